@@ -1,0 +1,4 @@
+Partial Class ipdadmitreport
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class accountwork
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AccountNameToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GuiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DefultAccountNameForLedgerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaleToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EntryToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnsalereportwhosale As System.Windows.Forms.Button
+    Friend WithEvents ServiceSaleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EntryToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RenewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MinimamQtyReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MinimamStockWithQuickOrderSystemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HqtWiseSaleWOneByOneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BillWiseAndPartyWiseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PersonReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaleReportToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CollectionReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HqtReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpeningAndPurStockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaleReportToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CollectionReportToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OutStandingToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemGroupWiseSummaryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NonMovingDumpStockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ErrorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IfBillAmtAndHsnAmtNoMatchRetailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaleRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewItemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemWiseProfitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BusinessChartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents HospitalSetupStateNametxtstateToStateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CessAndCessAmt0ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents NewToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,49 @@
+Partial Class accountwork
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents MasterCreationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TaxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccountNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateAndDeleteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateAndDeleteToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BillWiseOpeningAmountEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateAndDeleteToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InvoiceToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EntryToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateDeleteToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GodownNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EntryToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateDeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BarcodePrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InvoiceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaleReportBillWiseAndUpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EntryToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateDeleteToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateDeleteToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseReportBillWiseAndUpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccountWorkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReceiptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateDeleteToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VoucherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateDeleteToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CountraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccountSettleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreditNoteReturnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,53 @@
+Partial Class accountwork
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents EntryToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateDeleteToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CurrentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProductConvtStrip0To1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnstockretails As System.Windows.Forms.Button
+    Friend WithEvents RetailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WhosaleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btndailyreport As System.Windows.Forms.Button
+    Friend WithEvents ViewOfAccountToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnprofitreport As System.Windows.Forms.Button
+    Friend WithEvents ProfitBillWisewithoutTaxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents btnwhosale As System.Windows.Forms.Button
+    Friend WithEvents UpdateProductSerialNoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OneByOneLedzerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalePosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents QuotationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OrderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccountOnlyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReceiptToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VoucherToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccountSpecialToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExpiryReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProductWiseToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SupplierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompanySupplierProductToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents DataGridView1daybook As System.Windows.Forms.DataGridView
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents B1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PatientLegderRetailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoodsAndServiceTaxGstToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Gstr1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents txtexpiryscroll1 As System.Windows.Forms.Label
+    Friend WithEvents btnrefreshexpiry As System.Windows.Forms.Button
+End Class

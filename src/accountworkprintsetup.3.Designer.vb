@@ -1,0 +1,4 @@
+Partial Class accountworkprintsetup
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class employename
+    Inherits System.Windows.Forms.Form
+
+End Class

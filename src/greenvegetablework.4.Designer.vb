@@ -1,0 +1,4 @@
+Partial Class greenvegetablework
+    Inherits System.Windows.Forms.Form
+
+End Class

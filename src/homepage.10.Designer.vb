@@ -1,0 +1,54 @@
+Partial Class homepage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents EasyReportEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label6path As System.Windows.Forms.Label
+    Friend WithEvents PatientWiseTestReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents MoneyReceiptReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RegistrationDbullToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MedicineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MedicineEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox3evlazo As System.Windows.Forms.PictureBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents DailyCollectionAndExpenseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpdReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblemailid As System.Windows.Forms.Label
+    Friend WithEvents lblmobil As System.Windows.Forms.Label
+    Friend WithEvents lblwebsite As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents lblmobileno1 As System.Windows.Forms.Label
+    Friend WithEvents lblregno As System.Windows.Forms.Label
+    Friend WithEvents IPDSERVICEADMITREPORTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DailyProgressEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TreatmentChartEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EntryToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BloodRequestFormToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AppotimentReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label12mac As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents ReceptionCounterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents InvoiceBillFoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OTNotesEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents bt55 As Button
+    Friend WithEvents bt48 As Button
+    Friend WithEvents bt41 As Button
+    Friend WithEvents bt34 As Button
+    Friend WithEvents bt27 As Button
+    Friend WithEvents bt20 As Button
+    Friend WithEvents bt13 As Button
+    Friend WithEvents bt6 As Button
+    Friend WithEvents bt54 As Button
+    Friend WithEvents bt47 As Button
+    Friend WithEvents bt40 As Button
+    Friend WithEvents bt33 As Button
+    Friend WithEvents bt26 As Button
+    Friend WithEvents bt19 As Button
+End Class

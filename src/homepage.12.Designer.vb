@@ -1,0 +1,50 @@
+Partial Class homepage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DateTimePicker3 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DischargePatientToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DischargeSummaryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DischargeBillToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PatientStatusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RegNoWiseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DoctorWiseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PatientDuesShortToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PatientDuesDetailsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents DublicateReceiptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OPDBILLENTRYToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents QRPrintFindToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label2user As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents MaintainDatatbaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SmsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetUserPasswordSenderidToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ApiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetSmsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BlockSmsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ApiHelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SendDuesSmsToCustomerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents DrPrecripctionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BillEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents XRayReportEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents XRayReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents UserReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DaySetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents EntryToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox2 As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ServiceTaxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

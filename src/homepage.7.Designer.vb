@@ -1,0 +1,52 @@
+Partial Class homepage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents MasterEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DoctorNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DoctorTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PersonNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TransportingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DriverNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VanNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RoomNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RoomTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RegIdNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BillingEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UnitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TaxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProductToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccountMasterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchasesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreditNoteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DebitNoteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RegistrationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RegistrationToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents AttenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mainmenu As System.Windows.Forms.GroupBox
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents AccountsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MoneyReceiptToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OutdoorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestBookingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpdToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DiagnosticNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndoorEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RommBookingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingOptionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PathologyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestDoneReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RegistrationToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestBookingToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestReportDoneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PendingReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestReporDoneTNameWiseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DoctorListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,634 @@
+Imports System.Data.OleDb
+Partial Public Class homepage
+    Inherits System.Windows.Forms.Form
+
+    Private Sub NewToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem2.Click
+        ' Suggests the next purchase entry number as the highest stored entryno plus one. Example:
+        ' highest 41 suggests 42. On an empty table MAX returns NULL and NULL+1 stays NULL, which
+        ' the IsDBNull branch turns into 1. Nothing is written or reserved here, so the number is
+        ' only what the table held at the moment of the click.
+        cmd = New OleDbCommand("select max(entryno)+1 from purchaseentry", cnt)
+        reader = cmd.ExecuteReader
+        ' An aggregate query without GROUP BY returns exactly one row, so this loop runs once.
+        While reader.Read
+            If IsDBNull(reader.Item(0)) = True Then
+                ' The Integer is converted implicitly to the text "1".
+                purchaseentry.txtinvnoauoto.Text = 1
+            Else
+                purchaseentry.txtinvnoauoto.Text = reader.Item(0)
+            End If
+        End While
+        ' The reader must be closed before another command runs on cnt, because an OLE DB
+        ' connection refuses a new command while a DataReader is still open on it.
+        reader.Close()
+        ' An owned form stays in front of this window and is minimized and closed along with it.
+        Me.AddOwnedForm(purchaseentry)
+        purchaseentry.Show()
+    End Sub
+
+    Private Sub PurReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurReportToolStripMenuItem.Click
+        ' Swaps this window's Button1 for Button2 before the report opens. The same four steps
+        ' appear in the credit note and purchase return report handlers, so change them together.
+        Button1.Hide()
+        Button1.Enabled = False
+        Button2.Show()
+        Button2.Enabled = True
+        Me.AddOwnedForm(purupdate)
+        purupdate.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem3.Click
+        ' Opening for a new commission disables the grid and hides Button3 and Button5. The update
+        ' menu hides Button4 instead.
+        commissionentry.DataGridView1.Enabled = False
+        commissionentry.Button3.Hide()
+        commissionentry.Button5.Hide()
+        Me.AddOwnedForm(commissionentry)
+        commissionentry.Show()
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem.Click
+        ' Update mode hides Button4, the button the new-entry menu leaves visible.
+        commissionentry.Button4.Hide()
+        Me.AddOwnedForm(commissionentry)
+        commissionentry.Show()
+    End Sub
+
+    Private Sub SingleDoctorWilseAsPrDoctorNameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SingleDoctorWilseAsPrDoctorNameToolStripMenuItem.Click
+        Me.AddOwnedForm(Commissionreport)
+        Commissionreport.Show()
+    End Sub
+
+    Private Sub CommissionEntryDoctorAndTestWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommissionEntryDoctorAndTestWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(commissionreporttestwise)
+        commissionreporttestwise.Show()
+        ' The same report form serves two menus. This one hides GroupBox4, while the
+        ' person-and-test-wise menu hides GroupBox3 instead.
+        commissionreporttestwise.GroupBox4.Hide()
+    End Sub
+
+    Private Sub DayBookToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DayBookToolStripMenuItem1.Click
+        Me.AddOwnedForm(daybookreportwindow)
+        daybookreportwindow.Show()
+    End Sub
+
+    Private Sub SaleReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaleReportToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub BillWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(purreport)
+        purreport.Show()
+    End Sub
+
+    Private Sub BillWiseToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillWiseToolStripMenuItem1.Click
+        Me.AddOwnedForm(salereport)
+        salereport.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem4.Click
+        Me.AddOwnedForm(creditnoteentry)
+        creditnoteentry.Show()
+    End Sub
+
+    Private Sub CreditNoteReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreditNoteReportToolStripMenuItem.Click
+        Button1.Hide()
+        Button1.Enabled = False
+        Button2.Show()
+        Button2.Enabled = True
+        Me.AddOwnedForm(creditnoteupdate)
+        creditnoteupdate.Show()
+
+    End Sub
+
+    Private Sub PaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub ReceiptsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceiptsToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub PatientDuesDetailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatientDuesDetailsToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub ProductHistoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProductHistoryToolStripMenuItem.Click
+        Me.AddOwnedForm(producthistory)
+        producthistory.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem5.Click
+        Me.AddOwnedForm(debitnoteentry)
+        debitnoteentry.Show()
+
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem1.Click
+        Button1.Hide()
+        Button1.Enabled = False
+        Button2.Show()
+        Button2.Enabled = True
+        Me.AddOwnedForm(purchasereturnreport)
+        purchasereturnreport.Show()
+    End Sub
+
+    Private Sub LedzerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LedzerToolStripMenuItem.Click
+        Me.AddOwnedForm(ladgeraccount)
+        ladgeraccount.Show()
+
+    End Sub
+
+    Private Sub AdviceMedicineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdviceMedicineToolStripMenuItem.Click
+        Me.AddOwnedForm(advicemedicine)
+        advicemedicine.Show()
+    End Sub
+
+    Private Sub ReportAndUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportAndUpdateToolStripMenuItem.Click
+        Me.AddOwnedForm(appoimentreport)
+        appoimentreport.Show()
+    End Sub
+
+    Private Sub DoctorPrecribeReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoctorPrecribeReportToolStripMenuItem.Click
+        Me.AddOwnedForm(opdreport)
+        opdreport.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem6.Click
+        Me.AddOwnedForm(regornobooking)
+        regornobooking.Show()
+    End Sub
+
+    Private Sub ReportUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportUpdateToolStripMenuItem.Click
+        Me.AddOwnedForm(numberbookingreport)
+        numberbookingreport.Show()
+    End Sub
+
+    Private Sub DischargeSummaryReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DischargeSummaryReportToolStripMenuItem.Click
+        Me.AddOwnedForm(dischargesummaryreport)
+        dischargesummaryreport.Show()
+    End Sub
+
+    Private Sub DischargeBillReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DischargeBillReportToolStripMenuItem.Click
+        Me.AddOwnedForm(dischargereport)
+        dischargereport.Show()
+    End Sub
+
+    Private Sub OPDBIllReportAndUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OPDBIllReportAndUpdateToolStripMenuItem.Click
+        Me.AddOwnedForm(opdbillreport)
+        opdbillreport.Show()
+    End Sub
+    Private Sub NewToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        sampleentry.cmbregno.Enabled = True
+        Me.AddOwnedForm(sampleentry)
+        sampleentry.Show()
+        ' Update and delete are hidden because this path opens the form for a new sample entry.
+        sampleentry.btnupdate.Hide()
+        sampleentry.btndel.Hide()
+        cmd = New OleDbCommand("select max(idno)+1 from sampleentry", cnt)
+        reader = cmd.ExecuteReader
+        While reader.Read
+            If IsDBNull(reader.Item(0)) = True Then
+                sampleentry.txtidno.Text = 1
+            Else
+                sampleentry.txtidno.Text = reader.Item(0)
+            End If
+        End While
+        reader.Close()
+    End Sub
+
+    Private Sub SampleReportPatientWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SampleReportPatientWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(Testbookingreport)
+        Testbookingreport.Show()
+    End Sub
+
+    Private Sub SampleReportTestWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SampleReportTestWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(samplereportpatientwise)
+        samplereportpatientwise.Show()
+    End Sub
+
+    Private Sub VoucherEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VoucherEntryToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub NewToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem8.Click
+        Me.AddOwnedForm(expensesentryhospital)
+        expensesentryhospital.Show()
+        ' Update is hidden because this path creates a new voucher.
+        expensesentryhospital.btnupdate.Hide()
+        ' The shared expenses form is fixed to the "Voucher" entry type and the combo is disabled,
+        ' so entries made from this menu are always vouchers.
+        expensesentryhospital.cmbentrytype.Text = "Voucher"
+        expensesentryhospital.cmbentrytype.Enabled = False
+
+    End Sub
+
+    Private Sub VoucherReportUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VoucherReportUpdateToolStripMenuItem.Click
+        Me.AddOwnedForm(expensesreporthospital)
+        expensesreporthospital.Show()
+    End Sub
+
+    Private Sub SampleReportUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SampleReportUpdateToolStripMenuItem.Click
+        Me.AddOwnedForm(sampleentryreportupdate)
+        sampleentryreportupdate.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem9.Click
+        Me.AddOwnedForm(Roombooking)
+        Roombooking.Show()
+
+
+    End Sub
+
+    Private Sub UpdateDeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateDeleteToolStripMenuItem.Click
+        Me.AddOwnedForm(roombookingreport)
+        roombookingreport.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem10.Click
+        ' The registration edit fields are blanked before either form is chosen, so the next
+        ' registration starts empty. The cleared form is shown only when the else branch is taken.
+        registration.CMBgroupedit.Text = ""
+        registration.txtregidedit.Text = ""
+        registration.cmbrefedit.Text = ""
+        registration.cmbcategoryofpatientedit.Text = ""
+        registration.cmbselectrelectionedit.Text = ""
+        registration.txtnameofrelationedit.Text = ""
+        registration.txtaddressedit2.Text = ""
+        registration.txtcityedit.Text = ""
+        registration.txtstateedit.Text = ""
+        registration.txtmob1edit.Text = ""
+        registration.Cmboccupationedit.Text = ""
+        registration.txtageedit.Text = ""
+        registration.cmbsexedit.Text = ""
+        registration.txtheightedit.Text = ""
+        registration.txtweightedit.Text = ""
+        registration.txtremarksedit.Text = ""
+        registration.txtpaidfeeedit.Text = ""
+        registration.txtrefroomnoedit.Text = ""
+        registration.cmbdiagnosisedit.Text = ""
+        registration.cmbconsltantbyedit.Text = ""
+        registration.cmbpatienttypeedit.Text = ""
+
+        ' The label text is a String compared with an Integer, so it is converted to a number
+        ' first. Text such as "1" or "1.0" opens registrationoldnouse. Any other number opens
+        ' registration. Empty or non-numeric text throws an InvalidCastException here.
+        If lblregopentype.Text = 1 Then
+            Me.AddOwnedForm(registrationoldnouse)
+            registrationoldnouse.Show()
+        Else
+            Me.AddOwnedForm(registration)
+            registration.Show()
+        End If
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem2.Click
+        Me.AddOwnedForm(registrationreport)
+        registrationreport.Show()
+    End Sub
+
+    Private Sub DublicateRegNoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DublicateRegNoToolStripMenuItem.Click
+
+        Try
+            ' Duplicate cleanup, step one: add a temporary autoincrement column sno so that every
+            ' row, including rows with the same regid, gets its own number. The delete below
+            ' cannot tell identical duplicates apart without it.
+            cmd = New OleDbCommand("alter table registration add  column sno autoincrement", cnt)
+            cmd.ExecuteNonQuery()
+            ' Keep only the lowest-numbered row within each regid and delete the rest. Example:
+            ' three rows with regid 7 numbered 3, 9 and 12 keep row 3 and lose rows 9 and 12. Rows
+            ' whose regid occurs once are untouched, because their own sno is the group minimum.
+            cmd = New OleDbCommand("delete from registration where sno not in( SELECT * FROM(select min(sno) from registration group by regid) AS temp_tab)", cnt)
+            cmd.ExecuteNonQuery()
+            ' Drop sno only after the delete has used it, so the table ends with its previous
+            ' columns. If an earlier statement throws, control jumps to the Catch and the
+            ' statements after it do not run.
+            cmd = New OleDbCommand("alter table registration drop  column sno", cnt)
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        MsgBox("<----- success ----->")
+    End Sub
+
+    Private Sub NewToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub NewToolStripMenuItem11_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem11.Click
+
+        Me.AddOwnedForm(receiptentrypathoerp)
+        receiptentrypathoerp.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem12.Click
+        Me.AddOwnedForm(ladzerentery)
+        ladzerentery.Show()
+    End Sub
+
+    Private Sub UpdateAndDeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateAndDeleteToolStripMenuItem.Click
+        Me.AddOwnedForm(ladzerenteryupdate)
+        ladzerenteryupdate.Show()
+    End Sub
+
+    Private Sub AdviceMedicineTimeTableToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdviceMedicineTimeTableToolStripMenuItem.Click
+        Me.AddOwnedForm(advicemedicinetimetable)
+        advicemedicinetimetable.Show()
+
+    End Sub
+
+    Private Sub DoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoToolStripMenuItem.Click
+        Me.AddOwnedForm(Doctorconstlantname)
+        Doctorconstlantname.Show()
+    End Sub
+
+    Private Sub RegistrationWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub IPDPatientReportDateWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IPDPatientReportDateWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(patientidpdatewise)
+        patientidpdatewise.Show()
+    End Sub
+
+    Private Sub IPDDUESSUMMARYToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IPDDUESSUMMARYToolStripMenuItem.Click
+        ' Button4 is hidden before the dues summary is shown.
+        patientduesamtpatho.Button4.Hide()
+        Me.AddOwnedForm(patientduesamtpatho)
+        patientduesamtpatho.Show()
+    End Sub
+
+    Private Sub NormalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NormalToolStripMenuItem.Click
+        Me.AddOwnedForm(moneyreceiptreport)
+        moneyreceiptreport.Show()
+    End Sub
+
+    Private Sub ErpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErpToolStripMenuItem.Click
+        Me.AddOwnedForm(receiptpropertiesreport)
+        receiptpropertiesreport.Show()
+    End Sub
+
+    Private Sub BedTransferToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BedTransferToolStripMenuItem.Click
+        Me.AddOwnedForm(bedtransfer)
+        bedtransfer.Show()
+    End Sub
+
+    Private Sub DischargeBillNewPrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DischargeBillNewPrintToolStripMenuItem.Click
+        Me.AddOwnedForm(dischargebillgroupwise)
+        dischargebillgroupwise.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem13.Click
+        Me.AddOwnedForm(commissionentrymanual)
+        commissionentrymanual.Show()
+
+    End Sub
+
+    Private Sub NewToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem14.Click
+        moneyreceipt.cmbname.Enabled = True
+        ' Select has no effect while the form is not yet visible. On the first open, the call
+        ' repeated after Show is the one that puts focus on the receipt date.
+        moneyreceipt.DateTimePicker1recdate.Select()
+        Me.AddOwnedForm(moneyreceipt)
+        moneyreceipt.Show()
+        moneyreceipt.Label3vou.Text = "RECEIPT"
+        moneyreceipt.DateTimePicker1recdate.Select()
+    End Sub
+
+    Private Sub UpdateDeleteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateDeleteToolStripMenuItem1.Click
+        Me.AddOwnedForm(receiptreporthospital)
+        receiptreporthospital.Show()
+    End Sub
+
+    Private Sub BirthToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.AddOwnedForm(birthcertificate)
+        birthcertificate.Show()
+    End Sub
+
+    Private Sub DeathToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.AddOwnedForm(deathcertificate)
+        deathcertificate.Show()
+    End Sub
+
+    Private Sub MedicalFitnessToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.AddOwnedForm(medicalfitnesshospital)
+        medicalfitnesshospital.Show()
+    End Sub
+
+    Private Sub MedicalFitnessCertificateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub MedicalFitnessCertificateToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedicalFitnessCertificateToolStripMenuItem1.Click
+        Me.AddOwnedForm(medicalfitnesshospital)
+        medicalfitnesshospital.Show()
+    End Sub
+
+    Private Sub BirthCertificateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BirthCertificateToolStripMenuItem.Click
+        Me.AddOwnedForm(birthcertificate)
+        birthcertificate.Show()
+    End Sub
+
+    Private Sub DeathCertificateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeathCertificateToolStripMenuItem.Click
+        Me.AddOwnedForm(deathcertificate)
+        deathcertificate.Show()
+    End Sub
+
+    Private Sub MedicalFitnessCertificateForm1AARMSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedicalFitnessCertificateForm1AARMSToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub MedicalCertificateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedicalCertificateToolStripMenuItem.Click
+        Me.AddOwnedForm(medicalcertificatehospital)
+        medicalcertificatehospital.Show()
+    End Sub
+
+    Private Sub PrecrToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+
+
+    End Sub
+
+    Private Sub DoctorPrecribeWithHistoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoctorPrecribeWithHistoryToolStripMenuItem.Click
+        Me.AddOwnedForm(drprecribeentrydetail)
+        drprecribeentrydetail.Show()
+    End Sub
+
+    Private Sub UltrasoundToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UltrasoundToolStripMenuItem.Click
+        Me.AddOwnedForm(ultrasoundpage)
+        ultrasoundpage.Show()
+
+    End Sub
+
+    Private Sub EmployLedzerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployLedzerToolStripMenuItem.Click
+        ' Employee ledgers reuse the ledger form. GroupBox4 is shown and the group name is preset
+        ' to "EMPLOY" before Show, so the form opens on that group.
+        ladgeraccount.GroupBox4.Show()
+        ladgeraccount.cmbgroupname.Text = "EMPLOY"
+        Me.AddOwnedForm(ladgeraccount)
+        ladgeraccount.Show()
+    End Sub
+
+    Private Sub AttandanceSheetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AttandanceSheetToolStripMenuItem.Click
+        Me.AddOwnedForm(attandancesheetshow)
+        attandancesheetshow.Show()
+    End Sub
+
+    Private Sub ReportingToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportingToolStripMenuItem1.Click
+
+    End Sub
+
+    Private Sub PatientTestDrNameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatientTestDrNameToolStripMenuItem.Click
+        Me.AddOwnedForm(salepartypropathology)
+        salepartypropathology.Show()
+    End Sub
+
+    Private Sub ReceiveSampleTestWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceiveSampleTestWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(samplereportpatientwise)
+        samplereportpatientwise.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem15.Click
+        Me.AddOwnedForm(Roomname)
+        Roomname.Show()
+        ' Room status is disabled on a new room, so it is not chosen when the room is created.
+        Roomname.cmbroomstatus.Enabled = False
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem3.Click
+        Me.AddOwnedForm(roomnameupdate)
+        roomnameupdate.Show()
+    End Sub
+
+    Private Sub BToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BToolStripMenuItem.Click
+        Me.AddOwnedForm(branchtestsaleentry)
+        branchtestsaleentry.Show()
+    End Sub
+
+    Private Sub PathoErpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.AddOwnedForm(testgrouplistpatho)
+        testgrouplistpatho.Show()
+
+    End Sub
+
+    Private Sub HspitalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.AddOwnedForm(testgrouplisthospital)
+        testgrouplisthospital.Show()
+    End Sub
+
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub NewToolStripMenuItem7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem7.Click
+        Me.AddOwnedForm(sampleentry)
+        sampleentry.Show()
+        sampleentry.btndel.Hide()
+        sampleentry.btnupdate.Hide()
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+
+    End Sub
+
+    Private Sub SampleReportGroupWiseToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SampleReportGroupWiseToolStripMenuItem1.Click
+        Me.AddOwnedForm(samplereportgroupwise)
+        samplereportgroupwise.Show()
+    End Sub
+
+    Private Sub SampleReportGroupWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SampleReportGroupWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(samplereportgroupwise)
+        samplereportgroupwise.Show()
+    End Sub
+
+    Private Sub OldToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OldToolStripMenuItem.Click
+        Me.AddOwnedForm(testname)
+        testname.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem16.Click
+        Me.AddOwnedForm(testnamehospital)
+        testnamehospital.Show()
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem4.Click
+        Me.AddOwnedForm(testgrouplisthospital)
+        testgrouplisthospital.Show()
+    End Sub
+
+    Private Sub SampleReportPaidAmtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SampleReportPaidAmtToolStripMenuItem.Click
+        ' Recomputes paidamt for every row in sampleentry, because there is no WHERE clause.
+        ' Example: cashpay 300 and otherpay 200 give paidamt 500. If either column is NULL in a
+        ' row, the sum is NULL and that row's paidamt becomes NULL. There is no Try here, so a
+        ' database error leaves this click handler unhandled.
+        cmd = New OleDbCommand("update sampleentry set paidamt=cashpay+otherpay ", cnt)
+        cmd.ExecuteNonQuery()
+        MsgBox("<--- Success --->")
+
+    End Sub
+
+    Private Sub OutdoorToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OutdoorToolStripMenuItem1.Click
+
+    End Sub
+
+    Private Sub IndoorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IndoorToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub NewToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem17.Click
+        Me.AddOwnedForm(ipdservice)
+        ipdservice.Show()
+    End Sub
+
+    Private Sub IpdServiceViewGroupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IpdServiceViewGroupToolStripMenuItem.Click
+        Me.AddOwnedForm(ipdservicegroupwise)
+        ipdservicegroupwise.Show()
+    End Sub
+
+    Private Sub GroupReportSetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupReportSetupToolStripMenuItem.Click
+        Me.AddOwnedForm(groupreportbillsetup)
+        groupreportbillsetup.Show()
+    End Sub
+
+    Private Sub GroupReportSetupToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupReportSetupToolStripMenuItem1.Click
+        Me.AddOwnedForm(groupreportbillsetup)
+        groupreportbillsetup.Show()
+    End Sub
+
+    Private Sub RePrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RePrintToolStripMenuItem.Click
+        moneyreceipt.cmbname.Enabled = True
+        moneyreceipt.DateTimePicker1recdate.Select()
+        Me.AddOwnedForm(moneyreceipt)
+        moneyreceipt.Show()
+        moneyreceipt.Label3vou.Text = "RECEIPT"
+        ' Re-print mode marks the print type and locks the date, registration number, entry
+        ' control and TextBox1, so an existing receipt is printed again without those values being
+        ' changed.
+        moneyreceipt.txtprinttype.Text = "RE-PRINT"
+        moneyreceipt.DateTimePicker1recdate.Select()
+        moneyreceipt.receiptentry.Enabled = False
+        moneyreceipt.DateTimePicker1recdate.Enabled = False
+        moneyreceipt.cmbregno.Enabled = False
+        moneyreceipt.TextBox1.Enabled = False
+    End Sub
+
+    Private Sub GroupNameUnderEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupNameUnderEntryToolStripMenuItem.Click
+        Me.AddOwnedForm(groupnameunderentry)
+        groupnameunderentry.Show()
+    End Sub
+
+    Private Sub BarcodePrintingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BarcodePrintingToolStripMenuItem.Click
+        Me.AddOwnedForm(barcodesetdynemic)
+        barcodesetdynemic.Show()
+
+    End Sub
+
+    Private Sub PersonWiseTestWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PersonWiseTestWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(commissionreporttestwise)
+        commissionreporttestwise.Show()
+        ' Counterpart of the doctor-and-test-wise menu, which hides GroupBox4 on this same form.
+        commissionreporttestwise.GroupBox3.Hide()
+
+    End Sub
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class homepage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents WardNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EntryToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditAndDeleteToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UsernameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents DayBookToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IpdServiceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ServiceNameEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DischargeReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReceiveSampleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestReportNameWiseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DoctorPrecribeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FeeSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BankNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BarcodeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents Linkdailyreg As System.Windows.Forms.LinkLabel
+    Friend WithEvents Linkregreport As System.Windows.Forms.LinkLabel
+    Friend WithEvents Linkdischargereport As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Linkruppies As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents CloseSoftwareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents RiskBondToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button1 As Button
+    Friend WithEvents ODSlipToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NumberOrRegistrationBookingToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DateTimePicker2 As DateTimePicker
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents lblpcname As Label
+    Friend WithEvents Label4ip As Label
+    Friend WithEvents Labeldays As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Button5 As Button
+    Friend WithEvents ErrorSetupToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DefultAdminToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Button6 As Button
+End Class

@@ -1,0 +1,441 @@
+Imports System.Data.OleDb
+Partial Public Class inventoryproductlistflexwork
+    Inherits System.Windows.Forms.Form
+
+    Private Sub DataGridView1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
+        ' Shift shows the totals panel and loads the item details.
+        If e.KeyCode = Keys.ShiftKey Then
+            Label2.Text = "Total Qty:."
+            GroupBox4.Show()
+            Call iteminfodetals()
+        End If
+
+
+        If e.KeyCode = Keys.Escape Then
+            ' Escape re-enables the sale entry form before closing, so focus returns to its
+            ' product name.
+            saleentrywho.Enabled = True
+            saleentrywho.txtproductname.Select()
+            Me.Close()
+
+        End If
+
+
+        If e.KeyCode = Keys.Enter Then
+            ' With an empty grid CurrentRow would be Nothing, so the message stands in for the
+            ' hand-over.
+            If DataGridView1.Rows.Count = 0 Then
+                MsgBox("< --- Please Add Product Name --->")
+
+            Else
+                ' Cells 0, 2 and 3 go to the sale form as product name, sale rate and unit, so the
+                ' grid column order must stay as it is.
+                saleflexentry.txtproductname.Text = DataGridView1.CurrentRow.Cells(0).Value
+                saleflexentry.txtsalerate.Text = DataGridView1.CurrentRow.Cells(2).Value
+                saleflexentry.Label64.Text = DataGridView1.CurrentRow.Cells(3).Value
+
+                If DataGridView1.Rows.Count > 0 Then
+                    ' SELF_PRODUCT returns focus to the product name and closes at once, skipping
+                    ' the quantity defaults below.
+                    If DataGridView1.CurrentRow.Cells(0).Value <> "SELF_PRODUCT" Then
+                        saleflexentry.txtheight.Select()
+
+
+                    Else
+
+                        saleflexentry.txtproductname.Select()
+                        Me.Close()
+                        Exit Sub
+
+                    End If
+
+                End If
+
+
+                saleflexentry.txtproductname.BackColor = Color.White
+                saleflexentry.Enabled = True
+                If lblqtydata.Text <> "0" Then
+                    If batchcount = 1 Then
+                        saleflexentry.txtheight.Select()
+                        Me.Close()
+                    Else
+
+                        saleflexentry.txtheight.Select()
+                        Me.Close()
+                    End If
+
+                Else
+                    Me.Close()
+
+                    saleflexentry.txtheight.Select()
+
+
+                    ' With lblqtydata at "0" and unit PCS, height and width default to 1 and focus
+                    ' jumps straight to the sale rate.
+                    saleflexentry.txtheight.BackColor = Color.GreenYellow
+                    If saleflexentry.Label64.Text = "PCS" Then
+                        saleflexentry.txtheight.Text = "1"
+                        saleflexentry.txtwight.Text = "1"
+                        saleflexentry.txtsalerate.Select()
+                    End If
+
+                End If
+
+            End If
+        End If
+
+        If e.KeyCode = Keys.F3 Then
+            GroupBox1.Show()
+            cmbgroup.Select()
+
+        End If
+
+
+        If e.KeyCode = Keys.F4 Then
+            Dim dbcommand As OleDbCommandBuilder
+            Dim dbdataadapter As OleDbDataAdapter
+            Dim ds As DataSet
+
+            Dim str As String
+
+            Me.AddOwnedForm(productnameentry)
+            productnameentry.Show()
+            Try
+                productnameentry.Button1.Show()
+                productnameentry.Button3.Show()
+                productnameentry.Button7.Hide()
+                ds = New DataSet
+                str = "select * from productname where productname=?"
+                dbdataadapter = New OleDbDataAdapter(str, cnt)
+                dbdataadapter.SelectCommand.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
+                dbcommand = New OleDbCommandBuilder(dbdataadapter)
+                dbdataadapter.Fill(ds, "productname")
+                ' Fields are copied by column position 0 to 18, so the productname table's column
+                ' order must match this list. If no row is found, Rows(0) throws, the message
+                ' shows and the editor stays open with blank fields.
+                productnameentry.txtserialno.Text = ds.Tables(0).Rows(0).Item(0)
+                productnameentry.cmbgroup.Text = ds.Tables(0).Rows(0).Item(1)
+                productnameentry.cmbproductname.Text = ds.Tables(0).Rows(0).Item(2)
+                productnameentry.txtproductnamedit.Text = ds.Tables(0).Rows(0).Item(2)
+                productnameentry.txtcompanyname.Text = ds.Tables(0).Rows(0).Item(3)
+                productnameentry.txtmfg.Text = ds.Tables(0).Rows(0).Item(4)
+                productnameentry.cmbunit.Text = ds.Tables(0).Rows(0).Item(5)
+                productnameentry.txtpack1.Text = ds.Tables(0).Rows(0).Item(6)
+                productnameentry.txtpack2loose.Text = ds.Tables(0).Rows(0).Item(7)
+                productnameentry.txthsncode.Text = ds.Tables(0).Rows(0).Item(8)
+                productnameentry.cmbpurtax.Text = ds.Tables(0).Rows(0).Item(9)
+                productnameentry.cmbsaletax.Text = ds.Tables(0).Rows(0).Item(10)
+                productnameentry.cmbmedicine.Text = ds.Tables(0).Rows(0).Item(11)
+                productnameentry.cmbdays.Text = ds.Tables(0).Rows(0).Item(12)
+                productnameentry.cmbtime.Text = ds.Tables(0).Rows(0).Item(13)
+                productnameentry.cnbdose.Text = ds.Tables(0).Rows(0).Item(14)
+                productnameentry.txtbarcodeno.Text = ds.Tables(0).Rows(0).Item(15)
+                productnameentry.txtboxqty.Text = ds.Tables(0).Rows(0).Item(16)
+                productnameentry.txtcomposition.Text = ds.Tables(0).Rows(0).Item(17)
+                productnameentry.txtminqty.Text = ds.Tables(0).Rows(0).Item(18)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+
+            End Try
+            Try
+                ' The stock query uses the serial number filled in just above, so it depends on
+                ' that block having succeeded. With several batches, the last row read is what the
+                ' editor shows.
+                cmd = New OleDbCommand("select batchno,oppqty,mrprate,salerate,traderate,purrate from stockentry where serialno=?", cnt)
+                cmd.Parameters.AddWithValue("@serialno", productnameentry.txtserialno.Text)
+                reader = cmd.ExecuteReader
+                Do While reader.Read
+                    productnameentry.txtbatch.Text = reader(0)
+                    productnameentry.txtbatchnoedit.Text = reader(0)
+                    productnameentry.txtoppqty.Text = reader(1)
+                    productnameentry.txtmrp.Text = reader(2)
+                    productnameentry.txtsale.Text = reader(3)
+                    productnameentry.txttrade.Text = reader(4)
+                    productnameentry.txtpur.Text = reader(5)
+                Loop
+            Catch ex As Exception
+                MsgBox(ex.Message)
+
+            End Try
+            cmd = New OleDbCommand("select productname from stockentry where productname=?", cnt)
+            cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
+            reader = cmd.ExecuteReader
+            ' Any stock row for the product locks the box quantity in the editor.
+            Do While reader.Read
+                productnameentry.txtboxqty.Enabled = False
+
+            Loop
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Does nothing while lblqtydata shows "0". A batchcount of 1 takes the FIFO path; any other
+    ''' count shows the full batch list.
+    ''' </summary>
+    Sub productbatchdetailswho()
+        If lblqtydata.Text <> "0" Then
+            ' The batch count is re-read only under FIFO batch sale. Otherwise the value already
+            ' held in batchcount is used.
+            If fifobatchsale = 1 Then
+                Try
+                    cmd = New OleDbCommand("select count(batchno) from stockentry where productname=?", cnt)
+                    cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
+                    reader = cmd.ExecuteReader
+                    Do While reader.Read
+                        ' Each row read overwrites batchcount, so the last row read decides.
+                        Me.batchcount = reader(0)
+
+                    Loop
+                    reader.Close()
+
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
+                If Me.batchcount = 1 Then
+                    Call fifobatchnoshow()
+                Else
+                    Call batchnogeneralshow()
+                End If
+
+            Else
+                If Me.batchcount = 1 Then
+                    Call fifobatchnoshow()
+                Else
+                    Call batchnogeneralshow()
+                End If
+
+            End If
+
+        End If
+    End Sub
+    Sub batchnogeneralshow()
+        saleentrywho.DataGridView1ALLNOBATCH.Rows.Clear()
+        ' Lists the product's batches that still hold stock (totalstock<>0), joined to productname
+        ' for the sale tax. The product is taken from saleentrywho.txtproductname, not from this
+        ' window's grid.
+        cmd = New OleDbCommand("select st.totalstock,st.batchno,st.mrprate,st.salerate,st.purrate,st.scheme,st.disper,st.expirydate,p.saletax from stockentry st,productname p where st.productname=p.productname and st.productname=? and totalstock<>0", cnt)
+        cmd.Parameters.AddWithValue("@productname", saleentrywho.txtproductname.Text)
+        reader = cmd.ExecuteReader
+        Dim i As Integer = 0
+        Dim b As Decimal
+        Dim j As Integer = 0
+
+        Do While reader.Read
+            i = 1
+            Dim kz As Integer = 0
+            b = reader(0)
+
+            For j = 0 To saleentrywho.DataGridView1.Rows.Count - 1
+
+                ' A batch already on the bill matches on batch number (cell 1) and product name
+                ' (cell 0). Every matching bill row is subtracted, so one batch entered twice is
+                ' taken away twice.
+                If saleentrywho.DataGridView1.Rows(j).Cells(1).Value = reader(1) And saleentrywho.DataGridView1.Rows(j).Cells(0).Value = saleentrywho.txtproductname.Text Then
+                    ' Available quantity is stock less the bill's cells 4 and 5. For example,
+                    ' stock 50 with one bill row of 10 and 2 leaves 38. Val turns a blank cell
+                    ' into 0.
+                    b = b - Val(Val(saleentrywho.DataGridView1.Rows(j).Cells(4).Value) + Val(saleentrywho.DataGridView1.Rows(j).Cells(5).Value))
+                    kz = 1
+                End If
+            Next j
+
+
+
+            ' With no matching bill row the stored totalstock is shown as read.
+            If kz = 0 Then
+                ' Column 0 starts at 0 and the remaining stock goes in column 9, after the sale
+                ' tax.
+                saleentrywho.DataGridView1ALLNOBATCH.Rows.Add(0, reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(0))
+            Else
+                saleentrywho.DataGridView1ALLNOBATCH.Rows.Add(0, reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), b)
+
+            End If
+
+        Loop
+        reader.Close()
+        If saleentrywho.DataGridView1ALLNOBATCH.Rows.Count > 0 Then
+
+            For i = 0 To saleentrywho.DataGridView1ALLNOBATCH.Rows.Count - 1
+
+                ' Column 11 is set to "O" when the batch appears in purchaseentrydetail.
+                cmd = New OleDbCommand("select * from purchaseentrydetail where productname=? and batchno=?", cnt)
+                cmd.Parameters.AddWithValue("@productname", saleentrywho.txtproductname.Text)
+                cmd.Parameters.AddWithValue("@batchno", Convert.ToString(saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value))
+                reader = cmd.ExecuteReader
+                Do While reader.Read
+
+                    saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(11).Value = "O"
+                Loop
+                reader.Close()
+
+
+                ' This runs after the "O" marking, so a batchsymbol from purchaseentrydetailest
+                ' replaces it. Keep this order.
+                cmd = New OleDbCommand("select batchsymbol from purchaseentrydetailest where productname=? and batchno=?", cnt)
+                cmd.Parameters.AddWithValue("@productname", saleentrywho.txtproductname.Text)
+                cmd.Parameters.AddWithValue("@batchno", Convert.ToString(saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value))
+                reader = cmd.ExecuteReader
+                Do While reader.Read
+                    saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(11).Value = reader(0)
+                Loop
+                reader.Close()
+            Next i
+            saleentrywho.DataGridView1ALLNOBATCH.Show()
+            saleentrywho.DataGridView1ALLNOBATCH.Select()
+            Call casesprintbatchwho()
+        Else
+            ' With no batch in stock, the list is hidden and the batch number is typed into
+            ' txtbatchno instead.
+            saleentrywho.txtbatchno.Enabled = True
+            saleentrywho.Enabled = True
+            saleentrywho.DataGridView1ALLNOBATCH.Hide()
+            saleentrywho.txtbatchno.Select()
+
+        End If
+    End Sub
+    Private Sub inventoryproductlist_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        GroupBox4.Hide()
+        GroupBox1.Hide()
+        DataGridView1.Select()
+        Try
+            ' The sales setup flags are read once at load. Each row read overwrites them, so the
+            ' last row decides. Only a realtimestock of exactly 1 turns live stock on.
+            cmd = New OleDbCommand("select showstocktype,fifobatchsale,realtimestock from salessetup", cnt)
+            reader = cmd.ExecuteReader
+            Do While reader.Read
+                Me.showstocktype = reader(0)
+                Me.fifobatchsale = reader(1)
+                If reader(2) = 1 Then
+                    lblrealtimestock.Text = 1
+                Else
+                    lblrealtimestock.Text = 0
+                End If
+            Loop
+            reader.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        DataGridView3composition.Hide()
+        DataGridView2.Hide()
+        Button1.Hide()
+        Try
+
+            ' The shared reader is closed before cnt runs the next command, since an OLE DB
+            ' connection serves one open reader at a time.
+            reader.Close()
+            ' max(serialno)+1 is NULL when productname has no rows, so numbering starts at 1.
+            ' Otherwise the barcodes repeat the number around "000", for example 42 gives
+            ' "4200042".
+            cmd = New OleDbCommand("select max(serialno)+1 from productname", cnt)
+            reader = cmd.ExecuteReader
+            Do While reader.Read
+                If IsDBNull(reader(0)) Then
+                    txtserialno.Text = 1
+                    txtbarcodeno.Text = 1
+                    txtbatchbarcode.Text = 1
+                Else
+                    txtserialno.Text = reader(0)
+                    txtbarcodeno.Text = reader(0) & "000" & reader(0)
+                    txtbatchbarcode.Text = reader(0) & "000" & reader(0)
+
+                End If
+
+            Loop
+            reader.Close()
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        Try
+
+            cmd = New OleDbCommand("select * from productgroup", cnt)
+            reader = cmd.ExecuteReader
+            Do While reader.Read
+                cmbgroup.Items.Add(reader(1))
+
+            Loop
+            reader.Close()
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        Try
+
+            cmd = New OleDbCommand("select showsaletype,batchname from salessetup", cnt)
+            reader = cmd.ExecuteReader
+            Do While reader.Read
+                ' Sale types W and O use the single pack quantity field in place of pack2 and its
+                ' label.
+                If reader(0) = "W" Or reader(0) = "O" Then
+                    txtpack2.Hide()
+                    txtpack2.Enabled = False
+                    txtpackqty.Show()
+                    txtpackqty.Enabled = True
+                    Label8.Hide()
+                    Label40.Show()
+                    GroupBox2.Hide()
+                Else
+                    txtpack2.Show()
+                    txtpack2.Enabled = True
+                    txtpackqty.Hide()
+                    txtpackqty.Enabled = False
+                    Label8.Show()
+                    Label40.Hide()
+                    GroupBox2.Show()
+
+                End If
+
+            Loop
+            reader.Close()
+            If lblrealtimestock.Text = 1 Then
+                If DataGridView1.Rows.Count > 0 Then
+                    Dim i As Integer = 0
+
+                    ' Live stock replaces column 1 with the sum over all of the product's batches,
+                    ' or "0" when it has none.
+                    For i = 0 To DataGridView1.Rows.Count - 1
+
+                        cmd = New OleDbCommand("select sum(totalstock) from stockentry where productname=?", cnt)
+                        cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1.Rows(i).Cells(0).Value))
+                        reader = cmd.ExecuteReader
+                        Do While reader.Read
+                            If IsDBNull(reader(0)) Then
+                                DataGridView1.Rows(i).Cells(1).Value = "0"
+                            Else
+                                DataGridView1.Rows(i).Cells(1).Value = reader(0)
+                            End If
+
+                        Loop
+                        reader.Close()
+                        ' The displayed rate is the last salerate row read. When the product has
+                        ' no stock rows, the cell keeps its earlier value.
+                        cmd = New OleDbCommand("select salerate from stockentry where productname=?", cnt)
+                        cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1.Rows(i).Cells(0).Value))
+                        reader = cmd.ExecuteReader
+                        Do While reader.Read
+                            If IsDBNull(reader(0)) Then
+                                DataGridView1.Rows(i).Cells(2).Value = "0"
+                            Else
+                                DataGridView1.Rows(i).Cells(2).Value = reader(0)
+                            End If
+
+                        Loop
+                        reader.Close()
+
+                    Next i
+
+
+                End If
+
+            End If
+            ' GroupBox2 ends hidden whichever sale type branch ran above.
+            GroupBox2.Hide()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+
+    End Sub
+
+End Class

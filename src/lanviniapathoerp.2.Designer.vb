@@ -1,0 +1,53 @@
+Partial Class lanviniapathoerp
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents lblusernamepatho As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents SeriesNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReceiptVoucherReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PatientLedzerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents TestNameGroupListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DaiyReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SampleBookingFindingReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WorkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NnnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TestRemarksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccountToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseEstToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StockToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PatientTestReportQuickToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents SettingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WhatsAppToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewItemToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PackageSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UpdateToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ErrorCheckToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox7foradd As System.Windows.Forms.PictureBox
+    Friend WithEvents homepicadd1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6gold As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox7silver As System.Windows.Forms.GroupBox
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,4 @@
+Partial Class newjobentry
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class opd
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmbdoctorname As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents MaskedTextimetime As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents groupparyinfo1 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtmail As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents txtpaidfee As System.Windows.Forms.TextBox
+    Friend WithEvents txtmob1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtstate As System.Windows.Forms.TextBox
+    Friend WithEvents txtcity As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Public WithEvents datetimetxtdateofbirth As System.Windows.Forms.DateTimePicker
+    Friend WithEvents cmbgender As System.Windows.Forms.ComboBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents txtage As System.Windows.Forms.TextBox
+    Friend WithEvents txtweight As System.Windows.Forms.TextBox
+    Friend WithEvents txtheight As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents txtaddress1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents txtnameofrelation As System.Windows.Forms.TextBox
+    Friend WithEvents txtname As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents txtpatientqueno As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtno As System.Windows.Forms.TextBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents BTNEDIT As System.Windows.Forms.Button
+    Friend WithEvents btndone As System.Windows.Forms.Button
+    Friend WithEvents DataGridView1diagnocis As System.Windows.Forms.DataGridView
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtroomno As System.Windows.Forms.TextBox
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox1doctor As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents RichTextBox2clinic As System.Windows.Forms.RichTextBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+End Class

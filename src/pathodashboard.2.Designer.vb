@@ -1,0 +1,57 @@
+Partial Class pathodashboard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents EnglishToHindiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents TestNameFixedListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents cmbtestname As System.Windows.Forms.ComboBox
+    Friend WithEvents DataGridView2testname As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView1testgroup As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewLinkColumn
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents PatinetDuesAmtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PendingTestReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents MultiReportPrint1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PersonReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CollectSampleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PersonNameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MiniStatmentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox5 As PictureBox
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents mainmenu As GroupBox
+    Friend WithEvents lblpath As Label
+    Friend WithEvents XRAYToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PrintAndEntryReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents XRayReportPrintToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents DataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents Column2 As DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As DataGridViewTextBoxColumn
+    Friend WithEvents WidalToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SampleReportAllDateWiseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NewEpToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents UpdaeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CkToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ErrorSetupToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SampleErrorToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents Label23 As Label
+End Class

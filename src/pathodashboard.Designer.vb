@@ -1,0 +1,56 @@
+Partial Class pathodashboard
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents MasterEntryToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DoctorTypeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DoctorNameToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AccountToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TestNameToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DiagosisNameToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PathlogyToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SampleReceiveToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TestReportEntryToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SettingToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CloseProgramToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ReportingToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents TestListToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents DoctorNameToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents RegistrationToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents TestBookingToolStripMenuItem3 As ToolStripMenuItem
+    Friend WithEvents ReceiveSampleToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TestReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TestReportNameWiseToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CommissionReportToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents LeaveReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DayBookToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SettingToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents BarcodeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Labeldays As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label4ip As Label
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents DateTimePicker2 As DateTimePicker
+    Friend WithEvents DateTimePicker1 As DateTimePicker
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents DATETIMEPIKER1today As DateTimePicker
+    Friend WithEvents Label2user As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Labelmob1 As Label
+    Friend WithEvents Labeladd2 As Label
+    Friend WithEvents Labeladd1 As Label
+    Friend WithEvents Labelcompany As Label
+    Friend WithEvents DailyCollectionExpensesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RegistrationReportToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents AccountWorkToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ReceiptsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents VoucherExpensesToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PatientWiseTestReportToolStripMenuItem As ToolStripMenuItem
+End Class

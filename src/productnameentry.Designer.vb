@@ -1,0 +1,54 @@
+Partial Class productnameentry
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtbarcodeno As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtpur As System.Windows.Forms.TextBox
+    Friend WithEvents txttrade As System.Windows.Forms.TextBox
+    Friend WithEvents txtsale As System.Windows.Forms.TextBox
+    Friend WithEvents txtmrp As System.Windows.Forms.TextBox
+    Friend WithEvents txtoppqty As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents txtbatch As System.Windows.Forms.TextBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents txtproductnamedit As System.Windows.Forms.TextBox
+    Friend WithEvents txtbatchnoedit As System.Windows.Forms.TextBox
+    Friend WithEvents lblboxqty As System.Windows.Forms.Label
+    Friend WithEvents txtboxqty As System.Windows.Forms.TextBox
+    Friend WithEvents txtbatchbarcode As System.Windows.Forms.TextBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents txtcompanyname As System.Windows.Forms.TextBox
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewButtonColumn1 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents txtcomposition As System.Windows.Forms.TextBox
+    Friend WithEvents txtminqty As System.Windows.Forms.TextBox
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents DataGridView3composition As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewButtonColumn2 As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents txtoldpack As System.Windows.Forms.TextBox
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents txtcurrentqty As System.Windows.Forms.TextBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents txtsalerate As System.Windows.Forms.TextBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents txtcessper As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents txtcessamt As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents txtrackno As System.Windows.Forms.TextBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents txtsostwaretype As System.Windows.Forms.TextBox
+End Class

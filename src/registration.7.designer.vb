@@ -1,0 +1,54 @@
+Partial Class registration
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents datetimepikeredit As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents cmbdiagnosis As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbdiagnosisedit As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbpatienttypeedit As System.Windows.Forms.ComboBox
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents txtviewedit As System.Windows.Forms.TextBox
+    Friend WithEvents txtviewfee As System.Windows.Forms.TextBox
+    Friend WithEvents cmbpatienttype As System.Windows.Forms.ComboBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents cmbconsltantby As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbconsltantbyedit As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtrecno As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents lblsize As System.Windows.Forms.Label
+    Friend WithEvents lblmrp As System.Windows.Forms.Label
+    Friend WithEvents lblbcode As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents txtbarcode As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents txtbarcodeedit As System.Windows.Forms.TextBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents cmbbarcodeserach As System.Windows.Forms.ComboBox
+    Friend WithEvents txtno As System.Windows.Forms.TextBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents txtnoed As System.Windows.Forms.TextBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents grouppatientprevies As System.Windows.Forms.GroupBox
+    Friend WithEvents txttotaldays As System.Windows.Forms.TextBox
+    Friend WithEvents cmbregprevies As System.Windows.Forms.ComboBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents picture1photo As System.Windows.Forms.PictureBox
+    Friend WithEvents picboxpatientqrcode As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents txtcity As System.Windows.Forms.ComboBox
+    Friend WithEvents txtstate As System.Windows.Forms.ComboBox
+    Friend WithEvents txtmob2 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtyear As System.Windows.Forms.TextBox
+    Friend WithEvents Cachedtestdonereportshortrpt11 As tortanix.Cachedtestdonereportshortrpt1
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+End Class

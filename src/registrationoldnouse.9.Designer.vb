@@ -1,0 +1,53 @@
+Partial Class registrationoldnouse
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Cachedtestdonereportshortrpt11 As tortanix.Cachedtestdonereportshortrpt1
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents cmbmarotalstatus As System.Windows.Forms.ComboBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents cmbmaritalstatusedit As System.Windows.Forms.ComboBox
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents lblopdprint As System.Windows.Forms.Label
+    Friend WithEvents txtregnodublicate As System.Windows.Forms.Label
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents chkdefultpicture As System.Windows.Forms.CheckBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents lblusermake As System.Windows.Forms.Label
+    Friend WithEvents txtspo2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents txtprbpm As System.Windows.Forms.TextBox
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents txtprbpmedit As System.Windows.Forms.TextBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents txtspo2edit As System.Windows.Forms.TextBox
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents cmbtitle As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbtitleedit As System.Windows.Forms.ComboBox
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents cmbcountryname As System.Windows.Forms.ComboBox
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents cmbcountrynameedit As System.Windows.Forms.ComboBox
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents txtregnoextra As System.Windows.Forms.TextBox
+    Friend WithEvents txtmanualregno As System.Windows.Forms.TextBox
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents txtmanualregedit As System.Windows.Forms.TextBox
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents cmbsearchregnoedit As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents cmbformatname As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents datetimetxtdateofbirth As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DataGridView1registrationrpt As System.Windows.Forms.DataGridView
+End Class

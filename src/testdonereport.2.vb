@@ -1,0 +1,4 @@
+Partial Public Class testdonereport
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class testname
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents txttestnet As System.Windows.Forms.TextBox
+    Friend WithEvents cmbtesttax As System.Windows.Forms.ComboBox
+    Friend WithEvents txttestcharge As System.Windows.Forms.TextBox
+    Friend WithEvents txttestcode As System.Windows.Forms.TextBox
+    Friend WithEvents txttestname As System.Windows.Forms.TextBox
+    Friend WithEvents cmbtestgroup As System.Windows.Forms.ComboBox
+    Friend WithEvents txttestid As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents txttestnameedit As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents cmbtestnameedit As System.Windows.Forms.ComboBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents txtnetcostedit As System.Windows.Forms.TextBox
+    Friend WithEvents cmbtaxedit As System.Windows.Forms.ComboBox
+    Friend WithEvents txttestchargeedit As System.Windows.Forms.TextBox
+    Friend WithEvents txtcodeedit As System.Windows.Forms.TextBox
+    Friend WithEvents cmbgroupedit As System.Windows.Forms.ComboBox
+    Friend WithEvents txttestidedit As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents DataGridView1testname As System.Windows.Forms.DataGridView
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents cmbtestnamedelete As System.Windows.Forms.ComboBox
+    Friend WithEvents txtidnodelete As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmbtestheading As System.Windows.Forms.ComboBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+End Class

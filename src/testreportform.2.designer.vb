@@ -1,0 +1,4 @@
+Partial Class testreportform
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,5 @@
+Partial Class testreportformquick
+    Inherits System.Windows.Forms.Form
+
+
+End Class

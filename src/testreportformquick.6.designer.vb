@@ -1,0 +1,4 @@
+Partial Class testreportformquick
+    Inherits System.Windows.Forms.Form
+
+End Class

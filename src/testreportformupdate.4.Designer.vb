@@ -1,0 +1,4 @@
+Partial Class testreportformupdate
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Sets the form's public access; the designer half supplies Dispose and InitializeComponent.
+''' </summary>
+Public Class viewtestidform
+
+End Class
