@@ -22,6 +22,8 @@ Partial Public Class dailycollection
     Friend WithEvents txttotalamt As System.Windows.Forms.TextBox
     Friend WithEvents DataGridView1testname As System.Windows.Forms.DataGridView
 
+    Dim totalcollection, regamt, sampleamt, dischargeamt, voucheramt, opdbillamt, opdbillamtlst, ipdamt, advamt As Decimal
+
     ''' <summary>
     ''' Fills the test grid with one row per test. Cell 2 is the total received in the date range,
     ''' cell 3 the part with a nonzero regno, cell 4 the part with regno 0, and cell 5 the count of

@@ -49,6 +49,8 @@ Partial Public Class drprescriptioneye
     Friend WithEvents Label43 As System.Windows.Forms.Label
     Friend WithEvents Label42 As System.Windows.Forms.Label
 
+    Dim likeproduct As Decimal
+
     ''' <summary>
     ''' Buttons, groups and the grid stay hidden until new-patient or lookup mode is chosen.
     ''' </summary>

@@ -43,6 +43,8 @@ Partial Public Class insuranceaayushmanreport
     Friend WithEvents Button20 As System.Windows.Forms.Button
     Friend WithEvents Button21 As System.Windows.Forms.Button
 
+    Dim regamt, ipdamt, roombookamt, sampleamt, recamttest, recamtmoney, recamtser As Decimal
+
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Me.Close()
     End Sub

@@ -31,6 +31,8 @@ Partial Public Class ipdserviceentrydatewise
     Friend WithEvents Button8 As System.Windows.Forms.Button
     Friend WithEvents lbladmittime As System.Windows.Forms.Label
 
+    Dim ipdreceamt As Decimal
+
     Private Sub cmbregno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbregno.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Choosing a number also fires SelectedIndexChanged, so picking and then pressing

@@ -1,6 +1,10 @@
 Partial Public Class labreportingquick
     Inherits System.Windows.Forms.Form
 
+    Dim parameter1 As String
+    Dim parameter2 As String
+    Dim splreport As String
+
     ''' <summary>
     ''' Fills derived rows of DataGridView1result from values typed into the same grid, in one pass
     ''' from top to bottom. Column 0 holds the row label and column 2 the value. Label1.Text picks

@@ -43,6 +43,10 @@ Partial Public Class labreportingquickerpnew
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents lblnexttest As System.Windows.Forms.Label
 
+    Dim parameter1 As String
+    Dim parameter2 As String
+    Dim splreport As String
+
     Private Sub labreportingquick_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DataGridView2selectedtest.Hide()
 

@@ -81,7 +81,7 @@ Partial Public Class ladgeraccountsingle
             If Me.TextBox1.Text = "COMPANY-SUNDRY CRE" Then
                 ' The balance is the unsigned difference rounded to two places. For example, debit
                 ' 1500.456 and credit 1000 give 500.46.
-                Me.txtbal.Text = Math.Abs(Math.Round(((Val(Me.txtdramt.Text) - Val(Val(Me.txtcramt.Text))), 2)))
+                Me.txtbal.Text = Math.Abs(Math.Round((Val(Me.txtdramt.Text) - Val(Val(Me.txtcramt.Text))), 2))
 
             Else
                 Me.txtbal.Text = Math.Abs(Math.Round(((Val(Me.txtdramt.Text) - Val(Me.txtcramt.Text))), 2))

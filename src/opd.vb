@@ -4,6 +4,8 @@ Imports System.IO
 Partial Public Class opd
     Inherits System.Windows.Forms.Form
 
+    Dim doctorqlf, Doctortype, pathname, unitnameopd As String
+
     ''' <summary>
     ''' Finishes a visit. It needs a registration number and fills empty grids with placeholder
     ''' rows. If CheckBox1 is ticked, it fills reporta and shows the preview before asking. After

@@ -4,6 +4,7 @@ Public Class pathoerppateintlist
     Dim counter As Integer
     Dim CompanyName As String
     Dim groupname As String
+    Dim int As Integer
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         For int = 0 To DataGridView1.Rows.Count - 1
             ' A row is highlighted when any of its first three cells is selected. The fourth

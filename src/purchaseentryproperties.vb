@@ -54,6 +54,8 @@ Partial Public Class purchaseentryproperties
     Friend WithEvents Column6 As System.Windows.Forms.DataGridViewButtonColumn
     Friend WithEvents Label8 As System.Windows.Forms.Label
 
+    Dim ascnonew, ascnoold, entryno As Decimal
+
     Private Sub ComboBox5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbpaymenttype.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Enter moves focus to the next control in tab order instead of being taken by the

@@ -123,6 +123,7 @@ Partial Public Class salebillprint
     Dim mrprate As String
     Dim netrnd As String
     Dim unitname As String
+    Dim Fixrate As Decimal
 
     ''' <summary>
     ''' InitializeComponent must run before any control field is read. Until it assigns them they

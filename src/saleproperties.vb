@@ -56,6 +56,8 @@ Partial Public Class saleproperties
     Friend WithEvents Column6 As System.Windows.Forms.DataGridViewButtonColumn
     Friend WithEvents Label8 As System.Windows.Forms.Label
 
+    Dim ascnonew, ascnoold, entryno As Decimal
+
 
     Private Sub ComboBox5_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbpaymenttype.KeyDown
 

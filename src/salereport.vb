@@ -29,6 +29,10 @@ Partial Public Class salereport
     Friend WithEvents Column37 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents cmbinvformat As System.Windows.Forms.ComboBox
 
+    Dim totalamtest, totaldisest, totaltaxest, totaladjest, totalfireght, totalroundest, netestpuramt As Decimal
+    Dim totalamtpk, totaldispk, totaltaxpk, totaladjpk, totalfireghtpk, totalroundpk, netamtpk As Decimal
+    Dim amt1, amt2 As Decimal
+
     Private Sub salereport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RichTextBox1.Hide()
         GroupBox4.Hide()

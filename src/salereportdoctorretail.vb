@@ -3,6 +3,10 @@ Imports System.Drawing.Drawing2D
 Partial Public Class salereportdoctorretail
     Inherits System.Windows.Forms.Form
 
+    Dim totalamtest, totaldisest, totaltaxest, totaladjest, totalfireght, totalroundest, netestpuramt As Decimal
+    Dim totalamtpk, totaldispk, totaltaxpk, totaladjpk, totalfireghtpk, totalroundpk, netamtpk As Decimal
+    Dim amt1, amt2 As Decimal
+
     ''' <summary>
     ''' Builds the doctor report from sale rows, then estimate rows, then credit note rows, and
     ''' fills the total boxes. Rows are appended in that order, and later steps depend on it.

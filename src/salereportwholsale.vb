@@ -5,6 +5,8 @@ Imports System.Data.SqlClient
 Partial Public Class salereportwholsale
     Inherits System.Windows.Forms.Form
 
+    Dim recamt As Decimal
+
     ''' <summary>
     ''' Key handler for the report grid. F3 opens the search panel, Escape goes back to the filters,
     ''' and Enter opens the selected document in its entry form. Each Enter branch is chosen by the

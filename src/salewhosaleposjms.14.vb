@@ -19,7 +19,7 @@ Partial Public Class salewhosaleposjms
                 ff.DataGridView1registrationrpt.Columns(2).Width = 200
                 ff.DataGridView1registrationrpt.Columns(3).Width = 151
                 ff.txtaccountname.Select()
-                sign = 0
+                suggest.sign = 0
                 Exit Sub
             Else
                 RichTextBox2shipto.Hide()

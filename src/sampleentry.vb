@@ -37,6 +37,13 @@ Partial Public Class sampleentry
     Friend WithEvents Column21 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents cmbpatientfindtype As System.Windows.Forms.ComboBox
 
+    Dim add1, add2, email, website, regno, mobile1 As String
+    Dim grouptype As String
+    Dim printgruop As String
+    Dim testidshow As Decimal
+    Dim nextdateon, locksaledate As Decimal
+    Dim patientmobvvi As String
+
     Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4time.Click
         Label4time.Text = Now()
     End Sub

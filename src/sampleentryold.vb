@@ -8,6 +8,11 @@ Imports System.Drawing.Printing
 Partial Public Class sampleentryold
     Inherits System.Windows.Forms.Form
 
+    Dim add1, add2, email, website, regno, mobile1 As String
+    Dim grouptype As String
+    Dim printgruop As String
+    Dim nextdateon As Decimal
+
 
     ''' <summary>
     ''' Runs a query on every keystroke. The shared connection cnt must already be open, because

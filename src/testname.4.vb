@@ -170,7 +170,7 @@ Partial Public Class testname
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles productpic.Click
         OpenFileDialog1.Filter = "Image Files(*.jpg)|*.jpg|(*.jpeg)|*.jpeg|(*.png)|*.png|All Files (*.*)|*.*"
         OpenFileDialog1.FilterIndex = 0
-        If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+        If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
         ' The All Files filter allows any file. A non-image makes Load throw before pathname is
@@ -184,7 +184,7 @@ Partial Public Class testname
     Private Sub PictureBox1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         OpenFileDialog1.Filter = "Image Files(*.jpg)|*.jpg|(*.jpeg)|*.jpeg|(*.png)|*.png|All Files (*.*)|*.*"
         OpenFileDialog1.FilterIndex = 0
-        If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+        If OpenFileDialog1.ShowDialog = System.Windows.Forms.DialogResult.Cancel Then
             Exit Sub
         End If
         PictureBox1.Load(OpenFileDialog1.FileName)

@@ -19,6 +19,13 @@ Partial Public Class testreportfindingsingle
     Dim pathofont As String
     Dim pathosize As String
     Dim pathocolour As String
+    Dim drqua As String
+    Dim methodprint As String
+    Dim parameter1 As String
+    Dim parameter2 As String
+    Dim splreport As String
+    Dim resultname As String
+    Dim rm1, rm2, rm3, rm4, rm5, rm6, rm7, rm8, rm9, rm10 As String
     ''' <summary>
     ''' Sets up the form before it is shown: marks tests that already have results, proposes the
     ''' next report number, and loads print and formula options from settingoption.

@@ -1,0 +1,3 @@
+Public Class Commissionreport
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Conpanyheadear
+
+End Class

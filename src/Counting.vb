@@ -1,0 +1,3 @@
+Public Class Counting
+
+End Class

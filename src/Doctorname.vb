@@ -1,0 +1,3 @@
+Public Class Doctorname
+
+End Class

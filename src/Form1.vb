@@ -1,0 +1,3 @@
+Public Class Form1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Registrationwithdrprescribe
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Roomname
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Testbookingreport
+
+End Class

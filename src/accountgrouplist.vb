@@ -1,0 +1,3 @@
+Public Class accountgrouplist
+
+End Class

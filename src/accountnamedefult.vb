@@ -1,0 +1,3 @@
+Public Class accountnamedefult
+
+End Class

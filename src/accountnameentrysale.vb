@@ -1,0 +1,3 @@
+Public Class accountnameentrysale
+
+End Class

@@ -1,0 +1,3 @@
+Public Class accountsetup
+
+End Class

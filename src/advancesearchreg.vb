@@ -1,0 +1,3 @@
+Public Class advancesearchreg
+
+End Class

@@ -1,0 +1,3 @@
+Public Class advicemedicine
+
+End Class

@@ -1,0 +1,3 @@
+Public Class agentnameentry
+
+End Class

@@ -1,0 +1,3 @@
+Public Class appointmententry
+
+End Class

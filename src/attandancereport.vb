@@ -1,0 +1,3 @@
+Public Class attandancereport
+
+End Class

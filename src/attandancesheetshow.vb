@@ -1,0 +1,3 @@
+Public Class attandancesheetshow
+
+End Class

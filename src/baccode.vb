@@ -1,0 +1,3 @@
+Public Class baccode
+
+End Class

@@ -1,0 +1,3 @@
+Public Class backupdrive
+
+End Class

@@ -1,0 +1,3 @@
+Public Class commissionentry
+
+End Class

@@ -1,0 +1,3 @@
+Public Class commissionentrymanual
+
+End Class

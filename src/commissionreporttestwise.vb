@@ -1,0 +1,3 @@
+Public Class commissionreporttestwise
+
+End Class

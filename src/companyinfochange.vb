@@ -1,0 +1,3 @@
+Public Class companyinfochange
+
+End Class

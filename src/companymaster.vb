@@ -1,0 +1,3 @@
+Public Class companymaster
+
+End Class

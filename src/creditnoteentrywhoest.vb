@@ -1,0 +1,3 @@
+Public Class creditnoteentrywhoest
+
+End Class

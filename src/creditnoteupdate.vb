@@ -1,0 +1,3 @@
+Public Class creditnoteupdate
+
+End Class

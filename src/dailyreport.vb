@@ -1,0 +1,3 @@
+Public Class dailyreport
+
+End Class

@@ -1,0 +1,3 @@
+Public Class damalamcertificate
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Day book: daybookreportwindow fills its grid and totals.
+''' </summary>
+Public Class daybook
+
+End Class

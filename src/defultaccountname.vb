@@ -1,0 +1,3 @@
+Public Class defultaccountname
+
+End Class

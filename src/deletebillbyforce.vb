@@ -1,0 +1,3 @@
+Public Class deletebillbyforce
+
+End Class

@@ -1,0 +1,3 @@
+Public Class departmententry
+
+End Class

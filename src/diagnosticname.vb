@@ -1,0 +1,3 @@
+Public Class diagnosticname
+
+End Class

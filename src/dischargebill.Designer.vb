@@ -1,0 +1,809 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class dischargebill
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.cmbregno = New System.Windows.Forms.ComboBox()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.cmbpatientstatus = New System.Windows.Forms.ComboBox()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.txtintamt = New System.Windows.Forms.TextBox()
+        Me.txtadjamt = New System.Windows.Forms.TextBox()
+        Me.cmbintper = New System.Windows.Forms.ComboBox()
+        Me.txtdues = New System.Windows.Forms.TextBox()
+        Me.txttotalrec = New System.Windows.Forms.TextBox()
+        Me.txtcardamt = New System.Windows.Forms.TextBox()
+        Me.txtcashamt = New System.Windows.Forms.TextBox()
+        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.cmbrednoedit = New System.Windows.Forms.ComboBox()
+        Me.txtpreviesreceive = New System.Windows.Forms.TextBox()
+        Me.cmbsponsarname = New System.Windows.Forms.ComboBox()
+        Me.cmbmedicine = New System.Windows.Forms.TextBox()
+        Me.lbldischargetime = New System.Windows.Forms.DateTimePicker()
+        Me.DateTimePicker1dischargedate = New System.Windows.Forms.DateTimePicker()
+        Me.txtregmaxbillno = New System.Windows.Forms.TextBox()
+        Me.txtmanualregno = New System.Windows.Forms.TextBox()
+        Me.txttotaltaxamt = New System.Windows.Forms.TextBox()
+        Me.DataGridView3regietails = New System.Windows.Forms.DataGridView()
+        Me.cmbformatname = New System.Windows.Forms.ComboBox()
+        Me.DateTimePicker1duschargedate2 = New System.Windows.Forms.DateTimePicker()
+        Me.txtpayment = New System.Windows.Forms.TextBox()
+        Me.txtname = New System.Windows.Forms.TextBox()
+        Me.txtage = New System.Windows.Forms.TextBox()
+        Me.txtdiscounttotal = New System.Windows.Forms.TextBox()
+        Me.txtgender = New System.Windows.Forms.TextBox()
+        Me.txtadmitdate = New System.Windows.Forms.TextBox()
+        Me.txtaddress = New System.Windows.Forms.TextBox()
+        Me.txtipdno = New System.Windows.Forms.TextBox()
+        Me.txtregno = New System.Windows.Forms.TextBox()
+        Me.txtroomname = New System.Windows.Forms.TextBox()
+        Me.txtparentname = New System.Windows.Forms.TextBox()
+        Me.txtamounttotal = New System.Windows.Forms.TextBox()
+        Me.txtbillno = New System.Windows.Forms.TextBox()
+        Me.txtduesamt = New System.Windows.Forms.TextBox()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.DataGridView1diagnocis = New System.Windows.Forms.DataGridView()
+        Me.txtdoctorconsult = New System.Windows.Forms.TextBox()
+        Me.txtmobno = New System.Windows.Forms.TextBox()
+        Me.txtreletivename = New System.Windows.Forms.TextBox()
+        Me.txtadmittime = New System.Windows.Forms.TextBox()
+        Me.txtayushmanopdno = New System.Windows.Forms.TextBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.DataGridView2 = New System.Windows.Forms.DataGridView()
+        Me.Label13dis = New System.Windows.Forms.Label()
+        Me.Button12 = New System.Windows.Forms.Button()
+        Me.cmbtime = New System.Windows.Forms.ComboBox()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.cmbmode = New System.Windows.Forms.ComboBox()
+        Me.cmbpaytype = New System.Windows.Forms.ComboBox()
+        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Column29 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column31 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column30 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column19 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column20 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column21 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column22 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column23 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.Button14 = New System.Windows.Forms.Button()
+        Me.GroupBox4.SuspendLayout()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView3regietails, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1diagnocis, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'cmbregno
+        '
+        Me.cmbregno.FormattingEnabled = True
+        Me.cmbregno.Location = New System.Drawing.Point(10, 8)
+        Me.cmbregno.Name = "cmbregno"
+        Me.cmbregno.Size = New System.Drawing.Size(160, 21)
+        Me.cmbregno.TabIndex = 0
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Location = New System.Drawing.Point(10, 318)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.Size = New System.Drawing.Size(500, 180)
+        Me.DataGridView1.TabIndex = 1
+        '
+        'cmbpatientstatus
+        '
+        Me.cmbpatientstatus.FormattingEnabled = True
+        Me.cmbpatientstatus.Location = New System.Drawing.Point(180, 8)
+        Me.cmbpatientstatus.Name = "cmbpatientstatus"
+        Me.cmbpatientstatus.Size = New System.Drawing.Size(160, 21)
+        Me.cmbpatientstatus.TabIndex = 2
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Location = New System.Drawing.Point(520, 318)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
+        Me.GroupBox4.TabIndex = 3
+        Me.GroupBox4.Text = "GroupBox4"
+        '
+        'Button7
+        '
+        Me.Button7.Location = New System.Drawing.Point(350, 8)
+        Me.Button7.Name = "Button7"
+        Me.Button7.Size = New System.Drawing.Size(160, 25)
+        Me.Button7.TabIndex = 4
+        Me.Button7.Text = "Button7"
+        Me.Button7.UseVisualStyleBackColor = True
+        '
+        'txtintamt
+        '
+        Me.txtintamt.Location = New System.Drawing.Point(520, 8)
+        Me.txtintamt.Name = "txtintamt"
+        Me.txtintamt.Size = New System.Drawing.Size(160, 20)
+        Me.txtintamt.TabIndex = 5
+        '
+        'txtadjamt
+        '
+        Me.txtadjamt.Location = New System.Drawing.Point(690, 8)
+        Me.txtadjamt.Name = "txtadjamt"
+        Me.txtadjamt.Size = New System.Drawing.Size(160, 20)
+        Me.txtadjamt.TabIndex = 6
+        '
+        'cmbintper
+        '
+        Me.cmbintper.FormattingEnabled = True
+        Me.cmbintper.Location = New System.Drawing.Point(860, 8)
+        Me.cmbintper.Name = "cmbintper"
+        Me.cmbintper.Size = New System.Drawing.Size(160, 21)
+        Me.cmbintper.TabIndex = 7
+        '
+        'txtdues
+        '
+        Me.txtdues.Location = New System.Drawing.Point(10, 38)
+        Me.txtdues.Name = "txtdues"
+        Me.txtdues.Size = New System.Drawing.Size(160, 20)
+        Me.txtdues.TabIndex = 8
+        '
+        'txttotalrec
+        '
+        Me.txttotalrec.Location = New System.Drawing.Point(180, 38)
+        Me.txttotalrec.Name = "txttotalrec"
+        Me.txttotalrec.Size = New System.Drawing.Size(160, 20)
+        Me.txttotalrec.TabIndex = 9
+        '
+        'txtcardamt
+        '
+        Me.txtcardamt.Location = New System.Drawing.Point(350, 38)
+        Me.txtcardamt.Name = "txtcardamt"
+        Me.txtcardamt.Size = New System.Drawing.Size(160, 20)
+        Me.txtcardamt.TabIndex = 10
+        '
+        'txtcashamt
+        '
+        Me.txtcashamt.Location = New System.Drawing.Point(520, 38)
+        Me.txtcashamt.Name = "txtcashamt"
+        Me.txtcashamt.Size = New System.Drawing.Size(160, 20)
+        Me.txtcashamt.TabIndex = 11
+        '
+        'TextBox3
+        '
+        Me.TextBox3.Location = New System.Drawing.Point(690, 38)
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox3.TabIndex = 12
+        '
+        'CheckBox2
+        '
+        Me.CheckBox2.Location = New System.Drawing.Point(860, 38)
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
+        Me.CheckBox2.TabIndex = 13
+        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.UseVisualStyleBackColor = True
+        '
+        'cmbrednoedit
+        '
+        Me.cmbrednoedit.FormattingEnabled = True
+        Me.cmbrednoedit.Location = New System.Drawing.Point(10, 68)
+        Me.cmbrednoedit.Name = "cmbrednoedit"
+        Me.cmbrednoedit.Size = New System.Drawing.Size(160, 21)
+        Me.cmbrednoedit.TabIndex = 14
+        '
+        'txtpreviesreceive
+        '
+        Me.txtpreviesreceive.Location = New System.Drawing.Point(180, 68)
+        Me.txtpreviesreceive.Name = "txtpreviesreceive"
+        Me.txtpreviesreceive.Size = New System.Drawing.Size(160, 20)
+        Me.txtpreviesreceive.TabIndex = 15
+        '
+        'cmbsponsarname
+        '
+        Me.cmbsponsarname.FormattingEnabled = True
+        Me.cmbsponsarname.Location = New System.Drawing.Point(350, 68)
+        Me.cmbsponsarname.Name = "cmbsponsarname"
+        Me.cmbsponsarname.Size = New System.Drawing.Size(160, 21)
+        Me.cmbsponsarname.TabIndex = 16
+        '
+        'cmbmedicine
+        '
+        Me.cmbmedicine.Location = New System.Drawing.Point(520, 68)
+        Me.cmbmedicine.Name = "cmbmedicine"
+        Me.cmbmedicine.Size = New System.Drawing.Size(160, 20)
+        Me.cmbmedicine.TabIndex = 17
+        '
+        'lbldischargetime
+        '
+        Me.lbldischargetime.Format = System.Windows.Forms.DateTimePickerFormat.Time
+        Me.lbldischargetime.Location = New System.Drawing.Point(690, 68)
+        Me.lbldischargetime.Name = "lbldischargetime"
+        Me.lbldischargetime.Size = New System.Drawing.Size(160, 20)
+        Me.lbldischargetime.TabIndex = 18
+        '
+        'DateTimePicker1dischargedate
+        '
+        Me.DateTimePicker1dischargedate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.DateTimePicker1dischargedate.Location = New System.Drawing.Point(860, 68)
+        Me.DateTimePicker1dischargedate.Name = "DateTimePicker1dischargedate"
+        Me.DateTimePicker1dischargedate.Size = New System.Drawing.Size(160, 20)
+        Me.DateTimePicker1dischargedate.TabIndex = 19
+        '
+        'txtregmaxbillno
+        '
+        Me.txtregmaxbillno.Location = New System.Drawing.Point(10, 98)
+        Me.txtregmaxbillno.Name = "txtregmaxbillno"
+        Me.txtregmaxbillno.Size = New System.Drawing.Size(160, 20)
+        Me.txtregmaxbillno.TabIndex = 20
+        '
+        'txtmanualregno
+        '
+        Me.txtmanualregno.Location = New System.Drawing.Point(180, 98)
+        Me.txtmanualregno.Name = "txtmanualregno"
+        Me.txtmanualregno.Size = New System.Drawing.Size(160, 20)
+        Me.txtmanualregno.TabIndex = 21
+        '
+        'txttotaltaxamt
+        '
+        Me.txttotaltaxamt.Location = New System.Drawing.Point(350, 98)
+        Me.txttotaltaxamt.Name = "txttotaltaxamt"
+        Me.txttotaltaxamt.Size = New System.Drawing.Size(160, 20)
+        Me.txttotaltaxamt.TabIndex = 22
+        '
+        'DataGridView3regietails
+        '
+        Me.DataGridView3regietails.AllowUserToAddRows = False
+        Me.DataGridView3regietails.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView3regietails.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column29, Me.Column31, Me.Column30, Me.Column6, Me.Column1, Me.Column7, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column10, Me.Column8, Me.Column9, Me.Column11, Me.Column19, Me.Column20, Me.Column21, Me.Column22, Me.Column23})
+        Me.DataGridView3regietails.Location = New System.Drawing.Point(10, 508)
+        Me.DataGridView3regietails.Name = "DataGridView3regietails"
+        Me.DataGridView3regietails.Size = New System.Drawing.Size(500, 180)
+        Me.DataGridView3regietails.TabIndex = 23
+        '
+        'cmbformatname
+        '
+        Me.cmbformatname.FormattingEnabled = True
+        Me.cmbformatname.Location = New System.Drawing.Point(520, 98)
+        Me.cmbformatname.Name = "cmbformatname"
+        Me.cmbformatname.Size = New System.Drawing.Size(160, 21)
+        Me.cmbformatname.TabIndex = 24
+        '
+        'DateTimePicker1duschargedate2
+        '
+        Me.DateTimePicker1duschargedate2.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.DateTimePicker1duschargedate2.Location = New System.Drawing.Point(690, 98)
+        Me.DateTimePicker1duschargedate2.Name = "DateTimePicker1duschargedate2"
+        Me.DateTimePicker1duschargedate2.Size = New System.Drawing.Size(160, 20)
+        Me.DateTimePicker1duschargedate2.TabIndex = 25
+        '
+        'txtpayment
+        '
+        Me.txtpayment.Location = New System.Drawing.Point(860, 98)
+        Me.txtpayment.Name = "txtpayment"
+        Me.txtpayment.Size = New System.Drawing.Size(160, 20)
+        Me.txtpayment.TabIndex = 26
+        '
+        'txtname
+        '
+        Me.txtname.Location = New System.Drawing.Point(10, 128)
+        Me.txtname.Name = "txtname"
+        Me.txtname.Size = New System.Drawing.Size(160, 20)
+        Me.txtname.TabIndex = 27
+        '
+        'txtage
+        '
+        Me.txtage.Location = New System.Drawing.Point(180, 128)
+        Me.txtage.Name = "txtage"
+        Me.txtage.Size = New System.Drawing.Size(160, 20)
+        Me.txtage.TabIndex = 28
+        '
+        'txtdiscounttotal
+        '
+        Me.txtdiscounttotal.Location = New System.Drawing.Point(350, 128)
+        Me.txtdiscounttotal.Name = "txtdiscounttotal"
+        Me.txtdiscounttotal.Size = New System.Drawing.Size(160, 20)
+        Me.txtdiscounttotal.TabIndex = 29
+        '
+        'txtgender
+        '
+        Me.txtgender.Location = New System.Drawing.Point(520, 128)
+        Me.txtgender.Name = "txtgender"
+        Me.txtgender.Size = New System.Drawing.Size(160, 20)
+        Me.txtgender.TabIndex = 30
+        '
+        'txtadmitdate
+        '
+        Me.txtadmitdate.Location = New System.Drawing.Point(690, 128)
+        Me.txtadmitdate.Name = "txtadmitdate"
+        Me.txtadmitdate.Size = New System.Drawing.Size(160, 20)
+        Me.txtadmitdate.TabIndex = 31
+        '
+        'txtaddress
+        '
+        Me.txtaddress.Location = New System.Drawing.Point(860, 128)
+        Me.txtaddress.Name = "txtaddress"
+        Me.txtaddress.Size = New System.Drawing.Size(160, 20)
+        Me.txtaddress.TabIndex = 32
+        '
+        'txtipdno
+        '
+        Me.txtipdno.Location = New System.Drawing.Point(10, 158)
+        Me.txtipdno.Name = "txtipdno"
+        Me.txtipdno.Size = New System.Drawing.Size(160, 20)
+        Me.txtipdno.TabIndex = 33
+        '
+        'txtregno
+        '
+        Me.txtregno.Location = New System.Drawing.Point(180, 158)
+        Me.txtregno.Name = "txtregno"
+        Me.txtregno.Size = New System.Drawing.Size(160, 20)
+        Me.txtregno.TabIndex = 34
+        '
+        'txtroomname
+        '
+        Me.txtroomname.Location = New System.Drawing.Point(350, 158)
+        Me.txtroomname.Name = "txtroomname"
+        Me.txtroomname.Size = New System.Drawing.Size(160, 20)
+        Me.txtroomname.TabIndex = 35
+        '
+        'txtparentname
+        '
+        Me.txtparentname.Location = New System.Drawing.Point(520, 158)
+        Me.txtparentname.Name = "txtparentname"
+        Me.txtparentname.Size = New System.Drawing.Size(160, 20)
+        Me.txtparentname.TabIndex = 36
+        '
+        'txtamounttotal
+        '
+        Me.txtamounttotal.Location = New System.Drawing.Point(690, 158)
+        Me.txtamounttotal.Name = "txtamounttotal"
+        Me.txtamounttotal.Size = New System.Drawing.Size(160, 20)
+        Me.txtamounttotal.TabIndex = 37
+        '
+        'txtbillno
+        '
+        Me.txtbillno.Location = New System.Drawing.Point(860, 158)
+        Me.txtbillno.Name = "txtbillno"
+        Me.txtbillno.Size = New System.Drawing.Size(160, 20)
+        Me.txtbillno.TabIndex = 38
+        '
+        'txtduesamt
+        '
+        Me.txtduesamt.Location = New System.Drawing.Point(10, 188)
+        Me.txtduesamt.Name = "txtduesamt"
+        Me.txtduesamt.Size = New System.Drawing.Size(160, 20)
+        Me.txtduesamt.TabIndex = 39
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Location = New System.Drawing.Point(520, 508)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(160, 120)
+        Me.PictureBox1.TabIndex = 40
+        '
+        'DataGridView1diagnocis
+        '
+        Me.DataGridView1diagnocis.AllowUserToAddRows = False
+        Me.DataGridView1diagnocis.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1diagnocis.Location = New System.Drawing.Point(10, 698)
+        Me.DataGridView1diagnocis.Name = "DataGridView1diagnocis"
+        Me.DataGridView1diagnocis.Size = New System.Drawing.Size(500, 180)
+        Me.DataGridView1diagnocis.TabIndex = 41
+        '
+        'txtdoctorconsult
+        '
+        Me.txtdoctorconsult.Location = New System.Drawing.Point(180, 188)
+        Me.txtdoctorconsult.Name = "txtdoctorconsult"
+        Me.txtdoctorconsult.Size = New System.Drawing.Size(160, 20)
+        Me.txtdoctorconsult.TabIndex = 42
+        '
+        'txtmobno
+        '
+        Me.txtmobno.Location = New System.Drawing.Point(350, 188)
+        Me.txtmobno.Name = "txtmobno"
+        Me.txtmobno.Size = New System.Drawing.Size(160, 20)
+        Me.txtmobno.TabIndex = 43
+        '
+        'txtreletivename
+        '
+        Me.txtreletivename.Location = New System.Drawing.Point(520, 188)
+        Me.txtreletivename.Name = "txtreletivename"
+        Me.txtreletivename.Size = New System.Drawing.Size(160, 20)
+        Me.txtreletivename.TabIndex = 44
+        '
+        'txtadmittime
+        '
+        Me.txtadmittime.Location = New System.Drawing.Point(690, 188)
+        Me.txtadmittime.Name = "txtadmittime"
+        Me.txtadmittime.Size = New System.Drawing.Size(160, 20)
+        Me.txtadmittime.TabIndex = 45
+        '
+        'txtayushmanopdno
+        '
+        Me.txtayushmanopdno.Location = New System.Drawing.Point(860, 188)
+        Me.txtayushmanopdno.Name = "txtayushmanopdno"
+        Me.txtayushmanopdno.Size = New System.Drawing.Size(160, 20)
+        Me.txtayushmanopdno.TabIndex = 46
+        '
+        'Label11
+        '
+        Me.Label11.Location = New System.Drawing.Point(10, 218)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(160, 20)
+        Me.Label11.TabIndex = 47
+        Me.Label11.Text = "Label11"
+        '
+        'DataGridView2
+        '
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView2.Location = New System.Drawing.Point(520, 698)
+        Me.DataGridView2.Name = "DataGridView2"
+        Me.DataGridView2.Size = New System.Drawing.Size(500, 180)
+        Me.DataGridView2.TabIndex = 48
+        '
+        'Label13dis
+        '
+        Me.Label13dis.Location = New System.Drawing.Point(180, 218)
+        Me.Label13dis.Name = "Label13dis"
+        Me.Label13dis.Size = New System.Drawing.Size(160, 20)
+        Me.Label13dis.TabIndex = 49
+        Me.Label13dis.Text = "Label13dis"
+        '
+        'Button12
+        '
+        Me.Button12.Location = New System.Drawing.Point(350, 218)
+        Me.Button12.Name = "Button12"
+        Me.Button12.Size = New System.Drawing.Size(160, 25)
+        Me.Button12.TabIndex = 50
+        Me.Button12.Text = "Button12"
+        Me.Button12.UseVisualStyleBackColor = True
+        '
+        'cmbtime
+        '
+        Me.cmbtime.FormattingEnabled = True
+        Me.cmbtime.Location = New System.Drawing.Point(520, 218)
+        Me.cmbtime.Name = "cmbtime"
+        Me.cmbtime.Size = New System.Drawing.Size(160, 21)
+        Me.cmbtime.TabIndex = 51
+        '
+        'Button3
+        '
+        Me.Button3.Location = New System.Drawing.Point(690, 218)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(160, 25)
+        Me.Button3.TabIndex = 52
+        Me.Button3.Text = "Button3"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
+        'Label15
+        '
+        Me.Label15.Location = New System.Drawing.Point(860, 218)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(160, 20)
+        Me.Label15.TabIndex = 53
+        Me.Label15.Text = "Label15"
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.Location = New System.Drawing.Point(10, 248)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
+        Me.CheckBox1.TabIndex = 54
+        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.UseVisualStyleBackColor = True
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(180, 248)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(160, 25)
+        Me.Button1.TabIndex = 55
+        Me.Button1.Text = "Button1"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'cmbmode
+        '
+        Me.cmbmode.FormattingEnabled = True
+        Me.cmbmode.Location = New System.Drawing.Point(350, 248)
+        Me.cmbmode.Name = "cmbmode"
+        Me.cmbmode.Size = New System.Drawing.Size(160, 21)
+        Me.cmbmode.TabIndex = 56
+        '
+        'cmbpaytype
+        '
+        Me.cmbpaytype.FormattingEnabled = True
+        Me.cmbpaytype.Location = New System.Drawing.Point(520, 248)
+        Me.cmbpaytype.Name = "cmbpaytype"
+        Me.cmbpaytype.Size = New System.Drawing.Size(160, 21)
+        Me.cmbpaytype.TabIndex = 57
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Location = New System.Drawing.Point(690, 248)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox2.TabIndex = 58
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(860, 248)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(160, 25)
+        Me.Button4.TabIndex = 59
+        Me.Button4.Text = "Button4"
+        Me.Button4.UseVisualStyleBackColor = True
+        '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(10, 278)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(160, 25)
+        Me.Button5.TabIndex = 60
+        Me.Button5.Text = "Button5"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(180, 278)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(160, 25)
+        Me.Button2.TabIndex = 61
+        Me.Button2.Text = "Button2"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Column29
+        '
+        Me.Column29.HeaderText = "Column29"
+        Me.Column29.Name = "Column29"
+        '
+        'Column31
+        '
+        Me.Column31.HeaderText = "Column31"
+        Me.Column31.Name = "Column31"
+        '
+        'Column30
+        '
+        Me.Column30.HeaderText = "Column30"
+        Me.Column30.Name = "Column30"
+        '
+        'Column6
+        '
+        Me.Column6.HeaderText = "Column6"
+        Me.Column6.Name = "Column6"
+        '
+        'Column1
+        '
+        Me.Column1.HeaderText = "Column1"
+        Me.Column1.Name = "Column1"
+        '
+        'Column7
+        '
+        Me.Column7.HeaderText = "Column7"
+        Me.Column7.Name = "Column7"
+        '
+        'Column2
+        '
+        Me.Column2.HeaderText = "Column2"
+        Me.Column2.Name = "Column2"
+        '
+        'Column3
+        '
+        Me.Column3.HeaderText = "Column3"
+        Me.Column3.Name = "Column3"
+        '
+        'Column4
+        '
+        Me.Column4.HeaderText = "Column4"
+        Me.Column4.Name = "Column4"
+        '
+        'Column5
+        '
+        Me.Column5.HeaderText = "Column5"
+        Me.Column5.Name = "Column5"
+        '
+        'Column10
+        '
+        Me.Column10.HeaderText = "Column10"
+        Me.Column10.Name = "Column10"
+        '
+        'Column8
+        '
+        Me.Column8.HeaderText = "Column8"
+        Me.Column8.Name = "Column8"
+        '
+        'Column9
+        '
+        Me.Column9.HeaderText = "Column9"
+        Me.Column9.Name = "Column9"
+        '
+        'Column11
+        '
+        Me.Column11.HeaderText = "Column11"
+        Me.Column11.Name = "Column11"
+        '
+        'Column19
+        '
+        Me.Column19.HeaderText = "Column19"
+        Me.Column19.Name = "Column19"
+        '
+        'Column20
+        '
+        Me.Column20.HeaderText = "Column20"
+        Me.Column20.Name = "Column20"
+        '
+        'Column21
+        '
+        Me.Column21.HeaderText = "Column21"
+        Me.Column21.Name = "Column21"
+        '
+        'Column22
+        '
+        Me.Column22.HeaderText = "Column22"
+        Me.Column22.Name = "Column22"
+        '
+        'Column23
+        '
+        Me.Column23.HeaderText = "Column23"
+        Me.Column23.Name = "Column23"
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Location = New System.Drawing.Point(350, 278)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox1.TabIndex = 62
+        '
+        'Button14
+        '
+        Me.Button14.Location = New System.Drawing.Point(520, 278)
+        Me.Button14.Name = "Button14"
+        Me.Button14.Size = New System.Drawing.Size(160, 25)
+        Me.Button14.TabIndex = 63
+        Me.Button14.Text = "Button14"
+        Me.Button14.UseVisualStyleBackColor = True
+        '
+        'dischargebill
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScroll = True
+        Me.ClientSize = New System.Drawing.Size(1040, 700)
+        Me.Controls.Add(Me.Button14)
+        Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.TextBox2)
+        Me.Controls.Add(Me.cmbpaytype)
+        Me.Controls.Add(Me.cmbmode)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.CheckBox1)
+        Me.Controls.Add(Me.Label15)
+        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.cmbtime)
+        Me.Controls.Add(Me.Button12)
+        Me.Controls.Add(Me.Label13dis)
+        Me.Controls.Add(Me.DataGridView2)
+        Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.txtayushmanopdno)
+        Me.Controls.Add(Me.txtadmittime)
+        Me.Controls.Add(Me.txtreletivename)
+        Me.Controls.Add(Me.txtmobno)
+        Me.Controls.Add(Me.txtdoctorconsult)
+        Me.Controls.Add(Me.DataGridView1diagnocis)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.txtduesamt)
+        Me.Controls.Add(Me.txtbillno)
+        Me.Controls.Add(Me.txtamounttotal)
+        Me.Controls.Add(Me.txtparentname)
+        Me.Controls.Add(Me.txtroomname)
+        Me.Controls.Add(Me.txtregno)
+        Me.Controls.Add(Me.txtipdno)
+        Me.Controls.Add(Me.txtaddress)
+        Me.Controls.Add(Me.txtadmitdate)
+        Me.Controls.Add(Me.txtgender)
+        Me.Controls.Add(Me.txtdiscounttotal)
+        Me.Controls.Add(Me.txtage)
+        Me.Controls.Add(Me.txtname)
+        Me.Controls.Add(Me.txtpayment)
+        Me.Controls.Add(Me.DateTimePicker1duschargedate2)
+        Me.Controls.Add(Me.cmbformatname)
+        Me.Controls.Add(Me.DataGridView3regietails)
+        Me.Controls.Add(Me.txttotaltaxamt)
+        Me.Controls.Add(Me.txtmanualregno)
+        Me.Controls.Add(Me.txtregmaxbillno)
+        Me.Controls.Add(Me.DateTimePicker1dischargedate)
+        Me.Controls.Add(Me.lbldischargetime)
+        Me.Controls.Add(Me.cmbmedicine)
+        Me.Controls.Add(Me.cmbsponsarname)
+        Me.Controls.Add(Me.txtpreviesreceive)
+        Me.Controls.Add(Me.cmbrednoedit)
+        Me.Controls.Add(Me.CheckBox2)
+        Me.Controls.Add(Me.TextBox3)
+        Me.Controls.Add(Me.txtcashamt)
+        Me.Controls.Add(Me.txtcardamt)
+        Me.Controls.Add(Me.txttotalrec)
+        Me.Controls.Add(Me.txtdues)
+        Me.Controls.Add(Me.cmbintper)
+        Me.Controls.Add(Me.txtadjamt)
+        Me.Controls.Add(Me.txtintamt)
+        Me.Controls.Add(Me.Button7)
+        Me.Controls.Add(Me.GroupBox4)
+        Me.Controls.Add(Me.cmbpatientstatus)
+        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.cmbregno)
+        Me.Name = "dischargebill"
+        Me.Text = "dischargebill"
+        Me.GroupBox4.ResumeLayout(False)
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView3regietails, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView1diagnocis, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+    End Sub
+
+    Friend WithEvents txtpayment As System.Windows.Forms.TextBox
+    Friend WithEvents txtname As System.Windows.Forms.TextBox
+    Friend WithEvents txtage As System.Windows.Forms.TextBox
+    Friend WithEvents txtdiscounttotal As System.Windows.Forms.TextBox
+    Friend WithEvents txtgender As System.Windows.Forms.TextBox
+    Friend WithEvents txtadmitdate As System.Windows.Forms.TextBox
+    Friend WithEvents txtaddress As System.Windows.Forms.TextBox
+    Friend WithEvents txtipdno As System.Windows.Forms.TextBox
+    Friend WithEvents txtregno As System.Windows.Forms.TextBox
+    Friend WithEvents txtroomname As System.Windows.Forms.TextBox
+    Friend WithEvents txtparentname As System.Windows.Forms.TextBox
+    Friend WithEvents txtamounttotal As System.Windows.Forms.TextBox
+    Friend WithEvents txtbillno As System.Windows.Forms.TextBox
+    Friend WithEvents txtduesamt As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents DataGridView1diagnocis As System.Windows.Forms.DataGridView
+    Friend WithEvents txtdoctorconsult As System.Windows.Forms.TextBox
+    Friend WithEvents txtmobno As System.Windows.Forms.TextBox
+    Friend WithEvents txtreletivename As System.Windows.Forms.TextBox
+    Friend WithEvents txtadmittime As System.Windows.Forms.TextBox
+    Friend WithEvents txtayushmanopdno As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents Label13dis As System.Windows.Forms.Label
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents cmbtime As System.Windows.Forms.ComboBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents cmbmode As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbpaytype As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+End Class

@@ -1,0 +1,3 @@
+Public Class dischargesummaryreport
+
+End Class

@@ -1,0 +1,3 @@
+Public Class dischargesummarysetup
+
+End Class

@@ -1,0 +1,3 @@
+Public Class drpriscribereport
+
+End Class

@@ -1,0 +1,3 @@
+Public Class einvoiceformat
+
+End Class

@@ -1,0 +1,3 @@
+Public Class emailsetup
+
+End Class

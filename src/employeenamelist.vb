@@ -1,0 +1,3 @@
+Public Class employeenamelist
+
+End Class

@@ -1,0 +1,241 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class estimateoutpointofsaleupdate
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.txtnetamt = New System.Windows.Forms.TextBox()
+        Me.txtsearchname = New System.Windows.Forms.TextBox()
+        Me.cmbsearchtype = New System.Windows.Forms.ComboBox()
+        Me.DateTimePicker1end = New System.Windows.Forms.DateTimePicker()
+        Me.DateTimePicker1start = New System.Windows.Forms.DateTimePicker()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.Button8 = New System.Windows.Forms.Button()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1itemdetails = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1registrationrpt = New System.Windows.Forms.DataGridView()
+        Me.DataGridView2accountname = New System.Windows.Forms.DataGridView()
+        Me.DataGridView2invmode = New System.Windows.Forms.DataGridView()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1itemdetails, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1registrationrpt, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView2accountname, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView2invmode, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label6
+        '
+        Me.Label6.Location = New System.Drawing.Point(12, 12)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(155, 24)
+        Me.Label6.TabIndex = 0
+        Me.Label6.Text = "Label6"
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(177, 12)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(155, 24)
+        Me.TextBox1.TabIndex = 1
+        '
+        'txtnetamt
+        '
+        Me.txtnetamt.Location = New System.Drawing.Point(342, 12)
+        Me.txtnetamt.Name = "txtnetamt"
+        Me.txtnetamt.Size = New System.Drawing.Size(155, 24)
+        Me.txtnetamt.TabIndex = 2
+        '
+        'txtsearchname
+        '
+        Me.txtsearchname.Location = New System.Drawing.Point(507, 12)
+        Me.txtsearchname.Name = "txtsearchname"
+        Me.txtsearchname.Size = New System.Drawing.Size(155, 24)
+        Me.txtsearchname.TabIndex = 3
+        '
+        'cmbsearchtype
+        '
+        Me.cmbsearchtype.Location = New System.Drawing.Point(672, 12)
+        Me.cmbsearchtype.Name = "cmbsearchtype"
+        Me.cmbsearchtype.Size = New System.Drawing.Size(155, 24)
+        Me.cmbsearchtype.TabIndex = 4
+        '
+        'DateTimePicker1end
+        '
+        Me.DateTimePicker1end.Location = New System.Drawing.Point(837, 12)
+        Me.DateTimePicker1end.Name = "DateTimePicker1end"
+        Me.DateTimePicker1end.Size = New System.Drawing.Size(155, 24)
+        Me.DateTimePicker1end.TabIndex = 5
+        '
+        'DateTimePicker1start
+        '
+        Me.DateTimePicker1start.Location = New System.Drawing.Point(12, 42)
+        Me.DateTimePicker1start.Name = "DateTimePicker1start"
+        Me.DateTimePicker1start.Size = New System.Drawing.Size(155, 24)
+        Me.DateTimePicker1start.TabIndex = 6
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(177, 42)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(155, 24)
+        Me.Button1.TabIndex = 7
+        Me.Button1.Text = "Button1"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(342, 42)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(155, 24)
+        Me.Button2.TabIndex = 8
+        Me.Button2.Text = "Button2"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(507, 42)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(155, 24)
+        Me.Button4.TabIndex = 9
+        Me.Button4.Text = "Button4"
+        Me.Button4.UseVisualStyleBackColor = True
+        '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(672, 42)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(155, 24)
+        Me.Button5.TabIndex = 10
+        Me.Button5.Text = "Button5"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
+        'Button6
+        '
+        Me.Button6.Location = New System.Drawing.Point(837, 42)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(155, 24)
+        Me.Button6.TabIndex = 11
+        Me.Button6.Text = "Button6"
+        Me.Button6.UseVisualStyleBackColor = True
+        '
+        'Button7
+        '
+        Me.Button7.Location = New System.Drawing.Point(12, 72)
+        Me.Button7.Name = "Button7"
+        Me.Button7.Size = New System.Drawing.Size(155, 24)
+        Me.Button7.TabIndex = 12
+        Me.Button7.Text = "Button7"
+        Me.Button7.UseVisualStyleBackColor = True
+        '
+        'Button8
+        '
+        Me.Button8.Location = New System.Drawing.Point(177, 72)
+        Me.Button8.Name = "Button8"
+        Me.Button8.Size = New System.Drawing.Size(155, 24)
+        Me.Button8.TabIndex = 13
+        Me.Button8.Text = "Button8"
+        Me.Button8.UseVisualStyleBackColor = True
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Location = New System.Drawing.Point(342, 72)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
+        Me.GroupBox1.TabIndex = 14
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "GroupBox1"
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 144)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.Size = New System.Drawing.Size(980, 180)
+        Me.DataGridView1.TabIndex = 15
+        '
+        'DataGridView1itemdetails
+        '
+        Me.DataGridView1itemdetails.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1itemdetails.Location = New System.Drawing.Point(12, 336)
+        Me.DataGridView1itemdetails.Name = "DataGridView1itemdetails"
+        Me.DataGridView1itemdetails.Size = New System.Drawing.Size(980, 180)
+        Me.DataGridView1itemdetails.TabIndex = 16
+        '
+        'DataGridView1registrationrpt
+        '
+        Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 528)
+        Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"
+        Me.DataGridView1registrationrpt.Size = New System.Drawing.Size(980, 180)
+        Me.DataGridView1registrationrpt.TabIndex = 17
+        '
+        'DataGridView2accountname
+        '
+        Me.DataGridView2accountname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView2accountname.Location = New System.Drawing.Point(12, 720)
+        Me.DataGridView2accountname.Name = "DataGridView2accountname"
+        Me.DataGridView2accountname.Size = New System.Drawing.Size(980, 180)
+        Me.DataGridView2accountname.TabIndex = 18
+        '
+        'DataGridView2invmode
+        '
+        Me.DataGridView2invmode.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView2invmode.Location = New System.Drawing.Point(12, 912)
+        Me.DataGridView2invmode.Name = "DataGridView2invmode"
+        Me.DataGridView2invmode.Size = New System.Drawing.Size(980, 180)
+        Me.DataGridView2invmode.TabIndex = 19
+        '
+        'estimateoutpointofsaleupdate
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScroll = True
+        Me.ClientSize = New System.Drawing.Size(1004, 660)
+        Me.Controls.Add(Me.DataGridView2invmode)
+        Me.Controls.Add(Me.DataGridView2accountname)
+        Me.Controls.Add(Me.DataGridView1registrationrpt)
+        Me.Controls.Add(Me.DataGridView1itemdetails)
+        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.Button8)
+        Me.Controls.Add(Me.Button7)
+        Me.Controls.Add(Me.Button6)
+        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.DateTimePicker1start)
+        Me.Controls.Add(Me.DateTimePicker1end)
+        Me.Controls.Add(Me.cmbsearchtype)
+        Me.Controls.Add(Me.txtsearchname)
+        Me.Controls.Add(Me.txtnetamt)
+        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.Label6)
+        Me.Name = "estimateoutpointofsaleupdate"
+        Me.Text = "estimateoutpointofsaleupdate"
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView1itemdetails, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView1registrationrpt, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView2accountname, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView2invmode, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+End Class

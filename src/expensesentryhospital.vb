@@ -1,0 +1,3 @@
+Public Class expensesentryhospital
+
+End Class

@@ -1,0 +1,3 @@
+Public Class expensesreporthospital
+
+End Class

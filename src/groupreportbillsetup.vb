@@ -1,0 +1,3 @@
+Public Class groupreportbillsetup
+
+End Class

@@ -1,0 +1,3 @@
+Public Class gstr1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class gstr2
+
+End Class

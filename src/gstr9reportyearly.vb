@@ -1,0 +1,3 @@
+Public Class gstr9reportyearly
+
+End Class

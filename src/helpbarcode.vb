@@ -1,0 +1,3 @@
+Public Class helpbarcode
+
+End Class

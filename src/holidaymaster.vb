@@ -1,0 +1,3 @@
+Public Class holidaymaster
+
+End Class

@@ -1,0 +1,3 @@
+Public Class importnotepadfiletxt
+
+End Class

@@ -1,0 +1,3 @@
+Public Class inventorypatientregnolist
+
+End Class

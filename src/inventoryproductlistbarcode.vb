@@ -1,0 +1,3 @@
+Public Class inventoryproductlistbarcode
+
+End Class

@@ -1,0 +1,3 @@
+Public Class inventoryproductlistcnwho
+
+End Class

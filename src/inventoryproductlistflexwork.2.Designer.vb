@@ -1,0 +1,207 @@
+Partial Class inventoryproductlistflexwork
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.lblqtydata = New System.Windows.Forms.Label()
+        Me.lblrealtimestock = New System.Windows.Forms.Label()
+        Me.txtbarcodeno = New System.Windows.Forms.TextBox()
+        Me.txtbatchbarcode = New System.Windows.Forms.TextBox()
+        Me.txtpack2 = New System.Windows.Forms.TextBox()
+        Me.txtpackqty = New System.Windows.Forms.TextBox()
+        Me.txtserialno = New System.Windows.Forms.TextBox()
+        Me.cmbgroup = New System.Windows.Forms.ComboBox()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView2 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView3composition = New System.Windows.Forms.DataGridView()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView3composition, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(12, 12)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(155, 24)
+        Me.Label2.TabIndex = 0
+        Me.Label2.Text = "Label2"
+        '
+        'Label8
+        '
+        Me.Label8.Location = New System.Drawing.Point(177, 12)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(155, 24)
+        Me.Label8.TabIndex = 1
+        Me.Label8.Text = "Label8"
+        '
+        'Label40
+        '
+        Me.Label40.Location = New System.Drawing.Point(342, 12)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(155, 24)
+        Me.Label40.TabIndex = 2
+        Me.Label40.Text = "Label40"
+        '
+        'lblqtydata
+        '
+        Me.lblqtydata.Location = New System.Drawing.Point(507, 12)
+        Me.lblqtydata.Name = "lblqtydata"
+        Me.lblqtydata.Size = New System.Drawing.Size(155, 24)
+        Me.lblqtydata.TabIndex = 3
+        Me.lblqtydata.Text = "Qtydata"
+        '
+        'lblrealtimestock
+        '
+        Me.lblrealtimestock.Location = New System.Drawing.Point(672, 12)
+        Me.lblrealtimestock.Name = "lblrealtimestock"
+        Me.lblrealtimestock.Size = New System.Drawing.Size(155, 24)
+        Me.lblrealtimestock.TabIndex = 4
+        Me.lblrealtimestock.Text = "Realtimestock"
+        '
+        'txtbarcodeno
+        '
+        Me.txtbarcodeno.Location = New System.Drawing.Point(837, 12)
+        Me.txtbarcodeno.Name = "txtbarcodeno"
+        Me.txtbarcodeno.Size = New System.Drawing.Size(155, 24)
+        Me.txtbarcodeno.TabIndex = 5
+        '
+        'txtbatchbarcode
+        '
+        Me.txtbatchbarcode.Location = New System.Drawing.Point(12, 42)
+        Me.txtbatchbarcode.Name = "txtbatchbarcode"
+        Me.txtbatchbarcode.Size = New System.Drawing.Size(155, 24)
+        Me.txtbatchbarcode.TabIndex = 6
+        '
+        'txtpack2
+        '
+        Me.txtpack2.Location = New System.Drawing.Point(177, 42)
+        Me.txtpack2.Name = "txtpack2"
+        Me.txtpack2.Size = New System.Drawing.Size(155, 24)
+        Me.txtpack2.TabIndex = 7
+        '
+        'txtpackqty
+        '
+        Me.txtpackqty.Location = New System.Drawing.Point(342, 42)
+        Me.txtpackqty.Name = "txtpackqty"
+        Me.txtpackqty.Size = New System.Drawing.Size(155, 24)
+        Me.txtpackqty.TabIndex = 8
+        '
+        'txtserialno
+        '
+        Me.txtserialno.Location = New System.Drawing.Point(507, 42)
+        Me.txtserialno.Name = "txtserialno"
+        Me.txtserialno.Size = New System.Drawing.Size(155, 24)
+        Me.txtserialno.TabIndex = 9
+        '
+        'cmbgroup
+        '
+        Me.cmbgroup.Location = New System.Drawing.Point(672, 42)
+        Me.cmbgroup.Name = "cmbgroup"
+        Me.cmbgroup.Size = New System.Drawing.Size(155, 24)
+        Me.cmbgroup.TabIndex = 10
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(837, 42)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(155, 24)
+        Me.Button1.TabIndex = 11
+        Me.Button1.Text = "Button1"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 72)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
+        Me.GroupBox1.TabIndex = 12
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "GroupBox1"
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Location = New System.Drawing.Point(177, 72)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
+        Me.GroupBox2.TabIndex = 13
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "GroupBox2"
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Location = New System.Drawing.Point(342, 72)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
+        Me.GroupBox4.TabIndex = 14
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = "GroupBox4"
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 144)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.Size = New System.Drawing.Size(980, 180)
+        Me.DataGridView1.TabIndex = 15
+        '
+        'DataGridView2
+        '
+        Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView2.Location = New System.Drawing.Point(12, 336)
+        Me.DataGridView2.Name = "DataGridView2"
+        Me.DataGridView2.Size = New System.Drawing.Size(980, 180)
+        Me.DataGridView2.TabIndex = 16
+        '
+        'DataGridView3composition
+        '
+        Me.DataGridView3composition.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView3composition.Location = New System.Drawing.Point(12, 528)
+        Me.DataGridView3composition.Name = "DataGridView3composition"
+        Me.DataGridView3composition.Size = New System.Drawing.Size(980, 180)
+        Me.DataGridView3composition.TabIndex = 17
+        '
+        'inventoryproductlistflexwork
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScroll = True
+        Me.ClientSize = New System.Drawing.Size(1004, 660)
+        Me.Controls.Add(Me.DataGridView3composition)
+        Me.Controls.Add(Me.DataGridView2)
+        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.GroupBox4)
+        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.cmbgroup)
+        Me.Controls.Add(Me.txtserialno)
+        Me.Controls.Add(Me.txtpackqty)
+        Me.Controls.Add(Me.txtpack2)
+        Me.Controls.Add(Me.txtbatchbarcode)
+        Me.Controls.Add(Me.txtbarcodeno)
+        Me.Controls.Add(Me.lblrealtimestock)
+        Me.Controls.Add(Me.lblqtydata)
+        Me.Controls.Add(Me.Label40)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.Label2)
+        Me.Name = "inventoryproductlistflexwork"
+        Me.Text = "inventoryproductlistflexwork"
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView3composition, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class

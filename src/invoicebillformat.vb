@@ -1,0 +1,3 @@
+Public Class invoicebillformat
+
+End Class

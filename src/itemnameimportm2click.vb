@@ -1,0 +1,3 @@
+Public Class itemnameimportm2click
+
+End Class

@@ -1,0 +1,3 @@
+Public Class journalentryproperties
+
+End Class

@@ -1,0 +1,3 @@
+Public Class labname
+
+End Class

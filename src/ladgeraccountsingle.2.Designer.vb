@@ -1,0 +1,456 @@
+Partial Class ladgeraccountsingle
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.lblaccountname = New System.Windows.Forms.Label()
+        Me.lblremarks = New System.Windows.Forms.Label()
+        Me.TextBox3 = New System.Windows.Forms.Label()
+        Me.txtpartymob1 = New System.Windows.Forms.Label()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.txtaddress1 = New System.Windows.Forms.TextBox()
+        Me.txtbal = New System.Windows.Forms.TextBox()
+        Me.txtbalopp = New System.Windows.Forms.TextBox()
+        Me.txtcramt = New System.Windows.Forms.TextBox()
+        Me.txtcropp = New System.Windows.Forms.TextBox()
+        Me.txtdaterange = New System.Windows.Forms.TextBox()
+        Me.txtdramt = New System.Windows.Forms.TextBox()
+        Me.txtdramtopp = New System.Windows.Forms.TextBox()
+        Me.txtname = New System.Windows.Forms.TextBox()
+        Me.txtopp = New System.Windows.Forms.TextBox()
+        Me.txtoppamtdatewise = New System.Windows.Forms.TextBox()
+        Me.ComboBox2 = New System.Windows.Forms.ComboBox()
+        Me.datefromsale = New System.Windows.Forms.DateTimePicker()
+        Me.DateTimePicker2oppstart = New System.Windows.Forms.DateTimePicker()
+        Me.DateTimePicker3oppend = New System.Windows.Forms.DateTimePicker()
+        Me.datetosale = New System.Windows.Forms.DateTimePicker()
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox4 = New System.Windows.Forms.CheckBox()
+        Me.RadioButton1 = New System.Windows.Forms.CheckBox()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button10 = New System.Windows.Forms.Button()
+        Me.Button11 = New System.Windows.Forms.Button()
+        Me.Button12 = New System.Windows.Forms.Button()
+        Me.Button13 = New System.Windows.Forms.Button()
+        Me.Button14 = New System.Windows.Forms.Button()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox()
+        Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.datagrideview1itemname = New System.Windows.Forms.DataGridView()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.DataGridView2opening = New System.Windows.Forms.DataGridView()
+        CType(Me.datagrideview1itemname, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView2opening, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'Label12
+        '
+        Me.Label12.Location = New System.Drawing.Point(12, 12)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(155, 24)
+        Me.Label12.TabIndex = 0
+        Me.Label12.Text = "Label12"
+        '
+        'lblaccountname
+        '
+        Me.lblaccountname.Location = New System.Drawing.Point(177, 12)
+        Me.lblaccountname.Name = "lblaccountname"
+        Me.lblaccountname.Size = New System.Drawing.Size(155, 24)
+        Me.lblaccountname.TabIndex = 1
+        Me.lblaccountname.Text = "Accountname"
+        '
+        'lblremarks
+        '
+        Me.lblremarks.Location = New System.Drawing.Point(342, 12)
+        Me.lblremarks.Name = "lblremarks"
+        Me.lblremarks.Size = New System.Drawing.Size(155, 24)
+        Me.lblremarks.TabIndex = 2
+        Me.lblremarks.Text = "Remarks"
+        '
+        'TextBox3
+        '
+        Me.TextBox3.Location = New System.Drawing.Point(507, 12)
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Size = New System.Drawing.Size(155, 24)
+        Me.TextBox3.TabIndex = 3
+        Me.TextBox3.Text = "TextBox3"
+        '
+        'txtpartymob1
+        '
+        Me.txtpartymob1.Location = New System.Drawing.Point(672, 12)
+        Me.txtpartymob1.Name = "txtpartymob1"
+        Me.txtpartymob1.Size = New System.Drawing.Size(155, 24)
+        Me.txtpartymob1.TabIndex = 4
+        Me.txtpartymob1.Text = "txtpartymob1"
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(837, 12)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(155, 24)
+        Me.TextBox1.TabIndex = 5
+        '
+        'txtaddress1
+        '
+        Me.txtaddress1.Location = New System.Drawing.Point(12, 42)
+        Me.txtaddress1.Name = "txtaddress1"
+        Me.txtaddress1.Size = New System.Drawing.Size(155, 24)
+        Me.txtaddress1.TabIndex = 6
+        '
+        'txtbal
+        '
+        Me.txtbal.Location = New System.Drawing.Point(177, 42)
+        Me.txtbal.Name = "txtbal"
+        Me.txtbal.Size = New System.Drawing.Size(155, 24)
+        Me.txtbal.TabIndex = 7
+        '
+        'txtbalopp
+        '
+        Me.txtbalopp.Location = New System.Drawing.Point(342, 42)
+        Me.txtbalopp.Name = "txtbalopp"
+        Me.txtbalopp.Size = New System.Drawing.Size(155, 24)
+        Me.txtbalopp.TabIndex = 8
+        '
+        'txtcramt
+        '
+        Me.txtcramt.Location = New System.Drawing.Point(507, 42)
+        Me.txtcramt.Name = "txtcramt"
+        Me.txtcramt.Size = New System.Drawing.Size(155, 24)
+        Me.txtcramt.TabIndex = 9
+        '
+        'txtcropp
+        '
+        Me.txtcropp.Location = New System.Drawing.Point(672, 42)
+        Me.txtcropp.Name = "txtcropp"
+        Me.txtcropp.Size = New System.Drawing.Size(155, 24)
+        Me.txtcropp.TabIndex = 10
+        '
+        'txtdaterange
+        '
+        Me.txtdaterange.Location = New System.Drawing.Point(837, 42)
+        Me.txtdaterange.Name = "txtdaterange"
+        Me.txtdaterange.Size = New System.Drawing.Size(155, 24)
+        Me.txtdaterange.TabIndex = 11
+        '
+        'txtdramt
+        '
+        Me.txtdramt.Location = New System.Drawing.Point(12, 72)
+        Me.txtdramt.Name = "txtdramt"
+        Me.txtdramt.Size = New System.Drawing.Size(155, 24)
+        Me.txtdramt.TabIndex = 12
+        '
+        'txtdramtopp
+        '
+        Me.txtdramtopp.Location = New System.Drawing.Point(177, 72)
+        Me.txtdramtopp.Name = "txtdramtopp"
+        Me.txtdramtopp.Size = New System.Drawing.Size(155, 24)
+        Me.txtdramtopp.TabIndex = 13
+        '
+        'txtname
+        '
+        Me.txtname.Location = New System.Drawing.Point(342, 72)
+        Me.txtname.Name = "txtname"
+        Me.txtname.Size = New System.Drawing.Size(155, 24)
+        Me.txtname.TabIndex = 14
+        '
+        'txtopp
+        '
+        Me.txtopp.Location = New System.Drawing.Point(507, 72)
+        Me.txtopp.Name = "txtopp"
+        Me.txtopp.Size = New System.Drawing.Size(155, 24)
+        Me.txtopp.TabIndex = 15
+        '
+        'txtoppamtdatewise
+        '
+        Me.txtoppamtdatewise.Location = New System.Drawing.Point(672, 72)
+        Me.txtoppamtdatewise.Name = "txtoppamtdatewise"
+        Me.txtoppamtdatewise.Size = New System.Drawing.Size(155, 24)
+        Me.txtoppamtdatewise.TabIndex = 16
+        '
+        'ComboBox2
+        '
+        Me.ComboBox2.Location = New System.Drawing.Point(837, 72)
+        Me.ComboBox2.Name = "ComboBox2"
+        Me.ComboBox2.Size = New System.Drawing.Size(155, 24)
+        Me.ComboBox2.TabIndex = 17
+        '
+        'datefromsale
+        '
+        Me.datefromsale.Location = New System.Drawing.Point(12, 102)
+        Me.datefromsale.Name = "datefromsale"
+        Me.datefromsale.Size = New System.Drawing.Size(155, 24)
+        Me.datefromsale.TabIndex = 18
+        '
+        'DateTimePicker2oppstart
+        '
+        Me.DateTimePicker2oppstart.Location = New System.Drawing.Point(177, 102)
+        Me.DateTimePicker2oppstart.Name = "DateTimePicker2oppstart"
+        Me.DateTimePicker2oppstart.Size = New System.Drawing.Size(155, 24)
+        Me.DateTimePicker2oppstart.TabIndex = 19
+        '
+        'DateTimePicker3oppend
+        '
+        Me.DateTimePicker3oppend.Location = New System.Drawing.Point(342, 102)
+        Me.DateTimePicker3oppend.Name = "DateTimePicker3oppend"
+        Me.DateTimePicker3oppend.Size = New System.Drawing.Size(155, 24)
+        Me.DateTimePicker3oppend.TabIndex = 20
+        '
+        'datetosale
+        '
+        Me.datetosale.Location = New System.Drawing.Point(507, 102)
+        Me.datetosale.Name = "datetosale"
+        Me.datetosale.Size = New System.Drawing.Size(155, 24)
+        Me.datetosale.TabIndex = 21
+        '
+        'CheckBox2
+        '
+        Me.CheckBox2.Location = New System.Drawing.Point(672, 102)
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Size = New System.Drawing.Size(155, 24)
+        Me.CheckBox2.TabIndex = 22
+        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.UseVisualStyleBackColor = True
+        '
+        'CheckBox3
+        '
+        Me.CheckBox3.Location = New System.Drawing.Point(837, 102)
+        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.Size = New System.Drawing.Size(155, 24)
+        Me.CheckBox3.TabIndex = 23
+        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.UseVisualStyleBackColor = True
+        '
+        'CheckBox4
+        '
+        Me.CheckBox4.Location = New System.Drawing.Point(12, 132)
+        Me.CheckBox4.Name = "CheckBox4"
+        Me.CheckBox4.Size = New System.Drawing.Size(155, 24)
+        Me.CheckBox4.TabIndex = 24
+        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.UseVisualStyleBackColor = True
+        '
+        'RadioButton1
+        '
+        Me.RadioButton1.Location = New System.Drawing.Point(177, 132)
+        Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.Size = New System.Drawing.Size(155, 24)
+        Me.RadioButton1.TabIndex = 25
+        Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.UseVisualStyleBackColor = True
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(342, 132)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(155, 24)
+        Me.Button1.TabIndex = 26
+        Me.Button1.Text = "Button1"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(507, 132)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(155, 24)
+        Me.Button2.TabIndex = 27
+        Me.Button2.Text = "Button2"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button3
+        '
+        Me.Button3.Location = New System.Drawing.Point(672, 132)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(155, 24)
+        Me.Button3.TabIndex = 28
+        Me.Button3.Text = "Button3"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(837, 132)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(155, 24)
+        Me.Button4.TabIndex = 29
+        Me.Button4.Text = "Button4"
+        Me.Button4.UseVisualStyleBackColor = True
+        '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(12, 162)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(155, 24)
+        Me.Button5.TabIndex = 30
+        Me.Button5.Text = "Button5"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
+        'Button6
+        '
+        Me.Button6.Location = New System.Drawing.Point(177, 162)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(155, 24)
+        Me.Button6.TabIndex = 31
+        Me.Button6.Text = "Button6"
+        Me.Button6.UseVisualStyleBackColor = True
+        '
+        'Button10
+        '
+        Me.Button10.Location = New System.Drawing.Point(342, 162)
+        Me.Button10.Name = "Button10"
+        Me.Button10.Size = New System.Drawing.Size(155, 24)
+        Me.Button10.TabIndex = 32
+        Me.Button10.Text = "Button10"
+        Me.Button10.UseVisualStyleBackColor = True
+        '
+        'Button11
+        '
+        Me.Button11.Location = New System.Drawing.Point(507, 162)
+        Me.Button11.Name = "Button11"
+        Me.Button11.Size = New System.Drawing.Size(155, 24)
+        Me.Button11.TabIndex = 33
+        Me.Button11.Text = "Button11"
+        Me.Button11.UseVisualStyleBackColor = True
+        '
+        'Button12
+        '
+        Me.Button12.Location = New System.Drawing.Point(672, 162)
+        Me.Button12.Name = "Button12"
+        Me.Button12.Size = New System.Drawing.Size(155, 24)
+        Me.Button12.TabIndex = 34
+        Me.Button12.Text = "Button12"
+        Me.Button12.UseVisualStyleBackColor = True
+        '
+        'Button13
+        '
+        Me.Button13.Location = New System.Drawing.Point(837, 162)
+        Me.Button13.Name = "Button13"
+        Me.Button13.Size = New System.Drawing.Size(155, 24)
+        Me.Button13.TabIndex = 35
+        Me.Button13.Text = "Button13"
+        Me.Button13.UseVisualStyleBackColor = True
+        '
+        'Button14
+        '
+        Me.Button14.Location = New System.Drawing.Point(12, 192)
+        Me.Button14.Name = "Button14"
+        Me.Button14.Size = New System.Drawing.Size(155, 24)
+        Me.Button14.TabIndex = 36
+        Me.Button14.Text = "Button14"
+        Me.Button14.UseVisualStyleBackColor = True
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Location = New System.Drawing.Point(177, 192)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
+        Me.GroupBox4.TabIndex = 37
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = "GroupBox4"
+        '
+        'GroupBox5
+        '
+        Me.GroupBox5.Location = New System.Drawing.Point(342, 192)
+        Me.GroupBox5.Name = "GroupBox5"
+        Me.GroupBox5.Size = New System.Drawing.Size(155, 60)
+        Me.GroupBox5.TabIndex = 38
+        Me.GroupBox5.TabStop = False
+        Me.GroupBox5.Text = "GroupBox5"
+        '
+        'datagrideview1itemname
+        '
+        Me.datagrideview1itemname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.datagrideview1itemname.Location = New System.Drawing.Point(12, 264)
+        Me.datagrideview1itemname.Name = "datagrideview1itemname"
+        Me.datagrideview1itemname.Size = New System.Drawing.Size(980, 180)
+        Me.datagrideview1itemname.TabIndex = 39
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 456)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.Size = New System.Drawing.Size(980, 180)
+        Me.DataGridView1.TabIndex = 40
+        '
+        'Column1
+        '
+        Me.Column1.HeaderText = "Column1"
+        Me.Column1.Name = "Column1"
+        '
+        'DataGridView2opening
+        '
+        Me.DataGridView2opening.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView2opening.Location = New System.Drawing.Point(12, 648)
+        Me.DataGridView2opening.Name = "DataGridView2opening"
+        Me.DataGridView2opening.Size = New System.Drawing.Size(980, 180)
+        Me.DataGridView2opening.TabIndex = 41
+        '
+        'ladgeraccountsingle
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScroll = True
+        Me.ClientSize = New System.Drawing.Size(1004, 660)
+        Me.Controls.Add(Me.DataGridView2opening)
+        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.datagrideview1itemname)
+        Me.Controls.Add(Me.GroupBox5)
+        Me.Controls.Add(Me.GroupBox4)
+        Me.Controls.Add(Me.Button14)
+        Me.Controls.Add(Me.Button13)
+        Me.Controls.Add(Me.Button12)
+        Me.Controls.Add(Me.Button11)
+        Me.Controls.Add(Me.Button10)
+        Me.Controls.Add(Me.Button6)
+        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.RadioButton1)
+        Me.Controls.Add(Me.CheckBox4)
+        Me.Controls.Add(Me.CheckBox3)
+        Me.Controls.Add(Me.CheckBox2)
+        Me.Controls.Add(Me.datetosale)
+        Me.Controls.Add(Me.DateTimePicker3oppend)
+        Me.Controls.Add(Me.DateTimePicker2oppstart)
+        Me.Controls.Add(Me.datefromsale)
+        Me.Controls.Add(Me.ComboBox2)
+        Me.Controls.Add(Me.txtoppamtdatewise)
+        Me.Controls.Add(Me.txtopp)
+        Me.Controls.Add(Me.txtname)
+        Me.Controls.Add(Me.txtdramtopp)
+        Me.Controls.Add(Me.txtdramt)
+        Me.Controls.Add(Me.txtdaterange)
+        Me.Controls.Add(Me.txtcropp)
+        Me.Controls.Add(Me.txtcramt)
+        Me.Controls.Add(Me.txtbalopp)
+        Me.Controls.Add(Me.txtbal)
+        Me.Controls.Add(Me.txtaddress1)
+        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.txtpartymob1)
+        Me.Controls.Add(Me.TextBox3)
+        Me.Controls.Add(Me.lblremarks)
+        Me.Controls.Add(Me.lblaccountname)
+        Me.Controls.Add(Me.Label12)
+        Me.Name = "ladgeraccountsingle"
+        Me.Text = "ladgeraccountsingle"
+        CType(Me.datagrideview1itemname, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView2opening, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class

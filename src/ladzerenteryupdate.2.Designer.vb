@@ -1,0 +1,403 @@
+Partial Class ladzerenteryupdate
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lbladd1 = New System.Windows.Forms.Label()
+        Me.lbladd2 = New System.Windows.Forms.Label()
+        Me.lblbillingon = New System.Windows.Forms.Label()
+        Me.lblcityname = New System.Windows.Forms.Label()
+        Me.lbldlno = New System.Windows.Forms.Label()
+        Me.lblemaiid = New System.Windows.Forms.Label()
+        Me.lblgstin = New System.Windows.Forms.Label()
+        Me.lblhqtarea = New System.Windows.Forms.Label()
+        Me.lblmobno = New System.Windows.Forms.Label()
+        Me.lbloppdate = New System.Windows.Forms.Label()
+        Me.lblpanno = New System.Windows.Forms.Label()
+        Me.lblpincode = New System.Windows.Forms.Label()
+        Me.lblsearch = New System.Windows.Forms.Label()
+        Me.lblstate = New System.Windows.Forms.Label()
+        Me.txtaddress1 = New System.Windows.Forms.TextBox()
+        Me.txtgstno = New System.Windows.Forms.TextBox()
+        Me.txtmobileno = New System.Windows.Forms.TextBox()
+        Me.txtnetamt = New System.Windows.Forms.TextBox()
+        Me.cmbcitytown = New System.Windows.Forms.ComboBox()
+        Me.cmbgroupname = New System.Windows.Forms.ComboBox()
+        Me.cmbhqtname = New System.Windows.Forms.ComboBox()
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.Button8 = New System.Windows.Forms.Button()
+        Me.Button9 = New System.Windows.Forms.Button()
+        Me.Button10 = New System.Windows.Forms.Button()
+        Me.Button11 = New System.Windows.Forms.Button()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'lbladd1
+        '
+        Me.lbladd1.Location = New System.Drawing.Point(12, 12)
+        Me.lbladd1.Name = "lbladd1"
+        Me.lbladd1.Size = New System.Drawing.Size(155, 24)
+        Me.lbladd1.TabIndex = 0
+        Me.lbladd1.Text = "Add1"
+        '
+        'lbladd2
+        '
+        Me.lbladd2.Location = New System.Drawing.Point(177, 12)
+        Me.lbladd2.Name = "lbladd2"
+        Me.lbladd2.Size = New System.Drawing.Size(155, 24)
+        Me.lbladd2.TabIndex = 1
+        Me.lbladd2.Text = "Add2"
+        '
+        'lblbillingon
+        '
+        Me.lblbillingon.Location = New System.Drawing.Point(342, 12)
+        Me.lblbillingon.Name = "lblbillingon"
+        Me.lblbillingon.Size = New System.Drawing.Size(155, 24)
+        Me.lblbillingon.TabIndex = 2
+        Me.lblbillingon.Text = "Billingon"
+        '
+        'lblcityname
+        '
+        Me.lblcityname.Location = New System.Drawing.Point(507, 12)
+        Me.lblcityname.Name = "lblcityname"
+        Me.lblcityname.Size = New System.Drawing.Size(155, 24)
+        Me.lblcityname.TabIndex = 3
+        Me.lblcityname.Text = "Cityname"
+        '
+        'lbldlno
+        '
+        Me.lbldlno.Location = New System.Drawing.Point(672, 12)
+        Me.lbldlno.Name = "lbldlno"
+        Me.lbldlno.Size = New System.Drawing.Size(155, 24)
+        Me.lbldlno.TabIndex = 4
+        Me.lbldlno.Text = "Dlno"
+        '
+        'lblemaiid
+        '
+        Me.lblemaiid.Location = New System.Drawing.Point(837, 12)
+        Me.lblemaiid.Name = "lblemaiid"
+        Me.lblemaiid.Size = New System.Drawing.Size(155, 24)
+        Me.lblemaiid.TabIndex = 5
+        Me.lblemaiid.Text = "Emaiid"
+        '
+        'lblgstin
+        '
+        Me.lblgstin.Location = New System.Drawing.Point(12, 42)
+        Me.lblgstin.Name = "lblgstin"
+        Me.lblgstin.Size = New System.Drawing.Size(155, 24)
+        Me.lblgstin.TabIndex = 6
+        Me.lblgstin.Text = "Gstin"
+        '
+        'lblhqtarea
+        '
+        Me.lblhqtarea.Location = New System.Drawing.Point(177, 42)
+        Me.lblhqtarea.Name = "lblhqtarea"
+        Me.lblhqtarea.Size = New System.Drawing.Size(155, 24)
+        Me.lblhqtarea.TabIndex = 7
+        Me.lblhqtarea.Text = "Hqtarea"
+        '
+        'lblmobno
+        '
+        Me.lblmobno.Location = New System.Drawing.Point(342, 42)
+        Me.lblmobno.Name = "lblmobno"
+        Me.lblmobno.Size = New System.Drawing.Size(155, 24)
+        Me.lblmobno.TabIndex = 8
+        Me.lblmobno.Text = "Mobno"
+        '
+        'lbloppdate
+        '
+        Me.lbloppdate.Location = New System.Drawing.Point(507, 42)
+        Me.lbloppdate.Name = "lbloppdate"
+        Me.lbloppdate.Size = New System.Drawing.Size(155, 24)
+        Me.lbloppdate.TabIndex = 9
+        Me.lbloppdate.Text = "Oppdate"
+        '
+        'lblpanno
+        '
+        Me.lblpanno.Location = New System.Drawing.Point(672, 42)
+        Me.lblpanno.Name = "lblpanno"
+        Me.lblpanno.Size = New System.Drawing.Size(155, 24)
+        Me.lblpanno.TabIndex = 10
+        Me.lblpanno.Text = "Panno"
+        '
+        'lblpincode
+        '
+        Me.lblpincode.Location = New System.Drawing.Point(837, 42)
+        Me.lblpincode.Name = "lblpincode"
+        Me.lblpincode.Size = New System.Drawing.Size(155, 24)
+        Me.lblpincode.TabIndex = 11
+        Me.lblpincode.Text = "Pincode"
+        '
+        'lblsearch
+        '
+        Me.lblsearch.Location = New System.Drawing.Point(12, 72)
+        Me.lblsearch.Name = "lblsearch"
+        Me.lblsearch.Size = New System.Drawing.Size(155, 24)
+        Me.lblsearch.TabIndex = 12
+        Me.lblsearch.Text = "Search"
+        '
+        'lblstate
+        '
+        Me.lblstate.Location = New System.Drawing.Point(177, 72)
+        Me.lblstate.Name = "lblstate"
+        Me.lblstate.Size = New System.Drawing.Size(155, 24)
+        Me.lblstate.TabIndex = 13
+        Me.lblstate.Text = "State"
+        '
+        'txtaddress1
+        '
+        Me.txtaddress1.Location = New System.Drawing.Point(342, 72)
+        Me.txtaddress1.Name = "txtaddress1"
+        Me.txtaddress1.Size = New System.Drawing.Size(155, 24)
+        Me.txtaddress1.TabIndex = 14
+        '
+        'txtgstno
+        '
+        Me.txtgstno.Location = New System.Drawing.Point(507, 72)
+        Me.txtgstno.Name = "txtgstno"
+        Me.txtgstno.Size = New System.Drawing.Size(155, 24)
+        Me.txtgstno.TabIndex = 15
+        '
+        'txtmobileno
+        '
+        Me.txtmobileno.Location = New System.Drawing.Point(672, 72)
+        Me.txtmobileno.Name = "txtmobileno"
+        Me.txtmobileno.Size = New System.Drawing.Size(155, 24)
+        Me.txtmobileno.TabIndex = 16
+        '
+        'txtnetamt
+        '
+        Me.txtnetamt.Location = New System.Drawing.Point(837, 72)
+        Me.txtnetamt.Name = "txtnetamt"
+        Me.txtnetamt.Size = New System.Drawing.Size(155, 24)
+        Me.txtnetamt.TabIndex = 17
+        '
+        'cmbcitytown
+        '
+        Me.cmbcitytown.Location = New System.Drawing.Point(12, 102)
+        Me.cmbcitytown.Name = "cmbcitytown"
+        Me.cmbcitytown.Size = New System.Drawing.Size(155, 24)
+        Me.cmbcitytown.TabIndex = 18
+        '
+        'cmbgroupname
+        '
+        Me.cmbgroupname.Location = New System.Drawing.Point(177, 102)
+        Me.cmbgroupname.Name = "cmbgroupname"
+        Me.cmbgroupname.Size = New System.Drawing.Size(155, 24)
+        Me.cmbgroupname.TabIndex = 19
+        '
+        'cmbhqtname
+        '
+        Me.cmbhqtname.Location = New System.Drawing.Point(342, 102)
+        Me.cmbhqtname.Name = "cmbhqtname"
+        Me.cmbhqtname.Size = New System.Drawing.Size(155, 24)
+        Me.cmbhqtname.TabIndex = 20
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.Location = New System.Drawing.Point(507, 102)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
+        Me.CheckBox1.TabIndex = 21
+        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.UseVisualStyleBackColor = True
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(672, 102)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(155, 24)
+        Me.Button1.TabIndex = 22
+        Me.Button1.Text = "Button1"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(837, 102)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(155, 24)
+        Me.Button2.TabIndex = 23
+        Me.Button2.Text = "Button2"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button3
+        '
+        Me.Button3.Location = New System.Drawing.Point(12, 132)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(155, 24)
+        Me.Button3.TabIndex = 24
+        Me.Button3.Text = "Button3"
+        Me.Button3.UseVisualStyleBackColor = True
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(177, 132)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(155, 24)
+        Me.Button4.TabIndex = 25
+        Me.Button4.Text = "Button4"
+        Me.Button4.UseVisualStyleBackColor = True
+        '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(342, 132)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(155, 24)
+        Me.Button5.TabIndex = 26
+        Me.Button5.Text = "Button5"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
+        'Button6
+        '
+        Me.Button6.Location = New System.Drawing.Point(507, 132)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(155, 24)
+        Me.Button6.TabIndex = 27
+        Me.Button6.Text = "Button6"
+        Me.Button6.UseVisualStyleBackColor = True
+        '
+        'Button7
+        '
+        Me.Button7.Location = New System.Drawing.Point(672, 132)
+        Me.Button7.Name = "Button7"
+        Me.Button7.Size = New System.Drawing.Size(155, 24)
+        Me.Button7.TabIndex = 28
+        Me.Button7.Text = "Button7"
+        Me.Button7.UseVisualStyleBackColor = True
+        '
+        'Button8
+        '
+        Me.Button8.Location = New System.Drawing.Point(837, 132)
+        Me.Button8.Name = "Button8"
+        Me.Button8.Size = New System.Drawing.Size(155, 24)
+        Me.Button8.TabIndex = 29
+        Me.Button8.Text = "Button8"
+        Me.Button8.UseVisualStyleBackColor = True
+        '
+        'Button9
+        '
+        Me.Button9.Location = New System.Drawing.Point(12, 162)
+        Me.Button9.Name = "Button9"
+        Me.Button9.Size = New System.Drawing.Size(155, 24)
+        Me.Button9.TabIndex = 30
+        Me.Button9.Text = "Button9"
+        Me.Button9.UseVisualStyleBackColor = True
+        '
+        'Button10
+        '
+        Me.Button10.Location = New System.Drawing.Point(177, 162)
+        Me.Button10.Name = "Button10"
+        Me.Button10.Size = New System.Drawing.Size(155, 24)
+        Me.Button10.TabIndex = 31
+        Me.Button10.Text = "Button10"
+        Me.Button10.UseVisualStyleBackColor = True
+        '
+        'Button11
+        '
+        Me.Button11.Location = New System.Drawing.Point(342, 162)
+        Me.Button11.Name = "Button11"
+        Me.Button11.Size = New System.Drawing.Size(155, 24)
+        Me.Button11.TabIndex = 32
+        Me.Button11.Text = "Button11"
+        Me.Button11.UseVisualStyleBackColor = True
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Location = New System.Drawing.Point(507, 162)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
+        Me.GroupBox1.TabIndex = 33
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "GroupBox1"
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Location = New System.Drawing.Point(672, 162)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
+        Me.GroupBox2.TabIndex = 34
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "GroupBox2"
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Location = New System.Drawing.Point(837, 162)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
+        Me.GroupBox4.TabIndex = 35
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = "GroupBox4"
+        '
+        'DataGridView1
+        '
+        Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 234)
+        Me.DataGridView1.Name = "DataGridView1"
+        Me.DataGridView1.Size = New System.Drawing.Size(980, 180)
+        Me.DataGridView1.TabIndex = 36
+        '
+        'ladzerenteryupdate
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScroll = True
+        Me.ClientSize = New System.Drawing.Size(1004, 426)
+        Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.GroupBox4)
+        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.Button11)
+        Me.Controls.Add(Me.Button10)
+        Me.Controls.Add(Me.Button9)
+        Me.Controls.Add(Me.Button8)
+        Me.Controls.Add(Me.Button7)
+        Me.Controls.Add(Me.Button6)
+        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.CheckBox1)
+        Me.Controls.Add(Me.cmbhqtname)
+        Me.Controls.Add(Me.cmbgroupname)
+        Me.Controls.Add(Me.cmbcitytown)
+        Me.Controls.Add(Me.txtnetamt)
+        Me.Controls.Add(Me.txtmobileno)
+        Me.Controls.Add(Me.txtgstno)
+        Me.Controls.Add(Me.txtaddress1)
+        Me.Controls.Add(Me.lblstate)
+        Me.Controls.Add(Me.lblsearch)
+        Me.Controls.Add(Me.lblpincode)
+        Me.Controls.Add(Me.lblpanno)
+        Me.Controls.Add(Me.lbloppdate)
+        Me.Controls.Add(Me.lblmobno)
+        Me.Controls.Add(Me.lblhqtarea)
+        Me.Controls.Add(Me.lblgstin)
+        Me.Controls.Add(Me.lblemaiid)
+        Me.Controls.Add(Me.lbldlno)
+        Me.Controls.Add(Me.lblcityname)
+        Me.Controls.Add(Me.lblbillingon)
+        Me.Controls.Add(Me.lbladd2)
+        Me.Controls.Add(Me.lbladd1)
+        Me.Name = "ladzerenteryupdate"
+        Me.Text = "ladzerenteryupdate"
+        CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class

@@ -1,0 +1,3 @@
+Public Class ladzerentryspecialname
+
+End Class

@@ -1,0 +1,3 @@
+Public Class leavereport
+
+End Class

@@ -1,0 +1,3 @@
+Public Class mainsetup
+
+End Class

@@ -1,0 +1,3 @@
+Public Class medicalcertificatehospital
+
+End Class

@@ -1,0 +1,3 @@
+Public Class medicalfitnesshospital
+
+End Class

@@ -1,0 +1,3 @@
+Public Class medicinemoreinfo
+
+End Class

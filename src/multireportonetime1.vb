@@ -1,0 +1,3 @@
+Public Class multireportonetime1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class newprodutpos
+
+End Class

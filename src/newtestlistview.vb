@@ -1,0 +1,3 @@
+Public Class newtestlistview
+
+End Class

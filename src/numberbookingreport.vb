@@ -1,0 +1,3 @@
+Public Class numberbookingreport
+
+End Class

@@ -1,0 +1,3 @@
+Public Class odslip
+
+End Class

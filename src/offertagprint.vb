@@ -1,0 +1,3 @@
+Public Class offertagprint
+
+End Class

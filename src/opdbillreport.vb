@@ -1,0 +1,3 @@
+Public Class opdbillreport
+
+End Class

@@ -1,0 +1,3 @@
+Public Class opdreport
+
+End Class

@@ -1,0 +1,3 @@
+Public Class opdtextsetup
+
+End Class

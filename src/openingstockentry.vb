@@ -1,0 +1,3 @@
+Public Class openingstockentry
+
+End Class

@@ -1,0 +1,3 @@
+Public Class opticalladgershow
+
+End Class

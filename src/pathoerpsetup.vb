@@ -1,0 +1,3 @@
+Public Class pathoerpsetup
+
+End Class

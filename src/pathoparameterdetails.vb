@@ -1,0 +1,3 @@
+Public Class pathoparameterdetails
+
+End Class

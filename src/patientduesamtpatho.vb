@@ -1,0 +1,3 @@
+Public Class patientduesamtpatho
+
+End Class

@@ -1,0 +1,3 @@
+Public Class patientidpdatewise
+
+End Class

@@ -1,0 +1,3 @@
+Public Class patientregnolist
+
+End Class

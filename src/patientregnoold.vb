@@ -1,0 +1,3 @@
+Public Class patientregnoold
+
+End Class

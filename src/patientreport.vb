@@ -1,0 +1,3 @@
+Public Class patientreport
+
+End Class

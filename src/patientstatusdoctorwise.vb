@@ -1,0 +1,3 @@
+Public Class patientstatusdoctorwise
+
+End Class

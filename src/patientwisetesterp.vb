@@ -1,0 +1,3 @@
+Public Class patientwisetesterp
+
+End Class

@@ -1,0 +1,3 @@
+Public Class paysalary
+
+End Class

@@ -1,0 +1,3 @@
+Public Class personEntry
+
+End Class

@@ -1,0 +1,3 @@
+Public Class personcollectsample
+
+End Class

@@ -1,0 +1,3 @@
+Public Class poskggrm
+
+End Class

@@ -1,0 +1,3 @@
+Public Class postradingdetails
+
+End Class

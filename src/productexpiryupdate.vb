@@ -1,0 +1,3 @@
+Public Class productexpiryupdate
+
+End Class

@@ -1,0 +1,3 @@
+Public Class productgroup
+
+End Class

@@ -1,0 +1,3 @@
+Public Class productmonitor
+
+End Class

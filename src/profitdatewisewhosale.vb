@@ -1,0 +1,3 @@
+Public Class profitdatewisewhosale
+
+End Class

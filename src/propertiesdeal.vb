@@ -1,0 +1,3 @@
+Public Class propertiesdeal
+
+End Class

@@ -1,0 +1,3 @@
+Public Class purandsaleitemwise
+
+End Class

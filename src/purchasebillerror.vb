@@ -1,0 +1,3 @@
+Public Class purchasebillerror
+
+End Class

@@ -1,0 +1,3 @@
+Public Class purchaseentryclick
+
+End Class

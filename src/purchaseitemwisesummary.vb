@@ -1,0 +1,3 @@
+Public Class purchaseitemwisesummary
+
+End Class

@@ -1,0 +1,3 @@
+Public Class purestimateupdate
+
+End Class

@@ -1,0 +1,3 @@
+Public Class purupdate
+
+End Class

@@ -1,0 +1,3 @@
+Public Class quaupdatevegetable
+
+End Class

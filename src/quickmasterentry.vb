@@ -1,0 +1,3 @@
+Public Class quickmasterentry
+
+End Class

@@ -1,0 +1,222 @@
+Imports System.Data.OleDb
+Partial Class quotationentry
+    Dim saleratemaster As Decimal
+
+    Public Sub winprint()
+        cmd = New OleDbCommand("delete from reporta", cnt)
+        cmd.ExecuteNonQuery()
+        Dim streetads As String
+        Dim emailadd As String
+        Dim panadd As String
+        Dim adharadd As String
+        Dim Pincodenoadd As String
+        Dim hqadd As String
+        Dim cityadd As String
+        Dim printingnameis As String
+        Dim React5 As String
+        Dim React4 As String
+        cmd = New OleDbCommand("select gstin,statename,pincode,emailno,panno,adharno,regno,hqtname,city,printingname from accountnameentry where accname=?", cnt)
+        cmd.Parameters.AddWithValue("?", txtname.Text)
+        reader = cmd.ExecuteReader
+        While reader.Read
+            txtgstno.Text = reader(0)
+            lblstatename.Text = reader(1)
+            streetads = reader(2)
+            emailadd = reader(3)
+            panadd = reader(4)
+            adharadd = reader(5)
+            Pincodenoadd = reader(6)
+            hqadd = reader(7)
+            cityadd = reader(8)
+            printingnameis = reader(9)
+        End While
+        reader.Close()
+        For i As Integer = 0 To DataGridView1sale.Rows.Count - 1
+            cmd = New OleDbCommand("select unitname,hsncode from productname where productname=? ", cnt)
+            cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
+            reader = cmd.ExecuteReader
+            While reader.Read
+                React4 = reader(0)
+                React5 = reader(1)
+            End While
+            reader.Close()
+            cmd = New OleDbCommand("select expirydate,traderate,batchbarcode,batchmfgname,salerate from stockentry where productname=? and batchno=? ", cnt)
+            cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
+            cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(1).Value))
+            reader = cmd.ExecuteReader
+            Dim bdate As Date
+            Dim traderate As String
+            Dim str1 As String
+            Dim str2 As String
+            While reader.Read
+                bdate = reader(0)
+                traderate = reader(1)
+                str1 = reader(2)
+                str2 = reader(3)
+                saleratemaster = reader(4)
+            End While
+            reader.Close()
+            If ckhqrcode.Checked = False And ckhqrcodebilldetails.Checked = False Then
+                cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45,r46,r47,r48,r49,r50,r51,r52,r53,r54,r55,r56,r57,r58,r59,r60,r61,r62,r63,itemactualrate) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                cmd.Parameters.AddWithValue("?", accountwork.Labelcompany.Text)
+                cmd.Parameters.AddWithValue("?", accountwork.Labeladdress1.Text)
+                cmd.Parameters.AddWithValue("?", accountwork.Labeladdress1.Text)
+                cmd.Parameters.AddWithValue("?", txtentryno.Text)
+                cmd.Parameters.AddWithValue("?", "Bill Amt: " & lblbillamt.Text & " , Return Amt: " & lblreturn.Text)
+                cmd.Parameters.AddWithValue("?", If(printingnameis, ""))
+                cmd.Parameters.AddWithValue("?", txtaddress1.Text)
+                cmd.Parameters.AddWithValue("?", DateTimePicker3entry.Text)
+                cmd.Parameters.AddWithValue("?", DateTimePicker3entry.Text)
+                cmd.Parameters.AddWithValue("?", txtmobileno.Text)
+                cmd.Parameters.AddWithValue("?", DateTimePicker3entry.Text)
+                cmd.Parameters.AddWithValue("?", cmbbilltype.Text)
+                cmd.Parameters.AddWithValue("?", txtcash.Text)
+                cmd.Parameters.AddWithValue("?", cmbonlinetype.Text)
+                cmd.Parameters.AddWithValue("?", txtonline.Text)
+                cmd.Parameters.AddWithValue("?", If(streetads, ""))
+                cmd.Parameters.AddWithValue("?", If(emailadd, ""))
+                cmd.Parameters.AddWithValue("?", If(panadd, ""))
+                cmd.Parameters.AddWithValue("?", If(adharadd, ""))
+                cmd.Parameters.AddWithValue("?", If(Pincodenoadd, ""))
+                cmd.Parameters.AddWithValue("?", If(hqadd, ""))
+                cmd.Parameters.AddWithValue("?", If(cityadd, ""))
+                cmd.Parameters.AddWithValue("?", "0")
+                cmd.Parameters.AddWithValue("?", "0")
+                cmd.Parameters.AddWithValue("?", "0")
+                cmd.Parameters.AddWithValue("?", txtentryno.Text)
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(1).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(2).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(3).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(4).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(5).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(6).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(7).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(18).Value))
+                cmd.Parameters.AddWithValue("?", txtamountfooter.Text)
+                cmd.Parameters.AddWithValue("?", txtdisfooter.Text)
+                cmd.Parameters.AddWithValue("?", txttaxamtfooter.Text)
+                cmd.Parameters.AddWithValue("?", txtaddless.Text)
+                cmd.Parameters.AddWithValue("?", txtrounded.Text)
+                cmd.Parameters.AddWithValue("?", txtnetamt.Text)
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
+                cmd.Parameters.AddWithValue("?", "0")
+                cmd.Parameters.AddWithValue("?", "0")
+                cmd.Parameters.AddWithValue("?", "")
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(13).Value))
+                cmd.Parameters.AddWithValue("?", txtaddress2.Text)
+                cmd.Parameters.AddWithValue("?", txtgstno.Text)
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(14).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(15).Value))
+                cmd.Parameters.AddWithValue("?", If(React4, ""))
+                cmd.Parameters.AddWithValue("?", bdate.ToString("MM-yyyy"))
+                cmd.Parameters.AddWithValue("?", If(traderate, ""))
+                cmd.Parameters.AddWithValue("?", If(str1, ""))
+                cmd.Parameters.AddWithValue("?", If(str2, ""))
+                cmd.Parameters.AddWithValue("?", lblbackdues.Text)
+                cmd.Parameters.AddWithValue("?", If(React5, ""))
+                cmd.Parameters.AddWithValue("?", txtgstno.Text)
+                cmd.Parameters.AddWithValue("?", lblstatename.Text)
+                cmd.Parameters.AddWithValue("?", i + 1)
+                cmd.Parameters.AddWithValue("?", "0")
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(8).Value))
+                cmd.Parameters.AddWithValue("?", CStr(saleratemaster))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(19).Value))
+                cmd.ExecuteNonQuery()
+                React4 = ""
+            Else
+                Dim strcodeupiname As String
+                Dim strcodepayeename As String
+                Dim strupiamt As String
+                Dim strcodeinr As String
+                Dim upilinkimage As String
+                Dim urlAddress1 As String
+                Dim Url As String
+                strcodeupiname = accountwork.txtupiname.Text
+                strcodepayeename = accountwork.txtpayername.Text
+                strupiamt = Val(txtnetamt.Text)
+                strcodeinr = "INR"
+                upilinkimage = "upi://pay?pa=" & strcodeupiname & "&pn=" & strcodepayeename & "&am=" & strupiamt & "&cu=" & strcodeinr & ""
+                Dim qrCodeData() As Byte = QRCodeGeneratorModule.GenerateQRCode(upilinkimage)
+                urlAddress1 = "Bill No.=" & txtentryno.Text & "  " & ",Date.=" & DateTimePicker3entry.Text & " " & ",Bill Amt.=" & txtnetamt.Text & " ,No Of item.=" & lblnoofitem.Text & "  " & ",Account Name.=" & txtname.Text & " ,Reguard :=" & accountwork.Labelcompany.Text & ""
+                Dim qrCodeData1() As Byte = QRCodeGeneratorModule.GenerateQRCode(urlAddress1)
+                Url = "https://drive.example/file/d/sample-file/view"
+                Dim qrCodeData2() As Byte = QRCodeGeneratorModule.GenerateQRCode(Url)
+                reader.Close()
+                cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45,r46,r47,r48,r49,r50,r51,r52,r53,r54,r55,r56,r57,r58,r59,r60,r61,r62,r63,ro61,ro62,ro63,itemactualrate) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                cmd.Parameters.AddWithValue("?", accountwork.Labelcompany.Text)
+                cmd.Parameters.AddWithValue("?", accountwork.Labeladdress1.Text)
+                cmd.Parameters.AddWithValue("?", accountwork.Labeladdress1.Text)
+                cmd.Parameters.AddWithValue("?", txtentryno.Text)
+                cmd.Parameters.AddWithValue("?", "Bill Amt: " & lblbillamt.Text & " , Return Amt: " & lblreturn.Text)
+                cmd.Parameters.AddWithValue("?", If(printingnameis, ""))
+                cmd.Parameters.AddWithValue("?", txtaddress1.Text)
+                cmd.Parameters.AddWithValue("?", DateTimePicker3entry.Text)
+                cmd.Parameters.AddWithValue("?", DateTimePicker3entry.Text)
+                cmd.Parameters.AddWithValue("?", txtmobileno.Text)
+                cmd.Parameters.AddWithValue("?", DateTimePicker3entry.Text)
+                cmd.Parameters.AddWithValue("?", cmbbilltype.Text)
+                cmd.Parameters.AddWithValue("?", txtcash.Text)
+                cmd.Parameters.AddWithValue("?", cmbonlinetype.Text)
+                cmd.Parameters.AddWithValue("?", txtonline.Text)
+                cmd.Parameters.AddWithValue("?", If(streetads, ""))
+                cmd.Parameters.AddWithValue("?", If(emailadd, ""))
+                cmd.Parameters.AddWithValue("?", If(panadd, ""))
+                cmd.Parameters.AddWithValue("?", If(adharadd, ""))
+                cmd.Parameters.AddWithValue("?", If(Pincodenoadd, ""))
+                cmd.Parameters.AddWithValue("?", If(hqadd, ""))
+                cmd.Parameters.AddWithValue("?", If(cityadd, ""))
+                cmd.Parameters.AddWithValue("?", "0")
+                cmd.Parameters.AddWithValue("?", "0")
+                cmd.Parameters.AddWithValue("?", "0")
+                cmd.Parameters.AddWithValue("?", txtentryno.Text)
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(1).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(2).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(3).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(4).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(5).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(6).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(7).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(18).Value))
+                cmd.Parameters.AddWithValue("?", txtamountfooter.Text)
+                cmd.Parameters.AddWithValue("?", txtdisfooter.Text)
+                cmd.Parameters.AddWithValue("?", txttaxamtfooter.Text)
+                cmd.Parameters.AddWithValue("?", txtaddless.Text)
+                cmd.Parameters.AddWithValue("?", txtrounded.Text)
+                cmd.Parameters.AddWithValue("?", txtnetamt.Text)
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
+                cmd.Parameters.AddWithValue("?", "0")
+                cmd.Parameters.AddWithValue("?", "0")
+                cmd.Parameters.AddWithValue("?", "")
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(13).Value))
+                cmd.Parameters.AddWithValue("?", txtaddress2.Text)
+                cmd.Parameters.AddWithValue("?", txtgstno.Text)
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(14).Value))
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(15).Value))
+                cmd.Parameters.AddWithValue("?", If(React4, ""))
+                cmd.Parameters.AddWithValue("?", bdate.ToString("MM-yyyy"))
+                cmd.Parameters.AddWithValue("?", If(traderate, ""))
+                cmd.Parameters.AddWithValue("?", If(str1, ""))
+                cmd.Parameters.AddWithValue("?", If(str2, ""))
+                cmd.Parameters.AddWithValue("?", lblbackdues.Text)
+                cmd.Parameters.AddWithValue("?", If(React5, ""))
+                cmd.Parameters.AddWithValue("?", txtgstno.Text)
+                cmd.Parameters.AddWithValue("?", lblstatename.Text)
+                cmd.Parameters.AddWithValue("?", i + 1)
+                cmd.Parameters.AddWithValue("?", "0")
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(8).Value))
+                cmd.Parameters.AddWithValue("?", CStr(saleratemaster))
+                cmd.Parameters.AddWithValue("@ro61", qrCodeData)
+                cmd.Parameters.AddWithValue("@ro62", qrCodeData1)
+                cmd.Parameters.AddWithValue("@ro63", qrCodeData2)
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(19).Value))
+                cmd.ExecuteNonQuery()
+                React4 = ""
+            End If
+        Next
+        printshow.lblcursorstop.Text = "POS"
+        printshow.Label1printshow.Text = cmbformatname.Text
+        Me.AddOwnedForm(printshow)
+        printshow.Show()
+    End Sub
+
+End Class

@@ -1,0 +1,3 @@
+Public Class quotationreport
+
+End Class

@@ -1,0 +1,3 @@
+Public Class receiptentryhospitallist
+
+End Class

@@ -1,0 +1,3 @@
+Public Class receiptproperties
+
+End Class

@@ -1,0 +1,3 @@
+Public Class registrationreport
+
+End Class

@@ -1,0 +1,3 @@
+Public Class regornobooking
+
+End Class

@@ -1,0 +1,3 @@
+Public Class regview
+
+End Class

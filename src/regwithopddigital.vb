@@ -1,0 +1,3 @@
+Public Class regwithopddigital
+
+End Class

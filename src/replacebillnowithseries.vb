@@ -1,0 +1,3 @@
+Public Class replacebillnowithseries
+
+End Class

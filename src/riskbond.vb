@@ -1,0 +1,3 @@
+Public Class riskbond
+
+End Class

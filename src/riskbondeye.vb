@@ -1,0 +1,3 @@
+Public Class riskbondeye
+
+End Class

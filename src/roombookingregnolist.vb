@@ -1,0 +1,3 @@
+Public Class roombookingregnolist
+
+End Class

@@ -1,0 +1,3 @@
+Public Class runsetupfirsttime
+
+End Class

@@ -1,0 +1,3 @@
+Public Class saleentrywhoestnouse
+
+End Class

@@ -1,0 +1,3 @@
+Public Class saleopticalupdate
+
+End Class

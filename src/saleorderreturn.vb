@@ -1,0 +1,3 @@
+Public Class saleorderreturn
+
+End Class

@@ -1,0 +1,3 @@
+Public Class salepartypropathology
+
+End Class

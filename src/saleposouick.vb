@@ -1,0 +1,3 @@
+Public Class saleposouick
+
+End Class

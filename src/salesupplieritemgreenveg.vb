@@ -1,0 +1,3 @@
+Public Class salesupplieritemgreenveg
+
+End Class

@@ -1,0 +1,3 @@
+Public Class salewhosaleestbatchdetails
+
+End Class

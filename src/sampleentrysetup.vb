@@ -1,0 +1,3 @@
+Public Class sampleentrysetup
+
+End Class

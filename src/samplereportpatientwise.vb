@@ -1,0 +1,3 @@
+Public Class samplereportpatientwise
+
+End Class

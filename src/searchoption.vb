@@ -1,0 +1,3 @@
+Public Class searchoption
+
+End Class

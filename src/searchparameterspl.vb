@@ -1,0 +1,3 @@
+Public Class searchparameterspl
+
+End Class

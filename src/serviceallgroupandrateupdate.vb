@@ -1,0 +1,3 @@
+Public Class serviceallgroupandrateupdate
+
+End Class

@@ -1,0 +1,3 @@
+Public Class serviceform
+
+End Class

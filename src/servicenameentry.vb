@@ -1,0 +1,3 @@
+Public Class servicenameentry
+
+End Class

@@ -1,0 +1,3 @@
+Public Class setbackuppath
+
+End Class

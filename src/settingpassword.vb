@@ -1,0 +1,3 @@
+Public Class settingpassword
+
+End Class

@@ -1,0 +1,3 @@
+Public Class shorttest
+
+End Class

@@ -1,0 +1,3 @@
+Public Class simpleultrasoundreport
+
+End Class

@@ -1,0 +1,3 @@
+Public Class sitenameproperties
+
+End Class

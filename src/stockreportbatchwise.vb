@@ -1,0 +1,3 @@
+Public Class stockreportbatchwise
+
+End Class

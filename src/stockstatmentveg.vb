@@ -1,0 +1,3 @@
+Public Class stockstatmentveg
+
+End Class

@@ -1,0 +1,3 @@
+Public Class stockstatmentvegshort
+
+End Class

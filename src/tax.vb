@@ -1,0 +1,3 @@
+Public Class tax
+
+End Class

@@ -1,0 +1,3 @@
+Public Class testbooking
+
+End Class

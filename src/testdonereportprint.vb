@@ -1,0 +1,3 @@
+Public Class testdonereportprint
+
+End Class

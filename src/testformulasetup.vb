@@ -1,0 +1,3 @@
+Public Class testformulasetup
+
+End Class

@@ -1,0 +1,3 @@
+Public Class testnameentryerpnew
+
+End Class

@@ -1,0 +1,3 @@
+Public Class typeofinv
+
+End Class

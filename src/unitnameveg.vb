@@ -1,0 +1,3 @@
+Public Class unitnameveg
+
+End Class

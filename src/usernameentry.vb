@@ -1,0 +1,3 @@
+Public Class usernameentry
+
+End Class

@@ -1,0 +1,3 @@
+Public Class userpaymentreport
+
+End Class

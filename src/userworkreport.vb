@@ -1,0 +1,3 @@
+Public Class userworkreport
+
+End Class

@@ -1,0 +1,3 @@
+Public Class voucherproperties
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' The wholeabdomenmiss screen, under the name its callers use.
+''' </summary>
+Public Class wholeabdomen
+    Inherits wholeabdomenmiss
+End Class
