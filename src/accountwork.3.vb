@@ -629,4 +629,494 @@ Partial Public Class accountwork
         collectionreport.Show()
 
     End Sub
+    Private Sub AccountNameToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AccountNameToolStripMenuItem1.Click
+        Me.AddOwnedForm(ladzerentery)
+        ladzerentery.Show()
+    End Sub
+
+    Private Sub EntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EntryToolStripMenuItem.Click, btnretail.Click
+        cmd = New OleDbCommand("select max(entryno)+1 from saleentry", cnt)
+        reader = cmd.ExecuteReader
+        While reader.Read
+            If IsDBNull(reader.Item(0)) = True Then
+                saleentry.txtinvno.Text = 1
+            Else
+                saleentry.txtinvno.Text = reader.Item(0)
+            End If
+        End While
+        reader.Close()
+        Me.AddOwnedForm(saleentry)
+        saleentry.Show()
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem.Click
+        Me.AddOwnedForm(saleupdate)
+        saleupdate.Show()
+    End Sub
+
+    Private Sub UpdateBillWithEstimateSaleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateBillWithEstimateSaleToolStripMenuItem.Click
+        Me.AddOwnedForm(salewithestupdate)
+        salewithestupdate.Show()
+    End Sub
+
+    Private Sub EntryToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EntryToolStripMenuItem4.Click, btnwhosale.Click
+        linksalewho_LinkClicked(sender, Nothing)
+    End Sub
+
+    Private Sub UpdateDeleteToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateDeleteToolStripMenuItem8.Click
+        Me.AddOwnedForm(salewhosaleupdate)
+        salewhosaleupdate.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem10.Click
+        Me.AddOwnedForm(saleorderquick)
+        saleorderquick.Show()
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem3.Click
+        Me.AddOwnedForm(saleorderupdate)
+        saleorderupdate.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem6.Click, btnpur.Click
+        LinkLabel2_LinkClicked(sender, Nothing)
+    End Sub
+
+    Private Sub UpdateDeleteToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateDeleteToolStripMenuItem4.Click
+        Me.AddOwnedForm(purupdate)
+        purupdate.Show()
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem2.Click, NewToolStripMenuItem11.Click
+        Me.AddOwnedForm(purchaseentryorder)
+        purchaseentryorder.Show()
+    End Sub
+
+    Private Sub UpdateDeleteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateDeleteToolStripMenuItem1.Click
+        Me.AddOwnedForm(purupdateorder)
+        purupdateorder.Show()
+    End Sub
+
+    Private Sub PatientRegistrationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatientRegistrationToolStripMenuItem.Click
+        Me.AddOwnedForm(registration)
+        registration.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem15.Click
+        Me.AddOwnedForm(salewhosalepos)
+        salewhosalepos.Show()
+    End Sub
+
+    Private Sub QuotationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuotationToolStripMenuItem.Click
+        Me.AddOwnedForm(posquotationentry)
+        posquotationentry.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem22.Click
+        Me.AddOwnedForm(enquaryentry)
+        enquaryentry.Show()
+    End Sub
+
+    Private Sub AARTHWORKToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AARTHWORKToolStripMenuItem.Click
+        Me.AddOwnedForm(greenvegetablework)
+        greenvegetablework.Show()
+    End Sub
+
+    Private Sub EntryToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EntryToolStripMenuItem8.Click
+        Me.AddOwnedForm(saleflexentry)
+        saleflexentry.Show()
+    End Sub
+
+    Private Sub OpeningCashEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpeningCashEntryToolStripMenuItem.Click
+        Me.AddOwnedForm(dailyopeningcashentry)
+        dailyopeningcashentry.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem4.Click, btneceipt.Click
+        LinkLabel4_LinkClicked(sender, Nothing)
+    End Sub
+
+    Private Sub UpdateDeleteToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateDeleteToolStripMenuItem2.Click, UpdateDeleteToolStripMenuItem3.Click, UpdateToolStripMenuItem1.Click
+        Me.AddOwnedForm(paymentupdate)
+        paymentupdate.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem5.Click, btnvoucher.Click
+        LinkLabel5_LinkClicked(sender, Nothing)
+    End Sub
+
+    Private Sub NewToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem9.Click
+        LinkLabel9_LinkClicked(sender, Nothing)
+    End Sub
+
+    Private Sub EntryToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EntryToolStripMenuItem7.Click
+        Me.AddOwnedForm(journalreceipt)
+        journalreceipt.Show()
+    End Sub
+
+    Private Sub UpdateDeleteToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateDeleteToolStripMenuItem9.Click
+        Me.AddOwnedForm(journalupdate)
+        journalupdate.Show()
+    End Sub
+
+    Private Sub ReceiptToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceiptToolStripMenuItem1.Click
+        Me.AddOwnedForm(receiptproperties)
+        receiptproperties.Show()
+    End Sub
+
+    Private Sub VoucherToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VoucherToolStripMenuItem1.Click
+        Me.AddOwnedForm(voucherproperties)
+        voucherproperties.Show()
+    End Sub
+
+    Private Sub ReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportToolStripMenuItem.Click
+        Me.AddOwnedForm(receiptpropertiesreport)
+        receiptpropertiesreport.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem23.Click
+        Me.AddOwnedForm(quickaccounting)
+        quickaccounting.Show()
+    End Sub
+
+    Private Sub SetupToolToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetupToolToolStripMenuItem.Click
+        Me.AddOwnedForm(mfgcomponentssetup)
+        mfgcomponentssetup.Show()
+    End Sub
+
+    Private Sub SaleRetailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaleRetailsToolStripMenuItem.Click
+        Me.AddOwnedForm(salepointofsaleupdatejms)
+        salepointofsaleupdatejms.Show()
+    End Sub
+
+    Private Sub DayBookToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DayBookToolStripMenuItem1.Click
+        Me.AddOwnedForm(daybookreportwindow)
+        daybookreportwindow.Show()
+    End Sub
+
+    Private Sub AdminWindowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdminWindowToolStripMenuItem.Click
+        Me.AddOwnedForm(adminwindow)
+        adminwindow.Show()
+    End Sub
+
+    Private Sub VanLoadingReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VanLoadingReportToolStripMenuItem.Click
+        Me.AddOwnedForm(vanloadingreport)
+        vanloadingreport.Show()
+    End Sub
+
+    Private Sub VToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VToolStripMenuItem.Click
+        Me.AddOwnedForm(vanlading)
+        vanlading.Show()
+    End Sub
+
+    Private Sub BillWiseWToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillWiseWToolStripMenuItem.Click, btnsalereportwhosale.Click
+        Me.AddOwnedForm(salereportwholsale)
+        salereportwholsale.Show()
+    End Sub
+
+    Private Sub BillWiseRToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillWiseRToolStripMenuItem.Click, btnsalereportretail.Click
+        Me.AddOwnedForm(salereport)
+        salereport.Show()
+    End Sub
+
+    Private Sub BillWiseAndPartyWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillWiseAndPartyWiseToolStripMenuItem.Click, SaleReportToolStripMenuItem2.Click
+        Me.AddOwnedForm(hqtbillwisesale)
+        hqtbillwisesale.Show()
+    End Sub
+
+    Private Sub DoctorAndCustoemrRToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoctorAndCustoemrRToolStripMenuItem.Click
+        Me.AddOwnedForm(salereportdoctorretail)
+        salereportdoctorretail.Show()
+    End Sub
+
+    Private Sub BillWiseAndSupplierWiseToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillWiseAndSupplierWiseToolStripMenuItem1.Click, btnpurreport.Click
+        Me.AddOwnedForm(purreport)
+        purreport.Show()
+    End Sub
+
+    Private Sub ItemWiseAndDateWisePurStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemWiseAndDateWisePurStockToolStripMenuItem.Click
+        Me.AddOwnedForm(purchasereportitemanddate)
+        purchasereportitemanddate.Show()
+    End Sub
+
+    Private Sub CollectionHeadQuaterWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CollectionHeadQuaterWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(hqtwisesalecollection)
+        hqtwisesalecollection.Show()
+    End Sub
+
+    Private Sub CollectionReportToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CollectionReportToolStripMenuItem1.Click
+        Me.AddOwnedForm(hqtbillwisecollection)
+        hqtbillwisecollection.Show()
+    End Sub
+
+    Private Sub GroupAccountToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupAccountToolStripMenuItem.Click, btnledger.Click, EmployeeLedgerToolStripMenuItem.Click
+        Me.AddOwnedForm(ladgeraccount)
+        ladgeraccount.Show()
+    End Sub
+
+    Private Sub OneByOneLedzerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OneByOneLedzerToolStripMenuItem.Click
+        Me.AddOwnedForm(dailyreport)
+        dailyreport.Show()
+    End Sub
+
+    Private Sub RetailToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RetailToolStripMenuItem.Click, btnstockretails.Click
+        Me.AddOwnedForm(stockreportretail)
+        stockreportretail.Show()
+    End Sub
+
+    Private Sub WhosaleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WhosaleToolStripMenuItem.Click, btnstockwhosale.Click
+        Me.AddOwnedForm(stockreportshortwho)
+        stockreportshortwho.Show()
+    End Sub
+
+    Private Sub CurrentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrentToolStripMenuItem.Click
+        Me.AddOwnedForm(stockreportbatchwise)
+        stockreportbatchwise.Show()
+    End Sub
+
+    Private Sub StockValueBatchWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StockValueBatchWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(stockvaluebatchwise)
+        stockvaluebatchwise.Show()
+    End Sub
+
+    Private Sub StockStatmentToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StockStatmentToolStripMenuItem1.Click
+        Me.AddOwnedForm(stockstatmentmain2023)
+        stockstatmentmain2023.Show()
+    End Sub
+
+    Private Sub StockStatmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StockStatmentToolStripMenuItem.Click
+        Me.AddOwnedForm(stockstatment)
+        stockstatment.Show()
+    End Sub
+
+    Private Sub StockStatmentDateWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StockStatmentDateWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(stockstatmentdatewise)
+        stockstatmentdatewise.Show()
+    End Sub
+
+    Private Sub WithBatchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WithBatchToolStripMenuItem.Click
+        Me.AddOwnedForm(stockratewisewithbatch)
+        stockratewisewithbatch.Show()
+    End Sub
+
+    Private Sub MinimamQtyReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinimamQtyReportToolStripMenuItem.Click
+        Me.AddOwnedForm(stockreportminimamqty)
+        stockreportminimamqty.Show()
+    End Sub
+
+    Private Sub ProfitBillWisewithoutTaxToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProfitBillWisewithoutTaxToolStripMenuItem.Click, btnprofitreport.Click
+        Me.AddOwnedForm(saleprofitbillwise)
+        saleprofitbillwise.Show()
+    End Sub
+
+    Private Sub DateWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(profitdatewise)
+        profitdatewise.Show()
+    End Sub
+
+    Private Sub Gstr1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gstr1ToolStripMenuItem.Click
+        Me.AddOwnedForm(gstr1)
+        gstr1.Show()
+    End Sub
+
+    Private Sub Gstr1HToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gstr1HToolStripMenuItem.Click
+        Me.AddOwnedForm(gstr1hospital)
+        gstr1hospital.Show()
+    End Sub
+
+    Private Sub Gstr2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gstr2ToolStripMenuItem.Click
+        Me.AddOwnedForm(gstr2)
+        gstr2.Show()
+    End Sub
+
+    Private Sub EinvoiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EinvoiceToolStripMenuItem.Click
+        Me.AddOwnedForm(einvoicebill)
+        einvoicebill.Show()
+    End Sub
+
+    Private Sub SaleRToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaleRToolStripMenuItem.Click
+        Me.AddOwnedForm(saleentryretailerror)
+        saleentryretailerror.Show()
+    End Sub
+
+    Private Sub PartyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PartyToolStripMenuItem.Click
+        Me.AddOwnedForm(billwiseoutstanding)
+        billwiseoutstanding.Show()
+    End Sub
+
+    Private Sub ProfitAndLossAcToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProfitAndLossAcToolStripMenuItem.Click
+        Me.AddOwnedForm(profitandlossreporthospital)
+        profitandlossreporthospital.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem7.Click
+        Me.AddOwnedForm(creditnoteentry)
+        creditnoteentry.Show()
+    End Sub
+
+    Private Sub NewWhosaleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewWhosaleToolStripMenuItem.Click
+        Me.AddOwnedForm(creditnoteentrywho)
+        creditnoteentrywho.Show()
+    End Sub
+
+    Private Sub UpdateDeleteToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateDeleteToolStripMenuItem5.Click
+        Me.AddOwnedForm(creditnoteupdate)
+        creditnoteupdate.Show()
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem4.Click
+        Me.AddOwnedForm(creditnotewhosaleupdate)
+        creditnotewhosaleupdate.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem8.Click
+        Me.AddOwnedForm(debitnoteentry)
+        debitnoteentry.Show()
+    End Sub
+
+    Private Sub UpdateDeleteToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateDeleteToolStripMenuItem6.Click
+        Me.AddOwnedForm(purchasereturnreport)
+        purchasereturnreport.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem12.Click
+        Me.AddOwnedForm(purchaseentryestimate)
+        purchaseentryestimate.Show()
+    End Sub
+
+    Private Sub UpdateDeleteToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateDeleteToolStripMenuItem11.Click
+        Me.AddOwnedForm(purestimateupdate)
+        purestimateupdate.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem13.Click
+        Me.AddOwnedForm(saleentryretailest)
+        saleentryretailest.Show()
+    End Sub
+
+    Private Sub EntryToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EntryToolStripMenuItem3.Click
+        Me.AddOwnedForm(saleentrywhoest)
+        saleentrywhoest.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem14.Click
+        Me.AddOwnedForm(breakageexpiry)
+        breakageexpiry.Show()
+    End Sub
+
+    Private Sub AttandanceSheetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AttandanceSheetToolStripMenuItem.Click
+        Me.AddOwnedForm(attandancesheetshow)
+        attandancesheetshow.Show()
+    End Sub
+
+    Private Sub CheckInToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckInToolStripMenuItem.Click
+        Me.AddOwnedForm(attandancein)
+        attandancein.Show()
+    End Sub
+
+    Private Sub CheckOutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckOutToolStripMenuItem.Click
+        Me.AddOwnedForm(attandancecheckout)
+        attandancecheckout.Show()
+    End Sub
+
+    Private Sub CheckInOutWithBalanceReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckInOutWithBalanceReportToolStripMenuItem.Click
+        Me.AddOwnedForm(attandancereport)
+        attandancereport.Show()
+    End Sub
+
+    Private Sub CompanyMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompanyMasterToolStripMenuItem.Click
+        Me.AddOwnedForm(companymaster)
+        companymaster.Show()
+    End Sub
+
+    Private Sub LoanMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoanMasterToolStripMenuItem.Click
+        Me.AddOwnedForm(loanmaster)
+        loanmaster.Show()
+    End Sub
+
+    Private Sub EmployeeNameEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployeeNameEntryToolStripMenuItem.Click
+        Me.AddOwnedForm(employename)
+        employename.Show()
+    End Sub
+
+    Private Sub EmployeeListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployeeListToolStripMenuItem.Click
+        Me.AddOwnedForm(employeenamelist)
+        employeenamelist.Show()
+    End Sub
+
+    Private Sub LeaveMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LeaveMasterToolStripMenuItem.Click
+        Me.AddOwnedForm(leavemaster)
+        leavemaster.Show()
+    End Sub
+
+    Private Sub HolidayMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HolidayMasterToolStripMenuItem.Click
+        Me.AddOwnedForm(holidaymaster)
+        holidaymaster.Show()
+    End Sub
+
+    Private Sub SalaryPayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalaryPayToolStripMenuItem.Click
+        Me.AddOwnedForm(paysalary)
+        paysalary.Show()
+    End Sub
+
+    Private Sub UsernameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsernameToolStripMenuItem.Click
+        Me.AddOwnedForm(usernameentry)
+        usernameentry.Show()
+    End Sub
+
+    Private Sub SettingToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingToolStripMenuItem1.Click
+        Me.AddOwnedForm(settingpassword)
+        settingpassword.Show()
+    End Sub
+
+    Private Sub StockImportFromPurchaseStockInToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StockImportFromPurchaseStockInToolStripMenuItem.Click
+        Me.AddOwnedForm(stockimportfrompur)
+        stockimportfrompur.Show()
+    End Sub
+
+    Private Sub UpdateProductSerialNoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateProductSerialNoToolStripMenuItem.Click
+        Me.AddOwnedForm(productserialupdate)
+        productserialupdate.Show()
+    End Sub
+
+    Private Sub RetailStockPackAndAmtToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RetailStockPackAndAmtToolStripMenuItem.Click
+        Me.AddOwnedForm(retailstockpackandamterror)
+        retailstockpackandamterror.Show()
+    End Sub
+
+    Private Sub StockCurrentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StockCurrentToolStripMenuItem.Click
+        Me.AddOwnedForm(veryficitionaccountandstockcurrent)
+        veryficitionaccountandstockcurrent.Show()
+    End Sub
+
+    Private Sub BalanceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BalanceToolStripMenuItem.Click
+        Me.AddOwnedForm(verifybalancepartycom)
+        verifybalancepartycom.Show()
+    End Sub
+
+    Private Sub SetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetupToolStripMenuItem.Click
+        Me.AddOwnedForm(emailsetup)
+        emailsetup.Show()
+    End Sub
+
+    Private Sub NewItemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewItemToolStripMenuItem.Click
+        Me.AddOwnedForm(whatsappnewitem)
+        whatsappnewitem.Show()
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        Me.AddOwnedForm(searchoption)
+        searchoption.Show()
+    End Sub
+
+    Private Sub CloseSoftwreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseSoftwreToolStripMenuItem.Click
+        login.Close()
+        Me.Close()
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        Me.AddOwnedForm(producthistory)
+        producthistory.Show()
+    End Sub
+
 End Class

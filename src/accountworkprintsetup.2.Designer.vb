@@ -24,6 +24,7 @@ Partial Class accountworkprintsetup
         Me.Label3 = New System.Windows.Forms.Label()
         Me.txtcompanyfoodlno = New System.Windows.Forms.TextBox()
         Me.txtcompanyname = New System.Windows.Forms.TextBox()
+        Me.tortanix = New System.Windows.Forms.TextBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.btncencelroom = New System.Windows.Forms.Button()
@@ -340,6 +341,17 @@ Partial Class accountworkprintsetup
         Me.txtcompanyname.Name = "txtcompanyname"
         Me.txtcompanyname.Size = New System.Drawing.Size(221, 22)
         Me.txtcompanyname.TabIndex = 150
+        '
+        'tortanix
+        '
+        Me.tortanix.BackColor = System.Drawing.Color.White
+        Me.tortanix.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tortanix.Location = New System.Drawing.Point(354, 79)
+        Me.tortanix.Name = "tortanix"
+        Me.tortanix.Size = New System.Drawing.Size(96, 22)
+        Me.tortanix.TabIndex = 151
+        Me.tortanix.Text = "9"
+        Me.tortanix.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label4
         '
@@ -2030,6 +2042,7 @@ Partial Class accountworkprintsetup
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.btncencelroom)
         Me.Controls.Add(Me.txtcompanyname)
+        Me.Controls.Add(Me.tortanix)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.txtcompanyfoodlno)

@@ -181,4 +181,5 @@ Partial Class accountworkprintsetup
     Friend WithEvents TextBox49 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox50 As System.Windows.Forms.TextBox
     Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents tortanix As System.Windows.Forms.TextBox
 End Class

@@ -202,4 +202,9 @@ Partial Public Class dischargebill
         End If
     End Sub
 
+    Private Sub DateTimePicker1dischargedate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DateTimePicker1dischargedate.KeyDown, cmbmedicine.KeyDown, cmbsponsarname.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
 End Class

@@ -529,4 +529,12 @@ Partial Public Class drprescriptioneye
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Me.Close()
     End Sub
+    Private Sub DATETIMEPIKERreg_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DATETIMEPIKERreg.KeyDown, cmbcatogryofpatient.KeyDown, cmbgender.KeyDown, cmbrefby.KeyDown, cmbtitle.KeyDown, _
+            txtaddress1.KeyDown, txtage.KeyDown, txtcity.KeyDown, txtco.KeyDown, txtgh.KeyDown, txtheight.KeyDown, _
+            txtho.KeyDown, txtmob1.KeyDown, txtmob2.KeyDown, txtname.KeyDown, txtnameofrelation.KeyDown, txtpg.KeyDown, _
+            txtprbpm.KeyDown, txtspo2.KeyDown, txtvaleright.KeyDown, txtvareleft.KeyDown, txtweight.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
 End Class

@@ -380,4 +380,251 @@ Partial Public Class estimateoutwhosalepos
 
     End Sub
 
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        chkitemserialno.Checked = False
+        GroupBox2.Hide()
+        middlecal()
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
+        If pointofsaleserial = 1 Then
+            chkitemserialno.Checked = True
+            GroupBox2.Show()
+            RichTextBox1.Select()
+        Else
+            GroupBox2.Hide()
+            middlecal()
+        End If
+    End Sub
+
+    Private Sub DataGridView3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView3.KeyPress
+        GroupBox7item.Show()
+    End Sub
+
+    Private Sub DateTimePicker3entry_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles DateTimePicker3entry.KeyDown
+        If e.KeyCode = Keys.Escape Then
+            Dim msg9 As Integer
+            msg9 = MsgBox("Do You Want To Close Or Back", MsgBoxStyle.Information + MsgBoxStyle.YesNo)
+            If msg9 = vbYes Then
+                Me.Close()
+            End If
+        End If
+        If e.KeyCode = Keys.Enter Then
+            ckhroundedoff.Checked = False
+            If DateTimePicker1.Text = DateTimePicker3entry.Text Then
+            Else
+                Dim msg9 As Integer
+                msg9 = MsgBox("Do You Want To Change Date", MsgBoxStyle.Information + MsgBoxStyle.YesNo)
+                If msg9 = vbNo Then
+                    DateTimePicker3entry.Select()
+                    Exit Sub
+                End If
+            End If
+            DateTimePicker3entry.BackColor = Color.White
+            txtname.BackColor = Color.Yellow
+            txtname.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub RichTextBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RichTextBox1.KeyDown
+        If e.KeyCode = Keys.End Then
+            chkitemserialno.Checked = False
+            GroupBox2.Hide()
+            middlecal()
+        End If
+    End Sub
+
+    Private Sub cmbbilltype_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbbilltype.SelectedIndexChanged
+        If cmbbilltype.Text = "Cash" Then
+            txtcash.Enabled = False
+            txtonline.Enabled = False
+        Else
+            txtcash.Enabled = True
+            txtonline.Enabled = True
+            txtcash.Select()
+        End If
+    End Sub
+
+    Private Sub cmbonlinetype_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbonlinetype.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtonline.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtaddress2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtaddress2.KeyDown
+        If e.KeyCode = Keys.Escape Then
+            txtaddress1.Select()
+        End If
+        If e.KeyCode = Keys.Enter Then
+            txtaddress2.BackColor = Color.White
+            txtmobileno.BackColor = Color.Yellow
+            txtmobileno.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtamount_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtamount.KeyPress
+        If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
+        Else
+            If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+                e.Handled = True
+            End If
+        End If
+        If Asc(e.KeyChar) = 46 And Me.txtamount.Text.Contains(".") Then e.Handled = True
+    End Sub
+
+    Private Sub txtcasename_KeyDown(sender As Object, e As KeyEventArgs) Handles txtcasename.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If txtcasename.Text = "" Then
+                txtcasename.Text = 0
+            End If
+            If Label61.Text = "0" Or Label61.Text = "" Then
+                MsgBox("<-- Please Check Product Box Qty -->")
+            End If
+            txtqty.Text = Val(txtcasename.Text) * Val(Label61.Text)
+            txtqty.BackColor = Color.Yellow
+            txtcasename.BackColor = Color.White
+            txtqty.Select()
+        End If
+    End Sub
+
+    Private Sub txtcash_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtcash.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            cmbonlinetype.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtcash_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcash.TextChanged
+        dueamatshow()
+    End Sub
+
+    Private Sub txtdisamt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtdisamt.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtdisamt.BackColor = Color.White
+            txttaxper.BackColor = Color.Yellow
+            txttaxper.Select()
+        ElseIf e.KeyCode = Keys.End Then
+            middlecal()
+        End If
+    End Sub
+
+    Private Sub txtdisamt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtdisamt.KeyPress
+        If Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58 Then
+        Else
+            If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+                e.Handled = True
+            End If
+        End If
+        If Asc(e.KeyChar) = 46 And txtdisamt.Text.Contains(".") Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtdisper_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtdisper.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtdisper.BackColor = Color.White
+            txtdisamt.BackColor = Color.Yellow
+            txtdisamt.Select()
+        ElseIf e.KeyCode = Keys.End Then
+            middlecal()
+        End If
+    End Sub
+
+    Private Sub txtdisper_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtdisper.KeyPress
+        If Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58 Then
+        Else
+            If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+                e.Handled = True
+            End If
+        End If
+        If Asc(e.KeyChar) = 46 And txtdisper.Text.Contains(".") Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtfreeqty_KeyDown(sender As Object, e As KeyEventArgs) Handles txtfreeqty.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtfreeqty.BackColor = Color.White
+            txtdisper.BackColor = Color.Yellow
+            txtdisper.Select()
+        ElseIf e.KeyCode = Keys.End Then
+            middlecal()
+        End If
+    End Sub
+
+    Private Sub txtmrp_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtmrp.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtsalerate.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtmrp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtmrp.KeyPress
+        If Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58 Then
+        ElseIf Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+            e.Handled = True
+        End If
+        If Asc(e.KeyChar) = 46 And txtmrp.Text.Contains(".") Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtmrp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtmrp.TextChanged
+        DataGridView3.Hide()
+        GroupBox7itemgride.Hide()
+    End Sub
+
+    Private Sub txtqty_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtqty.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If freeqty = 1 Then
+                txtfreeqty.BackColor = Color.Yellow
+                txtqty.BackColor = Color.White
+                txtfreeqty.Select()
+                Exit Sub
+            End If
+            txtqty.BackColor = Color.White
+            txtdisper.BackColor = Color.Yellow
+            txtdisper.Select()
+        ElseIf e.KeyCode = Keys.End Then
+            Call middlecal()
+        End If
+    End Sub
+
+    Private Sub txtqty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtqty.KeyPress
+        If Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58 Then
+        Else
+            If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+                e.Handled = True
+            End If
+        End If
+        If Asc(e.KeyChar) = 46 And txtqty.Text.Contains(".") Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtsalerate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtsalerate.KeyPress
+        If Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58 Then
+        ElseIf Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+            e.Handled = True
+        End If
+        If Asc(e.KeyChar) = 46 And txtsalerate.Text.Contains(".") Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txttaxper_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txttaxper.KeyPress
+        If Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58 Then
+        Else
+            If Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+                e.Handled = True
+            End If
+        End If
+        If Asc(e.KeyChar) = 46 And txttaxper.Text.Contains(".") Then
+            e.Handled = True
+        End If
+    End Sub
+
 End Class

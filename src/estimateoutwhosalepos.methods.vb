@@ -128,4 +128,234 @@ Partial Class estimateoutwhosalepos
         End If
     End Sub
 
+    ''' <summary>
+    ''' Recomputes the stock of every batch in the sale grid from all stock movements (as the
+    ''' purchase screen does), so a save and an update give the same result.
+    ''' </summary>
+    Public Sub salestockupdatewho()
+        Dim op_qty_select As Integer = 0
+        Dim sale_qty_totl As Integer = 0
+        Dim pur_qty_select As Integer = 0
+        Dim pur_qty_est As Integer = 0
+        Dim s As Integer
+        Dim m As Integer
+        Dim j As Integer
+        Dim apur_qty_select As Integer = 0
+        Dim apur_qty_bank As Integer = 0
+        Dim apur_qty_pos As Integer = 0
+        Dim apur_qty_est As Integer = 0
+        Dim asale_ret_select As Integer = 0
+        Dim asale_ret_bank As Integer = 0
+        Dim asale_ret_pos As Integer = 0
+        Dim asale_ret_est As Integer = 0
+        Dim asale_repl As Integer = 0
+        For m = 0 To DataGridView1sale.Rows.Count - 1
+            apur_qty_bank = 0
+            ' The variable names do not follow the queries. apur_qty_bank holds non-return sales
+            ' from saleentrydetail. asale_ret_bank holds the RETURN rows of that table.
+            connection.cmd = New OleDbCommand("select sum(totalloose) from saleentrydetail where batchno=? and productname=? and seriesname<>'RETURN'", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            ' Every reader runs on the one shared connection, so each must be closed before the
+            ' next ExecuteReader is called.
+            connection.reader = connection.cmd.ExecuteReader
+            connection.reader.Read()
+            ' SUM over no matching rows gives NULL. The counter then stays at the 0 it was reset
+            ' to just above.
+            If IsDBNull(connection.reader(0)) Then
+            Else
+                apur_qty_bank = Val(connection.reader(0))
+            End If
+            connection.reader.Close()
+
+            asale_ret_bank = 0
+            connection.cmd = New OleDbCommand("select sum(totalloose) from saleentrydetail where batchno=? and productname=? and seriesname='RETURN'", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            connection.reader = connection.cmd.ExecuteReader
+            connection.reader.Read()
+            If IsDBNull(connection.reader(0)) Then
+            Else
+                asale_ret_bank = Val(connection.reader(0))
+            End If
+            connection.reader.Close()
+
+            apur_qty_select = 0
+            connection.cmd = New OleDbCommand("select sum(saleqty+salefree) from salewhosaledetail where batchno=? and productname=? and seriesname<>'RETURN'", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            connection.reader = connection.cmd.ExecuteReader
+            connection.reader.Read()
+            If IsDBNull(connection.reader(0)) Then
+            Else
+                apur_qty_select = Val(connection.reader(0))
+            End If
+            connection.reader.Close()
+
+            asale_ret_select = 0
+            connection.cmd = New OleDbCommand("select sum(saleqty+salefree) from salewhosaledetail where batchno=? and productname=? and seriesname='RETURN'", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            connection.reader = connection.cmd.ExecuteReader
+            connection.reader.Read()
+            If IsDBNull(connection.reader(0)) Then
+            Else
+                asale_ret_select = Val(connection.reader(0))
+            End If
+            connection.reader.Close()
+            apur_qty_est = 0
+            connection.cmd = New OleDbCommand("select sum(saleqty+salefree) from salewholsaleestmatedetail where batchno=? and productname=? and seriesname<>'RETURN'", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            connection.reader = connection.cmd.ExecuteReader
+            connection.reader.Read()
+            If IsDBNull(connection.reader(0)) Then
+            Else
+                apur_qty_est = Val(connection.reader(0))
+            End If
+            connection.reader.Close()
+
+            asale_ret_est = 0
+            connection.cmd = New OleDbCommand("select sum(saleqty+salefree) from salewholsaleestmatedetail where batchno=? and productname=? and seriesname='RETURN'", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            connection.reader = connection.cmd.ExecuteReader
+            connection.reader.Read()
+            If IsDBNull(connection.reader(0)) Then
+            Else
+                asale_ret_est = Val(connection.reader(0))
+            End If
+            connection.reader.Close()
+
+            pur_qty_select = 0
+            connection.cmd = New OleDbCommand("select sum(saleqty+salefree) from purchaseentrydetail where batchno=? and productname=?", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            connection.reader = connection.cmd.ExecuteReader
+            connection.reader.Read()
+            If IsDBNull(connection.reader(0)) Then
+            Else
+                pur_qty_select = Val(connection.reader(0))
+            End If
+            connection.reader.Close()
+
+            pur_qty_est = 0
+            connection.cmd = New OleDbCommand("select sum(saleqty+salefree) from purchaseentrydetailest where batchno=? and productname=?", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            connection.reader = connection.cmd.ExecuteReader
+            connection.reader.Read()
+            If IsDBNull(connection.reader(0)) Then
+            Else
+                pur_qty_est = Val(connection.reader(0))
+            End If
+            connection.reader.Close()
+            sale_qty_totl = 0
+
+            apur_qty_pos = 0
+            ' apur_qty_pos holds debit note returns, which are subtracted from stock.
+            connection.cmd = New OleDbCommand("select sum(totalloose) from debitnoteentrydetail where batchno=? and productname=? and returnmode='RETURN'", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            connection.reader = connection.cmd.ExecuteReader
+            connection.reader.Read()
+            If IsDBNull(connection.reader(0)) Then
+            Else
+                apur_qty_pos = Val(connection.reader(0))
+            End If
+            connection.reader.Close()
+
+
+            asale_ret_pos = 0
+            ' asale_ret_pos holds breakage and expiry quantities. This query takes the batch from
+            ' column 2 of the row, unlike the other queries.
+            connection.cmd = New OleDbCommand("select sum(qtybr+freebr) from breakageexpiryentry where batchbr=? and productnamebr=?", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(2).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            connection.reader = connection.cmd.ExecuteReader
+            connection.reader.Read()
+            If IsDBNull(connection.reader(0)) Then
+            Else
+                asale_ret_pos = Val(connection.reader(0))
+            End If
+            connection.reader.Close()
+
+            asale_repl = 0
+            ' softwaretype is a String compared with a number. When it is 1, credit notes are
+            ' counted by totalloose; otherwise by saleqty+salefree.
+            If softwaretype = 1 Then
+                connection.cmd = New OleDbCommand("select sum(totalloose) from creditnotedetail cn where cn.batchno=? and cn.productname=? and cn.returnmode='RETURN'", connection.cnt)
+                connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
+                connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+                connection.reader = connection.cmd.ExecuteReader
+                connection.reader.Read()
+                If IsDBNull(connection.reader(0)) Then
+                Else
+                    asale_repl = connection.reader(0)
+                End If
+                connection.reader.Close()
+            Else
+                connection.cmd = New OleDbCommand("select sum(saleqty+salefree) from creditnotedetail where batchno=? and productname=? and returnmode='RETURN'", connection.cnt)
+                connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
+                connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+                connection.reader = connection.cmd.ExecuteReader
+                connection.reader.Read()
+                If IsDBNull(connection.reader(0)) Then
+                Else
+                    asale_repl = Val(connection.reader(0))
+                End If
+                connection.reader.Close()
+            End If
+            op_qty_select = 0
+            ' Opening stock is held as whole packs plus loose units.
+            connection.cmd = New OleDbCommand("select sum(oppqty),sum(opploose) from stockentry where batchno=? and productname=?", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            connection.reader = connection.cmd.ExecuteReader
+            connection.reader.Read()
+            If IsDBNull(connection.reader(0)) Then
+            Else
+                ' Only the packs column is checked for NULL; a NULL loose column reads as 0
+                ' through Val. Example: oppqty 2, column 4 value 12, opploose 3 gives 27.
+                op_qty_select = Val(connection.reader(0)) * Val(DataGridView1sale.Rows(m).Cells(4).Value) + Val(connection.reader(1))
+            End If
+            connection.reader.Close()
+
+            ' Inflow is opening stock, purchases (regular and estimate), credit note returns, and
+            ' sale returns from all three sale tables.
+            pur_qty_select = Val(Val(op_qty_select) + Val(pur_qty_est) + Val(pur_qty_select) + Val(asale_repl) + Val(asale_ret_bank) + asale_ret_select + asale_ret_est)
+            ' Outflow is sales from all three sale tables, debit note returns, and breakage.
+            ' sale_qty_totl is reset to 0 above, so nothing carries over from the previous row.
+            sale_qty_totl = Val(Val(sale_qty_totl) + Val(apur_qty_bank) + Val(apur_qty_pos) + Val(asale_ret_pos) + apur_qty_select + apur_qty_est)
+            ' OLE DB parameters are bound by position. Here the product name comes first, unlike
+            ' the selects above, so the two AddWithValue calls must stay in this order.
+            connection.cmd = New OleDbCommand("update stockentry set totalstock=" & Val(pur_qty_select) - Val(sale_qty_totl) & " where productname=? and batchno=?", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
+            connection.cmd.ExecuteNonQuery()
+        Next
+        ' This loop must run after the first one, because it sums the totalstock values just
+        ' written. A product that appears in several rows is summed again each time, with the same
+        ' result.
+        For j = 0 To DataGridView1sale.Rows.Count - 1
+            connection.cmd = New OleDbCommand("select sum(totalstock) from stockentry where productname=?", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(j).Cells(0).Value)
+            connection.reader = connection.cmd.ExecuteReader()
+            ' An aggregate with no GROUP BY returns exactly one row, so s is set on every pass.
+            While connection.reader.Read
+                If IsDBNull(connection.reader(0)) Then
+                    s = 0
+                Else
+                    s = connection.reader(0)
+                End If
+            End While
+            connection.reader.Close()
+            ' All three product quantity columns get the same loose-unit total. Qty_Loose is
+            ' written as a quoted text value; the other two are written as numbers.
+            connection.cmd = New OleDbCommand("update productname set Qty_Loose='" & s & "',totallooseqty=" & s & ",qty=" & s & " where productname=?", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(j).Cells(0).Value)
+            connection.cmd.ExecuteNonQuery()
+        Next
+    End Sub
+
 End Class

@@ -35,7 +35,7 @@ Partial Public Class homepage
 
     End Sub
 
-    Private Sub ReceiptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReceiptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceiptToolStripMenuItem.Click
         moneyreceipt.GroupBox2.Show()
         moneyreceipt.cmbregno.Select()
         Me.AddOwnedForm(moneyreceipt)
@@ -372,7 +372,7 @@ Partial Public Class homepage
 
     End Sub
 
-    Private Sub DischargeBillToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DischargeBillToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DischargeBillToolStripMenuItem.Click
 
     End Sub
 
@@ -495,11 +495,11 @@ Partial Public Class homepage
 
     End Sub
 
-    Private Sub ComboBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ComboBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox1.KeyDown
 
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
 
     End Sub
 

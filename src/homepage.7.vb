@@ -630,5 +630,344 @@ Partial Public Class homepage
         commissionreporttestwise.GroupBox3.Hide()
 
     End Sub
+    Private Sub DoctorNameToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoctorNameToolStripMenuItem1.Click
+        Me.AddOwnedForm(Doctorname)
+        Doctorname.Show()
+    End Sub
+
+    Private Sub EntryToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EntryToolStripMenuItem3.Click
+        Me.AddOwnedForm(daysetup)
+        daysetup.Show()
+    End Sub
+
+    Private Sub PackaeSeupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PackaeSeupToolStripMenuItem.Click
+        Me.AddOwnedForm(packagesetupentry)
+        packagesetupentry.Show()
+    End Sub
+
+    Private Sub MedicineEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedicineEntryToolStripMenuItem.Click
+        Me.AddOwnedForm(productnameentry)
+        productnameentry.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem19.Click
+        Me.AddOwnedForm(ladzerentery)
+        ladzerentery.Show()
+    End Sub
+
+    Private Sub UpdateDeleteToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateDeleteToolStripMenuItem2.Click
+        Me.AddOwnedForm(ladzerenteryupdate)
+        ladzerenteryupdate.Show()
+    End Sub
+
+    Private Sub OpeningStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpeningStockToolStripMenuItem.Click
+        Me.AddOwnedForm(openingstockentry)
+        openingstockentry.Show()
+    End Sub
+
+    Private Sub AdviceMedicineQtyMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdviceMedicineQtyMasterToolStripMenuItem.Click
+        Me.AddOwnedForm(advicemedicineqtymaster)
+        advicemedicineqtymaster.Show()
+    End Sub
+
+    Private Sub HsnAndGstUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HsnAndGstUpdateToolStripMenuItem.Click
+        Me.AddOwnedForm(gsthsnproduct)
+        gsthsnproduct.Show()
+    End Sub
+
+    Private Sub SettingToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingToolStripMenuItem3.Click
+        Me.AddOwnedForm(softwaresetup)
+        softwaresetup.Show()
+    End Sub
+
+    Private Sub InvoiceBillFoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvoiceBillFoToolStripMenuItem.Click
+        Me.AddOwnedForm(invoicebillformat)
+        invoicebillformat.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
+        Me.AddOwnedForm(tax)
+        tax.Show()
+    End Sub
+
+    Private Sub SaleOrderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaleOrderToolStripMenuItem.Click
+        Me.AddOwnedForm(opticalbill)
+        opticalbill.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem1.Click
+        cmd = New OleDbCommand("select max(entryno)+1 from saleentry", cnt)
+        reader = cmd.ExecuteReader
+        While reader.Read
+            If IsDBNull(reader.Item(0)) = True Then
+                saleentry.txtinvno.Text = 1
+            Else
+                saleentry.txtinvno.Text = reader.Item(0)
+            End If
+        End While
+        reader.Close()
+        Me.AddOwnedForm(saleentry)
+        saleentry.Show()
+    End Sub
+
+    Private Sub ModiyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModiyToolStripMenuItem.Click
+        Me.AddOwnedForm(salereport)
+        salereport.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem22.Click
+        Me.AddOwnedForm(saleentryretailest)
+        saleentryretailest.Show()
+    End Sub
+
+    Private Sub ReceiptToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReceiptToolStripMenuItem1.Click
+        paymentreceipt.cmbentrytype.Text = "RECEIPT"
+        paymentreceipt.Label6.Text = "Payment Receipt"
+        Me.AddOwnedForm(paymentreceipt)
+        paymentreceipt.Show()
+    End Sub
+
+    Private Sub VoucherToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VoucherToolStripMenuItem1.Click
+        paymentreceipt.cmbentrytype.Text = "VOUCHER"
+        paymentreceipt.Label6.Text = "Payment Voucher"
+        Me.AddOwnedForm(paymentreceipt)
+        paymentreceipt.Show()
+    End Sub
+
+    Private Sub CountraToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CountraToolStripMenuItem.Click
+        paymentreceipt.cmbentrytype.Text = "CONTRA"
+        paymentreceipt.Label6.Text = "Payment Countra"
+        Me.AddOwnedForm(paymentreceipt)
+        paymentreceipt.Show()
+    End Sub
+
+    Private Sub PaymentUpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaymentUpdateToolStripMenuItem.Click
+        Me.AddOwnedForm(paymentupdate)
+        paymentupdate.Show()
+    End Sub
+
+    Private Sub BalanceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BalanceToolStripMenuItem.Click
+        Me.AddOwnedForm(verifybalancepartycom)
+        verifybalancepartycom.Show()
+    End Sub
+
+    Private Sub CurrentStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrentStockToolStripMenuItem.Click
+        Me.AddOwnedForm(stockreportretail)
+        stockreportretail.Show()
+    End Sub
+
+    Private Sub StockReportBatchWise2023ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StockReportBatchWise2023ToolStripMenuItem.Click
+        Me.AddOwnedForm(stockreportbatchwise)
+        stockreportbatchwise.Show()
+    End Sub
+
+    Private Sub NewToolStripMenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem20.Click
+        Me.AddOwnedForm(journalreceipt)
+        journalreceipt.Show()
+    End Sub
+
+    Private Sub UpdateDeleteToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateDeleteToolStripMenuItem3.Click
+        Me.AddOwnedForm(journalupdate)
+        journalupdate.Show()
+    End Sub
+
+    Private Sub QuatationEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuatationEntryToolStripMenuItem.Click
+        Me.AddOwnedForm(quotationentry)
+        quotationentry.Show()
+    End Sub
+
+    Private Sub NewOPDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewOPDToolStripMenuItem.Click
+        Me.AddOwnedForm(opd)
+        opd.Show()
+    End Sub
+
+    Private Sub DoctorPrescribeEyeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoctorPrescribeEyeToolStripMenuItem.Click
+        Me.AddOwnedForm(opddrprescribeeye)
+        opddrprescribeeye.Show()
+    End Sub
+
+    Private Sub BedInfoWithPatientToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BedInfoWithPatientToolStripMenuItem.Click
+        Me.AddOwnedForm(patientbedinfo)
+        patientbedinfo.Show()
+    End Sub
+
+    Private Sub EntryDateWiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EntryDateWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(ipdserviceentrydatewise)
+        ipdserviceentrydatewise.Show()
+    End Sub
+
+    Private Sub DailyProgressEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DailyProgressEntryToolStripMenuItem.Click
+        Me.AddOwnedForm(patientdailyprogressentry)
+        patientdailyprogressentry.Show()
+    End Sub
+
+    Private Sub EntryToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EntryToolStripMenuItem2.Click
+        Me.AddOwnedForm(treatmentchartentry)
+        treatmentchartentry.Show()
+    End Sub
+
+    Private Sub Entry2023ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Entry2023ToolStripMenuItem.Click
+        Me.AddOwnedForm(treatmentchartnew2023)
+        treatmentchartnew2023.Show()
+    End Sub
+
+    Private Sub BloodRequestFormToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BloodRequestFormToolStripMenuItem.Click
+        Me.AddOwnedForm(bloodrequestformat)
+        bloodrequestformat.Show()
+    End Sub
+
+    Private Sub OTNotesEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OTNotesEntryToolStripMenuItem.Click
+        Me.AddOwnedForm(otnotesentry)
+        otnotesentry.Show()
+    End Sub
+
+    Private Sub ConsolidatedSummaryBillToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConsolidatedSummaryBillToolStripMenuItem1.Click
+        Me.AddOwnedForm(ipdconsolidatedbill)
+        ipdconsolidatedbill.Show()
+    End Sub
+
+    Private Sub DischargeSummaryEyeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DischargeSummaryEyeToolStripMenuItem.Click
+        Me.AddOwnedForm(dischargesummaryeye)
+        dischargesummaryeye.Show()
+    End Sub
+
+    Private Sub PatientWiseTestReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatientWiseTestReportToolStripMenuItem.Click
+        Me.AddOwnedForm(patientwisetest)
+        patientwisetest.Show()
+    End Sub
+
+    Private Sub XRayReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XRayReportToolStripMenuItem.Click
+        Me.AddOwnedForm(ultasoundxraypatientwise)
+        ultasoundxraypatientwise.Show()
+    End Sub
+
+    Private Sub DamaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DamaToolStripMenuItem.Click
+        Me.AddOwnedForm(damalamcertificate)
+        damalamcertificate.Show()
+    End Sub
+
+    Private Sub VaccineCertificateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VaccineCertificateToolStripMenuItem.Click
+        Me.AddOwnedForm(vaccinecertificatemenigitis)
+        vaccinecertificatemenigitis.Show()
+    End Sub
+
+    Private Sub BillEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BillEntryToolStripMenuItem.Click
+        Me.AddOwnedForm(opdbillreport)
+        opdbillreport.Show()
+    End Sub
+
+    Private Sub IPDSERVICEADMITREPORTToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IPDSERVICEADMITREPORTToolStripMenuItem.Click
+        Me.AddOwnedForm(ipdadmitreport)
+        ipdadmitreport.Show()
+    End Sub
+
+    Private Sub AppotimentReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AppotimentReportToolStripMenuItem.Click
+        Me.AddOwnedForm(appoimentreport)
+        appoimentreport.Show()
+    End Sub
+
+    Private Sub UserReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserReportToolStripMenuItem.Click
+        Me.AddOwnedForm(userworkreport)
+        userworkreport.Show()
+    End Sub
+
+    Private Sub Gstr1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gstr1ToolStripMenuItem.Click
+        Me.AddOwnedForm(gstr1hospital)
+        gstr1hospital.Show()
+    End Sub
+
+    Private Sub VaccineCertificateToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VaccineCertificateToolStripMenuItem1.Click
+        Me.AddOwnedForm(Vaccinecertificatereport)
+        Vaccinecertificatereport.Show()
+    End Sub
+
+    Private Sub DischargeSummaryReportToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DischargeSummaryReportToolStripMenuItem1.Click
+        Me.AddOwnedForm(dischargesummaryreport)
+        dischargesummaryreport.Show()
+    End Sub
+
+    Private Sub InsuranceInToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsuranceInToolStripMenuItem.Click
+        Me.AddOwnedForm(insuranceaayushmanreport)
+        insuranceaayushmanreport.Show()
+    End Sub
+
+    Private Sub DailyCollectionAndExpenseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DailyCollectionAndExpenseToolStripMenuItem.Click
+        Me.AddOwnedForm(dailycollection)
+        dailycollection.Show()
+    End Sub
+
+    Private Sub SampleEssorSetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SampleEssorSetupToolStripMenuItem.Click
+        Me.AddOwnedForm(sampleerrorsetup)
+        sampleerrorsetup.Show()
+    End Sub
+
+    Private Sub MultiDeleteingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MultiDeleteingToolStripMenuItem.Click
+        Me.AddOwnedForm(multideleteting)
+        multideleteting.Show()
+    End Sub
+
+    Private Sub ZeroRegNoErrorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZeroRegNoErrorToolStripMenuItem.Click
+        Me.AddOwnedForm(zeroregnoerror)
+        zeroregnoerror.Show()
+    End Sub
+
+    Private Sub ErrorAlertToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErrorAlertToolStripMenuItem.Click
+        Me.AddOwnedForm(erroralert)
+        erroralert.Show()
+    End Sub
+
+    Private Sub SetUserPasswordSenderidToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetUserPasswordSenderidToolStripMenuItem.Click, ApiToolStripMenuItem.Click
+        Me.AddOwnedForm(apisetup)
+        apisetup.Show()
+    End Sub
+
+    Private Sub BlockSmsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BlockSmsToolStripMenuItem.Click
+        Me.AddOwnedForm(blockmsg)
+        blockmsg.Show()
+    End Sub
+
+    Private Sub NewItemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewItemToolStripMenuItem.Click
+        Me.AddOwnedForm(whatsappnewitem)
+        whatsappnewitem.Show()
+    End Sub
+
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+        Me.AddOwnedForm(searchoption)
+        searchoption.Show()
+    End Sub
+
+    Private Sub Button10_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        Me.AddOwnedForm(visitorpass)
+        visitorpass.Show()
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        Me.AddOwnedForm(gatepass)
+        gatepass.Show()
+    End Sub
+
+    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Me.AddOwnedForm(regornobooking)
+        regornobooking.Show()
+    End Sub
+
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        Me.AddOwnedForm(opdbillentry)
+        opdbillentry.Show()
+    End Sub
+
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+        Me.AddOwnedForm(sampleentry)
+        sampleentry.Show()
+    End Sub
+
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        GroupBox3.Hide()
+    End Sub
+
+    Private Sub LinkLabel3_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+        Me.AddOwnedForm(adminwindow)
+        adminwindow.Show()
+    End Sub
 
 End Class

@@ -14,4 +14,23 @@ Partial Public Class inventoryaccountlist
     Private Sub DataGridView1_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
     End Sub
 
+    Private Sub DataGridView1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
+        If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            Exit Sub
+        ElseIf Asc(e.KeyChar) = 8 Then
+            If lblsearch.Text <> "" Then lblsearch.Text = lblsearch.Text.Remove(lblsearch.Text.Count - 1, 1)
+        ElseIf Asc(e.KeyChar) = 13 Then
+        Else
+            lblsearch.Text = lblsearch.Text + e.KeyChar
+        End If
+        Me.DataGridView1.Rows.Clear()
+        cmd = New OleDb.OleDbCommand("select idno,accname,accgroup,mob1,oppdr,oppcr,perdaypey from accountnameentry where accname like ? order by accname asc", cnt)
+        cmd.Parameters.AddWithValue("?", "%" & lblsearch.Text & "%")
+        reader = cmd.ExecuteReader
+        Do While (reader.Read)
+            Me.DataGridView1.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4), reader.Item(5), reader.Item(6))
+        Loop
+        reader.Close()
+    End Sub
+
 End Class

@@ -482,4 +482,78 @@ Partial Public Class inventoryproductlistsaleposother
         End If
     End Sub
 
+    Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+      For i As Integer = 0 To DataGridView1.Rows.Count - 1
+         If DataGridView1.Rows(i).Cells(0).Selected = True Or DataGridView1.Rows(i).Cells(1).Selected = True Or DataGridView1.Rows(i).Cells(2).Selected = True Or DataGridView1.Rows(i).Cells(3).Selected = True Or DataGridView1.Rows(i).Cells(4).Selected = True Or DataGridView1.Rows(i).Cells(5).Selected = True Then
+            DataGridView1.Rows(i).DefaultCellStyle.BackColor = Color.Gray
+            DataGridView1.Rows(i).DefaultCellStyle.ForeColor = Color.White
+         Else
+            DataGridView1.Rows(i).DefaultCellStyle.BackColor = Color.White
+            DataGridView1.Rows(i).DefaultCellStyle.ForeColor = Color.Black
+         End If
+      Next
+    End Sub
+
+    Private Sub cmbpurtax_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbpurtax.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If cmbpurtax.Text = "" Or cmbpurtax.Text = " " Then
+                MsgBox("<-- Please Select Purchase Tax -->")
+                cmbpurtax.Select()
+            Else
+                cmbpurtax.BackColor = Color.AliceBlue
+                cmbsaletax.BackColor = Color.LightGray
+                SendKeys.Send("{tab}")
+            End If
+        End If
+    End Sub
+
+    Private Sub cmbsaletax_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbsaletax.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If cmbsaletax.Text = "" Or cmbsaletax.Text = " " Then
+                MsgBox("<-- Please Select Purchase Tax -->")
+                cmbsaletax.Select()
+            Else
+                cmbsaletax.BackColor = Color.AliceBlue
+                txtbarcodeno.BackColor = Color.LightGray
+                txtbarcodeno.Select()
+            End If
+        End If
+    End Sub
+
+    Private Sub txthsncode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txthsncode.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txthsncode.BackColor = Color.AliceBlue
+            cmbpurtax.BackColor = Color.LightGray
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
+
+    Private Sub txtminqty_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtminqty.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txthsncode.Select()
+        End If
+    End Sub
+
+    Private Sub txtpack2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtpack2.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If txtpack2.Text = "0" Or txtpack2.Text = "" Then
+                txtpack2.Text = 1
+            End If
+            txtpack2.BackColor = Color.AliceBlue
+            txtminqty.BackColor = Color.LightGray
+            txtminqty.Select()
+        End If
+    End Sub
+
+    Private Sub txtpackqty_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtpackqty.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If txtpackqty.Text = "0" Or txtpackqty.Text = "" Then
+                txtpackqty.Text = 1
+            End If
+            txtpackqty.BackColor = Color.AliceBlue
+            txthsncode.BackColor = Color.LightGray
+            txthsncode.Select()
+        End If
+    End Sub
+
 End Class

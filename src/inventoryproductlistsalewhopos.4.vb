@@ -377,4 +377,100 @@ Partial Public Class inventoryproductlistsalewhopos
 
     End Sub
 
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub DataGridView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyUp
+        iteminfodetals()
+        If lblrealtimestock.Text = 1 Then
+            If Me.DataGridView1.Rows.Count > 0 Then
+                Dim i As Integer
+                For i = 0 To Me.DataGridView1.Rows.Count - 1
+                    cmd = New OleDbCommand("select sum(totalstock) from stockentry where productname=?", cnt)
+                    cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(i).Cells(0).Value))
+                    reader = cmd.ExecuteReader
+                    Do While reader.Read
+                        DataGridView1.Rows(i).Cells(1).Value = reader(0)
+                    Loop
+                    reader.Close()
+                Next
+            End If
+        Else
+            If Me.DataGridView1.Rows.Count > 0 Then
+                DataGridView1.CurrentRow.Cells(1).Value = lblqtydata.Text
+            End If
+        End If
+    End Sub
+
+    Private Sub DataGridView1_SelectionChanged(sender As Object, e As EventArgs) Handles DataGridView1.SelectionChanged
+        If DataGridView1.Rows.Count > 0 Then
+            If IsDBNull(DataGridView1.CurrentRow.Cells(0).Value) Then
+                DataGridView1.CurrentRow.Cells(0).Value = 0
+            End If
+        End If
+        If DataGridView1.Rows.Count > 0 Then
+            cmd = New OleDbCommand("select sum(totalstock) from stockentry  where productname=?", cnt)
+            cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
+            reader = cmd.ExecuteReader
+            Do While reader.Read = True
+                If IsDBNull(reader.Item(0)) Then
+                    lblqtydata.Text = 0
+                Else
+                    lblqtydata.Text = Val(reader.Item(0))
+                    DataGridView1.CurrentRow.Cells(1).Value = lblqtydata.Text
+                End If
+            Loop
+            reader.Close()
+        End If
+    End Sub
+
+    Private Sub cmbgroup_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbgroup.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            cmbgroup.BackColor = Color.AliceBlue
+            cmbproductname.BackColor = Color.LightGray
+            If cmbgroup.Text = "" Then
+                cmbgroup.Text = "GENERAL"
+            End If
+            cmbproductname.Select()
+        ElseIf e.KeyCode = Keys.Escape Then
+            Me.Close()
+        ElseIf (e.KeyCode = Keys.F3) Then
+            Me.AddOwnedForm(productgroup)
+            productgroup.Show()
+        End If
+    End Sub
+
+    Private Sub cmbproductname_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbproductname.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If cmbproductname.Text = "" Then
+                MsgBox("<-- Please Enter Product Name -->")
+                cmbproductname.Select()
+            Else
+                cmbproductname.BackColor = Color.AliceBlue
+                txtcompanyname.BackColor = Color.LightGray
+                txtcompanyname.Select()
+            End If
+        ElseIf e.KeyCode = Keys.Escape Then
+            cmbproductname.Select()
+        End If
+    End Sub
+
+    Private Sub cmbproductname_TextChanged(sender As Object, e As EventArgs) Handles cmbproductname.TextChanged
+        If CheckBox1.Checked = True Then
+            Try
+                DataGridView1.Rows.Clear()
+                cmd = New OleDbCommand("select productname,serialno from productname where productname like ?", cnt)
+                cmd.Parameters.AddWithValue("?", "%" & cmbproductname.Text & "%")
+                reader = cmd.ExecuteReader
+                Do While reader.Read = True
+                    DataGridView1.Rows.Add(reader.Item(0), reader.Item(1))
+                Loop
+                reader.Close()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+        End If
+    End Sub
+
 End Class

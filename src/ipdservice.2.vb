@@ -7,7 +7,7 @@ Imports CrystalDecisions.Shared
 Partial Public Class ipdservice
     Inherits System.Windows.Forms.Form
 
-    Private Sub ComboBox3_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox3_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         If CheckBox9.Checked = True Then
             Try
                 cmbservicename.Items.Clear()
@@ -49,10 +49,10 @@ Partial Public Class ipdservice
         End If
     End Sub
 
-    Private Sub DataGridView1ipd_CursorChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DataGridView1ipd_CursorChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1ipd.CursorChanged
 
     End Sub
-    Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1ipd.KeyDown
         If e.KeyCode = Keys.Delete Then
             If MsgBox("DO YOU WANT TO REMOVE : " & DataGridView1ipd.CurrentRow.Cells(0).Value & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
                 If chkcureentdate.Checked = True Then
@@ -89,7 +89,7 @@ Partial Public Class ipdservice
         End If
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If cmbformatname.Text = "ipdservice_date_group" Then
 
         Else
@@ -195,7 +195,7 @@ Partial Public Class ipdservice
 
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
         If CheckBox2.Checked = True Then
             DataGridView3testwise.Show()
         Else
@@ -228,17 +228,17 @@ Partial Public Class ipdservice
         MsgBox("<  Date Wise Update Success >")
     End Sub
 
-    Private Sub txtrecamt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtrecamt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtrecamt.KeyDown
         If e.KeyCode = Keys.Enter Then
             Button5.Select()
         End If
     End Sub
 
-    Private Sub txtrecamt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtrecamt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtrecamt.TextChanged
 
     End Sub
 
-    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
         If CheckBox4.Checked = True Then
             PictureBox1.Show()
         Else
@@ -250,109 +250,109 @@ Partial Public Class ipdservice
 
     End Sub
 
-    Private Sub txtadmitdate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtadmitdate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtadmitdate.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
         End If
 
     End Sub
 
-    Private Sub txtadmitdate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtadmitdate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtadmitdate.TextChanged
     End Sub
 
-    Private Sub txtaddress_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtaddress_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtaddress.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
         End If
     End Sub
 
-    Private Sub txtaddress_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtaddress_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtaddress.TextChanged
 
     End Sub
 
-    Private Sub txtregno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtregno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtregno.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
         End If
     End Sub
 
-    Private Sub txtregno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtregno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtregno.TextChanged
 
     End Sub
 
-    Private Sub txtipdno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtipdno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtipdno.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
         End If
     End Sub
 
-    Private Sub txtipdno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtipdno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtipdno.TextChanged
     End Sub
-    Private Sub txtdoctorconsult_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtdoctorconsult_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtdoctorconsult.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
         End If
     End Sub
 
-    Private Sub txtdoctorconsult_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtdoctorconsult_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtdoctorconsult.TextChanged
     End Sub
 
-    Private Sub txtperson_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtperson_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtperson.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
         End If
     End Sub
 
-    Private Sub txtperson_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtperson_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtperson.TextChanged
     End Sub
 
-    Private Sub txtroomname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtroomname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtroomname.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
         End If
     End Sub
 
-    Private Sub txtroomname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtroomname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtroomname.TextChanged
     End Sub
 
-    Private Sub txtbed_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtbed_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtbed.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
         End If
     End Sub
 
-    Private Sub txtbed_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtbed_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbed.TextChanged
 
     End Sub
-    Private Sub txtparentname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtparentname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtparentname.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
         End If
     End Sub
 
-    Private Sub txtparentname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtparentname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtparentname.TextChanged
 
     End Sub
 
-    Private Sub txtpayment_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtpayment_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtpayment.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
         End If
     End Sub
 
-    Private Sub txtpayment_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtpayment_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtpayment.TextChanged
 
     End Sub
 
-    Private Sub GroupBox2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub GroupBox2_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox2.Enter
 
     End Sub
 
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
 
     End Sub
 
-    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox5.CheckedChanged
         If CheckBox5.Checked = True Then
             cmbrednoedit.Enabled = True
             cmbregno.Enabled = False
@@ -365,14 +365,14 @@ Partial Public Class ipdservice
 
     End Sub
 
-    Private Sub cmbrednoedit_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub cmbrednoedit_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbrednoedit.KeyDown
         If e.KeyCode = Keys.Enter Then
             Call ipdserviceedit()
             cmbservicename.Select()
         End If
     End Sub
 
-    Private Sub cmbrednoedit_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbrednoedit_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbrednoedit.SelectedIndexChanged
         Call ipdserviceedit()
     End Sub
 

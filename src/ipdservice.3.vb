@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Partial Public Class ipdservice
     Inherits System.Windows.Forms.Form
 
-    Private Sub txtpatientfind_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtpatientfind_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtpatientfind.TextChanged
         Try
             ' Cleared first so each keystroke replaces the results rather than adding to them.
             DataGridView2.Rows.Clear()
@@ -24,7 +24,7 @@ Partial Public Class ipdservice
         End Try
     End Sub
 
-    Private Sub txtmobnofind_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtmobnofind_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtmobnofind.TextChanged
         Try
             DataGridView2.Rows.Clear()
             ' Same substring search on mob1. For example, "98" matches any mobile number
@@ -43,7 +43,7 @@ Partial Public Class ipdservice
         End Try
     End Sub
 
-    Private Sub txtmanualregnofind_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtmanualregnofind_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtmanualregnofind.TextChanged
         Try
             DataGridView2.Rows.Clear()
             ' Same substring search on manualregno, with results ordered by regid.
@@ -63,7 +63,7 @@ Partial Public Class ipdservice
     End Sub
     
     
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' For each grid row, cell 0 is looked up in three tables in turn. Each match overwrites
         ' cell 11, so room remarks win over the test value, which wins over the diagnostic group.
         ' A null match becomes "-".
@@ -121,19 +121,19 @@ Partial Public Class ipdservice
 
     End Sub
 
-    Private Sub datetimepickerservicedt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub datetimepickerservicedt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles datetimepickerservicedt.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Enter moves focus straight to the service name.
             cmbservicename.Select()
         Else
         End If
     End Sub
-    Private Sub datetimepickerservicedt_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub datetimepickerservicedt_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles datetimepickerservicedt.ValueChanged
 
 
     End Sub
 
-    Private Sub CheckBox9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox9.CheckedChanged
         ' Checked: ComboBox3 lists groups from four tables. DISTINCT applies per query, so a group
         ' present in two tables appears twice.
         If CheckBox9.Checked = True Then
@@ -237,7 +237,7 @@ Partial Public Class ipdservice
     End Sub
 
 
-    Private Sub chksample_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chksample_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chksample.CheckedChanged
       
     End Sub
 
@@ -246,7 +246,7 @@ Partial Public Class ipdservice
 
     End Sub
 
-    Private Sub CheckBox10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox10.CheckedChanged
         ' Unchecked hides all eight option boxes and checked shows them. Their checked state is
         ' left unchanged.
         If CheckBox10.Checked = False Then
@@ -272,13 +272,13 @@ Partial Public Class ipdservice
 
     
 
-    Private Sub Button8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         ' The mobile number, parent name, reg no, dues and homepage company label are joined into
         ' the message text exactly as typed.
         Process.Start("https://api.whatsapp.com/send?phone=91Hi%20%'" & txtmobileno.Text & "'&text=Hi%20%20%20'Dear Sir : " & txtparentname.Text & " ,Reg No : " & cmbregno.Text & " ,Your Dues Amt : " & txtdues.Text & " ,Please Clear Dues Amt And Take Smooth Service , Reguard : " & homepage.Labelcompany.Text & "'%20%F0%9F%91%8B")
     End Sub
 
-    Private Sub cmbformatname_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbformatname_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbformatname.SelectedIndexChanged
         ' The match is exact and case-sensitive under the default binary comparison. Only this
         ' format shows the date filters.
         If cmbformatname.Text = "ipdservice_date_group" Then

@@ -9,7 +9,7 @@ Partial Public Class ipdservice
     ''' date-group format is selected. Every field and running total is reset first, so a query that
     ''' returns no rows leaves zeros instead of the previous patient's values.
     ''' </summary>
-    Private Sub Button9_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button9_Click(sender As System.Object, e As System.EventArgs) Handles Button9.Click
         If cmbformatname.Text = "ipdservice_date_group" Then
             Try
                 DataGridView1ipd.Rows.Clear()
@@ -273,7 +273,7 @@ Partial Public Class ipdservice
     ''' <summary>
     ''' On Enter, "Y" pre-fills the service as Bed-Allow. Focus moves to cmbdoctorcons either way.
     ''' </summary>
-    Private Sub cmbautoincrease_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub cmbautoincrease_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbautoincrease.KeyDown
         If e.KeyCode = Keys.Return Then
             If cmbautoincrease.Text = "Y" Then
                 cmbdoctorcons.Text = "Bed-Allow"
@@ -286,16 +286,16 @@ Partial Public Class ipdservice
         End If
     End Sub
 
-    Private Sub cmbautoincrease_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cmbautoincrease_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbautoincrease.SelectedIndexChanged
 
     End Sub
     ''' <summary>
     ''' Selecting any receipt cell shows the update button.
     ''' </summary>
-    Private Sub DataGridView4_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView4_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView4.CellClick
         btnreceiptupdate.Show()
     End Sub
-    Private Sub DataGridView4_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView4_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView4.CellContentClick
 
     End Sub
 
@@ -304,7 +304,7 @@ Partial Public Class ipdservice
     ''' F4 opens the money receipt form in re-print mode for the receipt number in cell 0 of the
     ''' current row. A row must be current.
     ''' </summary>
-    Private Sub DataGridView4_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView4_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles DataGridView4.KeyDown
         If e.KeyCode = Keys.F4 Then
             moneyreceipt.cmbname.Enabled = True
             moneyreceipt.DateTimePicker1recdate.Select()
@@ -334,7 +334,7 @@ Partial Public Class ipdservice
     ''' its service name (cell 0), its service date (cell 7) and the current bill. Rows sharing a
     ''' name and date all keep the last value written. The screen is reloaded afterwards.
     ''' </summary>
-    Private Sub Button10_Click(sender As Object, e As System.EventArgs)
+    Private Sub Button10_Click(sender As Object, e As System.EventArgs) Handles Button10.Click
         If MsgBox("DO YOU WANT TO UPDATE GROUP REG NO:-" + cmbrednoedit.Text, vbYesNo + vbInformation) = vbYes Then
             For rowIndex As Integer = 0 To DataGridView1ipd.Rows.Count - 1
                 ' The date goes through the picker to be formatted. Using the same date at both
@@ -350,14 +350,14 @@ Partial Public Class ipdservice
         End If
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         System.Diagnostics.Process.Start("https://www.youtube.com/watch?v=xZsxhDLf49c")
     End Sub
 
     ''' <summary>
     ''' F3 opens package setup as a form owned by this one.
     ''' </summary>
-    Private Sub cmbselectpackagename_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub cmbselectpackagename_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles cmbselectpackagename.KeyDown
         If e.KeyCode = Keys.F3 Then
             AddOwnedForm(packagesetupentry)
             packagesetupentry.Show()

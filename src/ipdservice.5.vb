@@ -7,7 +7,7 @@ Partial Public Class ipdservice
     ''' The grid is cleared before loading, so the insert loop below saves exactly the services of
     ''' the selected package. If the package has no services, nothing is inserted.
     ''' </summary>
-    Private Sub cmbselectpackagename_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbselectpackagename_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbselectpackagename.SelectedIndexChanged
         Me.DataGridView1ipd.Rows.Clear()
         cmd = New OleDbCommand("select servicename,charge,qty,totalamount from packageentry where treatmentname=?", cnt)
         cmd.Parameters.AddWithValue("@treatmentname", Me.cmbselectpackagename.Text)
@@ -44,7 +44,7 @@ Partial Public Class ipdservice
         Next Counter
 
     End Sub
-    Private Sub Button11_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button11_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button11.Click
         ' As an owned form, the registration form stays in front of this screen and closes or
         ' minimizes with it.
         Me.AddOwnedForm(registrationnewerp)

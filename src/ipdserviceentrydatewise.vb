@@ -406,4 +406,13 @@ Partial Public Class ipdserviceentrydatewise
         End If
     End Sub
 
+    Private Sub txtamount_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtamount.KeyDown, txtcharge.KeyDown, txtqty.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
+
+    Private Sub txtcharge_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcharge.TextChanged, txtqty.TextChanged
+        txtamount.Text = Val(txtcharge.Text) * Val(txtqty.Text)
+    End Sub
 End Class

@@ -29,7 +29,7 @@ Partial Public Class ipdservicegroupwise
     ''' Reloads the whole bill for the row picked in DataGridView7, keyed on the bill number in that
     ''' row's third cell (index 2).
     ''' </summary>
-    Private Sub DataGridView7_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView7_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView7.CellClick
         ' Every field and grid is reset first because each reader loop below only writes when it
         ' finds rows, so a bill with no rows in a table would otherwise keep the previous bill's
         ' values.
@@ -212,7 +212,7 @@ Partial Public Class ipdservicegroupwise
 
     End Sub
 
-    Private Sub DataGridView7_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView7_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView7.CellContentClick
 
     End Sub
 End Class

@@ -377,4 +377,9 @@ Partial Public Class labreportingquick
     Private Sub DataGridView1username_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1username.CellContentClick
 
     End Sub
+    Private Sub txtpatientname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtpatientname.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
 End Class

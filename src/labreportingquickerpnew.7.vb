@@ -427,4 +427,9 @@ Partial Public Class labreportingquickerpnew
     End Sub
 
 
+    Private Sub cmbtitle_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbtitle.KeyDown, txtaddress1.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
 End Class

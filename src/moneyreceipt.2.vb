@@ -29,7 +29,7 @@ Partial Public Class moneyreceipt
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents txtregnognomanual As System.Windows.Forms.TextBox
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' The next receipt number is the current maximum plus one. On an empty table MAX returns
         ' NULL, so numbering starts at 1.
         cmd = New OleDbCommand("select max(recno)+1 from moneyreceiptamt", cnt)
@@ -68,11 +68,11 @@ Partial Public Class moneyreceipt
         Me.Close()
     End Sub
 
-    Private Sub DataGridView1recno_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView1recno_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1recno.CellContentClick
 
     End Sub
 
-    Private Sub DataGridView1recno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView1recno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1recno.KeyDown
         ' Enter is turned into Tab so the grid moves to the next cell or control.
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
@@ -80,7 +80,7 @@ Partial Public Class moneyreceipt
     End Sub
 
 
-    Private Sub txtrecno_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtrecno_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtrecno.KeyDown
         If e.KeyCode = Keys.Enter Then
 
             Try
@@ -244,7 +244,7 @@ Partial Public Class moneyreceipt
         End If
     End Sub
 
-    Private Sub txtrecno_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtrecno_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtrecno.SelectedIndexChanged
         ' This selection handler loads a receipt only while RadioButton1 is checked.
         If RadioButton1.Checked = True Then
             Try

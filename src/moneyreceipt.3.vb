@@ -14,7 +14,7 @@ Partial Public Class moneyreceipt
     ''' loads the latest bill number and earlier receipts, and computes totals and the due amount.
     ''' F3 opens the registration form instead.
     ''' </summary>
-    Private Sub TextBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
         If e.KeyCode = Keys.F3 Then
             Me.AddOwnedForm(registration)
             registration.Show()
@@ -241,22 +241,22 @@ Partial Public Class moneyreceipt
         End If
     End Sub
 
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
 
     End Sub
 
-    Private Sub TextBox1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyUp
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
 
     End Sub
 
     ''' <summary>
     ''' cmbregno is shown and focused only while RadioButton5 is checked, and hidden otherwise.
     ''' </summary>
-    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
         If RadioButton5.Checked = True Then
             cmbregno.Show()
             cmbregno.Select()
@@ -265,7 +265,7 @@ Partial Public Class moneyreceipt
         End If
     End Sub
 
-    Private Sub DataGridView2_CellContentClick_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView2_CellContentClick_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
 
     End Sub
 
@@ -274,7 +274,7 @@ Partial Public Class moneyreceipt
     ''' branch, list window or re-enter check. A missing row leaves the fields blank instead of
     ''' raising.
     ''' </summary>
-    Private Sub DataGridView2_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView2_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView2.KeyDown
         If e.KeyCode = Keys.Enter Then
             gridfill()
             txtdueamt.Text = 0
@@ -370,7 +370,7 @@ Partial Public Class moneyreceipt
         End If
     End Sub
 
-    Private Sub DataGridView2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub DataGridView2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView2.KeyPress
 
     End Sub
 

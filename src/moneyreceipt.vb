@@ -38,7 +38,7 @@ Partial Public Class moneyreceipt
     ''' applies the current user's locks. The steps run in this order so that the lock settings and
     ''' the re-print check see the final button states.
     ''' </summary>
-    Private Sub moneyreceipt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub moneyreceipt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         RadioButton5.Hide()
         Label3.Hide()

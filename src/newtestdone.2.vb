@@ -389,4 +389,9 @@ Partial Public Class newtestdone
     End Sub
 
 
+    Private Sub cmbparametername_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbparametername.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
 End Class

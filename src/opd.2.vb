@@ -450,4 +450,12 @@ Partial Public Class opd
         End If
     End Sub
 
+    Private Sub MaskedTextimetime_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MaskedTextimetime.KeyDown, TextBox1.KeyDown, cmbdoctorname.KeyDown, cmbgender.KeyDown, cmboldregno.KeyDown, _
+            datetimetxtdateofbirth.KeyDown, txtaddress1.KeyDown, txtage.KeyDown, txtayshmanopdno.KeyDown, txtcity.KeyDown, _
+            txtheight.KeyDown, txtmail.KeyDown, txtmob1.KeyDown, txtname.KeyDown, txtnameofrelation.KeyDown, _
+            txtopdno.KeyDown, txtpaidfee.KeyDown, txtpatientqueno.KeyDown, txtroomno.KeyDown, txtstate.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
 End Class

@@ -139,4 +139,10 @@ Partial Public Class pathotestreporterp
     Private Sub DataGridView1group_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1group.CellContentClick
 
     End Sub
+    Private Sub cmbtitle_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbtitle.KeyDown, datetimepicker1estbooking.KeyDown, txtaddress.KeyDown, txtage.KeyDown, txtgender.KeyDown, _
+            txtpateintmob.KeyDown, txtpatientname.KeyDown, txtrefby.KeyDown, txtreportdate.KeyDown, txtyearday.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
 End Class

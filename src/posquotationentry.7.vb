@@ -423,4 +423,296 @@ Partial Public Class posquotationentry
     Private Sub GroupBox4_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox4.Enter
 
     End Sub
+    Private Sub Button3_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Button3.KeyDown
+        If e.KeyCode = Keys.Tab Then
+            Button6.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Try
+            Dim db As String = Application.StartupPath & "\tortanix1.mdb"
+            System.IO.File.Copy(db, Application.StartupPath & "\BACKUP\" & CStr(Now.Day) & "-" & CStr(Now.Month) & "-" & CStr(Now.Year) & "-" & CStr(Now.Hour) & "-" & CStr(Now.Minute) & "-" & CStr(Now.Second) & "POS_DELETE.mdb")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            cmd = New OleDb.OleDbCommand("delete from salepos where invno=?", cnt)
+            cmd.Parameters.AddWithValue("?", txtinvno.Text)
+            reader = cmd.ExecuteReader
+            cmd = New OleDb.OleDbCommand("delete from saleposdetails where invno=?", cnt)
+            cmd.Parameters.AddWithValue("?", txtinvno.Text)
+            reader = cmd.ExecuteReader
+            DataGridView1saleentry.Rows.Clear()
+            txtbillamt.Text = 0
+            cmbproductname.Select()
+        End If
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Me.AddOwnedForm(productnameentry)
+        productnameentry.Show()
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        CheckBox1rounded.Checked = True
+        salebpos()
+        stockeffect()
+        txtinvno.Items.Add(txtinvno.Text)
+        DataGridView1saleentry.Rows.Clear()
+        cmbpartyname.Text = "COUNTER SALE"
+        txtpartydetals.Text = 0
+        txtbillamt.Text = 0
+        txtproductdis.Text = 0
+        txtnetamt.Text = 0
+        txttaxamtfooter.Text = 0
+        txtrecamt.Text = 0
+        lblreturnamt.Text = 0
+        txtfrieght.Text = 0
+        txtchallanno.Text = 0
+        txtroadpermitno.Text = 0
+        txtbillfrieght.Text = 0
+        txtreceiveamt.Text = 0
+        txtinvno.Text = Val(txtinvno.Text) + 1
+        CheckBox1rounded.Checked = False
+        MsgBox("< -  - - Succes Entry - - - >")
+        cmbproductname.Select()
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Me.AddOwnedForm(postradingdetails)
+        postradingdetails.Show()
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        Dim objparty As New posquotationentry
+        Me.AddOwnedForm(objparty)
+        objparty.Show()
+        objparty.txtinvno.Text = CDbl(txtinvno.Text) + 1
+    End Sub
+
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
+        If CheckBox2.Checked = True Then
+            ComboBox2.Show()
+            Label33.Show()
+        Else
+            Label33.Hide()
+            ComboBox2.Hide()
+        End If
+    End Sub
+
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
+        If CheckBox3.Checked = True Then
+            GroupBox1.Show()
+            cmbtaxper.Show()
+        Else
+            GroupBox1.Hide()
+            cmbtaxper.Hide()
+        End If
+    End Sub
+
+    Private Sub ComboBox2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox2.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            Try
+                cmd = New OleDb.OleDbCommand("select p.product_name from product p where p.codeno=?", cnt)
+                cmd.Parameters.AddWithValue("?", ComboBox2.Text)
+                reader = cmd.ExecuteReader
+                While reader.Read
+                    cmbproductname.Text = reader(0)
+                End While
+                reader.Close()
+                cmd = New OleDb.OleDbCommand("select ps.salerate from productstock ps where ps.procode=?", cnt)
+                cmd.Parameters.AddWithValue("?", txtpno.Text)
+                reader = cmd.ExecuteReader
+                While reader.Read
+                    txtrate.Text = reader(0)
+                End While
+                reader.Close()
+                txtrate.Select()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+        Else
+        End If
+    End Sub
+
+    Private Sub DataGridView1saleentry_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1saleentry.CellValidated
+        salemiddlecal()
+    End Sub
+
+    Private Sub DataGridView1saleentry_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridView1saleentry.CellValidating
+        salemiddlecal()
+        If (e.ColumnIndex = 1) Then
+            If (Me.DataGridView1saleentry.IsCurrentCellDirty) Then
+                If Not IsNumeric(e.FormattedValue) Then
+                    e.Cancel = True
+                    MsgBox("SORRY ALLOW NUMBER ONLY")
+                End If
+            End If
+        End If
+        If (e.ColumnIndex = 2) Then
+            If (Me.DataGridView1saleentry.IsCurrentCellDirty) Then
+                If Not IsNumeric(e.FormattedValue) Then
+                    e.Cancel = True
+                    MsgBox("SORRY ALLOW NUMBER ONLY")
+                End If
+            End If
+        End If
+    End Sub
+
+    Private Sub DataGridView1saleentry_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1saleentry.CellValueChanged
+        salemiddlecal()
+    End Sub
+
+    Private Sub DataGridView1saleentry_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1saleentry.CurrentCellDirtyStateChanged
+        If DataGridView1saleentry.IsCurrentCellDirty Then
+            DataGridView1saleentry.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End If
+    End Sub
+
+    Private Sub TextBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            ComboBox1.Items.Add(TextBox1.Text)
+            If cmbtaxper.Text = "GST0%" Then
+                cmbtaxper.Text = 0
+            End If
+            If cmbtaxper.Text = "GST5%" Then
+                cmbtaxper.Text = 5
+            End If
+            If cmbtaxper.Text = "GST12%" Then
+                cmbtaxper.Text = 12
+            End If
+            If cmbtaxper.Text = "GST18%" Then
+                cmbtaxper.Text = 18
+            End If
+            If cmbtaxper.Text = "GST28%" Then
+                cmbtaxper.Text = 28
+            End If
+            txtrate.Select()
+            GroupBox2.Hide()
+            TextBox3.Hide()
+        End If
+    End Sub
+
+    Private Sub cmbperson_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbperson.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            cmbtransport.Select()
+        End If
+    End Sub
+
+    Private Sub cmbtaxper_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbtaxper.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            middilecal()
+            DataGridView1batchdetails.Hide()
+            txtkeypresson.Text = 0
+            cmbproductname.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub cmbtaxper_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbtaxper.SelectedIndexChanged
+        Try
+            cmd = New OleDb.OleDbCommand("select * from tax where taxname=?", cnt)
+            cmd.Parameters.AddWithValue("?", cmbtaxper.Text)
+            reader = cmd.ExecuteReader
+            reader.Read()
+            If reader.HasRows Then
+                txttaxper.Text = reader.Item(6)
+            End If
+            reader.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub cmbtransport_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbtransport.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            cmbvehıcla.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub cmbvehıcla_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbvehıcla.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtchallanno.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtaddress1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtaddress1.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtmob1.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtdisamt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtdisamt.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            cmbtaxper.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtdisamt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtdisamt.KeyPress
+        If Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58 Then
+        ElseIf Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+            e.Handled = True
+        End If
+        If Asc(e.KeyChar) = 46 And txtdisamt.Text.Contains(".") = True Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtdisper_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtdisper.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
+
+    Private Sub txtdisper_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtdisper.KeyPress
+        If Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58 Then
+        ElseIf Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+            e.Handled = True
+        End If
+        If Asc(e.KeyChar) = 46 And txtdisper.Text.Contains(".") = True Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtfrieght_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtfrieght.TextChanged
+        If RadioButton2.Checked = True Then
+            txtnetamt.Text = Val(Val(txtbillamt.Text) + Val(txttaxamtfooter.Text) + Val(txtfrieght.Text)) - Val(Val(txtproductdis.Text) + Val(txtcashdisamt.Text))
+        End If
+    End Sub
+
+    Private Sub txtnetamt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtnetamt.TextChanged
+        lblreturnamt.Text = Math.Round(Val(txtnetamt.Text) - Val(txtrecamt.Text), 2)
+        If Val(txtrecamt.Text) = 0 Then
+            lblreturnamt.Text = 0
+        End If
+    End Sub
+
+    Private Sub txtonamt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtonamt.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtper.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtpartydetals_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtpartydetals.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtaddress1.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtper_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtper.TextChanged
+        If RadioButton1.Checked = True Then
+            txtcashdisamt.Text = Val(txtonamt.Text) * Val(txtper.Text) / 100
+            txtnetamt.Text = Val(Val(txtbillamt.Text) + Val(txttaxamtfooter.Text)) - Val(Val(txtproductdis.Text) + Val(txtcashdisamt.Text))
+        End If
+        Dim taxtot As Decimal
+    End Sub
+
 End Class

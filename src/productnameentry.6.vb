@@ -425,4 +425,16 @@ Partial Public Class productnameentry
     End Sub
 
 
+    Private Sub txtminqty_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtminqty.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txthsncode.Select()
+        End If
+    End Sub
+
+    Private Sub txtrackno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtrackno.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txthsncode.Select()
+        End If
+    End Sub
+
 End Class

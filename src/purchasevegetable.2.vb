@@ -483,4 +483,8 @@ Partial Public Class purchasevegetable
     End Sub
 
 
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Shell("c:\windows\system32\calc.exe", AppWinStyle.MinimizedFocus)
+    End Sub
+
 End Class

@@ -218,4 +218,8 @@ Partial Public Class purreport
         End If
     End Sub
 
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        Me.AddOwnedForm(purchaseentry)
+        purchaseentry.Show()
+    End Sub
 End Class

@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Partial Class purwhosalepos
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         cmd = New OleDbCommand("select max(entryno)+1 from saleentrywho", cnt)
         reader = cmd.ExecuteReader
         Do While reader.Read

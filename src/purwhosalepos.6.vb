@@ -239,4 +239,131 @@ Partial Public Class purwhosalepos
         End If
     End Sub
 
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        chkitemserialno.Checked = False
+        GroupBox2.Hide()
+        middlecal()
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Me.AddOwnedForm(saleorderquick)
+        saleorderquick.Show()
+    End Sub
+
+    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox2.CheckedChanged
+        If CheckBox2.Checked = True Then
+            GroupBox5.Show()
+        Else
+            GroupBox5.Hide()
+        End If
+    End Sub
+
+    Private Sub DataGridView1sale_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1sale.CellValidated
+        middleedit()
+    End Sub
+
+    Private Sub DataGridView3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DataGridView3.KeyPress
+        GroupBox7item.Show()
+    End Sub
+
+    Private Sub DateTimePicker3entry_KeyDown(sender As Object, e As KeyEventArgs) Handles DateTimePicker3entry.KeyDown
+        If e.KeyCode = Keys.Escape Then
+            If MsgBox("Do You Want To Close Or Back", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+                Me.Close()
+                Exit Sub
+            End If
+        End If
+        If e.KeyCode = Keys.Enter Then
+            ckhroundedoff.Checked = False
+            If DateTimePicker1.Text = DateTimePicker3entry.Text Then
+            Else
+                If accountwork.lblfinancialdayas.Text < 0 Then
+                    DateTimePicker3entry.Text = accountwork.DateTimePicker1endfinan.Text
+                End If
+                If MsgBox("Do You Want To Change Date", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.No Then
+                    DateTimePicker3entry.Select()
+                    Exit Sub
+                End If
+            End If
+            DateTimePicker3entry.BackColor = Color.White
+            txtname.BackColor = Color.Yellow
+            txtname.Select()
+            Exit Sub
+        End If
+    End Sub
+
+    Private Sub RichTextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles RichTextBox1.KeyDown
+        If e.KeyCode = Keys.End Then
+            chkitemserialno.Checked = False
+            GroupBox2.Hide()
+            middlecal()
+        Else
+        End If
+    End Sub
+
+    Private Sub chkbarcodebill_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbarcodebill.CheckedChanged
+        If chkbarcodebill.Checked = True Then
+            txtproductname.Select()
+            txtbarcodeno.Show()
+        Else
+            txtbarcodeno.Hide()
+            txtproductname.Select()
+        End If
+    End Sub
+
+    Private Sub cmbbilltype_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbbilltype.SelectedIndexChanged
+        If cmbbilltype.Text = "Cash" Then
+            txtcash.Enabled = False
+            txtonline.Enabled = False
+        Else
+            txtcash.Enabled = True
+            txtonline.Enabled = True
+            txtcash.Select()
+        End If
+    End Sub
+
+    Private Sub cmbgodownbranchname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbgodownbranchname.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            cmbgodownbranchname.BackColor = Color.White
+            Button6.Select()
+        ElseIf e.KeyCode = Keys.End Then
+            middlecal()
+        End If
+    End Sub
+
+    Private Sub cmbonlinetype_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbonlinetype.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtonline.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtaddress2_KeyDown(sender As Object, e As KeyEventArgs) Handles txtaddress2.KeyDown
+        If e.KeyCode = Keys.Escape Then
+            txtaddress1.Select()
+            Exit Sub
+        End If
+        If e.KeyCode = Keys.Enter Then
+            txtaddress2.BackColor = Color.White
+            txtmobileno.BackColor = Color.Yellow
+            txtmobileno.Select()
+            Exit Sub
+        End If
+    End Sub
+
+    Private Sub txtcash_KeyDown(sender As Object, e As KeyEventArgs) Handles txtcash.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            cmbonlinetype.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtcash_TextChanged(sender As Object, e As EventArgs) Handles txtcash.TextChanged
+        dueamatshow()
+    End Sub
+
+    Private Sub txtonline_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtonline.TextChanged
+        dueamatshow()
+    End Sub
+
 End Class

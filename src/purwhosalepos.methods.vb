@@ -290,4 +290,51 @@ Partial Class purwhosalepos
         Next
     End Sub
 
+    ''' <summary>
+    ''' Saves a new purchase bill: takes the next entry number, writes the purchaseentry header and
+    ''' then the lines and stock through salebillupdateset, as an update does. A failure sets erroshow.
+    ''' </summary>
+    Sub saleetrywhosetup()
+        Try
+            cmd = New OleDbCommand("select max(entryno)+1 from purchaseentry", cnt)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                If IsDBNull(reader(0)) Then
+                    txtentryno.Text = 1
+                Else
+                    txtentryno.Text = reader(0)
+                End If
+            End While
+            reader.Close()
+            cmd = New OleDbCommand("insert into purchaseentry(entryno,invno,invseries,invdate,invtime,accountname,address1,address2,mobileno,drname,totalamt,totaldis,totaltax,adjamt,frieghtamt,cashdisper,cashdisamt,roundedamt,netamt,receiveamt,invmode,entrydate) values(?,?,?,?,?,?,?,?,?,'0',?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+            cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
+            cmd.Parameters.AddWithValue("?", txtinvnopur.Text)
+            cmd.Parameters.AddWithValue("?", txtseries.Text)
+            cmd.Parameters.AddWithValue("?", DateTimePicker3entry.Text)
+            cmd.Parameters.AddWithValue("?", txttime.Text)
+            cmd.Parameters.AddWithValue("?", txtname.Text)
+            cmd.Parameters.AddWithValue("?", txtaddress1.Text)
+            cmd.Parameters.AddWithValue("?", txtaddress2.Text)
+            cmd.Parameters.AddWithValue("?", txtmobileno.Text)
+            cmd.Parameters.AddWithValue("?", Val(txtamountfooter.Text))
+            cmd.Parameters.AddWithValue("?", Val(txtdisfooter.Text))
+            cmd.Parameters.AddWithValue("?", Val(txttaxamtfooter.Text))
+            cmd.Parameters.AddWithValue("?", Val(txtaddless.Text))
+            cmd.Parameters.AddWithValue("?", Val(txtfrieghtamt.Text))
+            cmd.Parameters.AddWithValue("?", Val(txtdisperfoot.Text))
+            cmd.Parameters.AddWithValue("?", Val(txtdisperamtfoot.Text))
+            cmd.Parameters.AddWithValue("?", Val(txtrounded.Text))
+            cmd.Parameters.AddWithValue("?", Val(txtnetamt.Text))
+            cmd.Parameters.AddWithValue("?", Val(txtcash.Text) + Val(txtonline.Text))
+            cmd.Parameters.AddWithValue("?", cmbbilltype.Text)
+            cmd.Parameters.AddWithValue("?", accountwork.DATETIMEPIKER1today.Text)
+            cmd.ExecuteNonQuery()
+            salebillupdateset()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            MsgBox("<-- Please Check Purchase Entery -->")
+            erroshow = 1
+        End Try
+    End Sub
+
 End Class

@@ -280,4 +280,56 @@ Partial Public Class quatationvegetable
     Private Sub txttime_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txttime.TextChanged
 
     End Sub
+    Private Sub btndel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndel.Click
+        If MsgBox("DO YOU WANT TO BIILL DELETE : " & txtinvnoauoto.Text & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+            cmd = New OleDbCommand("delete from salegreenvegreturn where entryno=?", cnt)
+            cmd.Parameters.AddWithValue("?", txtinvnoauoto.Text)
+            cmd.ExecuteNonQuery()
+            cmd = New OleDbCommand("delete from salegreenvegdetailsreturn where entryno=?", cnt)
+            cmd.Parameters.AddWithValue("?", txtinvnoauoto.Text)
+            cmd.ExecuteNonQuery()
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub txtcarry_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtcarry.GotFocus
+        txtcarry.DroppedDown = True
+    End Sub
+
+    Private Sub txtgexp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtgexp.KeyPress
+        If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
+        ElseIf (Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46) Then
+            e.Handled = True
+        End If
+        If Asc(e.KeyChar) = 46 And txtgexp.Text.Contains(".") Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtsalerate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtsalerate.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtgexp.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtsalerate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtsalerate.KeyPress
+        If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
+        ElseIf (Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46) Then
+            e.Handled = True
+        End If
+        If Asc(e.KeyChar) = 46 And txtsalerate.Text.Contains(".") Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtsalerate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtsalerate.TextChanged
+        If txtcarry.Text = "HUNDA" Then
+            txtamountmid.Text = Val(txtqty.Text) * Val(txtsalerate.Text) + Val(txtgexp.Text)
+        Else
+            txtamountmid.Text = Val(txtweight.Text) * Val(txtsalerate.Text) + Val(txtgexp.Text)
+        End If
+        txtamounttotalmid.Text = Val(txtamountmid.Text) + Val(txtlabour.Text)
+    End Sub
+
 End Class

@@ -433,4 +433,89 @@ Partial Public Class quotationentry
     End Sub
 
 
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        chkitemserialno.Checked = False
+        GroupBox2.Hide()
+        middlecal()
+    End Sub
+
+    Private Sub DataGridView3_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView3.KeyPress
+        GroupBox7item.Show()
+    End Sub
+
+    Private Sub DateTimePicker3entry_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles DateTimePicker3entry.KeyDown
+        If e.KeyCode = Keys.Escape Then
+            Dim msg9 As Integer
+            msg9 = MsgBox("Do You Want To Close Or Back", MsgBoxStyle.Information + MsgBoxStyle.YesNo)
+            If msg9 = vbYes Then
+                Me.Close()
+            End If
+        End If
+        If e.KeyCode = Keys.Enter Then
+            ckhroundedoff.Checked = False
+            If DateTimePicker1.Text = DateTimePicker3entry.Text Then
+            Else
+                Dim msg9 As Integer
+                msg9 = MsgBox("Do You Want To Change Date", MsgBoxStyle.Information + MsgBoxStyle.YesNo)
+                If msg9 = vbNo Then
+                    DateTimePicker3entry.Select()
+                    Exit Sub
+                End If
+            End If
+            DateTimePicker3entry.BackColor = Color.White
+            txtname.BackColor = Color.Yellow
+            txtname.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub RichTextBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RichTextBox1.KeyDown
+        If e.KeyCode = Keys.End Then
+            chkitemserialno.Checked = False
+            GroupBox2.Hide()
+            middlecal()
+        End If
+    End Sub
+
+    Private Sub cmbbilltype_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbbilltype.SelectedIndexChanged
+        If cmbbilltype.Text = "Cash" Then
+            txtcash.Enabled = False
+            txtonline.Enabled = False
+        Else
+            txtcash.Enabled = True
+            txtonline.Enabled = True
+            txtcash.Select()
+        End If
+    End Sub
+
+    Private Sub cmbonlinetype_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbonlinetype.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtonline.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtaddless_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtaddless.TextChanged
+        middleedit()
+    End Sub
+
+    Private Sub txtaddress2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtaddress2.KeyDown
+        If e.KeyCode = Keys.Escape Then
+            txtaddress1.Select()
+        End If
+        If e.KeyCode = Keys.Enter Then
+            txtaddress2.BackColor = Color.White
+            txtmobileno.BackColor = Color.Yellow
+            txtmobileno.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub txtcash_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtcash.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            cmbonlinetype.Select()
+        Else
+        End If
+    End Sub
+
 End Class

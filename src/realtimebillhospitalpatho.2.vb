@@ -77,7 +77,7 @@ Partial Public Class realtimebillhospitalpatho
     ''' <summary>
     ''' Escape sends focus back to the show-type box so a new filter can be chosen.
     ''' </summary>
-    Private Sub Button3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Button3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Button3.KeyDown
         If e.KeyCode = Keys.Escape Then
             cmbshowtype.Select()
             Exit Sub
@@ -141,7 +141,7 @@ Partial Public Class realtimebillhospitalpatho
     ''' Picks the loader from the text of lblbillopentype. A value that matches none of these does
     ''' nothing, and "OPDBILL" and "SAMPLE" call loaders defined elsewhere in the class.
     ''' </summary>
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If lblbillopentype.Text = "SAMPLE" Then
             sampleentrypartybill()
         End If

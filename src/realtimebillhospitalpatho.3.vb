@@ -110,14 +110,14 @@ Partial Public Class realtimebillhospitalpatho
         End Try
         DataGridView1registrationrpt.Select()
     End Sub
-    Private Sub Button7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Button7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Button7.KeyDown
         If e.KeyCode = Keys.Escape Then
             txtaccountname.Select()
 
         End If
     End Sub
 
-    Private Sub DataGridView1registrationrpt_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView1registrationrpt_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1registrationrpt.CellContentClick
 
     End Sub
     Sub roombookingfinalbillopen()
@@ -128,7 +128,7 @@ Partial Public Class realtimebillhospitalpatho
         Roombooking.lblsavetype.Text = "U"
     End Sub
 
-    Private Sub DataGridView1registrationrpt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DataGridView1registrationrpt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1registrationrpt.KeyDown
         If e.KeyCode = Keys.Escape Then
             Dim k As Integer
             For k = 0 To DataGridView1registrationrpt.Rows.Count - 1

@@ -184,11 +184,11 @@ Partial Public Class realtimebillhospitalpatho
         End Try
     End Sub
 
-    Private Sub DataGridView1registrationrpt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub DataGridView1registrationrpt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1registrationrpt.KeyPress
 
     End Sub
 
-    Private Sub lblbillopentype_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblbillopentype_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblbillopentype.Click
 
     End Sub
     Public Sub pathoexpfinalbill()

@@ -672,4 +672,26 @@ Partial Public Class registration
 
 
     End Sub
+    Private Sub cmbbank_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbbank.KeyDown, cmbcatogryofpatient.KeyDown, cmbgender.KeyDown, cmbnewoldgroup.KeyDown, cmboccupation.KeyDown, _
+            cmbpatientmobnoedit.KeyDown, cmbrefby.KeyDown, cmbselectrelation.KeyDown, cmbselectrelectionedit.KeyDown, _
+            datetimetxtdateofbirth.KeyDown, txtaddress1.KeyDown, txtaddress2.KeyDown, txtcashpay.KeyDown, txtdays.KeyDown, _
+            txtdiscountamt.KeyDown, txtdiscountamtedit.KeyDown, txtheight.KeyDown, txtlefteye.KeyDown, _
+            txtlefteyeedit.KeyDown, txtmob1.KeyDown, txtmonth.KeyDown, txtname.KeyDown, txtnameofrelation.KeyDown, _
+            txtnameofrelationedit.KeyDown, txtotherpay.KeyDown, txtpaidfee.KeyDown, txtpreviesyear.KeyDown, _
+            txtrefroomno.KeyDown, txtregno.KeyDown, txtrighteye.KeyDown, txtrighteyeedit.KeyDown, txtweight.KeyDown, _
+            txtyearedit.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
+
+    Private Sub txtcashpay_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcashpay.TextChanged, txtotherpay.TextChanged, txtviewfee.TextChanged, txtdiscountamt.TextChanged
+        txtpaidfee.Text = Val(txtcashpay.Text) + Val(txtotherpay.Text)
+        txtduesamt.Text = Val(txtviewfee.Text) - Val(Val(txtpaidfee.Text) + Val(txtdiscountamt.Text))
+    End Sub
+
+    Private Sub txtcashpayedit_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcashpayedit.TextChanged, txtotherreceiveedit.TextChanged, txtviewedit.TextChanged, txtdiscountamtedit.TextChanged
+        txtpaidfeeedit.Text = Val(txtcashpayedit.Text) + Val(txtotherreceiveedit.Text)
+        txtduesamtedit.Text = Val(txtviewedit.Text) - Val(Val(txtpaidfeeedit.Text) + Val(txtdiscountamtedit.Text))
+    End Sub
 End Class

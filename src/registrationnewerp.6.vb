@@ -316,4 +316,29 @@ Partial Public Class registrationnewerp
     Private Sub cmbregprevies_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbregprevies.SelectedIndexChanged
 
     End Sub
+    Private Sub cmbondnewgroup_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbondnewgroup.KeyDown, txtprbpm.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
+
+    Private Sub txtcashpay_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcashpay.TextChanged, txtotherpay.TextChanged, txtviewfee.TextChanged
+        txtpaidfee.Text = Val(txtcashpay.Text) + Val(txtotherpay.Text)
+        txtduesamt.Text = Val(txtviewfee.Text) - Val(Val(txtpaidfee.Text) + Val(txtdiscountamt.Text))
+    End Sub
+
+    Private Sub cmbpatienttype_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbpatienttype.SelectedIndexChanged
+        Try
+            cmd = New OleDbCommand("select feeamt from feesetup where nameoffee=?", cnt)
+            cmd.Parameters.AddWithValue("?", cmbpatienttype.Text)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                txtviewfee.Text = Math.Round(reader(0), 0)
+                txtpaidfee.Text = Math.Round(reader(0), 0)
+            End While
+            reader.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
 End Class

@@ -725,4 +725,13 @@ Partial Public Class registrationoldnouse
             End If
         End If
     End Sub
+    Private Sub cmbcatogryofpatient_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbcatogryofpatient.KeyDown, cmbgender.KeyDown, cmbnewoldgroup.KeyDown, cmboccupation.KeyDown, _
+            cmbpatientmobnoedit.KeyDown, cmbrefby.KeyDown, cmbselectrelation.KeyDown, cmbselectrelectionedit.KeyDown, _
+            txtaddress1.KeyDown, txtaddress2.KeyDown, txtheight.KeyDown, txtmob1.KeyDown, txtname.KeyDown, _
+            txtnameofrelation.KeyDown, txtnameofrelationedit.KeyDown, txtpaidfee.KeyDown, txtrefroomno.KeyDown, _
+            txtregno.KeyDown, txtweight.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
 End Class

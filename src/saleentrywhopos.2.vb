@@ -153,7 +153,7 @@ Partial Public Class saleentrywhopos
     ''' Term of delivery is the last dispatch field, so Enter closes the dispatch group and returns
     ''' to the bill.
     ''' </summary>
-    Private Sub txttermofdelivery_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txttermofdelivery_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txttermofdelivery.KeyDown
         If e.KeyCode = Keys.Escape Then
             txtdestination.Select()
         ElseIf e.KeyCode = Keys.Enter Then
@@ -172,7 +172,7 @@ Partial Public Class saleentrywhopos
         End If
     End Sub
 
-    Private Sub txttermofdelivery_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txttermofdelivery_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txttermofdelivery.TextChanged
 
     End Sub
 
@@ -180,7 +180,7 @@ Partial Public Class saleentrywhopos
     ''' Transport name is the first dispatch field, so Escape leaves the group. Unlike Enter on the
     ''' last field, this does not check whether cmbinvmode is enabled.
     ''' </summary>
-    Private Sub txttranportname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txttranportname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txttranportname.KeyDown
         If e.KeyCode = Keys.Escape Then
             GroupBox8.Hide()
             cmbinvmode.Select()
@@ -195,7 +195,7 @@ Partial Public Class saleentrywhopos
         End If
     End Sub
 
-    Private Sub txttranportname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txttranportname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txttranportname.TextChanged
 
     End Sub
 
@@ -218,7 +218,7 @@ Partial Public Class saleentrywhopos
 
     End Sub
 
-    Private Sub txtvehicalno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtvehicalno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtvehicalno.KeyDown
         If e.KeyCode = Keys.Escape Then
             txttranportname.Select()
         ElseIf e.KeyCode = Keys.Enter Then
@@ -229,7 +229,7 @@ Partial Public Class saleentrywhopos
         End If
     End Sub
 
-    Private Sub txtvehicalno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtvehicalno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtvehicalno.TextChanged
 
     End Sub
 
@@ -264,7 +264,7 @@ Partial Public Class saleentrywhopos
 
     End Sub
 
-    Private Sub txtchallanno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtchallanno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtchallanno.KeyDown
         If e.KeyCode = Keys.Escape Then
             ' Escape steps back through the chain: term of delivery, destination, dispatch
             ' through, dispatch doc no, order no, road permit no, challan no, e-way bill no.
@@ -277,15 +277,15 @@ Partial Public Class saleentrywhopos
         End If
     End Sub
 
-    Private Sub txtchallanno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtchallanno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtchallanno.TextChanged
 
     End Sub
 
-    Private Sub txtproductname_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txtproductname_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtproductname.Validated
 
     End Sub
 
-    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
         ' The checkbox only shows or hides the rich text box. Its text is kept while it is hidden.
         If CheckBox3.Checked = True Then
             Me.RichTextBox1.Show()
@@ -297,7 +297,7 @@ Partial Public Class saleentrywhopos
         End If
     End Sub
 
-    Private Sub txtroadpermitno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtroadpermitno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtroadpermitno.KeyDown
         If e.KeyCode = Keys.Escape Then
             txtchallanno.Select()
         ElseIf e.KeyCode = Keys.Enter Then
@@ -308,11 +308,11 @@ Partial Public Class saleentrywhopos
         End If
     End Sub
 
-    Private Sub txtroadpermitno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtroadpermitno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtroadpermitno.TextChanged
 
     End Sub
 
-    Private Sub txtorderno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtorderno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtorderno.KeyDown
         If e.KeyCode = Keys.Escape Then
             txtroadpermitno.Select()
         ElseIf e.KeyCode = Keys.Enter Then
@@ -323,7 +323,7 @@ Partial Public Class saleentrywhopos
         End If
     End Sub
 
-    Private Sub txtorderno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtorderno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtorderno.TextChanged
 
     End Sub
 
@@ -339,7 +339,7 @@ Partial Public Class saleentrywhopos
 
     End Sub
 
-    Private Sub txtdispatchdocno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtdispatchdocno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtdispatchdocno.KeyDown
         If e.KeyCode = Keys.Escape Then
             txtorderno.Select()
         ElseIf e.KeyCode = Keys.Enter Then
@@ -349,7 +349,7 @@ Partial Public Class saleentrywhopos
         End If
     End Sub
 
-    Private Sub txtdispatchdocno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtdispatchdocno_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtdispatchdocno.TextChanged
 
     End Sub
 
@@ -364,7 +364,7 @@ Partial Public Class saleentrywhopos
 
     End Sub
 
-    Private Sub txtdispatchthrough_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtdispatchthrough_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtdispatchthrough.KeyDown
         If e.KeyCode = Keys.Escape Then
             txtdispatchdocno.Select()
         ElseIf e.KeyCode = Keys.Enter Then
@@ -373,11 +373,11 @@ Partial Public Class saleentrywhopos
 
         End If
     End Sub
-    Private Sub txtdispatchthrough_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtdispatchthrough_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtdispatchthrough.TextChanged
 
     End Sub
 
-    Private Sub txtdestination_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtdestination_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtdestination.KeyDown
         If e.KeyCode = Keys.Escape Then
             txtdispatchthrough.Select()
         ElseIf e.KeyCode = Keys.Enter Then
@@ -387,7 +387,7 @@ Partial Public Class saleentrywhopos
         End If
     End Sub
 
-    Private Sub txtdestination_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtdestination_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtdestination.TextChanged
 
     End Sub
 End Class

@@ -221,10 +221,10 @@ Partial Public Class saleentrywhopos
         Next increase
     End Sub
 
-    Private Sub txttime_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txttime_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txttime.KeyDown
     End Sub
 
-    Private Sub txttime_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub txttime_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txttime.TextChanged
 
     End Sub
 End Class

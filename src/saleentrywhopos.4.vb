@@ -305,7 +305,7 @@ Partial Public Class saleentrywhopos
     ''' Enter normally moves to the reference combo. When stopdirectadd1 is 2, the second Select
     ''' overrides the first and focus goes to the mobile number instead.
     ''' </summary>
-    Private Sub txtaddress2_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtaddress2_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtaddress2.KeyDown
         If e.KeyCode = Keys.Enter Then
             cmbrefby.Select()
             If stopdirectadd1 = 2 Then
@@ -317,11 +317,11 @@ Partial Public Class saleentrywhopos
         End If
     End Sub
 
-    Private Sub txtaddress2_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txtaddress2_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtaddress2.TextChanged
 
     End Sub
 
-    Private Sub btndel_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btndel_Click(sender As System.Object, e As System.EventArgs) Handles btndel.Click
         Try
             If MsgBox("DO YOU WANT TO BIILL DELETE : " & txtentryno.Text & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
 
@@ -369,7 +369,7 @@ Partial Public Class saleentrywhopos
         End Try
     End Sub
 
-    Private Sub txtboxenter_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtboxenter_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtboxenter.KeyDown
         If e.KeyCode = Keys.Enter Then
             txtqty.Select()
         Else
@@ -382,7 +382,7 @@ Partial Public Class saleentrywhopos
         txtqty.Text = Val(txtboxenter.Text) * Val(txtboxpack.Text)
     End Sub
 
-    Private Sub txtitemnotes2_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtitemnotes2_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtitemnotes2.KeyDown
         ' Escape moves back to the date picker. Enter closes the notes panel and continues item
         ' entry.
         If e.KeyCode = Keys.Escape Then
@@ -407,14 +407,14 @@ Partial Public Class saleentrywhopos
         End If
     End Sub
 
-    Private Sub txtitemnotes2_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub txtitemnotes2_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtitemnotes2.TextChanged
 
     End Sub
 
     ''' <summary>
     ''' GroupBox1 is visible only while CheckBox4 is ticked.
     ''' </summary>
-    Private Sub CheckBox4_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub CheckBox4_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox4.CheckedChanged
         If CheckBox4.Checked = True Then
             GroupBox1.Show()
         Else
@@ -425,7 +425,7 @@ Partial Public Class saleentrywhopos
     ''' <summary>
     ''' CheckBox6 shows and hides GroupBox6 and GroupBox3 together.
     ''' </summary>
-    Private Sub CheckBox6_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub CheckBox6_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CheckBox6.CheckedChanged
         If CheckBox6.Checked = True Then
             GroupBox6.Show()
             GroupBox3.Show()
@@ -465,7 +465,7 @@ Partial Public Class saleentrywhopos
         txtrecbalance.Text = Val(txtnetamt.Text) - Val(Val(txtreceiveamt.Text) + Val(txtotherrec.Text))
     End Sub
 
-    Private Sub ComboBox1_GotFocus(sender As Object, e As System.EventArgs)
+    Private Sub ComboBox1_GotFocus(sender As Object, e As System.EventArgs) Handles ComboBox1.GotFocus
 
         ' The list opens as soon as the combo gets focus, so the user can pick with the arrow keys
         ' and Enter.
@@ -473,7 +473,7 @@ Partial Public Class saleentrywhopos
     End Sub
 
 
-    Private Sub ComboBox1_KeyDown1(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ComboBox1_KeyDown1(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles ComboBox1.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Setting Checked raises CheckedChanged. If CheckBox4 was not already ticked, this
             ' shows the option panel.
@@ -504,7 +504,7 @@ Partial Public Class saleentrywhopos
         End If
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged_1(sender As System.Object, e As System.EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged_1(sender As System.Object, e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
 
     End Sub
 End Class

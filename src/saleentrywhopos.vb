@@ -53,7 +53,7 @@ Partial Public Class saleentrywhopos
 
         End If
     End Sub
-    Private Sub txtseries_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub txtseries_KeyDown(sender As Object, e As KeyEventArgs) Handles txtseries.KeyDown
         If e.KeyCode = Keys.Escape Then
             DATETIMEPIKERreg.Select()
         End If
@@ -78,7 +78,7 @@ Partial Public Class saleentrywhopos
         End If
 
     End Sub
-    Private Sub txtseries_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtseries_TextChanged(sender As Object, e As EventArgs) Handles txtseries.TextChanged
 
     End Sub
     Private Sub Button4_KeyDown(sender As Object, e As KeyEventArgs)
@@ -128,10 +128,10 @@ Partial Public Class saleentrywhopos
     Private Sub txtscheme_TextChanged(sender As Object, e As EventArgs)
 
     End Sub
-    Private Sub DataGridView1ALLNOBATCH_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridView1ALLNOBATCH_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1ALLNOBATCH.CellContentClick
 
     End Sub
-    Private Sub DataGridView1ALLNOBATCH_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub DataGridView1ALLNOBATCH_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGridView1ALLNOBATCH.KeyDown
         If e.KeyCode = Keys.F4 Then
             AddOwnedForm(itembatchupdateinsale)
             itembatchupdateinsale.Show()
@@ -295,10 +295,10 @@ Partial Public Class saleentrywhopos
 
         End If
     End Sub
-    Private Sub DataGridView1ALLNOBATCH_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub DataGridView1ALLNOBATCH_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DataGridView1ALLNOBATCH.KeyPress
 
     End Sub
-    Private Sub DataGridView1ALLNOBATCH_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub DataGridView1ALLNOBATCH_KeyUp(sender As Object, e As KeyEventArgs) Handles DataGridView1ALLNOBATCH.KeyUp
         For i = 0 To DataGridView1ALLNOBATCH.Rows.Count - 1
             ' A row counts as selected when any of its first six cells is selected. Every other
             ' row is set back to white.

@@ -460,4 +460,330 @@ Partial Public Class salewhosalepos
     Private Sub txtcasename_TextChanged(sender As Object, e As EventArgs) Handles txtcasename.TextChanged
 
     End Sub
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        If pointofsaleserial = 1 Then
+            chkitemserialno.Checked = True
+            GroupBox2.Show()
+            RichTextBox1.Select()
+        Else
+            GroupBox2.Hide()
+            middlecal()
+        End If
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        AddOwnedForm(saleorderquick)
+        saleorderquick.Show()
+    End Sub
+
+    Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox2.CheckedChanged
+        If CheckBox2.Checked = True Then
+            GroupBox5.Show()
+        Else
+            GroupBox5.Hide()
+        End If
+    End Sub
+
+    Private Sub CheckBox4_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox4.CheckedChanged
+        If CheckBox4.Checked = True Then
+            GroupBox4.Show()
+            RichTextBox2itemdesc.Show()
+        Else
+            GroupBox4.Hide()
+            RichTextBox2itemdesc.Hide()
+        End If
+    End Sub
+
+    Private Sub DataGridView1sale_CellValidated(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1sale.CellValidated
+        middleedit()
+    End Sub
+
+    Private Sub DataGridView1sale_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1sale.KeyUp
+        Label112.Show()
+        Label112.Text = DataGridView1sale.CurrentRow.Cells(0).Value
+        itemcoloursetup()
+    End Sub
+
+    Private Sub DataGridView4posgride_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView4posgride.KeyUp
+        If CheckBox3.Checked = False Then
+            If DataGridView4posgride.Rows.Count > 0 Then
+                cmd = New OleDbCommand("select sum(totalstock) from stockentry  where productname=?", cnt)
+                cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView4posgride.CurrentRow.Cells(0).Value))
+                reader = cmd.ExecuteReader
+                While reader.Read
+                    If IsDBNull(reader(0)) = True Then
+                        Label57.Text = "Item Stock : " & 0
+                    Else
+                        Label57.Text = "Item Stock : " & reader(0)
+                        DataGridView4posgride.CurrentRow.Cells(1).Value = reader(0)
+                    End If
+                End While
+                reader.Close()
+                cmd = New OleDbCommand("select salerate,purrate from stockentry  where productname=?", cnt)
+                cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView4posgride.CurrentRow.Cells(0).Value))
+                reader = cmd.ExecuteReader
+                While reader.Read
+                    If IsDBNull(reader(0)) = True Then
+                        DataGridView4posgride.CurrentRow.Cells(3).Value = 0
+                        DataGridView4posgride.CurrentRow.Cells(4).Value = 0
+                    Else
+                        DataGridView4posgride.CurrentRow.Cells(3).Value = reader(0)
+                        DataGridView4posgride.CurrentRow.Cells(4).Value = reader(1)
+                    End If
+                End While
+                reader.Close()
+            End If
+        End If
+        iteminfodetals()
+    End Sub
+
+    Private Sub DateTimePicker3entry_KeyDown(sender As Object, e As KeyEventArgs) Handles DateTimePicker3entry.KeyDown
+        If e.KeyCode = Keys.Escape Then
+            If MsgBox("Do You Want To Close Or Back", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+                Me.Close()
+                Exit Sub
+            End If
+        End If
+        If e.KeyCode = Keys.Enter Then
+            ckhroundedoff.Checked = False
+            If DateTimePicker1.Text = DateTimePicker3entry.Text Then
+            Else
+                If accountwork.lblfinancialdayas.Text < 0 Then
+                    DateTimePicker3entry.Text = accountwork.DateTimePicker1endfinan.Text
+                End If
+                If MsgBox("Do You Want To Change Date", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.No Then
+                    DateTimePicker3entry.Select()
+                    Exit Sub
+                End If
+            End If
+            DateTimePicker3entry.BackColor = Color.White
+            txtname.BackColor = Color.Yellow
+            txtname.Select()
+            Exit Sub
+        End If
+    End Sub
+
+    Private Sub RichTextBox2shipto_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RichTextBox2shipto.KeyDown
+        If e.KeyCode = Keys.End Then
+            txtproductname.Select()
+        End If
+    End Sub
+
+    Private Sub chkbarcodebill_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkbarcodebill.CheckedChanged
+        If chkbarcodebill.Checked = True Then
+            txtproductname.Select()
+            txtbarcodeno.Show()
+        Else
+            txtbarcodeno.Hide()
+            txtproductname.Select()
+        End If
+    End Sub
+
+    Private Sub chkpartymobno_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkpartymobno.CheckedChanged
+        If chkpartymobno.Checked Then
+            txtmobileno.Select()
+        Else
+        End If
+    End Sub
+
+    Private Sub ckhroundedoff_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ckhroundedoff.CheckedChanged
+        roundoff = 2
+        lblbillamt.Text = Val(txtamountfooter.Text) + Val(txttaxamtfooter.Text) + Val(txtaddless.Text) - Val(Val(txtdisfooter.Text))
+        txtnetamt.Text = Val(lblbillamt.Text) - Val(lblreturn.Text)
+        netrnd = txtnetamt.Text
+        If ckhroundedoff.Checked = True Then
+            Dim i As Integer = Math.Round(Val(txtnetamt.Text))
+            Dim j As Integer
+            Dim k As Integer
+            If roundoff = 1 Then
+                j = Math.Truncate(Val(txtnetamt.Text))
+                txtrounded.Text = Val(txtnetamt.Text) - j
+                If netamount < Val(txtnetamt.Text) Then
+                    txtrounded.Text = Val(i) - Val(txtnetamt.Text)
+                End If
+                txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 2)
+                txtrounded.Text = Math.Round(Val(txtrounded.Text), 2)
+            ElseIf roundoff = 2 Then
+                k = Math.Truncate(Val(txtnetamt.Text))
+                txtrounded.Text = Val(txtnetamt.Text) - k
+                If Val(txtrounded.Text) >= 0.50 Then
+                    txtrounded.Text = Val(i) - Val(txtnetamt.Text)
+                End If
+                txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 0)
+                txtrounded.Text = Math.Round(Val(txtrounded.Text), 2)
+            End If
+        Else
+            txtnetamt.Text = netrnd
+            txtrounded.Text = 0
+        End If
+    End Sub
+
+    Private Sub txtaddress2_KeyDown(sender As Object, e As KeyEventArgs) Handles txtaddress2.KeyDown
+        If e.KeyCode = Keys.Escape Then
+            txtaddress1.Select()
+            Exit Sub
+        End If
+        If e.KeyCode = Keys.Enter Then
+            txtaddress2.BackColor = Color.White
+            txtmobileno.BackColor = Color.Yellow
+            txtmobileno.Select()
+            Exit Sub
+        End If
+    End Sub
+
+    Private Sub txtbatchno_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtbatchno.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If txtmrp.Enabled = False Then
+                txtsalerate.Select()
+            Else
+                txtmrp.Select()
+            End If
+        Else
+        End If
+    End Sub
+
+    Private Sub txtdisamt_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtdisamt.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtdisamt.BackColor = Color.White
+            txttaxper.BackColor = Color.Yellow
+            txttaxper.Select()
+            Exit Sub
+        End If
+        If e.KeyCode = Keys.End Then
+            middlecal()
+            Exit Sub
+        End If
+    End Sub
+
+    Private Sub txtdisamt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtdisamt.KeyPress
+        If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
+        ElseIf Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+            e.Handled = True
+        End If
+        If Asc(e.KeyChar) = 46 And txtdisamt.Text.Contains(".") Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtdisper_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtdisper.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtdisper.BackColor = Color.White
+            txtdisamt.BackColor = Color.Yellow
+            txtdisamt.Select()
+            Exit Sub
+        End If
+        If e.KeyCode = Keys.End Then
+            middlecal()
+            Exit Sub
+        End If
+    End Sub
+
+    Private Sub txtdisper_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtdisper.KeyPress
+        If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
+        ElseIf Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+            e.Handled = True
+        End If
+        If Asc(e.KeyChar) = 46 And txtdisper.Text.Contains(".") Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtonline_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtonline.TextChanged
+        dueamatshow()
+    End Sub
+
+    Private Sub txtqty_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtqty.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If freeqty = 1 Then
+                txtfreeqty.BackColor = Color.Yellow
+                txtqty.BackColor = Color.White
+                txtfreeqty.Select()
+            Else
+                txtqty.BackColor = Color.White
+                txtdisper.BackColor = Color.Yellow
+                txtdisper.Select()
+            End If
+            Exit Sub
+        End If
+        If e.KeyCode = Keys.End Then
+            middlecal()
+            Exit Sub
+        End If
+    End Sub
+
+    Private Sub txtqty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtqty.KeyPress
+        If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
+        ElseIf Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+            e.Handled = True
+        End If
+        If Asc(e.KeyChar) = 46 And txtqty.Text.Contains(".") Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtsalerate_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtsalerate.KeyDown
+        If e.KeyCode = Keys.Space Then
+            If Val(txttaxper.Text) = 0 Then
+                MsgBox("<-- Please Tax % -->")
+                txttaxper.Select()
+                Exit Sub
+            End If
+            lblacualrate.Text = txtsalerate.Text
+            txtsalerate.Text = Math.Round(Val(txtsalerate.Text) - Val(Val(txtsalerate.Text) * Val(txttaxper.Text) / Val(100 + Val(txttaxper.Text))), 2)
+        End If
+        If e.KeyCode = Keys.Enter Then
+            If ComboBox1.Text = "N" Then
+                txttaxper.Text = 0
+            End If
+            If casebox = 1 Then
+                DataGridView3.Hide()
+                txtcasename.BackColor = Color.Yellow
+                txtsalerate.BackColor = Color.White
+                txtcasename.Select()
+            Else
+                DataGridView3.Hide()
+                txtsalerate.BackColor = Color.White
+                txtqty.BackColor = Color.Yellow
+                txtqty.Select()
+            End If
+        End If
+    End Sub
+
+    Private Sub txtsalerate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtsalerate.KeyPress
+        If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
+        ElseIf Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+            e.Handled = True
+        End If
+        If Asc(e.KeyChar) = 46 And txtsalerate.Text.Contains(".") Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txttaxper_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txttaxper.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txttaxper.BackColor = Color.White
+            If CheckBox5.Checked = True Then
+                cmbgodownbranchname.BackColor = Color.Yellow
+                cmbgodownbranchname.Select()
+            Else
+                Button6.Select()
+            End If
+            Exit Sub
+        End If
+        If e.KeyCode = Keys.End Then
+            middlecal()
+            Exit Sub
+        End If
+    End Sub
+
+    Private Sub txttaxper_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txttaxper.KeyPress
+        If (Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58) Then
+        ElseIf Asc(e.KeyChar) <> 8 And Asc(e.KeyChar) <> 46 Then
+            e.Handled = True
+        End If
+        If Asc(e.KeyChar) = 46 And txttaxper.Text.Contains(".") Then
+            e.Handled = True
+        End If
+    End Sub
+
 End Class

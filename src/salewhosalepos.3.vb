@@ -5,7 +5,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Partial Public Class salewhosalepos
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' The next number is max + 1. An empty table returns NULL, so numbering starts at 1.
         cmd = New OleDbCommand("select max(entryno)+1 from saleentrywho", cnt)
         reader = cmd.ExecuteReader

@@ -261,4 +261,14 @@ Partial Public Class testreportformquick
         End If
     End Sub
 #End Region
+    Private Sub TextBox3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox3.KeyDown, cmbrst10.KeyDown, cmbrst11.KeyDown, cmbrst13.KeyDown, cmbrst14.KeyDown, cmbrst15.KeyDown, _
+            cmbrst16.KeyDown, cmbrst17.KeyDown, cmbrst18.KeyDown, cmbrst19.KeyDown, cmbrst20.KeyDown, cmbrst21.KeyDown, _
+            cmbrst22.KeyDown, cmbrst23.KeyDown, cmbrst24.KeyDown, cmbrst25.KeyDown, cmbrst26.KeyDown, cmbrst27.KeyDown, _
+            cmbrst28.KeyDown, cmbrst29.KeyDown, cmbrst30.KeyDown, cmbrst31.KeyDown, cmbrst32.KeyDown, cmbrst33.KeyDown, _
+            cmbrst34.KeyDown, cmbrst35.KeyDown, cmbrst36.KeyDown, cmbrst37.KeyDown, cmbrst38.KeyDown, cmbrst39.KeyDown, _
+            cmbrst40.KeyDown, cmbrst9.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
 End Class

@@ -348,4 +348,9 @@ Partial Public Class testreportquicknew
         End If
     End Sub
 
+    Private Sub txtcollectiondate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtcollectiondate.KeyDown, txtgender.KeyDown, txtreportdate.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
 End Class

@@ -355,8 +355,8 @@ CREATE TABLE roomname (
   roomidno DOUBLE,
   roomremarks TEXT(255) COLLATE NOCASE,
   roomtype TEXT(255) COLLATE NOCASE,
-  rentamt DOUBLE,
   netame DOUBLE,
+  rentamt DOUBLE,
   taxname TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE testnamedetail (
@@ -366,22 +366,22 @@ CREATE TABLE testnamedetail (
   ascno DOUBLE,
   normalvalue DOUBLE,
   remarks2 TEXT(255) COLLATE NOCASE,
-  commant2 TEXT(255) COLLATE NOCASE,
-  uppervalue TEXT(255) COLLATE NOCASE,
-  savepametertestname TEXT(255) COLLATE NOCASE,
-  unit TEXT(255) COLLATE NOCASE,
+  commant1 TEXT(255) COLLATE NOCASE,
   commant10 TEXT(255) COLLATE NOCASE,
   commant11 TEXT(255) COLLATE NOCASE,
-  commant8 TEXT(255) COLLATE NOCASE,
-  commant7 TEXT(255) COLLATE NOCASE,
-  commant4 TEXT(255) COLLATE NOCASE,
-  parameter2print TEXT(255) COLLATE NOCASE,
-  commant6 TEXT(255) COLLATE NOCASE,
-  commant1 TEXT(255) COLLATE NOCASE,
+  commant2 TEXT(255) COLLATE NOCASE,
   commant3 TEXT(255) COLLATE NOCASE,
-  lowervalue TEXT(255) COLLATE NOCASE,
+  commant4 TEXT(255) COLLATE NOCASE,
+  commant5 TEXT(255) COLLATE NOCASE,
+  commant6 TEXT(255) COLLATE NOCASE,
+  commant7 TEXT(255) COLLATE NOCASE,
+  commant8 TEXT(255) COLLATE NOCASE,
   commant9 TEXT(255) COLLATE NOCASE,
-  commant5 TEXT(255) COLLATE NOCASE
+  lowervalue TEXT(255) COLLATE NOCASE,
+  parameter2print TEXT(255) COLLATE NOCASE,
+  savepametertestname TEXT(255) COLLATE NOCASE,
+  unit TEXT(255) COLLATE NOCASE,
+  uppervalue TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE moneyreceiptamt (
   recno DOUBLE,
@@ -446,19 +446,19 @@ CREATE TABLE newtestdonereportdetailprint (
   testremarks4 TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE diagnosticname (
-  diagnosticname TEXT(255) COLLATE NOCASE,
-  diagnosticgroup TEXT(255) COLLATE NOCASE,
-  diagnosticcharge DOUBLE,
-  netdiagnosticcost DOUBLE,
-  spldoctor TEXT(255) COLLATE NOCASE,
   diagnosticid DOUBLE,
+  diagnosticname TEXT(255) COLLATE NOCASE,
+  diagnosticcode TEXT(255) COLLATE NOCASE,
+  diagnosticcharge DOUBLE,
   tex TEXT(255) COLLATE NOCASE,
-  col8 TEXT(255) COLLATE NOCASE,
-  col9 TEXT(255) COLLATE NOCASE
+  netdiagnosticcost DOUBLE,
+  diagnosticgroup TEXT(255) COLLATE NOCASE,
+  remarks TEXT(255) COLLATE NOCASE,
+  spldoctor TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE newtestdonereportprint (
   customerid DOUBLE,
-  regno DOUBLE,
+  reportregno DOUBLE,
   collectiondate DATETIME,
   col4 DATETIME,
   refby TEXT(255) COLLATE NOCASE,
@@ -501,43 +501,43 @@ CREATE TABLE registrationsetup (
   defulttitle TEXT(255) COLLATE NOCASE,
   meritalstatus TEXT(255) COLLATE NOCASE,
   opdprint TEXT(255) COLLATE NOCASE,
-  rename TEXT(255) COLLATE NOCASE,
+  add1 TEXT(255) COLLATE NOCASE,
   nameofrel TEXT(255) COLLATE NOCASE,
   citynameshowhide TEXT(255) COLLATE NOCASE,
   city TEXT(255) COLLATE NOCASE,
   state TEXT(255) COLLATE NOCASE,
   mob1 TEXT(255) COLLATE NOCASE,
   mob2 TEXT(255) COLLATE NOCASE,
-  patientnomanual TEXT(255) COLLATE NOCASE,
+  counsltant TEXT(255) COLLATE NOCASE,
   dateofbirth TEXT(255) COLLATE NOCASE,
   gender TEXT(255) COLLATE NOCASE,
-  refroomno TEXT(255) COLLATE NOCASE,
+  height TEXT(255) COLLATE NOCASE,
   weight TEXT(255) COLLATE NOCASE,
   viewfee DOUBLE,
   selectdia TEXT(255) COLLATE NOCASE,
-  counsltant TEXT(255) COLLATE NOCASE,
+  lename TEXT(255) COLLATE NOCASE,
   remarks TEXT(255) COLLATE NOCASE,
   barcode TEXT(255) COLLATE NOCASE,
-  selectrelection TEXT(255) COLLATE NOCASE,
+  occuption TEXT(255) COLLATE NOCASE,
   add2 TEXT(255) COLLATE NOCASE,
   age CHAR(255) COLLATE NOCASE,
-  occuption TEXT(255) COLLATE NOCASE,
+  patientnomanual TEXT(255) COLLATE NOCASE,
   manualregno TEXT(255) COLLATE NOCASE,
-  statenameshowhide TEXT(255) COLLATE NOCASE,
+  patienttype TEXT(255) COLLATE NOCASE,
   receivefee DOUBLE,
   countryname TEXT(255) COLLATE NOCASE,
   spo2andprbpm TEXT(255) COLLATE NOCASE,
   autoregno TEXT(255) COLLATE NOCASE,
   spo2 TEXT(255) COLLATE NOCASE,
   prbpm TEXT(255) COLLATE NOCASE,
-  lename TEXT(255) COLLATE NOCASE,
+  refroomno TEXT(255) COLLATE NOCASE,
   autopatientnooff TEXT(255) COLLATE NOCASE,
-  patienttype TEXT(255) COLLATE NOCASE,
-  typeofpatient TEXT(255) COLLATE NOCASE,
-  height TEXT(255) COLLATE NOCASE,
+  rename TEXT(255) COLLATE NOCASE,
+  selectrelection TEXT(255) COLLATE NOCASE,
+  statenameshowhide TEXT(255) COLLATE NOCASE,
   previesyearregno TEXT(255) COLLATE NOCASE,
   regfeereplacedr TEXT(255) COLLATE NOCASE,
-  add1 TEXT(255) COLLATE NOCASE,
+  typeofpatient TEXT(255) COLLATE NOCASE,
   defultsaveprint TEXT(255) COLLATE NOCASE,
   regformopentype TEXT(255) COLLATE NOCASE
 );
@@ -631,58 +631,58 @@ CREATE TABLE birthcer (
   heightcm TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE reporsale (
-  codemanual TEXT(255) COLLATE NOCASE,
-  noofitem TEXT(255) COLLATE NOCASE,
-  qty DOUBLE,
-  partyadd1 TEXT(255) COLLATE NOCASE,
-  partymob1 TEXT(255) COLLATE NOCASE,
+  cashdisamt DOUBLE,
   cashdison TEXT(255) COLLATE NOCASE,
-  netrate DOUBLE,
-  saledate DATETIME,
-  invnosale TEXT(255) COLLATE NOCASE,
-  productname TEXT(255) COLLATE NOCASE,
-  partyname TEXT(255) COLLATE NOCASE,
-  frieghttotal DOUBLE,
   cashdispercentage TEXT(255) COLLATE NOCASE,
+  codemanual TEXT(255) COLLATE NOCASE,
+  disper1 TEXT(255) COLLATE NOCASE,
   disper2 TEXT(255) COLLATE NOCASE,
-  rateamt DOUBLE,
-  totalamount DOUBLE,
-  tottaltax DOUBLE,
+  frieghttotal DOUBLE,
   head2 TEXT(255) COLLATE NOCASE,
-  totaldiscount DOUBLE,
-  totalamountmiddle DOUBLE,
+  invnosale TEXT(255) COLLATE NOCASE,
   lrno TEXT(255) COLLATE NOCASE,
   msrname TEXT(255) COLLATE NOCASE,
-  serialno TEXT(255) COLLATE NOCASE,
-  cashdisamt DOUBLE,
   netamounttotal DOUBLE,
-  remarks TEXT(255) COLLATE NOCASE,
-  transportname TEXT(255) COLLATE NOCASE,
-  partyadd2 TEXT(255) COLLATE NOCASE,
-  disper1 TEXT(255) COLLATE NOCASE,
   netamt DOUBLE,
-  roundeoff TEXT(255) COLLATE NOCASE,
+  netrate DOUBLE,
+  noofitem TEXT(255) COLLATE NOCASE,
+  partyadd1 TEXT(255) COLLATE NOCASE,
+  partyadd2 TEXT(255) COLLATE NOCASE,
+  partymob1 TEXT(255) COLLATE NOCASE,
+  partyname TEXT(255) COLLATE NOCASE,
+  productname TEXT(255) COLLATE NOCASE,
+  qty DOUBLE,
+  rateamt DOUBLE,
+  remarks TEXT(255) COLLATE NOCASE,
+  saledate DATETIME,
+  serialno TEXT(255) COLLATE NOCASE,
+  totalamount DOUBLE,
+  totalamountmiddle DOUBLE,
+  totaldiscount DOUBLE,
+  tottaltax DOUBLE,
+  transportname TEXT(255) COLLATE NOCASE,
   batchno TEXT(255) COLLATE NOCASE,
-  partyregno TEXT(255) COLLATE NOCASE,
-  partymob2 TEXT(255) COLLATE NOCASE,
   expirydate TEXT(255) COLLATE NOCASE,
-  packing1 TEXT(255) COLLATE NOCASE,
   mfgname TEXT(255) COLLATE NOCASE,
-  partydlno TEXT(255) COLLATE NOCASE,
   mrpamt DOUBLE,
+  packing1 TEXT(255) COLLATE NOCASE,
+  partydlno TEXT(255) COLLATE NOCASE,
+  partymob2 TEXT(255) COLLATE NOCASE,
+  partyregno TEXT(255) COLLATE NOCASE,
+  roundeoff TEXT(255) COLLATE NOCASE,
   taxpercentage DOUBLE,
   noofcase TEXT(255) COLLATE NOCASE,
   scheme TEXT(255) COLLATE NOCASE,
-  roadpermit TEXT(255) COLLATE NOCASE,
-  challanno TEXT(255) COLLATE NOCASE
+  challanno TEXT(255) COLLATE NOCASE,
+  roadpermit TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE productstock (
   procode DOUBLE,
   batch TEXT(255) COLLATE NOCASE,
   mrp DOUBLE,
-  stock DOUBLE,
-  salerate DOUBLE,
   purrate DOUBLE,
+  salerate DOUBLE,
+  stock DOUBLE,
   exp TEXT(255) COLLATE NOCASE,
   col8 TEXT(255) COLLATE NOCASE,
   col9 TEXT(255) COLLATE NOCASE,
@@ -691,9 +691,9 @@ CREATE TABLE productstock (
   bcodestock DOUBLE
 );
 CREATE TABLE testdeonedetail (
-  result TEXT(255) COLLATE NOCASE,
-  parameter TEXT(255) COLLATE NOCASE,
   normalvalue TEXT(255) COLLATE NOCASE,
+  parameter TEXT(255) COLLATE NOCASE,
+  result TEXT(255) COLLATE NOCASE,
   testdonreg DOUBLE,
   testid TEXT(255) COLLATE NOCASE
 );
@@ -748,15 +748,15 @@ CREATE TABLE accmaster (
   persone TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE product (
-  pack1 DOUBLE,
   hsncode TEXT(255) COLLATE NOCASE,
+  pack1 DOUBLE,
   pack2 DOUBLE,
   product_name TEXT(255) COLLATE NOCASE,
   cases TEXT(255) COLLATE NOCASE,
   mfg TEXT(255) COLLATE NOCASE,
   codeno TEXT(255) COLLATE NOCASE,
-  procode TEXT(255) COLLATE NOCASE,
-  group_name TEXT(255) COLLATE NOCASE
+  group_name TEXT(255) COLLATE NOCASE,
+  procode TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE employacdetails (
   employaccname TEXT(255) COLLATE NOCASE,
@@ -884,8 +884,8 @@ CREATE TABLE drivername (
   usevan TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE appointmententry (
-  serialno TEXT(255) COLLATE NOCASE,
   accountname TEXT(255) COLLATE NOCASE,
+  serialno TEXT(255) COLLATE NOCASE,
   dateentry DATETIME,
   col4 TEXT(255) COLLATE NOCASE,
   col5 TEXT(255) COLLATE NOCASE,
@@ -1012,11 +1012,11 @@ CREATE TABLE attanedance (
 CREATE TABLE compositionproduct (
   procode DOUBLE,
   compositionname TEXT(255) COLLATE NOCASE,
-  otherinfo TEXT(255) COLLATE NOCASE,
-  dprate DOUBLE,
-  pur DOUBLE,
-  mrp DOUBLE,
   batch TEXT(255) COLLATE NOCASE,
+  dprate DOUBLE,
+  mrp DOUBLE,
+  otherinfo TEXT(255) COLLATE NOCASE,
+  pur DOUBLE,
   sale DOUBLE
 );
 CREATE TABLE generalexa (
@@ -1030,9 +1030,9 @@ CREATE TABLE username (
 );
 CREATE TABLE purpopshort (
   popdate DATETIME,
-  serialno TEXT(255) COLLATE NOCASE,
   accname TEXT(255) COLLATE NOCASE,
-  netamt DOUBLE
+  netamt DOUBLE,
+  serialno TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE purchasesdetails (
   suppliername TEXT(255) COLLATE NOCASE,
@@ -1063,16 +1063,16 @@ CREATE TABLE compositionentry (
   col2 TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE purchasesentrydetail (
-  disamt1 DOUBLE,
-  free TEXT(255) COLLATE NOCASE,
-  salerate DOUBLE,
   billno TEXT(255) COLLATE NOCASE,
+  companysupplier TEXT(255) COLLATE NOCASE,
+  disamt1 DOUBLE,
+  disper1 TEXT(255) COLLATE NOCASE,
+  free TEXT(255) COLLATE NOCASE,
+  mrp DOUBLE,
   procode TEXT(255) COLLATE NOCASE,
   purdate TEXT(255) COLLATE NOCASE,
-  companysupplier TEXT(255) COLLATE NOCASE,
   qty DOUBLE,
-  mrp DOUBLE,
-  disper1 TEXT(255) COLLATE NOCASE
+  salerate DOUBLE
 );
 CREATE TABLE itemnamefinish (
   itemname TEXT(255) COLLATE NOCASE,
@@ -1082,8 +1082,8 @@ CREATE TABLE wholeabdomen (
   entrydate DATETIME,
   entryno TEXT(255) COLLATE NOCASE,
   patientname TEXT(255) COLLATE NOCASE,
-  regno TEXT(255) COLLATE NOCASE,
-  refby TEXT(255) COLLATE NOCASE
+  refby TEXT(255) COLLATE NOCASE,
+  regno TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE estimateoutentrydetail (
   maxno DOUBLE

@@ -37,7 +37,7 @@ Partial Public Class updatesoftware
     ''' success message. An exception that escapes any setup call or SQL statement stops the
     ''' sequence before the message, and both forms stay open.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         Call itemmoreinfosetup()
         Call feesetupmaster()

@@ -40,6 +40,9 @@ Namespace Global.System.Data.OleDb
         Private Sub New(c As SqliteConnection)
             db = c
             db.Open()
+            ' Jet wrote to disk lazily too; waiting for each write to reach the disk makes setup's
+            ' five thousand statements take half a minute.
+            Using cm As New SqliteCommand("PRAGMA synchronous=OFF", db) : cm.ExecuteNonQuery() : End Using
         End Sub
 
         Private Class Tok
@@ -333,7 +336,7 @@ Namespace Global.System.Data.OleDb
             Dim toks = Tokens(If(sql, ""))
             If toks.Count = 0 Then Throw Fail("Invalid SQL statement; expected 'DELETE', 'INSERT', 'PROCEDURE', 'SELECT', or 'UPDATE'.")
             For i = 0 To toks.Count - 2
-                If toks(i).T = ";" Then Throw Fail("Characters found after end of SQL statement.")
+                If toks(i).K = "o"c AndAlso toks(i).T = ";" Then Throw Fail("Characters found after end of SQL statement.")
             Next
             Dim kind = toks(0).L, n = toks.Count
             Dim parts(n - 1) As String, target(n - 1) As Char
@@ -368,7 +371,6 @@ Namespace Global.System.Data.OleDb
                     ' Jet numbers the rows that are there when it adds a counter column.
                     If kind = "alter" AndAlso parts(p) = "COUNTER" Then after = "; UPDATE """ & toks(2).T & """ SET """ & toks(p - 1).T & """ = rowid"
                 Next
-                tables.Clear()
             Else
                 ' The tables the statement names, with their aliases.
                 Dim aliases As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase), named As New List(Of String)
@@ -405,7 +407,7 @@ Namespace Global.System.Data.OleDb
                     Dim ti = toks.FindIndex(Function(x) x.K = "w"c AndAlso x.L = "into") + 1
                     If ti > 0 AndAlso ti + 1 < v AndAlso toks(ti + 1).T = "(" Then
                         For c = ti + 2 To v - 1
-                            If IsName(toks(c)) Then cols.Add(TypeIn(named(0), toks(c).T))
+                            If toks(c).K = "w"c OrElse toks(c).K = "q"c Then cols.Add(TypeIn(named(0), toks(c).T))
                         Next
                     Else
                         cols.AddRange(Columns(named(0)).Select(Function(c) c.Value))
