@@ -430,26 +430,6 @@ Partial Public Class posquotationentry
         End If
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Try
-            Dim db As String = Application.StartupPath & "\tortanix1.mdb"
-            System.IO.File.Copy(db, Application.StartupPath & "\BACKUP\" & CStr(Now.Day) & "-" & CStr(Now.Month) & "-" & CStr(Now.Year) & "-" & CStr(Now.Hour) & "-" & CStr(Now.Minute) & "-" & CStr(Now.Second) & "POS_DELETE.mdb")
-        Catch ex As Exception
-            MsgBox(ex.Message)
-        End Try
-        If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-            cmd = New OleDb.OleDbCommand("delete from salepos where invno=?", cnt)
-            cmd.Parameters.AddWithValue("?", txtinvno.Text)
-            reader = cmd.ExecuteReader
-            cmd = New OleDb.OleDbCommand("delete from saleposdetails where invno=?", cnt)
-            cmd.Parameters.AddWithValue("?", txtinvno.Text)
-            reader = cmd.ExecuteReader
-            DataGridView1saleentry.Rows.Clear()
-            txtbillamt.Text = 0
-            cmbproductname.Select()
-        End If
-    End Sub
-
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Me.AddOwnedForm(productnameentry)
         productnameentry.Show()

@@ -487,4 +487,39 @@ Partial Public Class purchasevegetable
         Shell("c:\windows\system32\calc.exe", AppWinStyle.MinimizedFocus)
     End Sub
 
+    Private Sub txtnetamtformula_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtnetamtformula.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtsupplierfrieght.Select()
+        End If
+    End Sub
+
+    Private Sub txtsupplierfrieght_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtsupplierfrieght.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtselffrieght.Select()
+        End If
+    End Sub
+
+    Private Sub txtselffrieght_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtselffrieght.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtotherexp.Select()
+        End If
+    End Sub
+
+    Private Sub txtotherexp_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtotherexp.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtweightfrieght.Select()
+        End If
+    End Sub
+
+    Private Sub txtweightfrieght_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtweightfrieght.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            GroupBox3.Hide()
+            Button1.Select()
+        End If
+    End Sub
+
+    Private Sub txtnetamtformula_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtnetamtformula.TextChanged, txtsupplierfrieght.TextChanged, txtselffrieght.TextChanged, txtotherexp.TextChanged, txtweightfrieght.TextChanged
+        txtnetpurratemid.Text = Val(Val(txtnetamtformula.Text) + Val(txtsupplierfrieght.Text) + Val(txtselffrieght.Text) + Val(txtotherexp.Text)) / Val(txtweightfrieght.Text)
+    End Sub
+
 End Class

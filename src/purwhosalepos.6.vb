@@ -366,4 +366,78 @@ Partial Public Class purwhosalepos
         dueamatshow()
     End Sub
 
+    Private Sub txtinvnopur_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtinvnopur.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtinvnopur.BackColor = Color.White
+            txtname.BackColor = Color.Yellow
+            txtname.Select()
+        End If
+    End Sub
+
+    Private Sub txtname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtname.KeyDown
+        If e.KeyCode = Keys.Escape Then
+            DateTimePicker3entry.Select()
+            Exit Sub
+        End If
+        If e.KeyCode = Keys.Enter Then
+            txtname.BackColor = Color.White
+            txtaddress1.BackColor = Color.Yellow
+            txtaddress1.Select()
+        End If
+    End Sub
+
+    Private Sub txtbatchno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtbatchno.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If txtmrp.Enabled = False Then
+                txtpurrate.Select()
+            Else
+                txtmrp.Select()
+            End If
+        End If
+    End Sub
+
+    Private Sub txtsaleratepur_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtsaleratepur.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtsaleratepur.BackColor = Color.White
+            txttraderate.BackColor = Color.Yellow
+            txttraderate.Select()
+        End If
+    End Sub
+
+    Private Sub txttraderate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txttraderate.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txttraderate.BackColor = Color.White
+            Button6.Select()
+        ElseIf e.KeyCode = Keys.End Then
+            middlecal()
+        End If
+    End Sub
+
+    Private Sub txtdisperfoot_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtdisperfoot.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtdisperamtfoot.Select()
+        End If
+    End Sub
+
+    Private Sub txtdisperamtfoot_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtdisperamtfoot.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            txtfrieghtamt.Select()
+        End If
+    End Sub
+
+    Private Sub txtfrieghtamt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtfrieghtamt.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If lblupdate.Text = "UPDATE" Then
+                btnupdate.Select()
+            Else
+                btnsave.Select()
+            End If
+        End If
+    End Sub
+
+    Private Sub txtfrieghtamt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtfrieghtamt.TextChanged, txtdisperamtfoot.TextChanged
+        lblbillamt.Text = Val(txtamountfooter.Text) + Val(txttaxamtfooter.Text) + Val(txtaddless.Text) + Val(txtfrieghtamt.Text) - Val(Val(txtdisfooter.Text) + Val(txtdisperamtfoot.Text))
+        txtnetamt.Text = Val(lblbillamt.Text) - Val(lblreturn.Text)
+    End Sub
+
 End Class

@@ -280,18 +280,6 @@ Partial Public Class quatationvegetable
     Private Sub txttime_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txttime.TextChanged
 
     End Sub
-    Private Sub btndel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndel.Click
-        If MsgBox("DO YOU WANT TO BIILL DELETE : " & txtinvnoauoto.Text & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
-            cmd = New OleDbCommand("delete from salegreenvegreturn where entryno=?", cnt)
-            cmd.Parameters.AddWithValue("?", txtinvnoauoto.Text)
-            cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("delete from salegreenvegdetailsreturn where entryno=?", cnt)
-            cmd.Parameters.AddWithValue("?", txtinvnoauoto.Text)
-            cmd.ExecuteNonQuery()
-            Me.Close()
-        End If
-    End Sub
-
     Private Sub txtcarry_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtcarry.GotFocus
         txtcarry.DroppedDown = True
     End Sub

@@ -63,4 +63,9 @@ Partial Class salepointofsaleupdate
         Next
     End Sub
 
+    Public Sub invmodeamtshow()
+        ' This form has no invoice-mode grid (DataGridView1 holds the payment details filled just
+        ' before), so there is nothing to show the invoice-mode totals in.
+    End Sub
+
 End Class

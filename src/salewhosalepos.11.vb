@@ -786,4 +786,24 @@ Partial Public Class salewhosalepos
         End If
     End Sub
 
+    Private Sub txtname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtname.KeyDown
+        If e.KeyCode = Keys.Escape Then
+            DateTimePicker3entry.Select()
+            Exit Sub
+        End If
+        If e.KeyCode = Keys.Enter Then
+            If txtname.Text = " " Or txtname.Text = "" Then
+                Me.AddOwnedForm(massagealert)
+                massagealert.Show()
+                massagealert.lblalertname.Text = "Please Enter Account Name"
+                txtname.Select()
+                Exit Sub
+            End If
+            accountinfo()
+            txtname.BackColor = Color.White
+            txtaddress1.BackColor = Color.Yellow
+            txtaddress1.Select()
+        End If
+    End Sub
+
 End Class
