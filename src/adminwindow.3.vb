@@ -5,7 +5,7 @@ Partial Public Class adminwindow
     ''' Fills the staff grid, then the open admissions grid. Each block has its own Try, so a
     ''' failure in the first still lets the second run.
     ''' </summary>
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Try
             DataGridView1staff.Rows.Clear()
             cmd = New OleDb.OleDbCommand("select distinct fullname from employname", cnt)

@@ -109,6 +109,7 @@ Partial Class dischargebill
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 16
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(10, 318)
         Me.DataGridView1.Name = "DataGridView1"
@@ -407,6 +408,7 @@ Partial Class dischargebill
         'DataGridView1diagnocis
         '
         Me.DataGridView1diagnocis.AllowUserToAddRows = False
+        Me.DataGridView1diagnocis.ColumnCount = 10
         Me.DataGridView1diagnocis.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1diagnocis.Location = New System.Drawing.Point(10, 698)
         Me.DataGridView1diagnocis.Name = "DataGridView1diagnocis"
@@ -459,6 +461,7 @@ Partial Class dischargebill
         'DataGridView2
         '
         Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.ColumnCount = 7
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Location = New System.Drawing.Point(520, 698)
         Me.DataGridView2.Name = "DataGridView2"

@@ -113,6 +113,7 @@ Partial Class dischargesummary
         'DataGridView1diagnocis
         '
         Me.DataGridView1diagnocis.AllowUserToAddRows = False
+        Me.DataGridView1diagnocis.ColumnCount = 11
         Me.DataGridView1diagnocis.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1diagnocis.Location = New System.Drawing.Point(350, 358)
         Me.DataGridView1diagnocis.Name = "DataGridView1diagnocis"
@@ -294,6 +295,7 @@ Partial Class dischargesummary
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 11
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(350, 748)
         Me.DataGridView1.Name = "DataGridView1"

@@ -321,6 +321,7 @@ Partial Class drprecribeentrydetail
         Me.DataGridView1diagnocis.AllowUserToAddRows = False
         Me.DataGridView1diagnocis.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1diagnocis.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4})
+        Me.DataGridView1diagnocis.ColumnCount = 5
         Me.DataGridView1diagnocis.Location = New System.Drawing.Point(10, 358)
         Me.DataGridView1diagnocis.Name = "DataGridView1diagnocis"
         Me.DataGridView1diagnocis.Size = New System.Drawing.Size(500, 180)
@@ -394,6 +395,7 @@ Partial Class drprecribeentrydetail
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 2
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(350, 548)
         Me.DataGridView1.Name = "DataGridView1"
@@ -413,6 +415,7 @@ Partial Class drprecribeentrydetail
         'DataGridView3
         '
         Me.DataGridView3.AllowUserToAddRows = False
+        Me.DataGridView3.ColumnCount = 2
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3.Location = New System.Drawing.Point(520, 738)
         Me.DataGridView3.Name = "DataGridView3"
@@ -422,6 +425,7 @@ Partial Class drprecribeentrydetail
         'DataGridView2
         '
         Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.ColumnCount = 2
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Location = New System.Drawing.Point(10, 928)
         Me.DataGridView2.Name = "DataGridView2"

@@ -239,6 +239,7 @@ Partial Class drprescriptioneye
         'DataGridView4
         '
         Me.DataGridView4.AllowUserToAddRows = False
+        Me.DataGridView4.ColumnCount = 5
         Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView4.Location = New System.Drawing.Point(10, 358)
         Me.DataGridView4.Name = "DataGridView4"
@@ -248,6 +249,7 @@ Partial Class drprescriptioneye
         'DataGridView3
         '
         Me.DataGridView3.AllowUserToAddRows = False
+        Me.DataGridView3.ColumnCount = 3
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3.Location = New System.Drawing.Point(520, 358)
         Me.DataGridView3.Name = "DataGridView3"
@@ -257,6 +259,7 @@ Partial Class drprescriptioneye
         'DataGridView2
         '
         Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.ColumnCount = 3
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Location = New System.Drawing.Point(10, 548)
         Me.DataGridView2.Name = "DataGridView2"
@@ -266,6 +269,7 @@ Partial Class drprescriptioneye
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 3
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(520, 548)
         Me.DataGridView1.Name = "DataGridView1"
@@ -275,6 +279,7 @@ Partial Class drprescriptioneye
         'DataGridView7
         '
         Me.DataGridView7.AllowUserToAddRows = False
+        Me.DataGridView7.ColumnCount = 3
         Me.DataGridView7.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView7.Location = New System.Drawing.Point(10, 738)
         Me.DataGridView7.Name = "DataGridView7"
@@ -284,6 +289,7 @@ Partial Class drprescriptioneye
         'DataGridView6
         '
         Me.DataGridView6.AllowUserToAddRows = False
+        Me.DataGridView6.ColumnCount = 3
         Me.DataGridView6.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView6.Location = New System.Drawing.Point(520, 738)
         Me.DataGridView6.Name = "DataGridView6"
@@ -293,6 +299,7 @@ Partial Class drprescriptioneye
         'DataGridView9
         '
         Me.DataGridView9.AllowUserToAddRows = False
+        Me.DataGridView9.ColumnCount = 3
         Me.DataGridView9.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView9.Location = New System.Drawing.Point(10, 928)
         Me.DataGridView9.Name = "DataGridView9"
@@ -388,6 +395,7 @@ Partial Class drprescriptioneye
         'DataGridView1diagnocis
         '
         Me.DataGridView1diagnocis.AllowUserToAddRows = False
+        Me.DataGridView1diagnocis.ColumnCount = 5
         Me.DataGridView1diagnocis.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1diagnocis.Location = New System.Drawing.Point(350, 1118)
         Me.DataGridView1diagnocis.Name = "DataGridView1diagnocis"

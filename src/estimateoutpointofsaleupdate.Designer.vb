@@ -158,6 +158,8 @@ Partial Class estimateoutpointofsaleupdate
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 3
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 144)
         Me.DataGridView1.Name = "DataGridView1"
@@ -166,6 +168,8 @@ Partial Class estimateoutpointofsaleupdate
         '
         'DataGridView1itemdetails
         '
+        Me.DataGridView1itemdetails.AllowUserToAddRows = False
+        Me.DataGridView1itemdetails.ColumnCount = 6
         Me.DataGridView1itemdetails.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1itemdetails.Location = New System.Drawing.Point(12, 336)
         Me.DataGridView1itemdetails.Name = "DataGridView1itemdetails"
@@ -174,6 +178,8 @@ Partial Class estimateoutpointofsaleupdate
         '
         'DataGridView1registrationrpt
         '
+        Me.DataGridView1registrationrpt.AllowUserToAddRows = False
+        Me.DataGridView1registrationrpt.ColumnCount = 12
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 528)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"
@@ -190,6 +196,8 @@ Partial Class estimateoutpointofsaleupdate
         '
         'DataGridView2invmode
         '
+        Me.DataGridView2invmode.AllowUserToAddRows = False
+        Me.DataGridView2invmode.ColumnCount = 3
         Me.DataGridView2invmode.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2invmode.Location = New System.Drawing.Point(12, 912)
         Me.DataGridView2invmode.Name = "DataGridView2invmode"

@@ -149,6 +149,8 @@ Partial Class inventoryproductlistflexwork
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 6
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 144)
         Me.DataGridView1.Name = "DataGridView1"

@@ -114,6 +114,7 @@ Partial Class ipdserviceentrydatewise
         'DataGridView2
         '
         Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.ColumnCount = 4
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Location = New System.Drawing.Point(10, 408)
         Me.DataGridView2.Name = "DataGridView2"
@@ -519,6 +520,7 @@ Partial Class ipdserviceentrydatewise
         'DataGridView1ipd
         '
         Me.DataGridView1ipd.AllowUserToAddRows = False
+        Me.DataGridView1ipd.ColumnCount = 13
         Me.DataGridView1ipd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1ipd.Location = New System.Drawing.Point(10, 788)
         Me.DataGridView1ipd.Name = "DataGridView1ipd"

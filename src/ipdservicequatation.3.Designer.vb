@@ -636,6 +636,7 @@ Partial Class ipdservicequatation
         'DataGridView1ipd
         '
         Me.DataGridView1ipd.AllowUserToAddRows = False
+        Me.DataGridView1ipd.ColumnCount = 15
         Me.DataGridView1ipd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1ipd.Location = New System.Drawing.Point(10, 628)
         Me.DataGridView1ipd.Name = "DataGridView1ipd"
@@ -765,6 +766,7 @@ Partial Class ipdservicequatation
         'DataGridView4
         '
         Me.DataGridView4.AllowUserToAddRows = False
+        Me.DataGridView4.ColumnCount = 7
         Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView4.Location = New System.Drawing.Point(520, 818)
         Me.DataGridView4.Name = "DataGridView4"

@@ -142,6 +142,7 @@ Partial Class labreportingquick
         'DataGridView1group
         '
         Me.DataGridView1group.AllowUserToAddRows = False
+        Me.DataGridView1group.ColumnCount = 1
         Me.DataGridView1group.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1group.Location = New System.Drawing.Point(10, 288)
         Me.DataGridView1group.Name = "DataGridView1group"
@@ -214,6 +215,7 @@ Partial Class labreportingquick
         'DataGridView1username
         '
         Me.DataGridView1username.AllowUserToAddRows = False
+        Me.DataGridView1username.ColumnCount = 12
         Me.DataGridView1username.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1username.Location = New System.Drawing.Point(520, 288)
         Me.DataGridView1username.Name = "DataGridView1username"
@@ -529,6 +531,7 @@ Partial Class labreportingquick
         'DataGridView1result
         '
         Me.DataGridView1result.AllowUserToAddRows = False
+        Me.DataGridView1result.ColumnCount = 19
         Me.DataGridView1result.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1result.Location = New System.Drawing.Point(10, 858)
         Me.DataGridView1result.Name = "DataGridView1result"

@@ -368,6 +368,8 @@ Partial Class ladgeraccountsingle
         '
         'datagrideview1itemname
         '
+        Me.datagrideview1itemname.AllowUserToAddRows = False
+        Me.datagrideview1itemname.ColumnCount = 30
         Me.datagrideview1itemname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.datagrideview1itemname.Location = New System.Drawing.Point(12, 264)
         Me.datagrideview1itemname.Name = "datagrideview1itemname"
@@ -376,7 +378,9 @@ Partial Class ladgeraccountsingle
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
+        Me.DataGridView1.ColumnCount = 13
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 456)
         Me.DataGridView1.Name = "DataGridView1"

@@ -144,6 +144,8 @@ Partial Class ladgeraccountvegetable
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 6
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 144)
         Me.DataGridView1.Name = "DataGridView1"

@@ -133,6 +133,7 @@ Partial Class moneyreceipt
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 5
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(10, 318)
         Me.DataGridView1.Name = "DataGridView1"
@@ -407,6 +408,7 @@ Partial Class moneyreceipt
         'DataGridView3testwise
         '
         Me.DataGridView3testwise.AllowUserToAddRows = False
+        Me.DataGridView3testwise.ColumnCount = 8
         Me.DataGridView3testwise.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3testwise.Location = New System.Drawing.Point(10, 508)
         Me.DataGridView3testwise.Name = "DataGridView3testwise"

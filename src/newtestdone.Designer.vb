@@ -142,6 +142,7 @@ Partial Class newtestdone
         'MaskedTextimetime
         '
         Me.MaskedTextimetime.AllowUserToAddRows = False
+        Me.MaskedTextimetime.ColumnCount = 18
         Me.MaskedTextimetime.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MaskedTextimetime.Location = New System.Drawing.Point(10, 258)
         Me.MaskedTextimetime.Name = "MaskedTextimetime"
@@ -223,6 +224,7 @@ Partial Class newtestdone
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 16
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(520, 258)
         Me.DataGridView1.Name = "DataGridView1"

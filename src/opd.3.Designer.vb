@@ -483,6 +483,7 @@ Partial Class opd
         'DataGridView1diagnocis
         '
         Me.DataGridView1diagnocis.AllowUserToAddRows = False
+        Me.DataGridView1diagnocis.ColumnCount = 11
         Me.DataGridView1diagnocis.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1diagnocis.Location = New System.Drawing.Point(180, 1008)
         Me.DataGridView1diagnocis.Name = "DataGridView1diagnocis"
@@ -520,6 +521,7 @@ Partial Class opd
         'DataGridView1labtest
         '
         Me.DataGridView1labtest.AllowUserToAddRows = False
+        Me.DataGridView1labtest.ColumnCount = 5
         Me.DataGridView1labtest.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1labtest.Location = New System.Drawing.Point(350, 1198)
         Me.DataGridView1labtest.Name = "DataGridView1labtest"

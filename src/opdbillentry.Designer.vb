@@ -144,6 +144,7 @@ Partial Class opdbillentry
         'DataGridView1ipd
         '
         Me.DataGridView1ipd.AllowUserToAddRows = False
+        Me.DataGridView1ipd.ColumnCount = 12
         Me.DataGridView1ipd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1ipd.Location = New System.Drawing.Point(10, 228)
         Me.DataGridView1ipd.Name = "DataGridView1ipd"

@@ -82,6 +82,7 @@ Partial Class pateintledzerpatho
         'DataGridView1testbooking
         '
         Me.DataGridView1testbooking.AllowUserToAddRows = False
+        Me.DataGridView1testbooking.ColumnCount = 21
         Me.DataGridView1testbooking.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1testbooking.Location = New System.Drawing.Point(350, 108)
         Me.DataGridView1testbooking.Name = "DataGridView1testbooking"

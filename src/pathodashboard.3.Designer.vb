@@ -159,6 +159,7 @@ Partial Class pathodashboard
         'DataGridView2testname
         '
         Me.DataGridView2testname.AllowUserToAddRows = False
+        Me.DataGridView2testname.ColumnCount = 3
         Me.DataGridView2testname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2testname.Location = New System.Drawing.Point(10, 190)
         Me.DataGridView2testname.Name = "DataGridView2testname"

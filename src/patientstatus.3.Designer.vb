@@ -423,6 +423,7 @@ Partial Class patientstatus
         'DataGridView1ipd
         '
         Me.DataGridView1ipd.AllowUserToAddRows = False
+        Me.DataGridView1ipd.ColumnCount = 10
         Me.DataGridView1ipd.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1ipd.Location = New System.Drawing.Point(10, 568)
         Me.DataGridView1ipd.Name = "DataGridView1ipd"
@@ -539,6 +540,7 @@ Partial Class patientstatus
         'DataGridView4
         '
         Me.DataGridView4.AllowUserToAddRows = False
+        Me.DataGridView4.ColumnCount = 7
         Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView4.Location = New System.Drawing.Point(520, 568)
         Me.DataGridView4.Name = "DataGridView4"

@@ -341,6 +341,8 @@ Partial Class paymentreceipt
         '
         'DataGridView4recdetail
         '
+        Me.DataGridView4recdetail.AllowUserToAddRows = False
+        Me.DataGridView4recdetail.ColumnCount = 6
         Me.DataGridView4recdetail.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView4recdetail.Location = New System.Drawing.Point(12, 264)
         Me.DataGridView4recdetail.Name = "DataGridView4recdetail"

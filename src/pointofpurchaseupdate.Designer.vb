@@ -242,6 +242,8 @@ Partial Class pointofpurchaseupdate
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 2
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 174)
         Me.DataGridView1.Name = "DataGridView1"
@@ -250,6 +252,8 @@ Partial Class pointofpurchaseupdate
         '
         'DataGridView1itemdetails
         '
+        Me.DataGridView1itemdetails.AllowUserToAddRows = False
+        Me.DataGridView1itemdetails.ColumnCount = 6
         Me.DataGridView1itemdetails.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1itemdetails.Location = New System.Drawing.Point(12, 366)
         Me.DataGridView1itemdetails.Name = "DataGridView1itemdetails"
@@ -258,6 +262,8 @@ Partial Class pointofpurchaseupdate
         '
         'DataGridView1registrationrpt
         '
+        Me.DataGridView1registrationrpt.AllowUserToAddRows = False
+        Me.DataGridView1registrationrpt.ColumnCount = 12
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 558)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"
@@ -266,6 +272,8 @@ Partial Class pointofpurchaseupdate
         '
         'DataGridView2accountname
         '
+        Me.DataGridView2accountname.AllowUserToAddRows = False
+        Me.DataGridView2accountname.ColumnCount = 4
         Me.DataGridView2accountname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2accountname.Location = New System.Drawing.Point(12, 750)
         Me.DataGridView2accountname.Name = "DataGridView2accountname"
@@ -274,6 +282,8 @@ Partial Class pointofpurchaseupdate
         '
         'DataGridView2invmode
         '
+        Me.DataGridView2invmode.AllowUserToAddRows = False
+        Me.DataGridView2invmode.ColumnCount = 3
         Me.DataGridView2invmode.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2invmode.Location = New System.Drawing.Point(12, 942)
         Me.DataGridView2invmode.Name = "DataGridView2invmode"

@@ -909,6 +909,8 @@ Partial Class posquotationentry
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 1
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 630)
         Me.DataGridView1.Name = "DataGridView1"
@@ -917,6 +919,8 @@ Partial Class posquotationentry
         '
         'DataGridView1batchdetails
         '
+        Me.DataGridView1batchdetails.AllowUserToAddRows = False
+        Me.DataGridView1batchdetails.ColumnCount = 9
         Me.DataGridView1batchdetails.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1batchdetails.Location = New System.Drawing.Point(12, 822)
         Me.DataGridView1batchdetails.Name = "DataGridView1batchdetails"
@@ -925,6 +929,8 @@ Partial Class posquotationentry
         '
         'DataGridView1saleentry
         '
+        Me.DataGridView1saleentry.AllowUserToAddRows = False
+        Me.DataGridView1saleentry.ColumnCount = 19
         Me.DataGridView1saleentry.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1saleentry.Location = New System.Drawing.Point(12, 1014)
         Me.DataGridView1saleentry.Name = "DataGridView1saleentry"

@@ -562,6 +562,8 @@ Partial Class productnameentry
         '
         'DataGridView1opening
         '
+        Me.DataGridView1opening.AllowUserToAddRows = False
+        Me.DataGridView1opening.ColumnCount = 8
         Me.DataGridView1opening.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1opening.Location = New System.Drawing.Point(12, 384)
         Me.DataGridView1opening.Name = "DataGridView1opening"
@@ -570,6 +572,8 @@ Partial Class productnameentry
         '
         'DataGridView1showitem
         '
+        Me.DataGridView1showitem.AllowUserToAddRows = False
+        Me.DataGridView1showitem.ColumnCount = 2
         Me.DataGridView1showitem.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1showitem.Location = New System.Drawing.Point(12, 576)
         Me.DataGridView1showitem.Name = "DataGridView1showitem"
@@ -586,6 +590,8 @@ Partial Class productnameentry
         '
         'DataGridView3composition
         '
+        Me.DataGridView3composition.AllowUserToAddRows = False
+        Me.DataGridView3composition.ColumnCount = 1
         Me.DataGridView3composition.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3composition.Location = New System.Drawing.Point(12, 960)
         Me.DataGridView3composition.Name = "DataGridView3composition"

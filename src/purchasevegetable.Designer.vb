@@ -343,6 +343,8 @@ Partial Class purchasevegetable
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 14
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 264)
         Me.DataGridView1.Name = "DataGridView1"
@@ -351,6 +353,8 @@ Partial Class purchasevegetable
         '
         'DataGridView2accountname
         '
+        Me.DataGridView2accountname.AllowUserToAddRows = False
+        Me.DataGridView2accountname.ColumnCount = 4
         Me.DataGridView2accountname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2accountname.Location = New System.Drawing.Point(12, 456)
         Me.DataGridView2accountname.Name = "DataGridView2accountname"
@@ -359,6 +363,8 @@ Partial Class purchasevegetable
         '
         'DataGridView3productname
         '
+        Me.DataGridView3productname.AllowUserToAddRows = False
+        Me.DataGridView3productname.ColumnCount = 4
         Me.DataGridView3productname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3productname.Location = New System.Drawing.Point(12, 648)
         Me.DataGridView3productname.Name = "DataGridView3productname"

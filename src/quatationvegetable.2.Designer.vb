@@ -398,6 +398,8 @@ Partial Class quatationvegetable
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 17
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 294)
         Me.DataGridView1.Name = "DataGridView1"
@@ -406,6 +408,8 @@ Partial Class quatationvegetable
         '
         'DataGridView2
         '
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.ColumnCount = 1
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Location = New System.Drawing.Point(12, 486)
         Me.DataGridView2.Name = "DataGridView2"
@@ -414,6 +418,8 @@ Partial Class quatationvegetable
         '
         'DataGridView2accountname
         '
+        Me.DataGridView2accountname.AllowUserToAddRows = False
+        Me.DataGridView2accountname.ColumnCount = 4
         Me.DataGridView2accountname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2accountname.Location = New System.Drawing.Point(12, 678)
         Me.DataGridView2accountname.Name = "DataGridView2accountname"
@@ -422,6 +428,8 @@ Partial Class quatationvegetable
         '
         'DataGridView3productname
         '
+        Me.DataGridView3productname.AllowUserToAddRows = False
+        Me.DataGridView3productname.ColumnCount = 7
         Me.DataGridView3productname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3productname.Location = New System.Drawing.Point(12, 870)
         Me.DataGridView3productname.Name = "DataGridView3productname"

@@ -846,6 +846,8 @@ Partial Class quotationentry
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 5
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 570)
         Me.DataGridView1.Name = "DataGridView1"
@@ -854,6 +856,8 @@ Partial Class quotationentry
         '
         'DataGridView1sale
         '
+        Me.DataGridView1sale.AllowUserToAddRows = False
+        Me.DataGridView1sale.ColumnCount = 20
         Me.DataGridView1sale.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1sale.Location = New System.Drawing.Point(12, 762)
         Me.DataGridView1sale.Name = "DataGridView1sale"
@@ -862,6 +866,8 @@ Partial Class quotationentry
         '
         'DataGridView3
         '
+        Me.DataGridView3.AllowUserToAddRows = False
+        Me.DataGridView3.ColumnCount = 8
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3.Location = New System.Drawing.Point(12, 954)
         Me.DataGridView3.Name = "DataGridView3"
@@ -870,6 +876,8 @@ Partial Class quotationentry
         '
         'DataGridView4batch
         '
+        Me.DataGridView4batch.AllowUserToAddRows = False
+        Me.DataGridView4batch.ColumnCount = 8
         Me.DataGridView4batch.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView4batch.Location = New System.Drawing.Point(12, 1146)
         Me.DataGridView4batch.Name = "DataGridView4batch"

@@ -69,6 +69,7 @@ Partial Class realtimebillhospitalpatho
         'DataGridView1registrationrpt
         '
         Me.DataGridView1registrationrpt.AllowUserToAddRows = False
+        Me.DataGridView1registrationrpt.ColumnCount = 5
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(10, 78)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"

@@ -120,6 +120,8 @@ Partial Class realtimebillopen
         '
         'DataGridView1registrationrpt
         '
+        Me.DataGridView1registrationrpt.AllowUserToAddRows = False
+        Me.DataGridView1registrationrpt.ColumnCount = 6
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 114)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"

@@ -303,6 +303,7 @@ Partial Class registrationnewerp
         Me.DataGridView1registrationrpt.AllowUserToAddRows = False
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1registrationrpt.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
+        Me.DataGridView1registrationrpt.ColumnCount = 5
         Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(10, 628)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"
         Me.DataGridView1registrationrpt.Size = New System.Drawing.Size(500, 180)

@@ -972,6 +972,8 @@ Partial Class salebillprint
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 1
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 660)
         Me.DataGridView1.Name = "DataGridView1"
@@ -980,6 +982,8 @@ Partial Class salebillprint
         '
         'DataGridView1batchdetails
         '
+        Me.DataGridView1batchdetails.AllowUserToAddRows = False
+        Me.DataGridView1batchdetails.ColumnCount = 9
         Me.DataGridView1batchdetails.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1batchdetails.Location = New System.Drawing.Point(12, 852)
         Me.DataGridView1batchdetails.Name = "DataGridView1batchdetails"
@@ -988,6 +992,8 @@ Partial Class salebillprint
         '
         'DataGridView1saleentry
         '
+        Me.DataGridView1saleentry.AllowUserToAddRows = False
+        Me.DataGridView1saleentry.ColumnCount = 19
         Me.DataGridView1saleentry.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1saleentry.Location = New System.Drawing.Point(12, 1044)
         Me.DataGridView1saleentry.Name = "DataGridView1saleentry"

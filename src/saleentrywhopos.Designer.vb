@@ -640,6 +640,8 @@ Partial Class saleentrywhopos
         '
         'DataGridView1ALLNOBATCH
         '
+        Me.DataGridView1ALLNOBATCH.AllowUserToAddRows = False
+        Me.DataGridView1ALLNOBATCH.ColumnCount = 12
         Me.DataGridView1ALLNOBATCH.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1ALLNOBATCH.Location = New System.Drawing.Point(12, 480)
         Me.DataGridView1ALLNOBATCH.Name = "DataGridView1ALLNOBATCH"
@@ -648,6 +650,8 @@ Partial Class saleentrywhopos
         '
         'DataGridView1itemsale
         '
+        Me.DataGridView1itemsale.AllowUserToAddRows = False
+        Me.DataGridView1itemsale.ColumnCount = 30
         Me.DataGridView1itemsale.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1itemsale.Location = New System.Drawing.Point(12, 672)
         Me.DataGridView1itemsale.Name = "DataGridView1itemsale"
@@ -656,6 +660,8 @@ Partial Class saleentrywhopos
         '
         'DataGridView1previes
         '
+        Me.DataGridView1previes.AllowUserToAddRows = False
+        Me.DataGridView1previes.ColumnCount = 3
         Me.DataGridView1previes.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1previes.Location = New System.Drawing.Point(12, 864)
         Me.DataGridView1previes.Name = "DataGridView1previes"

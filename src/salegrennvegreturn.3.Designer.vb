@@ -563,6 +563,8 @@ Partial Class salegrennvegreturn
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 17
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 384)
         Me.DataGridView1.Name = "DataGridView1"
@@ -571,6 +573,8 @@ Partial Class salegrennvegreturn
         '
         'DataGridView2
         '
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.ColumnCount = 2
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Location = New System.Drawing.Point(12, 576)
         Me.DataGridView2.Name = "DataGridView2"
@@ -579,6 +583,8 @@ Partial Class salegrennvegreturn
         '
         'DataGridView2accountname
         '
+        Me.DataGridView2accountname.AllowUserToAddRows = False
+        Me.DataGridView2accountname.ColumnCount = 4
         Me.DataGridView2accountname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2accountname.Location = New System.Drawing.Point(12, 768)
         Me.DataGridView2accountname.Name = "DataGridView2accountname"
@@ -587,6 +593,8 @@ Partial Class salegrennvegreturn
         '
         'DataGridView3productname
         '
+        Me.DataGridView3productname.AllowUserToAddRows = False
+        Me.DataGridView3productname.ColumnCount = 8
         Me.DataGridView3productname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3productname.Location = New System.Drawing.Point(12, 960)
         Me.DataGridView3productname.Name = "DataGridView3productname"

@@ -242,6 +242,8 @@ Partial Class salepointofsaleupdate
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 3
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 174)
         Me.DataGridView1.Name = "DataGridView1"
@@ -250,6 +252,8 @@ Partial Class salepointofsaleupdate
         '
         'DataGridView1itemdetails
         '
+        Me.DataGridView1itemdetails.AllowUserToAddRows = False
+        Me.DataGridView1itemdetails.ColumnCount = 6
         Me.DataGridView1itemdetails.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1itemdetails.Location = New System.Drawing.Point(12, 366)
         Me.DataGridView1itemdetails.Name = "DataGridView1itemdetails"
@@ -258,6 +262,8 @@ Partial Class salepointofsaleupdate
         '
         'DataGridView1registrationrpt
         '
+        Me.DataGridView1registrationrpt.AllowUserToAddRows = False
+        Me.DataGridView1registrationrpt.ColumnCount = 12
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 558)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"
@@ -266,6 +272,8 @@ Partial Class salepointofsaleupdate
         '
         'DataGridView2accountname
         '
+        Me.DataGridView2accountname.AllowUserToAddRows = False
+        Me.DataGridView2accountname.ColumnCount = 4
         Me.DataGridView2accountname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2accountname.Location = New System.Drawing.Point(12, 750)
         Me.DataGridView2accountname.Name = "DataGridView2accountname"

@@ -252,6 +252,8 @@ Partial Class salepointofsaleupdatejms
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 3
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 204)
         Me.DataGridView1.Name = "DataGridView1"
@@ -260,6 +262,8 @@ Partial Class salepointofsaleupdatejms
         '
         'DataGridView1itemdetails
         '
+        Me.DataGridView1itemdetails.AllowUserToAddRows = False
+        Me.DataGridView1itemdetails.ColumnCount = 6
         Me.DataGridView1itemdetails.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1itemdetails.Location = New System.Drawing.Point(12, 396)
         Me.DataGridView1itemdetails.Name = "DataGridView1itemdetails"
@@ -268,6 +272,8 @@ Partial Class salepointofsaleupdatejms
         '
         'DataGridView1registrationrpt
         '
+        Me.DataGridView1registrationrpt.AllowUserToAddRows = False
+        Me.DataGridView1registrationrpt.ColumnCount = 12
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 588)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"
@@ -276,6 +282,8 @@ Partial Class salepointofsaleupdatejms
         '
         'DataGridView2accountname
         '
+        Me.DataGridView2accountname.AllowUserToAddRows = False
+        Me.DataGridView2accountname.ColumnCount = 4
         Me.DataGridView2accountname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2accountname.Location = New System.Drawing.Point(12, 780)
         Me.DataGridView2accountname.Name = "DataGridView2accountname"
@@ -284,6 +292,8 @@ Partial Class salepointofsaleupdatejms
         '
         'DataGridView2invmode
         '
+        Me.DataGridView2invmode.AllowUserToAddRows = False
+        Me.DataGridView2invmode.ColumnCount = 3
         Me.DataGridView2invmode.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2invmode.Location = New System.Drawing.Point(12, 972)
         Me.DataGridView2invmode.Name = "DataGridView2invmode"

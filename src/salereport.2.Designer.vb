@@ -457,6 +457,8 @@ Partial Class salereport
         '
         'datagrideview1itemname
         '
+        Me.datagrideview1itemname.AllowUserToAddRows = False
+        Me.datagrideview1itemname.ColumnCount = 21
         Me.datagrideview1itemname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.datagrideview1itemname.Location = New System.Drawing.Point(12, 360)
         Me.datagrideview1itemname.Name = "datagrideview1itemname"
@@ -465,6 +467,8 @@ Partial Class salereport
         '
         'DataGridView1registrationrpt
         '
+        Me.DataGridView1registrationrpt.AllowUserToAddRows = False
+        Me.DataGridView1registrationrpt.ColumnCount = 21
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 552)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"

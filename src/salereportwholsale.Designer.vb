@@ -373,6 +373,8 @@ Partial Class salereportwholsale
         '
         'datagrideview1itemname
         '
+        Me.datagrideview1itemname.AllowUserToAddRows = False
+        Me.datagrideview1itemname.ColumnCount = 21
         Me.datagrideview1itemname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.datagrideview1itemname.Location = New System.Drawing.Point(12, 264)
         Me.datagrideview1itemname.Name = "datagrideview1itemname"
@@ -381,6 +383,8 @@ Partial Class salereportwholsale
         '
         'DataGridView1registrationrpt
         '
+        Me.DataGridView1registrationrpt.AllowUserToAddRows = False
+        Me.DataGridView1registrationrpt.ColumnCount = 15
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 456)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"

@@ -581,6 +581,8 @@ Partial Class salevegetable
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 17
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(12, 384)
         Me.DataGridView1.Name = "DataGridView1"
@@ -589,6 +591,8 @@ Partial Class salevegetable
         '
         'DataGridView2
         '
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.ColumnCount = 2
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Location = New System.Drawing.Point(12, 576)
         Me.DataGridView2.Name = "DataGridView2"
@@ -597,6 +601,8 @@ Partial Class salevegetable
         '
         'DataGridView2accountname
         '
+        Me.DataGridView2accountname.AllowUserToAddRows = False
+        Me.DataGridView2accountname.ColumnCount = 4
         Me.DataGridView2accountname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2accountname.Location = New System.Drawing.Point(12, 768)
         Me.DataGridView2accountname.Name = "DataGridView2accountname"
@@ -605,6 +611,8 @@ Partial Class salevegetable
         '
         'DataGridView3productname
         '
+        Me.DataGridView3productname.AllowUserToAddRows = False
+        Me.DataGridView3productname.ColumnCount = 7
         Me.DataGridView3productname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView3productname.Location = New System.Drawing.Point(12, 960)
         Me.DataGridView3productname.Name = "DataGridView3productname"

@@ -199,6 +199,7 @@ Partial Class sampleentry
         'DataGridView1username
         '
         Me.DataGridView1username.AllowUserToAddRows = False
+        Me.DataGridView1username.ColumnCount = 16
         Me.DataGridView1username.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1username.Location = New System.Drawing.Point(10, 498)
         Me.DataGridView1username.Name = "DataGridView1username"

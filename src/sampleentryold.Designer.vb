@@ -148,6 +148,7 @@ Partial Class sampleentryold
         'DataGridView1username
         '
         Me.DataGridView1username.AllowUserToAddRows = False
+        Me.DataGridView1username.ColumnCount = 10
         Me.DataGridView1username.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1username.Location = New System.Drawing.Point(10, 258)
         Me.DataGridView1username.Name = "DataGridView1username"
@@ -215,6 +216,7 @@ Partial Class sampleentryold
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 18
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(520, 258)
         Me.DataGridView1.Name = "DataGridView1"

@@ -328,6 +328,8 @@ Partial Class stockreportshortwho
         '
         'DataGridView2
         '
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.ColumnCount = 6
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Location = New System.Drawing.Point(12, 462)
         Me.DataGridView2.Name = "DataGridView2"

@@ -89,6 +89,8 @@ Partial Class stockreportshortwhoerp2025
         '
         'DataGridView1itemlist
         '
+        Me.DataGridView1itemlist.AllowUserToAddRows = False
+        Me.DataGridView1itemlist.ColumnCount = 6
         Me.DataGridView1itemlist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1itemlist.Location = New System.Drawing.Point(12, 150)
         Me.DataGridView1itemlist.Name = "DataGridView1itemlist"
@@ -97,6 +99,8 @@ Partial Class stockreportshortwhoerp2025
         '
         'DataGridView2
         '
+        Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.ColumnCount = 6
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Location = New System.Drawing.Point(12, 342)
         Me.DataGridView2.Name = "DataGridView2"

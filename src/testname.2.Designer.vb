@@ -329,6 +329,7 @@ Partial Class testname
         'DataGridView1testname
         '
         Me.DataGridView1testname.AllowUserToAddRows = False
+        Me.DataGridView1testname.ColumnCount = 2
         Me.DataGridView1testname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1testname.Location = New System.Drawing.Point(10, 438)
         Me.DataGridView1testname.Name = "DataGridView1testname"
@@ -427,6 +428,7 @@ Partial Class testname
         'DataGridView1testnormalvalue
         '
         Me.DataGridView1testnormalvalue.AllowUserToAddRows = False
+        Me.DataGridView1testnormalvalue.ColumnCount = 11
         Me.DataGridView1testnormalvalue.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1testnormalvalue.Location = New System.Drawing.Point(350, 628)
         Me.DataGridView1testnormalvalue.Name = "DataGridView1testnormalvalue"
@@ -436,6 +438,7 @@ Partial Class testname
         'DataGridView1normalvalueedit
         '
         Me.DataGridView1normalvalueedit.AllowUserToAddRows = False
+        Me.DataGridView1normalvalueedit.ColumnCount = 11
         Me.DataGridView1normalvalueedit.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1normalvalueedit.Location = New System.Drawing.Point(10, 818)
         Me.DataGridView1normalvalueedit.Name = "DataGridView1normalvalueedit"

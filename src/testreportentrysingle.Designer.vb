@@ -252,6 +252,7 @@ Partial Class testreportentrysingle
         'DataGridView1group
         '
         Me.DataGridView1group.AllowUserToAddRows = False
+        Me.DataGridView1group.ColumnCount = 1
         Me.DataGridView1group.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1group.Location = New System.Drawing.Point(10, 288)
         Me.DataGridView1group.Name = "DataGridView1group"
@@ -302,6 +303,7 @@ Partial Class testreportentrysingle
         'DataGridView2parameter
         '
         Me.DataGridView2parameter.AllowUserToAddRows = False
+        Me.DataGridView2parameter.ColumnCount = 3
         Me.DataGridView2parameter.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2parameter.Location = New System.Drawing.Point(350, 478)
         Me.DataGridView2parameter.Name = "DataGridView2parameter"
@@ -311,6 +313,7 @@ Partial Class testreportentrysingle
         'DataGridView1username
         '
         Me.DataGridView1username.AllowUserToAddRows = False
+        Me.DataGridView1username.ColumnCount = 9
         Me.DataGridView1username.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1username.Location = New System.Drawing.Point(10, 668)
         Me.DataGridView1username.Name = "DataGridView1username"

@@ -230,6 +230,7 @@ Partial Class testreportfindingsingle
         'DataGridView1selecttest
         '
         Me.DataGridView1selecttest.AllowUserToAddRows = False
+        Me.DataGridView1selecttest.ColumnCount = 3
         Me.DataGridView1selecttest.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1selecttest.Location = New System.Drawing.Point(350, 318)
         Me.DataGridView1selecttest.Name = "DataGridView1selecttest"
@@ -253,6 +254,7 @@ Partial Class testreportfindingsingle
         'DataGridView1result
         '
         Me.DataGridView1result.AllowUserToAddRows = False
+        Me.DataGridView1result.ColumnCount = 23
         Me.DataGridView1result.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1result.Location = New System.Drawing.Point(10, 508)
         Me.DataGridView1result.Name = "DataGridView1result"
@@ -368,6 +370,7 @@ Partial Class testreportfindingsingle
         'DataGridView2
         '
         Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.ColumnCount = 7
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Location = New System.Drawing.Point(350, 698)
         Me.DataGridView2.Name = "DataGridView2"

@@ -103,6 +103,7 @@ Partial Class testreportquicknew
         'DataGridView1selecttest
         '
         Me.DataGridView1selecttest.AllowUserToAddRows = False
+        Me.DataGridView1selecttest.ColumnCount = 3
         Me.DataGridView1selecttest.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1selecttest.Location = New System.Drawing.Point(10, 228)
         Me.DataGridView1selecttest.Name = "DataGridView1selecttest"
@@ -126,6 +127,7 @@ Partial Class testreportquicknew
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
+        Me.DataGridView1.ColumnCount = 15
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(520, 228)
         Me.DataGridView1.Name = "DataGridView1"
@@ -150,6 +152,7 @@ Partial Class testreportquicknew
         'DataGridView2
         '
         Me.DataGridView2.AllowUserToAddRows = False
+        Me.DataGridView2.ColumnCount = 7
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Location = New System.Drawing.Point(10, 418)
         Me.DataGridView2.Name = "DataGridView2"

@@ -20,6 +20,7 @@ Namespace Global.System.Data.OleDb
         Inherits Component
         Public Property ConnectionString As String
         Friend db As JetFile
+        Friend xls As String
 
         Public Sub New()
         End Sub
@@ -29,26 +30,35 @@ Namespace Global.System.Data.OleDb
 
         Public ReadOnly Property State As ConnectionState
             Get
-                Return If(db Is Nothing, ConnectionState.Closed, ConnectionState.Open)
+                Return If(db Is Nothing AndAlso xls Is Nothing, ConnectionState.Closed, ConnectionState.Open)
             End Get
         End Property
 
         ' Data Source names the file; |DataDirectory| is the AppDomain's "DataDirectory" or else the
-        ' program's folder. The other keys (provider, password) mean nothing to SQLite.
+        ' program's folder. The other keys (provider, password) mean nothing to SQLite. Extended
+        ' Properties naming Excel make Data Source a workbook (ExcelSheet.vb).
         Public Sub Open()
-            If db IsNot Nothing Then Throw New InvalidOperationException("The connection was not closed. The connection's current state is open.")
-            Dim src = ""
+            If State = ConnectionState.Open Then Throw New InvalidOperationException("The connection was not closed. The connection's current state is open.")
+            Dim src = "", excel = False
             For Each part In ConnectionString.Split(";"c)
                 Dim kv = part.Split({"="c}, 2)
                 If kv.Length = 2 AndAlso kv(0).Trim().Equals("Data Source", StringComparison.OrdinalIgnoreCase) Then src = kv(1).Trim()
+                If kv.Length = 2 AndAlso kv(0).Trim().Equals("Extended Properties", StringComparison.OrdinalIgnoreCase) Then excel = kv(1).IndexOf("Excel", StringComparison.OrdinalIgnoreCase) >= 0
             Next
             Dim dir = TryCast(AppDomain.CurrentDomain.GetData("DataDirectory"), String)
             If String.IsNullOrEmpty(dir) Then dir = AppDomain.CurrentDomain.BaseDirectory
-            db = JetFile.Open(IO.Path.GetFullPath(src.Replace("|DataDirectory|", dir & "/").Replace("\"c, "/"c)))
+            Dim full = IO.Path.GetFullPath(src.Replace("|DataDirectory|", dir & "/").Replace("\"c, "/"c))
+            If excel Then
+                If Not IO.File.Exists(full) Then Throw New OleDbException("Could not find file '" & full & "'.")
+                xls = full
+            Else
+                db = JetFile.Open(full)
+            End If
         End Sub
 
         Public Sub Close()
             db = Nothing
+            xls = Nothing
         End Sub
 
         Protected Overrides Sub Dispose(disposing As Boolean)
@@ -94,6 +104,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Friend Function Run() As JetResult
+            If Connection IsNot Nothing AndAlso Connection.xls IsNot Nothing Then Return ExcelSheet.Run(Connection.xls, CommandText)
             If Connection Is Nothing OrElse Connection.db Is Nothing Then Throw New InvalidOperationException("The command requires an open and available Connection. The connection's current state is closed.")
             Return Connection.db.Run(CommandText, Parameters)
         End Function
