@@ -21,12 +21,24 @@ Partial Class inventoryproductlistflexwork
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.lblhsncode = New System.Windows.Forms.Label()
+        Me.lblgstper = New System.Windows.Forms.Label()
+        Me.lblsalt = New System.Windows.Forms.Label()
+        Me.lblbarcode = New System.Windows.Forms.Label()
+        Me.lblperbox = New System.Windows.Forms.Label()
+        Me.lblconvpack = New System.Windows.Forms.Label()
+        Me.lblrackno = New System.Windows.Forms.Label()
+        Me.lblpurrate = New System.Windows.Forms.Label()
+        Me.lblsalerate = New System.Windows.Forms.Label()
+        Me.lblscheme = New System.Windows.Forms.Label()
+        Me.lblprofitper = New System.Windows.Forms.Label()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.DataGridView2 = New System.Windows.Forms.DataGridView()
         Me.DataGridView3composition = New System.Windows.Forms.DataGridView()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView3composition, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox4.SuspendLayout()
         Me.SuspendLayout()
         '
         'Label2
@@ -140,12 +152,111 @@ Partial Class inventoryproductlistflexwork
         '
         'GroupBox4
         '
+        Me.GroupBox4.Controls.Add(Me.lblprofitper)
+        Me.GroupBox4.Controls.Add(Me.lblscheme)
+        Me.GroupBox4.Controls.Add(Me.lblsalerate)
+        Me.GroupBox4.Controls.Add(Me.lblpurrate)
+        Me.GroupBox4.Controls.Add(Me.lblrackno)
+        Me.GroupBox4.Controls.Add(Me.lblconvpack)
+        Me.GroupBox4.Controls.Add(Me.lblperbox)
+        Me.GroupBox4.Controls.Add(Me.lblbarcode)
+        Me.GroupBox4.Controls.Add(Me.lblsalt)
+        Me.GroupBox4.Controls.Add(Me.lblgstper)
+        Me.GroupBox4.Controls.Add(Me.lblhsncode)
         Me.GroupBox4.Location = New System.Drawing.Point(342, 72)
         Me.GroupBox4.Name = "GroupBox4"
-        Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
+        Me.GroupBox4.Size = New System.Drawing.Size(650, 60)
         Me.GroupBox4.TabIndex = 14
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "GroupBox4"
+        '
+        'lblhsncode
+        '
+        Me.lblhsncode.Location = New System.Drawing.Point(6, 16)
+        Me.lblhsncode.Name = "lblhsncode"
+        Me.lblhsncode.Size = New System.Drawing.Size(105, 20)
+        Me.lblhsncode.TabIndex = 0
+        Me.lblhsncode.Text = "Hsncode"
+        '
+        'lblgstper
+        '
+        Me.lblgstper.Location = New System.Drawing.Point(113, 16)
+        Me.lblgstper.Name = "lblgstper"
+        Me.lblgstper.Size = New System.Drawing.Size(105, 20)
+        Me.lblgstper.TabIndex = 1
+        Me.lblgstper.Text = "Gstper"
+        '
+        'lblsalt
+        '
+        Me.lblsalt.Location = New System.Drawing.Point(220, 16)
+        Me.lblsalt.Name = "lblsalt"
+        Me.lblsalt.Size = New System.Drawing.Size(105, 20)
+        Me.lblsalt.TabIndex = 2
+        Me.lblsalt.Text = "Salt"
+        '
+        'lblbarcode
+        '
+        Me.lblbarcode.Location = New System.Drawing.Point(327, 16)
+        Me.lblbarcode.Name = "lblbarcode"
+        Me.lblbarcode.Size = New System.Drawing.Size(105, 20)
+        Me.lblbarcode.TabIndex = 3
+        Me.lblbarcode.Text = "Barcode"
+        '
+        'lblperbox
+        '
+        Me.lblperbox.Location = New System.Drawing.Point(434, 16)
+        Me.lblperbox.Name = "lblperbox"
+        Me.lblperbox.Size = New System.Drawing.Size(105, 20)
+        Me.lblperbox.TabIndex = 4
+        Me.lblperbox.Text = "Perbox"
+        '
+        'lblconvpack
+        '
+        Me.lblconvpack.Location = New System.Drawing.Point(541, 16)
+        Me.lblconvpack.Name = "lblconvpack"
+        Me.lblconvpack.Size = New System.Drawing.Size(105, 20)
+        Me.lblconvpack.TabIndex = 5
+        Me.lblconvpack.Text = "Convpack"
+        '
+        'lblrackno
+        '
+        Me.lblrackno.Location = New System.Drawing.Point(6, 36)
+        Me.lblrackno.Name = "lblrackno"
+        Me.lblrackno.Size = New System.Drawing.Size(105, 20)
+        Me.lblrackno.TabIndex = 6
+        Me.lblrackno.Text = "Rackno"
+        '
+        'lblpurrate
+        '
+        Me.lblpurrate.Location = New System.Drawing.Point(113, 36)
+        Me.lblpurrate.Name = "lblpurrate"
+        Me.lblpurrate.Size = New System.Drawing.Size(105, 20)
+        Me.lblpurrate.TabIndex = 7
+        Me.lblpurrate.Text = "Purrate"
+        '
+        'lblsalerate
+        '
+        Me.lblsalerate.Location = New System.Drawing.Point(220, 36)
+        Me.lblsalerate.Name = "lblsalerate"
+        Me.lblsalerate.Size = New System.Drawing.Size(105, 20)
+        Me.lblsalerate.TabIndex = 8
+        Me.lblsalerate.Text = "Salerate"
+        '
+        'lblscheme
+        '
+        Me.lblscheme.Location = New System.Drawing.Point(327, 36)
+        Me.lblscheme.Name = "lblscheme"
+        Me.lblscheme.Size = New System.Drawing.Size(105, 20)
+        Me.lblscheme.TabIndex = 9
+        Me.lblscheme.Text = "Scheme"
+        '
+        'lblprofitper
+        '
+        Me.lblprofitper.Location = New System.Drawing.Point(434, 36)
+        Me.lblprofitper.Name = "lblprofitper"
+        Me.lblprofitper.Size = New System.Drawing.Size(212, 20)
+        Me.lblprofitper.TabIndex = 10
+        Me.lblprofitper.Text = "Profitper"
         '
         'DataGridView1
         '
@@ -202,6 +313,7 @@ Partial Class inventoryproductlistflexwork
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView3composition, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox4.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

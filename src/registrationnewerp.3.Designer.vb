@@ -113,6 +113,7 @@ Partial Class registrationnewerp
         Me.Column30 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtage = New System.Windows.Forms.TextBox()
         Me.Button2 = New System.Windows.Forms.Button()
+        Me.txtduesamt = New System.Windows.Forms.TextBox()
         Me.grouppatientprevies.SuspendLayout()
         CType(Me.DataGridView1registrationrpt, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picture1photo, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -942,12 +943,20 @@ Partial Class registrationnewerp
         Me.Button2.Text = "Button2"
         Me.Button2.UseVisualStyleBackColor = True
         '
+        'txtduesamt
+        '
+        Me.txtduesamt.Location = New System.Drawing.Point(350, 488)
+        Me.txtduesamt.Name = "txtduesamt"
+        Me.txtduesamt.Size = New System.Drawing.Size(160, 20)
+        Me.txtduesamt.TabIndex = 103
+        '
         'registrationnewerp
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1040, 700)
+        Me.Controls.Add(Me.txtduesamt)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.txtage)
         Me.Controls.Add(Me.txtdiscountamt)

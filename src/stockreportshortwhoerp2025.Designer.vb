@@ -15,11 +15,14 @@ Partial Class stockreportshortwhoerp2025
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.lblhsncode = New System.Windows.Forms.Label()
+        Me.lblgstper = New System.Windows.Forms.Label()
         Me.DataGridView1itemlist = New System.Windows.Forms.DataGridView()
         Me.DataGridView2 = New System.Windows.Forms.DataGridView()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView1itemlist, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox2.SuspendLayout()
         Me.SuspendLayout()
         '
         'Label5
@@ -80,12 +83,30 @@ Partial Class stockreportshortwhoerp2025
         '
         'GroupBox2
         '
+        Me.GroupBox2.Controls.Add(Me.lblgstper)
+        Me.GroupBox2.Controls.Add(Me.lblhsncode)
         Me.GroupBox2.Location = New System.Drawing.Point(177, 78)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 7
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "GroupBox2"
+        '
+        'lblhsncode
+        '
+        Me.lblhsncode.Location = New System.Drawing.Point(6, 16)
+        Me.lblhsncode.Name = "lblhsncode"
+        Me.lblhsncode.Size = New System.Drawing.Size(143, 20)
+        Me.lblhsncode.TabIndex = 0
+        Me.lblhsncode.Text = "Hsncode"
+        '
+        'lblgstper
+        '
+        Me.lblgstper.Location = New System.Drawing.Point(6, 36)
+        Me.lblgstper.Name = "lblgstper"
+        Me.lblgstper.Size = New System.Drawing.Size(143, 20)
+        Me.lblgstper.TabIndex = 1
+        Me.lblgstper.Text = "Gstper"
         '
         'DataGridView1itemlist
         '
@@ -128,6 +149,7 @@ Partial Class stockreportshortwhoerp2025
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView1itemlist, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox2.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -505,6 +505,13 @@ Namespace Global.System.Data.OleDb
                     wrap(a, i - 1)
                     wrap(i + 1, b)
                 Next
+                ' LIKE reads a number as Jet writes it: 101, not 101.0.
+                For i = 1 To n - 1
+                    If toks(i).K <> "w"c OrElse toks(i).L <> "like" OrElse Not IsName(toks(i - 1)) OrElse parts(i - 1) = "" Then Continue For
+                    Dim a = If(i >= 3 AndAlso toks(i - 2).T = ".", i - 3, i - 1), x = String.Join(" ", parts, a, i - a)
+                    For c = a To i - 1 : parts(c) = "" : Next
+                    parts(a) = "(CASE WHEN typeof(" & x & ")='real' THEN printf('%.15g'," & x & ") ELSE " & x & " END)"
+                Next
             End If
 
             ' Jet SQL has no comments: "- -" stays two minus signs.
