@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class gstr1gov
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,6 @@
 Imports GenCode128
 Imports System.Data.SqlClient
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class gstr1hospital
     Inherits System.Windows.Forms.Form
 

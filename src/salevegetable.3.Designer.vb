@@ -96,6 +96,7 @@ Partial Class salevegetable
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(155, 24)
         Me.TextBox1.TabIndex = 1
+        Me.TextBox1.Text = "0"
         '
         'txtaddress1
         '
@@ -131,6 +132,7 @@ Partial Class salevegetable
         Me.txtcarringcharge.Name = "txtcarringcharge"
         Me.txtcarringcharge.Size = New System.Drawing.Size(155, 24)
         Me.txtcarringcharge.TabIndex = 6
+        Me.txtcarringcharge.Text = "0"
         '
         'txtcode
         '
@@ -152,6 +154,7 @@ Partial Class salevegetable
         Me.txtdis.Name = "txtdis"
         Me.txtdis.Size = New System.Drawing.Size(155, 24)
         Me.txtdis.TabIndex = 9
+        Me.txtdis.Text = "0"
         '
         'txtfareamt
         '
@@ -166,6 +169,7 @@ Partial Class salevegetable
         Me.txtgaddicharge.Name = "txtgaddicharge"
         Me.txtgaddicharge.Size = New System.Drawing.Size(155, 24)
         Me.txtgaddicharge.TabIndex = 11
+        Me.txtgaddicharge.Text = "0"
         '
         'txtgexp
         '
@@ -201,6 +205,7 @@ Partial Class salevegetable
         Me.txtlabourcharge.Name = "txtlabourcharge"
         Me.txtlabourcharge.Size = New System.Drawing.Size(155, 24)
         Me.txtlabourcharge.TabIndex = 16
+        Me.txtlabourcharge.Text = "0"
         '
         'txtlessamt
         '
@@ -264,6 +269,7 @@ Partial Class salevegetable
         Me.txtothercharge.Name = "txtothercharge"
         Me.txtothercharge.Size = New System.Drawing.Size(155, 24)
         Me.txtothercharge.TabIndex = 25
+        Me.txtothercharge.Text = "0"
         '
         'txtotherexp
         '
@@ -320,6 +326,7 @@ Partial Class salevegetable
         Me.txttax.Name = "txttax"
         Me.txttax.Size = New System.Drawing.Size(155, 24)
         Me.txttax.TabIndex = 33
+        Me.txttax.Text = "0"
         '
         'txttime
         '
@@ -348,6 +355,7 @@ Partial Class salevegetable
         Me.txttransportcharge.Name = "txttransportcharge"
         Me.txttransportcharge.Size = New System.Drawing.Size(155, 24)
         Me.txttransportcharge.TabIndex = 37
+        Me.txttransportcharge.Text = "0"
         '
         'txttransportname
         '
@@ -421,6 +429,7 @@ Partial Class salevegetable
         '
         'DATETIMEPIKERreg
         '
+        Me.DATETIMEPIKERreg.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DATETIMEPIKERreg.Location = New System.Drawing.Point(12, 252)
         Me.DATETIMEPIKERreg.Name = "DATETIMEPIKERreg"
         Me.DATETIMEPIKERreg.Size = New System.Drawing.Size(155, 24)

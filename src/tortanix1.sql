@@ -247,7 +247,7 @@ CREATE TABLE sampleentry (
   nic TEXT(255) COLLATE NOCASE,
   add1 TEXT(255) COLLATE NOCASE,
   selectdoctor TEXT(255) COLLATE NOCASE,
-  person DOUBLE,
+  person TEXT(255) COLLATE NOCASE,
   totalamt DOUBLE,
   disper DOUBLE,
   disamt DOUBLE,
@@ -455,6 +455,37 @@ CREATE TABLE diagnosticname (
   diagnosticgroup TEXT(255) COLLATE NOCASE,
   remarks TEXT(255) COLLATE NOCASE,
   spldoctor TEXT(255) COLLATE NOCASE
+);
+CREATE TABLE newtestdonereport (
+  reportregno DOUBLE,
+  customerid DOUBLE,
+  datereport DATETIME,
+  reporttime TEXT(255) COLLATE NOCASE,
+  doctorname TEXT(255) COLLATE NOCASE,
+  remarks TEXT(255) COLLATE NOCASE,
+  patientname TEXT(255) COLLATE NOCASE,
+  address1 TEXT(255) COLLATE NOCASE,
+  cityname TEXT(255) COLLATE NOCASE,
+  statename TEXT(255) COLLATE NOCASE,
+  mobno TEXT(255) COLLATE NOCASE,
+  col12 TEXT(255) COLLATE NOCASE,
+  col13 DATETIME,
+  age TEXT(255) COLLATE NOCASE,
+  sex TEXT(255) COLLATE NOCASE,
+  col16 TEXT(255) COLLATE NOCASE,
+  col17 TEXT(255) COLLATE NOCASE,
+  col18 TEXT(255) COLLATE NOCASE,
+  col19 TEXT(255) COLLATE NOCASE,
+  col20 TEXT(255) COLLATE NOCASE,
+  testname TEXT(255) COLLATE NOCASE,
+  idno TEXT(255) COLLATE NOCASE,
+  nameof TEXT(255) COLLATE NOCASE,
+  col24 TEXT(255) COLLATE NOCASE,
+  col25 TEXT(255) COLLATE NOCASE,
+  col26 TEXT(255) COLLATE NOCASE,
+  col27 TEXT(255) COLLATE NOCASE,
+  col28 TEXT(255) COLLATE NOCASE,
+  col29 TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE newtestdonereportprint (
   customerid DOUBLE,
@@ -1089,6 +1120,44 @@ CREATE TABLE estimateoutentrydetail (
   maxno DOUBLE
 );
 
+CREATE TABLE employname (
+  empolynameid DOUBLE,
+  applieddate DATETIME,
+  primerpost TEXT(255) COLLATE NOCASE,
+  secondypost TEXT(255) COLLATE NOCASE,
+  fullname TEXT(255) COLLATE NOCASE,
+  fathername TEXT(255) COLLATE NOCASE,
+  placeofbirth TEXT(255) COLLATE NOCASE,
+  passport TEXT(255) COLLATE NOCASE,
+  placeofissue TEXT(255) COLLATE NOCASE,
+  dateofbirth DATETIME,
+  address1 TEXT(255) COLLATE NOCASE,
+  cityname TEXT(255) COLLATE NOCASE,
+  pincode TEXT(255) COLLATE NOCASE,
+  mob1 TEXT(255) COLLATE NOCASE,
+  mob2 TEXT(255) COLLATE NOCASE,
+  email TEXT(255) COLLATE NOCASE,
+  dateofjo DATETIME,
+  dateofexp DATETIME,
+  SEX TEXT(255) COLLATE NOCASE,
+  ofday TEXT(255) COLLATE NOCASE,
+  fullhelf TEXT(255) COLLATE NOCASE,
+  overtime TEXT(255) COLLATE NOCASE,
+  exphis TEXT(255) COLLATE NOCASE,
+  companyid TEXT(255) COLLATE NOCASE,
+  depid TEXT(255) COLLATE NOCASE,
+  desid TEXT(255) COLLATE NOCASE,
+  categoryid TEXT(255) COLLATE NOCASE,
+  userid TEXT(255) COLLATE NOCASE,
+  swipecard TEXT(255) COLLATE NOCASE,
+  basicsalary DOUBLE,
+  shifttype TEXT(255) COLLATE NOCASE,
+  leaveallwono TEXT(255) COLLATE NOCASE,
+  remarkstiming TEXT(255) COLLATE NOCASE
+);
+
 -- The first rows: the settings row that login reads, and the first user.
-INSERT INTO settingoption VALUES(0,'0','0',0,0,'0',0,0,0,'0','0','0','0','0','0','0','0','0',0,'0',0,'0','0','0','0','0','0','0','0',0,'0','0','0','0','0','0','0','0','0');
+INSERT INTO settingoption VALUES(0,'0','0',0,0,'0',0,0,0,'0','1','0','0','0','0','0','0','0',0,'0',0,'0','0','0','0','0','0','0','0',0,'0','0','0','0','0','0','0','0','0');
 INSERT INTO login VALUES('Admin','Admin','');
+-- The sales settings row that setup's updates expect, with the values they write (updatesoftware.3.vb).
+INSERT INTO salessetup VALUES('0','0','0','2','2','Qty-Loose','Qty','Loose','0','Batch No','0','0','0','0','Rate Rt','Trade Rt','0','0','0','R','SHOW','Expiry Dt','1','0','0','0',0,1,2,1,1,0,0,0,0,0,0,0,0,0,0,0,0,0,0,'Sale Who','Sale Retail','Purchase Entry','New Receipt','New Voucher','Ledger',0,0,'NO',0,0,'N','0','S',0,0,0,0,0,0,0,1,0,0,0,0,0,0,'SALE','A','0','0','N',0,0,'R','WIN',0,1,0,1,'Frieght.','Add/less.',0,0);
