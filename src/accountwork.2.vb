@@ -199,9 +199,9 @@ Partial Public Class accountwork
             ' stops the rest of loading.
             If (System.IO.File.Exists(Application.StartupPath & "\productpic\" & homepicadd1.Text & ".jpg")) Then
 
-                PictureBox7foradd.Load(Application.StartupPath & "/productpic/" & homepicadd1.Text & ".jpg")
+                PictureBox7foradd.Load(Application.StartupPath & "\productpic\" & homepicadd1.Text & ".jpg")
             Else
-                PictureBox7foradd.Load(Application.StartupPath & "/productpic/" & "homepicadd1" & ".jpg")
+                PictureBox7foradd.Load(Application.StartupPath & "\productpic\" & "homepicadd1" & ".jpg")
             End If
             setupread()
             newtestdoneprintform.Close()

@@ -26,9 +26,9 @@ Public Class evlazoeyehomepage
         DateTimePicker3to.Enabled = False
         DATETIMEPIKER1today.Enabled = False
         If File.Exists(Application.StartupPath + "\" & "productpic\" & Labelcompany.Text & ".jpg") Then
-            PictureBox1.Load(System.Windows.Forms.Application.StartupPath + "/" & "productpic/" & Labelcompany.Text & ".jpg")
+            PictureBox1.Load(System.Windows.Forms.Application.StartupPath + "\" & "productpic\" & Labelcompany.Text & ".jpg")
         Else
-            PictureBox1.Load(System.Windows.Forms.Application.StartupPath + "/" & "productpic/homepic1.jpg")
+            PictureBox1.Load(System.Windows.Forms.Application.StartupPath + "\" & "productpic\homepic1.jpg")
         End If
     End Sub
 

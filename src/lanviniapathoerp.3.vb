@@ -99,9 +99,9 @@ Partial Public Class lanviniapathoerp
         ' Uses the image named after homepicadd1's text if it exists. Otherwise it falls back to
         ' homepicadd1.jpg, and Load throws if that file is also absent.
         If File.Exists(Application.StartupPath & "\productpic\" & homepicadd1.Text & ".jpg") Then
-            PictureBox7foradd.Load(Application.StartupPath & "/productpic/" & homepicadd1.Text & ".jpg")
+            PictureBox7foradd.Load(Application.StartupPath & "\productpic\" & homepicadd1.Text & ".jpg")
         Else
-            PictureBox7foradd.Load(Application.StartupPath & "/productpic/homepicadd1.jpg")
+            PictureBox7foradd.Load(Application.StartupPath & "\productpic\homepicadd1.jpg")
         End If
     End Sub
     Private Sub MultiTestReprintToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MultiTestReprintToolStripMenuItem.Click

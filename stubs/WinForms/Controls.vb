@@ -4,7 +4,7 @@
 ' The program sets Text with such strings in hundreds of places; this keeps .NET's rule.
 Imports System.Globalization
 
-Namespace WinFormsDateTimePicker
+Namespace WinFormsControls
     Public Class DateTimePicker
         Inherits System.Windows.Forms.DateTimePicker
 
@@ -20,5 +20,18 @@ Namespace WinFormsDateTimePicker
                 End If
             End Set
         End Property
+    End Class
+End Namespace
+
+Namespace WinFormsControls
+    ' Stands in for the .NET Framework's PictureBox.Load on Windows, where a file path written with
+    ' backslashes is found. Mono's picture library opens the file itself, past MONO_IOMAP, and fails
+    ' on such a path; this loads it by the same path with the separators of this system.
+    Public Class PictureBox
+        Inherits System.Windows.Forms.PictureBox
+
+        Public Shadows Sub Load(url As String)
+            MyBase.Load(url.Replace("\"c, IO.Path.DirectorySeparatorChar))
+        End Sub
     End Class
 End Namespace
