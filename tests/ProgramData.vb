@@ -1,0 +1,84 @@
+Imports System.IO
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+' Test helpers: a data file made from the shipped schema in a temporary folder, the program's
+' folder prepared as the build prepares it, and the program's message boxes answered and recorded
+' (a box left open would stop the run).
+Public Class ProgramData
+    Implements IDisposable
+
+    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "tortanix-test-" & Guid.NewGuid().ToString("N"))
+    Public ReadOnly DataFile As String = Path.Combine(Folder, "tortanix1.mdb")
+    Public ReadOnly Messages As New List(Of String)
+    Private WithEvents answerer As New Timer() With {.Interval = 50}
+    Public Answer As DialogResult = DialogResult.Yes
+
+    ' Makes the data file; with runSetup, the setup screen's Button1 then builds the tables it makes.
+    Public Sub New(Optional runSetup As Boolean = False)
+        Directory.CreateDirectory(Folder)
+        Dim p = Process.Start(New ProcessStartInfo("sqlite3", """" & DataFile & """") With {.RedirectStandardInput = True, .UseShellExecute = False})
+        p.StandardInput.Write(File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "tortanix1.sql")))
+        p.StandardInput.Close()
+        p.WaitForExit()
+        Dim backup = Path.Combine(Application.StartupPath, "BACKUP")
+        If Directory.Exists(backup) Then Directory.Delete(backup, True)
+        Directory.CreateDirectory(backup)
+        File.Copy(DataFile, Path.Combine(Application.StartupPath, "tortanix1.mdb"), True)
+        AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
+        answerer.Start()
+        tortanix.connect()
+        If runSetup Then
+            Dim setup = tortanix.My.MyProject.Forms.updatesoftware
+            setup.Show()
+            setup.Button1.PerformClick()
+            Messages.Clear()
+            tortanix.connect()
+        End If
+    End Sub
+
+    ' Closes each message box the program opens, with Answer, and keeps its text.
+    Private Sub answerer_Tick(sender As Object, e As EventArgs) Handles answerer.Tick
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = Answer
+            End If
+        Next
+    End Sub
+
+    Public Function Sql(text As String) As Object
+        Using c As New SqliteConnection("Data Source=" & DataFile)
+            c.Open()
+            Using cmd As New SqliteCommand(text, c)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Public Function ColumnName(table As String, index As Integer) As String
+        Using c As New SqliteConnection("Data Source=" & DataFile)
+            c.Open()
+            Using cmd As New SqliteCommand("select * from " & table & " limit 0", c)
+                Using r = cmd.ExecuteReader()
+                    Return r.GetName(index)
+                End Using
+            End Using
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        answerer.Stop()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        For Each p In GetType(tortanix.My.MyProject.MyForms).GetFields(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+            If GetType(Form).IsAssignableFrom(p.FieldType) Then p.SetValue(tortanix.My.MyProject.Forms, Nothing)
+        Next
+        SqliteConnection.ClearAllPools()
+        Try
+            Directory.Delete(Folder, True)
+        Catch
+        End Try
+    End Sub
+End Class
