@@ -590,6 +590,7 @@ Partial Class sampleentry
         Me.txtregmaxbillno.Name = "txtregmaxbillno"
         Me.txtregmaxbillno.Size = New System.Drawing.Size(160, 20)
         Me.txtregmaxbillno.TabIndex = 57
+        Me.txtregmaxbillno.Text = "0"
         '
         'CheckBox1
         '

@@ -58,7 +58,7 @@ Partial Public Class sampleentry
     Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
-    Private Sub sampleentry_Load(sender As Object, e As EventArgs)
+    Private Sub sampleentry_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Controls are hidden and disabled before any query runs, so the form opens in a new-entry
         ' state even if a later query fails.
         DataGridView2showsamplentry.Hide()

@@ -75,6 +75,10 @@ Public Class ProgramData
         For Each p In GetType(tortanix.My.MyProject.MyForms).GetFields(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
             If GetType(Form).IsAssignableFrom(p.FieldType) Then p.SetValue(tortanix.My.MyProject.Forms, Nothing)
         Next
+        ' A new start of the program: its shared look-up data and flags begin empty.
+        tortanix.suggest.ds = New DataSet()
+        tortanix.suggest.sign = 0
+        tortanix.connection.incharge = Nothing
         SqliteConnection.ClearAllPools()
         Try
             Directory.Delete(Folder, True)

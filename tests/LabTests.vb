@@ -1,0 +1,121 @@
+Imports System.Reflection
+Imports Xunit
+
+' The hospital/laboratory jobs, through the program's own screens after a HOSPITAL_PATHO login:
+' registering a patient, entering a sample for the patient, and saving the patient's test result.
+Public Class LabTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST CLINIC', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("update login set type='HOSPITAL_PATHO'")
+        Dim f = tortanix.My.MyProject.Forms.login
+        f.Show()
+        f.txtuserid.Text = "Admin"
+        f.Txtpassword.Text = "Admin"
+        f.btnform1ok.PerformClick()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    ' A key pressed on a control: the screens act on KeyDown, which has no public route.
+    Private Shared Sub Press(c As Control, k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' Patient 1 as the registration screen leaves it, and the test the lab offers.
+    Private Sub AddPatientAndTest()
+        data.Sql("insert into registration (regid, namepatient, age, mob1, sex, consltant, refby, address1, manualregno, agemonth, ageday) values (1, 'RAVI KUMAR', '46', '9876543210', 'MALE', 'DR SHARMA', 'DR MEHTA', '12 MG ROAD', '', 0, 0)")
+        data.Sql("insert into testname (testid, testname, codeoftest, nettestcost, testgroup, nameofchech) values (1, 'HAEMOGLOBIN', 'HB', 150, 'HAEMATOLOGY', 'HAEMATOLOGY')")
+    End Sub
+
+    <Fact>
+    Public Sub RegisteringAPatientSavesTheRegistration()
+        Dim f = tortanix.My.MyProject.Forms.registrationnewerp
+        f.Show()
+        f.cmbondnewgroup.Text = "NEW"
+        f.txtname.Text = "RAVI KUMAR"
+        f.datetimetxtdateofbirth.Text = "05-03-1980"
+        f.txtyear.Text = "46"
+        f.cmbgender.Text = "MALE"
+        f.cmbrefby.Text = "DR MEHTA"
+        f.txtviewfee.Text = "350"
+        f.txtcashpay.Text = "300"
+        f.Button1.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from registration"))
+        Assert.Equal("RAVI KUMAR", data.Sql("select namepatient from registration where regid=1"))
+        Assert.Equal(#3/5/1980#, CDate(data.Sql("select dateofbirth from registration")))
+        Assert.Equal(350.0, data.Sql("select viewfee from registration"))
+        Assert.Equal(300.0, data.Sql("select paidfee from registration"))
+        Assert.Equal(1L, data.Sql("select count(*) from userwork where entrytype='REG'"))
+    End Sub
+
+    ' Each save takes the next registration and bill numbers from the table (MAX+1).
+    <Fact>
+    Public Sub EachRegistrationTakesTheNextNumbers()
+        Dim f = tortanix.My.MyProject.Forms.registrationnewerp
+        f.Show()
+        f.cmbondnewgroup.Text = "NEW"
+        f.txtname.Text = "RAVI KUMAR"
+        f.txtviewfee.Text = "350"
+        f.txtcashpay.Text = "300"
+        f.Button1.PerformClick()
+        f.txtname.Text = "SITA DEVI"
+        f.Button1.PerformClick()
+        Assert.Equal("SITA DEVI", data.Sql("select namepatient from registration where regid=2 and regbillno=2"))
+        Assert.Equal("3", f.txtregno.Text)
+    End Sub
+
+    <Fact>
+    Public Sub EnteringASampleSavesTheBookingAndItsTests()
+        AddPatientAndTest()
+        tortanix.My.MyProject.Forms.homepage.NewToolStripMenuItem7.PerformClick()
+        Dim f = tortanix.My.MyProject.Forms.sampleentry
+        Assert.True(f.Visible)
+        f.DATETIMEPIKER1testbooking.Text = "03-11-2026"
+        f.cmbregnoday.Text = "1"
+        Press(f.cmbregnoday, Keys.Enter)
+        Assert.Equal("RAVI KUMAR", f.cmbpatient.Text)
+        f.cmbtestname.Text = ""
+        Press(f.cmbtestname, Keys.Enter)
+        Dim picker = tortanix.My.MyProject.Forms.inventortestnamesample
+        Assert.True(picker.Visible)
+        Press(picker.DataGridView1, Keys.Enter)
+        Assert.Equal(1, f.DataGridView1username.Rows.Count)
+        Press(f.cmbtestname, Keys.Escape)
+        Assert.Equal(1L, data.Sql("select count(*) from sampleentry"))
+        Assert.Equal("RAVI KUMAR", data.Sql("select paitentname from sampleentry where patientregno=1"))
+        Assert.Equal(#11/3/2026#, CDate(data.Sql("select receivedate from sampleentry")))
+        Assert.Equal(150.0, data.Sql("select totalamt from sampleentry"))
+        Assert.Equal("HAEMOGLOBIN", data.Sql("select testname from sampledetails where testcode='HB'"))
+        Assert.Equal(#11/3/2026#, CDate(data.Sql("select entrydate from sampledetails")))
+        Assert.Equal(0, f.DataGridView1username.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub SavingATestResultSavesTheReport()
+        AddPatientAndTest()
+        data.Sql("insert into sampleentry (idno, receivedate, paitentname, ageday, ageyeear, geneder, phone1, add1, selectdoctor, reportdate, patientregno) values (1, '2026-11-03 00:00:00', 'RAVI KUMAR', 46, 'YEAR', 'MALE', '9876543210', '12 MG ROAD', 'DR MEHTA', '2026-11-05 00:00:00', 1)")
+        Dim f = tortanix.My.MyProject.Forms.labreportingquickerpnew
+        f.Show()
+        f.datetimepicker1estbooking.Text = "03-11-2026"
+        f.txtpatientname.Text = "RAVI"
+        Press(f.txtpatientname, Keys.Enter)
+        Assert.Equal("RAVI KUMAR", f.txtpatientname.Text)
+        Assert.Equal("1", f.cmbregno.Text)
+        ' The parameter rows come from the booked test's parameters; the result is typed in cell 2.
+        f.DataGridView1result.Rows.Add("HAEMOGLOBIN", "13.0 - 17.0", "13.5", f.cmbtestregnumber.Text, "HB", f.cmbregno.Text, "17", "13", "g/dL", 1, "g/dL", 0, 0, 0, 0, 0, 0, "HAEMATOLOGY")
+        f.Button5.PerformClick()
+        Assert.Equal("13.5", data.Sql("select result from newtestdonedetail where parameter='HAEMOGLOBIN' and regno='1'"))
+        Assert.Equal("RAVI KUMAR", data.Sql("select patientname from newtestdonedetail"))
+        Assert.Equal(1L, data.Sql("select count(*) from newtestdonereport where customerid=1 and reportregno=1 and patientname='RAVI KUMAR'"))
+        Assert.Equal(#11/3/2026#, CDate(data.Sql("select datereport from newtestdonereport")))
+        Assert.Equal(#11/5/2026#, CDate(data.Sql("select col13 from newtestdonereport")))
+        Assert.Equal("2", f.cmbtestregnumber.Text)
+    End Sub
+End Class

@@ -1,0 +1,134 @@
+Imports System.Reflection
+Imports Xunit
+
+' The trading jobs: a purchase bill, a point-of-sale bill and a vegetable sale bill, each through
+' the screen its menu opens, on a data file set up by the program's setup screen. The account and
+' product masters and the financial year are test data put straight into the data file.
+Public Class SaleTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST SHOP', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+        For Each acc In {"1, 'PARTY-SUNDRY DEB', 'RAM TRADERS'", "2, 'PARTY-SUNDRY CRE', 'SHYAM SUPPLIERS'"}
+            data.Sql("insert into accountnameentry values (" & acc & ", 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        Next
+        data.Sql("insert into productname (serialno, groupname, productname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, barcodeno, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (1, 'GENERAL', 'TOMATO KETCHUP', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', '890100001', 1, 0, '0', 0, 0, 110, 0, 0)")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    ' Logs in as a user of the given type, answering No to the stock-maintenance prompt.
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+    End Sub
+
+    ' Puts a stock batch of the product into the data file, as a purchase leaves it.
+    Private Sub Stock(qty As Integer)
+        data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values ('TOMATO KETCHUP', 0, '0', '2026-12-10 00:00:00', 0, 0, 120, 110, 100, 80, '0', 0, '0', " & qty & ", 800, '1PB-501', 89.6, 80, 80)")
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        c.Focus()
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+        If k = Keys.Enter Then GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ChrW(13))})
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' Types each "control=value" pair's value (when one is given) into the named control of the
+    ' form and presses Enter there, as a user moves through the bill.
+    Private Shared Sub Enter(f As Form, ParamArray steps As String())
+        For Each s In steps
+            Dim p = s.Split("="c)
+            Dim c = f.Controls.Find(p(0), True)(0)
+            If p.Length > 1 Then c.Text = p(1)
+            Key(c, Keys.Enter)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseBillIsSavedAndStocked()
+        LogIn("ACCOUNTS")
+        fs.accountwork.PurchaseToolStripMenuItem1.PerformClick()
+        fs.pointofpurchaseupdate.Button8.PerformClick()
+        Dim f = fs.purwhosalepos
+        f.DateTimePicker3entry.Value = New Date(2026, 12, 10)
+        Enter(f, "DateTimePicker3entry", "txtname=SHYAM SUPPLIERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
+              "txtproductname=TOMATO KETCHUP", "txtmrp=120", "txtpurrate=80", "txtqty=10", "txtdisper", "txtdisamt", "txttaxper=12",
+              "txtsaleratepur=110", "txttraderate=100")
+        f.Button6.PerformClick()
+        f.txtinvnopur.Text = "PB-501"
+        f.btnsave.PerformClick()
+        Assert.Contains("<---- Success ---->", data.Messages)
+        Assert.Equal(896.0, data.Sql("select netamt from purchaseentry where invno='PB-501' and accountname='SHYAM SUPPLIERS'"))
+        Assert.Equal(1L, data.Sql("select count(*) from purchaseentrydetail where productname='TOMATO KETCHUP' and saleqty=10 and purrate=80 and gstamt=96"))
+        Assert.Equal(10.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
+    <Fact>
+    Public Sub PointOfSaleBillIsSavedWithItsNetAndTakenFromStock()
+        Stock(10)
+        LogIn("ACCOUNTS")
+        fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+        fs.salepointofsaleupdate.Button8.PerformClick()
+        Dim f = fs.salewhosalepos
+        f.DateTimePicker3entry.Value = New Date(2026, 12, 11)
+        Enter(f, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtaddress2", "txtmobileno=9876500002",
+              "ComboBox1", "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=3", "txtdisper=5", "txtdisamt", "txttaxper")
+        f.Button6.PerformClick()
+        Assert.Equal("351.12", f.txtnetamt.Text)
+        f.btnsave.PerformClick()
+        Assert.Contains("<---- Success ---->", data.Messages)
+        Assert.Equal(351.0, data.Sql("select netamt from saleentrywho where accountname='RAM TRADERS' and mobileno='9876500002' and entrytype='SALE-POS'"))
+        Assert.Equal(351.12, data.Sql("select netamt from salewhosaledetail where productname='TOMATO KETCHUP' and saleqty=3 and totaldis=16.5 and gstamt=37.62"))
+        Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
+    <Fact>
+    Public Sub VegetableSaleBillIsSaved()
+        Stock(10)
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.SaleToolStripMenuItem.PerformClick()
+        Dim f = fs.salevegetable
+        f.DATETIMEPIKERreg.Value = New Date(2026, 12, 12)
+        Enter(f, "DATETIMEPIKERreg", "txtname=RAM TRADERS", "txtnotes=FRESH LOT")
+        f.txtproductname.Text = "TOMATO KETCHUP"
+        Key(f.txtproductname, Keys.Down)
+        Enter(f, "DataGridView2", "DataGridView3productname", "txtcode", "txttrademarkcompany", "txtcarry", "txtqty=2", "txtweight=2",
+              "txtsalerate=105", "txtgexp", "txtlabour", "txtlessamt")
+        f.Button1.PerformClick()
+        f.Button5.PerformClick()
+        Assert.Contains("DO YOU WANT TO SAVE", data.Messages)
+        Assert.Equal(210.0, data.Sql("select totalnetamt from salegreenveg where accountname='RAM TRADERS' and billnotes='FRESH LOT' and entrytype='SALE-VEG'"))
+        Assert.Equal(1L, data.Sql("select count(*) from salegreenvegdetails where productname='TOMATO KETCHUP' and qty=2 and salerate=105 and netamt=210"))
+        Assert.Equal(8.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
+    ' With the inclusive-rate setting the point-of-sale screen carves the tax out of the rate
+    ' (share 12/112 rounded to 0.107) instead of adding it, so the net stays at rate x qty.
+    <Fact>
+    Public Sub InclusiveRateKeepsTheNetAtTheRate()
+        Stock(10)
+        data.Sql("update salessetup set pointofsaleinclusiverate='1'")
+        LogIn("ACCOUNTS")
+        fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+        fs.salepointofsaleupdate.Button8.PerformClick()
+        Dim f = fs.salewhosalepos
+        Enter(f, "txtname=RAM TRADERS", "txtproductname=TOMATO KETCHUP", "txtsalerate=112", "txtqty=1", "txtdisper=0", "txtdisamt", "txttaxper=12")
+        f.Button6.PerformClick()
+        Assert.Equal("11.984", f.txttaxamtfooter.Text)
+        Assert.Equal("112", f.txtnetamt.Text)
+    End Sub
+End Class
