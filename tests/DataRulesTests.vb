@@ -1,0 +1,81 @@
+Imports Xunit
+
+' The data rules the jobs rest on, through the program's own screens: setup run again on a used
+' data file, text dates read day first and found by #MM-dd-yyyy# ranges, amounts read back as
+' numbers, and '' refused by a number column.
+Public Class DataRulesTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    ' Setup's CREATEs and ALTERs fail on what is already there, inside their Try blocks, so the
+    ' defaults that follow them are not written again over kept rows.
+    <Fact>
+    Public Sub SetupRunAgainKeepsTablesAndRows()
+        data.Sql("insert into employname (fullname, remarkstiming) values ('RAVI', 'LATE 10 MIN')")
+        Dim columns = data.Sql("select count(*) from pragma_table_info('employname')")
+        Dim setup = tortanix.My.MyProject.Forms.updatesoftware
+        setup.Show()
+        setup.Button1.PerformClick()
+        Assert.Equal("LATE 10 MIN", data.Sql("select remarkstiming from employname where fullname='RAVI'"))
+        Assert.Equal(1L, data.Sql("select count(*) from employname"))
+        Assert.Equal(columns, data.Sql("select count(*) from pragma_table_info('employname')"))
+        Assert.Equal("<---- SUCCESS UPDATE NEW VERSION ----> ", data.Messages.Last())
+        Assert.All(data.Messages.Take(data.Messages.Count - 1), Sub(m) Assert.Contains("already exists", m))
+    End Sub
+
+    ' Check-in writes the picker's short date into a date column; check-out finds the day with a
+    ' #MM-dd-yyyy# range, and check-in compares it back as a date.
+    <Fact>
+    Public Sub CheckInDateIsReadDayFirstAndFoundByCheckOut()
+        data.Sql("insert into employname (fullname) values ('RAVI')")
+        Dim checkin = tortanix.My.MyProject.Forms.attandancein
+        checkin.DateTimePicker1depa.Value = #1/2/2026#
+        checkin.Show()
+        checkin.Button1.PerformClick()
+        Assert.Equal(#1/2/2026#, CDate(data.Sql("select attdate from staffattandance where staffname='RAVI'")))
+        checkin.Button1.PerformClick()
+        Assert.Equal({"TODAY ATTANTANCE SUCCESS", "NO ALLOW ATTANDANCE ALL READY CREATED"}, data.Messages)
+        Dim checkout = tortanix.My.MyProject.Forms.attandancecheckout
+        checkout.DateTimePicker1depa.Value = #1/2/2026#
+        checkout.Show()
+        Assert.Equal(1, checkout.DataGridView1.Rows.Count)
+        Assert.Equal("RAVI", checkout.DataGridView1.Rows(0).Cells(0).Value)
+    End Sub
+
+    ' The day book's BETWEEN spans the year end as dates, and its totals add the amounts as
+    ' numbers (text would be joined: "0.00" + "1500").
+    <Fact>
+    Public Sub DayBookFindsRowsAcrossTheYearEndAndAddsTheirAmounts()
+        data.Sql("insert into accountnameentry (idno, accname) values (1, 'CASH')")
+        data.Sql("insert into incomeexp (billno, dateentry, accountname, entrytype, incomeamt, expamt, remarks) values (1, '2026-01-02 00:00:00', 'CASH', 'RECEIPT', 1500, 0, ''), (2, '2025-12-10 00:00:00', 'CASH', 'VOUCHER', 0, 400, ''), (3, '2026-02-01 00:00:00', 'CASH', 'RECEIPT', 999, 0, '')")
+        Dim f = tortanix.My.MyProject.Forms.daybookreportwindow
+        f.Show()
+        f.DateTimePicker1.Value = #12/1/2025#
+        f.DateTimePicker2.Value = #1/31/2026#
+        f.Button1.PerformClick()
+        Dim book = tortanix.My.MyProject.Forms.daybook
+        Assert.Empty(data.Messages)
+        Assert.Equal(2, book.DataGridView1.Rows.Count)
+        Assert.Equal(1500.0, Val(book.txtcramt.Text))
+        Assert.Equal(400.0, Val(book.txtdramt.Text))
+        Assert.Equal("1100", book.txtbalance.Text)
+    End Sub
+
+    ' A fee saved with its amount left empty: Jet refuses '' in the number column.
+    <Fact>
+    Public Sub EmptyAmountIsRefusedByTheNumberColumn()
+        Dim before = data.Sql("select count(*) from feesetup")
+        Dim f = tortanix.My.MyProject.Forms.feesetup
+        f.Show()
+        f.cmbpatienttype.Text = "NIGHT EMERGENCY"
+        f.txtpaidfee.Text = ""
+        Dim ex = Assert.ThrowsAny(Of Exception)(Sub() f.Button5.PerformClick())
+        Assert.StartsWith("Data type mismatch", ex.Message)
+        Assert.Equal(before, data.Sql("select count(*) from feesetup"))
+    End Sub
+End Class
