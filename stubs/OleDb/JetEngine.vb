@@ -401,7 +401,7 @@ Namespace Global.System.Data.OleDb
                              End Function
                 ' Where each value meets a column: the VALUES of an INSERT by position, and
                 ' col = value, col <> value ..., col BETWEEN value AND value.
-                Dim v = toks.FindIndex(Function(x) x.K = "w"c AndAlso x.L = "values")
+                Dim v = toks.FindIndex(Function(x) x.K = "w"c AndAlso x.L = "values"), fillAt = -1, fill = ""
                 If kind = "insert" AndAlso v > 0 AndAlso named.Count > 0 AndAlso v + 1 < n AndAlso toks(v + 1).T = "(" Then
                     Dim cols As New List(Of Char)
                     Dim ti = toks.FindIndex(Function(x) x.K = "w"c AndAlso x.L = "into") + 1
@@ -411,6 +411,7 @@ Namespace Global.System.Data.OleDb
                         Next
                     Else
                         cols.AddRange(Columns(named(0)).Select(Function(c) c.Value))
+                        fillAt = ti
                     End If
                     Dim s = v + 2, k = 0, depth = 0
                     For c = v + 2 To n - 1
@@ -422,6 +423,13 @@ Namespace Global.System.Data.OleDb
                         End If
                         If toks(c).T = ")" Then depth -= 1
                     Next
+                    ' A table grown by appended columns keeps them for older writers: fewer values
+                    ' than columns fill the leading columns, the rest keep their defaults.
+                    If fillAt > 0 AndAlso k > 0 AndAlso k < cols.Count Then
+                        fill = " (" & String.Join(", ", Columns(named(0)).Take(k).Select(Function(c) """" & c.Key.Replace("""", """""") & """")) & ")"
+                    Else
+                        fillAt = -1
+                    End If
                 End If
                 For i = 2 To n - 1
                     If "psnd".IndexOf(toks(i).K) < 0 OrElse target(i) <> Nothing Then Continue For
@@ -465,6 +473,7 @@ Namespace Global.System.Data.OleDb
                     End Select
                     parts(i) = s
                 Next
+                If fillAt > 0 Then parts(fillAt) &= fill
 
                 ' Jet's & joins text, a Null counting as empty and a number written as Jet writes it.
                 Dim wrapped(n - 1) As Boolean
