@@ -367,6 +367,15 @@ Partial Public Class updatesoftware
         Catch ex As Exception
 
         End Try
+        ' The point-of-sale credit note writes a sale line's three last values too, and its
+        ' update and the credit note list read itemnotes.
+        For Each c In {"itemnotes2 text(255)", "itemwiseprofit number", "godownbranch text(255)", "itemnotes text(255)"}
+            Try
+                cmd = New OleDbCommand("alter table creditnotedetail add column " & c, cnt)
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+            End Try
+        Next
     End Sub
 
 End Class

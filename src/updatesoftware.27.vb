@@ -401,6 +401,13 @@ Partial Class updatesoftware
 
         End Try
         '*****************************************************
+        ' The van loading report lists and picks the bills by series.
+        Try
+            cmd = New OleDb.OleDbCommand("alter table saleentry add column series text(255)", cnt)
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+
+        End Try
     End Sub
 
 End Class

@@ -299,6 +299,15 @@ Partial Public Class updatesoftware
             reader.Close()
         Catch ex As Exception
         End Try
+        ' The point-of-sale credit note writes a sale bill's values up to gstinself, and its
+        ' update sets the receipt and ship-to columns by name.
+        For Each c In {"dispatchdocno text(255)", "dispatchthrough text(255)", "destination text(255)", "termsofdelivery text(255)", "otherreceiveamt number", "otherrectype text(255)", "cashreceiveamt number", "shiptodetails text(255)", "gstinself text(255)"}
+            Try
+                cmd = New OleDbCommand("alter table creditnoteentry add column " & c, cnt)
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+            End Try
+        Next
     End Sub
 
     ''' <summary>
