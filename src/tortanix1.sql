@@ -267,8 +267,8 @@ CREATE TABLE sampleentry (
   cashpay DOUBLE,
   otherpay DOUBLE,
   otherpaytype TEXT(255) COLLATE NOCASE,
-  drdiscountamt DOUBLE,
   drdiscountper DOUBLE,
+  drdiscountamt DOUBLE,
   regbillno DOUBLE
 );
 CREATE TABLE ipdservice (
@@ -297,32 +297,32 @@ CREATE TABLE ipdservice (
   col23 DOUBLE
 );
 CREATE TABLE dischargebill (
-  dischargedate DATETIME,
-  patientname TEXT(255) COLLATE NOCASE,
-  chargername TEXT(255) COLLATE NOCASE,
-  ipdno TEXT(255) COLLATE NOCASE,
-  amount DOUBLE,
-  regnoipd DOUBLE,
-  servicename TEXT(255) COLLATE NOCASE,
-  roomname TEXT(255) COLLATE NOCASE,
-  username TEXT(255) COLLATE NOCASE,
-  servicegroup TEXT(255) COLLATE NOCASE,
   servicedate DATETIME,
-  ascno DOUBLE,
+  servicename TEXT(255) COLLATE NOCASE,
+  doctocrname TEXT(255) COLLATE NOCASE,
+  chargername TEXT(255) COLLATE NOCASE,
+  qty DOUBLE,
+  amount DOUBLE,
+  ipdno TEXT(255) COLLATE NOCASE,
+  ipddate DATETIME,
+  patientname TEXT(255) COLLATE NOCASE,
+  regnoipd DOUBLE,
+  dischargedate DATETIME,
+  patientstatus TEXT(255) COLLATE NOCASE,
   cardamt DOUBLE,
   cashamt DOUBLE,
-  doctocrname TEXT(255) COLLATE NOCASE,
-  entrytime TEXT(255) COLLATE NOCASE,
   disamt DOUBLE,
   dischargeyesno DOUBLE,
-  qty DOUBLE,
+  roomname TEXT(255) COLLATE NOCASE,
+  username TEXT(255) COLLATE NOCASE,
+  entrytime TEXT(255) COLLATE NOCASE,
   dischargebillno DOUBLE,
   sponsarname TEXT(255) COLLATE NOCASE,
-  patientstatus TEXT(255) COLLATE NOCASE,
+  servicegroup TEXT(255) COLLATE NOCASE,
   regbillno DOUBLE,
   intper TEXT(255) COLLATE NOCASE,
   intamt TEXT(255) COLLATE NOCASE,
-  col26 TEXT(255) COLLATE NOCASE
+  ascno DOUBLE
 );
 CREATE TABLE roombooking (
   ipdno DOUBLE,
