@@ -66,4 +66,21 @@ Public Class ShapeTests
         Assert.Equal(3.0, data.Sql("select noofday from leavemaster where idno=1"))
         Assert.Equal("2", f.cmbregid.Text)
     End Sub
+
+    <Fact>
+    Public Sub FetalStudyKeepsItsHeartRateText()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.UltrasoundToolStripMenuItem.PerformClick()
+        fs.ultrasoundpage.Button4.PerformClick()
+        Dim f = fs.fetalstudyreport
+        f.txtname.Text = "SITA DEVI"
+        f.txtage.Text = "28"
+        f.txtgender.Text = "FEMALE"
+        f.txtftheartrate.Text = "142 B/M"
+        data.Answer = DialogResult.Yes
+        f.Button3.PerformClick()
+        Assert.DoesNotContain("Data type mismatch in criteria expression.", data.Messages)
+        Assert.Equal("142 B/M", data.Sql("select ftheartrate from fetalstudy where entryno=1 and patientname='SITA DEVI'"))
+        Assert.Equal("2", f.txtentryno.Text)
+    End Sub
 End Class
