@@ -83,4 +83,16 @@ Public Class ShapeTests
         Assert.Equal("142 B/M", data.Sql("select ftheartrate from fetalstudy where entryno=1 and patientname='SITA DEVI'"))
         Assert.Equal("2", f.txtentryno.Text)
     End Sub
+
+    ' The van loading report offers the series of the sale bills, each ticked.
+    <Fact>
+    Public Sub VanLoadingReportListsTheSaleSeries()
+        data.Sql("insert into saleentry (entryno, invno, series) values (1, '1', 'A')")
+        LogIn("ACCOUNTS")
+        fs.accountwork.VToolStripMenuItem.PerformClick()
+        Dim f = fs.vanlading
+        Assert.Empty(data.Messages.Where(Function(m) m.Contains("no such column")))
+        Assert.Equal({"A"}, f.chkinvtype.Items.Cast(Of Object)().Select(Function(x) CStr(x)))
+        Assert.True(f.chkinvtype.GetItemChecked(0))
+    End Sub
 End Class
