@@ -109,6 +109,7 @@ Partial Class ladzerentery
         Me.txtcreditlimit.Name = "txtcreditlimit"
         Me.txtcreditlimit.Size = New System.Drawing.Size(155, 24)
         Me.txtcreditlimit.TabIndex = 8
+        Me.txtcreditlimit.Text = "0"
         '
         'txtcropp
         '
@@ -116,6 +117,7 @@ Partial Class ladzerentery
         Me.txtcropp.Name = "txtcropp"
         Me.txtcropp.Size = New System.Drawing.Size(155, 24)
         Me.txtcropp.TabIndex = 9
+        Me.txtcropp.Text = "0"
         '
         'txtdlno
         '
@@ -130,6 +132,7 @@ Partial Class ladzerentery
         Me.txtdropp.Name = "txtdropp"
         Me.txtdropp.Size = New System.Drawing.Size(155, 24)
         Me.txtdropp.TabIndex = 11
+        Me.txtdropp.Text = "0"
         '
         'txtemail
         '
@@ -293,6 +296,7 @@ Partial Class ladzerentery
         'DataGridView2
         '
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView2.ColumnCount = 3
         Me.DataGridView2.Location = New System.Drawing.Point(12, 390)
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Size = New System.Drawing.Size(980, 180)

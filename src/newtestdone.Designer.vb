@@ -142,6 +142,8 @@ Partial Class newtestdone
         'MaskedTextimetime
         '
         Me.MaskedTextimetime.AllowUserToAddRows = False
+        Me.MaskedTextimetime.ColumnCount = 9
+        Me.MaskedTextimetime.Columns.Add(Me.Column7)
         Me.MaskedTextimetime.ColumnCount = 18
         Me.MaskedTextimetime.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.MaskedTextimetime.Location = New System.Drawing.Point(10, 258)

@@ -206,6 +206,7 @@ Partial Class productnameentry
         Me.txtcessamt.Name = "txtcessamt"
         Me.txtcessamt.Size = New System.Drawing.Size(155, 24)
         Me.txtcessamt.TabIndex = 16
+        Me.txtcessamt.Text = "0"
         '
         'txtcessper
         '
@@ -213,6 +214,7 @@ Partial Class productnameentry
         Me.txtcessper.Name = "txtcessper"
         Me.txtcessper.Size = New System.Drawing.Size(155, 24)
         Me.txtcessper.TabIndex = 17
+        Me.txtcessper.Text = "0"
         '
         'txtcompanyname
         '
@@ -269,6 +271,7 @@ Partial Class productnameentry
         Me.txtminqty.Name = "txtminqty"
         Me.txtminqty.Size = New System.Drawing.Size(155, 24)
         Me.txtminqty.TabIndex = 25
+        Me.txtminqty.Text = "0"
         '
         'txtmrp
         '
@@ -353,6 +356,7 @@ Partial Class productnameentry
         Me.txtsalerate.Name = "txtsalerate"
         Me.txtsalerate.Size = New System.Drawing.Size(155, 24)
         Me.txtsalerate.TabIndex = 37
+        Me.txtsalerate.Text = "0"
         '
         'txtserialno
         '

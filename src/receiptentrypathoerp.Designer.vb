@@ -57,6 +57,26 @@ Partial Class receiptentrypathoerp
         Me.TextBox4 = New System.Windows.Forms.TextBox()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.TextBox5 = New System.Windows.Forms.TextBox()
+        Me.lblpatient21 = New System.Windows.Forms.Label()
+        Me.txtpatient = New System.Windows.Forms.TextBox()
+        Me.lblrefby21 = New System.Windows.Forms.Label()
+        Me.txtrefby = New System.Windows.Forms.TextBox()
+        Me.lblage21 = New System.Windows.Forms.Label()
+        Me.txtage = New System.Windows.Forms.TextBox()
+        Me.lblgender21 = New System.Windows.Forms.Label()
+        Me.txtgender = New System.Windows.Forms.TextBox()
+        Me.lbldob21 = New System.Windows.Forms.Label()
+        Me.txtdob = New System.Windows.Forms.TextBox()
+        Me.lbladd121 = New System.Windows.Forms.Label()
+        Me.txtadd1 = New System.Windows.Forms.TextBox()
+        Me.lblregnook21 = New System.Windows.Forms.Label()
+        Me.txtregnook = New System.Windows.Forms.TextBox()
+        Me.lblconslant21 = New System.Windows.Forms.Label()
+        Me.txtconslant = New System.Windows.Forms.TextBox()
+        Me.lbltype21 = New System.Windows.Forms.Label()
+        Me.txttype = New System.Windows.Forms.TextBox()
+        Me.lblbarcode21 = New System.Windows.Forms.Label()
+        Me.txtbarcode = New System.Windows.Forms.TextBox()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox6.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
@@ -276,7 +296,7 @@ Partial Class receiptentrypathoerp
         '
         Me.GroupBox3.Location = New System.Drawing.Point(350, 388)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(330, 90)
+        Me.GroupBox3.Size = New System.Drawing.Size(660, 136)
         Me.GroupBox3.TabIndex = 27
         Me.GroupBox3.Text = "GroupBox3"
         '
@@ -428,12 +448,162 @@ Partial Class receiptentrypathoerp
         Me.TextBox5.Size = New System.Drawing.Size(160, 20)
         Me.TextBox5.TabIndex = 40
         '
+        'lblpatient21
+        '
+        Me.lblpatient21.Location = New System.Drawing.Point(8, 16)
+        Me.lblpatient21.Name = "lblpatient21"
+        Me.lblpatient21.Size = New System.Drawing.Size(155, 14)
+        Me.lblpatient21.Text = "Patient"
+        '
+        'txtpatient
+        '
+        Me.txtpatient.Location = New System.Drawing.Point(8, 30)
+        Me.txtpatient.Name = "txtpatient"
+        Me.txtpatient.Size = New System.Drawing.Size(155, 20)
+        '
+        'lblrefby21
+        '
+        Me.lblrefby21.Location = New System.Drawing.Point(170, 16)
+        Me.lblrefby21.Name = "lblrefby21"
+        Me.lblrefby21.Size = New System.Drawing.Size(155, 14)
+        Me.lblrefby21.Text = "Ref. By"
+        '
+        'txtrefby
+        '
+        Me.txtrefby.Location = New System.Drawing.Point(170, 30)
+        Me.txtrefby.Name = "txtrefby"
+        Me.txtrefby.Size = New System.Drawing.Size(155, 20)
+        '
+        'lblage21
+        '
+        Me.lblage21.Location = New System.Drawing.Point(332, 16)
+        Me.lblage21.Name = "lblage21"
+        Me.lblage21.Size = New System.Drawing.Size(155, 14)
+        Me.lblage21.Text = "Age"
+        '
+        'txtage
+        '
+        Me.txtage.Location = New System.Drawing.Point(332, 30)
+        Me.txtage.Name = "txtage"
+        Me.txtage.Size = New System.Drawing.Size(155, 20)
+        '
+        'lblgender21
+        '
+        Me.lblgender21.Location = New System.Drawing.Point(494, 16)
+        Me.lblgender21.Name = "lblgender21"
+        Me.lblgender21.Size = New System.Drawing.Size(155, 14)
+        Me.lblgender21.Text = "Sex"
+        '
+        'txtgender
+        '
+        Me.txtgender.Location = New System.Drawing.Point(494, 30)
+        Me.txtgender.Name = "txtgender"
+        Me.txtgender.Size = New System.Drawing.Size(155, 20)
+        '
+        'lbldob21
+        '
+        Me.lbldob21.Location = New System.Drawing.Point(8, 56)
+        Me.lbldob21.Name = "lbldob21"
+        Me.lbldob21.Size = New System.Drawing.Size(155, 14)
+        Me.lbldob21.Text = "Date of Birth"
+        '
+        'txtdob
+        '
+        Me.txtdob.Location = New System.Drawing.Point(8, 70)
+        Me.txtdob.Name = "txtdob"
+        Me.txtdob.Size = New System.Drawing.Size(155, 20)
+        '
+        'lbladd121
+        '
+        Me.lbladd121.Location = New System.Drawing.Point(170, 56)
+        Me.lbladd121.Name = "lbladd121"
+        Me.lbladd121.Size = New System.Drawing.Size(155, 14)
+        Me.lbladd121.Text = "Address"
+        '
+        'txtadd1
+        '
+        Me.txtadd1.Location = New System.Drawing.Point(170, 70)
+        Me.txtadd1.Name = "txtadd1"
+        Me.txtadd1.Size = New System.Drawing.Size(155, 20)
+        '
+        'lblregnook21
+        '
+        Me.lblregnook21.Location = New System.Drawing.Point(332, 56)
+        Me.lblregnook21.Name = "lblregnook21"
+        Me.lblregnook21.Size = New System.Drawing.Size(155, 14)
+        Me.lblregnook21.Text = "Reg. No"
+        '
+        'txtregnook
+        '
+        Me.txtregnook.Location = New System.Drawing.Point(332, 70)
+        Me.txtregnook.Name = "txtregnook"
+        Me.txtregnook.Size = New System.Drawing.Size(155, 20)
+        '
+        'lblconslant21
+        '
+        Me.lblconslant21.Location = New System.Drawing.Point(494, 56)
+        Me.lblconslant21.Name = "lblconslant21"
+        Me.lblconslant21.Size = New System.Drawing.Size(155, 14)
+        Me.lblconslant21.Text = "Consultant"
+        '
+        'txtconslant
+        '
+        Me.txtconslant.Location = New System.Drawing.Point(494, 70)
+        Me.txtconslant.Name = "txtconslant"
+        Me.txtconslant.Size = New System.Drawing.Size(155, 20)
+        '
+        'lbltype21
+        '
+        Me.lbltype21.Location = New System.Drawing.Point(8, 96)
+        Me.lbltype21.Name = "lbltype21"
+        Me.lbltype21.Size = New System.Drawing.Size(155, 14)
+        Me.lbltype21.Text = "Patient Type"
+        '
+        'txttype
+        '
+        Me.txttype.Location = New System.Drawing.Point(8, 110)
+        Me.txttype.Name = "txttype"
+        Me.txttype.Size = New System.Drawing.Size(155, 20)
+        '
+        'lblbarcode21
+        '
+        Me.lblbarcode21.Location = New System.Drawing.Point(170, 96)
+        Me.lblbarcode21.Name = "lblbarcode21"
+        Me.lblbarcode21.Size = New System.Drawing.Size(155, 14)
+        Me.lblbarcode21.Text = "Barcode No"
+        '
+        'txtbarcode
+        '
+        Me.txtbarcode.Location = New System.Drawing.Point(170, 110)
+        Me.txtbarcode.Name = "txtbarcode"
+        Me.txtbarcode.Size = New System.Drawing.Size(155, 20)
+        Me.GroupBox3.Controls.Add(Me.lblpatient21)
+        Me.GroupBox3.Controls.Add(Me.txtpatient)
+        Me.GroupBox3.Controls.Add(Me.lblrefby21)
+        Me.GroupBox3.Controls.Add(Me.txtrefby)
+        Me.GroupBox3.Controls.Add(Me.lblage21)
+        Me.GroupBox3.Controls.Add(Me.txtage)
+        Me.GroupBox3.Controls.Add(Me.lblgender21)
+        Me.GroupBox3.Controls.Add(Me.txtgender)
+        Me.GroupBox3.Controls.Add(Me.lbldob21)
+        Me.GroupBox3.Controls.Add(Me.txtdob)
+        Me.GroupBox3.Controls.Add(Me.lbladd121)
+        Me.GroupBox3.Controls.Add(Me.txtadd1)
+        Me.GroupBox3.Controls.Add(Me.lblregnook21)
+        Me.GroupBox3.Controls.Add(Me.txtregnook)
+        Me.GroupBox3.Controls.Add(Me.lblconslant21)
+        Me.GroupBox3.Controls.Add(Me.txtconslant)
+        Me.GroupBox3.Controls.Add(Me.lbltype21)
+        Me.GroupBox3.Controls.Add(Me.txttype)
+        Me.GroupBox3.Controls.Add(Me.lblbarcode21)
+        Me.GroupBox3.Controls.Add(Me.txtbarcode)
+        '
         'receiptentrypathoerp
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1040, 488)
+        Me.ClientSize = New System.Drawing.Size(1040, 534)
         Me.Controls.Add(Me.TextBox5)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.TextBox4)
@@ -491,4 +661,14 @@ Partial Class receiptentrypathoerp
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents lblpatient21 As System.Windows.Forms.Label
+    Friend WithEvents lblrefby21 As System.Windows.Forms.Label
+    Friend WithEvents lblage21 As System.Windows.Forms.Label
+    Friend WithEvents lblgender21 As System.Windows.Forms.Label
+    Friend WithEvents lbldob21 As System.Windows.Forms.Label
+    Friend WithEvents lbladd121 As System.Windows.Forms.Label
+    Friend WithEvents lblregnook21 As System.Windows.Forms.Label
+    Friend WithEvents lblconslant21 As System.Windows.Forms.Label
+    Friend WithEvents lbltype21 As System.Windows.Forms.Label
+    Friend WithEvents lblbarcode21 As System.Windows.Forms.Label
 End Class

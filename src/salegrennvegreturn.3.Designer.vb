@@ -94,6 +94,7 @@ Partial Class salegrennvegreturn
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(155, 24)
         Me.TextBox1.TabIndex = 1
+        Me.TextBox1.Text = "0"
         '
         'txtaddress1
         '
