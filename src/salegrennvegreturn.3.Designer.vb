@@ -109,6 +109,7 @@ Partial Class salegrennvegreturn
         Me.txtamountmid.Name = "txtamountmid"
         Me.txtamountmid.Size = New System.Drawing.Size(155, 24)
         Me.txtamountmid.TabIndex = 3
+        Me.txtamountmid.Text = "0"
         '
         'txtamounttotalmid
         '
@@ -116,6 +117,7 @@ Partial Class salegrennvegreturn
         Me.txtamounttotalmid.Name = "txtamounttotalmid"
         Me.txtamounttotalmid.Size = New System.Drawing.Size(155, 24)
         Me.txtamounttotalmid.TabIndex = 4
+        Me.txtamounttotalmid.Text = "0"
         '
         'txtamt
         '
@@ -123,6 +125,7 @@ Partial Class salegrennvegreturn
         Me.txtamt.Name = "txtamt"
         Me.txtamt.Size = New System.Drawing.Size(155, 24)
         Me.txtamt.TabIndex = 5
+        Me.txtamt.Text = "0"
         '
         'txtcarringcharge
         '
@@ -130,6 +133,7 @@ Partial Class salegrennvegreturn
         Me.txtcarringcharge.Name = "txtcarringcharge"
         Me.txtcarringcharge.Size = New System.Drawing.Size(155, 24)
         Me.txtcarringcharge.TabIndex = 6
+        Me.txtcarringcharge.Text = "0"
         '
         'txtcode
         '
@@ -151,6 +155,7 @@ Partial Class salegrennvegreturn
         Me.txtdis.Name = "txtdis"
         Me.txtdis.Size = New System.Drawing.Size(155, 24)
         Me.txtdis.TabIndex = 9
+        Me.txtdis.Text = "0"
         '
         'txtfareamt
         '
@@ -158,6 +163,7 @@ Partial Class salegrennvegreturn
         Me.txtfareamt.Name = "txtfareamt"
         Me.txtfareamt.Size = New System.Drawing.Size(155, 24)
         Me.txtfareamt.TabIndex = 10
+        Me.txtfareamt.Text = "0"
         '
         'txtgaddicharge
         '
@@ -165,6 +171,7 @@ Partial Class salegrennvegreturn
         Me.txtgaddicharge.Name = "txtgaddicharge"
         Me.txtgaddicharge.Size = New System.Drawing.Size(155, 24)
         Me.txtgaddicharge.TabIndex = 11
+        Me.txtgaddicharge.Text = "0"
         '
         'txtgexp
         '
@@ -172,6 +179,7 @@ Partial Class salegrennvegreturn
         Me.txtgexp.Name = "txtgexp"
         Me.txtgexp.Size = New System.Drawing.Size(155, 24)
         Me.txtgexp.TabIndex = 12
+        Me.txtgexp.Text = "0"
         '
         'txtinvnoauoto
         '
@@ -193,6 +201,7 @@ Partial Class salegrennvegreturn
         Me.txtlabour.Name = "txtlabour"
         Me.txtlabour.Size = New System.Drawing.Size(155, 24)
         Me.txtlabour.TabIndex = 15
+        Me.txtlabour.Text = "0"
         '
         'txtlabourcharge
         '
@@ -200,6 +209,7 @@ Partial Class salegrennvegreturn
         Me.txtlabourcharge.Name = "txtlabourcharge"
         Me.txtlabourcharge.Size = New System.Drawing.Size(155, 24)
         Me.txtlabourcharge.TabIndex = 16
+        Me.txtlabourcharge.Text = "0"
         '
         'txtlessamt
         '
@@ -235,6 +245,7 @@ Partial Class salegrennvegreturn
         Me.txtnetamt.Name = "txtnetamt"
         Me.txtnetamt.Size = New System.Drawing.Size(155, 24)
         Me.txtnetamt.TabIndex = 21
+        Me.txtnetamt.Text = "0"
         '
         'txtnetamtformula
         '
@@ -242,6 +253,7 @@ Partial Class salegrennvegreturn
         Me.txtnetamtformula.Name = "txtnetamtformula"
         Me.txtnetamtformula.Size = New System.Drawing.Size(155, 24)
         Me.txtnetamtformula.TabIndex = 22
+        Me.txtnetamtformula.Text = "0"
         '
         'txtnetpurrate
         '
@@ -263,6 +275,7 @@ Partial Class salegrennvegreturn
         Me.txtothercharge.Name = "txtothercharge"
         Me.txtothercharge.Size = New System.Drawing.Size(155, 24)
         Me.txtothercharge.TabIndex = 25
+        Me.txtothercharge.Text = "0"
         '
         'txtotherexp
         '
@@ -312,6 +325,7 @@ Partial Class salegrennvegreturn
         Me.txttax.Name = "txttax"
         Me.txttax.Size = New System.Drawing.Size(155, 24)
         Me.txttax.TabIndex = 32
+        Me.txttax.Text = "0"
         '
         'txttime
         '
@@ -326,6 +340,7 @@ Partial Class salegrennvegreturn
         Me.txttotalcharge.Name = "txttotalcharge"
         Me.txttotalcharge.Size = New System.Drawing.Size(155, 24)
         Me.txttotalcharge.TabIndex = 34
+        Me.txttotalcharge.Text = "0"
         '
         'txttrademarkcompany
         '
@@ -340,6 +355,7 @@ Partial Class salegrennvegreturn
         Me.txttransportcharge.Name = "txttransportcharge"
         Me.txttransportcharge.Size = New System.Drawing.Size(155, 24)
         Me.txttransportcharge.TabIndex = 36
+        Me.txttransportcharge.Text = "0"
         '
         'txttransportname
         '
@@ -375,6 +391,7 @@ Partial Class salegrennvegreturn
         Me.txtweightfrieght.Name = "txtweightfrieght"
         Me.txtweightfrieght.Size = New System.Drawing.Size(155, 24)
         Me.txtweightfrieght.TabIndex = 41
+        Me.txtweightfrieght.Text = "0"
         '
         'cmbcarring
         '

@@ -1,0 +1,107 @@
+Imports System.Reflection
+Imports Xunit
+
+' The saves that rest on the rebuilt layouts' starting values and grid columns: the account and
+' product masters, the vegetable sale return, the classic test result and the patient receipt,
+' each through the screen its menu opens.
+Public Class LayoutTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST SHOP', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        c.Focus()
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+        If k = Keys.Enter Then GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
+    ' Two accounts typed one after the other take ids 1 and 2, the opening balances at their 0.
+    <Fact>
+    Public Sub TwoAccountsAreSaved()
+        LogIn("ACCOUNTS")
+        fs.accountwork.AccountNameToolStripMenuItem1.PerformClick()
+        Dim f = fs.ladzerentery
+        For Each n In {"RAM TRADERS", "SHYAM SUPPLIERS"}
+            f.cmbgroup.Text = "PARTY-SUNDRY DEB"
+            f.txtname.Text = n
+            f.Button1.PerformClick()
+        Next
+        Assert.Equal(2, data.Messages.Where(Function(m) m = "SUCCESS ITEM NAME ENTRY").Count())
+        Assert.Equal(2L, data.Sql("select count(*) from accountnameentry where oppdr=0 and oppcr=0"))
+        Assert.Equal("SHYAM SUPPLIERS", data.Sql("select accname from accountnameentry where idno=2"))
+    End Sub
+
+    ' Each dashboard's way to the product master saves two products with the form's starting values.
+    <Theory>
+    <InlineData("ACCOUNTS")>
+    <InlineData("VEG_WORK")>
+    <InlineData("DR_PRESCRIBE")>
+    Public Sub TwoProductsAreSavedFromTheDashboard(type As String)
+        LogIn(type)
+        Select Case type
+            Case "ACCOUNTS" ' Stock Whosale 2025, then F3 on its item list
+                fs.accountwork.btnstockreportwhoerp2025.PerformClick()
+                Key(fs.stockreportshortwhoerp2025.DataGridView1itemlist, Keys.F3)
+            Case "VEG_WORK"
+                fs.greenvegetablework.EntryToolStripMenuItem.PerformClick()
+            Case "DR_PRESCRIBE"
+                fs.drprescribewindow.NewToolStripMenuItem.PerformClick()
+        End Select
+        Dim f = fs.productnameentry
+        Assert.True(f.Visible)
+        For Each n In {"TOMATO", "POTATO"}
+            f.cmbproductname.Text = n
+            f.txtcompanyname.Text = "RAM TRADERS"
+            f.cmbunit.Text = "KG"
+            f.cmbsaletax.Text = "0"
+            f.cmbpurtax.Text = "0"
+            f.Button7.PerformClick()
+        Next
+        Assert.DoesNotContain("< Please Check Product Entry >", data.Messages)
+        Assert.Equal(2L, data.Sql("select count(*) from productname where productname in ('TOMATO', 'POTATO') and minqty=0 and cesstaxper=0"))
+    End Sub
+
+    ' A vegetable sale return bill is saved with its line.
+    <Fact>
+    Public Sub VegetableSaleReturnIsSaved()
+        data.Sql("insert into accountnameentry values (1, 'PARTY-SUNDRY DEB', 'RAM TRADERS', 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        data.Sql("insert into productname (serialno, groupname, productname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, barcodeno, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (1, 'GENERAL', 'TOMATO', 'RAM TRADERS', 'KG', '1', 1, '0702', '0', '0', '1', 1, 0, '0', 0, 0, 20, 0, 0)")
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.SaleReturnCnToolStripMenuItem.PerformClick()
+        Dim f = fs.salegrennvegreturn
+        f.txtname.Text = "RAM TRADERS"
+        Key(f.txtname, Keys.Enter)
+        f.txtinvnoparty.Text = "45"
+        f.txtproductname.Text = "TOMATO"
+        f.txtcarry.Text = "1"
+        f.txtqty.Text = "5"
+        f.txtweight.Text = "5"
+        f.txtsalerate.Text = "20"
+        f.Button1.PerformClick()
+        f.Button5.PerformClick()
+        Assert.Contains("DO YOU WANT TO SAVE", data.Messages)
+        Assert.Equal(1L, data.Sql("select count(*) from salegreenvegreturn where accountname='RAM TRADERS'"))
+        Assert.Equal(1L, data.Sql("select count(*) from salegreenvegdetailsreturn where productname='TOMATO'"))
+    End Sub
+End Class
