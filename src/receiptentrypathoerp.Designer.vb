@@ -182,6 +182,7 @@ Partial Class receiptentrypathoerp
         Me.txtdisamt.Name = "txtdisamt"
         Me.txtdisamt.Size = New System.Drawing.Size(160, 20)
         Me.txtdisamt.TabIndex = 12
+        Me.txtdisamt.Text = "0"
         '
         'txtnetrecamt
         '
@@ -189,6 +190,7 @@ Partial Class receiptentrypathoerp
         Me.txtnetrecamt.Name = "txtnetrecamt"
         Me.txtnetrecamt.Size = New System.Drawing.Size(160, 20)
         Me.txtnetrecamt.TabIndex = 13
+        Me.txtnetrecamt.Text = "0"
         '
         'GroupBox2
         '
@@ -283,6 +285,7 @@ Partial Class receiptentrypathoerp
         Me.txtmaxbillno.Name = "txtmaxbillno"
         Me.txtmaxbillno.Size = New System.Drawing.Size(160, 20)
         Me.txtmaxbillno.TabIndex = 25
+        Me.txtmaxbillno.Text = "0"
         '
         'cmbservicename
         '

@@ -104,4 +104,40 @@ Public Class LayoutTests
         Assert.Equal(1L, data.Sql("select count(*) from salegreenvegreturn where accountname='RAM TRADERS'"))
         Assert.Equal(1L, data.Sql("select count(*) from salegreenvegdetailsreturn where productname='TOMATO'"))
     End Sub
+
+    ' A saved report opened on the classic result screen takes a corrected result.
+    <Fact>
+    Public Sub ClassicTestResultIsSaved()
+        data.Sql("insert into registration (regid, namepatient, age, mob1, sex, consltant, refby, address1, manualregno, agemonth, ageday) values (1, 'RAVI KUMAR', '46', '9876543210', 'MALE', 'DR SHARMA', 'DR MEHTA', '12 MG ROAD', '', 0, 0)")
+        data.Sql("insert into newtestdonereport (reportregno, customerid, datereport, reporttime, doctorname, remarks, patientname, address1, col13, age, sex, testname, idno, col28) values (1, 1, '2026-11-03 00:00:00', '10:00', 'DR MEHTA', '', 'RAVI KUMAR', '12 MG ROAD', '2026-11-05 00:00:00', '46', 'MALE', 'HAEMOGLOBIN', '1', '')")
+        data.Sql("insert into newtestdonedetail values ('HAEMOGLOBIN', '13.0 - 17.0', '13.5', '1', '1', '1', '17', '13', 'g/dL', '1', '0', '', 'RAVI KUMAR', '')")
+        LogIn("HOSPITAL_PATHO")
+        Dim f = fs.newtestdone
+        f.Show()
+        f.cmbtestregnumber.SelectedIndex = 0
+        Assert.Equal("RAVI KUMAR", f.txtname.Text)
+        f.MaskedTextimetime.Rows(0).Cells(2).Value = "14.2"
+        f.Button3.PerformClick()
+        Assert.Equal("14.2", data.Sql("select result from newtestdonedetail where testdonreg='1' and parameter='HAEMOGLOBIN'"))
+    End Sub
+
+    ' A patient's receipt from the hospital menu is saved with its service line.
+    <Fact>
+    Public Sub PatientReceiptIsSaved()
+        data.Sql("insert into registration (regid, regbillno, namepatient, age, mob1, sex, consltant, refby, address1, manualregno, agemonth, ageday, dateofbirth, patienttype, barcodeno, nameofgroup) values (1, 1, 'RAVI KUMAR', '46', '9876543210', 'MALE', 'DR SHARMA', 'DR MEHTA', '12 MG ROAD', '', 0, 0, '1980-03-05 00:00:00', 'OPD', '1', '')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem11.PerformClick()
+        Dim f = fs.receiptentrypathoerp
+        f.txtregno.Text = "1"
+        Key(f.txtregno, Keys.Enter)
+        Assert.Equal("RAVI KUMAR", f.txtpatient.Text)
+        f.cmbcashcredit.Text = "CASH"
+        f.cmbservicename.Text = "HAEMOGLOBIN"
+        f.txtadjustno.Text = "1"
+        f.txtamount.Text = "500"
+        f.txtmaxbillno.Text = "1"
+        f.btnok.PerformClick()
+        Assert.Equal(500.0, data.Sql("select cashpay from moneyreceiptamt where regno=1 and pateintname='RAVI KUMAR'"))
+        Assert.Equal(1L, data.Sql("select count(*) from receipttype where servicename='HAEMOGLOBIN'"))
+    End Sub
 End Class
