@@ -32,6 +32,8 @@ Public Class apisetup
             While connection.reader.Read = True
                 txtapi.Text = connection.reader.Item(0)
                 txtapi2.Text = connection.reader.Item(1)
+                connection.apistr = txtapi.Text
+                connection.apistr1 = txtapi2.Text
             End While
             connection.reader.Close()
 
@@ -51,6 +53,8 @@ Public Class apisetup
             connection.cmd.Parameters.AddWithValue("@api1", txtapi.Text)
             connection.cmd.Parameters.AddWithValue("@api2", txtapi2.Text)
             connection.cmd.ExecuteNonQuery()
+            connection.apistr = txtapi.Text
+            connection.apistr1 = txtapi2.Text
             ' The row is already saved here, so a failed send shows an error but keeps the new
             ' addresses.
             smssuccesssetup()

@@ -33,7 +33,7 @@ Public Class blockmsg
     Private Sub admission_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
-            cmd = New OleDb.OleDbCommand("select * from blocksms where type='sale'", cnt)
+            cmd = New OleDb.OleDbCommand("select * from blocksms where type='reg'", cnt)
             reader = cmd.ExecuteReader
 
             ' If a type has no row, its box keeps its unchecked designer default. If it has

@@ -33,9 +33,11 @@ Public Class login
                 homepage.Labelcompany.Text = ComboBox1.Text
                 homepage.Label7.Text = ComboBox1.Text
                 homepage.Label2user.Text = txtuserid.Text
+                homepage.Label6path.Text = Application.StartupPath
 
                 accountwork.txtusername.Text = txtuserid.Text
                 accountwork.lblaccounttype.Text = reader.Item(2)
+                accountwork.Label6path.Text = Application.StartupPath
 
                 greenvegetablework.lblusername.Text = txtuserid.Text
                 greenvegetablework.Labelcompany.Text = ComboBox1.Text

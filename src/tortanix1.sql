@@ -1161,3 +1161,10 @@ INSERT INTO settingoption VALUES(0,'0','0',0,0,'0',0,0,0,'0','1','0','0','0','0'
 INSERT INTO login VALUES('Admin','Admin','');
 -- The sales settings row that setup's updates expect, with the values they write (updatesoftware.3.vb).
 INSERT INTO salessetup VALUES('0','0','0','2','2','Qty-Loose','Qty','Loose','0','Batch No','0','0','0','0','Rate Rt','Trade Rt','0','0','0','R','SHOW','Expiry Dt','1','0','0','0',0,1,2,1,1,0,0,0,0,0,0,0,0,0,0,0,0,0,0,'Sale Who','Sale Retail','Purchase Entry','New Receipt','New Voucher','Ledger',0,0,'NO',0,0,'N','0','S',0,0,0,0,0,0,0,1,0,0,0,0,0,0,'SALE','A','0','0','N',0,0,'R','WIN',0,1,0,1,'Frieght.','Add/less.',0,0);
+-- The financial year (1 April to 31 March) in which the file is made; setup's own steps for this
+-- table (updatesoftware.7.vb) then leave it as it is.
+CREATE TABLE financialyeardate (
+  startdate DATETIME,
+  enddate DATETIME
+);
+INSERT INTO financialyeardate VALUES(strftime('%Y', 'now', 'localtime', 'start of month', '-3 months') || '-04-01 00:00:00', strftime('%Y', 'now', 'localtime', 'start of month', '-3 months', '+1 year') || '-03-31 00:00:00');

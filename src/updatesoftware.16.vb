@@ -187,7 +187,7 @@ Partial Public Class updatesoftware
         End Try
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ' Owning the header window keeps it above this form and closes it along with this form.
         Me.AddOwnedForm(Conpanyheadear)
         Conpanyheadear.Show()
