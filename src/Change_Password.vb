@@ -197,7 +197,7 @@ Partial Public Class Change_Password
             End If
 
 
-            If ckhdischargeentry.Checked = True Then
+            If chktestnameentry.Checked = True Then
 
                 cmd = New OleDbCommand("update userlock set testnamenew='1' where username=?", cnt)
                 cmd.Parameters.AddWithValue("?", ComboBox2.Text)
@@ -470,7 +470,7 @@ Partial Public Class Change_Password
             End If
 
 
-            If CheckBox3.Checked = True Then
+            If chkpurupdatemed.Checked = True Then
 
                 cmd = New OleDbCommand("update userlock set purupdatemed='1' where username=?", cnt)
                 cmd.Parameters.AddWithValue("?", ComboBox2.Text)

@@ -1,0 +1,143 @@
+Imports System.Data.OleDb
+Partial Public Class Change_Password
+
+    ' The users of the login table, for the boxes that pick a user.
+    Private Sub Change_Password_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            cmd = New OleDbCommand("select username from login", cnt)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                cmbcurrentuser.Items.Add(reader(0))
+                CMBusernameDELETE.Items.Add(reader(0))
+                ComboBox2.Items.Add(reader(0))
+                ComboBox4.Items.Add(reader(0))
+            End While
+            reader.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ' True when the login table holds this user with this password.
+    Function userfound(ByVal username As String, ByVal password As String) As Boolean
+        cmd = New OleDbCommand("select * from login where username=? and password=?", cnt)
+        cmd.Parameters.AddWithValue("@username", username)
+        cmd.Parameters.AddWithValue("@password", password)
+        reader = cmd.ExecuteReader
+        userfound = reader.HasRows
+        reader.Close()
+    End Function
+
+    ' A user's userlock row, every right as the setup step starts it (userlocksetting in updatesoftware).
+    Sub userlockrow(ByVal username As String, ByVal password As String, ByVal usertype As String)
+        cmd = New OleDbCommand("insert into userlock (username,userpassword,usertype,regn,regu,regd,moneyn,moneyu,moneyd,regreceivefeeamt,dischargeentry,dischargeupdate,dischargedel,testnamenew,testnameupdate,testnamedel,samplenew,sampleupdate,sampledel,ipdnew,ipdupdate,ipddel,entrydatelock,testentry,testupdate,testdelete,feeentry,feeupdate,feedelete,diagnosisentry,diagnosisupdate,diagnosisdel,usercontrol,regdatelock,hospitalinmedicinelock,saledelmed,purdelmed,receiptdelmed,voucherdelmed,saleupdatemed,purupdatemed,recupdatemed,vouupdatemed,dailycollectionhos,openinglock,lockdatesamplevourec,voun,vouu,voud,opticalbillupdate,opticalbilldelete,hosnamechangeold,sampleratelock) values(?,?,?,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,0,1,0,0,0,0,0,0,0,0,0)", cnt)
+        cmd.Parameters.AddWithValue("@username", username)
+        cmd.Parameters.AddWithValue("@userpassword", password)
+        cmd.Parameters.AddWithValue("@usertype", usertype)
+        cmd.ExecuteNonQuery()
+    End Sub
+
+    ' A new user: its login row and its userlock row.
+    Sub newuser(ByVal username As String, ByVal password As String, ByVal type As String, ByVal usertype As String)
+        Try
+            cmd = New OleDbCommand("select * from login where username=?", cnt)
+            cmd.Parameters.AddWithValue("@username", username)
+            reader = cmd.ExecuteReader
+            If reader.HasRows Then
+                reader.Close()
+                MsgBox("<-- User Name Already Exists -->")
+                Return
+            End If
+            reader.Close()
+            cmd = New OleDbCommand("insert into login (username,[password],[type]) values(?,?,?)", cnt)
+            cmd.Parameters.AddWithValue("@username", username)
+            cmd.Parameters.AddWithValue("@password", password)
+            cmd.Parameters.AddWithValue("@type", type)
+            cmd.ExecuteNonQuery()
+            userlockrow(username, password, usertype)
+            cmbcurrentuser.Items.Add(username)
+            CMBusernameDELETE.Items.Add(username)
+            ComboBox2.Items.Add(username)
+            ComboBox4.Items.Add(username)
+            MsgBox("<---- Success ---->")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ' Change Password: the old password must match, and the new one be entered twice alike.
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Try
+            If userfound(cmbcurrentuser.Text, txtcurrentpass.Text) = False Then
+                MsgBox("User Id or Password is incorrect")
+                Return
+            End If
+            If txtnewpass.Text <> txtreenterpass.Text Then
+                MsgBox("<-- New Password And Re-Enter Password Not Match -->")
+                Return
+            End If
+            cmd = New OleDbCommand("update login set [password]=? where username=?", cnt)
+            cmd.Parameters.AddWithValue("@password", txtnewpass.Text)
+            cmd.Parameters.AddWithValue("@username", cmbcurrentuser.Text)
+            cmd.ExecuteNonQuery()
+            MsgBox("<---- Password Changed ---->")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ' User Name Delete: the user's login row and its userlock row.
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Try
+            If userfound(CMBusernameDELETE.Text, TXTCURRENTPASSDELETE.Text) = False Then
+                MsgBox("User Id or Password is incorrect")
+                Return
+            End If
+            If MsgBox("DO YOU WANT TO DELETE : " & CMBusernameDELETE.Text, MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                cmd = New OleDbCommand("delete from login where username=?", cnt)
+                cmd.Parameters.AddWithValue("@username", CMBusernameDELETE.Text)
+                cmd.ExecuteNonQuery()
+                cmd = New OleDbCommand("delete from userlock where username=?", cnt)
+                cmd.Parameters.AddWithValue("@username", CMBusernameDELETE.Text)
+                cmd.ExecuteNonQuery()
+                MsgBox("<---- Success ---->")
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ' Create User Name & Password.
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        newuser(txtnewuser.Text, txtnewpassword.Text, cmbtype.Text, "user")
+    End Sub
+
+    ' Create Admin Name & Password.
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+        newuser(txtadminname.Text, txtadminpassword.Text, cmbadminsoftwaretype.Text, "admin")
+    End Sub
+
+    ' User Setting: saves the ticked rights of the user in ComboBox2, making its userlock row
+    ' first where it has none.
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        Try
+            cmd = New OleDbCommand("select * from userlock where username=?", cnt)
+            cmd.Parameters.AddWithValue("@username", ComboBox2.Text)
+            reader = cmd.ExecuteReader
+            Dim found As Boolean = reader.HasRows
+            reader.Close()
+            If found = False Then
+                userlockrow(ComboBox2.Text, txtuserpass.Text, "user")
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Return
+        End Try
+        userlocksetting()
+        MsgBox("<---- Success ---->")
+    End Sub
+
+    Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, Button4.Click, Button5.Click, Button7.Click, Button9.Click, Button12.Click, Button17.Click
+        Me.Close()
+    End Sub
+End Class
