@@ -61,9 +61,9 @@ Partial Public Class accountwork
             Labelmobileno.Text = reader(2)
             lblcompanyemail.Text = reader(3)
 
-            DateTimePicker2.Text = reader(5)
-            DateTimePicker1start.Text = reader(4)
-            DateTimePicker2end.Text = reader(5)
+            DateTimePicker2.Text = reader(5) & ""
+            DateTimePicker1start.Text = reader(4) & ""
+            DateTimePicker2end.Text = reader(5) & ""
             Labelstate.Text = reader(6)
             txtupiname.Text = reader(7)
             txtpayername.Text = reader(8)
