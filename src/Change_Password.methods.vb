@@ -4,13 +4,14 @@ Partial Public Class Change_Password
     ' The users of the login table, for the boxes that pick a user.
     Private Sub Change_Password_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            cmd = New OleDbCommand("select username from login", cnt)
+            cmd = New OleDbCommand("select username,password,type from login", cnt)
             reader = cmd.ExecuteReader
             While reader.Read
                 cmbcurrentuser.Items.Add(reader(0))
                 CMBusernameDELETE.Items.Add(reader(0))
                 ComboBox2.Items.Add(reader(0))
                 ComboBox4.Items.Add(reader(0))
+                DataGridView1.Rows.Add(reader(0), reader(1), reader(2) & "", "Add User Lock")
             End While
             reader.Close()
         Catch ex As Exception
@@ -135,6 +136,54 @@ Partial Public Class Change_Password
         End Try
         userlocksetting()
         MsgBox("<---- Success ---->")
+    End Sub
+
+    ' User Lock Update: the grid's button gives a user its userlock row where it has none.
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        If e.RowIndex < 0 Or e.ColumnIndex <> 3 Then Return
+        Try
+            Dim username As String = DataGridView1.Rows(e.RowIndex).Cells(0).Value
+            cmd = New OleDbCommand("select * from userlock where username=?", cnt)
+            cmd.Parameters.AddWithValue("@username", username)
+            reader = cmd.ExecuteReader
+            Dim found As Boolean = reader.HasRows
+            reader.Close()
+            If found = False Then
+                userlockrow(username, DataGridView1.Rows(e.RowIndex).Cells(1).Value & "", "user")
+            End If
+            MsgBox("<---- Success ---->")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ' User Lock Update: saves the passwords and types edited in the grid.
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        Try
+            For i = 0 To DataGridView1.Rows.Count - 1
+                cmd = New OleDbCommand("update login set [password]=?,[type]=? where username=?", cnt)
+                cmd.Parameters.AddWithValue("@password", DataGridView1.Rows(i).Cells(1).Value & "")
+                cmd.Parameters.AddWithValue("@type", DataGridView1.Rows(i).Cells(2).Value & "")
+                cmd.Parameters.AddWithValue("@username", DataGridView1.Rows(i).Cells(0).Value & "")
+                cmd.ExecuteNonQuery()
+            Next
+            MsgBox("<---- Success ---->")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ' Password And Version: the ticked box fills in the login form's user and password at start
+    ' (salessetup.passwordenebal, which login reads).
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        Try
+            cmd = New OleDbCommand("update salessetup set passwordenebal=?", cnt)
+            cmd.Parameters.AddWithValue("@passwordenebal", If(chkloginpassword.Checked, 1, 0))
+            cmd.ExecuteNonQuery()
+            MsgBox("<---- Success ---->")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, Button4.Click, Button5.Click, Button7.Click, Button9.Click, Button12.Click, Button17.Click
