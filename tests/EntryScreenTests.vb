@@ -1,0 +1,44 @@
+Imports Xunit
+
+' The entry screens whose rows the present screens read: each is opened from its menu after a
+' HOSPITAL_PATHO login, two rows are typed in and saved, and the screen that reads them shows them.
+Public Class EntryScreenTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST CLINIC', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("update login set type='HOSPITAL_PATHO'")
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub RoomsEnteredAreOfferedByTheBedBooking()
+        fs.homepage.NewToolStripMenuItem15.PerformClick()
+        Dim f = fs.Roomname
+        For Each room In {"GENERAL BED 1|GENERAL|500", "PRIVATE 1|PRIVATE|1500"}
+            Dim v = room.Split("|"c)
+            f.txtroomname.Text = v(0)
+            f.cmbroomtype.Text = v(1)
+            f.txtrentamt.Text = v(2)
+            f.btndoneroom.PerformClick()
+        Next
+        Assert.Equal("3", f.txtroomidno.Text)
+        fs.homepage.NewToolStripMenuItem9.PerformClick()
+        Dim b = fs.Roombooking
+        Assert.Equal({"GENERAL BED 1", "PRIVATE 1"}, b.Cmbroomname.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
+        b.Cmbroomname.SelectedIndex = 1
+        Assert.Equal("1500", b.txtroomcharge.Text)
+        Assert.Equal("NO", b.txtroombooked.Text)
+    End Sub
+End Class
