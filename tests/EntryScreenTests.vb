@@ -41,4 +41,22 @@ Public Class EntryScreenTests
         Assert.Equal("1500", b.txtroomcharge.Text)
         Assert.Equal("NO", b.txtroombooked.Text)
     End Sub
+
+    <Fact>
+    Public Sub DoctorsEnteredAreOfferedAsRefByInSampleEntry()
+        fs.homepage.DoctorNameToolStripMenuItem.PerformClick()
+        Dim f = fs.Doctorname
+        For Each dr In {"DR MEHTA|MBBS", "DR RAO|MD"}
+            f.txtdoctorname.Text = dr.Split("|"c)(0)
+            f.txtqualification.Text = dr.Split("|"c)(1)
+            f.Button1.PerformClick()
+        Next
+        Assert.Equal(2, f.DataGridView1doctorname.Rows.Count)
+        fs.homepage.NewToolStripMenuItem7.PerformClick()
+        Dim s = fs.sampleentry
+        s.CheckBox8.Checked = True
+        s.cmbdoctor.Text = "DR"
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.cmbdoctor, {New KeyPressEventArgs("R"c)})
+        Assert.Equal({"DR MEHTA MBBS", "DR RAO MD"}, s.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value).ToArray())
+    End Sub
 End Class
