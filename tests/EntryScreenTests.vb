@@ -59,4 +59,21 @@ Public Class EntryScreenTests
         GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.cmbdoctor, {New KeyPressEventArgs("R"c)})
         Assert.Equal({"DR MEHTA MBBS", "DR RAO MD"}, s.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value).ToArray())
     End Sub
+
+    <Fact>
+    Public Sub PackagesEnteredAreListedByThePackageSetup()
+        fs.homepage.DiagnosticNameToolStripMenuItem.PerformClick()
+        Dim f = fs.diagnosticname
+        For Each p In {"CATARACT PACKAGE|12000", "DELIVERY PACKAGE|15000"}
+            f.txtdiagnosticname.Text = p.Split("|"c)(0)
+            f.cmbdiagnosticgroup.Text = "PACKAGE"
+            f.txtdiagnosticcharge.Text = p.Split("|"c)(1)
+            f.Button1.PerformClick()
+        Next
+        fs.homepage.PackaeSeupToolStripMenuItem.PerformClick()
+        Dim s = fs.packagesetupentry
+        Assert.Equal({"CATARACT PACKAGE", "DELIVERY PACKAGE"}, s.cmbpackagename.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
+        s.cmbpackagename.SelectedIndex = 1
+        Assert.Equal("15000", s.TextBox1.Text)
+    End Sub
 End Class
