@@ -76,4 +76,23 @@ Public Class EntryScreenTests
         s.cmbpackagename.SelectedIndex = 1
         Assert.Equal("15000", s.TextBox1.Text)
     End Sub
+
+    <Fact>
+    Public Sub VouchersEnteredAreSubtractedInTheDailyCollection()
+        fs.homepage.NewToolStripMenuItem8.PerformClick()
+        Dim f = fs.expensesentryhospital
+        For Each v In {"ELECTRICITY|1200", "STATIONERY|300"}
+            f.txtaccountname.Text = v.Split("|"c)(0)
+            f.txtexpamt.Text = v.Split("|"c)(1)
+            f.btnok.PerformClick()
+        Next
+        fs.homepage.DailyCollectionAndExpenseToolStripMenuItem.PerformClick()
+        Dim d = fs.dailycollection
+        d.cmbdepartment.Text = "EXP A/C"
+        d.Button13.PerformClick()
+        Assert.Equal("1500", d.txtvoucheramt.Text)
+        Assert.Equal("-1500", d.txttotalamt.Text)
+        fs.homepage.VoucherReportUpdateToolStripMenuItem.PerformClick()
+        Assert.Equal("1500", CStr(fs.expensesreporthospital.DataGridView1registrationrpt.Rows(2).Cells(3).Value))
+    End Sub
 End Class
