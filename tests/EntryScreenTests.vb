@@ -95,4 +95,20 @@ Public Class EntryScreenTests
         fs.homepage.VoucherReportUpdateToolStripMenuItem.PerformClick()
         Assert.Equal("1500", CStr(fs.expensesreporthospital.DataGridView1registrationrpt.Rows(2).Cells(3).Value))
     End Sub
+
+    <Fact>
+    Public Sub AppointmentsEnteredAreListedByTheAppointmentReport()
+        fs.homepage.EntryToolStripMenuItem.PerformClick()
+        Dim f = fs.appointmententry
+        For Each a In {"RAVI KUMAR|10:30 AM", "SITA DEVI|11:00 AM"}
+            f.txtaccountname.Text = a.Split("|"c)(0)
+            f.cmbmeettime.Text = a.Split("|"c)(1)
+            f.txtmob1.Text = "9876543210"
+            f.Button1.PerformClick()
+        Next
+        fs.homepage.ReportAndUpdateToolStripMenuItem.PerformClick()
+        Dim r = fs.appoimentreport
+        Assert.Equal({"RAVI KUMAR 10:30 AM 1", "SITA DEVI 11:00 AM 2"}, r.DataGridView1registrationrpt.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(1).Value & " " & x.Cells(6).Value & " " & x.Cells(8).Value).ToArray())
+        Assert.Equal(Today, CDate(r.DataGridView1registrationrpt.Rows(0).Cells(0).Value))
+    End Sub
 End Class
