@@ -351,14 +351,14 @@ CREATE TABLE roombooking (
   regbillno DOUBLE
 );
 CREATE TABLE roomname (
-  roomname TEXT(255) COLLATE NOCASE,
-  booked DOUBLE,
   roomidno DOUBLE,
-  roomremarks TEXT(255) COLLATE NOCASE,
+  roomname TEXT(255) COLLATE NOCASE,
   roomtype TEXT(255) COLLATE NOCASE,
-  netame DOUBLE,
+  taxname TEXT(255) COLLATE NOCASE,
   rentamt DOUBLE,
-  taxname TEXT(255) COLLATE NOCASE
+  netame DOUBLE,
+  roomremarks TEXT(255) COLLATE NOCASE,
+  booked DOUBLE
 );
 CREATE TABLE testnamedetail (
   parameter TEXT(255) COLLATE NOCASE,
@@ -916,15 +916,15 @@ CREATE TABLE drivername (
   usevan TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE appointmententry (
-  accountname TEXT(255) COLLATE NOCASE,
-  serialno TEXT(255) COLLATE NOCASE,
+  serialno DOUBLE,
   dateentry DATETIME,
-  col4 TEXT(255) COLLATE NOCASE,
-  col5 TEXT(255) COLLATE NOCASE,
-  col6 TEXT(255) COLLATE NOCASE,
-  col7 TEXT(255) COLLATE NOCASE,
-  col8 TEXT(255) COLLATE NOCASE,
-  col9 TEXT(255) COLLATE NOCASE
+  accountname TEXT(255) COLLATE NOCASE,
+  apptype TEXT(255) COLLATE NOCASE,
+  accounttype TEXT(255) COLLATE NOCASE,
+  mob1 TEXT(255) COLLATE NOCASE,
+  doctorname TEXT(255) COLLATE NOCASE,
+  meettime TEXT(255) COLLATE NOCASE,
+  remarks TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE employeducation (
   regid TEXT(255) COLLATE NOCASE,

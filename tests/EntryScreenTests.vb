@@ -1,0 +1,114 @@
+Imports Xunit
+
+' The entry screens whose rows the present screens read: each is opened from its menu after a
+' HOSPITAL_PATHO login, two rows are typed in and saved, and the screen that reads them shows them.
+Public Class EntryScreenTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST CLINIC', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("update login set type='HOSPITAL_PATHO'")
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub RoomsEnteredAreOfferedByTheBedBooking()
+        fs.homepage.NewToolStripMenuItem15.PerformClick()
+        Dim f = fs.Roomname
+        For Each room In {"GENERAL BED 1|GENERAL|500", "PRIVATE 1|PRIVATE|1500"}
+            Dim v = room.Split("|"c)
+            f.txtroomname.Text = v(0)
+            f.cmbroomtype.Text = v(1)
+            f.txtrentamt.Text = v(2)
+            f.btndoneroom.PerformClick()
+        Next
+        Assert.Equal("3", f.txtroomidno.Text)
+        fs.homepage.NewToolStripMenuItem9.PerformClick()
+        Dim b = fs.Roombooking
+        Assert.Equal({"GENERAL BED 1", "PRIVATE 1"}, b.Cmbroomname.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
+        b.Cmbroomname.SelectedIndex = 1
+        Assert.Equal("1500", b.txtroomcharge.Text)
+        Assert.Equal("NO", b.txtroombooked.Text)
+    End Sub
+
+    <Fact>
+    Public Sub DoctorsEnteredAreOfferedAsRefByInSampleEntry()
+        fs.homepage.DoctorNameToolStripMenuItem.PerformClick()
+        Dim f = fs.Doctorname
+        For Each dr In {"DR MEHTA|MBBS", "DR RAO|MD"}
+            f.txtdoctorname.Text = dr.Split("|"c)(0)
+            f.txtqualification.Text = dr.Split("|"c)(1)
+            f.Button1.PerformClick()
+        Next
+        Assert.Equal(2, f.DataGridView1doctorname.Rows.Count)
+        fs.homepage.NewToolStripMenuItem7.PerformClick()
+        Dim s = fs.sampleentry
+        s.CheckBox8.Checked = True
+        s.cmbdoctor.Text = "DR"
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.cmbdoctor, {New KeyPressEventArgs("R"c)})
+        Assert.Equal({"DR MEHTA MBBS", "DR RAO MD"}, s.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub PackagesEnteredAreListedByThePackageSetup()
+        fs.homepage.DiagnosticNameToolStripMenuItem.PerformClick()
+        Dim f = fs.diagnosticname
+        For Each p In {"CATARACT PACKAGE|12000", "DELIVERY PACKAGE|15000"}
+            f.txtdiagnosticname.Text = p.Split("|"c)(0)
+            f.cmbdiagnosticgroup.Text = "PACKAGE"
+            f.txtdiagnosticcharge.Text = p.Split("|"c)(1)
+            f.Button1.PerformClick()
+        Next
+        fs.homepage.PackaeSeupToolStripMenuItem.PerformClick()
+        Dim s = fs.packagesetupentry
+        Assert.Equal({"CATARACT PACKAGE", "DELIVERY PACKAGE"}, s.cmbpackagename.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
+        s.cmbpackagename.SelectedIndex = 1
+        Assert.Equal("15000", s.TextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub VouchersEnteredAreSubtractedInTheDailyCollection()
+        fs.homepage.NewToolStripMenuItem8.PerformClick()
+        Dim f = fs.expensesentryhospital
+        For Each v In {"ELECTRICITY|1200", "STATIONERY|300"}
+            f.txtaccountname.Text = v.Split("|"c)(0)
+            f.txtexpamt.Text = v.Split("|"c)(1)
+            f.btnok.PerformClick()
+        Next
+        fs.homepage.DailyCollectionAndExpenseToolStripMenuItem.PerformClick()
+        Dim d = fs.dailycollection
+        d.cmbdepartment.Text = "EXP A/C"
+        d.Button13.PerformClick()
+        Assert.Equal("1500", d.txtvoucheramt.Text)
+        Assert.Equal("-1500", d.txttotalamt.Text)
+        fs.homepage.VoucherReportUpdateToolStripMenuItem.PerformClick()
+        Assert.Equal("1500", CStr(fs.expensesreporthospital.DataGridView1registrationrpt.Rows(2).Cells(3).Value))
+    End Sub
+
+    <Fact>
+    Public Sub AppointmentsEnteredAreListedByTheAppointmentReport()
+        fs.homepage.EntryToolStripMenuItem.PerformClick()
+        Dim f = fs.appointmententry
+        For Each a In {"RAVI KUMAR|10:30 AM", "SITA DEVI|11:00 AM"}
+            f.txtaccountname.Text = a.Split("|"c)(0)
+            f.cmbmeettime.Text = a.Split("|"c)(1)
+            f.txtmob1.Text = "9876543210"
+            f.Button1.PerformClick()
+        Next
+        fs.homepage.ReportAndUpdateToolStripMenuItem.PerformClick()
+        Dim r = fs.appoimentreport
+        Assert.Equal({"RAVI KUMAR 10:30 AM 1", "SITA DEVI 11:00 AM 2"}, r.DataGridView1registrationrpt.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(1).Value & " " & x.Cells(6).Value & " " & x.Cells(8).Value).ToArray())
+        Assert.Equal(Today, CDate(r.DataGridView1registrationrpt.Rows(0).Cells(0).Value))
+    End Sub
+End Class
