@@ -1,0 +1,69 @@
+Imports System.Reflection
+Imports Xunit
+
+' The patient jobs of a HOSPITAL_PATHO login, each through the menu or link that opens it: a new
+' patient's registration, the IPD service bill, the discharge bill and summary, the patient ledger
+' and the daily collection.
+Public Class PatientJobTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST CLINIC', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("update login set type='HOSPITAL_PATHO'")
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' Two new patients saved through Save and Save & Print; the second is then picked for edit,
+    ' renamed and updated.
+    <Fact>
+    Public Sub RegisteringPatientsSavesAndUpdatesThem()
+        fs.homepage.NewToolStripMenuItem10.PerformClick()
+        Dim f = fs.registration
+        Assert.True(f.Visible)
+        f.Button11.PerformClick()
+        Assert.Equal("PLEASE ENTER NAME", fs.massagealert.lblalertname.Text)
+        f.cmbnewoldgroup.Text = "NEW"
+        f.txtname.Text = "RAVI KUMAR"
+        f.txtyear.Text = "46"
+        f.cmbgender.Text = "MALE"
+        f.txtviewfee.Text = "350"
+        f.txtcashpay.Text = "300"
+        f.Button11.PerformClick()
+        f.txtname.Text = "SITA DEVI"
+        f.Button13.PerformClick()
+        Assert.Equal("RAVI KUMAR", data.Sql("select namepatient from registration where regid=1 and regbillno=1"))
+        Assert.Equal(300.0, data.Sql("select paidfee from registration where regid=1"))
+        Assert.Equal("SITA DEVI", data.Sql("select namepatient from registration where regid=2 and regbillno=2"))
+        Assert.Equal("SITA DEVI", data.Sql("select r1 from reporta where r6='2'"))
+        Assert.True(fs.regview.Visible)
+        Assert.Equal("3", f.txtregno.Text)
+        f.TabControl1.SelectedTab = f.TabPage2
+        f.RadioButton5.Checked = True
+        f.cmbbarcodeserach.Text = "2"
+        Key(f.cmbbarcodeserach, Keys.Enter)
+        f.DataGridView3.CurrentCell = f.DataGridView3.Rows(0).Cells(1)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView3, {New DataGridViewCellEventArgs(1, 0)})
+        Assert.Equal("SITA DEVI", f.txtnameedit.Text)
+        f.txtnameedit.Text = "SITA RANI"
+        f.Button3.PerformClick()
+        Assert.Equal("SITA RANI", data.Sql("select namepatient from registration where regid=2"))
+        Assert.Equal(2L, data.Sql("select count(*) from registration"))
+        Assert.Equal("SITA RANI", data.Sql("select r1 from reporta"))
+        Assert.Equal(3L, data.Sql("select count(*) from userwork where entrytype='REG'"))
+    End Sub
+End Class
