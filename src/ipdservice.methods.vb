@@ -43,7 +43,7 @@ Partial Class ipdservice
                 txtmanualregno.Text = reader(8)
                 txtmobileno.Text = reader(9)
                 DateTimePicker1.Text = reader(10)
-                cmbrednoedit.Text = reader(4)
+                If cmbrednoedit.Text <> CStr(reader(4)) Then cmbrednoedit.Text = reader(4)
                 txtipdno.Text = reader(4)
                 Label9.Text = reader(11)
             End While
@@ -211,6 +211,67 @@ Partial Class ipdservice
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' A patient picked by reg no: loaded as ipdserviceedit loads one; an admitted patient with no
+    ''' IPD rows yet gets the bed of the room booking in ipdserviceadd, as ipdpatientdirect puts it.
+    ''' </summary>
+    Private Sub cmbregno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbregno.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            cmbrednoedit.Text = cmbregno.Text
+            Call ipdserviceedit()
+            If DataGridView1ipd.Rows.Count = 0 Then
+                ipdserviceadd.DataGridView1ipdaddnew.Rows.Clear()
+                cmd = New OleDbCommand("select nameofroom,roomcharge,dateadmitt,patientname,nameofroom from roombooking where regnumber=? and regbillno=?", cnt)
+                cmd.Parameters.AddWithValue("?", Val(txtregno.Text))
+                cmd.Parameters.AddWithValue("?", Val(txtregmaxbillno.Text))
+                reader = cmd.ExecuteReader
+                While reader.Read
+                    ipdserviceadd.DataGridView1ipdaddnew.Rows.Add("ROOM BOOKING-" & reader(0), "Bed-Allow", reader(1), 1, reader(1), "DELETE", txtipdno.Text, reader(2), reader(3), txtregno.Text, reader(4), 0)
+                End While
+                reader.Close()
+                If ipdserviceadd.DataGridView1ipdaddnew.Rows.Count > 0 Then
+                    Me.AddOwnedForm(ipdserviceadd)
+                    ipdserviceadd.Show()
+                End If
+            End If
+            cmbservicename.Select()
+        End If
+    End Sub
+
+    Private Sub txtcharge_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcharge.TextChanged, txtqty.TextChanged
+        txtamount.Text = Val(txtcharge.Text) * Val(txtqty.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Add &amp; Save: the service line into ipdservice, as ipdservicequatation's Button5 adds
+    ''' one to its estimate.
+    ''' </summary>
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        If txtrecamt.Text = "" Then txtrecamt.Text = "0"
+        If txtqty.Text = "" Then txtqty.Text = "1"
+        Try
+            txttaxamt.Text = Val(txtamount.Text) * Val(txttaxper.Text) / 100
+            cmd = New OleDbCommand("insert into ipdservice values(?,?,?,?,?,'delete',?,?,?,?,?,?," & 0 & ",?,?,?,?,?,?,?,?,?)", cnt)
+            For Each v In New Object() {cmbservicename.Text, cmbdoctorcons.Text, Val(txtcharge.Text), Val(txtqty.Text), Val(txtamount.Text), Val(txtipdno.Text), datetimepickerservicedt.Text, DateTimePicker1.Text, txtname.Text, Val(txtregno.Text), txtroomname.Text, Val(txtrecamt.Text), homepage.Label2user.Text, homepage.lbltime.Text, txtayshmanopdno.Text, txtservicegroup.Text, Val(txtregmaxbillno.Text), Val(txtascno.Text) + 1, Val(txttaxper.Text), Val(txttaxamt.Text)}
+                cmd.Parameters.AddWithValue("?", v)
+            Next
+            cmd.ExecuteNonQuery()
+            DataGridView1ipd.Rows.Add(cmbservicename.Text, cmbdoctorcons.Text, txtcharge.Text, txtqty.Text, txtamount.Text, "Delete", txtipdno.Text, datetimepickerservicedt.Text, txtname.Text, txtregno.Text, txtrecamt.Text, txtservicegroup.Text, Val(txtascno.Text) + 1, txttaxper.Text, txttaxamt.Text)
+            txtascno.Text = Val(txtascno.Text) + 1
+            txtamounttotal.Text = Val(txtamounttotal.Text) + Val(txtamount.Text)
+            txttotaltaxamt.Text = Val(txttotaltaxamt.Text) + Val(txttaxamt.Text)
+            txtpay.Text = Val(txtpay.Text) + Val(txtrecamt.Text)
+            txtdues.Text = Val(txtamounttotal.Text) - Val(txtpay.Text)
+            If Val(txtamounttotal.Text) < Val(txtpay.Text) Then Label31.Text = "Adv Amt" Else Label31.Text = "Dues Amt"
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        cmbservicename.Text = ""
+        txtcharge.Text = 0
+        txtrecamt.Text = 0
+        datetimepickerservicedt.Select()
     End Sub
 
 End Class

@@ -66,4 +66,42 @@ Public Class PatientJobTests
         Assert.Equal("SITA RANI", data.Sql("select r1 from reporta"))
         Assert.Equal(3L, data.Sql("select count(*) from userwork where entrytype='REG'"))
     End Sub
+    ' A registered patient, as the registration screen leaves one, admitted to a bed.
+    Private Sub Admit(regno As Integer, name As String)
+        data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, mob1, age, sex, paidfee, consltant, manualregno, regbillno) values ('NEW', '2026-12-14 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', '9876543210', '40', 'MALE', 0, 'DR SHARMA', '', " & regno & ")")
+        data.Sql("insert into roombooking (ipdno, dateadmitt, regnumber, nameofroom, ""add"", roomcharge, entrytime, patientname, regbillno) values (" & regno & ", '2026-12-14 00:00:00', " & regno & ", 'GENERAL WARD', 'BED " & regno & "', 500, '10:00', '" & name & "', " & regno & ")")
+    End Sub
+
+    ' Two admitted patients: the first's bed is added from its room booking, then a service line
+    ' for each is saved and the first's bill printed.
+    <Fact>
+    Public Sub IpdServiceBillSavesTheBedAndServicesOfAdmittedPatients()
+        Admit(1, "RAVI KUMAR")
+        Admit(2, "SITA DEVI")
+        fs.homepage.NewToolStripMenuItem17.PerformClick()
+        Dim f = fs.ipdservice
+        f.cmbregno.Text = "1"
+        Key(f.cmbregno, Keys.Enter)
+        Assert.Equal("RAVI KUMAR", f.txtname.Text)
+        Assert.True(fs.ipdserviceadd.Visible)
+        fs.ipdserviceadd.Button6.PerformClick()
+        Assert.Equal(500.0, data.Sql("select amount from ipdservice where regnoipd=1 and doctocrname='Bed-Allow'"))
+        f.cmbservicename.Text = "DRESSING"
+        f.txtcharge.Text = "200"
+        f.txtqty.Text = "2"
+        f.Button5.PerformClick()
+        Assert.Equal(400.0, data.Sql("select amount from ipdservice where regnoipd=1 and servicename='DRESSING' and regbillno=1 and ascno=2"))
+        f.Button3.PerformClick()
+        Assert.Equal(2L, data.Sql("select count(*) from reporta where r4='RAVI KUMAR'"))
+        Assert.True(fs.ipdserviceview.Visible)
+        f.cmbregno.Text = "2"
+        Key(f.cmbregno, Keys.Enter)
+        Assert.Equal("SITA DEVI", f.txtname.Text)
+        f.cmbservicename.Text = "OXYGEN"
+        f.txtcharge.Text = "300"
+        f.txtqty.Text = "1"
+        f.Button5.PerformClick()
+        Assert.Equal("SITA DEVI", data.Sql("select patientname from ipdservice where regnoipd=2 and servicename='OXYGEN' and amount=300"))
+        Assert.Equal("300", f.txtamounttotal.Text)
+    End Sub
 End Class
