@@ -125,6 +125,32 @@ Public Class multideleteting
         ' CellContentClick also fires for clicks in text cells. Only a click in the button column
         ' (index 5) goes on to delete.
         If DataGridView1registrationrpt.CurrentRow.Cells(5).Selected = True Then
+            ' In sample mode the row's sample and its tests are deleted by idno, as Button3 does.
+            If lbldeletetype.Text = "SAMPLE" Then
+                If MsgBox("DO YOU TO - D E L E T E", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                    Try
+                        connection.cmd = New OleDb.OleDbCommand("delete from  sampleentry where idno=?", connection.cnt)
+                        connection.cmd.Parameters.AddWithValue("@idno", DataGridView1registrationrpt.CurrentRow.Cells(1).Value)
+                        connection.cmd.ExecuteNonQuery()
+                        connection.cmd = New OleDb.OleDbCommand("delete from  sampledetails where idno=?", connection.cnt)
+                        connection.cmd.Parameters.AddWithValue("@idno", DataGridView1registrationrpt.CurrentRow.Cells(1).Value)
+                        connection.cmd.ExecuteNonQuery()
+                        connection.cmd = New OleDb.OleDbCommand("insert into userwork values('SAMPLE','DELETE',?,?,?,?,0,?,?,?)", connection.cnt)
+                        connection.cmd.Parameters.AddWithValue("@p1", Convert.ToString(DataGridView1registrationrpt.CurrentRow.Cells(1).Value))
+                        connection.cmd.Parameters.AddWithValue("@p2", homepage.DATETIMEPIKER1today.Text)
+                        connection.cmd.Parameters.AddWithValue("@p3", Convert.ToString(DataGridView1registrationrpt.CurrentRow.Cells(1).Value))
+                        connection.cmd.Parameters.AddWithValue("@p4", Convert.ToString(DataGridView1registrationrpt.CurrentRow.Cells(3).Value))
+                        connection.cmd.Parameters.AddWithValue("@p5", homepage.Label2user.Text)
+                        connection.cmd.Parameters.AddWithValue("@p6", homepage.lbltime.Text)
+                        connection.cmd.Parameters.AddWithValue("@p7", homepage.DATETIMEPIKER1today.Text)
+                        connection.cmd.ExecuteNonQuery()
+                        DataGridView1registrationrpt.Rows.Remove(DataGridView1registrationrpt.CurrentRow)
+                    Catch ex As Exception
+                        MsgBox(ex.Message)
+                    End Try
+                End If
+                Exit Sub
+            End If
 
             Try
                 connection.cmd = New OleDb.OleDbCommand("select regnoipd from ipdservice where regnoipd=? and regbillno=?", connection.cnt)

@@ -25,7 +25,7 @@ Public Class registrationreporteye
             ' Both ends of the range are the same home-page date, so the form opens on that one
             ' day's registrations. Dates go into #...# literals as MM-dd-yyyy because Access SQL
             ' reads such literals month first, whatever the Windows locale is.
-            cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,group,age,sex,paidfee,patienttype,mob1,address1 from registration where regdate between #" & homepage.DATETIMEPIKER1today.Value.ToString("MM-dd-yyyy") & "# and #" & homepage.DATETIMEPIKER1today.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
+            cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,[group],age,sex,paidfee,patienttype,mob1,address1 from registration where regdate between #" & homepage.DATETIMEPIKER1today.Value.ToString("MM-dd-yyyy") & "# and #" & homepage.DATETIMEPIKER1today.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
             reader = cmd.ExecuteReader
             Do While (reader.Read() = True)
                 newdate = reader(0)
@@ -90,7 +90,7 @@ Public Class registrationreporteye
                 txttotalreg.Text = 0
                 Dim newdate As Date
                 DataGridView1registrationrpt.Rows.Clear()
-                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,group,age,sex,paidfee,patienttype,mob1,address1 from registration order by regid desc", cnt)
+                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,[group],age,sex,paidfee,patienttype,mob1,address1 from registration order by regid desc", cnt)
                 reader = cmd.ExecuteReader
                 Do While (reader.Read() = True)
                     newdate = reader(0)
@@ -113,7 +113,7 @@ Public Class registrationreporteye
                 DataGridView1registrationrpt.Rows.Clear()
                 ' Between is inclusive at both ends, so equal from and to dates list that single
                 ' day.
-                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,group,age,sex,paidfee,patienttype,mob1,address1 from registration where regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
+                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,[group],age,sex,paidfee,patienttype,mob1,address1 from registration where regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
                 reader = cmd.ExecuteReader
                 Do While (reader.Read() = True)
                     newdate = reader(0)
@@ -355,7 +355,7 @@ Public Class registrationreporteye
                 Dim newdate As Date
                 DataGridView1registrationrpt.Rows.Clear()
                 ' Val on the box text: empty text gives regid=0, and "12a" gives 12.
-                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,group,age,sex,paidfee,patienttype,mob1,address1 from registration where regid=" & Val(txtregno.Text) & " and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
+                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,[group],age,sex,paidfee,patienttype,mob1,address1 from registration where regid=" & Val(txtregno.Text) & " and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
                 reader = cmd.ExecuteReader
                 Do While (reader.Read() = True)
                     newdate = reader(0)
@@ -381,7 +381,7 @@ Public Class registrationreporteye
                 txttotalreg.Text = 0
                 Dim newdate As Date
                 DataGridView1registrationrpt.Rows.Clear()
-                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,group,age,sex,paidfee,patienttype,mob1,address1 from registration where regbillno=" & Val(txtbillno.Text) & " and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
+                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,[group],age,sex,paidfee,patienttype,mob1,address1 from registration where regbillno=" & Val(txtbillno.Text) & " and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
                 reader = cmd.ExecuteReader
                 Do While (reader.Read() = True)
                     newdate = reader(0)
@@ -407,7 +407,7 @@ Public Class registrationreporteye
                 txttotalreg.Text = 0
                 Dim newdate As Date
                 DataGridView1registrationrpt.Rows.Clear()
-                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,group,age,sex,paidfee,patienttype,mob1,address1 from registration where patientno=" & Val(txtpatientno.Text) & " and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
+                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,[group],age,sex,paidfee,patienttype,mob1,address1 from registration where patientno=" & Val(txtpatientno.Text) & " and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
                 reader = cmd.ExecuteReader
                 Do While (reader.Read() = True)
                     newdate = reader(0)
@@ -432,7 +432,7 @@ Public Class registrationreporteye
                 txttotalreg.Text = 0
                 Dim newdate As Date
                 DataGridView1registrationrpt.Rows.Clear()
-                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,group,age,sex,paidfee,patienttype,mob1,address1 from registration where namepatient like ? and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
+                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,[group],age,sex,paidfee,patienttype,mob1,address1 from registration where namepatient like ? and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
                 ' OLE DB binds ? placeholders by position and ignores the name. The % on both
                 ' sides makes this a substring match, so an empty box lists every row in range
                 ' whose name is not null.
@@ -461,7 +461,7 @@ Public Class registrationreporteye
                 txttotalreg.Text = 0
                 Dim newdate As Date
                 DataGridView1registrationrpt.Rows.Clear()
-                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,group,age,sex,paidfee,patienttype,mob1,address1 from registration where sex=? and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
+                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,[group],age,sex,paidfee,patienttype,mob1,address1 from registration where sex=? and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
                 ' This is an exact match on the combo text, so typed text other than MALE or
                 ' FEMALE matches only that literal value.
                 cmd.Parameters.AddWithValue("@sex", cmbpatientgender.Text)
@@ -489,7 +489,7 @@ Public Class registrationreporteye
                 txttotalreg.Text = 0
                 Dim newdate As Date
                 DataGridView1registrationrpt.Rows.Clear()
-                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,group,age,sex,paidfee,patienttype,mob1,address1 from registration where mob1 like ? and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
+                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,[group],age,sex,paidfee,patienttype,mob1,address1 from registration where mob1 like ? and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
                 cmd.Parameters.AddWithValue("@mob1", "%" & txtmobno.Text & "%")
                 reader = cmd.ExecuteReader
                 Do While (reader.Read() = True)
@@ -515,7 +515,7 @@ Public Class registrationreporteye
                 txttotalreg.Text = 0
                 Dim newdate As Date
                 DataGridView1registrationrpt.Rows.Clear()
-                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,group,age,sex,paidfee,patienttype,mob1,address1 from registration where address1 like ? and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
+                cmd = New OleDbCommand("select regdate,regid,regbillno,patientno,namepatient,[group],age,sex,paidfee,patienttype,mob1,address1 from registration where address1 like ? and regdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
                 cmd.Parameters.AddWithValue("@address1", "%" & txtaddress1.Text & "%")
                 reader = cmd.ExecuteReader
                 Do While (reader.Read() = True)
