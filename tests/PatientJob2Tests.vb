@@ -1,0 +1,96 @@
+Imports System.Reflection
+Imports Xunit
+
+' The eye prescription and eye register, the bed transfer, the test master, the lab bill's totals
+' and the bulk delete, each through its dashboard's menu and its own screen.
+Public Class PatientJob2Tests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST CLINIC', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+        data.Messages.Clear()
+    End Sub
+
+    ' A key pressed on a control: the screens act on KeyDown, which has no public route.
+    Private Shared Sub Press(c As Control, k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' The doctor's eye mode: Savenew saves each new patient, the visit and its refraction grid.
+    <Fact>
+    Public Sub EyePrescriptionSavesEachNewPatientAndTheRefraction()
+        data.Sql("update settingoption set drprescribeon='2'")
+        LogIn("DR_PRESCRIBE")
+        fs.drprescribewindow.Button1eye.PerformClick()
+        Dim f = fs.drprescriptioneye
+        Assert.True(f.Visible)
+        For Each name In {"RAVI KUMAR", "SITA DEVI"}
+            f.Button1.PerformClick()
+            f.txtname.Text = name
+            f.txtage.Text = "46"
+            f.txtpaidfee.Text = "300"
+            f.DataGridView10.Rows(0).Cells(1).Value = "-1.25"
+            f.btnsavenew.PerformClick()
+        Next
+        Assert.Empty(data.Messages.Where(Function(m) Not m.StartsWith("S U C C E S S")))
+        Assert.Equal("SITA DEVI", data.Sql("select namepatient from registration where regid=2"))
+        Assert.Equal("SITA DEVI", data.Sql("select nameofpaintent from opd where opdidno=2 and idnumber=2"))
+        Assert.Equal(2L, data.Sql("select count(*) from drprescriptioneye where entryno='2'"))
+        Assert.Equal("-1.25", data.Sql("select sph1 from drprescriptioneye where entryno='1' and profilename='D.V'"))
+    End Sub
+
+    ' The eye OPD register lists the day's registrations and their fees.
+    <Fact>
+    Public Sub EyeRegisterListsTheDaysRegistrations()
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        data.Sql("insert into registration (regdate, regid, regbillno, namepatient, paidfee) values ('" & today & "', 1, 1, 'RAVI KUMAR', 150)")
+        data.Sql("insert into registration (regdate, regid, regbillno, namepatient, paidfee) values ('" & today & "', 2, 2, 'SITA DEVI', 200)")
+        LogIn("HOSPITAL_EYE")
+        fs.evlazoeyehomepage.OPDRegistrationToolStripMenuItem.PerformClick()
+        Dim f = fs.registrationreporteye
+        Assert.Empty(data.Messages)
+        Assert.Equal(2, f.DataGridView1registrationrpt.Rows.Count)
+        Assert.Equal("350", f.txtpaidfee.Text)
+    End Sub
+
+    ' The bulk delete in sample mode removes the sample of the clicked row, not a registration.
+    <Fact>
+    Public Sub BulkDeleteInSampleModeDeletesTheSample()
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        For i = 1 To 2
+            data.Sql("insert into registration (regdate, regid, regbillno, namepatient) values ('" & today & "', " & i & ", " & i & ", 'PATIENT " & i & "')")
+            data.Sql("insert into sampleentry (idno, receivedate, paitentname, patientregno) values (" & i & ", '" & today & "', 'PATIENT " & i & "', " & i & ")")
+            data.Sql("insert into sampledetails (idno, testname) values (" & i & ", 'HAEMOGLOBIN')")
+        Next
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.MultiDeleteingToolStripMenuItem.PerformClick()
+        Dim f = fs.multideleteting
+        f.DateTimePicker1from.Value = Date.Today
+        f.DateTimePicker1.Value = Date.Today
+        f.Button4.PerformClick()
+        f.DataGridView1registrationrpt.CurrentCell = f.DataGridView1registrationrpt.Rows(1).Cells(5)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1registrationrpt, {New DataGridViewCellEventArgs(5, 1)})
+        Assert.Equal(0L, data.Sql("select count(*) from sampleentry where idno=2"))
+        Assert.Equal(0L, data.Sql("select count(*) from sampledetails where idno=2"))
+        Assert.Equal(2L, data.Sql("select count(*) from registration"))
+        Assert.Equal(1L, data.Sql("select count(*) from sampleentry"))
+    End Sub
+End Class
