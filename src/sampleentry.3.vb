@@ -9,7 +9,7 @@ Partial Public Class sampleentry
     ''' inputs. With "Y", they are summed from grid columns. Any other value, Nothing included,
     ''' leaves every amount box as it is.
     ''' </summary>
-    Dim billwisecalc As String
+    Dim billwisecalc As String = "N"
 
     Friend WithEvents txtidno As System.Windows.Forms.TextBox
     Friend WithEvents DATETIMEPIKER1testbooking As System.Windows.Forms.DateTimePicker

@@ -272,6 +272,13 @@ Partial Public Class sampleentry
                 End If
             End While
             reader.Close()
+            ' The bill's totals are worked bill-wise ("Y") or test by test ("N", setup's default).
+            cmd = New OleDb.OleDbCommand("select billwisecalc from samplesetup", cnt)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                billwisecalc = reader.Item(0) & ""
+            End While
+            reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -93,4 +93,28 @@ Public Class PatientJob2Tests
         Assert.Equal(2L, data.Sql("select count(*) from registration"))
         Assert.Equal(1L, data.Sql("select count(*) from sampleentry"))
     End Sub
+    ' The lab bill's totals follow the bill-wise setting: with it off, each test is paid in full.
+    <Fact>
+    Public Sub LabBillSavesWhatWasPaid()
+        data.Sql("insert into samplesetup (billwisecalc) values ('N')")
+        data.Sql("insert into registration (regid, namepatient, age, mob1, sex, consltant, refby, address1, manualregno, agemonth, ageday) values (1, 'RAVI KUMAR', '46', '9876543210', 'MALE', 'DR SHARMA', 'DR MEHTA', '12 MG ROAD', '', 0, 0)")
+        data.Sql("insert into testname (testid, testname, codeoftest, nettestcost, testgroup, nameofchech) values (1, 'HAEMOGLOBIN', 'HB', 150, 'HAEMATOLOGY', 'HAEMATOLOGY')")
+        data.Sql("insert into testname (testid, testname, codeoftest, nettestcost, testgroup, nameofchech) values (2, 'ESR', 'ESR', 80, 'HAEMATOLOGY', 'HAEMATOLOGY')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem7.PerformClick()
+        Dim f = fs.sampleentry
+        f.cmbregnoday.Text = "1"
+        Press(f.cmbregnoday, Keys.Enter)
+        For i = 0 To 1
+            f.cmbtestname.Text = ""
+            Press(f.cmbtestname, Keys.Enter)
+            Dim picker = fs.inventortestnamesample.DataGridView1
+            picker.CurrentCell = picker.Rows(i).Cells(0)
+            Press(picker, Keys.Enter)
+        Next
+        Assert.Equal(2, f.DataGridView1username.Rows.Count)
+        Press(f.cmbtestname, Keys.Escape)
+        Assert.Equal(230.0, CDbl(data.Sql("select paidamt from sampleentry where patientregno=1")))
+        Assert.Equal(0.0, CDbl(data.Sql("select dueamt from sampleentry where patientregno=1")))
+    End Sub
 End Class
