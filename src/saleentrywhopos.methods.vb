@@ -1,0 +1,91 @@
+Imports System.Data.OleDb
+Partial Public Class saleentrywhopos
+
+    ' Button1 is the bill's save button (ComboBox1's Enter lands on it for a new bill); the save
+    ' is written in Button6_Click.
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Button6_Click(sender, e)
+    End Sub
+
+    ' Enter on the item name lists its batches with stock in DataGridView1ALLNOBATCH, in the order
+    ' the product lists fill it (0, batch, mrp, sale, pur, scheme, disper, expiry, sale tax, stock).
+    Private Sub txtproductname_KeyDown(sender As Object, e As KeyEventArgs) Handles txtproductname.KeyDown
+        If e.KeyCode = Keys.Enter And txtproductname.Text <> "" Then
+            DataGridView1ALLNOBATCH.Rows.Clear()
+            cmd = New OleDbCommand("select st.totalstock,st.batchno,st.mrprate,st.salerate,st.purrate,st.scheme,st.disper,st.expirydate,p.saletax from stockentry st,productname p where st.productname=p.productname and st.productname=? and totalstock<>0", cnt)
+            cmd.Parameters.AddWithValue("?", txtproductname.Text)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                DataGridView1ALLNOBATCH.Rows.Add(0, reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(0))
+            End While
+            reader.Close()
+            If DataGridView1ALLNOBATCH.Rows.Count > 0 Then
+                DataGridView1ALLNOBATCH.Show()
+                DataGridView1ALLNOBATCH.CurrentCell = DataGridView1ALLNOBATCH.Rows(0).Cells(1)
+                DataGridView1ALLNOBATCH.Select()
+            End If
+        End If
+    End Sub
+
+    Private Sub txtsalerate_KeyDown(sender As Object, e As KeyEventArgs) Handles txtsalerate.KeyDown
+        If e.KeyCode = Keys.Enter Then txtqty.Select()
+    End Sub
+
+    ' Enter on the quantity adds the line in the grid's column order, the order the save writes to
+    ' salewhosaledetail (23 ascno, 11 loose qty, 24 pack, 28 series ...), and totals the bill.
+    Private Sub txtqty_KeyDown(sender As Object, e As KeyEventArgs) Handles txtqty.KeyDown
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        If txtproductname.Text = "" Or Val(txtqty.Text) = 0 Or DataGridView1ALLNOBATCH.CurrentRow Is Nothing Then Exit Sub
+        Dim amount As Decimal = Val(txtsalerate.Text) * Val(txtqty.Text)
+        Dim disamt As Decimal = Math.Round(amount * Val(txtdisper.Text) / 100 + Val(txtdisamt.Text), 2)
+        Dim gstamt As Decimal = Math.Round((amount - disamt) * Val(txtgstper.Text) / 100, 2)
+        Dim netamt As Decimal = amount - disamt + gstamt
+        Dim pack2 As Decimal = 1
+        Dim ascno As Integer = DataGridView1itemsale.Rows.Count + 1
+        Try
+            cmd = New OleDbCommand("select pack2 from productname where productname=?", cnt)
+            cmd.Parameters.AddWithValue("?", txtproductname.Text)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                pack2 = Val(reader(0))
+            End While
+            reader.Close()
+            cmd = New OleDbCommand("select max(ascno) from salewhosaledetail", cnt)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                If Not IsDBNull(reader(0)) Then ascno = reader(0) + ascno
+            End While
+            reader.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        Dim batch As DataGridViewRow = DataGridView1ALLNOBATCH.CurrentRow
+        DataGridView1itemsale.Rows.Add(txtproductname.Text, txtbatchno.Text, txtmrp.Text, txtsalerate.Text, txtqty.Text, Val(txtfree.Text), Val(txtdisper.Text), Val(txtdisamt.Text), Val(txtgstper.Text), amount,
+                                       batch.Cells(7).Value, Val(txtqty.Text) + Val(txtfree.Text), disamt, amount - disamt, gstamt, Math.Round(netamt / Val(txtqty.Text), 2), netamt, 0, 0, 0,
+                                       0, "0", txtsalerate.Text, ascno, pack2, batch.Cells(4).Value, txtsalerate.Text, txtitemnotes1.Text, txtseries.Text, txtitemnotes2.Text)
+        Dim amt, dis, tax, net, qty, mrpvalue As Decimal
+        For Each row As DataGridViewRow In DataGridView1itemsale.Rows
+            amt = amt + Val(row.Cells(9).Value)
+            dis = dis + Val(row.Cells(12).Value)
+            tax = tax + Val(row.Cells(14).Value)
+            net = net + Val(row.Cells(16).Value)
+            qty = qty + Val(row.Cells(11).Value)
+            mrpvalue = mrpvalue + Val(row.Cells(2).Value) * Val(row.Cells(4).Value)
+        Next
+        txtamt.Text = amt
+        txtdis.Text = dis
+        txttax.Text = tax
+        txttotalqty.Text = qty
+        txtmrpvalue.Text = mrpvalue
+        txtcashdisamt.Text = Math.Round(net * Val(txtcashdisper.Text) / 100, 2)
+        net = net - Val(txtcashdisamt.Text) + Val(txtfrieghtamt.Text)
+        txtrounded.Text = Math.Round(net) - net
+        txtnetamt.Text = Math.Round(net)
+        txtproductname.Text = ""
+        txtbatchno.Text = ""
+        txtbatchno.Enabled = True
+        txtqty.Text = ""
+        txtfree.Text = ""
+        txtproductname.Select()
+    End Sub
+End Class

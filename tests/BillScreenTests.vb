@@ -1,0 +1,72 @@
+Imports System.Reflection
+Imports Xunit
+
+' The classic bill screens, each opened by its dashboard link or menu on a data file set up by the
+' setup screen, with an account, a product and an opening stock batch put straight into it.
+Public Class BillScreenTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST SHOP', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+        For Each acc In {"1, 'PARTY-SUNDRY DEB', 'RAM TRADERS'", "2, 'PARTY-SUNDRY CRE', 'SHYAM SUPPLIERS'"}
+            data.Sql("insert into accountnameentry values (" & acc & ", 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        Next
+        data.Sql("insert into productname (serialno, groupname, productname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, barcodeno, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (1, 'GENERAL', 'TOMATO KETCHUP', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', '890100001', 1, 0, '0', 0, 0, 110, 0, 0)")
+        data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values ('TOMATO KETCHUP', 0, 'B1', '2027-03-10 00:00:00', 10, 0, 120, 110, 100, 80, '0', 0, '0', 10, 800, 'B1', 110, 80, 80)")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        c.Focus()
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' Types each "control=value" pair's value (when one is given) and presses Enter there.
+    Private Shared Sub Enter(f As Form, ParamArray steps As String())
+        For Each s In steps
+            Dim p = s.Split("="c)
+            Dim c = f.Controls.Find(p(0), True)(0)
+            If p.Length > 1 Then c.Text = p(1)
+            Key(c, Keys.Enter)
+        Next
+    End Sub
+
+    Private Shared Sub Click(l As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
+    End Sub
+
+    <Fact>
+    Public Sub WholesaleSaleEntrySavesTheBillAndTakesItFromStock()
+        LogIn("ACCOUNTS")
+        Click(fs.accountwork.linksalewho)
+        Dim f = fs.saleentrywho
+        f.txtname.Text = "RAM TRADERS"
+        f.cmbinvmode.Text = "CREDIT"
+        f.txtotherrec.Text = "0"
+        Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=3")
+        Assert.Equal("370", f.txtnetamt.Text)
+        f.Button1.PerformClick()
+        Console.WriteLine("MSG: " & String.Join(" | ", data.Messages) & " GRID " & f.DataGridView1.Rows.Count & " " & f.txtnetamt.Text)
+        Assert.Equal(369.6, data.Sql("select netamt from salewhosaledetail where productname='TOMATO KETCHUP' and batchno='B1' and saleqty=3 and gstamt=39.6"))
+        Assert.Equal(370.0, data.Sql("select netamt from saleentrywho where accountname='RAM TRADERS' and entrytype='SALE-W' and receiveamt=0"))
+        Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+End Class
