@@ -64,7 +64,6 @@ Public Class BillScreenTests
         Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=3")
         Assert.Equal("370", f.txtnetamt.Text)
         f.Button1.PerformClick()
-        Console.WriteLine("MSG: " & String.Join(" | ", data.Messages) & " GRID " & f.DataGridView1.Rows.Count & " " & f.txtnetamt.Text)
         Assert.Equal(369.6, data.Sql("select netamt from salewhosaledetail where productname='TOMATO KETCHUP' and batchno='B1' and saleqty=3 and gstamt=39.6"))
         Assert.Equal(370.0, data.Sql("select netamt from saleentrywho where accountname='RAM TRADERS' and entrytype='SALE-W' and receiveamt=0"))
         Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
