@@ -68,4 +68,21 @@ Public Class BillScreenTests
         Assert.Equal(370.0, data.Sql("select netamt from saleentrywho where accountname='RAM TRADERS' and entrytype='SALE-W' and receiveamt=0"))
         Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
+
+    <Fact>
+    Public Sub PurchaseLinkSavesAPurchaseBillAndItsStock()
+        LogIn("ACCOUNTS")
+        Click(fs.accountwork.LinkLabel2)
+        Dim f = fs.purchaseentry
+        Assert.Equal("1", f.txtinvnoauoto.Text)
+        Enter(f, "txtname=SHYAM SUPPLIERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
+              "txtproductname=TOMATO KETCHUP", "txtmrp=120", "txtpurrate=80", "txtqty=5", "txtdisper", "txtdisamt", "txttaxper=12",
+              "txtsaleratepur=110", "txttraderate=100")
+        f.Button6.PerformClick()
+        f.txtinvnoparty.Text = "PB-9"
+        f.Button1.PerformClick()
+        Assert.Equal(448.0, data.Sql("select netamt from purchaseentry where invno='PB-9' and accountname='SHYAM SUPPLIERS' and entryno=1"))
+        Assert.Equal(1L, data.Sql("select count(*) from purchaseentrydetail where productname='TOMATO KETCHUP' and saleqty=5 and purrate=80"))
+        Assert.Equal(15.0, data.Sql("select sum(totalstock) from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
 End Class
