@@ -85,4 +85,20 @@ Public Class BillScreenTests
         Assert.Equal(1L, data.Sql("select count(*) from purchaseentrydetail where productname='TOMATO KETCHUP' and saleqty=5 and purrate=80"))
         Assert.Equal(15.0, data.Sql("select sum(totalstock) from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
+
+    ' The credit note screen logs its work with the accounts dashboard's date, so that dashboard is
+    ' open (an accounts login) when the medicine menu's Sale Return is used.
+    <Fact>
+    Public Sub SaleReturnMenuSavesACreditNoteAndPutsTheStockBack()
+        LogIn("ACCOUNTS")
+        fs.homepage.NewToolStripMenuItem4.PerformClick()
+        Dim f = fs.creditnoteentry
+        Enter(f, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
+              "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=2", "txtdisper", "txtdisamt", "txttaxper")
+        f.Button6.PerformClick()
+        f.Button1save.PerformClick()
+        Assert.Equal(246.4, data.Sql("select netamt from creditnotedetail where productname='TOMATO KETCHUP' and saleqty=2"))
+        Assert.Equal(246.0, data.Sql("select netamt from creditnoteentry where accountname='RAM TRADERS'"))
+        Assert.Equal(12.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
 End Class
