@@ -414,7 +414,7 @@ Partial Class estimateoutwhosalepos
         Me.lblactualrate.Name = "lblactualrate"
         Me.lblactualrate.Size = New System.Drawing.Size(155, 24)
         Me.lblactualrate.TabIndex = 508
-        Me.lblactualrate.Text = "Actualrate"
+        Me.lblactualrate.Text = "0"
         '
         'lblbackdues
         '

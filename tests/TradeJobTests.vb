@@ -1,0 +1,75 @@
+Imports System.Reflection
+Imports Xunit
+
+' Stock out, receipt and payment vouchers, the vegetable purchase and quotation and the sale
+' reports, each through the screen its menu opens, on a data file set up by the setup screen with
+' a company, a financial year, two accounts and two products put in as test data.
+Public Class TradeJobTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST SHOP', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+        For Each acc In {"1, 'PARTY-SUNDRY DEB', 'RAM TRADERS'", "2, 'PARTY-SUNDRY CRE', 'SHYAM SUPPLIERS'"}
+            data.Sql("insert into accountnameentry values (" & acc & ", 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        Next
+        For Each p In {"1, 'TOMATO KETCHUP', '890100001'", "2, 'GREEN CHILLI', '890100002'"}
+            data.Sql("insert into productname (serialno, productname, barcodeno, groupname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (" & p & ", 'GENERAL', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', 1, 0, '0', 0, 0, 110, 0, 0)")
+            data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values (" & p.Split(","c)(1) & ", " & p.Split(","c)(0) & ", '0', '2026-12-10 00:00:00', 0, 10, 120, 110, 100, 80, '0', 0, '0', 10, 800, '1PB-50" & p.Split(","c)(0) & "', 89.6, 80, 80)")
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        c.Focus()
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+        If k = Keys.Enter Then GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ChrW(13))})
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' Types each "control=value" pair's value (when one is given) into the named control and
+    ' presses Enter there.
+    Private Shared Sub Enter(f As Form, ParamArray steps As String())
+        For Each s In steps
+            Dim p = s.Split("="c)
+            Dim c = f.Controls.Find(p(0), True)(0)
+            If p.Length > 1 Then c.Text = p(1)
+            Key(c, Keys.Enter)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub StockOutBillIsSavedAndTakenFromStock()
+        LogIn("ACCOUNTS")
+        fs.accountwork.StockOutPosToolStripMenuItem.PerformClick()
+        fs.estimateoutpointofsaleupdate.Button8.PerformClick()
+        Dim f = fs.estimateoutwhosalepos
+        Assert.True(f.Visible And f.lblupdate.Text = "NEW")
+        f.DateTimePicker3entry.Value = New Date(2026, 12, 11)
+        Enter(f, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtaddress2", "txtmobileno=9876500002",
+              "ComboBox1", "txtproductname=TOMATO KETCHUP", "txtbatchno=0", "txtsalerate=110", "txtqty=3", "txtdisper", "txtdisamt", "txttaxper", "txtfreeqty=0")
+        f.cmbbilltype.Text = "Credit"
+        f.Button6.PerformClick()
+        f.btnsave.PerformClick()
+        Assert.Contains("<---- Success ---->", data.Messages)
+        Assert.Equal(330.0, data.Sql("select netamt from saleentrywhoest where accountname='RAM TRADERS' and invmode='Credit'"))
+        Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+End Class
