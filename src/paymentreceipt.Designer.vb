@@ -1,15 +1,12 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class paymentreceipt
-    Inherits System.Windows.Forms.Form
+    Inherits quickaccounting
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.Label6 = New System.Windows.Forms.Label()
-        Me.Label17 = New System.Windows.Forms.Label()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.TextBox3 = New System.Windows.Forms.TextBox()
         Me.TextBox4 = New System.Windows.Forms.TextBox()
         Me.txtactiveacs = New System.Windows.Forms.TextBox()
@@ -41,37 +38,10 @@ Partial Class paymentreceipt
         Me.DateTimePicker1depa = New System.Windows.Forms.DateTimePicker()
         Me.chkbillwholsale = New System.Windows.Forms.RadioButton()
         Me.chkestimatesale = New System.Windows.Forms.RadioButton()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
-        Me.Button5 = New System.Windows.Forms.Button()
         Me.GroupBox6 = New System.Windows.Forms.GroupBox()
         Me.DataGridView4recdetail = New System.Windows.Forms.DataGridView()
         CType(Me.DataGridView4recdetail, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '
-        'Label6
-        '
-        Me.Label6.Location = New System.Drawing.Point(12, 12)
-        Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(155, 24)
-        Me.Label6.TabIndex = 0
-        Me.Label6.Text = "Label6"
-        '
-        'Label17
-        '
-        Me.Label17.Location = New System.Drawing.Point(177, 12)
-        Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(155, 24)
-        Me.Label17.TabIndex = 1
-        Me.Label17.Text = "Label17"
-        '
-        'TextBox1
-        '
-        Me.TextBox1.Location = New System.Drawing.Point(342, 12)
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(155, 24)
-        Me.TextBox1.TabIndex = 2
         '
         'TextBox3
         '
@@ -294,42 +264,6 @@ Partial Class paymentreceipt
         Me.chkestimatesale.Text = "Estimatesale"
         Me.chkestimatesale.UseVisualStyleBackColor = True
         '
-        'Button1
-        '
-        Me.Button1.Location = New System.Drawing.Point(672, 162)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(155, 24)
-        Me.Button1.TabIndex = 34
-        Me.Button1.Text = "Button1"
-        Me.Button1.UseVisualStyleBackColor = True
-        '
-        'Button2
-        '
-        Me.Button2.Location = New System.Drawing.Point(837, 162)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(155, 24)
-        Me.Button2.TabIndex = 35
-        Me.Button2.Text = "Button2"
-        Me.Button2.UseVisualStyleBackColor = True
-        '
-        'Button3
-        '
-        Me.Button3.Location = New System.Drawing.Point(12, 192)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(155, 24)
-        Me.Button3.TabIndex = 36
-        Me.Button3.Text = "Button3"
-        Me.Button3.UseVisualStyleBackColor = True
-        '
-        'Button5
-        '
-        Me.Button5.Location = New System.Drawing.Point(177, 192)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(155, 24)
-        Me.Button5.TabIndex = 37
-        Me.Button5.Text = "Button5"
-        Me.Button5.UseVisualStyleBackColor = True
-        '
         'GroupBox6
         '
         Me.GroupBox6.Location = New System.Drawing.Point(342, 192)
@@ -354,13 +288,8 @@ Partial Class paymentreceipt
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 456)
         Me.Controls.Add(Me.DataGridView4recdetail)
         Me.Controls.Add(Me.GroupBox6)
-        Me.Controls.Add(Me.Button5)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.chkestimatesale)
         Me.Controls.Add(Me.chkbillwholsale)
         Me.Controls.Add(Me.DateTimePicker1depa)
@@ -392,9 +321,6 @@ Partial Class paymentreceipt
         Me.Controls.Add(Me.txtactiveacs)
         Me.Controls.Add(Me.TextBox4)
         Me.Controls.Add(Me.TextBox3)
-        Me.Controls.Add(Me.TextBox1)
-        Me.Controls.Add(Me.Label17)
-        Me.Controls.Add(Me.Label6)
         Me.Name = "paymentreceipt"
         Me.Text = "paymentreceipt"
         CType(Me.DataGridView4recdetail, System.ComponentModel.ISupportInitialize).EndInit()
@@ -403,9 +329,6 @@ Partial Class paymentreceipt
 
     End Sub
 
-    Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
     Friend WithEvents txtactiveacs As System.Windows.Forms.TextBox
     Friend WithEvents txtbalance2 As System.Windows.Forms.TextBox
@@ -421,9 +344,5 @@ Partial Class paymentreceipt
     Friend WithEvents cmbpersonname As System.Windows.Forms.ComboBox
     Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
     Friend WithEvents DateTimePicker1depa As System.Windows.Forms.DateTimePicker
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
 End Class

@@ -8,7 +8,7 @@ Imports Microsoft.Office.Interop
 
 
 Partial Public Class paymentreceipt
-    Inherits System.Windows.Forms.Form
+    Inherits quickaccounting
 
     Friend WithEvents txtbalance1 As System.Windows.Forms.TextBox
     Friend WithEvents txtcramt1 As System.Windows.Forms.TextBox

@@ -72,4 +72,26 @@ Public Class TradeJobTests
         Assert.Equal(330.0, data.Sql("select netamt from saleentrywhoest where accountname='RAM TRADERS' and invmode='Credit'"))
         Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
+
+    ' A receipt and a payment voucher from the Receipt / Payment menus, each for an account picked
+    ' in the screen's list, come into the voucher list.
+    <Fact>
+    Public Sub ReceiptAndPaymentVouchersAreSaved()
+        LogIn("VEG_WORK")
+        For Each v In {fs.greenvegetablework.EntryToolStripMenuItem1, fs.greenvegetablework.EntryToolStripMenuItem2}
+            v.PerformClick()
+            Dim f = fs.paymentreceipt
+            Dim party = If(v Is fs.greenvegetablework.EntryToolStripMenuItem1, "RAM TRADERS", "SHYAM SUPPLIERS")
+            f.DataGridView1accname.CurrentCell = f.DataGridView1accname.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = party).Cells(0)
+            Key(f.DataGridView1accname, Keys.ShiftKey)
+            Enter(f, "txtamount=" & If(party = "RAM TRADERS", 500, 200), "txtnotes=CASH PAID")
+            f.Button3.PerformClick()
+            f.Close()
+        Next
+        Assert.Equal(1L, data.Sql("select count(*) from incomeexp where accountname='RAM TRADERS' and incomeamt=500 and entrytype='RECEIPT' and drcrname='Cr'"))
+        Assert.Equal(1L, data.Sql("select count(*) from incomeexp where accountname='SHYAM SUPPLIERS' and expamt=200 and entrytype='VOUCHER' and drcrname='Dr'"))
+        fs.greenvegetablework.UpdateToolStripMenuItem1.PerformClick()
+        Assert.Equal("500", fs.paymentupdate.txtcramt.Text)
+        Assert.Equal("200", fs.paymentupdate.txtdramt.Text)
+    End Sub
 End Class
