@@ -377,6 +377,27 @@ Partial Class purchasevegetable
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1004, 660)
+        Me.txtsupplierfrieght = New System.Windows.Forms.TextBox()
+        Me.txtsupplierfrieght.Location = New System.Drawing.Point(342, 192)
+        Me.txtsupplierfrieght.Name = "txtsupplierfrieght"
+        Me.txtsupplierfrieght.Size = New System.Drawing.Size(155, 24)
+        Me.Controls.Add(Me.txtsupplierfrieght)
+        Me.txtselffrieght = New System.Windows.Forms.TextBox()
+        Me.txtselffrieght.Location = New System.Drawing.Point(507, 192)
+        Me.txtselffrieght.Name = "txtselffrieght"
+        Me.txtselffrieght.Size = New System.Drawing.Size(155, 24)
+        Me.Controls.Add(Me.txtselffrieght)
+        Me.txtotherexp = New System.Windows.Forms.TextBox()
+        Me.txtotherexp.Location = New System.Drawing.Point(672, 192)
+        Me.txtotherexp.Name = "txtotherexp"
+        Me.txtotherexp.Size = New System.Drawing.Size(155, 24)
+        Me.Controls.Add(Me.txtotherexp)
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button6.Location = New System.Drawing.Point(837, 192)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(155, 24)
+        Me.Button6.Text = "Button6"
+        Me.Controls.Add(Me.Button6)
         Me.Controls.Add(Me.DataGridView3productname)
         Me.Controls.Add(Me.DataGridView2accountname)
         Me.Controls.Add(Me.DataGridView1)

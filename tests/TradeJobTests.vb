@@ -94,4 +94,32 @@ Public Class TradeJobTests
         Assert.Equal("500", fs.paymentupdate.txtcramt.Text)
         Assert.Equal("200", fs.paymentupdate.txtdramt.Text)
     End Sub
+
+    ' A vegetable purchase from a grower's van comes into stock under its lot code, and the bijak
+    ' of that grower then finds the van and the purchase line.
+    <Fact>
+    Public Sub VegetablePurchaseIsSavedAndBijakFindsIt()
+        data.Sql("update accountnameentry set accgroup='COMPANY-SUNDRY CRE' where accname='SHYAM SUPPLIERS'")
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.PurchaseToolStripMenuItem.PerformClick()
+        Dim f = fs.purchasevegetable
+        f.DATETIMEPIKERreg.Value = Date.Today
+        Enter(f, "DATETIMEPIKERreg", "txtinvnoparty=PV-7", "txtname=SHYAM", "txtvanno=UP32AB1234", "txtnotes")
+        f.txtproductname.Text = "GREEN CHILLI"
+        Enter(f, "txtproductname", "txtcode", "txtpurrate=40", "txtqty=5", "txtweight=50")
+        f.Button1.PerformClick()
+        f.Button5.PerformClick()
+        Assert.Contains("<---- Success ---->", data.Messages)
+        Assert.Equal(2000.0, data.Sql("select totalnetamt from purgreenveg where accountname='SHYAM SUPPLIERS' and invno='PV-7' and vanno='UP32AB1234'"))
+        Assert.Equal(1L, data.Sql("select count(*) from purchasegreenveg where productname='GREEN CHILLI' and qty=5 and weight=50 and purrate=40 and amount=2000"))
+        Assert.Equal(5.0, data.Sql("select totalstock from stockentry where productname='GREEN CHILLI' and batchno='1'"))
+        fs.greenvegetablework.BijakBillToolStripMenuItem.PerformClick()
+        Dim b = fs.bijakentry
+        b.txtname.Text = "SHYAM"
+        Key(b.txtname, Keys.Enter)
+        Assert.Equal({"UP32AB1234"}, b.cmbvanno.Items.Cast(Of Object)().Select(Function(v) CStr(v)).ToArray())
+        b.cmbvanno.Text = "UP32AB1234"
+        b.Button3.PerformClick()
+        Assert.Equal("GREEN CHILLI", b.DataGridView2.Rows(0).Cells(0).Value)
+    End Sub
 End Class
