@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports Xunit
 
 ' Jobs whose saves meet their tables by position (insert into T values (...) with no column list),
@@ -94,5 +95,39 @@ Public Class ShapeTests
         Assert.Empty(data.Messages.Where(Function(m) m.Contains("no such column")))
         Assert.Equal({"A"}, f.chkinvtype.Items.Cast(Of Object)().Select(Function(x) CStr(x)))
         Assert.True(f.chkinvtype.GetItemChecked(0))
+    End Sub
+
+    ' Types each "control=value" pair's value (when one is given) into the named control of the
+    ' form and presses Enter there, as a user moves through the bill.
+    Private Shared Sub Enter(f As Form, ParamArray steps As String())
+        For Each s In steps
+            Dim p = s.Split("="c)
+            Dim c = f.Controls.Find(p(0), True)(0)
+            If p.Length > 1 Then c.Text = p(1)
+            c.Focus()
+            For Each m In {"OnKeyDown", "OnKeyUp"}
+                GetType(Control).GetMethod(m, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Enter)})
+            Next
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub PointOfSaleCreditNoteIsSaved()
+        data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+        data.Sql("insert into accountnameentry values (1, 'PARTY-SUNDRY DEB', 'RAM TRADERS', 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        data.Sql("insert into productname (serialno, groupname, productname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, barcodeno, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (1, 'GENERAL', 'TOMATO KETCHUP', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', '890100001', 1, 0, '0', 0, 0, 110, 0, 0)")
+        data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values ('TOMATO KETCHUP', 0, '0', '2026-12-10 00:00:00', 0, 0, 120, 110, 100, 80, '0', 0, '0', 10, 800, '1PB-501', 89.6, 80, 80)")
+        LogIn("ACCOUNTS")
+        fs.accountwork.CredinoteToolStripMenuItem.PerformClick()
+        fs.pointofcreditnoteupdate.Button8.PerformClick()
+        Dim f = fs.salewhosaleposcreditnote
+        Enter(f, "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtaddress2", "txtmobileno=9876500002",
+              "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=2", "txtdisper=0", "txtdisamt", "txttaxper=12")
+        f.Button6.PerformClick()
+        data.Answer = DialogResult.Yes
+        f.Button4.PerformClick()
+        Assert.Contains("<---- Success ---->", data.Messages)
+        Assert.Equal(246.0, data.Sql("select netamt from creditnoteentry where accountname='RAM TRADERS' and mobileno='9876500002' and entrytype='SALE-POS'"))
+        Assert.Equal(1L, data.Sql("select count(*) from creditnotedetail where productname='TOMATO KETCHUP' and saleqty=2 and salerate=110"))
     End Sub
 End Class
