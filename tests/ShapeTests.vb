@@ -130,4 +130,31 @@ Public Class ShapeTests
         Assert.Equal(246.0, data.Sql("select netamt from creditnoteentry where accountname='RAM TRADERS' and mobileno='9876500002' and entrytype='SALE-POS'"))
         Assert.Equal(1L, data.Sql("select count(*) from creditnotedetail where productname='TOMATO KETCHUP' and saleqty=2 and salerate=110"))
     End Sub
+
+    ' A new patient with two medicines: the registration, the OPD visit and both medicine lines.
+    <Fact>
+    Public Sub OpdPrescriptionOfANewPatientWithTwoMedicinesIsSaved()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.DoctorPrecribeWithHistoryToolStripMenuItem.PerformClick()
+        Dim f = fs.drprecribeentrydetail
+        f.Button1.PerformClick()
+        f.txtname.Text = "RAVI KUMAR"
+        f.txtage.Text = "46"
+        f.cmbgender.Text = "MALE"
+        f.cmbrefby.Text = "DR MEHTA"
+        f.txtpaidfee.Text = "300"
+        For Each m In {"PARACETAMOL 500", "CETIRIZINE 10"}
+            f.cmbmedicine.Text = m
+            f.cmbdays.Text = "5 DAYS"
+            f.cmbtime.Text = "1-0-1"
+            f.cnbdose.Text = "AFTER FOOD"
+            f.Button3.PerformClick()
+        Next
+        data.Answer = DialogResult.Yes
+        f.btnsavenew.PerformClick()
+        Assert.Equal("RAVI KUMAR", data.Sql("select namepatient from registration where regid=1 and consltant='DR MEHTA'"))
+        Assert.Equal(1L, data.Sql("select count(*) from opd where opdidno=1"))
+        Assert.Equal(2L, data.Sql("select count(*) from opddetail where patientname='RAVI KUMAR' and days='5 DAYS'"))
+        Assert.Equal(2L, data.Sql("select count(*) from dischargemedicine where patientname='RAVI KUMAR' and doctorname='DR MEHTA'"))
+    End Sub
 End Class
