@@ -106,6 +106,23 @@ Public Class FirstRunTests
     End Sub
 
     <Fact>
+    Public Sub MessageSettingsAreReadBackAsSaved()
+        data.Sql("update login set type='HOSPITAL'")
+        LogIn("Admin", "Admin")
+        fs.homepage.BlockSmsToolStripMenuItem.PerformClick()
+        fs.blockmsg.CheckBox2reg.Checked = True
+        fs.blockmsg.Btnsave.PerformClick()
+        fs.blockmsg.Close()
+        fs.homepage.BlockSmsToolStripMenuItem.PerformClick()
+        Assert.True(fs.blockmsg.CheckBox2reg.Checked)
+        fs.homepage.SetupToolStripMenuItem1.PerformClick()
+        fs.emailsetup.txtowneremailid.Text = "owner@example.com"
+        fs.emailsetup.txtemailidpassword.Text = "secret"
+        fs.emailsetup.btnsave.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from emailsetup where owneremailid='owner@example.com' and emailidpassword='secret'"))
+    End Sub
+
+    <Fact>
     Public Sub ExportPdfWritesItsFile()
         data.Sql("update login set type='HOSPITAL'")
         LogIn("Admin", "Admin")
