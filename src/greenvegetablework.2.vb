@@ -87,10 +87,10 @@ Partial Public Class greenvegetablework
                 ' is also the end of the range in every query above. Those queries ran before this
                 ' line, so Load uses the designer value, and Button17 uses the value set here.
                 ' Setting Text parses the stored value with the current culture.
-                DateTimePicker1.Text = reader.Item(4)
-                DateTimePicker2.Text = reader.Item(5)
-                DateTimePicker1start.Text = reader.Item(4)
-                DateTimePicker2end.Text = reader.Item(5)
+                DateTimePicker1.Text = reader.Item(4) & ""
+                DateTimePicker2.Text = reader.Item(5) & ""
+                DateTimePicker1start.Text = reader.Item(4) & ""
+                DateTimePicker2end.Text = reader.Item(5) & ""
                 Labelstate.Text = reader.Item(6)
             End While
             reader.Close()

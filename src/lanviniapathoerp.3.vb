@@ -20,8 +20,8 @@ Partial Public Class lanviniapathoerp
         While reader.Read
             Label2.Text = reader.Item(1)
             Label3.Text = reader.Item(2)
-            DateTimePicker1.Text = reader.Item(3)
-            DateTimePicker2.Text = reader.Item(4)
+            DateTimePicker1.Text = reader.Item(3) & ""
+            DateTimePicker2.Text = reader.Item(4) & ""
             lblproviderdetails.Text = (reader.Item(13))
             Label16.Text = (reader.Item(9))
             Label3.Text = (reader.Item(10))

@@ -146,12 +146,14 @@ Public Class FirstRunTests
         Assert.True(fs.newjobentry.Visible)
     End Sub
 
-    <Fact>
-    Public Sub PathologyDashboardStillClosesOnItsValidityCheck()
+    <Theory>
+    <InlineData("PATHO", "pathodashboard")>
+    <InlineData("PATHO_ERP", "softwizpathoerp")>
+    Public Sub PathologyDashboardsStillCloseOnTheirValidityCheck(type As String, dashboard As String)
         SaveCompany()
-        data.Sql("update login set type='PATHO'")
+        data.Sql("update login set type='" & type & "'")
         LogIn("Admin", "Admin")
         Assert.Contains(data.Messages, Function(m) m.Contains("Your Valid Date '0'"))
-        Assert.False(Application.OpenForms.Cast(Of Form)().Any(Function(x) x.GetType().Name = "pathodashboard" AndAlso x.Visible))
+        Assert.False(Application.OpenForms.Cast(Of Form)().Any(Function(x) x.GetType().Name = dashboard AndAlso x.Visible))
     End Sub
 End Class
