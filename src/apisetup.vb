@@ -32,8 +32,6 @@ Public Class apisetup
             While connection.reader.Read = True
                 txtapi.Text = connection.reader.Item(0)
                 txtapi2.Text = connection.reader.Item(1)
-                connection.apistr = txtapi.Text
-                connection.apistr1 = txtapi2.Text
             End While
             connection.reader.Close()
 

@@ -155,6 +155,18 @@ Public Class login
         txtrefpersonname.Hide()
         PictureBox2.Hide()
         connect()
+        ' The SMS gateway address that the screens send through, from the saved api row (none
+        ' before the setup screen has made the table).
+        Try
+            cmd = New OleDbCommand("select api1,api2 from api", cnt)
+            reader = cmd.ExecuteReader()
+            While reader.Read()
+                apistr = reader.Item(0)
+                apistr1 = reader.Item(1)
+            End While
+            reader.Close()
+        Catch ex As Exception
+        End Try
         DataGridView1.Hide()
         cmd = New OleDbCommand("select runsetupauto from settingoption", cnt)
         reader = cmd.ExecuteReader()
