@@ -102,6 +102,7 @@ Partial Class quatationvegetable
         '
         Me.txtcarringcharge.Location = New System.Drawing.Point(837, 12)
         Me.txtcarringcharge.Name = "txtcarringcharge"
+        Me.txtcarringcharge.Text = "0"
         Me.txtcarringcharge.Size = New System.Drawing.Size(155, 24)
         Me.txtcarringcharge.TabIndex = 5
         '
@@ -130,6 +131,7 @@ Partial Class quatationvegetable
         '
         Me.txtfareamt.Location = New System.Drawing.Point(507, 42)
         Me.txtfareamt.Name = "txtfareamt"
+        Me.txtfareamt.Text = "0"
         Me.txtfareamt.Size = New System.Drawing.Size(155, 24)
         Me.txtfareamt.TabIndex = 9
         '
@@ -137,6 +139,7 @@ Partial Class quatationvegetable
         '
         Me.txtgaddicharge.Location = New System.Drawing.Point(672, 42)
         Me.txtgaddicharge.Name = "txtgaddicharge"
+        Me.txtgaddicharge.Text = "0"
         Me.txtgaddicharge.Size = New System.Drawing.Size(155, 24)
         Me.txtgaddicharge.TabIndex = 10
         '
@@ -172,6 +175,7 @@ Partial Class quatationvegetable
         '
         Me.txtlabourcharge.Location = New System.Drawing.Point(507, 72)
         Me.txtlabourcharge.Name = "txtlabourcharge"
+        Me.txtlabourcharge.Text = "0"
         Me.txtlabourcharge.Size = New System.Drawing.Size(155, 24)
         Me.txtlabourcharge.TabIndex = 15
         '
@@ -200,6 +204,7 @@ Partial Class quatationvegetable
         '
         Me.txtothercharge.Location = New System.Drawing.Point(177, 102)
         Me.txtothercharge.Name = "txtothercharge"
+        Me.txtothercharge.Text = "0"
         Me.txtothercharge.Size = New System.Drawing.Size(155, 24)
         Me.txtothercharge.TabIndex = 19
         '
@@ -256,6 +261,7 @@ Partial Class quatationvegetable
         '
         Me.txttransportcharge.Location = New System.Drawing.Point(507, 132)
         Me.txttransportcharge.Name = "txttransportcharge"
+        Me.txttransportcharge.Text = "0"
         Me.txttransportcharge.Size = New System.Drawing.Size(155, 24)
         Me.txttransportcharge.TabIndex = 27
         '

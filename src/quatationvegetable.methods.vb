@@ -83,4 +83,64 @@ Partial Class quatationvegetable
         Return value
     End Function
 
+    ' The item box and its pick-list, as on the vegetable sale screen: typing lists the products,
+    ' Down moves into the list, and Enter there (DataGridView2_KeyDown) lists the product's lots.
+    Private Sub txtproductname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtproductname.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            If txtproductname.Text = "" Or DataGridView3productname.Rows.Count = 0 Then
+                MsgBox("<-- Please Ennter Item Name -->")
+                txtproductname.Select()
+                Exit Sub
+            End If
+            DataGridView3productname.Hide()
+            txtcode.Select()
+        ElseIf e.KeyCode = Keys.Down Then
+            DataGridView2.Select()
+        ElseIf e.KeyCode = Keys.Escape Then
+            DataGridView3productname.Hide()
+            DataGridView2.Hide()
+        End If
+    End Sub
+
+    Private Sub txtproductname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtproductname.TextChanged
+        DataGridView2.Show()
+        DataGridView3productname.Hide()
+        Try
+            DataGridView2.Rows.Clear()
+            cmd = New OleDbCommand("select productname from productname where productname like ?", cnt)
+            cmd.Parameters.AddWithValue("@productname", "%" & txtproductname.Text & "%")
+            reader = cmd.ExecuteReader
+            While reader.Read
+                DataGridView2.Rows.Add(New Object() {reader(0)})
+            End While
+            reader.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ' Adds the item line in the columns that midcal and the save read (txtlabour's Enter comes
+    ' here); the quotation has no less amount or net-rate box, so those cells start at 0.
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If txtproductname.Text = "" Then
+            MsgBox("<-- Please Ennter Item Name -->")
+            txtproductname.Select()
+            Exit Sub
+        End If
+        For Each t In {txtqty, txtweight, txtsalerate, txtgexp, txtlabour}
+            If t.Text = "" Then t.Text = 0
+        Next
+        DataGridView1.Rows.Add(New Object() {txtproductname.Text, txtcode.Text, txttrademarkcompany.Text, txtcarry.Text, txtqty.Text, txtweight.Text, txtsalerate.Text, txtgexp.Text, txtamountmid.Text, txtlabour.Text, txtamounttotalmid.Text, 0, 0, 0, 0, txtamountmid.Text, txtvannoitem.Text})
+        midcal()
+        txtproductname.Text = ""
+        txtcode.Text = "0"
+        txtqty.Text = "0"
+        txtweight.Text = 0
+        txtsalerate.Text = 0
+        txtgexp.Text = 0
+        txtlabour.Text = 0
+        DataGridView3productname.Hide()
+        txtproductname.Select()
+    End Sub
+
 End Class

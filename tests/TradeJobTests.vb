@@ -122,4 +122,26 @@ Public Class TradeJobTests
         b.Button3.PerformClick()
         Assert.Equal("GREEN CHILLI", b.DataGridView2.Rows(0).Cells(0).Value)
     End Sub
+
+    ' On the vegetable quotation the item box lists the products, the product's lots follow, and
+    ' the line goes into the bill and is saved with it.
+    <Fact>
+    Public Sub VegetableQuotationLineIsAddedAndSaved()
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.QuatationBillToolStripMenuItem.PerformClick()
+        Dim f = fs.quatationvegetable
+        f.txtinvnoparty.Text = "7"
+        f.txtname.Text = "RAM TRADERS"
+        f.txtproductname.Text = "TOMATO"
+        Key(f.txtproductname, Keys.Down)
+        Enter(f, "DataGridView2", "DataGridView3productname")
+        Assert.Equal("TOMATO KETCHUP", f.txtproductname.Text)
+        Assert.Equal("0", f.txtcode.Text)
+        f.txtqty.Text = "2"
+        f.txtweight.Text = "2"
+        f.txtsalerate.Text = "105"
+        f.Button1.PerformClick()
+        f.Button5.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from quagreenvegdetails where productname='TOMATO KETCHUP' and qty=2 and salerate=105 and netamt=210"))
+    End Sub
 End Class
