@@ -144,4 +144,32 @@ Public Class TradeJobTests
         f.Button5.PerformClick()
         Assert.Equal(1L, data.Sql("select count(*) from quagreenvegdetails where productname='TOMATO KETCHUP' and qty=2 and salerate=105 and netamt=210"))
     End Sub
+
+    ' A point-of-sale bill of 3 at 110 with 12% tax (net 369.6), as the sale screen saves it.
+    Private Sub SaleBill()
+        fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+        fs.salepointofsaleupdate.Button8.PerformClick()
+        Dim f = fs.salewhosalepos
+        f.DateTimePicker3entry.Value = Date.Today
+        Enter(f, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtaddress2", "txtmobileno=9876500002",
+              "ComboBox1", "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=3", "txtdisper=0", "txtdisamt", "txttaxper=12")
+        f.Button6.PerformClick()
+        f.btnsave.PerformClick()
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SaleSummaryShowsTheSaleOfTheProduct()
+        LogIn("ACCOUNTS")
+        SaleBill()
+        fs.accountwork.ProductCompanyGroupWiseSummaryToolStripMenuItem1.PerformClick()
+        Dim f = fs.saleitemwisesummary
+        f.txtreporttype.Text = "ALL"
+        Key(f.txtreporttype, Keys.Enter)
+        f.cmbsearchparty.Text = "ALL"
+        Key(f.cmbsearchparty, Keys.Enter)
+        f.Button1.PerformClick()
+        Dim row = f.DataGridView1.Rows(0)
+        Assert.Equal({"TOMATO KETCHUP", "3", "39.6"}, {CStr(row.Cells(0).Value), CStr(row.Cells(3).Value), CStr(row.Cells(8).Value)})
+    End Sub
 End Class
