@@ -95,10 +95,8 @@ Public Class TradeJobTests
         Assert.Equal("200", fs.paymentupdate.txtdramt.Text)
     End Sub
 
-    ' A vegetable purchase from a grower's van comes into stock under its lot code, and the bijak
-    ' of that grower then finds the van and the purchase line.
-    <Fact>
-    Public Sub VegetablePurchaseIsSavedAndBijakFindsIt()
+    ' A grower's purchase bill of 5 bags (50 kg) of green chilli at 40 from van UP32AB1234.
+    Private Sub VegPurchase()
         data.Sql("update accountnameentry set accgroup='COMPANY-SUNDRY CRE' where accname='SHYAM SUPPLIERS'")
         LogIn("VEG_WORK")
         fs.greenvegetablework.PurchaseToolStripMenuItem.PerformClick()
@@ -109,6 +107,13 @@ Public Class TradeJobTests
         Enter(f, "txtproductname", "txtcode", "txtpurrate=40", "txtqty=5", "txtweight=50")
         f.Button1.PerformClick()
         f.Button5.PerformClick()
+    End Sub
+
+    ' The purchase comes into stock under its lot code, and the bijak of that grower then finds
+    ' the van and the purchase line.
+    <Fact>
+    Public Sub VegetablePurchaseIsSavedAndBijakFindsIt()
+        VegPurchase()
         Assert.Contains("<---- Success ---->", data.Messages)
         Assert.Equal(2000.0, data.Sql("select totalnetamt from purgreenveg where accountname='SHYAM SUPPLIERS' and invno='PV-7' and vanno='UP32AB1234'"))
         Assert.Equal(1L, data.Sql("select count(*) from purchasegreenveg where productname='GREEN CHILLI' and qty=5 and weight=50 and purrate=40 and amount=2000"))
@@ -171,5 +176,16 @@ Public Class TradeJobTests
         f.Button1.PerformClick()
         Dim row = f.DataGridView1.Rows(0)
         Assert.Equal({"TOMATO KETCHUP", "3", "39.6"}, {CStr(row.Cells(0).Value), CStr(row.Cells(3).Value), CStr(row.Cells(8).Value)})
+    End Sub
+
+    ' Delete from the purchase list removes the bill and takes its lot out of stock again.
+    <Fact>
+    Public Sub VegetablePurchaseDeleteTakesItsStockBack()
+        VegPurchase()
+        fs.greenvegetablework.PurchaseUpdateToolStripMenuItem.PerformClick()
+        Key(fs.purupdatevegetable.DataGridView1registrationrpt, Keys.Delete)
+        fs.purchasevegetable.btndel.PerformClick()
+        Assert.Equal(0L, data.Sql("select count(*) from purgreenveg") + data.Sql("select count(*) from purchasegreenveg"))
+        Assert.Equal(0.0, data.Sql("select totalstock from stockentry where productname='GREEN CHILLI' and batchno='1'"))
     End Sub
 End Class
