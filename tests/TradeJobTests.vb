@@ -95,10 +95,8 @@ Public Class TradeJobTests
         Assert.Equal("200", fs.paymentupdate.txtdramt.Text)
     End Sub
 
-    ' A vegetable purchase from a grower's van comes into stock under its lot code, and the bijak
-    ' of that grower then finds the van and the purchase line.
-    <Fact>
-    Public Sub VegetablePurchaseIsSavedAndBijakFindsIt()
+    ' A grower's purchase bill of 5 bags (50 kg) of green chilli at 40 from van UP32AB1234.
+    Private Sub VegPurchase()
         data.Sql("update accountnameentry set accgroup='COMPANY-SUNDRY CRE' where accname='SHYAM SUPPLIERS'")
         LogIn("VEG_WORK")
         fs.greenvegetablework.PurchaseToolStripMenuItem.PerformClick()
@@ -109,6 +107,13 @@ Public Class TradeJobTests
         Enter(f, "txtproductname", "txtcode", "txtpurrate=40", "txtqty=5", "txtweight=50")
         f.Button1.PerformClick()
         f.Button5.PerformClick()
+    End Sub
+
+    ' The purchase comes into stock under its lot code, and the bijak of that grower then finds
+    ' the van and the purchase line.
+    <Fact>
+    Public Sub VegetablePurchaseIsSavedAndBijakFindsIt()
+        VegPurchase()
         Assert.Contains("<---- Success ---->", data.Messages)
         Assert.Equal(2000.0, data.Sql("select totalnetamt from purgreenveg where accountname='SHYAM SUPPLIERS' and invno='PV-7' and vanno='UP32AB1234'"))
         Assert.Equal(1L, data.Sql("select count(*) from purchasegreenveg where productname='GREEN CHILLI' and qty=5 and weight=50 and purrate=40 and amount=2000"))
@@ -121,5 +126,66 @@ Public Class TradeJobTests
         b.cmbvanno.Text = "UP32AB1234"
         b.Button3.PerformClick()
         Assert.Equal("GREEN CHILLI", b.DataGridView2.Rows(0).Cells(0).Value)
+    End Sub
+
+    ' On the vegetable quotation the item box lists the products, the product's lots follow, and
+    ' the line goes into the bill and is saved with it.
+    <Fact>
+    Public Sub VegetableQuotationLineIsAddedAndSaved()
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.QuatationBillToolStripMenuItem.PerformClick()
+        Dim f = fs.quatationvegetable
+        f.txtinvnoparty.Text = "7"
+        f.txtname.Text = "RAM TRADERS"
+        f.txtproductname.Text = "TOMATO"
+        Key(f.txtproductname, Keys.Down)
+        Enter(f, "DataGridView2", "DataGridView3productname")
+        Assert.Equal("TOMATO KETCHUP", f.txtproductname.Text)
+        Assert.Equal("0", f.txtcode.Text)
+        f.txtqty.Text = "2"
+        f.txtweight.Text = "2"
+        f.txtsalerate.Text = "105"
+        f.Button1.PerformClick()
+        f.Button5.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from quagreenvegdetails where productname='TOMATO KETCHUP' and qty=2 and salerate=105 and netamt=210"))
+    End Sub
+
+    ' A point-of-sale bill of 3 at 110 with 12% tax (net 369.6), as the sale screen saves it.
+    Private Sub SaleBill()
+        fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+        fs.salepointofsaleupdate.Button8.PerformClick()
+        Dim f = fs.salewhosalepos
+        f.DateTimePicker3entry.Value = Date.Today
+        Enter(f, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtaddress2", "txtmobileno=9876500002",
+              "ComboBox1", "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=3", "txtdisper=0", "txtdisamt", "txttaxper=12")
+        f.Button6.PerformClick()
+        f.btnsave.PerformClick()
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SaleSummaryShowsTheSaleOfTheProduct()
+        LogIn("ACCOUNTS")
+        SaleBill()
+        fs.accountwork.ProductCompanyGroupWiseSummaryToolStripMenuItem1.PerformClick()
+        Dim f = fs.saleitemwisesummary
+        f.txtreporttype.Text = "ALL"
+        Key(f.txtreporttype, Keys.Enter)
+        f.cmbsearchparty.Text = "ALL"
+        Key(f.cmbsearchparty, Keys.Enter)
+        f.Button1.PerformClick()
+        Dim row = f.DataGridView1.Rows(0)
+        Assert.Equal({"TOMATO KETCHUP", "3", "39.6"}, {CStr(row.Cells(0).Value), CStr(row.Cells(3).Value), CStr(row.Cells(8).Value)})
+    End Sub
+
+    ' Delete from the purchase list removes the bill and takes its lot out of stock again.
+    <Fact>
+    Public Sub VegetablePurchaseDeleteTakesItsStockBack()
+        VegPurchase()
+        fs.greenvegetablework.PurchaseUpdateToolStripMenuItem.PerformClick()
+        Key(fs.purupdatevegetable.DataGridView1registrationrpt, Keys.Delete)
+        fs.purchasevegetable.btndel.PerformClick()
+        Assert.Equal(0L, data.Sql("select count(*) from purgreenveg") + data.Sql("select count(*) from purchasegreenveg"))
+        Assert.Equal(0.0, data.Sql("select totalstock from stockentry where productname='GREEN CHILLI' and batchno='1'"))
     End Sub
 End Class
