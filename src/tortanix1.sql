@@ -361,14 +361,17 @@ CREATE TABLE roomname (
 );
 CREATE TABLE testnamedetail (
   parameter TEXT(255) COLLATE NOCASE,
+  normalvalue TEXT(255) COLLATE NOCASE,
   testid DOUBLE,
-  remarks TEXT(255) COLLATE NOCASE,
+  lowervalue TEXT(255) COLLATE NOCASE,
+  uppervalue TEXT(255) COLLATE NOCASE,
+  unit TEXT(255) COLLATE NOCASE,
   ascno DOUBLE,
-  normalvalue DOUBLE,
+  parameter2print TEXT(255) COLLATE NOCASE,
+  remarks TEXT(255) COLLATE NOCASE,
   remarks2 TEXT(255) COLLATE NOCASE,
+  savepametertestname TEXT(255) COLLATE NOCASE,
   commant1 TEXT(255) COLLATE NOCASE,
-  commant10 TEXT(255) COLLATE NOCASE,
-  commant11 TEXT(255) COLLATE NOCASE,
   commant2 TEXT(255) COLLATE NOCASE,
   commant3 TEXT(255) COLLATE NOCASE,
   commant4 TEXT(255) COLLATE NOCASE,
@@ -377,11 +380,8 @@ CREATE TABLE testnamedetail (
   commant7 TEXT(255) COLLATE NOCASE,
   commant8 TEXT(255) COLLATE NOCASE,
   commant9 TEXT(255) COLLATE NOCASE,
-  lowervalue TEXT(255) COLLATE NOCASE,
-  parameter2print TEXT(255) COLLATE NOCASE,
-  savepametertestname TEXT(255) COLLATE NOCASE,
-  unit TEXT(255) COLLATE NOCASE,
-  uppervalue TEXT(255) COLLATE NOCASE
+  commant10 TEXT(255) COLLATE NOCASE,
+  commant11 TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE moneyreceiptamt (
   recno DOUBLE,

@@ -11,12 +11,19 @@ Public Class EntryScreenTests
     Public Sub New()
         data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST CLINIC', 'ADDRESS 1', 'ADDRESS 2')")
         data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
-        data.Sql("update login set type='HOSPITAL_PATHO'")
+    End Sub
+
+    Private Sub LogIn(Optional type As String = "HOSPITAL_PATHO")
+        data.Sql("update login set type='" & type & "'")
         fs.login.Show()
         fs.login.txtuserid.Text = "Admin"
         fs.login.Txtpassword.Text = "Admin"
         fs.login.btnform1ok.PerformClick()
     End Sub
+
+    Private Shared Function Texts(items As IEnumerable) As String()
+        Return items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         data.Dispose()
@@ -24,6 +31,7 @@ Public Class EntryScreenTests
 
     <Fact>
     Public Sub RoomsEnteredAreOfferedByTheBedBooking()
+        LogIn()
         fs.homepage.NewToolStripMenuItem15.PerformClick()
         Dim f = fs.Roomname
         For Each room In {"GENERAL BED 1|GENERAL|500", "PRIVATE 1|PRIVATE|1500"}
@@ -36,7 +44,7 @@ Public Class EntryScreenTests
         Assert.Equal("3", f.txtroomidno.Text)
         fs.homepage.NewToolStripMenuItem9.PerformClick()
         Dim b = fs.Roombooking
-        Assert.Equal({"GENERAL BED 1", "PRIVATE 1"}, b.Cmbroomname.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
+        Assert.Equal({"GENERAL BED 1", "PRIVATE 1"}, Texts(b.Cmbroomname.Items))
         b.Cmbroomname.SelectedIndex = 1
         Assert.Equal("1500", b.txtroomcharge.Text)
         Assert.Equal("NO", b.txtroombooked.Text)
@@ -44,6 +52,7 @@ Public Class EntryScreenTests
 
     <Fact>
     Public Sub DoctorsEnteredAreOfferedAsRefByInSampleEntry()
+        LogIn()
         fs.homepage.DoctorNameToolStripMenuItem.PerformClick()
         Dim f = fs.Doctorname
         For Each dr In {"DR MEHTA|MBBS", "DR RAO|MD"}
@@ -62,6 +71,7 @@ Public Class EntryScreenTests
 
     <Fact>
     Public Sub PackagesEnteredAreListedByThePackageSetup()
+        LogIn()
         fs.homepage.DiagnosticNameToolStripMenuItem.PerformClick()
         Dim f = fs.diagnosticname
         For Each p In {"CATARACT PACKAGE|12000", "DELIVERY PACKAGE|15000"}
@@ -72,13 +82,14 @@ Public Class EntryScreenTests
         Next
         fs.homepage.PackaeSeupToolStripMenuItem.PerformClick()
         Dim s = fs.packagesetupentry
-        Assert.Equal({"CATARACT PACKAGE", "DELIVERY PACKAGE"}, s.cmbpackagename.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
+        Assert.Equal({"CATARACT PACKAGE", "DELIVERY PACKAGE"}, Texts(s.cmbpackagename.Items))
         s.cmbpackagename.SelectedIndex = 1
         Assert.Equal("15000", s.TextBox1.Text)
     End Sub
 
     <Fact>
     Public Sub VouchersEnteredAreSubtractedInTheDailyCollection()
+        LogIn()
         fs.homepage.NewToolStripMenuItem8.PerformClick()
         Dim f = fs.expensesentryhospital
         For Each v In {"ELECTRICITY|1200", "STATIONERY|300"}
@@ -98,6 +109,7 @@ Public Class EntryScreenTests
 
     <Fact>
     Public Sub AppointmentsEnteredAreListedByTheAppointmentReport()
+        LogIn()
         fs.homepage.EntryToolStripMenuItem.PerformClick()
         Dim f = fs.appointmententry
         For Each a In {"RAVI KUMAR|10:30 AM", "SITA DEVI|11:00 AM"}
@@ -110,5 +122,29 @@ Public Class EntryScreenTests
         Dim r = fs.appoimentreport
         Assert.Equal({"RAVI KUMAR 10:30 AM 1", "SITA DEVI 11:00 AM 2"}, r.DataGridView1registrationrpt.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(1).Value & " " & x.Cells(6).Value & " " & x.Cells(8).Value).ToArray())
         Assert.Equal(Today, CDate(r.DataGridView1registrationrpt.Rows(0).Cells(0).Value))
+    End Sub
+
+    <Fact>
+    Public Sub ParametersEnteredAreBookedBySampleEntry()
+        data.Sql("insert into testname (testid, testname, codeoftest, nettestcost, testgroup, nameofchech) values (1, 'BLOOD SUGAR', 'BS', 100, 'BIOCHEMISTRY', 'BIOCHEMISTRY')")
+        LogIn()
+        fs.homepage.TestNameToolStripMenuItem.PerformClick()
+        fs.testname.txttestidedit.Text = "1"
+        fs.testname.Button11.PerformClick()
+        Dim f = fs.pathoparameterdetails
+        For Each p In {"FASTING|70 - 110|60", "PP|100 - 140|80"}
+            Dim v = p.Split("|"c)
+            f.TextBox12.Text = v(0)
+            f.txtnormalvalue.Text = v(1)
+            f.txtremarks2.Text = v(2)
+            f.Button1.PerformClick()
+        Next
+        Assert.Equal(2, f.DataGridView1parameter.Rows.Count)
+        fs.homepage.NewToolStripMenuItem7.PerformClick()
+        Dim s = fs.sampleentry
+        Assert.Equal({"FASTING", "PP"}, Texts(s.ComboBox2.Items))
+        s.ComboBox2.Text = "PP"
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.ComboBox2, {New KeyEventArgs(Keys.Enter)})
+        Assert.Equal("1 PP 80", String.Join(" ", {1, 2, 3}.Select(Function(c) s.DataGridView1username.Rows(0).Cells(c).Value)))
     End Sub
 End Class
