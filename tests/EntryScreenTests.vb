@@ -147,4 +147,29 @@ Public Class EntryScreenTests
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.ComboBox2, {New KeyEventArgs(Keys.Enter)})
         Assert.Equal("1 PP 80", String.Join(" ", {1, 2, 3}.Select(Function(c) s.DataGridView1username.Rows(0).Cells(c).Value)))
     End Sub
+
+    <Fact>
+    Public Sub JournalsEnteredAreInTheLedger()
+        For Each acc In {"1, 'PARTY-SUNDRY DEB', 'RAM TRADERS'", "2, 'PARTY-SUNDRY CRE', 'SHYAM SUPPLIERS'"}
+            data.Sql("insert into accountnameentry values (" & acc & ", 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        Next
+        data.Answer = DialogResult.No
+        LogIn("VEG_WORK")
+        data.Answer = DialogResult.Yes
+        fs.greenvegetablework.NewToolStripMenuItem.PerformClick()
+        Dim f = fs.journalreceipt
+        For Each amt In {"500", "200"}
+            f.cmbaccount1.Text = "RAM TRADERS"
+            f.txtdramt1.Text = amt
+            f.cmbaccount2.Text = "SHYAM SUPPLIERS"
+            f.txtcramt2.Text = amt
+            f.Button1.PerformClick()
+        Next
+        Assert.Equal("3", f.cmbentryno.Text)
+        fs.greenvegetablework.AccountNameWiseToolStripMenuItem.PerformClick()
+        Dim l = fs.ladgeraccountvegetable
+        l.DataGridView1.CurrentCell = l.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "RAM TRADERS").Cells(1)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l.DataGridView1, {New KeyEventArgs(Keys.Enter)})
+        Assert.Equal({"JOURNAL 1 500", "JOURNAL 2 200"}, fs.ladgeraccountsingleveg.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(1).Value) = "JOURNAL").Select(Function(r) r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(3).Value).ToArray())
+    End Sub
 End Class
