@@ -172,4 +172,26 @@ Public Class EntryScreenTests
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l.DataGridView1, {New KeyEventArgs(Keys.Enter)})
         Assert.Equal({"JOURNAL 1 500", "JOURNAL 2 200"}, fs.ladgeraccountsingleveg.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(1).Value) = "JOURNAL").Select(Function(r) r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(3).Value).ToArray())
     End Sub
+
+    <Fact>
+    Public Sub EyeRegistrationsEnteredAreInTheEyeRegister()
+        LogIn("HOSPITAL_EYE")
+        fs.evlazoeyehomepage.OPDRegistrationToolStripMenuItem.PerformClick()
+        fs.registrationreporteye.Button2.PerformClick()
+        Dim f = fs.registrationentryeye
+        For Each p In {"RAVI KUMAR|300", "SITA DEVI|200"}
+            f.txtname.Text = p.Split("|"c)(0)
+            f.txtviewfee.Text = p.Split("|"c)(1)
+            f.txtpaidfee.Text = p.Split("|"c)(1)
+            f.btnsave.PerformClick()
+        Next
+        ' The eye register's own list selects the unbracketed column group (issue 24's mend); the eye
+        ' dashboard's daily collection reads the same rows.
+        fs.evlazoeyehomepage.IncomeAndExpensesToolStripMenuItem.PerformClick()
+        Dim d = fs.dailycollection
+        d.cmbdepartment.Text = "OPD REGISTRATION"
+        d.Button13.PerformClick()
+        Assert.Equal({"1 RAVI KUMAR 300", "2 SITA DEVI 200"}, d.datagrideview1.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(1).Value & " " & x.Cells(3).Value & " " & x.Cells(4).Value).ToArray())
+        Assert.Equal("500", d.txtopdamt.Text)
+    End Sub
 End Class
