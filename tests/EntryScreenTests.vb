@@ -194,4 +194,25 @@ Public Class EntryScreenTests
         Assert.Equal({"1 RAVI KUMAR 300", "2 SITA DEVI 200"}, d.datagrideview1.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(1).Value & " " & x.Cells(3).Value & " " & x.Cells(4).Value).ToArray())
         Assert.Equal("500", d.txtopdamt.Text)
     End Sub
+
+    <Fact>
+    Public Sub OperationDatesEnteredAreInTheOperationRegister()
+        data.Sql("insert into registration (regid, regbillno, namepatient, mob1, refby, paidfee) values (1, 1, 'RAVI KUMAR', '9876543210', 'DR MEHTA', 0)")
+        data.Sql("insert into registration (regid, regbillno, namepatient, mob1, refby, paidfee) values (2, 2, 'SITA DEVI', '9876500000', 'DR RAO', 0)")
+        LogIn("HOSPITAL_EYE")
+        fs.evlazoeyehomepage.OperationDateToolStripMenuItem.PerformClick()
+        fs.operationdatereport.Button2.PerformClick()
+        Dim f = fs.operationdateentryeye
+        For Each p In {"1|15000", "2|18000"}
+            f.cmbpatientregno.Text = p.Split("|"c)(0)
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.cmbpatientregno, {New KeyEventArgs(Keys.Enter)})
+            f.cmboperationnametype.Text = "CATARACT"
+            f.txtoperationamt.Text = p.Split("|"c)(1)
+            f.btnsave.PerformClick()
+        Next
+        Dim r = fs.operationdatereport
+        r.cmbshowtype.Text = "ALL"
+        r.Button3.PerformClick()
+        Assert.Equal({"1 RAVI KUMAR CATARACT 15000 DR MEHTA 1", "2 SITA DEVI CATARACT 18000 DR RAO 2"}, r.DataGridView1registrationrpt.Rows.Cast(Of DataGridViewRow).Select(Function(x) String.Join(" ", {2, 4, 5, 8, 9, 12}.Select(Function(c) x.Cells(c).Value))).OrderBy(Function(t) t).ToArray())
+    End Sub
 End Class
