@@ -299,6 +299,7 @@ Partial Class registrationentryeye
         Me.DataGridView3.Location = New System.Drawing.Point(460, 12)
         Me.DataGridView3.Name = "DataGridView3"
         Me.DataGridView3.Size = New System.Drawing.Size(330, 380)
+        Me.DataGridView3.Visible = False
         Me.DataGridView3.TabIndex = 19
         Me.DataGridView3.AllowUserToAddRows = False
         Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
