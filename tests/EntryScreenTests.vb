@@ -48,6 +48,8 @@ Public Class EntryScreenTests
         b.Cmbroomname.SelectedIndex = 1
         Assert.Equal("1500", b.txtroomcharge.Text)
         Assert.Equal("NO", b.txtroombooked.Text)
+        fs.homepage.bedinfo()
+        Assert.Equal("PRIVATE 1", fs.homepage.bt2.Text)
     End Sub
 
     <Fact>
