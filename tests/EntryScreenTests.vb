@@ -11,12 +11,19 @@ Public Class EntryScreenTests
     Public Sub New()
         data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST CLINIC', 'ADDRESS 1', 'ADDRESS 2')")
         data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
-        data.Sql("update login set type='HOSPITAL_PATHO'")
+    End Sub
+
+    Private Sub LogIn(Optional type As String = "HOSPITAL_PATHO")
+        data.Sql("update login set type='" & type & "'")
         fs.login.Show()
         fs.login.txtuserid.Text = "Admin"
         fs.login.Txtpassword.Text = "Admin"
         fs.login.btnform1ok.PerformClick()
     End Sub
+
+    Private Shared Function Texts(items As IEnumerable) As String()
+        Return items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray()
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         data.Dispose()
@@ -24,6 +31,7 @@ Public Class EntryScreenTests
 
     <Fact>
     Public Sub RoomsEnteredAreOfferedByTheBedBooking()
+        LogIn()
         fs.homepage.NewToolStripMenuItem15.PerformClick()
         Dim f = fs.Roomname
         For Each room In {"GENERAL BED 1|GENERAL|500", "PRIVATE 1|PRIVATE|1500"}
@@ -36,14 +44,17 @@ Public Class EntryScreenTests
         Assert.Equal("3", f.txtroomidno.Text)
         fs.homepage.NewToolStripMenuItem9.PerformClick()
         Dim b = fs.Roombooking
-        Assert.Equal({"GENERAL BED 1", "PRIVATE 1"}, b.Cmbroomname.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
+        Assert.Equal({"GENERAL BED 1", "PRIVATE 1"}, Texts(b.Cmbroomname.Items))
         b.Cmbroomname.SelectedIndex = 1
         Assert.Equal("1500", b.txtroomcharge.Text)
         Assert.Equal("NO", b.txtroombooked.Text)
+        fs.homepage.bedinfo()
+        Assert.Equal("PRIVATE 1", fs.homepage.bt2.Text)
     End Sub
 
     <Fact>
     Public Sub DoctorsEnteredAreOfferedAsRefByInSampleEntry()
+        LogIn()
         fs.homepage.DoctorNameToolStripMenuItem.PerformClick()
         Dim f = fs.Doctorname
         For Each dr In {"DR MEHTA|MBBS", "DR RAO|MD"}
@@ -62,6 +73,7 @@ Public Class EntryScreenTests
 
     <Fact>
     Public Sub PackagesEnteredAreListedByThePackageSetup()
+        LogIn()
         fs.homepage.DiagnosticNameToolStripMenuItem.PerformClick()
         Dim f = fs.diagnosticname
         For Each p In {"CATARACT PACKAGE|12000", "DELIVERY PACKAGE|15000"}
@@ -72,13 +84,14 @@ Public Class EntryScreenTests
         Next
         fs.homepage.PackaeSeupToolStripMenuItem.PerformClick()
         Dim s = fs.packagesetupentry
-        Assert.Equal({"CATARACT PACKAGE", "DELIVERY PACKAGE"}, s.cmbpackagename.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
+        Assert.Equal({"CATARACT PACKAGE", "DELIVERY PACKAGE"}, Texts(s.cmbpackagename.Items))
         s.cmbpackagename.SelectedIndex = 1
         Assert.Equal("15000", s.TextBox1.Text)
     End Sub
 
     <Fact>
     Public Sub VouchersEnteredAreSubtractedInTheDailyCollection()
+        LogIn()
         fs.homepage.NewToolStripMenuItem8.PerformClick()
         Dim f = fs.expensesentryhospital
         For Each v In {"ELECTRICITY|1200", "STATIONERY|300"}
@@ -98,6 +111,7 @@ Public Class EntryScreenTests
 
     <Fact>
     Public Sub AppointmentsEnteredAreListedByTheAppointmentReport()
+        LogIn()
         fs.homepage.EntryToolStripMenuItem.PerformClick()
         Dim f = fs.appointmententry
         For Each a In {"RAVI KUMAR|10:30 AM", "SITA DEVI|11:00 AM"}
@@ -110,5 +124,97 @@ Public Class EntryScreenTests
         Dim r = fs.appoimentreport
         Assert.Equal({"RAVI KUMAR 10:30 AM 1", "SITA DEVI 11:00 AM 2"}, r.DataGridView1registrationrpt.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(1).Value & " " & x.Cells(6).Value & " " & x.Cells(8).Value).ToArray())
         Assert.Equal(Today, CDate(r.DataGridView1registrationrpt.Rows(0).Cells(0).Value))
+    End Sub
+
+    <Fact>
+    Public Sub ParametersEnteredAreBookedBySampleEntry()
+        data.Sql("insert into testname (testid, testname, codeoftest, nettestcost, testgroup, nameofchech) values (1, 'BLOOD SUGAR', 'BS', 100, 'BIOCHEMISTRY', 'BIOCHEMISTRY')")
+        LogIn()
+        fs.homepage.TestNameToolStripMenuItem.PerformClick()
+        fs.testname.txttestidedit.Text = "1"
+        fs.testname.Button11.PerformClick()
+        Dim f = fs.pathoparameterdetails
+        For Each p In {"FASTING|70 - 110|60", "PP|100 - 140|80"}
+            Dim v = p.Split("|"c)
+            f.TextBox12.Text = v(0)
+            f.txtnormalvalue.Text = v(1)
+            f.txtremarks2.Text = v(2)
+            f.Button1.PerformClick()
+        Next
+        Assert.Equal(2, f.DataGridView1parameter.Rows.Count)
+        fs.homepage.NewToolStripMenuItem7.PerformClick()
+        Dim s = fs.sampleentry
+        Assert.Equal({"FASTING", "PP"}, Texts(s.ComboBox2.Items))
+        s.ComboBox2.Text = "PP"
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.ComboBox2, {New KeyEventArgs(Keys.Enter)})
+        Assert.Equal("1 PP 80", String.Join(" ", {1, 2, 3}.Select(Function(c) s.DataGridView1username.Rows(0).Cells(c).Value)))
+    End Sub
+
+    <Fact>
+    Public Sub JournalsEnteredAreInTheLedger()
+        For Each acc In {"1, 'PARTY-SUNDRY DEB', 'RAM TRADERS'", "2, 'PARTY-SUNDRY CRE', 'SHYAM SUPPLIERS'"}
+            data.Sql("insert into accountnameentry values (" & acc & ", 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        Next
+        data.Answer = DialogResult.No
+        LogIn("VEG_WORK")
+        data.Answer = DialogResult.Yes
+        fs.greenvegetablework.NewToolStripMenuItem.PerformClick()
+        Dim f = fs.journalreceipt
+        For Each amt In {"500", "200"}
+            f.cmbaccount1.Text = "RAM TRADERS"
+            f.txtdramt1.Text = amt
+            f.cmbaccount2.Text = "SHYAM SUPPLIERS"
+            f.txtcramt2.Text = amt
+            f.Button1.PerformClick()
+        Next
+        Assert.Equal("3", f.cmbentryno.Text)
+        fs.greenvegetablework.AccountNameWiseToolStripMenuItem.PerformClick()
+        Dim l = fs.ladgeraccountvegetable
+        l.DataGridView1.CurrentCell = l.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "RAM TRADERS").Cells(1)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l.DataGridView1, {New KeyEventArgs(Keys.Enter)})
+        Assert.Equal({"JOURNAL 1 500", "JOURNAL 2 200"}, fs.ladgeraccountsingleveg.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(1).Value) = "JOURNAL").Select(Function(r) r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(3).Value).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub EyeRegistrationsEnteredAreInTheEyeRegister()
+        LogIn("HOSPITAL_EYE")
+        fs.evlazoeyehomepage.OPDRegistrationToolStripMenuItem.PerformClick()
+        fs.registrationreporteye.Button2.PerformClick()
+        Dim f = fs.registrationentryeye
+        For Each p In {"RAVI KUMAR|300", "SITA DEVI|200"}
+            f.txtname.Text = p.Split("|"c)(0)
+            f.txtviewfee.Text = p.Split("|"c)(1)
+            f.txtpaidfee.Text = p.Split("|"c)(1)
+            f.btnsave.PerformClick()
+        Next
+        ' The eye register's own list selects the unbracketed column group (issue 24's mend); the eye
+        ' dashboard's daily collection reads the same rows.
+        fs.evlazoeyehomepage.IncomeAndExpensesToolStripMenuItem.PerformClick()
+        Dim d = fs.dailycollection
+        d.cmbdepartment.Text = "OPD REGISTRATION"
+        d.Button13.PerformClick()
+        Assert.Equal({"1 RAVI KUMAR 300", "2 SITA DEVI 200"}, d.datagrideview1.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(1).Value & " " & x.Cells(3).Value & " " & x.Cells(4).Value).ToArray())
+        Assert.Equal("500", d.txtopdamt.Text)
+    End Sub
+
+    <Fact>
+    Public Sub OperationDatesEnteredAreInTheOperationRegister()
+        data.Sql("insert into registration (regid, regbillno, namepatient, mob1, refby, paidfee) values (1, 1, 'RAVI KUMAR', '9876543210', 'DR MEHTA', 0)")
+        data.Sql("insert into registration (regid, regbillno, namepatient, mob1, refby, paidfee) values (2, 2, 'SITA DEVI', '9876500000', 'DR RAO', 0)")
+        LogIn("HOSPITAL_EYE")
+        fs.evlazoeyehomepage.OperationDateToolStripMenuItem.PerformClick()
+        fs.operationdatereport.Button2.PerformClick()
+        Dim f = fs.operationdateentryeye
+        For Each p In {"1|15000", "2|18000"}
+            f.cmbpatientregno.Text = p.Split("|"c)(0)
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.cmbpatientregno, {New KeyEventArgs(Keys.Enter)})
+            f.cmboperationnametype.Text = "CATARACT"
+            f.txtoperationamt.Text = p.Split("|"c)(1)
+            f.btnsave.PerformClick()
+        Next
+        Dim r = fs.operationdatereport
+        r.cmbshowtype.Text = "ALL"
+        r.Button3.PerformClick()
+        Assert.Equal({"1 RAVI KUMAR CATARACT 15000 DR MEHTA 1", "2 SITA DEVI CATARACT 18000 DR RAO 2"}, r.DataGridView1registrationrpt.Rows.Cast(Of DataGridViewRow).Select(Function(x) String.Join(" ", {2, 4, 5, 8, 9, 12}.Select(Function(c) x.Cells(c).Value))).OrderBy(Function(t) t).ToArray())
     End Sub
 End Class
