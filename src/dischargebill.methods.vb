@@ -181,4 +181,14 @@ Partial Public Class dischargebill
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The bill on screen printed through defultprintdischarebill, which reads this form's fields,
+    ''' in the format chosen in cmbformatname (as ipdservice's "Defult Print Only" opens defultprintipd).
+    ''' </summary>
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        defultprintdischarebill.Label1.Text = cmbformatname.Text
+        AddOwnedForm(defultprintdischarebill)
+        defultprintdischarebill.Show()
+    End Sub
+
 End Class

@@ -4,7 +4,7 @@ Imports System.Data.OleDb
 Partial Public Class dischargesummary
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         ' An empty registration number stops here, before any file path is built.
         If cmbregno.Text = "" Or cmbregno.Text = "" Then
 

@@ -68,7 +68,7 @@ Public Class PatientJobTests
     End Sub
     ' A registered patient, as the registration screen leaves one, admitted to a bed.
     Private Sub Admit(regno As Integer, name As String)
-        data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, mob1, age, sex, paidfee, consltant, manualregno, regbillno) values ('NEW', '2026-12-14 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', '9876543210', '40', 'MALE', 0, 'DR SHARMA', '', " & regno & ")")
+        data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, mob1, age, sex, weight, paidfee, consltant, manualregno, regbillno) values ('NEW', '2026-12-14 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', '9876543210', '40', 'MALE', 0, 0, 'DR SHARMA', '', " & regno & ")")
         data.Sql("insert into roombooking (ipdno, dateadmitt, regnumber, nameofroom, ""add"", roomcharge, entrytime, patientname, regbillno) values (" & regno & ", '2026-12-14 00:00:00', " & regno & ", 'GENERAL WARD', 'BED " & regno & "', 500, '10:00', '" & name & "', " & regno & ")")
     End Sub
 
@@ -103,5 +103,45 @@ Public Class PatientJobTests
         f.Button5.PerformClick()
         Assert.Equal("SITA DEVI", data.Sql("select patientname from ipdservice where regnoipd=2 and servicename='OXYGEN' and amount=300"))
         Assert.Equal("300", f.txtamounttotal.Text)
+    End Sub
+    ' An IPD service line of an admitted patient, as the IPD service bill saves it.
+    Private Sub Service(regno As Integer, name As String, service As String, amount As Integer, Optional received As Integer = 0)
+        data.Sql("insert into ipdservice (servicename, doctocrname, chargername, qty, amount, col6, ipdno, servicedate, ipddate, patientname, regnoipd, roomname, dischargeyesno, receiveamt, username, entrytime, ayushmanopdno, servicegroup, regbillno, ascno, taxper, taxamt) values ('" & service & "', 'DR SHARMA', " & amount & ", 1, " & amount & ", 'delete', " & regno & ", '2026-12-14 00:00:00', '2026-12-14 00:00:00', '" & name & "', " & regno & ", 'GENERAL WARD', 0, " & received & ", 'Admin', '10:00', '0', 'NO GROUP', " & regno & ", 1, 0, 0)")
+    End Sub
+
+    ' Two admitted patients discharged: the bill loads each one's IPD charges and saves them, and
+    ' the summary of one is saved.
+    <Fact>
+    Public Sub DischargeBillAndSummarySaveTheDischarge()
+        Admit(1, "RAVI KUMAR")
+        Admit(2, "SITA DEVI")
+        Service(1, "RAVI KUMAR", "DRESSING", 400, 100)
+        Service(1, "RAVI KUMAR", "OXYGEN", 500)
+        Service(2, "SITA DEVI", "DRESSING", 250)
+        fs.homepage.DischargeBillToolStripMenuItem1.PerformClick()
+        Dim f = fs.dischargebill
+        For Each p In {"1", "2"}
+            f.cmbregno.Enabled = True
+            f.cmbregno.Text = p
+            Key(f.cmbregno, Keys.Enter)
+            f.cmbpatientstatus.Text = "RECOVERED"
+            f.Button3.PerformClick()
+            f.txtcashamt.Text = "100"
+            f.Button7.PerformClick()
+        Next
+        Assert.Equal(2L, data.Sql("select count(*) from dischargebill where regnoipd=1"))
+        Assert.Equal(900.0, data.Sql("select sum(amount) from dischargebill where regnoipd=1"))
+        Assert.Equal(250.0, data.Sql("select sum(amount) from dischargebill where regnoipd=2 and patientname='SITA DEVI'"))
+        Assert.Equal(3.0, data.Sql("select sum(dischargeyesno) from ipdservice"))
+        Assert.True(fs.dischargebillview.Visible)
+
+        fs.homepage.DischargeSummaryToolStripMenuItem.PerformClick()
+        Dim s = fs.dischargesummary
+        s.cmbregno.Text = "2"
+        Key(s.cmbregno, Keys.Enter)
+        Assert.Equal("SITA DEVI", s.txtname.Text)
+        s.RichTextBoxdisgnosis.Text = "FEVER"
+        s.Button4.PerformClick()
+        Assert.Equal("FEVER", data.Sql("select Diagnosis from dischargesummary where entryno=1 and regno='2'"))
     End Sub
 End Class
