@@ -2,7 +2,7 @@ Imports System.IO
 Partial Public Class patientstatus
     Inherits System.Windows.Forms.Form
 
-    Private Sub patientstatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub patientstatus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         RichTextBox1.Hide()
         TextBox2.Text = homepage.Labelcompany.Text
@@ -22,6 +22,9 @@ Partial Public Class patientstatus
     Private Sub cmbregno_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbregno.KeyDown
 
         If e.KeyCode = Keys.Enter Then
+            ' A typed reg no lists its stays as a choice from the list does; the latest is the one shown.
+            cmbregno_SelectedIndexChanged(sender, e)
+            If DataGridView3.Rows.Count > 0 Then DataGridView3.CurrentCell = DataGridView3.Rows(DataGridView3.Rows.Count - 1).Cells(0)
             Button5.Show()
             ' These four fill the amount and payment boxes read below, so they must run before the
             ' totals are worked out.
@@ -37,7 +40,7 @@ Partial Public Class patientstatus
             txtdues.Text = (Val(txtamounttotal.Text) + Val(txtsampleamt.Text) + Val(txtopdamt.Text) + Val(txtmedicineamt.Text)) - (Val(txtipdpay.Text) + Val(txtsamplepayment.Text) + Val(txtopdpayment.Text) + Val(txtmedicinepayment.Text))
             ' The inpatient part comes from ipdamt plus receiptamt, not from txtipdpay as in the
             ' dues line. For example, 300+100 with other payments of 250 gives 650.
-            txttotalreceiveamt.Text = Val(ipdamt + receiptamt) + Val(Val(txtsamplepayment.Text) + Val(txtopdpayment.Text) + Val(txtmedicinepayment.Text))
+            txttotalreceiveamt.Text = Val(ipdamt + Val(txtadvancepayreceipt.Text)) + Val(Val(txtsamplepayment.Text) + Val(txtopdpayment.Text) + Val(txtmedicinepayment.Text))
 
 
             ' A patient's scanned document is stored as patientdoc\<regid>.jpg. If there is none,

@@ -68,8 +68,8 @@ Public Class PatientJobTests
     End Sub
     ' A registered patient, as the registration screen leaves one, admitted to a bed.
     Private Sub Admit(regno As Integer, name As String)
-        data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, mob1, age, sex, weight, paidfee, consltant, manualregno, regbillno) values ('NEW', '2026-12-14 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', '9876543210', '40', 'MALE', 0, 0, 'DR SHARMA', '', " & regno & ")")
-        data.Sql("insert into roombooking (ipdno, dateadmitt, regnumber, nameofroom, ""add"", roomcharge, entrytime, patientname, regbillno) values (" & regno & ", '2026-12-14 00:00:00', " & regno & ", 'GENERAL WARD', 'BED " & regno & "', 500, '10:00', '" & name & "', " & regno & ")")
+        data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, mob1, age, sex, weight, paidfee, consltant, manualregno, regbillno) values ('NEW', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', '9876543210', '40', 'MALE', 0, 0, 'DR SHARMA', '', " & regno & ")")
+        data.Sql("insert into roombooking (ipdno, dateadmitt, regnumber, nameofroom, ""add"", roomcharge, entrytime, patientname, regbillno) values (" & regno & ", '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & regno & ", 'GENERAL WARD', 'BED " & regno & "', 500, '10:00', '" & name & "', " & regno & ")")
     End Sub
 
     ' Two admitted patients: the first's bed is added from its room booking, then a service line
@@ -106,7 +106,7 @@ Public Class PatientJobTests
     End Sub
     ' An IPD service line of an admitted patient, as the IPD service bill saves it.
     Private Sub Service(regno As Integer, name As String, service As String, amount As Integer, Optional received As Integer = 0)
-        data.Sql("insert into ipdservice (servicename, doctocrname, chargername, qty, amount, col6, ipdno, servicedate, ipddate, patientname, regnoipd, roomname, dischargeyesno, receiveamt, username, entrytime, ayushmanopdno, servicegroup, regbillno, ascno, taxper, taxamt) values ('" & service & "', 'DR SHARMA', " & amount & ", 1, " & amount & ", 'delete', " & regno & ", '2026-12-14 00:00:00', '2026-12-14 00:00:00', '" & name & "', " & regno & ", 'GENERAL WARD', 0, " & received & ", 'Admin', '10:00', '0', 'NO GROUP', " & regno & ", 1, 0, 0)")
+        data.Sql("insert into ipdservice (servicename, doctocrname, chargername, qty, amount, col6, ipdno, servicedate, ipddate, patientname, regnoipd, roomname, dischargeyesno, receiveamt, username, entrytime, ayushmanopdno, servicegroup, regbillno, ascno, taxper, taxamt) values ('" & service & "', 'DR SHARMA', " & amount & ", 1, " & amount & ", 'delete', " & regno & ", '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '" & name & "', " & regno & ", 'GENERAL WARD', 0, " & received & ", 'Admin', '10:00', '0', 'NO GROUP', " & regno & ", 1, 0, 0)")
     End Sub
 
     ' Two admitted patients discharged: the bill loads each one's IPD charges and saves them, and
@@ -143,5 +143,30 @@ Public Class PatientJobTests
         s.RichTextBoxdisgnosis.Text = "FEVER"
         s.Button4.PerformClick()
         Assert.Equal("FEVER", data.Sql("select Diagnosis from dischargesummary where entryno=1 and regno='2'"))
+    End Sub
+
+    ' The ledger of two patients, each reg no typed and entered: lab bills, receipts and dues.
+    <Fact>
+    Public Sub PatientLedgerShowsEachPatientsBillsReceiptsAndDues()
+        Admit(1, "RAVI KUMAR")
+        Admit(2, "SITA DEVI")
+        Service(1, "RAVI KUMAR", "DRESSING", 400)
+        data.Sql("insert into sampleentry (idno, paitentname, netamt, paidamt, patientregno, regbillno) values (1, 'RAVI KUMAR', 230, 150, 1, 1)")
+        data.Sql("insert into sampleentry (idno, paitentname, netamt, paidamt, patientregno, regbillno) values (2, 'SITA DEVI', 80, 80, 2, 2)")
+        data.Sql("insert into moneyreceiptamt (recno, recdate, ""type"", pateintname, recamt, typeof, regno, regbillno) values (1, '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 'CASH', 'RAVI KUMAR', 100, 'Receipt', 1, 1)")
+        fs.homepage.Linkpatientreport.Links(0).Enabled = True
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.homepage.Linkpatientreport, {New LinkLabelLinkClickedEventArgs(fs.homepage.Linkpatientreport.Links(0))})
+        Dim f = fs.patientstatus
+        Assert.Equal(2, f.cmbregno.Items.Count)
+        f.cmbregno.Text = "1"
+        Key(f.cmbregno, Keys.Enter)
+        Assert.Equal("230", f.txtsampleamt.Text)
+        Assert.Equal("250", f.txttotalreceiveamt.Text)
+        Assert.Equal("480", f.txtdues.Text)
+        f.cmbregno.Text = "2"
+        Key(f.cmbregno, Keys.Enter)
+        Assert.Equal("80", f.txtsamplepayment.Text)
+        Assert.Equal("0", f.txtdues.Text)
+        Assert.Empty(data.Messages)
     End Sub
 End Class
