@@ -169,4 +169,25 @@ Public Class PatientJobTests
         Assert.Equal("0", f.txtdues.Text)
         Assert.Empty(data.Messages)
     End Sub
+
+    ' The day's collection of all types: two lab bills and two money receipts.
+    <Fact>
+    Public Sub DailyCollectionOfAllTypesCountsLabBillsAndReceipts()
+        Dim today = "'" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"
+        For Each bill In {"1, 'RAVI KUMAR', 150", "2, 'SITA DEVI', 80"}
+            data.Sql("insert into sampleentry (idno, paitentname, paidamt, receivedate, cashpay, otherpay, dueamt, disamt) values (" & bill & ", " & today & ", " & bill.Split(","c)(2) & ", 0, 0, 0)")
+        Next
+        For Each rec In {"1, 'RAVI KUMAR', 100", "2, 'SITA DEVI', 70"}
+            data.Sql("insert into moneyreceiptamt (recno, pateintname, balanceamt, recdate, recamt, cashpay, otherpay, typeof) values (" & rec & ", " & today & ", " & rec.Split(","c)(2) & ", " & rec.Split(","c)(2) & ", 0, 'Receipt')")
+        Next
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.homepage.Linkdailyreg, {New LinkLabelLinkClickedEventArgs(fs.homepage.Linkdailyreg.Links(0))})
+        Dim f = fs.dailycollection
+        f.RadioButton1.Checked = True
+        f.Button1.PerformClick()
+        Assert.Equal("170", f.txtreceiptamt.Text)
+        Assert.Equal("230", f.txtsampleamttotal.Text)
+        Assert.Equal("400", f.txttotalamt.Text)
+        Assert.Equal(5, f.datagrideview1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+        Assert.Empty(data.Messages)
+    End Sub
 End Class
