@@ -214,6 +214,51 @@ Partial Class ipdservice
     End Sub
 
     ''' <summary>
+    ''' The lists the screen picks from, as its copies ipdserviceentrydatewise and
+    ''' ipdservicequatation load them: reg nos of the dates, reg nos with IPD lines (edit), the
+    ''' services and the doctors.
+    ''' </summary>
+    Private Sub ipdservice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        cmbrednoedit.Enabled = False
+        PictureBox1.Hide()
+        DataGridView3testwise.Hide()
+        Label26.Hide()
+        Label27.Hide()
+        chksample.Checked = True
+        Try
+            cmd = New OleDbCommand("select distinct regnoipd from ipdservice order by regnoipd asc", cnt)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                cmbrednoedit.Items.Add(reader.Item(0))
+            End While
+            reader.Close()
+            cmd = New OleDbCommand("select distinct regid from registration where regdate between #" + homepage.DateTimePicker3to.Value.ToString("MM-dd-yyyy") + "# and #" + homepage.DATETIMEPIKER1today.Value.ToString("MM-dd-yyyy") + "# order by regid asc", cnt)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                cmbregno.Items.Add(reader.Item(0))
+            End While
+            reader.Close()
+            For Each q In New String() {"select testname from testname", "select * from servicename", "select diagnosticname from diagnosticname", "select roomname from roomname"}
+                cmd = New OleDbCommand(q, cnt)
+                reader = cmd.ExecuteReader
+                While reader.Read
+                    cmbservicename.Items.Add(reader.Item(0))
+                End While
+                reader.Close()
+            Next
+            cmd = New OleDbCommand("select * from doctorconsltantnameentry", cnt)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                cmbdoctorcons.Items.Add(reader.Item(1))
+                cmbservicename.Items.Add(reader.Item(1))
+            End While
+            reader.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' A patient picked by reg no: loaded as ipdserviceedit loads one; an admitted patient with no
     ''' IPD rows yet gets the bed of the room booking in ipdserviceadd, as ipdpatientdirect puts it.
     ''' </summary>

@@ -80,6 +80,7 @@ Public Class PatientJobTests
         Admit(2, "SITA DEVI")
         fs.homepage.NewToolStripMenuItem17.PerformClick()
         Dim f = fs.ipdservice
+        Assert.Equal(2, f.cmbregno.Items.Count)
         f.cmbregno.Text = "1"
         Key(f.cmbregno, Keys.Enter)
         Assert.Equal("RAVI KUMAR", f.txtname.Text)
@@ -103,6 +104,7 @@ Public Class PatientJobTests
         f.Button5.PerformClick()
         Assert.Equal("SITA DEVI", data.Sql("select patientname from ipdservice where regnoipd=2 and servicename='OXYGEN' and amount=300"))
         Assert.Equal("300", f.txtamounttotal.Text)
+        Assert.Empty(data.Messages)
     End Sub
     ' An IPD service line of an admitted patient, as the IPD service bill saves it.
     Private Sub Service(regno As Integer, name As String, service As String, amount As Integer, Optional received As Integer = 0)
