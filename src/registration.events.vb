@@ -95,10 +95,24 @@ Partial Public Class registration
     End Sub
 
     ''' <summary>
-    ''' Update and Update &amp; Print: the registration picked for edit, updated as
-    ''' registrationnewerp's Button3 updates one; Update &amp; Print then prints it again.
+    ''' Update (in the Check To Edit panel): the payment split of the visit picked for edit, as
+    ''' registrationoldnouse's Button15 writes it.
     ''' </summary>
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click, Button3.Click
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = vbYes Then
+            cmd = New OleDbCommand("update registration set cashreceive=?,otherreceive=?,othertype=?,chddno=? where regid=? and regbillno=?", cnt)
+            For Each v In New Object() {Val(txtcashpayedit.Text), Val(txtotherreceiveedit.Text), ComboBox18.Text, TextBox19.Text, Val(cmbsearchregnoedit.Text), Val(txtbillnoedit.Text)}
+                cmd.Parameters.AddWithValue("?", v)
+            Next
+            cmd.ExecuteNonQuery()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Update &amp; Print: the registration picked for edit, updated as registrationnewerp's
+    ''' Button3 updates one, then printed again as Re-Print prints it.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If txtnameedit.Text = "" Then
             AddOwnedForm(massagealert) : massagealert.Show()
             massagealert.lblalertname.Text = "PLEASE ENTER NAME"
@@ -120,7 +134,7 @@ Partial Public Class registration
                 MsgBox(ex.Message)
                 Exit Sub
             End Try
-            If sender Is Button3 Then Button10.PerformClick()
+            Button10.PerformClick()
         End If
     End Sub
 

@@ -65,6 +65,9 @@ Public Class PatientJobTests
         Assert.Equal(2L, data.Sql("select count(*) from registration"))
         Assert.Equal("SITA RANI", data.Sql("select r1 from reporta"))
         Assert.Equal(3L, data.Sql("select count(*) from userwork where entrytype='REG'"))
+        f.txtcashpayedit.Text = "250"
+        f.Button15.PerformClick()
+        Assert.Equal(250.0, data.Sql("select cashreceive from registration where regid=2"))
     End Sub
     ' A registered patient, as the registration screen leaves one, admitted to a bed.
     Private Sub Admit(regno As Integer, name As String)
