@@ -126,7 +126,8 @@ Public Class PatientJobTests
         fs.homepage.DischargeBillToolStripMenuItem1.PerformClick()
         Dim f = fs.dischargebill
         For Each p In {"1", "2"}
-            f.cmbregno.Enabled = True
+            f.CheckBox2.Checked = True
+            f.CheckBox2.Checked = False
             f.cmbregno.Text = p
             Key(f.cmbregno, Keys.Enter)
             f.cmbpatientstatus.Text = "RECOVERED"
@@ -139,6 +140,8 @@ Public Class PatientJobTests
         Assert.Equal(250.0, data.Sql("select sum(amount) from dischargebill where regnoipd=2 and patientname='SITA DEVI'"))
         Assert.Equal(3.0, data.Sql("select sum(dischargeyesno) from ipdservice"))
         Assert.True(fs.dischargebillview.Visible)
+        f.Button14.PerformClick()
+        Assert.True(fs.defultprintdischarebill.Visible)
 
         fs.homepage.DischargeSummaryToolStripMenuItem.PerformClick()
         Dim s = fs.dischargesummary
