@@ -264,24 +264,32 @@ Partial Class ipdservice
     ''' </summary>
     Private Sub cmbregno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbregno.KeyDown
         If e.KeyCode = Keys.Enter Then
-            cmbrednoedit.Text = cmbregno.Text
-            Call ipdserviceedit()
-            If DataGridView1ipd.Rows.Count = 0 Then
-                ipdserviceadd.DataGridView1ipdaddnew.Rows.Clear()
-                cmd = New OleDbCommand("select nameofroom,roomcharge,dateadmitt,patientname,nameofroom from roombooking where regnumber=? and regbillno=?", cnt)
-                cmd.Parameters.AddWithValue("?", Val(txtregno.Text))
-                cmd.Parameters.AddWithValue("?", Val(txtregmaxbillno.Text))
-                reader = cmd.ExecuteReader
-                While reader.Read
-                    ipdserviceadd.DataGridView1ipdaddnew.Rows.Add("ROOM BOOKING-" & reader(0), "Bed-Allow", reader(1), 1, reader(1), "DELETE", txtipdno.Text, reader(2), reader(3), txtregno.Text, reader(4), 0)
-                End While
-                reader.Close()
-                If ipdserviceadd.DataGridView1ipdaddnew.Rows.Count > 0 Then
-                    Me.AddOwnedForm(ipdserviceadd)
-                    ipdserviceadd.Show()
-                End If
-            End If
+            ipdservicenew()
             cmbservicename.Select()
+        End If
+    End Sub
+
+    Private Sub cmbregno_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbregno.SelectedIndexChanged
+        ipdservicenew()
+    End Sub
+
+    Sub ipdservicenew()
+        cmbrednoedit.Text = cmbregno.Text
+        Call ipdserviceedit()
+        If DataGridView1ipd.Rows.Count = 0 Then
+            ipdserviceadd.DataGridView1ipdaddnew.Rows.Clear()
+            cmd = New OleDbCommand("select nameofroom,roomcharge,dateadmitt,patientname,nameofroom from roombooking where regnumber=? and regbillno=?", cnt)
+            cmd.Parameters.AddWithValue("?", Val(txtregno.Text))
+            cmd.Parameters.AddWithValue("?", Val(txtregmaxbillno.Text))
+            reader = cmd.ExecuteReader
+            While reader.Read
+                ipdserviceadd.DataGridView1ipdaddnew.Rows.Add("ROOM BOOKING-" & reader(0), "Bed-Allow", reader(1), 1, reader(1), "DELETE", txtipdno.Text, reader(2), reader(3), txtregno.Text, reader(4), 0)
+            End While
+            reader.Close()
+            If ipdserviceadd.DataGridView1ipdaddnew.Rows.Count > 0 Then
+                Me.AddOwnedForm(ipdserviceadd)
+                ipdserviceadd.Show()
+            End If
         End If
     End Sub
 
