@@ -65,11 +65,14 @@ Public Class PatientJobTests
         Assert.Equal(2L, data.Sql("select count(*) from registration"))
         Assert.Equal("SITA RANI", data.Sql("select r1 from reporta"))
         Assert.Equal(3L, data.Sql("select count(*) from userwork where entrytype='REG'"))
+        f.txtcashpayedit.Text = "250"
+        f.Button15.PerformClick()
+        Assert.Equal(250.0, data.Sql("select cashreceive from registration where regid=2"))
     End Sub
     ' A registered patient, as the registration screen leaves one, admitted to a bed.
     Private Sub Admit(regno As Integer, name As String)
-        data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, mob1, age, sex, paidfee, consltant, manualregno, regbillno) values ('NEW', '2026-12-14 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', '9876543210', '40', 'MALE', 0, 'DR SHARMA', '', " & regno & ")")
-        data.Sql("insert into roombooking (ipdno, dateadmitt, regnumber, nameofroom, ""add"", roomcharge, entrytime, patientname, regbillno) values (" & regno & ", '2026-12-14 00:00:00', " & regno & ", 'GENERAL WARD', 'BED " & regno & "', 500, '10:00', '" & name & "', " & regno & ")")
+        data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, mob1, age, sex, weight, paidfee, consltant, manualregno, regbillno) values ('NEW', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', '9876543210', '40', 'MALE', 0, 0, 'DR SHARMA', '', " & regno & ")")
+        data.Sql("insert into roombooking (ipdno, dateadmitt, regnumber, nameofroom, ""add"", roomcharge, entrytime, patientname, regbillno) values (" & regno & ", '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & regno & ", 'GENERAL WARD', 'BED " & regno & "', 500, '10:00', '" & name & "', " & regno & ")")
     End Sub
 
     ' Two admitted patients: the first's bed is added from its room booking, then a service line
@@ -80,6 +83,7 @@ Public Class PatientJobTests
         Admit(2, "SITA DEVI")
         fs.homepage.NewToolStripMenuItem17.PerformClick()
         Dim f = fs.ipdservice
+        Assert.Equal(2, f.cmbregno.Items.Count)
         f.cmbregno.Text = "1"
         Key(f.cmbregno, Keys.Enter)
         Assert.Equal("RAVI KUMAR", f.txtname.Text)
@@ -103,5 +107,95 @@ Public Class PatientJobTests
         f.Button5.PerformClick()
         Assert.Equal("SITA DEVI", data.Sql("select patientname from ipdservice where regnoipd=2 and servicename='OXYGEN' and amount=300"))
         Assert.Equal("300", f.txtamounttotal.Text)
+        Assert.Empty(data.Messages)
+    End Sub
+    ' An IPD service line of an admitted patient, as the IPD service bill saves it.
+    Private Sub Service(regno As Integer, name As String, service As String, amount As Integer, Optional received As Integer = 0)
+        data.Sql("insert into ipdservice (servicename, doctocrname, chargername, qty, amount, col6, ipdno, servicedate, ipddate, patientname, regnoipd, roomname, dischargeyesno, receiveamt, username, entrytime, ayushmanopdno, servicegroup, regbillno, ascno, taxper, taxamt) values ('" & service & "', 'DR SHARMA', " & amount & ", 1, " & amount & ", 'delete', " & regno & ", '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '" & name & "', " & regno & ", 'GENERAL WARD', 0, " & received & ", 'Admin', '10:00', '0', 'NO GROUP', " & regno & ", 1, 0, 0)")
+    End Sub
+
+    ' Two admitted patients discharged: the bill loads each one's IPD charges and saves them, and
+    ' the summary of one is saved.
+    <Fact>
+    Public Sub DischargeBillAndSummarySaveTheDischarge()
+        Admit(1, "RAVI KUMAR")
+        Admit(2, "SITA DEVI")
+        Service(1, "RAVI KUMAR", "DRESSING", 400, 100)
+        Service(1, "RAVI KUMAR", "OXYGEN", 500)
+        Service(2, "SITA DEVI", "DRESSING", 250)
+        fs.homepage.DischargeBillToolStripMenuItem1.PerformClick()
+        Dim f = fs.dischargebill
+        For Each p In {"1", "2"}
+            f.CheckBox2.Checked = True
+            f.CheckBox2.Checked = False
+            f.cmbregno.Text = p
+            Key(f.cmbregno, Keys.Enter)
+            f.cmbpatientstatus.Text = "RECOVERED"
+            f.Button3.PerformClick()
+            f.txtcashamt.Text = "100"
+            f.Button7.PerformClick()
+        Next
+        Assert.Equal(2L, data.Sql("select count(*) from dischargebill where regnoipd=1"))
+        Assert.Equal(900.0, data.Sql("select sum(amount) from dischargebill where regnoipd=1"))
+        Assert.Equal(250.0, data.Sql("select sum(amount) from dischargebill where regnoipd=2 and patientname='SITA DEVI'"))
+        Assert.Equal(3.0, data.Sql("select sum(dischargeyesno) from ipdservice"))
+        Assert.True(fs.dischargebillview.Visible)
+        f.Button14.PerformClick()
+        Assert.True(fs.defultprintdischarebill.Visible)
+
+        fs.homepage.DischargeSummaryToolStripMenuItem.PerformClick()
+        Dim s = fs.dischargesummary
+        s.cmbregno.Text = "2"
+        Key(s.cmbregno, Keys.Enter)
+        Assert.Equal("SITA DEVI", s.txtname.Text)
+        s.RichTextBoxdisgnosis.Text = "FEVER"
+        s.Button4.PerformClick()
+        Assert.Equal("FEVER", data.Sql("select Diagnosis from dischargesummary where entryno=1 and regno='2'"))
+    End Sub
+
+    ' The ledger of two patients, each reg no typed and entered: lab bills, receipts and dues.
+    <Fact>
+    Public Sub PatientLedgerShowsEachPatientsBillsReceiptsAndDues()
+        Admit(1, "RAVI KUMAR")
+        Admit(2, "SITA DEVI")
+        Service(1, "RAVI KUMAR", "DRESSING", 400)
+        data.Sql("insert into sampleentry (idno, paitentname, netamt, paidamt, patientregno, regbillno) values (1, 'RAVI KUMAR', 230, 150, 1, 1)")
+        data.Sql("insert into sampleentry (idno, paitentname, netamt, paidamt, patientregno, regbillno) values (2, 'SITA DEVI', 80, 80, 2, 2)")
+        data.Sql("insert into moneyreceiptamt (recno, recdate, ""type"", pateintname, recamt, typeof, regno, regbillno) values (1, '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 'CASH', 'RAVI KUMAR', 100, 'Receipt', 1, 1)")
+        fs.homepage.Linkpatientreport.Links(0).Enabled = True
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.homepage.Linkpatientreport, {New LinkLabelLinkClickedEventArgs(fs.homepage.Linkpatientreport.Links(0))})
+        Dim f = fs.patientstatus
+        Assert.Equal(2, f.cmbregno.Items.Count)
+        f.cmbregno.Text = "1"
+        Key(f.cmbregno, Keys.Enter)
+        Assert.Equal("230", f.txtsampleamt.Text)
+        Assert.Equal("250", f.txttotalreceiveamt.Text)
+        Assert.Equal("480", f.txtdues.Text)
+        f.cmbregno.Text = "2"
+        Key(f.cmbregno, Keys.Enter)
+        Assert.Equal("80", f.txtsamplepayment.Text)
+        Assert.Equal("0", f.txtdues.Text)
+        Assert.Empty(data.Messages)
+    End Sub
+
+    ' The day's collection of all types: two lab bills and two money receipts.
+    <Fact>
+    Public Sub DailyCollectionOfAllTypesCountsLabBillsAndReceipts()
+        Dim today = "'" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"
+        For Each bill In {"1, 'RAVI KUMAR', 150", "2, 'SITA DEVI', 80"}
+            data.Sql("insert into sampleentry (idno, paitentname, paidamt, receivedate, cashpay, otherpay, dueamt, disamt) values (" & bill & ", " & today & ", " & bill.Split(","c)(2) & ", 0, 0, 0)")
+        Next
+        For Each rec In {"1, 'RAVI KUMAR', 100", "2, 'SITA DEVI', 70"}
+            data.Sql("insert into moneyreceiptamt (recno, pateintname, balanceamt, recdate, recamt, cashpay, otherpay, typeof) values (" & rec & ", " & today & ", " & rec.Split(","c)(2) & ", " & rec.Split(","c)(2) & ", 0, 'Receipt')")
+        Next
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.homepage.Linkdailyreg, {New LinkLabelLinkClickedEventArgs(fs.homepage.Linkdailyreg.Links(0))})
+        Dim f = fs.dailycollection
+        f.RadioButton1.Checked = True
+        f.Button1.PerformClick()
+        Assert.Equal("170", f.txtreceiptamt.Text)
+        Assert.Equal("230", f.txtsampleamttotal.Text)
+        Assert.Equal("400", f.txttotalamt.Text)
+        Assert.Equal(5, f.datagrideview1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+        Assert.Empty(data.Messages)
     End Sub
 End Class
