@@ -101,4 +101,17 @@ Public Class BillScreenTests
         Assert.Equal(246.0, data.Sql("select netamt from creditnoteentry where accountname='RAM TRADERS'"))
         Assert.Equal(12.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
+
+    <Fact>
+    Public Sub MedicineSaleMenuSavesASaleBill()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem1.PerformClick()
+        Dim f = fs.saleentry
+        f.txtname.Text = "RAM TRADERS"
+        f.txtotherrec.Text = "0"
+        Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=1")
+        f.Button1.PerformClick()
+        Assert.Equal(123.0, data.Sql("select netamt from saleentrywho where accountname='RAM TRADERS' and entrytype='SALE-W'"))
+        Assert.Equal(9.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
 End Class
