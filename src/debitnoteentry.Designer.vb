@@ -27,6 +27,7 @@ Partial Class debitnoteentry
         Me.txtaddress1 = New System.Windows.Forms.TextBox()
         Me.txtpartybalance = New System.Windows.Forms.TextBox()
         Me.txtproductname = New System.Windows.Forms.TextBox()
+        Me.txtqty = New System.Windows.Forms.TextBox()
         Me.Label37 = New System.Windows.Forms.Label()
         Me.DataGridView1ALLNOBATCH = New System.Windows.Forms.DataGridView()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
@@ -93,6 +94,13 @@ Partial Class debitnoteentry
         Me.txtproductname.Name = "txtproductname"
         Me.txtproductname.Size = New System.Drawing.Size(230, 22)
         Me.txtproductname.TabIndex = 4
+        '
+        'txtqty
+        '
+        Me.txtqty.Location = New System.Drawing.Point(500, 260)
+        Me.txtqty.Name = "txtqty"
+        Me.txtqty.Size = New System.Drawing.Size(100, 22)
+        Me.txtqty.TabIndex = 5
         '
         'Label37
         '
@@ -346,6 +354,7 @@ Partial Class debitnoteentry
         Me.Controls.Add(Me.GroupBox5)
         Me.Controls.Add(Me.DataGridView1ALLNOBATCH)
         Me.Controls.Add(Me.Label37)
+        Me.Controls.Add(Me.txtqty)
         Me.Controls.Add(Me.txtproductname)
         Me.Controls.Add(Me.txtpartybalance)
         Me.Controls.Add(Me.txtaddress1)
@@ -365,6 +374,7 @@ Partial Class debitnoteentry
     Friend WithEvents txtaddress1 As System.Windows.Forms.TextBox
     Friend WithEvents txtpartybalance As System.Windows.Forms.TextBox
     Friend WithEvents txtproductname As System.Windows.Forms.TextBox
+    Friend WithEvents txtqty As System.Windows.Forms.TextBox
     Friend WithEvents Label37 As System.Windows.Forms.Label
     Friend WithEvents DataGridView1ALLNOBATCH As System.Windows.Forms.DataGridView
     Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox

@@ -114,4 +114,21 @@ Public Class BillScreenTests
         Assert.Equal(123.0, data.Sql("select netamt from saleentrywho where accountname='RAM TRADERS' and entrytype='SALE-W'"))
         Assert.Equal(9.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
+
+    <Fact>
+    Public Sub PurchaseReturnMenuSavesADebitNoteAndTakesTheStockOut()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem5.PerformClick()
+        Dim f = fs.debitnoteentry
+        f.txtname.Text = "SHYAM SUPPLIERS"
+        Enter(f, "txtproductname")
+        Dim list = fs.inventoryproductlistdn.DataGridView1
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {New KeyPressEventArgs("T"c)})
+        Key(list, Keys.Enter)
+        Enter(f, "DataGridView1ALLNOBATCH", "txtqty=2")
+        f.Button1.PerformClick()
+        Assert.Equal(246.0, data.Sql("select netamt from debitnoteentry where accountname='SHYAM SUPPLIERS' and entryno=1"))
+        Assert.Equal(1L, data.Sql("select count(*) from debitnoteentrydetail where productname='TOMATO KETCHUP' and batchno='B1' and totalloose=2 and returnmode='RETURN'"))
+        Assert.Equal(8.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
 End Class
