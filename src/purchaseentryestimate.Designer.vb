@@ -54,6 +54,12 @@ Partial Class purchaseentryestimate
         Me.DateTimePicker2entrydate = New System.Windows.Forms.DateTimePicker()
         Me.txtinvoiceamtmanual = New System.Windows.Forms.TextBox()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.txtproductname = New System.Windows.Forms.TextBox()
+        Me.txtbatchno = New System.Windows.Forms.TextBox()
+        Me.txtmrp = New System.Windows.Forms.TextBox()
+        Me.txtpurrate = New System.Windows.Forms.TextBox()
+        Me.txtqty = New System.Windows.Forms.TextBox()
+        Me.txttaxper = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
         '
         'txtentryno
@@ -287,6 +293,48 @@ Partial Class purchaseentryestimate
         Me.DataGridView1.Size = New System.Drawing.Size(980, 250)
         Me.DataGridView1.TabIndex = 30
         '
+        'txtproductname
+        '
+        Me.txtproductname.Location = New System.Drawing.Point(10, 520)
+        Me.txtproductname.Name = "txtproductname"
+        Me.txtproductname.Size = New System.Drawing.Size(150, 22)
+        Me.txtproductname.TabIndex = 100
+        '
+        'txtbatchno
+        '
+        Me.txtbatchno.Location = New System.Drawing.Point(170, 520)
+        Me.txtbatchno.Name = "txtbatchno"
+        Me.txtbatchno.Size = New System.Drawing.Size(150, 22)
+        Me.txtbatchno.TabIndex = 101
+        '
+        'txtmrp
+        '
+        Me.txtmrp.Location = New System.Drawing.Point(330, 520)
+        Me.txtmrp.Name = "txtmrp"
+        Me.txtmrp.Size = New System.Drawing.Size(150, 22)
+        Me.txtmrp.TabIndex = 102
+        '
+        'txtpurrate
+        '
+        Me.txtpurrate.Location = New System.Drawing.Point(490, 520)
+        Me.txtpurrate.Name = "txtpurrate"
+        Me.txtpurrate.Size = New System.Drawing.Size(150, 22)
+        Me.txtpurrate.TabIndex = 103
+        '
+        'txtqty
+        '
+        Me.txtqty.Location = New System.Drawing.Point(650, 520)
+        Me.txtqty.Name = "txtqty"
+        Me.txtqty.Size = New System.Drawing.Size(150, 22)
+        Me.txtqty.TabIndex = 104
+        '
+        'txttaxper
+        '
+        Me.txttaxper.Location = New System.Drawing.Point(810, 520)
+        Me.txttaxper.Name = "txttaxper"
+        Me.txttaxper.Size = New System.Drawing.Size(150, 22)
+        Me.txttaxper.TabIndex = 105
+        '
         'purchaseentryestimate
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -301,6 +349,12 @@ Partial Class purchaseentryestimate
         Me.Controls.Add(Me.Label17)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.Button1save)
+        Me.Controls.Add(Me.txtproductname)
+        Me.Controls.Add(Me.txtbatchno)
+        Me.Controls.Add(Me.txtmrp)
+        Me.Controls.Add(Me.txtpurrate)
+        Me.Controls.Add(Me.txtqty)
+        Me.Controls.Add(Me.txttaxper)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.cmbinvmode)
         Me.Controls.Add(Me.txtreceiveamt)
@@ -355,6 +409,12 @@ Partial Class purchaseentryestimate
     Friend WithEvents txtreceiveamt As System.Windows.Forms.TextBox
     Friend WithEvents cmbinvmode As System.Windows.Forms.ComboBox
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents txtproductname As System.Windows.Forms.TextBox
+    Friend WithEvents txtbatchno As System.Windows.Forms.TextBox
+    Friend WithEvents txtmrp As System.Windows.Forms.TextBox
+    Friend WithEvents txtpurrate As System.Windows.Forms.TextBox
+    Friend WithEvents txtqty As System.Windows.Forms.TextBox
+    Friend WithEvents txttaxper As System.Windows.Forms.TextBox
     Friend WithEvents Button1save As System.Windows.Forms.Button
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents Label17 As System.Windows.Forms.Label

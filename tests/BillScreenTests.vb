@@ -131,4 +131,18 @@ Public Class BillScreenTests
         Assert.Equal(1L, data.Sql("select count(*) from debitnoteentrydetail where productname='TOMATO KETCHUP' and batchno='B1' and totalloose=2 and returnmode='RETURN'"))
         Assert.Equal(8.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
+
+    <Fact>
+    Public Sub EstimateInSavesAPurchaseEstimateAndItsStock()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem12.PerformClick()
+        Dim f = fs.purchaseentryestimate
+        f.txtname.Text = "SHYAM SUPPLIERS"
+        f.txtinvnoparty.Text = "E-7"
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtbatchno=B2", "txtmrp=120", "txtpurrate=80", "txtqty=4", "txttaxper=12")
+        f.Button1save.PerformClick()
+        Assert.Equal(358.0, data.Sql("select netamt from purchaseentryestimate where accountname='SHYAM SUPPLIERS' and invno='E-7'"))
+        Assert.Equal(358.4, data.Sql("select netamt from purchaseentrydetailest where productname='TOMATO KETCHUP' and batchno='B2' and totalloose=4"))
+        Assert.Equal(14.0, data.Sql("select sum(totalstock) from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
 End Class
