@@ -145,4 +145,18 @@ Public Class BillScreenTests
         Assert.Equal(358.4, data.Sql("select netamt from purchaseentrydetailest where productname='TOMATO KETCHUP' and batchno='B2' and totalloose=4"))
         Assert.Equal(14.0, data.Sql("select sum(totalstock) from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
+
+    <Fact>
+    Public Sub PurchaseOrderIsSavedWithoutStock()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem11.PerformClick()
+        Dim f = fs.purchaseentryorder
+        f.txtname.Text = "SHYAM SUPPLIERS"
+        f.txtinvnoparty.Text = "PO-3"
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtbatchno=B1", "txtmrp=120", "txtpurrate=80", "txtqty=4", "txttaxper=12")
+        f.Button1.PerformClick()
+        Assert.Equal(358.0, data.Sql("select netamt from purchaseentryorder where accountname='SHYAM SUPPLIERS' and invno='PO-3'"))
+        Assert.Equal(1L, data.Sql("select count(*) from purchaseentrydetailorder where productname='TOMATO KETCHUP' and saleqty=4"))
+        Assert.Equal(10.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
 End Class
