@@ -159,4 +159,15 @@ Public Class BillScreenTests
         Assert.Equal(1L, data.Sql("select count(*) from purchaseentrydetailorder where productname='TOMATO KETCHUP' and saleqty=4"))
         Assert.Equal(10.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
+
+    <Fact>
+    Public Sub QuickSaleOrderSavesItsLines()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem10.PerformClick()
+        Dim f = fs.saleorderquick
+        f.txtname.Text = "RAM TRADERS"
+        Enter(f, "txtitemname=TOMATO KETCHUP", "txtsuppliername=SHYAM SUPPLIERS", "txtorderqty=6")
+        f.Button1.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from saleorderquick where entryno=1 and customername='RAM TRADERS' and itemname='TOMATO KETCHUP' and orderqty='6'"))
+    End Sub
 End Class
