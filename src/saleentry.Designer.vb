@@ -18,6 +18,9 @@ Partial Class saleentry
         Me.txtitemnotes = New System.Windows.Forms.TextBox()
         Me.CheckBox5 = New System.Windows.Forms.CheckBox()
         Me.SuspendLayout()
+        ' Its callers read the item grid up to column 30 and the batch list up to column 12.
+        Me.DataGridView1itemsale.ColumnCount = 31
+        Me.DataGridView1ALLNOBATCH.ColumnCount = 13
         '
         'txtsale
         '

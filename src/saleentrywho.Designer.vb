@@ -17,6 +17,9 @@ Partial Class saleentrywho
         Me.txttotaltaxest = New System.Windows.Forms.TextBox()
         Me.txtgstno = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
+        ' Its callers read the item grid up to column 32 and the batch list up to column 12.
+        Me.DataGridView1itemsale.ColumnCount = 33
+        Me.DataGridView1ALLNOBATCH.ColumnCount = 13
         '
         'lblsearchitemtype
         '
