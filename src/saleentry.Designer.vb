@@ -21,6 +21,8 @@ Partial Class saleentry
         ' Its callers read the item grid up to column 30 and the batch list up to column 12.
         Me.DataGridView1itemsale.ColumnCount = 31
         Me.DataGridView1ALLNOBATCH.ColumnCount = 13
+        ' The save writes the other receipt as a number and sets it back to 0 after each bill.
+        Me.txtotherrec.Text = "0"
         '
         'txtsale
         '

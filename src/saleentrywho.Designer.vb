@@ -20,6 +20,8 @@ Partial Class saleentrywho
         ' Its callers read the item grid up to column 32 and the batch list up to column 12.
         Me.DataGridView1itemsale.ColumnCount = 33
         Me.DataGridView1ALLNOBATCH.ColumnCount = 13
+        ' The save writes the other receipt as a number and sets it back to 0 after each bill.
+        Me.txtotherrec.Text = "0"
         '
         'lblsearchitemtype
         '

@@ -60,7 +60,6 @@ Public Class BillScreenTests
         Dim f = fs.saleentrywho
         f.txtname.Text = "RAM TRADERS"
         f.cmbinvmode.Text = "CREDIT"
-        f.txtotherrec.Text = "0"
         Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=3")
         Assert.Equal("370", f.txtnetamt.Text)
         f.Button1.PerformClick()
@@ -108,7 +107,6 @@ Public Class BillScreenTests
         fs.homepage.NewToolStripMenuItem1.PerformClick()
         Dim f = fs.saleentry
         f.txtname.Text = "RAM TRADERS"
-        f.txtotherrec.Text = "0"
         Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=1")
         f.Button1.PerformClick()
         Assert.Equal(123.0, data.Sql("select netamt from saleentrywho where accountname='RAM TRADERS' and entrytype='SALE-W'"))
