@@ -60,7 +60,6 @@ Public Class BillScreenTests
         Dim f = fs.saleentrywho
         f.txtname.Text = "RAM TRADERS"
         f.cmbinvmode.Text = "CREDIT"
-        f.txtotherrec.Text = "0"
         Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=3")
         Assert.Equal("370", f.txtnetamt.Text)
         f.Button1.PerformClick()
@@ -100,5 +99,73 @@ Public Class BillScreenTests
         Assert.Equal(246.4, data.Sql("select netamt from creditnotedetail where productname='TOMATO KETCHUP' and saleqty=2"))
         Assert.Equal(246.0, data.Sql("select netamt from creditnoteentry where accountname='RAM TRADERS'"))
         Assert.Equal(12.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
+    <Fact>
+    Public Sub MedicineSaleMenuSavesASaleBill()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem1.PerformClick()
+        Dim f = fs.saleentry
+        f.txtname.Text = "RAM TRADERS"
+        Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=1")
+        f.Button1.PerformClick()
+        Assert.Equal(123.0, data.Sql("select netamt from saleentrywho where accountname='RAM TRADERS' and entrytype='SALE-W'"))
+        Assert.Equal(9.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseReturnMenuSavesADebitNoteAndTakesTheStockOut()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem5.PerformClick()
+        Dim f = fs.debitnoteentry
+        f.txtname.Text = "SHYAM SUPPLIERS"
+        Enter(f, "txtproductname")
+        Dim list = fs.inventoryproductlistdn.DataGridView1
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {New KeyPressEventArgs("T"c)})
+        Key(list, Keys.Enter)
+        Enter(f, "DataGridView1ALLNOBATCH", "txtqty=2")
+        f.Button1.PerformClick()
+        Assert.Equal(246.0, data.Sql("select netamt from debitnoteentry where accountname='SHYAM SUPPLIERS' and entryno=1"))
+        Assert.Equal(1L, data.Sql("select count(*) from debitnoteentrydetail where productname='TOMATO KETCHUP' and batchno='B1' and totalloose=2 and returnmode='RETURN'"))
+        Assert.Equal(8.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
+    <Fact>
+    Public Sub EstimateInSavesAPurchaseEstimateAndItsStock()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem12.PerformClick()
+        Dim f = fs.purchaseentryestimate
+        f.txtname.Text = "SHYAM SUPPLIERS"
+        f.txtinvnoparty.Text = "E-7"
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtbatchno=B2", "txtmrp=120", "txtpurrate=80", "txtqty=4", "txttaxper=12")
+        f.Button1save.PerformClick()
+        Assert.Equal(358.0, data.Sql("select netamt from purchaseentryestimate where accountname='SHYAM SUPPLIERS' and invno='E-7'"))
+        Assert.Equal(358.4, data.Sql("select netamt from purchaseentrydetailest where productname='TOMATO KETCHUP' and batchno='B2' and totalloose=4"))
+        Assert.Equal(14.0, data.Sql("select sum(totalstock) from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseOrderIsSavedWithoutStock()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem11.PerformClick()
+        Dim f = fs.purchaseentryorder
+        f.txtname.Text = "SHYAM SUPPLIERS"
+        f.txtinvnoparty.Text = "PO-3"
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtbatchno=B1", "txtmrp=120", "txtpurrate=80", "txtqty=4", "txttaxper=12")
+        f.Button1.PerformClick()
+        Assert.Equal(358.0, data.Sql("select netamt from purchaseentryorder where accountname='SHYAM SUPPLIERS' and invno='PO-3'"))
+        Assert.Equal(1L, data.Sql("select count(*) from purchaseentrydetailorder where productname='TOMATO KETCHUP' and saleqty=4"))
+        Assert.Equal(10.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
+    <Fact>
+    Public Sub QuickSaleOrderSavesItsLines()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem10.PerformClick()
+        Dim f = fs.saleorderquick
+        f.txtname.Text = "RAM TRADERS"
+        Enter(f, "txtitemname=TOMATO KETCHUP", "txtsuppliername=SHYAM SUPPLIERS", "txtorderqty=6")
+        f.Button1.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from saleorderquick where entryno=1 and customername='RAM TRADERS' and itemname='TOMATO KETCHUP' and orderqty='6'"))
     End Sub
 End Class
