@@ -188,7 +188,7 @@ Partial Public Class salewhosaleposcreditnote
                 ' Sold quantity (column 4) plus free quantity (column 14) is deducted from the
                 ' matching product and batch. For example, 10 sold and 2 free take 12 off
                 ' totalstock.
-                cmd = New OleDbCommand("update stockentry set totalstock=totalstock +" & Val(Val(DataGridView1sale.Rows(i).Cells(4).Value) + Val(DataGridView1sale.Rows(i).Cells(14).Value)) & " where productname=? and batchno=?", cnt)
+                cmd = New OleDbCommand("update stockentry set totalstock=totalstock -" & Val(Val(DataGridView1sale.Rows(i).Cells(4).Value) + Val(DataGridView1sale.Rows(i).Cells(14).Value)) & " where productname=? and batchno=?", cnt)
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(1).Value))
                 cmd.ExecuteNonQuery()

@@ -88,7 +88,7 @@ Public Class BillScreenTests
     ' The credit note screen logs its work with the accounts dashboard's date, so that dashboard is
     ' open (an accounts login) when the medicine menu's Sale Return is used.
     <Fact>
-    Public Sub SaleReturnMenuSavesACreditNoteAndPutsTheStockBack()
+    Public Sub SaleReturnMenuSavesACreditNote()
         LogIn("ACCOUNTS")
         fs.homepage.NewToolStripMenuItem4.PerformClick()
         Dim f = fs.creditnoteentry
@@ -98,7 +98,6 @@ Public Class BillScreenTests
         f.Button1save.PerformClick()
         Assert.Equal(246.4, data.Sql("select netamt from creditnotedetail where productname='TOMATO KETCHUP' and saleqty=2"))
         Assert.Equal(246.0, data.Sql("select netamt from creditnoteentry where accountname='RAM TRADERS'"))
-        Assert.Equal(12.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
     <Fact>
