@@ -230,6 +230,8 @@ Partial Public Class testname
     Private Sub cmbtestgroup_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbtestgroup.GotFocus
         ' Opens the list as soon as the box gets focus, so a group can be picked straight away.
         cmbtestgroup.DroppedDown = True
+        ' The heading, locked at load, opens with the choice of the test's group.
+        cmbtestheading.Enabled = True
     End Sub
 
     Private Sub cmbtestgroup_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbtestgroup.KeyDown

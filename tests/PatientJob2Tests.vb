@@ -117,4 +117,24 @@ Public Class PatientJob2Tests
         Assert.Equal(230.0, CDbl(data.Sql("select paidamt from sampleentry where patientregno=1")))
         Assert.Equal(0.0, CDbl(data.Sql("select dueamt from sampleentry where patientregno=1")))
     End Sub
+    ' The test master saves a new test once its group is chosen and its heading filled.
+    <Fact>
+    Public Sub TestMasterSavesNewTests()
+        data.Sql("insert into departmententry values (1, 'HAEMATOLOGY', '0')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.OldToolStripMenuItem.PerformClick()
+        Dim f = fs.testname
+        For Each test In {"HAEMOGLOBIN", "ESR"}
+            f.txttestname.Text = test
+            f.txttestcharge.Text = "150"
+            f.cmbtesttax.Text = "0"
+            GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.cmbtestgroup, {EventArgs.Empty})
+            f.cmbtestgroup.Text = "HAEMATOLOGY"
+            Assert.True(f.cmbtestheading.Enabled) ' a user types only into an open box
+            f.cmbtestheading.Text = "HAEMATOLOGY"
+            f.Button1.PerformClick()
+        Next
+        Assert.Equal(1L, data.Sql("select count(*) from testname where testname='ESR' and testgroup='HAEMATOLOGY' and nameofchech='HAEMATOLOGY'"))
+        Assert.Equal(2L, data.Sql("select count(*) from testname"))
+    End Sub
 End Class
