@@ -350,14 +350,14 @@ CREATE TABLE roombooking (
   regbillno DOUBLE
 );
 CREATE TABLE roomname (
-  roomname TEXT(255) COLLATE NOCASE,
-  booked DOUBLE,
   roomidno DOUBLE,
-  roomremarks TEXT(255) COLLATE NOCASE,
+  roomname TEXT(255) COLLATE NOCASE,
   roomtype TEXT(255) COLLATE NOCASE,
-  netame DOUBLE,
+  taxname TEXT(255) COLLATE NOCASE,
   rentamt DOUBLE,
-  taxname TEXT(255) COLLATE NOCASE
+  netame DOUBLE,
+  roomremarks TEXT(255) COLLATE NOCASE,
+  booked DOUBLE
 );
 CREATE TABLE testnamedetail (
   parameter TEXT(255) COLLATE NOCASE,
