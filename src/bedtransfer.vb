@@ -1,5 +1,7 @@
 Imports System.Data.OleDb
 Public Class bedtransfer
+    ' The IPD number of the patient's booking, read with the booking.
+    Dim ipdno As Object
     ''' <summary>
     ''' Opening the list on focus lets the user pick a bed without clicking the arrow.
     ''' </summary>
@@ -88,6 +90,7 @@ Public Class bedtransfer
             txtaddress1.Text = dt.Tables(0).Rows(0)(8)
             txtmobileno.Text = dt.Tables(0).Rows(0)(11)
             txtmaxbillno.Text = dt.Tables(0).Rows(0)(22)
+            ipdno = dt.Tables(0).Rows(0)(0)
 
             reader.Close()
 
@@ -121,9 +124,8 @@ Public Class bedtransfer
         cmd.Parameters.AddWithValue("@servicename", "ROOM TRANSFER-" + cmbnewbed.Text)
         cmd.Parameters.AddWithValue("@rate", CDbl(txtbedrentper.Text))
         cmd.Parameters.AddWithValue("@amount", CDbl(txtbedrentper.Text))
-        ' The IPD number is read from the ipdservice form's text box, not from this form. That
-        ' form must already hold the patient's IPD number.
-        cmd.Parameters.AddWithValue("@ipdno", CDbl(ipdservice.txtipdno.Text))
+        ' The IPD number is the one of the patient's booking.
+        cmd.Parameters.AddWithValue("@ipdno", ipdno)
         cmd.Parameters.AddWithValue("@fromdate", DateTimePicker1from.Text)
         cmd.Parameters.AddWithValue("@todate", DateTimePicker1from.Text)
         cmd.Parameters.AddWithValue("@name", txtname.Text)
@@ -255,7 +257,7 @@ Public Class bedtransfer
                 cmd.Parameters.AddWithValue("@servicename", "ROOM TRANSFER-" + cmbnewbed.Text)
                 cmd.Parameters.AddWithValue("@rate", CDbl(txtbedrentper.Text))
                 cmd.Parameters.AddWithValue("@amount", CDbl(txtbedrentper.Text))
-                cmd.Parameters.AddWithValue("@ipdno", CDbl(ipdservice.txtipdno.Text))
+                cmd.Parameters.AddWithValue("@ipdno", ipdno)
                 cmd.Parameters.AddWithValue("@fromdate", DateTimePicker1from.Text)
                 cmd.Parameters.AddWithValue("@todate", DateTimePicker1from.Text)
                 cmd.Parameters.AddWithValue("@name", txtname.Text)

@@ -137,4 +137,29 @@ Public Class PatientJob2Tests
         Assert.Equal(1L, data.Sql("select count(*) from testname where testname='ESR' and testgroup='HAEMATOLOGY' and nameofchech='HAEMATOLOGY'"))
         Assert.Equal(2L, data.Sql("select count(*) from testname"))
     End Sub
+    ' A bed transfer of an admitted patient: the new bed from the rooms, its rent, and the new bed's
+    ' charge line in the patient's IPD bill under the booking's IPD number.
+    <Fact>
+    Public Sub BedTransferMovesTheChargeToTheNewBed()
+        For Each room In {"GENERAL-1", "GENERAL-2", "PRIVATE-1"}
+            data.Sql("insert into roomname (roomname, booked, roomtype, rentamt, netame) values ('" & room & "', 0, 'WARD', 500, 500)")
+        Next
+        ' Bookings as the bed booking screen writes them, by position (src/Roombooking.2.vb:68).
+        For i = 1 To 2
+            data.Sql("insert into roombooking values (" & (i + 6) & ", '2026-12-01 00:00:00', " & i & ", 'WARD', 'GENERAL-" & i & "', 500, '0', 'PATIENT " & i & "', 'ADDRESS', 'CITY', 'STATE', '98765', 'REL', '1980-01-01 00:00:00', '0', '', '46', 'MALE', '0', '', 'Admin', '10:00', '0', " & i & ")")
+        Next
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.BedTransferToolStripMenuItem.PerformClick()
+        Dim f = fs.bedtransfer
+        For i = 1 To 2
+            f.cmbregno.SelectedIndex = f.cmbregno.Items.IndexOf(CDbl(i))
+            f.cmbnewbed.SelectedItem = "PRIVATE-1"
+            Assert.Equal("500", f.txtbedrentper.Text)
+            f.Button4.PerformClick()
+        Next
+        Assert.Empty(data.Messages.Where(Function(m) m <> "<--- Success --->"))
+        Assert.Equal("PRIVATE-1", data.Sql("select newbed from bedtransfer where regno='2' and oldbed='GENERAL-2'"))
+        Assert.Equal(8.0, CDbl(data.Sql("select ipdno from ipdservice where regnoipd=2 and roomname='PRIVATE-1' and doctocrname='Bed-Allow'")))
+        Assert.Equal(1L, data.Sql("select count(*) from ipdservice where regnoipd=1 and doctocrname='Bed-Allow'"))
+    End Sub
 End Class
