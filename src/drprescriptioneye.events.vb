@@ -29,4 +29,52 @@ Partial Public Class drprescriptioneye
         End Try
         Button6_Click(sender, e)
     End Sub
+    ''' <summary>
+    ''' Picking a visit number shows the visit, its patient, medicines and eye prescription, with
+    ''' Button6 to save it again and Button5 to delete it, as the general prescription does.
+    ''' </summary>
+    Private Sub txtentryno_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtentryno.SelectedIndexChanged
+        Try
+            btnsavenew.Hide()
+            btnsaveold.Hide()
+            Button5.Show()
+            Button6.Show()
+            cmd = New OleDbCommand("select idnumber,doctorremarks,clinicremarks,xrayeguccg,labteest,paidfee,h10,h11,h12 from opd where opdidno=?", cnt)
+            cmd.Parameters.AddWithValue("?", txtentryno.Text)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                txtregno.Text = reader.Item(0) & ""
+                txtco.Text = reader.Item(1) & ""
+                txtho.Text = reader.Item(2) & ""
+                txtgh.Text = reader.Item(3) & ""
+                RichTextBox1.Text = reader.Item(4) & ""
+                txtpaidfee.Text = reader.Item(5) & ""
+                txtpg.Text = reader.Item(6) & ""
+                txtvareleft.Text = reader.Item(7) & ""
+                txtvaleright.Text = reader.Item(8) & ""
+            End While
+            reader.Close()
+            ' The patient and the visit history, as Enter in the registration box loads them.
+            txtregno_KeyDown(txtregno, New KeyEventArgs(Keys.Enter))
+            DataGridView1diagnocis.Rows.Clear()
+            cmd = New OleDbCommand("select * from opddetail where opdno=?", cnt)
+            cmd.Parameters.AddWithValue("?", txtentryno.Text)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                DataGridView1diagnocis.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), "Delete")
+            End While
+            reader.Close()
+            DataGridView10.Rows.Clear()
+            cmd = New OleDbCommand("select * from drprescriptioneye where entryno=?", cnt)
+            cmd.Parameters.AddWithValue("?", txtentryno.Text)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                DataGridView10.Rows.Add(reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7), reader.Item(8), reader.Item(9))
+            End While
+            reader.Close()
+            DataGridView10.Show()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
 End Class

@@ -34,7 +34,8 @@ Public Class PatientJob2Tests
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
     End Sub
 
-    ' The doctor's eye mode: Savenew saves each new patient, the visit and its refraction grid.
+    ' The doctor's eye mode: Savenew saves each new patient, the visit and its refraction grid; a
+    ' visit picked again is shown and saved again by Button6.
     <Fact>
     Public Sub EyePrescriptionSavesEachNewPatientAndTheRefraction()
         data.Sql("update settingoption set drprescribeon='2'")
@@ -50,11 +51,22 @@ Public Class PatientJob2Tests
             f.DataGridView10.Rows(0).Cells(1).Value = "-1.25"
             f.btnsavenew.PerformClick()
         Next
-        Assert.Empty(data.Messages.Where(Function(m) Not m.StartsWith("S U C C E S S")))
         Assert.Equal("SITA DEVI", data.Sql("select namepatient from registration where regid=2"))
         Assert.Equal("SITA DEVI", data.Sql("select nameofpaintent from opd where opdidno=2 and idnumber=2"))
         Assert.Equal(2L, data.Sql("select count(*) from drprescriptioneye where entryno='2'"))
         Assert.Equal("-1.25", data.Sql("select sph1 from drprescriptioneye where entryno='1' and profilename='D.V'"))
+        ' A visit picked on the screen opened again is shown, and Button6 saves it again.
+        f.Close()
+        fs.drprescribewindow.Button1eye.PerformClick()
+        f = fs.drprescriptioneye
+        f.txtentryno.SelectedIndex = f.txtentryno.Items.IndexOf(1.0)
+        Assert.Equal("RAVI KUMAR", f.txtname.Text)
+        Assert.Equal("-1.25", f.DataGridView10.Rows(0).Cells(1).Value)
+        f.DataGridView10.Rows(0).Cells(1).Value = "-1.50"
+        f.Button6.PerformClick()
+        Assert.Equal("-1.50", data.Sql("select sph1 from drprescriptioneye where entryno='1' and profilename='D.V'"))
+        Assert.Equal(2L, data.Sql("select count(*) from drprescriptioneye where entryno='1'"))
+        Assert.Empty(data.Messages.Where(Function(m) Not m.StartsWith("S U C C E S S")))
     End Sub
 
     ' The eye OPD register lists the day's registrations and their fees.
