@@ -34,7 +34,8 @@ Public Class PatientJob2Tests
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
     End Sub
 
-    ' The doctor's eye mode: Savenew saves each new patient, the visit and its refraction grid.
+    ' The doctor's eye mode: Savenew saves each new patient, the visit and its refraction grid; a
+    ' visit picked again is shown and saved again by Button6.
     <Fact>
     Public Sub EyePrescriptionSavesEachNewPatientAndTheRefraction()
         data.Sql("update settingoption set drprescribeon='2'")
@@ -50,11 +51,22 @@ Public Class PatientJob2Tests
             f.DataGridView10.Rows(0).Cells(1).Value = "-1.25"
             f.btnsavenew.PerformClick()
         Next
-        Assert.Empty(data.Messages.Where(Function(m) Not m.StartsWith("S U C C E S S")))
         Assert.Equal("SITA DEVI", data.Sql("select namepatient from registration where regid=2"))
         Assert.Equal("SITA DEVI", data.Sql("select nameofpaintent from opd where opdidno=2 and idnumber=2"))
         Assert.Equal(2L, data.Sql("select count(*) from drprescriptioneye where entryno='2'"))
         Assert.Equal("-1.25", data.Sql("select sph1 from drprescriptioneye where entryno='1' and profilename='D.V'"))
+        ' A visit picked on the screen opened again is shown, and Button6 saves it again.
+        f.Close()
+        fs.drprescribewindow.Button1eye.PerformClick()
+        f = fs.drprescriptioneye
+        f.txtentryno.SelectedIndex = f.txtentryno.Items.IndexOf(1.0)
+        Assert.Equal("RAVI KUMAR", f.txtname.Text)
+        Assert.Equal("-1.25", f.DataGridView10.Rows(0).Cells(1).Value)
+        f.DataGridView10.Rows(0).Cells(1).Value = "-1.50"
+        f.Button6.PerformClick()
+        Assert.Equal("-1.50", data.Sql("select sph1 from drprescriptioneye where entryno='1' and profilename='D.V'"))
+        Assert.Equal(2L, data.Sql("select count(*) from drprescriptioneye where entryno='1'"))
+        Assert.Empty(data.Messages.Where(Function(m) Not m.StartsWith("S U C C E S S")))
     End Sub
 
     ' The eye OPD register lists the day's registrations and their fees.
@@ -116,5 +128,50 @@ Public Class PatientJob2Tests
         Press(f.cmbtestname, Keys.Escape)
         Assert.Equal(230.0, CDbl(data.Sql("select paidamt from sampleentry where patientregno=1")))
         Assert.Equal(0.0, CDbl(data.Sql("select dueamt from sampleentry where patientregno=1")))
+    End Sub
+    ' The test master saves a new test once its group is chosen and its heading filled.
+    <Fact>
+    Public Sub TestMasterSavesNewTests()
+        data.Sql("insert into departmententry values (1, 'HAEMATOLOGY', '0')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.OldToolStripMenuItem.PerformClick()
+        Dim f = fs.testname
+        For Each test In {"HAEMOGLOBIN", "ESR"}
+            f.txttestname.Text = test
+            f.txttestcharge.Text = "150"
+            f.cmbtesttax.Text = "0"
+            GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.cmbtestgroup, {EventArgs.Empty})
+            f.cmbtestgroup.Text = "HAEMATOLOGY"
+            Assert.True(f.cmbtestheading.Enabled) ' a user types only into an open box
+            f.cmbtestheading.Text = "HAEMATOLOGY"
+            f.Button1.PerformClick()
+        Next
+        Assert.Equal(1L, data.Sql("select count(*) from testname where testname='ESR' and testgroup='HAEMATOLOGY' and nameofchech='HAEMATOLOGY'"))
+        Assert.Equal(2L, data.Sql("select count(*) from testname"))
+    End Sub
+    ' A bed transfer of an admitted patient: the new bed from the rooms, its rent, and the new bed's
+    ' charge line in the patient's IPD bill under the booking's IPD number.
+    <Fact>
+    Public Sub BedTransferMovesTheChargeToTheNewBed()
+        For Each room In {"GENERAL-1", "GENERAL-2", "PRIVATE-1"}
+            data.Sql("insert into roomname (roomname, booked, roomtype, rentamt, netame) values ('" & room & "', 0, 'WARD', 500, 500)")
+        Next
+        ' Bookings as the bed booking screen writes them, by position (src/Roombooking.2.vb:68).
+        For i = 1 To 2
+            data.Sql("insert into roombooking values (" & (i + 6) & ", '2026-12-01 00:00:00', " & i & ", 'WARD', 'GENERAL-" & i & "', 500, '0', 'PATIENT " & i & "', 'ADDRESS', 'CITY', 'STATE', '98765', 'REL', '1980-01-01 00:00:00', '0', '', '46', 'MALE', '0', '', 'Admin', '10:00', '0', " & i & ")")
+        Next
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.BedTransferToolStripMenuItem.PerformClick()
+        Dim f = fs.bedtransfer
+        For i = 1 To 2
+            f.cmbregno.SelectedIndex = f.cmbregno.Items.IndexOf(CDbl(i))
+            f.cmbnewbed.SelectedItem = "PRIVATE-1"
+            Assert.Equal("500", f.txtbedrentper.Text)
+            f.Button4.PerformClick()
+        Next
+        Assert.Empty(data.Messages.Where(Function(m) m <> "<--- Success --->"))
+        Assert.Equal("PRIVATE-1", data.Sql("select newbed from bedtransfer where regno='2' and oldbed='GENERAL-2'"))
+        Assert.Equal(8.0, CDbl(data.Sql("select ipdno from ipdservice where regnoipd=2 and roomname='PRIVATE-1' and doctocrname='Bed-Allow'")))
+        Assert.Equal(1L, data.Sql("select count(*) from ipdservice where regnoipd=1 and doctocrname='Bed-Allow'"))
     End Sub
 End Class
