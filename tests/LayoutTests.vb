@@ -118,6 +118,7 @@ Public Class LayoutTests
         Assert.Equal("RAVI KUMAR", f.txtname.Text)
         f.MaskedTextimetime.Rows(0).Cells(2).Value = "14.2"
         f.Button3.PerformClick()
+        Assert.Empty(data.Messages)
         Assert.Equal("14.2", data.Sql("select result from newtestdonedetail where testdonreg='1' and parameter='HAEMOGLOBIN'"))
     End Sub
 
