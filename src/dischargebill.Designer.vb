@@ -130,7 +130,7 @@ Partial Class dischargebill
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox4.TabIndex = 3
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = "Discharge Status"
         '
         'Button7
         '
@@ -138,7 +138,7 @@ Partial Class dischargebill
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 4
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Calculate Bill"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'txtintamt
@@ -204,7 +204,7 @@ Partial Class dischargebill
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.TabIndex = 13
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Edit Saved Bill"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'cmbrednoedit
@@ -499,7 +499,7 @@ Partial Class dischargebill
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 52
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Discharge Status"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Label15
@@ -516,7 +516,7 @@ Partial Class dischargebill
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 54
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Show Photo"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'Button1
@@ -525,7 +525,7 @@ Partial Class dischargebill
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 55
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Close"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'cmbmode
@@ -557,7 +557,7 @@ Partial Class dischargebill
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 59
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Edit Discharge Status"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -566,7 +566,7 @@ Partial Class dischargebill
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 60
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Save and Print"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button2
@@ -575,7 +575,7 @@ Partial Class dischargebill
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 61
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Delete Bill"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Column29

@@ -349,7 +349,7 @@ Partial Class dischargesummary
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 36
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Update Summary"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'GroupBox3
@@ -514,7 +514,7 @@ Partial Class dischargesummary
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 57
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Save Summary"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button1
@@ -523,7 +523,7 @@ Partial Class dischargesummary
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 58
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Close"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button10
@@ -532,7 +532,7 @@ Partial Class dischargesummary
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(160, 25)
         Me.Button10.TabIndex = 59
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Open Excel Summary"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'Label46

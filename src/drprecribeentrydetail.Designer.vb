@@ -100,7 +100,7 @@ Partial Class drprecribeentrydetail
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox4.TabIndex = 1
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = "Prescription"
         '
         'DateTimePicker1
         '
@@ -250,7 +250,7 @@ Partial Class drprecribeentrydetail
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 21
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "New Prescription"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -259,7 +259,7 @@ Partial Class drprecribeentrydetail
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 22
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Edit Prescription"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'txtadvice
@@ -313,7 +313,7 @@ Partial Class drprecribeentrydetail
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 29
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Add Medicine"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'DataGridView1diagnocis
@@ -356,7 +356,7 @@ Partial Class drprecribeentrydetail
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 34
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Update and Print"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button5
@@ -365,7 +365,7 @@ Partial Class drprecribeentrydetail
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 35
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Delete Prescription"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button4
@@ -374,7 +374,7 @@ Partial Class drprecribeentrydetail
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 36
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Close"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'txtnameofrelation
@@ -390,7 +390,7 @@ Partial Class drprecribeentrydetail
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7.TabIndex = 38
-        Me.GroupBox7.Text = "GroupBox7"
+        Me.GroupBox7.Text = "Search Saved Prescription"
         '
         'DataGridView1
         '
@@ -448,7 +448,7 @@ Partial Class drprecribeentrydetail
         Me.RadioButton1reg.Name = "RadioButton1reg"
         Me.RadioButton1reg.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1reg.TabIndex = 44
-        Me.RadioButton1reg.Text = "RadioButton1reg"
+        Me.RadioButton1reg.Text = "Registration"
         Me.RadioButton1reg.UseVisualStyleBackColor = True
         '
         'RadioButton2test
@@ -457,7 +457,7 @@ Partial Class drprecribeentrydetail
         Me.RadioButton2test.Name = "RadioButton2test"
         Me.RadioButton2test.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton2test.TabIndex = 45
-        Me.RadioButton2test.Text = "RadioButton2test"
+        Me.RadioButton2test.Text = "Tests"
         Me.RadioButton2test.UseVisualStyleBackColor = True
         '
         'RadioButton3med
@@ -466,7 +466,7 @@ Partial Class drprecribeentrydetail
         Me.RadioButton3med.Name = "RadioButton3med"
         Me.RadioButton3med.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton3med.TabIndex = 46
-        Me.RadioButton3med.Text = "RadioButton3med"
+        Me.RadioButton3med.Text = "Medicines"
         Me.RadioButton3med.UseVisualStyleBackColor = True
         '
         'btnsaveold

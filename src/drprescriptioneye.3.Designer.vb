@@ -112,7 +112,7 @@ Partial Class drprescriptioneye
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 1
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Edit Prescription"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button1
@@ -121,7 +121,7 @@ Partial Class drprescriptioneye
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 2
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "New Prescription"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'txtheight
@@ -173,7 +173,7 @@ Partial Class drprescriptioneye
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox4.TabIndex = 9
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = "Prescription"
         '
         'cmbrefby
         '
@@ -197,7 +197,7 @@ Partial Class drprescriptioneye
         Me.RadioButton3med.Name = "RadioButton3med"
         Me.RadioButton3med.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton3med.TabIndex = 12
-        Me.RadioButton3med.Text = "RadioButton3med"
+        Me.RadioButton3med.Text = "Medicines"
         Me.RadioButton3med.UseVisualStyleBackColor = True
         '
         'txtpg
@@ -234,7 +234,7 @@ Partial Class drprescriptioneye
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7.TabIndex = 17
-        Me.GroupBox7.Text = "GroupBox7"
+        Me.GroupBox7.Text = "Search Saved Prescription"
         '
         'DataGridView4
         '
@@ -389,7 +389,7 @@ Partial Class drprescriptioneye
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 35
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Add Medicine"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'DataGridView1diagnocis
@@ -408,7 +408,7 @@ Partial Class drprescriptioneye
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 37
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Delete Prescription"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'btnsavenew
@@ -433,7 +433,7 @@ Partial Class drprescriptioneye
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 40
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Update and Print"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'cnbdose
@@ -450,7 +450,7 @@ Partial Class drprescriptioneye
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 42
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Close"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'cmbmedicine
@@ -482,7 +482,7 @@ Partial Class drprescriptioneye
         Me.RadioButton2test.Name = "RadioButton2test"
         Me.RadioButton2test.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton2test.TabIndex = 46
-        Me.RadioButton2test.Text = "RadioButton2test"
+        Me.RadioButton2test.Text = "Tests"
         Me.RadioButton2test.UseVisualStyleBackColor = True
         '
         'RadioButton1reg
@@ -491,7 +491,7 @@ Partial Class drprescriptioneye
         Me.RadioButton1reg.Name = "RadioButton1reg"
         Me.RadioButton1reg.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1reg.TabIndex = 47
-        Me.RadioButton1reg.Text = "RadioButton1reg"
+        Me.RadioButton1reg.Text = "Registration"
         Me.RadioButton1reg.UseVisualStyleBackColor = True
         '
         'regno

@@ -90,7 +90,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 7
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Find Entry No"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -99,7 +99,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 8
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Show Dates"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button4
@@ -108,7 +108,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 9
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Export to Excel"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -117,7 +117,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 10
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Close"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -126,7 +126,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 11
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Open Selected Bill"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7
@@ -135,7 +135,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 12
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Search"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button8
@@ -154,7 +154,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 14
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = "Payment Summary"
         '
         'DataGridView1
         '

@@ -300,7 +300,7 @@ Partial Class ipdpatientdirect
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 31
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Close"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'txtroomcharge
@@ -395,7 +395,7 @@ Partial Class ipdpatientdirect
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 43
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "IPD Service Bill"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'cmbtitle
@@ -434,7 +434,7 @@ Partial Class ipdpatientdirect
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 48
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Save Room Booking"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'DataGridView3

@@ -223,7 +223,7 @@ Partial Class ladgeraccount
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 23
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "WhatsApp Party"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button12
@@ -232,7 +232,7 @@ Partial Class ladgeraccount
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(155, 24)
         Me.Button12.TabIndex = 24
-        Me.Button12.Text = "Button12"
+        Me.Button12.Text = "Print Group Outstanding"
         Me.Button12.UseVisualStyleBackColor = True
         '
         'Button15
@@ -241,7 +241,7 @@ Partial Class ladgeraccount
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(155, 24)
         Me.Button15.TabIndex = 25
-        Me.Button15.Text = "Button15"
+        Me.Button15.Text = "Show Ledger"
         Me.Button15.UseVisualStyleBackColor = True
         '
         'GroupBox4

@@ -253,7 +253,7 @@ Partial Class ladzerentery
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 28
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Save Account"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -262,7 +262,7 @@ Partial Class ladzerentery
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 29
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Update Account"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -271,7 +271,7 @@ Partial Class ladzerentery
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 30
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Delete Account"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -280,7 +280,7 @@ Partial Class ladzerentery
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 31
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Close"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'DataGridView1

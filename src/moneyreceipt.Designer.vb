@@ -491,7 +491,7 @@ Partial Class moneyreceipt
         Me.RadioButton5.Name = "RadioButton5"
         Me.RadioButton5.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton5.TabIndex = 53
-        Me.RadioButton5.Text = "RadioButton5"
+        Me.RadioButton5.Text = "By Reg No"
         Me.RadioButton5.UseVisualStyleBackColor = True
         '
         'txtprinttype
@@ -548,7 +548,7 @@ Partial Class moneyreceipt
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 60
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "New Receipt"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'DataGridView1recno

@@ -136,7 +136,7 @@ Partial Class newtestdone
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 9
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Test List"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'MaskedTextimetime
@@ -157,7 +157,7 @@ Partial Class newtestdone
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 11
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Save and Print"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button1
@@ -310,7 +310,7 @@ Partial Class newtestdone
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7.TabIndex = 30
-        Me.GroupBox7.Text = "GroupBox7"
+        Me.GroupBox7.Text = "Remarks"
         '
         'RichTextBox2
         '
@@ -338,7 +338,7 @@ Partial Class newtestdone
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1.TabIndex = 33
-        Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Text = "By Reg No"
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'Label4
@@ -379,7 +379,7 @@ Partial Class newtestdone
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 38
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Confirm Booking"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button4
@@ -388,7 +388,7 @@ Partial Class newtestdone
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 39
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Close"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'txtpid

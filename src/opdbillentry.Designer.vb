@@ -285,7 +285,7 @@ Partial Class opdbillentry
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 30
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "More Details"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'GroupBox5
@@ -319,7 +319,7 @@ Partial Class opdbillentry
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1.TabIndex = 34
-        Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Text = "Search"
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'txtregbillnomax
@@ -343,7 +343,7 @@ Partial Class opdbillentry
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 37
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "OPD Bill Report"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'cmbrednoedit

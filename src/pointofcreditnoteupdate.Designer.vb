@@ -111,7 +111,7 @@ Partial Class pointofcreditnoteupdate
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 9
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Find Entry No"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -120,7 +120,7 @@ Partial Class pointofcreditnoteupdate
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 10
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Show Dates"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button4
@@ -129,7 +129,7 @@ Partial Class pointofcreditnoteupdate
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 11
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Export to Excel"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -138,7 +138,7 @@ Partial Class pointofcreditnoteupdate
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 12
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Close"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -147,7 +147,7 @@ Partial Class pointofcreditnoteupdate
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 13
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Open Selected Bill"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7
@@ -156,7 +156,7 @@ Partial Class pointofcreditnoteupdate
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 14
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Search"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button8
@@ -165,7 +165,7 @@ Partial Class pointofcreditnoteupdate
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(155, 24)
         Me.Button8.TabIndex = 15
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "New Credit Note"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'Button9
@@ -174,7 +174,7 @@ Partial Class pointofcreditnoteupdate
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(155, 24)
         Me.Button9.TabIndex = 16
-        Me.Button9.Text = "Button9"
+        Me.Button9.Text = "Payment Summary"
         Me.Button9.UseVisualStyleBackColor = True
         '
         'Button11
@@ -183,7 +183,7 @@ Partial Class pointofcreditnoteupdate
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(155, 24)
         Me.Button11.TabIndex = 17
-        Me.Button11.Text = "Button11"
+        Me.Button11.Text = "Stock Report"
         Me.Button11.UseVisualStyleBackColor = True
         '
         'Button12
@@ -192,7 +192,7 @@ Partial Class pointofcreditnoteupdate
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(155, 24)
         Me.Button12.TabIndex = 18
-        Me.Button12.Text = "Button12"
+        Me.Button12.Text = "Day Book"
         Me.Button12.UseVisualStyleBackColor = True
         '
         'Button15
@@ -201,7 +201,7 @@ Partial Class pointofcreditnoteupdate
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(155, 24)
         Me.Button15.TabIndex = 19
-        Me.Button15.Text = "Button15"
+        Me.Button15.Text = "Show Pay Mode"
         Me.Button15.UseVisualStyleBackColor = True
         '
         'GroupBox1
@@ -211,7 +211,7 @@ Partial Class pointofcreditnoteupdate
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 20
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = "Payment Summary"
         '
         'DataGridView1
         '

@@ -129,7 +129,7 @@ Partial Class pointofpurchaseupdate
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 11
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Find Entry No"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -138,7 +138,7 @@ Partial Class pointofpurchaseupdate
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 12
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Show Dates"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button4
@@ -147,7 +147,7 @@ Partial Class pointofpurchaseupdate
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 13
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Export to Excel"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -156,7 +156,7 @@ Partial Class pointofpurchaseupdate
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 14
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Close"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -165,7 +165,7 @@ Partial Class pointofpurchaseupdate
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 15
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Open Selected Bill"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7
@@ -174,7 +174,7 @@ Partial Class pointofpurchaseupdate
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 16
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Search"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button8
@@ -183,7 +183,7 @@ Partial Class pointofpurchaseupdate
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(155, 24)
         Me.Button8.TabIndex = 17
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "New Purchase"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'Button9
@@ -192,7 +192,7 @@ Partial Class pointofpurchaseupdate
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(155, 24)
         Me.Button9.TabIndex = 18
-        Me.Button9.Text = "Button9"
+        Me.Button9.Text = "Payment Summary"
         Me.Button9.UseVisualStyleBackColor = True
         '
         'Button10
@@ -201,7 +201,7 @@ Partial Class pointofpurchaseupdate
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(155, 24)
         Me.Button10.TabIndex = 19
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Sale Order"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'Button11
@@ -210,7 +210,7 @@ Partial Class pointofpurchaseupdate
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(155, 24)
         Me.Button11.TabIndex = 20
-        Me.Button11.Text = "Button11"
+        Me.Button11.Text = "Stock Report"
         Me.Button11.UseVisualStyleBackColor = True
         '
         'Button12
@@ -219,7 +219,7 @@ Partial Class pointofpurchaseupdate
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(155, 24)
         Me.Button12.TabIndex = 21
-        Me.Button12.Text = "Button12"
+        Me.Button12.Text = "Day Book"
         Me.Button12.UseVisualStyleBackColor = True
         '
         'Button15
@@ -228,7 +228,7 @@ Partial Class pointofpurchaseupdate
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(155, 24)
         Me.Button15.TabIndex = 22
-        Me.Button15.Text = "Button15"
+        Me.Button15.Text = "Show Pay Mode"
         Me.Button15.UseVisualStyleBackColor = True
         '
         'GroupBox1
@@ -238,7 +238,7 @@ Partial Class pointofpurchaseupdate
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 23
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = "Payment Summary"
         '
         'DataGridView1
         '

@@ -638,7 +638,7 @@ Partial Class posquotationentry
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 73
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Edit Address"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'CheckBox1rounded
@@ -647,7 +647,7 @@ Partial Class posquotationentry
         Me.CheckBox1rounded.Name = "CheckBox1rounded"
         Me.CheckBox1rounded.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1rounded.TabIndex = 74
-        Me.CheckBox1rounded.Text = "CheckBox1rounded"
+        Me.CheckBox1rounded.Text = "Round Off"
         Me.CheckBox1rounded.UseVisualStyleBackColor = True
         '
         'CheckBox2
@@ -656,7 +656,7 @@ Partial Class posquotationentry
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox2.TabIndex = 75
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Sale Type"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'CheckBox3
@@ -665,7 +665,7 @@ Partial Class posquotationentry
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox3.TabIndex = 76
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "Tax Footer"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -674,7 +674,7 @@ Partial Class posquotationentry
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox4.TabIndex = 77
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Notes"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'CheckBox5
@@ -683,7 +683,7 @@ Partial Class posquotationentry
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox5.TabIndex = 78
-        Me.CheckBox5.Text = "CheckBox5"
+        Me.CheckBox5.Text = "Party Details"
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
         'CheckBox6
@@ -692,7 +692,7 @@ Partial Class posquotationentry
         Me.CheckBox6.Name = "CheckBox6"
         Me.CheckBox6.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox6.TabIndex = 79
-        Me.CheckBox6.Text = "CheckBox6"
+        Me.CheckBox6.Text = "Payment Details"
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'RadioButton1
@@ -701,7 +701,7 @@ Partial Class posquotationentry
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(155, 24)
         Me.RadioButton1.TabIndex = 80
-        Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Text = "Cash Discount"
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'RadioButton2
@@ -710,7 +710,7 @@ Partial Class posquotationentry
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(155, 24)
         Me.RadioButton2.TabIndex = 81
-        Me.RadioButton2.Text = "RadioButton2"
+        Me.RadioButton2.Text = "Freight"
         Me.RadioButton2.UseVisualStyleBackColor = True
         '
         'RadioButton3
@@ -719,7 +719,7 @@ Partial Class posquotationentry
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.Size = New System.Drawing.Size(155, 24)
         Me.RadioButton3.TabIndex = 82
-        Me.RadioButton3.Text = "RadioButton3"
+        Me.RadioButton3.Text = "Inv No"
         Me.RadioButton3.UseVisualStyleBackColor = True
         '
         'RadioButton5
@@ -728,7 +728,7 @@ Partial Class posquotationentry
         Me.RadioButton5.Name = "RadioButton5"
         Me.RadioButton5.Size = New System.Drawing.Size(155, 24)
         Me.RadioButton5.TabIndex = 83
-        Me.RadioButton5.Text = "RadioButton5"
+        Me.RadioButton5.Text = "Party Name"
         Me.RadioButton5.UseVisualStyleBackColor = True
         '
         'Button1
@@ -737,7 +737,7 @@ Partial Class posquotationentry
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 84
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Close"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -746,7 +746,7 @@ Partial Class posquotationentry
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 85
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Update and Print"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -755,7 +755,7 @@ Partial Class posquotationentry
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 86
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Save and Print"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -773,7 +773,7 @@ Partial Class posquotationentry
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 88
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Save"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button10
@@ -782,7 +782,7 @@ Partial Class posquotationentry
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(155, 24)
         Me.Button10.TabIndex = 89
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Set Tax"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'Button11
@@ -791,7 +791,7 @@ Partial Class posquotationentry
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(155, 24)
         Me.Button11.TabIndex = 90
-        Me.Button11.Text = "Button11"
+        Me.Button11.Text = "Recalculate"
         Me.Button11.UseVisualStyleBackColor = True
         '
         'Button12
@@ -800,7 +800,7 @@ Partial Class posquotationentry
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(155, 24)
         Me.Button12.TabIndex = 91
-        Me.Button12.Text = "Button12"
+        Me.Button12.Text = "Print (DOS)"
         Me.Button12.UseVisualStyleBackColor = True
         '
         'Button12edit
@@ -809,7 +809,7 @@ Partial Class posquotationentry
         Me.Button12edit.Name = "Button12edit"
         Me.Button12edit.Size = New System.Drawing.Size(155, 24)
         Me.Button12edit.TabIndex = 92
-        Me.Button12edit.Text = "Button12edit"
+        Me.Button12edit.Text = "Remove Item"
         Me.Button12edit.UseVisualStyleBackColor = True
         '
         'Button14
@@ -818,7 +818,7 @@ Partial Class posquotationentry
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(155, 24)
         Me.Button14.TabIndex = 93
-        Me.Button14.Text = "Button14"
+        Me.Button14.Text = "Account and Stock"
         Me.Button14.UseVisualStyleBackColor = True
         '
         'Button15
@@ -827,7 +827,7 @@ Partial Class posquotationentry
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(155, 24)
         Me.Button15.TabIndex = 94
-        Me.Button15.Text = "Button15"
+        Me.Button15.Text = "Save and Print (DOS)"
         Me.Button15.UseVisualStyleBackColor = True
         '
         'Button16
@@ -836,7 +836,7 @@ Partial Class posquotationentry
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(155, 24)
         Me.Button16.TabIndex = 95
-        Me.Button16.Text = "Button16"
+        Me.Button16.Text = "Save Bill and Print (DOS)"
         Me.Button16.UseVisualStyleBackColor = True
         '
         'RichTextBox1
@@ -860,7 +860,7 @@ Partial Class posquotationentry
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 98
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = "Tax"
         '
         'GroupBox2
         '
@@ -878,7 +878,7 @@ Partial Class posquotationentry
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 100
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = "Address"
         '
         'GroupBox4
         '
@@ -887,7 +887,7 @@ Partial Class posquotationentry
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 101
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = "Party Details"
         '
         'GroupBox5
         '
@@ -896,7 +896,7 @@ Partial Class posquotationentry
         Me.GroupBox5.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox5.TabIndex = 102
         Me.GroupBox5.TabStop = False
-        Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Text = "Payment Details"
         '
         'GroupBox8
         '
@@ -905,7 +905,7 @@ Partial Class posquotationentry
         Me.GroupBox8.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox8.TabIndex = 103
         Me.GroupBox8.TabStop = False
-        Me.GroupBox8.Text = "GroupBox8"
+        Me.GroupBox8.Text = "Notes"
         '
         'DataGridView1
         '

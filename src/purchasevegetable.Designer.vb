@@ -257,7 +257,7 @@ Partial Class purchasevegetable
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox4.TabIndex = 28
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Adjust Net Amount"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'btndel
@@ -275,7 +275,7 @@ Partial Class purchasevegetable
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 30
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Add Item"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -284,7 +284,7 @@ Partial Class purchasevegetable
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 31
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "New Account"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -293,7 +293,7 @@ Partial Class purchasevegetable
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 32
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Close"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -320,7 +320,7 @@ Partial Class purchasevegetable
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 35
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Shortage Stock"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button8
@@ -329,7 +329,7 @@ Partial Class purchasevegetable
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(155, 24)
         Me.Button8.TabIndex = 36
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "Repair Table"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'GroupBox3
@@ -339,7 +339,7 @@ Partial Class purchasevegetable
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 37
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = "Net Amount"
         '
         'DataGridView1
         '

@@ -152,7 +152,7 @@ Partial Class receiptentrypathoerp
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 8
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Edit IPD Service"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'txtamount
@@ -198,7 +198,7 @@ Partial Class receiptentrypathoerp
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 14
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = "Users"
         '
         'DataGridView1username
         '
@@ -216,7 +216,7 @@ Partial Class receiptentrypathoerp
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 16
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Show Patient"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'PictureBox1
@@ -247,7 +247,7 @@ Partial Class receiptentrypathoerp
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6.TabIndex = 20
-        Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Text = "Payment"
         '
         'cmbbank
         '
@@ -301,7 +301,7 @@ Partial Class receiptentrypathoerp
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(660, 136)
         Me.GroupBox3.TabIndex = 27
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = "Patient"
         '
         'txtregnognomanual
         '

@@ -441,7 +441,7 @@ Partial Class salevegetable
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox2.TabIndex = 49
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Charges"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'CheckBox3
@@ -450,7 +450,7 @@ Partial Class salevegetable
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox3.TabIndex = 50
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "Print After Save"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -459,7 +459,7 @@ Partial Class salevegetable
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox4.TabIndex = 51
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Freight"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'chkcarring
@@ -513,7 +513,7 @@ Partial Class salevegetable
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 57
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Add Item"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -522,7 +522,7 @@ Partial Class salevegetable
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 58
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "New Account"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -531,7 +531,7 @@ Partial Class salevegetable
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 59
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Close"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -549,7 +549,7 @@ Partial Class salevegetable
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 61
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Save"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -558,7 +558,7 @@ Partial Class salevegetable
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 62
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Calculator"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7
@@ -567,7 +567,7 @@ Partial Class salevegetable
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 63
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Account and Stock"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'GroupBox3
@@ -577,7 +577,7 @@ Partial Class salevegetable
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 64
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = "Charges"
         '
         'GroupBox4
         '
@@ -586,7 +586,7 @@ Partial Class salevegetable
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 65
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = "Freight"
         '
         'DataGridView1
         '

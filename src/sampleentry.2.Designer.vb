@@ -312,7 +312,7 @@ Partial Class sampleentry
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 21
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "Test Group"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'DateTimePicker2
@@ -329,7 +329,7 @@ Partial Class sampleentry
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox5.TabIndex = 23
-        Me.CheckBox5.Text = "CheckBox5"
+        Me.CheckBox5.Text = "Report Date"
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
         'cmbpatient
@@ -359,7 +359,7 @@ Partial Class sampleentry
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.TabIndex = 27
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Show Photo"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'txtotherpay
@@ -443,7 +443,7 @@ Partial Class sampleentry
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton3.TabIndex = 38
-        Me.RadioButton3.Text = "RadioButton3"
+        Me.RadioButton3.Text = "Doctor Discount"
         Me.RadioButton3.UseVisualStyleBackColor = True
         '
         'txtdiscountdramt
@@ -538,7 +538,7 @@ Partial Class sampleentry
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 51
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Add Test"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'txtratenew
@@ -598,7 +598,7 @@ Partial Class sampleentry
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 58
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Test List"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'DateTimePicker3
@@ -662,7 +662,7 @@ Partial Class sampleentry
         Me.CheckBox7.Name = "CheckBox7"
         Me.CheckBox7.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox7.TabIndex = 66
-        Me.CheckBox7.Text = "CheckBox7"
+        Me.CheckBox7.Text = "Payment"
         Me.CheckBox7.UseVisualStyleBackColor = True
         '
         'GroupBox10
@@ -671,7 +671,7 @@ Partial Class sampleentry
         Me.GroupBox10.Name = "GroupBox10"
         Me.GroupBox10.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox10.TabIndex = 67
-        Me.GroupBox10.Text = "GroupBox10"
+        Me.GroupBox10.Text = "Payment"
         '
         'GroupBox11
         '
@@ -679,7 +679,7 @@ Partial Class sampleentry
         Me.GroupBox11.Name = "GroupBox11"
         Me.GroupBox11.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox11.TabIndex = 68
-        Me.GroupBox11.Text = "GroupBox11"
+        Me.GroupBox11.Text = "Details"
         '
         'Button15
         '
@@ -687,7 +687,7 @@ Partial Class sampleentry
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(160, 25)
         Me.Button15.TabIndex = 69
-        Me.Button15.Text = "Button15"
+        Me.Button15.Text = "Update Sample"
         Me.Button15.UseVisualStyleBackColor = True
         '
         'ComboBox17
@@ -704,7 +704,7 @@ Partial Class sampleentry
         Me.CheckBox11.Name = "CheckBox11"
         Me.CheckBox11.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox11.TabIndex = 71
-        Me.CheckBox11.Text = "CheckBox11"
+        Me.CheckBox11.Text = "Details"
         Me.CheckBox11.UseVisualStyleBackColor = True
         '
         'CheckBox8
@@ -713,7 +713,7 @@ Partial Class sampleentry
         Me.CheckBox8.Name = "CheckBox8"
         Me.CheckBox8.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox8.TabIndex = 72
-        Me.CheckBox8.Text = "CheckBox8"
+        Me.CheckBox8.Text = "Doctor"
         Me.CheckBox8.UseVisualStyleBackColor = True
         '
         'CheckBox9
@@ -722,7 +722,7 @@ Partial Class sampleentry
         Me.CheckBox9.Name = "CheckBox9"
         Me.CheckBox9.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox9.TabIndex = 73
-        Me.CheckBox9.Text = "CheckBox9"
+        Me.CheckBox9.Text = "Today's Patients"
         Me.CheckBox9.UseVisualStyleBackColor = True
         '
         'lblcashexpcted
@@ -757,7 +757,7 @@ Partial Class sampleentry
         Me.CheckBox10.Name = "CheckBox10"
         Me.CheckBox10.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox10.TabIndex = 77
-        Me.CheckBox10.Text = "CheckBox10"
+        Me.CheckBox10.Text = "Edit Sample"
         Me.CheckBox10.UseVisualStyleBackColor = True
         '
         'Button3
@@ -766,7 +766,7 @@ Partial Class sampleentry
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 78
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Show Samples"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'cmbpatientfindtype
@@ -799,7 +799,7 @@ Partial Class sampleentry
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 82
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = "Payment"
         '
         'cmbtestcode
         '
@@ -847,7 +847,7 @@ Partial Class sampleentry
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1.TabIndex = 88
-        Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Text = "Cash"
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'RadioButton2
@@ -856,7 +856,7 @@ Partial Class sampleentry
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton2.TabIndex = 89
-        Me.RadioButton2.Text = "RadioButton2"
+        Me.RadioButton2.Text = "Discount"
         Me.RadioButton2.UseVisualStyleBackColor = True
         '
         'ComboBox2
@@ -873,7 +873,7 @@ Partial Class sampleentry
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox4.TabIndex = 91
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Test Details"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -882,7 +882,7 @@ Partial Class sampleentry
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 92
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Repair Table"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'ComboBox3

@@ -160,7 +160,7 @@ Partial Class testname
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 1
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Close"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button1
@@ -169,7 +169,7 @@ Partial Class testname
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 2
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Save Test"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'txttestnet
@@ -254,7 +254,7 @@ Partial Class testname
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 13
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Close"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -263,7 +263,7 @@ Partial Class testname
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 14
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Update Test"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'txtnetcostedit
@@ -342,7 +342,7 @@ Partial Class testname
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 24
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Close"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -351,7 +351,7 @@ Partial Class testname
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 25
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Delete Test"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'cmbtestnamedelete
@@ -399,7 +399,7 @@ Partial Class testname
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 31
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = "Zero Parameters"
         '
         'cmbtestheading
         '
@@ -451,7 +451,7 @@ Partial Class testname
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 37
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Add Heading"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'productpic
@@ -478,7 +478,7 @@ Partial Class testname
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 40
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "Add Parameter"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'Label12
@@ -509,7 +509,7 @@ Partial Class testname
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(160, 25)
         Me.Button9.TabIndex = 44
-        Me.Button9.Text = "Button9"
+        Me.Button9.Text = "Check Data"
         Me.Button9.UseVisualStyleBackColor = True
         '
         'Button10
@@ -518,7 +518,7 @@ Partial Class testname
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(160, 25)
         Me.Button10.TabIndex = 45
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Check Data"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'chkbold
@@ -536,7 +536,7 @@ Partial Class testname
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 47
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Bold"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'txtremarks
@@ -599,7 +599,7 @@ Partial Class testname
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(160, 25)
         Me.Button11.TabIndex = 55
-        Me.Button11.Text = "Button11"
+        Me.Button11.Text = "Parameter Details"
         Me.Button11.UseVisualStyleBackColor = True
         '
         'Button12
@@ -608,7 +608,7 @@ Partial Class testname
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(160, 25)
         Me.Button12.TabIndex = 56
-        Me.Button12.Text = "Button12"
+        Me.Button12.Text = "Parameter Details"
         Me.Button12.UseVisualStyleBackColor = True
         '
         'TextBox3
@@ -659,7 +659,7 @@ Partial Class testname
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(160, 25)
         Me.Button13.TabIndex = 63
-        Me.Button13.Text = "Button13"
+        Me.Button13.Text = "Add Parameter"
         Me.Button13.UseVisualStyleBackColor = True
         '
         'ComboBox2
@@ -694,7 +694,7 @@ Partial Class testname
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(160, 25)
         Me.Button16.TabIndex = 67
-        Me.Button16.Text = "Button16"
+        Me.Button16.Text = "Delete Zero Parameter"
         Me.Button16.UseVisualStyleBackColor = True
         '
         'Button15
@@ -703,7 +703,7 @@ Partial Class testname
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(160, 25)
         Me.Button15.TabIndex = 68
-        Me.Button15.Text = "Button15"
+        Me.Button15.Text = "Update Zero Parameter"
         Me.Button15.UseVisualStyleBackColor = True
         '
         'Button14
@@ -712,7 +712,7 @@ Partial Class testname
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(160, 25)
         Me.Button14.TabIndex = 69
-        Me.Button14.Text = "Button14"
+        Me.Button14.Text = "Save Zero Parameter"
         Me.Button14.UseVisualStyleBackColor = True
         '
         'TextBox9
@@ -751,7 +751,7 @@ Partial Class testname
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.TabIndex = 74
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Test List"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'Label30
@@ -800,7 +800,7 @@ Partial Class testname
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 80
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "Zero Parameters"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'Column20

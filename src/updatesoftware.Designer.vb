@@ -47,7 +47,7 @@ Partial Class updatesoftware
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 1
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Clear Data..."
         Me.Button7.UseVisualStyleBackColor = True
         '
         'GroupBox1
@@ -56,7 +56,7 @@ Partial Class updatesoftware
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 2
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = "Clear Data"
         '
         'Button8
         '
@@ -64,7 +64,7 @@ Partial Class updatesoftware
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 3
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "Update Test Report Tables"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'Button10
@@ -73,7 +73,7 @@ Partial Class updatesoftware
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(160, 25)
         Me.Button10.TabIndex = 4
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Clear All Data"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'Button11
@@ -82,7 +82,7 @@ Partial Class updatesoftware
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(160, 25)
         Me.Button11.TabIndex = 5
-        Me.Button11.Text = "Button11"
+        Me.Button11.Text = "Change Password"
         Me.Button11.UseVisualStyleBackColor = True
         '
         'Button13
@@ -91,7 +91,7 @@ Partial Class updatesoftware
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(160, 25)
         Me.Button13.TabIndex = 6
-        Me.Button13.Text = "Button13"
+        Me.Button13.Text = "Error Setup"
         Me.Button13.UseVisualStyleBackColor = True
         '
         'Button14
@@ -100,7 +100,7 @@ Partial Class updatesoftware
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(160, 25)
         Me.Button14.TabIndex = 7
-        Me.Button14.Text = "Button14"
+        Me.Button14.Text = "Main Setup"
         Me.Button14.UseVisualStyleBackColor = True
         '
         'Button15
@@ -109,7 +109,7 @@ Partial Class updatesoftware
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(160, 25)
         Me.Button15.TabIndex = 8
-        Me.Button15.Text = "Button15"
+        Me.Button15.Text = "Save Setting and Close"
         Me.Button15.UseVisualStyleBackColor = True
         '
         'Button16
@@ -118,7 +118,7 @@ Partial Class updatesoftware
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(160, 25)
         Me.Button16.TabIndex = 9
-        Me.Button16.Text = "Button16"
+        Me.Button16.Text = "First-Run Setup"
         Me.Button16.UseVisualStyleBackColor = True
         '
         'Button17
@@ -127,7 +127,7 @@ Partial Class updatesoftware
         Me.Button17.Name = "Button17"
         Me.Button17.Size = New System.Drawing.Size(160, 25)
         Me.Button17.TabIndex = 10
-        Me.Button17.Text = "Button17"
+        Me.Button17.Text = "Company Information"
         Me.Button17.UseVisualStyleBackColor = True
         '
         'TextBox2
@@ -143,7 +143,7 @@ Partial Class updatesoftware
         Me.Button18.Name = "Button18"
         Me.Button18.Size = New System.Drawing.Size(160, 25)
         Me.Button18.TabIndex = 12
-        Me.Button18.Text = "Button18"
+        Me.Button18.Text = "Payment by Scan"
         Me.Button18.UseVisualStyleBackColor = True
         '
         'Button19
@@ -152,7 +152,7 @@ Partial Class updatesoftware
         Me.Button19.Name = "Button19"
         Me.Button19.Size = New System.Drawing.Size(160, 25)
         Me.Button19.TabIndex = 13
-        Me.Button19.Text = "Button19"
+        Me.Button19.Text = "Import Text File"
         Me.Button19.UseVisualStyleBackColor = True
         '
         'Button3
@@ -161,7 +161,7 @@ Partial Class updatesoftware
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 14
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Company Header"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button1
@@ -170,7 +170,7 @@ Partial Class updatesoftware
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 15
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Update Database (Setup)"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -179,7 +179,7 @@ Partial Class updatesoftware
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 16
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Full Backup"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button12
