@@ -43,9 +43,13 @@ Partial Class Registrationwithdrprescribe
         Me.Column18 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column19 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtcashfee = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcashfee = New System.Windows.Forms.Label()
         Me.txtotherfee = New System.Windows.Forms.TextBox()
+        Me.lbl21txtotherfee = New System.Windows.Forms.Label()
         Me.txtpaidfee = New System.Windows.Forms.TextBox()
+        Me.lbl21txtpaidfee = New System.Windows.Forms.Label()
         Me.txttotalreg = New System.Windows.Forms.TextBox()
+        Me.lbl21txttotalreg = New System.Windows.Forms.Label()
         CType(Me.DataGridView1registrationrpt, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -53,7 +57,7 @@ Partial Class Registrationwithdrprescribe
         '
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1registrationrpt.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7, Me.Column8, Me.Column9, Me.Column10, Me.Column11, Me.Column12, Me.Column13, Me.Column14, Me.Column15, Me.Column16, Me.Column17, Me.Column18, Me.Column19})
-        Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 82)
+        Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 112)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"
         Me.DataGridView1registrationrpt.Size = New System.Drawing.Size(776, 200)
         Me.DataGridView1registrationrpt.TabIndex = 0
@@ -153,30 +157,58 @@ Partial Class Registrationwithdrprescribe
         Me.Column19.HeaderText = "Column19"
         Me.Column19.Name = "Column19"
         '
+        'lbl21txtcashfee
+        '
+        Me.lbl21txtcashfee.AutoSize = True
+        Me.lbl21txtcashfee.Location = New System.Drawing.Point(12, 13)
+        Me.lbl21txtcashfee.Name = "lbl21txtcashfee"
+        Me.lbl21txtcashfee.Text = "Cash Fee"
+        '
         'txtcashfee
         '
-        Me.txtcashfee.Location = New System.Drawing.Point(12, 12)
+        Me.txtcashfee.Location = New System.Drawing.Point(12, 27)
         Me.txtcashfee.Name = "txtcashfee"
         Me.txtcashfee.Size = New System.Drawing.Size(240, 20)
         Me.txtcashfee.TabIndex = 1
         '
+        'lbl21txtotherfee
+        '
+        Me.lbl21txtotherfee.AutoSize = True
+        Me.lbl21txtotherfee.Location = New System.Drawing.Point(272, 13)
+        Me.lbl21txtotherfee.Name = "lbl21txtotherfee"
+        Me.lbl21txtotherfee.Text = "Other Fee"
+        '
         'txtotherfee
         '
-        Me.txtotherfee.Location = New System.Drawing.Point(272, 12)
+        Me.txtotherfee.Location = New System.Drawing.Point(272, 27)
         Me.txtotherfee.Name = "txtotherfee"
         Me.txtotherfee.Size = New System.Drawing.Size(240, 20)
         Me.txtotherfee.TabIndex = 2
         '
+        'lbl21txtpaidfee
+        '
+        Me.lbl21txtpaidfee.AutoSize = True
+        Me.lbl21txtpaidfee.Location = New System.Drawing.Point(532, 13)
+        Me.lbl21txtpaidfee.Name = "lbl21txtpaidfee"
+        Me.lbl21txtpaidfee.Text = "Paid Fee"
+        '
         'txtpaidfee
         '
-        Me.txtpaidfee.Location = New System.Drawing.Point(532, 12)
+        Me.txtpaidfee.Location = New System.Drawing.Point(532, 27)
         Me.txtpaidfee.Name = "txtpaidfee"
         Me.txtpaidfee.Size = New System.Drawing.Size(240, 20)
         Me.txtpaidfee.TabIndex = 3
         '
+        'lbl21txttotalreg
+        '
+        Me.lbl21txttotalreg.AutoSize = True
+        Me.lbl21txttotalreg.Location = New System.Drawing.Point(12, 60)
+        Me.lbl21txttotalreg.Name = "lbl21txttotalreg"
+        Me.lbl21txttotalreg.Text = "Total Reg"
+        '
         'txttotalreg
         '
-        Me.txttotalreg.Location = New System.Drawing.Point(12, 44)
+        Me.txttotalreg.Location = New System.Drawing.Point(12, 74)
         Me.txttotalreg.Name = "txttotalreg"
         Me.txttotalreg.Size = New System.Drawing.Size(240, 20)
         Me.txttotalreg.TabIndex = 4
@@ -185,11 +217,15 @@ Partial Class Registrationwithdrprescribe
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(800, 306)
+        Me.ClientSize = New System.Drawing.Size(800, 336)
         Me.Controls.Add(Me.txttotalreg)
+        Me.Controls.Add(Me.lbl21txttotalreg)
         Me.Controls.Add(Me.txtpaidfee)
+        Me.Controls.Add(Me.lbl21txtpaidfee)
         Me.Controls.Add(Me.txtotherfee)
+        Me.Controls.Add(Me.lbl21txtotherfee)
         Me.Controls.Add(Me.txtcashfee)
+        Me.Controls.Add(Me.lbl21txtcashfee)
         Me.Controls.Add(Me.DataGridView1registrationrpt)
         Me.Name = "Registrationwithdrprescribe"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -198,6 +234,10 @@ Partial Class Registrationwithdrprescribe
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents lbl21txtcashfee As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtotherfee As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpaidfee As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttotalreg As System.Windows.Forms.Label
     Friend WithEvents DataGridView1registrationrpt As System.Windows.Forms.DataGridView
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -23,21 +23,37 @@ Partial Class breakageexpiry
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.cmbproductnamebr = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbproductnamebr = New System.Windows.Forms.Label()
         Me.cmbserial = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbserial = New System.Windows.Forms.Label()
         Me.DataGridView1registrationrpt = New System.Windows.Forms.DataGridView()
         CType(Me.DataGridView1registrationrpt, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
+        'lbl21cmbproductnamebr
+        '
+        Me.lbl21cmbproductnamebr.AutoSize = True
+        Me.lbl21cmbproductnamebr.Location = New System.Drawing.Point(12, 13)
+        Me.lbl21cmbproductnamebr.Name = "lbl21cmbproductnamebr"
+        Me.lbl21cmbproductnamebr.Text = "Productnamebr"
+        '
         'cmbproductnamebr
         '
-        Me.cmbproductnamebr.Location = New System.Drawing.Point(12, 12)
+        Me.cmbproductnamebr.Location = New System.Drawing.Point(12, 27)
         Me.cmbproductnamebr.Name = "cmbproductnamebr"
         Me.cmbproductnamebr.Size = New System.Drawing.Size(240, 21)
         Me.cmbproductnamebr.TabIndex = 0
         '
+        'lbl21cmbserial
+        '
+        Me.lbl21cmbserial.AutoSize = True
+        Me.lbl21cmbserial.Location = New System.Drawing.Point(272, 13)
+        Me.lbl21cmbserial.Name = "lbl21cmbserial"
+        Me.lbl21cmbserial.Text = "Serial"
+        '
         'cmbserial
         '
-        Me.cmbserial.Location = New System.Drawing.Point(272, 12)
+        Me.cmbserial.Location = New System.Drawing.Point(272, 27)
         Me.cmbserial.Name = "cmbserial"
         Me.cmbserial.Size = New System.Drawing.Size(240, 21)
         Me.cmbserial.TabIndex = 1
@@ -45,7 +61,7 @@ Partial Class breakageexpiry
         'DataGridView1registrationrpt
         '
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 50)
+        Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 65)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"
         Me.DataGridView1registrationrpt.Size = New System.Drawing.Size(776, 200)
         Me.DataGridView1registrationrpt.TabIndex = 2
@@ -54,10 +70,12 @@ Partial Class breakageexpiry
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(800, 274)
+        Me.ClientSize = New System.Drawing.Size(800, 289)
         Me.Controls.Add(Me.DataGridView1registrationrpt)
         Me.Controls.Add(Me.cmbserial)
+        Me.Controls.Add(Me.lbl21cmbserial)
         Me.Controls.Add(Me.cmbproductnamebr)
+        Me.Controls.Add(Me.lbl21cmbproductnamebr)
         Me.Name = "breakageexpiry"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "breakageexpiry"
@@ -65,6 +83,8 @@ Partial Class breakageexpiry
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents lbl21cmbproductnamebr As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbserial As System.Windows.Forms.Label
     Friend WithEvents cmbproductnamebr As System.Windows.Forms.ComboBox
     Friend WithEvents cmbserial As System.Windows.Forms.ComboBox
     Friend WithEvents DataGridView1registrationrpt As System.Windows.Forms.DataGridView

@@ -23,11 +23,19 @@ Partial Class damalamcertificate
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.cmbmedicine = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbmedicine = New System.Windows.Forms.Label()
         Me.SuspendLayout()
+        '
+        'lbl21cmbmedicine
+        '
+        Me.lbl21cmbmedicine.AutoSize = True
+        Me.lbl21cmbmedicine.Location = New System.Drawing.Point(12, 13)
+        Me.lbl21cmbmedicine.Name = "lbl21cmbmedicine"
+        Me.lbl21cmbmedicine.Text = "Medicine"
         '
         'cmbmedicine
         '
-        Me.cmbmedicine.Location = New System.Drawing.Point(12, 12)
+        Me.cmbmedicine.Location = New System.Drawing.Point(12, 27)
         Me.cmbmedicine.Name = "cmbmedicine"
         Me.cmbmedicine.Size = New System.Drawing.Size(240, 21)
         Me.cmbmedicine.TabIndex = 0
@@ -36,13 +44,15 @@ Partial Class damalamcertificate
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(284, 120)
+        Me.ClientSize = New System.Drawing.Size(284, 135)
         Me.Controls.Add(Me.cmbmedicine)
+        Me.Controls.Add(Me.lbl21cmbmedicine)
         Me.Name = "damalamcertificate"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "damalamcertificate"
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents lbl21cmbmedicine As System.Windows.Forms.Label
     Friend WithEvents cmbmedicine As System.Windows.Forms.ComboBox
 End Class

@@ -9,11 +9,17 @@ Partial Class estimateoutpointofsaleupdate
     Private Sub InitializeComponent()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox1 = New System.Windows.Forms.Label()
         Me.txtnetamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtnetamt = New System.Windows.Forms.Label()
         Me.txtsearchname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtsearchname = New System.Windows.Forms.Label()
         Me.cmbsearchtype = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbsearchtype = New System.Windows.Forms.Label()
         Me.DateTimePicker1end = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DateTimePicker1end = New System.Windows.Forms.Label()
         Me.DateTimePicker1start = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DateTimePicker1start = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button4 = New System.Windows.Forms.Button()
@@ -36,57 +42,99 @@ Partial Class estimateoutpointofsaleupdate
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(12, 12)
+        Me.Label6.Location = New System.Drawing.Point(12, 27)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(155, 24)
         Me.Label6.TabIndex = 0
         Me.Label6.Text = "Label6"
         '
+        'lbl21TextBox1
+        '
+        Me.lbl21TextBox1.AutoSize = True
+        Me.lbl21TextBox1.Location = New System.Drawing.Point(177, 13)
+        Me.lbl21TextBox1.Name = "lbl21TextBox1"
+        Me.lbl21TextBox1.Text = "Entry No"
+        '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(177, 12)
+        Me.TextBox1.Location = New System.Drawing.Point(177, 27)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(155, 24)
         Me.TextBox1.TabIndex = 1
         '
+        'lbl21txtnetamt
+        '
+        Me.lbl21txtnetamt.AutoSize = True
+        Me.lbl21txtnetamt.Location = New System.Drawing.Point(342, 13)
+        Me.lbl21txtnetamt.Name = "lbl21txtnetamt"
+        Me.lbl21txtnetamt.Text = "Net Amount"
+        '
         'txtnetamt
         '
-        Me.txtnetamt.Location = New System.Drawing.Point(342, 12)
+        Me.txtnetamt.Location = New System.Drawing.Point(342, 27)
         Me.txtnetamt.Name = "txtnetamt"
         Me.txtnetamt.Size = New System.Drawing.Size(155, 24)
         Me.txtnetamt.TabIndex = 2
         '
+        'lbl21txtsearchname
+        '
+        Me.lbl21txtsearchname.AutoSize = True
+        Me.lbl21txtsearchname.Location = New System.Drawing.Point(507, 13)
+        Me.lbl21txtsearchname.Name = "lbl21txtsearchname"
+        Me.lbl21txtsearchname.Text = "Mobile No"
+        '
         'txtsearchname
         '
-        Me.txtsearchname.Location = New System.Drawing.Point(507, 12)
+        Me.txtsearchname.Location = New System.Drawing.Point(507, 27)
         Me.txtsearchname.Name = "txtsearchname"
         Me.txtsearchname.Size = New System.Drawing.Size(155, 24)
         Me.txtsearchname.TabIndex = 3
         '
+        'lbl21cmbsearchtype
+        '
+        Me.lbl21cmbsearchtype.AutoSize = True
+        Me.lbl21cmbsearchtype.Location = New System.Drawing.Point(672, 13)
+        Me.lbl21cmbsearchtype.Name = "lbl21cmbsearchtype"
+        Me.lbl21cmbsearchtype.Text = "Search Type"
+        '
         'cmbsearchtype
         '
-        Me.cmbsearchtype.Location = New System.Drawing.Point(672, 12)
+        Me.cmbsearchtype.Location = New System.Drawing.Point(672, 27)
         Me.cmbsearchtype.Name = "cmbsearchtype"
         Me.cmbsearchtype.Size = New System.Drawing.Size(155, 24)
         Me.cmbsearchtype.TabIndex = 4
         '
+        'lbl21DateTimePicker1end
+        '
+        Me.lbl21DateTimePicker1end.AutoSize = True
+        Me.lbl21DateTimePicker1end.Location = New System.Drawing.Point(837, 13)
+        Me.lbl21DateTimePicker1end.Name = "lbl21DateTimePicker1end"
+        Me.lbl21DateTimePicker1end.Text = "End"
+        '
         'DateTimePicker1end
         '
-        Me.DateTimePicker1end.Location = New System.Drawing.Point(837, 12)
+        Me.DateTimePicker1end.Location = New System.Drawing.Point(837, 27)
         Me.DateTimePicker1end.Name = "DateTimePicker1end"
         Me.DateTimePicker1end.Size = New System.Drawing.Size(155, 24)
         Me.DateTimePicker1end.TabIndex = 5
         '
+        'lbl21DateTimePicker1start
+        '
+        Me.lbl21DateTimePicker1start.AutoSize = True
+        Me.lbl21DateTimePicker1start.Location = New System.Drawing.Point(12, 58)
+        Me.lbl21DateTimePicker1start.Name = "lbl21DateTimePicker1start"
+        Me.lbl21DateTimePicker1start.Text = "Start"
+        '
         'DateTimePicker1start
         '
-        Me.DateTimePicker1start.Location = New System.Drawing.Point(12, 42)
+        Me.DateTimePicker1start.Location = New System.Drawing.Point(12, 72)
         Me.DateTimePicker1start.Name = "DateTimePicker1start"
         Me.DateTimePicker1start.Size = New System.Drawing.Size(155, 24)
         Me.DateTimePicker1start.TabIndex = 6
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(177, 42)
+        Me.Button1.Location = New System.Drawing.Point(177, 72)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 7
@@ -95,7 +143,7 @@ Partial Class estimateoutpointofsaleupdate
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(342, 42)
+        Me.Button2.Location = New System.Drawing.Point(342, 72)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 8
@@ -104,7 +152,7 @@ Partial Class estimateoutpointofsaleupdate
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(507, 42)
+        Me.Button4.Location = New System.Drawing.Point(507, 72)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 9
@@ -113,7 +161,7 @@ Partial Class estimateoutpointofsaleupdate
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(672, 42)
+        Me.Button5.Location = New System.Drawing.Point(672, 72)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 10
@@ -122,7 +170,7 @@ Partial Class estimateoutpointofsaleupdate
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(837, 42)
+        Me.Button6.Location = New System.Drawing.Point(837, 72)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 11
@@ -131,7 +179,7 @@ Partial Class estimateoutpointofsaleupdate
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(12, 72)
+        Me.Button7.Location = New System.Drawing.Point(12, 102)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 12
@@ -140,7 +188,7 @@ Partial Class estimateoutpointofsaleupdate
         '
         'Button8
         '
-        Me.Button8.Location = New System.Drawing.Point(177, 72)
+        Me.Button8.Location = New System.Drawing.Point(177, 102)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(155, 24)
         Me.Button8.TabIndex = 13
@@ -149,7 +197,7 @@ Partial Class estimateoutpointofsaleupdate
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(342, 72)
+        Me.GroupBox1.Location = New System.Drawing.Point(342, 102)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 14
@@ -161,7 +209,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnCount = 3
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 144)
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 174)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1.TabIndex = 15
@@ -171,7 +219,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.DataGridView1itemdetails.AllowUserToAddRows = False
         Me.DataGridView1itemdetails.ColumnCount = 6
         Me.DataGridView1itemdetails.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1itemdetails.Location = New System.Drawing.Point(12, 336)
+        Me.DataGridView1itemdetails.Location = New System.Drawing.Point(12, 366)
         Me.DataGridView1itemdetails.Name = "DataGridView1itemdetails"
         Me.DataGridView1itemdetails.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1itemdetails.TabIndex = 16
@@ -181,7 +229,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.DataGridView1registrationrpt.AllowUserToAddRows = False
         Me.DataGridView1registrationrpt.ColumnCount = 12
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 528)
+        Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 558)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"
         Me.DataGridView1registrationrpt.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1registrationrpt.TabIndex = 17
@@ -189,7 +237,7 @@ Partial Class estimateoutpointofsaleupdate
         'DataGridView2accountname
         '
         Me.DataGridView2accountname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2accountname.Location = New System.Drawing.Point(12, 720)
+        Me.DataGridView2accountname.Location = New System.Drawing.Point(12, 750)
         Me.DataGridView2accountname.Name = "DataGridView2accountname"
         Me.DataGridView2accountname.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView2accountname.TabIndex = 18
@@ -199,7 +247,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.DataGridView2invmode.AllowUserToAddRows = False
         Me.DataGridView2invmode.ColumnCount = 3
         Me.DataGridView2invmode.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2invmode.Location = New System.Drawing.Point(12, 912)
+        Me.DataGridView2invmode.Location = New System.Drawing.Point(12, 942)
         Me.DataGridView2invmode.Name = "DataGridView2invmode"
         Me.DataGridView2invmode.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView2invmode.TabIndex = 19
@@ -209,7 +257,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 660)
+        Me.ClientSize = New System.Drawing.Size(1004, 690)
         Me.Controls.Add(Me.DataGridView2invmode)
         Me.Controls.Add(Me.DataGridView2accountname)
         Me.Controls.Add(Me.DataGridView1registrationrpt)
@@ -224,11 +272,17 @@ Partial Class estimateoutpointofsaleupdate
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.DateTimePicker1start)
+        Me.Controls.Add(Me.lbl21DateTimePicker1start)
         Me.Controls.Add(Me.DateTimePicker1end)
+        Me.Controls.Add(Me.lbl21DateTimePicker1end)
         Me.Controls.Add(Me.cmbsearchtype)
+        Me.Controls.Add(Me.lbl21cmbsearchtype)
         Me.Controls.Add(Me.txtsearchname)
+        Me.Controls.Add(Me.lbl21txtsearchname)
         Me.Controls.Add(Me.txtnetamt)
+        Me.Controls.Add(Me.lbl21txtnetamt)
         Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.lbl21TextBox1)
         Me.Controls.Add(Me.Label6)
         Me.Name = "estimateoutpointofsaleupdate"
         Me.Text = "estimateoutpointofsaleupdate"
@@ -241,6 +295,12 @@ Partial Class estimateoutpointofsaleupdate
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21TextBox1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtnetamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtsearchname As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbsearchtype As System.Windows.Forms.Label
+    Friend WithEvents lbl21DateTimePicker1end As System.Windows.Forms.Label
+    Friend WithEvents lbl21DateTimePicker1start As System.Windows.Forms.Label
 
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button

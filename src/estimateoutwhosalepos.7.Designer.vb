@@ -95,6 +95,7 @@ Partial Class estimateoutwhosalepos
         Me.btnupdate = New System.Windows.Forms.Button()
         Me.btnsave = New System.Windows.Forms.Button()
         Me.txtmobileno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtmobileno = New System.Windows.Forms.Label()
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
         Me.DataGridView1sale = New System.Windows.Forms.DataGridView()
         Me.txtproductname = New System.Windows.Forms.TextBox()
@@ -122,18 +123,24 @@ Partial Class estimateoutwhosalepos
         Me.txtnetamt = New System.Windows.Forms.TextBox()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.txtentryno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtentryno = New System.Windows.Forms.Label()
         Me.Label47 = New System.Windows.Forms.Label()
         Me.txtseries = New System.Windows.Forms.TextBox()
+        Me.lbl21txtseries = New System.Windows.Forms.Label()
         Me.Label48 = New System.Windows.Forms.Label()
         Me.txtinvno = New System.Windows.Forms.TextBox()
         Me.txttime = New System.Windows.Forms.TextBox()
+        Me.lbl21txttime = New System.Windows.Forms.Label()
         Me.CheckBox4 = New System.Windows.Forms.CheckBox()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.txtaddress2 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtaddress2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.txtname = New System.Windows.Forms.ComboBox()
+        Me.lbl21txtname = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.txtgstno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtgstno = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.lblstatename = New System.Windows.Forms.Label()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
@@ -190,19 +197,25 @@ Partial Class estimateoutwhosalepos
         Me.Label21 = New System.Windows.Forms.Label()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.cmbbilltype = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbbilltype = New System.Windows.Forms.Label()
         Me.txtonline = New System.Windows.Forms.TextBox()
+        Me.lbl21txtonline = New System.Windows.Forms.Label()
         Me.txtcash = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcash = New System.Windows.Forms.Label()
         Me.cmbonlinetype = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbonlinetype = New System.Windows.Forms.Label()
         Me.Label57 = New System.Windows.Forms.Label()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.lblupdate = New System.Windows.Forms.Label()
         Me.Label96 = New System.Windows.Forms.Label()
         Me.txtfreeqty = New System.Windows.Forms.TextBox()
+        Me.lbl21txtfreeqty = New System.Windows.Forms.Label()
         Me.Label58 = New System.Windows.Forms.Label()
         Me.lblbackdues = New System.Windows.Forms.Label()
         Me.GroupBox6 = New System.Windows.Forms.GroupBox()
         Me.Label61 = New System.Windows.Forms.Label()
         Me.txtcasename = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcasename = New System.Windows.Forms.Label()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.Label62 = New System.Windows.Forms.Label()
         Me.DataGridView4posgride = New System.Windows.Forms.DataGridView()
@@ -278,8 +291,10 @@ Partial Class estimateoutwhosalepos
         Me.Column38 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Label32 = New System.Windows.Forms.Label()
         Me.cmbsalesman = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbsalesman = New System.Windows.Forms.Label()
         Me.lblactualrate = New System.Windows.Forms.Label()
         Me.cmbgodownbranchname = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbgodownbranchname = New System.Windows.Forms.Label()
         Me.chkgodownbranch = New System.Windows.Forms.CheckBox()
         Me.Column8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -304,6 +319,7 @@ Partial Class estimateoutwhosalepos
         Me.Column49 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column50 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtnotesbill = New System.Windows.Forms.TextBox()
+        Me.lbl21txtnotesbill = New System.Windows.Forms.Label()
         Me.Label127 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         CType(Me.DataGridView1sale, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -410,7 +426,7 @@ Partial Class estimateoutwhosalepos
         '
         'lblactualrate
         '
-        Me.lblactualrate.Location = New System.Drawing.Point(12, 790)
+        Me.lblactualrate.Location = New System.Drawing.Point(12, 805)
         Me.lblactualrate.Name = "lblactualrate"
         Me.lblactualrate.Size = New System.Drawing.Size(155, 24)
         Me.lblactualrate.TabIndex = 508
@@ -418,7 +434,7 @@ Partial Class estimateoutwhosalepos
         '
         'lblbackdues
         '
-        Me.lblbackdues.Location = New System.Drawing.Point(177, 790)
+        Me.lblbackdues.Location = New System.Drawing.Point(177, 805)
         Me.lblbackdues.Name = "lblbackdues"
         Me.lblbackdues.Size = New System.Drawing.Size(155, 24)
         Me.lblbackdues.TabIndex = 509
@@ -426,7 +442,7 @@ Partial Class estimateoutwhosalepos
         '
         'lblcalculation
         '
-        Me.lblcalculation.Location = New System.Drawing.Point(342, 790)
+        Me.lblcalculation.Location = New System.Drawing.Point(342, 805)
         Me.lblcalculation.Name = "lblcalculation"
         Me.lblcalculation.Size = New System.Drawing.Size(155, 24)
         Me.lblcalculation.TabIndex = 510
@@ -434,134 +450,246 @@ Partial Class estimateoutwhosalepos
         '
         'lblstatename
         '
-        Me.lblstatename.Location = New System.Drawing.Point(507, 790)
+        Me.lblstatename.Location = New System.Drawing.Point(507, 805)
         Me.lblstatename.Name = "lblstatename"
         Me.lblstatename.Size = New System.Drawing.Size(155, 24)
         Me.lblstatename.TabIndex = 511
         Me.lblstatename.Text = "Statename"
         '
+        'lbl21txtaddress2
+        '
+        Me.lbl21txtaddress2.AutoSize = True
+        Me.lbl21txtaddress2.Location = New System.Drawing.Point(672, 791)
+        Me.lbl21txtaddress2.Name = "lbl21txtaddress2"
+        Me.lbl21txtaddress2.Text = "Address2"
+        '
         'txtaddress2
         '
-        Me.txtaddress2.Location = New System.Drawing.Point(672, 790)
+        Me.txtaddress2.Location = New System.Drawing.Point(672, 805)
         Me.txtaddress2.Name = "txtaddress2"
         Me.txtaddress2.Size = New System.Drawing.Size(155, 24)
         Me.txtaddress2.TabIndex = 512
         '
+        'lbl21txtcasename
+        '
+        Me.lbl21txtcasename.AutoSize = True
+        Me.lbl21txtcasename.Location = New System.Drawing.Point(837, 791)
+        Me.lbl21txtcasename.Name = "lbl21txtcasename"
+        Me.lbl21txtcasename.Text = "Casename"
+        '
         'txtcasename
         '
-        Me.txtcasename.Location = New System.Drawing.Point(837, 790)
+        Me.txtcasename.Location = New System.Drawing.Point(837, 805)
         Me.txtcasename.Name = "txtcasename"
         Me.txtcasename.Size = New System.Drawing.Size(155, 24)
         Me.txtcasename.TabIndex = 513
         '
+        'lbl21txtcash
+        '
+        Me.lbl21txtcash.AutoSize = True
+        Me.lbl21txtcash.Location = New System.Drawing.Point(1002, 791)
+        Me.lbl21txtcash.Name = "lbl21txtcash"
+        Me.lbl21txtcash.Text = "Cash Receive Amount"
+        '
         'txtcash
         '
-        Me.txtcash.Location = New System.Drawing.Point(1002, 790)
+        Me.txtcash.Location = New System.Drawing.Point(1002, 805)
         Me.txtcash.Name = "txtcash"
         Me.txtcash.Size = New System.Drawing.Size(155, 24)
         Me.txtcash.TabIndex = 514
         '
+        'lbl21txtentryno
+        '
+        Me.lbl21txtentryno.AutoSize = True
+        Me.lbl21txtentryno.Location = New System.Drawing.Point(1167, 791)
+        Me.lbl21txtentryno.Name = "lbl21txtentryno"
+        Me.lbl21txtentryno.Text = "Entry No"
+        '
         'txtentryno
         '
-        Me.txtentryno.Location = New System.Drawing.Point(1167, 790)
+        Me.txtentryno.Location = New System.Drawing.Point(1167, 805)
         Me.txtentryno.Name = "txtentryno"
         Me.txtentryno.Size = New System.Drawing.Size(155, 24)
         Me.txtentryno.TabIndex = 515
         '
+        'lbl21txtfreeqty
+        '
+        Me.lbl21txtfreeqty.AutoSize = True
+        Me.lbl21txtfreeqty.Location = New System.Drawing.Point(12, 836)
+        Me.lbl21txtfreeqty.Name = "lbl21txtfreeqty"
+        Me.lbl21txtfreeqty.Text = "Free Qty"
+        '
         'txtfreeqty
         '
-        Me.txtfreeqty.Location = New System.Drawing.Point(12, 820)
+        Me.txtfreeqty.Location = New System.Drawing.Point(12, 850)
         Me.txtfreeqty.Name = "txtfreeqty"
         Me.txtfreeqty.Size = New System.Drawing.Size(155, 24)
         Me.txtfreeqty.TabIndex = 516
         '
+        'lbl21txtgstno
+        '
+        Me.lbl21txtgstno.AutoSize = True
+        Me.lbl21txtgstno.Location = New System.Drawing.Point(177, 836)
+        Me.lbl21txtgstno.Name = "lbl21txtgstno"
+        Me.lbl21txtgstno.Text = "GST No"
+        '
         'txtgstno
         '
-        Me.txtgstno.Location = New System.Drawing.Point(177, 820)
+        Me.txtgstno.Location = New System.Drawing.Point(177, 850)
         Me.txtgstno.Name = "txtgstno"
         Me.txtgstno.Size = New System.Drawing.Size(155, 24)
         Me.txtgstno.TabIndex = 517
         '
+        'lbl21txtmobileno
+        '
+        Me.lbl21txtmobileno.AutoSize = True
+        Me.lbl21txtmobileno.Location = New System.Drawing.Point(342, 836)
+        Me.lbl21txtmobileno.Name = "lbl21txtmobileno"
+        Me.lbl21txtmobileno.Text = "Mobile No"
+        '
         'txtmobileno
         '
-        Me.txtmobileno.Location = New System.Drawing.Point(342, 820)
+        Me.txtmobileno.Location = New System.Drawing.Point(342, 850)
         Me.txtmobileno.Name = "txtmobileno"
         Me.txtmobileno.Size = New System.Drawing.Size(155, 24)
         Me.txtmobileno.TabIndex = 518
         '
+        'lbl21txtnotesbill
+        '
+        Me.lbl21txtnotesbill.AutoSize = True
+        Me.lbl21txtnotesbill.Location = New System.Drawing.Point(507, 836)
+        Me.lbl21txtnotesbill.Name = "lbl21txtnotesbill"
+        Me.lbl21txtnotesbill.Text = "Notes"
+        '
         'txtnotesbill
         '
-        Me.txtnotesbill.Location = New System.Drawing.Point(507, 820)
+        Me.txtnotesbill.Location = New System.Drawing.Point(507, 850)
         Me.txtnotesbill.Name = "txtnotesbill"
         Me.txtnotesbill.Size = New System.Drawing.Size(155, 24)
         Me.txtnotesbill.TabIndex = 519
         '
+        'lbl21txtonline
+        '
+        Me.lbl21txtonline.AutoSize = True
+        Me.lbl21txtonline.Location = New System.Drawing.Point(672, 836)
+        Me.lbl21txtonline.Name = "lbl21txtonline"
+        Me.lbl21txtonline.Text = "Other Receive Amount"
+        '
         'txtonline
         '
-        Me.txtonline.Location = New System.Drawing.Point(672, 820)
+        Me.txtonline.Location = New System.Drawing.Point(672, 850)
         Me.txtonline.Name = "txtonline"
         Me.txtonline.Size = New System.Drawing.Size(155, 24)
         Me.txtonline.TabIndex = 520
         '
+        'lbl21txtseries
+        '
+        Me.lbl21txtseries.AutoSize = True
+        Me.lbl21txtseries.Location = New System.Drawing.Point(837, 836)
+        Me.lbl21txtseries.Name = "lbl21txtseries"
+        Me.lbl21txtseries.Text = "Inv Name"
+        '
         'txtseries
         '
-        Me.txtseries.Location = New System.Drawing.Point(837, 820)
+        Me.txtseries.Location = New System.Drawing.Point(837, 850)
         Me.txtseries.Name = "txtseries"
         Me.txtseries.Size = New System.Drawing.Size(155, 24)
         Me.txtseries.TabIndex = 521
         '
+        'lbl21txttime
+        '
+        Me.lbl21txttime.AutoSize = True
+        Me.lbl21txttime.Location = New System.Drawing.Point(1002, 836)
+        Me.lbl21txttime.Name = "lbl21txttime"
+        Me.lbl21txttime.Text = "Time"
+        '
         'txttime
         '
-        Me.txttime.Location = New System.Drawing.Point(1002, 820)
+        Me.txttime.Location = New System.Drawing.Point(1002, 850)
         Me.txttime.Name = "txttime"
         Me.txttime.Size = New System.Drawing.Size(155, 24)
         Me.txttime.TabIndex = 522
         '
+        'lbl21cmbbilltype
+        '
+        Me.lbl21cmbbilltype.AutoSize = True
+        Me.lbl21cmbbilltype.Location = New System.Drawing.Point(1167, 836)
+        Me.lbl21cmbbilltype.Name = "lbl21cmbbilltype"
+        Me.lbl21cmbbilltype.Text = "Bill Type"
+        '
         'cmbbilltype
         '
-        Me.cmbbilltype.Location = New System.Drawing.Point(1167, 820)
+        Me.cmbbilltype.Location = New System.Drawing.Point(1167, 850)
         Me.cmbbilltype.Name = "cmbbilltype"
         Me.cmbbilltype.Size = New System.Drawing.Size(155, 24)
         Me.cmbbilltype.TabIndex = 523
         '
+        'lbl21cmbgodownbranchname
+        '
+        Me.lbl21cmbgodownbranchname.AutoSize = True
+        Me.lbl21cmbgodownbranchname.Location = New System.Drawing.Point(12, 881)
+        Me.lbl21cmbgodownbranchname.Name = "lbl21cmbgodownbranchname"
+        Me.lbl21cmbgodownbranchname.Text = "Godown Branch Name"
+        '
         'cmbgodownbranchname
         '
-        Me.cmbgodownbranchname.Location = New System.Drawing.Point(12, 850)
+        Me.cmbgodownbranchname.Location = New System.Drawing.Point(12, 895)
         Me.cmbgodownbranchname.Name = "cmbgodownbranchname"
         Me.cmbgodownbranchname.Size = New System.Drawing.Size(155, 24)
         Me.cmbgodownbranchname.TabIndex = 524
         '
+        'lbl21cmbonlinetype
+        '
+        Me.lbl21cmbonlinetype.AutoSize = True
+        Me.lbl21cmbonlinetype.Location = New System.Drawing.Point(177, 881)
+        Me.lbl21cmbonlinetype.Name = "lbl21cmbonlinetype"
+        Me.lbl21cmbonlinetype.Text = "Online Type"
+        '
         'cmbonlinetype
         '
-        Me.cmbonlinetype.Location = New System.Drawing.Point(177, 850)
+        Me.cmbonlinetype.Location = New System.Drawing.Point(177, 895)
         Me.cmbonlinetype.Name = "cmbonlinetype"
         Me.cmbonlinetype.Size = New System.Drawing.Size(155, 24)
         Me.cmbonlinetype.TabIndex = 525
         '
+        'lbl21cmbsalesman
+        '
+        Me.lbl21cmbsalesman.AutoSize = True
+        Me.lbl21cmbsalesman.Location = New System.Drawing.Point(342, 881)
+        Me.lbl21cmbsalesman.Name = "lbl21cmbsalesman"
+        Me.lbl21cmbsalesman.Text = "Salesman"
+        '
         'cmbsalesman
         '
-        Me.cmbsalesman.Location = New System.Drawing.Point(342, 850)
+        Me.cmbsalesman.Location = New System.Drawing.Point(342, 895)
         Me.cmbsalesman.Name = "cmbsalesman"
         Me.cmbsalesman.Size = New System.Drawing.Size(155, 24)
         Me.cmbsalesman.TabIndex = 526
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(507, 850)
+        Me.ComboBox1.Location = New System.Drawing.Point(507, 895)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(155, 24)
         Me.ComboBox1.TabIndex = 527
         '
+        'lbl21txtname
+        '
+        Me.lbl21txtname.AutoSize = True
+        Me.lbl21txtname.Location = New System.Drawing.Point(672, 881)
+        Me.lbl21txtname.Name = "lbl21txtname"
+        Me.lbl21txtname.Text = "Account Name"
+        '
         'txtname
         '
-        Me.txtname.Location = New System.Drawing.Point(672, 850)
+        Me.txtname.Location = New System.Drawing.Point(672, 895)
         Me.txtname.Name = "txtname"
         Me.txtname.Size = New System.Drawing.Size(155, 24)
         Me.txtname.TabIndex = 528
         '
         'chkgodownbranch
         '
-        Me.chkgodownbranch.Location = New System.Drawing.Point(837, 850)
+        Me.chkgodownbranch.Location = New System.Drawing.Point(837, 895)
         Me.chkgodownbranch.Name = "chkgodownbranch"
         Me.chkgodownbranch.Size = New System.Drawing.Size(155, 24)
         Me.chkgodownbranch.TabIndex = 529
@@ -570,7 +698,7 @@ Partial Class estimateoutwhosalepos
         '
         'chkitemserialno
         '
-        Me.chkitemserialno.Location = New System.Drawing.Point(1002, 850)
+        Me.chkitemserialno.Location = New System.Drawing.Point(1002, 895)
         Me.chkitemserialno.Name = "chkitemserialno"
         Me.chkitemserialno.Size = New System.Drawing.Size(155, 24)
         Me.chkitemserialno.TabIndex = 530
@@ -579,7 +707,7 @@ Partial Class estimateoutwhosalepos
         '
         'chkpartymobno
         '
-        Me.chkpartymobno.Location = New System.Drawing.Point(1167, 850)
+        Me.chkpartymobno.Location = New System.Drawing.Point(1167, 895)
         Me.chkpartymobno.Name = "chkpartymobno"
         Me.chkpartymobno.Size = New System.Drawing.Size(155, 24)
         Me.chkpartymobno.TabIndex = 531
@@ -588,14 +716,14 @@ Partial Class estimateoutwhosalepos
         '
         'RichTextBox1
         '
-        Me.RichTextBox1.Location = New System.Drawing.Point(12, 880)
+        Me.RichTextBox1.Location = New System.Drawing.Point(12, 925)
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(155, 60)
         Me.RichTextBox1.TabIndex = 532
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(177, 880)
+        Me.GroupBox2.Location = New System.Drawing.Point(177, 925)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 533
@@ -604,7 +732,7 @@ Partial Class estimateoutwhosalepos
         '
         'GroupBox3
         '
-        Me.GroupBox3.Location = New System.Drawing.Point(342, 880)
+        Me.GroupBox3.Location = New System.Drawing.Point(342, 925)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 534
@@ -613,7 +741,7 @@ Partial Class estimateoutwhosalepos
         '
         'GroupBox6
         '
-        Me.GroupBox6.Location = New System.Drawing.Point(507, 880)
+        Me.GroupBox6.Location = New System.Drawing.Point(507, 925)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox6.TabIndex = 535
@@ -631,22 +759,38 @@ Partial Class estimateoutwhosalepos
         Me.Controls.Add(Me.chkitemserialno)
         Me.Controls.Add(Me.chkgodownbranch)
         Me.Controls.Add(Me.txtname)
+        Me.Controls.Add(Me.lbl21txtname)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.cmbsalesman)
+        Me.Controls.Add(Me.lbl21cmbsalesman)
         Me.Controls.Add(Me.cmbonlinetype)
+        Me.Controls.Add(Me.lbl21cmbonlinetype)
         Me.Controls.Add(Me.cmbgodownbranchname)
+        Me.Controls.Add(Me.lbl21cmbgodownbranchname)
         Me.Controls.Add(Me.cmbbilltype)
+        Me.Controls.Add(Me.lbl21cmbbilltype)
         Me.Controls.Add(Me.txttime)
+        Me.Controls.Add(Me.lbl21txttime)
         Me.Controls.Add(Me.txtseries)
+        Me.Controls.Add(Me.lbl21txtseries)
         Me.Controls.Add(Me.txtonline)
+        Me.Controls.Add(Me.lbl21txtonline)
         Me.Controls.Add(Me.txtnotesbill)
+        Me.Controls.Add(Me.lbl21txtnotesbill)
         Me.Controls.Add(Me.txtmobileno)
+        Me.Controls.Add(Me.lbl21txtmobileno)
         Me.Controls.Add(Me.txtgstno)
+        Me.Controls.Add(Me.lbl21txtgstno)
         Me.Controls.Add(Me.txtfreeqty)
+        Me.Controls.Add(Me.lbl21txtfreeqty)
         Me.Controls.Add(Me.txtentryno)
+        Me.Controls.Add(Me.lbl21txtentryno)
         Me.Controls.Add(Me.txtcash)
+        Me.Controls.Add(Me.lbl21txtcash)
         Me.Controls.Add(Me.txtcasename)
+        Me.Controls.Add(Me.lbl21txtcasename)
         Me.Controls.Add(Me.txtaddress2)
+        Me.Controls.Add(Me.lbl21txtaddress2)
         Me.Controls.Add(Me.lblstatename)
         Me.Controls.Add(Me.lblcalculation)
         Me.Controls.Add(Me.lblbackdues)
@@ -664,4 +808,20 @@ Partial Class estimateoutwhosalepos
         Me.InitializeComponentPart4()
 
     End Sub
+    Friend WithEvents lbl21txtmobileno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtentryno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtseries As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttime As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtaddress2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtgstno As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbbilltype As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtonline As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcash As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbonlinetype As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtfreeqty As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcasename As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbsalesman As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbgodownbranchname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtnotesbill As System.Windows.Forms.Label
 End Class

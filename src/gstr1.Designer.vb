@@ -23,21 +23,37 @@ Partial Class gstr1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.DateTimePicker1from = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DateTimePicker1from = New System.Windows.Forms.Label()
         Me.DateTimePicker1to = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DateTimePicker1to = New System.Windows.Forms.Label()
         Me.lblemailid = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.SuspendLayout()
         '
+        'lbl21DateTimePicker1from
+        '
+        Me.lbl21DateTimePicker1from.AutoSize = True
+        Me.lbl21DateTimePicker1from.Location = New System.Drawing.Point(12, 13)
+        Me.lbl21DateTimePicker1from.Name = "lbl21DateTimePicker1from"
+        Me.lbl21DateTimePicker1from.Text = "From"
+        '
         'DateTimePicker1from
         '
-        Me.DateTimePicker1from.Location = New System.Drawing.Point(12, 12)
+        Me.DateTimePicker1from.Location = New System.Drawing.Point(12, 27)
         Me.DateTimePicker1from.Name = "DateTimePicker1from"
         Me.DateTimePicker1from.Size = New System.Drawing.Size(240, 20)
         Me.DateTimePicker1from.TabIndex = 0
         '
+        'lbl21DateTimePicker1to
+        '
+        Me.lbl21DateTimePicker1to.AutoSize = True
+        Me.lbl21DateTimePicker1to.Location = New System.Drawing.Point(272, 13)
+        Me.lbl21DateTimePicker1to.Name = "lbl21DateTimePicker1to"
+        Me.lbl21DateTimePicker1to.Text = "To"
+        '
         'DateTimePicker1to
         '
-        Me.DateTimePicker1to.Location = New System.Drawing.Point(272, 12)
+        Me.DateTimePicker1to.Location = New System.Drawing.Point(272, 27)
         Me.DateTimePicker1to.Name = "DateTimePicker1to"
         Me.DateTimePicker1to.Size = New System.Drawing.Size(240, 20)
         Me.DateTimePicker1to.TabIndex = 1
@@ -45,7 +61,7 @@ Partial Class gstr1
         'lblemailid
         '
         Me.lblemailid.AutoSize = True
-        Me.lblemailid.Location = New System.Drawing.Point(532, 12)
+        Me.lblemailid.Location = New System.Drawing.Point(532, 27)
         Me.lblemailid.Name = "lblemailid"
         Me.lblemailid.Size = New System.Drawing.Size(60, 13)
         Me.lblemailid.TabIndex = 2
@@ -53,7 +69,7 @@ Partial Class gstr1
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(12, 44)
+        Me.ComboBox1.Location = New System.Drawing.Point(12, 59)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(240, 21)
         Me.ComboBox1.TabIndex = 3
@@ -62,11 +78,13 @@ Partial Class gstr1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(800, 120)
+        Me.ClientSize = New System.Drawing.Size(800, 135)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.lblemailid)
         Me.Controls.Add(Me.DateTimePicker1to)
+        Me.Controls.Add(Me.lbl21DateTimePicker1to)
         Me.Controls.Add(Me.DateTimePicker1from)
+        Me.Controls.Add(Me.lbl21DateTimePicker1from)
         Me.Name = "gstr1"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "gstr1"
@@ -74,6 +92,8 @@ Partial Class gstr1
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21DateTimePicker1from As System.Windows.Forms.Label
+    Friend WithEvents lbl21DateTimePicker1to As System.Windows.Forms.Label
     Friend WithEvents DateTimePicker1from As System.Windows.Forms.DateTimePicker
     Friend WithEvents DateTimePicker1to As System.Windows.Forms.DateTimePicker
     Friend WithEvents lblemailid As System.Windows.Forms.Label

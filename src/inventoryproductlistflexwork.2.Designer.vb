@@ -12,11 +12,17 @@ Partial Class inventoryproductlistflexwork
         Me.lblqtydata = New System.Windows.Forms.Label()
         Me.lblrealtimestock = New System.Windows.Forms.Label()
         Me.txtbarcodeno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbarcodeno = New System.Windows.Forms.Label()
         Me.txtbatchbarcode = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbatchbarcode = New System.Windows.Forms.Label()
         Me.txtpack2 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtpack2 = New System.Windows.Forms.Label()
         Me.txtpackqty = New System.Windows.Forms.TextBox()
+        Me.lbl21txtpackqty = New System.Windows.Forms.Label()
         Me.txtserialno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtserialno = New System.Windows.Forms.Label()
         Me.cmbgroup = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbgroup = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
@@ -43,7 +49,7 @@ Partial Class inventoryproductlistflexwork
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(12, 12)
+        Me.Label2.Location = New System.Drawing.Point(12, 27)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(155, 24)
         Me.Label2.TabIndex = 0
@@ -51,7 +57,7 @@ Partial Class inventoryproductlistflexwork
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(177, 12)
+        Me.Label8.Location = New System.Drawing.Point(177, 27)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(155, 24)
         Me.Label8.TabIndex = 1
@@ -59,7 +65,7 @@ Partial Class inventoryproductlistflexwork
         '
         'Label40
         '
-        Me.Label40.Location = New System.Drawing.Point(342, 12)
+        Me.Label40.Location = New System.Drawing.Point(342, 27)
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(155, 24)
         Me.Label40.TabIndex = 2
@@ -67,7 +73,7 @@ Partial Class inventoryproductlistflexwork
         '
         'lblqtydata
         '
-        Me.lblqtydata.Location = New System.Drawing.Point(507, 12)
+        Me.lblqtydata.Location = New System.Drawing.Point(507, 27)
         Me.lblqtydata.Name = "lblqtydata"
         Me.lblqtydata.Size = New System.Drawing.Size(155, 24)
         Me.lblqtydata.TabIndex = 3
@@ -75,57 +81,99 @@ Partial Class inventoryproductlistflexwork
         '
         'lblrealtimestock
         '
-        Me.lblrealtimestock.Location = New System.Drawing.Point(672, 12)
+        Me.lblrealtimestock.Location = New System.Drawing.Point(672, 27)
         Me.lblrealtimestock.Name = "lblrealtimestock"
         Me.lblrealtimestock.Size = New System.Drawing.Size(155, 24)
         Me.lblrealtimestock.TabIndex = 4
         Me.lblrealtimestock.Text = "Realtimestock"
         '
+        'lbl21txtbarcodeno
+        '
+        Me.lbl21txtbarcodeno.AutoSize = True
+        Me.lbl21txtbarcodeno.Location = New System.Drawing.Point(837, 13)
+        Me.lbl21txtbarcodeno.Name = "lbl21txtbarcodeno"
+        Me.lbl21txtbarcodeno.Text = "Barcode No"
+        '
         'txtbarcodeno
         '
-        Me.txtbarcodeno.Location = New System.Drawing.Point(837, 12)
+        Me.txtbarcodeno.Location = New System.Drawing.Point(837, 27)
         Me.txtbarcodeno.Name = "txtbarcodeno"
         Me.txtbarcodeno.Size = New System.Drawing.Size(155, 24)
         Me.txtbarcodeno.TabIndex = 5
         '
+        'lbl21txtbatchbarcode
+        '
+        Me.lbl21txtbatchbarcode.AutoSize = True
+        Me.lbl21txtbatchbarcode.Location = New System.Drawing.Point(12, 58)
+        Me.lbl21txtbatchbarcode.Name = "lbl21txtbatchbarcode"
+        Me.lbl21txtbatchbarcode.Text = "Batch Barcode"
+        '
         'txtbatchbarcode
         '
-        Me.txtbatchbarcode.Location = New System.Drawing.Point(12, 42)
+        Me.txtbatchbarcode.Location = New System.Drawing.Point(12, 72)
         Me.txtbatchbarcode.Name = "txtbatchbarcode"
         Me.txtbatchbarcode.Size = New System.Drawing.Size(155, 24)
         Me.txtbatchbarcode.TabIndex = 6
         '
+        'lbl21txtpack2
+        '
+        Me.lbl21txtpack2.AutoSize = True
+        Me.lbl21txtpack2.Location = New System.Drawing.Point(177, 58)
+        Me.lbl21txtpack2.Name = "lbl21txtpack2"
+        Me.lbl21txtpack2.Text = "Pack 2"
+        '
         'txtpack2
         '
-        Me.txtpack2.Location = New System.Drawing.Point(177, 42)
+        Me.txtpack2.Location = New System.Drawing.Point(177, 72)
         Me.txtpack2.Name = "txtpack2"
         Me.txtpack2.Size = New System.Drawing.Size(155, 24)
         Me.txtpack2.TabIndex = 7
         '
+        'lbl21txtpackqty
+        '
+        Me.lbl21txtpackqty.AutoSize = True
+        Me.lbl21txtpackqty.Location = New System.Drawing.Point(342, 58)
+        Me.lbl21txtpackqty.Name = "lbl21txtpackqty"
+        Me.lbl21txtpackqty.Text = "Pack Qty"
+        '
         'txtpackqty
         '
-        Me.txtpackqty.Location = New System.Drawing.Point(342, 42)
+        Me.txtpackqty.Location = New System.Drawing.Point(342, 72)
         Me.txtpackqty.Name = "txtpackqty"
         Me.txtpackqty.Size = New System.Drawing.Size(155, 24)
         Me.txtpackqty.TabIndex = 8
         '
+        'lbl21txtserialno
+        '
+        Me.lbl21txtserialno.AutoSize = True
+        Me.lbl21txtserialno.Location = New System.Drawing.Point(507, 58)
+        Me.lbl21txtserialno.Name = "lbl21txtserialno"
+        Me.lbl21txtserialno.Text = "Serial No"
+        '
         'txtserialno
         '
-        Me.txtserialno.Location = New System.Drawing.Point(507, 42)
+        Me.txtserialno.Location = New System.Drawing.Point(507, 72)
         Me.txtserialno.Name = "txtserialno"
         Me.txtserialno.Size = New System.Drawing.Size(155, 24)
         Me.txtserialno.TabIndex = 9
         '
+        'lbl21cmbgroup
+        '
+        Me.lbl21cmbgroup.AutoSize = True
+        Me.lbl21cmbgroup.Location = New System.Drawing.Point(672, 58)
+        Me.lbl21cmbgroup.Name = "lbl21cmbgroup"
+        Me.lbl21cmbgroup.Text = "Group"
+        '
         'cmbgroup
         '
-        Me.cmbgroup.Location = New System.Drawing.Point(672, 42)
+        Me.cmbgroup.Location = New System.Drawing.Point(672, 72)
         Me.cmbgroup.Name = "cmbgroup"
         Me.cmbgroup.Size = New System.Drawing.Size(155, 24)
         Me.cmbgroup.TabIndex = 10
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(837, 42)
+        Me.Button1.Location = New System.Drawing.Point(837, 72)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 11
@@ -134,7 +182,7 @@ Partial Class inventoryproductlistflexwork
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(12, 72)
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 102)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 12
@@ -143,7 +191,7 @@ Partial Class inventoryproductlistflexwork
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(177, 72)
+        Me.GroupBox2.Location = New System.Drawing.Point(177, 102)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 13
@@ -163,7 +211,7 @@ Partial Class inventoryproductlistflexwork
         Me.GroupBox4.Controls.Add(Me.lblsalt)
         Me.GroupBox4.Controls.Add(Me.lblgstper)
         Me.GroupBox4.Controls.Add(Me.lblhsncode)
-        Me.GroupBox4.Location = New System.Drawing.Point(342, 72)
+        Me.GroupBox4.Location = New System.Drawing.Point(342, 102)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(650, 60)
         Me.GroupBox4.TabIndex = 14
@@ -263,7 +311,7 @@ Partial Class inventoryproductlistflexwork
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnCount = 6
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 144)
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 174)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1.TabIndex = 15
@@ -271,7 +319,7 @@ Partial Class inventoryproductlistflexwork
         'DataGridView2
         '
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2.Location = New System.Drawing.Point(12, 336)
+        Me.DataGridView2.Location = New System.Drawing.Point(12, 366)
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView2.TabIndex = 16
@@ -279,7 +327,7 @@ Partial Class inventoryproductlistflexwork
         'DataGridView3composition
         '
         Me.DataGridView3composition.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView3composition.Location = New System.Drawing.Point(12, 528)
+        Me.DataGridView3composition.Location = New System.Drawing.Point(12, 558)
         Me.DataGridView3composition.Name = "DataGridView3composition"
         Me.DataGridView3composition.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView3composition.TabIndex = 17
@@ -289,7 +337,7 @@ Partial Class inventoryproductlistflexwork
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 660)
+        Me.ClientSize = New System.Drawing.Size(1004, 690)
         Me.Controls.Add(Me.DataGridView3composition)
         Me.Controls.Add(Me.DataGridView2)
         Me.Controls.Add(Me.DataGridView1)
@@ -298,11 +346,17 @@ Partial Class inventoryproductlistflexwork
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.cmbgroup)
+        Me.Controls.Add(Me.lbl21cmbgroup)
         Me.Controls.Add(Me.txtserialno)
+        Me.Controls.Add(Me.lbl21txtserialno)
         Me.Controls.Add(Me.txtpackqty)
+        Me.Controls.Add(Me.lbl21txtpackqty)
         Me.Controls.Add(Me.txtpack2)
+        Me.Controls.Add(Me.lbl21txtpack2)
         Me.Controls.Add(Me.txtbatchbarcode)
+        Me.Controls.Add(Me.lbl21txtbatchbarcode)
         Me.Controls.Add(Me.txtbarcodeno)
+        Me.Controls.Add(Me.lbl21txtbarcodeno)
         Me.Controls.Add(Me.lblrealtimestock)
         Me.Controls.Add(Me.lblqtydata)
         Me.Controls.Add(Me.Label40)
@@ -318,4 +372,10 @@ Partial Class inventoryproductlistflexwork
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21txtbarcodeno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtbatchbarcode As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpack2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpackqty As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtserialno As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbgroup As System.Windows.Forms.Label
 End Class

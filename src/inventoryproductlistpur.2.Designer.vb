@@ -8,20 +8,28 @@ Partial Class inventoryproductlistpur
     Private Sub InitializeComponent()
         Me.TextBox2 = New System.Windows.Forms.TextBox()
         Me.txtcessamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcessamt = New System.Windows.Forms.Label()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(12, 12)
+        Me.TextBox2.Location = New System.Drawing.Point(12, 27)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(155, 24)
         Me.TextBox2.TabIndex = 0
         '
+        'lbl21txtcessamt
+        '
+        Me.lbl21txtcessamt.AutoSize = True
+        Me.lbl21txtcessamt.Location = New System.Drawing.Point(177, 13)
+        Me.lbl21txtcessamt.Name = "lbl21txtcessamt"
+        Me.lbl21txtcessamt.Text = "Cess Amount"
+        '
         'txtcessamt
         '
-        Me.txtcessamt.Location = New System.Drawing.Point(177, 12)
+        Me.txtcessamt.Location = New System.Drawing.Point(177, 27)
         Me.txtcessamt.Name = "txtcessamt"
         Me.txtcessamt.Size = New System.Drawing.Size(155, 24)
         Me.txtcessamt.TabIndex = 1
@@ -31,7 +39,7 @@ Partial Class inventoryproductlistpur
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnCount = 6
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 48)
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 63)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1.TabIndex = 2
@@ -41,9 +49,10 @@ Partial Class inventoryproductlistpur
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 240)
+        Me.ClientSize = New System.Drawing.Size(1004, 255)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.txtcessamt)
+        Me.Controls.Add(Me.lbl21txtcessamt)
         Me.Controls.Add(Me.TextBox2)
         Me.Name = "inventoryproductlistpur"
         Me.Text = "inventoryproductlistpur"
@@ -52,4 +61,5 @@ Partial Class inventoryproductlistpur
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21txtcessamt As System.Windows.Forms.Label
 End Class

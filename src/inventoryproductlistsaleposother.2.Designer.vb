@@ -28,16 +28,27 @@ Partial Class inventoryproductlistsaleposother
         Me.lblscheme = New System.Windows.Forms.Label()
         Me.lblsearch = New System.Windows.Forms.Label()
         Me.cmbproductname = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbproductname = New System.Windows.Forms.Label()
         Me.txtbarcodeno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbarcodeno = New System.Windows.Forms.Label()
         Me.txtbatchbarcode = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbatchbarcode = New System.Windows.Forms.Label()
         Me.txtcompanyname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcompanyname = New System.Windows.Forms.Label()
         Me.txthsncode = New System.Windows.Forms.TextBox()
+        Me.lbl21txthsncode = New System.Windows.Forms.Label()
         Me.txtpack2 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtpack2 = New System.Windows.Forms.Label()
         Me.txtpackqty = New System.Windows.Forms.TextBox()
+        Me.lbl21txtpackqty = New System.Windows.Forms.Label()
         Me.txtserialno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtserialno = New System.Windows.Forms.Label()
         Me.cmbcolourstock = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbcolourstock = New System.Windows.Forms.Label()
         Me.cmbgroup = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbgroup = New System.Windows.Forms.Label()
         Me.cmbsearchtype = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbsearchtype = New System.Windows.Forms.Label()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
@@ -197,7 +208,7 @@ Partial Class inventoryproductlistsaleposother
         '
         'lblscheme
         '
-        Me.lblscheme.Location = New System.Drawing.Point(12, 102)
+        Me.lblscheme.Location = New System.Drawing.Point(12, 117)
         Me.lblscheme.Name = "lblscheme"
         Me.lblscheme.Size = New System.Drawing.Size(155, 24)
         Me.lblscheme.TabIndex = 18
@@ -205,92 +216,169 @@ Partial Class inventoryproductlistsaleposother
         '
         'lblsearch
         '
-        Me.lblsearch.Location = New System.Drawing.Point(177, 102)
+        Me.lblsearch.Location = New System.Drawing.Point(177, 117)
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 19
         Me.lblsearch.Text = "Search"
         '
+        'lbl21cmbproductname
+        '
+        Me.lbl21cmbproductname.AutoSize = True
+        Me.lbl21cmbproductname.Location = New System.Drawing.Point(342, 103)
+        Me.lbl21cmbproductname.Name = "lbl21cmbproductname"
+        Me.lbl21cmbproductname.Text = "Product Name"
+        '
         'cmbproductname
         '
-        Me.cmbproductname.Location = New System.Drawing.Point(342, 102)
+        Me.cmbproductname.Location = New System.Drawing.Point(342, 117)
         Me.cmbproductname.Name = "cmbproductname"
         Me.cmbproductname.Size = New System.Drawing.Size(155, 24)
         Me.cmbproductname.TabIndex = 20
         '
+        'lbl21txtbarcodeno
+        '
+        Me.lbl21txtbarcodeno.AutoSize = True
+        Me.lbl21txtbarcodeno.Location = New System.Drawing.Point(507, 103)
+        Me.lbl21txtbarcodeno.Name = "lbl21txtbarcodeno"
+        Me.lbl21txtbarcodeno.Text = "Barcode No"
+        '
         'txtbarcodeno
         '
-        Me.txtbarcodeno.Location = New System.Drawing.Point(507, 102)
+        Me.txtbarcodeno.Location = New System.Drawing.Point(507, 117)
         Me.txtbarcodeno.Name = "txtbarcodeno"
         Me.txtbarcodeno.Size = New System.Drawing.Size(155, 24)
         Me.txtbarcodeno.TabIndex = 21
         '
+        'lbl21txtbatchbarcode
+        '
+        Me.lbl21txtbatchbarcode.AutoSize = True
+        Me.lbl21txtbatchbarcode.Location = New System.Drawing.Point(672, 103)
+        Me.lbl21txtbatchbarcode.Name = "lbl21txtbatchbarcode"
+        Me.lbl21txtbatchbarcode.Text = "Batch Barcode"
+        '
         'txtbatchbarcode
         '
-        Me.txtbatchbarcode.Location = New System.Drawing.Point(672, 102)
+        Me.txtbatchbarcode.Location = New System.Drawing.Point(672, 117)
         Me.txtbatchbarcode.Name = "txtbatchbarcode"
         Me.txtbatchbarcode.Size = New System.Drawing.Size(155, 24)
         Me.txtbatchbarcode.TabIndex = 22
         '
+        'lbl21txtcompanyname
+        '
+        Me.lbl21txtcompanyname.AutoSize = True
+        Me.lbl21txtcompanyname.Location = New System.Drawing.Point(837, 103)
+        Me.lbl21txtcompanyname.Name = "lbl21txtcompanyname"
+        Me.lbl21txtcompanyname.Text = "Company Name"
+        '
         'txtcompanyname
         '
-        Me.txtcompanyname.Location = New System.Drawing.Point(837, 102)
+        Me.txtcompanyname.Location = New System.Drawing.Point(837, 117)
         Me.txtcompanyname.Name = "txtcompanyname"
         Me.txtcompanyname.Size = New System.Drawing.Size(155, 24)
         Me.txtcompanyname.TabIndex = 23
         '
+        'lbl21txthsncode
+        '
+        Me.lbl21txthsncode.AutoSize = True
+        Me.lbl21txthsncode.Location = New System.Drawing.Point(12, 148)
+        Me.lbl21txthsncode.Name = "lbl21txthsncode"
+        Me.lbl21txthsncode.Text = "HSN Code"
+        '
         'txthsncode
         '
-        Me.txthsncode.Location = New System.Drawing.Point(12, 132)
+        Me.txthsncode.Location = New System.Drawing.Point(12, 162)
         Me.txthsncode.Name = "txthsncode"
         Me.txthsncode.Size = New System.Drawing.Size(155, 24)
         Me.txthsncode.TabIndex = 24
         '
+        'lbl21txtpack2
+        '
+        Me.lbl21txtpack2.AutoSize = True
+        Me.lbl21txtpack2.Location = New System.Drawing.Point(177, 148)
+        Me.lbl21txtpack2.Name = "lbl21txtpack2"
+        Me.lbl21txtpack2.Text = "Pack 2"
+        '
         'txtpack2
         '
-        Me.txtpack2.Location = New System.Drawing.Point(177, 132)
+        Me.txtpack2.Location = New System.Drawing.Point(177, 162)
         Me.txtpack2.Name = "txtpack2"
         Me.txtpack2.Size = New System.Drawing.Size(155, 24)
         Me.txtpack2.TabIndex = 25
         '
+        'lbl21txtpackqty
+        '
+        Me.lbl21txtpackqty.AutoSize = True
+        Me.lbl21txtpackqty.Location = New System.Drawing.Point(342, 148)
+        Me.lbl21txtpackqty.Name = "lbl21txtpackqty"
+        Me.lbl21txtpackqty.Text = "Pack Qty"
+        '
         'txtpackqty
         '
-        Me.txtpackqty.Location = New System.Drawing.Point(342, 132)
+        Me.txtpackqty.Location = New System.Drawing.Point(342, 162)
         Me.txtpackqty.Name = "txtpackqty"
         Me.txtpackqty.Size = New System.Drawing.Size(155, 24)
         Me.txtpackqty.TabIndex = 26
         '
+        'lbl21txtserialno
+        '
+        Me.lbl21txtserialno.AutoSize = True
+        Me.lbl21txtserialno.Location = New System.Drawing.Point(507, 148)
+        Me.lbl21txtserialno.Name = "lbl21txtserialno"
+        Me.lbl21txtserialno.Text = "Serial No"
+        '
         'txtserialno
         '
-        Me.txtserialno.Location = New System.Drawing.Point(507, 132)
+        Me.txtserialno.Location = New System.Drawing.Point(507, 162)
         Me.txtserialno.Name = "txtserialno"
         Me.txtserialno.Size = New System.Drawing.Size(155, 24)
         Me.txtserialno.TabIndex = 27
         '
+        'lbl21cmbcolourstock
+        '
+        Me.lbl21cmbcolourstock.AutoSize = True
+        Me.lbl21cmbcolourstock.Location = New System.Drawing.Point(672, 148)
+        Me.lbl21cmbcolourstock.Name = "lbl21cmbcolourstock"
+        Me.lbl21cmbcolourstock.Text = "Colour Stock"
+        '
         'cmbcolourstock
         '
-        Me.cmbcolourstock.Location = New System.Drawing.Point(672, 132)
+        Me.cmbcolourstock.Location = New System.Drawing.Point(672, 162)
         Me.cmbcolourstock.Name = "cmbcolourstock"
         Me.cmbcolourstock.Size = New System.Drawing.Size(155, 24)
         Me.cmbcolourstock.TabIndex = 28
         '
+        'lbl21cmbgroup
+        '
+        Me.lbl21cmbgroup.AutoSize = True
+        Me.lbl21cmbgroup.Location = New System.Drawing.Point(837, 148)
+        Me.lbl21cmbgroup.Name = "lbl21cmbgroup"
+        Me.lbl21cmbgroup.Text = "Group"
+        '
         'cmbgroup
         '
-        Me.cmbgroup.Location = New System.Drawing.Point(837, 132)
+        Me.cmbgroup.Location = New System.Drawing.Point(837, 162)
         Me.cmbgroup.Name = "cmbgroup"
         Me.cmbgroup.Size = New System.Drawing.Size(155, 24)
         Me.cmbgroup.TabIndex = 29
         '
+        'lbl21cmbsearchtype
+        '
+        Me.lbl21cmbsearchtype.AutoSize = True
+        Me.lbl21cmbsearchtype.Location = New System.Drawing.Point(12, 193)
+        Me.lbl21cmbsearchtype.Name = "lbl21cmbsearchtype"
+        Me.lbl21cmbsearchtype.Text = "Search Type"
+        '
         'cmbsearchtype
         '
-        Me.cmbsearchtype.Location = New System.Drawing.Point(12, 162)
+        Me.cmbsearchtype.Location = New System.Drawing.Point(12, 207)
         Me.cmbsearchtype.Name = "cmbsearchtype"
         Me.cmbsearchtype.Size = New System.Drawing.Size(155, 24)
         Me.cmbsearchtype.TabIndex = 30
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(177, 162)
+        Me.CheckBox1.Location = New System.Drawing.Point(177, 207)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 31
@@ -299,7 +387,7 @@ Partial Class inventoryproductlistsaleposother
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(342, 162)
+        Me.Button1.Location = New System.Drawing.Point(342, 207)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 32
@@ -308,7 +396,7 @@ Partial Class inventoryproductlistsaleposother
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(507, 162)
+        Me.GroupBox1.Location = New System.Drawing.Point(507, 207)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 33
@@ -317,7 +405,7 @@ Partial Class inventoryproductlistsaleposother
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(672, 162)
+        Me.GroupBox2.Location = New System.Drawing.Point(672, 207)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 34
@@ -326,7 +414,7 @@ Partial Class inventoryproductlistsaleposother
         '
         'GroupBox4
         '
-        Me.GroupBox4.Location = New System.Drawing.Point(837, 162)
+        Me.GroupBox4.Location = New System.Drawing.Point(837, 207)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 35
@@ -336,7 +424,7 @@ Partial Class inventoryproductlistsaleposother
         'DataGridView1
         '
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 234)
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 279)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1.TabIndex = 36
@@ -344,7 +432,7 @@ Partial Class inventoryproductlistsaleposother
         'DataGridView2
         '
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2.Location = New System.Drawing.Point(12, 426)
+        Me.DataGridView2.Location = New System.Drawing.Point(12, 471)
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView2.TabIndex = 37
@@ -352,7 +440,7 @@ Partial Class inventoryproductlistsaleposother
         'DataGridView3composition
         '
         Me.DataGridView3composition.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView3composition.Location = New System.Drawing.Point(12, 618)
+        Me.DataGridView3composition.Location = New System.Drawing.Point(12, 663)
         Me.DataGridView3composition.Name = "DataGridView3composition"
         Me.DataGridView3composition.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView3composition.TabIndex = 38
@@ -362,7 +450,7 @@ Partial Class inventoryproductlistsaleposother
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 660)
+        Me.ClientSize = New System.Drawing.Size(1004, 705)
         Me.Controls.Add(Me.DataGridView3composition)
         Me.Controls.Add(Me.DataGridView2)
         Me.Controls.Add(Me.DataGridView1)
@@ -372,16 +460,27 @@ Partial Class inventoryproductlistsaleposother
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.cmbsearchtype)
+        Me.Controls.Add(Me.lbl21cmbsearchtype)
         Me.Controls.Add(Me.cmbgroup)
+        Me.Controls.Add(Me.lbl21cmbgroup)
         Me.Controls.Add(Me.cmbcolourstock)
+        Me.Controls.Add(Me.lbl21cmbcolourstock)
         Me.Controls.Add(Me.txtserialno)
+        Me.Controls.Add(Me.lbl21txtserialno)
         Me.Controls.Add(Me.txtpackqty)
+        Me.Controls.Add(Me.lbl21txtpackqty)
         Me.Controls.Add(Me.txtpack2)
+        Me.Controls.Add(Me.lbl21txtpack2)
         Me.Controls.Add(Me.txthsncode)
+        Me.Controls.Add(Me.lbl21txthsncode)
         Me.Controls.Add(Me.txtcompanyname)
+        Me.Controls.Add(Me.lbl21txtcompanyname)
         Me.Controls.Add(Me.txtbatchbarcode)
+        Me.Controls.Add(Me.lbl21txtbatchbarcode)
         Me.Controls.Add(Me.txtbarcodeno)
+        Me.Controls.Add(Me.lbl21txtbarcodeno)
         Me.Controls.Add(Me.cmbproductname)
+        Me.Controls.Add(Me.lbl21cmbproductname)
         Me.Controls.Add(Me.lblsearch)
         Me.Controls.Add(Me.lblscheme)
         Me.Controls.Add(Me.lblsalt)
@@ -411,4 +510,15 @@ Partial Class inventoryproductlistsaleposother
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21cmbproductname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtbarcodeno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtbatchbarcode As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcompanyname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txthsncode As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpack2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpackqty As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtserialno As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbcolourstock As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbgroup As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbsearchtype As System.Windows.Forms.Label
 End Class

@@ -27,25 +27,44 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblscheme = New System.Windows.Forms.Label()
         Me.lblsearch = New System.Windows.Forms.Label()
         Me.cmbproductname = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbproductname = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.txtbarcodeno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbarcodeno = New System.Windows.Forms.Label()
         Me.txtbatchbarcode = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbatchbarcode = New System.Windows.Forms.Label()
         Me.txtcessamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcessamt = New System.Windows.Forms.Label()
         Me.txtcessper = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcessper = New System.Windows.Forms.Label()
         Me.txtcompanyname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcompanyname = New System.Windows.Forms.Label()
         Me.txtcomposition = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcomposition = New System.Windows.Forms.Label()
         Me.txthsncode = New System.Windows.Forms.TextBox()
+        Me.lbl21txthsncode = New System.Windows.Forms.Label()
         Me.txtmfg = New System.Windows.Forms.TextBox()
+        Me.lbl21txtmfg = New System.Windows.Forms.Label()
         Me.txtminqty = New System.Windows.Forms.TextBox()
+        Me.lbl21txtminqty = New System.Windows.Forms.Label()
         Me.txtpack1 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtpack1 = New System.Windows.Forms.Label()
         Me.txtpack2 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtpack2 = New System.Windows.Forms.Label()
         Me.txtpackqty = New System.Windows.Forms.TextBox()
+        Me.lbl21txtpackqty = New System.Windows.Forms.Label()
         Me.txtrackno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtrackno = New System.Windows.Forms.Label()
         Me.txtserialno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtserialno = New System.Windows.Forms.Label()
         Me.cmbgroup = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbgroup = New System.Windows.Forms.Label()
         Me.cmbpurtax = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbpurtax = New System.Windows.Forms.Label()
         Me.cmbsaletax = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbsaletax = New System.Windows.Forms.Label()
         Me.cmbunit = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbunit = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button4 = New System.Windows.Forms.Button()
@@ -206,7 +225,7 @@ Partial Class inventoryproductlistsalewhoest
         '
         'lblscheme
         '
-        Me.lblscheme.Location = New System.Drawing.Point(12, 102)
+        Me.lblscheme.Location = New System.Drawing.Point(12, 117)
         Me.lblscheme.Name = "lblscheme"
         Me.lblscheme.Size = New System.Drawing.Size(155, 24)
         Me.lblscheme.TabIndex = 18
@@ -214,155 +233,288 @@ Partial Class inventoryproductlistsalewhoest
         '
         'lblsearch
         '
-        Me.lblsearch.Location = New System.Drawing.Point(177, 102)
+        Me.lblsearch.Location = New System.Drawing.Point(177, 117)
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 19
         Me.lblsearch.Text = "Search"
         '
+        'lbl21cmbproductname
+        '
+        Me.lbl21cmbproductname.AutoSize = True
+        Me.lbl21cmbproductname.Location = New System.Drawing.Point(342, 103)
+        Me.lbl21cmbproductname.Name = "lbl21cmbproductname"
+        Me.lbl21cmbproductname.Text = "Product Name"
+        '
         'cmbproductname
         '
-        Me.cmbproductname.Location = New System.Drawing.Point(342, 102)
+        Me.cmbproductname.Location = New System.Drawing.Point(342, 117)
         Me.cmbproductname.Name = "cmbproductname"
         Me.cmbproductname.Size = New System.Drawing.Size(155, 24)
         Me.cmbproductname.TabIndex = 20
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(507, 102)
+        Me.TextBox1.Location = New System.Drawing.Point(507, 117)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(155, 24)
         Me.TextBox1.TabIndex = 21
         '
+        'lbl21txtbarcodeno
+        '
+        Me.lbl21txtbarcodeno.AutoSize = True
+        Me.lbl21txtbarcodeno.Location = New System.Drawing.Point(672, 103)
+        Me.lbl21txtbarcodeno.Name = "lbl21txtbarcodeno"
+        Me.lbl21txtbarcodeno.Text = "Barcode No"
+        '
         'txtbarcodeno
         '
-        Me.txtbarcodeno.Location = New System.Drawing.Point(672, 102)
+        Me.txtbarcodeno.Location = New System.Drawing.Point(672, 117)
         Me.txtbarcodeno.Name = "txtbarcodeno"
         Me.txtbarcodeno.Size = New System.Drawing.Size(155, 24)
         Me.txtbarcodeno.TabIndex = 22
         '
+        'lbl21txtbatchbarcode
+        '
+        Me.lbl21txtbatchbarcode.AutoSize = True
+        Me.lbl21txtbatchbarcode.Location = New System.Drawing.Point(837, 103)
+        Me.lbl21txtbatchbarcode.Name = "lbl21txtbatchbarcode"
+        Me.lbl21txtbatchbarcode.Text = "Batch Barcode"
+        '
         'txtbatchbarcode
         '
-        Me.txtbatchbarcode.Location = New System.Drawing.Point(837, 102)
+        Me.txtbatchbarcode.Location = New System.Drawing.Point(837, 117)
         Me.txtbatchbarcode.Name = "txtbatchbarcode"
         Me.txtbatchbarcode.Size = New System.Drawing.Size(155, 24)
         Me.txtbatchbarcode.TabIndex = 23
         '
+        'lbl21txtcessamt
+        '
+        Me.lbl21txtcessamt.AutoSize = True
+        Me.lbl21txtcessamt.Location = New System.Drawing.Point(12, 148)
+        Me.lbl21txtcessamt.Name = "lbl21txtcessamt"
+        Me.lbl21txtcessamt.Text = "Cess Amount"
+        '
         'txtcessamt
         '
-        Me.txtcessamt.Location = New System.Drawing.Point(12, 132)
+        Me.txtcessamt.Location = New System.Drawing.Point(12, 162)
         Me.txtcessamt.Name = "txtcessamt"
         Me.txtcessamt.Size = New System.Drawing.Size(155, 24)
         Me.txtcessamt.TabIndex = 24
         '
+        'lbl21txtcessper
+        '
+        Me.lbl21txtcessper.AutoSize = True
+        Me.lbl21txtcessper.Location = New System.Drawing.Point(177, 148)
+        Me.lbl21txtcessper.Name = "lbl21txtcessper"
+        Me.lbl21txtcessper.Text = "Cess %"
+        '
         'txtcessper
         '
-        Me.txtcessper.Location = New System.Drawing.Point(177, 132)
+        Me.txtcessper.Location = New System.Drawing.Point(177, 162)
         Me.txtcessper.Name = "txtcessper"
         Me.txtcessper.Size = New System.Drawing.Size(155, 24)
         Me.txtcessper.TabIndex = 25
         '
+        'lbl21txtcompanyname
+        '
+        Me.lbl21txtcompanyname.AutoSize = True
+        Me.lbl21txtcompanyname.Location = New System.Drawing.Point(342, 148)
+        Me.lbl21txtcompanyname.Name = "lbl21txtcompanyname"
+        Me.lbl21txtcompanyname.Text = "Company Name"
+        '
         'txtcompanyname
         '
-        Me.txtcompanyname.Location = New System.Drawing.Point(342, 132)
+        Me.txtcompanyname.Location = New System.Drawing.Point(342, 162)
         Me.txtcompanyname.Name = "txtcompanyname"
         Me.txtcompanyname.Size = New System.Drawing.Size(155, 24)
         Me.txtcompanyname.TabIndex = 26
         '
+        'lbl21txtcomposition
+        '
+        Me.lbl21txtcomposition.AutoSize = True
+        Me.lbl21txtcomposition.Location = New System.Drawing.Point(507, 148)
+        Me.lbl21txtcomposition.Name = "lbl21txtcomposition"
+        Me.lbl21txtcomposition.Text = "Composition"
+        '
         'txtcomposition
         '
-        Me.txtcomposition.Location = New System.Drawing.Point(507, 132)
+        Me.txtcomposition.Location = New System.Drawing.Point(507, 162)
         Me.txtcomposition.Name = "txtcomposition"
         Me.txtcomposition.Size = New System.Drawing.Size(155, 24)
         Me.txtcomposition.TabIndex = 27
         '
+        'lbl21txthsncode
+        '
+        Me.lbl21txthsncode.AutoSize = True
+        Me.lbl21txthsncode.Location = New System.Drawing.Point(672, 148)
+        Me.lbl21txthsncode.Name = "lbl21txthsncode"
+        Me.lbl21txthsncode.Text = "HSN Code"
+        '
         'txthsncode
         '
-        Me.txthsncode.Location = New System.Drawing.Point(672, 132)
+        Me.txthsncode.Location = New System.Drawing.Point(672, 162)
         Me.txthsncode.Name = "txthsncode"
         Me.txthsncode.Size = New System.Drawing.Size(155, 24)
         Me.txthsncode.TabIndex = 28
         '
+        'lbl21txtmfg
+        '
+        Me.lbl21txtmfg.AutoSize = True
+        Me.lbl21txtmfg.Location = New System.Drawing.Point(837, 148)
+        Me.lbl21txtmfg.Name = "lbl21txtmfg"
+        Me.lbl21txtmfg.Text = "Mfg"
+        '
         'txtmfg
         '
-        Me.txtmfg.Location = New System.Drawing.Point(837, 132)
+        Me.txtmfg.Location = New System.Drawing.Point(837, 162)
         Me.txtmfg.Name = "txtmfg"
         Me.txtmfg.Size = New System.Drawing.Size(155, 24)
         Me.txtmfg.TabIndex = 29
         '
+        'lbl21txtminqty
+        '
+        Me.lbl21txtminqty.AutoSize = True
+        Me.lbl21txtminqty.Location = New System.Drawing.Point(12, 193)
+        Me.lbl21txtminqty.Name = "lbl21txtminqty"
+        Me.lbl21txtminqty.Text = "Min Qty"
+        '
         'txtminqty
         '
-        Me.txtminqty.Location = New System.Drawing.Point(12, 162)
+        Me.txtminqty.Location = New System.Drawing.Point(12, 207)
         Me.txtminqty.Name = "txtminqty"
         Me.txtminqty.Size = New System.Drawing.Size(155, 24)
         Me.txtminqty.TabIndex = 30
         '
+        'lbl21txtpack1
+        '
+        Me.lbl21txtpack1.AutoSize = True
+        Me.lbl21txtpack1.Location = New System.Drawing.Point(177, 193)
+        Me.lbl21txtpack1.Name = "lbl21txtpack1"
+        Me.lbl21txtpack1.Text = "Pack 1"
+        '
         'txtpack1
         '
-        Me.txtpack1.Location = New System.Drawing.Point(177, 162)
+        Me.txtpack1.Location = New System.Drawing.Point(177, 207)
         Me.txtpack1.Name = "txtpack1"
         Me.txtpack1.Size = New System.Drawing.Size(155, 24)
         Me.txtpack1.TabIndex = 31
         '
+        'lbl21txtpack2
+        '
+        Me.lbl21txtpack2.AutoSize = True
+        Me.lbl21txtpack2.Location = New System.Drawing.Point(342, 193)
+        Me.lbl21txtpack2.Name = "lbl21txtpack2"
+        Me.lbl21txtpack2.Text = "Pack 2"
+        '
         'txtpack2
         '
-        Me.txtpack2.Location = New System.Drawing.Point(342, 162)
+        Me.txtpack2.Location = New System.Drawing.Point(342, 207)
         Me.txtpack2.Name = "txtpack2"
         Me.txtpack2.Size = New System.Drawing.Size(155, 24)
         Me.txtpack2.TabIndex = 32
         '
+        'lbl21txtpackqty
+        '
+        Me.lbl21txtpackqty.AutoSize = True
+        Me.lbl21txtpackqty.Location = New System.Drawing.Point(507, 193)
+        Me.lbl21txtpackqty.Name = "lbl21txtpackqty"
+        Me.lbl21txtpackqty.Text = "Pack Qty"
+        '
         'txtpackqty
         '
-        Me.txtpackqty.Location = New System.Drawing.Point(507, 162)
+        Me.txtpackqty.Location = New System.Drawing.Point(507, 207)
         Me.txtpackqty.Name = "txtpackqty"
         Me.txtpackqty.Size = New System.Drawing.Size(155, 24)
         Me.txtpackqty.TabIndex = 33
         '
+        'lbl21txtrackno
+        '
+        Me.lbl21txtrackno.AutoSize = True
+        Me.lbl21txtrackno.Location = New System.Drawing.Point(672, 193)
+        Me.lbl21txtrackno.Name = "lbl21txtrackno"
+        Me.lbl21txtrackno.Text = "Rack No"
+        '
         'txtrackno
         '
-        Me.txtrackno.Location = New System.Drawing.Point(672, 162)
+        Me.txtrackno.Location = New System.Drawing.Point(672, 207)
         Me.txtrackno.Name = "txtrackno"
         Me.txtrackno.Size = New System.Drawing.Size(155, 24)
         Me.txtrackno.TabIndex = 34
         '
+        'lbl21txtserialno
+        '
+        Me.lbl21txtserialno.AutoSize = True
+        Me.lbl21txtserialno.Location = New System.Drawing.Point(837, 193)
+        Me.lbl21txtserialno.Name = "lbl21txtserialno"
+        Me.lbl21txtserialno.Text = "Serial No"
+        '
         'txtserialno
         '
-        Me.txtserialno.Location = New System.Drawing.Point(837, 162)
+        Me.txtserialno.Location = New System.Drawing.Point(837, 207)
         Me.txtserialno.Name = "txtserialno"
         Me.txtserialno.Size = New System.Drawing.Size(155, 24)
         Me.txtserialno.TabIndex = 35
         '
+        'lbl21cmbgroup
+        '
+        Me.lbl21cmbgroup.AutoSize = True
+        Me.lbl21cmbgroup.Location = New System.Drawing.Point(12, 238)
+        Me.lbl21cmbgroup.Name = "lbl21cmbgroup"
+        Me.lbl21cmbgroup.Text = "Group"
+        '
         'cmbgroup
         '
-        Me.cmbgroup.Location = New System.Drawing.Point(12, 192)
+        Me.cmbgroup.Location = New System.Drawing.Point(12, 252)
         Me.cmbgroup.Name = "cmbgroup"
         Me.cmbgroup.Size = New System.Drawing.Size(155, 24)
         Me.cmbgroup.TabIndex = 36
         '
+        'lbl21cmbpurtax
+        '
+        Me.lbl21cmbpurtax.AutoSize = True
+        Me.lbl21cmbpurtax.Location = New System.Drawing.Point(177, 238)
+        Me.lbl21cmbpurtax.Name = "lbl21cmbpurtax"
+        Me.lbl21cmbpurtax.Text = "Purchase Tax"
+        '
         'cmbpurtax
         '
-        Me.cmbpurtax.Location = New System.Drawing.Point(177, 192)
+        Me.cmbpurtax.Location = New System.Drawing.Point(177, 252)
         Me.cmbpurtax.Name = "cmbpurtax"
         Me.cmbpurtax.Size = New System.Drawing.Size(155, 24)
         Me.cmbpurtax.TabIndex = 37
         '
+        'lbl21cmbsaletax
+        '
+        Me.lbl21cmbsaletax.AutoSize = True
+        Me.lbl21cmbsaletax.Location = New System.Drawing.Point(342, 238)
+        Me.lbl21cmbsaletax.Name = "lbl21cmbsaletax"
+        Me.lbl21cmbsaletax.Text = "Sale Tax"
+        '
         'cmbsaletax
         '
-        Me.cmbsaletax.Location = New System.Drawing.Point(342, 192)
+        Me.cmbsaletax.Location = New System.Drawing.Point(342, 252)
         Me.cmbsaletax.Name = "cmbsaletax"
         Me.cmbsaletax.Size = New System.Drawing.Size(155, 24)
         Me.cmbsaletax.TabIndex = 38
         '
+        'lbl21cmbunit
+        '
+        Me.lbl21cmbunit.AutoSize = True
+        Me.lbl21cmbunit.Location = New System.Drawing.Point(507, 238)
+        Me.lbl21cmbunit.Name = "lbl21cmbunit"
+        Me.lbl21cmbunit.Text = "Unit"
+        '
         'cmbunit
         '
-        Me.cmbunit.Location = New System.Drawing.Point(507, 192)
+        Me.cmbunit.Location = New System.Drawing.Point(507, 252)
         Me.cmbunit.Name = "cmbunit"
         Me.cmbunit.Size = New System.Drawing.Size(155, 24)
         Me.cmbunit.TabIndex = 39
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(672, 192)
+        Me.Button1.Location = New System.Drawing.Point(672, 252)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 40
@@ -371,7 +523,7 @@ Partial Class inventoryproductlistsalewhoest
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(837, 192)
+        Me.Button2.Location = New System.Drawing.Point(837, 252)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 41
@@ -380,7 +532,7 @@ Partial Class inventoryproductlistsalewhoest
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(12, 222)
+        Me.Button4.Location = New System.Drawing.Point(12, 282)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 42
@@ -389,7 +541,7 @@ Partial Class inventoryproductlistsalewhoest
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(177, 222)
+        Me.GroupBox1.Location = New System.Drawing.Point(177, 282)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 43
@@ -398,7 +550,7 @@ Partial Class inventoryproductlistsalewhoest
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(342, 222)
+        Me.GroupBox2.Location = New System.Drawing.Point(342, 282)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 44
@@ -407,7 +559,7 @@ Partial Class inventoryproductlistsalewhoest
         '
         'GroupBox4
         '
-        Me.GroupBox4.Location = New System.Drawing.Point(507, 222)
+        Me.GroupBox4.Location = New System.Drawing.Point(507, 282)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 45
@@ -417,7 +569,7 @@ Partial Class inventoryproductlistsalewhoest
         'DataGridView1
         '
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 294)
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 354)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1.TabIndex = 46
@@ -425,7 +577,7 @@ Partial Class inventoryproductlistsalewhoest
         'DataGridView2
         '
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2.Location = New System.Drawing.Point(12, 486)
+        Me.DataGridView2.Location = New System.Drawing.Point(12, 546)
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView2.TabIndex = 47
@@ -433,7 +585,7 @@ Partial Class inventoryproductlistsalewhoest
         'DataGridView3composition
         '
         Me.DataGridView3composition.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView3composition.Location = New System.Drawing.Point(12, 678)
+        Me.DataGridView3composition.Location = New System.Drawing.Point(12, 738)
         Me.DataGridView3composition.Name = "DataGridView3composition"
         Me.DataGridView3composition.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView3composition.TabIndex = 48
@@ -443,7 +595,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 660)
+        Me.ClientSize = New System.Drawing.Size(1004, 720)
         Me.Controls.Add(Me.DataGridView3composition)
         Me.Controls.Add(Me.DataGridView2)
         Me.Controls.Add(Me.DataGridView1)
@@ -454,25 +606,44 @@ Partial Class inventoryproductlistsalewhoest
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.cmbunit)
+        Me.Controls.Add(Me.lbl21cmbunit)
         Me.Controls.Add(Me.cmbsaletax)
+        Me.Controls.Add(Me.lbl21cmbsaletax)
         Me.Controls.Add(Me.cmbpurtax)
+        Me.Controls.Add(Me.lbl21cmbpurtax)
         Me.Controls.Add(Me.cmbgroup)
+        Me.Controls.Add(Me.lbl21cmbgroup)
         Me.Controls.Add(Me.txtserialno)
+        Me.Controls.Add(Me.lbl21txtserialno)
         Me.Controls.Add(Me.txtrackno)
+        Me.Controls.Add(Me.lbl21txtrackno)
         Me.Controls.Add(Me.txtpackqty)
+        Me.Controls.Add(Me.lbl21txtpackqty)
         Me.Controls.Add(Me.txtpack2)
+        Me.Controls.Add(Me.lbl21txtpack2)
         Me.Controls.Add(Me.txtpack1)
+        Me.Controls.Add(Me.lbl21txtpack1)
         Me.Controls.Add(Me.txtminqty)
+        Me.Controls.Add(Me.lbl21txtminqty)
         Me.Controls.Add(Me.txtmfg)
+        Me.Controls.Add(Me.lbl21txtmfg)
         Me.Controls.Add(Me.txthsncode)
+        Me.Controls.Add(Me.lbl21txthsncode)
         Me.Controls.Add(Me.txtcomposition)
+        Me.Controls.Add(Me.lbl21txtcomposition)
         Me.Controls.Add(Me.txtcompanyname)
+        Me.Controls.Add(Me.lbl21txtcompanyname)
         Me.Controls.Add(Me.txtcessper)
+        Me.Controls.Add(Me.lbl21txtcessper)
         Me.Controls.Add(Me.txtcessamt)
+        Me.Controls.Add(Me.lbl21txtcessamt)
         Me.Controls.Add(Me.txtbatchbarcode)
+        Me.Controls.Add(Me.lbl21txtbatchbarcode)
         Me.Controls.Add(Me.txtbarcodeno)
+        Me.Controls.Add(Me.lbl21txtbarcodeno)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.cmbproductname)
+        Me.Controls.Add(Me.lbl21cmbproductname)
         Me.Controls.Add(Me.lblsearch)
         Me.Controls.Add(Me.lblscheme)
         Me.Controls.Add(Me.lblsalt)
@@ -502,4 +673,23 @@ Partial Class inventoryproductlistsalewhoest
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21cmbproductname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtbarcodeno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtbatchbarcode As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcessamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcessper As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcompanyname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcomposition As System.Windows.Forms.Label
+    Friend WithEvents lbl21txthsncode As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtmfg As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtminqty As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpack1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpack2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpackqty As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtrackno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtserialno As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbgroup As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbpurtax As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbsaletax As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbunit As System.Windows.Forms.Label
 End Class

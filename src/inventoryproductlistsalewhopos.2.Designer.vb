@@ -24,25 +24,44 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblsalt = New System.Windows.Forms.Label()
         Me.lblscheme = New System.Windows.Forms.Label()
         Me.cmbproductname = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbproductname = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.txtbarcodeno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbarcodeno = New System.Windows.Forms.Label()
         Me.txtbatchbarcode = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbatchbarcode = New System.Windows.Forms.Label()
         Me.txtcessamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcessamt = New System.Windows.Forms.Label()
         Me.txtcessper = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcessper = New System.Windows.Forms.Label()
         Me.txtcompanyname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcompanyname = New System.Windows.Forms.Label()
         Me.txtcomposition = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcomposition = New System.Windows.Forms.Label()
         Me.txthsncode = New System.Windows.Forms.TextBox()
+        Me.lbl21txthsncode = New System.Windows.Forms.Label()
         Me.txtmfg = New System.Windows.Forms.TextBox()
+        Me.lbl21txtmfg = New System.Windows.Forms.Label()
         Me.txtminqty = New System.Windows.Forms.TextBox()
+        Me.lbl21txtminqty = New System.Windows.Forms.Label()
         Me.txtpack1 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtpack1 = New System.Windows.Forms.Label()
         Me.txtpack2 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtpack2 = New System.Windows.Forms.Label()
         Me.txtpackqty = New System.Windows.Forms.TextBox()
+        Me.lbl21txtpackqty = New System.Windows.Forms.Label()
         Me.txtrackno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtrackno = New System.Windows.Forms.Label()
         Me.txtserialno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtserialno = New System.Windows.Forms.Label()
         Me.cmbgroup = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbgroup = New System.Windows.Forms.Label()
         Me.cmbpurtax = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbpurtax = New System.Windows.Forms.Label()
         Me.cmbsaletax = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbsaletax = New System.Windows.Forms.Label()
         Me.cmbunit = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbunit = New System.Windows.Forms.Label()
         Me.CheckBox3 = New System.Windows.Forms.CheckBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
@@ -157,7 +176,7 @@ Partial Class inventoryproductlistsalewhopos
         '
         'lblrackno
         '
-        Me.lblrackno.Location = New System.Drawing.Point(12, 72)
+        Me.lblrackno.Location = New System.Drawing.Point(12, 87)
         Me.lblrackno.Name = "lblrackno"
         Me.lblrackno.Size = New System.Drawing.Size(155, 24)
         Me.lblrackno.TabIndex = 12
@@ -165,7 +184,7 @@ Partial Class inventoryproductlistsalewhopos
         '
         'lblrealtimestock
         '
-        Me.lblrealtimestock.Location = New System.Drawing.Point(177, 72)
+        Me.lblrealtimestock.Location = New System.Drawing.Point(177, 87)
         Me.lblrealtimestock.Name = "lblrealtimestock"
         Me.lblrealtimestock.Size = New System.Drawing.Size(155, 24)
         Me.lblrealtimestock.TabIndex = 13
@@ -173,7 +192,7 @@ Partial Class inventoryproductlistsalewhopos
         '
         'lblsalerate
         '
-        Me.lblsalerate.Location = New System.Drawing.Point(342, 72)
+        Me.lblsalerate.Location = New System.Drawing.Point(342, 87)
         Me.lblsalerate.Name = "lblsalerate"
         Me.lblsalerate.Size = New System.Drawing.Size(155, 24)
         Me.lblsalerate.TabIndex = 14
@@ -181,7 +200,7 @@ Partial Class inventoryproductlistsalewhopos
         '
         'lblsalt
         '
-        Me.lblsalt.Location = New System.Drawing.Point(507, 72)
+        Me.lblsalt.Location = New System.Drawing.Point(507, 87)
         Me.lblsalt.Name = "lblsalt"
         Me.lblsalt.Size = New System.Drawing.Size(155, 24)
         Me.lblsalt.TabIndex = 15
@@ -189,155 +208,288 @@ Partial Class inventoryproductlistsalewhopos
         '
         'lblscheme
         '
-        Me.lblscheme.Location = New System.Drawing.Point(672, 72)
+        Me.lblscheme.Location = New System.Drawing.Point(672, 87)
         Me.lblscheme.Name = "lblscheme"
         Me.lblscheme.Size = New System.Drawing.Size(155, 24)
         Me.lblscheme.TabIndex = 16
         Me.lblscheme.Text = "Scheme"
         '
+        'lbl21cmbproductname
+        '
+        Me.lbl21cmbproductname.AutoSize = True
+        Me.lbl21cmbproductname.Location = New System.Drawing.Point(837, 73)
+        Me.lbl21cmbproductname.Name = "lbl21cmbproductname"
+        Me.lbl21cmbproductname.Text = "Product Name"
+        '
         'cmbproductname
         '
-        Me.cmbproductname.Location = New System.Drawing.Point(837, 72)
+        Me.cmbproductname.Location = New System.Drawing.Point(837, 87)
         Me.cmbproductname.Name = "cmbproductname"
         Me.cmbproductname.Size = New System.Drawing.Size(155, 24)
         Me.cmbproductname.TabIndex = 17
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(12, 102)
+        Me.TextBox1.Location = New System.Drawing.Point(12, 132)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(155, 24)
         Me.TextBox1.TabIndex = 18
         '
+        'lbl21txtbarcodeno
+        '
+        Me.lbl21txtbarcodeno.AutoSize = True
+        Me.lbl21txtbarcodeno.Location = New System.Drawing.Point(177, 118)
+        Me.lbl21txtbarcodeno.Name = "lbl21txtbarcodeno"
+        Me.lbl21txtbarcodeno.Text = "Barcode No"
+        '
         'txtbarcodeno
         '
-        Me.txtbarcodeno.Location = New System.Drawing.Point(177, 102)
+        Me.txtbarcodeno.Location = New System.Drawing.Point(177, 132)
         Me.txtbarcodeno.Name = "txtbarcodeno"
         Me.txtbarcodeno.Size = New System.Drawing.Size(155, 24)
         Me.txtbarcodeno.TabIndex = 19
         '
+        'lbl21txtbatchbarcode
+        '
+        Me.lbl21txtbatchbarcode.AutoSize = True
+        Me.lbl21txtbatchbarcode.Location = New System.Drawing.Point(342, 118)
+        Me.lbl21txtbatchbarcode.Name = "lbl21txtbatchbarcode"
+        Me.lbl21txtbatchbarcode.Text = "Batch Barcode"
+        '
         'txtbatchbarcode
         '
-        Me.txtbatchbarcode.Location = New System.Drawing.Point(342, 102)
+        Me.txtbatchbarcode.Location = New System.Drawing.Point(342, 132)
         Me.txtbatchbarcode.Name = "txtbatchbarcode"
         Me.txtbatchbarcode.Size = New System.Drawing.Size(155, 24)
         Me.txtbatchbarcode.TabIndex = 20
         '
+        'lbl21txtcessamt
+        '
+        Me.lbl21txtcessamt.AutoSize = True
+        Me.lbl21txtcessamt.Location = New System.Drawing.Point(507, 118)
+        Me.lbl21txtcessamt.Name = "lbl21txtcessamt"
+        Me.lbl21txtcessamt.Text = "Cess Amount"
+        '
         'txtcessamt
         '
-        Me.txtcessamt.Location = New System.Drawing.Point(507, 102)
+        Me.txtcessamt.Location = New System.Drawing.Point(507, 132)
         Me.txtcessamt.Name = "txtcessamt"
         Me.txtcessamt.Size = New System.Drawing.Size(155, 24)
         Me.txtcessamt.TabIndex = 21
         '
+        'lbl21txtcessper
+        '
+        Me.lbl21txtcessper.AutoSize = True
+        Me.lbl21txtcessper.Location = New System.Drawing.Point(672, 118)
+        Me.lbl21txtcessper.Name = "lbl21txtcessper"
+        Me.lbl21txtcessper.Text = "Cess %"
+        '
         'txtcessper
         '
-        Me.txtcessper.Location = New System.Drawing.Point(672, 102)
+        Me.txtcessper.Location = New System.Drawing.Point(672, 132)
         Me.txtcessper.Name = "txtcessper"
         Me.txtcessper.Size = New System.Drawing.Size(155, 24)
         Me.txtcessper.TabIndex = 22
         '
+        'lbl21txtcompanyname
+        '
+        Me.lbl21txtcompanyname.AutoSize = True
+        Me.lbl21txtcompanyname.Location = New System.Drawing.Point(837, 118)
+        Me.lbl21txtcompanyname.Name = "lbl21txtcompanyname"
+        Me.lbl21txtcompanyname.Text = "Company Name"
+        '
         'txtcompanyname
         '
-        Me.txtcompanyname.Location = New System.Drawing.Point(837, 102)
+        Me.txtcompanyname.Location = New System.Drawing.Point(837, 132)
         Me.txtcompanyname.Name = "txtcompanyname"
         Me.txtcompanyname.Size = New System.Drawing.Size(155, 24)
         Me.txtcompanyname.TabIndex = 23
         '
+        'lbl21txtcomposition
+        '
+        Me.lbl21txtcomposition.AutoSize = True
+        Me.lbl21txtcomposition.Location = New System.Drawing.Point(12, 163)
+        Me.lbl21txtcomposition.Name = "lbl21txtcomposition"
+        Me.lbl21txtcomposition.Text = "Composition"
+        '
         'txtcomposition
         '
-        Me.txtcomposition.Location = New System.Drawing.Point(12, 132)
+        Me.txtcomposition.Location = New System.Drawing.Point(12, 177)
         Me.txtcomposition.Name = "txtcomposition"
         Me.txtcomposition.Size = New System.Drawing.Size(155, 24)
         Me.txtcomposition.TabIndex = 24
         '
+        'lbl21txthsncode
+        '
+        Me.lbl21txthsncode.AutoSize = True
+        Me.lbl21txthsncode.Location = New System.Drawing.Point(177, 163)
+        Me.lbl21txthsncode.Name = "lbl21txthsncode"
+        Me.lbl21txthsncode.Text = "HSN Code"
+        '
         'txthsncode
         '
-        Me.txthsncode.Location = New System.Drawing.Point(177, 132)
+        Me.txthsncode.Location = New System.Drawing.Point(177, 177)
         Me.txthsncode.Name = "txthsncode"
         Me.txthsncode.Size = New System.Drawing.Size(155, 24)
         Me.txthsncode.TabIndex = 25
         '
+        'lbl21txtmfg
+        '
+        Me.lbl21txtmfg.AutoSize = True
+        Me.lbl21txtmfg.Location = New System.Drawing.Point(342, 163)
+        Me.lbl21txtmfg.Name = "lbl21txtmfg"
+        Me.lbl21txtmfg.Text = "Mfg"
+        '
         'txtmfg
         '
-        Me.txtmfg.Location = New System.Drawing.Point(342, 132)
+        Me.txtmfg.Location = New System.Drawing.Point(342, 177)
         Me.txtmfg.Name = "txtmfg"
         Me.txtmfg.Size = New System.Drawing.Size(155, 24)
         Me.txtmfg.TabIndex = 26
         '
+        'lbl21txtminqty
+        '
+        Me.lbl21txtminqty.AutoSize = True
+        Me.lbl21txtminqty.Location = New System.Drawing.Point(507, 163)
+        Me.lbl21txtminqty.Name = "lbl21txtminqty"
+        Me.lbl21txtminqty.Text = "Min Qty"
+        '
         'txtminqty
         '
-        Me.txtminqty.Location = New System.Drawing.Point(507, 132)
+        Me.txtminqty.Location = New System.Drawing.Point(507, 177)
         Me.txtminqty.Name = "txtminqty"
         Me.txtminqty.Size = New System.Drawing.Size(155, 24)
         Me.txtminqty.TabIndex = 27
         '
+        'lbl21txtpack1
+        '
+        Me.lbl21txtpack1.AutoSize = True
+        Me.lbl21txtpack1.Location = New System.Drawing.Point(672, 163)
+        Me.lbl21txtpack1.Name = "lbl21txtpack1"
+        Me.lbl21txtpack1.Text = "Pack 1"
+        '
         'txtpack1
         '
-        Me.txtpack1.Location = New System.Drawing.Point(672, 132)
+        Me.txtpack1.Location = New System.Drawing.Point(672, 177)
         Me.txtpack1.Name = "txtpack1"
         Me.txtpack1.Size = New System.Drawing.Size(155, 24)
         Me.txtpack1.TabIndex = 28
         '
+        'lbl21txtpack2
+        '
+        Me.lbl21txtpack2.AutoSize = True
+        Me.lbl21txtpack2.Location = New System.Drawing.Point(837, 163)
+        Me.lbl21txtpack2.Name = "lbl21txtpack2"
+        Me.lbl21txtpack2.Text = "Pack 2"
+        '
         'txtpack2
         '
-        Me.txtpack2.Location = New System.Drawing.Point(837, 132)
+        Me.txtpack2.Location = New System.Drawing.Point(837, 177)
         Me.txtpack2.Name = "txtpack2"
         Me.txtpack2.Size = New System.Drawing.Size(155, 24)
         Me.txtpack2.TabIndex = 29
         '
+        'lbl21txtpackqty
+        '
+        Me.lbl21txtpackqty.AutoSize = True
+        Me.lbl21txtpackqty.Location = New System.Drawing.Point(12, 208)
+        Me.lbl21txtpackqty.Name = "lbl21txtpackqty"
+        Me.lbl21txtpackqty.Text = "Pack Qty"
+        '
         'txtpackqty
         '
-        Me.txtpackqty.Location = New System.Drawing.Point(12, 162)
+        Me.txtpackqty.Location = New System.Drawing.Point(12, 222)
         Me.txtpackqty.Name = "txtpackqty"
         Me.txtpackqty.Size = New System.Drawing.Size(155, 24)
         Me.txtpackqty.TabIndex = 30
         '
+        'lbl21txtrackno
+        '
+        Me.lbl21txtrackno.AutoSize = True
+        Me.lbl21txtrackno.Location = New System.Drawing.Point(177, 208)
+        Me.lbl21txtrackno.Name = "lbl21txtrackno"
+        Me.lbl21txtrackno.Text = "Rack No"
+        '
         'txtrackno
         '
-        Me.txtrackno.Location = New System.Drawing.Point(177, 162)
+        Me.txtrackno.Location = New System.Drawing.Point(177, 222)
         Me.txtrackno.Name = "txtrackno"
         Me.txtrackno.Size = New System.Drawing.Size(155, 24)
         Me.txtrackno.TabIndex = 31
         '
+        'lbl21txtserialno
+        '
+        Me.lbl21txtserialno.AutoSize = True
+        Me.lbl21txtserialno.Location = New System.Drawing.Point(342, 208)
+        Me.lbl21txtserialno.Name = "lbl21txtserialno"
+        Me.lbl21txtserialno.Text = "Serial No"
+        '
         'txtserialno
         '
-        Me.txtserialno.Location = New System.Drawing.Point(342, 162)
+        Me.txtserialno.Location = New System.Drawing.Point(342, 222)
         Me.txtserialno.Name = "txtserialno"
         Me.txtserialno.Size = New System.Drawing.Size(155, 24)
         Me.txtserialno.TabIndex = 32
         '
+        'lbl21cmbgroup
+        '
+        Me.lbl21cmbgroup.AutoSize = True
+        Me.lbl21cmbgroup.Location = New System.Drawing.Point(507, 208)
+        Me.lbl21cmbgroup.Name = "lbl21cmbgroup"
+        Me.lbl21cmbgroup.Text = "Group"
+        '
         'cmbgroup
         '
-        Me.cmbgroup.Location = New System.Drawing.Point(507, 162)
+        Me.cmbgroup.Location = New System.Drawing.Point(507, 222)
         Me.cmbgroup.Name = "cmbgroup"
         Me.cmbgroup.Size = New System.Drawing.Size(155, 24)
         Me.cmbgroup.TabIndex = 33
         '
+        'lbl21cmbpurtax
+        '
+        Me.lbl21cmbpurtax.AutoSize = True
+        Me.lbl21cmbpurtax.Location = New System.Drawing.Point(672, 208)
+        Me.lbl21cmbpurtax.Name = "lbl21cmbpurtax"
+        Me.lbl21cmbpurtax.Text = "Purchase Tax"
+        '
         'cmbpurtax
         '
-        Me.cmbpurtax.Location = New System.Drawing.Point(672, 162)
+        Me.cmbpurtax.Location = New System.Drawing.Point(672, 222)
         Me.cmbpurtax.Name = "cmbpurtax"
         Me.cmbpurtax.Size = New System.Drawing.Size(155, 24)
         Me.cmbpurtax.TabIndex = 34
         '
+        'lbl21cmbsaletax
+        '
+        Me.lbl21cmbsaletax.AutoSize = True
+        Me.lbl21cmbsaletax.Location = New System.Drawing.Point(837, 208)
+        Me.lbl21cmbsaletax.Name = "lbl21cmbsaletax"
+        Me.lbl21cmbsaletax.Text = "Sale Tax"
+        '
         'cmbsaletax
         '
-        Me.cmbsaletax.Location = New System.Drawing.Point(837, 162)
+        Me.cmbsaletax.Location = New System.Drawing.Point(837, 222)
         Me.cmbsaletax.Name = "cmbsaletax"
         Me.cmbsaletax.Size = New System.Drawing.Size(155, 24)
         Me.cmbsaletax.TabIndex = 35
         '
+        'lbl21cmbunit
+        '
+        Me.lbl21cmbunit.AutoSize = True
+        Me.lbl21cmbunit.Location = New System.Drawing.Point(12, 253)
+        Me.lbl21cmbunit.Name = "lbl21cmbunit"
+        Me.lbl21cmbunit.Text = "Unit"
+        '
         'cmbunit
         '
-        Me.cmbunit.Location = New System.Drawing.Point(12, 192)
+        Me.cmbunit.Location = New System.Drawing.Point(12, 267)
         Me.cmbunit.Name = "cmbunit"
         Me.cmbunit.Size = New System.Drawing.Size(155, 24)
         Me.cmbunit.TabIndex = 36
         '
         'CheckBox3
         '
-        Me.CheckBox3.Location = New System.Drawing.Point(177, 192)
+        Me.CheckBox3.Location = New System.Drawing.Point(177, 267)
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox3.TabIndex = 37
@@ -346,7 +498,7 @@ Partial Class inventoryproductlistsalewhopos
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(342, 192)
+        Me.Button1.Location = New System.Drawing.Point(342, 267)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 38
@@ -355,7 +507,7 @@ Partial Class inventoryproductlistsalewhopos
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(507, 192)
+        Me.Button2.Location = New System.Drawing.Point(507, 267)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 39
@@ -364,7 +516,7 @@ Partial Class inventoryproductlistsalewhopos
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(672, 192)
+        Me.Button4.Location = New System.Drawing.Point(672, 267)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 40
@@ -373,7 +525,7 @@ Partial Class inventoryproductlistsalewhopos
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(837, 192)
+        Me.Button5.Location = New System.Drawing.Point(837, 267)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 41
@@ -382,7 +534,7 @@ Partial Class inventoryproductlistsalewhopos
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(12, 222)
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 297)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 42
@@ -391,7 +543,7 @@ Partial Class inventoryproductlistsalewhopos
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(177, 222)
+        Me.GroupBox2.Location = New System.Drawing.Point(177, 297)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 43
@@ -400,7 +552,7 @@ Partial Class inventoryproductlistsalewhopos
         '
         'GroupBox4
         '
-        Me.GroupBox4.Location = New System.Drawing.Point(342, 222)
+        Me.GroupBox4.Location = New System.Drawing.Point(342, 297)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 44
@@ -412,7 +564,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnCount = 6
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 294)
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 369)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1.TabIndex = 45
@@ -420,7 +572,7 @@ Partial Class inventoryproductlistsalewhopos
         'DataGridView2
         '
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2.Location = New System.Drawing.Point(12, 486)
+        Me.DataGridView2.Location = New System.Drawing.Point(12, 561)
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView2.TabIndex = 46
@@ -428,7 +580,7 @@ Partial Class inventoryproductlistsalewhopos
         'DataGridView3composition
         '
         Me.DataGridView3composition.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView3composition.Location = New System.Drawing.Point(12, 678)
+        Me.DataGridView3composition.Location = New System.Drawing.Point(12, 753)
         Me.DataGridView3composition.Name = "DataGridView3composition"
         Me.DataGridView3composition.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView3composition.TabIndex = 47
@@ -438,7 +590,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 660)
+        Me.ClientSize = New System.Drawing.Size(1004, 735)
         Me.Controls.Add(Me.DataGridView3composition)
         Me.Controls.Add(Me.DataGridView2)
         Me.Controls.Add(Me.DataGridView1)
@@ -451,25 +603,44 @@ Partial Class inventoryproductlistsalewhopos
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.CheckBox3)
         Me.Controls.Add(Me.cmbunit)
+        Me.Controls.Add(Me.lbl21cmbunit)
         Me.Controls.Add(Me.cmbsaletax)
+        Me.Controls.Add(Me.lbl21cmbsaletax)
         Me.Controls.Add(Me.cmbpurtax)
+        Me.Controls.Add(Me.lbl21cmbpurtax)
         Me.Controls.Add(Me.cmbgroup)
+        Me.Controls.Add(Me.lbl21cmbgroup)
         Me.Controls.Add(Me.txtserialno)
+        Me.Controls.Add(Me.lbl21txtserialno)
         Me.Controls.Add(Me.txtrackno)
+        Me.Controls.Add(Me.lbl21txtrackno)
         Me.Controls.Add(Me.txtpackqty)
+        Me.Controls.Add(Me.lbl21txtpackqty)
         Me.Controls.Add(Me.txtpack2)
+        Me.Controls.Add(Me.lbl21txtpack2)
         Me.Controls.Add(Me.txtpack1)
+        Me.Controls.Add(Me.lbl21txtpack1)
         Me.Controls.Add(Me.txtminqty)
+        Me.Controls.Add(Me.lbl21txtminqty)
         Me.Controls.Add(Me.txtmfg)
+        Me.Controls.Add(Me.lbl21txtmfg)
         Me.Controls.Add(Me.txthsncode)
+        Me.Controls.Add(Me.lbl21txthsncode)
         Me.Controls.Add(Me.txtcomposition)
+        Me.Controls.Add(Me.lbl21txtcomposition)
         Me.Controls.Add(Me.txtcompanyname)
+        Me.Controls.Add(Me.lbl21txtcompanyname)
         Me.Controls.Add(Me.txtcessper)
+        Me.Controls.Add(Me.lbl21txtcessper)
         Me.Controls.Add(Me.txtcessamt)
+        Me.Controls.Add(Me.lbl21txtcessamt)
         Me.Controls.Add(Me.txtbatchbarcode)
+        Me.Controls.Add(Me.lbl21txtbatchbarcode)
         Me.Controls.Add(Me.txtbarcodeno)
+        Me.Controls.Add(Me.lbl21txtbarcodeno)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.cmbproductname)
+        Me.Controls.Add(Me.lbl21cmbproductname)
         Me.Controls.Add(Me.lblscheme)
         Me.Controls.Add(Me.lblsalt)
         Me.Controls.Add(Me.lblsalerate)
@@ -496,4 +667,23 @@ Partial Class inventoryproductlistsalewhopos
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21cmbproductname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtbarcodeno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtbatchbarcode As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcessamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcessper As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcompanyname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcomposition As System.Windows.Forms.Label
+    Friend WithEvents lbl21txthsncode As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtmfg As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtminqty As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpack1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpack2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpackqty As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtrackno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtserialno As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbgroup As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbpurtax As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbsaletax As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbunit As System.Windows.Forms.Label
 End Class

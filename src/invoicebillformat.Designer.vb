@@ -23,27 +23,35 @@ Partial Class invoicebillformat
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.cmbtype = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbtype = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
         '
+        'lbl21cmbtype
+        '
+        Me.lbl21cmbtype.AutoSize = True
+        Me.lbl21cmbtype.Location = New System.Drawing.Point(12, 13)
+        Me.lbl21cmbtype.Name = "lbl21cmbtype"
+        Me.lbl21cmbtype.Text = "Type"
+        '
         'cmbtype
         '
-        Me.cmbtype.Location = New System.Drawing.Point(12, 12)
+        Me.cmbtype.Location = New System.Drawing.Point(12, 27)
         Me.cmbtype.Name = "cmbtype"
         Me.cmbtype.Size = New System.Drawing.Size(240, 21)
         Me.cmbtype.TabIndex = 0
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(272, 12)
+        Me.ComboBox1.Location = New System.Drawing.Point(272, 27)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(240, 21)
         Me.ComboBox1.TabIndex = 1
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(532, 12)
+        Me.TextBox1.Location = New System.Drawing.Point(532, 27)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(240, 20)
         Me.TextBox1.TabIndex = 2
@@ -52,16 +60,18 @@ Partial Class invoicebillformat
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(800, 120)
+        Me.ClientSize = New System.Drawing.Size(800, 135)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.cmbtype)
+        Me.Controls.Add(Me.lbl21cmbtype)
         Me.Name = "invoicebillformat"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "invoicebillformat"
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents lbl21cmbtype As System.Windows.Forms.Label
     Friend WithEvents cmbtype As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox

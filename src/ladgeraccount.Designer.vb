@@ -25,10 +25,15 @@ Partial Class ladgeraccount
         Me.lblstate = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.txtbal = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbal = New System.Windows.Forms.Label()
         Me.txtcr = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcr = New System.Windows.Forms.Label()
         Me.txtdr = New System.Windows.Forms.TextBox()
+        Me.lbl21txtdr = New System.Windows.Forms.Label()
         Me.cmbarea = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbarea = New System.Windows.Forms.Label()
         Me.cmbgroupname = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbgroupname = New System.Windows.Forms.Label()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button12 = New System.Windows.Forms.Button()
@@ -136,7 +141,7 @@ Partial Class ladgeraccount
         '
         'lblpanno
         '
-        Me.lblpanno.Location = New System.Drawing.Point(12, 72)
+        Me.lblpanno.Location = New System.Drawing.Point(12, 87)
         Me.lblpanno.Name = "lblpanno"
         Me.lblpanno.Size = New System.Drawing.Size(155, 24)
         Me.lblpanno.TabIndex = 12
@@ -144,7 +149,7 @@ Partial Class ladgeraccount
         '
         'lblpincode
         '
-        Me.lblpincode.Location = New System.Drawing.Point(177, 72)
+        Me.lblpincode.Location = New System.Drawing.Point(177, 87)
         Me.lblpincode.Name = "lblpincode"
         Me.lblpincode.Size = New System.Drawing.Size(155, 24)
         Me.lblpincode.TabIndex = 13
@@ -152,7 +157,7 @@ Partial Class ladgeraccount
         '
         'lblsearch
         '
-        Me.lblsearch.Location = New System.Drawing.Point(342, 72)
+        Me.lblsearch.Location = New System.Drawing.Point(342, 87)
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 14
@@ -160,7 +165,7 @@ Partial Class ladgeraccount
         '
         'lblstate
         '
-        Me.lblstate.Location = New System.Drawing.Point(507, 72)
+        Me.lblstate.Location = New System.Drawing.Point(507, 87)
         Me.lblstate.Name = "lblstate"
         Me.lblstate.Size = New System.Drawing.Size(155, 24)
         Me.lblstate.TabIndex = 15
@@ -168,49 +173,84 @@ Partial Class ladgeraccount
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(672, 72)
+        Me.TextBox1.Location = New System.Drawing.Point(672, 87)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(155, 24)
         Me.TextBox1.TabIndex = 16
         '
+        'lbl21txtbal
+        '
+        Me.lbl21txtbal.AutoSize = True
+        Me.lbl21txtbal.Location = New System.Drawing.Point(837, 73)
+        Me.lbl21txtbal.Name = "lbl21txtbal"
+        Me.lbl21txtbal.Text = "Balance"
+        '
         'txtbal
         '
-        Me.txtbal.Location = New System.Drawing.Point(837, 72)
+        Me.txtbal.Location = New System.Drawing.Point(837, 87)
         Me.txtbal.Name = "txtbal"
         Me.txtbal.Size = New System.Drawing.Size(155, 24)
         Me.txtbal.TabIndex = 17
         '
+        'lbl21txtcr
+        '
+        Me.lbl21txtcr.AutoSize = True
+        Me.lbl21txtcr.Location = New System.Drawing.Point(12, 118)
+        Me.lbl21txtcr.Name = "lbl21txtcr"
+        Me.lbl21txtcr.Text = "Cr"
+        '
         'txtcr
         '
-        Me.txtcr.Location = New System.Drawing.Point(12, 102)
+        Me.txtcr.Location = New System.Drawing.Point(12, 132)
         Me.txtcr.Name = "txtcr"
         Me.txtcr.Size = New System.Drawing.Size(155, 24)
         Me.txtcr.TabIndex = 18
         '
+        'lbl21txtdr
+        '
+        Me.lbl21txtdr.AutoSize = True
+        Me.lbl21txtdr.Location = New System.Drawing.Point(177, 118)
+        Me.lbl21txtdr.Name = "lbl21txtdr"
+        Me.lbl21txtdr.Text = "Dr"
+        '
         'txtdr
         '
-        Me.txtdr.Location = New System.Drawing.Point(177, 102)
+        Me.txtdr.Location = New System.Drawing.Point(177, 132)
         Me.txtdr.Name = "txtdr"
         Me.txtdr.Size = New System.Drawing.Size(155, 24)
         Me.txtdr.TabIndex = 19
         '
+        'lbl21cmbarea
+        '
+        Me.lbl21cmbarea.AutoSize = True
+        Me.lbl21cmbarea.Location = New System.Drawing.Point(342, 118)
+        Me.lbl21cmbarea.Name = "lbl21cmbarea"
+        Me.lbl21cmbarea.Text = "Area"
+        '
         'cmbarea
         '
-        Me.cmbarea.Location = New System.Drawing.Point(342, 102)
+        Me.cmbarea.Location = New System.Drawing.Point(342, 132)
         Me.cmbarea.Name = "cmbarea"
         Me.cmbarea.Size = New System.Drawing.Size(155, 24)
         Me.cmbarea.TabIndex = 20
         '
+        'lbl21cmbgroupname
+        '
+        Me.lbl21cmbgroupname.AutoSize = True
+        Me.lbl21cmbgroupname.Location = New System.Drawing.Point(507, 118)
+        Me.lbl21cmbgroupname.Name = "lbl21cmbgroupname"
+        Me.lbl21cmbgroupname.Text = "Account Group"
+        '
         'cmbgroupname
         '
-        Me.cmbgroupname.Location = New System.Drawing.Point(507, 102)
+        Me.cmbgroupname.Location = New System.Drawing.Point(507, 132)
         Me.cmbgroupname.Name = "cmbgroupname"
         Me.cmbgroupname.Size = New System.Drawing.Size(155, 24)
         Me.cmbgroupname.TabIndex = 21
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(672, 102)
+        Me.CheckBox1.Location = New System.Drawing.Point(672, 132)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 22
@@ -219,7 +259,7 @@ Partial Class ladgeraccount
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(837, 102)
+        Me.Button1.Location = New System.Drawing.Point(837, 132)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 23
@@ -228,7 +268,7 @@ Partial Class ladgeraccount
         '
         'Button12
         '
-        Me.Button12.Location = New System.Drawing.Point(12, 132)
+        Me.Button12.Location = New System.Drawing.Point(12, 162)
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(155, 24)
         Me.Button12.TabIndex = 24
@@ -237,7 +277,7 @@ Partial Class ladgeraccount
         '
         'Button15
         '
-        Me.Button15.Location = New System.Drawing.Point(177, 132)
+        Me.Button15.Location = New System.Drawing.Point(177, 162)
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(155, 24)
         Me.Button15.TabIndex = 25
@@ -246,7 +286,7 @@ Partial Class ladgeraccount
         '
         'GroupBox4
         '
-        Me.GroupBox4.Location = New System.Drawing.Point(342, 132)
+        Me.GroupBox4.Location = New System.Drawing.Point(342, 162)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 26
@@ -258,7 +298,7 @@ Partial Class ladgeraccount
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnCount = 7
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 204)
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 234)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1.TabIndex = 27
@@ -268,7 +308,7 @@ Partial Class ladgeraccount
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 396)
+        Me.ClientSize = New System.Drawing.Size(1004, 426)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.Button15)
@@ -276,10 +316,15 @@ Partial Class ladgeraccount
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.cmbgroupname)
+        Me.Controls.Add(Me.lbl21cmbgroupname)
         Me.Controls.Add(Me.cmbarea)
+        Me.Controls.Add(Me.lbl21cmbarea)
         Me.Controls.Add(Me.txtdr)
+        Me.Controls.Add(Me.lbl21txtdr)
         Me.Controls.Add(Me.txtcr)
+        Me.Controls.Add(Me.lbl21txtcr)
         Me.Controls.Add(Me.txtbal)
+        Me.Controls.Add(Me.lbl21txtbal)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.lblstate)
         Me.Controls.Add(Me.lblsearch)
@@ -304,6 +349,11 @@ Partial Class ladgeraccount
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21txtbal As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcr As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtdr As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbarea As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbgroupname As System.Windows.Forms.Label
 
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Button1 As System.Windows.Forms.Button

@@ -21,12 +21,19 @@ Partial Class ladzerenteryupdate
         Me.lblsearch = New System.Windows.Forms.Label()
         Me.lblstate = New System.Windows.Forms.Label()
         Me.txtaddress1 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtaddress1 = New System.Windows.Forms.Label()
         Me.txtgstno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtgstno = New System.Windows.Forms.Label()
         Me.txtmobileno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtmobileno = New System.Windows.Forms.Label()
         Me.txtnetamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtnetamt = New System.Windows.Forms.Label()
         Me.cmbcitytown = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbcitytown = New System.Windows.Forms.Label()
         Me.cmbgroupname = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbgroupname = New System.Windows.Forms.Label()
         Me.cmbhqtname = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbhqtname = New System.Windows.Forms.Label()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
@@ -144,7 +151,7 @@ Partial Class ladzerenteryupdate
         '
         'lblsearch
         '
-        Me.lblsearch.Location = New System.Drawing.Point(12, 72)
+        Me.lblsearch.Location = New System.Drawing.Point(12, 87)
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 12
@@ -152,64 +159,113 @@ Partial Class ladzerenteryupdate
         '
         'lblstate
         '
-        Me.lblstate.Location = New System.Drawing.Point(177, 72)
+        Me.lblstate.Location = New System.Drawing.Point(177, 87)
         Me.lblstate.Name = "lblstate"
         Me.lblstate.Size = New System.Drawing.Size(155, 24)
         Me.lblstate.TabIndex = 13
         Me.lblstate.Text = "State"
         '
+        'lbl21txtaddress1
+        '
+        Me.lbl21txtaddress1.AutoSize = True
+        Me.lbl21txtaddress1.Location = New System.Drawing.Point(342, 73)
+        Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
+        Me.lbl21txtaddress1.Text = "Address1"
+        '
         'txtaddress1
         '
-        Me.txtaddress1.Location = New System.Drawing.Point(342, 72)
+        Me.txtaddress1.Location = New System.Drawing.Point(342, 87)
         Me.txtaddress1.Name = "txtaddress1"
         Me.txtaddress1.Size = New System.Drawing.Size(155, 24)
         Me.txtaddress1.TabIndex = 14
         '
+        'lbl21txtgstno
+        '
+        Me.lbl21txtgstno.AutoSize = True
+        Me.lbl21txtgstno.Location = New System.Drawing.Point(507, 73)
+        Me.lbl21txtgstno.Name = "lbl21txtgstno"
+        Me.lbl21txtgstno.Text = "GST No"
+        '
         'txtgstno
         '
-        Me.txtgstno.Location = New System.Drawing.Point(507, 72)
+        Me.txtgstno.Location = New System.Drawing.Point(507, 87)
         Me.txtgstno.Name = "txtgstno"
         Me.txtgstno.Size = New System.Drawing.Size(155, 24)
         Me.txtgstno.TabIndex = 15
         '
+        'lbl21txtmobileno
+        '
+        Me.lbl21txtmobileno.AutoSize = True
+        Me.lbl21txtmobileno.Location = New System.Drawing.Point(672, 73)
+        Me.lbl21txtmobileno.Name = "lbl21txtmobileno"
+        Me.lbl21txtmobileno.Text = "Mobile No"
+        '
         'txtmobileno
         '
-        Me.txtmobileno.Location = New System.Drawing.Point(672, 72)
+        Me.txtmobileno.Location = New System.Drawing.Point(672, 87)
         Me.txtmobileno.Name = "txtmobileno"
         Me.txtmobileno.Size = New System.Drawing.Size(155, 24)
         Me.txtmobileno.TabIndex = 16
         '
+        'lbl21txtnetamt
+        '
+        Me.lbl21txtnetamt.AutoSize = True
+        Me.lbl21txtnetamt.Location = New System.Drawing.Point(837, 73)
+        Me.lbl21txtnetamt.Name = "lbl21txtnetamt"
+        Me.lbl21txtnetamt.Text = "Net Amount"
+        '
         'txtnetamt
         '
-        Me.txtnetamt.Location = New System.Drawing.Point(837, 72)
+        Me.txtnetamt.Location = New System.Drawing.Point(837, 87)
         Me.txtnetamt.Name = "txtnetamt"
         Me.txtnetamt.Size = New System.Drawing.Size(155, 24)
         Me.txtnetamt.TabIndex = 17
         '
+        'lbl21cmbcitytown
+        '
+        Me.lbl21cmbcitytown.AutoSize = True
+        Me.lbl21cmbcitytown.Location = New System.Drawing.Point(12, 118)
+        Me.lbl21cmbcitytown.Name = "lbl21cmbcitytown"
+        Me.lbl21cmbcitytown.Text = "City"
+        '
         'cmbcitytown
         '
-        Me.cmbcitytown.Location = New System.Drawing.Point(12, 102)
+        Me.cmbcitytown.Location = New System.Drawing.Point(12, 132)
         Me.cmbcitytown.Name = "cmbcitytown"
         Me.cmbcitytown.Size = New System.Drawing.Size(155, 24)
         Me.cmbcitytown.TabIndex = 18
         '
+        'lbl21cmbgroupname
+        '
+        Me.lbl21cmbgroupname.AutoSize = True
+        Me.lbl21cmbgroupname.Location = New System.Drawing.Point(177, 118)
+        Me.lbl21cmbgroupname.Name = "lbl21cmbgroupname"
+        Me.lbl21cmbgroupname.Text = "Account Group"
+        '
         'cmbgroupname
         '
-        Me.cmbgroupname.Location = New System.Drawing.Point(177, 102)
+        Me.cmbgroupname.Location = New System.Drawing.Point(177, 132)
         Me.cmbgroupname.Name = "cmbgroupname"
         Me.cmbgroupname.Size = New System.Drawing.Size(155, 24)
         Me.cmbgroupname.TabIndex = 19
         '
+        'lbl21cmbhqtname
+        '
+        Me.lbl21cmbhqtname.AutoSize = True
+        Me.lbl21cmbhqtname.Location = New System.Drawing.Point(342, 118)
+        Me.lbl21cmbhqtname.Name = "lbl21cmbhqtname"
+        Me.lbl21cmbhqtname.Text = "HQ Name"
+        '
         'cmbhqtname
         '
-        Me.cmbhqtname.Location = New System.Drawing.Point(342, 102)
+        Me.cmbhqtname.Location = New System.Drawing.Point(342, 132)
         Me.cmbhqtname.Name = "cmbhqtname"
         Me.cmbhqtname.Size = New System.Drawing.Size(155, 24)
         Me.cmbhqtname.TabIndex = 20
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(507, 102)
+        Me.CheckBox1.Location = New System.Drawing.Point(507, 132)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 21
@@ -218,7 +274,7 @@ Partial Class ladzerenteryupdate
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(672, 102)
+        Me.Button1.Location = New System.Drawing.Point(672, 132)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 22
@@ -227,7 +283,7 @@ Partial Class ladzerenteryupdate
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(837, 102)
+        Me.Button2.Location = New System.Drawing.Point(837, 132)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 23
@@ -236,7 +292,7 @@ Partial Class ladzerenteryupdate
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(12, 132)
+        Me.Button3.Location = New System.Drawing.Point(12, 162)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 24
@@ -245,7 +301,7 @@ Partial Class ladzerenteryupdate
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(177, 132)
+        Me.Button4.Location = New System.Drawing.Point(177, 162)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 25
@@ -254,7 +310,7 @@ Partial Class ladzerenteryupdate
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(342, 132)
+        Me.Button5.Location = New System.Drawing.Point(342, 162)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 26
@@ -263,7 +319,7 @@ Partial Class ladzerenteryupdate
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(507, 132)
+        Me.Button6.Location = New System.Drawing.Point(507, 162)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 27
@@ -272,7 +328,7 @@ Partial Class ladzerenteryupdate
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(672, 132)
+        Me.Button7.Location = New System.Drawing.Point(672, 162)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 28
@@ -281,7 +337,7 @@ Partial Class ladzerenteryupdate
         '
         'Button8
         '
-        Me.Button8.Location = New System.Drawing.Point(837, 132)
+        Me.Button8.Location = New System.Drawing.Point(837, 162)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(155, 24)
         Me.Button8.TabIndex = 29
@@ -290,7 +346,7 @@ Partial Class ladzerenteryupdate
         '
         'Button9
         '
-        Me.Button9.Location = New System.Drawing.Point(12, 162)
+        Me.Button9.Location = New System.Drawing.Point(12, 192)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(155, 24)
         Me.Button9.TabIndex = 30
@@ -299,7 +355,7 @@ Partial Class ladzerenteryupdate
         '
         'Button10
         '
-        Me.Button10.Location = New System.Drawing.Point(177, 162)
+        Me.Button10.Location = New System.Drawing.Point(177, 192)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(155, 24)
         Me.Button10.TabIndex = 31
@@ -308,7 +364,7 @@ Partial Class ladzerenteryupdate
         '
         'Button11
         '
-        Me.Button11.Location = New System.Drawing.Point(342, 162)
+        Me.Button11.Location = New System.Drawing.Point(342, 192)
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(155, 24)
         Me.Button11.TabIndex = 32
@@ -317,7 +373,7 @@ Partial Class ladzerenteryupdate
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(507, 162)
+        Me.GroupBox1.Location = New System.Drawing.Point(507, 192)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 33
@@ -326,7 +382,7 @@ Partial Class ladzerenteryupdate
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(672, 162)
+        Me.GroupBox2.Location = New System.Drawing.Point(672, 192)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 34
@@ -335,7 +391,7 @@ Partial Class ladzerenteryupdate
         '
         'GroupBox4
         '
-        Me.GroupBox4.Location = New System.Drawing.Point(837, 162)
+        Me.GroupBox4.Location = New System.Drawing.Point(837, 192)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 35
@@ -347,7 +403,7 @@ Partial Class ladzerenteryupdate
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnCount = 8
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 234)
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 264)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1.TabIndex = 36
@@ -357,7 +413,7 @@ Partial Class ladzerenteryupdate
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 426)
+        Me.ClientSize = New System.Drawing.Size(1004, 456)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.GroupBox2)
@@ -375,12 +431,19 @@ Partial Class ladzerenteryupdate
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.cmbhqtname)
+        Me.Controls.Add(Me.lbl21cmbhqtname)
         Me.Controls.Add(Me.cmbgroupname)
+        Me.Controls.Add(Me.lbl21cmbgroupname)
         Me.Controls.Add(Me.cmbcitytown)
+        Me.Controls.Add(Me.lbl21cmbcitytown)
         Me.Controls.Add(Me.txtnetamt)
+        Me.Controls.Add(Me.lbl21txtnetamt)
         Me.Controls.Add(Me.txtmobileno)
+        Me.Controls.Add(Me.lbl21txtmobileno)
         Me.Controls.Add(Me.txtgstno)
+        Me.Controls.Add(Me.lbl21txtgstno)
         Me.Controls.Add(Me.txtaddress1)
+        Me.Controls.Add(Me.lbl21txtaddress1)
         Me.Controls.Add(Me.lblstate)
         Me.Controls.Add(Me.lblsearch)
         Me.Controls.Add(Me.lblpincode)
@@ -402,4 +465,11 @@ Partial Class ladzerenteryupdate
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21txtaddress1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtgstno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtmobileno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtnetamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbcitytown As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbgroupname As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbhqtname As System.Windows.Forms.Label
 End Class

@@ -72,6 +72,7 @@ Partial Class lanviniapathoerp
         Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
         Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
         Me.DATETIMEPIKER1today = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DATETIMEPIKER1today = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.lblpcnamepatho = New System.Windows.Forms.Label()
         Me.WidalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -85,6 +86,7 @@ Partial Class lanviniapathoerp
         Me.Button8 = New System.Windows.Forms.Button()
         Me.Button9 = New System.Windows.Forms.Button()
         Me.cmbversion = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbversion = New System.Windows.Forms.Label()
         Me.ErrorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportColouArrowHLMarkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Button10 = New System.Windows.Forms.Button()
@@ -98,6 +100,7 @@ Partial Class lanviniapathoerp
         Me.BatchWiseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WhatsAppAtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.lblproviderdetails = New System.Windows.Forms.TextBox()
+        Me.lbl21lblproviderdetails = New System.Windows.Forms.Label()
         Me.NewToolStripMenuItem9 = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpForWorkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MultiDeletingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -330,7 +333,7 @@ Partial Class lanviniapathoerp
         '
         'PictureBox7foradd
         '
-        Me.PictureBox7foradd.Location = New System.Drawing.Point(10, 190)
+        Me.PictureBox7foradd.Location = New System.Drawing.Point(10, 235)
         Me.PictureBox7foradd.Name = "PictureBox7foradd"
         Me.PictureBox7foradd.Size = New System.Drawing.Size(160, 120)
         Me.PictureBox7foradd.TabIndex = 6
@@ -345,7 +348,7 @@ Partial Class lanviniapathoerp
         '
         'GroupBox6gold
         '
-        Me.GroupBox6gold.Location = New System.Drawing.Point(180, 190)
+        Me.GroupBox6gold.Location = New System.Drawing.Point(180, 235)
         Me.GroupBox6gold.Name = "GroupBox6gold"
         Me.GroupBox6gold.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6gold.TabIndex = 8
@@ -353,7 +356,7 @@ Partial Class lanviniapathoerp
         '
         'GroupBox7silver
         '
-        Me.GroupBox7silver.Location = New System.Drawing.Point(520, 190)
+        Me.GroupBox7silver.Location = New System.Drawing.Point(520, 235)
         Me.GroupBox7silver.Name = "GroupBox7silver"
         Me.GroupBox7silver.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7silver.TabIndex = 9
@@ -410,7 +413,7 @@ Partial Class lanviniapathoerp
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(10, 320)
+        Me.GroupBox1.Location = New System.Drawing.Point(10, 365)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 14
@@ -480,7 +483,7 @@ Partial Class lanviniapathoerp
         '
         'GroupBox4
         '
-        Me.GroupBox4.Location = New System.Drawing.Point(350, 320)
+        Me.GroupBox4.Location = New System.Drawing.Point(350, 365)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox4.TabIndex = 15
@@ -488,14 +491,14 @@ Partial Class lanviniapathoerp
         '
         'PictureBox6
         '
-        Me.PictureBox6.Location = New System.Drawing.Point(690, 320)
+        Me.PictureBox6.Location = New System.Drawing.Point(690, 365)
         Me.PictureBox6.Name = "PictureBox6"
         Me.PictureBox6.Size = New System.Drawing.Size(160, 120)
         Me.PictureBox6.TabIndex = 16
         '
         'PictureBox2
         '
-        Me.PictureBox2.Location = New System.Drawing.Point(860, 320)
+        Me.PictureBox2.Location = New System.Drawing.Point(860, 365)
         Me.PictureBox2.Name = "PictureBox2"
         Me.PictureBox2.Size = New System.Drawing.Size(160, 120)
         Me.PictureBox2.TabIndex = 17
@@ -518,7 +521,7 @@ Partial Class lanviniapathoerp
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(10, 90)
+        Me.Label1.Location = New System.Drawing.Point(10, 105)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(160, 20)
         Me.Label1.TabIndex = 20
@@ -526,7 +529,7 @@ Partial Class lanviniapathoerp
         '
         'PictureBox3
         '
-        Me.PictureBox3.Location = New System.Drawing.Point(10, 450)
+        Me.PictureBox3.Location = New System.Drawing.Point(10, 495)
         Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(160, 120)
         Me.PictureBox3.TabIndex = 21
@@ -539,7 +542,7 @@ Partial Class lanviniapathoerp
         '
         'Labeldays
         '
-        Me.Labeldays.Location = New System.Drawing.Point(180, 90)
+        Me.Labeldays.Location = New System.Drawing.Point(180, 105)
         Me.Labeldays.Name = "Labeldays"
         Me.Labeldays.Size = New System.Drawing.Size(160, 20)
         Me.Labeldays.TabIndex = 22
@@ -547,7 +550,7 @@ Partial Class lanviniapathoerp
         '
         'Label4ip
         '
-        Me.Label4ip.Location = New System.Drawing.Point(350, 90)
+        Me.Label4ip.Location = New System.Drawing.Point(350, 105)
         Me.Label4ip.Name = "Label4ip"
         Me.Label4ip.Size = New System.Drawing.Size(160, 20)
         Me.Label4ip.TabIndex = 23
@@ -556,7 +559,7 @@ Partial Class lanviniapathoerp
         'DateTimePicker2
         '
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DateTimePicker2.Location = New System.Drawing.Point(520, 90)
+        Me.DateTimePicker2.Location = New System.Drawing.Point(520, 105)
         Me.DateTimePicker2.Name = "DateTimePicker2"
         Me.DateTimePicker2.Size = New System.Drawing.Size(160, 20)
         Me.DateTimePicker2.TabIndex = 24
@@ -564,22 +567,29 @@ Partial Class lanviniapathoerp
         'DateTimePicker1
         '
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DateTimePicker1.Location = New System.Drawing.Point(690, 90)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(690, 105)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Size = New System.Drawing.Size(160, 20)
         Me.DateTimePicker1.TabIndex = 25
         '
+        'lbl21DATETIMEPIKER1today
+        '
+        Me.lbl21DATETIMEPIKER1today.AutoSize = True
+        Me.lbl21DATETIMEPIKER1today.Location = New System.Drawing.Point(860, 91)
+        Me.lbl21DATETIMEPIKER1today.Name = "lbl21DATETIMEPIKER1today"
+        Me.lbl21DATETIMEPIKER1today.Text = "To Day"
+        '
         'DATETIMEPIKER1today
         '
         Me.DATETIMEPIKER1today.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DATETIMEPIKER1today.Location = New System.Drawing.Point(860, 90)
+        Me.DATETIMEPIKER1today.Location = New System.Drawing.Point(860, 105)
         Me.DATETIMEPIKER1today.Name = "DATETIMEPIKER1today"
         Me.DATETIMEPIKER1today.Size = New System.Drawing.Size(160, 20)
         Me.DATETIMEPIKER1today.TabIndex = 26
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(10, 120)
+        Me.Label7.Location = New System.Drawing.Point(10, 150)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(160, 20)
         Me.Label7.TabIndex = 27
@@ -587,7 +597,7 @@ Partial Class lanviniapathoerp
         '
         'lblpcnamepatho
         '
-        Me.lblpcnamepatho.Location = New System.Drawing.Point(180, 120)
+        Me.lblpcnamepatho.Location = New System.Drawing.Point(180, 150)
         Me.lblpcnamepatho.Name = "lblpcnamepatho"
         Me.lblpcnamepatho.Size = New System.Drawing.Size(160, 20)
         Me.lblpcnamepatho.TabIndex = 28
@@ -637,7 +647,7 @@ Partial Class lanviniapathoerp
         '
         'lbltime
         '
-        Me.lbltime.Location = New System.Drawing.Point(350, 120)
+        Me.lbltime.Location = New System.Drawing.Point(350, 150)
         Me.lbltime.Name = "lbltime"
         Me.lbltime.Size = New System.Drawing.Size(160, 20)
         Me.lbltime.TabIndex = 29
@@ -645,7 +655,7 @@ Partial Class lanviniapathoerp
         '
         'Button8
         '
-        Me.Button8.Location = New System.Drawing.Point(520, 120)
+        Me.Button8.Location = New System.Drawing.Point(520, 150)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 30
@@ -654,17 +664,24 @@ Partial Class lanviniapathoerp
         '
         'Button9
         '
-        Me.Button9.Location = New System.Drawing.Point(690, 120)
+        Me.Button9.Location = New System.Drawing.Point(690, 150)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(160, 25)
         Me.Button9.TabIndex = 31
         Me.Button9.Text = "Button9"
         Me.Button9.UseVisualStyleBackColor = True
         '
+        'lbl21cmbversion
+        '
+        Me.lbl21cmbversion.AutoSize = True
+        Me.lbl21cmbversion.Location = New System.Drawing.Point(860, 136)
+        Me.lbl21cmbversion.Name = "lbl21cmbversion"
+        Me.lbl21cmbversion.Text = "Version"
+        '
         'cmbversion
         '
         Me.cmbversion.FormattingEnabled = True
-        Me.cmbversion.Location = New System.Drawing.Point(860, 120)
+        Me.cmbversion.Location = New System.Drawing.Point(860, 150)
         Me.cmbversion.Name = "cmbversion"
         Me.cmbversion.Size = New System.Drawing.Size(160, 21)
         Me.cmbversion.TabIndex = 32
@@ -683,7 +700,7 @@ Partial Class lanviniapathoerp
         '
         'Button10
         '
-        Me.Button10.Location = New System.Drawing.Point(10, 150)
+        Me.Button10.Location = New System.Drawing.Point(10, 195)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(160, 25)
         Me.Button10.TabIndex = 33
@@ -744,9 +761,16 @@ Partial Class lanviniapathoerp
         Me.WhatsAppAtToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
         Me.WhatsAppAtToolStripMenuItem.Text = "Whats App At"
         '
+        'lbl21lblproviderdetails
+        '
+        Me.lbl21lblproviderdetails.AutoSize = True
+        Me.lbl21lblproviderdetails.Location = New System.Drawing.Point(180, 181)
+        Me.lbl21lblproviderdetails.Name = "lbl21lblproviderdetails"
+        Me.lbl21lblproviderdetails.Text = "Lblproviderdetails"
+        '
         'lblproviderdetails
         '
-        Me.lblproviderdetails.Location = New System.Drawing.Point(180, 150)
+        Me.lblproviderdetails.Location = New System.Drawing.Point(180, 195)
         Me.lblproviderdetails.Name = "lblproviderdetails"
         Me.lblproviderdetails.Size = New System.Drawing.Size(160, 20)
         Me.lblproviderdetails.TabIndex = 34
@@ -771,7 +795,7 @@ Partial Class lanviniapathoerp
         '
         'lblwebsite
         '
-        Me.lblwebsite.Location = New System.Drawing.Point(350, 150)
+        Me.lblwebsite.Location = New System.Drawing.Point(350, 195)
         Me.lblwebsite.Name = "lblwebsite"
         Me.lblwebsite.Size = New System.Drawing.Size(160, 20)
         Me.lblwebsite.TabIndex = 35
@@ -779,7 +803,7 @@ Partial Class lanviniapathoerp
         '
         'lbllabregno
         '
-        Me.lbllabregno.Location = New System.Drawing.Point(520, 150)
+        Me.lbllabregno.Location = New System.Drawing.Point(520, 195)
         Me.lbllabregno.Name = "lbllabregno"
         Me.lbllabregno.Size = New System.Drawing.Size(160, 20)
         Me.lbllabregno.TabIndex = 36
@@ -896,18 +920,21 @@ Partial Class lanviniapathoerp
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1040, 580)
+        Me.ClientSize = New System.Drawing.Size(1040, 625)
         Me.Controls.Add(Me.lbllabregno)
         Me.Controls.Add(Me.lblwebsite)
         Me.Controls.Add(Me.lblproviderdetails)
+        Me.Controls.Add(Me.lbl21lblproviderdetails)
         Me.Controls.Add(Me.Button10)
         Me.Controls.Add(Me.cmbversion)
+        Me.Controls.Add(Me.lbl21cmbversion)
         Me.Controls.Add(Me.Button9)
         Me.Controls.Add(Me.Button8)
         Me.Controls.Add(Me.lbltime)
         Me.Controls.Add(Me.lblpcnamepatho)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.DATETIMEPIKER1today)
+        Me.Controls.Add(Me.lbl21DATETIMEPIKER1today)
         Me.Controls.Add(Me.DateTimePicker1)
         Me.Controls.Add(Me.DateTimePicker2)
         Me.Controls.Add(Me.Label4ip)
@@ -948,6 +975,9 @@ Partial Class lanviniapathoerp
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
+    Friend WithEvents lbl21DATETIMEPIKER1today As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbversion As System.Windows.Forms.Label
+    Friend WithEvents lbl21lblproviderdetails As System.Windows.Forms.Label
 
     Friend WithEvents ReportUpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TestAscendingNoUpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -7,20 +7,28 @@ Partial Class newtestdonespl
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.cmbregno = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbregno = New System.Windows.Forms.Label()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.txttestsplreport = New System.Windows.Forms.ComboBox()
+        Me.lbl21txttestsplreport = New System.Windows.Forms.Label()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.cmbtestname = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbtestname = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox1 = New System.Windows.Forms.Label()
         Me.cmbrefby = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbrefby = New System.Windows.Forms.Label()
         Me.txtname = New System.Windows.Forms.ComboBox()
+        Me.lbl21txtname = New System.Windows.Forms.Label()
         Me.cmbtestregnumber = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbtestregnumber = New System.Windows.Forms.Label()
         Me.Label15L = New System.Windows.Forms.Label()
         Me.GroupBox7 = New System.Windows.Forms.GroupBox()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.cmbregtype = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbregtype = New System.Windows.Forms.Label()
         Me.Column10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column15 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column16 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -43,17 +51,24 @@ Partial Class newtestdonespl
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
+        'lbl21cmbregno
+        '
+        Me.lbl21cmbregno.AutoSize = True
+        Me.lbl21cmbregno.Location = New System.Drawing.Point(10, 9)
+        Me.lbl21cmbregno.Name = "lbl21cmbregno"
+        Me.lbl21cmbregno.Text = "Reg No"
+        '
         'cmbregno
         '
         Me.cmbregno.FormattingEnabled = True
-        Me.cmbregno.Location = New System.Drawing.Point(10, 8)
+        Me.cmbregno.Location = New System.Drawing.Point(10, 23)
         Me.cmbregno.Name = "cmbregno"
         Me.cmbregno.Size = New System.Drawing.Size(160, 21)
         Me.cmbregno.TabIndex = 0
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(180, 8)
+        Me.Button3.Location = New System.Drawing.Point(180, 23)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 1
@@ -62,22 +77,29 @@ Partial Class newtestdonespl
         '
         'RichTextBox1
         '
-        Me.RichTextBox1.Location = New System.Drawing.Point(10, 78)
+        Me.RichTextBox1.Location = New System.Drawing.Point(10, 108)
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(330, 90)
         Me.RichTextBox1.TabIndex = 2
         '
+        'lbl21txttestsplreport
+        '
+        Me.lbl21txttestsplreport.AutoSize = True
+        Me.lbl21txttestsplreport.Location = New System.Drawing.Point(350, 9)
+        Me.lbl21txttestsplreport.Name = "lbl21txttestsplreport"
+        Me.lbl21txttestsplreport.Text = "Test Special Report"
+        '
         'txttestsplreport
         '
         Me.txttestsplreport.FormattingEnabled = True
-        Me.txttestsplreport.Location = New System.Drawing.Point(350, 8)
+        Me.txttestsplreport.Location = New System.Drawing.Point(350, 23)
         Me.txttestsplreport.Name = "txttestsplreport"
         Me.txttestsplreport.Size = New System.Drawing.Size(160, 21)
         Me.txttestsplreport.TabIndex = 3
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(520, 8)
+        Me.Label14.Location = New System.Drawing.Point(520, 23)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(160, 20)
         Me.Label14.TabIndex = 4
@@ -88,53 +110,88 @@ Partial Class newtestdonespl
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column10, Me.Column15, Me.Column16, Me.Column17, Me.Column18, Me.Column19, Me.Column20, Me.Column21, Me.Column22, Me.Column23, Me.Column24, Me.Column26, Me.Column27, Me.Column28, Me.Column25, Me.Column29})
-        Me.DataGridView1.Location = New System.Drawing.Point(350, 78)
+        Me.DataGridView1.Location = New System.Drawing.Point(350, 108)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(500, 180)
         Me.DataGridView1.TabIndex = 5
         '
+        'lbl21cmbtestname
+        '
+        Me.lbl21cmbtestname.AutoSize = True
+        Me.lbl21cmbtestname.Location = New System.Drawing.Point(690, 9)
+        Me.lbl21cmbtestname.Name = "lbl21cmbtestname"
+        Me.lbl21cmbtestname.Text = "Testname"
+        '
         'cmbtestname
         '
         Me.cmbtestname.FormattingEnabled = True
-        Me.cmbtestname.Location = New System.Drawing.Point(690, 8)
+        Me.cmbtestname.Location = New System.Drawing.Point(690, 23)
         Me.cmbtestname.Name = "cmbtestname"
         Me.cmbtestname.Size = New System.Drawing.Size(160, 21)
         Me.cmbtestname.TabIndex = 6
         '
+        'lbl21TextBox1
+        '
+        Me.lbl21TextBox1.AutoSize = True
+        Me.lbl21TextBox1.Location = New System.Drawing.Point(860, 9)
+        Me.lbl21TextBox1.Name = "lbl21TextBox1"
+        Me.lbl21TextBox1.Text = "Test Id"
+        '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(860, 8)
+        Me.TextBox1.Location = New System.Drawing.Point(860, 23)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(160, 20)
         Me.TextBox1.TabIndex = 7
         '
+        'lbl21cmbrefby
+        '
+        Me.lbl21cmbrefby.AutoSize = True
+        Me.lbl21cmbrefby.Location = New System.Drawing.Point(10, 54)
+        Me.lbl21cmbrefby.Name = "lbl21cmbrefby"
+        Me.lbl21cmbrefby.Text = "Ref. By"
+        '
         'cmbrefby
         '
         Me.cmbrefby.FormattingEnabled = True
-        Me.cmbrefby.Location = New System.Drawing.Point(10, 38)
+        Me.cmbrefby.Location = New System.Drawing.Point(10, 68)
         Me.cmbrefby.Name = "cmbrefby"
         Me.cmbrefby.Size = New System.Drawing.Size(160, 21)
         Me.cmbrefby.TabIndex = 8
         '
+        'lbl21txtname
+        '
+        Me.lbl21txtname.AutoSize = True
+        Me.lbl21txtname.Location = New System.Drawing.Point(180, 54)
+        Me.lbl21txtname.Name = "lbl21txtname"
+        Me.lbl21txtname.Text = "Name"
+        '
         'txtname
         '
         Me.txtname.FormattingEnabled = True
-        Me.txtname.Location = New System.Drawing.Point(180, 38)
+        Me.txtname.Location = New System.Drawing.Point(180, 68)
         Me.txtname.Name = "txtname"
         Me.txtname.Size = New System.Drawing.Size(160, 21)
         Me.txtname.TabIndex = 9
         '
+        'lbl21cmbtestregnumber
+        '
+        Me.lbl21cmbtestregnumber.AutoSize = True
+        Me.lbl21cmbtestregnumber.Location = New System.Drawing.Point(350, 54)
+        Me.lbl21cmbtestregnumber.Name = "lbl21cmbtestregnumber"
+        Me.lbl21cmbtestregnumber.Text = "Test Reg Number"
+        '
         'cmbtestregnumber
         '
         Me.cmbtestregnumber.FormattingEnabled = True
-        Me.cmbtestregnumber.Location = New System.Drawing.Point(350, 38)
+        Me.cmbtestregnumber.Location = New System.Drawing.Point(350, 68)
         Me.cmbtestregnumber.Name = "cmbtestregnumber"
         Me.cmbtestregnumber.Size = New System.Drawing.Size(160, 21)
         Me.cmbtestregnumber.TabIndex = 10
         '
         'Label15L
         '
-        Me.Label15L.Location = New System.Drawing.Point(520, 38)
+        Me.Label15L.Location = New System.Drawing.Point(520, 68)
         Me.Label15L.Name = "Label15L"
         Me.Label15L.Size = New System.Drawing.Size(160, 20)
         Me.Label15L.TabIndex = 11
@@ -142,7 +199,7 @@ Partial Class newtestdonespl
         '
         'GroupBox7
         '
-        Me.GroupBox7.Location = New System.Drawing.Point(10, 268)
+        Me.GroupBox7.Location = New System.Drawing.Point(10, 298)
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7.TabIndex = 12
@@ -150,16 +207,23 @@ Partial Class newtestdonespl
         '
         'GroupBox5
         '
-        Me.GroupBox5.Location = New System.Drawing.Point(350, 268)
+        Me.GroupBox5.Location = New System.Drawing.Point(350, 298)
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5.TabIndex = 13
         Me.GroupBox5.Text = "GroupBox5"
         '
+        'lbl21cmbregtype
+        '
+        Me.lbl21cmbregtype.AutoSize = True
+        Me.lbl21cmbregtype.Location = New System.Drawing.Point(690, 54)
+        Me.lbl21cmbregtype.Name = "lbl21cmbregtype"
+        Me.lbl21cmbregtype.Text = "Reg Type"
+        '
         'cmbregtype
         '
         Me.cmbregtype.FormattingEnabled = True
-        Me.cmbregtype.Location = New System.Drawing.Point(690, 38)
+        Me.cmbregtype.Location = New System.Drawing.Point(690, 68)
         Me.cmbregtype.Name = "cmbregtype"
         Me.cmbregtype.Size = New System.Drawing.Size(160, 21)
         Me.cmbregtype.TabIndex = 14
@@ -246,7 +310,7 @@ Partial Class newtestdonespl
         '
         'CheckBox4
         '
-        Me.CheckBox4.Location = New System.Drawing.Point(860, 38)
+        Me.CheckBox4.Location = New System.Drawing.Point(860, 68)
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox4.TabIndex = 15
@@ -258,23 +322,31 @@ Partial Class newtestdonespl
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1040, 368)
+        Me.ClientSize = New System.Drawing.Size(1040, 398)
         Me.Controls.Add(Me.CheckBox4)
         Me.Controls.Add(Me.cmbregtype)
+        Me.Controls.Add(Me.lbl21cmbregtype)
         Me.Controls.Add(Me.GroupBox5)
         Me.Controls.Add(Me.GroupBox7)
         Me.Controls.Add(Me.Label15L)
         Me.Controls.Add(Me.cmbtestregnumber)
+        Me.Controls.Add(Me.lbl21cmbtestregnumber)
         Me.Controls.Add(Me.txtname)
+        Me.Controls.Add(Me.lbl21txtname)
         Me.Controls.Add(Me.cmbrefby)
+        Me.Controls.Add(Me.lbl21cmbrefby)
         Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.lbl21TextBox1)
         Me.Controls.Add(Me.cmbtestname)
+        Me.Controls.Add(Me.lbl21cmbtestname)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.Label14)
         Me.Controls.Add(Me.txttestsplreport)
+        Me.Controls.Add(Me.lbl21txttestsplreport)
         Me.Controls.Add(Me.RichTextBox1)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.cmbregno)
+        Me.Controls.Add(Me.lbl21cmbregno)
         Me.Name = "newtestdonespl"
         Me.Text = "newtestdonespl"
         Me.GroupBox7.ResumeLayout(False)
@@ -283,4 +355,12 @@ Partial Class newtestdonespl
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
+    Friend WithEvents lbl21cmbregno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttestsplreport As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbtestname As System.Windows.Forms.Label
+    Friend WithEvents lbl21TextBox1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrefby As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtname As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbtestregnumber As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbregtype As System.Windows.Forms.Label
 End Class

@@ -23,22 +23,30 @@ Partial Class operationdateentryeye
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.txtentryno = New System.Windows.Forms.ComboBox()
+        Me.lbl21txtentryno = New System.Windows.Forms.Label()
         Me.btnndel = New System.Windows.Forms.Button()
         Me.btnsave = New System.Windows.Forms.Button()
         Me.btnupdate = New System.Windows.Forms.Button()
         Me.chkbilledit = New System.Windows.Forms.CheckBox()
         Me.SuspendLayout()
         '
+        'lbl21txtentryno
+        '
+        Me.lbl21txtentryno.AutoSize = True
+        Me.lbl21txtentryno.Location = New System.Drawing.Point(12, 13)
+        Me.lbl21txtentryno.Name = "lbl21txtentryno"
+        Me.lbl21txtentryno.Text = "Entry No"
+        '
         'txtentryno
         '
-        Me.txtentryno.Location = New System.Drawing.Point(12, 12)
+        Me.txtentryno.Location = New System.Drawing.Point(12, 27)
         Me.txtentryno.Name = "txtentryno"
         Me.txtentryno.Size = New System.Drawing.Size(240, 21)
         Me.txtentryno.TabIndex = 0
         '
         'btnndel
         '
-        Me.btnndel.Location = New System.Drawing.Point(272, 12)
+        Me.btnndel.Location = New System.Drawing.Point(272, 27)
         Me.btnndel.Name = "btnndel"
         Me.btnndel.Size = New System.Drawing.Size(100, 23)
         Me.btnndel.TabIndex = 1
@@ -47,7 +55,7 @@ Partial Class operationdateentryeye
         '
         'btnsave
         '
-        Me.btnsave.Location = New System.Drawing.Point(532, 12)
+        Me.btnsave.Location = New System.Drawing.Point(532, 27)
         Me.btnsave.Name = "btnsave"
         Me.btnsave.Size = New System.Drawing.Size(100, 23)
         Me.btnsave.TabIndex = 2
@@ -56,7 +64,7 @@ Partial Class operationdateentryeye
         '
         'btnupdate
         '
-        Me.btnupdate.Location = New System.Drawing.Point(12, 44)
+        Me.btnupdate.Location = New System.Drawing.Point(12, 59)
         Me.btnupdate.Name = "btnupdate"
         Me.btnupdate.Size = New System.Drawing.Size(100, 23)
         Me.btnupdate.TabIndex = 3
@@ -65,7 +73,7 @@ Partial Class operationdateentryeye
         '
         'chkbilledit
         '
-        Me.chkbilledit.Location = New System.Drawing.Point(272, 44)
+        Me.chkbilledit.Location = New System.Drawing.Point(272, 59)
         Me.chkbilledit.Name = "chkbilledit"
         Me.chkbilledit.Size = New System.Drawing.Size(120, 17)
         Me.chkbilledit.TabIndex = 4
@@ -76,18 +84,20 @@ Partial Class operationdateentryeye
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(800, 120)
+        Me.ClientSize = New System.Drawing.Size(800, 135)
         Me.Controls.Add(Me.chkbilledit)
         Me.Controls.Add(Me.btnupdate)
         Me.Controls.Add(Me.btnsave)
         Me.Controls.Add(Me.btnndel)
         Me.Controls.Add(Me.txtentryno)
+        Me.Controls.Add(Me.lbl21txtentryno)
         Me.Name = "operationdateentryeye"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "operationdateentryeye"
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents lbl21txtentryno As System.Windows.Forms.Label
     Friend WithEvents txtentryno As System.Windows.Forms.ComboBox
     Friend WithEvents btnndel As System.Windows.Forms.Button
     Friend WithEvents btnsave As System.Windows.Forms.Button

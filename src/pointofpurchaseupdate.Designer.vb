@@ -10,13 +10,21 @@ Partial Class pointofpurchaseupdate
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox1 = New System.Windows.Forms.Label()
         Me.txtnetamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtnetamt = New System.Windows.Forms.Label()
         Me.txtsearchname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtsearchname = New System.Windows.Forms.Label()
         Me.cmbsearchtype = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbsearchtype = New System.Windows.Forms.Label()
         Me.cmbshowtype = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbshowtype = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.lbl21ComboBox1 = New System.Windows.Forms.Label()
         Me.DateTimePicker1end = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DateTimePicker1end = New System.Windows.Forms.Label()
         Me.DateTimePicker1start = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DateTimePicker1start = New System.Windows.Forms.Label()
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
@@ -45,7 +53,7 @@ Partial Class pointofpurchaseupdate
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(12, 12)
+        Me.Label4.Location = New System.Drawing.Point(12, 27)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(155, 24)
         Me.Label4.TabIndex = 0
@@ -53,71 +61,127 @@ Partial Class pointofpurchaseupdate
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(177, 12)
+        Me.Label6.Location = New System.Drawing.Point(177, 27)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(155, 24)
         Me.Label6.TabIndex = 1
         Me.Label6.Text = "Label6"
         '
+        'lbl21TextBox1
+        '
+        Me.lbl21TextBox1.AutoSize = True
+        Me.lbl21TextBox1.Location = New System.Drawing.Point(342, 13)
+        Me.lbl21TextBox1.Name = "lbl21TextBox1"
+        Me.lbl21TextBox1.Text = "Entry No"
+        '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(342, 12)
+        Me.TextBox1.Location = New System.Drawing.Point(342, 27)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(155, 24)
         Me.TextBox1.TabIndex = 2
         '
+        'lbl21txtnetamt
+        '
+        Me.lbl21txtnetamt.AutoSize = True
+        Me.lbl21txtnetamt.Location = New System.Drawing.Point(507, 13)
+        Me.lbl21txtnetamt.Name = "lbl21txtnetamt"
+        Me.lbl21txtnetamt.Text = "Net Amount"
+        '
         'txtnetamt
         '
-        Me.txtnetamt.Location = New System.Drawing.Point(507, 12)
+        Me.txtnetamt.Location = New System.Drawing.Point(507, 27)
         Me.txtnetamt.Name = "txtnetamt"
         Me.txtnetamt.Size = New System.Drawing.Size(155, 24)
         Me.txtnetamt.TabIndex = 3
         '
+        'lbl21txtsearchname
+        '
+        Me.lbl21txtsearchname.AutoSize = True
+        Me.lbl21txtsearchname.Location = New System.Drawing.Point(672, 13)
+        Me.lbl21txtsearchname.Name = "lbl21txtsearchname"
+        Me.lbl21txtsearchname.Text = "Mobile No"
+        '
         'txtsearchname
         '
-        Me.txtsearchname.Location = New System.Drawing.Point(672, 12)
+        Me.txtsearchname.Location = New System.Drawing.Point(672, 27)
         Me.txtsearchname.Name = "txtsearchname"
         Me.txtsearchname.Size = New System.Drawing.Size(155, 24)
         Me.txtsearchname.TabIndex = 4
         '
+        'lbl21cmbsearchtype
+        '
+        Me.lbl21cmbsearchtype.AutoSize = True
+        Me.lbl21cmbsearchtype.Location = New System.Drawing.Point(837, 13)
+        Me.lbl21cmbsearchtype.Name = "lbl21cmbsearchtype"
+        Me.lbl21cmbsearchtype.Text = "Search Type"
+        '
         'cmbsearchtype
         '
-        Me.cmbsearchtype.Location = New System.Drawing.Point(837, 12)
+        Me.cmbsearchtype.Location = New System.Drawing.Point(837, 27)
         Me.cmbsearchtype.Name = "cmbsearchtype"
         Me.cmbsearchtype.Size = New System.Drawing.Size(155, 24)
         Me.cmbsearchtype.TabIndex = 5
         '
+        'lbl21cmbshowtype
+        '
+        Me.lbl21cmbshowtype.AutoSize = True
+        Me.lbl21cmbshowtype.Location = New System.Drawing.Point(12, 58)
+        Me.lbl21cmbshowtype.Name = "lbl21cmbshowtype"
+        Me.lbl21cmbshowtype.Text = "Showtype"
+        '
         'cmbshowtype
         '
-        Me.cmbshowtype.Location = New System.Drawing.Point(12, 42)
+        Me.cmbshowtype.Location = New System.Drawing.Point(12, 72)
         Me.cmbshowtype.Name = "cmbshowtype"
         Me.cmbshowtype.Size = New System.Drawing.Size(155, 24)
         Me.cmbshowtype.TabIndex = 6
         '
+        'lbl21ComboBox1
+        '
+        Me.lbl21ComboBox1.AutoSize = True
+        Me.lbl21ComboBox1.Location = New System.Drawing.Point(177, 58)
+        Me.lbl21ComboBox1.Name = "lbl21ComboBox1"
+        Me.lbl21ComboBox1.Text = "Inv Mode"
+        '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(177, 42)
+        Me.ComboBox1.Location = New System.Drawing.Point(177, 72)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(155, 24)
         Me.ComboBox1.TabIndex = 7
         '
+        'lbl21DateTimePicker1end
+        '
+        Me.lbl21DateTimePicker1end.AutoSize = True
+        Me.lbl21DateTimePicker1end.Location = New System.Drawing.Point(342, 58)
+        Me.lbl21DateTimePicker1end.Name = "lbl21DateTimePicker1end"
+        Me.lbl21DateTimePicker1end.Text = "End"
+        '
         'DateTimePicker1end
         '
-        Me.DateTimePicker1end.Location = New System.Drawing.Point(342, 42)
+        Me.DateTimePicker1end.Location = New System.Drawing.Point(342, 72)
         Me.DateTimePicker1end.Name = "DateTimePicker1end"
         Me.DateTimePicker1end.Size = New System.Drawing.Size(155, 24)
         Me.DateTimePicker1end.TabIndex = 8
         '
+        'lbl21DateTimePicker1start
+        '
+        Me.lbl21DateTimePicker1start.AutoSize = True
+        Me.lbl21DateTimePicker1start.Location = New System.Drawing.Point(507, 58)
+        Me.lbl21DateTimePicker1start.Name = "lbl21DateTimePicker1start"
+        Me.lbl21DateTimePicker1start.Text = "Start"
+        '
         'DateTimePicker1start
         '
-        Me.DateTimePicker1start.Location = New System.Drawing.Point(507, 42)
+        Me.DateTimePicker1start.Location = New System.Drawing.Point(507, 72)
         Me.DateTimePicker1start.Name = "DateTimePicker1start"
         Me.DateTimePicker1start.Size = New System.Drawing.Size(155, 24)
         Me.DateTimePicker1start.TabIndex = 9
         '
         'LinkLabel1
         '
-        Me.LinkLabel1.Location = New System.Drawing.Point(672, 42)
+        Me.LinkLabel1.Location = New System.Drawing.Point(672, 72)
         Me.LinkLabel1.Name = "LinkLabel1"
         Me.LinkLabel1.Size = New System.Drawing.Size(155, 24)
         Me.LinkLabel1.TabIndex = 10
@@ -125,7 +189,7 @@ Partial Class pointofpurchaseupdate
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(837, 42)
+        Me.Button1.Location = New System.Drawing.Point(837, 72)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 11
@@ -134,7 +198,7 @@ Partial Class pointofpurchaseupdate
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(12, 72)
+        Me.Button2.Location = New System.Drawing.Point(12, 102)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 12
@@ -143,7 +207,7 @@ Partial Class pointofpurchaseupdate
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(177, 72)
+        Me.Button4.Location = New System.Drawing.Point(177, 102)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 13
@@ -152,7 +216,7 @@ Partial Class pointofpurchaseupdate
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(342, 72)
+        Me.Button5.Location = New System.Drawing.Point(342, 102)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 14
@@ -161,7 +225,7 @@ Partial Class pointofpurchaseupdate
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(507, 72)
+        Me.Button6.Location = New System.Drawing.Point(507, 102)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 15
@@ -170,7 +234,7 @@ Partial Class pointofpurchaseupdate
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(672, 72)
+        Me.Button7.Location = New System.Drawing.Point(672, 102)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 16
@@ -179,7 +243,7 @@ Partial Class pointofpurchaseupdate
         '
         'Button8
         '
-        Me.Button8.Location = New System.Drawing.Point(837, 72)
+        Me.Button8.Location = New System.Drawing.Point(837, 102)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(155, 24)
         Me.Button8.TabIndex = 17
@@ -188,7 +252,7 @@ Partial Class pointofpurchaseupdate
         '
         'Button9
         '
-        Me.Button9.Location = New System.Drawing.Point(12, 102)
+        Me.Button9.Location = New System.Drawing.Point(12, 132)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(155, 24)
         Me.Button9.TabIndex = 18
@@ -197,7 +261,7 @@ Partial Class pointofpurchaseupdate
         '
         'Button10
         '
-        Me.Button10.Location = New System.Drawing.Point(177, 102)
+        Me.Button10.Location = New System.Drawing.Point(177, 132)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(155, 24)
         Me.Button10.TabIndex = 19
@@ -206,7 +270,7 @@ Partial Class pointofpurchaseupdate
         '
         'Button11
         '
-        Me.Button11.Location = New System.Drawing.Point(342, 102)
+        Me.Button11.Location = New System.Drawing.Point(342, 132)
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(155, 24)
         Me.Button11.TabIndex = 20
@@ -215,7 +279,7 @@ Partial Class pointofpurchaseupdate
         '
         'Button12
         '
-        Me.Button12.Location = New System.Drawing.Point(507, 102)
+        Me.Button12.Location = New System.Drawing.Point(507, 132)
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(155, 24)
         Me.Button12.TabIndex = 21
@@ -224,7 +288,7 @@ Partial Class pointofpurchaseupdate
         '
         'Button15
         '
-        Me.Button15.Location = New System.Drawing.Point(672, 102)
+        Me.Button15.Location = New System.Drawing.Point(672, 132)
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(155, 24)
         Me.Button15.TabIndex = 22
@@ -233,7 +297,7 @@ Partial Class pointofpurchaseupdate
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(837, 102)
+        Me.GroupBox1.Location = New System.Drawing.Point(837, 132)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 23
@@ -245,7 +309,7 @@ Partial Class pointofpurchaseupdate
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnCount = 2
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 174)
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 204)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1.TabIndex = 24
@@ -255,7 +319,7 @@ Partial Class pointofpurchaseupdate
         Me.DataGridView1itemdetails.AllowUserToAddRows = False
         Me.DataGridView1itemdetails.ColumnCount = 6
         Me.DataGridView1itemdetails.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1itemdetails.Location = New System.Drawing.Point(12, 366)
+        Me.DataGridView1itemdetails.Location = New System.Drawing.Point(12, 396)
         Me.DataGridView1itemdetails.Name = "DataGridView1itemdetails"
         Me.DataGridView1itemdetails.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1itemdetails.TabIndex = 25
@@ -265,7 +329,7 @@ Partial Class pointofpurchaseupdate
         Me.DataGridView1registrationrpt.AllowUserToAddRows = False
         Me.DataGridView1registrationrpt.ColumnCount = 12
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 558)
+        Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 588)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"
         Me.DataGridView1registrationrpt.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1registrationrpt.TabIndex = 26
@@ -275,7 +339,7 @@ Partial Class pointofpurchaseupdate
         Me.DataGridView2accountname.AllowUserToAddRows = False
         Me.DataGridView2accountname.ColumnCount = 4
         Me.DataGridView2accountname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2accountname.Location = New System.Drawing.Point(12, 750)
+        Me.DataGridView2accountname.Location = New System.Drawing.Point(12, 780)
         Me.DataGridView2accountname.Name = "DataGridView2accountname"
         Me.DataGridView2accountname.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView2accountname.TabIndex = 27
@@ -285,7 +349,7 @@ Partial Class pointofpurchaseupdate
         Me.DataGridView2invmode.AllowUserToAddRows = False
         Me.DataGridView2invmode.ColumnCount = 3
         Me.DataGridView2invmode.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2invmode.Location = New System.Drawing.Point(12, 942)
+        Me.DataGridView2invmode.Location = New System.Drawing.Point(12, 972)
         Me.DataGridView2invmode.Name = "DataGridView2invmode"
         Me.DataGridView2invmode.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView2invmode.TabIndex = 28
@@ -295,7 +359,7 @@ Partial Class pointofpurchaseupdate
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 660)
+        Me.ClientSize = New System.Drawing.Size(1004, 690)
         Me.Controls.Add(Me.DataGridView2invmode)
         Me.Controls.Add(Me.DataGridView2accountname)
         Me.Controls.Add(Me.DataGridView1registrationrpt)
@@ -316,13 +380,21 @@ Partial Class pointofpurchaseupdate
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.LinkLabel1)
         Me.Controls.Add(Me.DateTimePicker1start)
+        Me.Controls.Add(Me.lbl21DateTimePicker1start)
         Me.Controls.Add(Me.DateTimePicker1end)
+        Me.Controls.Add(Me.lbl21DateTimePicker1end)
         Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.lbl21ComboBox1)
         Me.Controls.Add(Me.cmbshowtype)
+        Me.Controls.Add(Me.lbl21cmbshowtype)
         Me.Controls.Add(Me.cmbsearchtype)
+        Me.Controls.Add(Me.lbl21cmbsearchtype)
         Me.Controls.Add(Me.txtsearchname)
+        Me.Controls.Add(Me.lbl21txtsearchname)
         Me.Controls.Add(Me.txtnetamt)
+        Me.Controls.Add(Me.lbl21txtnetamt)
         Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.lbl21TextBox1)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label4)
         Me.Name = "pointofpurchaseupdate"
@@ -336,6 +408,14 @@ Partial Class pointofpurchaseupdate
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21TextBox1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtnetamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtsearchname As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbsearchtype As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbshowtype As System.Windows.Forms.Label
+    Friend WithEvents lbl21ComboBox1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21DateTimePicker1end As System.Windows.Forms.Label
+    Friend WithEvents lbl21DateTimePicker1start As System.Windows.Forms.Label
 
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents Button4 As System.Windows.Forms.Button

@@ -9,11 +9,17 @@ Partial Class realtimebillopen
     Private Sub InitializeComponent()
         Me.lblbillopentype = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox1 = New System.Windows.Forms.Label()
         Me.txtaccountname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtaccountname = New System.Windows.Forms.Label()
         Me.txtnetamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtnetamt = New System.Windows.Forms.Label()
         Me.cmbshowtype = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbshowtype = New System.Windows.Forms.Label()
         Me.DateTimePicker1end = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DateTimePicker1end = New System.Windows.Forms.Label()
         Me.DateTimePicker1start = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DateTimePicker1start = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
@@ -25,57 +31,99 @@ Partial Class realtimebillopen
         '
         'lblbillopentype
         '
-        Me.lblbillopentype.Location = New System.Drawing.Point(12, 12)
+        Me.lblbillopentype.Location = New System.Drawing.Point(12, 27)
         Me.lblbillopentype.Name = "lblbillopentype"
         Me.lblbillopentype.Size = New System.Drawing.Size(155, 24)
         Me.lblbillopentype.TabIndex = 0
         Me.lblbillopentype.Text = "Billopentype"
         '
+        'lbl21TextBox1
+        '
+        Me.lbl21TextBox1.AutoSize = True
+        Me.lbl21TextBox1.Location = New System.Drawing.Point(177, 13)
+        Me.lbl21TextBox1.Name = "lbl21TextBox1"
+        Me.lbl21TextBox1.Text = "Inv No"
+        '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(177, 12)
+        Me.TextBox1.Location = New System.Drawing.Point(177, 27)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(155, 24)
         Me.TextBox1.TabIndex = 1
         '
+        'lbl21txtaccountname
+        '
+        Me.lbl21txtaccountname.AutoSize = True
+        Me.lbl21txtaccountname.Location = New System.Drawing.Point(342, 13)
+        Me.lbl21txtaccountname.Name = "lbl21txtaccountname"
+        Me.lbl21txtaccountname.Text = "Account Name"
+        '
         'txtaccountname
         '
-        Me.txtaccountname.Location = New System.Drawing.Point(342, 12)
+        Me.txtaccountname.Location = New System.Drawing.Point(342, 27)
         Me.txtaccountname.Name = "txtaccountname"
         Me.txtaccountname.Size = New System.Drawing.Size(155, 24)
         Me.txtaccountname.TabIndex = 2
         '
+        'lbl21txtnetamt
+        '
+        Me.lbl21txtnetamt.AutoSize = True
+        Me.lbl21txtnetamt.Location = New System.Drawing.Point(507, 13)
+        Me.lbl21txtnetamt.Name = "lbl21txtnetamt"
+        Me.lbl21txtnetamt.Text = "Net Amount"
+        '
         'txtnetamt
         '
-        Me.txtnetamt.Location = New System.Drawing.Point(507, 12)
+        Me.txtnetamt.Location = New System.Drawing.Point(507, 27)
         Me.txtnetamt.Name = "txtnetamt"
         Me.txtnetamt.Size = New System.Drawing.Size(155, 24)
         Me.txtnetamt.TabIndex = 3
         '
+        'lbl21cmbshowtype
+        '
+        Me.lbl21cmbshowtype.AutoSize = True
+        Me.lbl21cmbshowtype.Location = New System.Drawing.Point(672, 13)
+        Me.lbl21cmbshowtype.Name = "lbl21cmbshowtype"
+        Me.lbl21cmbshowtype.Text = "Showtype"
+        '
         'cmbshowtype
         '
-        Me.cmbshowtype.Location = New System.Drawing.Point(672, 12)
+        Me.cmbshowtype.Location = New System.Drawing.Point(672, 27)
         Me.cmbshowtype.Name = "cmbshowtype"
         Me.cmbshowtype.Size = New System.Drawing.Size(155, 24)
         Me.cmbshowtype.TabIndex = 4
         '
+        'lbl21DateTimePicker1end
+        '
+        Me.lbl21DateTimePicker1end.AutoSize = True
+        Me.lbl21DateTimePicker1end.Location = New System.Drawing.Point(837, 13)
+        Me.lbl21DateTimePicker1end.Name = "lbl21DateTimePicker1end"
+        Me.lbl21DateTimePicker1end.Text = "End"
+        '
         'DateTimePicker1end
         '
-        Me.DateTimePicker1end.Location = New System.Drawing.Point(837, 12)
+        Me.DateTimePicker1end.Location = New System.Drawing.Point(837, 27)
         Me.DateTimePicker1end.Name = "DateTimePicker1end"
         Me.DateTimePicker1end.Size = New System.Drawing.Size(155, 24)
         Me.DateTimePicker1end.TabIndex = 5
         '
+        'lbl21DateTimePicker1start
+        '
+        Me.lbl21DateTimePicker1start.AutoSize = True
+        Me.lbl21DateTimePicker1start.Location = New System.Drawing.Point(12, 58)
+        Me.lbl21DateTimePicker1start.Name = "lbl21DateTimePicker1start"
+        Me.lbl21DateTimePicker1start.Text = "Start"
+        '
         'DateTimePicker1start
         '
-        Me.DateTimePicker1start.Location = New System.Drawing.Point(12, 42)
+        Me.DateTimePicker1start.Location = New System.Drawing.Point(12, 72)
         Me.DateTimePicker1start.Name = "DateTimePicker1start"
         Me.DateTimePicker1start.Size = New System.Drawing.Size(155, 24)
         Me.DateTimePicker1start.TabIndex = 6
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(177, 42)
+        Me.Button1.Location = New System.Drawing.Point(177, 72)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 7
@@ -84,7 +132,7 @@ Partial Class realtimebillopen
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(342, 42)
+        Me.Button2.Location = New System.Drawing.Point(342, 72)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 8
@@ -93,7 +141,7 @@ Partial Class realtimebillopen
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(507, 42)
+        Me.Button3.Location = New System.Drawing.Point(507, 72)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 9
@@ -102,7 +150,7 @@ Partial Class realtimebillopen
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(672, 42)
+        Me.Button7.Location = New System.Drawing.Point(672, 72)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 10
@@ -111,7 +159,7 @@ Partial Class realtimebillopen
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(837, 42)
+        Me.GroupBox1.Location = New System.Drawing.Point(837, 72)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 11
@@ -123,7 +171,7 @@ Partial Class realtimebillopen
         Me.DataGridView1registrationrpt.AllowUserToAddRows = False
         Me.DataGridView1registrationrpt.ColumnCount = 6
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 114)
+        Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 144)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"
         Me.DataGridView1registrationrpt.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1registrationrpt.TabIndex = 12
@@ -133,7 +181,7 @@ Partial Class realtimebillopen
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 306)
+        Me.ClientSize = New System.Drawing.Size(1004, 336)
         Me.Controls.Add(Me.DataGridView1registrationrpt)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Button7)
@@ -141,11 +189,17 @@ Partial Class realtimebillopen
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.DateTimePicker1start)
+        Me.Controls.Add(Me.lbl21DateTimePicker1start)
         Me.Controls.Add(Me.DateTimePicker1end)
+        Me.Controls.Add(Me.lbl21DateTimePicker1end)
         Me.Controls.Add(Me.cmbshowtype)
+        Me.Controls.Add(Me.lbl21cmbshowtype)
         Me.Controls.Add(Me.txtnetamt)
+        Me.Controls.Add(Me.lbl21txtnetamt)
         Me.Controls.Add(Me.txtaccountname)
+        Me.Controls.Add(Me.lbl21txtaccountname)
         Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.lbl21TextBox1)
         Me.Controls.Add(Me.lblbillopentype)
         Me.Name = "realtimebillopen"
         Me.Text = "realtimebillopen"
@@ -154,4 +208,10 @@ Partial Class realtimebillopen
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21TextBox1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtaccountname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtnetamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbshowtype As System.Windows.Forms.Label
+    Friend WithEvents lbl21DateTimePicker1end As System.Windows.Forms.Label
+    Friend WithEvents lbl21DateTimePicker1start As System.Windows.Forms.Label
 End Class

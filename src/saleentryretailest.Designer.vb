@@ -23,196 +23,374 @@ Partial Class saleentryretailest
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.txtentryno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtentryno = New System.Windows.Forms.Label()
         Me.txtinvno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtinvno = New System.Windows.Forms.Label()
         Me.txtseries = New System.Windows.Forms.TextBox()
+        Me.lbl21txtseries = New System.Windows.Forms.Label()
         Me.DATETIMEPIKERreg = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DATETIMEPIKERreg = New System.Windows.Forms.Label()
         Me.txttime = New System.Windows.Forms.TextBox()
+        Me.lbl21txttime = New System.Windows.Forms.Label()
         Me.txtname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtname = New System.Windows.Forms.Label()
         Me.txtaddress1 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtaddress1 = New System.Windows.Forms.Label()
         Me.txtaddress2 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtaddress2 = New System.Windows.Forms.Label()
         Me.txtmobno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtmobno = New System.Windows.Forms.Label()
         Me.cmbrefby = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbrefby = New System.Windows.Forms.Label()
         Me.txtnotes = New System.Windows.Forms.TextBox()
+        Me.lbl21txtnotes = New System.Windows.Forms.Label()
         Me.txtamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtamt = New System.Windows.Forms.Label()
         Me.txtdis = New System.Windows.Forms.TextBox()
+        Me.lbl21txtdis = New System.Windows.Forms.Label()
         Me.txttax = New System.Windows.Forms.TextBox()
+        Me.lbl21txttax = New System.Windows.Forms.Label()
         Me.txtadj = New System.Windows.Forms.TextBox()
+        Me.lbl21txtadj = New System.Windows.Forms.Label()
         Me.txtfrieghtamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtfrieghtamt = New System.Windows.Forms.Label()
         Me.txtcashdisper = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcashdisper = New System.Windows.Forms.Label()
         Me.txtcashdisamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcashdisamt = New System.Windows.Forms.Label()
         Me.txtrounded = New System.Windows.Forms.TextBox()
+        Me.lbl21txtrounded = New System.Windows.Forms.Label()
         Me.txtnetamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtnetamt = New System.Windows.Forms.Label()
         Me.txtreceiveamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtreceiveamt = New System.Windows.Forms.Label()
         Me.cmbinvmode = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbinvmode = New System.Windows.Forms.Label()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.txtpatientregno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtpatientregno = New System.Windows.Forms.Label()
         Me.lblusername = New System.Windows.Forms.Label()
         Me.txtregbillno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtregbillno = New System.Windows.Forms.Label()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
+        'lbl21txtentryno
+        '
+        Me.lbl21txtentryno.AutoSize = True
+        Me.lbl21txtentryno.Location = New System.Drawing.Point(10, 11)
+        Me.lbl21txtentryno.Name = "lbl21txtentryno"
+        Me.lbl21txtentryno.Text = "Entry No"
+        '
         'txtentryno
         '
-        Me.txtentryno.Location = New System.Drawing.Point(10, 10)
+        Me.txtentryno.Location = New System.Drawing.Point(10, 25)
         Me.txtentryno.Name = "txtentryno"
         Me.txtentryno.Size = New System.Drawing.Size(230, 22)
         Me.txtentryno.TabIndex = 0
         '
+        'lbl21txtinvno
+        '
+        Me.lbl21txtinvno.AutoSize = True
+        Me.lbl21txtinvno.Location = New System.Drawing.Point(255, 11)
+        Me.lbl21txtinvno.Name = "lbl21txtinvno"
+        Me.lbl21txtinvno.Text = "Inv No"
+        '
         'txtinvno
         '
-        Me.txtinvno.Location = New System.Drawing.Point(255, 10)
+        Me.txtinvno.Location = New System.Drawing.Point(255, 25)
         Me.txtinvno.Name = "txtinvno"
         Me.txtinvno.Size = New System.Drawing.Size(230, 22)
         Me.txtinvno.TabIndex = 1
         '
+        'lbl21txtseries
+        '
+        Me.lbl21txtseries.AutoSize = True
+        Me.lbl21txtseries.Location = New System.Drawing.Point(500, 11)
+        Me.lbl21txtseries.Name = "lbl21txtseries"
+        Me.lbl21txtseries.Text = "Series"
+        '
         'txtseries
         '
-        Me.txtseries.Location = New System.Drawing.Point(500, 10)
+        Me.txtseries.Location = New System.Drawing.Point(500, 25)
         Me.txtseries.Name = "txtseries"
         Me.txtseries.Size = New System.Drawing.Size(230, 22)
         Me.txtseries.TabIndex = 2
         '
+        'lbl21DATETIMEPIKERreg
+        '
+        Me.lbl21DATETIMEPIKERreg.AutoSize = True
+        Me.lbl21DATETIMEPIKERreg.Location = New System.Drawing.Point(745, 11)
+        Me.lbl21DATETIMEPIKERreg.Name = "lbl21DATETIMEPIKERreg"
+        Me.lbl21DATETIMEPIKERreg.Text = "Reg"
+        '
         'DATETIMEPIKERreg
         '
-        Me.DATETIMEPIKERreg.Location = New System.Drawing.Point(745, 10)
+        Me.DATETIMEPIKERreg.Location = New System.Drawing.Point(745, 25)
         Me.DATETIMEPIKERreg.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DATETIMEPIKERreg.Name = "DATETIMEPIKERreg"
         Me.DATETIMEPIKERreg.Size = New System.Drawing.Size(230, 22)
         Me.DATETIMEPIKERreg.TabIndex = 3
         '
+        'lbl21txttime
+        '
+        Me.lbl21txttime.AutoSize = True
+        Me.lbl21txttime.Location = New System.Drawing.Point(10, 56)
+        Me.lbl21txttime.Name = "lbl21txttime"
+        Me.lbl21txttime.Text = "Time"
+        '
         'txttime
         '
-        Me.txttime.Location = New System.Drawing.Point(10, 40)
+        Me.txttime.Location = New System.Drawing.Point(10, 70)
         Me.txttime.Name = "txttime"
         Me.txttime.Size = New System.Drawing.Size(230, 22)
         Me.txttime.TabIndex = 4
         '
+        'lbl21txtname
+        '
+        Me.lbl21txtname.AutoSize = True
+        Me.lbl21txtname.Location = New System.Drawing.Point(255, 56)
+        Me.lbl21txtname.Name = "lbl21txtname"
+        Me.lbl21txtname.Text = "Name"
+        '
         'txtname
         '
-        Me.txtname.Location = New System.Drawing.Point(255, 40)
+        Me.txtname.Location = New System.Drawing.Point(255, 70)
         Me.txtname.Name = "txtname"
         Me.txtname.Size = New System.Drawing.Size(230, 22)
         Me.txtname.TabIndex = 5
         '
+        'lbl21txtaddress1
+        '
+        Me.lbl21txtaddress1.AutoSize = True
+        Me.lbl21txtaddress1.Location = New System.Drawing.Point(500, 56)
+        Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
+        Me.lbl21txtaddress1.Text = "Address1"
+        '
         'txtaddress1
         '
-        Me.txtaddress1.Location = New System.Drawing.Point(500, 40)
+        Me.txtaddress1.Location = New System.Drawing.Point(500, 70)
         Me.txtaddress1.Name = "txtaddress1"
         Me.txtaddress1.Size = New System.Drawing.Size(230, 22)
         Me.txtaddress1.TabIndex = 6
         '
+        'lbl21txtaddress2
+        '
+        Me.lbl21txtaddress2.AutoSize = True
+        Me.lbl21txtaddress2.Location = New System.Drawing.Point(745, 56)
+        Me.lbl21txtaddress2.Name = "lbl21txtaddress2"
+        Me.lbl21txtaddress2.Text = "Address2"
+        '
         'txtaddress2
         '
-        Me.txtaddress2.Location = New System.Drawing.Point(745, 40)
+        Me.txtaddress2.Location = New System.Drawing.Point(745, 70)
         Me.txtaddress2.Name = "txtaddress2"
         Me.txtaddress2.Size = New System.Drawing.Size(230, 22)
         Me.txtaddress2.TabIndex = 7
         '
+        'lbl21txtmobno
+        '
+        Me.lbl21txtmobno.AutoSize = True
+        Me.lbl21txtmobno.Location = New System.Drawing.Point(10, 101)
+        Me.lbl21txtmobno.Name = "lbl21txtmobno"
+        Me.lbl21txtmobno.Text = "Mobile No"
+        '
         'txtmobno
         '
-        Me.txtmobno.Location = New System.Drawing.Point(10, 70)
+        Me.txtmobno.Location = New System.Drawing.Point(10, 115)
         Me.txtmobno.Name = "txtmobno"
         Me.txtmobno.Size = New System.Drawing.Size(230, 22)
         Me.txtmobno.TabIndex = 8
         '
+        'lbl21cmbrefby
+        '
+        Me.lbl21cmbrefby.AutoSize = True
+        Me.lbl21cmbrefby.Location = New System.Drawing.Point(255, 101)
+        Me.lbl21cmbrefby.Name = "lbl21cmbrefby"
+        Me.lbl21cmbrefby.Text = "Ref. By"
+        '
         'cmbrefby
         '
-        Me.cmbrefby.Location = New System.Drawing.Point(255, 70)
+        Me.cmbrefby.Location = New System.Drawing.Point(255, 115)
         Me.cmbrefby.Name = "cmbrefby"
         Me.cmbrefby.Size = New System.Drawing.Size(230, 22)
         Me.cmbrefby.TabIndex = 9
         '
+        'lbl21txtnotes
+        '
+        Me.lbl21txtnotes.AutoSize = True
+        Me.lbl21txtnotes.Location = New System.Drawing.Point(500, 101)
+        Me.lbl21txtnotes.Name = "lbl21txtnotes"
+        Me.lbl21txtnotes.Text = "Notes"
+        '
         'txtnotes
         '
-        Me.txtnotes.Location = New System.Drawing.Point(500, 70)
+        Me.txtnotes.Location = New System.Drawing.Point(500, 115)
         Me.txtnotes.Name = "txtnotes"
         Me.txtnotes.Size = New System.Drawing.Size(230, 22)
         Me.txtnotes.TabIndex = 10
         '
+        'lbl21txtamt
+        '
+        Me.lbl21txtamt.AutoSize = True
+        Me.lbl21txtamt.Location = New System.Drawing.Point(745, 101)
+        Me.lbl21txtamt.Name = "lbl21txtamt"
+        Me.lbl21txtamt.Text = "Amount"
+        '
         'txtamt
         '
-        Me.txtamt.Location = New System.Drawing.Point(745, 70)
+        Me.txtamt.Location = New System.Drawing.Point(745, 115)
         Me.txtamt.Name = "txtamt"
         Me.txtamt.Size = New System.Drawing.Size(230, 22)
         Me.txtamt.TabIndex = 11
         '
+        'lbl21txtdis
+        '
+        Me.lbl21txtdis.AutoSize = True
+        Me.lbl21txtdis.Location = New System.Drawing.Point(10, 146)
+        Me.lbl21txtdis.Name = "lbl21txtdis"
+        Me.lbl21txtdis.Text = "Discount"
+        '
         'txtdis
         '
-        Me.txtdis.Location = New System.Drawing.Point(10, 100)
+        Me.txtdis.Location = New System.Drawing.Point(10, 160)
         Me.txtdis.Name = "txtdis"
         Me.txtdis.Size = New System.Drawing.Size(230, 22)
         Me.txtdis.TabIndex = 12
         '
+        'lbl21txttax
+        '
+        Me.lbl21txttax.AutoSize = True
+        Me.lbl21txttax.Location = New System.Drawing.Point(255, 146)
+        Me.lbl21txttax.Name = "lbl21txttax"
+        Me.lbl21txttax.Text = "Tax"
+        '
         'txttax
         '
-        Me.txttax.Location = New System.Drawing.Point(255, 100)
+        Me.txttax.Location = New System.Drawing.Point(255, 160)
         Me.txttax.Name = "txttax"
         Me.txttax.Size = New System.Drawing.Size(230, 22)
         Me.txttax.TabIndex = 13
         '
+        'lbl21txtadj
+        '
+        Me.lbl21txtadj.AutoSize = True
+        Me.lbl21txtadj.Location = New System.Drawing.Point(500, 146)
+        Me.lbl21txtadj.Name = "lbl21txtadj"
+        Me.lbl21txtadj.Text = "Adj"
+        '
         'txtadj
         '
-        Me.txtadj.Location = New System.Drawing.Point(500, 100)
+        Me.txtadj.Location = New System.Drawing.Point(500, 160)
         Me.txtadj.Name = "txtadj"
         Me.txtadj.Size = New System.Drawing.Size(230, 22)
         Me.txtadj.TabIndex = 14
         '
+        'lbl21txtfrieghtamt
+        '
+        Me.lbl21txtfrieghtamt.AutoSize = True
+        Me.lbl21txtfrieghtamt.Location = New System.Drawing.Point(745, 146)
+        Me.lbl21txtfrieghtamt.Name = "lbl21txtfrieghtamt"
+        Me.lbl21txtfrieghtamt.Text = "Frieght Amount"
+        '
         'txtfrieghtamt
         '
-        Me.txtfrieghtamt.Location = New System.Drawing.Point(745, 100)
+        Me.txtfrieghtamt.Location = New System.Drawing.Point(745, 160)
         Me.txtfrieghtamt.Name = "txtfrieghtamt"
         Me.txtfrieghtamt.Size = New System.Drawing.Size(230, 22)
         Me.txtfrieghtamt.TabIndex = 15
         '
+        'lbl21txtcashdisper
+        '
+        Me.lbl21txtcashdisper.AutoSize = True
+        Me.lbl21txtcashdisper.Location = New System.Drawing.Point(10, 191)
+        Me.lbl21txtcashdisper.Name = "lbl21txtcashdisper"
+        Me.lbl21txtcashdisper.Text = "Cash Discount %"
+        '
         'txtcashdisper
         '
-        Me.txtcashdisper.Location = New System.Drawing.Point(10, 130)
+        Me.txtcashdisper.Location = New System.Drawing.Point(10, 205)
         Me.txtcashdisper.Name = "txtcashdisper"
         Me.txtcashdisper.Size = New System.Drawing.Size(230, 22)
         Me.txtcashdisper.TabIndex = 16
         '
+        'lbl21txtcashdisamt
+        '
+        Me.lbl21txtcashdisamt.AutoSize = True
+        Me.lbl21txtcashdisamt.Location = New System.Drawing.Point(255, 191)
+        Me.lbl21txtcashdisamt.Name = "lbl21txtcashdisamt"
+        Me.lbl21txtcashdisamt.Text = "Cash Discount Amount"
+        '
         'txtcashdisamt
         '
-        Me.txtcashdisamt.Location = New System.Drawing.Point(255, 130)
+        Me.txtcashdisamt.Location = New System.Drawing.Point(255, 205)
         Me.txtcashdisamt.Name = "txtcashdisamt"
         Me.txtcashdisamt.Size = New System.Drawing.Size(230, 22)
         Me.txtcashdisamt.TabIndex = 17
         '
+        'lbl21txtrounded
+        '
+        Me.lbl21txtrounded.AutoSize = True
+        Me.lbl21txtrounded.Location = New System.Drawing.Point(500, 191)
+        Me.lbl21txtrounded.Name = "lbl21txtrounded"
+        Me.lbl21txtrounded.Text = "Rounded"
+        '
         'txtrounded
         '
-        Me.txtrounded.Location = New System.Drawing.Point(500, 130)
+        Me.txtrounded.Location = New System.Drawing.Point(500, 205)
         Me.txtrounded.Name = "txtrounded"
         Me.txtrounded.Size = New System.Drawing.Size(230, 22)
         Me.txtrounded.TabIndex = 18
         '
+        'lbl21txtnetamt
+        '
+        Me.lbl21txtnetamt.AutoSize = True
+        Me.lbl21txtnetamt.Location = New System.Drawing.Point(745, 191)
+        Me.lbl21txtnetamt.Name = "lbl21txtnetamt"
+        Me.lbl21txtnetamt.Text = "Net Amount"
+        '
         'txtnetamt
         '
-        Me.txtnetamt.Location = New System.Drawing.Point(745, 130)
+        Me.txtnetamt.Location = New System.Drawing.Point(745, 205)
         Me.txtnetamt.Name = "txtnetamt"
         Me.txtnetamt.Size = New System.Drawing.Size(230, 22)
         Me.txtnetamt.TabIndex = 19
         '
+        'lbl21txtreceiveamt
+        '
+        Me.lbl21txtreceiveamt.AutoSize = True
+        Me.lbl21txtreceiveamt.Location = New System.Drawing.Point(10, 236)
+        Me.lbl21txtreceiveamt.Name = "lbl21txtreceiveamt"
+        Me.lbl21txtreceiveamt.Text = "Receive Amount"
+        '
         'txtreceiveamt
         '
-        Me.txtreceiveamt.Location = New System.Drawing.Point(10, 160)
+        Me.txtreceiveamt.Location = New System.Drawing.Point(10, 250)
         Me.txtreceiveamt.Name = "txtreceiveamt"
         Me.txtreceiveamt.Size = New System.Drawing.Size(230, 22)
         Me.txtreceiveamt.TabIndex = 20
         '
+        'lbl21cmbinvmode
+        '
+        Me.lbl21cmbinvmode.AutoSize = True
+        Me.lbl21cmbinvmode.Location = New System.Drawing.Point(255, 236)
+        Me.lbl21cmbinvmode.Name = "lbl21cmbinvmode"
+        Me.lbl21cmbinvmode.Text = "Inv Mode"
+        '
         'cmbinvmode
         '
-        Me.cmbinvmode.Location = New System.Drawing.Point(255, 160)
+        Me.cmbinvmode.Location = New System.Drawing.Point(255, 250)
         Me.cmbinvmode.Name = "cmbinvmode"
         Me.cmbinvmode.Size = New System.Drawing.Size(230, 22)
         Me.cmbinvmode.TabIndex = 21
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(500, 160)
+        Me.Button1.Location = New System.Drawing.Point(500, 250)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(230, 28)
         Me.Button1.TabIndex = 22
@@ -221,7 +399,7 @@ Partial Class saleentryretailest
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(745, 160)
+        Me.Button2.Location = New System.Drawing.Point(745, 250)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(230, 28)
         Me.Button2.TabIndex = 23
@@ -231,39 +409,53 @@ Partial Class saleentryretailest
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(10, 190)
+        Me.Label17.Location = New System.Drawing.Point(10, 295)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(230, 20)
         Me.Label17.TabIndex = 24
         Me.Label17.Text = "Label17"
         Me.Label17.AutoSize = False
         '
+        'lbl21txtpatientregno
+        '
+        Me.lbl21txtpatientregno.AutoSize = True
+        Me.lbl21txtpatientregno.Location = New System.Drawing.Point(255, 281)
+        Me.lbl21txtpatientregno.Name = "lbl21txtpatientregno"
+        Me.lbl21txtpatientregno.Text = "Patient Reg No"
+        '
         'txtpatientregno
         '
-        Me.txtpatientregno.Location = New System.Drawing.Point(255, 190)
+        Me.txtpatientregno.Location = New System.Drawing.Point(255, 295)
         Me.txtpatientregno.Name = "txtpatientregno"
         Me.txtpatientregno.Size = New System.Drawing.Size(230, 22)
         Me.txtpatientregno.TabIndex = 25
         '
         'lblusername
         '
-        Me.lblusername.Location = New System.Drawing.Point(500, 190)
+        Me.lblusername.Location = New System.Drawing.Point(500, 295)
         Me.lblusername.Name = "lblusername"
         Me.lblusername.Size = New System.Drawing.Size(230, 20)
         Me.lblusername.TabIndex = 26
         Me.lblusername.Text = "lblusername"
         Me.lblusername.AutoSize = False
         '
+        'lbl21txtregbillno
+        '
+        Me.lbl21txtregbillno.AutoSize = True
+        Me.lbl21txtregbillno.Location = New System.Drawing.Point(745, 281)
+        Me.lbl21txtregbillno.Name = "lbl21txtregbillno"
+        Me.lbl21txtregbillno.Text = "Reg Bill No"
+        '
         'txtregbillno
         '
-        Me.txtregbillno.Location = New System.Drawing.Point(745, 190)
+        Me.txtregbillno.Location = New System.Drawing.Point(745, 295)
         Me.txtregbillno.Name = "txtregbillno"
         Me.txtregbillno.Size = New System.Drawing.Size(230, 22)
         Me.txtregbillno.TabIndex = 27
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(10, 220)
+        Me.CheckBox1.Location = New System.Drawing.Point(10, 325)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(230, 24)
         Me.CheckBox1.TabIndex = 28
@@ -274,7 +466,7 @@ Partial Class saleentryretailest
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnCount = 29
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(10, 260)
+        Me.DataGridView1.Location = New System.Drawing.Point(10, 365)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(980, 250)
         Me.DataGridView1.TabIndex = 29
@@ -284,37 +476,61 @@ Partial Class saleentryretailest
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1000, 530)
+        Me.ClientSize = New System.Drawing.Size(1000, 635)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.txtregbillno)
+        Me.Controls.Add(Me.lbl21txtregbillno)
         Me.Controls.Add(Me.lblusername)
         Me.Controls.Add(Me.txtpatientregno)
+        Me.Controls.Add(Me.lbl21txtpatientregno)
         Me.Controls.Add(Me.Label17)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.cmbinvmode)
+        Me.Controls.Add(Me.lbl21cmbinvmode)
         Me.Controls.Add(Me.txtreceiveamt)
+        Me.Controls.Add(Me.lbl21txtreceiveamt)
         Me.Controls.Add(Me.txtnetamt)
+        Me.Controls.Add(Me.lbl21txtnetamt)
         Me.Controls.Add(Me.txtrounded)
+        Me.Controls.Add(Me.lbl21txtrounded)
         Me.Controls.Add(Me.txtcashdisamt)
+        Me.Controls.Add(Me.lbl21txtcashdisamt)
         Me.Controls.Add(Me.txtcashdisper)
+        Me.Controls.Add(Me.lbl21txtcashdisper)
         Me.Controls.Add(Me.txtfrieghtamt)
+        Me.Controls.Add(Me.lbl21txtfrieghtamt)
         Me.Controls.Add(Me.txtadj)
+        Me.Controls.Add(Me.lbl21txtadj)
         Me.Controls.Add(Me.txttax)
+        Me.Controls.Add(Me.lbl21txttax)
         Me.Controls.Add(Me.txtdis)
+        Me.Controls.Add(Me.lbl21txtdis)
         Me.Controls.Add(Me.txtamt)
+        Me.Controls.Add(Me.lbl21txtamt)
         Me.Controls.Add(Me.txtnotes)
+        Me.Controls.Add(Me.lbl21txtnotes)
         Me.Controls.Add(Me.cmbrefby)
+        Me.Controls.Add(Me.lbl21cmbrefby)
         Me.Controls.Add(Me.txtmobno)
+        Me.Controls.Add(Me.lbl21txtmobno)
         Me.Controls.Add(Me.txtaddress2)
+        Me.Controls.Add(Me.lbl21txtaddress2)
         Me.Controls.Add(Me.txtaddress1)
+        Me.Controls.Add(Me.lbl21txtaddress1)
         Me.Controls.Add(Me.txtname)
+        Me.Controls.Add(Me.lbl21txtname)
         Me.Controls.Add(Me.txttime)
+        Me.Controls.Add(Me.lbl21txttime)
         Me.Controls.Add(Me.DATETIMEPIKERreg)
+        Me.Controls.Add(Me.lbl21DATETIMEPIKERreg)
         Me.Controls.Add(Me.txtseries)
+        Me.Controls.Add(Me.lbl21txtseries)
         Me.Controls.Add(Me.txtinvno)
+        Me.Controls.Add(Me.lbl21txtinvno)
         Me.Controls.Add(Me.txtentryno)
+        Me.Controls.Add(Me.lbl21txtentryno)
         Me.Name = "saleentryretailest"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "saleentryretailest"
@@ -323,6 +539,30 @@ Partial Class saleentryretailest
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21txtentryno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtinvno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtseries As System.Windows.Forms.Label
+    Friend WithEvents lbl21DATETIMEPIKERreg As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttime As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtaddress1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtaddress2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtmobno As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrefby As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtnotes As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtdis As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttax As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtadj As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtfrieghtamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcashdisper As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcashdisamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtrounded As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtnetamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtreceiveamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbinvmode As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpatientregno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtregbillno As System.Windows.Forms.Label
     Friend WithEvents txtentryno As System.Windows.Forms.TextBox
     Friend WithEvents txtinvno As System.Windows.Forms.TextBox
     Friend WithEvents txtseries As System.Windows.Forms.TextBox

@@ -36,12 +36,18 @@ Partial Class saleentrywhoestnouse
         Me.Column11 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column12 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtproductname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtproductname = New System.Windows.Forms.Label()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.txtbatchno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbatchno = New System.Windows.Forms.Label()
         Me.txtsalerate = New System.Windows.Forms.TextBox()
+        Me.lbl21txtsalerate = New System.Windows.Forms.Label()
         Me.txtbatchstock = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbatchstock = New System.Windows.Forms.Label()
         Me.txtmrp = New System.Windows.Forms.TextBox()
+        Me.lbl21txtmrp = New System.Windows.Forms.Label()
         Me.txttax = New System.Windows.Forms.TextBox()
+        Me.lbl21txttax = New System.Windows.Forms.Label()
         CType(Me.DataGridView1ALLNOBATCH, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -50,7 +56,7 @@ Partial Class saleentrywhoestnouse
         '
         Me.DataGridView1ALLNOBATCH.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1ALLNOBATCH.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7, Me.Column8, Me.Column9, Me.Column10, Me.Column11, Me.Column12})
-        Me.DataGridView1ALLNOBATCH.Location = New System.Drawing.Point(12, 82)
+        Me.DataGridView1ALLNOBATCH.Location = New System.Drawing.Point(12, 112)
         Me.DataGridView1ALLNOBATCH.Name = "DataGridView1ALLNOBATCH"
         Me.DataGridView1ALLNOBATCH.Size = New System.Drawing.Size(776, 200)
         Me.DataGridView1ALLNOBATCH.TabIndex = 0
@@ -115,9 +121,16 @@ Partial Class saleentrywhoestnouse
         Me.Column12.HeaderText = "Column12"
         Me.Column12.Name = "Column12"
         '
+        'lbl21txtproductname
+        '
+        Me.lbl21txtproductname.AutoSize = True
+        Me.lbl21txtproductname.Location = New System.Drawing.Point(12, 13)
+        Me.lbl21txtproductname.Name = "lbl21txtproductname"
+        Me.lbl21txtproductname.Text = "Product Name"
+        '
         'txtproductname
         '
-        Me.txtproductname.Location = New System.Drawing.Point(12, 12)
+        Me.txtproductname.Location = New System.Drawing.Point(12, 27)
         Me.txtproductname.Name = "txtproductname"
         Me.txtproductname.Size = New System.Drawing.Size(240, 20)
         Me.txtproductname.TabIndex = 1
@@ -125,42 +138,77 @@ Partial Class saleentrywhoestnouse
         'DataGridView1
         '
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(12, 294)
+        Me.DataGridView1.Location = New System.Drawing.Point(12, 324)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(776, 200)
         Me.DataGridView1.TabIndex = 2
         '
+        'lbl21txtbatchno
+        '
+        Me.lbl21txtbatchno.AutoSize = True
+        Me.lbl21txtbatchno.Location = New System.Drawing.Point(272, 13)
+        Me.lbl21txtbatchno.Name = "lbl21txtbatchno"
+        Me.lbl21txtbatchno.Text = "Batch No"
+        '
         'txtbatchno
         '
-        Me.txtbatchno.Location = New System.Drawing.Point(272, 12)
+        Me.txtbatchno.Location = New System.Drawing.Point(272, 27)
         Me.txtbatchno.Name = "txtbatchno"
         Me.txtbatchno.Size = New System.Drawing.Size(240, 20)
         Me.txtbatchno.TabIndex = 3
         '
+        'lbl21txtsalerate
+        '
+        Me.lbl21txtsalerate.AutoSize = True
+        Me.lbl21txtsalerate.Location = New System.Drawing.Point(532, 13)
+        Me.lbl21txtsalerate.Name = "lbl21txtsalerate"
+        Me.lbl21txtsalerate.Text = "Sale Rate"
+        '
         'txtsalerate
         '
-        Me.txtsalerate.Location = New System.Drawing.Point(532, 12)
+        Me.txtsalerate.Location = New System.Drawing.Point(532, 27)
         Me.txtsalerate.Name = "txtsalerate"
         Me.txtsalerate.Size = New System.Drawing.Size(240, 20)
         Me.txtsalerate.TabIndex = 4
         '
+        'lbl21txtbatchstock
+        '
+        Me.lbl21txtbatchstock.AutoSize = True
+        Me.lbl21txtbatchstock.Location = New System.Drawing.Point(12, 60)
+        Me.lbl21txtbatchstock.Name = "lbl21txtbatchstock"
+        Me.lbl21txtbatchstock.Text = "Batch Stock"
+        '
         'txtbatchstock
         '
-        Me.txtbatchstock.Location = New System.Drawing.Point(12, 44)
+        Me.txtbatchstock.Location = New System.Drawing.Point(12, 74)
         Me.txtbatchstock.Name = "txtbatchstock"
         Me.txtbatchstock.Size = New System.Drawing.Size(240, 20)
         Me.txtbatchstock.TabIndex = 5
         '
+        'lbl21txtmrp
+        '
+        Me.lbl21txtmrp.AutoSize = True
+        Me.lbl21txtmrp.Location = New System.Drawing.Point(272, 60)
+        Me.lbl21txtmrp.Name = "lbl21txtmrp"
+        Me.lbl21txtmrp.Text = "MRP"
+        '
         'txtmrp
         '
-        Me.txtmrp.Location = New System.Drawing.Point(272, 44)
+        Me.txtmrp.Location = New System.Drawing.Point(272, 74)
         Me.txtmrp.Name = "txtmrp"
         Me.txtmrp.Size = New System.Drawing.Size(240, 20)
         Me.txtmrp.TabIndex = 6
         '
+        'lbl21txttax
+        '
+        Me.lbl21txttax.AutoSize = True
+        Me.lbl21txttax.Location = New System.Drawing.Point(532, 60)
+        Me.lbl21txttax.Name = "lbl21txttax"
+        Me.lbl21txttax.Text = "Tax"
+        '
         'txttax
         '
-        Me.txttax.Location = New System.Drawing.Point(532, 44)
+        Me.txttax.Location = New System.Drawing.Point(532, 74)
         Me.txttax.Name = "txttax"
         Me.txttax.Size = New System.Drawing.Size(240, 20)
         Me.txttax.TabIndex = 7
@@ -169,14 +217,20 @@ Partial Class saleentrywhoestnouse
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(800, 518)
+        Me.ClientSize = New System.Drawing.Size(800, 548)
         Me.Controls.Add(Me.txttax)
+        Me.Controls.Add(Me.lbl21txttax)
         Me.Controls.Add(Me.txtmrp)
+        Me.Controls.Add(Me.lbl21txtmrp)
         Me.Controls.Add(Me.txtbatchstock)
+        Me.Controls.Add(Me.lbl21txtbatchstock)
         Me.Controls.Add(Me.txtsalerate)
+        Me.Controls.Add(Me.lbl21txtsalerate)
         Me.Controls.Add(Me.txtbatchno)
+        Me.Controls.Add(Me.lbl21txtbatchno)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.txtproductname)
+        Me.Controls.Add(Me.lbl21txtproductname)
         Me.Controls.Add(Me.DataGridView1ALLNOBATCH)
         Me.Name = "saleentrywhoestnouse"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -186,6 +240,12 @@ Partial Class saleentrywhoestnouse
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents lbl21txtproductname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtbatchno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtsalerate As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtbatchstock As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtmrp As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttax As System.Windows.Forms.Label
     Friend WithEvents DataGridView1ALLNOBATCH As System.Windows.Forms.DataGridView
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn

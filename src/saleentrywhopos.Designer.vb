@@ -13,60 +13,113 @@ Partial Class saleentrywhopos
         Me.Label67 = New System.Windows.Forms.Label()
         Me.Label68 = New System.Windows.Forms.Label()
         Me.txtaddress1 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtaddress1 = New System.Windows.Forms.Label()
         Me.txtaddress2 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtaddress2 = New System.Windows.Forms.Label()
         Me.txtadj = New System.Windows.Forms.TextBox()
+        Me.lbl21txtadj = New System.Windows.Forms.Label()
         Me.txtamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtamt = New System.Windows.Forms.Label()
         Me.txtascmaxno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtascmaxno = New System.Windows.Forms.Label()
         Me.txtbatchno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbatchno = New System.Windows.Forms.Label()
         Me.txtbatchstock = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbatchstock = New System.Windows.Forms.Label()
         Me.txtboxenter = New System.Windows.Forms.TextBox()
+        Me.lbl21txtboxenter = New System.Windows.Forms.Label()
         Me.txtboxpack = New System.Windows.Forms.TextBox()
+        Me.lbl21txtboxpack = New System.Windows.Forms.Label()
         Me.txtcashdisamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcashdisamt = New System.Windows.Forms.Label()
         Me.txtcashdisper = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcashdisper = New System.Windows.Forms.Label()
         Me.txtchallanno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtchallanno = New System.Windows.Forms.Label()
         Me.txtdestination = New System.Windows.Forms.TextBox()
+        Me.lbl21txtdestination = New System.Windows.Forms.Label()
         Me.txtdis = New System.Windows.Forms.TextBox()
+        Me.lbl21txtdis = New System.Windows.Forms.Label()
         Me.txtdisamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtdisamt = New System.Windows.Forms.Label()
         Me.txtdispatchdocno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtdispatchdocno = New System.Windows.Forms.Label()
         Me.txtdispatchthrough = New System.Windows.Forms.TextBox()
+        Me.lbl21txtdispatchthrough = New System.Windows.Forms.Label()
         Me.txtdisper = New System.Windows.Forms.TextBox()
+        Me.lbl21txtdisper = New System.Windows.Forms.Label()
         Me.txtentryno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtentryno = New System.Windows.Forms.Label()
         Me.txtewaybillno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtewaybillno = New System.Windows.Forms.Label()
         Me.txtfree = New System.Windows.Forms.TextBox()
+        Me.lbl21txtfree = New System.Windows.Forms.Label()
         Me.txtfrieghtamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtfrieghtamt = New System.Windows.Forms.Label()
         Me.txtgstper = New System.Windows.Forms.TextBox()
+        Me.lbl21txtgstper = New System.Windows.Forms.Label()
         Me.txtinvno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtinvno = New System.Windows.Forms.Label()
         Me.txtitemnotes1 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtitemnotes1 = New System.Windows.Forms.Label()
         Me.txtitemnotes2 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtitemnotes2 = New System.Windows.Forms.Label()
         Me.txtmobno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtmobno = New System.Windows.Forms.Label()
         Me.txtmrp = New System.Windows.Forms.TextBox()
+        Me.lbl21txtmrp = New System.Windows.Forms.Label()
         Me.txtmrpvalue = New System.Windows.Forms.TextBox()
+        Me.lbl21txtmrpvalue = New System.Windows.Forms.Label()
         Me.txtname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtname = New System.Windows.Forms.Label()
         Me.txtnetamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtnetamt = New System.Windows.Forms.Label()
         Me.txtnotes = New System.Windows.Forms.TextBox()
+        Me.lbl21txtnotes = New System.Windows.Forms.Label()
         Me.txtorderno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtorderno = New System.Windows.Forms.Label()
         Me.txtotherrec = New System.Windows.Forms.TextBox()
+        Me.lbl21txtotherrec = New System.Windows.Forms.Label()
         Me.txtpartybalance = New System.Windows.Forms.TextBox()
+        Me.lbl21txtpartybalance = New System.Windows.Forms.Label()
         Me.txtproductname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtproductname = New System.Windows.Forms.Label()
         Me.txtqty = New System.Windows.Forms.TextBox()
+        Me.lbl21txtqty = New System.Windows.Forms.Label()
         Me.txtrecbalance = New System.Windows.Forms.TextBox()
+        Me.lbl21txtrecbalance = New System.Windows.Forms.Label()
         Me.txtreceiveamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtreceiveamt = New System.Windows.Forms.Label()
         Me.txtroadpermitno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtroadpermitno = New System.Windows.Forms.Label()
         Me.txtrounded = New System.Windows.Forms.TextBox()
+        Me.lbl21txtrounded = New System.Windows.Forms.Label()
         Me.txtsalerate = New System.Windows.Forms.TextBox()
+        Me.lbl21txtsalerate = New System.Windows.Forms.Label()
         Me.txtseries = New System.Windows.Forms.TextBox()
+        Me.lbl21txtseries = New System.Windows.Forms.Label()
         Me.txttax = New System.Windows.Forms.TextBox()
+        Me.lbl21txttax = New System.Windows.Forms.Label()
         Me.txttermofdelivery = New System.Windows.Forms.TextBox()
+        Me.lbl21txttermofdelivery = New System.Windows.Forms.Label()
         Me.txttime = New System.Windows.Forms.TextBox()
+        Me.lbl21txttime = New System.Windows.Forms.Label()
         Me.txttotalqty = New System.Windows.Forms.TextBox()
+        Me.lbl21txttotalqty = New System.Windows.Forms.Label()
         Me.txttranportname = New System.Windows.Forms.TextBox()
+        Me.lbl21txttranportname = New System.Windows.Forms.Label()
         Me.txtvehicalno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtvehicalno = New System.Windows.Forms.Label()
         Me.cmbinvformat = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbinvformat = New System.Windows.Forms.Label()
         Me.cmbinvmode = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbinvmode = New System.Windows.Forms.Label()
         Me.cmbrefby = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbrefby = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
         Me.DATETIMEPIKERreg = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DATETIMEPIKERreg = New System.Windows.Forms.Label()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.CheckBox3 = New System.Windows.Forms.CheckBox()
         Me.CheckBox4 = New System.Windows.Forms.CheckBox()
@@ -91,7 +144,7 @@ Partial Class saleentrywhopos
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(12, 12)
+        Me.Label1.Location = New System.Drawing.Point(12, 27)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(155, 24)
         Me.Label1.TabIndex = 0
@@ -99,7 +152,7 @@ Partial Class saleentrywhopos
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(177, 12)
+        Me.Label3.Location = New System.Drawing.Point(177, 27)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(155, 24)
         Me.Label3.TabIndex = 1
@@ -107,7 +160,7 @@ Partial Class saleentrywhopos
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(342, 12)
+        Me.Label17.Location = New System.Drawing.Point(342, 27)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(155, 24)
         Me.Label17.TabIndex = 2
@@ -115,7 +168,7 @@ Partial Class saleentrywhopos
         '
         'Label67
         '
-        Me.Label67.Location = New System.Drawing.Point(507, 12)
+        Me.Label67.Location = New System.Drawing.Point(507, 27)
         Me.Label67.Name = "Label67"
         Me.Label67.Size = New System.Drawing.Size(155, 24)
         Me.Label67.TabIndex = 3
@@ -123,400 +176,771 @@ Partial Class saleentrywhopos
         '
         'Label68
         '
-        Me.Label68.Location = New System.Drawing.Point(672, 12)
+        Me.Label68.Location = New System.Drawing.Point(672, 27)
         Me.Label68.Name = "Label68"
         Me.Label68.Size = New System.Drawing.Size(155, 24)
         Me.Label68.TabIndex = 4
         Me.Label68.Text = "Label68"
         '
+        'lbl21txtaddress1
+        '
+        Me.lbl21txtaddress1.AutoSize = True
+        Me.lbl21txtaddress1.Location = New System.Drawing.Point(837, 13)
+        Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
+        Me.lbl21txtaddress1.Text = "Address1"
+        '
         'txtaddress1
         '
-        Me.txtaddress1.Location = New System.Drawing.Point(837, 12)
+        Me.txtaddress1.Location = New System.Drawing.Point(837, 27)
         Me.txtaddress1.Name = "txtaddress1"
         Me.txtaddress1.Size = New System.Drawing.Size(155, 24)
         Me.txtaddress1.TabIndex = 5
         '
+        'lbl21txtaddress2
+        '
+        Me.lbl21txtaddress2.AutoSize = True
+        Me.lbl21txtaddress2.Location = New System.Drawing.Point(12, 58)
+        Me.lbl21txtaddress2.Name = "lbl21txtaddress2"
+        Me.lbl21txtaddress2.Text = "Address2"
+        '
         'txtaddress2
         '
-        Me.txtaddress2.Location = New System.Drawing.Point(12, 42)
+        Me.txtaddress2.Location = New System.Drawing.Point(12, 72)
         Me.txtaddress2.Name = "txtaddress2"
         Me.txtaddress2.Size = New System.Drawing.Size(155, 24)
         Me.txtaddress2.TabIndex = 6
         '
+        'lbl21txtadj
+        '
+        Me.lbl21txtadj.AutoSize = True
+        Me.lbl21txtadj.Location = New System.Drawing.Point(177, 58)
+        Me.lbl21txtadj.Name = "lbl21txtadj"
+        Me.lbl21txtadj.Text = "Adj"
+        '
         'txtadj
         '
-        Me.txtadj.Location = New System.Drawing.Point(177, 42)
+        Me.txtadj.Location = New System.Drawing.Point(177, 72)
         Me.txtadj.Name = "txtadj"
         Me.txtadj.Size = New System.Drawing.Size(155, 24)
         Me.txtadj.TabIndex = 7
         '
+        'lbl21txtamt
+        '
+        Me.lbl21txtamt.AutoSize = True
+        Me.lbl21txtamt.Location = New System.Drawing.Point(342, 58)
+        Me.lbl21txtamt.Name = "lbl21txtamt"
+        Me.lbl21txtamt.Text = "Amount"
+        '
         'txtamt
         '
-        Me.txtamt.Location = New System.Drawing.Point(342, 42)
+        Me.txtamt.Location = New System.Drawing.Point(342, 72)
         Me.txtamt.Name = "txtamt"
         Me.txtamt.Size = New System.Drawing.Size(155, 24)
         Me.txtamt.TabIndex = 8
         '
+        'lbl21txtascmaxno
+        '
+        Me.lbl21txtascmaxno.AutoSize = True
+        Me.lbl21txtascmaxno.Location = New System.Drawing.Point(507, 58)
+        Me.lbl21txtascmaxno.Name = "lbl21txtascmaxno"
+        Me.lbl21txtascmaxno.Text = "Ascmaxno"
+        '
         'txtascmaxno
         '
-        Me.txtascmaxno.Location = New System.Drawing.Point(507, 42)
+        Me.txtascmaxno.Location = New System.Drawing.Point(507, 72)
         Me.txtascmaxno.Name = "txtascmaxno"
         Me.txtascmaxno.Size = New System.Drawing.Size(155, 24)
         Me.txtascmaxno.TabIndex = 9
         '
+        'lbl21txtbatchno
+        '
+        Me.lbl21txtbatchno.AutoSize = True
+        Me.lbl21txtbatchno.Location = New System.Drawing.Point(672, 58)
+        Me.lbl21txtbatchno.Name = "lbl21txtbatchno"
+        Me.lbl21txtbatchno.Text = "Batch No"
+        '
         'txtbatchno
         '
-        Me.txtbatchno.Location = New System.Drawing.Point(672, 42)
+        Me.txtbatchno.Location = New System.Drawing.Point(672, 72)
         Me.txtbatchno.Name = "txtbatchno"
         Me.txtbatchno.Size = New System.Drawing.Size(155, 24)
         Me.txtbatchno.TabIndex = 10
         '
+        'lbl21txtbatchstock
+        '
+        Me.lbl21txtbatchstock.AutoSize = True
+        Me.lbl21txtbatchstock.Location = New System.Drawing.Point(837, 58)
+        Me.lbl21txtbatchstock.Name = "lbl21txtbatchstock"
+        Me.lbl21txtbatchstock.Text = "Batch Stock"
+        '
         'txtbatchstock
         '
-        Me.txtbatchstock.Location = New System.Drawing.Point(837, 42)
+        Me.txtbatchstock.Location = New System.Drawing.Point(837, 72)
         Me.txtbatchstock.Name = "txtbatchstock"
         Me.txtbatchstock.Size = New System.Drawing.Size(155, 24)
         Me.txtbatchstock.TabIndex = 11
         '
+        'lbl21txtboxenter
+        '
+        Me.lbl21txtboxenter.AutoSize = True
+        Me.lbl21txtboxenter.Location = New System.Drawing.Point(12, 103)
+        Me.lbl21txtboxenter.Name = "lbl21txtboxenter"
+        Me.lbl21txtboxenter.Text = "Boxenter"
+        '
         'txtboxenter
         '
-        Me.txtboxenter.Location = New System.Drawing.Point(12, 72)
+        Me.txtboxenter.Location = New System.Drawing.Point(12, 117)
         Me.txtboxenter.Name = "txtboxenter"
         Me.txtboxenter.Size = New System.Drawing.Size(155, 24)
         Me.txtboxenter.TabIndex = 12
         '
+        'lbl21txtboxpack
+        '
+        Me.lbl21txtboxpack.AutoSize = True
+        Me.lbl21txtboxpack.Location = New System.Drawing.Point(177, 103)
+        Me.lbl21txtboxpack.Name = "lbl21txtboxpack"
+        Me.lbl21txtboxpack.Text = "Box Pack"
+        '
         'txtboxpack
         '
-        Me.txtboxpack.Location = New System.Drawing.Point(177, 72)
+        Me.txtboxpack.Location = New System.Drawing.Point(177, 117)
         Me.txtboxpack.Name = "txtboxpack"
         Me.txtboxpack.Size = New System.Drawing.Size(155, 24)
         Me.txtboxpack.TabIndex = 13
         '
+        'lbl21txtcashdisamt
+        '
+        Me.lbl21txtcashdisamt.AutoSize = True
+        Me.lbl21txtcashdisamt.Location = New System.Drawing.Point(342, 103)
+        Me.lbl21txtcashdisamt.Name = "lbl21txtcashdisamt"
+        Me.lbl21txtcashdisamt.Text = "Cash Discount Amount"
+        '
         'txtcashdisamt
         '
-        Me.txtcashdisamt.Location = New System.Drawing.Point(342, 72)
+        Me.txtcashdisamt.Location = New System.Drawing.Point(342, 117)
         Me.txtcashdisamt.Name = "txtcashdisamt"
         Me.txtcashdisamt.Size = New System.Drawing.Size(155, 24)
         Me.txtcashdisamt.TabIndex = 14
         '
+        'lbl21txtcashdisper
+        '
+        Me.lbl21txtcashdisper.AutoSize = True
+        Me.lbl21txtcashdisper.Location = New System.Drawing.Point(507, 103)
+        Me.lbl21txtcashdisper.Name = "lbl21txtcashdisper"
+        Me.lbl21txtcashdisper.Text = "Cash Discount %"
+        '
         'txtcashdisper
         '
-        Me.txtcashdisper.Location = New System.Drawing.Point(507, 72)
+        Me.txtcashdisper.Location = New System.Drawing.Point(507, 117)
         Me.txtcashdisper.Name = "txtcashdisper"
         Me.txtcashdisper.Size = New System.Drawing.Size(155, 24)
         Me.txtcashdisper.TabIndex = 15
         '
+        'lbl21txtchallanno
+        '
+        Me.lbl21txtchallanno.AutoSize = True
+        Me.lbl21txtchallanno.Location = New System.Drawing.Point(672, 103)
+        Me.lbl21txtchallanno.Name = "lbl21txtchallanno"
+        Me.lbl21txtchallanno.Text = "Challan No"
+        '
         'txtchallanno
         '
-        Me.txtchallanno.Location = New System.Drawing.Point(672, 72)
+        Me.txtchallanno.Location = New System.Drawing.Point(672, 117)
         Me.txtchallanno.Name = "txtchallanno"
         Me.txtchallanno.Size = New System.Drawing.Size(155, 24)
         Me.txtchallanno.TabIndex = 16
         '
+        'lbl21txtdestination
+        '
+        Me.lbl21txtdestination.AutoSize = True
+        Me.lbl21txtdestination.Location = New System.Drawing.Point(837, 103)
+        Me.lbl21txtdestination.Name = "lbl21txtdestination"
+        Me.lbl21txtdestination.Text = "Destination"
+        '
         'txtdestination
         '
-        Me.txtdestination.Location = New System.Drawing.Point(837, 72)
+        Me.txtdestination.Location = New System.Drawing.Point(837, 117)
         Me.txtdestination.Name = "txtdestination"
         Me.txtdestination.Size = New System.Drawing.Size(155, 24)
         Me.txtdestination.TabIndex = 17
         '
+        'lbl21txtdis
+        '
+        Me.lbl21txtdis.AutoSize = True
+        Me.lbl21txtdis.Location = New System.Drawing.Point(12, 148)
+        Me.lbl21txtdis.Name = "lbl21txtdis"
+        Me.lbl21txtdis.Text = "Discount"
+        '
         'txtdis
         '
-        Me.txtdis.Location = New System.Drawing.Point(12, 102)
+        Me.txtdis.Location = New System.Drawing.Point(12, 162)
         Me.txtdis.Name = "txtdis"
         Me.txtdis.Size = New System.Drawing.Size(155, 24)
         Me.txtdis.TabIndex = 18
         '
+        'lbl21txtdisamt
+        '
+        Me.lbl21txtdisamt.AutoSize = True
+        Me.lbl21txtdisamt.Location = New System.Drawing.Point(177, 148)
+        Me.lbl21txtdisamt.Name = "lbl21txtdisamt"
+        Me.lbl21txtdisamt.Text = "Discount Amount"
+        '
         'txtdisamt
         '
-        Me.txtdisamt.Location = New System.Drawing.Point(177, 102)
+        Me.txtdisamt.Location = New System.Drawing.Point(177, 162)
         Me.txtdisamt.Name = "txtdisamt"
         Me.txtdisamt.Size = New System.Drawing.Size(155, 24)
         Me.txtdisamt.TabIndex = 19
         '
+        'lbl21txtdispatchdocno
+        '
+        Me.lbl21txtdispatchdocno.AutoSize = True
+        Me.lbl21txtdispatchdocno.Location = New System.Drawing.Point(342, 148)
+        Me.lbl21txtdispatchdocno.Name = "lbl21txtdispatchdocno"
+        Me.lbl21txtdispatchdocno.Text = "Dispatch Doc No"
+        '
         'txtdispatchdocno
         '
-        Me.txtdispatchdocno.Location = New System.Drawing.Point(342, 102)
+        Me.txtdispatchdocno.Location = New System.Drawing.Point(342, 162)
         Me.txtdispatchdocno.Name = "txtdispatchdocno"
         Me.txtdispatchdocno.Size = New System.Drawing.Size(155, 24)
         Me.txtdispatchdocno.TabIndex = 20
         '
+        'lbl21txtdispatchthrough
+        '
+        Me.lbl21txtdispatchthrough.AutoSize = True
+        Me.lbl21txtdispatchthrough.Location = New System.Drawing.Point(507, 148)
+        Me.lbl21txtdispatchthrough.Name = "lbl21txtdispatchthrough"
+        Me.lbl21txtdispatchthrough.Text = "Dispatch Through"
+        '
         'txtdispatchthrough
         '
-        Me.txtdispatchthrough.Location = New System.Drawing.Point(507, 102)
+        Me.txtdispatchthrough.Location = New System.Drawing.Point(507, 162)
         Me.txtdispatchthrough.Name = "txtdispatchthrough"
         Me.txtdispatchthrough.Size = New System.Drawing.Size(155, 24)
         Me.txtdispatchthrough.TabIndex = 21
         '
+        'lbl21txtdisper
+        '
+        Me.lbl21txtdisper.AutoSize = True
+        Me.lbl21txtdisper.Location = New System.Drawing.Point(672, 148)
+        Me.lbl21txtdisper.Name = "lbl21txtdisper"
+        Me.lbl21txtdisper.Text = "Discount %"
+        '
         'txtdisper
         '
-        Me.txtdisper.Location = New System.Drawing.Point(672, 102)
+        Me.txtdisper.Location = New System.Drawing.Point(672, 162)
         Me.txtdisper.Name = "txtdisper"
         Me.txtdisper.Size = New System.Drawing.Size(155, 24)
         Me.txtdisper.TabIndex = 22
         '
+        'lbl21txtentryno
+        '
+        Me.lbl21txtentryno.AutoSize = True
+        Me.lbl21txtentryno.Location = New System.Drawing.Point(837, 148)
+        Me.lbl21txtentryno.Name = "lbl21txtentryno"
+        Me.lbl21txtentryno.Text = "Entry No"
+        '
         'txtentryno
         '
-        Me.txtentryno.Location = New System.Drawing.Point(837, 102)
+        Me.txtentryno.Location = New System.Drawing.Point(837, 162)
         Me.txtentryno.Name = "txtentryno"
         Me.txtentryno.Size = New System.Drawing.Size(155, 24)
         Me.txtentryno.TabIndex = 23
         '
+        'lbl21txtewaybillno
+        '
+        Me.lbl21txtewaybillno.AutoSize = True
+        Me.lbl21txtewaybillno.Location = New System.Drawing.Point(12, 193)
+        Me.lbl21txtewaybillno.Name = "lbl21txtewaybillno"
+        Me.lbl21txtewaybillno.Text = "Ewaybillno"
+        '
         'txtewaybillno
         '
-        Me.txtewaybillno.Location = New System.Drawing.Point(12, 132)
+        Me.txtewaybillno.Location = New System.Drawing.Point(12, 207)
         Me.txtewaybillno.Name = "txtewaybillno"
         Me.txtewaybillno.Size = New System.Drawing.Size(155, 24)
         Me.txtewaybillno.TabIndex = 24
         '
+        'lbl21txtfree
+        '
+        Me.lbl21txtfree.AutoSize = True
+        Me.lbl21txtfree.Location = New System.Drawing.Point(177, 193)
+        Me.lbl21txtfree.Name = "lbl21txtfree"
+        Me.lbl21txtfree.Text = "Free"
+        '
         'txtfree
         '
-        Me.txtfree.Location = New System.Drawing.Point(177, 132)
+        Me.txtfree.Location = New System.Drawing.Point(177, 207)
         Me.txtfree.Name = "txtfree"
         Me.txtfree.Size = New System.Drawing.Size(155, 24)
         Me.txtfree.TabIndex = 25
         '
+        'lbl21txtfrieghtamt
+        '
+        Me.lbl21txtfrieghtamt.AutoSize = True
+        Me.lbl21txtfrieghtamt.Location = New System.Drawing.Point(342, 193)
+        Me.lbl21txtfrieghtamt.Name = "lbl21txtfrieghtamt"
+        Me.lbl21txtfrieghtamt.Text = "Frieght Amount"
+        '
         'txtfrieghtamt
         '
-        Me.txtfrieghtamt.Location = New System.Drawing.Point(342, 132)
+        Me.txtfrieghtamt.Location = New System.Drawing.Point(342, 207)
         Me.txtfrieghtamt.Name = "txtfrieghtamt"
         Me.txtfrieghtamt.Size = New System.Drawing.Size(155, 24)
         Me.txtfrieghtamt.TabIndex = 26
         '
+        'lbl21txtgstper
+        '
+        Me.lbl21txtgstper.AutoSize = True
+        Me.lbl21txtgstper.Location = New System.Drawing.Point(507, 193)
+        Me.lbl21txtgstper.Name = "lbl21txtgstper"
+        Me.lbl21txtgstper.Text = "GST %"
+        '
         'txtgstper
         '
-        Me.txtgstper.Location = New System.Drawing.Point(507, 132)
+        Me.txtgstper.Location = New System.Drawing.Point(507, 207)
         Me.txtgstper.Name = "txtgstper"
         Me.txtgstper.Size = New System.Drawing.Size(155, 24)
         Me.txtgstper.TabIndex = 27
         '
+        'lbl21txtinvno
+        '
+        Me.lbl21txtinvno.AutoSize = True
+        Me.lbl21txtinvno.Location = New System.Drawing.Point(672, 193)
+        Me.lbl21txtinvno.Name = "lbl21txtinvno"
+        Me.lbl21txtinvno.Text = "Inv No"
+        '
         'txtinvno
         '
-        Me.txtinvno.Location = New System.Drawing.Point(672, 132)
+        Me.txtinvno.Location = New System.Drawing.Point(672, 207)
         Me.txtinvno.Name = "txtinvno"
         Me.txtinvno.Size = New System.Drawing.Size(155, 24)
         Me.txtinvno.TabIndex = 28
         '
+        'lbl21txtitemnotes1
+        '
+        Me.lbl21txtitemnotes1.AutoSize = True
+        Me.lbl21txtitemnotes1.Location = New System.Drawing.Point(837, 193)
+        Me.lbl21txtitemnotes1.Name = "lbl21txtitemnotes1"
+        Me.lbl21txtitemnotes1.Text = "Item Notes 1"
+        '
         'txtitemnotes1
         '
-        Me.txtitemnotes1.Location = New System.Drawing.Point(837, 132)
+        Me.txtitemnotes1.Location = New System.Drawing.Point(837, 207)
         Me.txtitemnotes1.Name = "txtitemnotes1"
         Me.txtitemnotes1.Size = New System.Drawing.Size(155, 24)
         Me.txtitemnotes1.TabIndex = 29
         '
+        'lbl21txtitemnotes2
+        '
+        Me.lbl21txtitemnotes2.AutoSize = True
+        Me.lbl21txtitemnotes2.Location = New System.Drawing.Point(12, 238)
+        Me.lbl21txtitemnotes2.Name = "lbl21txtitemnotes2"
+        Me.lbl21txtitemnotes2.Text = "Item Notes 2"
+        '
         'txtitemnotes2
         '
-        Me.txtitemnotes2.Location = New System.Drawing.Point(12, 162)
+        Me.txtitemnotes2.Location = New System.Drawing.Point(12, 252)
         Me.txtitemnotes2.Name = "txtitemnotes2"
         Me.txtitemnotes2.Size = New System.Drawing.Size(155, 24)
         Me.txtitemnotes2.TabIndex = 30
         '
+        'lbl21txtmobno
+        '
+        Me.lbl21txtmobno.AutoSize = True
+        Me.lbl21txtmobno.Location = New System.Drawing.Point(177, 238)
+        Me.lbl21txtmobno.Name = "lbl21txtmobno"
+        Me.lbl21txtmobno.Text = "Mobile No"
+        '
         'txtmobno
         '
-        Me.txtmobno.Location = New System.Drawing.Point(177, 162)
+        Me.txtmobno.Location = New System.Drawing.Point(177, 252)
         Me.txtmobno.Name = "txtmobno"
         Me.txtmobno.Size = New System.Drawing.Size(155, 24)
         Me.txtmobno.TabIndex = 31
         '
+        'lbl21txtmrp
+        '
+        Me.lbl21txtmrp.AutoSize = True
+        Me.lbl21txtmrp.Location = New System.Drawing.Point(342, 238)
+        Me.lbl21txtmrp.Name = "lbl21txtmrp"
+        Me.lbl21txtmrp.Text = "MRP"
+        '
         'txtmrp
         '
-        Me.txtmrp.Location = New System.Drawing.Point(342, 162)
+        Me.txtmrp.Location = New System.Drawing.Point(342, 252)
         Me.txtmrp.Name = "txtmrp"
         Me.txtmrp.Size = New System.Drawing.Size(155, 24)
         Me.txtmrp.TabIndex = 32
         '
+        'lbl21txtmrpvalue
+        '
+        Me.lbl21txtmrpvalue.AutoSize = True
+        Me.lbl21txtmrpvalue.Location = New System.Drawing.Point(507, 238)
+        Me.lbl21txtmrpvalue.Name = "lbl21txtmrpvalue"
+        Me.lbl21txtmrpvalue.Text = "MRP Value"
+        '
         'txtmrpvalue
         '
-        Me.txtmrpvalue.Location = New System.Drawing.Point(507, 162)
+        Me.txtmrpvalue.Location = New System.Drawing.Point(507, 252)
         Me.txtmrpvalue.Name = "txtmrpvalue"
         Me.txtmrpvalue.Size = New System.Drawing.Size(155, 24)
         Me.txtmrpvalue.TabIndex = 33
         '
+        'lbl21txtname
+        '
+        Me.lbl21txtname.AutoSize = True
+        Me.lbl21txtname.Location = New System.Drawing.Point(672, 238)
+        Me.lbl21txtname.Name = "lbl21txtname"
+        Me.lbl21txtname.Text = "Name"
+        '
         'txtname
         '
-        Me.txtname.Location = New System.Drawing.Point(672, 162)
+        Me.txtname.Location = New System.Drawing.Point(672, 252)
         Me.txtname.Name = "txtname"
         Me.txtname.Size = New System.Drawing.Size(155, 24)
         Me.txtname.TabIndex = 34
         '
+        'lbl21txtnetamt
+        '
+        Me.lbl21txtnetamt.AutoSize = True
+        Me.lbl21txtnetamt.Location = New System.Drawing.Point(837, 238)
+        Me.lbl21txtnetamt.Name = "lbl21txtnetamt"
+        Me.lbl21txtnetamt.Text = "Net Amount"
+        '
         'txtnetamt
         '
-        Me.txtnetamt.Location = New System.Drawing.Point(837, 162)
+        Me.txtnetamt.Location = New System.Drawing.Point(837, 252)
         Me.txtnetamt.Name = "txtnetamt"
         Me.txtnetamt.Size = New System.Drawing.Size(155, 24)
         Me.txtnetamt.TabIndex = 35
         '
+        'lbl21txtnotes
+        '
+        Me.lbl21txtnotes.AutoSize = True
+        Me.lbl21txtnotes.Location = New System.Drawing.Point(12, 283)
+        Me.lbl21txtnotes.Name = "lbl21txtnotes"
+        Me.lbl21txtnotes.Text = "Notes"
+        '
         'txtnotes
         '
-        Me.txtnotes.Location = New System.Drawing.Point(12, 192)
+        Me.txtnotes.Location = New System.Drawing.Point(12, 297)
         Me.txtnotes.Name = "txtnotes"
         Me.txtnotes.Size = New System.Drawing.Size(155, 24)
         Me.txtnotes.TabIndex = 36
         '
+        'lbl21txtorderno
+        '
+        Me.lbl21txtorderno.AutoSize = True
+        Me.lbl21txtorderno.Location = New System.Drawing.Point(177, 283)
+        Me.lbl21txtorderno.Name = "lbl21txtorderno"
+        Me.lbl21txtorderno.Text = "Order No"
+        '
         'txtorderno
         '
-        Me.txtorderno.Location = New System.Drawing.Point(177, 192)
+        Me.txtorderno.Location = New System.Drawing.Point(177, 297)
         Me.txtorderno.Name = "txtorderno"
         Me.txtorderno.Size = New System.Drawing.Size(155, 24)
         Me.txtorderno.TabIndex = 37
         '
+        'lbl21txtotherrec
+        '
+        Me.lbl21txtotherrec.AutoSize = True
+        Me.lbl21txtotherrec.Location = New System.Drawing.Point(342, 283)
+        Me.lbl21txtotherrec.Name = "lbl21txtotherrec"
+        Me.lbl21txtotherrec.Text = "Other Received"
+        '
         'txtotherrec
         '
-        Me.txtotherrec.Location = New System.Drawing.Point(342, 192)
+        Me.txtotherrec.Location = New System.Drawing.Point(342, 297)
         Me.txtotherrec.Name = "txtotherrec"
         Me.txtotherrec.Size = New System.Drawing.Size(155, 24)
         Me.txtotherrec.TabIndex = 38
         '
+        'lbl21txtpartybalance
+        '
+        Me.lbl21txtpartybalance.AutoSize = True
+        Me.lbl21txtpartybalance.Location = New System.Drawing.Point(507, 283)
+        Me.lbl21txtpartybalance.Name = "lbl21txtpartybalance"
+        Me.lbl21txtpartybalance.Text = "Party Balance"
+        '
         'txtpartybalance
         '
-        Me.txtpartybalance.Location = New System.Drawing.Point(507, 192)
+        Me.txtpartybalance.Location = New System.Drawing.Point(507, 297)
         Me.txtpartybalance.Name = "txtpartybalance"
         Me.txtpartybalance.Size = New System.Drawing.Size(155, 24)
         Me.txtpartybalance.TabIndex = 39
         '
+        'lbl21txtproductname
+        '
+        Me.lbl21txtproductname.AutoSize = True
+        Me.lbl21txtproductname.Location = New System.Drawing.Point(672, 283)
+        Me.lbl21txtproductname.Name = "lbl21txtproductname"
+        Me.lbl21txtproductname.Text = "Product Name"
+        '
         'txtproductname
         '
-        Me.txtproductname.Location = New System.Drawing.Point(672, 192)
+        Me.txtproductname.Location = New System.Drawing.Point(672, 297)
         Me.txtproductname.Name = "txtproductname"
         Me.txtproductname.Size = New System.Drawing.Size(155, 24)
         Me.txtproductname.TabIndex = 40
         '
+        'lbl21txtqty
+        '
+        Me.lbl21txtqty.AutoSize = True
+        Me.lbl21txtqty.Location = New System.Drawing.Point(837, 283)
+        Me.lbl21txtqty.Name = "lbl21txtqty"
+        Me.lbl21txtqty.Text = "Qty"
+        '
         'txtqty
         '
-        Me.txtqty.Location = New System.Drawing.Point(837, 192)
+        Me.txtqty.Location = New System.Drawing.Point(837, 297)
         Me.txtqty.Name = "txtqty"
         Me.txtqty.Size = New System.Drawing.Size(155, 24)
         Me.txtqty.TabIndex = 41
         '
+        'lbl21txtrecbalance
+        '
+        Me.lbl21txtrecbalance.AutoSize = True
+        Me.lbl21txtrecbalance.Location = New System.Drawing.Point(12, 328)
+        Me.lbl21txtrecbalance.Name = "lbl21txtrecbalance"
+        Me.lbl21txtrecbalance.Text = "Received Balance"
+        '
         'txtrecbalance
         '
-        Me.txtrecbalance.Location = New System.Drawing.Point(12, 222)
+        Me.txtrecbalance.Location = New System.Drawing.Point(12, 342)
         Me.txtrecbalance.Name = "txtrecbalance"
         Me.txtrecbalance.Size = New System.Drawing.Size(155, 24)
         Me.txtrecbalance.TabIndex = 42
         '
+        'lbl21txtreceiveamt
+        '
+        Me.lbl21txtreceiveamt.AutoSize = True
+        Me.lbl21txtreceiveamt.Location = New System.Drawing.Point(177, 328)
+        Me.lbl21txtreceiveamt.Name = "lbl21txtreceiveamt"
+        Me.lbl21txtreceiveamt.Text = "Receive Amount"
+        '
         'txtreceiveamt
         '
-        Me.txtreceiveamt.Location = New System.Drawing.Point(177, 222)
+        Me.txtreceiveamt.Location = New System.Drawing.Point(177, 342)
         Me.txtreceiveamt.Name = "txtreceiveamt"
         Me.txtreceiveamt.Size = New System.Drawing.Size(155, 24)
         Me.txtreceiveamt.TabIndex = 43
         '
+        'lbl21txtroadpermitno
+        '
+        Me.lbl21txtroadpermitno.AutoSize = True
+        Me.lbl21txtroadpermitno.Location = New System.Drawing.Point(342, 328)
+        Me.lbl21txtroadpermitno.Name = "lbl21txtroadpermitno"
+        Me.lbl21txtroadpermitno.Text = "Road Permit No"
+        '
         'txtroadpermitno
         '
-        Me.txtroadpermitno.Location = New System.Drawing.Point(342, 222)
+        Me.txtroadpermitno.Location = New System.Drawing.Point(342, 342)
         Me.txtroadpermitno.Name = "txtroadpermitno"
         Me.txtroadpermitno.Size = New System.Drawing.Size(155, 24)
         Me.txtroadpermitno.TabIndex = 44
         '
+        'lbl21txtrounded
+        '
+        Me.lbl21txtrounded.AutoSize = True
+        Me.lbl21txtrounded.Location = New System.Drawing.Point(507, 328)
+        Me.lbl21txtrounded.Name = "lbl21txtrounded"
+        Me.lbl21txtrounded.Text = "Rounded"
+        '
         'txtrounded
         '
-        Me.txtrounded.Location = New System.Drawing.Point(507, 222)
+        Me.txtrounded.Location = New System.Drawing.Point(507, 342)
         Me.txtrounded.Name = "txtrounded"
         Me.txtrounded.Size = New System.Drawing.Size(155, 24)
         Me.txtrounded.TabIndex = 45
         '
+        'lbl21txtsalerate
+        '
+        Me.lbl21txtsalerate.AutoSize = True
+        Me.lbl21txtsalerate.Location = New System.Drawing.Point(672, 328)
+        Me.lbl21txtsalerate.Name = "lbl21txtsalerate"
+        Me.lbl21txtsalerate.Text = "Sale Rate"
+        '
         'txtsalerate
         '
-        Me.txtsalerate.Location = New System.Drawing.Point(672, 222)
+        Me.txtsalerate.Location = New System.Drawing.Point(672, 342)
         Me.txtsalerate.Name = "txtsalerate"
         Me.txtsalerate.Size = New System.Drawing.Size(155, 24)
         Me.txtsalerate.TabIndex = 46
         '
+        'lbl21txtseries
+        '
+        Me.lbl21txtseries.AutoSize = True
+        Me.lbl21txtseries.Location = New System.Drawing.Point(837, 328)
+        Me.lbl21txtseries.Name = "lbl21txtseries"
+        Me.lbl21txtseries.Text = "Inv Name"
+        '
         'txtseries
         '
-        Me.txtseries.Location = New System.Drawing.Point(837, 222)
+        Me.txtseries.Location = New System.Drawing.Point(837, 342)
         Me.txtseries.Name = "txtseries"
         Me.txtseries.Size = New System.Drawing.Size(155, 24)
         Me.txtseries.TabIndex = 47
         '
+        'lbl21txttax
+        '
+        Me.lbl21txttax.AutoSize = True
+        Me.lbl21txttax.Location = New System.Drawing.Point(12, 373)
+        Me.lbl21txttax.Name = "lbl21txttax"
+        Me.lbl21txttax.Text = "Tax"
+        '
         'txttax
         '
-        Me.txttax.Location = New System.Drawing.Point(12, 252)
+        Me.txttax.Location = New System.Drawing.Point(12, 387)
         Me.txttax.Name = "txttax"
         Me.txttax.Size = New System.Drawing.Size(155, 24)
         Me.txttax.TabIndex = 48
         '
+        'lbl21txttermofdelivery
+        '
+        Me.lbl21txttermofdelivery.AutoSize = True
+        Me.lbl21txttermofdelivery.Location = New System.Drawing.Point(177, 373)
+        Me.lbl21txttermofdelivery.Name = "lbl21txttermofdelivery"
+        Me.lbl21txttermofdelivery.Text = "Term Of Delivery"
+        '
         'txttermofdelivery
         '
-        Me.txttermofdelivery.Location = New System.Drawing.Point(177, 252)
+        Me.txttermofdelivery.Location = New System.Drawing.Point(177, 387)
         Me.txttermofdelivery.Name = "txttermofdelivery"
         Me.txttermofdelivery.Size = New System.Drawing.Size(155, 24)
         Me.txttermofdelivery.TabIndex = 49
         '
+        'lbl21txttime
+        '
+        Me.lbl21txttime.AutoSize = True
+        Me.lbl21txttime.Location = New System.Drawing.Point(342, 373)
+        Me.lbl21txttime.Name = "lbl21txttime"
+        Me.lbl21txttime.Text = "Time"
+        '
         'txttime
         '
-        Me.txttime.Location = New System.Drawing.Point(342, 252)
+        Me.txttime.Location = New System.Drawing.Point(342, 387)
         Me.txttime.Name = "txttime"
         Me.txttime.Size = New System.Drawing.Size(155, 24)
         Me.txttime.TabIndex = 50
         '
+        'lbl21txttotalqty
+        '
+        Me.lbl21txttotalqty.AutoSize = True
+        Me.lbl21txttotalqty.Location = New System.Drawing.Point(507, 373)
+        Me.lbl21txttotalqty.Name = "lbl21txttotalqty"
+        Me.lbl21txttotalqty.Text = "Total Qty"
+        '
         'txttotalqty
         '
-        Me.txttotalqty.Location = New System.Drawing.Point(507, 252)
+        Me.txttotalqty.Location = New System.Drawing.Point(507, 387)
         Me.txttotalqty.Name = "txttotalqty"
         Me.txttotalqty.Size = New System.Drawing.Size(155, 24)
         Me.txttotalqty.TabIndex = 51
         '
+        'lbl21txttranportname
+        '
+        Me.lbl21txttranportname.AutoSize = True
+        Me.lbl21txttranportname.Location = New System.Drawing.Point(672, 373)
+        Me.lbl21txttranportname.Name = "lbl21txttranportname"
+        Me.lbl21txttranportname.Text = "Tranport Name"
+        '
         'txttranportname
         '
-        Me.txttranportname.Location = New System.Drawing.Point(672, 252)
+        Me.txttranportname.Location = New System.Drawing.Point(672, 387)
         Me.txttranportname.Name = "txttranportname"
         Me.txttranportname.Size = New System.Drawing.Size(155, 24)
         Me.txttranportname.TabIndex = 52
         '
+        'lbl21txtvehicalno
+        '
+        Me.lbl21txtvehicalno.AutoSize = True
+        Me.lbl21txtvehicalno.Location = New System.Drawing.Point(837, 373)
+        Me.lbl21txtvehicalno.Name = "lbl21txtvehicalno"
+        Me.lbl21txtvehicalno.Text = "Vehical No"
+        '
         'txtvehicalno
         '
-        Me.txtvehicalno.Location = New System.Drawing.Point(837, 252)
+        Me.txtvehicalno.Location = New System.Drawing.Point(837, 387)
         Me.txtvehicalno.Name = "txtvehicalno"
         Me.txtvehicalno.Size = New System.Drawing.Size(155, 24)
         Me.txtvehicalno.TabIndex = 53
         '
+        'lbl21cmbinvformat
+        '
+        Me.lbl21cmbinvformat.AutoSize = True
+        Me.lbl21cmbinvformat.Location = New System.Drawing.Point(12, 418)
+        Me.lbl21cmbinvformat.Name = "lbl21cmbinvformat"
+        Me.lbl21cmbinvformat.Text = "Inv Format"
+        '
         'cmbinvformat
         '
-        Me.cmbinvformat.Location = New System.Drawing.Point(12, 282)
+        Me.cmbinvformat.Location = New System.Drawing.Point(12, 432)
         Me.cmbinvformat.Name = "cmbinvformat"
         Me.cmbinvformat.Size = New System.Drawing.Size(155, 24)
         Me.cmbinvformat.TabIndex = 54
         '
+        'lbl21cmbinvmode
+        '
+        Me.lbl21cmbinvmode.AutoSize = True
+        Me.lbl21cmbinvmode.Location = New System.Drawing.Point(177, 418)
+        Me.lbl21cmbinvmode.Name = "lbl21cmbinvmode"
+        Me.lbl21cmbinvmode.Text = "Inv Mode"
+        '
         'cmbinvmode
         '
-        Me.cmbinvmode.Location = New System.Drawing.Point(177, 282)
+        Me.cmbinvmode.Location = New System.Drawing.Point(177, 432)
         Me.cmbinvmode.Name = "cmbinvmode"
         Me.cmbinvmode.Size = New System.Drawing.Size(155, 24)
         Me.cmbinvmode.TabIndex = 55
         '
+        'lbl21cmbrefby
+        '
+        Me.lbl21cmbrefby.AutoSize = True
+        Me.lbl21cmbrefby.Location = New System.Drawing.Point(342, 418)
+        Me.lbl21cmbrefby.Name = "lbl21cmbrefby"
+        Me.lbl21cmbrefby.Text = "Ref. By"
+        '
         'cmbrefby
         '
-        Me.cmbrefby.Location = New System.Drawing.Point(342, 282)
+        Me.cmbrefby.Location = New System.Drawing.Point(342, 432)
         Me.cmbrefby.Name = "cmbrefby"
         Me.cmbrefby.Size = New System.Drawing.Size(155, 24)
         Me.cmbrefby.TabIndex = 56
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(507, 282)
+        Me.ComboBox1.Location = New System.Drawing.Point(507, 432)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(155, 24)
         Me.ComboBox1.TabIndex = 57
         '
         'DateTimePicker1
         '
-        Me.DateTimePicker1.Location = New System.Drawing.Point(672, 282)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(672, 432)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Size = New System.Drawing.Size(155, 24)
         Me.DateTimePicker1.TabIndex = 58
         '
+        'lbl21DATETIMEPIKERreg
+        '
+        Me.lbl21DATETIMEPIKERreg.AutoSize = True
+        Me.lbl21DATETIMEPIKERreg.Location = New System.Drawing.Point(837, 418)
+        Me.lbl21DATETIMEPIKERreg.Name = "lbl21DATETIMEPIKERreg"
+        Me.lbl21DATETIMEPIKERreg.Text = "Date"
+        '
         'DATETIMEPIKERreg
         '
-        Me.DATETIMEPIKERreg.Location = New System.Drawing.Point(837, 282)
+        Me.DATETIMEPIKERreg.Location = New System.Drawing.Point(837, 432)
         Me.DATETIMEPIKERreg.Name = "DATETIMEPIKERreg"
         Me.DATETIMEPIKERreg.Size = New System.Drawing.Size(155, 24)
         Me.DATETIMEPIKERreg.TabIndex = 59
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(12, 312)
+        Me.CheckBox1.Location = New System.Drawing.Point(12, 462)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 60
@@ -525,7 +949,7 @@ Partial Class saleentrywhopos
         '
         'CheckBox3
         '
-        Me.CheckBox3.Location = New System.Drawing.Point(177, 312)
+        Me.CheckBox3.Location = New System.Drawing.Point(177, 462)
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox3.TabIndex = 61
@@ -534,7 +958,7 @@ Partial Class saleentrywhopos
         '
         'CheckBox4
         '
-        Me.CheckBox4.Location = New System.Drawing.Point(342, 312)
+        Me.CheckBox4.Location = New System.Drawing.Point(342, 462)
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox4.TabIndex = 62
@@ -543,7 +967,7 @@ Partial Class saleentrywhopos
         '
         'CheckBox6
         '
-        Me.CheckBox6.Location = New System.Drawing.Point(507, 312)
+        Me.CheckBox6.Location = New System.Drawing.Point(507, 462)
         Me.CheckBox6.Name = "CheckBox6"
         Me.CheckBox6.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox6.TabIndex = 63
@@ -552,7 +976,7 @@ Partial Class saleentrywhopos
         '
         'RadioButton1
         '
-        Me.RadioButton1.Location = New System.Drawing.Point(672, 312)
+        Me.RadioButton1.Location = New System.Drawing.Point(672, 462)
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(155, 24)
         Me.RadioButton1.TabIndex = 64
@@ -561,7 +985,7 @@ Partial Class saleentrywhopos
         '
         'btndel
         '
-        Me.btndel.Location = New System.Drawing.Point(837, 312)
+        Me.btndel.Location = New System.Drawing.Point(837, 462)
         Me.btndel.Name = "btndel"
         Me.btndel.Size = New System.Drawing.Size(155, 24)
         Me.btndel.TabIndex = 65
@@ -570,7 +994,7 @@ Partial Class saleentrywhopos
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(12, 342)
+        Me.Button1.Location = New System.Drawing.Point(12, 492)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 66
@@ -579,7 +1003,7 @@ Partial Class saleentrywhopos
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(177, 342)
+        Me.Button2.Location = New System.Drawing.Point(177, 492)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 67
@@ -588,14 +1012,14 @@ Partial Class saleentrywhopos
         '
         'RichTextBox1
         '
-        Me.RichTextBox1.Location = New System.Drawing.Point(342, 342)
+        Me.RichTextBox1.Location = New System.Drawing.Point(342, 492)
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(155, 60)
         Me.RichTextBox1.TabIndex = 68
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(507, 342)
+        Me.GroupBox1.Location = New System.Drawing.Point(507, 492)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 69
@@ -604,7 +1028,7 @@ Partial Class saleentrywhopos
         '
         'GroupBox3
         '
-        Me.GroupBox3.Location = New System.Drawing.Point(672, 342)
+        Me.GroupBox3.Location = New System.Drawing.Point(672, 492)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 70
@@ -613,7 +1037,7 @@ Partial Class saleentrywhopos
         '
         'GroupBox5
         '
-        Me.GroupBox5.Location = New System.Drawing.Point(837, 342)
+        Me.GroupBox5.Location = New System.Drawing.Point(837, 492)
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox5.TabIndex = 71
@@ -622,7 +1046,7 @@ Partial Class saleentrywhopos
         '
         'GroupBox6
         '
-        Me.GroupBox6.Location = New System.Drawing.Point(12, 408)
+        Me.GroupBox6.Location = New System.Drawing.Point(12, 558)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox6.TabIndex = 72
@@ -631,7 +1055,7 @@ Partial Class saleentrywhopos
         '
         'GroupBox8
         '
-        Me.GroupBox8.Location = New System.Drawing.Point(177, 408)
+        Me.GroupBox8.Location = New System.Drawing.Point(177, 558)
         Me.GroupBox8.Name = "GroupBox8"
         Me.GroupBox8.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox8.TabIndex = 73
@@ -643,7 +1067,7 @@ Partial Class saleentrywhopos
         Me.DataGridView1ALLNOBATCH.AllowUserToAddRows = False
         Me.DataGridView1ALLNOBATCH.ColumnCount = 12
         Me.DataGridView1ALLNOBATCH.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1ALLNOBATCH.Location = New System.Drawing.Point(12, 480)
+        Me.DataGridView1ALLNOBATCH.Location = New System.Drawing.Point(12, 630)
         Me.DataGridView1ALLNOBATCH.Name = "DataGridView1ALLNOBATCH"
         Me.DataGridView1ALLNOBATCH.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1ALLNOBATCH.TabIndex = 74
@@ -653,7 +1077,7 @@ Partial Class saleentrywhopos
         Me.DataGridView1itemsale.AllowUserToAddRows = False
         Me.DataGridView1itemsale.ColumnCount = 30
         Me.DataGridView1itemsale.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1itemsale.Location = New System.Drawing.Point(12, 672)
+        Me.DataGridView1itemsale.Location = New System.Drawing.Point(12, 822)
         Me.DataGridView1itemsale.Name = "DataGridView1itemsale"
         Me.DataGridView1itemsale.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1itemsale.TabIndex = 75
@@ -663,7 +1087,7 @@ Partial Class saleentrywhopos
         Me.DataGridView1previes.AllowUserToAddRows = False
         Me.DataGridView1previes.ColumnCount = 3
         Me.DataGridView1previes.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1previes.Location = New System.Drawing.Point(12, 864)
+        Me.DataGridView1previes.Location = New System.Drawing.Point(12, 1014)
         Me.DataGridView1previes.Name = "DataGridView1previes"
         Me.DataGridView1previes.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1previes.TabIndex = 76
@@ -673,7 +1097,7 @@ Partial Class saleentrywhopos
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 660)
+        Me.ClientSize = New System.Drawing.Size(1004, 810)
         Me.Controls.Add(Me.DataGridView1previes)
         Me.Controls.Add(Me.DataGridView1itemsale)
         Me.Controls.Add(Me.DataGridView1ALLNOBATCH)
@@ -692,60 +1116,113 @@ Partial Class saleentrywhopos
         Me.Controls.Add(Me.CheckBox3)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.DATETIMEPIKERreg)
+        Me.Controls.Add(Me.lbl21DATETIMEPIKERreg)
         Me.Controls.Add(Me.DateTimePicker1)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.cmbrefby)
+        Me.Controls.Add(Me.lbl21cmbrefby)
         Me.Controls.Add(Me.cmbinvmode)
+        Me.Controls.Add(Me.lbl21cmbinvmode)
         Me.Controls.Add(Me.cmbinvformat)
+        Me.Controls.Add(Me.lbl21cmbinvformat)
         Me.Controls.Add(Me.txtvehicalno)
+        Me.Controls.Add(Me.lbl21txtvehicalno)
         Me.Controls.Add(Me.txttranportname)
+        Me.Controls.Add(Me.lbl21txttranportname)
         Me.Controls.Add(Me.txttotalqty)
+        Me.Controls.Add(Me.lbl21txttotalqty)
         Me.Controls.Add(Me.txttime)
+        Me.Controls.Add(Me.lbl21txttime)
         Me.Controls.Add(Me.txttermofdelivery)
+        Me.Controls.Add(Me.lbl21txttermofdelivery)
         Me.Controls.Add(Me.txttax)
+        Me.Controls.Add(Me.lbl21txttax)
         Me.Controls.Add(Me.txtseries)
+        Me.Controls.Add(Me.lbl21txtseries)
         Me.Controls.Add(Me.txtsalerate)
+        Me.Controls.Add(Me.lbl21txtsalerate)
         Me.Controls.Add(Me.txtrounded)
+        Me.Controls.Add(Me.lbl21txtrounded)
         Me.Controls.Add(Me.txtroadpermitno)
+        Me.Controls.Add(Me.lbl21txtroadpermitno)
         Me.Controls.Add(Me.txtreceiveamt)
+        Me.Controls.Add(Me.lbl21txtreceiveamt)
         Me.Controls.Add(Me.txtrecbalance)
+        Me.Controls.Add(Me.lbl21txtrecbalance)
         Me.Controls.Add(Me.txtqty)
+        Me.Controls.Add(Me.lbl21txtqty)
         Me.Controls.Add(Me.txtproductname)
+        Me.Controls.Add(Me.lbl21txtproductname)
         Me.Controls.Add(Me.txtpartybalance)
+        Me.Controls.Add(Me.lbl21txtpartybalance)
         Me.Controls.Add(Me.txtotherrec)
+        Me.Controls.Add(Me.lbl21txtotherrec)
         Me.Controls.Add(Me.txtorderno)
+        Me.Controls.Add(Me.lbl21txtorderno)
         Me.Controls.Add(Me.txtnotes)
+        Me.Controls.Add(Me.lbl21txtnotes)
         Me.Controls.Add(Me.txtnetamt)
+        Me.Controls.Add(Me.lbl21txtnetamt)
         Me.Controls.Add(Me.txtname)
+        Me.Controls.Add(Me.lbl21txtname)
         Me.Controls.Add(Me.txtmrpvalue)
+        Me.Controls.Add(Me.lbl21txtmrpvalue)
         Me.Controls.Add(Me.txtmrp)
+        Me.Controls.Add(Me.lbl21txtmrp)
         Me.Controls.Add(Me.txtmobno)
+        Me.Controls.Add(Me.lbl21txtmobno)
         Me.Controls.Add(Me.txtitemnotes2)
+        Me.Controls.Add(Me.lbl21txtitemnotes2)
         Me.Controls.Add(Me.txtitemnotes1)
+        Me.Controls.Add(Me.lbl21txtitemnotes1)
         Me.Controls.Add(Me.txtinvno)
+        Me.Controls.Add(Me.lbl21txtinvno)
         Me.Controls.Add(Me.txtgstper)
+        Me.Controls.Add(Me.lbl21txtgstper)
         Me.Controls.Add(Me.txtfrieghtamt)
+        Me.Controls.Add(Me.lbl21txtfrieghtamt)
         Me.Controls.Add(Me.txtfree)
+        Me.Controls.Add(Me.lbl21txtfree)
         Me.Controls.Add(Me.txtewaybillno)
+        Me.Controls.Add(Me.lbl21txtewaybillno)
         Me.Controls.Add(Me.txtentryno)
+        Me.Controls.Add(Me.lbl21txtentryno)
         Me.Controls.Add(Me.txtdisper)
+        Me.Controls.Add(Me.lbl21txtdisper)
         Me.Controls.Add(Me.txtdispatchthrough)
+        Me.Controls.Add(Me.lbl21txtdispatchthrough)
         Me.Controls.Add(Me.txtdispatchdocno)
+        Me.Controls.Add(Me.lbl21txtdispatchdocno)
         Me.Controls.Add(Me.txtdisamt)
+        Me.Controls.Add(Me.lbl21txtdisamt)
         Me.Controls.Add(Me.txtdis)
+        Me.Controls.Add(Me.lbl21txtdis)
         Me.Controls.Add(Me.txtdestination)
+        Me.Controls.Add(Me.lbl21txtdestination)
         Me.Controls.Add(Me.txtchallanno)
+        Me.Controls.Add(Me.lbl21txtchallanno)
         Me.Controls.Add(Me.txtcashdisper)
+        Me.Controls.Add(Me.lbl21txtcashdisper)
         Me.Controls.Add(Me.txtcashdisamt)
+        Me.Controls.Add(Me.lbl21txtcashdisamt)
         Me.Controls.Add(Me.txtboxpack)
+        Me.Controls.Add(Me.lbl21txtboxpack)
         Me.Controls.Add(Me.txtboxenter)
+        Me.Controls.Add(Me.lbl21txtboxenter)
         Me.Controls.Add(Me.txtbatchstock)
+        Me.Controls.Add(Me.lbl21txtbatchstock)
         Me.Controls.Add(Me.txtbatchno)
+        Me.Controls.Add(Me.lbl21txtbatchno)
         Me.Controls.Add(Me.txtascmaxno)
+        Me.Controls.Add(Me.lbl21txtascmaxno)
         Me.Controls.Add(Me.txtamt)
+        Me.Controls.Add(Me.lbl21txtamt)
         Me.Controls.Add(Me.txtadj)
+        Me.Controls.Add(Me.lbl21txtadj)
         Me.Controls.Add(Me.txtaddress2)
+        Me.Controls.Add(Me.lbl21txtaddress2)
         Me.Controls.Add(Me.txtaddress1)
+        Me.Controls.Add(Me.lbl21txtaddress1)
         Me.Controls.Add(Me.Label68)
         Me.Controls.Add(Me.Label67)
         Me.Controls.Add(Me.Label17)
@@ -760,6 +1237,59 @@ Partial Class saleentrywhopos
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21txtaddress1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtaddress2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtadj As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtascmaxno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtbatchno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtbatchstock As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtboxenter As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtboxpack As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcashdisamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcashdisper As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtchallanno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtdestination As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtdis As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtdisamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtdispatchdocno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtdispatchthrough As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtdisper As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtentryno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtewaybillno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtfree As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtfrieghtamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtgstper As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtinvno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtitemnotes1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtitemnotes2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtmobno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtmrp As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtmrpvalue As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtnetamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtnotes As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtorderno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtotherrec As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpartybalance As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtproductname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtqty As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtrecbalance As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtreceiveamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtroadpermitno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtrounded As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtsalerate As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtseries As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttax As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttermofdelivery As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttime As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttotalqty As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttranportname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtvehicalno As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbinvformat As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbinvmode As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrefby As System.Windows.Forms.Label
+    Friend WithEvents lbl21DATETIMEPIKERreg As System.Windows.Forms.Label
 
     Friend WithEvents Label67 As System.Windows.Forms.Label
     Friend WithEvents btndel As System.Windows.Forms.Button

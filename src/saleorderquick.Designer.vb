@@ -23,11 +23,19 @@ Partial Class saleorderquick
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.txtname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtname = New System.Windows.Forms.Label()
         Me.SuspendLayout()
+        '
+        'lbl21txtname
+        '
+        Me.lbl21txtname.AutoSize = True
+        Me.lbl21txtname.Location = New System.Drawing.Point(10, 11)
+        Me.lbl21txtname.Name = "lbl21txtname"
+        Me.lbl21txtname.Text = "Name"
         '
         'txtname
         '
-        Me.txtname.Location = New System.Drawing.Point(10, 10)
+        Me.txtname.Location = New System.Drawing.Point(10, 25)
         Me.txtname.Name = "txtname"
         Me.txtname.Size = New System.Drawing.Size(465, 22)
         Me.txtname.TabIndex = 0
@@ -37,8 +45,9 @@ Partial Class saleorderquick
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(500, 60)
+        Me.ClientSize = New System.Drawing.Size(500, 75)
         Me.Controls.Add(Me.txtname)
+        Me.Controls.Add(Me.lbl21txtname)
         Me.Name = "saleorderquick"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "saleorderquick"
@@ -46,5 +55,6 @@ Partial Class saleorderquick
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21txtname As System.Windows.Forms.Label
     Friend WithEvents txtname As System.Windows.Forms.TextBox
 End Class

@@ -34,6 +34,7 @@ Partial Class saleposouick
         Me.Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.txtproductname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtproductname = New System.Windows.Forms.Label()
         CType(Me.DataGridView1ALLNOBATCH, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -41,7 +42,7 @@ Partial Class saleposouick
         '
         Me.DataGridView1ALLNOBATCH.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1ALLNOBATCH.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7, Me.Column8, Me.Column9, Me.Column10})
-        Me.DataGridView1ALLNOBATCH.Location = New System.Drawing.Point(12, 50)
+        Me.DataGridView1ALLNOBATCH.Location = New System.Drawing.Point(12, 65)
         Me.DataGridView1ALLNOBATCH.Name = "DataGridView1ALLNOBATCH"
         Me.DataGridView1ALLNOBATCH.Size = New System.Drawing.Size(776, 200)
         Me.DataGridView1ALLNOBATCH.TabIndex = 0
@@ -96,9 +97,16 @@ Partial Class saleposouick
         Me.Column10.HeaderText = "Column10"
         Me.Column10.Name = "Column10"
         '
+        'lbl21txtproductname
+        '
+        Me.lbl21txtproductname.AutoSize = True
+        Me.lbl21txtproductname.Location = New System.Drawing.Point(12, 13)
+        Me.lbl21txtproductname.Name = "lbl21txtproductname"
+        Me.lbl21txtproductname.Text = "Product Name"
+        '
         'txtproductname
         '
-        Me.txtproductname.Location = New System.Drawing.Point(12, 12)
+        Me.txtproductname.Location = New System.Drawing.Point(12, 27)
         Me.txtproductname.Name = "txtproductname"
         Me.txtproductname.Size = New System.Drawing.Size(240, 20)
         Me.txtproductname.TabIndex = 1
@@ -107,8 +115,9 @@ Partial Class saleposouick
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(800, 274)
+        Me.ClientSize = New System.Drawing.Size(800, 289)
         Me.Controls.Add(Me.txtproductname)
+        Me.Controls.Add(Me.lbl21txtproductname)
         Me.Controls.Add(Me.DataGridView1ALLNOBATCH)
         Me.Name = "saleposouick"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -117,6 +126,7 @@ Partial Class saleposouick
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents lbl21txtproductname As System.Windows.Forms.Label
     Friend WithEvents DataGridView1ALLNOBATCH As System.Windows.Forms.DataGridView
     Friend WithEvents Column1 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column2 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -13,25 +13,45 @@ Partial Class salereportwholsale
         Me.TextBox4 = New System.Windows.Forms.TextBox()
         Me.TextBox5 = New System.Windows.Forms.TextBox()
         Me.txtcnadjamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcnadjamt = New System.Windows.Forms.Label()
         Me.txtcnamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcnamt = New System.Windows.Forms.Label()
         Me.txtcndisamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcndisamt = New System.Windows.Forms.Label()
         Me.txtcnfrieght = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcnfrieght = New System.Windows.Forms.Label()
         Me.txtcnnetamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcnnetamt = New System.Windows.Forms.Label()
         Me.txtcnround = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcnround = New System.Windows.Forms.Label()
         Me.txtcntaxamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcntaxamt = New System.Windows.Forms.Label()
         Me.txtcramt = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcramt = New System.Windows.Forms.Label()
         Me.txtfrieght = New System.Windows.Forms.TextBox()
+        Me.lbl21txtfrieght = New System.Windows.Forms.Label()
         Me.txtnetsaletotal = New System.Windows.Forms.TextBox()
+        Me.lbl21txtnetsaletotal = New System.Windows.Forms.Label()
         Me.txtregno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtregno = New System.Windows.Forms.Label()
         Me.txtround = New System.Windows.Forms.TextBox()
+        Me.lbl21txtround = New System.Windows.Forms.Label()
         Me.txttotaladj = New System.Windows.Forms.TextBox()
+        Me.lbl21txttotaladj = New System.Windows.Forms.Label()
         Me.txttotalamt = New System.Windows.Forms.TextBox()
+        Me.lbl21txttotalamt = New System.Windows.Forms.Label()
         Me.txttotaldis = New System.Windows.Forms.TextBox()
+        Me.lbl21txttotaldis = New System.Windows.Forms.Label()
         Me.txttotaltax = New System.Windows.Forms.TextBox()
+        Me.lbl21txttotaltax = New System.Windows.Forms.Label()
         Me.cmbinvmode = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbinvmode = New System.Windows.Forms.Label()
         Me.cmbrefby = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbrefby = New System.Windows.Forms.Label()
         Me.DateTimePicker1from = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DateTimePicker1from = New System.Windows.Forms.Label()
         Me.DateTimePicker1to = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DateTimePicker1to = New System.Windows.Forms.Label()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
         Me.chkerrorhighlight = New System.Windows.Forms.CheckBox()
@@ -56,7 +76,7 @@ Partial Class salereportwholsale
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(12, 12)
+        Me.Label3.Location = New System.Drawing.Point(12, 27)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(155, 24)
         Me.Label3.TabIndex = 0
@@ -64,175 +84,315 @@ Partial Class salereportwholsale
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(177, 12)
+        Me.TextBox2.Location = New System.Drawing.Point(177, 27)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(155, 24)
         Me.TextBox2.TabIndex = 1
         '
         'TextBox3
         '
-        Me.TextBox3.Location = New System.Drawing.Point(342, 12)
+        Me.TextBox3.Location = New System.Drawing.Point(342, 27)
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(155, 24)
         Me.TextBox3.TabIndex = 2
         '
         'TextBox4
         '
-        Me.TextBox4.Location = New System.Drawing.Point(507, 12)
+        Me.TextBox4.Location = New System.Drawing.Point(507, 27)
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(155, 24)
         Me.TextBox4.TabIndex = 3
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(672, 12)
+        Me.TextBox5.Location = New System.Drawing.Point(672, 27)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(155, 24)
         Me.TextBox5.TabIndex = 4
         '
+        'lbl21txtcnadjamt
+        '
+        Me.lbl21txtcnadjamt.AutoSize = True
+        Me.lbl21txtcnadjamt.Location = New System.Drawing.Point(837, 13)
+        Me.lbl21txtcnadjamt.Name = "lbl21txtcnadjamt"
+        Me.lbl21txtcnadjamt.Text = "Cnadjamt"
+        '
         'txtcnadjamt
         '
-        Me.txtcnadjamt.Location = New System.Drawing.Point(837, 12)
+        Me.txtcnadjamt.Location = New System.Drawing.Point(837, 27)
         Me.txtcnadjamt.Name = "txtcnadjamt"
         Me.txtcnadjamt.Size = New System.Drawing.Size(155, 24)
         Me.txtcnadjamt.TabIndex = 5
         '
+        'lbl21txtcnamt
+        '
+        Me.lbl21txtcnamt.AutoSize = True
+        Me.lbl21txtcnamt.Location = New System.Drawing.Point(12, 58)
+        Me.lbl21txtcnamt.Name = "lbl21txtcnamt"
+        Me.lbl21txtcnamt.Text = "Cnamt"
+        '
         'txtcnamt
         '
-        Me.txtcnamt.Location = New System.Drawing.Point(12, 42)
+        Me.txtcnamt.Location = New System.Drawing.Point(12, 72)
         Me.txtcnamt.Name = "txtcnamt"
         Me.txtcnamt.Size = New System.Drawing.Size(155, 24)
         Me.txtcnamt.TabIndex = 6
         '
+        'lbl21txtcndisamt
+        '
+        Me.lbl21txtcndisamt.AutoSize = True
+        Me.lbl21txtcndisamt.Location = New System.Drawing.Point(177, 58)
+        Me.lbl21txtcndisamt.Name = "lbl21txtcndisamt"
+        Me.lbl21txtcndisamt.Text = "Cndisamt"
+        '
         'txtcndisamt
         '
-        Me.txtcndisamt.Location = New System.Drawing.Point(177, 42)
+        Me.txtcndisamt.Location = New System.Drawing.Point(177, 72)
         Me.txtcndisamt.Name = "txtcndisamt"
         Me.txtcndisamt.Size = New System.Drawing.Size(155, 24)
         Me.txtcndisamt.TabIndex = 7
         '
+        'lbl21txtcnfrieght
+        '
+        Me.lbl21txtcnfrieght.AutoSize = True
+        Me.lbl21txtcnfrieght.Location = New System.Drawing.Point(342, 58)
+        Me.lbl21txtcnfrieght.Name = "lbl21txtcnfrieght"
+        Me.lbl21txtcnfrieght.Text = "Cnfrieght"
+        '
         'txtcnfrieght
         '
-        Me.txtcnfrieght.Location = New System.Drawing.Point(342, 42)
+        Me.txtcnfrieght.Location = New System.Drawing.Point(342, 72)
         Me.txtcnfrieght.Name = "txtcnfrieght"
         Me.txtcnfrieght.Size = New System.Drawing.Size(155, 24)
         Me.txtcnfrieght.TabIndex = 8
         '
+        'lbl21txtcnnetamt
+        '
+        Me.lbl21txtcnnetamt.AutoSize = True
+        Me.lbl21txtcnnetamt.Location = New System.Drawing.Point(507, 58)
+        Me.lbl21txtcnnetamt.Name = "lbl21txtcnnetamt"
+        Me.lbl21txtcnnetamt.Text = "Cnnetamt"
+        '
         'txtcnnetamt
         '
-        Me.txtcnnetamt.Location = New System.Drawing.Point(507, 42)
+        Me.txtcnnetamt.Location = New System.Drawing.Point(507, 72)
         Me.txtcnnetamt.Name = "txtcnnetamt"
         Me.txtcnnetamt.Size = New System.Drawing.Size(155, 24)
         Me.txtcnnetamt.TabIndex = 9
         '
+        'lbl21txtcnround
+        '
+        Me.lbl21txtcnround.AutoSize = True
+        Me.lbl21txtcnround.Location = New System.Drawing.Point(672, 58)
+        Me.lbl21txtcnround.Name = "lbl21txtcnround"
+        Me.lbl21txtcnround.Text = "Cnround"
+        '
         'txtcnround
         '
-        Me.txtcnround.Location = New System.Drawing.Point(672, 42)
+        Me.txtcnround.Location = New System.Drawing.Point(672, 72)
         Me.txtcnround.Name = "txtcnround"
         Me.txtcnround.Size = New System.Drawing.Size(155, 24)
         Me.txtcnround.TabIndex = 10
         '
+        'lbl21txtcntaxamt
+        '
+        Me.lbl21txtcntaxamt.AutoSize = True
+        Me.lbl21txtcntaxamt.Location = New System.Drawing.Point(837, 58)
+        Me.lbl21txtcntaxamt.Name = "lbl21txtcntaxamt"
+        Me.lbl21txtcntaxamt.Text = "Cntaxamt"
+        '
         'txtcntaxamt
         '
-        Me.txtcntaxamt.Location = New System.Drawing.Point(837, 42)
+        Me.txtcntaxamt.Location = New System.Drawing.Point(837, 72)
         Me.txtcntaxamt.Name = "txtcntaxamt"
         Me.txtcntaxamt.Size = New System.Drawing.Size(155, 24)
         Me.txtcntaxamt.TabIndex = 11
         '
+        'lbl21txtcramt
+        '
+        Me.lbl21txtcramt.AutoSize = True
+        Me.lbl21txtcramt.Location = New System.Drawing.Point(12, 103)
+        Me.lbl21txtcramt.Name = "lbl21txtcramt"
+        Me.lbl21txtcramt.Text = "Cr Amount"
+        '
         'txtcramt
         '
-        Me.txtcramt.Location = New System.Drawing.Point(12, 72)
+        Me.txtcramt.Location = New System.Drawing.Point(12, 117)
         Me.txtcramt.Name = "txtcramt"
         Me.txtcramt.Size = New System.Drawing.Size(155, 24)
         Me.txtcramt.TabIndex = 12
         '
+        'lbl21txtfrieght
+        '
+        Me.lbl21txtfrieght.AutoSize = True
+        Me.lbl21txtfrieght.Location = New System.Drawing.Point(177, 103)
+        Me.lbl21txtfrieght.Name = "lbl21txtfrieght"
+        Me.lbl21txtfrieght.Text = "Frieght"
+        '
         'txtfrieght
         '
-        Me.txtfrieght.Location = New System.Drawing.Point(177, 72)
+        Me.txtfrieght.Location = New System.Drawing.Point(177, 117)
         Me.txtfrieght.Name = "txtfrieght"
         Me.txtfrieght.Size = New System.Drawing.Size(155, 24)
         Me.txtfrieght.TabIndex = 13
         '
+        'lbl21txtnetsaletotal
+        '
+        Me.lbl21txtnetsaletotal.AutoSize = True
+        Me.lbl21txtnetsaletotal.Location = New System.Drawing.Point(342, 103)
+        Me.lbl21txtnetsaletotal.Name = "lbl21txtnetsaletotal"
+        Me.lbl21txtnetsaletotal.Text = "Net Sale Total"
+        '
         'txtnetsaletotal
         '
-        Me.txtnetsaletotal.Location = New System.Drawing.Point(342, 72)
+        Me.txtnetsaletotal.Location = New System.Drawing.Point(342, 117)
         Me.txtnetsaletotal.Name = "txtnetsaletotal"
         Me.txtnetsaletotal.Size = New System.Drawing.Size(155, 24)
         Me.txtnetsaletotal.TabIndex = 14
         '
+        'lbl21txtregno
+        '
+        Me.lbl21txtregno.AutoSize = True
+        Me.lbl21txtregno.Location = New System.Drawing.Point(507, 103)
+        Me.lbl21txtregno.Name = "lbl21txtregno"
+        Me.lbl21txtregno.Text = "Reg No"
+        '
         'txtregno
         '
-        Me.txtregno.Location = New System.Drawing.Point(507, 72)
+        Me.txtregno.Location = New System.Drawing.Point(507, 117)
         Me.txtregno.Name = "txtregno"
         Me.txtregno.Size = New System.Drawing.Size(155, 24)
         Me.txtregno.TabIndex = 15
         '
+        'lbl21txtround
+        '
+        Me.lbl21txtround.AutoSize = True
+        Me.lbl21txtround.Location = New System.Drawing.Point(672, 103)
+        Me.lbl21txtround.Name = "lbl21txtround"
+        Me.lbl21txtround.Text = "Round"
+        '
         'txtround
         '
-        Me.txtround.Location = New System.Drawing.Point(672, 72)
+        Me.txtround.Location = New System.Drawing.Point(672, 117)
         Me.txtround.Name = "txtround"
         Me.txtround.Size = New System.Drawing.Size(155, 24)
         Me.txtround.TabIndex = 16
         '
+        'lbl21txttotaladj
+        '
+        Me.lbl21txttotaladj.AutoSize = True
+        Me.lbl21txttotaladj.Location = New System.Drawing.Point(837, 103)
+        Me.lbl21txttotaladj.Name = "lbl21txttotaladj"
+        Me.lbl21txttotaladj.Text = "Totaladj"
+        '
         'txttotaladj
         '
-        Me.txttotaladj.Location = New System.Drawing.Point(837, 72)
+        Me.txttotaladj.Location = New System.Drawing.Point(837, 117)
         Me.txttotaladj.Name = "txttotaladj"
         Me.txttotaladj.Size = New System.Drawing.Size(155, 24)
         Me.txttotaladj.TabIndex = 17
         '
+        'lbl21txttotalamt
+        '
+        Me.lbl21txttotalamt.AutoSize = True
+        Me.lbl21txttotalamt.Location = New System.Drawing.Point(12, 148)
+        Me.lbl21txttotalamt.Name = "lbl21txttotalamt"
+        Me.lbl21txttotalamt.Text = "Totalamt"
+        '
         'txttotalamt
         '
-        Me.txttotalamt.Location = New System.Drawing.Point(12, 102)
+        Me.txttotalamt.Location = New System.Drawing.Point(12, 162)
         Me.txttotalamt.Name = "txttotalamt"
         Me.txttotalamt.Size = New System.Drawing.Size(155, 24)
         Me.txttotalamt.TabIndex = 18
         '
+        'lbl21txttotaldis
+        '
+        Me.lbl21txttotaldis.AutoSize = True
+        Me.lbl21txttotaldis.Location = New System.Drawing.Point(177, 148)
+        Me.lbl21txttotaldis.Name = "lbl21txttotaldis"
+        Me.lbl21txttotaldis.Text = "Total Discount"
+        '
         'txttotaldis
         '
-        Me.txttotaldis.Location = New System.Drawing.Point(177, 102)
+        Me.txttotaldis.Location = New System.Drawing.Point(177, 162)
         Me.txttotaldis.Name = "txttotaldis"
         Me.txttotaldis.Size = New System.Drawing.Size(155, 24)
         Me.txttotaldis.TabIndex = 19
         '
+        'lbl21txttotaltax
+        '
+        Me.lbl21txttotaltax.AutoSize = True
+        Me.lbl21txttotaltax.Location = New System.Drawing.Point(342, 148)
+        Me.lbl21txttotaltax.Name = "lbl21txttotaltax"
+        Me.lbl21txttotaltax.Text = "Total Tax"
+        '
         'txttotaltax
         '
-        Me.txttotaltax.Location = New System.Drawing.Point(342, 102)
+        Me.txttotaltax.Location = New System.Drawing.Point(342, 162)
         Me.txttotaltax.Name = "txttotaltax"
         Me.txttotaltax.Size = New System.Drawing.Size(155, 24)
         Me.txttotaltax.TabIndex = 20
         '
+        'lbl21cmbinvmode
+        '
+        Me.lbl21cmbinvmode.AutoSize = True
+        Me.lbl21cmbinvmode.Location = New System.Drawing.Point(507, 148)
+        Me.lbl21cmbinvmode.Name = "lbl21cmbinvmode"
+        Me.lbl21cmbinvmode.Text = "Inv Mode"
+        '
         'cmbinvmode
         '
-        Me.cmbinvmode.Location = New System.Drawing.Point(507, 102)
+        Me.cmbinvmode.Location = New System.Drawing.Point(507, 162)
         Me.cmbinvmode.Name = "cmbinvmode"
         Me.cmbinvmode.Size = New System.Drawing.Size(155, 24)
         Me.cmbinvmode.TabIndex = 21
         '
+        'lbl21cmbrefby
+        '
+        Me.lbl21cmbrefby.AutoSize = True
+        Me.lbl21cmbrefby.Location = New System.Drawing.Point(672, 148)
+        Me.lbl21cmbrefby.Name = "lbl21cmbrefby"
+        Me.lbl21cmbrefby.Text = "Dr Name"
+        '
         'cmbrefby
         '
-        Me.cmbrefby.Location = New System.Drawing.Point(672, 102)
+        Me.cmbrefby.Location = New System.Drawing.Point(672, 162)
         Me.cmbrefby.Name = "cmbrefby"
         Me.cmbrefby.Size = New System.Drawing.Size(155, 24)
         Me.cmbrefby.TabIndex = 22
         '
+        'lbl21DateTimePicker1from
+        '
+        Me.lbl21DateTimePicker1from.AutoSize = True
+        Me.lbl21DateTimePicker1from.Location = New System.Drawing.Point(837, 148)
+        Me.lbl21DateTimePicker1from.Name = "lbl21DateTimePicker1from"
+        Me.lbl21DateTimePicker1from.Text = "From"
+        '
         'DateTimePicker1from
         '
-        Me.DateTimePicker1from.Location = New System.Drawing.Point(837, 102)
+        Me.DateTimePicker1from.Location = New System.Drawing.Point(837, 162)
         Me.DateTimePicker1from.Name = "DateTimePicker1from"
         Me.DateTimePicker1from.Size = New System.Drawing.Size(155, 24)
         Me.DateTimePicker1from.TabIndex = 23
         '
+        'lbl21DateTimePicker1to
+        '
+        Me.lbl21DateTimePicker1to.AutoSize = True
+        Me.lbl21DateTimePicker1to.Location = New System.Drawing.Point(12, 193)
+        Me.lbl21DateTimePicker1to.Name = "lbl21DateTimePicker1to"
+        Me.lbl21DateTimePicker1to.Text = "To"
+        '
         'DateTimePicker1to
         '
-        Me.DateTimePicker1to.Location = New System.Drawing.Point(12, 132)
+        Me.DateTimePicker1to.Location = New System.Drawing.Point(12, 207)
         Me.DateTimePicker1to.Name = "DateTimePicker1to"
         Me.DateTimePicker1to.Size = New System.Drawing.Size(155, 24)
         Me.DateTimePicker1to.TabIndex = 24
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(177, 132)
+        Me.CheckBox1.Location = New System.Drawing.Point(177, 207)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 25
@@ -241,7 +401,7 @@ Partial Class salereportwholsale
         '
         'CheckBox2
         '
-        Me.CheckBox2.Location = New System.Drawing.Point(342, 132)
+        Me.CheckBox2.Location = New System.Drawing.Point(342, 207)
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox2.TabIndex = 26
@@ -250,7 +410,7 @@ Partial Class salereportwholsale
         '
         'chkerrorhighlight
         '
-        Me.chkerrorhighlight.Location = New System.Drawing.Point(507, 132)
+        Me.chkerrorhighlight.Location = New System.Drawing.Point(507, 207)
         Me.chkerrorhighlight.Name = "chkerrorhighlight"
         Me.chkerrorhighlight.Size = New System.Drawing.Size(155, 24)
         Me.chkerrorhighlight.TabIndex = 27
@@ -259,7 +419,7 @@ Partial Class salereportwholsale
         '
         'chkinclusivevalue
         '
-        Me.chkinclusivevalue.Location = New System.Drawing.Point(672, 132)
+        Me.chkinclusivevalue.Location = New System.Drawing.Point(672, 207)
         Me.chkinclusivevalue.Name = "chkinclusivevalue"
         Me.chkinclusivevalue.Size = New System.Drawing.Size(155, 24)
         Me.chkinclusivevalue.TabIndex = 28
@@ -268,7 +428,7 @@ Partial Class salereportwholsale
         '
         'LinkLabel1
         '
-        Me.LinkLabel1.Location = New System.Drawing.Point(837, 132)
+        Me.LinkLabel1.Location = New System.Drawing.Point(837, 207)
         Me.LinkLabel1.Name = "LinkLabel1"
         Me.LinkLabel1.Size = New System.Drawing.Size(155, 24)
         Me.LinkLabel1.TabIndex = 29
@@ -276,7 +436,7 @@ Partial Class salereportwholsale
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(12, 162)
+        Me.Button2.Location = New System.Drawing.Point(12, 237)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 30
@@ -285,7 +445,7 @@ Partial Class salereportwholsale
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(177, 162)
+        Me.Button3.Location = New System.Drawing.Point(177, 237)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 31
@@ -294,7 +454,7 @@ Partial Class salereportwholsale
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(342, 162)
+        Me.Button4.Location = New System.Drawing.Point(342, 237)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 32
@@ -303,7 +463,7 @@ Partial Class salereportwholsale
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(507, 162)
+        Me.Button5.Location = New System.Drawing.Point(507, 237)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 33
@@ -312,7 +472,7 @@ Partial Class salereportwholsale
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(672, 162)
+        Me.Button6.Location = New System.Drawing.Point(672, 237)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 34
@@ -321,7 +481,7 @@ Partial Class salereportwholsale
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(837, 162)
+        Me.Button7.Location = New System.Drawing.Point(837, 237)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 35
@@ -330,14 +490,14 @@ Partial Class salereportwholsale
         '
         'RichTextBox1
         '
-        Me.RichTextBox1.Location = New System.Drawing.Point(12, 192)
+        Me.RichTextBox1.Location = New System.Drawing.Point(12, 267)
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(155, 60)
         Me.RichTextBox1.TabIndex = 36
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(177, 192)
+        Me.GroupBox1.Location = New System.Drawing.Point(177, 267)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 37
@@ -346,7 +506,7 @@ Partial Class salereportwholsale
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(342, 192)
+        Me.GroupBox2.Location = New System.Drawing.Point(342, 267)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 38
@@ -355,7 +515,7 @@ Partial Class salereportwholsale
         '
         'GroupBox3
         '
-        Me.GroupBox3.Location = New System.Drawing.Point(507, 192)
+        Me.GroupBox3.Location = New System.Drawing.Point(507, 267)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 39
@@ -364,7 +524,7 @@ Partial Class salereportwholsale
         '
         'GroupBox4
         '
-        Me.GroupBox4.Location = New System.Drawing.Point(672, 192)
+        Me.GroupBox4.Location = New System.Drawing.Point(672, 267)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 40
@@ -376,7 +536,7 @@ Partial Class salereportwholsale
         Me.datagrideview1itemname.AllowUserToAddRows = False
         Me.datagrideview1itemname.ColumnCount = 21
         Me.datagrideview1itemname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.datagrideview1itemname.Location = New System.Drawing.Point(12, 264)
+        Me.datagrideview1itemname.Location = New System.Drawing.Point(12, 339)
         Me.datagrideview1itemname.Name = "datagrideview1itemname"
         Me.datagrideview1itemname.Size = New System.Drawing.Size(980, 180)
         Me.datagrideview1itemname.TabIndex = 41
@@ -386,7 +546,7 @@ Partial Class salereportwholsale
         Me.DataGridView1registrationrpt.AllowUserToAddRows = False
         Me.DataGridView1registrationrpt.ColumnCount = 15
         Me.DataGridView1registrationrpt.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 456)
+        Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 531)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"
         Me.DataGridView1registrationrpt.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1registrationrpt.TabIndex = 42
@@ -396,7 +556,7 @@ Partial Class salereportwholsale
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 648)
+        Me.ClientSize = New System.Drawing.Size(1004, 723)
         Me.Controls.Add(Me.DataGridView1registrationrpt)
         Me.Controls.Add(Me.datagrideview1itemname)
         Me.Controls.Add(Me.GroupBox4)
@@ -416,25 +576,45 @@ Partial Class salereportwholsale
         Me.Controls.Add(Me.CheckBox2)
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.DateTimePicker1to)
+        Me.Controls.Add(Me.lbl21DateTimePicker1to)
         Me.Controls.Add(Me.DateTimePicker1from)
+        Me.Controls.Add(Me.lbl21DateTimePicker1from)
         Me.Controls.Add(Me.cmbrefby)
+        Me.Controls.Add(Me.lbl21cmbrefby)
         Me.Controls.Add(Me.cmbinvmode)
+        Me.Controls.Add(Me.lbl21cmbinvmode)
         Me.Controls.Add(Me.txttotaltax)
+        Me.Controls.Add(Me.lbl21txttotaltax)
         Me.Controls.Add(Me.txttotaldis)
+        Me.Controls.Add(Me.lbl21txttotaldis)
         Me.Controls.Add(Me.txttotalamt)
+        Me.Controls.Add(Me.lbl21txttotalamt)
         Me.Controls.Add(Me.txttotaladj)
+        Me.Controls.Add(Me.lbl21txttotaladj)
         Me.Controls.Add(Me.txtround)
+        Me.Controls.Add(Me.lbl21txtround)
         Me.Controls.Add(Me.txtregno)
+        Me.Controls.Add(Me.lbl21txtregno)
         Me.Controls.Add(Me.txtnetsaletotal)
+        Me.Controls.Add(Me.lbl21txtnetsaletotal)
         Me.Controls.Add(Me.txtfrieght)
+        Me.Controls.Add(Me.lbl21txtfrieght)
         Me.Controls.Add(Me.txtcramt)
+        Me.Controls.Add(Me.lbl21txtcramt)
         Me.Controls.Add(Me.txtcntaxamt)
+        Me.Controls.Add(Me.lbl21txtcntaxamt)
         Me.Controls.Add(Me.txtcnround)
+        Me.Controls.Add(Me.lbl21txtcnround)
         Me.Controls.Add(Me.txtcnnetamt)
+        Me.Controls.Add(Me.lbl21txtcnnetamt)
         Me.Controls.Add(Me.txtcnfrieght)
+        Me.Controls.Add(Me.lbl21txtcnfrieght)
         Me.Controls.Add(Me.txtcndisamt)
+        Me.Controls.Add(Me.lbl21txtcndisamt)
         Me.Controls.Add(Me.txtcnamt)
+        Me.Controls.Add(Me.lbl21txtcnamt)
         Me.Controls.Add(Me.txtcnadjamt)
+        Me.Controls.Add(Me.lbl21txtcnadjamt)
         Me.Controls.Add(Me.TextBox5)
         Me.Controls.Add(Me.TextBox4)
         Me.Controls.Add(Me.TextBox3)
@@ -448,6 +628,26 @@ Partial Class salereportwholsale
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21txtcnadjamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcnamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcndisamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcnfrieght As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcnnetamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcnround As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcntaxamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcramt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtfrieght As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtnetsaletotal As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtregno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtround As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttotaladj As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttotalamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttotaldis As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttotaltax As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbinvmode As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrefby As System.Windows.Forms.Label
+    Friend WithEvents lbl21DateTimePicker1from As System.Windows.Forms.Label
+    Friend WithEvents lbl21DateTimePicker1to As System.Windows.Forms.Label
 
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox

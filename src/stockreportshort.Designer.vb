@@ -25,7 +25,9 @@ Partial Class stockreportshort
         Me.lblserialno = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.txtprosuctnamesearch = New System.Windows.Forms.TextBox()
+        Me.lbl21txtprosuctnamesearch = New System.Windows.Forms.Label()
         Me.txttotalstockvalue = New System.Windows.Forms.TextBox()
+        Me.lbl21txttotalstockvalue = New System.Windows.Forms.Label()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button8 = New System.Windows.Forms.Button()
         Me.Button10 = New System.Windows.Forms.Button()
@@ -134,7 +136,7 @@ Partial Class stockreportshort
         '
         'lblsalt
         '
-        Me.lblsalt.Location = New System.Drawing.Point(12, 72)
+        Me.lblsalt.Location = New System.Drawing.Point(12, 87)
         Me.lblsalt.Name = "lblsalt"
         Me.lblsalt.Size = New System.Drawing.Size(155, 24)
         Me.lblsalt.TabIndex = 12
@@ -142,7 +144,7 @@ Partial Class stockreportshort
         '
         'lblscheme
         '
-        Me.lblscheme.Location = New System.Drawing.Point(177, 72)
+        Me.lblscheme.Location = New System.Drawing.Point(177, 87)
         Me.lblscheme.Name = "lblscheme"
         Me.lblscheme.Size = New System.Drawing.Size(155, 24)
         Me.lblscheme.TabIndex = 13
@@ -150,7 +152,7 @@ Partial Class stockreportshort
         '
         'lblsearch
         '
-        Me.lblsearch.Location = New System.Drawing.Point(342, 72)
+        Me.lblsearch.Location = New System.Drawing.Point(342, 87)
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 14
@@ -158,7 +160,7 @@ Partial Class stockreportshort
         '
         'lblserialno
         '
-        Me.lblserialno.Location = New System.Drawing.Point(507, 72)
+        Me.lblserialno.Location = New System.Drawing.Point(507, 87)
         Me.lblserialno.Name = "lblserialno"
         Me.lblserialno.Size = New System.Drawing.Size(155, 24)
         Me.lblserialno.TabIndex = 15
@@ -166,28 +168,42 @@ Partial Class stockreportshort
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(672, 72)
+        Me.TextBox1.Location = New System.Drawing.Point(672, 87)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(155, 24)
         Me.TextBox1.TabIndex = 16
         '
+        'lbl21txtprosuctnamesearch
+        '
+        Me.lbl21txtprosuctnamesearch.AutoSize = True
+        Me.lbl21txtprosuctnamesearch.Location = New System.Drawing.Point(837, 73)
+        Me.lbl21txtprosuctnamesearch.Name = "lbl21txtprosuctnamesearch"
+        Me.lbl21txtprosuctnamesearch.Text = "Prosuct Name Search"
+        '
         'txtprosuctnamesearch
         '
-        Me.txtprosuctnamesearch.Location = New System.Drawing.Point(837, 72)
+        Me.txtprosuctnamesearch.Location = New System.Drawing.Point(837, 87)
         Me.txtprosuctnamesearch.Name = "txtprosuctnamesearch"
         Me.txtprosuctnamesearch.Size = New System.Drawing.Size(155, 24)
         Me.txtprosuctnamesearch.TabIndex = 17
         '
+        'lbl21txttotalstockvalue
+        '
+        Me.lbl21txttotalstockvalue.AutoSize = True
+        Me.lbl21txttotalstockvalue.Location = New System.Drawing.Point(12, 118)
+        Me.lbl21txttotalstockvalue.Name = "lbl21txttotalstockvalue"
+        Me.lbl21txttotalstockvalue.Text = "Total Stock Value"
+        '
         'txttotalstockvalue
         '
-        Me.txttotalstockvalue.Location = New System.Drawing.Point(12, 102)
+        Me.txttotalstockvalue.Location = New System.Drawing.Point(12, 132)
         Me.txttotalstockvalue.Name = "txttotalstockvalue"
         Me.txttotalstockvalue.Size = New System.Drawing.Size(155, 24)
         Me.txttotalstockvalue.TabIndex = 18
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(177, 102)
+        Me.Button2.Location = New System.Drawing.Point(177, 132)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 19
@@ -196,7 +212,7 @@ Partial Class stockreportshort
         '
         'Button8
         '
-        Me.Button8.Location = New System.Drawing.Point(342, 102)
+        Me.Button8.Location = New System.Drawing.Point(342, 132)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(155, 24)
         Me.Button8.TabIndex = 20
@@ -205,7 +221,7 @@ Partial Class stockreportshort
         '
         'Button10
         '
-        Me.Button10.Location = New System.Drawing.Point(507, 102)
+        Me.Button10.Location = New System.Drawing.Point(507, 132)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(155, 24)
         Me.Button10.TabIndex = 21
@@ -214,7 +230,7 @@ Partial Class stockreportshort
         '
         'GroupBox3
         '
-        Me.GroupBox3.Location = New System.Drawing.Point(672, 102)
+        Me.GroupBox3.Location = New System.Drawing.Point(672, 132)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 22
@@ -224,7 +240,7 @@ Partial Class stockreportshort
         'DataGridView1productlist
         '
         Me.DataGridView1productlist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1productlist.Location = New System.Drawing.Point(12, 174)
+        Me.DataGridView1productlist.Location = New System.Drawing.Point(12, 204)
         Me.DataGridView1productlist.Name = "DataGridView1productlist"
         Me.DataGridView1productlist.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1productlist.TabIndex = 23
@@ -232,7 +248,7 @@ Partial Class stockreportshort
         'DataGridView2
         '
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2.Location = New System.Drawing.Point(12, 366)
+        Me.DataGridView2.Location = New System.Drawing.Point(12, 396)
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView2.TabIndex = 24
@@ -242,7 +258,7 @@ Partial Class stockreportshort
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 558)
+        Me.ClientSize = New System.Drawing.Size(1004, 588)
         Me.Controls.Add(Me.DataGridView2)
         Me.Controls.Add(Me.DataGridView1productlist)
         Me.Controls.Add(Me.GroupBox3)
@@ -250,7 +266,9 @@ Partial Class stockreportshort
         Me.Controls.Add(Me.Button8)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.txttotalstockvalue)
+        Me.Controls.Add(Me.lbl21txttotalstockvalue)
         Me.Controls.Add(Me.txtprosuctnamesearch)
+        Me.Controls.Add(Me.lbl21txtprosuctnamesearch)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.lblserialno)
         Me.Controls.Add(Me.lblsearch)
@@ -276,6 +294,8 @@ Partial Class stockreportshort
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21txtprosuctnamesearch As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttotalstockvalue As System.Windows.Forms.Label
 
     Friend WithEvents txtprosuctnamesearch As System.Windows.Forms.TextBox
     Friend WithEvents txttotalstockvalue As System.Windows.Forms.TextBox

@@ -22,9 +22,13 @@ Partial Class stockreportshortwho
         Me.lblsearch = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.txttotalstockvalue = New System.Windows.Forms.TextBox()
+        Me.lbl21txttotalstockvalue = New System.Windows.Forms.Label()
         Me.cmbrate = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbrate = New System.Windows.Forms.Label()
         Me.cmbrealtimestock = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbrealtimestock = New System.Windows.Forms.Label()
         Me.cmbstockcolourshow = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbstockcolourshow = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.CheckBox1 = New System.Windows.Forms.CheckBox()
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
@@ -145,7 +149,7 @@ Partial Class stockreportshortwho
         '
         'lblsearch
         '
-        Me.lblsearch.Location = New System.Drawing.Point(12, 72)
+        Me.lblsearch.Location = New System.Drawing.Point(12, 87)
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 12
@@ -153,49 +157,77 @@ Partial Class stockreportshortwho
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(177, 72)
+        Me.TextBox1.Location = New System.Drawing.Point(177, 87)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(155, 24)
         Me.TextBox1.TabIndex = 13
         '
+        'lbl21txttotalstockvalue
+        '
+        Me.lbl21txttotalstockvalue.AutoSize = True
+        Me.lbl21txttotalstockvalue.Location = New System.Drawing.Point(342, 73)
+        Me.lbl21txttotalstockvalue.Name = "lbl21txttotalstockvalue"
+        Me.lbl21txttotalstockvalue.Text = "Total Stock Value"
+        '
         'txttotalstockvalue
         '
-        Me.txttotalstockvalue.Location = New System.Drawing.Point(342, 72)
+        Me.txttotalstockvalue.Location = New System.Drawing.Point(342, 87)
         Me.txttotalstockvalue.Name = "txttotalstockvalue"
         Me.txttotalstockvalue.Size = New System.Drawing.Size(155, 24)
         Me.txttotalstockvalue.TabIndex = 14
         '
+        'lbl21cmbrate
+        '
+        Me.lbl21cmbrate.AutoSize = True
+        Me.lbl21cmbrate.Location = New System.Drawing.Point(507, 73)
+        Me.lbl21cmbrate.Name = "lbl21cmbrate"
+        Me.lbl21cmbrate.Text = "Rate"
+        '
         'cmbrate
         '
-        Me.cmbrate.Location = New System.Drawing.Point(507, 72)
+        Me.cmbrate.Location = New System.Drawing.Point(507, 87)
         Me.cmbrate.Name = "cmbrate"
         Me.cmbrate.Size = New System.Drawing.Size(155, 24)
         Me.cmbrate.TabIndex = 15
         '
+        'lbl21cmbrealtimestock
+        '
+        Me.lbl21cmbrealtimestock.AutoSize = True
+        Me.lbl21cmbrealtimestock.Location = New System.Drawing.Point(672, 73)
+        Me.lbl21cmbrealtimestock.Name = "lbl21cmbrealtimestock"
+        Me.lbl21cmbrealtimestock.Text = "Realtimestock"
+        '
         'cmbrealtimestock
         '
-        Me.cmbrealtimestock.Location = New System.Drawing.Point(672, 72)
+        Me.cmbrealtimestock.Location = New System.Drawing.Point(672, 87)
         Me.cmbrealtimestock.Name = "cmbrealtimestock"
         Me.cmbrealtimestock.Size = New System.Drawing.Size(155, 24)
         Me.cmbrealtimestock.TabIndex = 16
         '
+        'lbl21cmbstockcolourshow
+        '
+        Me.lbl21cmbstockcolourshow.AutoSize = True
+        Me.lbl21cmbstockcolourshow.Location = New System.Drawing.Point(837, 73)
+        Me.lbl21cmbstockcolourshow.Name = "lbl21cmbstockcolourshow"
+        Me.lbl21cmbstockcolourshow.Text = "Stockcolourshow"
+        '
         'cmbstockcolourshow
         '
-        Me.cmbstockcolourshow.Location = New System.Drawing.Point(837, 72)
+        Me.cmbstockcolourshow.Location = New System.Drawing.Point(837, 87)
         Me.cmbstockcolourshow.Name = "cmbstockcolourshow"
         Me.cmbstockcolourshow.Size = New System.Drawing.Size(155, 24)
         Me.cmbstockcolourshow.TabIndex = 17
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(12, 102)
+        Me.ComboBox1.Location = New System.Drawing.Point(12, 117)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(155, 24)
         Me.ComboBox1.TabIndex = 18
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(177, 102)
+        Me.CheckBox1.Location = New System.Drawing.Point(177, 117)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 19
@@ -204,7 +236,7 @@ Partial Class stockreportshortwho
         '
         'CheckBox2
         '
-        Me.CheckBox2.Location = New System.Drawing.Point(342, 102)
+        Me.CheckBox2.Location = New System.Drawing.Point(342, 117)
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox2.TabIndex = 20
@@ -213,7 +245,7 @@ Partial Class stockreportshortwho
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(507, 102)
+        Me.Button1.Location = New System.Drawing.Point(507, 117)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 21
@@ -222,7 +254,7 @@ Partial Class stockreportshortwho
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(672, 102)
+        Me.Button2.Location = New System.Drawing.Point(672, 117)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 22
@@ -231,7 +263,7 @@ Partial Class stockreportshortwho
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(837, 102)
+        Me.Button3.Location = New System.Drawing.Point(837, 117)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 23
@@ -240,7 +272,7 @@ Partial Class stockreportshortwho
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(12, 132)
+        Me.Button4.Location = New System.Drawing.Point(12, 147)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 24
@@ -249,7 +281,7 @@ Partial Class stockreportshortwho
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(177, 132)
+        Me.Button5.Location = New System.Drawing.Point(177, 147)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 25
@@ -258,7 +290,7 @@ Partial Class stockreportshortwho
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(342, 132)
+        Me.Button6.Location = New System.Drawing.Point(342, 147)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 26
@@ -267,7 +299,7 @@ Partial Class stockreportshortwho
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(507, 132)
+        Me.Button7.Location = New System.Drawing.Point(507, 147)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 27
@@ -276,7 +308,7 @@ Partial Class stockreportshortwho
         '
         'Button9
         '
-        Me.Button9.Location = New System.Drawing.Point(672, 132)
+        Me.Button9.Location = New System.Drawing.Point(672, 147)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(155, 24)
         Me.Button9.TabIndex = 28
@@ -285,7 +317,7 @@ Partial Class stockreportshortwho
         '
         'PictureBox1
         '
-        Me.PictureBox1.Location = New System.Drawing.Point(837, 132)
+        Me.PictureBox1.Location = New System.Drawing.Point(837, 147)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(155, 60)
         Me.PictureBox1.TabIndex = 29
@@ -293,7 +325,7 @@ Partial Class stockreportshortwho
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(12, 198)
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 213)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 30
@@ -302,7 +334,7 @@ Partial Class stockreportshortwho
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(177, 198)
+        Me.GroupBox2.Location = New System.Drawing.Point(177, 213)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 31
@@ -311,7 +343,7 @@ Partial Class stockreportshortwho
         '
         'GroupBox3
         '
-        Me.GroupBox3.Location = New System.Drawing.Point(342, 198)
+        Me.GroupBox3.Location = New System.Drawing.Point(342, 213)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 32
@@ -321,7 +353,7 @@ Partial Class stockreportshortwho
         'DataGridView1itemlist
         '
         Me.DataGridView1itemlist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1itemlist.Location = New System.Drawing.Point(12, 270)
+        Me.DataGridView1itemlist.Location = New System.Drawing.Point(12, 285)
         Me.DataGridView1itemlist.Name = "DataGridView1itemlist"
         Me.DataGridView1itemlist.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1itemlist.TabIndex = 33
@@ -331,7 +363,7 @@ Partial Class stockreportshortwho
         Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.ColumnCount = 6
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2.Location = New System.Drawing.Point(12, 462)
+        Me.DataGridView2.Location = New System.Drawing.Point(12, 477)
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView2.TabIndex = 34
@@ -341,7 +373,7 @@ Partial Class stockreportshortwho
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 654)
+        Me.ClientSize = New System.Drawing.Size(1004, 669)
         Me.Controls.Add(Me.DataGridView2)
         Me.Controls.Add(Me.DataGridView1itemlist)
         Me.Controls.Add(Me.GroupBox3)
@@ -360,9 +392,13 @@ Partial Class stockreportshortwho
         Me.Controls.Add(Me.CheckBox1)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.cmbstockcolourshow)
+        Me.Controls.Add(Me.lbl21cmbstockcolourshow)
         Me.Controls.Add(Me.cmbrealtimestock)
+        Me.Controls.Add(Me.lbl21cmbrealtimestock)
         Me.Controls.Add(Me.cmbrate)
+        Me.Controls.Add(Me.lbl21cmbrate)
         Me.Controls.Add(Me.txttotalstockvalue)
+        Me.Controls.Add(Me.lbl21txttotalstockvalue)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.lblsearch)
         Me.Controls.Add(Me.lblscheme)
@@ -386,6 +422,10 @@ Partial Class stockreportshortwho
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21txttotalstockvalue As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrate As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrealtimestock As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbstockcolourshow As System.Windows.Forms.Label
 
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button4 As System.Windows.Forms.Button

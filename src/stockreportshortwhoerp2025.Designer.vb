@@ -11,6 +11,7 @@ Partial Class stockreportshortwhoerp2025
         Me.lblqtydata = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.cmbstockcolourshow = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbstockcolourshow = New System.Windows.Forms.Label()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
@@ -27,7 +28,7 @@ Partial Class stockreportshortwhoerp2025
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(12, 12)
+        Me.Label5.Location = New System.Drawing.Point(12, 27)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(155, 24)
         Me.Label5.TabIndex = 0
@@ -35,7 +36,7 @@ Partial Class stockreportshortwhoerp2025
         '
         'lblqtydata
         '
-        Me.lblqtydata.Location = New System.Drawing.Point(177, 12)
+        Me.lblqtydata.Location = New System.Drawing.Point(177, 27)
         Me.lblqtydata.Name = "lblqtydata"
         Me.lblqtydata.Size = New System.Drawing.Size(155, 24)
         Me.lblqtydata.TabIndex = 1
@@ -43,21 +44,28 @@ Partial Class stockreportshortwhoerp2025
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(342, 12)
+        Me.TextBox1.Location = New System.Drawing.Point(342, 27)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(155, 24)
         Me.TextBox1.TabIndex = 2
         '
+        'lbl21cmbstockcolourshow
+        '
+        Me.lbl21cmbstockcolourshow.AutoSize = True
+        Me.lbl21cmbstockcolourshow.Location = New System.Drawing.Point(507, 13)
+        Me.lbl21cmbstockcolourshow.Name = "lbl21cmbstockcolourshow"
+        Me.lbl21cmbstockcolourshow.Text = "Stockcolourshow"
+        '
         'cmbstockcolourshow
         '
-        Me.cmbstockcolourshow.Location = New System.Drawing.Point(507, 12)
+        Me.cmbstockcolourshow.Location = New System.Drawing.Point(507, 27)
         Me.cmbstockcolourshow.Name = "cmbstockcolourshow"
         Me.cmbstockcolourshow.Size = New System.Drawing.Size(155, 24)
         Me.cmbstockcolourshow.TabIndex = 3
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(672, 12)
+        Me.Button3.Location = New System.Drawing.Point(672, 27)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 4
@@ -66,7 +74,7 @@ Partial Class stockreportshortwhoerp2025
         '
         'PictureBox1
         '
-        Me.PictureBox1.Location = New System.Drawing.Point(837, 12)
+        Me.PictureBox1.Location = New System.Drawing.Point(837, 27)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(155, 60)
         Me.PictureBox1.TabIndex = 5
@@ -74,7 +82,7 @@ Partial Class stockreportshortwhoerp2025
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(12, 78)
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 93)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 6
@@ -85,7 +93,7 @@ Partial Class stockreportshortwhoerp2025
         '
         Me.GroupBox2.Controls.Add(Me.lblgstper)
         Me.GroupBox2.Controls.Add(Me.lblhsncode)
-        Me.GroupBox2.Location = New System.Drawing.Point(177, 78)
+        Me.GroupBox2.Location = New System.Drawing.Point(177, 93)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 7
@@ -113,7 +121,7 @@ Partial Class stockreportshortwhoerp2025
         Me.DataGridView1itemlist.AllowUserToAddRows = False
         Me.DataGridView1itemlist.ColumnCount = 6
         Me.DataGridView1itemlist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1itemlist.Location = New System.Drawing.Point(12, 150)
+        Me.DataGridView1itemlist.Location = New System.Drawing.Point(12, 165)
         Me.DataGridView1itemlist.Name = "DataGridView1itemlist"
         Me.DataGridView1itemlist.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1itemlist.TabIndex = 8
@@ -123,7 +131,7 @@ Partial Class stockreportshortwhoerp2025
         Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.ColumnCount = 6
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2.Location = New System.Drawing.Point(12, 342)
+        Me.DataGridView2.Location = New System.Drawing.Point(12, 357)
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView2.TabIndex = 9
@@ -133,7 +141,7 @@ Partial Class stockreportshortwhoerp2025
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 534)
+        Me.ClientSize = New System.Drawing.Size(1004, 549)
         Me.Controls.Add(Me.DataGridView2)
         Me.Controls.Add(Me.DataGridView1itemlist)
         Me.Controls.Add(Me.GroupBox2)
@@ -141,6 +149,7 @@ Partial Class stockreportshortwhoerp2025
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.cmbstockcolourshow)
+        Me.Controls.Add(Me.lbl21cmbstockcolourshow)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.lblqtydata)
         Me.Controls.Add(Me.Label5)
@@ -154,4 +163,5 @@ Partial Class stockreportshortwhoerp2025
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21cmbstockcolourshow As System.Windows.Forms.Label
 End Class

@@ -27,15 +27,23 @@ Partial Class stockvaluebatchwise
         Me.lblsalt = New System.Windows.Forms.Label()
         Me.lblscheme = New System.Windows.Forms.Label()
         Me.lblsearch = New System.Windows.Forms.TextBox()
+        Me.lbl21lblsearch = New System.Windows.Forms.Label()
         Me.txtaddress1 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtaddress1 = New System.Windows.Forms.Label()
         Me.txtname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtname = New System.Windows.Forms.Label()
         Me.cmbdaterange = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbdaterange = New System.Windows.Forms.Label()
         Me.cmbqtyloose = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbqtyloose = New System.Windows.Forms.Label()
         Me.cmbrate = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbrate = New System.Windows.Forms.Label()
         Me.cmbrealtimestock = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbrealtimestock = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.ComboBox2 = New System.Windows.Forms.ComboBox()
         Me.DateTimePicker1to = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DateTimePicker1to = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
@@ -197,7 +205,7 @@ Partial Class stockvaluebatchwise
         '
         'lblsalt
         '
-        Me.lblsalt.Location = New System.Drawing.Point(12, 102)
+        Me.lblsalt.Location = New System.Drawing.Point(12, 117)
         Me.lblsalt.Name = "lblsalt"
         Me.lblsalt.Size = New System.Drawing.Size(155, 24)
         Me.lblsalt.TabIndex = 18
@@ -205,85 +213,141 @@ Partial Class stockvaluebatchwise
         '
         'lblscheme
         '
-        Me.lblscheme.Location = New System.Drawing.Point(177, 102)
+        Me.lblscheme.Location = New System.Drawing.Point(177, 117)
         Me.lblscheme.Name = "lblscheme"
         Me.lblscheme.Size = New System.Drawing.Size(155, 24)
         Me.lblscheme.TabIndex = 19
         Me.lblscheme.Text = "Scheme"
         '
+        'lbl21lblsearch
+        '
+        Me.lbl21lblsearch.AutoSize = True
+        Me.lbl21lblsearch.Location = New System.Drawing.Point(342, 103)
+        Me.lbl21lblsearch.Name = "lbl21lblsearch"
+        Me.lbl21lblsearch.Text = "Search"
+        '
         'lblsearch
         '
-        Me.lblsearch.Location = New System.Drawing.Point(342, 102)
+        Me.lblsearch.Location = New System.Drawing.Point(342, 117)
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 20
         '
+        'lbl21txtaddress1
+        '
+        Me.lbl21txtaddress1.AutoSize = True
+        Me.lbl21txtaddress1.Location = New System.Drawing.Point(507, 103)
+        Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
+        Me.lbl21txtaddress1.Text = "Address1"
+        '
         'txtaddress1
         '
-        Me.txtaddress1.Location = New System.Drawing.Point(507, 102)
+        Me.txtaddress1.Location = New System.Drawing.Point(507, 117)
         Me.txtaddress1.Name = "txtaddress1"
         Me.txtaddress1.Size = New System.Drawing.Size(155, 24)
         Me.txtaddress1.TabIndex = 21
         '
+        'lbl21txtname
+        '
+        Me.lbl21txtname.AutoSize = True
+        Me.lbl21txtname.Location = New System.Drawing.Point(672, 103)
+        Me.lbl21txtname.Name = "lbl21txtname"
+        Me.lbl21txtname.Text = "Name"
+        '
         'txtname
         '
-        Me.txtname.Location = New System.Drawing.Point(672, 102)
+        Me.txtname.Location = New System.Drawing.Point(672, 117)
         Me.txtname.Name = "txtname"
         Me.txtname.Size = New System.Drawing.Size(155, 24)
         Me.txtname.TabIndex = 22
         '
+        'lbl21cmbdaterange
+        '
+        Me.lbl21cmbdaterange.AutoSize = True
+        Me.lbl21cmbdaterange.Location = New System.Drawing.Point(837, 103)
+        Me.lbl21cmbdaterange.Name = "lbl21cmbdaterange"
+        Me.lbl21cmbdaterange.Text = "Date Range"
+        '
         'cmbdaterange
         '
-        Me.cmbdaterange.Location = New System.Drawing.Point(837, 102)
+        Me.cmbdaterange.Location = New System.Drawing.Point(837, 117)
         Me.cmbdaterange.Name = "cmbdaterange"
         Me.cmbdaterange.Size = New System.Drawing.Size(155, 24)
         Me.cmbdaterange.TabIndex = 23
         '
+        'lbl21cmbqtyloose
+        '
+        Me.lbl21cmbqtyloose.AutoSize = True
+        Me.lbl21cmbqtyloose.Location = New System.Drawing.Point(12, 148)
+        Me.lbl21cmbqtyloose.Name = "lbl21cmbqtyloose"
+        Me.lbl21cmbqtyloose.Text = "Qty Loose"
+        '
         'cmbqtyloose
         '
-        Me.cmbqtyloose.Location = New System.Drawing.Point(12, 132)
+        Me.cmbqtyloose.Location = New System.Drawing.Point(12, 162)
         Me.cmbqtyloose.Name = "cmbqtyloose"
         Me.cmbqtyloose.Size = New System.Drawing.Size(155, 24)
         Me.cmbqtyloose.TabIndex = 24
         '
+        'lbl21cmbrate
+        '
+        Me.lbl21cmbrate.AutoSize = True
+        Me.lbl21cmbrate.Location = New System.Drawing.Point(177, 148)
+        Me.lbl21cmbrate.Name = "lbl21cmbrate"
+        Me.lbl21cmbrate.Text = "Rate"
+        '
         'cmbrate
         '
-        Me.cmbrate.Location = New System.Drawing.Point(177, 132)
+        Me.cmbrate.Location = New System.Drawing.Point(177, 162)
         Me.cmbrate.Name = "cmbrate"
         Me.cmbrate.Size = New System.Drawing.Size(155, 24)
         Me.cmbrate.TabIndex = 25
         '
+        'lbl21cmbrealtimestock
+        '
+        Me.lbl21cmbrealtimestock.AutoSize = True
+        Me.lbl21cmbrealtimestock.Location = New System.Drawing.Point(342, 148)
+        Me.lbl21cmbrealtimestock.Name = "lbl21cmbrealtimestock"
+        Me.lbl21cmbrealtimestock.Text = "Realtimestock"
+        '
         'cmbrealtimestock
         '
-        Me.cmbrealtimestock.Location = New System.Drawing.Point(342, 132)
+        Me.cmbrealtimestock.Location = New System.Drawing.Point(342, 162)
         Me.cmbrealtimestock.Name = "cmbrealtimestock"
         Me.cmbrealtimestock.Size = New System.Drawing.Size(155, 24)
         Me.cmbrealtimestock.TabIndex = 26
         '
         'ComboBox1
         '
-        Me.ComboBox1.Location = New System.Drawing.Point(507, 132)
+        Me.ComboBox1.Location = New System.Drawing.Point(507, 162)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(155, 24)
         Me.ComboBox1.TabIndex = 27
         '
         'ComboBox2
         '
-        Me.ComboBox2.Location = New System.Drawing.Point(672, 132)
+        Me.ComboBox2.Location = New System.Drawing.Point(672, 162)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(155, 24)
         Me.ComboBox2.TabIndex = 28
         '
+        'lbl21DateTimePicker1to
+        '
+        Me.lbl21DateTimePicker1to.AutoSize = True
+        Me.lbl21DateTimePicker1to.Location = New System.Drawing.Point(837, 148)
+        Me.lbl21DateTimePicker1to.Name = "lbl21DateTimePicker1to"
+        Me.lbl21DateTimePicker1to.Text = "To"
+        '
         'DateTimePicker1to
         '
-        Me.DateTimePicker1to.Location = New System.Drawing.Point(837, 132)
+        Me.DateTimePicker1to.Location = New System.Drawing.Point(837, 162)
         Me.DateTimePicker1to.Name = "DateTimePicker1to"
         Me.DateTimePicker1to.Size = New System.Drawing.Size(155, 24)
         Me.DateTimePicker1to.TabIndex = 29
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(12, 162)
+        Me.Button1.Location = New System.Drawing.Point(12, 192)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 30
@@ -292,7 +356,7 @@ Partial Class stockvaluebatchwise
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(177, 162)
+        Me.Button2.Location = New System.Drawing.Point(177, 192)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 31
@@ -301,7 +365,7 @@ Partial Class stockvaluebatchwise
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(342, 162)
+        Me.Button3.Location = New System.Drawing.Point(342, 192)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 32
@@ -310,7 +374,7 @@ Partial Class stockvaluebatchwise
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(507, 162)
+        Me.Button4.Location = New System.Drawing.Point(507, 192)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 33
@@ -319,7 +383,7 @@ Partial Class stockvaluebatchwise
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(672, 162)
+        Me.Button5.Location = New System.Drawing.Point(672, 192)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 34
@@ -328,7 +392,7 @@ Partial Class stockvaluebatchwise
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(837, 162)
+        Me.Button6.Location = New System.Drawing.Point(837, 192)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 35
@@ -337,7 +401,7 @@ Partial Class stockvaluebatchwise
         '
         'Button9
         '
-        Me.Button9.Location = New System.Drawing.Point(12, 192)
+        Me.Button9.Location = New System.Drawing.Point(12, 222)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(155, 24)
         Me.Button9.TabIndex = 36
@@ -346,7 +410,7 @@ Partial Class stockvaluebatchwise
         '
         'Button10
         '
-        Me.Button10.Location = New System.Drawing.Point(177, 192)
+        Me.Button10.Location = New System.Drawing.Point(177, 222)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(155, 24)
         Me.Button10.TabIndex = 37
@@ -355,7 +419,7 @@ Partial Class stockvaluebatchwise
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(342, 192)
+        Me.GroupBox1.Location = New System.Drawing.Point(342, 222)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 38
@@ -364,7 +428,7 @@ Partial Class stockvaluebatchwise
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(507, 192)
+        Me.GroupBox2.Location = New System.Drawing.Point(507, 222)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 39
@@ -373,7 +437,7 @@ Partial Class stockvaluebatchwise
         '
         'GroupBox3
         '
-        Me.GroupBox3.Location = New System.Drawing.Point(672, 192)
+        Me.GroupBox3.Location = New System.Drawing.Point(672, 222)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 40
@@ -383,7 +447,7 @@ Partial Class stockvaluebatchwise
         'DataGridView1itemsale
         '
         Me.DataGridView1itemsale.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1itemsale.Location = New System.Drawing.Point(12, 264)
+        Me.DataGridView1itemsale.Location = New System.Drawing.Point(12, 294)
         Me.DataGridView1itemsale.Name = "DataGridView1itemsale"
         Me.DataGridView1itemsale.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1itemsale.TabIndex = 41
@@ -393,7 +457,7 @@ Partial Class stockvaluebatchwise
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1004, 456)
+        Me.ClientSize = New System.Drawing.Size(1004, 486)
         Me.Controls.Add(Me.DataGridView1itemsale)
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.GroupBox2)
@@ -407,15 +471,23 @@ Partial Class stockvaluebatchwise
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.DateTimePicker1to)
+        Me.Controls.Add(Me.lbl21DateTimePicker1to)
         Me.Controls.Add(Me.ComboBox2)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.cmbrealtimestock)
+        Me.Controls.Add(Me.lbl21cmbrealtimestock)
         Me.Controls.Add(Me.cmbrate)
+        Me.Controls.Add(Me.lbl21cmbrate)
         Me.Controls.Add(Me.cmbqtyloose)
+        Me.Controls.Add(Me.lbl21cmbqtyloose)
         Me.Controls.Add(Me.cmbdaterange)
+        Me.Controls.Add(Me.lbl21cmbdaterange)
         Me.Controls.Add(Me.txtname)
+        Me.Controls.Add(Me.lbl21txtname)
         Me.Controls.Add(Me.txtaddress1)
+        Me.Controls.Add(Me.lbl21txtaddress1)
         Me.Controls.Add(Me.lblsearch)
+        Me.Controls.Add(Me.lbl21lblsearch)
         Me.Controls.Add(Me.lblscheme)
         Me.Controls.Add(Me.lblsalt)
         Me.Controls.Add(Me.lblsalestock)
@@ -443,4 +515,12 @@ Partial Class stockvaluebatchwise
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21lblsearch As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtaddress1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtname As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbdaterange As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbqtyloose As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrate As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrealtimestock As System.Windows.Forms.Label
+    Friend WithEvents lbl21DateTimePicker1to As System.Windows.Forms.Label
 End Class

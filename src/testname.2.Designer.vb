@@ -10,37 +10,56 @@ Partial Class testname
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.txttestnet = New System.Windows.Forms.TextBox()
+        Me.lbl21txttestnet = New System.Windows.Forms.Label()
         Me.cmbtesttax = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbtesttax = New System.Windows.Forms.Label()
         Me.txttestcharge = New System.Windows.Forms.TextBox()
+        Me.lbl21txttestcharge = New System.Windows.Forms.Label()
         Me.txttestcode = New System.Windows.Forms.TextBox()
+        Me.lbl21txttestcode = New System.Windows.Forms.Label()
         Me.txttestname = New System.Windows.Forms.TextBox()
+        Me.lbl21txttestname = New System.Windows.Forms.Label()
         Me.cmbtestgroup = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbtestgroup = New System.Windows.Forms.Label()
         Me.txttestid = New System.Windows.Forms.TextBox()
+        Me.lbl21txttestid = New System.Windows.Forms.Label()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.txttestnameedit = New System.Windows.Forms.TextBox()
+        Me.lbl21txttestnameedit = New System.Windows.Forms.Label()
         Me.cmbtestnameedit = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbtestnameedit = New System.Windows.Forms.Label()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.txtnetcostedit = New System.Windows.Forms.TextBox()
+        Me.lbl21txtnetcostedit = New System.Windows.Forms.Label()
         Me.cmbtaxedit = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbtaxedit = New System.Windows.Forms.Label()
         Me.txttestchargeedit = New System.Windows.Forms.TextBox()
+        Me.lbl21txttestchargeedit = New System.Windows.Forms.Label()
         Me.txtcodeedit = New System.Windows.Forms.TextBox()
+        Me.lbl21txtcodeedit = New System.Windows.Forms.Label()
         Me.cmbgroupedit = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbgroupedit = New System.Windows.Forms.Label()
         Me.txttestidedit = New System.Windows.Forms.TextBox()
+        Me.lbl21txttestidedit = New System.Windows.Forms.Label()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.Label21 = New System.Windows.Forms.Label()
         Me.DataGridView1testname = New System.Windows.Forms.DataGridView()
         Me.Button5 = New System.Windows.Forms.Button()
         Me.Button6 = New System.Windows.Forms.Button()
         Me.cmbtestnamedelete = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbtestnamedelete = New System.Windows.Forms.Label()
         Me.txtidnodelete = New System.Windows.Forms.TextBox()
+        Me.lbl21txtidnodelete = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.cmbtestheading = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbtestheading = New System.Windows.Forms.Label()
         Me.Label28 = New System.Windows.Forms.Label()
         Me.cmbtestheadingedit = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbtestheadingedit = New System.Windows.Forms.Label()
         Me.DataGridView1testnormalvalue = New System.Windows.Forms.DataGridView()
         Me.DataGridView1normalvalueedit = New System.Windows.Forms.DataGridView()
         Me.Button7 = New System.Windows.Forms.Button()
@@ -58,10 +77,15 @@ Partial Class testname
         Me.txtremarks = New System.Windows.Forms.RichTextBox()
         Me.txtremarksedit = New System.Windows.Forms.RichTextBox()
         Me.cmbunitname = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbunitname = New System.Windows.Forms.Label()
         Me.cmbupperrange = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbupperrange = New System.Windows.Forms.Label()
         Me.cmblowerrange = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmblowerrange = New System.Windows.Forms.Label()
         Me.cmbnormalrange = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbnormalrange = New System.Windows.Forms.Label()
         Me.cmbparameter = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbparameter = New System.Windows.Forms.Label()
         Me.Button11 = New System.Windows.Forms.Button()
         Me.Button12 = New System.Windows.Forms.Button()
         Me.TextBox3 = New System.Windows.Forms.TextBox()
@@ -72,15 +96,19 @@ Partial Class testname
         Me.TextBox8 = New System.Windows.Forms.TextBox()
         Me.Button13 = New System.Windows.Forms.Button()
         Me.ComboBox2 = New System.Windows.Forms.ComboBox()
+        Me.lbl21ComboBox2 = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.lbl21ComboBox1 = New System.Windows.Forms.Label()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.Button16 = New System.Windows.Forms.Button()
         Me.Button15 = New System.Windows.Forms.Button()
         Me.Button14 = New System.Windows.Forms.Button()
         Me.TextBox9 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox9 = New System.Windows.Forms.Label()
         Me.ComboBox3 = New System.Windows.Forms.ComboBox()
         Me.TextBox10 = New System.Windows.Forms.TextBox()
         Me.ComboBox4 = New System.Windows.Forms.ComboBox()
+        Me.lbl21ComboBox4 = New System.Windows.Forms.Label()
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
         Me.Label30 = New System.Windows.Forms.Label()
         Me.Label29 = New System.Windows.Forms.Label()
@@ -116,19 +144,32 @@ Partial Class testname
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.cmbedittestname = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbedittestname = New System.Windows.Forms.Label()
         Me.txttextname = New System.Windows.Forms.TextBox()
+        Me.lbl21txttextname = New System.Windows.Forms.Label()
         Me.txttexscharge = New System.Windows.Forms.TextBox()
+        Me.lbl21txttexscharge = New System.Windows.Forms.Label()
         Me.txtedittestname = New System.Windows.Forms.TextBox()
+        Me.lbl21txtedittestname = New System.Windows.Forms.Label()
         Me.cmbeditgroup = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbeditgroup = New System.Windows.Forms.Label()
         Me.txteditcode = New System.Windows.Forms.TextBox()
+        Me.lbl21txteditcode = New System.Windows.Forms.Label()
         Me.txteditcharge = New System.Windows.Forms.TextBox()
+        Me.lbl21txteditcharge = New System.Windows.Forms.Label()
         Me.cmbedittax = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbedittax = New System.Windows.Forms.Label()
         Me.txteditnet = New System.Windows.Forms.TextBox()
+        Me.lbl21txteditnet = New System.Windows.Forms.Label()
         Me.txteditid = New System.Windows.Forms.TextBox()
+        Me.lbl21txteditid = New System.Windows.Forms.Label()
         Me.TextBox22aa = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox22aa = New System.Windows.Forms.Label()
         Me.TextBox76 = New System.Windows.Forms.TextBox()
         Me.cmbnameof = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbnameof = New System.Windows.Forms.Label()
         Me.cmbnameofedit = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbnameofedit = New System.Windows.Forms.Label()
         Me.chkzeroparameterprint = New System.Windows.Forms.CheckBox()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1.SuspendLayout()
@@ -156,7 +197,7 @@ Partial Class testname
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(10, 8)
+        Me.Button2.Location = New System.Drawing.Point(10, 23)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 1
@@ -165,60 +206,109 @@ Partial Class testname
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(180, 8)
+        Me.Button1.Location = New System.Drawing.Point(180, 23)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 2
         Me.Button1.Text = "Save Test"
         Me.Button1.UseVisualStyleBackColor = True
         '
+        'lbl21txttestnet
+        '
+        Me.lbl21txttestnet.AutoSize = True
+        Me.lbl21txttestnet.Location = New System.Drawing.Point(350, 9)
+        Me.lbl21txttestnet.Name = "lbl21txttestnet"
+        Me.lbl21txttestnet.Text = "Test Net"
+        '
         'txttestnet
         '
-        Me.txttestnet.Location = New System.Drawing.Point(350, 8)
+        Me.txttestnet.Location = New System.Drawing.Point(350, 23)
         Me.txttestnet.Name = "txttestnet"
         Me.txttestnet.Size = New System.Drawing.Size(160, 20)
         Me.txttestnet.TabIndex = 3
         '
+        'lbl21cmbtesttax
+        '
+        Me.lbl21cmbtesttax.AutoSize = True
+        Me.lbl21cmbtesttax.Location = New System.Drawing.Point(520, 9)
+        Me.lbl21cmbtesttax.Name = "lbl21cmbtesttax"
+        Me.lbl21cmbtesttax.Text = "Test Tax"
+        '
         'cmbtesttax
         '
         Me.cmbtesttax.FormattingEnabled = True
-        Me.cmbtesttax.Location = New System.Drawing.Point(520, 8)
+        Me.cmbtesttax.Location = New System.Drawing.Point(520, 23)
         Me.cmbtesttax.Name = "cmbtesttax"
         Me.cmbtesttax.Size = New System.Drawing.Size(160, 21)
         Me.cmbtesttax.TabIndex = 4
         '
+        'lbl21txttestcharge
+        '
+        Me.lbl21txttestcharge.AutoSize = True
+        Me.lbl21txttestcharge.Location = New System.Drawing.Point(690, 9)
+        Me.lbl21txttestcharge.Name = "lbl21txttestcharge"
+        Me.lbl21txttestcharge.Text = "Test Charge"
+        '
         'txttestcharge
         '
-        Me.txttestcharge.Location = New System.Drawing.Point(690, 8)
+        Me.txttestcharge.Location = New System.Drawing.Point(690, 23)
         Me.txttestcharge.Name = "txttestcharge"
         Me.txttestcharge.Size = New System.Drawing.Size(160, 20)
         Me.txttestcharge.TabIndex = 5
         '
+        'lbl21txttestcode
+        '
+        Me.lbl21txttestcode.AutoSize = True
+        Me.lbl21txttestcode.Location = New System.Drawing.Point(860, 9)
+        Me.lbl21txttestcode.Name = "lbl21txttestcode"
+        Me.lbl21txttestcode.Text = "Test Code"
+        '
         'txttestcode
         '
-        Me.txttestcode.Location = New System.Drawing.Point(860, 8)
+        Me.txttestcode.Location = New System.Drawing.Point(860, 23)
         Me.txttestcode.Name = "txttestcode"
         Me.txttestcode.Size = New System.Drawing.Size(160, 20)
         Me.txttestcode.TabIndex = 6
         '
+        'lbl21txttestname
+        '
+        Me.lbl21txttestname.AutoSize = True
+        Me.lbl21txttestname.Location = New System.Drawing.Point(10, 54)
+        Me.lbl21txttestname.Name = "lbl21txttestname"
+        Me.lbl21txttestname.Text = "Testname"
+        '
         'txttestname
         '
-        Me.txttestname.Location = New System.Drawing.Point(10, 38)
+        Me.txttestname.Location = New System.Drawing.Point(10, 68)
         Me.txttestname.Name = "txttestname"
         Me.txttestname.Size = New System.Drawing.Size(160, 20)
         Me.txttestname.TabIndex = 7
         '
+        'lbl21cmbtestgroup
+        '
+        Me.lbl21cmbtestgroup.AutoSize = True
+        Me.lbl21cmbtestgroup.Location = New System.Drawing.Point(180, 54)
+        Me.lbl21cmbtestgroup.Name = "lbl21cmbtestgroup"
+        Me.lbl21cmbtestgroup.Text = "Test Group"
+        '
         'cmbtestgroup
         '
         Me.cmbtestgroup.FormattingEnabled = True
-        Me.cmbtestgroup.Location = New System.Drawing.Point(180, 38)
+        Me.cmbtestgroup.Location = New System.Drawing.Point(180, 68)
         Me.cmbtestgroup.Name = "cmbtestgroup"
         Me.cmbtestgroup.Size = New System.Drawing.Size(160, 21)
         Me.cmbtestgroup.TabIndex = 8
         '
+        'lbl21txttestid
+        '
+        Me.lbl21txttestid.AutoSize = True
+        Me.lbl21txttestid.Location = New System.Drawing.Point(350, 54)
+        Me.lbl21txttestid.Name = "lbl21txttestid"
+        Me.lbl21txttestid.Text = "Test Id"
+        '
         'txttestid
         '
-        Me.txttestid.Location = New System.Drawing.Point(350, 38)
+        Me.txttestid.Location = New System.Drawing.Point(350, 68)
         Me.txttestid.Name = "txttestid"
         Me.txttestid.Size = New System.Drawing.Size(160, 20)
         Me.txttestid.TabIndex = 9
@@ -233,24 +323,38 @@ Partial Class testname
         Me.TabPage2.Text = "TabPage2"
         Me.TabPage2.UseVisualStyleBackColor = True
         '
+        'lbl21txttestnameedit
+        '
+        Me.lbl21txttestnameedit.AutoSize = True
+        Me.lbl21txttestnameedit.Location = New System.Drawing.Point(520, 54)
+        Me.lbl21txttestnameedit.Name = "lbl21txttestnameedit"
+        Me.lbl21txttestnameedit.Text = "Testname"
+        '
         'txttestnameedit
         '
-        Me.txttestnameedit.Location = New System.Drawing.Point(520, 38)
+        Me.txttestnameedit.Location = New System.Drawing.Point(520, 68)
         Me.txttestnameedit.Name = "txttestnameedit"
         Me.txttestnameedit.Size = New System.Drawing.Size(160, 20)
         Me.txttestnameedit.TabIndex = 11
         '
+        'lbl21cmbtestnameedit
+        '
+        Me.lbl21cmbtestnameedit.AutoSize = True
+        Me.lbl21cmbtestnameedit.Location = New System.Drawing.Point(690, 54)
+        Me.lbl21cmbtestnameedit.Name = "lbl21cmbtestnameedit"
+        Me.lbl21cmbtestnameedit.Text = "Testname"
+        '
         'cmbtestnameedit
         '
         Me.cmbtestnameedit.FormattingEnabled = True
-        Me.cmbtestnameedit.Location = New System.Drawing.Point(690, 38)
+        Me.cmbtestnameedit.Location = New System.Drawing.Point(690, 68)
         Me.cmbtestnameedit.Name = "cmbtestnameedit"
         Me.cmbtestnameedit.Size = New System.Drawing.Size(160, 21)
         Me.cmbtestnameedit.TabIndex = 12
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(860, 38)
+        Me.Button3.Location = New System.Drawing.Point(860, 68)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 13
@@ -259,60 +363,102 @@ Partial Class testname
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(10, 68)
+        Me.Button4.Location = New System.Drawing.Point(10, 113)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 14
         Me.Button4.Text = "Update Test"
         Me.Button4.UseVisualStyleBackColor = True
         '
+        'lbl21txtnetcostedit
+        '
+        Me.lbl21txtnetcostedit.AutoSize = True
+        Me.lbl21txtnetcostedit.Location = New System.Drawing.Point(180, 99)
+        Me.lbl21txtnetcostedit.Name = "lbl21txtnetcostedit"
+        Me.lbl21txtnetcostedit.Text = "Net Test Cost"
+        '
         'txtnetcostedit
         '
-        Me.txtnetcostedit.Location = New System.Drawing.Point(180, 68)
+        Me.txtnetcostedit.Location = New System.Drawing.Point(180, 113)
         Me.txtnetcostedit.Name = "txtnetcostedit"
         Me.txtnetcostedit.Size = New System.Drawing.Size(160, 20)
         Me.txtnetcostedit.TabIndex = 15
         '
+        'lbl21cmbtaxedit
+        '
+        Me.lbl21cmbtaxedit.AutoSize = True
+        Me.lbl21cmbtaxedit.Location = New System.Drawing.Point(350, 99)
+        Me.lbl21cmbtaxedit.Name = "lbl21cmbtaxedit"
+        Me.lbl21cmbtaxedit.Text = "Tax Edit"
+        '
         'cmbtaxedit
         '
         Me.cmbtaxedit.FormattingEnabled = True
-        Me.cmbtaxedit.Location = New System.Drawing.Point(350, 68)
+        Me.cmbtaxedit.Location = New System.Drawing.Point(350, 113)
         Me.cmbtaxedit.Name = "cmbtaxedit"
         Me.cmbtaxedit.Size = New System.Drawing.Size(160, 21)
         Me.cmbtaxedit.TabIndex = 16
         '
+        'lbl21txttestchargeedit
+        '
+        Me.lbl21txttestchargeedit.AutoSize = True
+        Me.lbl21txttestchargeedit.Location = New System.Drawing.Point(520, 99)
+        Me.lbl21txttestchargeedit.Name = "lbl21txttestchargeedit"
+        Me.lbl21txttestchargeedit.Text = "Test Charge"
+        '
         'txttestchargeedit
         '
-        Me.txttestchargeedit.Location = New System.Drawing.Point(520, 68)
+        Me.txttestchargeedit.Location = New System.Drawing.Point(520, 113)
         Me.txttestchargeedit.Name = "txttestchargeedit"
         Me.txttestchargeedit.Size = New System.Drawing.Size(160, 20)
         Me.txttestchargeedit.TabIndex = 17
         '
+        'lbl21txtcodeedit
+        '
+        Me.lbl21txtcodeedit.AutoSize = True
+        Me.lbl21txtcodeedit.Location = New System.Drawing.Point(690, 99)
+        Me.lbl21txtcodeedit.Name = "lbl21txtcodeedit"
+        Me.lbl21txtcodeedit.Text = "Code Of Test"
+        '
         'txtcodeedit
         '
-        Me.txtcodeedit.Location = New System.Drawing.Point(690, 68)
+        Me.txtcodeedit.Location = New System.Drawing.Point(690, 113)
         Me.txtcodeedit.Name = "txtcodeedit"
         Me.txtcodeedit.Size = New System.Drawing.Size(160, 20)
         Me.txtcodeedit.TabIndex = 18
         '
+        'lbl21cmbgroupedit
+        '
+        Me.lbl21cmbgroupedit.AutoSize = True
+        Me.lbl21cmbgroupedit.Location = New System.Drawing.Point(860, 99)
+        Me.lbl21cmbgroupedit.Name = "lbl21cmbgroupedit"
+        Me.lbl21cmbgroupedit.Text = "Test Group"
+        '
         'cmbgroupedit
         '
         Me.cmbgroupedit.FormattingEnabled = True
-        Me.cmbgroupedit.Location = New System.Drawing.Point(860, 68)
+        Me.cmbgroupedit.Location = New System.Drawing.Point(860, 113)
         Me.cmbgroupedit.Name = "cmbgroupedit"
         Me.cmbgroupedit.Size = New System.Drawing.Size(160, 21)
         Me.cmbgroupedit.TabIndex = 19
         '
+        'lbl21txttestidedit
+        '
+        Me.lbl21txttestidedit.AutoSize = True
+        Me.lbl21txttestidedit.Location = New System.Drawing.Point(10, 144)
+        Me.lbl21txttestidedit.Name = "lbl21txttestidedit"
+        Me.lbl21txttestidedit.Text = "Test Id"
+        '
         'txttestidedit
         '
-        Me.txttestidedit.Location = New System.Drawing.Point(10, 98)
+        Me.txttestidedit.Location = New System.Drawing.Point(10, 158)
         Me.txttestidedit.Name = "txttestidedit"
         Me.txttestidedit.Size = New System.Drawing.Size(160, 20)
         Me.txttestidedit.TabIndex = 20
         '
         'Label20
         '
-        Me.Label20.Location = New System.Drawing.Point(180, 98)
+        Me.Label20.Location = New System.Drawing.Point(180, 158)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(160, 20)
         Me.Label20.TabIndex = 21
@@ -320,7 +466,7 @@ Partial Class testname
         '
         'Label21
         '
-        Me.Label21.Location = New System.Drawing.Point(350, 98)
+        Me.Label21.Location = New System.Drawing.Point(350, 158)
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(160, 20)
         Me.Label21.TabIndex = 22
@@ -331,14 +477,14 @@ Partial Class testname
         Me.DataGridView1testname.AllowUserToAddRows = False
         Me.DataGridView1testname.ColumnCount = 2
         Me.DataGridView1testname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1testname.Location = New System.Drawing.Point(10, 438)
+        Me.DataGridView1testname.Location = New System.Drawing.Point(10, 633)
         Me.DataGridView1testname.Name = "DataGridView1testname"
         Me.DataGridView1testname.Size = New System.Drawing.Size(500, 180)
         Me.DataGridView1testname.TabIndex = 23
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(520, 98)
+        Me.Button5.Location = New System.Drawing.Point(520, 158)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 24
@@ -347,31 +493,45 @@ Partial Class testname
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(690, 98)
+        Me.Button6.Location = New System.Drawing.Point(690, 158)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 25
         Me.Button6.Text = "Delete Test"
         Me.Button6.UseVisualStyleBackColor = True
         '
+        'lbl21cmbtestnamedelete
+        '
+        Me.lbl21cmbtestnamedelete.AutoSize = True
+        Me.lbl21cmbtestnamedelete.Location = New System.Drawing.Point(860, 144)
+        Me.lbl21cmbtestnamedelete.Name = "lbl21cmbtestnamedelete"
+        Me.lbl21cmbtestnamedelete.Text = "Testname"
+        '
         'cmbtestnamedelete
         '
         Me.cmbtestnamedelete.FormattingEnabled = True
-        Me.cmbtestnamedelete.Location = New System.Drawing.Point(860, 98)
+        Me.cmbtestnamedelete.Location = New System.Drawing.Point(860, 158)
         Me.cmbtestnamedelete.Name = "cmbtestnamedelete"
         Me.cmbtestnamedelete.Size = New System.Drawing.Size(160, 21)
         Me.cmbtestnamedelete.TabIndex = 26
         '
+        'lbl21txtidnodelete
+        '
+        Me.lbl21txtidnodelete.AutoSize = True
+        Me.lbl21txtidnodelete.Location = New System.Drawing.Point(10, 189)
+        Me.lbl21txtidnodelete.Name = "lbl21txtidnodelete"
+        Me.lbl21txtidnodelete.Text = "Test Id"
+        '
         'txtidnodelete
         '
-        Me.txtidnodelete.Location = New System.Drawing.Point(10, 128)
+        Me.txtidnodelete.Location = New System.Drawing.Point(10, 203)
         Me.txtidnodelete.Name = "txtidnodelete"
         Me.txtidnodelete.Size = New System.Drawing.Size(160, 20)
         Me.txtidnodelete.TabIndex = 27
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(180, 128)
+        Me.Label7.Location = New System.Drawing.Point(180, 203)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(160, 20)
         Me.Label7.TabIndex = 28
@@ -379,7 +539,7 @@ Partial Class testname
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(350, 128)
+        Me.Label8.Location = New System.Drawing.Point(350, 203)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(160, 20)
         Me.Label8.TabIndex = 29
@@ -387,7 +547,7 @@ Partial Class testname
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(520, 438)
+        Me.GroupBox1.Location = New System.Drawing.Point(520, 633)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 30
@@ -395,32 +555,46 @@ Partial Class testname
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(10, 628)
+        Me.GroupBox2.Location = New System.Drawing.Point(10, 823)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 31
         Me.GroupBox2.Text = "Zero Parameters"
         '
+        'lbl21cmbtestheading
+        '
+        Me.lbl21cmbtestheading.AutoSize = True
+        Me.lbl21cmbtestheading.Location = New System.Drawing.Point(520, 189)
+        Me.lbl21cmbtestheading.Name = "lbl21cmbtestheading"
+        Me.lbl21cmbtestheading.Text = "Heading"
+        '
         'cmbtestheading
         '
         Me.cmbtestheading.FormattingEnabled = True
-        Me.cmbtestheading.Location = New System.Drawing.Point(520, 128)
+        Me.cmbtestheading.Location = New System.Drawing.Point(520, 203)
         Me.cmbtestheading.Name = "cmbtestheading"
         Me.cmbtestheading.Size = New System.Drawing.Size(160, 21)
         Me.cmbtestheading.TabIndex = 32
         '
         'Label28
         '
-        Me.Label28.Location = New System.Drawing.Point(690, 128)
+        Me.Label28.Location = New System.Drawing.Point(690, 203)
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(160, 20)
         Me.Label28.TabIndex = 33
         Me.Label28.Text = "Label28"
         '
+        'lbl21cmbtestheadingedit
+        '
+        Me.lbl21cmbtestheadingedit.AutoSize = True
+        Me.lbl21cmbtestheadingedit.Location = New System.Drawing.Point(860, 189)
+        Me.lbl21cmbtestheadingedit.Name = "lbl21cmbtestheadingedit"
+        Me.lbl21cmbtestheadingedit.Text = "Test Heading Edit"
+        '
         'cmbtestheadingedit
         '
         Me.cmbtestheadingedit.FormattingEnabled = True
-        Me.cmbtestheadingedit.Location = New System.Drawing.Point(860, 128)
+        Me.cmbtestheadingedit.Location = New System.Drawing.Point(860, 203)
         Me.cmbtestheadingedit.Name = "cmbtestheadingedit"
         Me.cmbtestheadingedit.Size = New System.Drawing.Size(160, 21)
         Me.cmbtestheadingedit.TabIndex = 34
@@ -430,7 +604,7 @@ Partial Class testname
         Me.DataGridView1testnormalvalue.AllowUserToAddRows = False
         Me.DataGridView1testnormalvalue.ColumnCount = 11
         Me.DataGridView1testnormalvalue.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1testnormalvalue.Location = New System.Drawing.Point(350, 628)
+        Me.DataGridView1testnormalvalue.Location = New System.Drawing.Point(350, 823)
         Me.DataGridView1testnormalvalue.Name = "DataGridView1testnormalvalue"
         Me.DataGridView1testnormalvalue.Size = New System.Drawing.Size(500, 180)
         Me.DataGridView1testnormalvalue.TabIndex = 35
@@ -440,14 +614,14 @@ Partial Class testname
         Me.DataGridView1normalvalueedit.AllowUserToAddRows = False
         Me.DataGridView1normalvalueedit.ColumnCount = 11
         Me.DataGridView1normalvalueedit.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1normalvalueedit.Location = New System.Drawing.Point(10, 818)
+        Me.DataGridView1normalvalueedit.Location = New System.Drawing.Point(10, 1013)
         Me.DataGridView1normalvalueedit.Name = "DataGridView1normalvalueedit"
         Me.DataGridView1normalvalueedit.Size = New System.Drawing.Size(500, 180)
         Me.DataGridView1normalvalueedit.TabIndex = 36
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(10, 158)
+        Me.Button7.Location = New System.Drawing.Point(10, 233)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 37
@@ -456,7 +630,7 @@ Partial Class testname
         '
         'productpic
         '
-        Me.productpic.Location = New System.Drawing.Point(520, 818)
+        Me.productpic.Location = New System.Drawing.Point(520, 1013)
         Me.productpic.Name = "productpic"
         Me.productpic.Size = New System.Drawing.Size(160, 120)
         Me.productpic.TabIndex = 38
@@ -467,14 +641,14 @@ Partial Class testname
         '
         'PictureBox1
         '
-        Me.PictureBox1.Location = New System.Drawing.Point(690, 818)
+        Me.PictureBox1.Location = New System.Drawing.Point(690, 1013)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(160, 120)
         Me.PictureBox1.TabIndex = 39
         '
         'Button8
         '
-        Me.Button8.Location = New System.Drawing.Point(180, 158)
+        Me.Button8.Location = New System.Drawing.Point(180, 233)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 40
@@ -483,7 +657,7 @@ Partial Class testname
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(350, 158)
+        Me.Label12.Location = New System.Drawing.Point(350, 233)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(160, 20)
         Me.Label12.TabIndex = 41
@@ -491,21 +665,21 @@ Partial Class testname
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(520, 158)
+        Me.TextBox1.Location = New System.Drawing.Point(520, 233)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(160, 20)
         Me.TextBox1.TabIndex = 42
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(690, 158)
+        Me.TextBox2.Location = New System.Drawing.Point(690, 233)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
         Me.TextBox2.TabIndex = 43
         '
         'Button9
         '
-        Me.Button9.Location = New System.Drawing.Point(860, 158)
+        Me.Button9.Location = New System.Drawing.Point(860, 233)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(160, 25)
         Me.Button9.TabIndex = 44
@@ -514,7 +688,7 @@ Partial Class testname
         '
         'Button10
         '
-        Me.Button10.Location = New System.Drawing.Point(10, 188)
+        Me.Button10.Location = New System.Drawing.Point(10, 278)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(160, 25)
         Me.Button10.TabIndex = 45
@@ -523,7 +697,7 @@ Partial Class testname
         '
         'chkbold
         '
-        Me.chkbold.Location = New System.Drawing.Point(180, 188)
+        Me.chkbold.Location = New System.Drawing.Point(180, 278)
         Me.chkbold.Name = "chkbold"
         Me.chkbold.Size = New System.Drawing.Size(160, 20)
         Me.chkbold.TabIndex = 46
@@ -532,7 +706,7 @@ Partial Class testname
         '
         'CheckBox1
         '
-        Me.CheckBox1.Location = New System.Drawing.Point(350, 188)
+        Me.CheckBox1.Location = New System.Drawing.Point(350, 278)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 47
@@ -541,61 +715,96 @@ Partial Class testname
         '
         'txtremarks
         '
-        Me.txtremarks.Location = New System.Drawing.Point(10, 1008)
+        Me.txtremarks.Location = New System.Drawing.Point(10, 1203)
         Me.txtremarks.Name = "txtremarks"
         Me.txtremarks.Size = New System.Drawing.Size(330, 90)
         Me.txtremarks.TabIndex = 48
         '
         'txtremarksedit
         '
-        Me.txtremarksedit.Location = New System.Drawing.Point(350, 1008)
+        Me.txtremarksedit.Location = New System.Drawing.Point(350, 1203)
         Me.txtremarksedit.Name = "txtremarksedit"
         Me.txtremarksedit.Size = New System.Drawing.Size(330, 90)
         Me.txtremarksedit.TabIndex = 49
         '
+        'lbl21cmbunitname
+        '
+        Me.lbl21cmbunitname.AutoSize = True
+        Me.lbl21cmbunitname.Location = New System.Drawing.Point(520, 264)
+        Me.lbl21cmbunitname.Name = "lbl21cmbunitname"
+        Me.lbl21cmbunitname.Text = "Unit Name"
+        '
         'cmbunitname
         '
         Me.cmbunitname.FormattingEnabled = True
-        Me.cmbunitname.Location = New System.Drawing.Point(520, 188)
+        Me.cmbunitname.Location = New System.Drawing.Point(520, 278)
         Me.cmbunitname.Name = "cmbunitname"
         Me.cmbunitname.Size = New System.Drawing.Size(160, 21)
         Me.cmbunitname.TabIndex = 50
         '
+        'lbl21cmbupperrange
+        '
+        Me.lbl21cmbupperrange.AutoSize = True
+        Me.lbl21cmbupperrange.Location = New System.Drawing.Point(690, 264)
+        Me.lbl21cmbupperrange.Name = "lbl21cmbupperrange"
+        Me.lbl21cmbupperrange.Text = "Upper Range"
+        '
         'cmbupperrange
         '
         Me.cmbupperrange.FormattingEnabled = True
-        Me.cmbupperrange.Location = New System.Drawing.Point(690, 188)
+        Me.cmbupperrange.Location = New System.Drawing.Point(690, 278)
         Me.cmbupperrange.Name = "cmbupperrange"
         Me.cmbupperrange.Size = New System.Drawing.Size(160, 21)
         Me.cmbupperrange.TabIndex = 51
         '
+        'lbl21cmblowerrange
+        '
+        Me.lbl21cmblowerrange.AutoSize = True
+        Me.lbl21cmblowerrange.Location = New System.Drawing.Point(860, 264)
+        Me.lbl21cmblowerrange.Name = "lbl21cmblowerrange"
+        Me.lbl21cmblowerrange.Text = "Lower Range"
+        '
         'cmblowerrange
         '
         Me.cmblowerrange.FormattingEnabled = True
-        Me.cmblowerrange.Location = New System.Drawing.Point(860, 188)
+        Me.cmblowerrange.Location = New System.Drawing.Point(860, 278)
         Me.cmblowerrange.Name = "cmblowerrange"
         Me.cmblowerrange.Size = New System.Drawing.Size(160, 21)
         Me.cmblowerrange.TabIndex = 52
         '
+        'lbl21cmbnormalrange
+        '
+        Me.lbl21cmbnormalrange.AutoSize = True
+        Me.lbl21cmbnormalrange.Location = New System.Drawing.Point(10, 309)
+        Me.lbl21cmbnormalrange.Name = "lbl21cmbnormalrange"
+        Me.lbl21cmbnormalrange.Text = "Normal Range"
+        '
         'cmbnormalrange
         '
         Me.cmbnormalrange.FormattingEnabled = True
-        Me.cmbnormalrange.Location = New System.Drawing.Point(10, 218)
+        Me.cmbnormalrange.Location = New System.Drawing.Point(10, 323)
         Me.cmbnormalrange.Name = "cmbnormalrange"
         Me.cmbnormalrange.Size = New System.Drawing.Size(160, 21)
         Me.cmbnormalrange.TabIndex = 53
         '
+        'lbl21cmbparameter
+        '
+        Me.lbl21cmbparameter.AutoSize = True
+        Me.lbl21cmbparameter.Location = New System.Drawing.Point(180, 309)
+        Me.lbl21cmbparameter.Name = "lbl21cmbparameter"
+        Me.lbl21cmbparameter.Text = "Parameter"
+        '
         'cmbparameter
         '
         Me.cmbparameter.FormattingEnabled = True
-        Me.cmbparameter.Location = New System.Drawing.Point(180, 218)
+        Me.cmbparameter.Location = New System.Drawing.Point(180, 323)
         Me.cmbparameter.Name = "cmbparameter"
         Me.cmbparameter.Size = New System.Drawing.Size(160, 21)
         Me.cmbparameter.TabIndex = 54
         '
         'Button11
         '
-        Me.Button11.Location = New System.Drawing.Point(350, 218)
+        Me.Button11.Location = New System.Drawing.Point(350, 323)
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(160, 25)
         Me.Button11.TabIndex = 55
@@ -604,7 +813,7 @@ Partial Class testname
         '
         'Button12
         '
-        Me.Button12.Location = New System.Drawing.Point(520, 218)
+        Me.Button12.Location = New System.Drawing.Point(520, 323)
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(160, 25)
         Me.Button12.TabIndex = 56
@@ -613,67 +822,81 @@ Partial Class testname
         '
         'TextBox3
         '
-        Me.TextBox3.Location = New System.Drawing.Point(690, 218)
+        Me.TextBox3.Location = New System.Drawing.Point(690, 323)
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(160, 20)
         Me.TextBox3.TabIndex = 57
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(860, 218)
+        Me.TextBox7.Location = New System.Drawing.Point(860, 323)
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(160, 20)
         Me.TextBox7.TabIndex = 58
         '
         'TextBox6
         '
-        Me.TextBox6.Location = New System.Drawing.Point(10, 248)
+        Me.TextBox6.Location = New System.Drawing.Point(10, 368)
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New System.Drawing.Size(160, 20)
         Me.TextBox6.TabIndex = 59
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(180, 248)
+        Me.TextBox5.Location = New System.Drawing.Point(180, 368)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(160, 20)
         Me.TextBox5.TabIndex = 60
         '
         'TextBox4
         '
-        Me.TextBox4.Location = New System.Drawing.Point(350, 248)
+        Me.TextBox4.Location = New System.Drawing.Point(350, 368)
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(160, 20)
         Me.TextBox4.TabIndex = 61
         '
         'TextBox8
         '
-        Me.TextBox8.Location = New System.Drawing.Point(520, 248)
+        Me.TextBox8.Location = New System.Drawing.Point(520, 368)
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(160, 20)
         Me.TextBox8.TabIndex = 62
         '
         'Button13
         '
-        Me.Button13.Location = New System.Drawing.Point(690, 248)
+        Me.Button13.Location = New System.Drawing.Point(690, 368)
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(160, 25)
         Me.Button13.TabIndex = 63
         Me.Button13.Text = "Add Parameter"
         Me.Button13.UseVisualStyleBackColor = True
         '
+        'lbl21ComboBox2
+        '
+        Me.lbl21ComboBox2.AutoSize = True
+        Me.lbl21ComboBox2.Location = New System.Drawing.Point(860, 354)
+        Me.lbl21ComboBox2.Name = "lbl21ComboBox2"
+        Me.lbl21ComboBox2.Text = "Parameter Name"
+        '
         'ComboBox2
         '
         Me.ComboBox2.FormattingEnabled = True
-        Me.ComboBox2.Location = New System.Drawing.Point(860, 248)
+        Me.ComboBox2.Location = New System.Drawing.Point(860, 368)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox2.TabIndex = 64
         '
+        'lbl21ComboBox1
+        '
+        Me.lbl21ComboBox1.AutoSize = True
+        Me.lbl21ComboBox1.Location = New System.Drawing.Point(10, 399)
+        Me.lbl21ComboBox1.Name = "lbl21ComboBox1"
+        Me.lbl21ComboBox1.Text = "Testname"
+        '
         'ComboBox1
         '
         Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Location = New System.Drawing.Point(10, 278)
+        Me.ComboBox1.Location = New System.Drawing.Point(10, 413)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox1.TabIndex = 65
@@ -683,14 +906,14 @@ Partial Class testname
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column20, Me.Column22, Me.Column21, Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.Column3, Me.Column5, Me.Column4, Me.Column8, Me.Column9, Me.Column13, Me.Column14, Me.Column16, Me.Column17, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.Column7, Me.Column6, Me.Column10, Me.Column11, Me.Column12, Me.Column15, Me.Column18, Me.Column19, Me.Column1, Me.Column2})
-        Me.DataGridView1.Location = New System.Drawing.Point(10, 1108)
+        Me.DataGridView1.Location = New System.Drawing.Point(10, 1303)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(500, 180)
         Me.DataGridView1.TabIndex = 66
         '
         'Button16
         '
-        Me.Button16.Location = New System.Drawing.Point(180, 278)
+        Me.Button16.Location = New System.Drawing.Point(180, 413)
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(160, 25)
         Me.Button16.TabIndex = 67
@@ -699,7 +922,7 @@ Partial Class testname
         '
         'Button15
         '
-        Me.Button15.Location = New System.Drawing.Point(350, 278)
+        Me.Button15.Location = New System.Drawing.Point(350, 413)
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(160, 25)
         Me.Button15.TabIndex = 68
@@ -708,16 +931,23 @@ Partial Class testname
         '
         'Button14
         '
-        Me.Button14.Location = New System.Drawing.Point(520, 278)
+        Me.Button14.Location = New System.Drawing.Point(520, 413)
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(160, 25)
         Me.Button14.TabIndex = 69
         Me.Button14.Text = "Save Zero Parameter"
         Me.Button14.UseVisualStyleBackColor = True
         '
+        'lbl21TextBox9
+        '
+        Me.lbl21TextBox9.AutoSize = True
+        Me.lbl21TextBox9.Location = New System.Drawing.Point(690, 399)
+        Me.lbl21TextBox9.Name = "lbl21TextBox9"
+        Me.lbl21TextBox9.Text = "Test Id"
+        '
         'TextBox9
         '
-        Me.TextBox9.Location = New System.Drawing.Point(690, 278)
+        Me.TextBox9.Location = New System.Drawing.Point(690, 413)
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.Size = New System.Drawing.Size(160, 20)
         Me.TextBox9.TabIndex = 70
@@ -725,29 +955,36 @@ Partial Class testname
         'ComboBox3
         '
         Me.ComboBox3.FormattingEnabled = True
-        Me.ComboBox3.Location = New System.Drawing.Point(860, 278)
+        Me.ComboBox3.Location = New System.Drawing.Point(860, 413)
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox3.TabIndex = 71
         '
         'TextBox10
         '
-        Me.TextBox10.Location = New System.Drawing.Point(10, 308)
+        Me.TextBox10.Location = New System.Drawing.Point(10, 458)
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.Size = New System.Drawing.Size(160, 20)
         Me.TextBox10.TabIndex = 72
         '
+        'lbl21ComboBox4
+        '
+        Me.lbl21ComboBox4.AutoSize = True
+        Me.lbl21ComboBox4.Location = New System.Drawing.Point(180, 444)
+        Me.lbl21ComboBox4.Name = "lbl21ComboBox4"
+        Me.lbl21ComboBox4.Text = "Format Name"
+        '
         'ComboBox4
         '
         Me.ComboBox4.FormattingEnabled = True
-        Me.ComboBox4.Location = New System.Drawing.Point(180, 308)
+        Me.ComboBox4.Location = New System.Drawing.Point(180, 458)
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox4.TabIndex = 73
         '
         'CheckBox2
         '
-        Me.CheckBox2.Location = New System.Drawing.Point(350, 308)
+        Me.CheckBox2.Location = New System.Drawing.Point(350, 458)
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.TabIndex = 74
@@ -756,7 +993,7 @@ Partial Class testname
         '
         'Label30
         '
-        Me.Label30.Location = New System.Drawing.Point(520, 308)
+        Me.Label30.Location = New System.Drawing.Point(520, 458)
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(160, 20)
         Me.Label30.TabIndex = 75
@@ -764,7 +1001,7 @@ Partial Class testname
         '
         'Label29
         '
-        Me.Label29.Location = New System.Drawing.Point(690, 308)
+        Me.Label29.Location = New System.Drawing.Point(690, 458)
         Me.Label29.Name = "Label29"
         Me.Label29.Size = New System.Drawing.Size(160, 20)
         Me.Label29.TabIndex = 76
@@ -772,7 +1009,7 @@ Partial Class testname
         '
         'Label31
         '
-        Me.Label31.Location = New System.Drawing.Point(860, 308)
+        Me.Label31.Location = New System.Drawing.Point(860, 458)
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(160, 20)
         Me.Label31.TabIndex = 77
@@ -780,7 +1017,7 @@ Partial Class testname
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(10, 338)
+        Me.Label5.Location = New System.Drawing.Point(10, 503)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(160, 20)
         Me.Label5.TabIndex = 78
@@ -788,7 +1025,7 @@ Partial Class testname
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(180, 338)
+        Me.Label4.Location = New System.Drawing.Point(180, 503)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(160, 20)
         Me.Label4.TabIndex = 79
@@ -796,7 +1033,7 @@ Partial Class testname
         '
         'CheckBox3
         '
-        Me.CheckBox3.Location = New System.Drawing.Point(350, 338)
+        Me.CheckBox3.Location = New System.Drawing.Point(350, 503)
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 80
@@ -938,112 +1175,203 @@ Partial Class testname
         Me.Column2.HeaderText = "Column2"
         Me.Column2.Name = "Column2"
         '
+        'lbl21cmbedittestname
+        '
+        Me.lbl21cmbedittestname.AutoSize = True
+        Me.lbl21cmbedittestname.Location = New System.Drawing.Point(520, 489)
+        Me.lbl21cmbedittestname.Name = "lbl21cmbedittestname"
+        Me.lbl21cmbedittestname.Text = "Edit Testname"
+        '
         'cmbedittestname
         '
         Me.cmbedittestname.FormattingEnabled = True
-        Me.cmbedittestname.Location = New System.Drawing.Point(520, 338)
+        Me.cmbedittestname.Location = New System.Drawing.Point(520, 503)
         Me.cmbedittestname.Name = "cmbedittestname"
         Me.cmbedittestname.Size = New System.Drawing.Size(160, 21)
         Me.cmbedittestname.TabIndex = 81
         '
+        'lbl21txttextname
+        '
+        Me.lbl21txttextname.AutoSize = True
+        Me.lbl21txttextname.Location = New System.Drawing.Point(690, 489)
+        Me.lbl21txttextname.Name = "lbl21txttextname"
+        Me.lbl21txttextname.Text = "Textname"
+        '
         'txttextname
         '
-        Me.txttextname.Location = New System.Drawing.Point(690, 338)
+        Me.txttextname.Location = New System.Drawing.Point(690, 503)
         Me.txttextname.Name = "txttextname"
         Me.txttextname.Size = New System.Drawing.Size(160, 20)
         Me.txttextname.TabIndex = 82
         '
+        'lbl21txttexscharge
+        '
+        Me.lbl21txttexscharge.AutoSize = True
+        Me.lbl21txttexscharge.Location = New System.Drawing.Point(860, 489)
+        Me.lbl21txttexscharge.Name = "lbl21txttexscharge"
+        Me.lbl21txttexscharge.Text = "Texscharge"
+        '
         'txttexscharge
         '
-        Me.txttexscharge.Location = New System.Drawing.Point(860, 338)
+        Me.txttexscharge.Location = New System.Drawing.Point(860, 503)
         Me.txttexscharge.Name = "txttexscharge"
         Me.txttexscharge.Size = New System.Drawing.Size(160, 20)
         Me.txttexscharge.TabIndex = 83
         '
+        'lbl21txtedittestname
+        '
+        Me.lbl21txtedittestname.AutoSize = True
+        Me.lbl21txtedittestname.Location = New System.Drawing.Point(10, 534)
+        Me.lbl21txtedittestname.Name = "lbl21txtedittestname"
+        Me.lbl21txtedittestname.Text = "Edit Testname"
+        '
         'txtedittestname
         '
-        Me.txtedittestname.Location = New System.Drawing.Point(10, 368)
+        Me.txtedittestname.Location = New System.Drawing.Point(10, 548)
         Me.txtedittestname.Name = "txtedittestname"
         Me.txtedittestname.Size = New System.Drawing.Size(160, 20)
         Me.txtedittestname.TabIndex = 84
         '
+        'lbl21cmbeditgroup
+        '
+        Me.lbl21cmbeditgroup.AutoSize = True
+        Me.lbl21cmbeditgroup.Location = New System.Drawing.Point(180, 534)
+        Me.lbl21cmbeditgroup.Name = "lbl21cmbeditgroup"
+        Me.lbl21cmbeditgroup.Text = "Edit Group"
+        '
         'cmbeditgroup
         '
         Me.cmbeditgroup.FormattingEnabled = True
-        Me.cmbeditgroup.Location = New System.Drawing.Point(180, 368)
+        Me.cmbeditgroup.Location = New System.Drawing.Point(180, 548)
         Me.cmbeditgroup.Name = "cmbeditgroup"
         Me.cmbeditgroup.Size = New System.Drawing.Size(160, 21)
         Me.cmbeditgroup.TabIndex = 85
         '
+        'lbl21txteditcode
+        '
+        Me.lbl21txteditcode.AutoSize = True
+        Me.lbl21txteditcode.Location = New System.Drawing.Point(350, 534)
+        Me.lbl21txteditcode.Name = "lbl21txteditcode"
+        Me.lbl21txteditcode.Text = "Edit Code"
+        '
         'txteditcode
         '
-        Me.txteditcode.Location = New System.Drawing.Point(350, 368)
+        Me.txteditcode.Location = New System.Drawing.Point(350, 548)
         Me.txteditcode.Name = "txteditcode"
         Me.txteditcode.Size = New System.Drawing.Size(160, 20)
         Me.txteditcode.TabIndex = 86
         '
+        'lbl21txteditcharge
+        '
+        Me.lbl21txteditcharge.AutoSize = True
+        Me.lbl21txteditcharge.Location = New System.Drawing.Point(520, 534)
+        Me.lbl21txteditcharge.Name = "lbl21txteditcharge"
+        Me.lbl21txteditcharge.Text = "Edit Charge"
+        '
         'txteditcharge
         '
-        Me.txteditcharge.Location = New System.Drawing.Point(520, 368)
+        Me.txteditcharge.Location = New System.Drawing.Point(520, 548)
         Me.txteditcharge.Name = "txteditcharge"
         Me.txteditcharge.Size = New System.Drawing.Size(160, 20)
         Me.txteditcharge.TabIndex = 87
         '
+        'lbl21cmbedittax
+        '
+        Me.lbl21cmbedittax.AutoSize = True
+        Me.lbl21cmbedittax.Location = New System.Drawing.Point(690, 534)
+        Me.lbl21cmbedittax.Name = "lbl21cmbedittax"
+        Me.lbl21cmbedittax.Text = "Edit Tax"
+        '
         'cmbedittax
         '
         Me.cmbedittax.FormattingEnabled = True
-        Me.cmbedittax.Location = New System.Drawing.Point(690, 368)
+        Me.cmbedittax.Location = New System.Drawing.Point(690, 548)
         Me.cmbedittax.Name = "cmbedittax"
         Me.cmbedittax.Size = New System.Drawing.Size(160, 21)
         Me.cmbedittax.TabIndex = 88
         '
+        'lbl21txteditnet
+        '
+        Me.lbl21txteditnet.AutoSize = True
+        Me.lbl21txteditnet.Location = New System.Drawing.Point(860, 534)
+        Me.lbl21txteditnet.Name = "lbl21txteditnet"
+        Me.lbl21txteditnet.Text = "Edit Net"
+        '
         'txteditnet
         '
-        Me.txteditnet.Location = New System.Drawing.Point(860, 368)
+        Me.txteditnet.Location = New System.Drawing.Point(860, 548)
         Me.txteditnet.Name = "txteditnet"
         Me.txteditnet.Size = New System.Drawing.Size(160, 20)
         Me.txteditnet.TabIndex = 89
         '
+        'lbl21txteditid
+        '
+        Me.lbl21txteditid.AutoSize = True
+        Me.lbl21txteditid.Location = New System.Drawing.Point(10, 579)
+        Me.lbl21txteditid.Name = "lbl21txteditid"
+        Me.lbl21txteditid.Text = "Edit Id"
+        '
         'txteditid
         '
-        Me.txteditid.Location = New System.Drawing.Point(10, 398)
+        Me.txteditid.Location = New System.Drawing.Point(10, 593)
         Me.txteditid.Name = "txteditid"
         Me.txteditid.Size = New System.Drawing.Size(160, 20)
         Me.txteditid.TabIndex = 90
         '
+        'lbl21TextBox22aa
+        '
+        Me.lbl21TextBox22aa.AutoSize = True
+        Me.lbl21TextBox22aa.Location = New System.Drawing.Point(180, 579)
+        Me.lbl21TextBox22aa.Name = "lbl21TextBox22aa"
+        Me.lbl21TextBox22aa.Text = "Aa"
+        '
         'TextBox22aa
         '
-        Me.TextBox22aa.Location = New System.Drawing.Point(180, 398)
+        Me.TextBox22aa.Location = New System.Drawing.Point(180, 593)
         Me.TextBox22aa.Name = "TextBox22aa"
         Me.TextBox22aa.Size = New System.Drawing.Size(160, 20)
         Me.TextBox22aa.TabIndex = 91
         '
         'TextBox76
         '
-        Me.TextBox76.Location = New System.Drawing.Point(350, 398)
+        Me.TextBox76.Location = New System.Drawing.Point(350, 593)
         Me.TextBox76.Name = "TextBox76"
         Me.TextBox76.Size = New System.Drawing.Size(160, 20)
         Me.TextBox76.TabIndex = 92
         '
+        'lbl21cmbnameof
+        '
+        Me.lbl21cmbnameof.AutoSize = True
+        Me.lbl21cmbnameof.Location = New System.Drawing.Point(520, 579)
+        Me.lbl21cmbnameof.Name = "lbl21cmbnameof"
+        Me.lbl21cmbnameof.Text = "Nameof"
+        '
         'cmbnameof
         '
         Me.cmbnameof.FormattingEnabled = True
-        Me.cmbnameof.Location = New System.Drawing.Point(520, 398)
+        Me.cmbnameof.Location = New System.Drawing.Point(520, 593)
         Me.cmbnameof.Name = "cmbnameof"
         Me.cmbnameof.Size = New System.Drawing.Size(160, 21)
         Me.cmbnameof.TabIndex = 93
         '
+        'lbl21cmbnameofedit
+        '
+        Me.lbl21cmbnameofedit.AutoSize = True
+        Me.lbl21cmbnameofedit.Location = New System.Drawing.Point(690, 579)
+        Me.lbl21cmbnameofedit.Name = "lbl21cmbnameofedit"
+        Me.lbl21cmbnameofedit.Text = "Nameof Edit"
+        '
         'cmbnameofedit
         '
         Me.cmbnameofedit.FormattingEnabled = True
-        Me.cmbnameofedit.Location = New System.Drawing.Point(690, 398)
+        Me.cmbnameofedit.Location = New System.Drawing.Point(690, 593)
         Me.cmbnameofedit.Name = "cmbnameofedit"
         Me.cmbnameofedit.Size = New System.Drawing.Size(160, 21)
         Me.cmbnameofedit.TabIndex = 94
         '
         'chkzeroparameterprint
         '
-        Me.chkzeroparameterprint.Location = New System.Drawing.Point(860, 398)
+        Me.chkzeroparameterprint.Location = New System.Drawing.Point(860, 593)
         Me.chkzeroparameterprint.Name = "chkzeroparameterprint"
         Me.chkzeroparameterprint.Size = New System.Drawing.Size(160, 20)
         Me.chkzeroparameterprint.TabIndex = 95
@@ -1054,7 +1382,7 @@ Partial Class testname
         '
         Me.TabControl1.Controls.Add(Me.TabPage1)
         Me.TabControl1.Controls.Add(Me.TabPage2)
-        Me.TabControl1.Location = New System.Drawing.Point(520, 1108)
+        Me.TabControl1.Location = New System.Drawing.Point(520, 1303)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.Size = New System.Drawing.Size(500, 180)
         Me.TabControl1.TabIndex = 96
@@ -1064,23 +1392,36 @@ Partial Class testname
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1040, 700)
+        Me.ClientSize = New System.Drawing.Size(1040, 895)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.chkzeroparameterprint)
         Me.Controls.Add(Me.cmbnameofedit)
+        Me.Controls.Add(Me.lbl21cmbnameofedit)
         Me.Controls.Add(Me.cmbnameof)
+        Me.Controls.Add(Me.lbl21cmbnameof)
         Me.Controls.Add(Me.TextBox76)
         Me.Controls.Add(Me.TextBox22aa)
+        Me.Controls.Add(Me.lbl21TextBox22aa)
         Me.Controls.Add(Me.txteditid)
+        Me.Controls.Add(Me.lbl21txteditid)
         Me.Controls.Add(Me.txteditnet)
+        Me.Controls.Add(Me.lbl21txteditnet)
         Me.Controls.Add(Me.cmbedittax)
+        Me.Controls.Add(Me.lbl21cmbedittax)
         Me.Controls.Add(Me.txteditcharge)
+        Me.Controls.Add(Me.lbl21txteditcharge)
         Me.Controls.Add(Me.txteditcode)
+        Me.Controls.Add(Me.lbl21txteditcode)
         Me.Controls.Add(Me.cmbeditgroup)
+        Me.Controls.Add(Me.lbl21cmbeditgroup)
         Me.Controls.Add(Me.txtedittestname)
+        Me.Controls.Add(Me.lbl21txtedittestname)
         Me.Controls.Add(Me.txttexscharge)
+        Me.Controls.Add(Me.lbl21txttexscharge)
         Me.Controls.Add(Me.txttextname)
+        Me.Controls.Add(Me.lbl21txttextname)
         Me.Controls.Add(Me.cmbedittestname)
+        Me.Controls.Add(Me.lbl21cmbedittestname)
         Me.Controls.Add(Me.CheckBox3)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label5)
@@ -1089,15 +1430,19 @@ Partial Class testname
         Me.Controls.Add(Me.Label30)
         Me.Controls.Add(Me.CheckBox2)
         Me.Controls.Add(Me.ComboBox4)
+        Me.Controls.Add(Me.lbl21ComboBox4)
         Me.Controls.Add(Me.TextBox10)
         Me.Controls.Add(Me.ComboBox3)
         Me.Controls.Add(Me.TextBox9)
+        Me.Controls.Add(Me.lbl21TextBox9)
         Me.Controls.Add(Me.Button14)
         Me.Controls.Add(Me.Button15)
         Me.Controls.Add(Me.Button16)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.lbl21ComboBox1)
         Me.Controls.Add(Me.ComboBox2)
+        Me.Controls.Add(Me.lbl21ComboBox2)
         Me.Controls.Add(Me.Button13)
         Me.Controls.Add(Me.TextBox8)
         Me.Controls.Add(Me.TextBox4)
@@ -1108,10 +1453,15 @@ Partial Class testname
         Me.Controls.Add(Me.Button12)
         Me.Controls.Add(Me.Button11)
         Me.Controls.Add(Me.cmbparameter)
+        Me.Controls.Add(Me.lbl21cmbparameter)
         Me.Controls.Add(Me.cmbnormalrange)
+        Me.Controls.Add(Me.lbl21cmbnormalrange)
         Me.Controls.Add(Me.cmblowerrange)
+        Me.Controls.Add(Me.lbl21cmblowerrange)
         Me.Controls.Add(Me.cmbupperrange)
+        Me.Controls.Add(Me.lbl21cmbupperrange)
         Me.Controls.Add(Me.cmbunitname)
+        Me.Controls.Add(Me.lbl21cmbunitname)
         Me.Controls.Add(Me.txtremarksedit)
         Me.Controls.Add(Me.txtremarks)
         Me.Controls.Add(Me.CheckBox1)
@@ -1128,36 +1478,55 @@ Partial Class testname
         Me.Controls.Add(Me.DataGridView1normalvalueedit)
         Me.Controls.Add(Me.DataGridView1testnormalvalue)
         Me.Controls.Add(Me.cmbtestheadingedit)
+        Me.Controls.Add(Me.lbl21cmbtestheadingedit)
         Me.Controls.Add(Me.Label28)
         Me.Controls.Add(Me.cmbtestheading)
+        Me.Controls.Add(Me.lbl21cmbtestheading)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.txtidnodelete)
+        Me.Controls.Add(Me.lbl21txtidnodelete)
         Me.Controls.Add(Me.cmbtestnamedelete)
+        Me.Controls.Add(Me.lbl21cmbtestnamedelete)
         Me.Controls.Add(Me.Button6)
         Me.Controls.Add(Me.Button5)
         Me.Controls.Add(Me.DataGridView1testname)
         Me.Controls.Add(Me.Label21)
         Me.Controls.Add(Me.Label20)
         Me.Controls.Add(Me.txttestidedit)
+        Me.Controls.Add(Me.lbl21txttestidedit)
         Me.Controls.Add(Me.cmbgroupedit)
+        Me.Controls.Add(Me.lbl21cmbgroupedit)
         Me.Controls.Add(Me.txtcodeedit)
+        Me.Controls.Add(Me.lbl21txtcodeedit)
         Me.Controls.Add(Me.txttestchargeedit)
+        Me.Controls.Add(Me.lbl21txttestchargeedit)
         Me.Controls.Add(Me.cmbtaxedit)
+        Me.Controls.Add(Me.lbl21cmbtaxedit)
         Me.Controls.Add(Me.txtnetcostedit)
+        Me.Controls.Add(Me.lbl21txtnetcostedit)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.cmbtestnameedit)
+        Me.Controls.Add(Me.lbl21cmbtestnameedit)
         Me.Controls.Add(Me.txttestnameedit)
+        Me.Controls.Add(Me.lbl21txttestnameedit)
         Me.Controls.Add(Me.txttestid)
+        Me.Controls.Add(Me.lbl21txttestid)
         Me.Controls.Add(Me.cmbtestgroup)
+        Me.Controls.Add(Me.lbl21cmbtestgroup)
         Me.Controls.Add(Me.txttestname)
+        Me.Controls.Add(Me.lbl21txttestname)
         Me.Controls.Add(Me.txttestcode)
+        Me.Controls.Add(Me.lbl21txttestcode)
         Me.Controls.Add(Me.txttestcharge)
+        Me.Controls.Add(Me.lbl21txttestcharge)
         Me.Controls.Add(Me.cmbtesttax)
+        Me.Controls.Add(Me.lbl21cmbtesttax)
         Me.Controls.Add(Me.txttestnet)
+        Me.Controls.Add(Me.lbl21txttestnet)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)
         Me.Name = "testname"
@@ -1176,6 +1545,47 @@ Partial Class testname
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
+    Friend WithEvents lbl21txttestnet As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbtesttax As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttestcharge As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttestcode As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttestname As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbtestgroup As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttestid As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttestnameedit As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbtestnameedit As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtnetcostedit As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbtaxedit As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttestchargeedit As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcodeedit As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbgroupedit As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttestidedit As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbtestnamedelete As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtidnodelete As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbtestheading As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbtestheadingedit As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbunitname As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbupperrange As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmblowerrange As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbnormalrange As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbparameter As System.Windows.Forms.Label
+    Friend WithEvents lbl21ComboBox2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21ComboBox1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21TextBox9 As System.Windows.Forms.Label
+    Friend WithEvents lbl21ComboBox4 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbedittestname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttextname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttexscharge As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtedittestname As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbeditgroup As System.Windows.Forms.Label
+    Friend WithEvents lbl21txteditcode As System.Windows.Forms.Label
+    Friend WithEvents lbl21txteditcharge As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbedittax As System.Windows.Forms.Label
+    Friend WithEvents lbl21txteditnet As System.Windows.Forms.Label
+    Friend WithEvents lbl21txteditid As System.Windows.Forms.Label
+    Friend WithEvents lbl21TextBox22aa As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbnameof As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbnameofedit As System.Windows.Forms.Label
 
     Friend WithEvents cmbedittestname As System.Windows.Forms.ComboBox
     Friend WithEvents txttextname As System.Windows.Forms.TextBox

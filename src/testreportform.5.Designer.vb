@@ -201,53 +201,101 @@ Partial Class testreportform
         Me.lblp48 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.cmbrst1 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst1 = New System.Windows.Forms.Label()
         Me.cmbrst2 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst2 = New System.Windows.Forms.Label()
         Me.cmbrst3 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst3 = New System.Windows.Forms.Label()
         Me.cmbrst4 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst4 = New System.Windows.Forms.Label()
         Me.cmbrst8 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst8 = New System.Windows.Forms.Label()
         Me.cmbrst7 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst7 = New System.Windows.Forms.Label()
         Me.cmbrst6 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst6 = New System.Windows.Forms.Label()
         Me.cmbrst5 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst5 = New System.Windows.Forms.Label()
         Me.cmbrst16 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst16 = New System.Windows.Forms.Label()
         Me.cmbrst12 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst12 = New System.Windows.Forms.Label()
         Me.cmbrst15 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst15 = New System.Windows.Forms.Label()
         Me.cmbrst11 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst11 = New System.Windows.Forms.Label()
         Me.cmbrst14 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst14 = New System.Windows.Forms.Label()
         Me.cmbrst10 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst10 = New System.Windows.Forms.Label()
         Me.cmbrst13 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst13 = New System.Windows.Forms.Label()
         Me.cmbrst9 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst9 = New System.Windows.Forms.Label()
         Me.cmbrst17 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst17 = New System.Windows.Forms.Label()
         Me.cmbrst18 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst18 = New System.Windows.Forms.Label()
         Me.cmbrst19 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst19 = New System.Windows.Forms.Label()
         Me.cmbrst20 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst20 = New System.Windows.Forms.Label()
         Me.cmbrst21 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst21 = New System.Windows.Forms.Label()
         Me.cmbrst22 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst22 = New System.Windows.Forms.Label()
         Me.cmbrst23 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst23 = New System.Windows.Forms.Label()
         Me.cmbrst24 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst24 = New System.Windows.Forms.Label()
         Me.cmbrst26 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst26 = New System.Windows.Forms.Label()
         Me.cmbrst25 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst25 = New System.Windows.Forms.Label()
         Me.cmbrst27 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst27 = New System.Windows.Forms.Label()
         Me.cmbrst28 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst28 = New System.Windows.Forms.Label()
         Me.cmbrst29 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst29 = New System.Windows.Forms.Label()
         Me.cmbrst30 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst30 = New System.Windows.Forms.Label()
         Me.cmbrst31 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst31 = New System.Windows.Forms.Label()
         Me.cmbrst32 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst32 = New System.Windows.Forms.Label()
         Me.cmbrst33 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst33 = New System.Windows.Forms.Label()
         Me.cmbrst34 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst34 = New System.Windows.Forms.Label()
         Me.cmbrst35 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst35 = New System.Windows.Forms.Label()
         Me.cmbrst36 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst36 = New System.Windows.Forms.Label()
         Me.cmbrst37 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst37 = New System.Windows.Forms.Label()
         Me.cmbrst38 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst38 = New System.Windows.Forms.Label()
         Me.cmbrst39 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst39 = New System.Windows.Forms.Label()
         Me.cmbrst40 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst40 = New System.Windows.Forms.Label()
         Me.cmbrst41 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst41 = New System.Windows.Forms.Label()
         Me.cmbrst42 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst42 = New System.Windows.Forms.Label()
         Me.cmbrst43 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst43 = New System.Windows.Forms.Label()
         Me.cmbrst44 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst44 = New System.Windows.Forms.Label()
         Me.cmbrst45 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst45 = New System.Windows.Forms.Label()
         Me.cmbrst46 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst46 = New System.Windows.Forms.Label()
         Me.cmbrst47 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst47 = New System.Windows.Forms.Label()
         Me.cmbrst48 = New System.Windows.Forms.TextBox()
+        Me.lbl21cmbrst48 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.chkaskprintonebyone = New System.Windows.Forms.CheckBox()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
@@ -275,12 +323,14 @@ Partial Class testreportform
         Me.ComboBox19 = New System.Windows.Forms.ComboBox()
         Me.ComboBox20 = New System.Windows.Forms.ComboBox()
         Me.txthbper = New System.Windows.Forms.TextBox()
+        Me.lbl21txthbper = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.chkautonexttest = New System.Windows.Forms.CheckBox()
         Me.lbltesttitlename = New System.Windows.Forms.Label()
         Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.cmbdefultvalue = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbdefultvalue = New System.Windows.Forms.Label()
         Me.Label23 = New System.Windows.Forms.Label()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button4 = New System.Windows.Forms.Button()
@@ -345,7 +395,7 @@ Partial Class testreportform
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(10, 1158)
+        Me.GroupBox1.Location = New System.Drawing.Point(10, 1323)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 1
@@ -377,7 +427,7 @@ Partial Class testreportform
         '
         'GroupBox2
         '
-        Me.GroupBox2.Location = New System.Drawing.Point(350, 1158)
+        Me.GroupBox2.Location = New System.Drawing.Point(350, 1323)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 5
@@ -409,7 +459,7 @@ Partial Class testreportform
         '
         'GroupBox3
         '
-        Me.GroupBox3.Location = New System.Drawing.Point(690, 1158)
+        Me.GroupBox3.Location = New System.Drawing.Point(690, 1323)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox3.TabIndex = 9
@@ -441,7 +491,7 @@ Partial Class testreportform
         '
         'GroupBox4
         '
-        Me.GroupBox4.Location = New System.Drawing.Point(10, 1258)
+        Me.GroupBox4.Location = New System.Drawing.Point(10, 1423)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox4.TabIndex = 13
@@ -473,7 +523,7 @@ Partial Class testreportform
         '
         'GroupBox8
         '
-        Me.GroupBox8.Location = New System.Drawing.Point(350, 1258)
+        Me.GroupBox8.Location = New System.Drawing.Point(350, 1423)
         Me.GroupBox8.Name = "GroupBox8"
         Me.GroupBox8.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox8.TabIndex = 17
@@ -505,7 +555,7 @@ Partial Class testreportform
         '
         'GroupBox7
         '
-        Me.GroupBox7.Location = New System.Drawing.Point(690, 1258)
+        Me.GroupBox7.Location = New System.Drawing.Point(690, 1423)
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7.TabIndex = 21
@@ -537,7 +587,7 @@ Partial Class testreportform
         '
         'GroupBox6
         '
-        Me.GroupBox6.Location = New System.Drawing.Point(10, 1358)
+        Me.GroupBox6.Location = New System.Drawing.Point(10, 1523)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6.TabIndex = 25
@@ -569,7 +619,7 @@ Partial Class testreportform
         '
         'GroupBox5
         '
-        Me.GroupBox5.Location = New System.Drawing.Point(350, 1358)
+        Me.GroupBox5.Location = New System.Drawing.Point(350, 1523)
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5.TabIndex = 29
@@ -601,7 +651,7 @@ Partial Class testreportform
         '
         'GroupBox1616
         '
-        Me.GroupBox1616.Location = New System.Drawing.Point(690, 1358)
+        Me.GroupBox1616.Location = New System.Drawing.Point(690, 1523)
         Me.GroupBox1616.Name = "GroupBox1616"
         Me.GroupBox1616.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1616.TabIndex = 33
@@ -633,7 +683,7 @@ Partial Class testreportform
         '
         'GroupBox12
         '
-        Me.GroupBox12.Location = New System.Drawing.Point(10, 1458)
+        Me.GroupBox12.Location = New System.Drawing.Point(10, 1623)
         Me.GroupBox12.Name = "GroupBox12"
         Me.GroupBox12.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox12.TabIndex = 37
@@ -665,7 +715,7 @@ Partial Class testreportform
         '
         'GroupBox1515
         '
-        Me.GroupBox1515.Location = New System.Drawing.Point(350, 1458)
+        Me.GroupBox1515.Location = New System.Drawing.Point(350, 1623)
         Me.GroupBox1515.Name = "GroupBox1515"
         Me.GroupBox1515.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1515.TabIndex = 41
@@ -697,7 +747,7 @@ Partial Class testreportform
         '
         'GroupBox1111
         '
-        Me.GroupBox1111.Location = New System.Drawing.Point(690, 1458)
+        Me.GroupBox1111.Location = New System.Drawing.Point(690, 1623)
         Me.GroupBox1111.Name = "GroupBox1111"
         Me.GroupBox1111.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1111.TabIndex = 45
@@ -729,7 +779,7 @@ Partial Class testreportform
         '
         'GroupBox1414
         '
-        Me.GroupBox1414.Location = New System.Drawing.Point(10, 1558)
+        Me.GroupBox1414.Location = New System.Drawing.Point(10, 1723)
         Me.GroupBox1414.Name = "GroupBox1414"
         Me.GroupBox1414.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1414.TabIndex = 49
@@ -761,7 +811,7 @@ Partial Class testreportform
         '
         'GroupBox1010
         '
-        Me.GroupBox1010.Location = New System.Drawing.Point(350, 1558)
+        Me.GroupBox1010.Location = New System.Drawing.Point(350, 1723)
         Me.GroupBox1010.Name = "GroupBox1010"
         Me.GroupBox1010.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1010.TabIndex = 53
@@ -793,7 +843,7 @@ Partial Class testreportform
         '
         'GroupBox1313
         '
-        Me.GroupBox1313.Location = New System.Drawing.Point(690, 1558)
+        Me.GroupBox1313.Location = New System.Drawing.Point(690, 1723)
         Me.GroupBox1313.Name = "GroupBox1313"
         Me.GroupBox1313.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1313.TabIndex = 57
@@ -825,7 +875,7 @@ Partial Class testreportform
         '
         'GroupBox99
         '
-        Me.GroupBox99.Location = New System.Drawing.Point(10, 1658)
+        Me.GroupBox99.Location = New System.Drawing.Point(10, 1823)
         Me.GroupBox99.Name = "GroupBox99"
         Me.GroupBox99.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox99.TabIndex = 61
@@ -857,7 +907,7 @@ Partial Class testreportform
         '
         'GroupBox17
         '
-        Me.GroupBox17.Location = New System.Drawing.Point(350, 1658)
+        Me.GroupBox17.Location = New System.Drawing.Point(350, 1823)
         Me.GroupBox17.Name = "GroupBox17"
         Me.GroupBox17.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox17.TabIndex = 65
@@ -889,7 +939,7 @@ Partial Class testreportform
         '
         'GroupBox18
         '
-        Me.GroupBox18.Location = New System.Drawing.Point(690, 1658)
+        Me.GroupBox18.Location = New System.Drawing.Point(690, 1823)
         Me.GroupBox18.Name = "GroupBox18"
         Me.GroupBox18.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox18.TabIndex = 69
@@ -921,7 +971,7 @@ Partial Class testreportform
         '
         'GroupBox19
         '
-        Me.GroupBox19.Location = New System.Drawing.Point(10, 1758)
+        Me.GroupBox19.Location = New System.Drawing.Point(10, 1923)
         Me.GroupBox19.Name = "GroupBox19"
         Me.GroupBox19.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox19.TabIndex = 73
@@ -953,7 +1003,7 @@ Partial Class testreportform
         '
         'GroupBox20
         '
-        Me.GroupBox20.Location = New System.Drawing.Point(350, 1758)
+        Me.GroupBox20.Location = New System.Drawing.Point(350, 1923)
         Me.GroupBox20.Name = "GroupBox20"
         Me.GroupBox20.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox20.TabIndex = 77
@@ -985,7 +1035,7 @@ Partial Class testreportform
         '
         'GroupBox21
         '
-        Me.GroupBox21.Location = New System.Drawing.Point(690, 1758)
+        Me.GroupBox21.Location = New System.Drawing.Point(690, 1923)
         Me.GroupBox21.Name = "GroupBox21"
         Me.GroupBox21.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox21.TabIndex = 81
@@ -1017,7 +1067,7 @@ Partial Class testreportform
         '
         'GroupBox22
         '
-        Me.GroupBox22.Location = New System.Drawing.Point(10, 1858)
+        Me.GroupBox22.Location = New System.Drawing.Point(10, 2023)
         Me.GroupBox22.Name = "GroupBox22"
         Me.GroupBox22.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox22.TabIndex = 85
@@ -1049,7 +1099,7 @@ Partial Class testreportform
         '
         'GroupBox23
         '
-        Me.GroupBox23.Location = New System.Drawing.Point(350, 1858)
+        Me.GroupBox23.Location = New System.Drawing.Point(350, 2023)
         Me.GroupBox23.Name = "GroupBox23"
         Me.GroupBox23.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox23.TabIndex = 89
@@ -1081,7 +1131,7 @@ Partial Class testreportform
         '
         'GroupBox24
         '
-        Me.GroupBox24.Location = New System.Drawing.Point(690, 1858)
+        Me.GroupBox24.Location = New System.Drawing.Point(690, 2023)
         Me.GroupBox24.Name = "GroupBox24"
         Me.GroupBox24.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox24.TabIndex = 93
@@ -1113,7 +1163,7 @@ Partial Class testreportform
         '
         'GroupBox25
         '
-        Me.GroupBox25.Location = New System.Drawing.Point(10, 1958)
+        Me.GroupBox25.Location = New System.Drawing.Point(10, 2123)
         Me.GroupBox25.Name = "GroupBox25"
         Me.GroupBox25.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox25.TabIndex = 97
@@ -1145,7 +1195,7 @@ Partial Class testreportform
         '
         'GroupBox26
         '
-        Me.GroupBox26.Location = New System.Drawing.Point(350, 1958)
+        Me.GroupBox26.Location = New System.Drawing.Point(350, 2123)
         Me.GroupBox26.Name = "GroupBox26"
         Me.GroupBox26.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox26.TabIndex = 101
@@ -1177,7 +1227,7 @@ Partial Class testreportform
         '
         'GroupBox27
         '
-        Me.GroupBox27.Location = New System.Drawing.Point(690, 1958)
+        Me.GroupBox27.Location = New System.Drawing.Point(690, 2123)
         Me.GroupBox27.Name = "GroupBox27"
         Me.GroupBox27.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox27.TabIndex = 105
@@ -1209,7 +1259,7 @@ Partial Class testreportform
         '
         'GroupBox28
         '
-        Me.GroupBox28.Location = New System.Drawing.Point(10, 2058)
+        Me.GroupBox28.Location = New System.Drawing.Point(10, 2223)
         Me.GroupBox28.Name = "GroupBox28"
         Me.GroupBox28.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox28.TabIndex = 109
@@ -1241,7 +1291,7 @@ Partial Class testreportform
         '
         'GroupBox29
         '
-        Me.GroupBox29.Location = New System.Drawing.Point(350, 2058)
+        Me.GroupBox29.Location = New System.Drawing.Point(350, 2223)
         Me.GroupBox29.Name = "GroupBox29"
         Me.GroupBox29.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox29.TabIndex = 113
@@ -1273,7 +1323,7 @@ Partial Class testreportform
         '
         'GroupBox30
         '
-        Me.GroupBox30.Location = New System.Drawing.Point(690, 2058)
+        Me.GroupBox30.Location = New System.Drawing.Point(690, 2223)
         Me.GroupBox30.Name = "GroupBox30"
         Me.GroupBox30.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox30.TabIndex = 117
@@ -1305,7 +1355,7 @@ Partial Class testreportform
         '
         'GroupBox31
         '
-        Me.GroupBox31.Location = New System.Drawing.Point(10, 2158)
+        Me.GroupBox31.Location = New System.Drawing.Point(10, 2323)
         Me.GroupBox31.Name = "GroupBox31"
         Me.GroupBox31.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox31.TabIndex = 121
@@ -1337,7 +1387,7 @@ Partial Class testreportform
         '
         'GroupBox32
         '
-        Me.GroupBox32.Location = New System.Drawing.Point(350, 2158)
+        Me.GroupBox32.Location = New System.Drawing.Point(350, 2323)
         Me.GroupBox32.Name = "GroupBox32"
         Me.GroupBox32.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox32.TabIndex = 125
@@ -1369,7 +1419,7 @@ Partial Class testreportform
         '
         'GroupBox33
         '
-        Me.GroupBox33.Location = New System.Drawing.Point(690, 2158)
+        Me.GroupBox33.Location = New System.Drawing.Point(690, 2323)
         Me.GroupBox33.Name = "GroupBox33"
         Me.GroupBox33.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox33.TabIndex = 129
@@ -1401,7 +1451,7 @@ Partial Class testreportform
         '
         'GroupBox34
         '
-        Me.GroupBox34.Location = New System.Drawing.Point(10, 2258)
+        Me.GroupBox34.Location = New System.Drawing.Point(10, 2423)
         Me.GroupBox34.Name = "GroupBox34"
         Me.GroupBox34.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox34.TabIndex = 133
@@ -1433,7 +1483,7 @@ Partial Class testreportform
         '
         'GroupBox35
         '
-        Me.GroupBox35.Location = New System.Drawing.Point(350, 2258)
+        Me.GroupBox35.Location = New System.Drawing.Point(350, 2423)
         Me.GroupBox35.Name = "GroupBox35"
         Me.GroupBox35.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox35.TabIndex = 137
@@ -1465,7 +1515,7 @@ Partial Class testreportform
         '
         'GroupBox36
         '
-        Me.GroupBox36.Location = New System.Drawing.Point(690, 2258)
+        Me.GroupBox36.Location = New System.Drawing.Point(690, 2423)
         Me.GroupBox36.Name = "GroupBox36"
         Me.GroupBox36.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox36.TabIndex = 141
@@ -1497,7 +1547,7 @@ Partial Class testreportform
         '
         'GroupBox37
         '
-        Me.GroupBox37.Location = New System.Drawing.Point(10, 2358)
+        Me.GroupBox37.Location = New System.Drawing.Point(10, 2523)
         Me.GroupBox37.Name = "GroupBox37"
         Me.GroupBox37.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox37.TabIndex = 145
@@ -1529,7 +1579,7 @@ Partial Class testreportform
         '
         'GroupBox38
         '
-        Me.GroupBox38.Location = New System.Drawing.Point(350, 2358)
+        Me.GroupBox38.Location = New System.Drawing.Point(350, 2523)
         Me.GroupBox38.Name = "GroupBox38"
         Me.GroupBox38.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox38.TabIndex = 149
@@ -1561,7 +1611,7 @@ Partial Class testreportform
         '
         'GroupBox39
         '
-        Me.GroupBox39.Location = New System.Drawing.Point(690, 2358)
+        Me.GroupBox39.Location = New System.Drawing.Point(690, 2523)
         Me.GroupBox39.Name = "GroupBox39"
         Me.GroupBox39.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox39.TabIndex = 153
@@ -1593,7 +1643,7 @@ Partial Class testreportform
         '
         'GroupBox40
         '
-        Me.GroupBox40.Location = New System.Drawing.Point(10, 2458)
+        Me.GroupBox40.Location = New System.Drawing.Point(10, 2623)
         Me.GroupBox40.Name = "GroupBox40"
         Me.GroupBox40.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox40.TabIndex = 157
@@ -1625,7 +1675,7 @@ Partial Class testreportform
         '
         'GroupBox41
         '
-        Me.GroupBox41.Location = New System.Drawing.Point(350, 2458)
+        Me.GroupBox41.Location = New System.Drawing.Point(350, 2623)
         Me.GroupBox41.Name = "GroupBox41"
         Me.GroupBox41.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox41.TabIndex = 161
@@ -1657,7 +1707,7 @@ Partial Class testreportform
         '
         'GroupBox42
         '
-        Me.GroupBox42.Location = New System.Drawing.Point(690, 2458)
+        Me.GroupBox42.Location = New System.Drawing.Point(690, 2623)
         Me.GroupBox42.Name = "GroupBox42"
         Me.GroupBox42.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox42.TabIndex = 165
@@ -1689,7 +1739,7 @@ Partial Class testreportform
         '
         'GroupBox43
         '
-        Me.GroupBox43.Location = New System.Drawing.Point(10, 2558)
+        Me.GroupBox43.Location = New System.Drawing.Point(10, 2723)
         Me.GroupBox43.Name = "GroupBox43"
         Me.GroupBox43.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox43.TabIndex = 169
@@ -1721,7 +1771,7 @@ Partial Class testreportform
         '
         'GroupBox44
         '
-        Me.GroupBox44.Location = New System.Drawing.Point(350, 2558)
+        Me.GroupBox44.Location = New System.Drawing.Point(350, 2723)
         Me.GroupBox44.Name = "GroupBox44"
         Me.GroupBox44.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox44.TabIndex = 173
@@ -1753,7 +1803,7 @@ Partial Class testreportform
         '
         'GroupBox45
         '
-        Me.GroupBox45.Location = New System.Drawing.Point(690, 2558)
+        Me.GroupBox45.Location = New System.Drawing.Point(690, 2723)
         Me.GroupBox45.Name = "GroupBox45"
         Me.GroupBox45.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox45.TabIndex = 177
@@ -1785,7 +1835,7 @@ Partial Class testreportform
         '
         'GroupBox46
         '
-        Me.GroupBox46.Location = New System.Drawing.Point(10, 2658)
+        Me.GroupBox46.Location = New System.Drawing.Point(10, 2823)
         Me.GroupBox46.Name = "GroupBox46"
         Me.GroupBox46.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox46.TabIndex = 181
@@ -1817,7 +1867,7 @@ Partial Class testreportform
         '
         'GroupBox47
         '
-        Me.GroupBox47.Location = New System.Drawing.Point(350, 2658)
+        Me.GroupBox47.Location = New System.Drawing.Point(350, 2823)
         Me.GroupBox47.Name = "GroupBox47"
         Me.GroupBox47.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox47.TabIndex = 185
@@ -1849,7 +1899,7 @@ Partial Class testreportform
         '
         'GroupBox48
         '
-        Me.GroupBox48.Location = New System.Drawing.Point(690, 2658)
+        Me.GroupBox48.Location = New System.Drawing.Point(690, 2823)
         Me.GroupBox48.Name = "GroupBox48"
         Me.GroupBox48.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox48.TabIndex = 189
@@ -1873,7 +1923,7 @@ Partial Class testreportform
         '
         'lblp48
         '
-        Me.lblp48.Location = New System.Drawing.Point(10, 728)
+        Me.lblp48.Location = New System.Drawing.Point(10, 743)
         Me.lblp48.Name = "lblp48"
         Me.lblp48.Size = New System.Drawing.Size(160, 20)
         Me.lblp48.TabIndex = 192
@@ -1881,352 +1931,688 @@ Partial Class testreportform
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(180, 728)
+        Me.Button1.Location = New System.Drawing.Point(180, 743)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 193
         Me.Button1.Text = "Button1"
         Me.Button1.UseVisualStyleBackColor = True
         '
+        'lbl21cmbrst1
+        '
+        Me.lbl21cmbrst1.AutoSize = True
+        Me.lbl21cmbrst1.Location = New System.Drawing.Point(350, 729)
+        Me.lbl21cmbrst1.Name = "lbl21cmbrst1"
+        Me.lbl21cmbrst1.Text = "Rst 1"
+        '
         'cmbrst1
         '
-        Me.cmbrst1.Location = New System.Drawing.Point(350, 728)
+        Me.cmbrst1.Location = New System.Drawing.Point(350, 743)
         Me.cmbrst1.Name = "cmbrst1"
         Me.cmbrst1.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst1.TabIndex = 194
         '
+        'lbl21cmbrst2
+        '
+        Me.lbl21cmbrst2.AutoSize = True
+        Me.lbl21cmbrst2.Location = New System.Drawing.Point(520, 729)
+        Me.lbl21cmbrst2.Name = "lbl21cmbrst2"
+        Me.lbl21cmbrst2.Text = "Rst 2"
+        '
         'cmbrst2
         '
-        Me.cmbrst2.Location = New System.Drawing.Point(520, 728)
+        Me.cmbrst2.Location = New System.Drawing.Point(520, 743)
         Me.cmbrst2.Name = "cmbrst2"
         Me.cmbrst2.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst2.TabIndex = 195
         '
+        'lbl21cmbrst3
+        '
+        Me.lbl21cmbrst3.AutoSize = True
+        Me.lbl21cmbrst3.Location = New System.Drawing.Point(690, 729)
+        Me.lbl21cmbrst3.Name = "lbl21cmbrst3"
+        Me.lbl21cmbrst3.Text = "Rst 3"
+        '
         'cmbrst3
         '
-        Me.cmbrst3.Location = New System.Drawing.Point(690, 728)
+        Me.cmbrst3.Location = New System.Drawing.Point(690, 743)
         Me.cmbrst3.Name = "cmbrst3"
         Me.cmbrst3.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst3.TabIndex = 196
         '
+        'lbl21cmbrst4
+        '
+        Me.lbl21cmbrst4.AutoSize = True
+        Me.lbl21cmbrst4.Location = New System.Drawing.Point(860, 729)
+        Me.lbl21cmbrst4.Name = "lbl21cmbrst4"
+        Me.lbl21cmbrst4.Text = "Rst 4"
+        '
         'cmbrst4
         '
-        Me.cmbrst4.Location = New System.Drawing.Point(860, 728)
+        Me.cmbrst4.Location = New System.Drawing.Point(860, 743)
         Me.cmbrst4.Name = "cmbrst4"
         Me.cmbrst4.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst4.TabIndex = 197
         '
+        'lbl21cmbrst8
+        '
+        Me.lbl21cmbrst8.AutoSize = True
+        Me.lbl21cmbrst8.Location = New System.Drawing.Point(10, 774)
+        Me.lbl21cmbrst8.Name = "lbl21cmbrst8"
+        Me.lbl21cmbrst8.Text = "Rst 8"
+        '
         'cmbrst8
         '
-        Me.cmbrst8.Location = New System.Drawing.Point(10, 758)
+        Me.cmbrst8.Location = New System.Drawing.Point(10, 788)
         Me.cmbrst8.Name = "cmbrst8"
         Me.cmbrst8.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst8.TabIndex = 198
         '
+        'lbl21cmbrst7
+        '
+        Me.lbl21cmbrst7.AutoSize = True
+        Me.lbl21cmbrst7.Location = New System.Drawing.Point(180, 774)
+        Me.lbl21cmbrst7.Name = "lbl21cmbrst7"
+        Me.lbl21cmbrst7.Text = "Rst 7"
+        '
         'cmbrst7
         '
-        Me.cmbrst7.Location = New System.Drawing.Point(180, 758)
+        Me.cmbrst7.Location = New System.Drawing.Point(180, 788)
         Me.cmbrst7.Name = "cmbrst7"
         Me.cmbrst7.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst7.TabIndex = 199
         '
+        'lbl21cmbrst6
+        '
+        Me.lbl21cmbrst6.AutoSize = True
+        Me.lbl21cmbrst6.Location = New System.Drawing.Point(350, 774)
+        Me.lbl21cmbrst6.Name = "lbl21cmbrst6"
+        Me.lbl21cmbrst6.Text = "Rst 6"
+        '
         'cmbrst6
         '
-        Me.cmbrst6.Location = New System.Drawing.Point(350, 758)
+        Me.cmbrst6.Location = New System.Drawing.Point(350, 788)
         Me.cmbrst6.Name = "cmbrst6"
         Me.cmbrst6.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst6.TabIndex = 200
         '
+        'lbl21cmbrst5
+        '
+        Me.lbl21cmbrst5.AutoSize = True
+        Me.lbl21cmbrst5.Location = New System.Drawing.Point(520, 774)
+        Me.lbl21cmbrst5.Name = "lbl21cmbrst5"
+        Me.lbl21cmbrst5.Text = "Rst 5"
+        '
         'cmbrst5
         '
-        Me.cmbrst5.Location = New System.Drawing.Point(520, 758)
+        Me.cmbrst5.Location = New System.Drawing.Point(520, 788)
         Me.cmbrst5.Name = "cmbrst5"
         Me.cmbrst5.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst5.TabIndex = 201
         '
+        'lbl21cmbrst16
+        '
+        Me.lbl21cmbrst16.AutoSize = True
+        Me.lbl21cmbrst16.Location = New System.Drawing.Point(690, 774)
+        Me.lbl21cmbrst16.Name = "lbl21cmbrst16"
+        Me.lbl21cmbrst16.Text = "Rst 16"
+        '
         'cmbrst16
         '
-        Me.cmbrst16.Location = New System.Drawing.Point(690, 758)
+        Me.cmbrst16.Location = New System.Drawing.Point(690, 788)
         Me.cmbrst16.Name = "cmbrst16"
         Me.cmbrst16.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst16.TabIndex = 202
         '
+        'lbl21cmbrst12
+        '
+        Me.lbl21cmbrst12.AutoSize = True
+        Me.lbl21cmbrst12.Location = New System.Drawing.Point(860, 774)
+        Me.lbl21cmbrst12.Name = "lbl21cmbrst12"
+        Me.lbl21cmbrst12.Text = "Rst 12"
+        '
         'cmbrst12
         '
-        Me.cmbrst12.Location = New System.Drawing.Point(860, 758)
+        Me.cmbrst12.Location = New System.Drawing.Point(860, 788)
         Me.cmbrst12.Name = "cmbrst12"
         Me.cmbrst12.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst12.TabIndex = 203
         '
+        'lbl21cmbrst15
+        '
+        Me.lbl21cmbrst15.AutoSize = True
+        Me.lbl21cmbrst15.Location = New System.Drawing.Point(10, 819)
+        Me.lbl21cmbrst15.Name = "lbl21cmbrst15"
+        Me.lbl21cmbrst15.Text = "Rst 15"
+        '
         'cmbrst15
         '
-        Me.cmbrst15.Location = New System.Drawing.Point(10, 788)
+        Me.cmbrst15.Location = New System.Drawing.Point(10, 833)
         Me.cmbrst15.Name = "cmbrst15"
         Me.cmbrst15.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst15.TabIndex = 204
         '
+        'lbl21cmbrst11
+        '
+        Me.lbl21cmbrst11.AutoSize = True
+        Me.lbl21cmbrst11.Location = New System.Drawing.Point(180, 819)
+        Me.lbl21cmbrst11.Name = "lbl21cmbrst11"
+        Me.lbl21cmbrst11.Text = "Rst 11"
+        '
         'cmbrst11
         '
-        Me.cmbrst11.Location = New System.Drawing.Point(180, 788)
+        Me.cmbrst11.Location = New System.Drawing.Point(180, 833)
         Me.cmbrst11.Name = "cmbrst11"
         Me.cmbrst11.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst11.TabIndex = 205
         '
+        'lbl21cmbrst14
+        '
+        Me.lbl21cmbrst14.AutoSize = True
+        Me.lbl21cmbrst14.Location = New System.Drawing.Point(350, 819)
+        Me.lbl21cmbrst14.Name = "lbl21cmbrst14"
+        Me.lbl21cmbrst14.Text = "Rst 14"
+        '
         'cmbrst14
         '
-        Me.cmbrst14.Location = New System.Drawing.Point(350, 788)
+        Me.cmbrst14.Location = New System.Drawing.Point(350, 833)
         Me.cmbrst14.Name = "cmbrst14"
         Me.cmbrst14.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst14.TabIndex = 206
         '
+        'lbl21cmbrst10
+        '
+        Me.lbl21cmbrst10.AutoSize = True
+        Me.lbl21cmbrst10.Location = New System.Drawing.Point(520, 819)
+        Me.lbl21cmbrst10.Name = "lbl21cmbrst10"
+        Me.lbl21cmbrst10.Text = "Rst 10"
+        '
         'cmbrst10
         '
-        Me.cmbrst10.Location = New System.Drawing.Point(520, 788)
+        Me.cmbrst10.Location = New System.Drawing.Point(520, 833)
         Me.cmbrst10.Name = "cmbrst10"
         Me.cmbrst10.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst10.TabIndex = 207
         '
+        'lbl21cmbrst13
+        '
+        Me.lbl21cmbrst13.AutoSize = True
+        Me.lbl21cmbrst13.Location = New System.Drawing.Point(690, 819)
+        Me.lbl21cmbrst13.Name = "lbl21cmbrst13"
+        Me.lbl21cmbrst13.Text = "Rst 13"
+        '
         'cmbrst13
         '
-        Me.cmbrst13.Location = New System.Drawing.Point(690, 788)
+        Me.cmbrst13.Location = New System.Drawing.Point(690, 833)
         Me.cmbrst13.Name = "cmbrst13"
         Me.cmbrst13.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst13.TabIndex = 208
         '
+        'lbl21cmbrst9
+        '
+        Me.lbl21cmbrst9.AutoSize = True
+        Me.lbl21cmbrst9.Location = New System.Drawing.Point(860, 819)
+        Me.lbl21cmbrst9.Name = "lbl21cmbrst9"
+        Me.lbl21cmbrst9.Text = "Rst 9"
+        '
         'cmbrst9
         '
-        Me.cmbrst9.Location = New System.Drawing.Point(860, 788)
+        Me.cmbrst9.Location = New System.Drawing.Point(860, 833)
         Me.cmbrst9.Name = "cmbrst9"
         Me.cmbrst9.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst9.TabIndex = 209
         '
+        'lbl21cmbrst17
+        '
+        Me.lbl21cmbrst17.AutoSize = True
+        Me.lbl21cmbrst17.Location = New System.Drawing.Point(10, 864)
+        Me.lbl21cmbrst17.Name = "lbl21cmbrst17"
+        Me.lbl21cmbrst17.Text = "Rst 17"
+        '
         'cmbrst17
         '
-        Me.cmbrst17.Location = New System.Drawing.Point(10, 818)
+        Me.cmbrst17.Location = New System.Drawing.Point(10, 878)
         Me.cmbrst17.Name = "cmbrst17"
         Me.cmbrst17.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst17.TabIndex = 210
         '
+        'lbl21cmbrst18
+        '
+        Me.lbl21cmbrst18.AutoSize = True
+        Me.lbl21cmbrst18.Location = New System.Drawing.Point(180, 864)
+        Me.lbl21cmbrst18.Name = "lbl21cmbrst18"
+        Me.lbl21cmbrst18.Text = "Rst 18"
+        '
         'cmbrst18
         '
-        Me.cmbrst18.Location = New System.Drawing.Point(180, 818)
+        Me.cmbrst18.Location = New System.Drawing.Point(180, 878)
         Me.cmbrst18.Name = "cmbrst18"
         Me.cmbrst18.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst18.TabIndex = 211
         '
+        'lbl21cmbrst19
+        '
+        Me.lbl21cmbrst19.AutoSize = True
+        Me.lbl21cmbrst19.Location = New System.Drawing.Point(350, 864)
+        Me.lbl21cmbrst19.Name = "lbl21cmbrst19"
+        Me.lbl21cmbrst19.Text = "Rst 19"
+        '
         'cmbrst19
         '
-        Me.cmbrst19.Location = New System.Drawing.Point(350, 818)
+        Me.cmbrst19.Location = New System.Drawing.Point(350, 878)
         Me.cmbrst19.Name = "cmbrst19"
         Me.cmbrst19.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst19.TabIndex = 212
         '
+        'lbl21cmbrst20
+        '
+        Me.lbl21cmbrst20.AutoSize = True
+        Me.lbl21cmbrst20.Location = New System.Drawing.Point(520, 864)
+        Me.lbl21cmbrst20.Name = "lbl21cmbrst20"
+        Me.lbl21cmbrst20.Text = "Rst 20"
+        '
         'cmbrst20
         '
-        Me.cmbrst20.Location = New System.Drawing.Point(520, 818)
+        Me.cmbrst20.Location = New System.Drawing.Point(520, 878)
         Me.cmbrst20.Name = "cmbrst20"
         Me.cmbrst20.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst20.TabIndex = 213
         '
+        'lbl21cmbrst21
+        '
+        Me.lbl21cmbrst21.AutoSize = True
+        Me.lbl21cmbrst21.Location = New System.Drawing.Point(690, 864)
+        Me.lbl21cmbrst21.Name = "lbl21cmbrst21"
+        Me.lbl21cmbrst21.Text = "Rst 21"
+        '
         'cmbrst21
         '
-        Me.cmbrst21.Location = New System.Drawing.Point(690, 818)
+        Me.cmbrst21.Location = New System.Drawing.Point(690, 878)
         Me.cmbrst21.Name = "cmbrst21"
         Me.cmbrst21.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst21.TabIndex = 214
         '
+        'lbl21cmbrst22
+        '
+        Me.lbl21cmbrst22.AutoSize = True
+        Me.lbl21cmbrst22.Location = New System.Drawing.Point(860, 864)
+        Me.lbl21cmbrst22.Name = "lbl21cmbrst22"
+        Me.lbl21cmbrst22.Text = "Rst 22"
+        '
         'cmbrst22
         '
-        Me.cmbrst22.Location = New System.Drawing.Point(860, 818)
+        Me.cmbrst22.Location = New System.Drawing.Point(860, 878)
         Me.cmbrst22.Name = "cmbrst22"
         Me.cmbrst22.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst22.TabIndex = 215
         '
+        'lbl21cmbrst23
+        '
+        Me.lbl21cmbrst23.AutoSize = True
+        Me.lbl21cmbrst23.Location = New System.Drawing.Point(10, 909)
+        Me.lbl21cmbrst23.Name = "lbl21cmbrst23"
+        Me.lbl21cmbrst23.Text = "Rst 23"
+        '
         'cmbrst23
         '
-        Me.cmbrst23.Location = New System.Drawing.Point(10, 848)
+        Me.cmbrst23.Location = New System.Drawing.Point(10, 923)
         Me.cmbrst23.Name = "cmbrst23"
         Me.cmbrst23.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst23.TabIndex = 216
         '
+        'lbl21cmbrst24
+        '
+        Me.lbl21cmbrst24.AutoSize = True
+        Me.lbl21cmbrst24.Location = New System.Drawing.Point(180, 909)
+        Me.lbl21cmbrst24.Name = "lbl21cmbrst24"
+        Me.lbl21cmbrst24.Text = "Rst 24"
+        '
         'cmbrst24
         '
-        Me.cmbrst24.Location = New System.Drawing.Point(180, 848)
+        Me.cmbrst24.Location = New System.Drawing.Point(180, 923)
         Me.cmbrst24.Name = "cmbrst24"
         Me.cmbrst24.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst24.TabIndex = 217
         '
+        'lbl21cmbrst26
+        '
+        Me.lbl21cmbrst26.AutoSize = True
+        Me.lbl21cmbrst26.Location = New System.Drawing.Point(350, 909)
+        Me.lbl21cmbrst26.Name = "lbl21cmbrst26"
+        Me.lbl21cmbrst26.Text = "Rst 26"
+        '
         'cmbrst26
         '
-        Me.cmbrst26.Location = New System.Drawing.Point(350, 848)
+        Me.cmbrst26.Location = New System.Drawing.Point(350, 923)
         Me.cmbrst26.Name = "cmbrst26"
         Me.cmbrst26.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst26.TabIndex = 218
         '
+        'lbl21cmbrst25
+        '
+        Me.lbl21cmbrst25.AutoSize = True
+        Me.lbl21cmbrst25.Location = New System.Drawing.Point(520, 909)
+        Me.lbl21cmbrst25.Name = "lbl21cmbrst25"
+        Me.lbl21cmbrst25.Text = "Rst 25"
+        '
         'cmbrst25
         '
-        Me.cmbrst25.Location = New System.Drawing.Point(520, 848)
+        Me.cmbrst25.Location = New System.Drawing.Point(520, 923)
         Me.cmbrst25.Name = "cmbrst25"
         Me.cmbrst25.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst25.TabIndex = 219
         '
+        'lbl21cmbrst27
+        '
+        Me.lbl21cmbrst27.AutoSize = True
+        Me.lbl21cmbrst27.Location = New System.Drawing.Point(690, 909)
+        Me.lbl21cmbrst27.Name = "lbl21cmbrst27"
+        Me.lbl21cmbrst27.Text = "Rst 27"
+        '
         'cmbrst27
         '
-        Me.cmbrst27.Location = New System.Drawing.Point(690, 848)
+        Me.cmbrst27.Location = New System.Drawing.Point(690, 923)
         Me.cmbrst27.Name = "cmbrst27"
         Me.cmbrst27.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst27.TabIndex = 220
         '
+        'lbl21cmbrst28
+        '
+        Me.lbl21cmbrst28.AutoSize = True
+        Me.lbl21cmbrst28.Location = New System.Drawing.Point(860, 909)
+        Me.lbl21cmbrst28.Name = "lbl21cmbrst28"
+        Me.lbl21cmbrst28.Text = "Rst 28"
+        '
         'cmbrst28
         '
-        Me.cmbrst28.Location = New System.Drawing.Point(860, 848)
+        Me.cmbrst28.Location = New System.Drawing.Point(860, 923)
         Me.cmbrst28.Name = "cmbrst28"
         Me.cmbrst28.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst28.TabIndex = 221
         '
+        'lbl21cmbrst29
+        '
+        Me.lbl21cmbrst29.AutoSize = True
+        Me.lbl21cmbrst29.Location = New System.Drawing.Point(10, 954)
+        Me.lbl21cmbrst29.Name = "lbl21cmbrst29"
+        Me.lbl21cmbrst29.Text = "Rst 29"
+        '
         'cmbrst29
         '
-        Me.cmbrst29.Location = New System.Drawing.Point(10, 878)
+        Me.cmbrst29.Location = New System.Drawing.Point(10, 968)
         Me.cmbrst29.Name = "cmbrst29"
         Me.cmbrst29.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst29.TabIndex = 222
         '
+        'lbl21cmbrst30
+        '
+        Me.lbl21cmbrst30.AutoSize = True
+        Me.lbl21cmbrst30.Location = New System.Drawing.Point(180, 954)
+        Me.lbl21cmbrst30.Name = "lbl21cmbrst30"
+        Me.lbl21cmbrst30.Text = "Rst 30"
+        '
         'cmbrst30
         '
-        Me.cmbrst30.Location = New System.Drawing.Point(180, 878)
+        Me.cmbrst30.Location = New System.Drawing.Point(180, 968)
         Me.cmbrst30.Name = "cmbrst30"
         Me.cmbrst30.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst30.TabIndex = 223
         '
+        'lbl21cmbrst31
+        '
+        Me.lbl21cmbrst31.AutoSize = True
+        Me.lbl21cmbrst31.Location = New System.Drawing.Point(350, 954)
+        Me.lbl21cmbrst31.Name = "lbl21cmbrst31"
+        Me.lbl21cmbrst31.Text = "Rst 31"
+        '
         'cmbrst31
         '
-        Me.cmbrst31.Location = New System.Drawing.Point(350, 878)
+        Me.cmbrst31.Location = New System.Drawing.Point(350, 968)
         Me.cmbrst31.Name = "cmbrst31"
         Me.cmbrst31.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst31.TabIndex = 224
         '
+        'lbl21cmbrst32
+        '
+        Me.lbl21cmbrst32.AutoSize = True
+        Me.lbl21cmbrst32.Location = New System.Drawing.Point(520, 954)
+        Me.lbl21cmbrst32.Name = "lbl21cmbrst32"
+        Me.lbl21cmbrst32.Text = "Rst 32"
+        '
         'cmbrst32
         '
-        Me.cmbrst32.Location = New System.Drawing.Point(520, 878)
+        Me.cmbrst32.Location = New System.Drawing.Point(520, 968)
         Me.cmbrst32.Name = "cmbrst32"
         Me.cmbrst32.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst32.TabIndex = 225
         '
+        'lbl21cmbrst33
+        '
+        Me.lbl21cmbrst33.AutoSize = True
+        Me.lbl21cmbrst33.Location = New System.Drawing.Point(690, 954)
+        Me.lbl21cmbrst33.Name = "lbl21cmbrst33"
+        Me.lbl21cmbrst33.Text = "Rst 33"
+        '
         'cmbrst33
         '
-        Me.cmbrst33.Location = New System.Drawing.Point(690, 878)
+        Me.cmbrst33.Location = New System.Drawing.Point(690, 968)
         Me.cmbrst33.Name = "cmbrst33"
         Me.cmbrst33.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst33.TabIndex = 226
         '
+        'lbl21cmbrst34
+        '
+        Me.lbl21cmbrst34.AutoSize = True
+        Me.lbl21cmbrst34.Location = New System.Drawing.Point(860, 954)
+        Me.lbl21cmbrst34.Name = "lbl21cmbrst34"
+        Me.lbl21cmbrst34.Text = "Rst 34"
+        '
         'cmbrst34
         '
-        Me.cmbrst34.Location = New System.Drawing.Point(860, 878)
+        Me.cmbrst34.Location = New System.Drawing.Point(860, 968)
         Me.cmbrst34.Name = "cmbrst34"
         Me.cmbrst34.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst34.TabIndex = 227
         '
+        'lbl21cmbrst35
+        '
+        Me.lbl21cmbrst35.AutoSize = True
+        Me.lbl21cmbrst35.Location = New System.Drawing.Point(10, 999)
+        Me.lbl21cmbrst35.Name = "lbl21cmbrst35"
+        Me.lbl21cmbrst35.Text = "Rst 35"
+        '
         'cmbrst35
         '
-        Me.cmbrst35.Location = New System.Drawing.Point(10, 908)
+        Me.cmbrst35.Location = New System.Drawing.Point(10, 1013)
         Me.cmbrst35.Name = "cmbrst35"
         Me.cmbrst35.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst35.TabIndex = 228
         '
+        'lbl21cmbrst36
+        '
+        Me.lbl21cmbrst36.AutoSize = True
+        Me.lbl21cmbrst36.Location = New System.Drawing.Point(180, 999)
+        Me.lbl21cmbrst36.Name = "lbl21cmbrst36"
+        Me.lbl21cmbrst36.Text = "Rst 36"
+        '
         'cmbrst36
         '
-        Me.cmbrst36.Location = New System.Drawing.Point(180, 908)
+        Me.cmbrst36.Location = New System.Drawing.Point(180, 1013)
         Me.cmbrst36.Name = "cmbrst36"
         Me.cmbrst36.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst36.TabIndex = 229
         '
+        'lbl21cmbrst37
+        '
+        Me.lbl21cmbrst37.AutoSize = True
+        Me.lbl21cmbrst37.Location = New System.Drawing.Point(350, 999)
+        Me.lbl21cmbrst37.Name = "lbl21cmbrst37"
+        Me.lbl21cmbrst37.Text = "Rst 37"
+        '
         'cmbrst37
         '
-        Me.cmbrst37.Location = New System.Drawing.Point(350, 908)
+        Me.cmbrst37.Location = New System.Drawing.Point(350, 1013)
         Me.cmbrst37.Name = "cmbrst37"
         Me.cmbrst37.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst37.TabIndex = 230
         '
+        'lbl21cmbrst38
+        '
+        Me.lbl21cmbrst38.AutoSize = True
+        Me.lbl21cmbrst38.Location = New System.Drawing.Point(520, 999)
+        Me.lbl21cmbrst38.Name = "lbl21cmbrst38"
+        Me.lbl21cmbrst38.Text = "Rst 38"
+        '
         'cmbrst38
         '
-        Me.cmbrst38.Location = New System.Drawing.Point(520, 908)
+        Me.cmbrst38.Location = New System.Drawing.Point(520, 1013)
         Me.cmbrst38.Name = "cmbrst38"
         Me.cmbrst38.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst38.TabIndex = 231
         '
+        'lbl21cmbrst39
+        '
+        Me.lbl21cmbrst39.AutoSize = True
+        Me.lbl21cmbrst39.Location = New System.Drawing.Point(690, 999)
+        Me.lbl21cmbrst39.Name = "lbl21cmbrst39"
+        Me.lbl21cmbrst39.Text = "Rst 39"
+        '
         'cmbrst39
         '
-        Me.cmbrst39.Location = New System.Drawing.Point(690, 908)
+        Me.cmbrst39.Location = New System.Drawing.Point(690, 1013)
         Me.cmbrst39.Name = "cmbrst39"
         Me.cmbrst39.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst39.TabIndex = 232
         '
+        'lbl21cmbrst40
+        '
+        Me.lbl21cmbrst40.AutoSize = True
+        Me.lbl21cmbrst40.Location = New System.Drawing.Point(860, 999)
+        Me.lbl21cmbrst40.Name = "lbl21cmbrst40"
+        Me.lbl21cmbrst40.Text = "Rst 40"
+        '
         'cmbrst40
         '
-        Me.cmbrst40.Location = New System.Drawing.Point(860, 908)
+        Me.cmbrst40.Location = New System.Drawing.Point(860, 1013)
         Me.cmbrst40.Name = "cmbrst40"
         Me.cmbrst40.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst40.TabIndex = 233
         '
+        'lbl21cmbrst41
+        '
+        Me.lbl21cmbrst41.AutoSize = True
+        Me.lbl21cmbrst41.Location = New System.Drawing.Point(10, 1044)
+        Me.lbl21cmbrst41.Name = "lbl21cmbrst41"
+        Me.lbl21cmbrst41.Text = "Rst 41"
+        '
         'cmbrst41
         '
-        Me.cmbrst41.Location = New System.Drawing.Point(10, 938)
+        Me.cmbrst41.Location = New System.Drawing.Point(10, 1058)
         Me.cmbrst41.Name = "cmbrst41"
         Me.cmbrst41.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst41.TabIndex = 234
         '
+        'lbl21cmbrst42
+        '
+        Me.lbl21cmbrst42.AutoSize = True
+        Me.lbl21cmbrst42.Location = New System.Drawing.Point(180, 1044)
+        Me.lbl21cmbrst42.Name = "lbl21cmbrst42"
+        Me.lbl21cmbrst42.Text = "Rst 42"
+        '
         'cmbrst42
         '
-        Me.cmbrst42.Location = New System.Drawing.Point(180, 938)
+        Me.cmbrst42.Location = New System.Drawing.Point(180, 1058)
         Me.cmbrst42.Name = "cmbrst42"
         Me.cmbrst42.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst42.TabIndex = 235
         '
+        'lbl21cmbrst43
+        '
+        Me.lbl21cmbrst43.AutoSize = True
+        Me.lbl21cmbrst43.Location = New System.Drawing.Point(350, 1044)
+        Me.lbl21cmbrst43.Name = "lbl21cmbrst43"
+        Me.lbl21cmbrst43.Text = "Rst 43"
+        '
         'cmbrst43
         '
-        Me.cmbrst43.Location = New System.Drawing.Point(350, 938)
+        Me.cmbrst43.Location = New System.Drawing.Point(350, 1058)
         Me.cmbrst43.Name = "cmbrst43"
         Me.cmbrst43.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst43.TabIndex = 236
         '
+        'lbl21cmbrst44
+        '
+        Me.lbl21cmbrst44.AutoSize = True
+        Me.lbl21cmbrst44.Location = New System.Drawing.Point(520, 1044)
+        Me.lbl21cmbrst44.Name = "lbl21cmbrst44"
+        Me.lbl21cmbrst44.Text = "Rst 44"
+        '
         'cmbrst44
         '
-        Me.cmbrst44.Location = New System.Drawing.Point(520, 938)
+        Me.cmbrst44.Location = New System.Drawing.Point(520, 1058)
         Me.cmbrst44.Name = "cmbrst44"
         Me.cmbrst44.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst44.TabIndex = 237
         '
+        'lbl21cmbrst45
+        '
+        Me.lbl21cmbrst45.AutoSize = True
+        Me.lbl21cmbrst45.Location = New System.Drawing.Point(690, 1044)
+        Me.lbl21cmbrst45.Name = "lbl21cmbrst45"
+        Me.lbl21cmbrst45.Text = "Rst 45"
+        '
         'cmbrst45
         '
-        Me.cmbrst45.Location = New System.Drawing.Point(690, 938)
+        Me.cmbrst45.Location = New System.Drawing.Point(690, 1058)
         Me.cmbrst45.Name = "cmbrst45"
         Me.cmbrst45.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst45.TabIndex = 238
         '
+        'lbl21cmbrst46
+        '
+        Me.lbl21cmbrst46.AutoSize = True
+        Me.lbl21cmbrst46.Location = New System.Drawing.Point(860, 1044)
+        Me.lbl21cmbrst46.Name = "lbl21cmbrst46"
+        Me.lbl21cmbrst46.Text = "Rst 46"
+        '
         'cmbrst46
         '
-        Me.cmbrst46.Location = New System.Drawing.Point(860, 938)
+        Me.cmbrst46.Location = New System.Drawing.Point(860, 1058)
         Me.cmbrst46.Name = "cmbrst46"
         Me.cmbrst46.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst46.TabIndex = 239
         '
+        'lbl21cmbrst47
+        '
+        Me.lbl21cmbrst47.AutoSize = True
+        Me.lbl21cmbrst47.Location = New System.Drawing.Point(10, 1089)
+        Me.lbl21cmbrst47.Name = "lbl21cmbrst47"
+        Me.lbl21cmbrst47.Text = "Rst 47"
+        '
         'cmbrst47
         '
-        Me.cmbrst47.Location = New System.Drawing.Point(10, 968)
+        Me.cmbrst47.Location = New System.Drawing.Point(10, 1103)
         Me.cmbrst47.Name = "cmbrst47"
         Me.cmbrst47.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst47.TabIndex = 240
         '
+        'lbl21cmbrst48
+        '
+        Me.lbl21cmbrst48.AutoSize = True
+        Me.lbl21cmbrst48.Location = New System.Drawing.Point(180, 1089)
+        Me.lbl21cmbrst48.Name = "lbl21cmbrst48"
+        Me.lbl21cmbrst48.Text = "Rst 48"
+        '
         'cmbrst48
         '
-        Me.cmbrst48.Location = New System.Drawing.Point(180, 968)
+        Me.cmbrst48.Location = New System.Drawing.Point(180, 1103)
         Me.cmbrst48.Name = "cmbrst48"
         Me.cmbrst48.Size = New System.Drawing.Size(160, 20)
         Me.cmbrst48.TabIndex = 241
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(350, 968)
+        Me.Label3.Location = New System.Drawing.Point(350, 1103)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(160, 20)
         Me.Label3.TabIndex = 242
@@ -2234,7 +2620,7 @@ Partial Class testreportform
         '
         'chkaskprintonebyone
         '
-        Me.chkaskprintonebyone.Location = New System.Drawing.Point(520, 968)
+        Me.chkaskprintonebyone.Location = New System.Drawing.Point(520, 1103)
         Me.chkaskprintonebyone.Name = "chkaskprintonebyone"
         Me.chkaskprintonebyone.Size = New System.Drawing.Size(160, 20)
         Me.chkaskprintonebyone.TabIndex = 243
@@ -2246,14 +2632,14 @@ Partial Class testreportform
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
-        Me.DataGridView1.Location = New System.Drawing.Point(10, 2758)
+        Me.DataGridView1.Location = New System.Drawing.Point(10, 2923)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(500, 180)
         Me.DataGridView1.TabIndex = 244
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(690, 968)
+        Me.Button2.Location = New System.Drawing.Point(690, 1103)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 245
@@ -2263,14 +2649,14 @@ Partial Class testreportform
         'combobox0
         '
         Me.combobox0.FormattingEnabled = True
-        Me.combobox0.Location = New System.Drawing.Point(860, 968)
+        Me.combobox0.Location = New System.Drawing.Point(860, 1103)
         Me.combobox0.Name = "combobox0"
         Me.combobox0.Size = New System.Drawing.Size(160, 21)
         Me.combobox0.TabIndex = 246
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(10, 998)
+        Me.Label6.Location = New System.Drawing.Point(10, 1133)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(160, 20)
         Me.Label6.TabIndex = 247
@@ -2279,7 +2665,7 @@ Partial Class testreportform
         'ComboBox1
         '
         Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Location = New System.Drawing.Point(180, 998)
+        Me.ComboBox1.Location = New System.Drawing.Point(180, 1133)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox1.TabIndex = 248
@@ -2287,7 +2673,7 @@ Partial Class testreportform
         'ComboBox2
         '
         Me.ComboBox2.FormattingEnabled = True
-        Me.ComboBox2.Location = New System.Drawing.Point(350, 998)
+        Me.ComboBox2.Location = New System.Drawing.Point(350, 1133)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox2.TabIndex = 249
@@ -2295,7 +2681,7 @@ Partial Class testreportform
         'ComboBox3
         '
         Me.ComboBox3.FormattingEnabled = True
-        Me.ComboBox3.Location = New System.Drawing.Point(520, 998)
+        Me.ComboBox3.Location = New System.Drawing.Point(520, 1133)
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox3.TabIndex = 250
@@ -2303,7 +2689,7 @@ Partial Class testreportform
         'ComboBox7
         '
         Me.ComboBox7.FormattingEnabled = True
-        Me.ComboBox7.Location = New System.Drawing.Point(690, 998)
+        Me.ComboBox7.Location = New System.Drawing.Point(690, 1133)
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox7.TabIndex = 251
@@ -2311,7 +2697,7 @@ Partial Class testreportform
         'ComboBox6
         '
         Me.ComboBox6.FormattingEnabled = True
-        Me.ComboBox6.Location = New System.Drawing.Point(860, 998)
+        Me.ComboBox6.Location = New System.Drawing.Point(860, 1133)
         Me.ComboBox6.Name = "ComboBox6"
         Me.ComboBox6.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox6.TabIndex = 252
@@ -2319,7 +2705,7 @@ Partial Class testreportform
         'ComboBox5
         '
         Me.ComboBox5.FormattingEnabled = True
-        Me.ComboBox5.Location = New System.Drawing.Point(10, 1028)
+        Me.ComboBox5.Location = New System.Drawing.Point(10, 1163)
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox5.TabIndex = 253
@@ -2327,7 +2713,7 @@ Partial Class testreportform
         'ComboBox4
         '
         Me.ComboBox4.FormattingEnabled = True
-        Me.ComboBox4.Location = New System.Drawing.Point(180, 1028)
+        Me.ComboBox4.Location = New System.Drawing.Point(180, 1163)
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox4.TabIndex = 254
@@ -2335,7 +2721,7 @@ Partial Class testreportform
         'ComboBox15
         '
         Me.ComboBox15.FormattingEnabled = True
-        Me.ComboBox15.Location = New System.Drawing.Point(350, 1028)
+        Me.ComboBox15.Location = New System.Drawing.Point(350, 1163)
         Me.ComboBox15.Name = "ComboBox15"
         Me.ComboBox15.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox15.TabIndex = 255
@@ -2343,7 +2729,7 @@ Partial Class testreportform
         'ComboBox11
         '
         Me.ComboBox11.FormattingEnabled = True
-        Me.ComboBox11.Location = New System.Drawing.Point(520, 1028)
+        Me.ComboBox11.Location = New System.Drawing.Point(520, 1163)
         Me.ComboBox11.Name = "ComboBox11"
         Me.ComboBox11.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox11.TabIndex = 256
@@ -2351,7 +2737,7 @@ Partial Class testreportform
         'ComboBox14
         '
         Me.ComboBox14.FormattingEnabled = True
-        Me.ComboBox14.Location = New System.Drawing.Point(690, 1028)
+        Me.ComboBox14.Location = New System.Drawing.Point(690, 1163)
         Me.ComboBox14.Name = "ComboBox14"
         Me.ComboBox14.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox14.TabIndex = 257
@@ -2359,7 +2745,7 @@ Partial Class testreportform
         'ComboBox10
         '
         Me.ComboBox10.FormattingEnabled = True
-        Me.ComboBox10.Location = New System.Drawing.Point(860, 1028)
+        Me.ComboBox10.Location = New System.Drawing.Point(860, 1163)
         Me.ComboBox10.Name = "ComboBox10"
         Me.ComboBox10.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox10.TabIndex = 258
@@ -2367,7 +2753,7 @@ Partial Class testreportform
         'ComboBox13
         '
         Me.ComboBox13.FormattingEnabled = True
-        Me.ComboBox13.Location = New System.Drawing.Point(10, 1058)
+        Me.ComboBox13.Location = New System.Drawing.Point(10, 1193)
         Me.ComboBox13.Name = "ComboBox13"
         Me.ComboBox13.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox13.TabIndex = 259
@@ -2375,7 +2761,7 @@ Partial Class testreportform
         'ComboBox9
         '
         Me.ComboBox9.FormattingEnabled = True
-        Me.ComboBox9.Location = New System.Drawing.Point(180, 1058)
+        Me.ComboBox9.Location = New System.Drawing.Point(180, 1193)
         Me.ComboBox9.Name = "ComboBox9"
         Me.ComboBox9.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox9.TabIndex = 260
@@ -2383,7 +2769,7 @@ Partial Class testreportform
         'ComboBox12
         '
         Me.ComboBox12.FormattingEnabled = True
-        Me.ComboBox12.Location = New System.Drawing.Point(350, 1058)
+        Me.ComboBox12.Location = New System.Drawing.Point(350, 1193)
         Me.ComboBox12.Name = "ComboBox12"
         Me.ComboBox12.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox12.TabIndex = 261
@@ -2391,7 +2777,7 @@ Partial Class testreportform
         'ComboBox8
         '
         Me.ComboBox8.FormattingEnabled = True
-        Me.ComboBox8.Location = New System.Drawing.Point(520, 1058)
+        Me.ComboBox8.Location = New System.Drawing.Point(520, 1193)
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox8.TabIndex = 262
@@ -2399,7 +2785,7 @@ Partial Class testreportform
         'ComboBox16
         '
         Me.ComboBox16.FormattingEnabled = True
-        Me.ComboBox16.Location = New System.Drawing.Point(690, 1058)
+        Me.ComboBox16.Location = New System.Drawing.Point(690, 1193)
         Me.ComboBox16.Name = "ComboBox16"
         Me.ComboBox16.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox16.TabIndex = 263
@@ -2407,7 +2793,7 @@ Partial Class testreportform
         'ComboBox17
         '
         Me.ComboBox17.FormattingEnabled = True
-        Me.ComboBox17.Location = New System.Drawing.Point(860, 1058)
+        Me.ComboBox17.Location = New System.Drawing.Point(860, 1193)
         Me.ComboBox17.Name = "ComboBox17"
         Me.ComboBox17.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox17.TabIndex = 264
@@ -2415,7 +2801,7 @@ Partial Class testreportform
         'ComboBox18
         '
         Me.ComboBox18.FormattingEnabled = True
-        Me.ComboBox18.Location = New System.Drawing.Point(10, 1088)
+        Me.ComboBox18.Location = New System.Drawing.Point(10, 1238)
         Me.ComboBox18.Name = "ComboBox18"
         Me.ComboBox18.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox18.TabIndex = 265
@@ -2423,7 +2809,7 @@ Partial Class testreportform
         'ComboBox19
         '
         Me.ComboBox19.FormattingEnabled = True
-        Me.ComboBox19.Location = New System.Drawing.Point(180, 1088)
+        Me.ComboBox19.Location = New System.Drawing.Point(180, 1238)
         Me.ComboBox19.Name = "ComboBox19"
         Me.ComboBox19.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox19.TabIndex = 266
@@ -2431,21 +2817,28 @@ Partial Class testreportform
         'ComboBox20
         '
         Me.ComboBox20.FormattingEnabled = True
-        Me.ComboBox20.Location = New System.Drawing.Point(350, 1088)
+        Me.ComboBox20.Location = New System.Drawing.Point(350, 1238)
         Me.ComboBox20.Name = "ComboBox20"
         Me.ComboBox20.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox20.TabIndex = 267
         '
+        'lbl21txthbper
+        '
+        Me.lbl21txthbper.AutoSize = True
+        Me.lbl21txthbper.Location = New System.Drawing.Point(520, 1224)
+        Me.lbl21txthbper.Name = "lbl21txthbper"
+        Me.lbl21txthbper.Text = "Hbper"
+        '
         'txthbper
         '
-        Me.txthbper.Location = New System.Drawing.Point(520, 1088)
+        Me.txthbper.Location = New System.Drawing.Point(520, 1238)
         Me.txthbper.Name = "txthbper"
         Me.txthbper.Size = New System.Drawing.Size(160, 20)
         Me.txthbper.TabIndex = 268
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(690, 1088)
+        Me.Label5.Location = New System.Drawing.Point(690, 1238)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(160, 20)
         Me.Label5.TabIndex = 269
@@ -2453,7 +2846,7 @@ Partial Class testreportform
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(860, 1088)
+        Me.Label7.Location = New System.Drawing.Point(860, 1238)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(160, 20)
         Me.Label7.TabIndex = 270
@@ -2461,7 +2854,7 @@ Partial Class testreportform
         '
         'chkautonexttest
         '
-        Me.chkautonexttest.Location = New System.Drawing.Point(10, 1118)
+        Me.chkautonexttest.Location = New System.Drawing.Point(10, 1283)
         Me.chkautonexttest.Name = "chkautonexttest"
         Me.chkautonexttest.Size = New System.Drawing.Size(160, 20)
         Me.chkautonexttest.TabIndex = 271
@@ -2470,7 +2863,7 @@ Partial Class testreportform
         '
         'lbltesttitlename
         '
-        Me.lbltesttitlename.Location = New System.Drawing.Point(180, 1118)
+        Me.lbltesttitlename.Location = New System.Drawing.Point(180, 1283)
         Me.lbltesttitlename.Name = "lbltesttitlename"
         Me.lbltesttitlename.Size = New System.Drawing.Size(160, 20)
         Me.lbltesttitlename.TabIndex = 272
@@ -2481,17 +2874,24 @@ Partial Class testreportform
         Me.Column1.HeaderText = "Column1"
         Me.Column1.Name = "Column1"
         '
+        'lbl21cmbdefultvalue
+        '
+        Me.lbl21cmbdefultvalue.AutoSize = True
+        Me.lbl21cmbdefultvalue.Location = New System.Drawing.Point(350, 1269)
+        Me.lbl21cmbdefultvalue.Name = "lbl21cmbdefultvalue"
+        Me.lbl21cmbdefultvalue.Text = "Defult Value"
+        '
         'cmbdefultvalue
         '
         Me.cmbdefultvalue.FormattingEnabled = True
-        Me.cmbdefultvalue.Location = New System.Drawing.Point(350, 1118)
+        Me.cmbdefultvalue.Location = New System.Drawing.Point(350, 1283)
         Me.cmbdefultvalue.Name = "cmbdefultvalue"
         Me.cmbdefultvalue.Size = New System.Drawing.Size(160, 21)
         Me.cmbdefultvalue.TabIndex = 273
         '
         'Label23
         '
-        Me.Label23.Location = New System.Drawing.Point(520, 1118)
+        Me.Label23.Location = New System.Drawing.Point(520, 1283)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(160, 20)
         Me.Label23.TabIndex = 274
@@ -2499,7 +2899,7 @@ Partial Class testreportform
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(690, 1118)
+        Me.Button3.Location = New System.Drawing.Point(690, 1283)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 275
@@ -2508,7 +2908,7 @@ Partial Class testreportform
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(860, 1118)
+        Me.Button4.Location = New System.Drawing.Point(860, 1283)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 276
@@ -2520,16 +2920,18 @@ Partial Class testreportform
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1040, 700)
+        Me.ClientSize = New System.Drawing.Size(1040, 865)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Label23)
         Me.Controls.Add(Me.cmbdefultvalue)
+        Me.Controls.Add(Me.lbl21cmbdefultvalue)
         Me.Controls.Add(Me.lbltesttitlename)
         Me.Controls.Add(Me.chkautonexttest)
         Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.txthbper)
+        Me.Controls.Add(Me.lbl21txthbper)
         Me.Controls.Add(Me.ComboBox20)
         Me.Controls.Add(Me.ComboBox19)
         Me.Controls.Add(Me.ComboBox18)
@@ -2557,53 +2959,101 @@ Partial Class testreportform
         Me.Controls.Add(Me.chkaskprintonebyone)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.cmbrst48)
+        Me.Controls.Add(Me.lbl21cmbrst48)
         Me.Controls.Add(Me.cmbrst47)
+        Me.Controls.Add(Me.lbl21cmbrst47)
         Me.Controls.Add(Me.cmbrst46)
+        Me.Controls.Add(Me.lbl21cmbrst46)
         Me.Controls.Add(Me.cmbrst45)
+        Me.Controls.Add(Me.lbl21cmbrst45)
         Me.Controls.Add(Me.cmbrst44)
+        Me.Controls.Add(Me.lbl21cmbrst44)
         Me.Controls.Add(Me.cmbrst43)
+        Me.Controls.Add(Me.lbl21cmbrst43)
         Me.Controls.Add(Me.cmbrst42)
+        Me.Controls.Add(Me.lbl21cmbrst42)
         Me.Controls.Add(Me.cmbrst41)
+        Me.Controls.Add(Me.lbl21cmbrst41)
         Me.Controls.Add(Me.cmbrst40)
+        Me.Controls.Add(Me.lbl21cmbrst40)
         Me.Controls.Add(Me.cmbrst39)
+        Me.Controls.Add(Me.lbl21cmbrst39)
         Me.Controls.Add(Me.cmbrst38)
+        Me.Controls.Add(Me.lbl21cmbrst38)
         Me.Controls.Add(Me.cmbrst37)
+        Me.Controls.Add(Me.lbl21cmbrst37)
         Me.Controls.Add(Me.cmbrst36)
+        Me.Controls.Add(Me.lbl21cmbrst36)
         Me.Controls.Add(Me.cmbrst35)
+        Me.Controls.Add(Me.lbl21cmbrst35)
         Me.Controls.Add(Me.cmbrst34)
+        Me.Controls.Add(Me.lbl21cmbrst34)
         Me.Controls.Add(Me.cmbrst33)
+        Me.Controls.Add(Me.lbl21cmbrst33)
         Me.Controls.Add(Me.cmbrst32)
+        Me.Controls.Add(Me.lbl21cmbrst32)
         Me.Controls.Add(Me.cmbrst31)
+        Me.Controls.Add(Me.lbl21cmbrst31)
         Me.Controls.Add(Me.cmbrst30)
+        Me.Controls.Add(Me.lbl21cmbrst30)
         Me.Controls.Add(Me.cmbrst29)
+        Me.Controls.Add(Me.lbl21cmbrst29)
         Me.Controls.Add(Me.cmbrst28)
+        Me.Controls.Add(Me.lbl21cmbrst28)
         Me.Controls.Add(Me.cmbrst27)
+        Me.Controls.Add(Me.lbl21cmbrst27)
         Me.Controls.Add(Me.cmbrst25)
+        Me.Controls.Add(Me.lbl21cmbrst25)
         Me.Controls.Add(Me.cmbrst26)
+        Me.Controls.Add(Me.lbl21cmbrst26)
         Me.Controls.Add(Me.cmbrst24)
+        Me.Controls.Add(Me.lbl21cmbrst24)
         Me.Controls.Add(Me.cmbrst23)
+        Me.Controls.Add(Me.lbl21cmbrst23)
         Me.Controls.Add(Me.cmbrst22)
+        Me.Controls.Add(Me.lbl21cmbrst22)
         Me.Controls.Add(Me.cmbrst21)
+        Me.Controls.Add(Me.lbl21cmbrst21)
         Me.Controls.Add(Me.cmbrst20)
+        Me.Controls.Add(Me.lbl21cmbrst20)
         Me.Controls.Add(Me.cmbrst19)
+        Me.Controls.Add(Me.lbl21cmbrst19)
         Me.Controls.Add(Me.cmbrst18)
+        Me.Controls.Add(Me.lbl21cmbrst18)
         Me.Controls.Add(Me.cmbrst17)
+        Me.Controls.Add(Me.lbl21cmbrst17)
         Me.Controls.Add(Me.cmbrst9)
+        Me.Controls.Add(Me.lbl21cmbrst9)
         Me.Controls.Add(Me.cmbrst13)
+        Me.Controls.Add(Me.lbl21cmbrst13)
         Me.Controls.Add(Me.cmbrst10)
+        Me.Controls.Add(Me.lbl21cmbrst10)
         Me.Controls.Add(Me.cmbrst14)
+        Me.Controls.Add(Me.lbl21cmbrst14)
         Me.Controls.Add(Me.cmbrst11)
+        Me.Controls.Add(Me.lbl21cmbrst11)
         Me.Controls.Add(Me.cmbrst15)
+        Me.Controls.Add(Me.lbl21cmbrst15)
         Me.Controls.Add(Me.cmbrst12)
+        Me.Controls.Add(Me.lbl21cmbrst12)
         Me.Controls.Add(Me.cmbrst16)
+        Me.Controls.Add(Me.lbl21cmbrst16)
         Me.Controls.Add(Me.cmbrst5)
+        Me.Controls.Add(Me.lbl21cmbrst5)
         Me.Controls.Add(Me.cmbrst6)
+        Me.Controls.Add(Me.lbl21cmbrst6)
         Me.Controls.Add(Me.cmbrst7)
+        Me.Controls.Add(Me.lbl21cmbrst7)
         Me.Controls.Add(Me.cmbrst8)
+        Me.Controls.Add(Me.lbl21cmbrst8)
         Me.Controls.Add(Me.cmbrst4)
+        Me.Controls.Add(Me.lbl21cmbrst4)
         Me.Controls.Add(Me.cmbrst3)
+        Me.Controls.Add(Me.lbl21cmbrst3)
         Me.Controls.Add(Me.cmbrst2)
+        Me.Controls.Add(Me.lbl21cmbrst2)
         Me.Controls.Add(Me.cmbrst1)
+        Me.Controls.Add(Me.lbl21cmbrst1)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.lblp48)
         Me.Controls.Add(Me.lblnormal48)
@@ -2852,6 +3302,56 @@ Partial Class testreportform
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
+    Friend WithEvents lbl21cmbrst1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst3 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst4 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst8 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst7 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst6 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst5 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst16 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst12 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst15 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst11 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst14 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst10 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst13 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst9 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst17 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst18 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst19 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst20 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst21 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst22 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst23 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst24 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst26 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst25 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst27 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst28 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst29 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst30 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst31 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst32 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst33 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst34 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst35 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst36 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst37 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst38 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst39 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst40 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst41 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst42 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst43 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst44 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst45 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst46 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst47 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrst48 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txthbper As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbdefultvalue As System.Windows.Forms.Label
 
     Friend WithEvents cmbdefultvalue As System.Windows.Forms.ComboBox
     Friend WithEvents Label23 As System.Windows.Forms.Label

@@ -21,6 +21,7 @@ Partial Class updatesoftware
         Me.Button16 = New System.Windows.Forms.Button()
         Me.Button17 = New System.Windows.Forms.Button()
         Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox2 = New System.Windows.Forms.Label()
         Me.Button18 = New System.Windows.Forms.Button()
         Me.Button19 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
@@ -52,7 +53,7 @@ Partial Class updatesoftware
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(10, 138)
+        Me.GroupBox1.Location = New System.Drawing.Point(10, 153)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 2
@@ -96,7 +97,7 @@ Partial Class updatesoftware
         '
         'Button14
         '
-        Me.Button14.Location = New System.Drawing.Point(10, 38)
+        Me.Button14.Location = New System.Drawing.Point(10, 53)
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(160, 25)
         Me.Button14.TabIndex = 7
@@ -105,7 +106,7 @@ Partial Class updatesoftware
         '
         'Button15
         '
-        Me.Button15.Location = New System.Drawing.Point(180, 38)
+        Me.Button15.Location = New System.Drawing.Point(180, 53)
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(160, 25)
         Me.Button15.TabIndex = 8
@@ -114,7 +115,7 @@ Partial Class updatesoftware
         '
         'Button16
         '
-        Me.Button16.Location = New System.Drawing.Point(350, 38)
+        Me.Button16.Location = New System.Drawing.Point(350, 53)
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(160, 25)
         Me.Button16.TabIndex = 9
@@ -123,23 +124,30 @@ Partial Class updatesoftware
         '
         'Button17
         '
-        Me.Button17.Location = New System.Drawing.Point(520, 38)
+        Me.Button17.Location = New System.Drawing.Point(520, 53)
         Me.Button17.Name = "Button17"
         Me.Button17.Size = New System.Drawing.Size(160, 25)
         Me.Button17.TabIndex = 10
         Me.Button17.Text = "Company Information"
         Me.Button17.UseVisualStyleBackColor = True
         '
+        'lbl21TextBox2
+        '
+        Me.lbl21TextBox2.AutoSize = True
+        Me.lbl21TextBox2.Location = New System.Drawing.Point(690, 39)
+        Me.lbl21TextBox2.Name = "lbl21TextBox2"
+        Me.lbl21TextBox2.Text = "Company Name Print"
+        '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(690, 38)
+        Me.TextBox2.Location = New System.Drawing.Point(690, 53)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
         Me.TextBox2.TabIndex = 11
         '
         'Button18
         '
-        Me.Button18.Location = New System.Drawing.Point(860, 38)
+        Me.Button18.Location = New System.Drawing.Point(860, 53)
         Me.Button18.Name = "Button18"
         Me.Button18.Size = New System.Drawing.Size(160, 25)
         Me.Button18.TabIndex = 12
@@ -148,7 +156,7 @@ Partial Class updatesoftware
         '
         'Button19
         '
-        Me.Button19.Location = New System.Drawing.Point(10, 68)
+        Me.Button19.Location = New System.Drawing.Point(10, 83)
         Me.Button19.Name = "Button19"
         Me.Button19.Size = New System.Drawing.Size(160, 25)
         Me.Button19.TabIndex = 13
@@ -157,7 +165,7 @@ Partial Class updatesoftware
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(180, 68)
+        Me.Button3.Location = New System.Drawing.Point(180, 83)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 14
@@ -166,7 +174,7 @@ Partial Class updatesoftware
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(350, 68)
+        Me.Button1.Location = New System.Drawing.Point(350, 83)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 15
@@ -175,7 +183,7 @@ Partial Class updatesoftware
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(520, 68)
+        Me.Button2.Location = New System.Drawing.Point(520, 83)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 16
@@ -184,7 +192,7 @@ Partial Class updatesoftware
         '
         'Button12
         '
-        Me.Button12.Location = New System.Drawing.Point(690, 68)
+        Me.Button12.Location = New System.Drawing.Point(690, 83)
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(160, 25)
         Me.Button12.TabIndex = 17
@@ -193,7 +201,7 @@ Partial Class updatesoftware
         '
         'Button20
         '
-        Me.Button20.Location = New System.Drawing.Point(860, 68)
+        Me.Button20.Location = New System.Drawing.Point(860, 83)
         Me.Button20.Name = "Button20"
         Me.Button20.Size = New System.Drawing.Size(160, 25)
         Me.Button20.TabIndex = 18
@@ -202,7 +210,7 @@ Partial Class updatesoftware
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(10, 98)
+        Me.Button5.Location = New System.Drawing.Point(10, 113)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 19
@@ -211,7 +219,7 @@ Partial Class updatesoftware
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(180, 98)
+        Me.Button6.Location = New System.Drawing.Point(180, 113)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 20
@@ -221,7 +229,7 @@ Partial Class updatesoftware
         'ComboBox1
         '
         Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Location = New System.Drawing.Point(350, 98)
+        Me.ComboBox1.Location = New System.Drawing.Point(350, 113)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox1.TabIndex = 21
@@ -231,7 +239,7 @@ Partial Class updatesoftware
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1040, 300)
+        Me.ClientSize = New System.Drawing.Size(1040, 315)
         Me.Controls.Add(Me.ComboBox1)
         Me.Controls.Add(Me.Button6)
         Me.Controls.Add(Me.Button5)
@@ -243,6 +251,7 @@ Partial Class updatesoftware
         Me.Controls.Add(Me.Button19)
         Me.Controls.Add(Me.Button18)
         Me.Controls.Add(Me.TextBox2)
+        Me.Controls.Add(Me.lbl21TextBox2)
         Me.Controls.Add(Me.Button17)
         Me.Controls.Add(Me.Button16)
         Me.Controls.Add(Me.Button15)
@@ -260,6 +269,7 @@ Partial Class updatesoftware
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
+    Friend WithEvents lbl21TextBox2 As System.Windows.Forms.Label
 
     Private components As System.ComponentModel.IContainer
     Friend WithEvents Button3 As System.Windows.Forms.Button

@@ -23,11 +23,19 @@ Partial Class voucherproperties
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.txtentryno = New System.Windows.Forms.TextBox()
+        Me.lbl21txtentryno = New System.Windows.Forms.Label()
         Me.SuspendLayout()
+        '
+        'lbl21txtentryno
+        '
+        Me.lbl21txtentryno.AutoSize = True
+        Me.lbl21txtentryno.Location = New System.Drawing.Point(12, 13)
+        Me.lbl21txtentryno.Name = "lbl21txtentryno"
+        Me.lbl21txtentryno.Text = "Entry No"
         '
         'txtentryno
         '
-        Me.txtentryno.Location = New System.Drawing.Point(12, 12)
+        Me.txtentryno.Location = New System.Drawing.Point(12, 27)
         Me.txtentryno.Name = "txtentryno"
         Me.txtentryno.Size = New System.Drawing.Size(240, 20)
         Me.txtentryno.TabIndex = 0
@@ -36,13 +44,15 @@ Partial Class voucherproperties
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(284, 120)
+        Me.ClientSize = New System.Drawing.Size(284, 135)
         Me.Controls.Add(Me.txtentryno)
+        Me.Controls.Add(Me.lbl21txtentryno)
         Me.Name = "voucherproperties"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "voucherproperties"
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents lbl21txtentryno As System.Windows.Forms.Label
     Friend WithEvents txtentryno As System.Windows.Forms.TextBox
 End Class
