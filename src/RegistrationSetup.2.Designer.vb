@@ -184,7 +184,7 @@ Partial Class registrationsetup
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 4
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Save"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button2
@@ -193,7 +193,7 @@ Partial Class registrationsetup
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 5
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Close"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'lbl21cmbnameofrel

@@ -177,7 +177,7 @@ Partial Class inventoryproductlistflexwork
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 11
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Close"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'GroupBox1

@@ -476,7 +476,7 @@ Partial Class inventoryproductlistsalewho
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 38
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Close"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -494,7 +494,7 @@ Partial Class inventoryproductlistsalewho
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 40
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Open Purchase Entry"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -503,7 +503,7 @@ Partial Class inventoryproductlistsalewho
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 41
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Open Quick Sale Order"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'GroupBox1

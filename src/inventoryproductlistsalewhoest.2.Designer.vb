@@ -518,7 +518,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 40
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Close"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -527,7 +527,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 41
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Save"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button4
@@ -536,7 +536,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 42
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Open Purchase Entry"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'GroupBox1

@@ -425,7 +425,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 32
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Close"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -434,7 +434,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 33
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Save"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button4
@@ -443,7 +443,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 34
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Open Purchase Entry"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'GroupBox1

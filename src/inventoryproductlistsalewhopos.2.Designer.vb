@@ -502,7 +502,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 38
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Close"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -511,7 +511,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 39
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Save"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button4
@@ -520,7 +520,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 40
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Open Purchase Entry"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -529,7 +529,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 41
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Open Quick Sale Order"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'GroupBox1

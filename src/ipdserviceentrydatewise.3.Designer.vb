@@ -386,7 +386,7 @@ Partial Class ipdserviceentrydatewise
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 23
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Print"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Label34
@@ -446,7 +446,7 @@ Partial Class ipdserviceentrydatewise
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 28
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Open Patient Receipt"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'lbl21txtmobnofind
@@ -525,7 +525,7 @@ Partial Class ipdserviceentrydatewise
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 34
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Update"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'TextBox2
@@ -719,7 +719,7 @@ Partial Class ipdserviceentrydatewise
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 49
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Update"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button5

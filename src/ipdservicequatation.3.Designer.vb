@@ -389,7 +389,7 @@ Partial Class ipdservicequatation
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 21
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Print"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'lbl21cmbrednoedit
@@ -511,7 +511,7 @@ Partial Class ipdservicequatation
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 30
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Update"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'TextBox2
@@ -642,7 +642,7 @@ Partial Class ipdservicequatation
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(160, 25)
         Me.Button9.TabIndex = 43
-        Me.Button9.Text = "Button9"
+        Me.Button9.Text = "Show"
         Me.Button9.UseVisualStyleBackColor = True
         '
         'DateTimePicker3
@@ -879,7 +879,7 @@ Partial Class ipdservicequatation
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 61
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Update"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'btndelete
@@ -897,7 +897,7 @@ Partial Class ipdservicequatation
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 63
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Close"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button5
@@ -906,7 +906,7 @@ Partial Class ipdservicequatation
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 64
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Save"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'DataGridView1ipd
@@ -1125,7 +1125,7 @@ Partial Class ipdservicequatation
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(160, 25)
         Me.Button10.TabIndex = 82
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Update"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'CheckBox2

@@ -599,7 +599,7 @@ Partial Class labreportingquick
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 38
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Close"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button4
@@ -617,7 +617,7 @@ Partial Class labreportingquick
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 40
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Print"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'lbl21cmbformatname
@@ -641,7 +641,7 @@ Partial Class labreportingquick
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 42
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Save"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button5
@@ -650,7 +650,7 @@ Partial Class labreportingquick
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 43
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Print"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'chkremarksprintauto

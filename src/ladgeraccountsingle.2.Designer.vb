@@ -384,7 +384,7 @@ Partial Class ladgeraccountsingle
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 27
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Show"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -420,7 +420,7 @@ Partial Class ladgeraccountsingle
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 31
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Export to Excel"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button10
@@ -429,7 +429,7 @@ Partial Class ladgeraccountsingle
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(155, 24)
         Me.Button10.TabIndex = 32
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Open Payment Receipt"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'Button11
@@ -438,7 +438,7 @@ Partial Class ladgeraccountsingle
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(155, 24)
         Me.Button11.TabIndex = 33
-        Me.Button11.Text = "Button11"
+        Me.Button11.Text = "Open Payment Receipt"
         Me.Button11.UseVisualStyleBackColor = True
         '
         'Button12
@@ -456,7 +456,7 @@ Partial Class ladgeraccountsingle
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(155, 24)
         Me.Button13.TabIndex = 35
-        Me.Button13.Text = "Button13"
+        Me.Button13.Text = "Print"
         Me.Button13.UseVisualStyleBackColor = True
         '
         'Button14
@@ -465,7 +465,7 @@ Partial Class ladgeraccountsingle
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(155, 24)
         Me.Button14.TabIndex = 36
-        Me.Button14.Text = "Button14"
+        Me.Button14.Text = "Close"
         Me.Button14.UseVisualStyleBackColor = True
         '
         'GroupBox4

@@ -290,7 +290,7 @@ Partial Class ladgeraccountsingleveg
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 19
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Show"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button5

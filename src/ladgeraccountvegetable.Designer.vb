@@ -186,7 +186,7 @@ Partial Class ladgeraccountvegetable
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(155, 24)
         Me.Button12.TabIndex = 13
-        Me.Button12.Text = "Button12"
+        Me.Button12.Text = "Print"
         Me.Button12.UseVisualStyleBackColor = True
         '
         'GroupBox4

@@ -278,7 +278,7 @@ Partial Class ladzerenteryupdate
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 22
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Open Account Master"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -305,7 +305,7 @@ Partial Class ladzerenteryupdate
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 25
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Export to Excel"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -314,7 +314,7 @@ Partial Class ladzerenteryupdate
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 26
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Close"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6

@@ -264,7 +264,7 @@ Partial Class lanviniapathoerp
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 2
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Open Test Booking Report"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button1
@@ -273,7 +273,7 @@ Partial Class lanviniapathoerp
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 3
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Open Test Report Entry"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button3
@@ -282,7 +282,7 @@ Partial Class lanviniapathoerp
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 4
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Open Test Name Edit"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -291,7 +291,7 @@ Partial Class lanviniapathoerp
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 5
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Open Widal Report"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'SettingToolStripMenuItem
@@ -368,7 +368,7 @@ Partial Class lanviniapathoerp
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 10
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Open Quick Lab Reporting"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -377,7 +377,7 @@ Partial Class lanviniapathoerp
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 11
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Open Widal Report"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7
@@ -386,7 +386,7 @@ Partial Class lanviniapathoerp
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 12
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Open Test Booking Report"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'MenuStrip1
@@ -659,7 +659,7 @@ Partial Class lanviniapathoerp
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 30
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "Open Test Name Edit"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'Button9
@@ -668,7 +668,7 @@ Partial Class lanviniapathoerp
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(160, 25)
         Me.Button9.TabIndex = 31
-        Me.Button9.Text = "Button9"
+        Me.Button9.Text = "Open Test Report Entry"
         Me.Button9.UseVisualStyleBackColor = True
         '
         'lbl21cmbversion
@@ -704,7 +704,7 @@ Partial Class lanviniapathoerp
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(160, 25)
         Me.Button10.TabIndex = 33
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Open Quick Lab Reporting (New)"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'UserReportToolStripMenuItem

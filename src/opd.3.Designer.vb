@@ -668,7 +668,7 @@ Partial Class opd
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 46
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Close"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'BTNEDIT

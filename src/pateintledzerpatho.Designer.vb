@@ -213,7 +213,7 @@ Partial Class pateintledzerpatho
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 13
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Export to Excel"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7

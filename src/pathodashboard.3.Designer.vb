@@ -101,7 +101,7 @@ Partial Class pathodashboard
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 0
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Open Patient-wise Tests"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button3
@@ -110,7 +110,7 @@ Partial Class pathodashboard
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 1
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Open Test Report Entry"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'EnglishToHindiToolStripMenuItem
@@ -125,7 +125,7 @@ Partial Class pathodashboard
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 2
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Open Sample Entry Old"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Label11
@@ -142,7 +142,7 @@ Partial Class pathodashboard
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 4
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Print"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'TestNameFixedListToolStripMenuItem
@@ -200,7 +200,7 @@ Partial Class pathodashboard
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 9
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Open Test Report Entry"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button5
@@ -209,7 +209,7 @@ Partial Class pathodashboard
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 10
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Open Widal Report"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button7
@@ -218,7 +218,7 @@ Partial Class pathodashboard
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 11
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Open Patient Dues"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'PatinetDuesAmtToolStripMenuItem
@@ -593,7 +593,7 @@ Partial Class pathodashboard
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(160, 25)
         Me.Button9.TabIndex = 28
-        Me.Button9.Text = "Button9"
+        Me.Button9.Text = "Open Sample Receive Report"
         Me.Button9.UseVisualStyleBackColor = True
         '
         'Column1

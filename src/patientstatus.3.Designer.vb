@@ -311,7 +311,7 @@ Partial Class patientstatus
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 8
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Print"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -320,7 +320,7 @@ Partial Class patientstatus
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 9
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Open Money Receipt"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7
@@ -329,7 +329,7 @@ Partial Class patientstatus
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 10
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Open Sale Entry"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button8
@@ -338,7 +338,7 @@ Partial Class patientstatus
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 11
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "Open Ipd Service"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'Button9
@@ -347,7 +347,7 @@ Partial Class patientstatus
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(160, 25)
         Me.Button9.TabIndex = 12
-        Me.Button9.Text = "Button9"
+        Me.Button9.Text = "Open Sample Entry"
         Me.Button9.UseVisualStyleBackColor = True
         '
         'Button10
@@ -356,7 +356,7 @@ Partial Class patientstatus
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(160, 25)
         Me.Button10.TabIndex = 13
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Open Discharge Bill"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'Button11
@@ -365,7 +365,7 @@ Partial Class patientstatus
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(160, 25)
         Me.Button11.TabIndex = 14
-        Me.Button11.Text = "Button11"
+        Me.Button11.Text = "Show"
         Me.Button11.UseVisualStyleBackColor = True
         '
         'lbl21txttestsearch
@@ -580,7 +580,7 @@ Partial Class patientstatus
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 32
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Print"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'lbl21cmbregno
@@ -899,7 +899,7 @@ Partial Class patientstatus
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(160, 25)
         Me.Button12.TabIndex = 59
-        Me.Button12.Text = "Button12"
+        Me.Button12.Text = "Show"
         Me.Button12.UseVisualStyleBackColor = True
         '
         'CheckBox1
@@ -924,7 +924,7 @@ Partial Class patientstatus
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(160, 25)
         Me.Button13.TabIndex = 62
-        Me.Button13.Text = "Button13"
+        Me.Button13.Text = "Show"
         Me.Button13.UseVisualStyleBackColor = True
         '
         'Button14
@@ -933,7 +933,7 @@ Partial Class patientstatus
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(160, 25)
         Me.Button14.TabIndex = 63
-        Me.Button14.Text = "Button14"
+        Me.Button14.Text = "Show"
         Me.Button14.UseVisualStyleBackColor = True
         '
         'lbl21txtsearchservice
@@ -986,7 +986,7 @@ Partial Class patientstatus
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(160, 25)
         Me.Button15.TabIndex = 67
-        Me.Button15.Text = "Button15"
+        Me.Button15.Text = "Open Ipd Service View"
         Me.Button15.UseVisualStyleBackColor = True
         '
         'lbl21txtgender
@@ -1381,7 +1381,7 @@ Partial Class patientstatus
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 80
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Open Ipd Service"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'TabControl1

@@ -828,7 +828,7 @@ Partial Class productnameentry
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 56
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Save"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -837,7 +837,7 @@ Partial Class productnameentry
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 57
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Close"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -846,7 +846,7 @@ Partial Class productnameentry
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 58
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Delete"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button7
@@ -855,7 +855,7 @@ Partial Class productnameentry
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 59
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Save"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'cmbmedicine

@@ -629,7 +629,7 @@ Partial Class quatationvegetable
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 40
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Open Account Master"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -638,7 +638,7 @@ Partial Class quatationvegetable
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 41
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Close"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button5
@@ -647,7 +647,7 @@ Partial Class quatationvegetable
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 42
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Save and Print"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6

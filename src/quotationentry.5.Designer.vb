@@ -981,7 +981,7 @@ Partial Class quotationentry
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 78
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Open Quick Sale Order"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -990,7 +990,7 @@ Partial Class quotationentry
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 79
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Update and Print"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -999,7 +999,7 @@ Partial Class quotationentry
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 80
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Close"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -1008,7 +1008,7 @@ Partial Class quotationentry
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 81
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Print"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button6
@@ -1026,7 +1026,7 @@ Partial Class quotationentry
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 83
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Open Quick Sale Order"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'RichTextBox1

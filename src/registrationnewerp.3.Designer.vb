@@ -357,7 +357,7 @@ Partial Class registrationnewerp
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 15
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Save and Print"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button3
@@ -366,7 +366,7 @@ Partial Class registrationnewerp
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 16
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Update"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -375,7 +375,7 @@ Partial Class registrationnewerp
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 17
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Delete"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'lbl21cmbformatname

@@ -1244,7 +1244,7 @@ Partial Class salebillprint
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 87
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Close"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -1253,7 +1253,7 @@ Partial Class salebillprint
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 88
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Save and Print"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -1262,7 +1262,7 @@ Partial Class salebillprint
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 89
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Print"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -1271,7 +1271,7 @@ Partial Class salebillprint
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 90
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Delete"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -1280,7 +1280,7 @@ Partial Class salebillprint
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 91
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Open Product Master"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -1298,7 +1298,7 @@ Partial Class salebillprint
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 93
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Open Trading Details"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button8
@@ -1307,7 +1307,7 @@ Partial Class salebillprint
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(155, 24)
         Me.Button8.TabIndex = 94
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "Print"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'Button9
@@ -1316,7 +1316,7 @@ Partial Class salebillprint
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(155, 24)
         Me.Button9.TabIndex = 95
-        Me.Button9.Text = "Button9"
+        Me.Button9.Text = "Show"
         Me.Button9.UseVisualStyleBackColor = True
         '
         'Button10
@@ -1343,7 +1343,7 @@ Partial Class salebillprint
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(155, 24)
         Me.Button12.TabIndex = 98
-        Me.Button12.Text = "Button12"
+        Me.Button12.Text = "Show"
         Me.Button12.UseVisualStyleBackColor = True
         '
         'Button12edit
@@ -1352,7 +1352,7 @@ Partial Class salebillprint
         Me.Button12edit.Name = "Button12edit"
         Me.Button12edit.Size = New System.Drawing.Size(155, 24)
         Me.Button12edit.TabIndex = 99
-        Me.Button12edit.Text = "Button12edit"
+        Me.Button12edit.Text = "Delete"
         Me.Button12edit.UseVisualStyleBackColor = True
         '
         'Button14
@@ -1361,7 +1361,7 @@ Partial Class salebillprint
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(155, 24)
         Me.Button14.TabIndex = 100
-        Me.Button14.Text = "Button14"
+        Me.Button14.Text = "Open Account and Stock"
         Me.Button14.UseVisualStyleBackColor = True
         '
         'Button15
@@ -1370,7 +1370,7 @@ Partial Class salebillprint
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(155, 24)
         Me.Button15.TabIndex = 101
-        Me.Button15.Text = "Button15"
+        Me.Button15.Text = "Save and Print"
         Me.Button15.UseVisualStyleBackColor = True
         '
         'Button16
@@ -1379,7 +1379,7 @@ Partial Class salebillprint
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(155, 24)
         Me.Button16.TabIndex = 102
-        Me.Button16.Text = "Button16"
+        Me.Button16.Text = "Print"
         Me.Button16.UseVisualStyleBackColor = True
         '
         'RichTextBox1

@@ -898,7 +898,7 @@ Partial Class salegrennvegreturn
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 57
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Open Account Master"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -907,7 +907,7 @@ Partial Class salegrennvegreturn
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 58
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Close"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -916,7 +916,7 @@ Partial Class salegrennvegreturn
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 59
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Save and Print"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -925,7 +925,7 @@ Partial Class salegrennvegreturn
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 60
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Save and Print"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6

@@ -212,7 +212,7 @@ Partial Class salepointofsaleupdatejms
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 13
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Export to Excel"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -221,7 +221,7 @@ Partial Class salepointofsaleupdatejms
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 14
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Close"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -230,7 +230,7 @@ Partial Class salepointofsaleupdatejms
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 15
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Open Sale Bill"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7
@@ -248,7 +248,7 @@ Partial Class salepointofsaleupdatejms
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(155, 24)
         Me.Button8.TabIndex = 17
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "Open Sale Bill (JMS)"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'Button9
@@ -266,7 +266,7 @@ Partial Class salepointofsaleupdatejms
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(155, 24)
         Me.Button10.TabIndex = 19
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Open Quick Sale Order"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'Button11
@@ -275,7 +275,7 @@ Partial Class salepointofsaleupdatejms
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(155, 24)
         Me.Button11.TabIndex = 20
-        Me.Button11.Text = "Button11"
+        Me.Button11.Text = "Open Stock Report"
         Me.Button11.UseVisualStyleBackColor = True
         '
         'Button12
@@ -284,7 +284,7 @@ Partial Class salepointofsaleupdatejms
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(155, 24)
         Me.Button12.TabIndex = 21
-        Me.Button12.Text = "Button12"
+        Me.Button12.Text = "Open Day Book"
         Me.Button12.UseVisualStyleBackColor = True
         '
         'Button13
@@ -293,7 +293,7 @@ Partial Class salepointofsaleupdatejms
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(155, 24)
         Me.Button13.TabIndex = 22
-        Me.Button13.Text = "Button13"
+        Me.Button13.Text = "Print"
         Me.Button13.UseVisualStyleBackColor = True
         '
         'Button15

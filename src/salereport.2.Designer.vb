@@ -506,7 +506,7 @@ Partial Class salereport
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 37
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Show"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -515,7 +515,7 @@ Partial Class salereport
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 38
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Print"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -524,7 +524,7 @@ Partial Class salereport
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 39
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Close"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -533,7 +533,7 @@ Partial Class salereport
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 40
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Export to Excel"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -542,7 +542,7 @@ Partial Class salereport
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 41
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Open Payment Receipt"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -551,7 +551,7 @@ Partial Class salereport
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 42
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Open Payment Receipt"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7
@@ -560,7 +560,7 @@ Partial Class salereport
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 43
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Open Sale Entry"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'button9
@@ -569,7 +569,7 @@ Partial Class salereport
         Me.button9.Name = "button9"
         Me.button9.Size = New System.Drawing.Size(155, 24)
         Me.button9.TabIndex = 44
-        Me.button9.Text = "button9"
+        Me.button9.Text = "Close"
         Me.button9.UseVisualStyleBackColor = True
         '
         'RichTextBox1

@@ -440,7 +440,7 @@ Partial Class salereportwholsale
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 30
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Print"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -449,7 +449,7 @@ Partial Class salereportwholsale
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 31
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Close"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -458,7 +458,7 @@ Partial Class salereportwholsale
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 32
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Export to Excel"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -467,7 +467,7 @@ Partial Class salereportwholsale
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 33
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Open Payment Receipt"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -476,7 +476,7 @@ Partial Class salereportwholsale
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 34
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Open Payment Receipt"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7
@@ -485,7 +485,7 @@ Partial Class salereportwholsale
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 35
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Open Sale Entry"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'RichTextBox1

@@ -676,7 +676,7 @@ Partial Class sampleentryold
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 48
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Delete"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button3
@@ -685,7 +685,7 @@ Partial Class sampleentryold
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 49
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Save and Print"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'sampleentryold

@@ -207,7 +207,7 @@ Partial Class stockreportshort
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 19
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Show"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button8
@@ -216,7 +216,7 @@ Partial Class stockreportshort
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(155, 24)
         Me.Button8.TabIndex = 20
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "Open Product Master"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'Button10

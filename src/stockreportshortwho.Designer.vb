@@ -249,7 +249,7 @@ Partial Class stockreportshortwho
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 21
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Open Software Setup"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -258,7 +258,7 @@ Partial Class stockreportshortwho
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 22
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Show"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -267,7 +267,7 @@ Partial Class stockreportshortwho
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 23
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Close"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -276,7 +276,7 @@ Partial Class stockreportshortwho
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 24
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Export to Excel"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -285,7 +285,7 @@ Partial Class stockreportshortwho
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 25
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Open Product Master"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -294,7 +294,7 @@ Partial Class stockreportshortwho
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 26
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Print"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7
@@ -303,7 +303,7 @@ Partial Class stockreportshortwho
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 27
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Show"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button9
@@ -312,7 +312,7 @@ Partial Class stockreportshortwho
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(155, 24)
         Me.Button9.TabIndex = 28
-        Me.Button9.Text = "Button9"
+        Me.Button9.Text = "Close"
         Me.Button9.UseVisualStyleBackColor = True
         '
         'PictureBox1

@@ -351,7 +351,7 @@ Partial Class stockvaluebatchwise
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 30
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Export to Excel"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -360,7 +360,7 @@ Partial Class stockvaluebatchwise
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 31
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Print"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -369,7 +369,7 @@ Partial Class stockvaluebatchwise
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 32
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Close"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -378,7 +378,7 @@ Partial Class stockvaluebatchwise
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 33
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Show"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -387,7 +387,7 @@ Partial Class stockvaluebatchwise
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 34
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Open Product Master"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -396,7 +396,7 @@ Partial Class stockvaluebatchwise
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 35
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Open Product Master"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button9
@@ -405,7 +405,7 @@ Partial Class stockvaluebatchwise
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(155, 24)
         Me.Button9.TabIndex = 36
-        Me.Button9.Text = "Button9"
+        Me.Button9.Text = "Close"
         Me.Button9.UseVisualStyleBackColor = True
         '
         'Button10
@@ -414,7 +414,7 @@ Partial Class stockvaluebatchwise
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(155, 24)
         Me.Button10.TabIndex = 37
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Close"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'GroupBox1

@@ -198,7 +198,7 @@ Partial Class testreportfindingsingle
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 8
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Print"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'GroupBox1
@@ -375,7 +375,7 @@ Partial Class testreportfindingsingle
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 22
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Delete"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button3
@@ -384,7 +384,7 @@ Partial Class testreportfindingsingle
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 23
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Update and Print"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'lbl21cmbformatname
@@ -612,7 +612,7 @@ Partial Class testreportfindingsingle
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 44
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Print"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'GroupBox2
@@ -833,7 +833,7 @@ Partial Class testreportfindingsingle
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 67
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Open Test Booking Report"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button2

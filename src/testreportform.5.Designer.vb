@@ -1935,7 +1935,7 @@ Partial Class testreportform
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 193
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Show"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'lbl21cmbrst1
@@ -2643,7 +2643,7 @@ Partial Class testreportform
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 245
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Show"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'combobox0

@@ -335,7 +335,7 @@ Partial Class testreportquicknew
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 19
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Print"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button4
@@ -344,7 +344,7 @@ Partial Class testreportquicknew
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 20
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Delete"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button3
@@ -353,7 +353,7 @@ Partial Class testreportquicknew
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 21
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Print"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'lbl21cmbtestregnumber
@@ -377,7 +377,7 @@ Partial Class testreportquicknew
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 23
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Save and Print"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'lblusermake
@@ -410,7 +410,7 @@ Partial Class testreportquicknew
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 27
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Print"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'CheckBox9
@@ -560,7 +560,7 @@ Partial Class testreportquicknew
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 42
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Open Test Booking Report"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'DataGridView1fillreport
@@ -605,7 +605,7 @@ Partial Class testreportquicknew
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 47
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Close"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button8
@@ -614,7 +614,7 @@ Partial Class testreportquicknew
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 48
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "Print"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'testreportquicknew
