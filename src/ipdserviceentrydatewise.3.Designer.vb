@@ -273,7 +273,7 @@ Partial Class ipdserviceentrydatewise
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.TabIndex = 12
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Test-wise List"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'lbl21txtrecamt
@@ -305,7 +305,7 @@ Partial Class ipdserviceentrydatewise
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox4.TabIndex = 15
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Show Photo"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'PictureBox1
@@ -321,7 +321,7 @@ Partial Class ipdserviceentrydatewise
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox5.TabIndex = 17
-        Me.CheckBox5.Text = "CheckBox5"
+        Me.CheckBox5.Text = "Edit Saved Bill"
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
         'CheckBox6
@@ -330,7 +330,7 @@ Partial Class ipdserviceentrydatewise
         Me.CheckBox6.Name = "CheckBox6"
         Me.CheckBox6.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox6.TabIndex = 18
-        Me.CheckBox6.Text = "CheckBox6"
+        Me.CheckBox6.Text = "Package Setup"
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'lbl21txtadmitdate
@@ -377,7 +377,7 @@ Partial Class ipdserviceentrydatewise
         Me.CheckBox8.Name = "CheckBox8"
         Me.CheckBox8.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox8.TabIndex = 22
-        Me.CheckBox8.Text = "CheckBox8"
+        Me.CheckBox8.Text = "Package Setup"
         Me.CheckBox8.UseVisualStyleBackColor = True
         '
         'Button2
@@ -871,7 +871,7 @@ Partial Class ipdserviceentrydatewise
         Me.CheckBox9.Name = "CheckBox9"
         Me.CheckBox9.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox9.TabIndex = 62
-        Me.CheckBox9.Text = "CheckBox9"
+        Me.CheckBox9.Text = "Service List"
         Me.CheckBox9.UseVisualStyleBackColor = True
         '
         'lbl21txtregmaxbillno
@@ -920,7 +920,7 @@ Partial Class ipdserviceentrydatewise
         Me.CheckBox10.Name = "CheckBox10"
         Me.CheckBox10.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox10.TabIndex = 66
-        Me.CheckBox10.Text = "CheckBox10"
+        Me.CheckBox10.Text = "More Options"
         Me.CheckBox10.UseVisualStyleBackColor = True
         '
         'Button8
@@ -929,7 +929,7 @@ Partial Class ipdserviceentrydatewise
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 67
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "WhatsApp Patient"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'lbladmittime

@@ -171,7 +171,7 @@ Partial Class ipdservicequatation
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 0
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Details"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'Button6
@@ -180,7 +180,7 @@ Partial Class ipdservicequatation
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 1
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Hide Details"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'DataGridView2
@@ -308,7 +308,7 @@ Partial Class ipdservicequatation
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox4.TabIndex = 13
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Show Photo"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'PictureBox1
@@ -324,7 +324,7 @@ Partial Class ipdservicequatation
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox5.TabIndex = 15
-        Me.CheckBox5.Text = "CheckBox5"
+        Me.CheckBox5.Text = "Edit Saved Quotation"
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
         'CheckBox6
@@ -333,7 +333,7 @@ Partial Class ipdservicequatation
         Me.CheckBox6.Name = "CheckBox6"
         Me.CheckBox6.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox6.TabIndex = 16
-        Me.CheckBox6.Text = "CheckBox6"
+        Me.CheckBox6.Text = "Package Setup"
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'lbl21txtadmitdate
@@ -380,7 +380,7 @@ Partial Class ipdservicequatation
         Me.CheckBox8.Name = "CheckBox8"
         Me.CheckBox8.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox8.TabIndex = 20
-        Me.CheckBox8.Text = "CheckBox8"
+        Me.CheckBox8.Text = "Package Setup"
         Me.CheckBox8.UseVisualStyleBackColor = True
         '
         'Button2
@@ -549,7 +549,7 @@ Partial Class ipdservicequatation
         Me.CheckBox9.Name = "CheckBox9"
         Me.CheckBox9.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox9.TabIndex = 34
-        Me.CheckBox9.Text = "CheckBox9"
+        Me.CheckBox9.Text = "Service List"
         Me.CheckBox9.UseVisualStyleBackColor = True
         '
         'lbl21txtregmaxbillno
@@ -593,7 +593,7 @@ Partial Class ipdservicequatation
         Me.CheckBox10.Name = "CheckBox10"
         Me.CheckBox10.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox10.TabIndex = 38
-        Me.CheckBox10.Text = "CheckBox10"
+        Me.CheckBox10.Text = "More Options"
         Me.CheckBox10.UseVisualStyleBackColor = True
         '
         'Button8
@@ -602,7 +602,7 @@ Partial Class ipdservicequatation
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 39
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "WhatsApp Patient"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'lbladmittime
@@ -1134,7 +1134,7 @@ Partial Class ipdservicequatation
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.TabIndex = 83
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Date-wise Update"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'Column14

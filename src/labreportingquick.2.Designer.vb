@@ -328,7 +328,7 @@ Partial Class labreportingquick
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 16
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Sample Setup"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button1
@@ -337,7 +337,7 @@ Partial Class labreportingquick
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 17
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Save and Next"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'GroupBox6
@@ -524,7 +524,7 @@ Partial Class labreportingquick
         Me.CheckBox6.Name = "CheckBox6"
         Me.CheckBox6.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox6.TabIndex = 31
-        Me.CheckBox6.Text = "CheckBox6"
+        Me.CheckBox6.Text = "By Sample Entry No"
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'lbl21cmbcollectioncenter
@@ -728,7 +728,7 @@ Partial Class labreportingquick
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 51
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Edit Saved Report"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'DataGridView1result

@@ -339,7 +339,7 @@ Partial Class ladgeraccountsingle
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox2.TabIndex = 22
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Balance Only"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'CheckBox3
@@ -348,7 +348,7 @@ Partial Class ladgeraccountsingle
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox3.TabIndex = 23
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "Opening Date-wise"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -375,7 +375,7 @@ Partial Class ladgeraccountsingle
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 26
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Show Details"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -393,7 +393,7 @@ Partial Class ladgeraccountsingle
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 28
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Hide Details"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -402,7 +402,7 @@ Partial Class ladgeraccountsingle
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 29
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Show Ledger"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -411,7 +411,7 @@ Partial Class ladgeraccountsingle
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 30
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "WhatsApp Dues"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button6
@@ -447,7 +447,7 @@ Partial Class ladgeraccountsingle
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(155, 24)
         Me.Button12.TabIndex = 34
-        Me.Button12.Text = "Button12"
+        Me.Button12.Text = "Export to Excel"
         Me.Button12.UseVisualStyleBackColor = True
         '
         'Button13

@@ -281,7 +281,7 @@ Partial Class ladgeraccountsingleveg
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox2.TabIndex = 18
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Show Details"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'Button2
@@ -299,7 +299,7 @@ Partial Class ladgeraccountsingleveg
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 20
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "WhatsApp Dues"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'GroupBox4

@@ -168,7 +168,7 @@ Partial Class ladgeraccountvegetable
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 11
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Hide First Column"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'Button1

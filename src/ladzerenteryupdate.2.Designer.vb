@@ -269,7 +269,7 @@ Partial Class ladzerenteryupdate
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 21
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Filters"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'Button1
@@ -287,7 +287,7 @@ Partial Class ladzerenteryupdate
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 23
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Unused Accounts"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -323,7 +323,7 @@ Partial Class ladzerenteryupdate
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 27
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "With GSTIN"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7
@@ -332,7 +332,7 @@ Partial Class ladzerenteryupdate
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 28
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Without GSTIN"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button8
@@ -341,7 +341,7 @@ Partial Class ladzerenteryupdate
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(155, 24)
         Me.Button8.TabIndex = 29
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "With Mobile"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'Button9
@@ -350,7 +350,7 @@ Partial Class ladzerenteryupdate
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(155, 24)
         Me.Button9.TabIndex = 30
-        Me.Button9.Text = "Button9"
+        Me.Button9.Text = "Without Mobile"
         Me.Button9.UseVisualStyleBackColor = True
         '
         'Button10
@@ -359,7 +359,7 @@ Partial Class ladzerenteryupdate
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(155, 24)
         Me.Button10.TabIndex = 31
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "With DL No"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'Button11
@@ -368,7 +368,7 @@ Partial Class ladzerenteryupdate
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(155, 24)
         Me.Button11.TabIndex = 32
-        Me.Button11.Text = "Button11"
+        Me.Button11.Text = "Without DL No"
         Me.Button11.UseVisualStyleBackColor = True
         '
         'GroupBox1

@@ -218,7 +218,7 @@ Partial Class opd
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 5
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Hide Test Group"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'DataGridView1testname

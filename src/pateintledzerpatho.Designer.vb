@@ -204,7 +204,7 @@ Partial Class pateintledzerpatho
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(160, 25)
         Me.Button9.TabIndex = 12
-        Me.Button9.Text = "Button9"
+        Me.Button9.Text = "Show Bookings"
         Me.Button9.UseVisualStyleBackColor = True
         '
         'Button6
@@ -222,7 +222,7 @@ Partial Class pateintledzerpatho
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 14
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Show Bookings"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'pateintledzerpatho

@@ -239,7 +239,7 @@ Partial Class pathodashboard
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 12
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "Backup"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'MultiReportPrint1ToolStripMenuItem

@@ -464,7 +464,7 @@ Partial Class patientstatus
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 23
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Choose Document"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button3
@@ -473,7 +473,7 @@ Partial Class patientstatus
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 24
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Save Document"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'OpenFileDialog1
@@ -908,7 +908,7 @@ Partial Class patientstatus
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 60
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Remarks"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'RichTextBox1
@@ -1023,7 +1023,7 @@ Partial Class patientstatus
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(160, 25)
         Me.Button16.TabIndex = 70
-        Me.Button16.Text = "Button16"
+        Me.Button16.Text = "Show Receipts"
         Me.Button16.UseVisualStyleBackColor = True
         '
         'lbl21DateTimePicker5
@@ -1072,7 +1072,7 @@ Partial Class patientstatus
         Me.Button17.Name = "Button17"
         Me.Button17.Size = New System.Drawing.Size(160, 25)
         Me.Button17.TabIndex = 74
-        Me.Button17.Text = "Button17"
+        Me.Button17.Text = "WhatsApp Patient"
         Me.Button17.UseVisualStyleBackColor = True
         '
         'lbl21txtadvancepayreceipt

@@ -783,7 +783,7 @@ Partial Class productnameentry
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 51
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Saved Items"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'CheckBox3
@@ -801,7 +801,7 @@ Partial Class productnameentry
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox4.TabIndex = 53
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "No Expiry"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'chkmfgcal

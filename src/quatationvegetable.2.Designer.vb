@@ -593,7 +593,7 @@ Partial Class quatationvegetable
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 36
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Add Charges"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'CheckBox2
@@ -602,7 +602,7 @@ Partial Class quatationvegetable
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox2.TabIndex = 37
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Charges"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'CheckBox3
@@ -656,7 +656,7 @@ Partial Class quatationvegetable
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 43
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Calculator"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'GroupBox3

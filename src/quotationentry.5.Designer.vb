@@ -891,7 +891,7 @@ Partial Class quotationentry
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox2.TabIndex = 68
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Payment Details"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'CheckBox3
@@ -900,7 +900,7 @@ Partial Class quotationentry
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox3.TabIndex = 69
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "Item List"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -1017,7 +1017,7 @@ Partial Class quotationentry
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 82
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Add Item"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7

@@ -129,7 +129,7 @@ Partial Class realtimebillhospitalpatho
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 8
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Party-wise Bills"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button3

@@ -127,7 +127,7 @@ Partial Class realtimebillopen
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 7
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Open Bill"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -136,7 +136,7 @@ Partial Class realtimebillopen
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 8
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Close"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -145,7 +145,7 @@ Partial Class realtimebillopen
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 9
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Date-wise Bills"
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button7
@@ -154,7 +154,7 @@ Partial Class realtimebillopen
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 10
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Party-wise Bills"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'GroupBox1

@@ -573,7 +573,7 @@ Partial Class registrationnewerp
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(160, 25)
         Me.Button10.TabIndex = 35
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Print Setup"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'picture1photo

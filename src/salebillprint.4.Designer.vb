@@ -1163,7 +1163,7 @@ Partial Class salebillprint
         Me.CheckBox1rounded.Name = "CheckBox1rounded"
         Me.CheckBox1rounded.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1rounded.TabIndex = 78
-        Me.CheckBox1rounded.Text = "CheckBox1rounded"
+        Me.CheckBox1rounded.Text = "Round Off"
         Me.CheckBox1rounded.UseVisualStyleBackColor = True
         '
         'CheckBox2
@@ -1172,7 +1172,7 @@ Partial Class salebillprint
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox2.TabIndex = 79
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Sale Type"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'CheckBox3
@@ -1181,7 +1181,7 @@ Partial Class salebillprint
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox3.TabIndex = 80
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "Tax Footer"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -1190,7 +1190,7 @@ Partial Class salebillprint
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox4.TabIndex = 81
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Notes"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'CheckBox5
@@ -1199,7 +1199,7 @@ Partial Class salebillprint
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox5.TabIndex = 82
-        Me.CheckBox5.Text = "CheckBox5"
+        Me.CheckBox5.Text = "Party Details"
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
         'CheckBox6
@@ -1208,7 +1208,7 @@ Partial Class salebillprint
         Me.CheckBox6.Name = "CheckBox6"
         Me.CheckBox6.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox6.TabIndex = 83
-        Me.CheckBox6.Text = "CheckBox6"
+        Me.CheckBox6.Text = "Payment Details"
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'RadioButton1
@@ -1217,7 +1217,7 @@ Partial Class salebillprint
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(155, 24)
         Me.RadioButton1.TabIndex = 84
-        Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Text = "Cash Discount"
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'RadioButton2
@@ -1226,7 +1226,7 @@ Partial Class salebillprint
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(155, 24)
         Me.RadioButton2.TabIndex = 85
-        Me.RadioButton2.Text = "RadioButton2"
+        Me.RadioButton2.Text = "Freight"
         Me.RadioButton2.UseVisualStyleBackColor = True
         '
         'RadioButton3
@@ -1235,7 +1235,7 @@ Partial Class salebillprint
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.Size = New System.Drawing.Size(155, 24)
         Me.RadioButton3.TabIndex = 86
-        Me.RadioButton3.Text = "RadioButton3"
+        Me.RadioButton3.Text = "Inv No"
         Me.RadioButton3.UseVisualStyleBackColor = True
         '
         'Button1
@@ -1289,7 +1289,7 @@ Partial Class salebillprint
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 92
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Save"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'Button7
@@ -1325,7 +1325,7 @@ Partial Class salebillprint
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(155, 24)
         Me.Button10.TabIndex = 96
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Set Tax"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'Button11
@@ -1334,7 +1334,7 @@ Partial Class salebillprint
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(155, 24)
         Me.Button11.TabIndex = 97
-        Me.Button11.Text = "Button11"
+        Me.Button11.Text = "Recalculate"
         Me.Button11.UseVisualStyleBackColor = True
         '
         'Button12

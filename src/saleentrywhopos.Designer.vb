@@ -953,7 +953,7 @@ Partial Class saleentrywhopos
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox3.TabIndex = 61
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "Notes"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -962,7 +962,7 @@ Partial Class saleentrywhopos
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox4.TabIndex = 62
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Details"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'CheckBox6
@@ -971,7 +971,7 @@ Partial Class saleentrywhopos
         Me.CheckBox6.Name = "CheckBox6"
         Me.CheckBox6.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox6.TabIndex = 63
-        Me.CheckBox6.Text = "CheckBox6"
+        Me.CheckBox6.Text = "Payment Details"
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'RadioButton1

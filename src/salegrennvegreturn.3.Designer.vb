@@ -817,7 +817,7 @@ Partial Class salegrennvegreturn
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 48
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Add Charges"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'CheckBox2
@@ -826,7 +826,7 @@ Partial Class salegrennvegreturn
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox2.TabIndex = 49
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Charges"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'CheckBox3
@@ -889,7 +889,7 @@ Partial Class salegrennvegreturn
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 56
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Add Item"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -934,7 +934,7 @@ Partial Class salegrennvegreturn
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(155, 24)
         Me.Button6.TabIndex = 61
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Calculator"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'GroupBox3

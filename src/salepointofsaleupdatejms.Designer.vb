@@ -194,7 +194,7 @@ Partial Class salepointofsaleupdatejms
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 11
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Find Entry No"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -203,7 +203,7 @@ Partial Class salepointofsaleupdatejms
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 12
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Show Dates"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button4
@@ -239,7 +239,7 @@ Partial Class salepointofsaleupdatejms
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(155, 24)
         Me.Button7.TabIndex = 16
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Search"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button8
@@ -257,7 +257,7 @@ Partial Class salepointofsaleupdatejms
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(155, 24)
         Me.Button9.TabIndex = 18
-        Me.Button9.Text = "Button9"
+        Me.Button9.Text = "Payment Summary"
         Me.Button9.UseVisualStyleBackColor = True
         '
         'Button10
@@ -302,7 +302,7 @@ Partial Class salepointofsaleupdatejms
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(155, 24)
         Me.Button15.TabIndex = 23
-        Me.Button15.Text = "Button15"
+        Me.Button15.Text = "Show Pay Mode"
         Me.Button15.UseVisualStyleBackColor = True
         '
         'GroupBox1

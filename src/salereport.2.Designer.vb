@@ -444,7 +444,7 @@ Partial Class salereport
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 30
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Notes"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'chkcreditnote

@@ -396,7 +396,7 @@ Partial Class salereportwholsale
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 25
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Notes"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'CheckBox2

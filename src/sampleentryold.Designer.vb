@@ -405,7 +405,7 @@ Partial Class sampleentryold
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.TabIndex = 22
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Show Photo"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'PictureBox1
@@ -450,7 +450,7 @@ Partial Class sampleentryold
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 26
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "Test Group"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'DateTimePicker2
@@ -467,7 +467,7 @@ Partial Class sampleentryold
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox5.TabIndex = 28
-        Me.CheckBox5.Text = "CheckBox5"
+        Me.CheckBox5.Text = "Report Date"
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
         'RadioButton3
@@ -476,7 +476,7 @@ Partial Class sampleentryold
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton3.TabIndex = 29
-        Me.RadioButton3.Text = "RadioButton3"
+        Me.RadioButton3.Text = "By Reg No"
         Me.RadioButton3.UseVisualStyleBackColor = True
         '
         'Label4time
@@ -566,7 +566,7 @@ Partial Class sampleentryold
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton2.TabIndex = 38
-        Me.RadioButton2.Text = "RadioButton2"
+        Me.RadioButton2.Text = "Discount"
         Me.RadioButton2.UseVisualStyleBackColor = True
         '
         'lbl21ComboBox2
@@ -590,7 +590,7 @@ Partial Class sampleentryold
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox4.TabIndex = 40
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Test Details"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'lblusermake
@@ -622,7 +622,7 @@ Partial Class sampleentryold
         Me.CheckBox6.Name = "CheckBox6"
         Me.CheckBox6.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox6.TabIndex = 43
-        Me.CheckBox6.Text = "CheckBox6"
+        Me.CheckBox6.Text = "Today's Patients"
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'lbl21txttokenno
@@ -667,7 +667,7 @@ Partial Class sampleentryold
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 47
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Repair Table"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button4

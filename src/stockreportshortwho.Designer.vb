@@ -231,7 +231,7 @@ Partial Class stockreportshortwho
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 19
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Show First Column"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'CheckBox2
@@ -240,7 +240,7 @@ Partial Class stockreportshortwho
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox2.TabIndex = 20
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Show Picture"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'Button1

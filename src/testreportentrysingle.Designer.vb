@@ -111,7 +111,7 @@ Partial Class testreportentrysingle
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1.TabIndex = 0
-        Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Text = "By Format"
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'lbl21txtmobileno
@@ -148,7 +148,7 @@ Partial Class testreportentrysingle
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton2.TabIndex = 3
-        Me.RadioButton2.Text = "RadioButton2"
+        Me.RadioButton2.Text = "New Patient"
         Me.RadioButton2.UseVisualStyleBackColor = True
         '
         'TextBox3
@@ -746,7 +746,7 @@ Partial Class testreportentrysingle
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton3.TabIndex = 57
-        Me.RadioButton3.Text = "RadioButton3"
+        Me.RadioButton3.Text = "Parameters"
         Me.RadioButton3.UseVisualStyleBackColor = True
         '
         'DataGridView3patientname

@@ -163,7 +163,7 @@ Partial Class testreportfindingsingle
         Me.CheckBox9.Name = "CheckBox9"
         Me.CheckBox9.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox9.TabIndex = 4
-        Me.CheckBox9.Text = "CheckBox9"
+        Me.CheckBox9.Text = "Test List"
         Me.CheckBox9.UseVisualStyleBackColor = True
         '
         'CheckBox1
@@ -172,7 +172,7 @@ Partial Class testreportfindingsingle
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 5
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Select All"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'chkremarksprint
@@ -454,7 +454,7 @@ Partial Class testreportfindingsingle
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton2.TabIndex = 29
-        Me.RadioButton2.Text = "RadioButton2"
+        Me.RadioButton2.Text = "By Report No"
         Me.RadioButton2.UseVisualStyleBackColor = True
         '
         'lbl21txtunitname
@@ -542,7 +542,7 @@ Partial Class testreportfindingsingle
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 37
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Save and Next"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'lbl21txtyearday
@@ -582,7 +582,7 @@ Partial Class testreportfindingsingle
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.TabIndex = 41
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Remarks"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'RichTextBox1
@@ -770,7 +770,7 @@ Partial Class testreportfindingsingle
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox4.TabIndex = 60
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "More Details"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'Button8

@@ -394,7 +394,7 @@ Partial Class testreportquicknew
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.TabIndex = 25
-        Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Text = "Remarks"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'RichTextBox1
@@ -419,7 +419,7 @@ Partial Class testreportquicknew
         Me.CheckBox9.Name = "CheckBox9"
         Me.CheckBox9.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox9.TabIndex = 28
-        Me.CheckBox9.Text = "CheckBox9"
+        Me.CheckBox9.Text = "Test List"
         Me.CheckBox9.UseVisualStyleBackColor = True
         '
         'CheckBox1
@@ -428,7 +428,7 @@ Partial Class testreportquicknew
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 29
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Select All"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'CheckBox3
@@ -446,7 +446,7 @@ Partial Class testreportquicknew
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox4.TabIndex = 31
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "More Details"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'GroupBox2
@@ -534,7 +534,7 @@ Partial Class testreportquicknew
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton2.TabIndex = 39
-        Me.RadioButton2.Text = "RadioButton2"
+        Me.RadioButton2.Text = "By Report No"
         Me.RadioButton2.UseVisualStyleBackColor = True
         '
         'GroupBox6
