@@ -1019,7 +1019,7 @@ Partial Class ipdservicequatation
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 73
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = "Details"
         '
         'DateTimePicker2
         '

@@ -475,7 +475,7 @@ Partial Class ladgeraccountsingle
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 37
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = "Details"
         '
         'GroupBox5
         '
@@ -484,7 +484,7 @@ Partial Class ladgeraccountsingle
         Me.GroupBox5.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox5.TabIndex = 38
         Me.GroupBox5.TabStop = False
-        Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Text = "Payment Receipt"
         '
         'datagrideview1itemname
         '

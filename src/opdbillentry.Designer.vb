@@ -452,7 +452,7 @@ Partial Class opdbillentry
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox4.TabIndex = 27
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = "More Details"
         '
         'lbl21txtlastpayment
         '

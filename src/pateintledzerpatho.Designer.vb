@@ -57,7 +57,7 @@ Partial Class pateintledzerpatho
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 1
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = "Bookings"
         '
         'lbl21DateTimePicker1to
         '

@@ -666,7 +666,7 @@ Partial Class quatationvegetable
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 44
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = "Charges"
         '
         'DataGridView1
         '

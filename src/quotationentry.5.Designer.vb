@@ -1043,7 +1043,7 @@ Partial Class quotationentry
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 85
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = "Item"
         '
         'GroupBox3
         '
@@ -1070,7 +1070,7 @@ Partial Class quotationentry
         Me.GroupBox5.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox5.TabIndex = 88
         Me.GroupBox5.TabStop = False
-        Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Text = "Payment Details"
         '
         'GroupBox6
         '

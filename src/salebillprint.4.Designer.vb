@@ -1403,7 +1403,7 @@ Partial Class salebillprint
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 105
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = "Tax"
         '
         'GroupBox2
         '
@@ -1430,7 +1430,7 @@ Partial Class salebillprint
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 108
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = "Party Details"
         '
         'GroupBox5
         '
@@ -1439,7 +1439,7 @@ Partial Class salebillprint
         Me.GroupBox5.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox5.TabIndex = 109
         Me.GroupBox5.TabStop = False
-        Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Text = "Payment Details"
         '
         'GroupBox8
         '
@@ -1448,7 +1448,7 @@ Partial Class salebillprint
         Me.GroupBox8.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox8.TabIndex = 110
         Me.GroupBox8.TabStop = False
-        Me.GroupBox8.Text = "GroupBox8"
+        Me.GroupBox8.Text = "Notes"
         '
         'DataGridView1
         '

@@ -1024,7 +1024,7 @@ Partial Class saleentrywhopos
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 69
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = "Details"
         '
         'GroupBox3
         '
@@ -1033,7 +1033,7 @@ Partial Class saleentrywhopos
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 70
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = "Payment Details"
         '
         'GroupBox5
         '
@@ -1051,7 +1051,7 @@ Partial Class saleentrywhopos
         Me.GroupBox6.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox6.TabIndex = 72
         Me.GroupBox6.TabStop = False
-        Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Text = "Payment Details"
         '
         'GroupBox8
         '

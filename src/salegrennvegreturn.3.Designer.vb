@@ -944,7 +944,7 @@ Partial Class salegrennvegreturn
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 62
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = "Charges"
         '
         'GroupBox4
         '

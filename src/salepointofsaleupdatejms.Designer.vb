@@ -312,7 +312,7 @@ Partial Class salepointofsaleupdatejms
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 24
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = "Payment Summary"
         '
         'DataGridView1
         '

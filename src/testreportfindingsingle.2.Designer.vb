@@ -477,7 +477,7 @@ Partial Class testreportfindingsingle
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5.TabIndex = 31
-        Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Text = "More Details"
         '
         'lbl21ComboBox1
         '
@@ -621,7 +621,7 @@ Partial Class testreportfindingsingle
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 45
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = "More Details"
         '
         'chkqrcodeprint
         '

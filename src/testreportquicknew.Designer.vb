@@ -455,7 +455,7 @@ Partial Class testreportquicknew
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 32
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = "More Details"
         '
         'CheckBox5
         '
@@ -517,7 +517,7 @@ Partial Class testreportquicknew
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5.TabIndex = 37
-        Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Text = "More Details"
         '
         'chkupdate
         '
