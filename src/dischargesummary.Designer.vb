@@ -757,7 +757,7 @@ Partial Class dischargesummary
         Me.Label46.Name = "Label46"
         Me.Label46.Size = New System.Drawing.Size(160, 20)
         Me.Label46.TabIndex = 60
-        Me.Label46.Text = "Label46"
+        Me.Label46.Text = ""
         '
         'ComboBox1
         '

@@ -18,7 +18,7 @@ Partial Class inventoryaccountlist
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(155, 24)
         Me.Label2.TabIndex = 0
-        Me.Label2.Text = "Label2"
+        Me.Label2.Text = ""
         '
         'lblopentype
         '

@@ -42,7 +42,7 @@ Partial Class inventoryproductlistcnwho
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(60, 13)
         Me.Label1.TabIndex = 1
-        Me.Label1.Text = "Label1"
+        Me.Label1.Text = ""
         '
         'inventoryproductlistcnwho
         '

@@ -1090,7 +1090,7 @@ Partial Class opd
         Me.LinkLabel1.Name = "LinkLabel1"
         Me.LinkLabel1.Size = New System.Drawing.Size(160, 20)
         Me.LinkLabel1.TabIndex = 84
-        Me.LinkLabel1.Text = "LinkLabel1"
+        Me.LinkLabel1.Text = ""
         '
         'lbl21MaskedTextimetime
         '

@@ -9,7 +9,7 @@ Partial Class registration
         Me.Label146.Location = New System.Drawing.Point(10, 155)
         Me.Label146.Name = "Label146"
         Me.Label146.Size = New System.Drawing.Size(160, 20)
-        Me.Label146.Text = "Label146"
+        Me.Label146.Text = ""
         '
         'lblmaxregno
         '
@@ -31,7 +31,7 @@ Partial Class registration
         Me.Label135.Location = New System.Drawing.Point(520, 155)
         Me.Label135.Name = "Label135"
         Me.Label135.Size = New System.Drawing.Size(160, 20)
-        Me.Label135.Text = "Label135"
+        Me.Label135.Text = ""
         '
         'TextBox2
         '
@@ -57,7 +57,7 @@ Partial Class registration
         Me.Label65.Location = New System.Drawing.Point(180, 185)
         Me.Label65.Name = "Label65"
         Me.Label65.Size = New System.Drawing.Size(160, 20)
-        Me.Label65.Text = "Label65"
+        Me.Label65.Text = ""
         '
         'txttotaldays
         '
@@ -77,14 +77,14 @@ Partial Class registration
         Me.Label64.Location = New System.Drawing.Point(690, 185)
         Me.Label64.Name = "Label64"
         Me.Label64.Size = New System.Drawing.Size(160, 20)
-        Me.Label64.Text = "Label64"
+        Me.Label64.Text = ""
         '
         'Label31
         '
         Me.Label31.Location = New System.Drawing.Point(10, 574)
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(160, 20)
-        Me.Label31.Text = "Label31"
+        Me.Label31.Text = ""
         '
         'cmbtitle
         '
@@ -98,14 +98,14 @@ Partial Class registration
         Me.Label6.Location = New System.Drawing.Point(350, 574)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(160, 20)
-        Me.Label6.Text = "Label6"
+        Me.Label6.Text = ""
         '
         'Label142
         '
         Me.Label142.Location = New System.Drawing.Point(520, 574)
         Me.Label142.Name = "Label142"
         Me.Label142.Size = New System.Drawing.Size(160, 20)
-        Me.Label142.Text = "Label142"
+        Me.Label142.Text = ""
         '
         'GroupBox3
         '
@@ -166,7 +166,7 @@ Partial Class registration
         Me.Label138.Location = New System.Drawing.Point(180, 604)
         Me.Label138.Name = "Label138"
         Me.Label138.Size = New System.Drawing.Size(160, 20)
-        Me.Label138.Text = "Label138"
+        Me.Label138.Text = ""
         '
         'CheckBox5
         '
@@ -195,7 +195,7 @@ Partial Class registration
         Me.Label133.Location = New System.Drawing.Point(860, 604)
         Me.Label133.Name = "Label133"
         Me.Label133.Size = New System.Drawing.Size(160, 20)
-        Me.Label133.Text = "Label133"
+        Me.Label133.Text = ""
         '
         'txtmonth
         '
@@ -208,14 +208,14 @@ Partial Class registration
         Me.Label86.Location = New System.Drawing.Point(180, 634)
         Me.Label86.Name = "Label86"
         Me.Label86.Size = New System.Drawing.Size(160, 20)
-        Me.Label86.Text = "Label86"
+        Me.Label86.Text = ""
         '
         'Label84
         '
         Me.Label84.Location = New System.Drawing.Point(350, 634)
         Me.Label84.Name = "Label84"
         Me.Label84.Size = New System.Drawing.Size(160, 20)
-        Me.Label84.Text = "Label84"
+        Me.Label84.Text = ""
         '
         'DateTimePicker1validupto
         '
@@ -234,7 +234,7 @@ Partial Class registration
         Me.Label82.Location = New System.Drawing.Point(860, 634)
         Me.Label82.Name = "Label82"
         Me.Label82.Size = New System.Drawing.Size(160, 20)
-        Me.Label82.Text = "Label82"
+        Me.Label82.Text = ""
         '
         'txtrefroomno
         '
@@ -260,7 +260,7 @@ Partial Class registration
         Me.Label151.Location = New System.Drawing.Point(860, 746)
         Me.Label151.Name = "Label151"
         Me.Label151.Size = New System.Drawing.Size(160, 20)
-        Me.Label151.Text = "Label151"
+        Me.Label151.Text = ""
         '
         'txtduesamt
         '
@@ -286,21 +286,21 @@ Partial Class registration
         Me.Label148.Location = New System.Drawing.Point(520, 776)
         Me.Label148.Name = "Label148"
         Me.Label148.Size = New System.Drawing.Size(160, 20)
-        Me.Label148.Text = "Label148"
+        Me.Label148.Text = ""
         '
         'Label22
         '
         Me.Label22.Location = New System.Drawing.Point(690, 776)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(160, 20)
-        Me.Label22.Text = "Label22"
+        Me.Label22.Text = ""
         '
         'Label55
         '
         Me.Label55.Location = New System.Drawing.Point(860, 776)
         Me.Label55.Name = "Label55"
         Me.Label55.Size = New System.Drawing.Size(160, 20)
-        Me.Label55.Text = "Label55"
+        Me.Label55.Text = ""
         '
         'txtdiscountamt
         '
@@ -319,14 +319,14 @@ Partial Class registration
         Me.Label57.Location = New System.Drawing.Point(350, 806)
         Me.Label57.Name = "Label57"
         Me.Label57.Size = New System.Drawing.Size(160, 20)
-        Me.Label57.Text = "Label57"
+        Me.Label57.Text = ""
         '
         'Label147
         '
         Me.Label147.Location = New System.Drawing.Point(520, 806)
         Me.Label147.Name = "Label147"
         Me.Label147.Size = New System.Drawing.Size(160, 20)
-        Me.Label147.Text = "Label147"
+        Me.Label147.Text = ""
         '
         'txtcashpay
         '
@@ -339,7 +339,7 @@ Partial Class registration
         Me.Label66.Location = New System.Drawing.Point(860, 806)
         Me.Label66.Name = "Label66"
         Me.Label66.Size = New System.Drawing.Size(160, 20)
-        Me.Label66.Text = "Label66"
+        Me.Label66.Text = ""
         '
         'txtregnoextra
         '
@@ -368,7 +368,7 @@ Partial Class registration
         Me.Label35.Location = New System.Drawing.Point(690, 664)
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(160, 20)
-        Me.Label35.Text = "Label35"
+        Me.Label35.Text = ""
         '
         'Button1
         '
@@ -383,7 +383,7 @@ Partial Class registration
         Me.Label18.Location = New System.Drawing.Point(10, 694)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(160, 20)
-        Me.Label18.Text = "Label18"
+        Me.Label18.Text = ""
         '
         'txtpaidfee
         '
@@ -408,7 +408,7 @@ Partial Class registration
         Me.Label27.Location = New System.Drawing.Point(690, 694)
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(160, 20)
-        Me.Label27.Text = "Label27"
+        Me.Label27.Text = ""
         '
         'txtbarcode
         '
@@ -421,7 +421,7 @@ Partial Class registration
         Me.Label77.Location = New System.Drawing.Point(10, 724)
         Me.Label77.Name = "Label77"
         Me.Label77.Size = New System.Drawing.Size(160, 20)
-        Me.Label77.Text = "Label77"
+        Me.Label77.Text = ""
         '
         'cmbcountryname
         '
@@ -435,14 +435,14 @@ Partial Class registration
         Me.Label74.Location = New System.Drawing.Point(350, 724)
         Me.Label74.Name = "Label74"
         Me.Label74.Size = New System.Drawing.Size(160, 20)
-        Me.Label74.Text = "Label74"
+        Me.Label74.Text = ""
         '
         'Label17
         '
         Me.Label17.Location = New System.Drawing.Point(520, 724)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(160, 20)
-        Me.Label17.Text = "Label17"
+        Me.Label17.Text = ""
         '
         'txtremarks
         '
@@ -461,7 +461,7 @@ Partial Class registration
         Me.Label70.Location = New System.Drawing.Point(860, 724)
         Me.Label70.Name = "Label70"
         Me.Label70.Size = New System.Drawing.Size(160, 20)
-        Me.Label70.Text = "Label70"
+        Me.Label70.Text = ""
         '
         'txtspo2
         '
@@ -474,7 +474,7 @@ Partial Class registration
         Me.Label69.Location = New System.Drawing.Point(180, 754)
         Me.Label69.Name = "Label69"
         Me.Label69.Size = New System.Drawing.Size(160, 20)
-        Me.Label69.Text = "Label69"
+        Me.Label69.Text = ""
         '
         'txtregnodublicate
         '
@@ -502,7 +502,7 @@ Partial Class registration
         Me.Label50.Location = New System.Drawing.Point(860, 754)
         Me.Label50.Name = "Label50"
         Me.Label50.Size = New System.Drawing.Size(160, 20)
-        Me.Label50.Text = "Label50"
+        Me.Label50.Text = ""
         '
         'txtmob2
         '
@@ -543,14 +543,14 @@ Partial Class registration
         Me.Label60.Location = New System.Drawing.Point(860, 784)
         Me.Label60.Name = "Label60"
         Me.Label60.Size = New System.Drawing.Size(160, 20)
-        Me.Label60.Text = "Label60"
+        Me.Label60.Text = ""
         '
         'Label48
         '
         Me.Label48.Location = New System.Drawing.Point(10, 814)
         Me.Label48.Name = "Label48"
         Me.Label48.Size = New System.Drawing.Size(160, 20)
-        Me.Label48.Text = "Label48"
+        Me.Label48.Text = ""
         '
         'txtno
         '
@@ -563,7 +563,7 @@ Partial Class registration
         Me.Label58.Location = New System.Drawing.Point(350, 814)
         Me.Label58.Name = "Label58"
         Me.Label58.Size = New System.Drawing.Size(160, 20)
-        Me.Label58.Text = "Label58"
+        Me.Label58.Text = ""
         '
         'lblsize
         '
@@ -604,7 +604,7 @@ Partial Class registration
         Me.Label32.Location = New System.Drawing.Point(350, 844)
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(160, 20)
-        Me.Label32.Text = "Label32"
+        Me.Label32.Text = ""
         '
         'DATETIMEPIKERreg
         '
@@ -624,7 +624,7 @@ Partial Class registration
         Me.Label36.Location = New System.Drawing.Point(860, 844)
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(160, 20)
-        Me.Label36.Text = "Label36"
+        Me.Label36.Text = ""
         '
         'txtweight
         '
@@ -650,28 +650,28 @@ Partial Class registration
         Me.Label16.Location = New System.Drawing.Point(520, 874)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(160, 20)
-        Me.Label16.Text = "Label16"
+        Me.Label16.Text = ""
         '
         'Label15
         '
         Me.Label15.Location = New System.Drawing.Point(690, 874)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(160, 20)
-        Me.Label15.Text = "Label15"
+        Me.Label15.Text = ""
         '
         'Label14
         '
         Me.Label14.Location = New System.Drawing.Point(860, 874)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(160, 20)
-        Me.Label14.Text = "Label14"
+        Me.Label14.Text = ""
         '
         'Label13
         '
         Me.Label13.Location = New System.Drawing.Point(10, 904)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(160, 20)
-        Me.Label13.Text = "Label13"
+        Me.Label13.Text = ""
         '
         'txtmob1
         '
@@ -696,7 +696,7 @@ Partial Class registration
         Me.Label12.Location = New System.Drawing.Point(690, 904)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(160, 20)
-        Me.Label12.Text = "Label12"
+        Me.Label12.Text = ""
         '
         'txtnameofrelation
         '
@@ -753,7 +753,7 @@ Partial Class registration
         Me.Label99.Location = New System.Drawing.Point(10, 836)
         Me.Label99.Name = "Label99"
         Me.Label99.Size = New System.Drawing.Size(160, 20)
-        Me.Label99.Text = "Label99"
+        Me.Label99.Text = ""
         '
         'RichTextBox1
         '
@@ -772,7 +772,7 @@ Partial Class registration
         Me.Label100.Location = New System.Drawing.Point(350, 836)
         Me.Label100.Name = "Label100"
         Me.Label100.Size = New System.Drawing.Size(160, 20)
-        Me.Label100.Text = "Label100"
+        Me.Label100.Text = ""
         '
         'TextBox14
         '
@@ -785,21 +785,21 @@ Partial Class registration
         Me.Label101.Location = New System.Drawing.Point(690, 836)
         Me.Label101.Name = "Label101"
         Me.Label101.Size = New System.Drawing.Size(160, 20)
-        Me.Label101.Text = "Label101"
+        Me.Label101.Text = ""
         '
         'Label102
         '
         Me.Label102.Location = New System.Drawing.Point(860, 836)
         Me.Label102.Name = "Label102"
         Me.Label102.Size = New System.Drawing.Size(160, 20)
-        Me.Label102.Text = "Label102"
+        Me.Label102.Text = ""
         '
         'Label103
         '
         Me.Label103.Location = New System.Drawing.Point(10, 866)
         Me.Label103.Name = "Label103"
         Me.Label103.Size = New System.Drawing.Size(160, 20)
-        Me.Label103.Text = "Label103"
+        Me.Label103.Text = ""
         '
         'ComboBox4
         '
@@ -813,7 +813,7 @@ Partial Class registration
         Me.Label104.Location = New System.Drawing.Point(350, 866)
         Me.Label104.Name = "Label104"
         Me.Label104.Size = New System.Drawing.Size(160, 20)
-        Me.Label104.Text = "Label104"
+        Me.Label104.Text = ""
         '
         'ComboBox5
         '
@@ -854,14 +854,14 @@ Partial Class registration
         Me.Label105.Location = New System.Drawing.Point(350, 896)
         Me.Label105.Name = "Label105"
         Me.Label105.Size = New System.Drawing.Size(160, 20)
-        Me.Label105.Text = "Label105"
+        Me.Label105.Text = ""
         '
         'Label106
         '
         Me.Label106.Location = New System.Drawing.Point(520, 896)
         Me.Label106.Name = "Label106"
         Me.Label106.Size = New System.Drawing.Size(160, 20)
-        Me.Label106.Text = "Label106"
+        Me.Label106.Text = ""
         '
         'TextBox16
         '
@@ -874,35 +874,35 @@ Partial Class registration
         Me.Label107.Location = New System.Drawing.Point(860, 896)
         Me.Label107.Name = "Label107"
         Me.Label107.Size = New System.Drawing.Size(160, 20)
-        Me.Label107.Text = "Label107"
+        Me.Label107.Text = ""
         '
         'Label108
         '
         Me.Label108.Location = New System.Drawing.Point(10, 926)
         Me.Label108.Name = "Label108"
         Me.Label108.Size = New System.Drawing.Size(160, 20)
-        Me.Label108.Text = "Label108"
+        Me.Label108.Text = ""
         '
         'Label109
         '
         Me.Label109.Location = New System.Drawing.Point(180, 926)
         Me.Label109.Name = "Label109"
         Me.Label109.Size = New System.Drawing.Size(160, 20)
-        Me.Label109.Text = "Label109"
+        Me.Label109.Text = ""
         '
         'Label110
         '
         Me.Label110.Location = New System.Drawing.Point(350, 926)
         Me.Label110.Name = "Label110"
         Me.Label110.Size = New System.Drawing.Size(160, 20)
-        Me.Label110.Text = "Label110"
+        Me.Label110.Text = ""
         '
         'Label111
         '
         Me.Label111.Location = New System.Drawing.Point(520, 926)
         Me.Label111.Name = "Label111"
         Me.Label111.Size = New System.Drawing.Size(160, 20)
-        Me.Label111.Text = "Label111"
+        Me.Label111.Text = ""
         '
         'PictureBox3
         '
@@ -934,14 +934,14 @@ Partial Class registration
         Me.Label112.Location = New System.Drawing.Point(180, 956)
         Me.Label112.Name = "Label112"
         Me.Label112.Size = New System.Drawing.Size(160, 20)
-        Me.Label112.Text = "Label112"
+        Me.Label112.Text = ""
         '
         'Label113
         '
         Me.Label113.Location = New System.Drawing.Point(350, 956)
         Me.Label113.Name = "Label113"
         Me.Label113.Size = New System.Drawing.Size(160, 20)
-        Me.Label113.Text = "Label113"
+        Me.Label113.Text = ""
         '
         'ComboBox10
         '
@@ -955,7 +955,7 @@ Partial Class registration
         Me.Label114.Location = New System.Drawing.Point(690, 956)
         Me.Label114.Name = "Label114"
         Me.Label114.Size = New System.Drawing.Size(160, 20)
-        Me.Label114.Text = "Label114"
+        Me.Label114.Text = ""
         '
         'DateTimePicker3
         '
@@ -968,7 +968,7 @@ Partial Class registration
         Me.Label115.Location = New System.Drawing.Point(10, 986)
         Me.Label115.Name = "Label115"
         Me.Label115.Size = New System.Drawing.Size(160, 20)
-        Me.Label115.Text = "Label115"
+        Me.Label115.Text = ""
         '
         'ComboBox11
         '
@@ -982,7 +982,7 @@ Partial Class registration
         Me.Label116.Location = New System.Drawing.Point(350, 986)
         Me.Label116.Name = "Label116"
         Me.Label116.Size = New System.Drawing.Size(160, 20)
-        Me.Label116.Text = "Label116"
+        Me.Label116.Text = ""
         '
         'TextBox19
         '
@@ -1008,28 +1008,28 @@ Partial Class registration
         Me.Label117.Location = New System.Drawing.Point(10, 1016)
         Me.Label117.Name = "Label117"
         Me.Label117.Size = New System.Drawing.Size(160, 20)
-        Me.Label117.Text = "Label117"
+        Me.Label117.Text = ""
         '
         'Label118
         '
         Me.Label118.Location = New System.Drawing.Point(180, 1016)
         Me.Label118.Name = "Label118"
         Me.Label118.Size = New System.Drawing.Size(160, 20)
-        Me.Label118.Text = "Label118"
+        Me.Label118.Text = ""
         '
         'Label119
         '
         Me.Label119.Location = New System.Drawing.Point(350, 1016)
         Me.Label119.Name = "Label119"
         Me.Label119.Size = New System.Drawing.Size(160, 20)
-        Me.Label119.Text = "Label119"
+        Me.Label119.Text = ""
         '
         'Label120
         '
         Me.Label120.Location = New System.Drawing.Point(520, 1016)
         Me.Label120.Name = "Label120"
         Me.Label120.Size = New System.Drawing.Size(160, 20)
-        Me.Label120.Text = "Label120"
+        Me.Label120.Text = ""
         '
         'TextBox21
         '
@@ -1054,7 +1054,7 @@ Partial Class registration
         Me.Label121.Location = New System.Drawing.Point(180, 1046)
         Me.Label121.Name = "Label121"
         Me.Label121.Size = New System.Drawing.Size(160, 20)
-        Me.Label121.Text = "Label121"
+        Me.Label121.Text = ""
         '
         'TextBox24
         '
@@ -1107,77 +1107,77 @@ Partial Class registration
         Me.Label122.Location = New System.Drawing.Point(520, 1076)
         Me.Label122.Name = "Label122"
         Me.Label122.Size = New System.Drawing.Size(160, 20)
-        Me.Label122.Text = "Label122"
+        Me.Label122.Text = ""
         '
         'Label123
         '
         Me.Label123.Location = New System.Drawing.Point(690, 1076)
         Me.Label123.Name = "Label123"
         Me.Label123.Size = New System.Drawing.Size(160, 20)
-        Me.Label123.Text = "Label123"
+        Me.Label123.Text = ""
         '
         'Label124
         '
         Me.Label124.Location = New System.Drawing.Point(860, 1076)
         Me.Label124.Name = "Label124"
         Me.Label124.Size = New System.Drawing.Size(160, 20)
-        Me.Label124.Text = "Label124"
+        Me.Label124.Text = ""
         '
         'Label125
         '
         Me.Label125.Location = New System.Drawing.Point(10, 1106)
         Me.Label125.Name = "Label125"
         Me.Label125.Size = New System.Drawing.Size(160, 20)
-        Me.Label125.Text = "Label125"
+        Me.Label125.Text = ""
         '
         'Label126
         '
         Me.Label126.Location = New System.Drawing.Point(180, 1106)
         Me.Label126.Name = "Label126"
         Me.Label126.Size = New System.Drawing.Size(160, 20)
-        Me.Label126.Text = "Label126"
+        Me.Label126.Text = ""
         '
         'Label127
         '
         Me.Label127.Location = New System.Drawing.Point(350, 1106)
         Me.Label127.Name = "Label127"
         Me.Label127.Size = New System.Drawing.Size(160, 20)
-        Me.Label127.Text = "Label127"
+        Me.Label127.Text = ""
         '
         'Label128
         '
         Me.Label128.Location = New System.Drawing.Point(520, 1106)
         Me.Label128.Name = "Label128"
         Me.Label128.Size = New System.Drawing.Size(160, 20)
-        Me.Label128.Text = "Label128"
+        Me.Label128.Text = ""
         '
         'Label129
         '
         Me.Label129.Location = New System.Drawing.Point(690, 1106)
         Me.Label129.Name = "Label129"
         Me.Label129.Size = New System.Drawing.Size(160, 20)
-        Me.Label129.Text = "Label129"
+        Me.Label129.Text = ""
         '
         'Label130
         '
         Me.Label130.Location = New System.Drawing.Point(860, 1106)
         Me.Label130.Name = "Label130"
         Me.Label130.Size = New System.Drawing.Size(160, 20)
-        Me.Label130.Text = "Label130"
+        Me.Label130.Text = ""
         '
         'Label131
         '
         Me.Label131.Location = New System.Drawing.Point(10, 1136)
         Me.Label131.Name = "Label131"
         Me.Label131.Size = New System.Drawing.Size(160, 20)
-        Me.Label131.Text = "Label131"
+        Me.Label131.Text = ""
         '
         'Label132
         '
         Me.Label132.Location = New System.Drawing.Point(180, 1136)
         Me.Label132.Name = "Label132"
         Me.Label132.Size = New System.Drawing.Size(160, 20)
-        Me.Label132.Text = "Label132"
+        Me.Label132.Text = ""
         '
         'lblregnew
         '

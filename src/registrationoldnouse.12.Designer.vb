@@ -15,7 +15,7 @@ Partial Class registrationoldnouse
         Me.Label133.Location = New System.Drawing.Point(180, 623)
         Me.Label133.Name = "Label133"
         Me.Label133.Size = New System.Drawing.Size(160, 20)
-        Me.Label133.Text = "Label133"
+        Me.Label133.Text = ""
         '
         'txtmonth
         '
@@ -28,14 +28,14 @@ Partial Class registrationoldnouse
         Me.Label86.Location = New System.Drawing.Point(520, 623)
         Me.Label86.Name = "Label86"
         Me.Label86.Size = New System.Drawing.Size(160, 20)
-        Me.Label86.Text = "Label86"
+        Me.Label86.Text = ""
         '
         'Label84
         '
         Me.Label84.Location = New System.Drawing.Point(690, 623)
         Me.Label84.Name = "Label84"
         Me.Label84.Size = New System.Drawing.Size(160, 20)
-        Me.Label84.Text = "Label84"
+        Me.Label84.Text = ""
         '
         'DateTimePicker1validupto
         '
@@ -54,7 +54,7 @@ Partial Class registrationoldnouse
         Me.Label82.Location = New System.Drawing.Point(180, 653)
         Me.Label82.Name = "Label82"
         Me.Label82.Size = New System.Drawing.Size(160, 20)
-        Me.Label82.Text = "Label82"
+        Me.Label82.Text = ""
         '
         'txtrefroomno
         '
@@ -80,7 +80,7 @@ Partial Class registrationoldnouse
         Me.Label151.Location = New System.Drawing.Point(180, 746)
         Me.Label151.Name = "Label151"
         Me.Label151.Size = New System.Drawing.Size(160, 20)
-        Me.Label151.Text = "Label151"
+        Me.Label151.Text = ""
         '
         'txtduesamt
         '
@@ -106,21 +106,21 @@ Partial Class registrationoldnouse
         Me.Label148.Location = New System.Drawing.Point(860, 746)
         Me.Label148.Name = "Label148"
         Me.Label148.Size = New System.Drawing.Size(160, 20)
-        Me.Label148.Text = "Label148"
+        Me.Label148.Text = ""
         '
         'Label22
         '
         Me.Label22.Location = New System.Drawing.Point(10, 776)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(160, 20)
-        Me.Label22.Text = "Label22"
+        Me.Label22.Text = ""
         '
         'Label55
         '
         Me.Label55.Location = New System.Drawing.Point(180, 776)
         Me.Label55.Name = "Label55"
         Me.Label55.Size = New System.Drawing.Size(160, 20)
-        Me.Label55.Text = "Label55"
+        Me.Label55.Text = ""
         '
         'txtdiscountamt
         '
@@ -139,14 +139,14 @@ Partial Class registrationoldnouse
         Me.Label57.Location = New System.Drawing.Point(690, 776)
         Me.Label57.Name = "Label57"
         Me.Label57.Size = New System.Drawing.Size(160, 20)
-        Me.Label57.Text = "Label57"
+        Me.Label57.Text = ""
         '
         'Label147
         '
         Me.Label147.Location = New System.Drawing.Point(860, 776)
         Me.Label147.Name = "Label147"
         Me.Label147.Size = New System.Drawing.Size(160, 20)
-        Me.Label147.Text = "Label147"
+        Me.Label147.Text = ""
         '
         'txtcashpay
         '
@@ -159,7 +159,7 @@ Partial Class registrationoldnouse
         Me.Label66.Location = New System.Drawing.Point(180, 806)
         Me.Label66.Name = "Label66"
         Me.Label66.Size = New System.Drawing.Size(160, 20)
-        Me.Label66.Text = "Label66"
+        Me.Label66.Text = ""
         '
         'txtregnoextra
         '
@@ -241,7 +241,7 @@ Partial Class registrationoldnouse
         Me.Label77.Location = New System.Drawing.Point(350, 713)
         Me.Label77.Name = "Label77"
         Me.Label77.Size = New System.Drawing.Size(160, 20)
-        Me.Label77.Text = "Label77"
+        Me.Label77.Text = ""
         '
         'cmbcountryname
         '
@@ -363,7 +363,7 @@ Partial Class registrationoldnouse
         Me.Label60.Location = New System.Drawing.Point(180, 803)
         Me.Label60.Name = "Label60"
         Me.Label60.Size = New System.Drawing.Size(160, 20)
-        Me.Label60.Text = "Label60"
+        Me.Label60.Text = ""
         '
         'Label48
         '
@@ -383,7 +383,7 @@ Partial Class registrationoldnouse
         Me.Label58.Location = New System.Drawing.Point(690, 803)
         Me.Label58.Name = "Label58"
         Me.Label58.Size = New System.Drawing.Size(160, 20)
-        Me.Label58.Text = "Label58"
+        Me.Label58.Text = ""
         '
         'lblsize
         '
@@ -577,14 +577,14 @@ Partial Class registrationoldnouse
         Me.Label105.Location = New System.Drawing.Point(690, 806)
         Me.Label105.Name = "Label105"
         Me.Label105.Size = New System.Drawing.Size(160, 20)
-        Me.Label105.Text = "Label105"
+        Me.Label105.Text = ""
         '
         'Label106
         '
         Me.Label106.Location = New System.Drawing.Point(860, 806)
         Me.Label106.Name = "Label106"
         Me.Label106.Size = New System.Drawing.Size(160, 20)
-        Me.Label106.Text = "Label106"
+        Me.Label106.Text = ""
         '
         'TextBox16
         '
@@ -597,35 +597,35 @@ Partial Class registrationoldnouse
         Me.Label107.Location = New System.Drawing.Point(180, 836)
         Me.Label107.Name = "Label107"
         Me.Label107.Size = New System.Drawing.Size(160, 20)
-        Me.Label107.Text = "Label107"
+        Me.Label107.Text = ""
         '
         'Label108
         '
         Me.Label108.Location = New System.Drawing.Point(350, 836)
         Me.Label108.Name = "Label108"
         Me.Label108.Size = New System.Drawing.Size(160, 20)
-        Me.Label108.Text = "Label108"
+        Me.Label108.Text = ""
         '
         'Label109
         '
         Me.Label109.Location = New System.Drawing.Point(520, 836)
         Me.Label109.Name = "Label109"
         Me.Label109.Size = New System.Drawing.Size(160, 20)
-        Me.Label109.Text = "Label109"
+        Me.Label109.Text = ""
         '
         'Label110
         '
         Me.Label110.Location = New System.Drawing.Point(690, 836)
         Me.Label110.Name = "Label110"
         Me.Label110.Size = New System.Drawing.Size(160, 20)
-        Me.Label110.Text = "Label110"
+        Me.Label110.Text = ""
         '
         'Label111
         '
         Me.Label111.Location = New System.Drawing.Point(860, 836)
         Me.Label111.Name = "Label111"
         Me.Label111.Size = New System.Drawing.Size(160, 20)
-        Me.Label111.Text = "Label111"
+        Me.Label111.Text = ""
         '
         'PictureBox3
         '
@@ -657,14 +657,14 @@ Partial Class registrationoldnouse
         Me.Label112.Location = New System.Drawing.Point(520, 866)
         Me.Label112.Name = "Label112"
         Me.Label112.Size = New System.Drawing.Size(160, 20)
-        Me.Label112.Text = "Label112"
+        Me.Label112.Text = ""
         '
         'Label113
         '
         Me.Label113.Location = New System.Drawing.Point(690, 866)
         Me.Label113.Name = "Label113"
         Me.Label113.Size = New System.Drawing.Size(160, 20)
-        Me.Label113.Text = "Label113"
+        Me.Label113.Text = ""
         '
         'ComboBox10
         '
@@ -678,7 +678,7 @@ Partial Class registrationoldnouse
         Me.Label114.Location = New System.Drawing.Point(10, 896)
         Me.Label114.Name = "Label114"
         Me.Label114.Size = New System.Drawing.Size(160, 20)
-        Me.Label114.Text = "Label114"
+        Me.Label114.Text = ""
         '
         'DateTimePicker3
         '
@@ -691,7 +691,7 @@ Partial Class registrationoldnouse
         Me.Label115.Location = New System.Drawing.Point(350, 896)
         Me.Label115.Name = "Label115"
         Me.Label115.Size = New System.Drawing.Size(160, 20)
-        Me.Label115.Text = "Label115"
+        Me.Label115.Text = ""
         '
         'ComboBox11
         '
@@ -705,7 +705,7 @@ Partial Class registrationoldnouse
         Me.Label116.Location = New System.Drawing.Point(690, 896)
         Me.Label116.Name = "Label116"
         Me.Label116.Size = New System.Drawing.Size(160, 20)
-        Me.Label116.Text = "Label116"
+        Me.Label116.Text = ""
         '
         'TextBox19
         '
@@ -731,28 +731,28 @@ Partial Class registrationoldnouse
         Me.Label117.Location = New System.Drawing.Point(350, 926)
         Me.Label117.Name = "Label117"
         Me.Label117.Size = New System.Drawing.Size(160, 20)
-        Me.Label117.Text = "Label117"
+        Me.Label117.Text = ""
         '
         'Label118
         '
         Me.Label118.Location = New System.Drawing.Point(520, 926)
         Me.Label118.Name = "Label118"
         Me.Label118.Size = New System.Drawing.Size(160, 20)
-        Me.Label118.Text = "Label118"
+        Me.Label118.Text = ""
         '
         'Label119
         '
         Me.Label119.Location = New System.Drawing.Point(690, 926)
         Me.Label119.Name = "Label119"
         Me.Label119.Size = New System.Drawing.Size(160, 20)
-        Me.Label119.Text = "Label119"
+        Me.Label119.Text = ""
         '
         'Label120
         '
         Me.Label120.Location = New System.Drawing.Point(860, 926)
         Me.Label120.Name = "Label120"
         Me.Label120.Size = New System.Drawing.Size(160, 20)
-        Me.Label120.Text = "Label120"
+        Me.Label120.Text = ""
         '
         'TextBox21
         '
@@ -777,7 +777,7 @@ Partial Class registrationoldnouse
         Me.Label121.Location = New System.Drawing.Point(520, 956)
         Me.Label121.Name = "Label121"
         Me.Label121.Size = New System.Drawing.Size(160, 20)
-        Me.Label121.Text = "Label121"
+        Me.Label121.Text = ""
         '
         'TextBox24
         '

@@ -1424,7 +1424,7 @@ Partial Class sampleentry
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(160, 20)
         Me.Label4.TabIndex = 99
-        Me.Label4.Text = "Label4"
+        Me.Label4.Text = ""
         '
         'CheckBox6
         '

@@ -2895,7 +2895,7 @@ Partial Class testreportform
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(160, 20)
         Me.Label23.TabIndex = 274
-        Me.Label23.Text = "Label23"
+        Me.Label23.Text = ""
         '
         'Button3
         '
