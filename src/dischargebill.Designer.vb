@@ -29,6 +29,7 @@ Partial Class dischargebill
         Me.txtcashamt = New System.Windows.Forms.TextBox()
         Me.lbl21txtcashamt = New System.Windows.Forms.Label()
         Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox3 = New System.Windows.Forms.Label()
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
         Me.cmbrednoedit = New System.Windows.Forms.ComboBox()
         Me.lbl21cmbrednoedit = New System.Windows.Forms.Label()
@@ -295,6 +296,13 @@ Partial Class dischargebill
         Me.txtcashamt.Name = "txtcashamt"
         Me.txtcashamt.Size = New System.Drawing.Size(160, 20)
         Me.txtcashamt.TabIndex = 11
+        '
+        'lbl21TextBox3
+        '
+        Me.lbl21TextBox3.AutoSize = True
+        Me.lbl21TextBox3.Location = New System.Drawing.Point(690, 54)
+        Me.lbl21TextBox3.Name = "lbl21TextBox3"
+        Me.lbl21TextBox3.Text = "Bill Total"
         '
         'TextBox3
         '
@@ -1117,6 +1125,7 @@ Partial Class dischargebill
         Me.Controls.Add(Me.lbl21cmbrednoedit)
         Me.Controls.Add(Me.CheckBox2)
         Me.Controls.Add(Me.TextBox3)
+        Me.Controls.Add(Me.lbl21TextBox3)
         Me.Controls.Add(Me.txtcashamt)
         Me.Controls.Add(Me.lbl21txtcashamt)
         Me.Controls.Add(Me.txtcardamt)
@@ -1149,6 +1158,7 @@ Partial Class dischargebill
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
+    Friend WithEvents lbl21TextBox3 As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbregno As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbpatientstatus As System.Windows.Forms.Label
     Friend WithEvents lbl21txtintamt As System.Windows.Forms.Label

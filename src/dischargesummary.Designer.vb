@@ -54,6 +54,7 @@ Partial Class dischargesummary
         Me.txtadmitdate = New System.Windows.Forms.DateTimePicker()
         Me.lbl21txtadmitdate = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox1 = New System.Windows.Forms.Label()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.Label16 = New System.Windows.Forms.Label()
@@ -430,6 +431,13 @@ Partial Class dischargesummary
         Me.txtadmitdate.Name = "txtadmitdate"
         Me.txtadmitdate.Size = New System.Drawing.Size(160, 20)
         Me.txtadmitdate.TabIndex = 28
+        '
+        'lbl21TextBox1
+        '
+        Me.lbl21TextBox1.AutoSize = True
+        Me.lbl21TextBox1.Location = New System.Drawing.Point(860, 99)
+        Me.lbl21TextBox1.Name = "lbl21TextBox1"
+        Me.lbl21TextBox1.Text = "Days Admitted"
         '
         'TextBox1
         '
@@ -816,6 +824,7 @@ Partial Class dischargesummary
         Me.Controls.Add(Me.Label15)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.lbl21TextBox1)
         Me.Controls.Add(Me.txtadmitdate)
         Me.Controls.Add(Me.lbl21txtadmitdate)
         Me.Controls.Add(Me.DateTimePicker1disch)
@@ -870,6 +879,7 @@ Partial Class dischargesummary
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
+    Friend WithEvents lbl21TextBox1 As System.Windows.Forms.Label
     Friend WithEvents lbl21DateTimePicker2operation As System.Windows.Forms.Label
     Friend WithEvents lbl21TextBox2 As System.Windows.Forms.Label
     Friend WithEvents lbl21txtdischargetime As System.Windows.Forms.Label

@@ -10,6 +10,7 @@ Partial Class drprecribeentrydetail
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
         Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DateTimePicker1 = New System.Windows.Forms.Label()
         Me.DATETIMEPIKERreg = New System.Windows.Forms.DateTimePicker()
         Me.lbl21DATETIMEPIKERreg = New System.Windows.Forms.Label()
         Me.cmbtitle = New System.Windows.Forms.ComboBox()
@@ -127,6 +128,13 @@ Partial Class drprecribeentrydetail
         Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox4.TabIndex = 1
         Me.GroupBox4.Text = "Prescription"
+        '
+        'lbl21DateTimePicker1
+        '
+        Me.lbl21DateTimePicker1.AutoSize = True
+        Me.lbl21DateTimePicker1.Location = New System.Drawing.Point(10, 9)
+        Me.lbl21DateTimePicker1.Name = "lbl21DateTimePicker1"
+        Me.lbl21DateTimePicker1.Text = "Date"
         '
         'DateTimePicker1
         '
@@ -887,6 +895,7 @@ Partial Class drprecribeentrydetail
         Me.Controls.Add(Me.DATETIMEPIKERreg)
         Me.Controls.Add(Me.lbl21DATETIMEPIKERreg)
         Me.Controls.Add(Me.DateTimePicker1)
+        Me.Controls.Add(Me.lbl21DateTimePicker1)
         Me.Controls.Add(Me.GroupBox4)
         Me.Controls.Add(Me.GroupBox2)
         Me.Name = "drprecribeentrydetail"
@@ -903,6 +912,7 @@ Partial Class drprecribeentrydetail
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
+    Friend WithEvents lbl21DateTimePicker1 As System.Windows.Forms.Label
     Friend WithEvents lbl21DATETIMEPIKERreg As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbtitle As System.Windows.Forms.Label
     Friend WithEvents lbl21txtprbpm As System.Windows.Forms.Label

@@ -24,6 +24,7 @@ Partial Class ladgeraccount
         Me.lblsearch = New System.Windows.Forms.Label()
         Me.lblstate = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox1 = New System.Windows.Forms.Label()
         Me.txtbal = New System.Windows.Forms.TextBox()
         Me.lbl21txtbal = New System.Windows.Forms.Label()
         Me.txtcr = New System.Windows.Forms.TextBox()
@@ -170,6 +171,13 @@ Partial Class ladgeraccount
         Me.lblstate.Size = New System.Drawing.Size(155, 24)
         Me.lblstate.TabIndex = 15
         Me.lblstate.Text = "State"
+        '
+        'lbl21TextBox1
+        '
+        Me.lbl21TextBox1.AutoSize = True
+        Me.lbl21TextBox1.Location = New System.Drawing.Point(672, 73)
+        Me.lbl21TextBox1.Name = "lbl21TextBox1"
+        Me.lbl21TextBox1.Text = "Search"
         '
         'TextBox1
         '
@@ -326,6 +334,7 @@ Partial Class ladgeraccount
         Me.Controls.Add(Me.txtbal)
         Me.Controls.Add(Me.lbl21txtbal)
         Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.lbl21TextBox1)
         Me.Controls.Add(Me.lblstate)
         Me.Controls.Add(Me.lblsearch)
         Me.Controls.Add(Me.lblpincode)
@@ -349,6 +358,7 @@ Partial Class ladgeraccount
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21TextBox1 As System.Windows.Forms.Label
     Friend WithEvents lbl21txtbal As System.Windows.Forms.Label
     Friend WithEvents lbl21txtcr As System.Windows.Forms.Label
     Friend WithEvents lbl21txtdr As System.Windows.Forms.Label

@@ -34,6 +34,7 @@ Partial Class newtestdone
         Me.cmbtestname = New System.Windows.Forms.ComboBox()
         Me.lbl21cmbtestname = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox1 = New System.Windows.Forms.Label()
         Me.txtname = New System.Windows.Forms.ComboBox()
         Me.lbl21txtname = New System.Windows.Forms.Label()
         Me.cmbregno = New System.Windows.Forms.ComboBox()
@@ -51,6 +52,7 @@ Partial Class newtestdone
         Me.lbl21txttestsplreport = New System.Windows.Forms.Label()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
         Me.ComboBox4 = New System.Windows.Forms.ComboBox()
+        Me.lbl21ComboBox4 = New System.Windows.Forms.Label()
         Me.GroupBox7 = New System.Windows.Forms.GroupBox()
         Me.RichTextBox2 = New System.Windows.Forms.RichTextBox()
         Me.Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -279,6 +281,13 @@ Partial Class newtestdone
         Me.cmbtestname.Size = New System.Drawing.Size(160, 21)
         Me.cmbtestname.TabIndex = 14
         '
+        'lbl21TextBox1
+        '
+        Me.lbl21TextBox1.AutoSize = True
+        Me.lbl21TextBox1.Location = New System.Drawing.Point(350, 99)
+        Me.lbl21TextBox1.Name = "lbl21TextBox1"
+        Me.lbl21TextBox1.Text = "Test Id"
+        '
         'TextBox1
         '
         Me.TextBox1.Location = New System.Drawing.Point(350, 113)
@@ -411,6 +420,13 @@ Partial Class newtestdone
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(330, 90)
         Me.RichTextBox1.TabIndex = 28
+        '
+        'lbl21ComboBox4
+        '
+        Me.lbl21ComboBox4.AutoSize = True
+        Me.lbl21ComboBox4.Location = New System.Drawing.Point(350, 174)
+        Me.lbl21ComboBox4.Name = "lbl21ComboBox4"
+        Me.lbl21ComboBox4.Text = "Print Format"
         '
         'ComboBox4
         '
@@ -644,6 +660,7 @@ Partial Class newtestdone
         Me.Controls.Add(Me.RichTextBox2)
         Me.Controls.Add(Me.GroupBox7)
         Me.Controls.Add(Me.ComboBox4)
+        Me.Controls.Add(Me.lbl21ComboBox4)
         Me.Controls.Add(Me.RichTextBox1)
         Me.Controls.Add(Me.txttestsplreport)
         Me.Controls.Add(Me.lbl21txttestsplreport)
@@ -661,6 +678,7 @@ Partial Class newtestdone
         Me.Controls.Add(Me.txtname)
         Me.Controls.Add(Me.lbl21txtname)
         Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.lbl21TextBox1)
         Me.Controls.Add(Me.cmbtestname)
         Me.Controls.Add(Me.lbl21cmbtestname)
         Me.Controls.Add(Me.txtmobileno)
@@ -696,6 +714,8 @@ Partial Class newtestdone
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
+    Friend WithEvents lbl21ComboBox4 As System.Windows.Forms.Label
+    Friend WithEvents lbl21TextBox1 As System.Windows.Forms.Label
     Friend WithEvents lbl21datetimepicker1estbooking As System.Windows.Forms.Label
     Friend WithEvents lbl21txtaddress1 As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbtestregnumber As System.Windows.Forms.Label

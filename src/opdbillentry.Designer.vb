@@ -41,6 +41,7 @@ Partial Class opdbillentry
         Me.txtamounttotal = New System.Windows.Forms.TextBox()
         Me.lbl21txtamounttotal = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox1 = New System.Windows.Forms.Label()
         Me.txtremarks = New System.Windows.Forms.TextBox()
         Me.lbl21txtremarks = New System.Windows.Forms.Label()
         Me.Button2 = New System.Windows.Forms.Button()
@@ -66,6 +67,7 @@ Partial Class opdbillentry
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.lbl21ComboBox1 = New System.Windows.Forms.Label()
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
         Me.txtregbillnomax = New System.Windows.Forms.TextBox()
         Me.lbl21txtregbillnomax = New System.Windows.Forms.Label()
@@ -321,6 +323,13 @@ Partial Class opdbillentry
         Me.txtamounttotal.Size = New System.Drawing.Size(160, 20)
         Me.txtamounttotal.TabIndex = 16
         '
+        'lbl21TextBox1
+        '
+        Me.lbl21TextBox1.AutoSize = True
+        Me.lbl21TextBox1.Location = New System.Drawing.Point(690, 99)
+        Me.lbl21TextBox1.Name = "lbl21TextBox1"
+        Me.lbl21TextBox1.Text = "Discount Amount"
+        '
         'TextBox1
         '
         Me.TextBox1.Location = New System.Drawing.Point(690, 113)
@@ -509,6 +518,13 @@ Partial Class opdbillentry
         Me.DataGridView1.Size = New System.Drawing.Size(500, 180)
         Me.DataGridView1.TabIndex = 32
         '
+        'lbl21ComboBox1
+        '
+        Me.lbl21ComboBox1.AutoSize = True
+        Me.lbl21ComboBox1.Location = New System.Drawing.Point(860, 189)
+        Me.lbl21ComboBox1.Name = "lbl21ComboBox1"
+        Me.lbl21ComboBox1.Text = "Search By"
+        '
         'ComboBox1
         '
         Me.ComboBox1.FormattingEnabled = True
@@ -629,6 +645,7 @@ Partial Class opdbillentry
         Me.Controls.Add(Me.lbl21txtregbillnomax)
         Me.Controls.Add(Me.RadioButton1)
         Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.lbl21ComboBox1)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.GroupBox5)
         Me.Controls.Add(Me.CheckBox3)
@@ -654,6 +671,7 @@ Partial Class opdbillentry
         Me.Controls.Add(Me.txtremarks)
         Me.Controls.Add(Me.lbl21txtremarks)
         Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.lbl21TextBox1)
         Me.Controls.Add(Me.txtamounttotal)
         Me.Controls.Add(Me.lbl21txtamounttotal)
         Me.Controls.Add(Me.txtpay)
@@ -696,6 +714,8 @@ Partial Class opdbillentry
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
+    Friend WithEvents lbl21ComboBox1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21TextBox1 As System.Windows.Forms.Label
     Friend WithEvents lbl21txttotaldues As System.Windows.Forms.Label
     Friend WithEvents lbl21txtdisper As System.Windows.Forms.Label
     Friend WithEvents lbl21txtotherpay As System.Windows.Forms.Label

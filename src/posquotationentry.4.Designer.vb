@@ -20,9 +20,13 @@ Partial Class posquotationentry
         Me.txt20 = New System.Windows.Forms.TextBox()
         Me.txt50 = New System.Windows.Forms.TextBox()
         Me.txt100 = New System.Windows.Forms.TextBox()
+        Me.lbl21txt100 = New System.Windows.Forms.Label()
         Me.txt500 = New System.Windows.Forms.TextBox()
+        Me.lbl21txt500 = New System.Windows.Forms.Label()
         Me.txt1000 = New System.Windows.Forms.TextBox()
+        Me.lbl21txt1000 = New System.Windows.Forms.Label()
         Me.txt2000 = New System.Windows.Forms.TextBox()
+        Me.lbl21txt2000 = New System.Windows.Forms.Label()
         Me.txtaddress1 = New System.Windows.Forms.TextBox()
         Me.lbl21txtaddress1 = New System.Windows.Forms.Label()
         Me.txtamount = New System.Windows.Forms.TextBox()
@@ -269,12 +273,26 @@ Partial Class posquotationentry
         Me.txt50.Size = New System.Drawing.Size(155, 24)
         Me.txt50.TabIndex = 11
         '
+        'lbl21txt100
+        '
+        Me.lbl21txt100.AutoSize = True
+        Me.lbl21txt100.Location = New System.Drawing.Point(12, 88)
+        Me.lbl21txt100.Name = "lbl21txt100"
+        Me.lbl21txt100.Text = "Notes of 100"
+        '
         'txt100
         '
         Me.txt100.Location = New System.Drawing.Point(12, 102)
         Me.txt100.Name = "txt100"
         Me.txt100.Size = New System.Drawing.Size(155, 24)
         Me.txt100.TabIndex = 12
+        '
+        'lbl21txt500
+        '
+        Me.lbl21txt500.AutoSize = True
+        Me.lbl21txt500.Location = New System.Drawing.Point(177, 88)
+        Me.lbl21txt500.Name = "lbl21txt500"
+        Me.lbl21txt500.Text = "Notes of 500"
         '
         'txt500
         '
@@ -283,12 +301,26 @@ Partial Class posquotationentry
         Me.txt500.Size = New System.Drawing.Size(155, 24)
         Me.txt500.TabIndex = 13
         '
+        'lbl21txt1000
+        '
+        Me.lbl21txt1000.AutoSize = True
+        Me.lbl21txt1000.Location = New System.Drawing.Point(342, 88)
+        Me.lbl21txt1000.Name = "lbl21txt1000"
+        Me.lbl21txt1000.Text = "Notes of 1000"
+        '
         'txt1000
         '
         Me.txt1000.Location = New System.Drawing.Point(342, 102)
         Me.txt1000.Name = "txt1000"
         Me.txt1000.Size = New System.Drawing.Size(155, 24)
         Me.txt1000.TabIndex = 14
+        '
+        'lbl21txt2000
+        '
+        Me.lbl21txt2000.AutoSize = True
+        Me.lbl21txt2000.Location = New System.Drawing.Point(507, 88)
+        Me.lbl21txt2000.Name = "lbl21txt2000"
+        Me.lbl21txt2000.Text = "Notes of 2000"
         '
         'txt2000
         '
@@ -1547,9 +1579,13 @@ Partial Class posquotationentry
         Me.Controls.Add(Me.txtaddress1)
         Me.Controls.Add(Me.lbl21txtaddress1)
         Me.Controls.Add(Me.txt2000)
+        Me.Controls.Add(Me.lbl21txt2000)
         Me.Controls.Add(Me.txt1000)
+        Me.Controls.Add(Me.lbl21txt1000)
         Me.Controls.Add(Me.txt500)
+        Me.Controls.Add(Me.lbl21txt500)
         Me.Controls.Add(Me.txt100)
+        Me.Controls.Add(Me.lbl21txt100)
         Me.Controls.Add(Me.txt50)
         Me.Controls.Add(Me.txt20)
         Me.Controls.Add(Me.txt10)
@@ -1572,6 +1608,10 @@ Partial Class posquotationentry
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21txt2000 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txt1000 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txt500 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txt100 As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbinvtype As System.Windows.Forms.Label
     Friend WithEvents lbl21txtaddress1 As System.Windows.Forms.Label
     Friend WithEvents lbl21txtamount As System.Windows.Forms.Label

@@ -10,6 +10,7 @@ Partial Class salepointofsaleupdate
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox1 = New System.Windows.Forms.Label()
         Me.txtnetamt = New System.Windows.Forms.TextBox()
         Me.lbl21txtnetamt = New System.Windows.Forms.Label()
         Me.txtsearchname = New System.Windows.Forms.TextBox()
@@ -62,6 +63,13 @@ Partial Class salepointofsaleupdate
         Me.Label6.Size = New System.Drawing.Size(155, 24)
         Me.Label6.TabIndex = 1
         Me.Label6.Text = "Label6"
+        '
+        'lbl21TextBox1
+        '
+        Me.lbl21TextBox1.AutoSize = True
+        Me.lbl21TextBox1.Location = New System.Drawing.Point(342, 13)
+        Me.lbl21TextBox1.Name = "lbl21TextBox1"
+        Me.lbl21TextBox1.Text = "Entry No"
         '
         'TextBox1
         '
@@ -366,6 +374,7 @@ Partial Class salepointofsaleupdate
         Me.Controls.Add(Me.txtnetamt)
         Me.Controls.Add(Me.lbl21txtnetamt)
         Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.lbl21TextBox1)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label4)
         Me.Name = "salepointofsaleupdate"
@@ -378,6 +387,7 @@ Partial Class salepointofsaleupdate
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21TextBox1 As System.Windows.Forms.Label
     Friend WithEvents lbl21txtnetamt As System.Windows.Forms.Label
     Friend WithEvents lbl21txtsearchname As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbsearchtype As System.Windows.Forms.Label

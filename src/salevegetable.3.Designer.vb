@@ -8,6 +8,7 @@ Partial Class salevegetable
     Private Sub InitializeComponent()
         Me.Label20 = New System.Windows.Forms.Label()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox1 = New System.Windows.Forms.Label()
         Me.txtaddress1 = New System.Windows.Forms.TextBox()
         Me.lbl21txtaddress1 = New System.Windows.Forms.Label()
         Me.txtamountmid = New System.Windows.Forms.TextBox()
@@ -135,6 +136,13 @@ Partial Class salevegetable
         Me.Label20.Size = New System.Drawing.Size(155, 24)
         Me.Label20.TabIndex = 0
         Me.Label20.Text = "Label20"
+        '
+        'lbl21TextBox1
+        '
+        Me.lbl21TextBox1.AutoSize = True
+        Me.lbl21TextBox1.Location = New System.Drawing.Point(177, 13)
+        Me.lbl21TextBox1.Name = "lbl21TextBox1"
+        Me.lbl21TextBox1.Text = "Net Rate"
         '
         'TextBox1
         '
@@ -1117,6 +1125,7 @@ Partial Class salevegetable
         Me.Controls.Add(Me.txtaddress1)
         Me.Controls.Add(Me.lbl21txtaddress1)
         Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.lbl21TextBox1)
         Me.Controls.Add(Me.Label20)
         Me.Name = "salevegetable"
         Me.Text = "salevegetable"
@@ -1128,6 +1137,7 @@ Partial Class salevegetable
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents lbl21TextBox1 As System.Windows.Forms.Label
     Friend WithEvents lbl21txtaddress1 As System.Windows.Forms.Label
     Friend WithEvents lbl21txtamountmid As System.Windows.Forms.Label
     Friend WithEvents lbl21txtamounttotalmid As System.Windows.Forms.Label

@@ -46,6 +46,7 @@ Partial Class sampleentry
         Me.lbl21cmbgroup = New System.Windows.Forms.Label()
         Me.CheckBox3 = New System.Windows.Forms.CheckBox()
         Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21DateTimePicker2 = New System.Windows.Forms.Label()
         Me.CheckBox5 = New System.Windows.Forms.CheckBox()
         Me.cmbpatient = New System.Windows.Forms.TextBox()
         Me.lbl21cmbpatient = New System.Windows.Forms.Label()
@@ -121,6 +122,7 @@ Partial Class sampleentry
         Me.GroupBox11 = New System.Windows.Forms.GroupBox()
         Me.Button15 = New System.Windows.Forms.Button()
         Me.ComboBox17 = New System.Windows.Forms.ComboBox()
+        Me.lbl21ComboBox17 = New System.Windows.Forms.Label()
         Me.CheckBox11 = New System.Windows.Forms.CheckBox()
         Me.CheckBox8 = New System.Windows.Forms.CheckBox()
         Me.CheckBox9 = New System.Windows.Forms.CheckBox()
@@ -466,6 +468,13 @@ Partial Class sampleentry
         Me.CheckBox3.TabIndex = 21
         Me.CheckBox3.Text = "Test Group"
         Me.CheckBox3.UseVisualStyleBackColor = True
+        '
+        'lbl21DateTimePicker2
+        '
+        Me.lbl21DateTimePicker2.AutoSize = True
+        Me.lbl21DateTimePicker2.Location = New System.Drawing.Point(350, 144)
+        Me.lbl21DateTimePicker2.Name = "lbl21DateTimePicker2"
+        Me.lbl21DateTimePicker2.Text = "Report Date"
         '
         'DateTimePicker2
         '
@@ -1031,6 +1040,13 @@ Partial Class sampleentry
         Me.Button15.Text = "Update Sample"
         Me.Button15.UseVisualStyleBackColor = True
         '
+        'lbl21ComboBox17
+        '
+        Me.lbl21ComboBox17.AutoSize = True
+        Me.lbl21ComboBox17.Location = New System.Drawing.Point(690, 459)
+        Me.lbl21ComboBox17.Name = "lbl21ComboBox17"
+        Me.lbl21ComboBox17.Text = "Pay Mode Change"
+        '
         'ComboBox17
         '
         Me.ComboBox17.FormattingEnabled = True
@@ -1495,6 +1511,7 @@ Partial Class sampleentry
         Me.Controls.Add(Me.CheckBox8)
         Me.Controls.Add(Me.CheckBox11)
         Me.Controls.Add(Me.ComboBox17)
+        Me.Controls.Add(Me.lbl21ComboBox17)
         Me.Controls.Add(Me.Button15)
         Me.Controls.Add(Me.GroupBox11)
         Me.Controls.Add(Me.GroupBox10)
@@ -1570,6 +1587,7 @@ Partial Class sampleentry
         Me.Controls.Add(Me.lbl21cmbpatient)
         Me.Controls.Add(Me.CheckBox5)
         Me.Controls.Add(Me.DateTimePicker2)
+        Me.Controls.Add(Me.lbl21DateTimePicker2)
         Me.Controls.Add(Me.CheckBox3)
         Me.Controls.Add(Me.cmbgroup)
         Me.Controls.Add(Me.lbl21cmbgroup)
@@ -1621,6 +1639,8 @@ Partial Class sampleentry
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
+    Friend WithEvents lbl21ComboBox17 As System.Windows.Forms.Label
+    Friend WithEvents lbl21DateTimePicker2 As System.Windows.Forms.Label
     Friend WithEvents lbl21txtidno As System.Windows.Forms.Label
     Friend WithEvents lbl21DATETIMEPIKER1testbooking As System.Windows.Forms.Label
     Friend WithEvents lbl21txtage As System.Windows.Forms.Label

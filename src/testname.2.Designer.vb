@@ -89,10 +89,15 @@ Partial Class testname
         Me.Button11 = New System.Windows.Forms.Button()
         Me.Button12 = New System.Windows.Forms.Button()
         Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox3 = New System.Windows.Forms.Label()
         Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox7 = New System.Windows.Forms.Label()
         Me.TextBox6 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox6 = New System.Windows.Forms.Label()
         Me.TextBox5 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox5 = New System.Windows.Forms.Label()
         Me.TextBox4 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox4 = New System.Windows.Forms.Label()
         Me.TextBox8 = New System.Windows.Forms.TextBox()
         Me.Button13 = New System.Windows.Forms.Button()
         Me.ComboBox2 = New System.Windows.Forms.ComboBox()
@@ -106,7 +111,9 @@ Partial Class testname
         Me.TextBox9 = New System.Windows.Forms.TextBox()
         Me.lbl21TextBox9 = New System.Windows.Forms.Label()
         Me.ComboBox3 = New System.Windows.Forms.ComboBox()
+        Me.lbl21ComboBox3 = New System.Windows.Forms.Label()
         Me.TextBox10 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox10 = New System.Windows.Forms.Label()
         Me.ComboBox4 = New System.Windows.Forms.ComboBox()
         Me.lbl21ComboBox4 = New System.Windows.Forms.Label()
         Me.CheckBox2 = New System.Windows.Forms.CheckBox()
@@ -820,12 +827,26 @@ Partial Class testname
         Me.Button12.Text = "Parameter Details"
         Me.Button12.UseVisualStyleBackColor = True
         '
+        'lbl21TextBox3
+        '
+        Me.lbl21TextBox3.AutoSize = True
+        Me.lbl21TextBox3.Location = New System.Drawing.Point(690, 309)
+        Me.lbl21TextBox3.Name = "lbl21TextBox3"
+        Me.lbl21TextBox3.Text = "Serial No"
+        '
         'TextBox3
         '
         Me.TextBox3.Location = New System.Drawing.Point(690, 323)
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(160, 20)
         Me.TextBox3.TabIndex = 57
+        '
+        'lbl21TextBox7
+        '
+        Me.lbl21TextBox7.AutoSize = True
+        Me.lbl21TextBox7.Location = New System.Drawing.Point(860, 309)
+        Me.lbl21TextBox7.Name = "lbl21TextBox7"
+        Me.lbl21TextBox7.Text = "Upper Range"
         '
         'TextBox7
         '
@@ -834,6 +855,13 @@ Partial Class testname
         Me.TextBox7.Size = New System.Drawing.Size(160, 20)
         Me.TextBox7.TabIndex = 58
         '
+        'lbl21TextBox6
+        '
+        Me.lbl21TextBox6.AutoSize = True
+        Me.lbl21TextBox6.Location = New System.Drawing.Point(10, 354)
+        Me.lbl21TextBox6.Name = "lbl21TextBox6"
+        Me.lbl21TextBox6.Text = "Lower Range"
+        '
         'TextBox6
         '
         Me.TextBox6.Location = New System.Drawing.Point(10, 368)
@@ -841,12 +869,26 @@ Partial Class testname
         Me.TextBox6.Size = New System.Drawing.Size(160, 20)
         Me.TextBox6.TabIndex = 59
         '
+        'lbl21TextBox5
+        '
+        Me.lbl21TextBox5.AutoSize = True
+        Me.lbl21TextBox5.Location = New System.Drawing.Point(180, 354)
+        Me.lbl21TextBox5.Name = "lbl21TextBox5"
+        Me.lbl21TextBox5.Text = "Normal Range"
+        '
         'TextBox5
         '
         Me.TextBox5.Location = New System.Drawing.Point(180, 368)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(160, 20)
         Me.TextBox5.TabIndex = 60
+        '
+        'lbl21TextBox4
+        '
+        Me.lbl21TextBox4.AutoSize = True
+        Me.lbl21TextBox4.Location = New System.Drawing.Point(350, 354)
+        Me.lbl21TextBox4.Name = "lbl21TextBox4"
+        Me.lbl21TextBox4.Text = "Parameter"
         '
         'TextBox4
         '
@@ -952,6 +994,13 @@ Partial Class testname
         Me.TextBox9.Size = New System.Drawing.Size(160, 20)
         Me.TextBox9.TabIndex = 70
         '
+        'lbl21ComboBox3
+        '
+        Me.lbl21ComboBox3.AutoSize = True
+        Me.lbl21ComboBox3.Location = New System.Drawing.Point(860, 399)
+        Me.lbl21ComboBox3.Name = "lbl21ComboBox3"
+        Me.lbl21ComboBox3.Text = "Unit"
+        '
         'ComboBox3
         '
         Me.ComboBox3.FormattingEnabled = True
@@ -959,6 +1008,13 @@ Partial Class testname
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox3.TabIndex = 71
+        '
+        'lbl21TextBox10
+        '
+        Me.lbl21TextBox10.AutoSize = True
+        Me.lbl21TextBox10.Location = New System.Drawing.Point(10, 444)
+        Me.lbl21TextBox10.Name = "lbl21TextBox10"
+        Me.lbl21TextBox10.Text = "Serial No"
         '
         'TextBox10
         '
@@ -1432,7 +1488,9 @@ Partial Class testname
         Me.Controls.Add(Me.ComboBox4)
         Me.Controls.Add(Me.lbl21ComboBox4)
         Me.Controls.Add(Me.TextBox10)
+        Me.Controls.Add(Me.lbl21TextBox10)
         Me.Controls.Add(Me.ComboBox3)
+        Me.Controls.Add(Me.lbl21ComboBox3)
         Me.Controls.Add(Me.TextBox9)
         Me.Controls.Add(Me.lbl21TextBox9)
         Me.Controls.Add(Me.Button14)
@@ -1446,10 +1504,15 @@ Partial Class testname
         Me.Controls.Add(Me.Button13)
         Me.Controls.Add(Me.TextBox8)
         Me.Controls.Add(Me.TextBox4)
+        Me.Controls.Add(Me.lbl21TextBox4)
         Me.Controls.Add(Me.TextBox5)
+        Me.Controls.Add(Me.lbl21TextBox5)
         Me.Controls.Add(Me.TextBox6)
+        Me.Controls.Add(Me.lbl21TextBox6)
         Me.Controls.Add(Me.TextBox7)
+        Me.Controls.Add(Me.lbl21TextBox7)
         Me.Controls.Add(Me.TextBox3)
+        Me.Controls.Add(Me.lbl21TextBox3)
         Me.Controls.Add(Me.Button12)
         Me.Controls.Add(Me.Button11)
         Me.Controls.Add(Me.cmbparameter)
@@ -1545,6 +1608,13 @@ Partial Class testname
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
+    Friend WithEvents lbl21TextBox3 As System.Windows.Forms.Label
+    Friend WithEvents lbl21TextBox10 As System.Windows.Forms.Label
+    Friend WithEvents lbl21ComboBox3 As System.Windows.Forms.Label
+    Friend WithEvents lbl21TextBox7 As System.Windows.Forms.Label
+    Friend WithEvents lbl21TextBox6 As System.Windows.Forms.Label
+    Friend WithEvents lbl21TextBox5 As System.Windows.Forms.Label
+    Friend WithEvents lbl21TextBox4 As System.Windows.Forms.Label
     Friend WithEvents lbl21txttestnet As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbtesttax As System.Windows.Forms.Label
     Friend WithEvents lbl21txttestcharge As System.Windows.Forms.Label
