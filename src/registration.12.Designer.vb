@@ -173,7 +173,7 @@ Partial Class registration
         Me.CheckBox5.Location = New System.Drawing.Point(350, 604)
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Size = New System.Drawing.Size(160, 20)
-        Me.CheckBox5.Text = "CheckBox5"
+        Me.CheckBox5.Text = "Age to Date of Birth"
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
         'CheckBox3
@@ -360,7 +360,7 @@ Partial Class registration
         Me.Button2.Location = New System.Drawing.Point(520, 664)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Close"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Label35
