@@ -267,7 +267,7 @@ Partial Class debitnoteentry
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(230, 28)
         Me.Button1.TabIndex = 27
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Save"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -276,7 +276,7 @@ Partial Class debitnoteentry
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(230, 28)
         Me.Button2.TabIndex = 28
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Update"
         Me.Button2.UseVisualStyleBackColor = True
         Me.Button2.Visible = False
         '

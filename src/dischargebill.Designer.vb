@@ -1031,7 +1031,7 @@ Partial Class dischargebill
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(160, 25)
         Me.Button14.TabIndex = 63
-        Me.Button14.Text = "Button14"
+        Me.Button14.Text = "Default Print"
         Me.Button14.UseVisualStyleBackColor = True
         '
         'dischargebill

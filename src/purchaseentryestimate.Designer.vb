@@ -402,7 +402,7 @@ Partial Class purchaseentryestimate
         Me.Button1save.Name = "Button1save"
         Me.Button1save.Size = New System.Drawing.Size(230, 28)
         Me.Button1save.TabIndex = 22
-        Me.Button1save.Text = "Button1save"
+        Me.Button1save.Text = "Save"
         Me.Button1save.UseVisualStyleBackColor = True
         '
         'CheckBox1
@@ -428,7 +428,7 @@ Partial Class purchaseentryestimate
         Me.Button2update.Name = "Button2update"
         Me.Button2update.Size = New System.Drawing.Size(230, 28)
         Me.Button2update.TabIndex = 25
-        Me.Button2update.Text = "Button2update"
+        Me.Button2update.Text = "Update"
         Me.Button2update.UseVisualStyleBackColor = True
         '
         'btndel
