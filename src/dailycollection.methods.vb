@@ -9,11 +9,12 @@ Partial Public Class dailycollection
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
             Dim opdrst, regrst, ipdrst, dischargerst, opdbillrst, samplerst, voucherrst As Decimal
-            Dim dates As String = " between #" & datetimepicker1start.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1end.Value.ToString("MM-dd-yyyy") & "#"
+            Dim dates As String = " between ? and ?"
             cmbusername.Text = ""
             datagrideview1.Rows.Clear()
             DataGridView1samplegroupreport.Rows.Clear()
             cmd = New OleDbCommand("select * from moneyreceiptamt where recdate" & dates, cnt)
+            datesparameters()
             reader = cmd.ExecuteReader
             While reader.Read = True
                 datagrideview1.Rows.Add(reader.Item(1) & " ", reader.Item(0), reader.Item(9), reader.Item(3), reader.Item(7), 0, reader.Item(8), reader.Item(12), reader.Item(11), 0, reader.Item(10), 0, reader.Item(15), reader.Item(16))
@@ -21,6 +22,7 @@ Partial Public Class dailycollection
             End While
             reader.Close()
             cmd = New OleDbCommand("select regdate,regid,namepatient,paidfee,regid,consltant,username,entrytime,patientno,refby from registration where paidfee>0 and regdate" & dates, cnt)
+            datesparameters()
             reader = cmd.ExecuteReader
             While reader.Read = True
                 datagrideview1.Rows.Add(reader.Item(0), reader.Item(1), "REG_RECEIPT", reader.Item(2), reader.Item(3), 0, "", 0, 0, 0, reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7), reader.Item(8), reader.Item(9))
@@ -28,6 +30,7 @@ Partial Public Class dailycollection
             End While
             reader.Close()
             cmd = New OleDbCommand("select servicedate,ipdno,patientname,receiveamt,doctocrname,username,entrytime from ipdservice where receiveamt>0 and servicedate" & dates, cnt)
+            datesparameters()
             reader = cmd.ExecuteReader
             While reader.Read = True
                 datagrideview1.Rows.Add(reader.Item(0) & " ", reader.Item(1), "IPD_RECEIPT", reader.Item(2), reader.Item(3), 0, 0, 0, 0, 0, reader.Item(1), reader.Item(4), reader.Item(5), reader.Item(6))
@@ -37,6 +40,7 @@ Partial Public Class dailycollection
             txtdischargecash.Text = 0
             txtdischargeonline.Text = 0
             cmd = New OleDbCommand("select distinct dischargedate,regnoipd,patientname,cardamt+cashamt,0,0,0,cashamt,cardamt from dischargebill where sponsarname<>'AYUSHMAN' and sponsarname<>'INSURANCE' and dischargedate" & dates, cnt)
+            datesparameters()
             reader = cmd.ExecuteReader
             While reader.Read = True
                 datagrideview1.Rows.Add(reader.Item(0) & " ", "Reg No.-" & reader.Item(1), "DISCHARGE_RECEIPT", reader.Item(2), reader.Item(3), 0, 0, 0, 0, 0, reader.Item(1), reader.Item(4), reader.Item(5), reader.Item(6))
@@ -48,6 +52,7 @@ Partial Public Class dailycollection
             txtopdbillcash.Text = 0
             txtopdbillonline.Text = 0
             cmd = New OleDbCommand("select opddate,entryno,patientname,totalpay,patientremarks,regno,username,entrytime,cashrec,onlinerec from opdbillshort where totalpay>0 and opddate" & dates, cnt)
+            datesparameters()
             reader = cmd.ExecuteReader
             While reader.Read = True
                 datagrideview1.Rows.Add(reader.Item(0) & " ", "E.No." & reader.Item(1), "OPD_RECEIPT", reader.Item(2), reader.Item(3), 0, reader.Item(4), 0, 0, 0, reader.Item(5), 0, reader.Item(6), reader.Item(7))
@@ -57,6 +62,7 @@ Partial Public Class dailycollection
             End While
             reader.Close()
             cmd = New OleDbCommand("select receivedate,idno,paitentname,paidamt,patientregno,selectdoctor,username,entrytime,tokenon,selectdoctor from sampleentry where paidamt>0 and receivedate" & dates, cnt)
+            datesparameters()
             reader = cmd.ExecuteReader
             While reader.Read = True
                 datagrideview1.Rows.Add(reader.Item(0) & " ", reader.Item(1), "SAMPLE_RECEIPT", reader.Item(2), reader.Item(3), 0, 0, 0, 0, 0, reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7), reader.Item(8), reader.Item(9))
@@ -64,6 +70,7 @@ Partial Public Class dailycollection
             End While
             reader.Close()
             cmd = New OleDbCommand("select entrydate,entryno,accountname,expamount,remarks,chddno,username from voucherhospital where entrydate" & dates, cnt)
+            datesparameters()
             reader = cmd.ExecuteReader
             While reader.Read = True
                 datagrideview1.Rows.Add(reader.Item(0) & " ", reader.Item(1), "Voucher-", reader.Item(2), 0, reader.Item(3), reader.Item(4), reader.Item(5), 0, 0, 0, 0, reader.Item(6))
@@ -89,5 +96,11 @@ Partial Public Class dailycollection
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    ' The from and to dates of the screen, as the two parameters of a " between ? and ?" range.
+    Private Sub datesparameters()
+        cmd.Parameters.AddWithValue("?", datetimepicker1start.Value.Date)
+        cmd.Parameters.AddWithValue("?", DateTimePicker1end.Value.Date)
     End Sub
 End Class
