@@ -3,6 +3,56 @@ Partial Class registration
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()
+        Me.lbl21txtregno = New System.Windows.Forms.Label()
+        Me.lbl21cmbrefby = New System.Windows.Forms.Label()
+        Me.lbl21cmbcatogryofpatient = New System.Windows.Forms.Label()
+        Me.lbl21txtname = New System.Windows.Forms.Label()
+        Me.lbl21cmbselectrelation = New System.Windows.Forms.Label()
+        Me.lbl21txtnameofrelation = New System.Windows.Forms.Label()
+        Me.lbl21txtaddress1 = New System.Windows.Forms.Label()
+        Me.lbl21txtaddress2 = New System.Windows.Forms.Label()
+        Me.lbl21txtcity = New System.Windows.Forms.Label()
+        Me.lbl21txtstate = New System.Windows.Forms.Label()
+        Me.lbl21txtmob1 = New System.Windows.Forms.Label()
+        Me.lbl21txtmob2 = New System.Windows.Forms.Label()
+        Me.lbl21cmboccupation = New System.Windows.Forms.Label()
+        Me.lbl21datetimetxtdateofbirth = New System.Windows.Forms.Label()
+        Me.lbl21txtyear = New System.Windows.Forms.Label()
+        Me.lbl21cmbgender = New System.Windows.Forms.Label()
+        Me.lbl21txtheight = New System.Windows.Forms.Label()
+        Me.lbl21txtweight = New System.Windows.Forms.Label()
+        Me.lbl21txtremarks = New System.Windows.Forms.Label()
+        Me.lbl21txtpaidfee = New System.Windows.Forms.Label()
+        Me.lbl21txtrefroomno = New System.Windows.Forms.Label()
+        Me.lbl21cmbconsltantby = New System.Windows.Forms.Label()
+        Me.lbl21cmbpatienttype = New System.Windows.Forms.Label()
+        Me.lbl21txtbarcode = New System.Windows.Forms.Label()
+        Me.lbl21txtno = New System.Windows.Forms.Label()
+        Me.lbl21cmbmarotalstatus = New System.Windows.Forms.Label()
+        Me.lbl21txtspo2 = New System.Windows.Forms.Label()
+        Me.lbl21txtprbpm = New System.Windows.Forms.Label()
+        Me.lbl21cmbtitle = New System.Windows.Forms.Label()
+        Me.lbl21cmbcountryname = New System.Windows.Forms.Label()
+        Me.lbl21txtmanualregno = New System.Windows.Forms.Label()
+        Me.lbl21txtcashpay = New System.Windows.Forms.Label()
+        Me.lbl21txtotherpay = New System.Windows.Forms.Label()
+        Me.lbl21cmbbank = New System.Windows.Forms.Label()
+        Me.lbl21txtchddno = New System.Windows.Forms.Label()
+        Me.lbl21txtbillno = New System.Windows.Forms.Label()
+        Me.lbl21txtmonth = New System.Windows.Forms.Label()
+        Me.lbl21txtdays = New System.Windows.Forms.Label()
+        Me.lbl21txtrighteye = New System.Windows.Forms.Label()
+        Me.lbl21txtlefteye = New System.Windows.Forms.Label()
+        Me.lbl21txtdiscountamt = New System.Windows.Forms.Label()
+        Me.lbl21txtdisper = New System.Windows.Forms.Label()
+        Me.lbl21DATETIMEPIKERreg = New System.Windows.Forms.Label()
+        Me.lbl21txtduesamt = New System.Windows.Forms.Label()
+        Me.lbl21DateTimePicker1validupto = New System.Windows.Forms.Label()
+        Me.lbl21cmbregprevies = New System.Windows.Forms.Label()
+        Me.lbl21DateTimePicker2pre = New System.Windows.Forms.Label()
+        Me.lbl21txttotaldays = New System.Windows.Forms.Label()
+        Me.lbl21TextBox19 = New System.Windows.Forms.Label()
+        Me.lbl21lblregtime = New System.Windows.Forms.Label()
         '
         'Label146
         '
@@ -39,6 +89,13 @@ Partial Class registration
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
         '
+        'lbl21DateTimePicker2pre
+        '
+        Me.lbl21DateTimePicker2pre.AutoSize = True
+        Me.lbl21DateTimePicker2pre.Location = New System.Drawing.Point(860, 136)
+        Me.lbl21DateTimePicker2pre.Name = "lbl21DateTimePicker2pre"
+        Me.lbl21DateTimePicker2pre.Text = "Previous Reg Date"
+        '
         'DateTimePicker2pre
         '
         Me.DateTimePicker2pre.Location = New System.Drawing.Point(860, 155)
@@ -59,11 +116,25 @@ Partial Class registration
         Me.Label65.Size = New System.Drawing.Size(160, 20)
         Me.Label65.Text = ""
         '
+        'lbl21txttotaldays
+        '
+        Me.lbl21txttotaldays.AutoSize = True
+        Me.lbl21txttotaldays.Location = New System.Drawing.Point(350, 166)
+        Me.lbl21txttotaldays.Name = "lbl21txttotaldays"
+        Me.lbl21txttotaldays.Text = "Days Since Last Visit"
+        '
         'txttotaldays
         '
         Me.txttotaldays.Location = New System.Drawing.Point(350, 185)
         Me.txttotaldays.Name = "txttotaldays"
         Me.txttotaldays.Size = New System.Drawing.Size(160, 20)
+        '
+        'lbl21cmbregprevies
+        '
+        Me.lbl21cmbregprevies.AutoSize = True
+        Me.lbl21cmbregprevies.Location = New System.Drawing.Point(520, 166)
+        Me.lbl21cmbregprevies.Name = "lbl21cmbregprevies"
+        Me.lbl21cmbregprevies.Text = "Previous Reg No"
         '
         'cmbregprevies
         '
@@ -81,96 +152,124 @@ Partial Class registration
         '
         'Label31
         '
-        Me.Label31.Location = New System.Drawing.Point(10, 574)
+        Me.Label31.Location = New System.Drawing.Point(10, 730)
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(160, 20)
         Me.Label31.Text = ""
         '
+        'lbl21cmbtitle
+        '
+        Me.lbl21cmbtitle.AutoSize = True
+        Me.lbl21cmbtitle.Location = New System.Drawing.Point(180, 711)
+        Me.lbl21cmbtitle.Name = "lbl21cmbtitle"
+        Me.lbl21cmbtitle.Text = "Title"
+        '
         'cmbtitle
         '
         Me.cmbtitle.FormattingEnabled = True
-        Me.cmbtitle.Location = New System.Drawing.Point(180, 574)
+        Me.cmbtitle.Location = New System.Drawing.Point(180, 730)
         Me.cmbtitle.Name = "cmbtitle"
         Me.cmbtitle.Size = New System.Drawing.Size(160, 21)
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(350, 574)
+        Me.Label6.Location = New System.Drawing.Point(350, 730)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(160, 20)
         Me.Label6.Text = ""
         '
         'Label142
         '
-        Me.Label142.Location = New System.Drawing.Point(520, 574)
+        Me.Label142.Location = New System.Drawing.Point(520, 730)
         Me.Label142.Name = "Label142"
         Me.Label142.Size = New System.Drawing.Size(160, 20)
         Me.Label142.Text = ""
         '
         'GroupBox3
         '
-        Me.GroupBox3.Location = New System.Drawing.Point(10, 974)
+        Me.GroupBox3.Location = New System.Drawing.Point(10, 1370)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(330, 120)
         Me.GroupBox3.Text = "GroupBox3"
         '
+        'lbl21txtlefteye
+        '
+        Me.lbl21txtlefteye.AutoSize = True
+        Me.lbl21txtlefteye.Location = New System.Drawing.Point(10, 1541)
+        Me.lbl21txtlefteye.Name = "lbl21txtlefteye"
+        Me.lbl21txtlefteye.Text = "Left Eye"
+        '
         'txtlefteye
         '
-        Me.txtlefteye.Location = New System.Drawing.Point(10, 746)
+        Me.txtlefteye.Location = New System.Drawing.Point(10, 1556)
         Me.txtlefteye.Name = "txtlefteye"
         Me.txtlefteye.Size = New System.Drawing.Size(160, 20)
         '
         'Label141le
         '
-        Me.Label141le.Location = New System.Drawing.Point(180, 746)
+        Me.Label141le.Location = New System.Drawing.Point(180, 1556)
         Me.Label141le.Name = "Label141le"
         Me.Label141le.Size = New System.Drawing.Size(160, 20)
         Me.Label141le.Text = "Label141le"
         '
+        'lbl21txtrighteye
+        '
+        Me.lbl21txtrighteye.AutoSize = True
+        Me.lbl21txtrighteye.Location = New System.Drawing.Point(350, 1541)
+        Me.lbl21txtrighteye.Name = "lbl21txtrighteye"
+        Me.lbl21txtrighteye.Text = "Right Eye"
+        '
         'txtrighteye
         '
-        Me.txtrighteye.Location = New System.Drawing.Point(350, 746)
+        Me.txtrighteye.Location = New System.Drawing.Point(350, 1556)
         Me.txtrighteye.Name = "txtrighteye"
         Me.txtrighteye.Size = New System.Drawing.Size(160, 20)
         '
         'Label140re
         '
-        Me.Label140re.Location = New System.Drawing.Point(520, 746)
+        Me.Label140re.Location = New System.Drawing.Point(520, 1556)
         Me.Label140re.Name = "Label140re"
         Me.Label140re.Size = New System.Drawing.Size(160, 20)
         Me.Label140re.Text = "Label140re"
         '
         'lbldoctorwisepatientno
         '
-        Me.lbldoctorwisepatientno.Location = New System.Drawing.Point(690, 574)
+        Me.lbldoctorwisepatientno.Location = New System.Drawing.Point(690, 730)
         Me.lbldoctorwisepatientno.Name = "lbldoctorwisepatientno"
         Me.lbldoctorwisepatientno.Size = New System.Drawing.Size(160, 20)
         Me.lbldoctorwisepatientno.Text = "doctorwisepatientno"
         '
         'Button14
         '
-        Me.Button14.Location = New System.Drawing.Point(860, 574)
+        Me.Button14.Location = New System.Drawing.Point(860, 730)
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(160, 25)
         Me.Button14.Text = "Button14"
         Me.Button14.UseVisualStyleBackColor = True
         '
+        'lbl21lblregtime
+        '
+        Me.lbl21lblregtime.AutoSize = True
+        Me.lbl21lblregtime.Location = New System.Drawing.Point(10, 759)
+        Me.lbl21lblregtime.Name = "lbl21lblregtime"
+        Me.lbl21lblregtime.Text = "Entry Time"
+        '
         'lblregtime
         '
-        Me.lblregtime.Location = New System.Drawing.Point(10, 604)
+        Me.lblregtime.Location = New System.Drawing.Point(10, 778)
         Me.lblregtime.Name = "lblregtime"
         Me.lblregtime.Size = New System.Drawing.Size(160, 20)
         '
         'Label138
         '
-        Me.Label138.Location = New System.Drawing.Point(180, 604)
+        Me.Label138.Location = New System.Drawing.Point(180, 778)
         Me.Label138.Name = "Label138"
         Me.Label138.Size = New System.Drawing.Size(160, 20)
         Me.Label138.Text = ""
         '
         'CheckBox5
         '
-        Me.CheckBox5.Location = New System.Drawing.Point(350, 604)
+        Me.CheckBox5.Location = New System.Drawing.Point(350, 778)
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox5.Text = "Age to Date of Birth"
@@ -178,178 +277,262 @@ Partial Class registration
         '
         'CheckBox3
         '
-        Me.CheckBox3.Location = New System.Drawing.Point(520, 604)
+        Me.CheckBox3.Location = New System.Drawing.Point(520, 778)
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.Text = "CheckBox3"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
+        'lbl21txtdays
+        '
+        Me.lbl21txtdays.AutoSize = True
+        Me.lbl21txtdays.Location = New System.Drawing.Point(690, 759)
+        Me.lbl21txtdays.Name = "lbl21txtdays"
+        Me.lbl21txtdays.Text = "Age Day"
+        '
         'txtdays
         '
-        Me.txtdays.Location = New System.Drawing.Point(690, 604)
+        Me.txtdays.Location = New System.Drawing.Point(690, 778)
         Me.txtdays.Name = "txtdays"
         Me.txtdays.Size = New System.Drawing.Size(160, 20)
         '
         'Label133
         '
-        Me.Label133.Location = New System.Drawing.Point(860, 604)
+        Me.Label133.Location = New System.Drawing.Point(860, 778)
         Me.Label133.Name = "Label133"
         Me.Label133.Size = New System.Drawing.Size(160, 20)
         Me.Label133.Text = ""
         '
+        'lbl21txtmonth
+        '
+        Me.lbl21txtmonth.AutoSize = True
+        Me.lbl21txtmonth.Location = New System.Drawing.Point(10, 807)
+        Me.lbl21txtmonth.Name = "lbl21txtmonth"
+        Me.lbl21txtmonth.Text = "Age Month"
+        '
         'txtmonth
         '
-        Me.txtmonth.Location = New System.Drawing.Point(10, 634)
+        Me.txtmonth.Location = New System.Drawing.Point(10, 826)
         Me.txtmonth.Name = "txtmonth"
         Me.txtmonth.Size = New System.Drawing.Size(160, 20)
         '
         'Label86
         '
-        Me.Label86.Location = New System.Drawing.Point(180, 634)
+        Me.Label86.Location = New System.Drawing.Point(180, 826)
         Me.Label86.Name = "Label86"
         Me.Label86.Size = New System.Drawing.Size(160, 20)
         Me.Label86.Text = ""
         '
         'Label84
         '
-        Me.Label84.Location = New System.Drawing.Point(350, 634)
+        Me.Label84.Location = New System.Drawing.Point(350, 826)
         Me.Label84.Name = "Label84"
         Me.Label84.Size = New System.Drawing.Size(160, 20)
         Me.Label84.Text = ""
         '
+        'lbl21DateTimePicker1validupto
+        '
+        Me.lbl21DateTimePicker1validupto.AutoSize = True
+        Me.lbl21DateTimePicker1validupto.Location = New System.Drawing.Point(520, 807)
+        Me.lbl21DateTimePicker1validupto.Name = "lbl21DateTimePicker1validupto"
+        Me.lbl21DateTimePicker1validupto.Text = "Valid Up To"
+        '
         'DateTimePicker1validupto
         '
-        Me.DateTimePicker1validupto.Location = New System.Drawing.Point(520, 634)
+        Me.DateTimePicker1validupto.Location = New System.Drawing.Point(520, 826)
         Me.DateTimePicker1validupto.Name = "DateTimePicker1validupto"
         Me.DateTimePicker1validupto.Size = New System.Drawing.Size(160, 20)
         '
+        'lbl21txtbillno
+        '
+        Me.lbl21txtbillno.AutoSize = True
+        Me.lbl21txtbillno.Location = New System.Drawing.Point(690, 807)
+        Me.lbl21txtbillno.Name = "lbl21txtbillno"
+        Me.lbl21txtbillno.Text = "Reg Bill No"
+        '
         'txtbillno
         '
-        Me.txtbillno.Location = New System.Drawing.Point(690, 634)
+        Me.txtbillno.Location = New System.Drawing.Point(690, 826)
         Me.txtbillno.Name = "txtbillno"
         Me.txtbillno.Size = New System.Drawing.Size(160, 20)
         '
         'Label82
         '
-        Me.Label82.Location = New System.Drawing.Point(860, 634)
+        Me.Label82.Location = New System.Drawing.Point(860, 826)
         Me.Label82.Name = "Label82"
         Me.Label82.Size = New System.Drawing.Size(160, 20)
         Me.Label82.Text = ""
         '
+        'lbl21txtrefroomno
+        '
+        Me.lbl21txtrefroomno.AutoSize = True
+        Me.lbl21txtrefroomno.Location = New System.Drawing.Point(10, 855)
+        Me.lbl21txtrefroomno.Name = "lbl21txtrefroomno"
+        Me.lbl21txtrefroomno.Text = "Ref Room No"
+        '
         'txtrefroomno
         '
-        Me.txtrefroomno.Location = New System.Drawing.Point(10, 664)
+        Me.txtrefroomno.Location = New System.Drawing.Point(10, 874)
         Me.txtrefroomno.Name = "txtrefroomno"
         Me.txtrefroomno.Size = New System.Drawing.Size(160, 20)
         '
         'GroupBox6
         '
-        Me.GroupBox6.Location = New System.Drawing.Point(350, 974)
+        Me.GroupBox6.Location = New System.Drawing.Point(350, 1370)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 120)
         Me.GroupBox6.Text = "GroupBox6"
         '
+        'lbl21txtdisper
+        '
+        Me.lbl21txtdisper.AutoSize = True
+        Me.lbl21txtdisper.Location = New System.Drawing.Point(690, 1541)
+        Me.lbl21txtdisper.Name = "lbl21txtdisper"
+        Me.lbl21txtdisper.Text = "Discount %"
+        '
         'txtdisper
         '
-        Me.txtdisper.Location = New System.Drawing.Point(690, 746)
+        Me.txtdisper.Location = New System.Drawing.Point(690, 1556)
         Me.txtdisper.Name = "txtdisper"
         Me.txtdisper.Size = New System.Drawing.Size(160, 20)
         '
         'Label151
         '
-        Me.Label151.Location = New System.Drawing.Point(860, 746)
+        Me.Label151.Location = New System.Drawing.Point(860, 1556)
         Me.Label151.Name = "Label151"
         Me.Label151.Size = New System.Drawing.Size(160, 20)
         Me.Label151.Text = ""
         '
+        'lbl21txtduesamt
+        '
+        Me.lbl21txtduesamt.AutoSize = True
+        Me.lbl21txtduesamt.Location = New System.Drawing.Point(10, 1589)
+        Me.lbl21txtduesamt.Name = "lbl21txtduesamt"
+        Me.lbl21txtduesamt.Text = "Dues Amt"
+        '
         'txtduesamt
         '
-        Me.txtduesamt.Location = New System.Drawing.Point(10, 776)
+        Me.txtduesamt.Location = New System.Drawing.Point(10, 1604)
         Me.txtduesamt.Name = "txtduesamt"
         Me.txtduesamt.Size = New System.Drawing.Size(160, 20)
         '
+        'lbl21txtchddno
+        '
+        Me.lbl21txtchddno.AutoSize = True
+        Me.lbl21txtchddno.Location = New System.Drawing.Point(180, 1589)
+        Me.lbl21txtchddno.Name = "lbl21txtchddno"
+        Me.lbl21txtchddno.Text = "Ch/DD No"
+        '
         'txtchddno
         '
-        Me.txtchddno.Location = New System.Drawing.Point(180, 776)
+        Me.txtchddno.Location = New System.Drawing.Point(180, 1604)
         Me.txtchddno.Name = "txtchddno"
         Me.txtchddno.Size = New System.Drawing.Size(160, 20)
+        '
+        'lbl21cmbbank
+        '
+        Me.lbl21cmbbank.AutoSize = True
+        Me.lbl21cmbbank.Location = New System.Drawing.Point(350, 1589)
+        Me.lbl21cmbbank.Name = "lbl21cmbbank"
+        Me.lbl21cmbbank.Text = "Other Type"
         '
         'cmbbank
         '
         Me.cmbbank.FormattingEnabled = True
-        Me.cmbbank.Location = New System.Drawing.Point(350, 776)
+        Me.cmbbank.Location = New System.Drawing.Point(350, 1604)
         Me.cmbbank.Name = "cmbbank"
         Me.cmbbank.Size = New System.Drawing.Size(160, 21)
         '
         'Label148
         '
-        Me.Label148.Location = New System.Drawing.Point(520, 776)
+        Me.Label148.Location = New System.Drawing.Point(520, 1604)
         Me.Label148.Name = "Label148"
         Me.Label148.Size = New System.Drawing.Size(160, 20)
         Me.Label148.Text = ""
         '
         'Label22
         '
-        Me.Label22.Location = New System.Drawing.Point(690, 776)
+        Me.Label22.Location = New System.Drawing.Point(690, 1604)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(160, 20)
         Me.Label22.Text = ""
         '
         'Label55
         '
-        Me.Label55.Location = New System.Drawing.Point(860, 776)
+        Me.Label55.Location = New System.Drawing.Point(860, 1604)
         Me.Label55.Name = "Label55"
         Me.Label55.Size = New System.Drawing.Size(160, 20)
         Me.Label55.Text = ""
         '
+        'lbl21txtdiscountamt
+        '
+        Me.lbl21txtdiscountamt.AutoSize = True
+        Me.lbl21txtdiscountamt.Location = New System.Drawing.Point(10, 1637)
+        Me.lbl21txtdiscountamt.Name = "lbl21txtdiscountamt"
+        Me.lbl21txtdiscountamt.Text = "Discount Amt"
+        '
         'txtdiscountamt
         '
-        Me.txtdiscountamt.Location = New System.Drawing.Point(10, 806)
+        Me.txtdiscountamt.Location = New System.Drawing.Point(10, 1652)
         Me.txtdiscountamt.Name = "txtdiscountamt"
         Me.txtdiscountamt.Size = New System.Drawing.Size(160, 20)
         '
+        'lbl21txtotherpay
+        '
+        Me.lbl21txtotherpay.AutoSize = True
+        Me.lbl21txtotherpay.Location = New System.Drawing.Point(180, 1637)
+        Me.lbl21txtotherpay.Name = "lbl21txtotherpay"
+        Me.lbl21txtotherpay.Text = "Other Receive"
+        '
         'txtotherpay
         '
-        Me.txtotherpay.Location = New System.Drawing.Point(180, 806)
+        Me.txtotherpay.Location = New System.Drawing.Point(180, 1652)
         Me.txtotherpay.Name = "txtotherpay"
         Me.txtotherpay.Size = New System.Drawing.Size(160, 20)
         '
         'Label57
         '
-        Me.Label57.Location = New System.Drawing.Point(350, 806)
+        Me.Label57.Location = New System.Drawing.Point(350, 1652)
         Me.Label57.Name = "Label57"
         Me.Label57.Size = New System.Drawing.Size(160, 20)
         Me.Label57.Text = ""
         '
         'Label147
         '
-        Me.Label147.Location = New System.Drawing.Point(520, 806)
+        Me.Label147.Location = New System.Drawing.Point(520, 1652)
         Me.Label147.Name = "Label147"
         Me.Label147.Size = New System.Drawing.Size(160, 20)
         Me.Label147.Text = ""
         '
+        'lbl21txtcashpay
+        '
+        Me.lbl21txtcashpay.AutoSize = True
+        Me.lbl21txtcashpay.Location = New System.Drawing.Point(690, 1637)
+        Me.lbl21txtcashpay.Name = "lbl21txtcashpay"
+        Me.lbl21txtcashpay.Text = "Cash Receive"
+        '
         'txtcashpay
         '
-        Me.txtcashpay.Location = New System.Drawing.Point(690, 806)
+        Me.txtcashpay.Location = New System.Drawing.Point(690, 1652)
         Me.txtcashpay.Name = "txtcashpay"
         Me.txtcashpay.Size = New System.Drawing.Size(160, 20)
         '
         'Label66
         '
-        Me.Label66.Location = New System.Drawing.Point(860, 806)
+        Me.Label66.Location = New System.Drawing.Point(860, 1652)
         Me.Label66.Name = "Label66"
         Me.Label66.Size = New System.Drawing.Size(160, 20)
         Me.Label66.Text = ""
         '
         'txtregnoextra
         '
-        Me.txtregnoextra.Location = New System.Drawing.Point(180, 664)
+        Me.txtregnoextra.Location = New System.Drawing.Point(180, 874)
         Me.txtregnoextra.Name = "txtregnoextra"
         Me.txtregnoextra.Size = New System.Drawing.Size(160, 20)
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(350, 664)
+        Me.Button7.Location = New System.Drawing.Point(350, 874)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.Text = "Button7"
@@ -357,7 +540,7 @@ Partial Class registration
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(520, 664)
+        Me.Button2.Location = New System.Drawing.Point(520, 874)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.Text = "Close"
@@ -365,14 +548,14 @@ Partial Class registration
         '
         'Label35
         '
-        Me.Label35.Location = New System.Drawing.Point(690, 664)
+        Me.Label35.Location = New System.Drawing.Point(690, 874)
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(160, 20)
         Me.Label35.Text = ""
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(860, 664)
+        Me.Button1.Location = New System.Drawing.Point(860, 874)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.Text = "Button1"
@@ -380,360 +563,570 @@ Partial Class registration
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(10, 694)
+        Me.Label18.Location = New System.Drawing.Point(10, 922)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(160, 20)
         Me.Label18.Text = ""
         '
+        'lbl21txtpaidfee
+        '
+        Me.lbl21txtpaidfee.AutoSize = True
+        Me.lbl21txtpaidfee.Location = New System.Drawing.Point(180, 903)
+        Me.lbl21txtpaidfee.Name = "lbl21txtpaidfee"
+        Me.lbl21txtpaidfee.Text = "Paid Fee"
+        '
         'txtpaidfee
         '
-        Me.txtpaidfee.Location = New System.Drawing.Point(180, 694)
+        Me.txtpaidfee.Location = New System.Drawing.Point(180, 922)
         Me.txtpaidfee.Name = "txtpaidfee"
         Me.txtpaidfee.Size = New System.Drawing.Size(160, 20)
         '
+        'lbl21datetimetxtdateofbirth
+        '
+        Me.lbl21datetimetxtdateofbirth.AutoSize = True
+        Me.lbl21datetimetxtdateofbirth.Location = New System.Drawing.Point(350, 903)
+        Me.lbl21datetimetxtdateofbirth.Name = "lbl21datetimetxtdateofbirth"
+        Me.lbl21datetimetxtdateofbirth.Text = "Date of Birth"
+        '
         'datetimetxtdateofbirth
         '
-        Me.datetimetxtdateofbirth.Location = New System.Drawing.Point(350, 694)
+        Me.datetimetxtdateofbirth.Location = New System.Drawing.Point(350, 922)
         Me.datetimetxtdateofbirth.Name = "datetimetxtdateofbirth"
         Me.datetimetxtdateofbirth.Size = New System.Drawing.Size(160, 20)
         '
+        'lbl21txtmanualregno
+        '
+        Me.lbl21txtmanualregno.AutoSize = True
+        Me.lbl21txtmanualregno.Location = New System.Drawing.Point(520, 903)
+        Me.lbl21txtmanualregno.Name = "lbl21txtmanualregno"
+        Me.lbl21txtmanualregno.Text = "Manual Reg No"
+        '
         'txtmanualregno
         '
-        Me.txtmanualregno.Location = New System.Drawing.Point(520, 694)
+        Me.txtmanualregno.Location = New System.Drawing.Point(520, 922)
         Me.txtmanualregno.Name = "txtmanualregno"
         Me.txtmanualregno.Size = New System.Drawing.Size(160, 20)
         '
         'Label27
         '
-        Me.Label27.Location = New System.Drawing.Point(690, 694)
+        Me.Label27.Location = New System.Drawing.Point(690, 922)
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(160, 20)
         Me.Label27.Text = ""
         '
+        'lbl21txtbarcode
+        '
+        Me.lbl21txtbarcode.AutoSize = True
+        Me.lbl21txtbarcode.Location = New System.Drawing.Point(860, 903)
+        Me.lbl21txtbarcode.Name = "lbl21txtbarcode"
+        Me.lbl21txtbarcode.Text = "Barcode No"
+        '
         'txtbarcode
         '
-        Me.txtbarcode.Location = New System.Drawing.Point(860, 694)
+        Me.txtbarcode.Location = New System.Drawing.Point(860, 922)
         Me.txtbarcode.Name = "txtbarcode"
         Me.txtbarcode.Size = New System.Drawing.Size(160, 20)
         '
         'Label77
         '
-        Me.Label77.Location = New System.Drawing.Point(10, 724)
+        Me.Label77.Location = New System.Drawing.Point(10, 970)
         Me.Label77.Name = "Label77"
         Me.Label77.Size = New System.Drawing.Size(160, 20)
         Me.Label77.Text = ""
         '
+        'lbl21cmbcountryname
+        '
+        Me.lbl21cmbcountryname.AutoSize = True
+        Me.lbl21cmbcountryname.Location = New System.Drawing.Point(180, 951)
+        Me.lbl21cmbcountryname.Name = "lbl21cmbcountryname"
+        Me.lbl21cmbcountryname.Text = "Country"
+        '
         'cmbcountryname
         '
         Me.cmbcountryname.FormattingEnabled = True
-        Me.cmbcountryname.Location = New System.Drawing.Point(180, 724)
+        Me.cmbcountryname.Location = New System.Drawing.Point(180, 970)
         Me.cmbcountryname.Name = "cmbcountryname"
         Me.cmbcountryname.Size = New System.Drawing.Size(160, 21)
         '
         'Label74
         '
-        Me.Label74.Location = New System.Drawing.Point(350, 724)
+        Me.Label74.Location = New System.Drawing.Point(350, 970)
         Me.Label74.Name = "Label74"
         Me.Label74.Size = New System.Drawing.Size(160, 20)
         Me.Label74.Text = ""
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(520, 724)
+        Me.Label17.Location = New System.Drawing.Point(520, 970)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(160, 20)
         Me.Label17.Text = ""
         '
+        'lbl21txtremarks
+        '
+        Me.lbl21txtremarks.AutoSize = True
+        Me.lbl21txtremarks.Location = New System.Drawing.Point(690, 1351)
+        Me.lbl21txtremarks.Name = "lbl21txtremarks"
+        Me.lbl21txtremarks.Text = "Remarks"
+        '
         'txtremarks
         '
-        Me.txtremarks.Location = New System.Drawing.Point(690, 974)
+        Me.txtremarks.Location = New System.Drawing.Point(690, 1370)
         Me.txtremarks.Name = "txtremarks"
         Me.txtremarks.Size = New System.Drawing.Size(330, 90)
         '
+        'lbl21txtprbpm
+        '
+        Me.lbl21txtprbpm.AutoSize = True
+        Me.lbl21txtprbpm.Location = New System.Drawing.Point(690, 951)
+        Me.lbl21txtprbpm.Name = "lbl21txtprbpm"
+        Me.lbl21txtprbpm.Text = "PR bpm"
+        '
         'txtprbpm
         '
-        Me.txtprbpm.Location = New System.Drawing.Point(690, 724)
+        Me.txtprbpm.Location = New System.Drawing.Point(690, 970)
         Me.txtprbpm.Name = "txtprbpm"
         Me.txtprbpm.Size = New System.Drawing.Size(160, 20)
         '
         'Label70
         '
-        Me.Label70.Location = New System.Drawing.Point(860, 724)
+        Me.Label70.Location = New System.Drawing.Point(860, 970)
         Me.Label70.Name = "Label70"
         Me.Label70.Size = New System.Drawing.Size(160, 20)
         Me.Label70.Text = ""
         '
+        'lbl21txtspo2
+        '
+        Me.lbl21txtspo2.AutoSize = True
+        Me.lbl21txtspo2.Location = New System.Drawing.Point(10, 999)
+        Me.lbl21txtspo2.Name = "lbl21txtspo2"
+        Me.lbl21txtspo2.Text = "SpO2"
+        '
         'txtspo2
         '
-        Me.txtspo2.Location = New System.Drawing.Point(10, 754)
+        Me.txtspo2.Location = New System.Drawing.Point(10, 1018)
         Me.txtspo2.Name = "txtspo2"
         Me.txtspo2.Size = New System.Drawing.Size(160, 20)
         '
         'Label69
         '
-        Me.Label69.Location = New System.Drawing.Point(180, 754)
+        Me.Label69.Location = New System.Drawing.Point(180, 1018)
         Me.Label69.Name = "Label69"
         Me.Label69.Size = New System.Drawing.Size(160, 20)
         Me.Label69.Text = ""
         '
         'txtregnodublicate
         '
-        Me.txtregnodublicate.Location = New System.Drawing.Point(350, 754)
+        Me.txtregnodublicate.Location = New System.Drawing.Point(350, 1018)
         Me.txtregnodublicate.Name = "txtregnodublicate"
         Me.txtregnodublicate.Size = New System.Drawing.Size(160, 20)
         Me.txtregnodublicate.Text = "txtregnodublicate"
         '
         'lblopdprint
         '
-        Me.lblopdprint.Location = New System.Drawing.Point(520, 754)
+        Me.lblopdprint.Location = New System.Drawing.Point(520, 1018)
         Me.lblopdprint.Name = "lblopdprint"
         Me.lblopdprint.Size = New System.Drawing.Size(160, 20)
         Me.lblopdprint.Text = "opdprint"
         '
+        'lbl21cmbmarotalstatus
+        '
+        Me.lbl21cmbmarotalstatus.AutoSize = True
+        Me.lbl21cmbmarotalstatus.Location = New System.Drawing.Point(690, 999)
+        Me.lbl21cmbmarotalstatus.Name = "lbl21cmbmarotalstatus"
+        Me.lbl21cmbmarotalstatus.Text = "Marital Status"
+        '
         'cmbmarotalstatus
         '
         Me.cmbmarotalstatus.FormattingEnabled = True
-        Me.cmbmarotalstatus.Location = New System.Drawing.Point(690, 754)
+        Me.cmbmarotalstatus.Location = New System.Drawing.Point(690, 1018)
         Me.cmbmarotalstatus.Name = "cmbmarotalstatus"
         Me.cmbmarotalstatus.Size = New System.Drawing.Size(160, 21)
         '
         'Label50
         '
-        Me.Label50.Location = New System.Drawing.Point(860, 754)
+        Me.Label50.Location = New System.Drawing.Point(860, 1018)
         Me.Label50.Name = "Label50"
         Me.Label50.Size = New System.Drawing.Size(160, 20)
         Me.Label50.Text = ""
         '
+        'lbl21txtmob2
+        '
+        Me.lbl21txtmob2.AutoSize = True
+        Me.lbl21txtmob2.Location = New System.Drawing.Point(10, 1047)
+        Me.lbl21txtmob2.Name = "lbl21txtmob2"
+        Me.lbl21txtmob2.Text = "Mob 2"
+        '
         'txtmob2
         '
         Me.txtmob2.FormattingEnabled = True
-        Me.txtmob2.Location = New System.Drawing.Point(10, 784)
+        Me.txtmob2.Location = New System.Drawing.Point(10, 1066)
         Me.txtmob2.Name = "txtmob2"
         Me.txtmob2.Size = New System.Drawing.Size(160, 21)
         '
+        'lbl21txtyear
+        '
+        Me.lbl21txtyear.AutoSize = True
+        Me.lbl21txtyear.Location = New System.Drawing.Point(180, 1047)
+        Me.lbl21txtyear.Name = "lbl21txtyear"
+        Me.lbl21txtyear.Text = "Age"
+        '
         'txtyear
         '
-        Me.txtyear.Location = New System.Drawing.Point(180, 784)
+        Me.txtyear.Location = New System.Drawing.Point(180, 1066)
         Me.txtyear.Name = "txtyear"
         Me.txtyear.Size = New System.Drawing.Size(160, 20)
+        '
+        'lbl21txtstate
+        '
+        Me.lbl21txtstate.AutoSize = True
+        Me.lbl21txtstate.Location = New System.Drawing.Point(350, 1047)
+        Me.lbl21txtstate.Name = "lbl21txtstate"
+        Me.lbl21txtstate.Text = "State"
         '
         'txtstate
         '
         Me.txtstate.FormattingEnabled = True
-        Me.txtstate.Location = New System.Drawing.Point(350, 784)
+        Me.txtstate.Location = New System.Drawing.Point(350, 1066)
         Me.txtstate.Name = "txtstate"
         Me.txtstate.Size = New System.Drawing.Size(160, 21)
+        '
+        'lbl21txtcity
+        '
+        Me.lbl21txtcity.AutoSize = True
+        Me.lbl21txtcity.Location = New System.Drawing.Point(520, 1047)
+        Me.lbl21txtcity.Name = "lbl21txtcity"
+        Me.lbl21txtcity.Text = "City"
         '
         'txtcity
         '
         Me.txtcity.FormattingEnabled = True
-        Me.txtcity.Location = New System.Drawing.Point(520, 784)
+        Me.txtcity.Location = New System.Drawing.Point(520, 1066)
         Me.txtcity.Name = "txtcity"
         Me.txtcity.Size = New System.Drawing.Size(160, 21)
+        '
+        'lbl21cmbconsltantby
+        '
+        Me.lbl21cmbconsltantby.AutoSize = True
+        Me.lbl21cmbconsltantby.Location = New System.Drawing.Point(690, 1047)
+        Me.lbl21cmbconsltantby.Name = "lbl21cmbconsltantby"
+        Me.lbl21cmbconsltantby.Text = "Consultant"
         '
         'cmbconsltantby
         '
         Me.cmbconsltantby.FormattingEnabled = True
-        Me.cmbconsltantby.Location = New System.Drawing.Point(690, 784)
+        Me.cmbconsltantby.Location = New System.Drawing.Point(690, 1066)
         Me.cmbconsltantby.Name = "cmbconsltantby"
         Me.cmbconsltantby.Size = New System.Drawing.Size(160, 21)
         '
         'Label60
         '
-        Me.Label60.Location = New System.Drawing.Point(860, 784)
+        Me.Label60.Location = New System.Drawing.Point(860, 1066)
         Me.Label60.Name = "Label60"
         Me.Label60.Size = New System.Drawing.Size(160, 20)
         Me.Label60.Text = ""
         '
         'Label48
         '
-        Me.Label48.Location = New System.Drawing.Point(10, 814)
+        Me.Label48.Location = New System.Drawing.Point(10, 1114)
         Me.Label48.Name = "Label48"
         Me.Label48.Size = New System.Drawing.Size(160, 20)
         Me.Label48.Text = ""
         '
+        'lbl21txtno
+        '
+        Me.lbl21txtno.AutoSize = True
+        Me.lbl21txtno.Location = New System.Drawing.Point(180, 1095)
+        Me.lbl21txtno.Name = "lbl21txtno"
+        Me.lbl21txtno.Text = "Patient No"
+        '
         'txtno
         '
-        Me.txtno.Location = New System.Drawing.Point(180, 814)
+        Me.txtno.Location = New System.Drawing.Point(180, 1114)
         Me.txtno.Name = "txtno"
         Me.txtno.Size = New System.Drawing.Size(160, 20)
         '
         'Label58
         '
-        Me.Label58.Location = New System.Drawing.Point(350, 814)
+        Me.Label58.Location = New System.Drawing.Point(350, 1114)
         Me.Label58.Name = "Label58"
         Me.Label58.Size = New System.Drawing.Size(160, 20)
         Me.Label58.Text = ""
         '
         'lblsize
         '
-        Me.lblsize.Location = New System.Drawing.Point(520, 814)
+        Me.lblsize.Location = New System.Drawing.Point(520, 1114)
         Me.lblsize.Name = "lblsize"
         Me.lblsize.Size = New System.Drawing.Size(160, 20)
         Me.lblsize.Text = "size"
         '
         'lblmrp
         '
-        Me.lblmrp.Location = New System.Drawing.Point(690, 814)
+        Me.lblmrp.Location = New System.Drawing.Point(690, 1114)
         Me.lblmrp.Name = "lblmrp"
         Me.lblmrp.Size = New System.Drawing.Size(160, 20)
         Me.lblmrp.Text = "mrp"
         '
         'lblbcode
         '
-        Me.lblbcode.Location = New System.Drawing.Point(860, 814)
+        Me.lblbcode.Location = New System.Drawing.Point(860, 1114)
         Me.lblbcode.Name = "lblbcode"
         Me.lblbcode.Size = New System.Drawing.Size(160, 20)
         Me.lblbcode.Text = "bcode"
         '
         'txtrecno
         '
-        Me.txtrecno.Location = New System.Drawing.Point(10, 844)
+        Me.txtrecno.Location = New System.Drawing.Point(10, 1162)
         Me.txtrecno.Name = "txtrecno"
         Me.txtrecno.Size = New System.Drawing.Size(160, 20)
+        '
+        'lbl21cmbpatienttype
+        '
+        Me.lbl21cmbpatienttype.AutoSize = True
+        Me.lbl21cmbpatienttype.Location = New System.Drawing.Point(180, 1143)
+        Me.lbl21cmbpatienttype.Name = "lbl21cmbpatienttype"
+        Me.lbl21cmbpatienttype.Text = "Patient Type"
         '
         'cmbpatienttype
         '
         Me.cmbpatienttype.FormattingEnabled = True
-        Me.cmbpatienttype.Location = New System.Drawing.Point(180, 844)
+        Me.cmbpatienttype.Location = New System.Drawing.Point(180, 1162)
         Me.cmbpatienttype.Name = "cmbpatienttype"
         Me.cmbpatienttype.Size = New System.Drawing.Size(160, 21)
         '
         'Label32
         '
-        Me.Label32.Location = New System.Drawing.Point(350, 844)
+        Me.Label32.Location = New System.Drawing.Point(350, 1162)
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(160, 20)
         Me.Label32.Text = ""
         '
+        'lbl21DATETIMEPIKERreg
+        '
+        Me.lbl21DATETIMEPIKERreg.AutoSize = True
+        Me.lbl21DATETIMEPIKERreg.Location = New System.Drawing.Point(520, 1143)
+        Me.lbl21DATETIMEPIKERreg.Name = "lbl21DATETIMEPIKERreg"
+        Me.lbl21DATETIMEPIKERreg.Text = "Reg Date"
+        '
         'DATETIMEPIKERreg
         '
-        Me.DATETIMEPIKERreg.Location = New System.Drawing.Point(520, 844)
+        Me.DATETIMEPIKERreg.Location = New System.Drawing.Point(520, 1162)
         Me.DATETIMEPIKERreg.Name = "DATETIMEPIKERreg"
         Me.DATETIMEPIKERreg.Size = New System.Drawing.Size(160, 20)
+        '
+        'lbl21cmbgender
+        '
+        Me.lbl21cmbgender.AutoSize = True
+        Me.lbl21cmbgender.Location = New System.Drawing.Point(690, 1143)
+        Me.lbl21cmbgender.Name = "lbl21cmbgender"
+        Me.lbl21cmbgender.Text = "Sex"
         '
         'cmbgender
         '
         Me.cmbgender.FormattingEnabled = True
-        Me.cmbgender.Location = New System.Drawing.Point(690, 844)
+        Me.cmbgender.Location = New System.Drawing.Point(690, 1162)
         Me.cmbgender.Name = "cmbgender"
         Me.cmbgender.Size = New System.Drawing.Size(160, 21)
         '
         'Label36
         '
-        Me.Label36.Location = New System.Drawing.Point(860, 844)
+        Me.Label36.Location = New System.Drawing.Point(860, 1162)
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(160, 20)
         Me.Label36.Text = ""
         '
+        'lbl21txtweight
+        '
+        Me.lbl21txtweight.AutoSize = True
+        Me.lbl21txtweight.Location = New System.Drawing.Point(10, 1191)
+        Me.lbl21txtweight.Name = "lbl21txtweight"
+        Me.lbl21txtweight.Text = "Weight"
+        '
         'txtweight
         '
-        Me.txtweight.Location = New System.Drawing.Point(10, 874)
+        Me.txtweight.Location = New System.Drawing.Point(10, 1210)
         Me.txtweight.Name = "txtweight"
         Me.txtweight.Size = New System.Drawing.Size(160, 20)
+        '
+        'lbl21cmboccupation
+        '
+        Me.lbl21cmboccupation.AutoSize = True
+        Me.lbl21cmboccupation.Location = New System.Drawing.Point(180, 1191)
+        Me.lbl21cmboccupation.Name = "lbl21cmboccupation"
+        Me.lbl21cmboccupation.Text = "Occupation"
         '
         'cmboccupation
         '
         Me.cmboccupation.FormattingEnabled = True
-        Me.cmboccupation.Location = New System.Drawing.Point(180, 874)
+        Me.cmboccupation.Location = New System.Drawing.Point(180, 1210)
         Me.cmboccupation.Name = "cmboccupation"
         Me.cmboccupation.Size = New System.Drawing.Size(160, 21)
         '
+        'lbl21txtheight
+        '
+        Me.lbl21txtheight.AutoSize = True
+        Me.lbl21txtheight.Location = New System.Drawing.Point(350, 1191)
+        Me.lbl21txtheight.Name = "lbl21txtheight"
+        Me.lbl21txtheight.Text = "Height"
+        '
         'txtheight
         '
-        Me.txtheight.Location = New System.Drawing.Point(350, 874)
+        Me.txtheight.Location = New System.Drawing.Point(350, 1210)
         Me.txtheight.Name = "txtheight"
         Me.txtheight.Size = New System.Drawing.Size(160, 20)
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(520, 874)
+        Me.Label16.Location = New System.Drawing.Point(520, 1210)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(160, 20)
         Me.Label16.Text = ""
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(690, 874)
+        Me.Label15.Location = New System.Drawing.Point(690, 1210)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(160, 20)
         Me.Label15.Text = ""
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(860, 874)
+        Me.Label14.Location = New System.Drawing.Point(860, 1210)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(160, 20)
         Me.Label14.Text = ""
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(10, 904)
+        Me.Label13.Location = New System.Drawing.Point(10, 1258)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(160, 20)
         Me.Label13.Text = ""
         '
+        'lbl21txtmob1
+        '
+        Me.lbl21txtmob1.AutoSize = True
+        Me.lbl21txtmob1.Location = New System.Drawing.Point(180, 1239)
+        Me.lbl21txtmob1.Name = "lbl21txtmob1"
+        Me.lbl21txtmob1.Text = "Mob 1"
+        '
         'txtmob1
         '
-        Me.txtmob1.Location = New System.Drawing.Point(180, 904)
+        Me.txtmob1.Location = New System.Drawing.Point(180, 1258)
         Me.txtmob1.Name = "txtmob1"
         Me.txtmob1.Size = New System.Drawing.Size(160, 20)
         '
+        'lbl21txtaddress2
+        '
+        Me.lbl21txtaddress2.AutoSize = True
+        Me.lbl21txtaddress2.Location = New System.Drawing.Point(350, 1239)
+        Me.lbl21txtaddress2.Name = "lbl21txtaddress2"
+        Me.lbl21txtaddress2.Text = "Address 2"
+        '
         'txtaddress2
         '
-        Me.txtaddress2.Location = New System.Drawing.Point(350, 904)
+        Me.txtaddress2.Location = New System.Drawing.Point(350, 1258)
         Me.txtaddress2.Name = "txtaddress2"
         Me.txtaddress2.Size = New System.Drawing.Size(160, 20)
         '
+        'lbl21txtaddress1
+        '
+        Me.lbl21txtaddress1.AutoSize = True
+        Me.lbl21txtaddress1.Location = New System.Drawing.Point(520, 1239)
+        Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
+        Me.lbl21txtaddress1.Text = "Address 1"
+        '
         'txtaddress1
         '
-        Me.txtaddress1.Location = New System.Drawing.Point(520, 904)
+        Me.txtaddress1.Location = New System.Drawing.Point(520, 1258)
         Me.txtaddress1.Name = "txtaddress1"
         Me.txtaddress1.Size = New System.Drawing.Size(160, 20)
         '
         'Label12
         '
-        Me.Label12.Location = New System.Drawing.Point(690, 904)
+        Me.Label12.Location = New System.Drawing.Point(690, 1258)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(160, 20)
         Me.Label12.Text = ""
         '
+        'lbl21txtnameofrelation
+        '
+        Me.lbl21txtnameofrelation.AutoSize = True
+        Me.lbl21txtnameofrelation.Location = New System.Drawing.Point(860, 1239)
+        Me.lbl21txtnameofrelation.Name = "lbl21txtnameofrelation"
+        Me.lbl21txtnameofrelation.Text = "Relation Name"
+        '
         'txtnameofrelation
         '
-        Me.txtnameofrelation.Location = New System.Drawing.Point(860, 904)
+        Me.txtnameofrelation.Location = New System.Drawing.Point(860, 1258)
         Me.txtnameofrelation.Name = "txtnameofrelation"
         Me.txtnameofrelation.Size = New System.Drawing.Size(160, 20)
+        '
+        'lbl21cmbselectrelation
+        '
+        Me.lbl21cmbselectrelation.AutoSize = True
+        Me.lbl21cmbselectrelation.Location = New System.Drawing.Point(10, 1287)
+        Me.lbl21cmbselectrelation.Name = "lbl21cmbselectrelation"
+        Me.lbl21cmbselectrelation.Text = "Relation"
         '
         'cmbselectrelation
         '
         Me.cmbselectrelation.FormattingEnabled = True
-        Me.cmbselectrelation.Location = New System.Drawing.Point(10, 934)
+        Me.cmbselectrelation.Location = New System.Drawing.Point(10, 1306)
         Me.cmbselectrelation.Name = "cmbselectrelation"
         Me.cmbselectrelation.Size = New System.Drawing.Size(160, 21)
         '
+        'lbl21txtname
+        '
+        Me.lbl21txtname.AutoSize = True
+        Me.lbl21txtname.Location = New System.Drawing.Point(180, 1287)
+        Me.lbl21txtname.Name = "lbl21txtname"
+        Me.lbl21txtname.Text = "Patient Name"
+        '
         'txtname
         '
-        Me.txtname.Location = New System.Drawing.Point(180, 934)
+        Me.txtname.Location = New System.Drawing.Point(180, 1306)
         Me.txtname.Name = "txtname"
         Me.txtname.Size = New System.Drawing.Size(160, 20)
+        '
+        'lbl21cmbcatogryofpatient
+        '
+        Me.lbl21cmbcatogryofpatient.AutoSize = True
+        Me.lbl21cmbcatogryofpatient.Location = New System.Drawing.Point(350, 1287)
+        Me.lbl21cmbcatogryofpatient.Name = "lbl21cmbcatogryofpatient"
+        Me.lbl21cmbcatogryofpatient.Text = "Type of Patient"
         '
         'cmbcatogryofpatient
         '
         Me.cmbcatogryofpatient.FormattingEnabled = True
-        Me.cmbcatogryofpatient.Location = New System.Drawing.Point(350, 934)
+        Me.cmbcatogryofpatient.Location = New System.Drawing.Point(350, 1306)
         Me.cmbcatogryofpatient.Name = "cmbcatogryofpatient"
         Me.cmbcatogryofpatient.Size = New System.Drawing.Size(160, 21)
+        '
+        'lbl21cmbrefby
+        '
+        Me.lbl21cmbrefby.AutoSize = True
+        Me.lbl21cmbrefby.Location = New System.Drawing.Point(520, 1287)
+        Me.lbl21cmbrefby.Name = "lbl21cmbrefby"
+        Me.lbl21cmbrefby.Text = "Ref By"
         '
         'cmbrefby
         '
         Me.cmbrefby.FormattingEnabled = True
-        Me.cmbrefby.Location = New System.Drawing.Point(520, 934)
+        Me.cmbrefby.Location = New System.Drawing.Point(520, 1306)
         Me.cmbrefby.Name = "cmbrefby"
         Me.cmbrefby.Size = New System.Drawing.Size(160, 21)
         '
+        'lbl21txtregno
+        '
+        Me.lbl21txtregno.AutoSize = True
+        Me.lbl21txtregno.Location = New System.Drawing.Point(690, 1287)
+        Me.lbl21txtregno.Name = "lbl21txtregno"
+        Me.lbl21txtregno.Text = "Reg No"
+        '
         'txtregno
         '
-        Me.txtregno.Location = New System.Drawing.Point(690, 934)
+        Me.txtregno.Location = New System.Drawing.Point(690, 1306)
         Me.txtregno.Name = "txtregno"
         '
         'Label79
@@ -750,53 +1143,53 @@ Partial Class registration
         '
         'Label99
         '
-        Me.Label99.Location = New System.Drawing.Point(10, 836)
+        Me.Label99.Location = New System.Drawing.Point(10, 1700)
         Me.Label99.Name = "Label99"
         Me.Label99.Size = New System.Drawing.Size(160, 20)
         Me.Label99.Text = ""
         '
         'RichTextBox1
         '
-        Me.RichTextBox1.Location = New System.Drawing.Point(10, 1176)
+        Me.RichTextBox1.Location = New System.Drawing.Point(10, 2244)
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(330, 90)
         '
         'TextBox13
         '
-        Me.TextBox13.Location = New System.Drawing.Point(180, 836)
+        Me.TextBox13.Location = New System.Drawing.Point(180, 1700)
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.Size = New System.Drawing.Size(160, 20)
         '
         'Label100
         '
-        Me.Label100.Location = New System.Drawing.Point(350, 836)
+        Me.Label100.Location = New System.Drawing.Point(350, 1700)
         Me.Label100.Name = "Label100"
         Me.Label100.Size = New System.Drawing.Size(160, 20)
         Me.Label100.Text = ""
         '
         'TextBox14
         '
-        Me.TextBox14.Location = New System.Drawing.Point(520, 836)
+        Me.TextBox14.Location = New System.Drawing.Point(520, 1700)
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New System.Drawing.Size(160, 20)
         '
         'Label101
         '
-        Me.Label101.Location = New System.Drawing.Point(690, 836)
+        Me.Label101.Location = New System.Drawing.Point(690, 1700)
         Me.Label101.Name = "Label101"
         Me.Label101.Size = New System.Drawing.Size(160, 20)
         Me.Label101.Text = ""
         '
         'Label102
         '
-        Me.Label102.Location = New System.Drawing.Point(860, 836)
+        Me.Label102.Location = New System.Drawing.Point(860, 1700)
         Me.Label102.Name = "Label102"
         Me.Label102.Size = New System.Drawing.Size(160, 20)
         Me.Label102.Text = ""
         '
         'Label103
         '
-        Me.Label103.Location = New System.Drawing.Point(10, 866)
+        Me.Label103.Location = New System.Drawing.Point(10, 1748)
         Me.Label103.Name = "Label103"
         Me.Label103.Size = New System.Drawing.Size(160, 20)
         Me.Label103.Text = ""
@@ -804,13 +1197,13 @@ Partial Class registration
         'ComboBox4
         '
         Me.ComboBox4.FormattingEnabled = True
-        Me.ComboBox4.Location = New System.Drawing.Point(180, 866)
+        Me.ComboBox4.Location = New System.Drawing.Point(180, 1748)
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(160, 21)
         '
         'Label104
         '
-        Me.Label104.Location = New System.Drawing.Point(350, 866)
+        Me.Label104.Location = New System.Drawing.Point(350, 1748)
         Me.Label104.Name = "Label104"
         Me.Label104.Size = New System.Drawing.Size(160, 20)
         Me.Label104.Text = ""
@@ -818,127 +1211,127 @@ Partial Class registration
         'ComboBox5
         '
         Me.ComboBox5.FormattingEnabled = True
-        Me.ComboBox5.Location = New System.Drawing.Point(520, 866)
+        Me.ComboBox5.Location = New System.Drawing.Point(520, 1748)
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(160, 21)
         '
         'TextBox15
         '
-        Me.TextBox15.Location = New System.Drawing.Point(690, 866)
+        Me.TextBox15.Location = New System.Drawing.Point(690, 1748)
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.Size = New System.Drawing.Size(160, 20)
         '
         'ComboBox6
         '
         Me.ComboBox6.FormattingEnabled = True
-        Me.ComboBox6.Location = New System.Drawing.Point(860, 866)
+        Me.ComboBox6.Location = New System.Drawing.Point(860, 1748)
         Me.ComboBox6.Name = "ComboBox6"
         Me.ComboBox6.Size = New System.Drawing.Size(160, 21)
         '
         'ComboBox7
         '
         Me.ComboBox7.FormattingEnabled = True
-        Me.ComboBox7.Location = New System.Drawing.Point(10, 896)
+        Me.ComboBox7.Location = New System.Drawing.Point(10, 1796)
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.Size = New System.Drawing.Size(160, 21)
         '
         'ComboBox8
         '
         Me.ComboBox8.FormattingEnabled = True
-        Me.ComboBox8.Location = New System.Drawing.Point(180, 896)
+        Me.ComboBox8.Location = New System.Drawing.Point(180, 1796)
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Size = New System.Drawing.Size(160, 21)
         '
         'Label105
         '
-        Me.Label105.Location = New System.Drawing.Point(350, 896)
+        Me.Label105.Location = New System.Drawing.Point(350, 1796)
         Me.Label105.Name = "Label105"
         Me.Label105.Size = New System.Drawing.Size(160, 20)
         Me.Label105.Text = ""
         '
         'Label106
         '
-        Me.Label106.Location = New System.Drawing.Point(520, 896)
+        Me.Label106.Location = New System.Drawing.Point(520, 1796)
         Me.Label106.Name = "Label106"
         Me.Label106.Size = New System.Drawing.Size(160, 20)
         Me.Label106.Text = ""
         '
         'TextBox16
         '
-        Me.TextBox16.Location = New System.Drawing.Point(690, 896)
+        Me.TextBox16.Location = New System.Drawing.Point(690, 1796)
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New System.Drawing.Size(160, 20)
         '
         'Label107
         '
-        Me.Label107.Location = New System.Drawing.Point(860, 896)
+        Me.Label107.Location = New System.Drawing.Point(860, 1796)
         Me.Label107.Name = "Label107"
         Me.Label107.Size = New System.Drawing.Size(160, 20)
         Me.Label107.Text = ""
         '
         'Label108
         '
-        Me.Label108.Location = New System.Drawing.Point(10, 926)
+        Me.Label108.Location = New System.Drawing.Point(10, 1844)
         Me.Label108.Name = "Label108"
         Me.Label108.Size = New System.Drawing.Size(160, 20)
         Me.Label108.Text = ""
         '
         'Label109
         '
-        Me.Label109.Location = New System.Drawing.Point(180, 926)
+        Me.Label109.Location = New System.Drawing.Point(180, 1844)
         Me.Label109.Name = "Label109"
         Me.Label109.Size = New System.Drawing.Size(160, 20)
         Me.Label109.Text = ""
         '
         'Label110
         '
-        Me.Label110.Location = New System.Drawing.Point(350, 926)
+        Me.Label110.Location = New System.Drawing.Point(350, 1844)
         Me.Label110.Name = "Label110"
         Me.Label110.Size = New System.Drawing.Size(160, 20)
         Me.Label110.Text = ""
         '
         'Label111
         '
-        Me.Label111.Location = New System.Drawing.Point(520, 926)
+        Me.Label111.Location = New System.Drawing.Point(520, 1844)
         Me.Label111.Name = "Label111"
         Me.Label111.Size = New System.Drawing.Size(160, 20)
         Me.Label111.Text = ""
         '
         'PictureBox3
         '
-        Me.PictureBox3.Location = New System.Drawing.Point(350, 1176)
+        Me.PictureBox3.Location = New System.Drawing.Point(350, 2244)
         Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(160, 120)
         '
         'TextBox17
         '
-        Me.TextBox17.Location = New System.Drawing.Point(690, 926)
+        Me.TextBox17.Location = New System.Drawing.Point(690, 1844)
         Me.TextBox17.Name = "TextBox17"
         Me.TextBox17.Size = New System.Drawing.Size(160, 20)
         '
         'TextBox18
         '
-        Me.TextBox18.Location = New System.Drawing.Point(860, 926)
+        Me.TextBox18.Location = New System.Drawing.Point(860, 1844)
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.Size = New System.Drawing.Size(160, 20)
         '
         'ComboBox9
         '
         Me.ComboBox9.FormattingEnabled = True
-        Me.ComboBox9.Location = New System.Drawing.Point(10, 956)
+        Me.ComboBox9.Location = New System.Drawing.Point(10, 1892)
         Me.ComboBox9.Name = "ComboBox9"
         Me.ComboBox9.Size = New System.Drawing.Size(160, 21)
         '
         'Label112
         '
-        Me.Label112.Location = New System.Drawing.Point(180, 956)
+        Me.Label112.Location = New System.Drawing.Point(180, 1892)
         Me.Label112.Name = "Label112"
         Me.Label112.Size = New System.Drawing.Size(160, 20)
         Me.Label112.Text = ""
         '
         'Label113
         '
-        Me.Label113.Location = New System.Drawing.Point(350, 956)
+        Me.Label113.Location = New System.Drawing.Point(350, 1892)
         Me.Label113.Name = "Label113"
         Me.Label113.Size = New System.Drawing.Size(160, 20)
         Me.Label113.Text = ""
@@ -946,26 +1339,26 @@ Partial Class registration
         'ComboBox10
         '
         Me.ComboBox10.FormattingEnabled = True
-        Me.ComboBox10.Location = New System.Drawing.Point(520, 956)
+        Me.ComboBox10.Location = New System.Drawing.Point(520, 1892)
         Me.ComboBox10.Name = "ComboBox10"
         Me.ComboBox10.Size = New System.Drawing.Size(160, 21)
         '
         'Label114
         '
-        Me.Label114.Location = New System.Drawing.Point(690, 956)
+        Me.Label114.Location = New System.Drawing.Point(690, 1892)
         Me.Label114.Name = "Label114"
         Me.Label114.Size = New System.Drawing.Size(160, 20)
         Me.Label114.Text = ""
         '
         'DateTimePicker3
         '
-        Me.DateTimePicker3.Location = New System.Drawing.Point(860, 956)
+        Me.DateTimePicker3.Location = New System.Drawing.Point(860, 1892)
         Me.DateTimePicker3.Name = "DateTimePicker3"
         Me.DateTimePicker3.Size = New System.Drawing.Size(160, 20)
         '
         'Label115
         '
-        Me.Label115.Location = New System.Drawing.Point(10, 986)
+        Me.Label115.Location = New System.Drawing.Point(10, 1940)
         Me.Label115.Name = "Label115"
         Me.Label115.Size = New System.Drawing.Size(160, 20)
         Me.Label115.Text = ""
@@ -973,222 +1366,229 @@ Partial Class registration
         'ComboBox11
         '
         Me.ComboBox11.FormattingEnabled = True
-        Me.ComboBox11.Location = New System.Drawing.Point(180, 986)
+        Me.ComboBox11.Location = New System.Drawing.Point(180, 1940)
         Me.ComboBox11.Name = "ComboBox11"
         Me.ComboBox11.Size = New System.Drawing.Size(160, 21)
         '
         'Label116
         '
-        Me.Label116.Location = New System.Drawing.Point(350, 986)
+        Me.Label116.Location = New System.Drawing.Point(350, 1940)
         Me.Label116.Name = "Label116"
         Me.Label116.Size = New System.Drawing.Size(160, 20)
         Me.Label116.Text = ""
         '
+        'lbl21TextBox19
+        '
+        Me.lbl21TextBox19.AutoSize = True
+        Me.lbl21TextBox19.Location = New System.Drawing.Point(520, 1925)
+        Me.lbl21TextBox19.Name = "lbl21TextBox19"
+        Me.lbl21TextBox19.Text = "Edit Ch/DD No"
+        '
         'TextBox19
         '
-        Me.TextBox19.Location = New System.Drawing.Point(520, 986)
+        Me.TextBox19.Location = New System.Drawing.Point(520, 1940)
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.Size = New System.Drawing.Size(160, 20)
         '
         'ComboBox12
         '
         Me.ComboBox12.FormattingEnabled = True
-        Me.ComboBox12.Location = New System.Drawing.Point(690, 986)
+        Me.ComboBox12.Location = New System.Drawing.Point(690, 1940)
         Me.ComboBox12.Name = "ComboBox12"
         Me.ComboBox12.Size = New System.Drawing.Size(160, 21)
         '
         'TextBox20
         '
-        Me.TextBox20.Location = New System.Drawing.Point(860, 986)
+        Me.TextBox20.Location = New System.Drawing.Point(860, 1940)
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New System.Drawing.Size(160, 20)
         '
         'Label117
         '
-        Me.Label117.Location = New System.Drawing.Point(10, 1016)
+        Me.Label117.Location = New System.Drawing.Point(10, 1988)
         Me.Label117.Name = "Label117"
         Me.Label117.Size = New System.Drawing.Size(160, 20)
         Me.Label117.Text = ""
         '
         'Label118
         '
-        Me.Label118.Location = New System.Drawing.Point(180, 1016)
+        Me.Label118.Location = New System.Drawing.Point(180, 1988)
         Me.Label118.Name = "Label118"
         Me.Label118.Size = New System.Drawing.Size(160, 20)
         Me.Label118.Text = ""
         '
         'Label119
         '
-        Me.Label119.Location = New System.Drawing.Point(350, 1016)
+        Me.Label119.Location = New System.Drawing.Point(350, 1988)
         Me.Label119.Name = "Label119"
         Me.Label119.Size = New System.Drawing.Size(160, 20)
         Me.Label119.Text = ""
         '
         'Label120
         '
-        Me.Label120.Location = New System.Drawing.Point(520, 1016)
+        Me.Label120.Location = New System.Drawing.Point(520, 1988)
         Me.Label120.Name = "Label120"
         Me.Label120.Size = New System.Drawing.Size(160, 20)
         Me.Label120.Text = ""
         '
         'TextBox21
         '
-        Me.TextBox21.Location = New System.Drawing.Point(690, 1016)
+        Me.TextBox21.Location = New System.Drawing.Point(690, 1988)
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.Size = New System.Drawing.Size(160, 20)
         '
         'TextBox22
         '
-        Me.TextBox22.Location = New System.Drawing.Point(860, 1016)
+        Me.TextBox22.Location = New System.Drawing.Point(860, 1988)
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(160, 20)
         '
         'TextBox23
         '
-        Me.TextBox23.Location = New System.Drawing.Point(10, 1046)
+        Me.TextBox23.Location = New System.Drawing.Point(10, 2036)
         Me.TextBox23.Name = "TextBox23"
         Me.TextBox23.Size = New System.Drawing.Size(160, 20)
         '
         'Label121
         '
-        Me.Label121.Location = New System.Drawing.Point(180, 1046)
+        Me.Label121.Location = New System.Drawing.Point(180, 2036)
         Me.Label121.Name = "Label121"
         Me.Label121.Size = New System.Drawing.Size(160, 20)
         Me.Label121.Text = ""
         '
         'TextBox24
         '
-        Me.TextBox24.Location = New System.Drawing.Point(350, 1046)
+        Me.TextBox24.Location = New System.Drawing.Point(350, 2036)
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox24.Size = New System.Drawing.Size(160, 20)
         '
         'ComboBox13
         '
         Me.ComboBox13.FormattingEnabled = True
-        Me.ComboBox13.Location = New System.Drawing.Point(520, 1046)
+        Me.ComboBox13.Location = New System.Drawing.Point(520, 2036)
         Me.ComboBox13.Name = "ComboBox13"
         Me.ComboBox13.Size = New System.Drawing.Size(160, 21)
         '
         'TextBox25
         '
-        Me.TextBox25.Location = New System.Drawing.Point(690, 1046)
+        Me.TextBox25.Location = New System.Drawing.Point(690, 2036)
         Me.TextBox25.Name = "TextBox25"
         Me.TextBox25.Size = New System.Drawing.Size(160, 20)
         '
         'ComboBox14
         '
         Me.ComboBox14.FormattingEnabled = True
-        Me.ComboBox14.Location = New System.Drawing.Point(860, 1046)
+        Me.ComboBox14.Location = New System.Drawing.Point(860, 2036)
         Me.ComboBox14.Name = "ComboBox14"
         Me.ComboBox14.Size = New System.Drawing.Size(160, 21)
         '
         'ComboBox15
         '
         Me.ComboBox15.FormattingEnabled = True
-        Me.ComboBox15.Location = New System.Drawing.Point(10, 1076)
+        Me.ComboBox15.Location = New System.Drawing.Point(10, 2084)
         Me.ComboBox15.Name = "ComboBox15"
         Me.ComboBox15.Size = New System.Drawing.Size(160, 21)
         '
         'TextBox26
         '
-        Me.TextBox26.Location = New System.Drawing.Point(180, 1076)
+        Me.TextBox26.Location = New System.Drawing.Point(180, 2084)
         Me.TextBox26.Name = "TextBox26"
         Me.TextBox26.Size = New System.Drawing.Size(160, 20)
         '
         'ComboBox16
         '
         Me.ComboBox16.FormattingEnabled = True
-        Me.ComboBox16.Location = New System.Drawing.Point(350, 1076)
+        Me.ComboBox16.Location = New System.Drawing.Point(350, 2084)
         Me.ComboBox16.Name = "ComboBox16"
         Me.ComboBox16.Size = New System.Drawing.Size(160, 21)
         '
         'Label122
         '
-        Me.Label122.Location = New System.Drawing.Point(520, 1076)
+        Me.Label122.Location = New System.Drawing.Point(520, 2084)
         Me.Label122.Name = "Label122"
         Me.Label122.Size = New System.Drawing.Size(160, 20)
         Me.Label122.Text = ""
         '
         'Label123
         '
-        Me.Label123.Location = New System.Drawing.Point(690, 1076)
+        Me.Label123.Location = New System.Drawing.Point(690, 2084)
         Me.Label123.Name = "Label123"
         Me.Label123.Size = New System.Drawing.Size(160, 20)
         Me.Label123.Text = ""
         '
         'Label124
         '
-        Me.Label124.Location = New System.Drawing.Point(860, 1076)
+        Me.Label124.Location = New System.Drawing.Point(860, 2084)
         Me.Label124.Name = "Label124"
         Me.Label124.Size = New System.Drawing.Size(160, 20)
         Me.Label124.Text = ""
         '
         'Label125
         '
-        Me.Label125.Location = New System.Drawing.Point(10, 1106)
+        Me.Label125.Location = New System.Drawing.Point(10, 2132)
         Me.Label125.Name = "Label125"
         Me.Label125.Size = New System.Drawing.Size(160, 20)
         Me.Label125.Text = ""
         '
         'Label126
         '
-        Me.Label126.Location = New System.Drawing.Point(180, 1106)
+        Me.Label126.Location = New System.Drawing.Point(180, 2132)
         Me.Label126.Name = "Label126"
         Me.Label126.Size = New System.Drawing.Size(160, 20)
         Me.Label126.Text = ""
         '
         'Label127
         '
-        Me.Label127.Location = New System.Drawing.Point(350, 1106)
+        Me.Label127.Location = New System.Drawing.Point(350, 2132)
         Me.Label127.Name = "Label127"
         Me.Label127.Size = New System.Drawing.Size(160, 20)
         Me.Label127.Text = ""
         '
         'Label128
         '
-        Me.Label128.Location = New System.Drawing.Point(520, 1106)
+        Me.Label128.Location = New System.Drawing.Point(520, 2132)
         Me.Label128.Name = "Label128"
         Me.Label128.Size = New System.Drawing.Size(160, 20)
         Me.Label128.Text = ""
         '
         'Label129
         '
-        Me.Label129.Location = New System.Drawing.Point(690, 1106)
+        Me.Label129.Location = New System.Drawing.Point(690, 2132)
         Me.Label129.Name = "Label129"
         Me.Label129.Size = New System.Drawing.Size(160, 20)
         Me.Label129.Text = ""
         '
         'Label130
         '
-        Me.Label130.Location = New System.Drawing.Point(860, 1106)
+        Me.Label130.Location = New System.Drawing.Point(860, 2132)
         Me.Label130.Name = "Label130"
         Me.Label130.Size = New System.Drawing.Size(160, 20)
         Me.Label130.Text = ""
         '
         'Label131
         '
-        Me.Label131.Location = New System.Drawing.Point(10, 1136)
+        Me.Label131.Location = New System.Drawing.Point(10, 2180)
         Me.Label131.Name = "Label131"
         Me.Label131.Size = New System.Drawing.Size(160, 20)
         Me.Label131.Text = ""
         '
         'Label132
         '
-        Me.Label132.Location = New System.Drawing.Point(180, 1136)
+        Me.Label132.Location = New System.Drawing.Point(180, 2180)
         Me.Label132.Name = "Label132"
         Me.Label132.Size = New System.Drawing.Size(160, 20)
         Me.Label132.Text = ""
         '
         'lblregnew
         '
-        Me.lblregnew.Location = New System.Drawing.Point(350, 1136)
+        Me.lblregnew.Location = New System.Drawing.Point(350, 2180)
         Me.lblregnew.Name = "lblregnew"
         Me.lblregnew.Size = New System.Drawing.Size(160, 20)
         Me.lblregnew.Text = "regnew"
         '
         'DataGridView2showregdetails
         '
-        Me.DataGridView2showregdetails.Location = New System.Drawing.Point(520, 1176)
+        Me.DataGridView2showregdetails.Location = New System.Drawing.Point(520, 2244)
         Me.DataGridView2showregdetails.Name = "DataGridView2showregdetails"
         Me.DataGridView2showregdetails.Size = New System.Drawing.Size(500, 180)
     End Sub
@@ -1214,7 +1614,7 @@ Partial Class registration
         '
         'TabControl1
         '
-        Me.TabControl1.Size = New System.Drawing.Size(1038, 1134)
+        Me.TabControl1.Size = New System.Drawing.Size(1038, 1530)
         '
         'grouppatientprevies
         '
@@ -1371,6 +1771,56 @@ Partial Class registration
         Me.Controls.Add(Me.Label141le)
         Me.Controls.Add(Me.txtlefteye)
         Me.Controls.Add(Me.TabControl1)
+        Me.TabPage1.Controls.Add(Me.lbl21txtregno)
+        Me.TabPage1.Controls.Add(Me.lbl21cmbrefby)
+        Me.TabPage1.Controls.Add(Me.lbl21cmbcatogryofpatient)
+        Me.TabPage1.Controls.Add(Me.lbl21txtname)
+        Me.TabPage1.Controls.Add(Me.lbl21cmbselectrelation)
+        Me.TabPage1.Controls.Add(Me.lbl21txtnameofrelation)
+        Me.TabPage1.Controls.Add(Me.lbl21txtaddress1)
+        Me.TabPage1.Controls.Add(Me.lbl21txtaddress2)
+        Me.TabPage1.Controls.Add(Me.lbl21txtcity)
+        Me.TabPage1.Controls.Add(Me.lbl21txtstate)
+        Me.TabPage1.Controls.Add(Me.lbl21txtmob1)
+        Me.TabPage1.Controls.Add(Me.lbl21txtmob2)
+        Me.TabPage1.Controls.Add(Me.lbl21cmboccupation)
+        Me.TabPage1.Controls.Add(Me.lbl21datetimetxtdateofbirth)
+        Me.TabPage1.Controls.Add(Me.lbl21txtyear)
+        Me.TabPage1.Controls.Add(Me.lbl21cmbgender)
+        Me.TabPage1.Controls.Add(Me.lbl21txtheight)
+        Me.TabPage1.Controls.Add(Me.lbl21txtweight)
+        Me.TabPage1.Controls.Add(Me.lbl21txtremarks)
+        Me.TabPage1.Controls.Add(Me.lbl21txtpaidfee)
+        Me.TabPage1.Controls.Add(Me.lbl21txtrefroomno)
+        Me.TabPage1.Controls.Add(Me.lbl21cmbconsltantby)
+        Me.TabPage1.Controls.Add(Me.lbl21cmbpatienttype)
+        Me.TabPage1.Controls.Add(Me.lbl21txtbarcode)
+        Me.TabPage1.Controls.Add(Me.lbl21txtno)
+        Me.TabPage1.Controls.Add(Me.lbl21cmbmarotalstatus)
+        Me.TabPage1.Controls.Add(Me.lbl21txtspo2)
+        Me.TabPage1.Controls.Add(Me.lbl21txtprbpm)
+        Me.TabPage1.Controls.Add(Me.lbl21cmbtitle)
+        Me.TabPage1.Controls.Add(Me.lbl21cmbcountryname)
+        Me.TabPage1.Controls.Add(Me.lbl21txtmanualregno)
+        Me.Controls.Add(Me.lbl21txtcashpay)
+        Me.Controls.Add(Me.lbl21txtotherpay)
+        Me.Controls.Add(Me.lbl21cmbbank)
+        Me.Controls.Add(Me.lbl21txtchddno)
+        Me.TabPage1.Controls.Add(Me.lbl21txtbillno)
+        Me.TabPage1.Controls.Add(Me.lbl21txtmonth)
+        Me.TabPage1.Controls.Add(Me.lbl21txtdays)
+        Me.Controls.Add(Me.lbl21txtrighteye)
+        Me.Controls.Add(Me.lbl21txtlefteye)
+        Me.Controls.Add(Me.lbl21txtdiscountamt)
+        Me.Controls.Add(Me.lbl21txtdisper)
+        Me.TabPage1.Controls.Add(Me.lbl21DATETIMEPIKERreg)
+        Me.Controls.Add(Me.lbl21txtduesamt)
+        Me.TabPage1.Controls.Add(Me.lbl21DateTimePicker1validupto)
+        Me.grouppatientprevies.Controls.Add(Me.lbl21cmbregprevies)
+        Me.grouppatientprevies.Controls.Add(Me.lbl21DateTimePicker2pre)
+        Me.grouppatientprevies.Controls.Add(Me.lbl21txttotaldays)
+        Me.Controls.Add(Me.lbl21TextBox19)
+        Me.TabPage1.Controls.Add(Me.lbl21lblregtime)
         Me.Name = "registration"
         Me.Text = "registration"
         Me.TabControl1.ResumeLayout(False)
@@ -1411,4 +1861,54 @@ Partial Class registration
         Me.PerformLayout()
     End Sub
 
+    Friend WithEvents lbl21txtregno As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbrefby As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbcatogryofpatient As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtname As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbselectrelation As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtnameofrelation As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtaddress1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtaddress2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcity As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtstate As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtmob1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtmob2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmboccupation As System.Windows.Forms.Label
+    Friend WithEvents lbl21datetimetxtdateofbirth As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtyear As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbgender As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtheight As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtweight As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtremarks As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtpaidfee As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtrefroomno As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbconsltantby As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbpatienttype As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtbarcode As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtno As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbmarotalstatus As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtspo2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtprbpm As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbtitle As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbcountryname As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtmanualregno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtcashpay As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtotherpay As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbbank As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtchddno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtbillno As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtmonth As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtdays As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtrighteye As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtlefteye As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtdiscountamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtdisper As System.Windows.Forms.Label
+    Friend WithEvents lbl21DATETIMEPIKERreg As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtduesamt As System.Windows.Forms.Label
+    Friend WithEvents lbl21DateTimePicker1validupto As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbregprevies As System.Windows.Forms.Label
+    Friend WithEvents lbl21DateTimePicker2pre As System.Windows.Forms.Label
+    Friend WithEvents lbl21txttotaldays As System.Windows.Forms.Label
+    Friend WithEvents lbl21TextBox19 As System.Windows.Forms.Label
+    Friend WithEvents lbl21lblregtime As System.Windows.Forms.Label
 End Class
