@@ -1477,7 +1477,7 @@ Partial Class Change_Password
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(96, 25)
         Me.Label15.TabIndex = 27
-        Me.Label15.Text = "Label15"
+        Me.Label15.Text = "--"
         '
         'Label22
         '
@@ -1695,6 +1695,7 @@ Partial Class Change_Password
         Me.TextBox5.PasswordChar = Global.Microsoft.VisualBasic.ChrW(43)
         Me.TextBox5.Size = New System.Drawing.Size(199, 29)
         Me.TextBox5.TabIndex = 21
+        Me.TextBox5.Visible = False
         '
         'GroupBox7
         '
@@ -1828,6 +1829,7 @@ Partial Class Change_Password
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(91, 20)
         Me.Label31.TabIndex = 7
+        Me.Label31.Visible = False
         Me.Label31.Text = "Password:"
         '
         'TextBox6
@@ -1840,6 +1842,7 @@ Partial Class Change_Password
         Me.TextBox6.PasswordChar = Global.Microsoft.VisualBasic.ChrW(43)
         Me.TextBox6.Size = New System.Drawing.Size(216, 29)
         Me.TextBox6.TabIndex = 6
+        Me.TextBox6.Visible = False
         '
         'Button14
         '
@@ -1848,6 +1851,7 @@ Partial Class Change_Password
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(97, 36)
         Me.Button14.TabIndex = 5
+        Me.Button14.Visible = False
         Me.Button14.Text = "Save"
         Me.Button14.UseVisualStyleBackColor = False
         '

@@ -186,6 +186,72 @@ Partial Public Class Change_Password
         End Try
     End Sub
 
+    ' The rights boxes of the User Setting tab by the userlock column that userlocksetting saves
+    ' each one into (a ticked box is a locked right, 1).
+    Function rights() As Dictionary(Of String, CheckBox)
+        rights = New Dictionary(Of String, CheckBox) From {{"regn", chkregentry}, {"regu", chkregupdate}, {"regd", chkregdelete}, {"moneyn", chkmoneyent}, {"moneyu", chkmoneyupdate}, {"moneyd", chkmoneydel}, {"regreceivefeeamt", chkfeereceiveamt}, {"dischargeentry", ckhdischargeentry}, {"dischargeupdate", chkdischargeupdate}, {"dischargedel", chkdischargedelete}, {"testnamenew", chktestnameentry}, {"testnameupdate", chktestupdate}, {"testnamedel", chktestdelete}, {"samplenew", chksampleentry}, {"sampleupdate", chksampleupdate}, {"sampledel", chksampledelete}, {"ipdnew", chkipdentry}, {"ipdupdate", chkipdupdate}, {"ipddel", chkipddelete}, {"feeentry", chkfeeentry}, {"feeupdate", chkfeeupdate}, {"feedelete", chkfeedel}, {"diagnosisentry", chkdiaentry}, {"diagnosisupdate", chkdiaupdate}, {"diagnosisdel", chkdiadel}, {"regdatelock", chkreddatelock}, {"hospitalinmedicinelock", chkmedicinehospital}, {"entrydatelock", chksaledatelock}, {"saledelmed", CheckBox2}, {"saleupdatemed", chksaleupdatemed}, {"purdelmed", CheckBox3}, {"purupdatemed", chkpurupdatemed}, {"receiptdelmed", CheckBox4}, {"recupdatemed", chkreceiptupdatemed}, {"voucherdelmed", CheckBox5}, {"vouupdatemed", chkvoucherupdatemed}, {"dailycollectionhos", chkdailycollection}, {"openinglock", chkopeninglock}, {"lockdatesamplevourec", chkalldatelock}, {"opticalbillupdate", chkopticalupdate}, {"opticalbilldelete", chkopticaldel}, {"hosnamechangeold", chkoldpatientname}}
+    End Function
+
+    ' Show: the admin picked in "Select admin" with its password (a user made as "user" is no
+    ' admin); then the rights saved for the user in "Select User" are shown ticked, and the user's
+    ' software type beside "Software Type:".
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        Try
+            If userfound(ComboBox4.Text, TextBox4.Text) = False Then
+                MsgBox("User Id or Password is incorrect")
+                Return
+            End If
+            cmd = New OleDbCommand("select usertype from userlock where username=?", cnt)
+            cmd.Parameters.AddWithValue("@username", ComboBox4.Text)
+            reader = cmd.ExecuteReader
+            Dim usertype As String = ""
+            While reader.Read
+                usertype = reader(0) & ""
+            End While
+            reader.Close()
+            If usertype = "user" Then
+                MsgBox("<-- Sorry Please Contact Admin -->")
+                Return
+            End If
+            cmd = New OleDbCommand("select type from login where username=?", cnt)
+            cmd.Parameters.AddWithValue("@username", ComboBox2.Text)
+            reader = cmd.ExecuteReader
+            Label15.Text = "--"
+            While reader.Read
+                Label15.Text = reader(0) & ""
+            End While
+            reader.Close()
+            Dim boxes = rights()
+            cmd = New OleDbCommand("select " & String.Join(",", boxes.Keys) & " from userlock where username=?", cnt)
+            cmd.Parameters.AddWithValue("@username", ComboBox2.Text)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                For Each rightbox In boxes
+                    rightbox.Value.Checked = Val(reader(rightbox.Key) & "") = 1
+                Next
+            End While
+            reader.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ' Lock One Time: every right of the user in "Select User" locked at once, saved as User
+    ' Setting's Save saves them.
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        For Each rightbox In rights().Values
+            rightbox.Checked = True
+        Next
+        Button8_Click(sender, e)
+    End Sub
+
+    ' Enter in the admin box moves on, as in the user box.
+    Private Sub ComboBox4_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox4.KeyDown
+        If e.KeyCode = Keys.Return Then
+            SendKeys.Send("{tab}")
+        End If
+    End Sub
+
     Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click, Button4.Click, Button5.Click, Button7.Click, Button9.Click, Button12.Click, Button17.Click
         Me.Close()
     End Sub

@@ -50,7 +50,7 @@ Partial Class serviceform
         Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "serviceform"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "serviceform"
+        Me.Text = "Service Work"
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
         Me.ResumeLayout(False)

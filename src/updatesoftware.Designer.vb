@@ -10,6 +10,7 @@ Partial Class updatesoftware
         Me.components = New System.ComponentModel.Container()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.lbl21TextBox1 = New System.Windows.Forms.Label()
         Me.Button7 = New System.Windows.Forms.Button()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.Button8 = New System.Windows.Forms.Button()
@@ -35,11 +36,18 @@ Partial Class updatesoftware
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
         '
+        'lbl21TextBox1
+        '
+        Me.lbl21TextBox1.AutoSize = True
+        Me.lbl21TextBox1.Location = New System.Drawing.Point(10, 113)
+        Me.lbl21TextBox1.Name = "lbl21TextBox1"
+        Me.lbl21TextBox1.Text = "Program Folder"
+        '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(10, 8)
+        Me.TextBox1.Location = New System.Drawing.Point(10, 127)
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox1.Size = New System.Drawing.Size(500, 20)
         Me.TextBox1.TabIndex = 0
         '
         'Button7
@@ -198,6 +206,7 @@ Partial Class updatesoftware
         Me.Button12.TabIndex = 17
         Me.Button12.Text = "Button12"
         Me.Button12.UseVisualStyleBackColor = True
+        Me.Button12.Visible = False
         '
         'Button20
         '
@@ -207,6 +216,7 @@ Partial Class updatesoftware
         Me.Button20.TabIndex = 18
         Me.Button20.Text = "Button20"
         Me.Button20.UseVisualStyleBackColor = True
+        Me.Button20.Visible = False
         '
         'Button5
         '
@@ -216,6 +226,7 @@ Partial Class updatesoftware
         Me.Button5.TabIndex = 19
         Me.Button5.Text = "Button5"
         Me.Button5.UseVisualStyleBackColor = True
+        Me.Button5.Visible = False
         '
         'Button6
         '
@@ -225,6 +236,7 @@ Partial Class updatesoftware
         Me.Button6.TabIndex = 20
         Me.Button6.Text = "Button6"
         Me.Button6.UseVisualStyleBackColor = True
+        Me.Button6.Visible = False
         '
         'ComboBox1
         '
@@ -233,6 +245,7 @@ Partial Class updatesoftware
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox1.TabIndex = 21
+        Me.ComboBox1.Visible = False
         '
         'updatesoftware
         '
@@ -263,13 +276,15 @@ Partial Class updatesoftware
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Button7)
         Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.lbl21TextBox1)
         Me.Name = "updatesoftware"
-        Me.Text = "updatesoftware"
+        Me.Text = "Software Setup"
         Me.GroupBox1.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
     Friend WithEvents lbl21TextBox2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21TextBox1 As System.Windows.Forms.Label
 
     Private components As System.ComponentModel.IContainer
     Friend WithEvents Button3 As System.Windows.Forms.Button
