@@ -536,7 +536,7 @@ Partial Class newjobentry
         '
         Me.ckhqrcode.Location = New System.Drawing.Point(752, 336)
         Me.ckhqrcode.Name = "ckhqrcode"
-        Me.ckhqrcode.Size = New System.Drawing.Size(205, 24)
+        Me.ckhqrcode.Size = New System.Drawing.Size(175, 24)
         Me.ckhqrcode.TabIndex = 32
         Me.ckhqrcode.Text = "UPI Payment QR Code"
         Me.ckhqrcode.UseVisualStyleBackColor = True
@@ -545,7 +545,7 @@ Partial Class newjobentry
         '
         Me.ckhqrcodebilldetails.Location = New System.Drawing.Point(752, 360)
         Me.ckhqrcodebilldetails.Name = "ckhqrcodebilldetails"
-        Me.ckhqrcodebilldetails.Size = New System.Drawing.Size(205, 24)
+        Me.ckhqrcodebilldetails.Size = New System.Drawing.Size(175, 24)
         Me.ckhqrcodebilldetails.TabIndex = 33
         Me.ckhqrcodebilldetails.Text = "Bill Details QR Code"
         Me.ckhqrcodebilldetails.UseVisualStyleBackColor = True
