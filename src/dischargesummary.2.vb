@@ -147,6 +147,7 @@ Partial Public Class dischargesummary
             ' This line runs only after a confirmed save, so the new entry number appears in the
             ' list without a reload.
             cmbentryno.Items.Add(cmbentryno.Text)
+            cmbentryno.Text = Val(cmbentryno.Text) + 1
         End If
 
     End Sub

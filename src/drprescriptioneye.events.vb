@@ -19,6 +19,14 @@ Partial Public Class drprescriptioneye
                     cmd.Parameters.AddWithValue("?", value)
                 Next
                 cmd.ExecuteNonQuery()
+            Else
+                ' An old patient's visit takes the next visit number, as Button1 takes it.
+                cmd = New OleDbCommand("select max(opdidno)+1 from opd", cnt)
+                reader = cmd.ExecuteReader
+                While reader.Read
+                    If IsDBNull(reader(0)) Then txtentryno.Text = 1 Else txtentryno.Text = reader(0)
+                End While
+                reader.Close()
             End If
             cmd = New OleDbCommand("insert into opd (opdidno,idnumber) values (?,?)", cnt)
             cmd.Parameters.AddWithValue("?", txtentryno.Text)
