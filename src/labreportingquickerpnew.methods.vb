@@ -14,20 +14,20 @@ Partial Class labreportingquickerpnew
 
     ''' <summary>
     ''' Adds the parameters of every confirmed test (DataGridView1confirmtest) to DataGridView1result
-    ''' from testnameerp, with the normal range for the patient's gender.
+    ''' as the test master keeps them (testname, its parameters in testnamedetail, in their order),
+    ''' and names the report by the first booked test (lblnexttest, saved as the report's test).
     ''' </summary>
     Sub newaddtest()
-        Dim n As Integer = 6
-        If UCase(cmbgender.Text).StartsWith("F") Then n = 9
         For t As Integer = 0 To DataGridView1confirmtest.Rows.Count - 1
-            cmd = New OleDb.OleDbCommand("select * from testnameerp where testgroupname=? order by ascno asc", cnt)
+            cmd = New OleDb.OleDbCommand("select d.parameter,d.normalvalue,d.lowervalue,d.uppervalue,d.unit,d.parameter2print,d.remarks from testnamedetail d,testname t where d.testid=t.testid and t.testname=? order by d.ascno asc", cnt)
             cmd.Parameters.AddWithValue("?", "" & DataGridView1confirmtest.Rows(t).Cells(0).Value)
             reader = cmd.ExecuteReader
             While reader.Read
-                DataGridView1result.Rows.Add(reader(3), reader(n), reader(5), cmbsampleentryno.Text, DataGridView1confirmtest.Rows(t).Cells(2).Value, cmbregno.Text, reader(n + 1), reader(n + 2), reader(4), 0, reader(4), 0, 0, 0, 0, 0, 0, reader(2))
+                DataGridView1result.Rows.Add(reader(0) & "", reader(1) & "", "", cmbsampleentryno.Text, DataGridView1confirmtest.Rows(t).Cells(2).Value, cmbregno.Text, reader(2) & "", reader(3) & "", reader(4) & "", 0, reader(5) & "", 0, 0, 0, 0, reader(6) & "", 0, DataGridView1confirmtest.Rows(t).Cells(0).Value)
             End While
             reader.Close()
         Next
+        If DataGridView1confirmtest.Rows.Count > 0 Then lblnexttest.Text = "" & DataGridView1confirmtest.Rows(0).Cells(0).Value
     End Sub
 
 End Class

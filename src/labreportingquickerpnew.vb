@@ -204,6 +204,9 @@ Partial Public Class labreportingquickerpnew
                 DateTimePicker1.Text = DataGridView1testbooking.CurrentRow.Cells(3).Value
                 txtnameoftest.Text = DataGridView1testbooking.CurrentRow.Cells(10).Value
                 txtmobileno.Text = DataGridView1testbooking.CurrentRow.Cells(8).Value
+                ' The booked tests of the sample picked are listed and their parameters put in the result grid.
+                cmbsampleentryno.Text = DataGridView1testbooking.CurrentRow.Cells(0).Value
+                Button9_Click(sender, e)
                 ' The next report number is read again here, so reports saved after the form
                 ' opened are counted.
                 cmd = New OleDbCommand("select max(reportregno)+1 from newtestdonereport", cnt)

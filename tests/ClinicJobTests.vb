@@ -62,4 +62,81 @@ Public Class ClinicJobTests
         Assert.Equal("FEVER 1", data.Sql("select Diagnosis from dischargesummary where entryno=2 and regno='2'"))
         Assert.Equal("3", f.cmbentryno.Text)
     End Sub
+    ' The admitted patients' dues shown, printed through the report viewer and exported to Excel.
+    <Fact>
+    Public Sub AdmittedReportIsPrintedAndExported()
+        Admit("RAVI KUMAR", "SITA DEVI")
+        Dim xf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "IPD_ADMIT_REPORT.xlsx")
+        Directory.CreateDirectory(Path.GetDirectoryName(xf))
+        If File.Exists(xf) Then File.Delete(xf)
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.IPDSERVICEADMITREPORTToolStripMenuItem.PerformClick()
+        Dim f = fs.ipdadmitreport
+        Assert.Equal(2, f.ComboBox1.Items.Count)
+        f.Button1.PerformClick()
+        f.Button2.PerformClick()
+        Assert.Equal("ipdadmitreport", fs.printshow.Label1printshow.Text)
+        Assert.True(fs.printshow.Visible)
+        Assert.Equal(2L, data.Sql("select count(*) from reporta"))
+        Assert.Equal("SITA DEVI", data.Sql("select r6 from reporta where r7='2'"))
+        f.btnok.PerformClick()
+        Assert.Contains("Export Successfull-> IPD ADMIT REPORT", data.Messages)
+        Assert.True(File.Exists(xf))
+        File.Delete(xf)
+    End Sub
+
+    ' Two patients' booked tests listed from the test master, each result saved under its test.
+    <Fact>
+    Public Sub QuickReportsSaveEachBookedTest()
+        For Each t In {"1, 'HAEMOGLOBIN', 'HB'", "2, 'BLOOD SUGAR', 'BSF'"}
+            data.Sql("insert into testname values (" & t & ", 150, '0', 150, 'HAEMATOLOGY', '', 'HAEMATOLOGY', '', 'testreport')")
+            data.Sql("insert into testnamedetail (parameter, normalvalue, testid, lowervalue, uppervalue, unit, ascno, parameter2print, remarks, remarks2, savepametertestname) values (" & t.Split(","c)(1) & ", '10 - 20', " & t.Split(","c)(0) & ", '10', '20', 'mg', 1, " & t.Split(","c)(1) & ", '', '', " & t.Split(","c)(1) & ")")
+        Next
+        For Each p In {"1, 'RAVI KUMAR', 'HB', 'HAEMOGLOBIN'", "2, 'SITA DEVI', 'BSF', 'BLOOD SUGAR'"}
+            Dim v = p.Split(","c)
+            data.Sql("insert into sampleentry (idno, receivedate, paitentname, ageday, ageyeear, geneder, phone1, nic, add1, selectdoctor, person, reportdate, patientregno) values (" & v(0) & ", '" & today & "', " & v(1) & ", 40, 'YEAR', 'MALE', '98765', '', 'MG ROAD', 'DR MEHTA', '', '" & today & "', " & v(0) & ")")
+            data.Sql("insert into sampledetails (testcode, testname, testcharge, receivetestamt, idno, entrydate, patientname, regno) values (" & v(2) & ", " & v(3) & ", 150, 150, " & v(0) & ", '" & today & "', " & v(1) & ", '" & v(0) & "')")
+        Next
+        ' Its dashboard (PATHO_ERP) closes on the validity check with no validity date, so the
+        ' screen is opened as the lab tests open it.
+        Dim f = fs.labreportingquickerpnew
+        f.Show()
+        For Each name In {"RAVI", "SITA"}
+            f.txtpatientname.Text = name
+            Key(f.txtpatientname, Keys.Enter)
+            Assert.Equal(1, f.DataGridView1confirmtest.Rows.Count)
+            Assert.Equal(1, f.DataGridView1result.Rows.Count)
+            f.DataGridView1result.Rows(0).Cells(2).Value = "12"
+            f.Button5.PerformClick()
+        Next
+        Assert.Empty(data.Messages)
+        Assert.Equal("HAEMOGLOBIN", data.Sql("select testname from newtestdonereport where customerid=1 and reportregno=1"))
+        Assert.Equal("BLOOD SUGAR", data.Sql("select testname from newtestdonereport where customerid=2 and reportregno=2"))
+        Assert.Equal("12", data.Sql("select result from newtestdonedetail where parameter='BLOOD SUGAR' and testidno='BSF' and regno='2' and testdonreg='2'"))
+    End Sub
+
+    ' Two registered patients come back: each old-patient visit takes the next visit number.
+    <Fact>
+    Public Sub OldPatientEyeVisitsTakeTheNextNumber()
+        data.Sql("update settingoption set drprescribeon='2'")
+        LogIn("DR_PRESCRIBE")
+        fs.drprescribewindow.Button1eye.PerformClick()
+        Dim f = fs.drprescriptioneye
+        For Each name In {"RAVI KUMAR", "SITA DEVI"}
+            f.Button1.PerformClick()
+            f.txtname.Text = name
+            f.txtpaidfee.Text = "0"
+            f.btnsavenew.PerformClick()
+        Next
+        f.Button2.PerformClick()
+        For Each regno In {"1", "2"}
+            f.txtregno.Text = regno
+            Key(f.txtregno, Keys.Enter)
+            f.btnsaveold.PerformClick()
+        Next
+        Assert.Equal(4L, data.Sql("select count(*) from opd"))
+        Assert.Equal("SITA DEVI", data.Sql("select nameofpaintent from opd where opdidno=2 and idnumber=2"))
+        Assert.Equal("RAVI KUMAR", data.Sql("select nameofpaintent from opd where opdidno=3 and idnumber=1"))
+        Assert.Equal("SITA DEVI", data.Sql("select nameofpaintent from opd where opdidno=4 and idnumber=2"))
+    End Sub
 End Class
