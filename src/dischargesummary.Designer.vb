@@ -29,6 +29,8 @@ Partial Class dischargesummary
         Me.lbl21cmbregno = New System.Windows.Forms.Label()
         Me.txtipdno = New System.Windows.Forms.TextBox()
         Me.lbl21txtipdno = New System.Windows.Forms.Label()
+        Me.lbl21RichTextBox1remarks = New System.Windows.Forms.Label()
+        Me.lbl21txtentryno = New System.Windows.Forms.Label()
         Me.txtbed = New System.Windows.Forms.TextBox()
         Me.lbl21txtbed = New System.Windows.Forms.Label()
         Me.txtroomname = New System.Windows.Forms.TextBox()
@@ -104,30 +106,30 @@ Partial Class dischargesummary
         '
         'RichTextBox1casetype
         '
-        Me.RichTextBox1casetype.Location = New System.Drawing.Point(10, 363)
+        Me.RichTextBox1casetype.Location = New System.Drawing.Point(10, 379)
         Me.RichTextBox1casetype.Name = "RichTextBox1casetype"
-        Me.RichTextBox1casetype.Size = New System.Drawing.Size(330, 90)
+        Me.RichTextBox1casetype.Size = New System.Drawing.Size(330, 74)
         Me.RichTextBox1casetype.TabIndex = 0
         '
         'RichTextBox1treatmentgiven
         '
-        Me.RichTextBox1treatmentgiven.Location = New System.Drawing.Point(350, 363)
+        Me.RichTextBox1treatmentgiven.Location = New System.Drawing.Point(350, 379)
         Me.RichTextBox1treatmentgiven.Name = "RichTextBox1treatmentgiven"
-        Me.RichTextBox1treatmentgiven.Size = New System.Drawing.Size(330, 90)
+        Me.RichTextBox1treatmentgiven.Size = New System.Drawing.Size(330, 74)
         Me.RichTextBox1treatmentgiven.TabIndex = 1
         '
         'RichTextBox2conditiondisc
         '
-        Me.RichTextBox2conditiondisc.Location = New System.Drawing.Point(690, 363)
+        Me.RichTextBox2conditiondisc.Location = New System.Drawing.Point(690, 379)
         Me.RichTextBox2conditiondisc.Name = "RichTextBox2conditiondisc"
-        Me.RichTextBox2conditiondisc.Size = New System.Drawing.Size(330, 90)
+        Me.RichTextBox2conditiondisc.Size = New System.Drawing.Size(330, 74)
         Me.RichTextBox2conditiondisc.TabIndex = 2
         '
         'RichTextBox3furtheradvice
         '
-        Me.RichTextBox3furtheradvice.Location = New System.Drawing.Point(10, 463)
+        Me.RichTextBox3furtheradvice.Location = New System.Drawing.Point(10, 479)
         Me.RichTextBox3furtheradvice.Name = "RichTextBox3furtheradvice"
-        Me.RichTextBox3furtheradvice.Size = New System.Drawing.Size(330, 90)
+        Me.RichTextBox3furtheradvice.Size = New System.Drawing.Size(330, 74)
         Me.RichTextBox3furtheradvice.TabIndex = 3
         '
         'lbl21DateTimePicker2operation
@@ -171,23 +173,23 @@ Partial Class dischargesummary
         '
         'RichTextBoxdisgnosis
         '
-        Me.RichTextBoxdisgnosis.Location = New System.Drawing.Point(10, 653)
+        Me.RichTextBoxdisgnosis.Location = New System.Drawing.Point(10, 669)
         Me.RichTextBoxdisgnosis.Name = "RichTextBoxdisgnosis"
-        Me.RichTextBoxdisgnosis.Size = New System.Drawing.Size(330, 90)
+        Me.RichTextBoxdisgnosis.Size = New System.Drawing.Size(330, 74)
         Me.RichTextBoxdisgnosis.TabIndex = 7
         '
         'RichTextBoxhistory
         '
-        Me.RichTextBoxhistory.Location = New System.Drawing.Point(350, 653)
+        Me.RichTextBoxhistory.Location = New System.Drawing.Point(350, 669)
         Me.RichTextBoxhistory.Name = "RichTextBoxhistory"
-        Me.RichTextBoxhistory.Size = New System.Drawing.Size(330, 90)
+        Me.RichTextBoxhistory.Size = New System.Drawing.Size(330, 74)
         Me.RichTextBoxhistory.TabIndex = 8
         '
         'RichTextBoxce
         '
-        Me.RichTextBoxce.Location = New System.Drawing.Point(690, 653)
+        Me.RichTextBoxce.Location = New System.Drawing.Point(690, 669)
         Me.RichTextBoxce.Name = "RichTextBoxce"
-        Me.RichTextBoxce.Size = New System.Drawing.Size(330, 90)
+        Me.RichTextBoxce.Size = New System.Drawing.Size(330, 74)
         Me.RichTextBoxce.TabIndex = 9
         '
         'lbl21txtdischargetime
@@ -207,30 +209,30 @@ Partial Class dischargesummary
         '
         'RichTextBox1remarks
         '
-        Me.RichTextBox1remarks.Location = New System.Drawing.Point(10, 753)
+        Me.RichTextBox1remarks.Location = New System.Drawing.Point(10, 769)
         Me.RichTextBox1remarks.Name = "RichTextBox1remarks"
-        Me.RichTextBox1remarks.Size = New System.Drawing.Size(330, 90)
+        Me.RichTextBox1remarks.Size = New System.Drawing.Size(330, 74)
         Me.RichTextBox1remarks.TabIndex = 11
         '
         'RichTextBox1surgery
         '
-        Me.RichTextBox1surgery.Location = New System.Drawing.Point(350, 753)
+        Me.RichTextBox1surgery.Location = New System.Drawing.Point(350, 769)
         Me.RichTextBox1surgery.Name = "RichTextBox1surgery"
-        Me.RichTextBox1surgery.Size = New System.Drawing.Size(330, 90)
+        Me.RichTextBox1surgery.Size = New System.Drawing.Size(330, 74)
         Me.RichTextBox1surgery.TabIndex = 12
         '
         'RichTextBox1anesthesia
         '
-        Me.RichTextBox1anesthesia.Location = New System.Drawing.Point(690, 753)
+        Me.RichTextBox1anesthesia.Location = New System.Drawing.Point(690, 769)
         Me.RichTextBox1anesthesia.Name = "RichTextBox1anesthesia"
-        Me.RichTextBox1anesthesia.Size = New System.Drawing.Size(330, 90)
+        Me.RichTextBox1anesthesia.Size = New System.Drawing.Size(330, 74)
         Me.RichTextBox1anesthesia.TabIndex = 13
         '
         'RichTextBox1hospitalcourse
         '
-        Me.RichTextBox1hospitalcourse.Location = New System.Drawing.Point(10, 853)
+        Me.RichTextBox1hospitalcourse.Location = New System.Drawing.Point(10, 869)
         Me.RichTextBox1hospitalcourse.Name = "RichTextBox1hospitalcourse"
-        Me.RichTextBox1hospitalcourse.Size = New System.Drawing.Size(330, 90)
+        Me.RichTextBox1hospitalcourse.Size = New System.Drawing.Size(330, 74)
         Me.RichTextBox1hospitalcourse.TabIndex = 14
         '
         'lbl21cmbregno
@@ -337,7 +339,7 @@ Partial Class dischargesummary
         Me.lbl21txtdoctorconsult.AutoSize = True
         Me.lbl21txtdoctorconsult.Location = New System.Drawing.Point(690, 54)
         Me.lbl21txtdoctorconsult.Name = "lbl21txtdoctorconsult"
-        Me.lbl21txtdoctorconsult.Text = "Doctorconsult"
+        Me.lbl21txtdoctorconsult.Text = "Consultant"
         '
         'txtdoctorconsult
         '
@@ -458,38 +460,39 @@ Partial Class dischargesummary
         '
         'Label15
         '
-        Me.Label15.Location = New System.Drawing.Point(10, 143)
+        Me.Label15.Location = New System.Drawing.Point(10, 363)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(160, 20)
+        Me.Label15.Size = New System.Drawing.Size(330, 16)
         Me.Label15.TabIndex = 31
-        Me.Label15.Text = "Label15"
+        Me.Label15.Text = "INVESTIGATION"
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(180, 143)
+        Me.Label16.Location = New System.Drawing.Point(350, 363)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(160, 20)
+        Me.Label16.Size = New System.Drawing.Size(330, 16)
         Me.Label16.TabIndex = 32
-        Me.Label16.Text = "Label16"
+        Me.Label16.Text = "TREATMENT GIVEN:"
         '
         'Label17
         '
-        Me.Label17.Location = New System.Drawing.Point(350, 143)
+        Me.Label17.Location = New System.Drawing.Point(690, 363)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(160, 20)
+        Me.Label17.Size = New System.Drawing.Size(330, 16)
         Me.Label17.TabIndex = 33
-        Me.Label17.Text = "Label17"
+        Me.Label17.Text = "CONDITION AT THE TIME OF DISCHARGE:"
         '
         'Label22
         '
-        Me.Label22.Location = New System.Drawing.Point(520, 143)
+        Me.Label22.Location = New System.Drawing.Point(10, 463)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(160, 20)
+        Me.Label22.Size = New System.Drawing.Size(330, 16)
         Me.Label22.TabIndex = 34
-        Me.Label22.Text = "Label22"
+        Me.Label22.Text = "Further Advice :"
         '
         'Button2
         '
+        Me.Button2.Visible = False
         Me.Button2.Location = New System.Drawing.Point(690, 143)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
@@ -508,6 +511,7 @@ Partial Class dischargesummary
         '
         'GroupBox3
         '
+        Me.GroupBox3.Visible = False
         Me.GroupBox3.Location = New System.Drawing.Point(10, 1043)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(330, 90)
@@ -531,6 +535,7 @@ Partial Class dischargesummary
         '
         'chkoperationdate
         '
+        Me.chkoperationdate.Visible = False
         Me.chkoperationdate.Location = New System.Drawing.Point(180, 188)
         Me.chkoperationdate.Name = "chkoperationdate"
         Me.chkoperationdate.Size = New System.Drawing.Size(160, 20)
@@ -569,27 +574,27 @@ Partial Class dischargesummary
         '
         'Label28
         '
-        Me.Label28.Location = New System.Drawing.Point(690, 188)
+        Me.Label28.Location = New System.Drawing.Point(10, 653)
         Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(160, 20)
+        Me.Label28.Size = New System.Drawing.Size(330, 16)
         Me.Label28.TabIndex = 42
-        Me.Label28.Text = "Label28"
+        Me.Label28.Text = "Diagnosis:"
         '
         'Label29
         '
-        Me.Label29.Location = New System.Drawing.Point(860, 188)
+        Me.Label29.Location = New System.Drawing.Point(350, 653)
         Me.Label29.Name = "Label29"
-        Me.Label29.Size = New System.Drawing.Size(160, 20)
+        Me.Label29.Size = New System.Drawing.Size(330, 16)
         Me.Label29.TabIndex = 43
-        Me.Label29.Text = "Label29"
+        Me.Label29.Text = "History :"
         '
         'Label30
         '
-        Me.Label30.Location = New System.Drawing.Point(10, 233)
+        Me.Label30.Location = New System.Drawing.Point(690, 653)
         Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(160, 20)
+        Me.Label30.Size = New System.Drawing.Size(330, 16)
         Me.Label30.TabIndex = 44
-        Me.Label30.Text = "Label30"
+        Me.Label30.Text = "C/E."
         '
         'txtentryno
         '
@@ -597,7 +602,7 @@ Partial Class dischargesummary
         Me.txtentryno.Name = "txtentryno"
         Me.txtentryno.Size = New System.Drawing.Size(160, 20)
         Me.txtentryno.TabIndex = 45
-        Me.txtentryno.Text = "txtentryno"
+        Me.txtentryno.Text = "0"
         '
         'lbl21cmbentryno
         '
@@ -672,27 +677,27 @@ Partial Class dischargesummary
         '
         'Label44
         '
-        Me.Label44.Location = New System.Drawing.Point(180, 278)
+        Me.Label44.Location = New System.Drawing.Point(350, 753)
         Me.Label44.Name = "Label44"
-        Me.Label44.Size = New System.Drawing.Size(160, 20)
+        Me.Label44.Size = New System.Drawing.Size(330, 16)
         Me.Label44.TabIndex = 51
-        Me.Label44.Text = "Label44"
+        Me.Label44.Text = "Surgery:"
         '
         'Label45
         '
-        Me.Label45.Location = New System.Drawing.Point(350, 278)
+        Me.Label45.Location = New System.Drawing.Point(690, 753)
         Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(160, 20)
+        Me.Label45.Size = New System.Drawing.Size(330, 16)
         Me.Label45.TabIndex = 52
-        Me.Label45.Text = "Label45"
+        Me.Label45.Text = "Anesthesia:"
         '
         'chkhospitalcourse
         '
-        Me.chkhospitalcourse.Location = New System.Drawing.Point(520, 278)
+        Me.chkhospitalcourse.Location = New System.Drawing.Point(10, 853)
         Me.chkhospitalcourse.Name = "chkhospitalcourse"
-        Me.chkhospitalcourse.Size = New System.Drawing.Size(160, 20)
+        Me.chkhospitalcourse.Size = New System.Drawing.Size(330, 16)
         Me.chkhospitalcourse.TabIndex = 53
-        Me.chkhospitalcourse.Text = "Hospitalcourse"
+        Me.chkhospitalcourse.Text = "Hospital Course:"
         '
         'chkadvanceprint
         '
@@ -700,7 +705,7 @@ Partial Class dischargesummary
         Me.chkadvanceprint.Name = "chkadvanceprint"
         Me.chkadvanceprint.Size = New System.Drawing.Size(160, 20)
         Me.chkadvanceprint.TabIndex = 54
-        Me.chkadvanceprint.Text = "Advanceprint"
+        Me.chkadvanceprint.Text = "Advance Print"
         Me.chkadvanceprint.UseVisualStyleBackColor = True
         '
         'lbl21txtdischargestatus
@@ -719,6 +724,7 @@ Partial Class dischargesummary
         '
         'lbl21cmbmedicine
         '
+        Me.lbl21cmbmedicine.Visible = False
         Me.lbl21cmbmedicine.AutoSize = True
         Me.lbl21cmbmedicine.Location = New System.Drawing.Point(10, 309)
         Me.lbl21cmbmedicine.Name = "lbl21cmbmedicine"
@@ -726,6 +732,7 @@ Partial Class dischargesummary
         '
         'cmbmedicine
         '
+        Me.cmbmedicine.Visible = False
         Me.cmbmedicine.FormattingEnabled = True
         Me.cmbmedicine.Location = New System.Drawing.Point(10, 323)
         Me.cmbmedicine.Name = "cmbmedicine"
@@ -761,14 +768,30 @@ Partial Class dischargesummary
         '
         'Label46
         '
+        Me.Label46.Visible = False
         Me.Label46.Location = New System.Drawing.Point(690, 323)
         Me.Label46.Name = "Label46"
         Me.Label46.Size = New System.Drawing.Size(160, 20)
         Me.Label46.TabIndex = 60
         Me.Label46.Text = ""
         '
+        'lbl21RichTextBox1remarks
+        '
+        Me.lbl21RichTextBox1remarks.AutoSize = True
+        Me.lbl21RichTextBox1remarks.Location = New System.Drawing.Point(10, 753)
+        Me.lbl21RichTextBox1remarks.Name = "lbl21RichTextBox1remarks"
+        Me.lbl21RichTextBox1remarks.Text = "Remarks"
+        '
+        'lbl21txtentryno
+        '
+        Me.lbl21txtentryno.AutoSize = True
+        Me.lbl21txtentryno.Location = New System.Drawing.Point(180, 219)
+        Me.lbl21txtentryno.Name = "lbl21txtentryno"
+        Me.lbl21txtentryno.Text = "Discharge No"
+        '
         'ComboBox1
         '
+        Me.ComboBox1.Visible = False
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Location = New System.Drawing.Point(860, 323)
         Me.ComboBox1.Name = "ComboBox1"
@@ -782,6 +805,8 @@ Partial Class dischargesummary
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1040, 805)
         Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.lbl21RichTextBox1remarks)
+        Me.Controls.Add(Me.lbl21txtentryno)
         Me.Controls.Add(Me.Label46)
         Me.Controls.Add(Me.Button10)
         Me.Controls.Add(Me.Button1)
@@ -872,7 +897,7 @@ Partial Class dischargesummary
         Me.Controls.Add(Me.RichTextBox1treatmentgiven)
         Me.Controls.Add(Me.RichTextBox1casetype)
         Me.Name = "dischargesummary"
-        Me.Text = "dischargesummary"
+        Me.Text = "Discharge Summary"
         Me.GroupBox3.ResumeLayout(False)
         CType(Me.DataGridView1diagnocis, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
@@ -907,6 +932,8 @@ Partial Class dischargesummary
     Friend WithEvents lbl21txtmanualregno As System.Windows.Forms.Label
     Friend WithEvents lbl21txtdischargestatus As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbmedicine As System.Windows.Forms.Label
+    Friend WithEvents lbl21RichTextBox1remarks As System.Windows.Forms.Label
+    Friend WithEvents lbl21txtentryno As System.Windows.Forms.Label
 
     Friend WithEvents cmbmedicine As System.Windows.Forms.ComboBox
     Friend WithEvents Button4 As System.Windows.Forms.Button

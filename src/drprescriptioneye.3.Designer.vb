@@ -134,7 +134,7 @@ Partial Class drprescriptioneye
         Me.lbl21cmbgender.AutoSize = True
         Me.lbl21cmbgender.Location = New System.Drawing.Point(10, 9)
         Me.lbl21cmbgender.Name = "lbl21cmbgender"
-        Me.lbl21cmbgender.Text = "Age"
+        Me.lbl21cmbgender.Text = "Sex"
         '
         'cmbgender
         '
@@ -167,7 +167,7 @@ Partial Class drprescriptioneye
         Me.lbl21txtheight.AutoSize = True
         Me.lbl21txtheight.Location = New System.Drawing.Point(520, 9)
         Me.lbl21txtheight.Name = "lbl21txtheight"
-        Me.lbl21txtheight.Text = "Sex"
+        Me.lbl21txtheight.Text = "Height"
         '
         'txtheight
         '
@@ -182,14 +182,14 @@ Partial Class drprescriptioneye
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 4
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = "Search Patient"
         '
         'lbl21txtweight
         '
         Me.lbl21txtweight.AutoSize = True
         Me.lbl21txtweight.Location = New System.Drawing.Point(690, 9)
         Me.lbl21txtweight.Name = "lbl21txtweight"
-        Me.lbl21txtweight.Text = "Height"
+        Me.lbl21txtweight.Text = "Weight"
         '
         'txtweight
         '
@@ -203,7 +203,7 @@ Partial Class drprescriptioneye
         Me.lbl21txtmob1.AutoSize = True
         Me.lbl21txtmob1.Location = New System.Drawing.Point(860, 9)
         Me.lbl21txtmob1.Name = "lbl21txtmob1"
-        Me.lbl21txtmob1.Text = "City"
+        Me.lbl21txtmob1.Text = "Mobile"
         '
         'txtmob1
         '
@@ -217,7 +217,7 @@ Partial Class drprescriptioneye
         Me.lbl21txtaddress1.AutoSize = True
         Me.lbl21txtaddress1.Location = New System.Drawing.Point(10, 54)
         Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
-        Me.lbl21txtaddress1.Text = "Address1"
+        Me.lbl21txtaddress1.Text = "Address"
         '
         'txtaddress1
         '
@@ -268,7 +268,7 @@ Partial Class drprescriptioneye
         Me.lbl21DATETIMEPIKERreg.AutoSize = True
         Me.lbl21DATETIMEPIKERreg.Location = New System.Drawing.Point(520, 54)
         Me.lbl21DATETIMEPIKERreg.Name = "lbl21DATETIMEPIKERreg"
-        Me.lbl21DATETIMEPIKERreg.Text = "Id Number"
+        Me.lbl21DATETIMEPIKERreg.Text = "Visit Date"
         '
         'DATETIMEPIKERreg
         '
@@ -292,7 +292,7 @@ Partial Class drprescriptioneye
         Me.lbl21txtpg.AutoSize = True
         Me.lbl21txtpg.Location = New System.Drawing.Point(860, 54)
         Me.lbl21txtpg.Name = "lbl21txtpg"
-        Me.lbl21txtpg.Text = "Pg"
+        Me.lbl21txtpg.Text = "PG (R / L)"
         '
         'txtpg
         '
@@ -306,7 +306,7 @@ Partial Class drprescriptioneye
         Me.lbl21txtgh.AutoSize = True
         Me.lbl21txtgh.Location = New System.Drawing.Point(10, 99)
         Me.lbl21txtgh.Name = "lbl21txtgh"
-        Me.lbl21txtgh.Text = "Clinic Remarks"
+        Me.lbl21txtgh.Text = "X-Ray / ECG / USG"
         '
         'txtgh
         '
@@ -320,7 +320,7 @@ Partial Class drprescriptioneye
         Me.lbl21txtvaleright.AutoSize = True
         Me.lbl21txtvaleright.Location = New System.Drawing.Point(180, 99)
         Me.lbl21txtvaleright.Name = "lbl21txtvaleright"
-        Me.lbl21txtvaleright.Text = "Valeright"
+        Me.lbl21txtvaleright.Text = "VA Right Eye"
         '
         'txtvaleright
         '
@@ -334,7 +334,7 @@ Partial Class drprescriptioneye
         Me.lbl21txtvareleft.AutoSize = True
         Me.lbl21txtvareleft.Location = New System.Drawing.Point(350, 99)
         Me.lbl21txtvareleft.Name = "lbl21txtvareleft"
-        Me.lbl21txtvareleft.Text = "Vareleft"
+        Me.lbl21txtvareleft.Text = "VA Left Eye"
         '
         'txtvareleft
         '
@@ -458,7 +458,7 @@ Partial Class drprescriptioneye
         Me.lbl21txttestname.AutoSize = True
         Me.lbl21txttestname.Location = New System.Drawing.Point(690, 99)
         Me.lbl21txttestname.Name = "lbl21txttestname"
-        Me.lbl21txttestname.Text = "Testname"
+        Me.lbl21txttestname.Text = "Test Name"
         '
         'txttestname
         '
@@ -472,7 +472,7 @@ Partial Class drprescriptioneye
         Me.lbl21txtho.AutoSize = True
         Me.lbl21txtho.Location = New System.Drawing.Point(860, 99)
         Me.lbl21txtho.Name = "lbl21txtho"
-        Me.lbl21txtho.Text = "Doctor Remarks"
+        Me.lbl21txtho.Text = "Clinic Remarks"
         '
         'txtho
         '
@@ -486,7 +486,7 @@ Partial Class drprescriptioneye
         Me.lbl21txtco.AutoSize = True
         Me.lbl21txtco.Location = New System.Drawing.Point(10, 144)
         Me.lbl21txtco.Name = "lbl21txtco"
-        Me.lbl21txtco.Text = "Paid Fee"
+        Me.lbl21txtco.Text = "Doctor Remarks"
         '
         'txtco
         '
@@ -500,7 +500,7 @@ Partial Class drprescriptioneye
         Me.lbl21DateTimePicker1.AutoSize = True
         Me.lbl21DateTimePicker1.Location = New System.Drawing.Point(180, 144)
         Me.lbl21DateTimePicker1.Name = "lbl21DateTimePicker1"
-        Me.lbl21DateTimePicker1.Text = "Date"
+        Me.lbl21DateTimePicker1.Text = "Medicine Date"
         '
         'DateTimePicker1
         '
@@ -529,7 +529,7 @@ Partial Class drprescriptioneye
         Me.lbl21txtnameofrelation.AutoSize = True
         Me.lbl21txtnameofrelation.Location = New System.Drawing.Point(520, 144)
         Me.lbl21txtnameofrelation.Name = "lbl21txtnameofrelation"
-        Me.lbl21txtnameofrelation.Text = "Mobile"
+        Me.lbl21txtnameofrelation.Text = "Relative Name"
         '
         'txtnameofrelation
         '
@@ -544,7 +544,7 @@ Partial Class drprescriptioneye
         Me.btnsaveold.Name = "btnsaveold"
         Me.btnsaveold.Size = New System.Drawing.Size(160, 25)
         Me.btnsaveold.TabIndex = 34
-        Me.btnsaveold.Text = "Saveold"
+        Me.btnsaveold.Text = "Save (Old Patient)"
         Me.btnsaveold.UseVisualStyleBackColor = True
         '
         'Button3
@@ -581,7 +581,7 @@ Partial Class drprescriptioneye
         Me.btnsavenew.Name = "btnsavenew"
         Me.btnsavenew.Size = New System.Drawing.Size(160, 25)
         Me.btnsavenew.TabIndex = 38
-        Me.btnsavenew.Text = "Savenew"
+        Me.btnsavenew.Text = "Save (New Patient)"
         Me.btnsavenew.UseVisualStyleBackColor = True
         '
         'lbl21txtpaidfee
@@ -589,7 +589,7 @@ Partial Class drprescriptioneye
         Me.lbl21txtpaidfee.AutoSize = True
         Me.lbl21txtpaidfee.Location = New System.Drawing.Point(350, 189)
         Me.lbl21txtpaidfee.Name = "lbl21txtpaidfee"
-        Me.lbl21txtpaidfee.Text = "Weight"
+        Me.lbl21txtpaidfee.Text = "Paid Fee"
         '
         'txtpaidfee
         '
@@ -636,7 +636,7 @@ Partial Class drprescriptioneye
         Me.lbl21cmbmedicine.AutoSize = True
         Me.lbl21cmbmedicine.Location = New System.Drawing.Point(10, 234)
         Me.lbl21cmbmedicine.Name = "lbl21cmbmedicine"
-        Me.lbl21cmbmedicine.Text = "Product Name"
+        Me.lbl21cmbmedicine.Text = "Medicine"
         '
         'cmbmedicine
         '
@@ -699,7 +699,7 @@ Partial Class drprescriptioneye
         Me.regno.Name = "regno"
         Me.regno.Size = New System.Drawing.Size(160, 20)
         Me.regno.TabIndex = 48
-        Me.regno.Text = "regno"
+        Me.regno.Text = "Reg No."
         '
         'lbl21cmbtitle
         '
@@ -749,7 +749,7 @@ Partial Class drprescriptioneye
         Me.lbl21txtage.AutoSize = True
         Me.lbl21txtage.Location = New System.Drawing.Point(520, 279)
         Me.lbl21txtage.Name = "lbl21txtage"
-        Me.lbl21txtage.Text = "Date Of Birth"
+        Me.lbl21txtage.Text = "Age"
         '
         'txtage
         '
@@ -763,7 +763,7 @@ Partial Class drprescriptioneye
         Me.lbl21txtcity.AutoSize = True
         Me.lbl21txtcity.Location = New System.Drawing.Point(690, 279)
         Me.lbl21txtcity.Name = "lbl21txtcity"
-        Me.lbl21txtcity.Text = "Address"
+        Me.lbl21txtcity.Text = "City"
         '
         'txtcity
         '
@@ -897,7 +897,7 @@ Partial Class drprescriptioneye
         Me.lbl21cmbcatogryofpatient.AutoSize = True
         Me.lbl21cmbcatogryofpatient.Location = New System.Drawing.Point(10, 324)
         Me.lbl21cmbcatogryofpatient.Name = "lbl21cmbcatogryofpatient"
-        Me.lbl21cmbcatogryofpatient.Text = "Catogryofpatient"
+        Me.lbl21cmbcatogryofpatient.Text = "Patient Category"
         '
         'cmbcatogryofpatient
         '
@@ -1003,7 +1003,7 @@ Partial Class drprescriptioneye
         Me.Controls.Add(Me.cmbgender)
         Me.Controls.Add(Me.lbl21cmbgender)
         Me.Name = "drprescriptioneye"
-        Me.Text = "drprescriptioneye"
+        Me.Text = "Eye Prescription"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox4.ResumeLayout(False)
         Me.GroupBox7.ResumeLayout(False)
