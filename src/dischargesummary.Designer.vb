@@ -261,6 +261,7 @@ Partial Class dischargesummary
         '
         Me.txtipdno.Location = New System.Drawing.Point(690, 23)
         Me.txtipdno.Name = "txtipdno"
+        Me.txtipdno.Text = "0"
         Me.txtipdno.Size = New System.Drawing.Size(160, 20)
         Me.txtipdno.TabIndex = 16
         '

@@ -238,14 +238,6 @@ Namespace Global.System.Data.OleDb
             Return Plain(v)
         End Function
 
-        ' An empty text value compared with a number column in a WHERE: Jet took it and matched no
-        ' row by it (the discharge summary looks up a registration by a box no step fills); going
-        ' into a number column it stays refused.
-        Private Shared Function EmptyCriterion(toks As List(Of Tok), i As Integer, val As Object, t As Char) As Boolean
-            Dim w = toks.FindIndex(Function(x) x.K = "w"c AndAlso x.L = "where")
-            Return w >= 0 AndAlso i > w AndAlso TypeOf val Is String AndAlso CStr(val).Trim() = "" AndAlso "DMI".IndexOf(t) >= 0
-        End Function
-
         ' ---- values on the way out ----
 
         Private Shared Function ToJet(v As Object, t As Char) As Object
@@ -457,7 +449,6 @@ Namespace Global.System.Data.OleDb
                             Dim val = params(pn).Value
                             pn += 1
                             If val Is Nothing Then Throw Fail("Parameter ?_" & pn & " has no default value.")
-                            If EmptyCriterion(toks, i, val, t) Then val = DBNull.Value
                             values.Add(If(t = Nothing OrElse t = "?"c, Plain(val), ConvertTo(val, t)))
                             s = "@p" & (values.Count - 1)
                         Case "s"c
