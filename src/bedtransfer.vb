@@ -89,7 +89,7 @@ Public Class bedtransfer
             txtname.Text = dt.Tables(0).Rows(0)(7)
             txtaddress1.Text = dt.Tables(0).Rows(0)(8)
             txtmobileno.Text = dt.Tables(0).Rows(0)(11)
-            txtmaxbillno.Text = dt.Tables(0).Rows(0)(22)
+            txtmaxbillno.Text = dt.Tables(0).Rows(0)(23)
             ipdno = dt.Tables(0).Rows(0)(0)
 
             reader.Close()

@@ -14,7 +14,7 @@ Partial Public Class registration
                 .DataGridView1registrationrpt.Rows.Clear()
             End With
 
-            cmd = New OleDbCommand("select regdate,entrytime,regbillno,regid,patientno,namepatient,sex,mob1,address1,patienttype,group,paidfee,cashreceive,otherreceive,othertype,manualregno from registration where regdate between ? and ? order by regid desc", cnt)
+            cmd = New OleDbCommand("select regdate,entrytime,regbillno,regid,patientno,namepatient,sex,mob1,address1,patienttype,[group],paidfee,cashreceive,otherreceive,othertype,manualregno from registration where regdate between ? and ? order by regid desc", cnt)
             ' OleDb matches ? placeholders by position, not by name, so the from date must be
             ' added before the to date. Both are the same day, so BETWEEN returns only that date's
             ' registrations.
