@@ -144,6 +144,7 @@ Partial Class moneyreceipt
         Me.cmbtype.Name = "cmbtype"
         Me.cmbtype.Size = New System.Drawing.Size(160, 21)
         Me.cmbtype.TabIndex = 1
+        Me.cmbtype.Items.AddRange(New Object() {"CASH", "OTHER"})
         '
         'lbl21txtbalancerec
         '
@@ -207,7 +208,7 @@ Partial Class moneyreceipt
         Me.Label3vou.Name = "Label3vou"
         Me.Label3vou.Size = New System.Drawing.Size(160, 20)
         Me.Label3vou.TabIndex = 6
-        Me.Label3vou.Text = "Label3vou"
+        Me.Label3vou.Text = "RECEIPT"
         '
         'DataGridView1
         '
@@ -218,6 +219,11 @@ Partial Class moneyreceipt
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(500, 180)
         Me.DataGridView1.TabIndex = 7
+        Me.DataGridView1.Columns(0).HeaderText = "Service"
+        Me.DataGridView1.Columns(1).HeaderText = "Amount"
+        Me.DataGridView1.Columns(2).HeaderText = "Receipt No"
+        Me.DataGridView1.Columns(3).HeaderText = "Reg No"
+        Me.DataGridView1.Columns(4).HeaderText = "Charge"
         '
         'lbl21txtchddno
         '
@@ -401,7 +407,7 @@ Partial Class moneyreceipt
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1.TabIndex = 21
-        Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Text = "Load Receipt On Pick"
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'lbl21txtregnognomanual
@@ -481,6 +487,7 @@ Partial Class moneyreceipt
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 27
         Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Visible = False
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'RadioButton2
@@ -489,7 +496,7 @@ Partial Class moneyreceipt
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton2.TabIndex = 28
-        Me.RadioButton2.Text = "RadioButton2"
+        Me.RadioButton2.Text = "Patient List"
         Me.RadioButton2.UseVisualStyleBackColor = True
         '
         'lbl21cmbname
@@ -560,7 +567,7 @@ Partial Class moneyreceipt
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 34
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Delete"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'lbl21DateTimePicker1recdate
@@ -606,7 +613,7 @@ Partial Class moneyreceipt
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 38
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = "Receipt Details"
         '
         'lbl21cmbregno
         '
@@ -676,6 +683,7 @@ Partial Class moneyreceipt
         Me.GroupBox5.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5.TabIndex = 44
         Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Visible = False
         '
         'TextBox4
         '
@@ -697,7 +705,7 @@ Partial Class moneyreceipt
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 47
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Add"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button10
@@ -706,7 +714,7 @@ Partial Class moneyreceipt
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(160, 25)
         Me.Button10.TabIndex = 48
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Re-Print"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'GroupBox6
@@ -716,6 +724,7 @@ Partial Class moneyreceipt
         Me.GroupBox6.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6.TabIndex = 49
         Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Visible = False
         '
         'lbl21cmbbank
         '
@@ -790,6 +799,7 @@ Partial Class moneyreceipt
         Me.CheckBox4.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox4.TabIndex = 55
         Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Visible = False
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'lbl21cmbsearchtype
@@ -806,6 +816,8 @@ Partial Class moneyreceipt
         Me.cmbsearchtype.Name = "cmbsearchtype"
         Me.cmbsearchtype.Size = New System.Drawing.Size(160, 21)
         Me.cmbsearchtype.TabIndex = 56
+        Me.cmbsearchtype.Items.AddRange(New Object() {"REGNO", "M.REG"})
+        Me.cmbsearchtype.Text = "REGNO"
         '
         'lbl21txtmanualrecno
         '
@@ -828,6 +840,7 @@ Partial Class moneyreceipt
         Me.Label3.Size = New System.Drawing.Size(160, 20)
         Me.Label3.TabIndex = 58
         Me.Label3.Text = "Label3"
+        Me.Label3.Visible = False
         '
         'receiptentry
         '
@@ -835,7 +848,7 @@ Partial Class moneyreceipt
         Me.receiptentry.Name = "receiptentry"
         Me.receiptentry.Size = New System.Drawing.Size(160, 25)
         Me.receiptentry.TabIndex = 59
-        Me.receiptentry.Text = "receiptentry"
+        Me.receiptentry.Text = "Open Receipt"
         Me.receiptentry.UseVisualStyleBackColor = True
         '
         'Button2
@@ -972,7 +985,7 @@ Partial Class moneyreceipt
         Me.Controls.Add(Me.txtrecamt)
         Me.Controls.Add(Me.lbl21txtrecamt)
         Me.Name = "moneyreceipt"
-        Me.Text = "moneyreceipt"
+        Me.Text = "Money Receipt"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox5.ResumeLayout(False)
         Me.GroupBox6.ResumeLayout(False)

@@ -1,0 +1,72 @@
+Imports System.Reflection
+Imports Xunit
+
+' The hospital jobs of a HOSPITAL_PATHO login, each from the dashboard menu that opens it: money
+' receipts and their re-print, the day register, a bed transfer and a direct IPD admission.
+Public Class HospitalJobTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST CLINIC', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("update login set type='HOSPITAL_PATHO'")
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' A patient as the registration screen saves one.
+    Private Sub Register(regno As Integer, name As String)
+        data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, city, state, mob1, mob2, dateofbirth, age, sex, height, weight, paidfee, patienttype, consltant, barcodeno, manualregno, regbillno, cashreceive, otherreceive, othertype, entrytime) values ('NEW', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', 'NAGPUR', 'MH', '9876543210', '', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '40', 'MALE', 0, 0, 0, 'GENERAL', 'DR SHARMA', '', '', " & regno & ", 0, 0, '', '10:00')")
+    End Sub
+
+    ' Two receipts saved and printed from Accounts > Receipts > New, then the first printed again
+    ' from Re-Print, updated and read back by the receipt register.
+    <Fact>
+    Public Sub MoneyReceiptsAreSavedPrintedAndReprinted()
+        Register(1, "RAVI KUMAR")
+        Register(2, "SITA DEVI")
+        fs.homepage.NewToolStripMenuItem14.PerformClick()
+        Dim f = fs.moneyreceipt
+        For Each p In {"1,DRESSING,300", "2,OXYGEN,450"}
+            Dim v = p.Split(","c)
+            f.TextBox1.Text = v(0)
+            Key(f.TextBox1, Keys.Enter)
+            f.ComboBox1.Text = v(1)
+            f.txtrecamttest.Text = v(2)
+            f.Button7.PerformClick()
+            f.cmbtype.Text = "CASH"
+            f.btnok.PerformClick()
+        Next
+        Assert.Equal("RAVI KUMAR", data.Sql("select pateintname from moneyreceiptamt where recno=1 and regno=1 and recamt=300 and cashpay=300 and typeof='RECEIPT' and regbillno=1"))
+        Assert.Equal(450.0, data.Sql("select balanceamt from moneyreceiptamt where recno=2 and regno=2"))
+        Assert.Equal("OXYGEN", data.Sql("select servicename from receipttype where entryno=2 and regno=2 and amount=450"))
+        Assert.Equal("SITA DEVI", data.Sql("select r6 from reporta where r2='2' and r43='OXYGEN'"))
+        Assert.Equal("receipt", fs.printshow.Label1printshow.Text)
+        Assert.Equal("3", f.txtrecno.Text)
+
+        fs.homepage.RePrintToolStripMenuItem.PerformClick()
+        f.txtrecno.Text = "1"
+        Key(f.txtrecno, Keys.Enter)
+        Assert.True(f.Button10.Visible)
+        f.Button10.PerformClick()
+        Assert.Equal("RAVI KUMAR", data.Sql("select r6 from reporta where r2='1' and r8='300'"))
+        Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("PRINT")))
+
+        fs.homepage.NormalToolStripMenuItem.PerformClick()
+        fs.moneyreceiptreport.Button1.PerformClick()
+        Assert.Equal(2, fs.moneyreceiptreport.DataGridView1registrationrpt.Rows.Count)
+    End Sub
+End Class
