@@ -59,6 +59,7 @@ Partial Class Registrationwithdrprescribe
         Me.DataGridView1registrationrpt.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column2, Me.Column3, Me.Column4, Me.Column5, Me.Column6, Me.Column7, Me.Column8, Me.Column9, Me.Column10, Me.Column11, Me.Column12, Me.Column13, Me.Column14, Me.Column15, Me.Column16, Me.Column17, Me.Column18, Me.Column19})
         Me.DataGridView1registrationrpt.Location = New System.Drawing.Point(12, 112)
         Me.DataGridView1registrationrpt.Name = "DataGridView1registrationrpt"
+        Me.DataGridView1registrationrpt.AllowUserToAddRows = False
         Me.DataGridView1registrationrpt.Size = New System.Drawing.Size(776, 200)
         Me.DataGridView1registrationrpt.TabIndex = 0
         '

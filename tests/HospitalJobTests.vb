@@ -69,4 +69,43 @@ Public Class HospitalJobTests
         fs.moneyreceiptreport.Button1.PerformClick()
         Assert.Equal(2, fs.moneyreceiptreport.DataGridView1registrationrpt.Rows.Count)
     End Sub
+
+    ' Two patients registered from Registration > New, then Close lists the day's register.
+    <Fact>
+    Public Sub ClosingRegistrationListsTheDayRegister()
+        fs.homepage.NewToolStripMenuItem10.PerformClick()
+        Dim f = fs.registration
+        For Each name In {"RAVI KUMAR", "SITA DEVI"}
+            f.cmbnewoldgroup.Text = "NEW"
+            f.txtname.Text = name
+            f.txtyear.Text = "46"
+            f.cmbgender.Text = "MALE"
+            f.txtviewfee.Text = "350"
+            f.txtcashpay.Text = "300"
+            f.Button11.PerformClick()
+        Next
+        f.Button2.PerformClick()
+        Dim r = fs.Registrationwithdrprescribe
+        Assert.Equal(2, r.DataGridView1registrationrpt.Rows.Count)
+        Assert.Equal("SITA DEVI", r.DataGridView1registrationrpt.Rows(0).Cells(5).Value)
+        Assert.Equal("2", r.txttotalreg.Text)
+        Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("S U C C E S S")))
+    End Sub
+
+    ' A patient booked into BED 1, as the room booking saves it, moved to BED 2 by Bed Transfer.
+    <Fact>
+    Public Sub BedTransferChargesTheSecondBed()
+        Register(1, "RAVI KUMAR")
+        data.Sql("insert into roomname values (1, 'BED 1', 'GENERAL', '', 500, 500, '', 1), (2, 'BED 2', 'GENERAL', '', 800, 800, '', 0)")
+        data.Sql("insert into roombooking values (1, '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 1, 'GENERAL', 'BED 1', 500, '0', 'RAVI KUMAR', 'MG ROAD', 'NAGPUR', 'MH', '9876543210', 'RAM', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '0', '', '40', 'MALE', '0', 'BED 1', 'Admin', '10:00', '', 1)")
+        fs.homepage.BedTransferToolStripMenuItem.PerformClick()
+        Dim f = fs.bedtransfer
+        f.cmbregno.SelectedIndex = 0
+        Assert.Equal("BED 1", f.txtoldbed.Text)
+        f.cmbnewbed.Text = "BED 2"
+        f.Button4.PerformClick()
+        Assert.Equal("BED 2", data.Sql("select newbed from bedtransfer where entryno=1 and oldbed='BED 1'"))
+        Assert.Equal(800.0, data.Sql("select amount from ipdservice where regnoipd=1 and roomname='BED 2' and doctocrname='Bed-Allow' and regbillno=1 and ipdno=1"))
+        Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("Success")))
+    End Sub
 End Class
