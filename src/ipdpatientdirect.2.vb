@@ -4,7 +4,7 @@ Partial Public Class ipdpatientdirect
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
     End Sub
-    Private Sub Cmbroomname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Cmbroomname.KeyDown, DATETIMEPIKERreg.KeyDown, TextBox2.KeyDown, cmbbank.KeyDown, cmbcatogryofpatient.KeyDown, _
+    Private Sub Cmbroomname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Cmbroomname.KeyDown, DATETIMEPIKERreg.KeyDown, cmbbank.KeyDown, cmbcatogryofpatient.KeyDown, _
             cmbconsltantby.KeyDown, cmbcountryname.KeyDown, cmbdiagnosis.KeyDown, cmbgender.KeyDown, _
             cmbnewoldgroup.KeyDown, cmbpatienttype.KeyDown, cmbrefby.KeyDown, cmbroomtype.KeyDown, _
             cmbselectrelation.KeyDown, cmbtitle.KeyDown, txtaddress1.KeyDown, txtcashpay.KeyDown, txtchddno.KeyDown, _

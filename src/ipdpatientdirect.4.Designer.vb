@@ -77,6 +77,7 @@ Partial Class ipdpatientdirect
         Me.lbl21cmbroomtype = New System.Windows.Forms.Label()
         Me.txtno = New System.Windows.Forms.TextBox()
         Me.lbl21txtno = New System.Windows.Forms.Label()
+        Me.lbl21TextBox2 = New System.Windows.Forms.Label()
         Me.txtmob2 = New System.Windows.Forms.ComboBox()
         Me.lbl21txtmob2 = New System.Windows.Forms.Label()
         Me.cmbcountryname = New System.Windows.Forms.ComboBox()
@@ -125,7 +126,7 @@ Partial Class ipdpatientdirect
         Me.lbl21cmbcatogryofpatient.AutoSize = True
         Me.lbl21cmbcatogryofpatient.Location = New System.Drawing.Point(180, 9)
         Me.lbl21cmbcatogryofpatient.Name = "lbl21cmbcatogryofpatient"
-        Me.lbl21cmbcatogryofpatient.Text = "Catogryofpatient"
+        Me.lbl21cmbcatogryofpatient.Text = "Category of Patient"
         '
         'cmbcatogryofpatient
         '
@@ -242,7 +243,7 @@ Partial Class ipdpatientdirect
         Me.lbl21txtnameofrelation.AutoSize = True
         Me.lbl21txtnameofrelation.Location = New System.Drawing.Point(520, 54)
         Me.lbl21txtnameofrelation.Name = "lbl21txtnameofrelation"
-        Me.lbl21txtnameofrelation.Text = "Nameof Relation"
+        Me.lbl21txtnameofrelation.Text = "Name of Relation"
         '
         'txtnameofrelation
         '
@@ -342,7 +343,7 @@ Partial Class ipdpatientdirect
         Me.lbl21txtprbpm.AutoSize = True
         Me.lbl21txtprbpm.Location = New System.Drawing.Point(690, 99)
         Me.lbl21txtprbpm.Name = "lbl21txtprbpm"
-        Me.lbl21txtprbpm.Text = "Prbpm"
+        Me.lbl21txtprbpm.Text = "PR/BPM"
         '
         'txtprbpm
         '
@@ -356,7 +357,7 @@ Partial Class ipdpatientdirect
         Me.lbl21txtspo2.AutoSize = True
         Me.lbl21txtspo2.Location = New System.Drawing.Point(860, 99)
         Me.lbl21txtspo2.Name = "lbl21txtspo2"
-        Me.lbl21txtspo2.Text = "Spo2"
+        Me.lbl21txtspo2.Text = "SPO2"
         '
         'txtspo2
         '
@@ -457,7 +458,7 @@ Partial Class ipdpatientdirect
         Me.lbl21lblregtime.AutoSize = True
         Me.lbl21lblregtime.Location = New System.Drawing.Point(10, 189)
         Me.lbl21lblregtime.Name = "lbl21lblregtime"
-        Me.lbl21lblregtime.Text = "Lblregtime"
+        Me.lbl21lblregtime.Text = "Reg Time"
         '
         'lblregtime
         '
@@ -486,7 +487,7 @@ Partial Class ipdpatientdirect
         Me.lbl21txtchddno.AutoSize = True
         Me.lbl21txtchddno.Location = New System.Drawing.Point(350, 189)
         Me.lbl21txtchddno.Name = "lbl21txtchddno"
-        Me.lbl21txtchddno.Text = "Chddno"
+        Me.lbl21txtchddno.Text = "Cheque/DD No"
         '
         'txtchddno
         '
@@ -610,7 +611,7 @@ Partial Class ipdpatientdirect
         Me.lbl21txtno.AutoSize = True
         Me.lbl21txtno.Location = New System.Drawing.Point(860, 234)
         Me.lbl21txtno.Name = "lbl21txtno"
-        Me.lbl21txtno.Text = "No"
+        Me.lbl21txtno.Text = "Patient No"
         '
         'txtno
         '
@@ -655,7 +656,7 @@ Partial Class ipdpatientdirect
         Me.cmbipdentrynumber.Name = "cmbipdentrynumber"
         Me.cmbipdentrynumber.Size = New System.Drawing.Size(160, 20)
         Me.cmbipdentrynumber.TabIndex = 38
-        Me.cmbipdentrynumber.Text = "cmbipdentrynumber"
+        Me.cmbipdentrynumber.Text = ""
         '
         'lblregnonew
         '
@@ -687,7 +688,7 @@ Partial Class ipdpatientdirect
         Me.txtrebbillno.Name = "txtrebbillno"
         Me.txtrebbillno.Size = New System.Drawing.Size(160, 20)
         Me.txtrebbillno.TabIndex = 42
-        Me.txtrebbillno.Text = "txtrebbillno"
+        Me.txtrebbillno.Text = ""
         '
         'Button1
         '
@@ -746,7 +747,7 @@ Partial Class ipdpatientdirect
         Me.lbl21DATETIMEPIKERreg.AutoSize = True
         Me.lbl21DATETIMEPIKERreg.Location = New System.Drawing.Point(860, 324)
         Me.lbl21DATETIMEPIKERreg.Name = "lbl21DATETIMEPIKERreg"
-        Me.lbl21DATETIMEPIKERreg.Text = "Reg"
+        Me.lbl21DATETIMEPIKERreg.Text = "Reg Date"
         '
         'DATETIMEPIKERreg
         '
@@ -777,17 +778,17 @@ Partial Class ipdpatientdirect
         '
         'Column29
         '
-        Me.Column29.HeaderText = "Column29"
+        Me.Column29.HeaderText = "Reg Date"
         Me.Column29.Name = "Column29"
         '
         'Column31
         '
-        Me.Column31.HeaderText = "Column31"
+        Me.Column31.HeaderText = "Reg No"
         Me.Column31.Name = "Column31"
         '
         'Column30
         '
-        Me.Column30.HeaderText = "Column30"
+        Me.Column30.HeaderText = "Bill No"
         Me.Column30.Name = "Column30"
         '
         'Button4
@@ -797,6 +798,7 @@ Partial Class ipdpatientdirect
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 50
         Me.Button4.Text = "Button4"
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -806,6 +808,7 @@ Partial Class ipdpatientdirect
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 51
         Me.Button5.Text = "Button5"
+        Me.Button5.Visible = False
         Me.Button5.UseVisualStyleBackColor = True
         '
         'TextBox2
@@ -815,6 +818,13 @@ Partial Class ipdpatientdirect
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
         Me.TextBox2.TabIndex = 52
         '
+        'lbl21TextBox2
+        '
+        Me.lbl21TextBox2.AutoSize = True
+        Me.lbl21TextBox2.Location = New System.Drawing.Point(520, 354)
+        Me.lbl21TextBox2.Name = "lbl21TextBox2"
+        Me.lbl21TextBox2.Text = "Find Reg No (Enter)"
+        '
         'ipdpatientdirect
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -822,6 +832,7 @@ Partial Class ipdpatientdirect
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1040, 598)
         Me.Controls.Add(Me.TextBox2)
+        Me.Controls.Add(Me.lbl21TextBox2)
         Me.Controls.Add(Me.Button5)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.DataGridView3)
@@ -916,7 +927,7 @@ Partial Class ipdpatientdirect
         Me.Controls.Add(Me.txtname)
         Me.Controls.Add(Me.lbl21txtname)
         Me.Name = "ipdpatientdirect"
-        Me.Text = "ipdpatientdirect"
+        Me.Text = "IPD Registration Direct"
         CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -956,6 +967,7 @@ Partial Class ipdpatientdirect
     Friend WithEvents lbl21Cmbroomname As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbroomtype As System.Windows.Forms.Label
     Friend WithEvents lbl21txtno As System.Windows.Forms.Label
+    Friend WithEvents lbl21TextBox2 As System.Windows.Forms.Label
     Friend WithEvents lbl21txtmob2 As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbcountryname As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbtitle As System.Windows.Forms.Label

@@ -230,7 +230,7 @@ Partial Class moneyreceipt
         Me.lbl21txtchddno.AutoSize = True
         Me.lbl21txtchddno.Location = New System.Drawing.Point(180, 54)
         Me.lbl21txtchddno.Name = "lbl21txtchddno"
-        Me.lbl21txtchddno.Text = "Chddno"
+        Me.lbl21txtchddno.Text = "Cheque/DD No"
         '
         'txtchddno
         '
@@ -356,7 +356,7 @@ Partial Class moneyreceipt
         Me.lbl21txttotalamttest.AutoSize = True
         Me.lbl21txttotalamttest.Location = New System.Drawing.Point(690, 99)
         Me.lbl21txttotalamttest.Name = "lbl21txttotalamttest"
-        Me.lbl21txttotalamttest.Text = "Totalamt Test"
+        Me.lbl21txttotalamttest.Text = "Total of Lines"
         '
         'txttotalamttest
         '
@@ -415,7 +415,7 @@ Partial Class moneyreceipt
         Me.lbl21txtregnognomanual.AutoSize = True
         Me.lbl21txtregnognomanual.Location = New System.Drawing.Point(520, 144)
         Me.lbl21txtregnognomanual.Name = "lbl21txtregnognomanual"
-        Me.lbl21txtregnognomanual.Text = "Regnognomanual"
+        Me.lbl21txtregnognomanual.Text = "Manual Reg No"
         '
         'txtregnognomanual
         '
@@ -471,7 +471,7 @@ Partial Class moneyreceipt
         Me.lbl21TextBox1.AutoSize = True
         Me.lbl21TextBox1.Location = New System.Drawing.Point(180, 189)
         Me.lbl21TextBox1.Name = "lbl21TextBox1"
-        Me.lbl21TextBox1.Text = "Manual Reg No"
+        Me.lbl21TextBox1.Text = "Reg No (Enter)"
         '
         'TextBox1
         '
@@ -590,7 +590,7 @@ Partial Class moneyreceipt
         Me.lbl21txtrecamttest.AutoSize = True
         Me.lbl21txtrecamttest.Location = New System.Drawing.Point(860, 234)
         Me.lbl21txtrecamttest.Name = "lbl21txtrecamttest"
-        Me.lbl21txtrecamttest.Text = "Received Amount Test"
+        Me.lbl21txtrecamttest.Text = "Line Amount"
         '
         'txtrecamttest
         '
@@ -657,7 +657,7 @@ Partial Class moneyreceipt
         Me.lbl21TextBox1t.AutoSize = True
         Me.lbl21TextBox1t.Location = New System.Drawing.Point(690, 279)
         Me.lbl21TextBox1t.Name = "lbl21TextBox1t"
-        Me.lbl21TextBox1t.Text = "T"
+        Me.lbl21TextBox1t.Text = "Screen Type"
         '
         'TextBox1t
         '

@@ -29,7 +29,7 @@ Public Class HospitalJobTests
 
     ' A patient as the registration screen saves one.
     Private Sub Register(regno As Integer, name As String)
-        data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, city, state, mob1, mob2, dateofbirth, age, sex, height, weight, paidfee, patienttype, consltant, barcodeno, manualregno, regbillno, cashreceive, otherreceive, othertype, entrytime) values ('NEW', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', 'NAGPUR', 'MH', '9876543210', '', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '40', 'MALE', 0, 0, 0, 'GENERAL', 'DR SHARMA', '', '', " & regno & ", 0, 0, '', '10:00')")
+        data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, city, state, mob1, mob2, dateofbirth, age, sex, height, weight, paidfee, patienttype, consltant, barcodeno, manualregno, regbillno, cashreceive, otherreceive, othertype, entrytime, viewfee) values ('NEW', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', 'NAGPUR', 'MH', '9876543210', '', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '40', 'MALE', 0, 0, 0, 'GENERAL', 'DR SHARMA', '', '', " & regno & ", 0, 0, '', '10:00', 0)")
     End Sub
 
     ' Two receipts saved and printed from Accounts > Receipts > New, then the first printed again
@@ -107,5 +107,31 @@ Public Class HospitalJobTests
         Assert.Equal("BED 2", data.Sql("select newbed from bedtransfer where entryno=1 and oldbed='BED 1'"))
         Assert.Equal(800.0, data.Sql("select amount from ipdservice where regnoipd=1 and roomname='BED 2' and doctocrname='Bed-Allow' and regbillno=1 and ipdno=1"))
         Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("Success")))
+    End Sub
+
+    ' Two registered patients admitted to beds from Indoor > IPD Registration Direct: each found
+    ' by reg no, picked from the visit list and saved with Save Room Booking.
+    <Fact>
+    Public Sub DirectIpdBooksARoomForEachPatient()
+        Register(1, "RAVI KUMAR")
+        Register(2, "SITA DEVI")
+        data.Sql("insert into roomname values (1, 'BED 1', 'GENERAL', '', 500, 500, '', 0), (2, 'BED 2', 'GENERAL', '', 800, 800, '', 0)")
+        fs.homepage.IPDRegistrationDirectToolStripMenuItem.PerformClick()
+        Dim f = fs.ipdpatientdirect
+        For Each p In {"1,BED 1", "2,BED 2"}
+            f.TextBox2.Text = p.Split(","c)(0)
+            Key(f.TextBox2, Keys.Enter)
+            f.DataGridView3.CurrentCell = f.DataGridView3.Rows(0).Cells(1)
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView3, {New DataGridViewCellEventArgs(1, 0)})
+            f.cmbroomtype.Text = "GENERAL"
+            f.Cmbroomname.Text = p.Split(","c)(1)
+            f.Button2.PerformClick()
+        Next
+        Assert.Equal("RAVI KUMAR", data.Sql("select patientname from roombooking where ipdno=1 and regnumber=1 and nameofroom='BED 1' and roomcharge=500 and regbillno=1"))
+        Assert.Equal("SITA DEVI", data.Sql("select patientname from roombooking where ipdno=2 and regnumber=2 and nameofroom='BED 2' and roomcharge=800 and regbillno=2"))
+        Assert.Equal("BED 2", data.Sql("select refroomno from registration where regid=2"))
+        Assert.Equal("SITA DEVI", data.Sql("select r10 from reporta"))
+        Assert.True(fs.regview.Visible)
+        Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("UPDATE") And Not m.Contains("PRINT")))
     End Sub
 End Class
