@@ -32,8 +32,8 @@ Public Class HospitalJobTests
         data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, city, state, mob1, mob2, dateofbirth, age, sex, height, weight, paidfee, patienttype, consltant, barcodeno, manualregno, regbillno, cashreceive, otherreceive, othertype, entrytime, viewfee) values ('NEW', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', 'NAGPUR', 'MH', '9876543210', '', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '40', 'MALE', 0, 0, 0, 'GENERAL', 'DR SHARMA', '', '', " & regno & ", 0, 0, '', '10:00', 0)")
     End Sub
 
-    ' Two receipts saved and printed from Accounts > Receipts > New, then the first printed again
-    ' from Re-Print, updated and read back by the receipt register.
+    ' Two receipts saved and printed from Accounts > Receipts > New; the second opened and updated,
+    ' the first printed again from Re-Print, and both read back by the receipt register.
     <Fact>
     Public Sub MoneyReceiptsAreSavedPrintedAndReprinted()
         Register(1, "RAVI KUMAR")
@@ -56,6 +56,13 @@ Public Class HospitalJobTests
         Assert.Equal("SITA DEVI", data.Sql("select r6 from reporta where r2='2' and r43='OXYGEN'"))
         Assert.Equal("receipt", fs.printshow.Label1printshow.Text)
         Assert.Equal("3", f.txtrecno.Text)
+        f.receiptentry.PerformClick()
+        f.txtrecno.Text = "2"
+        Key(f.txtrecno, Keys.Enter)
+        f.txtdisamt.Text = "50"
+        f.btnupdate.PerformClick()
+        Assert.Equal(400.0, data.Sql("select balanceamt from moneyreceiptamt where recno=2 and disamt=50 and pateintname='SITA DEVI'"))
+        Assert.Equal(1L, data.Sql("select count(*) from receipttype where entryno=2 and servicename='OXYGEN'"))
 
         fs.homepage.RePrintToolStripMenuItem.PerformClick()
         f.txtrecno.Text = "1"
@@ -63,7 +70,7 @@ Public Class HospitalJobTests
         Assert.True(f.Button10.Visible)
         f.Button10.PerformClick()
         Assert.Equal("RAVI KUMAR", data.Sql("select r6 from reporta where r2='1' and r8='300'"))
-        Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("PRINT")))
+        Assert.Empty(data.Messages.Where(Function(m) Not m.StartsWith("DO YOU WANT")))
 
         fs.homepage.NormalToolStripMenuItem.PerformClick()
         fs.moneyreceiptreport.Button1.PerformClick()
