@@ -78,6 +78,7 @@ Partial Class ipdpatientdirect
         Me.txtno = New System.Windows.Forms.TextBox()
         Me.lbl21txtno = New System.Windows.Forms.Label()
         Me.lbl21TextBox2 = New System.Windows.Forms.Label()
+        Me.lbl21cmbipdentrynumber = New System.Windows.Forms.Label()
         Me.txtmob2 = New System.Windows.Forms.ComboBox()
         Me.lbl21txtmob2 = New System.Windows.Forms.Label()
         Me.cmbcountryname = New System.Windows.Forms.ComboBox()
@@ -664,7 +665,7 @@ Partial Class ipdpatientdirect
         Me.lblregnonew.Name = "lblregnonew"
         Me.lblregnonew.Size = New System.Drawing.Size(160, 20)
         Me.lblregnonew.TabIndex = 39
-        Me.lblregnonew.Text = "Regnonew"
+        Me.lblregnonew.Text = ""
         '
         'lblageyear
         '
@@ -672,7 +673,7 @@ Partial Class ipdpatientdirect
         Me.lblageyear.Name = "lblageyear"
         Me.lblageyear.Size = New System.Drawing.Size(160, 20)
         Me.lblageyear.TabIndex = 40
-        Me.lblageyear.Text = "Ageyear"
+        Me.lblageyear.Text = ""
         '
         'lblregno
         '
@@ -680,7 +681,7 @@ Partial Class ipdpatientdirect
         Me.lblregno.Name = "lblregno"
         Me.lblregno.Size = New System.Drawing.Size(160, 20)
         Me.lblregno.TabIndex = 41
-        Me.lblregno.Text = "Regno"
+        Me.lblregno.Text = ""
         '
         'txtrebbillno
         '
@@ -818,6 +819,13 @@ Partial Class ipdpatientdirect
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
         Me.TextBox2.TabIndex = 52
         '
+        'lbl21cmbipdentrynumber
+        '
+        Me.lbl21cmbipdentrynumber.AutoSize = True
+        Me.lbl21cmbipdentrynumber.Location = New System.Drawing.Point(350, 279)
+        Me.lbl21cmbipdentrynumber.Name = "lbl21cmbipdentrynumber"
+        Me.lbl21cmbipdentrynumber.Text = "IPD No"
+        '
         'lbl21TextBox2
         '
         Me.lbl21TextBox2.AutoSize = True
@@ -851,6 +859,7 @@ Partial Class ipdpatientdirect
         Me.Controls.Add(Me.lblageyear)
         Me.Controls.Add(Me.lblregnonew)
         Me.Controls.Add(Me.cmbipdentrynumber)
+        Me.Controls.Add(Me.lbl21cmbipdentrynumber)
         Me.Controls.Add(Me.cmbcountryname)
         Me.Controls.Add(Me.lbl21cmbcountryname)
         Me.Controls.Add(Me.txtmob2)
@@ -968,6 +977,7 @@ Partial Class ipdpatientdirect
     Friend WithEvents lbl21cmbroomtype As System.Windows.Forms.Label
     Friend WithEvents lbl21txtno As System.Windows.Forms.Label
     Friend WithEvents lbl21TextBox2 As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbipdentrynumber As System.Windows.Forms.Label
     Friend WithEvents lbl21txtmob2 As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbcountryname As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbtitle As System.Windows.Forms.Label

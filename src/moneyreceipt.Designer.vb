@@ -76,6 +76,8 @@ Partial Class moneyreceipt
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.cmbregno = New System.Windows.Forms.ComboBox()
         Me.lbl21cmbregno = New System.Windows.Forms.Label()
+        Me.lbl21ComboBox1 = New System.Windows.Forms.Label()
+        Me.lbl21ComboBox5 = New System.Windows.Forms.Label()
         Me.txtadjusttype = New System.Windows.Forms.TextBox()
         Me.lbl21txtadjusttype = New System.Windows.Forms.Label()
         Me.ComboBox5 = New System.Windows.Forms.ComboBox()
@@ -135,7 +137,7 @@ Partial Class moneyreceipt
         Me.lbl21cmbtype.AutoSize = True
         Me.lbl21cmbtype.Location = New System.Drawing.Point(180, 9)
         Me.lbl21cmbtype.Name = "lbl21cmbtype"
-        Me.lbl21cmbtype.Text = "Type"
+        Me.lbl21cmbtype.Text = "Cash/Other"
         '
         'cmbtype
         '
@@ -151,7 +153,7 @@ Partial Class moneyreceipt
         Me.lbl21txtbalancerec.AutoSize = True
         Me.lbl21txtbalancerec.Location = New System.Drawing.Point(350, 9)
         Me.lbl21txtbalancerec.Name = "lbl21txtbalancerec"
-        Me.lbl21txtbalancerec.Text = "Balance Received"
+        Me.lbl21txtbalancerec.Text = "Net Received"
         '
         'txtbalancerec
         '
@@ -244,7 +246,7 @@ Partial Class moneyreceipt
         Me.lbl21txtadd1.AutoSize = True
         Me.lbl21txtadd1.Location = New System.Drawing.Point(350, 54)
         Me.lbl21txtadd1.Name = "lbl21txtadd1"
-        Me.lbl21txtadd1.Text = "Add1"
+        Me.lbl21txtadd1.Text = "Address"
         '
         'txtadd1
         '
@@ -385,14 +387,14 @@ Partial Class moneyreceipt
         Me.lblusermake.Name = "lblusermake"
         Me.lblusermake.Size = New System.Drawing.Size(160, 20)
         Me.lblusermake.TabIndex = 19
-        Me.lblusermake.Text = "Usermake"
+        Me.lblusermake.Text = ""
         '
         'lbl21txtregmaxbillno
         '
         Me.lbl21txtregmaxbillno.AutoSize = True
         Me.lbl21txtregmaxbillno.Location = New System.Drawing.Point(180, 144)
         Me.lbl21txtregmaxbillno.Name = "lbl21txtregmaxbillno"
-        Me.lbl21txtregmaxbillno.Text = "Reg Max Bill No"
+        Me.lbl21txtregmaxbillno.Text = "Bill No"
         '
         'txtregmaxbillno
         '
@@ -429,7 +431,7 @@ Partial Class moneyreceipt
         Me.lbl21txttype.AutoSize = True
         Me.lbl21txttype.Location = New System.Drawing.Point(690, 144)
         Me.lbl21txttype.Name = "lbl21txttype"
-        Me.lbl21txttype.Text = "Type"
+        Me.lbl21txttype.Text = "Patient Type"
         '
         'txttype
         '
@@ -520,6 +522,7 @@ Partial Class moneyreceipt
         Me.lbl21txtdueamt.Location = New System.Drawing.Point(860, 189)
         Me.lbl21txtdueamt.Name = "lbl21txtdueamt"
         Me.lbl21txtdueamt.Text = "Due Amount"
+        Me.lbl21txtdueamt.Visible = False
         '
         'txtdueamt
         '
@@ -615,12 +618,27 @@ Partial Class moneyreceipt
         Me.GroupBox2.TabIndex = 38
         Me.GroupBox2.Text = "Receipt Details"
         '
+        'lbl21ComboBox1
+        '
+        Me.lbl21ComboBox1.AutoSize = True
+        Me.lbl21ComboBox1.Location = New System.Drawing.Point(10, 279)
+        Me.lbl21ComboBox1.Name = "lbl21ComboBox1"
+        Me.lbl21ComboBox1.Text = "Service"
+        '
+        'lbl21ComboBox5
+        '
+        Me.lbl21ComboBox5.AutoSize = True
+        Me.lbl21ComboBox5.Location = New System.Drawing.Point(520, 279)
+        Me.lbl21ComboBox5.Name = "lbl21ComboBox5"
+        Me.lbl21ComboBox5.Text = "Company"
+        '
         'lbl21cmbregno
         '
         Me.lbl21cmbregno.AutoSize = True
         Me.lbl21cmbregno.Location = New System.Drawing.Point(180, 279)
         Me.lbl21cmbregno.Name = "lbl21cmbregno"
         Me.lbl21cmbregno.Text = "Reg No"
+        Me.lbl21cmbregno.Visible = False
         '
         'cmbregno
         '
@@ -825,6 +843,7 @@ Partial Class moneyreceipt
         Me.lbl21txtmanualrecno.Location = New System.Drawing.Point(690, 369)
         Me.lbl21txtmanualrecno.Name = "lbl21txtmanualrecno"
         Me.lbl21txtmanualrecno.Text = "Manual Received No"
+        Me.lbl21txtmanualrecno.Visible = False
         '
         'txtmanualrecno
         '
@@ -913,12 +932,14 @@ Partial Class moneyreceipt
         Me.Controls.Add(Me.TextBox1t)
         Me.Controls.Add(Me.lbl21TextBox1t)
         Me.Controls.Add(Me.ComboBox5)
+        Me.Controls.Add(Me.lbl21ComboBox5)
         Me.Controls.Add(Me.txtadjusttype)
         Me.Controls.Add(Me.lbl21txtadjusttype)
         Me.Controls.Add(Me.cmbregno)
         Me.Controls.Add(Me.lbl21cmbregno)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.lbl21ComboBox1)
         Me.Controls.Add(Me.txtrecamttest)
         Me.Controls.Add(Me.lbl21txtrecamttest)
         Me.Controls.Add(Me.DateTimePicker1recdate)
@@ -1025,6 +1046,8 @@ Partial Class moneyreceipt
     Friend WithEvents lbl21DateTimePicker1recdate As System.Windows.Forms.Label
     Friend WithEvents lbl21txtrecamttest As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbregno As System.Windows.Forms.Label
+    Friend WithEvents lbl21ComboBox1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21ComboBox5 As System.Windows.Forms.Label
     Friend WithEvents lbl21txtadjusttype As System.Windows.Forms.Label
     Friend WithEvents lbl21TextBox1t As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbbank As System.Windows.Forms.Label
