@@ -76,6 +76,8 @@ Partial Class moneyreceipt
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.cmbregno = New System.Windows.Forms.ComboBox()
         Me.lbl21cmbregno = New System.Windows.Forms.Label()
+        Me.lbl21ComboBox1 = New System.Windows.Forms.Label()
+        Me.lbl21ComboBox5 = New System.Windows.Forms.Label()
         Me.txtadjusttype = New System.Windows.Forms.TextBox()
         Me.lbl21txtadjusttype = New System.Windows.Forms.Label()
         Me.ComboBox5 = New System.Windows.Forms.ComboBox()
@@ -135,7 +137,7 @@ Partial Class moneyreceipt
         Me.lbl21cmbtype.AutoSize = True
         Me.lbl21cmbtype.Location = New System.Drawing.Point(180, 9)
         Me.lbl21cmbtype.Name = "lbl21cmbtype"
-        Me.lbl21cmbtype.Text = "Type"
+        Me.lbl21cmbtype.Text = "Cash/Other"
         '
         'cmbtype
         '
@@ -144,13 +146,14 @@ Partial Class moneyreceipt
         Me.cmbtype.Name = "cmbtype"
         Me.cmbtype.Size = New System.Drawing.Size(160, 21)
         Me.cmbtype.TabIndex = 1
+        Me.cmbtype.Items.AddRange(New Object() {"CASH", "OTHER"})
         '
         'lbl21txtbalancerec
         '
         Me.lbl21txtbalancerec.AutoSize = True
         Me.lbl21txtbalancerec.Location = New System.Drawing.Point(350, 9)
         Me.lbl21txtbalancerec.Name = "lbl21txtbalancerec"
-        Me.lbl21txtbalancerec.Text = "Balance Received"
+        Me.lbl21txtbalancerec.Text = "Net Received"
         '
         'txtbalancerec
         '
@@ -207,7 +210,7 @@ Partial Class moneyreceipt
         Me.Label3vou.Name = "Label3vou"
         Me.Label3vou.Size = New System.Drawing.Size(160, 20)
         Me.Label3vou.TabIndex = 6
-        Me.Label3vou.Text = "Label3vou"
+        Me.Label3vou.Text = "RECEIPT"
         '
         'DataGridView1
         '
@@ -218,13 +221,18 @@ Partial Class moneyreceipt
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(500, 180)
         Me.DataGridView1.TabIndex = 7
+        Me.DataGridView1.Columns(0).HeaderText = "Service"
+        Me.DataGridView1.Columns(1).HeaderText = "Amount"
+        Me.DataGridView1.Columns(2).HeaderText = "Receipt No"
+        Me.DataGridView1.Columns(3).HeaderText = "Reg No"
+        Me.DataGridView1.Columns(4).HeaderText = "Charge"
         '
         'lbl21txtchddno
         '
         Me.lbl21txtchddno.AutoSize = True
         Me.lbl21txtchddno.Location = New System.Drawing.Point(180, 54)
         Me.lbl21txtchddno.Name = "lbl21txtchddno"
-        Me.lbl21txtchddno.Text = "Chddno"
+        Me.lbl21txtchddno.Text = "Cheque/DD No"
         '
         'txtchddno
         '
@@ -238,7 +246,7 @@ Partial Class moneyreceipt
         Me.lbl21txtadd1.AutoSize = True
         Me.lbl21txtadd1.Location = New System.Drawing.Point(350, 54)
         Me.lbl21txtadd1.Name = "lbl21txtadd1"
-        Me.lbl21txtadd1.Text = "Add1"
+        Me.lbl21txtadd1.Text = "Address"
         '
         'txtadd1
         '
@@ -350,7 +358,7 @@ Partial Class moneyreceipt
         Me.lbl21txttotalamttest.AutoSize = True
         Me.lbl21txttotalamttest.Location = New System.Drawing.Point(690, 99)
         Me.lbl21txttotalamttest.Name = "lbl21txttotalamttest"
-        Me.lbl21txttotalamttest.Text = "Totalamt Test"
+        Me.lbl21txttotalamttest.Text = "Total of Lines"
         '
         'txttotalamttest
         '
@@ -379,14 +387,14 @@ Partial Class moneyreceipt
         Me.lblusermake.Name = "lblusermake"
         Me.lblusermake.Size = New System.Drawing.Size(160, 20)
         Me.lblusermake.TabIndex = 19
-        Me.lblusermake.Text = "Usermake"
+        Me.lblusermake.Text = ""
         '
         'lbl21txtregmaxbillno
         '
         Me.lbl21txtregmaxbillno.AutoSize = True
         Me.lbl21txtregmaxbillno.Location = New System.Drawing.Point(180, 144)
         Me.lbl21txtregmaxbillno.Name = "lbl21txtregmaxbillno"
-        Me.lbl21txtregmaxbillno.Text = "Reg Max Bill No"
+        Me.lbl21txtregmaxbillno.Text = "Bill No"
         '
         'txtregmaxbillno
         '
@@ -401,7 +409,7 @@ Partial Class moneyreceipt
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1.TabIndex = 21
-        Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Text = "Load Receipt On Pick"
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'lbl21txtregnognomanual
@@ -409,7 +417,7 @@ Partial Class moneyreceipt
         Me.lbl21txtregnognomanual.AutoSize = True
         Me.lbl21txtregnognomanual.Location = New System.Drawing.Point(520, 144)
         Me.lbl21txtregnognomanual.Name = "lbl21txtregnognomanual"
-        Me.lbl21txtregnognomanual.Text = "Regnognomanual"
+        Me.lbl21txtregnognomanual.Text = "Manual Reg No"
         '
         'txtregnognomanual
         '
@@ -423,7 +431,7 @@ Partial Class moneyreceipt
         Me.lbl21txttype.AutoSize = True
         Me.lbl21txttype.Location = New System.Drawing.Point(690, 144)
         Me.lbl21txttype.Name = "lbl21txttype"
-        Me.lbl21txttype.Text = "Type"
+        Me.lbl21txttype.Text = "Patient Type"
         '
         'txttype
         '
@@ -465,7 +473,7 @@ Partial Class moneyreceipt
         Me.lbl21TextBox1.AutoSize = True
         Me.lbl21TextBox1.Location = New System.Drawing.Point(180, 189)
         Me.lbl21TextBox1.Name = "lbl21TextBox1"
-        Me.lbl21TextBox1.Text = "Manual Reg No"
+        Me.lbl21TextBox1.Text = "Reg No (Enter)"
         '
         'TextBox1
         '
@@ -481,6 +489,7 @@ Partial Class moneyreceipt
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 27
         Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Visible = False
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'RadioButton2
@@ -489,7 +498,7 @@ Partial Class moneyreceipt
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton2.TabIndex = 28
-        Me.RadioButton2.Text = "RadioButton2"
+        Me.RadioButton2.Text = "Patient List"
         Me.RadioButton2.UseVisualStyleBackColor = True
         '
         'lbl21cmbname
@@ -513,6 +522,7 @@ Partial Class moneyreceipt
         Me.lbl21txtdueamt.Location = New System.Drawing.Point(860, 189)
         Me.lbl21txtdueamt.Name = "lbl21txtdueamt"
         Me.lbl21txtdueamt.Text = "Due Amount"
+        Me.lbl21txtdueamt.Visible = False
         '
         'txtdueamt
         '
@@ -560,7 +570,7 @@ Partial Class moneyreceipt
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 34
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Delete"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'lbl21DateTimePicker1recdate
@@ -583,7 +593,7 @@ Partial Class moneyreceipt
         Me.lbl21txtrecamttest.AutoSize = True
         Me.lbl21txtrecamttest.Location = New System.Drawing.Point(860, 234)
         Me.lbl21txtrecamttest.Name = "lbl21txtrecamttest"
-        Me.lbl21txtrecamttest.Text = "Received Amount Test"
+        Me.lbl21txtrecamttest.Text = "Line Amount"
         '
         'txtrecamttest
         '
@@ -606,7 +616,21 @@ Partial Class moneyreceipt
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 38
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = "Receipt Details"
+        '
+        'lbl21ComboBox1
+        '
+        Me.lbl21ComboBox1.AutoSize = True
+        Me.lbl21ComboBox1.Location = New System.Drawing.Point(10, 279)
+        Me.lbl21ComboBox1.Name = "lbl21ComboBox1"
+        Me.lbl21ComboBox1.Text = "Service"
+        '
+        'lbl21ComboBox5
+        '
+        Me.lbl21ComboBox5.AutoSize = True
+        Me.lbl21ComboBox5.Location = New System.Drawing.Point(520, 279)
+        Me.lbl21ComboBox5.Name = "lbl21ComboBox5"
+        Me.lbl21ComboBox5.Text = "Company"
         '
         'lbl21cmbregno
         '
@@ -614,6 +638,7 @@ Partial Class moneyreceipt
         Me.lbl21cmbregno.Location = New System.Drawing.Point(180, 279)
         Me.lbl21cmbregno.Name = "lbl21cmbregno"
         Me.lbl21cmbregno.Text = "Reg No"
+        Me.lbl21cmbregno.Visible = False
         '
         'cmbregno
         '
@@ -650,7 +675,7 @@ Partial Class moneyreceipt
         Me.lbl21TextBox1t.AutoSize = True
         Me.lbl21TextBox1t.Location = New System.Drawing.Point(690, 279)
         Me.lbl21TextBox1t.Name = "lbl21TextBox1t"
-        Me.lbl21TextBox1t.Text = "T"
+        Me.lbl21TextBox1t.Text = "Screen Type"
         '
         'TextBox1t
         '
@@ -676,6 +701,7 @@ Partial Class moneyreceipt
         Me.GroupBox5.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5.TabIndex = 44
         Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Visible = False
         '
         'TextBox4
         '
@@ -697,7 +723,7 @@ Partial Class moneyreceipt
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 47
-        Me.Button7.Text = "Button7"
+        Me.Button7.Text = "Add"
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button10
@@ -706,7 +732,7 @@ Partial Class moneyreceipt
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(160, 25)
         Me.Button10.TabIndex = 48
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = "Re-Print"
         Me.Button10.UseVisualStyleBackColor = True
         '
         'GroupBox6
@@ -716,6 +742,7 @@ Partial Class moneyreceipt
         Me.GroupBox6.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6.TabIndex = 49
         Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Visible = False
         '
         'lbl21cmbbank
         '
@@ -790,6 +817,7 @@ Partial Class moneyreceipt
         Me.CheckBox4.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox4.TabIndex = 55
         Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Visible = False
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'lbl21cmbsearchtype
@@ -806,6 +834,8 @@ Partial Class moneyreceipt
         Me.cmbsearchtype.Name = "cmbsearchtype"
         Me.cmbsearchtype.Size = New System.Drawing.Size(160, 21)
         Me.cmbsearchtype.TabIndex = 56
+        Me.cmbsearchtype.Items.AddRange(New Object() {"REGNO", "M.REG"})
+        Me.cmbsearchtype.Text = "REGNO"
         '
         'lbl21txtmanualrecno
         '
@@ -813,6 +843,7 @@ Partial Class moneyreceipt
         Me.lbl21txtmanualrecno.Location = New System.Drawing.Point(690, 369)
         Me.lbl21txtmanualrecno.Name = "lbl21txtmanualrecno"
         Me.lbl21txtmanualrecno.Text = "Manual Received No"
+        Me.lbl21txtmanualrecno.Visible = False
         '
         'txtmanualrecno
         '
@@ -828,6 +859,7 @@ Partial Class moneyreceipt
         Me.Label3.Size = New System.Drawing.Size(160, 20)
         Me.Label3.TabIndex = 58
         Me.Label3.Text = "Label3"
+        Me.Label3.Visible = False
         '
         'receiptentry
         '
@@ -835,7 +867,7 @@ Partial Class moneyreceipt
         Me.receiptentry.Name = "receiptentry"
         Me.receiptentry.Size = New System.Drawing.Size(160, 25)
         Me.receiptentry.TabIndex = 59
-        Me.receiptentry.Text = "receiptentry"
+        Me.receiptentry.Text = "Open Receipt"
         Me.receiptentry.UseVisualStyleBackColor = True
         '
         'Button2
@@ -900,12 +932,14 @@ Partial Class moneyreceipt
         Me.Controls.Add(Me.TextBox1t)
         Me.Controls.Add(Me.lbl21TextBox1t)
         Me.Controls.Add(Me.ComboBox5)
+        Me.Controls.Add(Me.lbl21ComboBox5)
         Me.Controls.Add(Me.txtadjusttype)
         Me.Controls.Add(Me.lbl21txtadjusttype)
         Me.Controls.Add(Me.cmbregno)
         Me.Controls.Add(Me.lbl21cmbregno)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.lbl21ComboBox1)
         Me.Controls.Add(Me.txtrecamttest)
         Me.Controls.Add(Me.lbl21txtrecamttest)
         Me.Controls.Add(Me.DateTimePicker1recdate)
@@ -972,7 +1006,7 @@ Partial Class moneyreceipt
         Me.Controls.Add(Me.txtrecamt)
         Me.Controls.Add(Me.lbl21txtrecamt)
         Me.Name = "moneyreceipt"
-        Me.Text = "moneyreceipt"
+        Me.Text = "Money Receipt"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox5.ResumeLayout(False)
         Me.GroupBox6.ResumeLayout(False)
@@ -1012,6 +1046,8 @@ Partial Class moneyreceipt
     Friend WithEvents lbl21DateTimePicker1recdate As System.Windows.Forms.Label
     Friend WithEvents lbl21txtrecamttest As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbregno As System.Windows.Forms.Label
+    Friend WithEvents lbl21ComboBox1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21ComboBox5 As System.Windows.Forms.Label
     Friend WithEvents lbl21txtadjusttype As System.Windows.Forms.Label
     Friend WithEvents lbl21TextBox1t As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbbank As System.Windows.Forms.Label

@@ -1,0 +1,144 @@
+Imports System.Reflection
+Imports Xunit
+
+' The hospital jobs of a HOSPITAL_PATHO login, each from the dashboard menu that opens it: money
+' receipts and their re-print, the day register, a bed transfer and a direct IPD admission.
+Public Class HospitalJobTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST CLINIC', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("update login set type='HOSPITAL_PATHO'")
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' A patient as the registration screen saves one.
+    Private Sub Register(regno As Integer, name As String)
+        data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, city, state, mob1, mob2, dateofbirth, age, sex, height, weight, paidfee, patienttype, consltant, barcodeno, manualregno, regbillno, cashreceive, otherreceive, othertype, entrytime, viewfee) values ('NEW', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', 'NAGPUR', 'MH', '9876543210', '', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '40', 'MALE', 0, 0, 0, 'GENERAL', 'DR SHARMA', '', '', " & regno & ", 0, 0, '', '10:00', 0)")
+    End Sub
+
+    ' Two receipts saved and printed from Accounts > Receipts > New; the second opened and updated,
+    ' the first printed again from Re-Print, and both read back by the receipt register.
+    <Fact>
+    Public Sub MoneyReceiptsAreSavedPrintedAndReprinted()
+        Register(1, "RAVI KUMAR")
+        Register(2, "SITA DEVI")
+        fs.homepage.NewToolStripMenuItem14.PerformClick()
+        Dim f = fs.moneyreceipt
+        For Each p In {"1,DRESSING,300", "2,OXYGEN,450"}
+            Dim v = p.Split(","c)
+            f.TextBox1.Text = v(0)
+            Key(f.TextBox1, Keys.Enter)
+            f.ComboBox1.Text = v(1)
+            f.txtrecamttest.Text = v(2)
+            f.Button7.PerformClick()
+            f.cmbtype.Text = "CASH"
+            f.btnok.PerformClick()
+        Next
+        Assert.Equal("RAVI KUMAR", data.Sql("select pateintname from moneyreceiptamt where recno=1 and regno=1 and recamt=300 and cashpay=300 and typeof='RECEIPT' and regbillno=1"))
+        Assert.Equal(450.0, data.Sql("select balanceamt from moneyreceiptamt where recno=2 and regno=2"))
+        Assert.Equal("OXYGEN", data.Sql("select servicename from receipttype where entryno=2 and regno=2 and amount=450"))
+        Assert.Equal("SITA DEVI", data.Sql("select r6 from reporta where r2='2' and r43='OXYGEN'"))
+        Assert.Equal("receipt", fs.printshow.Label1printshow.Text)
+        Assert.Equal("3", f.txtrecno.Text)
+        f.receiptentry.PerformClick()
+        f.txtrecno.Text = "2"
+        Key(f.txtrecno, Keys.Enter)
+        f.txtdisamt.Text = "50"
+        f.btnupdate.PerformClick()
+        Assert.Equal(400.0, data.Sql("select balanceamt from moneyreceiptamt where recno=2 and disamt=50 and pateintname='SITA DEVI'"))
+        Assert.Equal(1L, data.Sql("select count(*) from receipttype where entryno=2 and servicename='OXYGEN'"))
+
+        fs.homepage.RePrintToolStripMenuItem.PerformClick()
+        f.txtrecno.Text = "1"
+        Key(f.txtrecno, Keys.Enter)
+        Assert.True(f.Button10.Visible)
+        f.Button10.PerformClick()
+        Assert.Equal("RAVI KUMAR", data.Sql("select r6 from reporta where r2='1' and r8='300'"))
+        Assert.Empty(data.Messages.Where(Function(m) Not m.StartsWith("DO YOU WANT")))
+
+        fs.homepage.NormalToolStripMenuItem.PerformClick()
+        fs.moneyreceiptreport.Button1.PerformClick()
+        Assert.Equal(2, fs.moneyreceiptreport.DataGridView1registrationrpt.Rows.Count)
+    End Sub
+
+    ' Two patients registered from Registration > New, then Close lists the day's register.
+    <Fact>
+    Public Sub ClosingRegistrationListsTheDayRegister()
+        fs.homepage.NewToolStripMenuItem10.PerformClick()
+        Dim f = fs.registration
+        For Each name In {"RAVI KUMAR", "SITA DEVI"}
+            f.cmbnewoldgroup.Text = "NEW"
+            f.txtname.Text = name
+            f.txtyear.Text = "46"
+            f.cmbgender.Text = "MALE"
+            f.txtviewfee.Text = "350"
+            f.txtcashpay.Text = "300"
+            f.Button11.PerformClick()
+        Next
+        f.Button2.PerformClick()
+        Dim r = fs.Registrationwithdrprescribe
+        Assert.Equal(2, r.DataGridView1registrationrpt.Rows.Count)
+        Assert.Equal("SITA DEVI", r.DataGridView1registrationrpt.Rows(0).Cells(5).Value)
+        Assert.Equal("2", r.txttotalreg.Text)
+        Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("S U C C E S S")))
+    End Sub
+
+    ' A patient booked into BED 1, as the room booking saves it, moved to BED 2 by Bed Transfer.
+    <Fact>
+    Public Sub BedTransferChargesTheSecondBed()
+        Register(1, "RAVI KUMAR")
+        data.Sql("insert into roomname values (1, 'BED 1', 'GENERAL', '', 500, 500, '', 1), (2, 'BED 2', 'GENERAL', '', 800, 800, '', 0)")
+        data.Sql("insert into roombooking values (1, '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 1, 'GENERAL', 'BED 1', 500, '0', 'RAVI KUMAR', 'MG ROAD', 'NAGPUR', 'MH', '9876543210', 'RAM', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '0', '', '40', 'MALE', '0', 'BED 1', 'Admin', '10:00', '', 1)")
+        fs.homepage.BedTransferToolStripMenuItem.PerformClick()
+        Dim f = fs.bedtransfer
+        f.cmbregno.SelectedIndex = 0
+        Assert.Equal("BED 1", f.txtoldbed.Text)
+        f.cmbnewbed.Text = "BED 2"
+        f.Button4.PerformClick()
+        Assert.Equal("BED 2", data.Sql("select newbed from bedtransfer where entryno=1 and oldbed='BED 1'"))
+        Assert.Equal(800.0, data.Sql("select amount from ipdservice where regnoipd=1 and roomname='BED 2' and doctocrname='Bed-Allow' and regbillno=1 and ipdno=1"))
+        Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("Success")))
+    End Sub
+
+    ' Two registered patients admitted to beds from Indoor > IPD Registration Direct: each found
+    ' by reg no, picked from the visit list and saved with Save Room Booking.
+    <Fact>
+    Public Sub DirectIpdBooksARoomForEachPatient()
+        Register(1, "RAVI KUMAR")
+        Register(2, "SITA DEVI")
+        data.Sql("insert into roomname values (1, 'BED 1', 'GENERAL', '', 500, 500, '', 0), (2, 'BED 2', 'GENERAL', '', 800, 800, '', 0)")
+        fs.homepage.IPDRegistrationDirectToolStripMenuItem.PerformClick()
+        Dim f = fs.ipdpatientdirect
+        For Each p In {"1,BED 1", "2,BED 2"}
+            f.TextBox2.Text = p.Split(","c)(0)
+            Key(f.TextBox2, Keys.Enter)
+            f.DataGridView3.CurrentCell = f.DataGridView3.Rows(0).Cells(1)
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView3, {New DataGridViewCellEventArgs(1, 0)})
+            f.cmbroomtype.Text = "GENERAL"
+            f.Cmbroomname.Text = p.Split(","c)(1)
+            f.Button2.PerformClick()
+        Next
+        Assert.Equal("RAVI KUMAR", data.Sql("select patientname from roombooking where ipdno=1 and regnumber=1 and nameofroom='BED 1' and roomcharge=500 and regbillno=1"))
+        Assert.Equal("SITA DEVI", data.Sql("select patientname from roombooking where ipdno=2 and regnumber=2 and nameofroom='BED 2' and roomcharge=800 and regbillno=2"))
+        Assert.Equal("BED 2", data.Sql("select refroomno from registration where regid=2"))
+        Assert.Equal("SITA DEVI", data.Sql("select r10 from reporta"))
+        Assert.True(fs.regview.Visible)
+        Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("UPDATE") And Not m.Contains("PRINT")))
+    End Sub
+End Class
