@@ -25,7 +25,7 @@ Partial Public Class drprecribeentrydetail
                 cmd.Parameters.AddWithValue("?", txtpaidfee.Text)
                 cmd.Parameters.AddWithValue("?", homepage.Label2user.Text)
                 cmd.Parameters.AddWithValue("?", homepage.lbltime.Text)
-                cmd.Parameters.AddWithValue("?", homepage.DATETIMEPIKER1today.Text)
+                cmd.Parameters.AddWithValue("?", Today)
                 cmd.ExecuteNonQuery()
 
                 ' There is no column list, so the values must follow the opd table's own column

@@ -319,6 +319,7 @@ Partial Public Class homepage
 
         Me.AddOwnedForm(receiptentrypathoerp)
         receiptentrypathoerp.Show()
+        receiptentrypathoerp.Label9.Text = "RECEIPT_PATHO"
     End Sub
 
     Private Sub NewToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem12.Click

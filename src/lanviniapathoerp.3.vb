@@ -151,6 +151,7 @@ Partial Public Class lanviniapathoerp
     Private Sub EntryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EntryToolStripMenuItem.Click
         Me.AddOwnedForm(receiptentrypathoerp)
         receiptentrypathoerp.Show()
+        receiptentrypathoerp.Label9.Text = "RECEIPT_PATHO"
     End Sub
 
     Private Sub Timer1_Tick(sender As System.Object, e As System.EventArgs) Handles Timer1.Tick

@@ -41,6 +41,19 @@ Public Class login
 
                 greenvegetablework.lblusername.Text = txtuserid.Text
                 greenvegetablework.Labelcompany.Text = ComboBox1.Text
+                cmd = New OleDbCommand("select address1,address2,emailid,website,regno,mobileno from companyinfo where companyname=?", cnt)
+                cmd.Parameters.AddWithValue("@companyname", ComboBox1.Text)
+                reader = cmd.ExecuteReader
+                While (reader.Read())
+                    homepage.Labeladd1.Text = reader(0) & ""
+                    homepage.Labeladd2.Text = reader(1) & ""
+                    homepage.lblemailid.Text = reader(2) & ""
+                    homepage.lblwebsite.Text = reader(3) & ""
+                    homepage.lblregno.Text = reader(4) & ""
+                    homepage.lblmobileno1.Text = reader(5) & ""
+                    homepage.Labelmob1.Text = reader(5) & ""
+                End While
+                reader.Close()
                 Try
                     cmd = New OleDbCommand("select type from login where username=?", cnt)
                     cmd.Parameters.AddWithValue("@username", txtuserid.Text)

@@ -8,8 +8,8 @@ Partial Public Class patientstatus
         txtsampleamt.Text = 0
         txtsamplepayment.Text = 0
         Try
-            cmd = New OleDbCommand("select sum(netamt),sum(paidamt) from sampleentry where regbillno=?", cnt)
-            cmd.Parameters.AddWithValue("?", Val(DataGridView3.CurrentRow.Cells(2).Value))
+            cmd = New OleDbCommand("select sum(netamt),sum(paidamt) from sampleentry where patientregno=?", cnt)
+            cmd.Parameters.AddWithValue("?", Val(DataGridView3.CurrentRow.Cells(1).Value))
             reader = cmd.ExecuteReader
             While reader.Read
                 If IsDBNull(reader(0)) = False Then txtsampleamt.Text = reader(0)

@@ -580,6 +580,7 @@ Partial Class posquotationentry
         Me.Txtnoofitemsale.Name = "Txtnoofitemsale"
         Me.Txtnoofitemsale.Size = New System.Drawing.Size(155, 24)
         Me.Txtnoofitemsale.TabIndex = 33
+        Me.Txtnoofitemsale.Text = "0"
         '
         'lbl21txtnoofreppies
         '

@@ -306,7 +306,7 @@ Partial Class purwhosalepos
                 End If
             End While
             reader.Close()
-            cmd = New OleDbCommand("insert into purchaseentry(entryno,invno,invseries,invdate,invtime,accountname,address1,address2,mobileno,drname,totalamt,totaldis,totaltax,adjamt,frieghtamt,cashdisper,cashdisamt,roundedamt,netamt,receiveamt,invmode,entrydate) values(?,?,?,?,?,?,?,?,?,'0',?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+            cmd = New OleDbCommand("insert into purchaseentry(entryno,invno,invseries,invdate,invtime,accountname,address1,address2,mobileno,drname,totalamt,totaldis,totaltax,adjamt,frieghtamt,cashdisper,cashdisamt,roundedamt,netamt,receiveamt,invmode,entrydate,entrytype) values(?,?,?,?,?,?,?,?,?,'0',?,?,?,?,?,?,?,?,?,?,?,?,'PUR')", cnt)
             cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
             cmd.Parameters.AddWithValue("?", txtinvnopur.Text)
             cmd.Parameters.AddWithValue("?", txtseries.Text)
@@ -327,7 +327,7 @@ Partial Class purwhosalepos
             cmd.Parameters.AddWithValue("?", Val(txtnetamt.Text))
             cmd.Parameters.AddWithValue("?", Val(txtcash.Text) + Val(txtonline.Text))
             cmd.Parameters.AddWithValue("?", cmbbilltype.Text)
-            cmd.Parameters.AddWithValue("?", accountwork.DATETIMEPIKER1today.Text)
+            cmd.Parameters.AddWithValue("?", Today)
             cmd.ExecuteNonQuery()
             salebillupdateset()
         Catch ex As Exception

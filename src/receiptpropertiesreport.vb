@@ -144,7 +144,7 @@ Public Class receiptpropertiesreport
                 Loop
 
                 connection.reader.Close()
-                connection.cmd = New OleDb.OleDbCommand("select recno,recdate,accountname,cramt,dramt,type,bankname,ddchcardno,remarks,adjustno from journalentry where recdate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# order by recdate asc", connection.cnt)
+                connection.cmd = New OleDb.OleDbCommand("select billno,dateentry,accountname,cramt,dramt,type,mode,chno,remarks,billadj from journalentry where dateentry between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# order by dateentry asc", connection.cnt)
                 connection.reader = connection.cmd.ExecuteReader
                 Do While connection.reader.Read
 
@@ -177,7 +177,7 @@ Public Class receiptpropertiesreport
                 Loop
 
                 connection.reader.Close()
-                connection.cmd = New OleDb.OleDbCommand("select recno,recdate,accountname,cramt,dramt,type,bankname,ddchcardno,remarks,adjustno from journalentry where accountname=? and recdate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# order by recdate asc", connection.cnt)
+                connection.cmd = New OleDb.OleDbCommand("select billno,dateentry,accountname,cramt,dramt,type,mode,chno,remarks,billadj from journalentry where accountname=? and dateentry between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# order by dateentry asc", connection.cnt)
                 connection.cmd.Parameters.AddWithValue("?", cmbparty.Text)
                 connection.reader = connection.cmd.ExecuteReader
                 Do While connection.reader.Read

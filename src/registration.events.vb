@@ -52,7 +52,7 @@ Partial Public Class registration
                 cmd.ExecuteNonQuery()
 
                 cmd = New OleDbCommand("insert into userwork values('REG','NEW+PRINT',?,?,?,?,?,?,?,?)", cnt)
-                For Each v In New Object() {txtregno.Text, DATETIMEPIKERreg.Text, txtregno.Text, txtname.Text, txtpaidfee.Text, homepage.Label2user.Text, homepage.lbltime.Text, homepage.DATETIMEPIKER1today.Text}
+                For Each v In New Object() {txtregno.Text, DATETIMEPIKERreg.Text, txtregno.Text, txtname.Text, txtpaidfee.Text, homepage.Label2user.Text, homepage.lbltime.Text, Today}
                     cmd.Parameters.AddWithValue("?", v)
                 Next
                 cmd.ExecuteNonQuery()

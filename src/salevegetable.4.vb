@@ -8,7 +8,7 @@ Partial Public Class salevegetable
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' This only warns; a bill with a different date still goes on to be saved.
-        If DATETIMEPIKERreg.Text <> homepage.DATETIMEPIKER1today.Text Then
+        If DATETIMEPIKERreg.Text <> Today.ToShortDateString Then
             MsgBox("<-- Please Check BIll Date -->")
         End If
 

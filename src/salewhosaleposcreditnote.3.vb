@@ -126,7 +126,7 @@ Partial Public Class salewhosaleposcreditnote
                 connection.cmd.Parameters.AddWithValue("@p5", Val(txtnetamt.Text))
                 connection.cmd.Parameters.AddWithValue("@p6", accountwork.lblusername.Text)
                 connection.cmd.Parameters.AddWithValue("@p7", accountwork.lbltime.Text)
-                connection.cmd.Parameters.AddWithValue("@p8", accountwork.DATETIMEPIKER1today.Text)
+                connection.cmd.Parameters.AddWithValue("@p8", Today)
                 connection.cmd.ExecuteNonQuery()
                 MsgBox("<---- Success ---->")
                 ' Walk-in accounts stay selected for the next entry. Any other name is blanked.

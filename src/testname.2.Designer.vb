@@ -248,6 +248,7 @@ Partial Class testname
         Me.cmbtesttax.Name = "cmbtesttax"
         Me.cmbtesttax.Size = New System.Drawing.Size(160, 21)
         Me.cmbtesttax.TabIndex = 4
+        Me.cmbtesttax.Text = "0"
         '
         'lbl21txttestcharge
         '

@@ -15,10 +15,10 @@ Public Class testreportdoneproduct
             Me.DataGridView1testreport.Rows.Clear()
             connection.cmd = New OleDb.OleDbCommand("select reportregno,datereport,testname,doctorname,patientname,mobno ,idno from newtestdonereport where datereport between ? and ? order by reportregno asc", cnt)
             ' OleDb binds ? parameters by position, not by name, so this first Add is the lower
-            ' bound of BETWEEN and the picker named "to" supplies it. .Date drops the time of day,
+            ' bound of BETWEEN and the picker named "from" supplies it. .Date drops the time of day,
             ' so both bounds sit at midnight.
-            connection.cmd.Parameters.Add("?", OleDb.OleDbType.Date).Value = DateTimePicker1to.Value.Date
             connection.cmd.Parameters.Add("?", OleDb.OleDbType.Date).Value = DateTimePicker1from.Value.Date
+            connection.cmd.Parameters.Add("?", OleDb.OleDbType.Date).Value = DateTimePicker1to.Value.Date
             ' Close below is reached only when the loop finishes; an exception in between goes
             ' straight to the message box.
             connection.reader = connection.cmd.ExecuteReader

@@ -433,10 +433,10 @@ CREATE TABLE newtestdonedetail (
   printformatname TEXT(255) COLLATE NOCASE
 );
 CREATE TABLE newtestdonereportdetailprint (
-  normalvalue TEXT(255) COLLATE NOCASE,
-  testdonreg DOUBLE,
   parameter TEXT(255) COLLATE NOCASE,
+  normalvalue TEXT(255) COLLATE NOCASE,
   result TEXT(255) COLLATE NOCASE,
+  testdonreg DOUBLE,
   testidno DOUBLE,
   unitname TEXT(255) COLLATE NOCASE,
   arrowmark TEXT(255) COLLATE NOCASE,

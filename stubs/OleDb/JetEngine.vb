@@ -523,11 +523,12 @@ Namespace Global.System.Data.OleDb
                 Next
             End If
 
-            ' Jet SQL has no comments: "- -" stays two minus signs.
+            ' Jet SQL has no comments: "- -" stays two minus signs. A parameter marker ends at its "?"
+            ' (Jet reads "?and" as a parameter and the word and).
             Dim sb As New Text.StringBuilder
             For i = 0 To n - 1
                 If parts(i) = "" Then Continue For
-                If sb.Length > 0 AndAlso (toks(i).Sp OrElse (toks(i).T = "-" AndAlso toks(i - 1).T = "-")) Then sb.Append(" "c)
+                If sb.Length > 0 AndAlso (toks(i).Sp OrElse (toks(i).T = "-" AndAlso toks(i - 1).T = "-") OrElse toks(i - 1).K = "p"c) Then sb.Append(" "c)
                 sb.Append(parts(i))
             Next
             sb.Append(after)
