@@ -78,7 +78,7 @@ Partial Public Class purwhosalepos
                 connection.cmd.Parameters.AddWithValue("@p5", Val(txtnetamt.Text))
                 connection.cmd.Parameters.AddWithValue("@p6", accountwork.lblusername.Text)
                 connection.cmd.Parameters.AddWithValue("@p7", accountwork.lbltime.Text)
-                connection.cmd.Parameters.AddWithValue("@p8", accountwork.DATETIMEPIKER1today.Text)
+                connection.cmd.Parameters.AddWithValue("@p8", Today)
                 connection.cmd.ExecuteNonQuery()
 
                 '---------------------------   User Work End -----------------------   
@@ -672,7 +672,7 @@ Partial Public Class purwhosalepos
                     connection.cmd.Parameters.AddWithValue("@p5", Val(txtnetamt.Text))
                     connection.cmd.Parameters.AddWithValue("@p6", accountwork.lblusername.Text)
                     connection.cmd.Parameters.AddWithValue("@p7", accountwork.lbltime.Text)
-                    connection.cmd.Parameters.AddWithValue("@p8", accountwork.DATETIMEPIKER1today.Text)
+                    connection.cmd.Parameters.AddWithValue("@p8", Today)
                     connection.cmd.ExecuteNonQuery()
 
                     '---------------------------   User Work End -----------------------   
