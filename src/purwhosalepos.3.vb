@@ -7,7 +7,7 @@ Partial Public Class purwhosalepos
 
         ' If the entry date differs from today, the user must confirm it. Answering No returns
         ' focus to the date and saves nothing.
-        If accountwork.DATETIMEPIKER1today.Text = DateTimePicker3entry.Text Then
+        If Today.ToShortDateString = DateTimePicker3entry.Text Then
         Else
             If MsgBox("Do You Want To Change Date", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                 DateTimePicker3entry.Select()

@@ -126,7 +126,7 @@ Partial Public Class registration
                 Next
                 cmd.ExecuteNonQuery()
                 cmd = New OleDbCommand("insert into userwork values('REG','UPDATE',?,?,?,?,?,?,?,? )", cnt)
-                For Each v In New Object() {txtregidedit.Text, datetimepikeredit.Text, txtregidedit.Text, txtnameedit.Text, txtpaidfeeedit.Text, homepage.Label2user.Text, homepage.lbltime.Text, homepage.DATETIMEPIKER1today.Text}
+                For Each v In New Object() {txtregidedit.Text, datetimepikeredit.Text, txtregidedit.Text, txtnameedit.Text, txtpaidfeeedit.Text, homepage.Label2user.Text, homepage.lbltime.Text, Today}
                     cmd.Parameters.AddWithValue("?", v)
                 Next
                 cmd.ExecuteNonQuery()

@@ -69,7 +69,7 @@ Partial Public Class salewhosaleposcreditnote
         Label12.Hide()
         ' A date other than today's needs confirmation. Answering No returns focus to the date
         ' without saving.
-        If (accountwork.DATETIMEPIKER1today.Text) = DateTimePicker3entry.Text Then
+        If (Today.ToShortDateString) = DateTimePicker3entry.Text Then
         Else
             If (MsgBox("Do You Want To Change Date", MsgBoxStyle.YesNo + MsgBoxStyle.Information)) = MsgBoxResult.No Then
                 DateTimePicker3entry.Select()

@@ -111,7 +111,7 @@ Partial Public Class salewhosaleposcreditnote
                     cmd.Parameters.AddWithValue("@netamt", txtnetamt.Text)
                     cmd.Parameters.AddWithValue("@username", accountwork.lblusername.Text)
                     cmd.Parameters.AddWithValue("@worktime", accountwork.lbltime.Text)
-                    cmd.Parameters.AddWithValue("@workdate", accountwork.DATETIMEPIKER1today.Text)
+                    cmd.Parameters.AddWithValue("@workdate", Today)
                     cmd.ExecuteNonQuery()
 
 

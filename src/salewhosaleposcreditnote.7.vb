@@ -34,7 +34,7 @@ Partial Public Class salewhosaleposcreditnote
                             cmd.Parameters.AddWithValue("?", Val(txtnetamt.Text))
                             cmd.Parameters.AddWithValue("?", accountwork.lblusername.Text)
                             cmd.Parameters.AddWithValue("?", accountwork.lbltime.Text)
-                            cmd.Parameters.AddWithValue("?", accountwork.DATETIMEPIKER1today.Text)
+                            cmd.Parameters.AddWithValue("?", Today)
                             cmd.ExecuteNonQuery()
                             cmd = New OleDbCommand("delete from creditnoteentry where entryno=?", cnt)
                             cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))

@@ -135,6 +135,7 @@ Public Class ValueTests
         c.Button1save.PerformClick()
         Assert.Equal(246.0, data.Sql("select netamt from creditnoteentry where accountname='RAM TRADERS'"))
         Assert.Equal(1L, data.Sql("select count(*) from userwork where entrytype='POS-SALE' and systemdate='" & day & "'"))
+        Assert.DoesNotContain("Do You Want To Change Date", data.Messages)
     End Sub
 
     ' A vegetable sale dated today saves with no bill-date warning.
