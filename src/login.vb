@@ -41,7 +41,7 @@ Public Class login
 
                 greenvegetablework.lblusername.Text = txtuserid.Text
                 greenvegetablework.Labelcompany.Text = ComboBox1.Text
-                cmd = New OleDbCommand("select address1,address2,emailid,website,regno,mobileno from companyinfo where companyname=?", cnt)
+                cmd = New OleDbCommand("select address1,address2,emailid,website,regno,mobileno,cityname,statename from companyinfo where companyname=?", cnt)
                 cmd.Parameters.AddWithValue("@companyname", ComboBox1.Text)
                 reader = cmd.ExecuteReader
                 While (reader.Read())
@@ -52,6 +52,8 @@ Public Class login
                     homepage.lblregno.Text = reader(4) & ""
                     homepage.lblmobileno1.Text = reader(5) & ""
                     homepage.Labelmob1.Text = reader(5) & ""
+                    homepage.lblcityname.Text = reader(6) & ""
+                    homepage.lblstatename.Text = reader(7) & ""
                 End While
                 reader.Close()
                 Try
