@@ -7,7 +7,7 @@ Partial Public Class purwhosalepos
 
         ' If the entry date differs from today, the user must confirm it. Answering No returns
         ' focus to the date and saves nothing.
-        If accountwork.DATETIMEPIKER1today.Text = DateTimePicker3entry.Text Then
+        If Today.ToShortDateString = DateTimePicker3entry.Text Then
         Else
             If MsgBox("Do You Want To Change Date", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                 DateTimePicker3entry.Select()
@@ -78,7 +78,7 @@ Partial Public Class purwhosalepos
                 connection.cmd.Parameters.AddWithValue("@p5", Val(txtnetamt.Text))
                 connection.cmd.Parameters.AddWithValue("@p6", accountwork.lblusername.Text)
                 connection.cmd.Parameters.AddWithValue("@p7", accountwork.lbltime.Text)
-                connection.cmd.Parameters.AddWithValue("@p8", accountwork.DATETIMEPIKER1today.Text)
+                connection.cmd.Parameters.AddWithValue("@p8", Today)
                 connection.cmd.ExecuteNonQuery()
 
                 '---------------------------   User Work End -----------------------   
@@ -672,7 +672,7 @@ Partial Public Class purwhosalepos
                     connection.cmd.Parameters.AddWithValue("@p5", Val(txtnetamt.Text))
                     connection.cmd.Parameters.AddWithValue("@p6", accountwork.lblusername.Text)
                     connection.cmd.Parameters.AddWithValue("@p7", accountwork.lbltime.Text)
-                    connection.cmd.Parameters.AddWithValue("@p8", accountwork.DATETIMEPIKER1today.Text)
+                    connection.cmd.Parameters.AddWithValue("@p8", Today)
                     connection.cmd.ExecuteNonQuery()
 
                     '---------------------------   User Work End -----------------------   

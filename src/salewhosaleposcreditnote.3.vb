@@ -69,7 +69,7 @@ Partial Public Class salewhosaleposcreditnote
         Label12.Hide()
         ' A date other than today's needs confirmation. Answering No returns focus to the date
         ' without saving.
-        If (accountwork.DATETIMEPIKER1today.Text) = DateTimePicker3entry.Text Then
+        If (Today.ToShortDateString) = DateTimePicker3entry.Text Then
         Else
             If (MsgBox("Do You Want To Change Date", MsgBoxStyle.YesNo + MsgBoxStyle.Information)) = MsgBoxResult.No Then
                 DateTimePicker3entry.Select()
@@ -126,7 +126,7 @@ Partial Public Class salewhosaleposcreditnote
                 connection.cmd.Parameters.AddWithValue("@p5", Val(txtnetamt.Text))
                 connection.cmd.Parameters.AddWithValue("@p6", accountwork.lblusername.Text)
                 connection.cmd.Parameters.AddWithValue("@p7", accountwork.lbltime.Text)
-                connection.cmd.Parameters.AddWithValue("@p8", accountwork.DATETIMEPIKER1today.Text)
+                connection.cmd.Parameters.AddWithValue("@p8", Today)
                 connection.cmd.ExecuteNonQuery()
                 MsgBox("<---- Success ---->")
                 ' Walk-in accounts stay selected for the next entry. Any other name is blanked.
