@@ -17,6 +17,8 @@ Partial Class creditnoteentry
         Me.txtpatientregno = New System.Windows.Forms.TextBox()
         Me.txtageandgender = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
+        ' The reports that open a bill here fill its item grid with rows of up to 29 cells.
+        Me.DataGridView1sale.ColumnCount = 29
         '
         'cmbrefby
         '

@@ -16,6 +16,8 @@ Partial Class purchaseentry
         Me.txttcsamt = New System.Windows.Forms.TextBox()
         Me.txtpartybalance = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
+        ' The reports that open a bill here fill its item grid with rows of up to 30 cells.
+        Me.DataGridView1sale.ColumnCount = 30
         '
         'txtboxpack
         '

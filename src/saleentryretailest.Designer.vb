@@ -14,6 +14,8 @@ Partial Class saleentryretailest
         Me.lblusername = New System.Windows.Forms.Label()
         Me.txtregbillno = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
+        ' The reports that open a bill here fill its item grid with rows of up to 29 cells.
+        Me.DataGridView1sale.ColumnCount = 29
         '
         'cmbrefby
         '

@@ -24,6 +24,8 @@ Partial Class saleentrywhoest
         Me.DataGridView1ALLNOBATCH = New System.Windows.Forms.DataGridView()
         CType(Me.DataGridView1ALLNOBATCH, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        ' The reports that open a bill here fill its item grid with rows of up to 29 cells.
+        Me.DataGridView1sale.ColumnCount = 29
         '
         'cmbrefby
         '

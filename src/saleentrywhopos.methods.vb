@@ -2,9 +2,73 @@ Imports System.Data.OleDb
 Partial Public Class saleentrywhopos
 
     ' Button1 is the bill's save button (ComboBox1's Enter lands on it for a new bill); the save
-    ' is written in Button6_Click.
+    ' is written in Button6_Click. The retail screen saleentry saves into its own tables (savebill).
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Button6_Click(sender, e)
+        savebill()
+    End Sub
+
+    ' The save sets the series back to billformatname after each bill; nothing else sets it, so it is
+    ' the series the screen was opened with (the dashboard's link reads it from invno).
+    Protected Overridable Sub savebill()
+        If billformatname = "" Then billformatname = txtseries.Text
+        Button6_Click(Button1, EventArgs.Empty)
+    End Sub
+
+    ' Button2 is the update of a bill opened from a list or report (Label17 reads "Update" and
+    ' ComboBox1's Enter lands on it then).
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        updatebill()
+    End Sub
+
+    ' The opened wholesale bill is written again under its own entry number: the header columns the
+    ' save writes, its lines in salewhosaledetail in the save's order, then the stock of its lines.
+    Protected Overridable Sub updatebill()
+        If txtentryno.Text = "" Or DataGridView1itemsale.Rows.Count = 0 Then Exit Sub
+        Try
+            cmd = New OleDbCommand("update saleentrywho set invseries=?,invdate=?,invtime=?,accountname=?,address1=?,address2=?,mobileno=?,drname=?,invnotes=?,totalamt=?,totaldis=?,totaltax=?,adjamt=?,frieghtamt=?,cashdisper=?,cashdisamt=?,roundedamt=?,netamt=?,receiveamt=?,invmode=? where entryno=?", cnt)
+            cmd.Parameters.AddWithValue("@series", txtseries.Text)
+            cmd.Parameters.AddWithValue("@date", DATETIMEPIKERreg.Text)
+            cmd.Parameters.AddWithValue("@time", txttime.Text)
+            cmd.Parameters.AddWithValue("@name", txtname.Text)
+            cmd.Parameters.AddWithValue("@address1", txtaddress1.Text)
+            cmd.Parameters.AddWithValue("@address2", txtaddress2.Text)
+            cmd.Parameters.AddWithValue("@mobno", txtmobno.Text)
+            cmd.Parameters.AddWithValue("@refby", cmbrefby.Text)
+            cmd.Parameters.AddWithValue("@notes", txtnotes.Text)
+            cmd.Parameters.AddWithValue("@amt", Val(txtamt.Text))
+            cmd.Parameters.AddWithValue("@dis", Val(txtdis.Text))
+            cmd.Parameters.AddWithValue("@tax", Val(txttax.Text))
+            cmd.Parameters.AddWithValue("@adj", Val(txtadj.Text))
+            cmd.Parameters.AddWithValue("@frieghtamt", Val(txtfrieghtamt.Text))
+            cmd.Parameters.AddWithValue("@cashdisper", Val(txtcashdisper.Text))
+            cmd.Parameters.AddWithValue("@cashdisamt", Val(txtcashdisamt.Text))
+            cmd.Parameters.AddWithValue("@rounded", Val(txtrounded.Text))
+            cmd.Parameters.AddWithValue("@netamt", Val(txtnetamt.Text))
+            cmd.Parameters.AddWithValue("@receiveamt", Val(txtreceiveamt.Text))
+            cmd.Parameters.AddWithValue("@invmode", cmbinvmode.Text)
+            cmd.Parameters.AddWithValue("@entryno", Val(txtentryno.Text))
+            cmd.ExecuteNonQuery()
+            cmd = New OleDbCommand("delete from salewhosaledetail where entryno=?", cnt)
+            cmd.Parameters.AddWithValue("@entryno", Val(txtentryno.Text))
+            cmd.ExecuteNonQuery()
+            For Each row As DataGridViewRow In DataGridView1itemsale.Rows
+                cmd = New OleDbCommand("insert into salewhosaledetail values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                For Each c In {23, 0, 1, 2, 3, 4, 5, 6, 7, 9, 12, 13, 8, 14, 10, 15, 16, 17, 18, 19, 20}
+                    cmd.Parameters.AddWithValue("@c" & c, "" & row.Cells(c).Value)
+                Next
+                cmd.Parameters.AddWithValue("@entryno", txtentryno.Text)
+                cmd.Parameters.AddWithValue("@date", DATETIMEPIKERreg.Text)
+                cmd.Parameters.AddWithValue("@name", txtname.Text)
+                For Each c In {28, 24, 11, 25, 26, 21, 22, 27, 29}
+                    cmd.Parameters.AddWithValue("@c" & c, "" & row.Cells(c).Value)
+                Next
+                cmd.ExecuteNonQuery()
+            Next
+            salestockupdatewho()
+            MsgBox("U P D A T E - E N T R Y")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     ' Enter on the item name lists its batches with stock in DataGridView1ALLNOBATCH, in the order

@@ -45,6 +45,12 @@ Partial Public Class updatesoftware
             cmd.ExecuteNonQuery()
             cmd = New OleDbCommand("update invno set invno='1'", cnt)
             cmd.ExecuteNonQuery()
+            ' The updates above find no row in the new table; the bill series they name is written here,
+            ' its counter at 0 as the year closing leaves it, so the series' first bill is numbered 1.
+            cmd = New OleDbCommand("insert into invno(invname,invno) values(?,?)", cnt)
+            cmd.Parameters.AddWithValue("@invname", "T/")
+            cmd.Parameters.AddWithValue("@invno", 0)
+            cmd.ExecuteNonQuery()
 
             reader.Close()
         Catch ex As Exception
