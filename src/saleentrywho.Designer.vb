@@ -25,78 +25,88 @@ Partial Class saleentrywho
         '
         'lblsearchitemtype
         '
-        Me.lblsearchitemtype.Location = New System.Drawing.Point(12, 860)
+        Me.lblsearchitemtype.Location = New System.Drawing.Point(1000, 4)
         Me.lblsearchitemtype.Name = "lblsearchitemtype"
-        Me.lblsearchitemtype.Size = New System.Drawing.Size(230, 20)
+        Me.lblsearchitemtype.Size = New System.Drawing.Size(16, 16)
         Me.lblsearchitemtype.TabIndex = 12
         Me.lblsearchitemtype.Text = "lblsearchitemtype"
         Me.lblsearchitemtype.AutoSize = False
+        Me.lblsearchitemtype.Visible = False
         '
         'txtpurrateiteminfo
         '
-        Me.txtpurrateiteminfo.Location = New System.Drawing.Point(257, 860)
+        Me.txtpurrateiteminfo.Location = New System.Drawing.Point(1020, 4)
         Me.txtpurrateiteminfo.Name = "txtpurrateiteminfo"
-        Me.txtpurrateiteminfo.Size = New System.Drawing.Size(230, 22)
+        Me.txtpurrateiteminfo.Size = New System.Drawing.Size(16, 16)
         Me.txtpurrateiteminfo.TabIndex = 17
+        Me.txtpurrateiteminfo.Visible = False
         '
         'chkestimatebillon
         '
-        Me.chkestimatebillon.Location = New System.Drawing.Point(502, 860)
+        Me.chkestimatebillon.Location = New System.Drawing.Point(1040, 4)
         Me.chkestimatebillon.Name = "chkestimatebillon"
-        Me.chkestimatebillon.Size = New System.Drawing.Size(230, 24)
+        Me.chkestimatebillon.Size = New System.Drawing.Size(16, 16)
         Me.chkestimatebillon.TabIndex = 35
         Me.chkestimatebillon.Text = "chkestimatebillon"
+        Me.chkestimatebillon.Visible = False
         '
         'txtnetamtest
         '
-        Me.txtnetamtest.Location = New System.Drawing.Point(747, 860)
+        Me.txtnetamtest.Location = New System.Drawing.Point(1060, 4)
         Me.txtnetamtest.Name = "txtnetamtest"
-        Me.txtnetamtest.Size = New System.Drawing.Size(230, 22)
+        Me.txtnetamtest.Size = New System.Drawing.Size(16, 16)
         Me.txtnetamtest.TabIndex = 36
+        Me.txtnetamtest.Visible = False
         '
         'RichTextBox2shipto
         '
-        Me.RichTextBox2shipto.Location = New System.Drawing.Point(12, 890)
+        Me.RichTextBox2shipto.Location = New System.Drawing.Point(1080, 4)
         Me.RichTextBox2shipto.Name = "RichTextBox2shipto"
-        Me.RichTextBox2shipto.Size = New System.Drawing.Size(230, 22)
+        Me.RichTextBox2shipto.Size = New System.Drawing.Size(16, 16)
         Me.RichTextBox2shipto.TabIndex = 39
+        Me.RichTextBox2shipto.Visible = False
         '
         'lblinvnoest
         '
-        Me.lblinvnoest.Location = New System.Drawing.Point(257, 890)
+        Me.lblinvnoest.Location = New System.Drawing.Point(1100, 4)
         Me.lblinvnoest.Name = "lblinvnoest"
-        Me.lblinvnoest.Size = New System.Drawing.Size(230, 20)
+        Me.lblinvnoest.Size = New System.Drawing.Size(16, 16)
         Me.lblinvnoest.TabIndex = 41
         Me.lblinvnoest.Text = "lblinvnoest"
         Me.lblinvnoest.AutoSize = False
+        Me.lblinvnoest.Visible = False
         '
         'txttotalamtest
         '
-        Me.txttotalamtest.Location = New System.Drawing.Point(502, 890)
+        Me.txttotalamtest.Location = New System.Drawing.Point(1120, 4)
         Me.txttotalamtest.Name = "txttotalamtest"
-        Me.txttotalamtest.Size = New System.Drawing.Size(230, 22)
+        Me.txttotalamtest.Size = New System.Drawing.Size(16, 16)
         Me.txttotalamtest.TabIndex = 42
+        Me.txttotalamtest.Visible = False
         '
         'txttotaldisest
         '
-        Me.txttotaldisest.Location = New System.Drawing.Point(747, 890)
+        Me.txttotaldisest.Location = New System.Drawing.Point(1140, 4)
         Me.txttotaldisest.Name = "txttotaldisest"
-        Me.txttotaldisest.Size = New System.Drawing.Size(230, 22)
+        Me.txttotaldisest.Size = New System.Drawing.Size(16, 16)
         Me.txttotaldisest.TabIndex = 43
+        Me.txttotaldisest.Visible = False
         '
         'txttotaltaxest
         '
-        Me.txttotaltaxest.Location = New System.Drawing.Point(12, 920)
+        Me.txttotaltaxest.Location = New System.Drawing.Point(1160, 4)
         Me.txttotaltaxest.Name = "txttotaltaxest"
-        Me.txttotaltaxest.Size = New System.Drawing.Size(230, 22)
+        Me.txttotaltaxest.Size = New System.Drawing.Size(16, 16)
         Me.txttotaltaxest.TabIndex = 44
+        Me.txttotaltaxest.Visible = False
         '
         'txtgstno
         '
-        Me.txtgstno.Location = New System.Drawing.Point(257, 920)
+        Me.txtgstno.Location = New System.Drawing.Point(1180, 4)
         Me.txtgstno.Name = "txtgstno"
-        Me.txtgstno.Size = New System.Drawing.Size(230, 22)
+        Me.txtgstno.Size = New System.Drawing.Size(16, 16)
         Me.txtgstno.TabIndex = 56
+        Me.txtgstno.Visible = False
         '
         'saleentrywho
         '
