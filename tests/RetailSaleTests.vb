@@ -92,10 +92,28 @@ Public Class RetailSaleTests
         Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
+    Private Shared Sub Click(l As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
+    End Sub
+
+    <Fact>
+    Public Sub WholesaleBillOpenedFromTheSaleUpdateListIsUpdated()
+        Click(fs.accountwork.linksalewho)
+        SaveBills(fs.saleentrywho, 1)
+        Click(fs.accountwork.LinkLabel1)
+        fs.salewhosaleupdate.Button1.PerformClick()
+        Key(fs.salewhosaleupdate.DataGridView1registrationrpt, Keys.Enter)
+        Dim f = fs.saleentrywho
+        Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=2")
+        f.Button2.PerformClick()
+        Assert.Equal(370.0, data.Sql("select netamt from saleentrywho where entryno=1"))
+        Assert.Equal(3.0, data.Sql("select sum(saleqty) from salewhosaledetail where entryno=1"))
+        Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
     <Fact>
     Public Sub TwoClassicBillsAreNumbered1And2()
-        Dim l = fs.accountwork.linksalewho
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
+        Click(fs.accountwork.linksalewho)
         SaveBills(fs.saleentrywho, 1, 1)
         Assert.Equal("1 2", data.Sql("select group_concat(cast(invno as int), ' ') from saleentrywho where invseries='T/'"))
     End Sub
