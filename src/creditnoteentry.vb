@@ -61,4 +61,17 @@ Public Class creditnoteentry
             Return Button2
         End Get
     End Property
+
+    ' The reports and lists that open a note here fill each line in the classic sale grid's order: the saved detail row's
+    ' columns, its line number in cell 23, 29 cells. This screen's code reads and writes a line in its own order (as its own
+    ' list, pointofcreditnoteupdate, fills it), so such a line is put into that order as it comes in (.NET raises RowsAdded
+    ' with the line's cells set, Mono sets them one by one after it).
+    Private Sub classicline(sender As Object, e As Object) Handles DataGridView1sale.RowsAdded, DataGridView1sale.CellValueChanged
+        Dim r = DataGridView1sale.Rows(e.RowIndex)
+        If r.Cells(28).Value Is Nothing Then Exit Sub
+        Dim v = r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value).ToArray()
+        r.Cells(28).Value = Nothing
+        r.Cells(17).Value = txtseries.Text
+        r.SetValues(v(0), v(1), v(2), v(3), v(4), v(6), v(7), v(8), v(9), v(12), v(13), v(14), v(15), v(28), v(5), 0, v(10), txtseries.Text, v(9), "", v(3), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+    End Sub
 End Class

@@ -108,7 +108,7 @@ Public Class BillScreenTests
         f.txtname.Text = "RAM TRADERS"
         Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=1")
         f.Button1.PerformClick()
-        Assert.Equal(123.0, data.Sql("select netamt from saleentrywho where accountname='RAM TRADERS' and entrytype='SALE-W'"))
+        Assert.Equal(123.0, data.Sql("select netamt from saleentry where accountname='RAM TRADERS' and entrytype='SALE'"))
         Assert.Equal(9.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 

@@ -117,4 +117,51 @@ Public Class RetailSaleTests
         SaveBills(fs.saleentrywho, 1, 1)
         Assert.Equal("1 2", data.Sql("select group_concat(cast(invno as int), ' ') from saleentrywho where invseries='T/'"))
     End Sub
+
+    ' Presses Enter on the first report row of the type in cell 9, as a user opens a bill from a report.
+    Private Shared Sub Open(g As DataGridView, type As String)
+        g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(r) "" & r.Cells(9).Value = type).Cells(0)
+        Key(g, Keys.Enter)
+    End Sub
+
+    ' Updates of an opened credit note or purchase bill need the user's row of the User Control screen.
+    <Fact>
+    Public Sub CreditNoteOpenedFromTheSaleReportIsUpdated()
+        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+        fs.homepage.NewToolStripMenuItem4.PerformClick()
+        Enter(fs.creditnoteentry, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
+              "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=2", "txtdisper", "txtdisamt", "txttaxper")
+        fs.creditnoteentry.Button6.PerformClick()
+        fs.creditnoteentry.Button1save.PerformClick()
+        fs.creditnoteentry.Close()
+        fs.accountwork.btnsalereportretail.PerformClick()
+        fs.salereport.Button1.PerformClick()
+        Open(fs.salereport.DataGridView1registrationrpt, "CN")
+        fs.creditnoteentry.DataGridView1itemsale.Rows(0).Cells(4).Value = 3
+        fs.creditnoteentry.Button2update.PerformClick()
+        Assert.Equal(370.0, data.Sql("select netamt from creditnoteentry where entryno=1"))
+        Assert.Equal("3 369.6 B1", data.Sql("select cast(saleqty as int) || ' ' || netamt || ' ' || batchno from creditnotedetail where entryno=1"))
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseBillOpenedFromThePurchaseReportIsUpdated()
+        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+        Click(fs.accountwork.LinkLabel2)
+        Enter(fs.purchaseentry, "txtname=RAM TRADERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
+              "txtproductname=TOMATO KETCHUP", "txtmrp=120", "txtpurrate=80", "txtqty=5", "txtdisper", "txtdisamt", "txttaxper=12",
+              "txtsaleratepur=110", "txttraderate=100")
+        fs.purchaseentry.Button6.PerformClick()
+        fs.purchaseentry.txtinvnoparty.Text = "PB-9"
+        fs.purchaseentry.Button1.PerformClick()
+        fs.purchaseentry.Close()
+        data.Sql("update purchaseentry set entrytype='PUR'") ' as the save writes it on main (issue 28)
+        fs.accountwork.btnpurreport.PerformClick()
+        fs.purreport.Button1.PerformClick()
+        Open(fs.purreport.DataGridView1registrationrpt, "PUR")
+        fs.purchaseentry.DataGridView1.Rows(0).Cells(4).Value = 6
+        fs.purchaseentry.Button2.PerformClick()
+        Assert.Equal(537.6, data.Sql("select netamt from purchaseentry where entryno=1 and invno='PB-9'"))
+        Assert.Equal("6 537.6 110", data.Sql("select cast(saleqty as int) || ' ' || netamt || ' ' || cast(salerate as int) from purchaseentrydetail where entryno=1"))
+        Assert.Equal(16.0, data.Sql("select sum(totalstock) from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
 End Class
