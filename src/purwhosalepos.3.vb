@@ -616,7 +616,8 @@ Partial Public Class purwhosalepos
             connection.cmd = New OleDbCommand("select saledelmed from userlock where username=?", connection.cnt)
             connection.cmd.Parameters.AddWithValue("@username", accountwork.txtusername.Text)
             connection.reader = connection.cmd.ExecuteReader
-            While connection.reader.Read = True
+            ' The user's one userlock row is read once: the stock lines below reuse the reader, so a While read it again closed.
+            If connection.reader.Read = True Then
                 ' A saledelmed value of 0 allows updating. Any other value blocks it with a
                 ' message.
                 If connection.reader(0) = 0 Then
@@ -680,7 +681,7 @@ Partial Public Class purwhosalepos
                     MsgBox("< Sorry Bill Update Lock,Please Open Admin -->")
                     Exit Sub
                 End If
-            End While
+            End If
             connection.reader.Close()
             ' After an update the form closes, whereas a save clears the form for the next bill.
             Me.Close()

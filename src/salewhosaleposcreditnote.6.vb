@@ -47,7 +47,8 @@ Partial Public Class salewhosaleposcreditnote
             cmd = New OleDb.OleDbCommand("select saledelmed from userlock where username=?", cnt)
             cmd.Parameters.AddWithValue("@username", accountwork.txtusername.Text)
             reader = cmd.ExecuteReader
-            While reader.Read
+            ' The user's one userlock row is read once: the stock lines below reuse the reader, so a While read it again closed.
+            If reader.Read Then
                 ' A saledelmed of 0 allows the update. Any other value shows the lock message and
                 ' leaves the form open without saving.
                 If reader(0) = 0 Then
@@ -119,7 +120,7 @@ Partial Public Class salewhosaleposcreditnote
                     MsgBox("< Sorry Bill Update Lock,Please Open Admin -->")
                     Exit Sub
                 End If
-            End While
+            End If
             reader.Close()
 
             ' This is reached only when the loop did not exit early on a lock.

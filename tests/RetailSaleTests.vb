@@ -160,6 +160,7 @@ Public Class RetailSaleTests
         Open(fs.purreport.DataGridView1registrationrpt, "PUR")
         fs.purchaseentry.DataGridView1.Rows(0).Cells(4).Value = 6
         fs.purchaseentry.Button2.PerformClick()
+        Assert.Equal("DO YOU WANT TO UPDATE", data.Messages.Last())
         Assert.Equal(537.6, data.Sql("select netamt from purchaseentry where entryno=1 and invno='PB-9'"))
         Assert.Equal("6 537.6 110", data.Sql("select cast(saleqty as int) || ' ' || netamt || ' ' || cast(salerate as int) from purchaseentrydetail where entryno=1"))
         Assert.Equal(16.0, data.Sql("select sum(totalstock) from stockentry where productname='TOMATO KETCHUP'"))
