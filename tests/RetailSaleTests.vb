@@ -1,0 +1,168 @@
+Imports System.Reflection
+Imports Xunit
+
+' The retail sale screen saleentry and the classic wholesale screen saleentrywho, opened from the
+' accounts dashboard on a data file set up by the setup screen, with an account and a stock batch.
+Public Class RetailSaleTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST SHOP', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+        data.Sql("insert into accountnameentry values (1, 'PARTY-SUNDRY DEB', 'RAM TRADERS', 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        data.Sql("insert into productname (serialno, groupname, productname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, barcodeno, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (1, 'GENERAL', 'TOMATO KETCHUP', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', '890100001', 1, 0, '0', 0, 0, 110, 0, 0)")
+        data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values ('TOMATO KETCHUP', 0, 'B1', '2027-03-10 00:00:00', 10, 0, 120, 110, 100, 80, '0', 0, '0', 10, 800, 'B1', 110, 80, 80)")
+        LogIn()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn()
+        data.Sql("update login set type='ACCOUNTS'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        c.Focus()
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    Private Shared Sub Enter(f As Form, ParamArray steps As String())
+        For Each s In steps
+            Dim p = s.Split("="c)
+            Dim c = f.Controls.Find(p(0), True)(0)
+            If p.Length > 1 Then c.Text = p(1)
+            Key(c, Keys.Enter)
+        Next
+    End Sub
+
+    ' Saves one bill of each quantity on the screen as it stands.
+    Private Shared Sub SaveBills(f As tortanix.saleentrywhopos, ParamArray qtys As Integer())
+        For Each q In qtys
+            f.txtname.Text = "RAM TRADERS"
+            f.cmbinvmode.Text = "CREDIT"
+            Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=" & q)
+            f.Button1.PerformClick()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TwoRetailBillsShowInTheSaleReportLedgerAndDayBook()
+        fs.accountwork.EntryToolStripMenuItem.PerformClick()
+        SaveBills(fs.saleentry, 1, 2)
+        Assert.Equal("1:123 2:246", data.Sql("select group_concat(cast(entryno as int) || ':' || cast(netamt as int), ' ') from saleentry where entrytype='SALE' and accountname='RAM TRADERS'"))
+        Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+        fs.accountwork.btnsalereportretail.PerformClick()
+        fs.salereport.Button1.PerformClick()
+        Assert.Equal({"1 RAM TRADERS", "2 RAM TRADERS"}, fs.salereport.DataGridView1registrationrpt.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(9).Value) = "SALE-R").Select(Function(r) r.Cells(8).Value & " " & r.Cells(2).Value).ToArray())
+        fs.accountwork.DayBookToolStripMenuItem1.PerformClick()
+        fs.daybookreportwindow.ComboBox1.Text = "SALE"
+        fs.daybookreportwindow.Button1.PerformClick()
+        Assert.Equal(2, fs.daybook.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) CStr(r.Cells(2).Value) = "SALE"))
+        fs.ladgeraccountsingle.txtname.Text = "RAM TRADERS"
+        fs.ladgeraccountsingle.Show()
+        fs.ladgeraccountsingle.Button2.PerformClick()
+        Assert.Equal({"SALE 1 123", "SALE 2 246"}, fs.ladgeraccountsingle.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(1).Value) = "SALE").Select(Function(r) r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(3).Value).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub RetailBillOpenedFromTheSaleReportIsUpdated()
+        fs.accountwork.EntryToolStripMenuItem.PerformClick()
+        SaveBills(fs.saleentry, 1)
+        fs.accountwork.btnsalereportretail.PerformClick()
+        fs.salereport.Button1.PerformClick()
+        Key(fs.salereport.DataGridView1registrationrpt, Keys.Enter)
+        Dim f = fs.saleentry
+        Assert.Equal("123", f.txtnetamt.Text)
+        Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=2")
+        f.Button2.PerformClick()
+        Assert.Equal(370.0, data.Sql("select netamt from saleentry where entryno=1"))
+        Assert.Equal(3.0, data.Sql("select sum(saleqty) from saleentrydetail where entryno=1"))
+        Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
+    Private Shared Sub Click(l As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
+    End Sub
+
+    <Fact>
+    Public Sub WholesaleBillOpenedFromTheSaleUpdateListIsUpdated()
+        Click(fs.accountwork.linksalewho)
+        SaveBills(fs.saleentrywho, 1)
+        Click(fs.accountwork.LinkLabel1)
+        fs.salewhosaleupdate.Button1.PerformClick()
+        Key(fs.salewhosaleupdate.DataGridView1registrationrpt, Keys.Enter)
+        Dim f = fs.saleentrywho
+        Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=2")
+        f.Button2.PerformClick()
+        Assert.Equal(370.0, data.Sql("select netamt from saleentrywho where entryno=1"))
+        Assert.Equal(3.0, data.Sql("select sum(saleqty) from salewhosaledetail where entryno=1"))
+        Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
+    <Fact>
+    Public Sub TwoClassicBillsAreNumbered1And2()
+        Click(fs.accountwork.linksalewho)
+        SaveBills(fs.saleentrywho, 1, 1)
+        Assert.Equal("1 2", data.Sql("select group_concat(cast(invno as int), ' ') from saleentrywho where invseries='T/'"))
+    End Sub
+
+    ' Presses Enter on the first report row of the type in cell 9, as a user opens a bill from a report.
+    Private Shared Sub Open(g As DataGridView, type As String)
+        g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(r) "" & r.Cells(9).Value = type).Cells(0)
+        Key(g, Keys.Enter)
+    End Sub
+
+    ' Updates of an opened credit note or purchase bill need the user's row of the User Control screen.
+    <Fact>
+    Public Sub CreditNoteOpenedFromTheSaleReportIsUpdated()
+        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+        fs.homepage.NewToolStripMenuItem4.PerformClick()
+        Enter(fs.creditnoteentry, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
+              "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=2", "txtdisper", "txtdisamt", "txttaxper")
+        fs.creditnoteentry.Button6.PerformClick()
+        fs.creditnoteentry.Button1save.PerformClick()
+        fs.creditnoteentry.Close()
+        fs.accountwork.btnsalereportretail.PerformClick()
+        fs.salereport.Button1.PerformClick()
+        Open(fs.salereport.DataGridView1registrationrpt, "CN")
+        fs.creditnoteentry.DataGridView1itemsale.Rows(0).Cells(4).Value = 3
+        fs.creditnoteentry.Button2update.PerformClick()
+        Assert.Equal(370.0, data.Sql("select netamt from creditnoteentry where entryno=1"))
+        Assert.Equal("3 369.6 B1", data.Sql("select cast(saleqty as int) || ' ' || netamt || ' ' || batchno from creditnotedetail where entryno=1"))
+    End Sub
+
+    <Fact>
+    Public Sub PurchaseBillOpenedFromThePurchaseReportIsUpdated()
+        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+        Click(fs.accountwork.LinkLabel2)
+        Enter(fs.purchaseentry, "txtname=RAM TRADERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
+              "txtproductname=TOMATO KETCHUP", "txtmrp=120", "txtpurrate=80", "txtqty=5", "txtdisper", "txtdisamt", "txttaxper=12",
+              "txtsaleratepur=110", "txttraderate=100")
+        fs.purchaseentry.Button6.PerformClick()
+        fs.purchaseentry.txtinvnoparty.Text = "PB-9"
+        fs.purchaseentry.Button1.PerformClick()
+        fs.purchaseentry.Close()
+        data.Sql("update purchaseentry set entrytype='PUR'") ' as the save writes it on main (issue 28)
+        fs.accountwork.btnpurreport.PerformClick()
+        fs.purreport.Button1.PerformClick()
+        Open(fs.purreport.DataGridView1registrationrpt, "PUR")
+        fs.purchaseentry.DataGridView1.Rows(0).Cells(4).Value = 6
+        fs.purchaseentry.Button2.PerformClick()
+        Assert.Equal("DO YOU WANT TO UPDATE", data.Messages.Last())
+        Assert.Equal(537.6, data.Sql("select netamt from purchaseentry where entryno=1 and invno='PB-9'"))
+        Assert.Equal("6 537.6 110", data.Sql("select cast(saleqty as int) || ' ' || netamt || ' ' || cast(salerate as int) from purchaseentrydetail where entryno=1"))
+        Assert.Equal(16.0, data.Sql("select sum(totalstock) from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+End Class
