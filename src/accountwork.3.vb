@@ -106,7 +106,8 @@ Partial Public Class accountwork
     End Sub
 
     Private Sub AccountNameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AccountNameToolStripMenuItem.Click
-
+        Me.AddOwnedForm(ladzerentery)
+        ladzerentery.Show()
     End Sub
     Private Sub New1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles New1ToolStripMenuItem.Click
         Me.AddOwnedForm(ladzerentryspecialname)
@@ -209,7 +210,8 @@ Partial Public Class accountwork
         saleopticalupdate.Show()
     End Sub
     Private Sub ItemNameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemNameToolStripMenuItem.Click
-
+        Me.AddOwnedForm(productnameentry)
+        productnameentry.Show()
     End Sub
     Private Sub DuesReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DuesReportToolStripMenuItem.Click
         Me.AddOwnedForm(opticalladgershow)
@@ -481,8 +483,8 @@ Partial Public Class accountwork
     End Sub
 
     Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
-        Me.AddOwnedForm(gstr1)
-        gstr1.Show()
+        Me.AddOwnedForm(gstr1summarywhosale)
+        gstr1summarywhosale.Show()
     End Sub
 
     Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
@@ -915,8 +917,8 @@ Partial Public Class accountwork
     End Sub
 
     Private Sub Gstr1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gstr1ToolStripMenuItem.Click
-        Me.AddOwnedForm(gstr1)
-        gstr1.Show()
+        Me.AddOwnedForm(gstr1allnew)
+        gstr1allnew.Show()
     End Sub
 
     Private Sub Gstr1HToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Gstr1HToolStripMenuItem.Click

@@ -22,18 +22,28 @@ Public Class debitnoteentry
         End If
     End Sub
 
-    ' Enter on the quantity adds the line at the batch's rate, discount and tax (list columns 2 batch,
-    ' 3 mrp, 4 rate, 5 disper, 7 expiry, 8 tax) in the grid's column order, and totals the note.
+    ' Enter on the quantity adds the line at the batch's purchase rate (a purchase return goes back at
+    ' what it was bought for, not at the list's sale rate), with the list's discount and tax (list
+    ' columns 2 batch, 3 mrp, 5 disper, 7 expiry, 8 tax) in the grid's column order, and totals the note.
     Private Sub txtqty_KeyDown(sender As Object, e As KeyEventArgs) Handles txtqty.KeyDown
         If e.KeyCode <> Keys.Enter Or Val(txtqty.Text) = 0 Or DataGridView1ALLNOBATCH.CurrentRow Is Nothing Then Exit Sub
         Dim b As DataGridViewRow = DataGridView1ALLNOBATCH.CurrentRow
-        Dim amount As Decimal = Val(b.Cells(4).Value) * Val(txtqty.Text)
+        Dim rate As Object = b.Cells(4).Value
+        cmd = New OleDbCommand("select purrate from stockentry where productname=? and batchno=?", cnt)
+        cmd.Parameters.AddWithValue("?", txtproductname.Text)
+        cmd.Parameters.AddWithValue("?", txtbatchnomiddile.Text)
+        reader = cmd.ExecuteReader
+        While reader.Read
+            rate = reader(0)
+        End While
+        reader.Close()
+        Dim amount As Decimal = Val(rate) * Val(txtqty.Text)
         Dim disamt As Decimal = Math.Round(amount * Val(b.Cells(5).Value) / 100, 2)
         Dim gstamt As Decimal = Math.Round((amount - disamt) * Val(b.Cells(8).Value) / 100, 2)
         Dim netamt As Decimal = amount - disamt + gstamt
-        DataGridView1debitnoteitemdetail.Rows.Add(txtproductname.Text, txtbatchnomiddile.Text, b.Cells(3).Value, b.Cells(4).Value, txtqty.Text, 0, Val(b.Cells(5).Value), disamt, Val(b.Cells(8).Value), amount,
+        DataGridView1debitnoteitemdetail.Rows.Add(txtproductname.Text, txtbatchnomiddile.Text, b.Cells(3).Value, rate, txtqty.Text, 0, Val(b.Cells(5).Value), disamt, Val(b.Cells(8).Value), amount,
                                                   b.Cells(7).Value, txtqty.Text, disamt, amount - disamt, gstamt, netamt, Math.Round(netamt / Val(txtqty.Text), 2), 0, 0, 0,
-                                                  0, 0, 0, DataGridView1debitnoteitemdetail.Rows.Count + 1, 1, b.Cells(4).Value, b.Cells(4).Value, "RETURN")
+                                                  0, 0, 0, DataGridView1debitnoteitemdetail.Rows.Count + 1, 1, rate, rate, "RETURN")
         Dim amt, dis, tax, net As Decimal
         For Each row As DataGridViewRow In DataGridView1debitnoteitemdetail.Rows
             amt = amt + Val(row.Cells(9).Value)

@@ -120,6 +120,12 @@ Partial Class stockreportshortwhoerp2025
         '
         Me.DataGridView1itemlist.AllowUserToAddRows = False
         Me.DataGridView1itemlist.ColumnCount = 6
+        Me.DataGridView1itemlist.Columns(0).HeaderText = "Product Name"
+        Me.DataGridView1itemlist.Columns(1).HeaderText = "Group"
+        Me.DataGridView1itemlist.Columns(2).HeaderText = "Company"
+        Me.DataGridView1itemlist.Columns(3).HeaderText = "Unit"
+        Me.DataGridView1itemlist.Columns(4).HeaderText = "Sale Rate"
+        Me.DataGridView1itemlist.Columns(5).HeaderText = "Stock"
         Me.DataGridView1itemlist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1itemlist.Location = New System.Drawing.Point(12, 165)
         Me.DataGridView1itemlist.Name = "DataGridView1itemlist"

@@ -322,7 +322,7 @@ Partial Public Class stockreportshortwhoerp2025
     ''' Everything except the basic controls starts hidden. Grids and groups appear later through
     ''' clicks and keys.
     ''' </summary>
-    Private Sub stockreportshort_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stockreportshort_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DataGridView1itemlist.Hide()
         GroupBox1.Hide()
         GroupBox2.Hide()
@@ -339,6 +339,15 @@ Partial Public Class stockreportshortwhoerp2025
             cmbstockcolourshow.Text = connection.reader(1)
         End While
         connection.reader.Close()
+        ' The item list: each product with its stock in loose units (cell 5, which the clicks split
+        ' into packs).
+        connection.cmd = New OleDbCommand("select p.productname,p.groupname,p.companyname,p.unitname,p.salerate,sum(s.totalstock) from productname p inner join stockentry s on s.productname=p.productname group by p.productname,p.groupname,p.companyname,p.unitname,p.salerate order by p.productname", connection.cnt)
+        connection.reader = connection.cmd.ExecuteReader
+        While connection.reader.Read = True
+            DataGridView1itemlist.Rows.Add(connection.reader(0), connection.reader(1), connection.reader(2), connection.reader(3), connection.reader(4), connection.reader(5))
+        End While
+        connection.reader.Close()
+        DataGridView1itemlist.Show()
     End Sub
 
 End Class

@@ -1,0 +1,39 @@
+' The dashboard's buttons that had no handler, each joined to the screen its caption names, as the
+' menu items of the same name open it.
+Partial Public Class accountwork
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.AddOwnedForm(ladzerentery)
+        ladzerentery.Show()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Me.AddOwnedForm(productnameentry)
+        productnameentry.Show()
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Me.AddOwnedForm(purchaseentryestimate)
+        purchaseentryestimate.Show()
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Me.AddOwnedForm(saleentryretailest)
+        saleentryretailest.Show()
+    End Sub
+
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        Me.AddOwnedForm(stockvaluebatchwise)
+        stockvaluebatchwise.Show()
+    End Sub
+
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        Me.AddOwnedForm(stockstatment)
+        stockstatment.Show()
+    End Sub
+
+    Private Sub btndailyreport_Click(sender As Object, e As EventArgs) Handles btndailyreport.Click
+        Me.AddOwnedForm(dailycollection)
+        dailycollection.Show()
+    End Sub
+End Class
