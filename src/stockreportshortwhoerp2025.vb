@@ -342,11 +342,13 @@ Partial Public Class stockreportshortwhoerp2025
         ' The item list: each product with its stock in loose units (cell 5, which the clicks split
         ' into packs).
         connection.cmd = New OleDbCommand("select p.productname,p.groupname,p.companyname,p.unitname,p.salerate,sum(s.totalstock) from productname p inner join stockentry s on s.productname=p.productname group by p.productname,p.groupname,p.companyname,p.unitname,p.salerate order by p.productname", connection.cnt)
-        connection.reader = connection.cmd.ExecuteReader
-        While connection.reader.Read = True
-            DataGridView1itemlist.Rows.Add(connection.reader(0), connection.reader(1), connection.reader(2), connection.reader(3), connection.reader(4), connection.reader(5))
+        ' Its own reader: each added row runs the list's SelectionChanged, which reads and closes
+        ' the shared one.
+        Dim itemreader As OleDbDataReader = connection.cmd.ExecuteReader
+        While itemreader.Read = True
+            DataGridView1itemlist.Rows.Add(itemreader(0), itemreader(1), itemreader(2), itemreader(3), itemreader(4), itemreader(5))
         End While
-        connection.reader.Close()
+        itemreader.Close()
         DataGridView1itemlist.Show()
     End Sub
 

@@ -1,0 +1,131 @@
+Imports System.Reflection
+Imports Xunit
+
+' The accounts jobs of issue 29 (items 4-9): the optical bill, opening stock in the product master,
+' the stock reports, GSTR-1, the debit note and the dashboard's joined items, each through the
+' screen its menu opens, on a data file set up by the setup screen with a company, a financial year,
+' two accounts and two products put in as test data.
+Public Class AccountsJobTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST SHOP', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+        For Each acc In {"1, 'PARTY-SUNDRY DEB', 'RAM TRADERS'", "2, 'PARTY-SUNDRY CRE', 'SHYAM SUPPLIERS'"}
+            data.Sql("insert into accountnameentry values (" & acc & ", 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        Next
+        For Each p In {"1, 'TOMATO KETCHUP', '890100001'", "2, 'TOMATO PUREE', '890100002'"}
+            data.Sql("insert into productname (serialno, productname, barcodeno, groupname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (" & p & ", 'GENERAL', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', 1, 0, '0', 0, 0, 110, 0, 0)")
+            data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values (" & p.Split(","c)(1) & ", " & p.Split(","c)(0) & ", '0', '2026-12-10 00:00:00', 0, 10, 120, 110, 100, 80, '0', 0, '0', 10, 800, '1PB-50" & p.Split(","c)(0) & "', 89.6, 80, 80)")
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        c.Focus()
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+        If k = Keys.Enter Then GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ChrW(13))})
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' Two optical bills, each with a frame, a lens and one item line, are saved with their sale bills.
+    <Fact>
+    Public Sub TwoOpticalBillsAreSaved()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem19.PerformClick()
+        Dim f = fs.opticalbill
+        For Each p In {"SITA DEVI", "RAM LAL"}
+            f.txtpatientname.Text = p
+            f.txtframe.Text = "500"
+            f.txtlens.Text = "700"
+            f.CheckBox3.Checked = True
+            f.DataGridView3.CurrentCell = f.DataGridView3.Rows(0).Cells(0)
+            Key(f.DataGridView3, Keys.Enter)
+            f.txtqty.Text = "2"
+            f.Button6.PerformClick()
+            f.Button4.PerformClick()
+        Next
+        Assert.Equal(2L, data.Sql("select count(*) from saleentryoptical where totalamt=1200 and framerate=500"))
+        Assert.Equal(1L, data.Sql("select count(*) from saleentryoptical where entryno=2 and patientname='RAM LAL'"))
+        Assert.Equal(2L, data.Sql("select count(*) from saleentrywho where netamt=246.4"))
+        Assert.Equal(2L, data.Sql("select count(*) from salewhosaledetail where productname='TOMATO KETCHUP' and saleqty=2"))
+    End Sub
+
+    ' Two items with an opening batch each, from Master Creation > Item Name, are in stock.
+    <Fact>
+    Public Sub OpeningStockOfTwoItemsIsSaved()
+        LogIn("ACCOUNTS")
+        fs.accountwork.ItemNameToolStripMenuItem.PerformClick()
+        Dim f = fs.productnameentry
+        For Each p In {"MANGO PICKLE", "LIME PICKLE"}
+            f.cmbproductname.Text = p
+            f.txtcompanyname.Text = "RAM TRADERS"
+            f.cmbunit.Text = "PCS"
+            f.cmbsaletax.Text = "12"
+            f.cmbpurtax.Text = "12"
+            f.CheckBox3.Checked = True
+            Assert.True(f.GroupBox4.Visible)
+            f.txtbatch.Text = "B1"
+            f.txtoppqty.Text = "5"
+            f.txtloose.Text = "0"
+            f.txtmrp.Text = "60"
+            f.txtsale.Text = "55"
+            f.txttrade.Text = "50"
+            f.txtpur.Text = "40"
+            f.DateTimePicker1exp.Text = "12/2028"
+            Key(f.DateTimePicker1exp, Keys.Enter)
+            f.Button7.PerformClick()
+        Next
+        Assert.Equal(2L, data.Sql("select count(*) from stockentry where productname like '%PICKLE' and batchno='B1' and oppqty=5 and purrate=40"))
+    End Sub
+
+    ' Stock Whosale 2025 lists each item in stock with its stock.
+    <Fact>
+    Public Sub StockWhosale2025ListsTheItems()
+        LogIn("ACCOUNTS")
+        fs.accountwork.btnstockreportwhoerp2025.PerformClick()
+        Dim g = fs.stockreportshortwhoerp2025.DataGridView1itemlist
+        Assert.True(g.Visible)
+        Assert.Equal({"TOMATO KETCHUP 10", "TOMATO PUREE 10"}, g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(5).Value).ToArray())
+    End Sub
+
+    ' The dashboard's joined items and buttons open the screens their captions name.
+    <Fact>
+    Public Sub JoinedDashboardItemsOpenTheirScreens()
+        LogIn("ACCOUNTS")
+        Dim a = fs.accountwork
+        Dim items As Object() = {a.AccountNameToolStripMenuItem, "ladzerentery", a.ItemNameToolStripMenuItem, "productnameentry", a.Gstr1ToolStripMenuItem, "gstr1allnew",
+                                 a.LinkLabel12, "gstr1summarywhosale", a.Button1, "ladzerentery", a.Button2, "productnameentry", a.Button3, "purchaseentryestimate",
+                                 a.Button4, "saleentryretailest", a.Button5, "stockvaluebatchwise", a.Button6, "stockstatment", a.btndailyreport, "dailycollection"}
+        For k = 0 To items.Length - 1 Step 2
+            Dim j = {items(k), items(k + 1)}
+            If TypeOf j(0) Is LinkLabel Then
+                GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(j(0), {New LinkLabelLinkClickedEventArgs(Nothing)})
+            ElseIf TypeOf j(0) Is Button Then
+                GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(j(0), {EventArgs.Empty})
+            Else
+                CType(j(0), ToolStripItem).PerformClick()
+            End If
+            Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = CStr(j(1)))
+            Assert.True(f IsNot Nothing AndAlso f.Visible, CStr(j(1)))
+            f.Close()
+        Next
+    End Sub
+End Class
