@@ -1,5 +1,5 @@
-' The dashboard's buttons that had no handler, each joined to the screen its caption names, as the
-' menu items of the same name open it.
+' The dashboard's buttons and menu items that had no handler, each joined to the screen its caption
+' names, as the menu items of the same kind open theirs.
 Partial Public Class accountwork
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -35,5 +35,40 @@ Partial Public Class accountwork
     Private Sub btndailyreport_Click(sender As Object, e As EventArgs) Handles btndailyreport.Click
         Me.AddOwnedForm(dailycollection)
         dailycollection.Show()
+    End Sub
+    Private Sub SaleReportBillWiseAndUpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaleReportBillWiseAndUpdateToolStripMenuItem.Click
+        Me.AddOwnedForm(salereport)
+        salereport.Show()
+    End Sub
+
+    Private Sub PurchaseReportBillWiseAndUpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PurchaseReportBillWiseAndUpdateToolStripMenuItem.Click
+        Me.AddOwnedForm(purreport)
+        purreport.Show()
+    End Sub
+
+    Private Sub ItemGroupWiseSummaryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ItemGroupWiseSummaryToolStripMenuItem.Click
+        Me.AddOwnedForm(groupwisereport)
+        groupwisereport.Show()
+    End Sub
+
+
+    Private Sub CollectionHeadQuaterWiseSummaryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CollectionHeadQuaterWiseSummaryToolStripMenuItem.Click
+        Me.AddOwnedForm(hqtbillwisecollection)
+        hqtbillwisecollection.Show()
+    End Sub
+
+    Private Sub HqtAccountToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HqtAccountToolStripMenuItem.Click
+        Me.AddOwnedForm(HQT)
+        HQT.Show()
+    End Sub
+
+    Private Sub AreaWiseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AreaWiseToolStripMenuItem.Click
+        Me.AddOwnedForm(groupwiseoutstanding)
+        groupwiseoutstanding.Show()
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles UpdateToolStripMenuItem5.Click
+        Me.AddOwnedForm(estimateoutpointofsaleupdate)
+        estimateoutpointofsaleupdate.Show()
     End Sub
 End Class

@@ -113,7 +113,11 @@ Public Class AccountsJobTests
         Dim a = fs.accountwork
         Dim items As Object() = {a.AccountNameToolStripMenuItem, "ladzerentery", a.ItemNameToolStripMenuItem, "productnameentry", a.Gstr1ToolStripMenuItem, "gstr1allnew",
                                  a.LinkLabel12, "gstr1summarywhosale", a.Button1, "ladzerentery", a.Button2, "productnameentry", a.Button3, "purchaseentryestimate",
-                                 a.Button4, "saleentryretailest", a.Button5, "stockvaluebatchwise", a.Button6, "stockstatment", a.btndailyreport, "dailycollection"}
+                                 a.Button4, "saleentryretailest", a.Button5, "stockvaluebatchwise", a.Button6, "stockstatment", a.btndailyreport, "dailycollection",
+                                 a.SaleReportBillWiseAndUpdateToolStripMenuItem, "salereport", a.PurchaseReportBillWiseAndUpdateToolStripMenuItem, "purreport",
+                                 a.ItemGroupWiseSummaryToolStripMenuItem, "groupwisereport",
+                                 a.CollectionHeadQuaterWiseSummaryToolStripMenuItem, "hqtbillwisecollection", a.HqtAccountToolStripMenuItem, "Hqt",
+                                 a.AreaWiseToolStripMenuItem, "groupwiseoutstanding", a.UpdateToolStripMenuItem5, "estimateoutpointofsaleupdate"}
         For k = 0 To items.Length - 1 Step 2
             Dim j = {items(k), items(k + 1)}
             If TypeOf j(0) Is LinkLabel Then
