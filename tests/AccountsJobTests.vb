@@ -96,6 +96,26 @@ Public Class AccountsJobTests
         Assert.Equal(2L, data.Sql("select count(*) from stockentry where productname like '%PICKLE' and batchno='B1' and oppqty=5 and purrate=40"))
     End Sub
 
+    ' A purchase return of 2 of a batch bought at 80 (sale rate 110) goes back at 80.
+    <Fact>
+    Public Sub DebitNoteIsAtPurchaseRate()
+        data.Sql("insert into purchaseentrydetail (ascno, productname, batchno, mrprate, purrate, saleqty, salefree, disper1, disamt1, amount, gstper, expirydate, entryno, invdate, accountname, salerate) values (1, 'TOMATO KETCHUP', '0', 120, 80, 10, 0, 0, 0, 800, 0, '2026-12-10 00:00:00', 1, '2026-12-01 00:00:00', 'SHYAM SUPPLIERS', 110)")
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem8.PerformClick()
+        Dim f = fs.debitnoteentry
+        f.txtname.Text = "SHYAM SUPPLIERS"
+        Key(f.txtproductname, Keys.Enter)
+        Dim l = fs.inventoryproductlistdn.DataGridView1
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {New KeyPressEventArgs("T"c)})
+        Key(l, Keys.Enter)
+        Key(f.DataGridView1ALLNOBATCH, Keys.Enter)
+        f.txtqty.Text = "2"
+        Key(f.txtqty, Keys.Enter)
+        f.Button1.PerformClick()
+        Assert.Equal(160.0, data.Sql("select netamt from debitnoteentry where accountname='SHYAM SUPPLIERS'"))
+        Assert.Equal(8.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
     ' Stock Whosale 2025 lists each item in stock with its stock.
     <Fact>
     Public Sub StockWhosale2025ListsTheItems()
