@@ -116,6 +116,33 @@ Public Class AccountsJobTests
         Assert.Equal(8.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
+    ' GSTR-1 (Gstr 1 G / All Trade) lists two point-of-sale bills of 3 at 110 with 12% tax.
+    <Fact>
+    Public Sub Gstr1ListsTwoBills()
+        LogIn("ACCOUNTS")
+        For b = 1 To 2
+            fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+            fs.salepointofsaleupdate.Button8.PerformClick()
+            Dim s = fs.salewhosalepos
+            s.DateTimePicker3entry.Value = Date.Today
+            For Each st In {"DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtaddress2", "txtmobileno=9876500002", "ComboBox1", "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=3", "txtdisper=0", "txtdisamt", "txttaxper=12"}
+                Dim p = st.Split("="c)
+                Dim c = s.Controls.Find(p(0), True)(0)
+                If p.Length > 1 Then c.Text = p(1)
+                Key(c, Keys.Enter)
+            Next
+            s.Button6.PerformClick()
+            s.btnsave.PerformClick()
+            s.Close()
+        Next
+        fs.accountwork.Gstr1ToolStripMenuItem.PerformClick()
+        Dim g = fs.gstr1allnew
+        g.datefromgstr1.Value = Date.Today.AddDays(-1)
+        g.datetogstr1.Value = Date.Today
+        g.Button8.PerformClick()
+        Assert.Equal({"1 330 369.6", "2 330 369.6", " 660 739.2"}, g.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(3).Value & " " & r.Cells(8).Value & " " & r.Cells(17).Value).ToArray())
+    End Sub
+
     ' Stock Whosale 2025 lists each item in stock with its stock.
     <Fact>
     Public Sub StockWhosale2025ListsTheItems()
