@@ -153,6 +153,20 @@ Public Class AccountsJobTests
         Assert.Equal({"TOMATO KETCHUP 10", "TOMATO PUREE 10"}, g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(5).Value).ToArray())
     End Sub
 
+    ' Stock Valuation lists both items with their stock read afresh (real-time stock), written into
+    ' its table-bound grid, whose new row takes a value too.
+    <Fact>
+    Public Sub StockValuationListsTheItems()
+        LogIn("ACCOUNTS")
+        fs.accountwork.StockValueBatchWiseToolStripMenuItem.PerformClick()
+        Dim v = fs.stockvaluebatchwise
+        v.ComboBox2.Text = "PRODUCT"
+        v.lblsearch.Text = "T"
+        v.cmbrealtimestock.Text = "Y"
+        v.Button4.PerformClick()
+        Assert.Equal({"TOMATO KETCHUP 10", "TOMATO PUREE 10", " 0"}, v.DataGridView1itemsale.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(5).Value).ToArray())
+    End Sub
+
     ' The dashboard's joined items and buttons open the screens their captions name.
     <Fact>
     Public Sub JoinedDashboardItemsOpenTheirScreens()

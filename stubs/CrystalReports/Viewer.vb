@@ -78,7 +78,7 @@ Namespace Global.CrystalDecisions.Windows.Forms
                     caption.AutoSize = True
                     caption.Font = New Font(Me.Font, FontStyle.Bold)
                     caption.Text = b.Caption
-                    Dim grid As New DataGridView()
+                    Dim grid As New WinFormsControls.DataGridView()
                     grid.ReadOnly = True
                     grid.AllowUserToAddRows = False
                     grid.AllowUserToDeleteRows = False

@@ -35,3 +35,42 @@ Namespace WinFormsControls
         End Sub
     End Class
 End Namespace
+
+Namespace WinFormsControls
+    ' Stands in for the .NET Framework's DataGridView rule for a cell of a data-bound grid whose row
+    ' is past the bound list (the grid's new row): .NET keeps a value written into such a cell in
+    ' the cell itself and reads it back from there; Mono's cell hands the missing row to the
+    ' column's property and throws. The grid's bound text columns take a cell that keeps .NET's
+    ' rule; everything else is Mono's.
+    Public Class DataGridView
+        Inherits System.Windows.Forms.DataGridView
+
+        Protected Overrides Sub OnColumnAdded(e As System.Windows.Forms.DataGridViewColumnEventArgs)
+            If e.Column.DataPropertyName <> "" AndAlso e.Column.CellTemplate IsNot Nothing AndAlso e.Column.CellTemplate.GetType() Is GetType(System.Windows.Forms.DataGridViewTextBoxCell) Then
+                e.Column.CellTemplate = New BoundTextBoxCell()
+            End If
+            MyBase.OnColumnAdded(e)
+        End Sub
+    End Class
+
+    Public Class BoundTextBoxCell
+        Inherits System.Windows.Forms.DataGridViewTextBoxCell
+
+        Private rowValue As Object
+
+        Private Function PastBoundList() As Boolean
+            Return DataGridView IsNot Nothing AndAlso DataGridView.DataSource IsNot Nothing AndAlso OwningRow IsNot Nothing AndAlso OwningRow.Index >= 0 AndAlso OwningRow.DataBoundItem Is Nothing
+        End Function
+
+        Protected Overrides Function SetValue(rowIndex As Integer, value As Object) As Boolean
+            If Not PastBoundList() Then Return MyBase.SetValue(rowIndex, value)
+            rowValue = value
+            Return True
+        End Function
+
+        Protected Overrides Function GetValue(rowIndex As Integer) As Object
+            If Not PastBoundList() Then Return MyBase.GetValue(rowIndex)
+            Return rowValue
+        End Function
+    End Class
+End Namespace

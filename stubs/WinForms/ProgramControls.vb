@@ -1,6 +1,7 @@
-' Stands in for System.Windows.Forms.DateTimePicker and PictureBox in the program, which compiles
-' this file in: the program's pickers take their Text as .NET's picker does, and its picture boxes
-' load files by the Windows paths the program writes (see Controls.vb).
+' Stands in for System.Windows.Forms.DateTimePicker, PictureBox and DataGridView in the program,
+' which compiles this file in: the program's pickers take their Text as .NET's picker does, its
+' picture boxes load files by the Windows paths the program writes, and its bound grids keep a
+' value written into their new row as .NET's do (see Controls.vb).
 Namespace Global.System.Windows.Forms
     Public Class DateTimePicker
         Inherits Global.WinFormsControls.DateTimePicker
@@ -8,5 +9,9 @@ Namespace Global.System.Windows.Forms
 
     Public Class PictureBox
         Inherits Global.WinFormsControls.PictureBox
+    End Class
+
+    Public Class DataGridView
+        Inherits Global.WinFormsControls.DataGridView
     End Class
 End Namespace
