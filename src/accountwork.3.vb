@@ -572,8 +572,8 @@ Partial Public Class accountwork
     End Sub
 
     Private Sub SaleReportToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaleReportToolStripMenuItem3.Click
-
-
+        Me.AddOwnedForm(salereportwholsale)
+        salereportwholsale.Show()
     End Sub
 
     Private Sub EmployeeNameListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmployeeNameListToolStripMenuItem.Click

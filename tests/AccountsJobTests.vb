@@ -178,7 +178,8 @@ Public Class AccountsJobTests
                                  a.SaleReportBillWiseAndUpdateToolStripMenuItem, "salereport", a.PurchaseReportBillWiseAndUpdateToolStripMenuItem, "purreport",
                                  a.ItemGroupWiseSummaryToolStripMenuItem, "groupwisereport",
                                  a.CollectionHeadQuaterWiseSummaryToolStripMenuItem, "hqtbillwisecollection", a.HqtAccountToolStripMenuItem, "Hqt",
-                                 a.AreaWiseToolStripMenuItem, "groupwiseoutstanding", a.UpdateToolStripMenuItem5, "estimateoutpointofsaleupdate"}
+                                 a.AreaWiseToolStripMenuItem, "groupwiseoutstanding", a.UpdateToolStripMenuItem5, "estimateoutpointofsaleupdate",
+                                 a.SaleReportToolStripMenuItem3, "salereportwholsale"}
         For k = 0 To items.Length - 1 Step 2
             Dim j = {items(k), items(k + 1)}
             If TypeOf j(0) Is LinkLabel Then
