@@ -71,4 +71,14 @@ Partial Public Class accountwork
         Me.AddOwnedForm(estimateoutpointofsaleupdate)
         estimateoutpointofsaleupdate.Show()
     End Sub
+
+    Private Sub NewToolStripMenuItem17_Click(sender As Object, e As EventArgs) Handles NewToolStripMenuItem17.Click, UpdateToolStripMenuItem8.Click
+        Me.AddOwnedForm(salebillprint)
+        salebillprint.Show()
+    End Sub
+
+    Private Sub PurchaseStockToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PurchaseStockToolStripMenuItem.Click
+        Me.AddOwnedForm(stockimportfrompur)
+        stockimportfrompur.Show()
+    End Sub
 End Class

@@ -179,7 +179,8 @@ Public Class AccountsJobTests
                                  a.ItemGroupWiseSummaryToolStripMenuItem, "groupwisereport",
                                  a.CollectionHeadQuaterWiseSummaryToolStripMenuItem, "hqtbillwisecollection", a.HqtAccountToolStripMenuItem, "Hqt",
                                  a.AreaWiseToolStripMenuItem, "groupwiseoutstanding", a.UpdateToolStripMenuItem5, "estimateoutpointofsaleupdate",
-                                 a.SaleReportToolStripMenuItem3, "salereportwholsale"}
+                                 a.SaleReportToolStripMenuItem3, "salereportwholsale", a.NewToolStripMenuItem17, "salebillprint",
+                                 a.UpdateToolStripMenuItem8, "salebillprint", a.PurchaseStockToolStripMenuItem, "stockimportfrompur"}
         For k = 0 To items.Length - 1 Step 2
             Dim j = {items(k), items(k + 1)}
             If TypeOf j(0) Is LinkLabel Then

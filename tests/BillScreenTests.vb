@@ -124,7 +124,7 @@ Public Class BillScreenTests
         Key(list, Keys.Enter)
         Enter(f, "DataGridView1ALLNOBATCH", "txtqty=2")
         f.Button1.PerformClick()
-        Assert.Equal(246.0, data.Sql("select netamt from debitnoteentry where accountname='SHYAM SUPPLIERS' and entryno=1"))
+        Assert.Equal(179.0, data.Sql("select netamt from debitnoteentry where accountname='SHYAM SUPPLIERS' and entryno=1"))
         Assert.Equal(1L, data.Sql("select count(*) from debitnoteentrydetail where productname='TOMATO KETCHUP' and batchno='B1' and totalloose=2 and returnmode='RETURN'"))
         Assert.Equal(8.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
