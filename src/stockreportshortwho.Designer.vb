@@ -153,7 +153,7 @@ Partial Class stockreportshortwho
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 12
-        Me.lblsearch.Text = "Search"
+        Me.lblsearch.Text = ""
         '
         'TextBox1
         '

@@ -167,6 +167,18 @@ Public Class AccountsJobTests
         Assert.Equal({"TOMATO KETCHUP 10", "TOMATO PUREE 10", " 0"}, v.DataGridView1itemsale.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(5).Value).ToArray())
     End Sub
 
+    ' Stock Whosale lists both items found by their first letter with their names and stock.
+    <Fact>
+    Public Sub StockWhosaleListsTheItems()
+        LogIn("ACCOUNTS")
+        fs.accountwork.WhosaleToolStripMenuItem.PerformClick()
+        Dim w = fs.stockreportshortwho
+        w.cmbrealtimestock.Text = "Y"
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(w.DataGridView1itemlist, {New KeyPressEventArgs("T"c)})
+        w.Button7.PerformClick()
+        Assert.Equal({"TOMATO KETCHUP 10", "TOMATO PUREE 10"}, w.DataGridView1itemlist.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value).ToArray())
+    End Sub
+
     ' The dashboard's joined items and buttons open the screens their captions name.
     <Fact>
     Public Sub JoinedDashboardItemsOpenTheirScreens()
