@@ -322,7 +322,7 @@ Partial Public Class stockreportshortwhoerp2025
     ''' Everything except the basic controls starts hidden. Grids and groups appear later through
     ''' clicks and keys.
     ''' </summary>
-    Private Sub stockreportshort_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub stockreportshort_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DataGridView1itemlist.Hide()
         GroupBox1.Hide()
         GroupBox2.Hide()
@@ -339,6 +339,17 @@ Partial Public Class stockreportshortwhoerp2025
             cmbstockcolourshow.Text = connection.reader(1)
         End While
         connection.reader.Close()
+        ' The item list: each product with its stock in loose units (cell 5, which the clicks split
+        ' into packs).
+        connection.cmd = New OleDbCommand("select p.productname,p.groupname,p.companyname,p.unitname,p.salerate,sum(s.totalstock) from productname p inner join stockentry s on s.productname=p.productname group by p.productname,p.groupname,p.companyname,p.unitname,p.salerate order by p.productname", connection.cnt)
+        ' Its own reader: each added row runs the list's SelectionChanged, which reads and closes
+        ' the shared one.
+        Dim itemreader As OleDbDataReader = connection.cmd.ExecuteReader
+        While itemreader.Read = True
+            DataGridView1itemlist.Rows.Add(itemreader(0), itemreader(1), itemreader(2), itemreader(3), itemreader(4), itemreader(5))
+        End While
+        itemreader.Close()
+        DataGridView1itemlist.Show()
     End Sub
 
 End Class

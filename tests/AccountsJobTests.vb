@@ -1,0 +1,210 @@
+Imports System.Reflection
+Imports Xunit
+
+' The accounts jobs of issue 29 (items 4-9): the optical bill, opening stock in the product master,
+' the stock reports, GSTR-1, the debit note and the dashboard's joined items, each through the
+' screen its menu opens, on a data file set up by the setup screen with a company, a financial year,
+' two accounts and two products put in as test data.
+Public Class AccountsJobTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST SHOP', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+        For Each acc In {"1, 'PARTY-SUNDRY DEB', 'RAM TRADERS'", "2, 'PARTY-SUNDRY CRE', 'SHYAM SUPPLIERS'"}
+            data.Sql("insert into accountnameentry values (" & acc & ", 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        Next
+        For Each p In {"1, 'TOMATO KETCHUP', '890100001'", "2, 'TOMATO PUREE', '890100002'"}
+            data.Sql("insert into productname (serialno, productname, barcodeno, groupname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (" & p & ", 'GENERAL', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', 1, 0, '0', 0, 0, 110, 0, 0)")
+            data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values (" & p.Split(","c)(1) & ", " & p.Split(","c)(0) & ", '0', '2026-12-10 00:00:00', 0, 10, 120, 110, 100, 80, '0', 0, '0', 10, 800, '1PB-50" & p.Split(","c)(0) & "', 89.6, 80, 80)")
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        c.Focus()
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+        If k = Keys.Enter Then GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ChrW(13))})
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' Two optical bills, each with a frame, a lens and one item line, are saved with their sale bills.
+    <Fact>
+    Public Sub TwoOpticalBillsAreSaved()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem19.PerformClick()
+        Dim f = fs.opticalbill
+        For Each p In {"SITA DEVI", "RAM LAL"}
+            f.txtpatientname.Text = p
+            f.txtframe.Text = "500"
+            f.txtlens.Text = "700"
+            f.CheckBox3.Checked = True
+            f.DataGridView3.CurrentCell = f.DataGridView3.Rows(0).Cells(0)
+            Key(f.DataGridView3, Keys.Enter)
+            f.txtqty.Text = "2"
+            f.Button6.PerformClick()
+            f.Button4.PerformClick()
+        Next
+        Assert.Equal(2L, data.Sql("select count(*) from saleentryoptical where totalamt=1200 and framerate=500"))
+        Assert.Equal(1L, data.Sql("select count(*) from saleentryoptical where entryno=2 and patientname='RAM LAL'"))
+        Assert.Equal(2L, data.Sql("select count(*) from saleentrywho where netamt=246.4"))
+        Assert.Equal(2L, data.Sql("select count(*) from salewhosaledetail where productname='TOMATO KETCHUP' and saleqty=2"))
+    End Sub
+
+    ' Two items with an opening batch each, from Master Creation > Item Name, are in stock.
+    <Fact>
+    Public Sub OpeningStockOfTwoItemsIsSaved()
+        LogIn("ACCOUNTS")
+        fs.accountwork.ItemNameToolStripMenuItem.PerformClick()
+        Dim f = fs.productnameentry
+        For Each p In {"MANGO PICKLE", "LIME PICKLE"}
+            f.cmbproductname.Text = p
+            f.txtcompanyname.Text = "RAM TRADERS"
+            f.cmbunit.Text = "PCS"
+            f.cmbsaletax.Text = "12"
+            f.cmbpurtax.Text = "12"
+            f.CheckBox3.Checked = True
+            Assert.True(f.GroupBox4.Visible)
+            f.txtbatch.Text = "B1"
+            f.txtoppqty.Text = "5"
+            f.txtloose.Text = "0"
+            f.txtmrp.Text = "60"
+            f.txtsale.Text = "55"
+            f.txttrade.Text = "50"
+            f.txtpur.Text = "40"
+            f.DateTimePicker1exp.Text = "12/2028"
+            Key(f.DateTimePicker1exp, Keys.Enter)
+            f.Button7.PerformClick()
+        Next
+        Assert.Equal(2L, data.Sql("select count(*) from stockentry where productname like '%PICKLE' and batchno='B1' and oppqty=5 and purrate=40"))
+    End Sub
+
+    ' A purchase return of 2 of a batch bought at 80 (sale rate 110) goes back at 80.
+    <Fact>
+    Public Sub DebitNoteIsAtPurchaseRate()
+        data.Sql("insert into purchaseentrydetail (ascno, productname, batchno, mrprate, purrate, saleqty, salefree, disper1, disamt1, amount, gstper, expirydate, entryno, invdate, accountname, salerate) values (1, 'TOMATO KETCHUP', '0', 120, 80, 10, 0, 0, 0, 800, 0, '2026-12-10 00:00:00', 1, '2026-12-01 00:00:00', 'SHYAM SUPPLIERS', 110)")
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem8.PerformClick()
+        Dim f = fs.debitnoteentry
+        f.txtname.Text = "SHYAM SUPPLIERS"
+        Key(f.txtproductname, Keys.Enter)
+        Dim l = fs.inventoryproductlistdn.DataGridView1
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {New KeyPressEventArgs("T"c)})
+        Key(l, Keys.Enter)
+        Key(f.DataGridView1ALLNOBATCH, Keys.Enter)
+        f.txtqty.Text = "2"
+        Key(f.txtqty, Keys.Enter)
+        f.Button1.PerformClick()
+        Assert.Equal(160.0, data.Sql("select netamt from debitnoteentry where accountname='SHYAM SUPPLIERS'"))
+        Assert.Equal(8.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
+    ' GSTR-1 (Gstr 1 G / All Trade) lists two point-of-sale bills of 3 at 110 with 12% tax.
+    <Fact>
+    Public Sub Gstr1ListsTwoBills()
+        LogIn("ACCOUNTS")
+        For b = 1 To 2
+            fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+            fs.salepointofsaleupdate.Button8.PerformClick()
+            Dim s = fs.salewhosalepos
+            s.DateTimePicker3entry.Value = Date.Today
+            For Each st In {"DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtaddress2", "txtmobileno=9876500002", "ComboBox1", "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=3", "txtdisper=0", "txtdisamt", "txttaxper=12"}
+                Dim p = st.Split("="c)
+                Dim c = s.Controls.Find(p(0), True)(0)
+                If p.Length > 1 Then c.Text = p(1)
+                Key(c, Keys.Enter)
+            Next
+            s.Button6.PerformClick()
+            s.btnsave.PerformClick()
+            s.Close()
+        Next
+        fs.accountwork.Gstr1ToolStripMenuItem.PerformClick()
+        Dim g = fs.gstr1allnew
+        g.datefromgstr1.Value = Date.Today.AddDays(-1)
+        g.datetogstr1.Value = Date.Today
+        g.Button8.PerformClick()
+        Assert.Equal({"1 330 369.6", "2 330 369.6", " 660 739.2"}, g.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(3).Value & " " & r.Cells(8).Value & " " & r.Cells(17).Value).ToArray())
+    End Sub
+
+    ' Stock Whosale 2025 lists each item in stock with its stock.
+    <Fact>
+    Public Sub StockWhosale2025ListsTheItems()
+        LogIn("ACCOUNTS")
+        fs.accountwork.btnstockreportwhoerp2025.PerformClick()
+        Dim g = fs.stockreportshortwhoerp2025.DataGridView1itemlist
+        Assert.True(g.Visible)
+        Assert.Equal({"TOMATO KETCHUP 10", "TOMATO PUREE 10"}, g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(5).Value).ToArray())
+    End Sub
+
+    ' Stock Valuation lists both items with their stock read afresh (real-time stock), written into
+    ' its table-bound grid, whose new row takes a value too.
+    <Fact>
+    Public Sub StockValuationListsTheItems()
+        LogIn("ACCOUNTS")
+        fs.accountwork.StockValueBatchWiseToolStripMenuItem.PerformClick()
+        Dim v = fs.stockvaluebatchwise
+        v.ComboBox2.Text = "PRODUCT"
+        v.lblsearch.Text = "T"
+        v.cmbrealtimestock.Text = "Y"
+        v.Button4.PerformClick()
+        Assert.Equal({"TOMATO KETCHUP 10", "TOMATO PUREE 10", " 0"}, v.DataGridView1itemsale.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(5).Value).ToArray())
+    End Sub
+
+    ' Stock Whosale lists both items found by their first letter with their names and stock.
+    <Fact>
+    Public Sub StockWhosaleListsTheItems()
+        LogIn("ACCOUNTS")
+        fs.accountwork.WhosaleToolStripMenuItem.PerformClick()
+        Dim w = fs.stockreportshortwho
+        w.cmbrealtimestock.Text = "Y"
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(w.DataGridView1itemlist, {New KeyPressEventArgs("T"c)})
+        w.Button7.PerformClick()
+        Assert.Equal({"TOMATO KETCHUP 10", "TOMATO PUREE 10"}, w.DataGridView1itemlist.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value).ToArray())
+    End Sub
+
+    ' The dashboard's joined items and buttons open the screens their captions name.
+    <Fact>
+    Public Sub JoinedDashboardItemsOpenTheirScreens()
+        LogIn("ACCOUNTS")
+        Dim a = fs.accountwork
+        Dim items As Object() = {a.AccountNameToolStripMenuItem, "ladzerentery", a.ItemNameToolStripMenuItem, "productnameentry", a.Gstr1ToolStripMenuItem, "gstr1allnew",
+                                 a.LinkLabel12, "gstr1summarywhosale", a.Button1, "ladzerentery", a.Button2, "productnameentry", a.Button3, "purchaseentryestimate",
+                                 a.Button4, "saleentryretailest", a.Button5, "stockvaluebatchwise", a.Button6, "stockstatment", a.btndailyreport, "dailycollection",
+                                 a.SaleReportBillWiseAndUpdateToolStripMenuItem, "salereport", a.PurchaseReportBillWiseAndUpdateToolStripMenuItem, "purreport",
+                                 a.ItemGroupWiseSummaryToolStripMenuItem, "groupwisereport",
+                                 a.CollectionHeadQuaterWiseSummaryToolStripMenuItem, "hqtbillwisecollection", a.HqtAccountToolStripMenuItem, "Hqt",
+                                 a.AreaWiseToolStripMenuItem, "groupwiseoutstanding", a.UpdateToolStripMenuItem5, "estimateoutpointofsaleupdate",
+                                 a.SaleReportToolStripMenuItem3, "salereportwholsale", a.NewToolStripMenuItem17, "salebillprint",
+                                 a.UpdateToolStripMenuItem8, "salebillprint", a.PurchaseStockToolStripMenuItem, "stockimportfrompur"}
+        For k = 0 To items.Length - 1 Step 2
+            Dim j = {items(k), items(k + 1)}
+            If TypeOf j(0) Is LinkLabel Then
+                GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(j(0), {New LinkLabelLinkClickedEventArgs(Nothing)})
+            ElseIf TypeOf j(0) Is Button Then
+                GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(j(0), {EventArgs.Empty})
+            Else
+                CType(j(0), ToolStripItem).PerformClick()
+            End If
+            Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.GetType().Name = CStr(j(1)))
+            Assert.True(f IsNot Nothing AndAlso f.Visible, CStr(j(1)))
+            f.Close()
+        Next
+    End Sub
+End Class
