@@ -64,6 +64,7 @@ Partial Class Doctorname
         Me.lblqualification.Name = "lblqualification"
         Me.lblqualification.AutoSize = True
         Me.lblqualification.Text = "Qualification"
+        Me.lblqualification.Visible = False
         '
         'txtqualification
         '

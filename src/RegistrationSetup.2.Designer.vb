@@ -634,7 +634,7 @@ Partial Class registrationsetup
         Me.lblmaxregno.Name = "lblmaxregno"
         Me.lblmaxregno.Size = New System.Drawing.Size(160, 20)
         Me.lblmaxregno.TabIndex = 35
-        Me.lblmaxregno.Text = "Maxregno"
+        Me.lblmaxregno.Text = ""
         '
         'lbl21cmbpatientno
         '

@@ -133,6 +133,7 @@ Partial Class Roomname
         Me.lblremarks.Name = "lblremarks"
         Me.lblremarks.AutoSize = True
         Me.lblremarks.Text = "Remarks"
+        Me.lblremarks.Visible = False
         '
         'txtremarks
         '

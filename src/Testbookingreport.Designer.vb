@@ -33,7 +33,8 @@ Partial Class Testbookingreport
         Me.Button18.Name = "Button18"
         Me.Button18.Size = New System.Drawing.Size(100, 23)
         Me.Button18.TabIndex = 0
-        Me.Button18.Text = "Button18"
+        Me.Button18.Text = ""
+        Me.Button18.Visible = False
         Me.Button18.UseVisualStyleBackColor = True
         '
         'Button4
@@ -43,6 +44,7 @@ Partial Class Testbookingreport
         Me.Button4.Size = New System.Drawing.Size(100, 23)
         Me.Button4.TabIndex = 1
         Me.Button4.Text = "Button4"
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button10
@@ -52,6 +54,7 @@ Partial Class Testbookingreport
         Me.Button10.Size = New System.Drawing.Size(100, 23)
         Me.Button10.TabIndex = 2
         Me.Button10.Text = "Button10"
+        Me.Button10.Visible = False
         Me.Button10.UseVisualStyleBackColor = True
         '
         'Testbookingreport

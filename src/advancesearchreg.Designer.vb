@@ -32,7 +32,7 @@ Partial Class advancesearchreg
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(60, 13)
         Me.Label6.TabIndex = 0
-        Me.Label6.Text = "Label6"
+        Me.Label6.Text = ""
         '
         'advancesearchreg
         '

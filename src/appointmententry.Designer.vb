@@ -166,6 +166,7 @@ Partial Class appointmententry
         Me.lblremarks.Name = "lblremarks"
         Me.lblremarks.AutoSize = True
         Me.lblremarks.Text = "Remarks"
+        Me.lblremarks.Visible = False
         '
         'txtremarks
         '

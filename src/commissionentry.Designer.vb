@@ -36,6 +36,7 @@ Partial Class commissionentry
         Me.Button3.Size = New System.Drawing.Size(100, 23)
         Me.Button3.TabIndex = 0
         Me.Button3.Text = "Button3"
+        Me.Button3.Visible = False
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -45,6 +46,7 @@ Partial Class commissionentry
         Me.Button4.Size = New System.Drawing.Size(100, 23)
         Me.Button4.TabIndex = 1
         Me.Button4.Text = "Button4"
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -54,6 +56,7 @@ Partial Class commissionentry
         Me.Button5.Size = New System.Drawing.Size(100, 23)
         Me.Button5.TabIndex = 2
         Me.Button5.Text = "Button5"
+        Me.Button5.Visible = False
         Me.Button5.UseVisualStyleBackColor = True
         '
         'DataGridView1

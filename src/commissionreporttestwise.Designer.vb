@@ -32,7 +32,7 @@ Partial Class commissionreporttestwise
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(240, 28)
         Me.GroupBox3.TabIndex = 0
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = ""
         '
         'GroupBox4
         '
@@ -40,7 +40,7 @@ Partial Class commissionreporttestwise
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(240, 28)
         Me.GroupBox4.TabIndex = 1
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'commissionreporttestwise
         '

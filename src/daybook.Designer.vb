@@ -78,7 +78,7 @@ Partial Class daybook
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(230, 20)
         Me.Label3.TabIndex = 2
-        Me.Label3.Text = "Label3"
+        Me.Label3.Text = ""
         Me.Label3.AutoSize = False
         '
         'Label11
@@ -87,7 +87,7 @@ Partial Class daybook
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(230, 20)
         Me.Label11.TabIndex = 3
-        Me.Label11.Text = "Label11"
+        Me.Label11.Text = ""
         Me.Label11.AutoSize = False
         '
         'Label12
@@ -96,7 +96,7 @@ Partial Class daybook
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(230, 20)
         Me.Label12.TabIndex = 4
-        Me.Label12.Text = "Label12"
+        Me.Label12.Text = ""
         Me.Label12.AutoSize = False
         '
         'lbl21txtbalance
@@ -161,7 +161,7 @@ Partial Class daybook
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(230, 20)
         Me.Label5.TabIndex = 9
-        Me.Label5.Text = "Label5"
+        Me.Label5.Text = ""
         Me.Label5.AutoSize = False
         '
         'DataGridView1

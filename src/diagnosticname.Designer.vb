@@ -150,6 +150,7 @@ Partial Class diagnosticname
         Me.lblremarks.Name = "lblremarks"
         Me.lblremarks.AutoSize = True
         Me.lblremarks.Text = "Remarks"
+        Me.lblremarks.Visible = False
         '
         'txtremarks
         '

@@ -779,7 +779,7 @@ Partial Class dischargebill
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(160, 20)
         Me.Label11.TabIndex = 47
-        Me.Label11.Text = "Label11"
+        Me.Label11.Text = ""
         '
         'DataGridView2
         '
@@ -797,7 +797,7 @@ Partial Class dischargebill
         Me.Label13dis.Name = "Label13dis"
         Me.Label13dis.Size = New System.Drawing.Size(160, 20)
         Me.Label13dis.TabIndex = 49
-        Me.Label13dis.Text = "Label13dis"
+        Me.Label13dis.Text = ""
         '
         'Button12
         '
@@ -806,6 +806,7 @@ Partial Class dischargebill
         Me.Button12.Size = New System.Drawing.Size(160, 25)
         Me.Button12.TabIndex = 50
         Me.Button12.Text = "Button12"
+        Me.Button12.Visible = False
         Me.Button12.UseVisualStyleBackColor = True
         '
         'lbl21cmbtime
@@ -839,6 +840,7 @@ Partial Class dischargebill
         Me.Label15.Size = New System.Drawing.Size(160, 20)
         Me.Label15.TabIndex = 53
         Me.Label15.Text = "Label15"
+        Me.Label15.Visible = False
         '
         'CheckBox1
         '

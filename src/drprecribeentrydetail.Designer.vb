@@ -119,7 +119,7 @@ Partial Class drprecribeentrydetail
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 0
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox4
         '
@@ -381,7 +381,7 @@ Partial Class drprecribeentrydetail
         Me.regno.Name = "regno"
         Me.regno.Size = New System.Drawing.Size(160, 20)
         Me.regno.TabIndex = 19
-        Me.regno.Text = "regno"
+        Me.regno.Text = ""
         '
         'lbl21txttestname
         '
@@ -779,6 +779,7 @@ Partial Class drprecribeentrydetail
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 49
         Me.Button8.Text = "Button8"
+        Me.Button8.Visible = False
         Me.Button8.UseVisualStyleBackColor = True
         '
         'TextBox1
@@ -787,6 +788,7 @@ Partial Class drprecribeentrydetail
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(160, 20)
         Me.TextBox1.TabIndex = 50
+        Me.TextBox1.Visible = False
         '
         'TextBox2
         '
@@ -794,6 +796,7 @@ Partial Class drprecribeentrydetail
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
         Me.TextBox2.TabIndex = 51
+        Me.TextBox2.Visible = False
         '
         'Button7
         '
@@ -802,6 +805,7 @@ Partial Class drprecribeentrydetail
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 52
         Me.Button7.Text = "Button7"
+        Me.Button7.Visible = False
         Me.Button7.UseVisualStyleBackColor = True
         '
         'TextBox3
@@ -810,6 +814,7 @@ Partial Class drprecribeentrydetail
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(160, 20)
         Me.TextBox3.TabIndex = 53
+        Me.TextBox3.Visible = False
         '
         'drprecribeentrydetail
         '

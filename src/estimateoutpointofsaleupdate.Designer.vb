@@ -46,7 +46,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(155, 24)
         Me.Label6.TabIndex = 0
-        Me.Label6.Text = "Label6"
+        Me.Label6.Text = ""
         '
         'lbl21TextBox1
         '
@@ -192,7 +192,7 @@ Partial Class estimateoutpointofsaleupdate
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(155, 24)
         Me.Button8.TabIndex = 13
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = "New Estimate"
         Me.Button8.UseVisualStyleBackColor = True
         '
         'GroupBox1

@@ -366,7 +366,7 @@ Partial Class estimateoutwhosalepos
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(155, 24)
         Me.Label3.TabIndex = 500
-        Me.Label3.Text = "Label3"
+        Me.Label3.Text = ""
         '
         'Label6
         '
@@ -374,7 +374,7 @@ Partial Class estimateoutwhosalepos
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(155, 24)
         Me.Label6.TabIndex = 501
-        Me.Label6.Text = "Label6"
+        Me.Label6.Text = ""
         '
         'Label32
         '
@@ -382,7 +382,7 @@ Partial Class estimateoutwhosalepos
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(155, 24)
         Me.Label32.TabIndex = 502
-        Me.Label32.Text = "Label32"
+        Me.Label32.Text = ""
         '
         'Label57
         '
@@ -390,7 +390,7 @@ Partial Class estimateoutwhosalepos
         Me.Label57.Name = "Label57"
         Me.Label57.Size = New System.Drawing.Size(155, 24)
         Me.Label57.TabIndex = 503
-        Me.Label57.Text = "Label57"
+        Me.Label57.Text = ""
         '
         'Label58
         '
@@ -398,7 +398,7 @@ Partial Class estimateoutwhosalepos
         Me.Label58.Name = "Label58"
         Me.Label58.Size = New System.Drawing.Size(155, 24)
         Me.Label58.TabIndex = 504
-        Me.Label58.Text = "Label58"
+        Me.Label58.Text = ""
         '
         'Label61
         '
@@ -406,7 +406,7 @@ Partial Class estimateoutwhosalepos
         Me.Label61.Name = "Label61"
         Me.Label61.Size = New System.Drawing.Size(155, 24)
         Me.Label61.TabIndex = 505
-        Me.Label61.Text = "Label61"
+        Me.Label61.Text = ""
         '
         'Label62
         '
@@ -415,6 +415,7 @@ Partial Class estimateoutwhosalepos
         Me.Label62.Size = New System.Drawing.Size(155, 24)
         Me.Label62.TabIndex = 506
         Me.Label62.Text = "Label62"
+        Me.Label62.Visible = False
         '
         'Label96
         '
@@ -423,6 +424,7 @@ Partial Class estimateoutwhosalepos
         Me.Label96.Size = New System.Drawing.Size(155, 24)
         Me.Label96.TabIndex = 507
         Me.Label96.Text = "Label96"
+        Me.Label96.Visible = False
         '
         'lblactualrate
         '
@@ -438,7 +440,7 @@ Partial Class estimateoutwhosalepos
         Me.lblbackdues.Name = "lblbackdues"
         Me.lblbackdues.Size = New System.Drawing.Size(155, 24)
         Me.lblbackdues.TabIndex = 509
-        Me.lblbackdues.Text = "Backdues"
+        Me.lblbackdues.Text = ""
         '
         'lblcalculation
         '
@@ -446,7 +448,7 @@ Partial Class estimateoutwhosalepos
         Me.lblcalculation.Name = "lblcalculation"
         Me.lblcalculation.Size = New System.Drawing.Size(155, 24)
         Me.lblcalculation.TabIndex = 510
-        Me.lblcalculation.Text = "Calculation"
+        Me.lblcalculation.Text = ""
         '
         'lblstatename
         '
@@ -454,7 +456,7 @@ Partial Class estimateoutwhosalepos
         Me.lblstatename.Name = "lblstatename"
         Me.lblstatename.Size = New System.Drawing.Size(155, 24)
         Me.lblstatename.TabIndex = 511
-        Me.lblstatename.Text = "Statename"
+        Me.lblstatename.Text = ""
         '
         'lbl21txtaddress2
         '
@@ -728,7 +730,7 @@ Partial Class estimateoutwhosalepos
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 533
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox3
         '
@@ -737,7 +739,7 @@ Partial Class estimateoutwhosalepos
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 534
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = ""
         '
         'GroupBox6
         '
@@ -746,7 +748,7 @@ Partial Class estimateoutwhosalepos
         Me.GroupBox6.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox6.TabIndex = 535
         Me.GroupBox6.TabStop = False
-        Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Text = ""
         '
         'estimateoutwhosalepos
         '

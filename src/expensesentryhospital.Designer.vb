@@ -213,6 +213,7 @@ Partial Class expensesentryhospital
         Me.lblremarks.Name = "lblremarks"
         Me.lblremarks.AutoSize = True
         Me.lblremarks.Text = "Remarks"
+        Me.lblremarks.Visible = False
         '
         'txtremarks
         '

@@ -65,7 +65,7 @@ Partial Class gstr1
         Me.lblemailid.Name = "lblemailid"
         Me.lblemailid.Size = New System.Drawing.Size(60, 13)
         Me.lblemailid.TabIndex = 2
-        Me.lblemailid.Text = "lblemailid"
+        Me.lblemailid.Text = ""
         '
         'ComboBox1
         '

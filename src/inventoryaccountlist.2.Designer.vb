@@ -27,6 +27,7 @@ Partial Class inventoryaccountlist
         Me.lblopentype.Size = New System.Drawing.Size(155, 24)
         Me.lblopentype.TabIndex = 1
         Me.lblopentype.Text = "Opentype"
+        Me.lblopentype.Visible = False
         '
         'DataGridView1
         '

@@ -53,7 +53,7 @@ Partial Class inventoryproductlistflexwork
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(155, 24)
         Me.Label2.TabIndex = 0
-        Me.Label2.Text = "Label2"
+        Me.Label2.Text = ""
         '
         'Label8
         '
@@ -61,7 +61,7 @@ Partial Class inventoryproductlistflexwork
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(155, 24)
         Me.Label8.TabIndex = 1
-        Me.Label8.Text = "Label8"
+        Me.Label8.Text = ""
         '
         'Label40
         '
@@ -69,7 +69,7 @@ Partial Class inventoryproductlistflexwork
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(155, 24)
         Me.Label40.TabIndex = 2
-        Me.Label40.Text = "Label40"
+        Me.Label40.Text = ""
         '
         'lblqtydata
         '
@@ -77,7 +77,7 @@ Partial Class inventoryproductlistflexwork
         Me.lblqtydata.Name = "lblqtydata"
         Me.lblqtydata.Size = New System.Drawing.Size(155, 24)
         Me.lblqtydata.TabIndex = 3
-        Me.lblqtydata.Text = "Qtydata"
+        Me.lblqtydata.Text = ""
         '
         'lblrealtimestock
         '
@@ -85,7 +85,7 @@ Partial Class inventoryproductlistflexwork
         Me.lblrealtimestock.Name = "lblrealtimestock"
         Me.lblrealtimestock.Size = New System.Drawing.Size(155, 24)
         Me.lblrealtimestock.TabIndex = 4
-        Me.lblrealtimestock.Text = "Realtimestock"
+        Me.lblrealtimestock.Text = "0"
         '
         'lbl21txtbarcodeno
         '
@@ -187,7 +187,7 @@ Partial Class inventoryproductlistflexwork
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 12
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'GroupBox2
         '
@@ -196,7 +196,7 @@ Partial Class inventoryproductlistflexwork
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 13
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox4
         '
@@ -216,7 +216,7 @@ Partial Class inventoryproductlistflexwork
         Me.GroupBox4.Size = New System.Drawing.Size(650, 60)
         Me.GroupBox4.TabIndex = 14
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'lblhsncode
         '
@@ -224,7 +224,7 @@ Partial Class inventoryproductlistflexwork
         Me.lblhsncode.Name = "lblhsncode"
         Me.lblhsncode.Size = New System.Drawing.Size(105, 20)
         Me.lblhsncode.TabIndex = 0
-        Me.lblhsncode.Text = "Hsncode"
+        Me.lblhsncode.Text = ""
         '
         'lblgstper
         '
@@ -232,7 +232,7 @@ Partial Class inventoryproductlistflexwork
         Me.lblgstper.Name = "lblgstper"
         Me.lblgstper.Size = New System.Drawing.Size(105, 20)
         Me.lblgstper.TabIndex = 1
-        Me.lblgstper.Text = "Gstper"
+        Me.lblgstper.Text = ""
         '
         'lblsalt
         '
@@ -240,7 +240,7 @@ Partial Class inventoryproductlistflexwork
         Me.lblsalt.Name = "lblsalt"
         Me.lblsalt.Size = New System.Drawing.Size(105, 20)
         Me.lblsalt.TabIndex = 2
-        Me.lblsalt.Text = "Salt"
+        Me.lblsalt.Text = ""
         '
         'lblbarcode
         '
@@ -248,7 +248,7 @@ Partial Class inventoryproductlistflexwork
         Me.lblbarcode.Name = "lblbarcode"
         Me.lblbarcode.Size = New System.Drawing.Size(105, 20)
         Me.lblbarcode.TabIndex = 3
-        Me.lblbarcode.Text = "Barcode"
+        Me.lblbarcode.Text = ""
         '
         'lblperbox
         '
@@ -256,7 +256,7 @@ Partial Class inventoryproductlistflexwork
         Me.lblperbox.Name = "lblperbox"
         Me.lblperbox.Size = New System.Drawing.Size(105, 20)
         Me.lblperbox.TabIndex = 4
-        Me.lblperbox.Text = "Perbox"
+        Me.lblperbox.Text = ""
         '
         'lblconvpack
         '
@@ -264,7 +264,7 @@ Partial Class inventoryproductlistflexwork
         Me.lblconvpack.Name = "lblconvpack"
         Me.lblconvpack.Size = New System.Drawing.Size(105, 20)
         Me.lblconvpack.TabIndex = 5
-        Me.lblconvpack.Text = "Convpack"
+        Me.lblconvpack.Text = ""
         '
         'lblrackno
         '
@@ -272,7 +272,7 @@ Partial Class inventoryproductlistflexwork
         Me.lblrackno.Name = "lblrackno"
         Me.lblrackno.Size = New System.Drawing.Size(105, 20)
         Me.lblrackno.TabIndex = 6
-        Me.lblrackno.Text = "Rackno"
+        Me.lblrackno.Text = ""
         '
         'lblpurrate
         '
@@ -280,7 +280,7 @@ Partial Class inventoryproductlistflexwork
         Me.lblpurrate.Name = "lblpurrate"
         Me.lblpurrate.Size = New System.Drawing.Size(105, 20)
         Me.lblpurrate.TabIndex = 7
-        Me.lblpurrate.Text = "Purrate"
+        Me.lblpurrate.Text = ""
         '
         'lblsalerate
         '
@@ -288,7 +288,7 @@ Partial Class inventoryproductlistflexwork
         Me.lblsalerate.Name = "lblsalerate"
         Me.lblsalerate.Size = New System.Drawing.Size(105, 20)
         Me.lblsalerate.TabIndex = 8
-        Me.lblsalerate.Text = "Salerate"
+        Me.lblsalerate.Text = ""
         '
         'lblscheme
         '
@@ -296,7 +296,7 @@ Partial Class inventoryproductlistflexwork
         Me.lblscheme.Name = "lblscheme"
         Me.lblscheme.Size = New System.Drawing.Size(105, 20)
         Me.lblscheme.TabIndex = 9
-        Me.lblscheme.Text = "Scheme"
+        Me.lblscheme.Text = ""
         '
         'lblprofitper
         '
@@ -304,7 +304,7 @@ Partial Class inventoryproductlistflexwork
         Me.lblprofitper.Name = "lblprofitper"
         Me.lblprofitper.Size = New System.Drawing.Size(212, 20)
         Me.lblprofitper.TabIndex = 10
-        Me.lblprofitper.Text = "Profitper"
+        Me.lblprofitper.Text = ""
         '
         'DataGridView1
         '

@@ -68,7 +68,7 @@ Partial Class inventoryproductlistsaleposother
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(155, 24)
         Me.Label8.TabIndex = 0
-        Me.Label8.Text = "Label8"
+        Me.Label8.Text = ""
         '
         'Label40
         '
@@ -76,7 +76,7 @@ Partial Class inventoryproductlistsaleposother
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(155, 24)
         Me.Label40.TabIndex = 1
-        Me.Label40.Text = "Label40"
+        Me.Label40.Text = ""
         '
         'Label65
         '
@@ -85,6 +85,7 @@ Partial Class inventoryproductlistsaleposother
         Me.Label65.Size = New System.Drawing.Size(155, 24)
         Me.Label65.TabIndex = 2
         Me.Label65.Text = "Label65"
+        Me.Label65.Visible = False
         '
         'lblbarcode
         '
@@ -92,7 +93,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblbarcode.Name = "lblbarcode"
         Me.lblbarcode.Size = New System.Drawing.Size(155, 24)
         Me.lblbarcode.TabIndex = 3
-        Me.lblbarcode.Text = "Barcode"
+        Me.lblbarcode.Text = ""
         '
         'lblconvpack
         '
@@ -100,7 +101,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblconvpack.Name = "lblconvpack"
         Me.lblconvpack.Size = New System.Drawing.Size(155, 24)
         Me.lblconvpack.TabIndex = 4
-        Me.lblconvpack.Text = "Convpack"
+        Me.lblconvpack.Text = ""
         '
         'lblgroupname
         '
@@ -108,7 +109,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblgroupname.Name = "lblgroupname"
         Me.lblgroupname.Size = New System.Drawing.Size(155, 24)
         Me.lblgroupname.TabIndex = 5
-        Me.lblgroupname.Text = "Groupname"
+        Me.lblgroupname.Text = ""
         '
         'lblgstper
         '
@@ -116,7 +117,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblgstper.Name = "lblgstper"
         Me.lblgstper.Size = New System.Drawing.Size(155, 24)
         Me.lblgstper.TabIndex = 6
-        Me.lblgstper.Text = "Gstper"
+        Me.lblgstper.Text = ""
         '
         'lblhsncode
         '
@@ -124,7 +125,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblhsncode.Name = "lblhsncode"
         Me.lblhsncode.Size = New System.Drawing.Size(155, 24)
         Me.lblhsncode.TabIndex = 7
-        Me.lblhsncode.Text = "Hsncode"
+        Me.lblhsncode.Text = ""
         '
         'lblminqty
         '
@@ -132,7 +133,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblminqty.Name = "lblminqty"
         Me.lblminqty.Size = New System.Drawing.Size(155, 24)
         Me.lblminqty.TabIndex = 8
-        Me.lblminqty.Text = "Minqty"
+        Me.lblminqty.Text = ""
         '
         'lblmrp
         '
@@ -140,7 +141,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblmrp.Name = "lblmrp"
         Me.lblmrp.Size = New System.Drawing.Size(155, 24)
         Me.lblmrp.TabIndex = 9
-        Me.lblmrp.Text = "Mrp"
+        Me.lblmrp.Text = ""
         '
         'lblperbox
         '
@@ -148,7 +149,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblperbox.Name = "lblperbox"
         Me.lblperbox.Size = New System.Drawing.Size(155, 24)
         Me.lblperbox.TabIndex = 10
-        Me.lblperbox.Text = "Perbox"
+        Me.lblperbox.Text = ""
         '
         'lblprofitper
         '
@@ -156,7 +157,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblprofitper.Name = "lblprofitper"
         Me.lblprofitper.Size = New System.Drawing.Size(155, 24)
         Me.lblprofitper.TabIndex = 11
-        Me.lblprofitper.Text = "Profitper"
+        Me.lblprofitper.Text = ""
         '
         'lblpurrate
         '
@@ -164,7 +165,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblpurrate.Name = "lblpurrate"
         Me.lblpurrate.Size = New System.Drawing.Size(155, 24)
         Me.lblpurrate.TabIndex = 12
-        Me.lblpurrate.Text = "Purrate"
+        Me.lblpurrate.Text = ""
         '
         'lblqtydata
         '
@@ -172,7 +173,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblqtydata.Name = "lblqtydata"
         Me.lblqtydata.Size = New System.Drawing.Size(155, 24)
         Me.lblqtydata.TabIndex = 13
-        Me.lblqtydata.Text = "Qtydata"
+        Me.lblqtydata.Text = ""
         '
         'lblrackno
         '
@@ -180,7 +181,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblrackno.Name = "lblrackno"
         Me.lblrackno.Size = New System.Drawing.Size(155, 24)
         Me.lblrackno.TabIndex = 14
-        Me.lblrackno.Text = "Rackno"
+        Me.lblrackno.Text = ""
         '
         'lblrealtimestock
         '
@@ -188,7 +189,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblrealtimestock.Name = "lblrealtimestock"
         Me.lblrealtimestock.Size = New System.Drawing.Size(155, 24)
         Me.lblrealtimestock.TabIndex = 15
-        Me.lblrealtimestock.Text = "Realtimestock"
+        Me.lblrealtimestock.Text = "0"
         '
         'lblsalerate
         '
@@ -196,7 +197,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblsalerate.Name = "lblsalerate"
         Me.lblsalerate.Size = New System.Drawing.Size(155, 24)
         Me.lblsalerate.TabIndex = 16
-        Me.lblsalerate.Text = "Salerate"
+        Me.lblsalerate.Text = ""
         '
         'lblsalt
         '
@@ -204,7 +205,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblsalt.Name = "lblsalt"
         Me.lblsalt.Size = New System.Drawing.Size(155, 24)
         Me.lblsalt.TabIndex = 17
-        Me.lblsalt.Text = "Salt"
+        Me.lblsalt.Text = ""
         '
         'lblscheme
         '
@@ -212,7 +213,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblscheme.Name = "lblscheme"
         Me.lblscheme.Size = New System.Drawing.Size(155, 24)
         Me.lblscheme.TabIndex = 18
-        Me.lblscheme.Text = "Scheme"
+        Me.lblscheme.Text = ""
         '
         'lblsearch
         '
@@ -220,7 +221,7 @@ Partial Class inventoryproductlistsaleposother
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 19
-        Me.lblsearch.Text = "Search"
+        Me.lblsearch.Text = ""
         '
         'lbl21cmbproductname
         '
@@ -382,7 +383,7 @@ Partial Class inventoryproductlistsaleposother
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 31
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Search As You Type"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'Button1
@@ -401,7 +402,7 @@ Partial Class inventoryproductlistsaleposother
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 33
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'GroupBox2
         '
@@ -410,7 +411,7 @@ Partial Class inventoryproductlistsaleposother
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 34
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox4
         '
@@ -419,7 +420,7 @@ Partial Class inventoryproductlistsaleposother
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 35
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'DataGridView1
         '

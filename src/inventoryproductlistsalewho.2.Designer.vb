@@ -81,7 +81,7 @@ Partial Class inventoryproductlistsalewho
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(155, 24)
         Me.Label8.TabIndex = 0
-        Me.Label8.Text = "Label8"
+        Me.Label8.Text = ""
         '
         'Label40
         '
@@ -89,7 +89,7 @@ Partial Class inventoryproductlistsalewho
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(155, 24)
         Me.Label40.TabIndex = 1
-        Me.Label40.Text = "Label40"
+        Me.Label40.Text = ""
         '
         'Label65
         '
@@ -98,6 +98,7 @@ Partial Class inventoryproductlistsalewho
         Me.Label65.Size = New System.Drawing.Size(155, 24)
         Me.Label65.TabIndex = 2
         Me.Label65.Text = "Label65"
+        Me.Label65.Visible = False
         '
         'lblbarcode
         '
@@ -105,7 +106,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblbarcode.Name = "lblbarcode"
         Me.lblbarcode.Size = New System.Drawing.Size(155, 24)
         Me.lblbarcode.TabIndex = 3
-        Me.lblbarcode.Text = "Barcode"
+        Me.lblbarcode.Text = ""
         '
         'lblconvpack
         '
@@ -113,7 +114,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblconvpack.Name = "lblconvpack"
         Me.lblconvpack.Size = New System.Drawing.Size(155, 24)
         Me.lblconvpack.TabIndex = 4
-        Me.lblconvpack.Text = "Convpack"
+        Me.lblconvpack.Text = ""
         '
         'lblgroupname
         '
@@ -121,7 +122,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblgroupname.Name = "lblgroupname"
         Me.lblgroupname.Size = New System.Drawing.Size(155, 24)
         Me.lblgroupname.TabIndex = 5
-        Me.lblgroupname.Text = "Groupname"
+        Me.lblgroupname.Text = ""
         '
         'lblgstper
         '
@@ -129,7 +130,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblgstper.Name = "lblgstper"
         Me.lblgstper.Size = New System.Drawing.Size(155, 24)
         Me.lblgstper.TabIndex = 6
-        Me.lblgstper.Text = "Gstper"
+        Me.lblgstper.Text = ""
         '
         'lblhsncode
         '
@@ -137,7 +138,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblhsncode.Name = "lblhsncode"
         Me.lblhsncode.Size = New System.Drawing.Size(155, 24)
         Me.lblhsncode.TabIndex = 7
-        Me.lblhsncode.Text = "Hsncode"
+        Me.lblhsncode.Text = ""
         '
         'lblminqty
         '
@@ -145,7 +146,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblminqty.Name = "lblminqty"
         Me.lblminqty.Size = New System.Drawing.Size(155, 24)
         Me.lblminqty.TabIndex = 8
-        Me.lblminqty.Text = "Minqty"
+        Me.lblminqty.Text = ""
         '
         'lblmrp
         '
@@ -153,7 +154,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblmrp.Name = "lblmrp"
         Me.lblmrp.Size = New System.Drawing.Size(155, 24)
         Me.lblmrp.TabIndex = 9
-        Me.lblmrp.Text = "Mrp"
+        Me.lblmrp.Text = ""
         '
         'lblnetpurrate
         '
@@ -161,7 +162,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblnetpurrate.Name = "lblnetpurrate"
         Me.lblnetpurrate.Size = New System.Drawing.Size(155, 24)
         Me.lblnetpurrate.TabIndex = 10
-        Me.lblnetpurrate.Text = "Netpurrate"
+        Me.lblnetpurrate.Text = ""
         '
         'lblperbox
         '
@@ -169,7 +170,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblperbox.Name = "lblperbox"
         Me.lblperbox.Size = New System.Drawing.Size(155, 24)
         Me.lblperbox.TabIndex = 11
-        Me.lblperbox.Text = "Perbox"
+        Me.lblperbox.Text = ""
         '
         'lblprofitper
         '
@@ -177,7 +178,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblprofitper.Name = "lblprofitper"
         Me.lblprofitper.Size = New System.Drawing.Size(155, 24)
         Me.lblprofitper.TabIndex = 12
-        Me.lblprofitper.Text = "Profitper"
+        Me.lblprofitper.Text = ""
         '
         'lblpurcostrate
         '
@@ -185,7 +186,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblpurcostrate.Name = "lblpurcostrate"
         Me.lblpurcostrate.Size = New System.Drawing.Size(155, 24)
         Me.lblpurcostrate.TabIndex = 13
-        Me.lblpurcostrate.Text = "Purcostrate"
+        Me.lblpurcostrate.Text = ""
         '
         'lblpurrate
         '
@@ -193,7 +194,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblpurrate.Name = "lblpurrate"
         Me.lblpurrate.Size = New System.Drawing.Size(155, 24)
         Me.lblpurrate.TabIndex = 14
-        Me.lblpurrate.Text = "Purrate"
+        Me.lblpurrate.Text = ""
         '
         'lblqtydata
         '
@@ -201,7 +202,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblqtydata.Name = "lblqtydata"
         Me.lblqtydata.Size = New System.Drawing.Size(155, 24)
         Me.lblqtydata.TabIndex = 15
-        Me.lblqtydata.Text = "Qtydata"
+        Me.lblqtydata.Text = ""
         '
         'lblrackno
         '
@@ -209,7 +210,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblrackno.Name = "lblrackno"
         Me.lblrackno.Size = New System.Drawing.Size(155, 24)
         Me.lblrackno.TabIndex = 16
-        Me.lblrackno.Text = "Rackno"
+        Me.lblrackno.Text = ""
         '
         'lblrealtimestock
         '
@@ -217,7 +218,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblrealtimestock.Name = "lblrealtimestock"
         Me.lblrealtimestock.Size = New System.Drawing.Size(155, 24)
         Me.lblrealtimestock.TabIndex = 17
-        Me.lblrealtimestock.Text = "Realtimestock"
+        Me.lblrealtimestock.Text = "0"
         '
         'lblsalerate
         '
@@ -225,7 +226,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblsalerate.Name = "lblsalerate"
         Me.lblsalerate.Size = New System.Drawing.Size(155, 24)
         Me.lblsalerate.TabIndex = 18
-        Me.lblsalerate.Text = "Salerate"
+        Me.lblsalerate.Text = ""
         '
         'lblsalt
         '
@@ -233,7 +234,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblsalt.Name = "lblsalt"
         Me.lblsalt.Size = New System.Drawing.Size(155, 24)
         Me.lblsalt.TabIndex = 19
-        Me.lblsalt.Text = "Salt"
+        Me.lblsalt.Text = ""
         '
         'lblscheme
         '
@@ -241,7 +242,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblscheme.Name = "lblscheme"
         Me.lblscheme.Size = New System.Drawing.Size(155, 24)
         Me.lblscheme.TabIndex = 20
-        Me.lblscheme.Text = "Scheme"
+        Me.lblscheme.Text = ""
         '
         'lblsearch
         '
@@ -249,7 +250,7 @@ Partial Class inventoryproductlistsalewho
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 21
-        Me.lblsearch.Text = "Search"
+        Me.lblsearch.Text = ""
         '
         'lbl21cmbproductname
         '
@@ -468,6 +469,7 @@ Partial Class inventoryproductlistsalewho
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 37
         Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Visible = False
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'Button1
@@ -486,6 +488,7 @@ Partial Class inventoryproductlistsalewho
         Me.Button2.Size = New System.Drawing.Size(155, 24)
         Me.Button2.TabIndex = 39
         Me.Button2.Text = "Button2"
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button4
@@ -513,7 +516,7 @@ Partial Class inventoryproductlistsalewho
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 42
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'GroupBox2
         '
@@ -522,7 +525,7 @@ Partial Class inventoryproductlistsalewho
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 43
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox4
         '
@@ -531,7 +534,7 @@ Partial Class inventoryproductlistsalewho
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 44
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'DataGridView1itemlist
         '

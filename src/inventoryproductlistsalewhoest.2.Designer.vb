@@ -85,7 +85,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(155, 24)
         Me.Label2.TabIndex = 0
-        Me.Label2.Text = "Label2"
+        Me.Label2.Text = ""
         '
         'Label8
         '
@@ -93,7 +93,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(155, 24)
         Me.Label8.TabIndex = 1
-        Me.Label8.Text = "Label8"
+        Me.Label8.Text = ""
         '
         'Label40
         '
@@ -101,7 +101,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(155, 24)
         Me.Label40.TabIndex = 2
-        Me.Label40.Text = "Label40"
+        Me.Label40.Text = ""
         '
         'lblbarcode
         '
@@ -109,7 +109,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblbarcode.Name = "lblbarcode"
         Me.lblbarcode.Size = New System.Drawing.Size(155, 24)
         Me.lblbarcode.TabIndex = 3
-        Me.lblbarcode.Text = "Barcode"
+        Me.lblbarcode.Text = ""
         '
         'lblconvpack
         '
@@ -117,7 +117,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblconvpack.Name = "lblconvpack"
         Me.lblconvpack.Size = New System.Drawing.Size(155, 24)
         Me.lblconvpack.TabIndex = 4
-        Me.lblconvpack.Text = "Convpack"
+        Me.lblconvpack.Text = ""
         '
         'lblgstper
         '
@@ -125,7 +125,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblgstper.Name = "lblgstper"
         Me.lblgstper.Size = New System.Drawing.Size(155, 24)
         Me.lblgstper.TabIndex = 5
-        Me.lblgstper.Text = "Gstper"
+        Me.lblgstper.Text = ""
         '
         'lblhsncode
         '
@@ -133,7 +133,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblhsncode.Name = "lblhsncode"
         Me.lblhsncode.Size = New System.Drawing.Size(155, 24)
         Me.lblhsncode.TabIndex = 6
-        Me.lblhsncode.Text = "Hsncode"
+        Me.lblhsncode.Text = ""
         '
         'lblminqty
         '
@@ -141,7 +141,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblminqty.Name = "lblminqty"
         Me.lblminqty.Size = New System.Drawing.Size(155, 24)
         Me.lblminqty.TabIndex = 7
-        Me.lblminqty.Text = "Minqty"
+        Me.lblminqty.Text = ""
         '
         'lblnetpurrate
         '
@@ -149,7 +149,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblnetpurrate.Name = "lblnetpurrate"
         Me.lblnetpurrate.Size = New System.Drawing.Size(155, 24)
         Me.lblnetpurrate.TabIndex = 8
-        Me.lblnetpurrate.Text = "Netpurrate"
+        Me.lblnetpurrate.Text = ""
         '
         'lblperbox
         '
@@ -157,7 +157,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblperbox.Name = "lblperbox"
         Me.lblperbox.Size = New System.Drawing.Size(155, 24)
         Me.lblperbox.TabIndex = 9
-        Me.lblperbox.Text = "Perbox"
+        Me.lblperbox.Text = ""
         '
         'lblprofitper
         '
@@ -165,7 +165,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblprofitper.Name = "lblprofitper"
         Me.lblprofitper.Size = New System.Drawing.Size(155, 24)
         Me.lblprofitper.TabIndex = 10
-        Me.lblprofitper.Text = "Profitper"
+        Me.lblprofitper.Text = ""
         '
         'lblpurcost
         '
@@ -173,7 +173,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblpurcost.Name = "lblpurcost"
         Me.lblpurcost.Size = New System.Drawing.Size(155, 24)
         Me.lblpurcost.TabIndex = 11
-        Me.lblpurcost.Text = "Purcost"
+        Me.lblpurcost.Text = ""
         '
         'lblpurrate
         '
@@ -181,7 +181,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblpurrate.Name = "lblpurrate"
         Me.lblpurrate.Size = New System.Drawing.Size(155, 24)
         Me.lblpurrate.TabIndex = 12
-        Me.lblpurrate.Text = "Purrate"
+        Me.lblpurrate.Text = ""
         '
         'lblqtydata
         '
@@ -189,7 +189,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblqtydata.Name = "lblqtydata"
         Me.lblqtydata.Size = New System.Drawing.Size(155, 24)
         Me.lblqtydata.TabIndex = 13
-        Me.lblqtydata.Text = "Qtydata"
+        Me.lblqtydata.Text = ""
         '
         'lblrackno
         '
@@ -197,7 +197,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblrackno.Name = "lblrackno"
         Me.lblrackno.Size = New System.Drawing.Size(155, 24)
         Me.lblrackno.TabIndex = 14
-        Me.lblrackno.Text = "Rackno"
+        Me.lblrackno.Text = ""
         '
         'lblrealtimestock
         '
@@ -205,7 +205,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblrealtimestock.Name = "lblrealtimestock"
         Me.lblrealtimestock.Size = New System.Drawing.Size(155, 24)
         Me.lblrealtimestock.TabIndex = 15
-        Me.lblrealtimestock.Text = "Realtimestock"
+        Me.lblrealtimestock.Text = "0"
         '
         'lblsalerate
         '
@@ -213,7 +213,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblsalerate.Name = "lblsalerate"
         Me.lblsalerate.Size = New System.Drawing.Size(155, 24)
         Me.lblsalerate.TabIndex = 16
-        Me.lblsalerate.Text = "Salerate"
+        Me.lblsalerate.Text = ""
         '
         'lblsalt
         '
@@ -221,7 +221,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblsalt.Name = "lblsalt"
         Me.lblsalt.Size = New System.Drawing.Size(155, 24)
         Me.lblsalt.TabIndex = 17
-        Me.lblsalt.Text = "Salt"
+        Me.lblsalt.Text = ""
         '
         'lblscheme
         '
@@ -229,7 +229,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblscheme.Name = "lblscheme"
         Me.lblscheme.Size = New System.Drawing.Size(155, 24)
         Me.lblscheme.TabIndex = 18
-        Me.lblscheme.Text = "Scheme"
+        Me.lblscheme.Text = ""
         '
         'lblsearch
         '
@@ -237,7 +237,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 19
-        Me.lblsearch.Text = "Search"
+        Me.lblsearch.Text = ""
         '
         'lbl21cmbproductname
         '
@@ -546,7 +546,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 43
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'GroupBox2
         '
@@ -555,7 +555,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 44
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox4
         '
@@ -564,7 +564,7 @@ Partial Class inventoryproductlistsalewhoest
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 45
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'DataGridView1
         '

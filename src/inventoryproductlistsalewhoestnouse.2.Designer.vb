@@ -74,7 +74,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(155, 24)
         Me.Label2.TabIndex = 0
-        Me.Label2.Text = "Label2"
+        Me.Label2.Text = ""
         '
         'Label8
         '
@@ -82,7 +82,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(155, 24)
         Me.Label8.TabIndex = 1
-        Me.Label8.Text = "Label8"
+        Me.Label8.Text = ""
         '
         'Label40
         '
@@ -90,7 +90,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(155, 24)
         Me.Label40.TabIndex = 2
-        Me.Label40.Text = "Label40"
+        Me.Label40.Text = ""
         '
         'lblbarcode
         '
@@ -98,7 +98,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.lblbarcode.Name = "lblbarcode"
         Me.lblbarcode.Size = New System.Drawing.Size(155, 24)
         Me.lblbarcode.TabIndex = 3
-        Me.lblbarcode.Text = "Barcode"
+        Me.lblbarcode.Text = ""
         '
         'lblconvpack
         '
@@ -106,7 +106,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.lblconvpack.Name = "lblconvpack"
         Me.lblconvpack.Size = New System.Drawing.Size(155, 24)
         Me.lblconvpack.TabIndex = 4
-        Me.lblconvpack.Text = "Convpack"
+        Me.lblconvpack.Text = ""
         '
         'lblgstper
         '
@@ -114,7 +114,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.lblgstper.Name = "lblgstper"
         Me.lblgstper.Size = New System.Drawing.Size(155, 24)
         Me.lblgstper.TabIndex = 5
-        Me.lblgstper.Text = "Gstper"
+        Me.lblgstper.Text = ""
         '
         'lblhsncode
         '
@@ -122,7 +122,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.lblhsncode.Name = "lblhsncode"
         Me.lblhsncode.Size = New System.Drawing.Size(155, 24)
         Me.lblhsncode.TabIndex = 6
-        Me.lblhsncode.Text = "Hsncode"
+        Me.lblhsncode.Text = ""
         '
         'lblperbox
         '
@@ -130,7 +130,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.lblperbox.Name = "lblperbox"
         Me.lblperbox.Size = New System.Drawing.Size(155, 24)
         Me.lblperbox.TabIndex = 7
-        Me.lblperbox.Text = "Perbox"
+        Me.lblperbox.Text = ""
         '
         'lblprofitper
         '
@@ -138,7 +138,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.lblprofitper.Name = "lblprofitper"
         Me.lblprofitper.Size = New System.Drawing.Size(155, 24)
         Me.lblprofitper.TabIndex = 8
-        Me.lblprofitper.Text = "Profitper"
+        Me.lblprofitper.Text = ""
         '
         'lblpurrate
         '
@@ -146,7 +146,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.lblpurrate.Name = "lblpurrate"
         Me.lblpurrate.Size = New System.Drawing.Size(155, 24)
         Me.lblpurrate.TabIndex = 9
-        Me.lblpurrate.Text = "Purrate"
+        Me.lblpurrate.Text = ""
         '
         'lblqtydata
         '
@@ -154,7 +154,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.lblqtydata.Name = "lblqtydata"
         Me.lblqtydata.Size = New System.Drawing.Size(155, 24)
         Me.lblqtydata.TabIndex = 10
-        Me.lblqtydata.Text = "Qtydata"
+        Me.lblqtydata.Text = ""
         '
         'lblsalerate
         '
@@ -162,7 +162,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.lblsalerate.Name = "lblsalerate"
         Me.lblsalerate.Size = New System.Drawing.Size(155, 24)
         Me.lblsalerate.TabIndex = 11
-        Me.lblsalerate.Text = "Salerate"
+        Me.lblsalerate.Text = ""
         '
         'lblsalt
         '
@@ -170,7 +170,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.lblsalt.Name = "lblsalt"
         Me.lblsalt.Size = New System.Drawing.Size(155, 24)
         Me.lblsalt.TabIndex = 12
-        Me.lblsalt.Text = "Salt"
+        Me.lblsalt.Text = ""
         '
         'lblscheme
         '
@@ -178,7 +178,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.lblscheme.Name = "lblscheme"
         Me.lblscheme.Size = New System.Drawing.Size(155, 24)
         Me.lblscheme.TabIndex = 13
-        Me.lblscheme.Text = "Scheme"
+        Me.lblscheme.Text = ""
         '
         'lblsearch
         '
@@ -186,7 +186,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 14
-        Me.lblsearch.Text = "Search"
+        Me.lblsearch.Text = ""
         '
         'lbl21cmbproductname
         '
@@ -453,7 +453,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 35
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'GroupBox2
         '
@@ -462,7 +462,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 36
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox4
         '
@@ -471,7 +471,7 @@ Partial Class inventoryproductlistsalewhoestnouse
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 37
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'DataGridView1
         '

@@ -84,7 +84,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(155, 24)
         Me.Label2.TabIndex = 0
-        Me.Label2.Text = "Label2"
+        Me.Label2.Text = ""
         '
         'Label8
         '
@@ -92,7 +92,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(155, 24)
         Me.Label8.TabIndex = 1
-        Me.Label8.Text = "Label8"
+        Me.Label8.Text = ""
         '
         'Label40
         '
@@ -100,7 +100,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.Label40.Name = "Label40"
         Me.Label40.Size = New System.Drawing.Size(155, 24)
         Me.Label40.TabIndex = 2
-        Me.Label40.Text = "Label40"
+        Me.Label40.Text = ""
         '
         'lblbarcode
         '
@@ -108,7 +108,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblbarcode.Name = "lblbarcode"
         Me.lblbarcode.Size = New System.Drawing.Size(155, 24)
         Me.lblbarcode.TabIndex = 3
-        Me.lblbarcode.Text = "Barcode"
+        Me.lblbarcode.Text = ""
         '
         'lblconvpack
         '
@@ -116,7 +116,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblconvpack.Name = "lblconvpack"
         Me.lblconvpack.Size = New System.Drawing.Size(155, 24)
         Me.lblconvpack.TabIndex = 4
-        Me.lblconvpack.Text = "Convpack"
+        Me.lblconvpack.Text = ""
         '
         'lblgstper
         '
@@ -124,7 +124,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblgstper.Name = "lblgstper"
         Me.lblgstper.Size = New System.Drawing.Size(155, 24)
         Me.lblgstper.TabIndex = 5
-        Me.lblgstper.Text = "Gstper"
+        Me.lblgstper.Text = ""
         '
         'lblhsncode
         '
@@ -132,7 +132,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblhsncode.Name = "lblhsncode"
         Me.lblhsncode.Size = New System.Drawing.Size(155, 24)
         Me.lblhsncode.TabIndex = 6
-        Me.lblhsncode.Text = "Hsncode"
+        Me.lblhsncode.Text = ""
         '
         'lblminqty
         '
@@ -140,7 +140,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblminqty.Name = "lblminqty"
         Me.lblminqty.Size = New System.Drawing.Size(155, 24)
         Me.lblminqty.TabIndex = 7
-        Me.lblminqty.Text = "Minqty"
+        Me.lblminqty.Text = "0"
         '
         'lblperbox
         '
@@ -148,7 +148,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblperbox.Name = "lblperbox"
         Me.lblperbox.Size = New System.Drawing.Size(155, 24)
         Me.lblperbox.TabIndex = 8
-        Me.lblperbox.Text = "Perbox"
+        Me.lblperbox.Text = ""
         '
         'lblprofitper
         '
@@ -156,7 +156,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblprofitper.Name = "lblprofitper"
         Me.lblprofitper.Size = New System.Drawing.Size(155, 24)
         Me.lblprofitper.TabIndex = 9
-        Me.lblprofitper.Text = "Profitper"
+        Me.lblprofitper.Text = ""
         '
         'lblpurrate
         '
@@ -164,7 +164,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblpurrate.Name = "lblpurrate"
         Me.lblpurrate.Size = New System.Drawing.Size(155, 24)
         Me.lblpurrate.TabIndex = 10
-        Me.lblpurrate.Text = "Purrate"
+        Me.lblpurrate.Text = ""
         '
         'lblqtydata
         '
@@ -180,7 +180,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblrackno.Name = "lblrackno"
         Me.lblrackno.Size = New System.Drawing.Size(155, 24)
         Me.lblrackno.TabIndex = 12
-        Me.lblrackno.Text = "Rackno"
+        Me.lblrackno.Text = ""
         '
         'lblrealtimestock
         '
@@ -188,7 +188,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblrealtimestock.Name = "lblrealtimestock"
         Me.lblrealtimestock.Size = New System.Drawing.Size(155, 24)
         Me.lblrealtimestock.TabIndex = 13
-        Me.lblrealtimestock.Text = "Realtimestock"
+        Me.lblrealtimestock.Text = "0"
         '
         'lblsalerate
         '
@@ -196,7 +196,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblsalerate.Name = "lblsalerate"
         Me.lblsalerate.Size = New System.Drawing.Size(155, 24)
         Me.lblsalerate.TabIndex = 14
-        Me.lblsalerate.Text = "Salerate"
+        Me.lblsalerate.Text = ""
         '
         'lblsalt
         '
@@ -204,7 +204,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblsalt.Name = "lblsalt"
         Me.lblsalt.Size = New System.Drawing.Size(155, 24)
         Me.lblsalt.TabIndex = 15
-        Me.lblsalt.Text = "Salt"
+        Me.lblsalt.Text = ""
         '
         'lblscheme
         '
@@ -212,7 +212,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.lblscheme.Name = "lblscheme"
         Me.lblscheme.Size = New System.Drawing.Size(155, 24)
         Me.lblscheme.TabIndex = 16
-        Me.lblscheme.Text = "Scheme"
+        Me.lblscheme.Text = ""
         '
         'lbl21cmbproductname
         '
@@ -493,7 +493,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox3.TabIndex = 37
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "Barcode Entry"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'Button1
@@ -539,7 +539,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 42
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'GroupBox2
         '
@@ -548,7 +548,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 43
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox4
         '
@@ -557,7 +557,7 @@ Partial Class inventoryproductlistsalewhopos
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 44
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'DataGridView1
         '

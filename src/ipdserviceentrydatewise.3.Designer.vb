@@ -166,7 +166,7 @@ Partial Class ipdserviceentrydatewise
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(160, 20)
         Me.Label26.TabIndex = 1
-        Me.Label26.Text = "Label26"
+        Me.Label26.Text = "Patient Discharged"
         '
         'Label27
         '
@@ -174,7 +174,7 @@ Partial Class ipdserviceentrydatewise
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(160, 20)
         Me.Label27.TabIndex = 2
-        Me.Label27.Text = "Label27"
+        Me.Label27.Text = "IPD Service Entered"
         '
         'ComboBox3
         '
@@ -224,7 +224,7 @@ Partial Class ipdserviceentrydatewise
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(160, 20)
         Me.Label31.TabIndex = 7
-        Me.Label31.Text = "Label31"
+        Me.Label31.Text = ""
         '
         'lbl21txtdues
         '
@@ -296,7 +296,8 @@ Partial Class ipdserviceentrydatewise
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 14
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = ""
+        Me.CheckBox3.Visible = False
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -368,7 +369,8 @@ Partial Class ipdserviceentrydatewise
         Me.CheckBox7.Name = "CheckBox7"
         Me.CheckBox7.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox7.TabIndex = 21
-        Me.CheckBox7.Text = "CheckBox7"
+        Me.CheckBox7.Text = ""
+        Me.CheckBox7.Visible = False
         Me.CheckBox7.UseVisualStyleBackColor = True
         '
         'CheckBox8
@@ -395,7 +397,7 @@ Partial Class ipdserviceentrydatewise
         Me.Label34.Name = "Label34"
         Me.Label34.Size = New System.Drawing.Size(160, 20)
         Me.Label34.TabIndex = 24
-        Me.Label34.Text = "Label34"
+        Me.Label34.Text = ""
         '
         'lbl21cmbrednoedit
         '
@@ -639,7 +641,7 @@ Partial Class ipdserviceentrydatewise
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(160, 20)
         Me.Label9.TabIndex = 43
-        Me.Label9.Text = "Label9"
+        Me.Label9.Text = ""
         '
         'lbl21txtcategory
         '
@@ -729,6 +731,7 @@ Partial Class ipdserviceentrydatewise
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 50
         Me.Button5.Text = "Button5"
+        Me.Button5.Visible = False
         Me.Button5.UseVisualStyleBackColor = True
         '
         'DataGridView1ipd
@@ -819,7 +822,7 @@ Partial Class ipdserviceentrydatewise
         Me.txtno.Name = "txtno"
         Me.txtno.Size = New System.Drawing.Size(160, 20)
         Me.txtno.TabIndex = 57
-        Me.txtno.Text = "txtno"
+        Me.txtno.Text = ""
         '
         'lbl21txtamounttotal
         '
@@ -841,7 +844,7 @@ Partial Class ipdserviceentrydatewise
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 59
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'lbl21txtservicename
         '
@@ -938,7 +941,7 @@ Partial Class ipdserviceentrydatewise
         Me.lbladmittime.Name = "lbladmittime"
         Me.lbladmittime.Size = New System.Drawing.Size(160, 20)
         Me.lbladmittime.TabIndex = 68
-        Me.lbladmittime.Text = "Admittime"
+        Me.lbladmittime.Text = ""
         '
         'Column19
         '
@@ -1057,6 +1060,7 @@ Partial Class ipdserviceentrydatewise
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox4.TabIndex = 71
+        Me.ComboBox4.Visible = False
         '
         'Button1
         '
@@ -1065,6 +1069,7 @@ Partial Class ipdserviceentrydatewise
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 72
         Me.Button1.Text = "Button1"
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button6
@@ -1074,6 +1079,7 @@ Partial Class ipdserviceentrydatewise
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 73
         Me.Button6.Text = "Button6"
+        Me.Button6.Visible = False
         Me.Button6.UseVisualStyleBackColor = True
         '
         'CheckBox1
@@ -1083,6 +1089,7 @@ Partial Class ipdserviceentrydatewise
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 74
         Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Visible = False
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'btndelete
@@ -1092,6 +1099,7 @@ Partial Class ipdserviceentrydatewise
         Me.btndelete.Size = New System.Drawing.Size(160, 25)
         Me.btndelete.TabIndex = 75
         Me.btndelete.Text = "Delete"
+        Me.btndelete.Visible = False
         Me.btndelete.UseVisualStyleBackColor = True
         '
         'lbl21txtamount

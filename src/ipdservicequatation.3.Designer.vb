@@ -199,7 +199,7 @@ Partial Class ipdservicequatation
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(160, 20)
         Me.Label27.TabIndex = 3
-        Me.Label27.Text = "Label27"
+        Me.Label27.Text = ""
         '
         'lbl21ComboBox3
         '
@@ -236,7 +236,7 @@ Partial Class ipdservicequatation
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(160, 20)
         Me.Label31.TabIndex = 6
-        Me.Label31.Text = "Label31"
+        Me.Label31.Text = ""
         '
         'lbl21txtdues
         '
@@ -299,7 +299,8 @@ Partial Class ipdservicequatation
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 12
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = ""
+        Me.CheckBox3.Visible = False
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -371,7 +372,7 @@ Partial Class ipdservicequatation
         Me.CheckBox7.Name = "CheckBox7"
         Me.CheckBox7.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox7.TabIndex = 19
-        Me.CheckBox7.Text = "CheckBox7"
+        Me.CheckBox7.Text = "Register If New"
         Me.CheckBox7.UseVisualStyleBackColor = True
         '
         'CheckBox8
@@ -611,7 +612,7 @@ Partial Class ipdservicequatation
         Me.lbladmittime.Name = "lbladmittime"
         Me.lbladmittime.Size = New System.Drawing.Size(160, 20)
         Me.lbladmittime.TabIndex = 40
-        Me.lbladmittime.Text = "Admittime"
+        Me.lbladmittime.Text = ""
         '
         'lbl21cmbformatname
         '
@@ -634,7 +635,7 @@ Partial Class ipdservicequatation
         Me.GroupBox5date.Name = "GroupBox5date"
         Me.GroupBox5date.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5date.TabIndex = 42
-        Me.GroupBox5date.Text = "GroupBox5date"
+        Me.GroupBox5date.Text = ""
         '
         'Button9
         '
@@ -757,7 +758,7 @@ Partial Class ipdservicequatation
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(160, 20)
         Me.Label9.TabIndex = 52
-        Me.Label9.Text = "Label9"
+        Me.Label9.Text = ""
         '
         'lbl21txtcategory
         '
@@ -997,7 +998,7 @@ Partial Class ipdservicequatation
         Me.txtno.Name = "txtno"
         Me.txtno.Size = New System.Drawing.Size(160, 20)
         Me.txtno.TabIndex = 71
-        Me.txtno.Text = "txtno"
+        Me.txtno.Text = ""
         '
         'lbl21txtamounttotal
         '
@@ -1077,7 +1078,7 @@ Partial Class ipdservicequatation
         Me.Label41.Name = "Label41"
         Me.Label41.Size = New System.Drawing.Size(160, 20)
         Me.Label41.TabIndex = 78
-        Me.Label41.Text = "Label41"
+        Me.Label41.Text = ""
         '
         'lbl21cmbautoincrease
         '
@@ -1199,6 +1200,7 @@ Partial Class ipdservicequatation
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 84
         Me.Button4.Text = "Button4"
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'DataGridView1

@@ -233,6 +233,7 @@ Partial Class journalreceipt
         Me.lbltotal.Name = "lbltotal"
         Me.lbltotal.AutoSize = True
         Me.lbltotal.Text = "Total"
+        Me.lbltotal.Visible = False
         '
         'txtcramttotal
         '
@@ -312,6 +313,7 @@ Partial Class journalreceipt
         Me.lblremarks.Name = "lblremarks"
         Me.lblremarks.AutoSize = True
         Me.lblremarks.Text = "Remarks"
+        Me.lblremarks.Visible = False
         '
         'txtremarks
         '

@@ -32,7 +32,7 @@ Partial Class labname
         Me.Label3tst.Name = "Label3tst"
         Me.Label3tst.Size = New System.Drawing.Size(60, 13)
         Me.Label3tst.TabIndex = 0
-        Me.Label3tst.Text = "Label3tst"
+        Me.Label3tst.Text = ""
         '
         'labname
         '

@@ -233,7 +233,7 @@ Partial Class labreportingquick
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(160, 20)
         Me.Label1.TabIndex = 7
-        Me.Label1.Text = "Label1"
+        Me.Label1.Text = ""
         '
         'lbl21cmbsampleentryno
         '
@@ -294,7 +294,7 @@ Partial Class labreportingquick
         Me.lblmaxascno.Name = "lblmaxascno"
         Me.lblmaxascno.Size = New System.Drawing.Size(160, 20)
         Me.lblmaxascno.TabIndex = 12
-        Me.lblmaxascno.Text = "Maxascno"
+        Me.lblmaxascno.Text = ""
         '
         'TextBox5
         '
@@ -319,7 +319,8 @@ Partial Class labreportingquick
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 15
-        Me.Button8.Text = "Button8"
+        Me.Button8.Text = ""
+        Me.Button8.Visible = False
         Me.Button8.UseVisualStyleBackColor = True
         '
         'Button7
@@ -346,7 +347,7 @@ Partial Class labreportingquick
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6.TabIndex = 18
-        Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Text = ""
         '
         'lbl21txtpaidamt
         '
@@ -548,7 +549,7 @@ Partial Class labreportingquick
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox5.TabIndex = 33
-        Me.CheckBox5.Text = "CheckBox5"
+        Me.CheckBox5.Text = "Print"
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
         'lbl21txtpatientname
@@ -571,7 +572,7 @@ Partial Class labreportingquick
         Me.cmbregno.Name = "cmbregno"
         Me.cmbregno.Size = New System.Drawing.Size(160, 20)
         Me.cmbregno.TabIndex = 35
-        Me.cmbregno.Text = "cmbregno"
+        Me.cmbregno.Text = ""
         '
         'DataGridView1testbooking
         '
@@ -608,7 +609,8 @@ Partial Class labreportingquick
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 39
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = ""
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button6
@@ -687,7 +689,7 @@ Partial Class labreportingquick
         Me.txttestname.Name = "txttestname"
         Me.txttestname.Size = New System.Drawing.Size(160, 20)
         Me.txttestname.TabIndex = 47
-        Me.txttestname.Text = "txttestname"
+        Me.txttestname.Text = ""
         '
         'chkselectprint
         '
@@ -704,7 +706,7 @@ Partial Class labreportingquick
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 49
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "2nd Copy"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'lbl21cmbtestregnumber
@@ -930,6 +932,7 @@ Partial Class labreportingquick
         Me.chkupdate.Size = New System.Drawing.Size(160, 20)
         Me.chkupdate.TabIndex = 58
         Me.chkupdate.Text = "Update"
+        Me.chkupdate.Visible = False
         Me.chkupdate.UseVisualStyleBackColor = True
         '
         'labreportingquick

@@ -50,7 +50,7 @@ Partial Class ladgeraccount
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(155, 24)
         Me.Label8.TabIndex = 0
-        Me.Label8.Text = "Label8"
+        Me.Label8.Text = ""
         '
         'lbladd1
         '
@@ -58,7 +58,7 @@ Partial Class ladgeraccount
         Me.lbladd1.Name = "lbladd1"
         Me.lbladd1.Size = New System.Drawing.Size(155, 24)
         Me.lbladd1.TabIndex = 1
-        Me.lbladd1.Text = "Add1"
+        Me.lbladd1.Text = ""
         '
         'lbladd2
         '
@@ -66,7 +66,7 @@ Partial Class ladgeraccount
         Me.lbladd2.Name = "lbladd2"
         Me.lbladd2.Size = New System.Drawing.Size(155, 24)
         Me.lbladd2.TabIndex = 2
-        Me.lbladd2.Text = "Add2"
+        Me.lbladd2.Text = ""
         '
         'lblbillingon
         '
@@ -74,7 +74,7 @@ Partial Class ladgeraccount
         Me.lblbillingon.Name = "lblbillingon"
         Me.lblbillingon.Size = New System.Drawing.Size(155, 24)
         Me.lblbillingon.TabIndex = 3
-        Me.lblbillingon.Text = "Billingon"
+        Me.lblbillingon.Text = ""
         '
         'lblcityname
         '
@@ -82,7 +82,7 @@ Partial Class ladgeraccount
         Me.lblcityname.Name = "lblcityname"
         Me.lblcityname.Size = New System.Drawing.Size(155, 24)
         Me.lblcityname.TabIndex = 4
-        Me.lblcityname.Text = "Cityname"
+        Me.lblcityname.Text = ""
         '
         'lbldlno
         '
@@ -90,7 +90,7 @@ Partial Class ladgeraccount
         Me.lbldlno.Name = "lbldlno"
         Me.lbldlno.Size = New System.Drawing.Size(155, 24)
         Me.lbldlno.TabIndex = 5
-        Me.lbldlno.Text = "Dlno"
+        Me.lbldlno.Text = ""
         '
         'lblemaiid
         '
@@ -98,7 +98,7 @@ Partial Class ladgeraccount
         Me.lblemaiid.Name = "lblemaiid"
         Me.lblemaiid.Size = New System.Drawing.Size(155, 24)
         Me.lblemaiid.TabIndex = 6
-        Me.lblemaiid.Text = "Emaiid"
+        Me.lblemaiid.Text = ""
         '
         'lblgstin
         '
@@ -106,7 +106,7 @@ Partial Class ladgeraccount
         Me.lblgstin.Name = "lblgstin"
         Me.lblgstin.Size = New System.Drawing.Size(155, 24)
         Me.lblgstin.TabIndex = 7
-        Me.lblgstin.Text = "Gstin"
+        Me.lblgstin.Text = ""
         '
         'lblhqtarea
         '
@@ -114,7 +114,7 @@ Partial Class ladgeraccount
         Me.lblhqtarea.Name = "lblhqtarea"
         Me.lblhqtarea.Size = New System.Drawing.Size(155, 24)
         Me.lblhqtarea.TabIndex = 8
-        Me.lblhqtarea.Text = "Hqtarea"
+        Me.lblhqtarea.Text = ""
         '
         'lblmobno
         '
@@ -122,7 +122,7 @@ Partial Class ladgeraccount
         Me.lblmobno.Name = "lblmobno"
         Me.lblmobno.Size = New System.Drawing.Size(155, 24)
         Me.lblmobno.TabIndex = 9
-        Me.lblmobno.Text = "Mobno"
+        Me.lblmobno.Text = ""
         '
         'lbloppcramt
         '
@@ -130,7 +130,7 @@ Partial Class ladgeraccount
         Me.lbloppcramt.Name = "lbloppcramt"
         Me.lbloppcramt.Size = New System.Drawing.Size(155, 24)
         Me.lbloppcramt.TabIndex = 10
-        Me.lbloppcramt.Text = "Oppcramt"
+        Me.lbloppcramt.Text = ""
         '
         'lbloppdate
         '
@@ -138,7 +138,7 @@ Partial Class ladgeraccount
         Me.lbloppdate.Name = "lbloppdate"
         Me.lbloppdate.Size = New System.Drawing.Size(155, 24)
         Me.lbloppdate.TabIndex = 11
-        Me.lbloppdate.Text = "Oppdate"
+        Me.lbloppdate.Text = ""
         '
         'lblpanno
         '
@@ -146,7 +146,7 @@ Partial Class ladgeraccount
         Me.lblpanno.Name = "lblpanno"
         Me.lblpanno.Size = New System.Drawing.Size(155, 24)
         Me.lblpanno.TabIndex = 12
-        Me.lblpanno.Text = "Panno"
+        Me.lblpanno.Text = ""
         '
         'lblpincode
         '
@@ -154,7 +154,7 @@ Partial Class ladgeraccount
         Me.lblpincode.Name = "lblpincode"
         Me.lblpincode.Size = New System.Drawing.Size(155, 24)
         Me.lblpincode.TabIndex = 13
-        Me.lblpincode.Text = "Pincode"
+        Me.lblpincode.Text = ""
         '
         'lblsearch
         '
@@ -162,7 +162,7 @@ Partial Class ladgeraccount
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 14
-        Me.lblsearch.Text = "Search"
+        Me.lblsearch.Text = ""
         '
         'lblstate
         '
@@ -170,7 +170,7 @@ Partial Class ladgeraccount
         Me.lblstate.Name = "lblstate"
         Me.lblstate.Size = New System.Drawing.Size(155, 24)
         Me.lblstate.TabIndex = 15
-        Me.lblstate.Text = "State"
+        Me.lblstate.Text = ""
         '
         'lbl21TextBox1
         '
@@ -262,7 +262,8 @@ Partial Class ladgeraccount
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 22
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = ""
+        Me.CheckBox1.Visible = False
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'Button1
@@ -299,7 +300,7 @@ Partial Class ladgeraccount
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 26
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'DataGridView1
         '

@@ -75,7 +75,7 @@ Partial Class ladgeraccountsingle
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(155, 24)
         Me.Label12.TabIndex = 0
-        Me.Label12.Text = "Label12"
+        Me.Label12.Text = ""
         '
         'lblaccountname
         '
@@ -84,6 +84,7 @@ Partial Class ladgeraccountsingle
         Me.lblaccountname.Size = New System.Drawing.Size(155, 24)
         Me.lblaccountname.TabIndex = 1
         Me.lblaccountname.Text = "Accountname"
+        Me.lblaccountname.Visible = False
         '
         'lblremarks
         '
@@ -92,6 +93,7 @@ Partial Class ladgeraccountsingle
         Me.lblremarks.Size = New System.Drawing.Size(155, 24)
         Me.lblremarks.TabIndex = 2
         Me.lblremarks.Text = "Remarks"
+        Me.lblremarks.Visible = False
         '
         'TextBox3
         '
@@ -99,7 +101,7 @@ Partial Class ladgeraccountsingle
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(155, 24)
         Me.TextBox3.TabIndex = 3
-        Me.TextBox3.Text = "TextBox3"
+        Me.TextBox3.Text = ""
         '
         'txtpartymob1
         '
@@ -107,7 +109,7 @@ Partial Class ladgeraccountsingle
         Me.txtpartymob1.Name = "txtpartymob1"
         Me.txtpartymob1.Size = New System.Drawing.Size(155, 24)
         Me.txtpartymob1.TabIndex = 4
-        Me.txtpartymob1.Text = "txtpartymob1"
+        Me.txtpartymob1.Text = ""
         '
         'TextBox1
         '
@@ -357,7 +359,7 @@ Partial Class ladgeraccountsingle
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox4.TabIndex = 24
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Opening Cash Date-wise"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'RadioButton1
@@ -366,7 +368,7 @@ Partial Class ladgeraccountsingle
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(155, 24)
         Me.RadioButton1.TabIndex = 25
-        Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Text = "Month-wise"
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'Button1

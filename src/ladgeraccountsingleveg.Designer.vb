@@ -56,7 +56,7 @@ Partial Class ladgeraccountsingleveg
         Me.txtpartymob1.Name = "txtpartymob1"
         Me.txtpartymob1.Size = New System.Drawing.Size(155, 24)
         Me.txtpartymob1.TabIndex = 0
-        Me.txtpartymob1.Text = "txtpartymob1"
+        Me.txtpartymob1.Text = ""
         '
         'TextBox1
         '
@@ -309,7 +309,7 @@ Partial Class ladgeraccountsingleveg
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 21
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'GroupBox5
         '
@@ -318,7 +318,7 @@ Partial Class ladgeraccountsingleveg
         Me.GroupBox5.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox5.TabIndex = 22
         Me.GroupBox5.TabStop = False
-        Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Text = ""
         '
         'DataGridView1
         '

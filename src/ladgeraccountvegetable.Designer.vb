@@ -39,7 +39,7 @@ Partial Class ladgeraccountvegetable
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(155, 24)
         Me.Label8.TabIndex = 0
-        Me.Label8.Text = "Label8"
+        Me.Label8.Text = ""
         '
         'Label9
         '
@@ -47,7 +47,7 @@ Partial Class ladgeraccountvegetable
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(155, 24)
         Me.Label9.TabIndex = 1
-        Me.Label9.Text = "Label9"
+        Me.Label9.Text = ""
         '
         'lblsearch
         '
@@ -55,7 +55,7 @@ Partial Class ladgeraccountvegetable
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 2
-        Me.lblsearch.Text = "Search"
+        Me.lblsearch.Text = ""
         '
         'lbl21cramt
         '
@@ -178,6 +178,7 @@ Partial Class ladgeraccountvegetable
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 12
         Me.Button1.Text = "Button1"
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button12
@@ -196,7 +197,7 @@ Partial Class ladgeraccountvegetable
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 14
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'DataGridView1
         '

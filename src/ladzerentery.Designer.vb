@@ -76,7 +76,7 @@ Partial Class ladzerentery
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(155, 24)
         Me.Label18.TabIndex = 0
-        Me.Label18.Text = "Label18"
+        Me.Label18.Text = ""
         '
         'lblopeninglock
         '
@@ -445,7 +445,7 @@ Partial Class ladzerentery
         Me.LinkLabel1.Name = "LinkLabel1"
         Me.LinkLabel1.Size = New System.Drawing.Size(155, 24)
         Me.LinkLabel1.TabIndex = 27
-        Me.LinkLabel1.Text = "Label1"
+        Me.LinkLabel1.Text = "Help Video"
         '
         'Button1
         '

@@ -59,7 +59,7 @@ Partial Class ladzerenteryupdate
         Me.lbladd1.Name = "lbladd1"
         Me.lbladd1.Size = New System.Drawing.Size(155, 24)
         Me.lbladd1.TabIndex = 0
-        Me.lbladd1.Text = "Add1"
+        Me.lbladd1.Text = ""
         '
         'lbladd2
         '
@@ -67,7 +67,7 @@ Partial Class ladzerenteryupdate
         Me.lbladd2.Name = "lbladd2"
         Me.lbladd2.Size = New System.Drawing.Size(155, 24)
         Me.lbladd2.TabIndex = 1
-        Me.lbladd2.Text = "Add2"
+        Me.lbladd2.Text = ""
         '
         'lblbillingon
         '
@@ -75,7 +75,7 @@ Partial Class ladzerenteryupdate
         Me.lblbillingon.Name = "lblbillingon"
         Me.lblbillingon.Size = New System.Drawing.Size(155, 24)
         Me.lblbillingon.TabIndex = 2
-        Me.lblbillingon.Text = "Billingon"
+        Me.lblbillingon.Text = ""
         '
         'lblcityname
         '
@@ -83,7 +83,7 @@ Partial Class ladzerenteryupdate
         Me.lblcityname.Name = "lblcityname"
         Me.lblcityname.Size = New System.Drawing.Size(155, 24)
         Me.lblcityname.TabIndex = 3
-        Me.lblcityname.Text = "Cityname"
+        Me.lblcityname.Text = ""
         '
         'lbldlno
         '
@@ -91,7 +91,7 @@ Partial Class ladzerenteryupdate
         Me.lbldlno.Name = "lbldlno"
         Me.lbldlno.Size = New System.Drawing.Size(155, 24)
         Me.lbldlno.TabIndex = 4
-        Me.lbldlno.Text = "Dlno"
+        Me.lbldlno.Text = ""
         '
         'lblemaiid
         '
@@ -99,7 +99,7 @@ Partial Class ladzerenteryupdate
         Me.lblemaiid.Name = "lblemaiid"
         Me.lblemaiid.Size = New System.Drawing.Size(155, 24)
         Me.lblemaiid.TabIndex = 5
-        Me.lblemaiid.Text = "Emaiid"
+        Me.lblemaiid.Text = ""
         '
         'lblgstin
         '
@@ -107,7 +107,7 @@ Partial Class ladzerenteryupdate
         Me.lblgstin.Name = "lblgstin"
         Me.lblgstin.Size = New System.Drawing.Size(155, 24)
         Me.lblgstin.TabIndex = 6
-        Me.lblgstin.Text = "Gstin"
+        Me.lblgstin.Text = ""
         '
         'lblhqtarea
         '
@@ -115,7 +115,7 @@ Partial Class ladzerenteryupdate
         Me.lblhqtarea.Name = "lblhqtarea"
         Me.lblhqtarea.Size = New System.Drawing.Size(155, 24)
         Me.lblhqtarea.TabIndex = 7
-        Me.lblhqtarea.Text = "Hqtarea"
+        Me.lblhqtarea.Text = ""
         '
         'lblmobno
         '
@@ -123,7 +123,7 @@ Partial Class ladzerenteryupdate
         Me.lblmobno.Name = "lblmobno"
         Me.lblmobno.Size = New System.Drawing.Size(155, 24)
         Me.lblmobno.TabIndex = 8
-        Me.lblmobno.Text = "Mobno"
+        Me.lblmobno.Text = ""
         '
         'lbloppdate
         '
@@ -131,7 +131,7 @@ Partial Class ladzerenteryupdate
         Me.lbloppdate.Name = "lbloppdate"
         Me.lbloppdate.Size = New System.Drawing.Size(155, 24)
         Me.lbloppdate.TabIndex = 9
-        Me.lbloppdate.Text = "Oppdate"
+        Me.lbloppdate.Text = ""
         '
         'lblpanno
         '
@@ -139,7 +139,7 @@ Partial Class ladzerenteryupdate
         Me.lblpanno.Name = "lblpanno"
         Me.lblpanno.Size = New System.Drawing.Size(155, 24)
         Me.lblpanno.TabIndex = 10
-        Me.lblpanno.Text = "Panno"
+        Me.lblpanno.Text = ""
         '
         'lblpincode
         '
@@ -147,7 +147,7 @@ Partial Class ladzerenteryupdate
         Me.lblpincode.Name = "lblpincode"
         Me.lblpincode.Size = New System.Drawing.Size(155, 24)
         Me.lblpincode.TabIndex = 11
-        Me.lblpincode.Text = "Pincode"
+        Me.lblpincode.Text = ""
         '
         'lblsearch
         '
@@ -155,7 +155,7 @@ Partial Class ladzerenteryupdate
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 12
-        Me.lblsearch.Text = "Search"
+        Me.lblsearch.Text = ""
         '
         'lblstate
         '
@@ -163,7 +163,7 @@ Partial Class ladzerenteryupdate
         Me.lblstate.Name = "lblstate"
         Me.lblstate.Size = New System.Drawing.Size(155, 24)
         Me.lblstate.TabIndex = 13
-        Me.lblstate.Text = "State"
+        Me.lblstate.Text = ""
         '
         'lbl21txtaddress1
         '
@@ -297,6 +297,7 @@ Partial Class ladzerenteryupdate
         Me.Button3.Size = New System.Drawing.Size(155, 24)
         Me.Button3.TabIndex = 24
         Me.Button3.Text = "Button3"
+        Me.Button3.Visible = False
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -378,7 +379,7 @@ Partial Class ladzerenteryupdate
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 33
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'GroupBox2
         '
@@ -387,7 +388,7 @@ Partial Class ladzerenteryupdate
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 34
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox4
         '
@@ -396,7 +397,7 @@ Partial Class ladzerenteryupdate
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 35
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'DataGridView1
         '

@@ -32,7 +32,7 @@ Partial Class ladzerentryspecialname
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(60, 13)
         Me.Label17.TabIndex = 0
-        Me.Label17.Text = "Label17"
+        Me.Label17.Text = ""
         '
         'ladzerentryspecialname
         '

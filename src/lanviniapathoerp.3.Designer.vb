@@ -139,7 +139,7 @@ Partial Class lanviniapathoerp
         Me.lblusernamepatho.Name = "lblusernamepatho"
         Me.lblusernamepatho.Size = New System.Drawing.Size(160, 20)
         Me.lblusernamepatho.TabIndex = 0
-        Me.lblusernamepatho.Text = "Usernamepatho"
+        Me.lblusernamepatho.Text = ""
         '
         'NewToolStripMenuItem5
         '
@@ -165,7 +165,7 @@ Partial Class lanviniapathoerp
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(160, 20)
         Me.Label16.TabIndex = 1
-        Me.Label16.Text = "Label16"
+        Me.Label16.Text = ""
         '
         'TestNameGroupListToolStripMenuItem
         '
@@ -344,7 +344,7 @@ Partial Class lanviniapathoerp
         Me.homepicadd1.Name = "homepicadd1"
         Me.homepicadd1.Size = New System.Drawing.Size(160, 20)
         Me.homepicadd1.TabIndex = 7
-        Me.homepicadd1.Text = "homepicadd1"
+        Me.homepicadd1.Text = ""
         '
         'GroupBox6gold
         '
@@ -352,7 +352,7 @@ Partial Class lanviniapathoerp
         Me.GroupBox6gold.Name = "GroupBox6gold"
         Me.GroupBox6gold.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6gold.TabIndex = 8
-        Me.GroupBox6gold.Text = "GroupBox6gold"
+        Me.GroupBox6gold.Text = ""
         '
         'GroupBox7silver
         '
@@ -360,7 +360,7 @@ Partial Class lanviniapathoerp
         Me.GroupBox7silver.Name = "GroupBox7silver"
         Me.GroupBox7silver.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7silver.TabIndex = 9
-        Me.GroupBox7silver.Text = "GroupBox7silver"
+        Me.GroupBox7silver.Text = ""
         '
         'Button5
         '
@@ -397,7 +397,7 @@ Partial Class lanviniapathoerp
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1040, 24)
         Me.MenuStrip1.TabIndex = 13
-        Me.MenuStrip1.Text = "MenuStrip1"
+        Me.MenuStrip1.Text = ""
         '
         'TransaToolStripMenuItem
         '
@@ -417,7 +417,7 @@ Partial Class lanviniapathoerp
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 14
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'DoctorNameToolStripMenuItem
         '
@@ -487,7 +487,7 @@ Partial Class lanviniapathoerp
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox4.TabIndex = 15
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'PictureBox6
         '
@@ -509,7 +509,7 @@ Partial Class lanviniapathoerp
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(160, 20)
         Me.Label3.TabIndex = 18
-        Me.Label3.Text = "Label3"
+        Me.Label3.Text = ""
         '
         'Label2
         '
@@ -517,7 +517,7 @@ Partial Class lanviniapathoerp
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(160, 20)
         Me.Label2.TabIndex = 19
-        Me.Label2.Text = "Label2"
+        Me.Label2.Text = ""
         '
         'Label1
         '
@@ -525,7 +525,7 @@ Partial Class lanviniapathoerp
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(160, 20)
         Me.Label1.TabIndex = 20
-        Me.Label1.Text = "Label1"
+        Me.Label1.Text = ""
         '
         'PictureBox3
         '
@@ -554,7 +554,7 @@ Partial Class lanviniapathoerp
         Me.Label4ip.Name = "Label4ip"
         Me.Label4ip.Size = New System.Drawing.Size(160, 20)
         Me.Label4ip.TabIndex = 23
-        Me.Label4ip.Text = "Label4ip"
+        Me.Label4ip.Text = ""
         '
         'DateTimePicker2
         '
@@ -593,7 +593,7 @@ Partial Class lanviniapathoerp
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(160, 20)
         Me.Label7.TabIndex = 27
-        Me.Label7.Text = "Label7"
+        Me.Label7.Text = ""
         '
         'lblpcnamepatho
         '
@@ -601,7 +601,7 @@ Partial Class lanviniapathoerp
         Me.lblpcnamepatho.Name = "lblpcnamepatho"
         Me.lblpcnamepatho.Size = New System.Drawing.Size(160, 20)
         Me.lblpcnamepatho.TabIndex = 28
-        Me.lblpcnamepatho.Text = "Pcnamepatho"
+        Me.lblpcnamepatho.Text = ""
         '
         'WidalToolStripMenuItem
         '
@@ -651,7 +651,7 @@ Partial Class lanviniapathoerp
         Me.lbltime.Name = "lbltime"
         Me.lbltime.Size = New System.Drawing.Size(160, 20)
         Me.lbltime.TabIndex = 29
-        Me.lbltime.Text = "Time"
+        Me.lbltime.Text = ""
         '
         'Button8
         '
@@ -799,7 +799,7 @@ Partial Class lanviniapathoerp
         Me.lblwebsite.Name = "lblwebsite"
         Me.lblwebsite.Size = New System.Drawing.Size(160, 20)
         Me.lblwebsite.TabIndex = 35
-        Me.lblwebsite.Text = "Website"
+        Me.lblwebsite.Text = ""
         '
         'lbllabregno
         '
@@ -807,7 +807,7 @@ Partial Class lanviniapathoerp
         Me.lbllabregno.Name = "lbllabregno"
         Me.lbllabregno.Size = New System.Drawing.Size(160, 20)
         Me.lbllabregno.TabIndex = 36
-        Me.lbllabregno.Text = "Labregno"
+        Me.lbllabregno.Text = ""
         '
         'TestMethodDeleteAllToolStripMenuItem
         '

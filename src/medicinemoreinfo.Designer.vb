@@ -32,7 +32,7 @@ Partial Class medicinemoreinfo
         Me.lblmedicinename.Name = "lblmedicinename"
         Me.lblmedicinename.Size = New System.Drawing.Size(60, 13)
         Me.lblmedicinename.TabIndex = 0
-        Me.lblmedicinename.Text = "lblmedicinename"
+        Me.lblmedicinename.Text = ""
         '
         'medicinemoreinfo
         '

@@ -250,6 +250,7 @@ Partial Class newtestdone
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 12
         Me.Button1.Text = "Button1"
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'lbl21txtmobileno
@@ -332,6 +333,7 @@ Partial Class newtestdone
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 18
         Me.Button6.Text = "Button6"
+        Me.Button6.Visible = False
         Me.Button6.UseVisualStyleBackColor = True
         '
         'TextBox2
@@ -357,7 +359,7 @@ Partial Class newtestdone
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(160, 20)
         Me.Label11.TabIndex = 21
-        Me.Label11.Text = "Label11"
+        Me.Label11.Text = "Special Test Parameters"
         '
         'Label13
         '
@@ -365,7 +367,7 @@ Partial Class newtestdone
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(160, 20)
         Me.Label13.TabIndex = 22
-        Me.Label13.Text = "Label13"
+        Me.Label13.Text = ""
         '
         'Label14
         '
@@ -373,7 +375,7 @@ Partial Class newtestdone
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(160, 20)
         Me.Label14.TabIndex = 23
-        Me.Label14.Text = "Label14"
+        Me.Label14.Text = ""
         '
         'Label15L
         '
@@ -381,7 +383,7 @@ Partial Class newtestdone
         Me.Label15L.Name = "Label15L"
         Me.Label15L.Size = New System.Drawing.Size(160, 20)
         Me.Label15L.TabIndex = 24
-        Me.Label15L.Text = "Label15L"
+        Me.Label15L.Text = ""
         '
         'Label3
         '
@@ -389,7 +391,7 @@ Partial Class newtestdone
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(160, 20)
         Me.Label3.TabIndex = 25
-        Me.Label3.Text = "Label3"
+        Me.Label3.Text = ""
         '
         'Label16L
         '
@@ -397,7 +399,7 @@ Partial Class newtestdone
         Me.Label16L.Name = "Label16L"
         Me.Label16L.Size = New System.Drawing.Size(160, 20)
         Me.Label16L.TabIndex = 26
-        Me.Label16L.Text = "Label16L"
+        Me.Label16L.Text = "0"
         '
         'lbl21txttestsplreport
         '
@@ -486,7 +488,7 @@ Partial Class newtestdone
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(160, 20)
         Me.Label4.TabIndex = 34
-        Me.Label4.Text = "Label4"
+        Me.Label4.Text = ""
         '
         'lbl21DateTimePicker1report
         '
@@ -523,7 +525,7 @@ Partial Class newtestdone
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 37
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Fast Print"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'Button5
@@ -565,6 +567,7 @@ Partial Class newtestdone
         Me.btndone.Size = New System.Drawing.Size(160, 25)
         Me.btndone.TabIndex = 41
         Me.btndone.Text = "Done"
+        Me.btndone.Visible = False
         Me.btndone.UseVisualStyleBackColor = True
         '
         'DataGridView1testlist
@@ -583,6 +586,7 @@ Partial Class newtestdone
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 43
         Me.Button8.Text = "Button8"
+        Me.Button8.Visible = False
         Me.Button8.UseVisualStyleBackColor = True
         '
         'Button9
@@ -592,6 +596,7 @@ Partial Class newtestdone
         Me.Button9.Size = New System.Drawing.Size(160, 25)
         Me.Button9.TabIndex = 44
         Me.Button9.Text = "Button9"
+        Me.Button9.Visible = False
         Me.Button9.UseVisualStyleBackColor = True
         '
         'CheckBox2
@@ -601,6 +606,7 @@ Partial Class newtestdone
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.TabIndex = 45
         Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Visible = False
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'CheckBox3
@@ -610,6 +616,7 @@ Partial Class newtestdone
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 46
         Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Visible = False
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -619,6 +626,7 @@ Partial Class newtestdone
         Me.CheckBox4.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox4.TabIndex = 47
         Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Visible = False
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'RadioButton2
@@ -628,6 +636,7 @@ Partial Class newtestdone
         Me.RadioButton2.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton2.TabIndex = 48
         Me.RadioButton2.Text = "RadioButton2"
+        Me.RadioButton2.Visible = False
         Me.RadioButton2.UseVisualStyleBackColor = True
         '
         'newtestdone

@@ -73,6 +73,7 @@ Partial Class newtestdonespl
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 1
         Me.Button3.Text = "Button3"
+        Me.Button3.Visible = False
         Me.Button3.UseVisualStyleBackColor = True
         '
         'RichTextBox1
@@ -103,7 +104,7 @@ Partial Class newtestdonespl
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(160, 20)
         Me.Label14.TabIndex = 4
-        Me.Label14.Text = "Label14"
+        Me.Label14.Text = ""
         '
         'DataGridView1
         '
@@ -195,7 +196,7 @@ Partial Class newtestdonespl
         Me.Label15L.Name = "Label15L"
         Me.Label15L.Size = New System.Drawing.Size(160, 20)
         Me.Label15L.TabIndex = 11
-        Me.Label15L.Text = "Label15L"
+        Me.Label15L.Text = ""
         '
         'GroupBox7
         '
@@ -203,7 +204,7 @@ Partial Class newtestdonespl
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7.TabIndex = 12
-        Me.GroupBox7.Text = "GroupBox7"
+        Me.GroupBox7.Text = ""
         '
         'GroupBox5
         '
@@ -211,7 +212,7 @@ Partial Class newtestdonespl
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5.TabIndex = 13
-        Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Text = ""
         '
         'lbl21cmbregtype
         '
@@ -315,6 +316,7 @@ Partial Class newtestdonespl
         Me.CheckBox4.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox4.TabIndex = 15
         Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Visible = False
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'newtestdonespl

@@ -85,7 +85,8 @@ Partial Class newtestlistview
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(100, 23)
         Me.Button1.TabIndex = 1
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = ""
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2
@@ -94,7 +95,8 @@ Partial Class newtestlistview
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(100, 23)
         Me.Button2.TabIndex = 2
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = ""
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'newtestlistview

@@ -130,7 +130,7 @@ Partial Class newultrasound
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(230, 20)
         Me.Label1.TabIndex = 6
-        Me.Label1.Text = "Label1"
+        Me.Label1.Text = ""
         Me.Label1.AutoSize = False
         '
         'Label2
@@ -139,7 +139,7 @@ Partial Class newultrasound
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(230, 20)
         Me.Label2.TabIndex = 7
-        Me.Label2.Text = "Label2"
+        Me.Label2.Text = ""
         Me.Label2.AutoSize = False
         '
         'Label3
@@ -148,7 +148,7 @@ Partial Class newultrasound
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(230, 20)
         Me.Label3.TabIndex = 8
-        Me.Label3.Text = "Label3"
+        Me.Label3.Text = ""
         Me.Label3.AutoSize = False
         '
         'newultrasound

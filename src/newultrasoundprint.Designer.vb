@@ -35,7 +35,7 @@ Partial Class newultrasoundprint
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(39, 13)
         Me.Label1.TabIndex = 1
-        Me.Label1.Text = "Label1"
+        Me.Label1.Text = ""
         Me.Label1.Visible = False
         '
         'Label2
@@ -45,7 +45,7 @@ Partial Class newultrasoundprint
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(39, 13)
         Me.Label2.TabIndex = 2
-        Me.Label2.Text = "Label2"
+        Me.Label2.Text = ""
         Me.Label2.Visible = False
         '
         'Label3
@@ -55,7 +55,7 @@ Partial Class newultrasoundprint
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(39, 13)
         Me.Label3.TabIndex = 3
-        Me.Label3.Text = "Label3"
+        Me.Label3.Text = ""
         Me.Label3.Visible = False
         '
         'CrystalReportViewer1

@@ -210,7 +210,7 @@ Partial Class opd
         Me.grouptestname.Name = "grouptestname"
         Me.grouptestname.Size = New System.Drawing.Size(330, 90)
         Me.grouptestname.TabIndex = 4
-        Me.grouptestname.Text = "grouptestname"
+        Me.grouptestname.Text = ""
         '
         'Button3
         '
@@ -287,7 +287,7 @@ Partial Class opd
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 11
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Print Preview"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'h1
@@ -618,7 +618,7 @@ Partial Class opd
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(160, 20)
         Me.Label21.TabIndex = 42
-        Me.Label21.Text = "Label21"
+        Me.Label21.Text = ""
         '
         'lbl21txtnameofrelation
         '
@@ -946,7 +946,7 @@ Partial Class opd
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox4.TabIndex = 70
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Hindi Dose"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'chkpatientdocupload
@@ -991,6 +991,7 @@ Partial Class opd
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 74
         Me.Button2.Text = "Button2"
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'DataGridView1regidnumber
@@ -1018,6 +1019,7 @@ Partial Class opd
         Me.BTNDELETE.Size = New System.Drawing.Size(160, 25)
         Me.BTNDELETE.TabIndex = 77
         Me.BTNDELETE.Text = "DELETE"
+        Me.BTNDELETE.Visible = False
         Me.BTNDELETE.UseVisualStyleBackColor = True
         '
         'lbl21cmbtestname
@@ -1057,6 +1059,7 @@ Partial Class opd
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 80
         Me.Button1.Text = "Button1"
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'CheckBox2
@@ -1066,6 +1069,7 @@ Partial Class opd
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.TabIndex = 81
         Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Visible = False
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'GroupBox1
@@ -1075,6 +1079,7 @@ Partial Class opd
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 82
         Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Visible = False
         '
         'GroupBox3
         '
@@ -1083,6 +1088,7 @@ Partial Class opd
         Me.GroupBox3.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox3.TabIndex = 83
         Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Visible = False
         '
         'LinkLabel1
         '
@@ -1127,6 +1133,7 @@ Partial Class opd
         Me.groupparyinfo1.Size = New System.Drawing.Size(330, 90)
         Me.groupparyinfo1.TabIndex = 88
         Me.groupparyinfo1.Text = "groupparyinfo1"
+        Me.groupparyinfo1.Visible = False
         '
         'opd
         '

@@ -358,6 +358,7 @@ Partial Class opdbillentry
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 19
         Me.Button2.Text = "Button2"
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -366,7 +367,8 @@ Partial Class opdbillentry
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 20
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Update"
+        Me.Button3.Visible = False
         Me.Button3.UseVisualStyleBackColor = True
         '
         'lbl21txtopdno
@@ -507,7 +509,7 @@ Partial Class opdbillentry
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5.TabIndex = 31
-        Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Text = ""
         '
         'DataGridView1
         '
@@ -602,6 +604,7 @@ Partial Class opdbillentry
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 39
         Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Visible = False
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'TextBox2
@@ -610,6 +613,7 @@ Partial Class opdbillentry
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
         Me.TextBox2.TabIndex = 40
+        Me.TextBox2.Visible = False
         '
         'lbl21cmbregno
         '

@@ -40,6 +40,7 @@ Partial Class openingstockentry
         Me.Button7.Size = New System.Drawing.Size(100, 23)
         Me.Button7.TabIndex = 0
         Me.Button7.Text = "Button7"
+        Me.Button7.Visible = False
         Me.Button7.UseVisualStyleBackColor = True
         '
         'lbl21cmbproductname

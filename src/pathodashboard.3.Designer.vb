@@ -134,7 +134,7 @@ Partial Class pathodashboard
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(160, 20)
         Me.Label11.TabIndex = 3
-        Me.Label11.Text = "Label11"
+        Me.Label11.Text = ""
         '
         'Button2
         '
@@ -192,7 +192,7 @@ Partial Class pathodashboard
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox4.TabIndex = 8
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'Button6
         '
@@ -273,7 +273,7 @@ Partial Class pathodashboard
         Me.lblpath.Name = "lblpath"
         Me.lblpath.Size = New System.Drawing.Size(160, 20)
         Me.lblpath.TabIndex = 14
-        Me.lblpath.Text = "Path"
+        Me.lblpath.Text = ""
         '
         'PrintAndEntryReportToolStripMenuItem
         '
@@ -293,7 +293,7 @@ Partial Class pathodashboard
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(160, 20)
         Me.Label7.TabIndex = 15
-        Me.Label7.Text = "Label7"
+        Me.Label7.Text = ""
         '
         'WidalToolStripMenuItem
         '
@@ -331,7 +331,7 @@ Partial Class pathodashboard
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5.TabIndex = 16
-        Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Text = ""
         '
         'MenuStrip1
         '
@@ -341,7 +341,7 @@ Partial Class pathodashboard
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1040, 24)
         Me.MenuStrip1.TabIndex = 17
-        Me.MenuStrip1.Text = "MenuStrip1"
+        Me.MenuStrip1.Text = ""
         '
         'DoctorTypeToolStripMenuItem
         '
@@ -465,7 +465,7 @@ Partial Class pathodashboard
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(160, 20)
         Me.Label8.TabIndex = 19
-        Me.Label8.Text = "Label8"
+        Me.Label8.Text = ""
         '
         'Label4ip
         '
@@ -473,7 +473,7 @@ Partial Class pathodashboard
         Me.Label4ip.Name = "Label4ip"
         Me.Label4ip.Size = New System.Drawing.Size(160, 20)
         Me.Label4ip.TabIndex = 20
-        Me.Label4ip.Text = "Label4ip"
+        Me.Label4ip.Text = ""
         '
         'DateTimePicker2
         '
@@ -512,7 +512,7 @@ Partial Class pathodashboard
         Me.Labeladd2.Name = "Labeladd2"
         Me.Labeladd2.Size = New System.Drawing.Size(160, 20)
         Me.Labeladd2.TabIndex = 24
-        Me.Labeladd2.Text = "Labeladd2"
+        Me.Labeladd2.Text = ""
         '
         'Labeladd1
         '
@@ -520,7 +520,7 @@ Partial Class pathodashboard
         Me.Labeladd1.Name = "Labeladd1"
         Me.Labeladd1.Size = New System.Drawing.Size(160, 20)
         Me.Labeladd1.TabIndex = 25
-        Me.Labeladd1.Text = "Labeladd1"
+        Me.Labeladd1.Text = ""
         '
         'Labelcompany
         '
@@ -528,7 +528,7 @@ Partial Class pathodashboard
         Me.Labelcompany.Name = "Labelcompany"
         Me.Labelcompany.Size = New System.Drawing.Size(160, 20)
         Me.Labelcompany.TabIndex = 26
-        Me.Labelcompany.Text = "Labelcompany"
+        Me.Labelcompany.Text = ""
         '
         'DailyCollectionExpensesToolStripMenuItem
         '

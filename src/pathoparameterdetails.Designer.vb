@@ -122,6 +122,7 @@ Partial Class pathoparameterdetails
         Me.lblunit.Name = "lblunit"
         Me.lblunit.AutoSize = True
         Me.lblunit.Text = "Unit"
+        Me.lblunit.Visible = False
         '
         'txtunit
         '

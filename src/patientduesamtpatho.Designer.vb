@@ -34,6 +34,7 @@ Partial Class patientduesamtpatho
         Me.Button2.Size = New System.Drawing.Size(100, 23)
         Me.Button2.TabIndex = 0
         Me.Button2.Text = "Button2"
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button4
@@ -43,6 +44,7 @@ Partial Class patientduesamtpatho
         Me.Button4.Size = New System.Drawing.Size(100, 23)
         Me.Button4.TabIndex = 1
         Me.Button4.Text = "Button4"
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button6
@@ -52,6 +54,7 @@ Partial Class patientduesamtpatho
         Me.Button6.Size = New System.Drawing.Size(100, 23)
         Me.Button6.TabIndex = 2
         Me.Button6.Text = "Button6"
+        Me.Button6.Visible = False
         Me.Button6.UseVisualStyleBackColor = True
         '
         'patientduesamtpatho

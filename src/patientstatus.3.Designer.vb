@@ -297,6 +297,7 @@ Partial Class patientstatus
         Me.lbl21Label25.Location = New System.Drawing.Point(180, 54)
         Me.lbl21Label25.Name = "lbl21Label25"
         Me.lbl21Label25.Text = "Label25"
+        Me.lbl21Label25.Visible = False
         '
         'Label25
         '
@@ -418,7 +419,7 @@ Partial Class patientstatus
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7.TabIndex = 18
-        Me.GroupBox7.Text = "GroupBox7"
+        Me.GroupBox7.Text = ""
         '
         'TextBox2
         '
@@ -769,7 +770,7 @@ Partial Class patientstatus
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(160, 20)
         Me.Label27.TabIndex = 46
-        Me.Label27.Text = "Label27"
+        Me.Label27.Text = "IPD Patient"
         '
         'lbl21txtdues
         '
@@ -840,6 +841,7 @@ Partial Class patientstatus
         Me.Label13.Size = New System.Drawing.Size(160, 20)
         Me.Label13.TabIndex = 52
         Me.Label13.Text = "Label13"
+        Me.Label13.Visible = False
         '
         'Label15
         '
@@ -848,6 +850,7 @@ Partial Class patientstatus
         Me.Label15.Size = New System.Drawing.Size(160, 20)
         Me.Label15.TabIndex = 53
         Me.Label15.Text = "Label15"
+        Me.Label15.Visible = False
         '
         'DataGridView1m
         '
@@ -883,7 +886,7 @@ Partial Class patientstatus
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(160, 20)
         Me.Label26.TabIndex = 57
-        Me.Label26.Text = "Label26"
+        Me.Label26.Text = ""
         '
         'Label32
         '
@@ -892,6 +895,7 @@ Partial Class patientstatus
         Me.Label32.Size = New System.Drawing.Size(160, 20)
         Me.Label32.TabIndex = 58
         Me.Label32.Text = "Label32"
+        Me.Label32.Visible = False
         '
         'Button12
         '
@@ -1391,6 +1395,7 @@ Partial Class patientstatus
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.Size = New System.Drawing.Size(500, 180)
         Me.TabControl1.TabIndex = 81
+        Me.TabControl1.Visible = False
         '
         'patientstatus
         '

@@ -271,7 +271,7 @@ Partial Class paymentreceipt
         Me.GroupBox6.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox6.TabIndex = 38
         Me.GroupBox6.TabStop = False
-        Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Text = ""
         '
         'DataGridView4recdetail
         '

@@ -53,7 +53,7 @@ Partial Class pointofcreditnoteupdate
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(155, 24)
         Me.Label4.TabIndex = 0
-        Me.Label4.Text = "Label4"
+        Me.Label4.Text = ""
         '
         'Label6
         '
@@ -61,7 +61,7 @@ Partial Class pointofcreditnoteupdate
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(155, 24)
         Me.Label6.TabIndex = 1
-        Me.Label6.Text = "Label6"
+        Me.Label6.Text = ""
         '
         'lbl21TextBox1
         '

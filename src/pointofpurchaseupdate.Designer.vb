@@ -57,7 +57,7 @@ Partial Class pointofpurchaseupdate
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(155, 24)
         Me.Label4.TabIndex = 0
-        Me.Label4.Text = "Label4"
+        Me.Label4.Text = ""
         '
         'Label6
         '
@@ -65,7 +65,7 @@ Partial Class pointofpurchaseupdate
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(155, 24)
         Me.Label6.TabIndex = 1
-        Me.Label6.Text = "Label6"
+        Me.Label6.Text = ""
         '
         'lbl21TextBox1
         '
@@ -185,7 +185,7 @@ Partial Class pointofpurchaseupdate
         Me.LinkLabel1.Name = "LinkLabel1"
         Me.LinkLabel1.Size = New System.Drawing.Size(155, 24)
         Me.LinkLabel1.TabIndex = 10
-        Me.LinkLabel1.Text = "Label1"
+        Me.LinkLabel1.Text = "Help Video"
         '
         'Button1
         '

@@ -185,7 +185,7 @@ Partial Class posquotationentry
         Me.Label33.Name = "Label33"
         Me.Label33.Size = New System.Drawing.Size(155, 24)
         Me.Label33.TabIndex = 0
-        Me.Label33.Text = "Label33"
+        Me.Label33.Text = ""
         '
         'Label64
         '
@@ -194,6 +194,7 @@ Partial Class posquotationentry
         Me.Label64.Size = New System.Drawing.Size(155, 24)
         Me.Label64.TabIndex = 1
         Me.Label64.Text = "Label64"
+        Me.Label64.Visible = False
         '
         'lblreturnamt
         '
@@ -201,7 +202,7 @@ Partial Class posquotationentry
         Me.lblreturnamt.Name = "lblreturnamt"
         Me.lblreturnamt.Size = New System.Drawing.Size(155, 24)
         Me.lblreturnamt.TabIndex = 2
-        Me.lblreturnamt.Text = "Returnamt"
+        Me.lblreturnamt.Text = ""
         '
         'lbl21cmbinvtype
         '
@@ -1252,7 +1253,8 @@ Partial Class posquotationentry
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 87
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = ""
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button6
@@ -1357,7 +1359,7 @@ Partial Class posquotationentry
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 99
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox3
         '

@@ -34,7 +34,7 @@ Partial Class propertiesdeal
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(60, 13)
         Me.Label1.TabIndex = 0
-        Me.Label1.Text = "Label1"
+        Me.Label1.Text = ""
         '
         'Label2
         '
@@ -43,7 +43,7 @@ Partial Class propertiesdeal
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(60, 13)
         Me.Label2.TabIndex = 1
-        Me.Label2.Text = "Label2"
+        Me.Label2.Text = ""
         '
         'Label3
         '
@@ -52,7 +52,7 @@ Partial Class propertiesdeal
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(60, 13)
         Me.Label3.TabIndex = 2
-        Me.Label3.Text = "Label3"
+        Me.Label3.Text = ""
         '
         'propertiesdeal
         '

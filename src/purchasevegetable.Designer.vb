@@ -457,6 +457,7 @@ Partial Class purchasevegetable
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 27
         Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Visible = False
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -510,7 +511,7 @@ Partial Class purchasevegetable
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 33
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Update"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -519,7 +520,7 @@ Partial Class purchasevegetable
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 34
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Save"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button7

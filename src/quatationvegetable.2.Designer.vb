@@ -103,6 +103,7 @@ Partial Class quatationvegetable
         Me.Label20.Size = New System.Drawing.Size(155, 24)
         Me.Label20.TabIndex = 0
         Me.Label20.Text = "Label20"
+        Me.Label20.Visible = False
         '
         'lbl21txtaddress1
         '
@@ -617,7 +618,7 @@ Partial Class quatationvegetable
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox3.TabIndex = 38
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "Print"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'Button1
@@ -626,7 +627,7 @@ Partial Class quatationvegetable
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 39
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Add"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2

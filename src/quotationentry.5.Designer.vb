@@ -151,6 +151,7 @@ Partial Class quotationentry
         Me.Label12.Size = New System.Drawing.Size(155, 24)
         Me.Label12.TabIndex = 0
         Me.Label12.Text = "Label12"
+        Me.Label12.Visible = False
         '
         'Label57
         '
@@ -158,7 +159,7 @@ Partial Class quotationentry
         Me.Label57.Name = "Label57"
         Me.Label57.Size = New System.Drawing.Size(155, 24)
         Me.Label57.TabIndex = 1
-        Me.Label57.Text = "Label57"
+        Me.Label57.Text = ""
         '
         'Label58
         '
@@ -166,7 +167,7 @@ Partial Class quotationentry
         Me.Label58.Name = "Label58"
         Me.Label58.Size = New System.Drawing.Size(155, 24)
         Me.Label58.TabIndex = 2
-        Me.Label58.Text = "Label58"
+        Me.Label58.Text = ""
         '
         'Label61
         '
@@ -174,7 +175,7 @@ Partial Class quotationentry
         Me.Label61.Name = "Label61"
         Me.Label61.Size = New System.Drawing.Size(155, 24)
         Me.Label61.TabIndex = 3
-        Me.Label61.Text = "Label61"
+        Me.Label61.Text = ""
         '
         'Label62
         '
@@ -183,6 +184,7 @@ Partial Class quotationentry
         Me.Label62.Size = New System.Drawing.Size(155, 24)
         Me.Label62.TabIndex = 4
         Me.Label62.Text = "Label62"
+        Me.Label62.Visible = False
         '
         'Label96
         '
@@ -190,7 +192,7 @@ Partial Class quotationentry
         Me.Label96.Name = "Label96"
         Me.Label96.Size = New System.Drawing.Size(155, 24)
         Me.Label96.TabIndex = 5
-        Me.Label96.Text = "Label96"
+        Me.Label96.Text = ""
         '
         'Label112
         '
@@ -198,7 +200,7 @@ Partial Class quotationentry
         Me.Label112.Name = "Label112"
         Me.Label112.Size = New System.Drawing.Size(155, 24)
         Me.Label112.TabIndex = 6
-        Me.Label112.Text = "Label112"
+        Me.Label112.Text = ""
         '
         'lblbackdues
         '
@@ -206,7 +208,7 @@ Partial Class quotationentry
         Me.lblbackdues.Name = "lblbackdues"
         Me.lblbackdues.Size = New System.Drawing.Size(155, 24)
         Me.lblbackdues.TabIndex = 7
-        Me.lblbackdues.Text = "Backdues"
+        Me.lblbackdues.Text = ""
         '
         'lblbarcode
         '
@@ -214,7 +216,7 @@ Partial Class quotationentry
         Me.lblbarcode.Name = "lblbarcode"
         Me.lblbarcode.Size = New System.Drawing.Size(155, 24)
         Me.lblbarcode.TabIndex = 8
-        Me.lblbarcode.Text = "Barcode"
+        Me.lblbarcode.Text = ""
         '
         'lblbillamt
         '
@@ -222,7 +224,7 @@ Partial Class quotationentry
         Me.lblbillamt.Name = "lblbillamt"
         Me.lblbillamt.Size = New System.Drawing.Size(155, 24)
         Me.lblbillamt.TabIndex = 9
-        Me.lblbillamt.Text = "Billamt"
+        Me.lblbillamt.Text = ""
         '
         'lblbillno
         '
@@ -230,7 +232,7 @@ Partial Class quotationentry
         Me.lblbillno.Name = "lblbillno"
         Me.lblbillno.Size = New System.Drawing.Size(155, 24)
         Me.lblbillno.TabIndex = 10
-        Me.lblbillno.Text = "Billno"
+        Me.lblbillno.Text = ""
         '
         'lblcompany
         '
@@ -238,7 +240,7 @@ Partial Class quotationentry
         Me.lblcompany.Name = "lblcompany"
         Me.lblcompany.Size = New System.Drawing.Size(155, 24)
         Me.lblcompany.TabIndex = 11
-        Me.lblcompany.Text = "Company"
+        Me.lblcompany.Text = ""
         '
         'lblconvpack
         '
@@ -246,7 +248,7 @@ Partial Class quotationentry
         Me.lblconvpack.Name = "lblconvpack"
         Me.lblconvpack.Size = New System.Drawing.Size(155, 24)
         Me.lblconvpack.TabIndex = 12
-        Me.lblconvpack.Text = "Convpack"
+        Me.lblconvpack.Text = ""
         '
         'lbldate
         '
@@ -254,7 +256,7 @@ Partial Class quotationentry
         Me.lbldate.Name = "lbldate"
         Me.lbldate.Size = New System.Drawing.Size(155, 24)
         Me.lbldate.TabIndex = 13
-        Me.lbldate.Text = "Date"
+        Me.lbldate.Text = ""
         '
         'lbldisper
         '
@@ -262,7 +264,7 @@ Partial Class quotationentry
         Me.lbldisper.Name = "lbldisper"
         Me.lbldisper.Size = New System.Drawing.Size(155, 24)
         Me.lbldisper.TabIndex = 14
-        Me.lbldisper.Text = "Disper"
+        Me.lbldisper.Text = ""
         '
         'lblenteyno
         '
@@ -270,7 +272,7 @@ Partial Class quotationentry
         Me.lblenteyno.Name = "lblenteyno"
         Me.lblenteyno.Size = New System.Drawing.Size(155, 24)
         Me.lblenteyno.TabIndex = 15
-        Me.lblenteyno.Text = "Enteyno"
+        Me.lblenteyno.Text = ""
         '
         'lblgstper
         '
@@ -278,7 +280,7 @@ Partial Class quotationentry
         Me.lblgstper.Name = "lblgstper"
         Me.lblgstper.Size = New System.Drawing.Size(155, 24)
         Me.lblgstper.TabIndex = 16
-        Me.lblgstper.Text = "Gstper"
+        Me.lblgstper.Text = ""
         '
         'lblhsncode
         '
@@ -286,7 +288,7 @@ Partial Class quotationentry
         Me.lblhsncode.Name = "lblhsncode"
         Me.lblhsncode.Size = New System.Drawing.Size(155, 24)
         Me.lblhsncode.TabIndex = 17
-        Me.lblhsncode.Text = "Hsncode"
+        Me.lblhsncode.Text = ""
         '
         'lblminqty
         '
@@ -294,7 +296,7 @@ Partial Class quotationentry
         Me.lblminqty.Name = "lblminqty"
         Me.lblminqty.Size = New System.Drawing.Size(155, 24)
         Me.lblminqty.TabIndex = 18
-        Me.lblminqty.Text = "Minqty"
+        Me.lblminqty.Text = ""
         '
         'lblmrp
         '
@@ -302,7 +304,7 @@ Partial Class quotationentry
         Me.lblmrp.Name = "lblmrp"
         Me.lblmrp.Size = New System.Drawing.Size(155, 24)
         Me.lblmrp.TabIndex = 19
-        Me.lblmrp.Text = "Mrp"
+        Me.lblmrp.Text = ""
         '
         'lblnoofitem
         '
@@ -310,7 +312,7 @@ Partial Class quotationentry
         Me.lblnoofitem.Name = "lblnoofitem"
         Me.lblnoofitem.Size = New System.Drawing.Size(155, 24)
         Me.lblnoofitem.TabIndex = 20
-        Me.lblnoofitem.Text = "Noofitem"
+        Me.lblnoofitem.Text = ""
         '
         'lblperbox
         '
@@ -318,7 +320,7 @@ Partial Class quotationentry
         Me.lblperbox.Name = "lblperbox"
         Me.lblperbox.Size = New System.Drawing.Size(155, 24)
         Me.lblperbox.TabIndex = 21
-        Me.lblperbox.Text = "Perbox"
+        Me.lblperbox.Text = ""
         '
         'lblprofitper
         '
@@ -326,7 +328,7 @@ Partial Class quotationentry
         Me.lblprofitper.Name = "lblprofitper"
         Me.lblprofitper.Size = New System.Drawing.Size(155, 24)
         Me.lblprofitper.TabIndex = 22
-        Me.lblprofitper.Text = "Profitper"
+        Me.lblprofitper.Text = ""
         '
         'lblpurrate
         '
@@ -334,7 +336,7 @@ Partial Class quotationentry
         Me.lblpurrate.Name = "lblpurrate"
         Me.lblpurrate.Size = New System.Drawing.Size(155, 24)
         Me.lblpurrate.TabIndex = 23
-        Me.lblpurrate.Text = "Purrate"
+        Me.lblpurrate.Text = ""
         '
         'lblpurrateitem
         '
@@ -342,7 +344,7 @@ Partial Class quotationentry
         Me.lblpurrateitem.Name = "lblpurrateitem"
         Me.lblpurrateitem.Size = New System.Drawing.Size(155, 24)
         Me.lblpurrateitem.TabIndex = 24
-        Me.lblpurrateitem.Text = "Purrateitem"
+        Me.lblpurrateitem.Text = ""
         '
         'lblrackno
         '
@@ -350,7 +352,7 @@ Partial Class quotationentry
         Me.lblrackno.Name = "lblrackno"
         Me.lblrackno.Size = New System.Drawing.Size(155, 24)
         Me.lblrackno.TabIndex = 25
-        Me.lblrackno.Text = "Rackno"
+        Me.lblrackno.Text = ""
         '
         'lblreturn
         '
@@ -358,7 +360,7 @@ Partial Class quotationentry
         Me.lblreturn.Name = "lblreturn"
         Me.lblreturn.Size = New System.Drawing.Size(155, 24)
         Me.lblreturn.TabIndex = 26
-        Me.lblreturn.Text = "Return"
+        Me.lblreturn.Text = ""
         '
         'lblsalerate
         '
@@ -366,7 +368,7 @@ Partial Class quotationentry
         Me.lblsalerate.Name = "lblsalerate"
         Me.lblsalerate.Size = New System.Drawing.Size(155, 24)
         Me.lblsalerate.TabIndex = 27
-        Me.lblsalerate.Text = "Salerate"
+        Me.lblsalerate.Text = ""
         '
         'lblsalt
         '
@@ -374,7 +376,7 @@ Partial Class quotationentry
         Me.lblsalt.Name = "lblsalt"
         Me.lblsalt.Size = New System.Drawing.Size(155, 24)
         Me.lblsalt.TabIndex = 28
-        Me.lblsalt.Text = "Salt"
+        Me.lblsalt.Text = ""
         '
         'lblscheme
         '
@@ -382,7 +384,7 @@ Partial Class quotationentry
         Me.lblscheme.Name = "lblscheme"
         Me.lblscheme.Size = New System.Drawing.Size(155, 24)
         Me.lblscheme.TabIndex = 29
-        Me.lblscheme.Text = "Scheme"
+        Me.lblscheme.Text = ""
         '
         'lblstocktotal
         '
@@ -390,7 +392,7 @@ Partial Class quotationentry
         Me.lblstocktotal.Name = "lblstocktotal"
         Me.lblstocktotal.Size = New System.Drawing.Size(155, 24)
         Me.lblstocktotal.TabIndex = 30
-        Me.lblstocktotal.Text = "Stocktotal"
+        Me.lblstocktotal.Text = ""
         '
         'lblsupplier
         '
@@ -398,7 +400,7 @@ Partial Class quotationentry
         Me.lblsupplier.Name = "lblsupplier"
         Me.lblsupplier.Size = New System.Drawing.Size(155, 24)
         Me.lblsupplier.TabIndex = 31
-        Me.lblsupplier.Text = "Supplier"
+        Me.lblsupplier.Text = ""
         '
         'lbl21txtaddless
         '
@@ -883,6 +885,7 @@ Partial Class quotationentry
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 67
         Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Visible = False
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'CheckBox2
@@ -909,7 +912,7 @@ Partial Class quotationentry
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox4.TabIndex = 70
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Item List"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'chkbarcodebill
@@ -1052,7 +1055,7 @@ Partial Class quotationentry
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 86
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = ""
         '
         'GroupBox4
         '
@@ -1061,7 +1064,7 @@ Partial Class quotationentry
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 87
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'GroupBox5
         '
@@ -1079,7 +1082,7 @@ Partial Class quotationentry
         Me.GroupBox6.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox6.TabIndex = 89
         Me.GroupBox6.TabStop = False
-        Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Text = ""
         '
         'GroupBox7batchdetails
         '
@@ -1088,7 +1091,7 @@ Partial Class quotationentry
         Me.GroupBox7batchdetails.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox7batchdetails.TabIndex = 90
         Me.GroupBox7batchdetails.TabStop = False
-        Me.GroupBox7batchdetails.Text = "GroupBox7batchdetails"
+        Me.GroupBox7batchdetails.Text = ""
         '
         'GroupBox7item
         '
@@ -1097,7 +1100,7 @@ Partial Class quotationentry
         Me.GroupBox7item.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox7item.TabIndex = 91
         Me.GroupBox7item.TabStop = False
-        Me.GroupBox7item.Text = "GroupBox7item"
+        Me.GroupBox7item.Text = ""
         '
         'GroupBox7itemgride
         '
@@ -1106,7 +1109,7 @@ Partial Class quotationentry
         Me.GroupBox7itemgride.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox7itemgride.TabIndex = 92
         Me.GroupBox7itemgride.TabStop = False
-        Me.GroupBox7itemgride.Text = "GroupBox7itemgride"
+        Me.GroupBox7itemgride.Text = ""
         '
         'DataGridView1
         '

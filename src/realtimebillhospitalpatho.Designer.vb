@@ -52,7 +52,7 @@ Partial Class realtimebillhospitalpatho
         Me.lblbillopentype.Name = "lblbillopentype"
         Me.lblbillopentype.Size = New System.Drawing.Size(160, 20)
         Me.lblbillopentype.TabIndex = 2
-        Me.lblbillopentype.Text = "Billopentype"
+        Me.lblbillopentype.Text = ""
         '
         'lbl21cmbshowtype
         '
@@ -139,6 +139,7 @@ Partial Class realtimebillhospitalpatho
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 9
         Me.Button3.Text = "Button3"
+        Me.Button3.Visible = False
         Me.Button3.UseVisualStyleBackColor = True
         '
         'realtimebillhospitalpatho

@@ -35,7 +35,7 @@ Partial Class realtimebillopen
         Me.lblbillopentype.Name = "lblbillopentype"
         Me.lblbillopentype.Size = New System.Drawing.Size(155, 24)
         Me.lblbillopentype.TabIndex = 0
-        Me.lblbillopentype.Text = "Billopentype"
+        Me.lblbillopentype.Text = ""
         '
         'lbl21TextBox1
         '
@@ -164,7 +164,7 @@ Partial Class realtimebillopen
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 11
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'DataGridView1registrationrpt
         '

@@ -573,6 +573,7 @@ Partial Class receiptentrypathoerp
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(160, 20)
         Me.TextBox1.TabIndex = 33
+        Me.TextBox1.Visible = False
         '
         'lbl21cmbregno
         '
@@ -595,6 +596,7 @@ Partial Class receiptentrypathoerp
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(160, 20)
         Me.TextBox3.TabIndex = 35
+        Me.TextBox3.Visible = False
         '
         'TextBox2
         '
@@ -602,6 +604,7 @@ Partial Class receiptentrypathoerp
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
         Me.TextBox2.TabIndex = 36
+        Me.TextBox2.Visible = False
         '
         'Button3
         '
@@ -610,6 +613,7 @@ Partial Class receiptentrypathoerp
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 37
         Me.Button3.Text = "Button3"
+        Me.Button3.Visible = False
         Me.Button3.UseVisualStyleBackColor = True
         '
         'TextBox4
@@ -618,6 +622,7 @@ Partial Class receiptentrypathoerp
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(160, 20)
         Me.TextBox4.TabIndex = 38
+        Me.TextBox4.Visible = False
         '
         'Button4
         '
@@ -626,6 +631,7 @@ Partial Class receiptentrypathoerp
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 39
         Me.Button4.Text = "Button4"
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'TextBox5
@@ -634,6 +640,7 @@ Partial Class receiptentrypathoerp
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(160, 20)
         Me.TextBox5.TabIndex = 40
+        Me.TextBox5.Visible = False
         '
         'lblpatient21
         '

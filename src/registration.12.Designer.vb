@@ -67,6 +67,7 @@ Partial Class registration
         Me.lblmaxregno.Name = "lblmaxregno"
         Me.lblmaxregno.Size = New System.Drawing.Size(160, 20)
         Me.lblmaxregno.Text = "maxregno"
+        Me.lblmaxregno.Visible = False
         '
         'CheckBox2
         '
@@ -74,6 +75,7 @@ Partial Class registration
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Visible = False
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'Label135
@@ -107,7 +109,8 @@ Partial Class registration
         Me.Label73.Location = New System.Drawing.Point(10, 185)
         Me.Label73.Name = "Label73"
         Me.Label73.Size = New System.Drawing.Size(160, 20)
-        Me.Label73.Text = "Label73"
+        Me.Label73.Text = "0"
+        Me.Label73.Visible = False
         '
         'Label65
         '
@@ -191,6 +194,7 @@ Partial Class registration
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(330, 120)
         Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Visible = False
         '
         'lbl21txtlefteye
         '
@@ -211,6 +215,7 @@ Partial Class registration
         Me.Label141le.Name = "Label141le"
         Me.Label141le.Size = New System.Drawing.Size(160, 20)
         Me.Label141le.Text = "Label141le"
+        Me.Label141le.Visible = False
         '
         'lbl21txtrighteye
         '
@@ -231,6 +236,7 @@ Partial Class registration
         Me.Label140re.Name = "Label140re"
         Me.Label140re.Size = New System.Drawing.Size(160, 20)
         Me.Label140re.Text = "Label140re"
+        Me.Label140re.Visible = False
         '
         'lbldoctorwisepatientno
         '
@@ -238,6 +244,7 @@ Partial Class registration
         Me.lbldoctorwisepatientno.Name = "lbldoctorwisepatientno"
         Me.lbldoctorwisepatientno.Size = New System.Drawing.Size(160, 20)
         Me.lbldoctorwisepatientno.Text = "doctorwisepatientno"
+        Me.lbldoctorwisepatientno.Visible = False
         '
         'Button14
         '
@@ -245,6 +252,7 @@ Partial Class registration
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(160, 25)
         Me.Button14.Text = "Button14"
+        Me.Button14.Visible = False
         Me.Button14.UseVisualStyleBackColor = True
         '
         'lbl21lblregtime
@@ -281,6 +289,7 @@ Partial Class registration
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Visible = False
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'lbl21txtdays
@@ -382,6 +391,7 @@ Partial Class registration
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 120)
         Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Visible = False
         '
         'lbl21txtdisper
         '
@@ -536,6 +546,7 @@ Partial Class registration
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.Text = "Button7"
+        Me.Button7.Visible = False
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button2
@@ -559,6 +570,7 @@ Partial Class registration
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.Text = "Button1"
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Label18
@@ -721,6 +733,7 @@ Partial Class registration
         Me.txtregnodublicate.Name = "txtregnodublicate"
         Me.txtregnodublicate.Size = New System.Drawing.Size(160, 20)
         Me.txtregnodublicate.Text = "txtregnodublicate"
+        Me.txtregnodublicate.Visible = False
         '
         'lblopdprint
         '
@@ -728,6 +741,7 @@ Partial Class registration
         Me.lblopdprint.Name = "lblopdprint"
         Me.lblopdprint.Size = New System.Drawing.Size(160, 20)
         Me.lblopdprint.Text = "opdprint"
+        Me.lblopdprint.Visible = False
         '
         'lbl21cmbmarotalstatus
         '
@@ -859,6 +873,7 @@ Partial Class registration
         Me.lblsize.Name = "lblsize"
         Me.lblsize.Size = New System.Drawing.Size(160, 20)
         Me.lblsize.Text = "size"
+        Me.lblsize.Visible = False
         '
         'lblmrp
         '
@@ -866,6 +881,7 @@ Partial Class registration
         Me.lblmrp.Name = "lblmrp"
         Me.lblmrp.Size = New System.Drawing.Size(160, 20)
         Me.lblmrp.Text = "mrp"
+        Me.lblmrp.Visible = False
         '
         'lblbcode
         '
@@ -873,6 +889,7 @@ Partial Class registration
         Me.lblbcode.Name = "lblbcode"
         Me.lblbcode.Size = New System.Drawing.Size(160, 20)
         Me.lblbcode.Text = "bcode"
+        Me.lblbcode.Visible = False
         '
         'txtrecno
         '
@@ -1585,6 +1602,7 @@ Partial Class registration
         Me.lblregnew.Name = "lblregnew"
         Me.lblregnew.Size = New System.Drawing.Size(160, 20)
         Me.lblregnew.Text = "regnew"
+        Me.lblregnew.Visible = False
         '
         'DataGridView2showregdetails
         '

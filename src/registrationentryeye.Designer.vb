@@ -121,6 +121,7 @@ Partial Class registrationentryeye
         Me.lblage.Name = "lblage"
         Me.lblage.AutoSize = True
         Me.lblage.Text = "Age"
+        Me.lblage.Visible = False
         '
         'txtage
         '
@@ -135,6 +136,7 @@ Partial Class registrationentryeye
         Me.lblsex.Name = "lblsex"
         Me.lblsex.AutoSize = True
         Me.lblsex.Text = "Sex"
+        Me.lblsex.Visible = False
         '
         'cmbsex
         '

@@ -254,6 +254,7 @@ Partial Class registrationnewerp
         Me.Label35.Size = New System.Drawing.Size(160, 20)
         Me.Label35.TabIndex = 5
         Me.Label35.Text = "Label35"
+        Me.Label35.Visible = False
         '
         'Label27
         '
@@ -262,6 +263,7 @@ Partial Class registrationnewerp
         Me.Label27.Size = New System.Drawing.Size(160, 20)
         Me.Label27.TabIndex = 6
         Me.Label27.Text = "Label27"
+        Me.Label27.Visible = False
         '
         'lbl21txtpaidfee
         '
@@ -283,7 +285,7 @@ Partial Class registrationnewerp
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(160, 20)
         Me.Label28.TabIndex = 8
-        Me.Label28.Text = "Label28"
+        Me.Label28.Text = ""
         '
         'lbl21txtbarcode
         '
@@ -342,6 +344,7 @@ Partial Class registrationnewerp
         Me.Label31.Size = New System.Drawing.Size(160, 20)
         Me.Label31.TabIndex = 13
         Me.Label31.Text = "Label31"
+        Me.Label31.Visible = False
         '
         'Label32
         '
@@ -350,6 +353,7 @@ Partial Class registrationnewerp
         Me.Label32.Size = New System.Drawing.Size(160, 20)
         Me.Label32.TabIndex = 14
         Me.Label32.Text = "Label32"
+        Me.Label32.Visible = False
         '
         'Button1
         '
@@ -400,6 +404,7 @@ Partial Class registrationnewerp
         Me.Label30.Size = New System.Drawing.Size(160, 20)
         Me.Label30.TabIndex = 19
         Me.Label30.Text = "Label30"
+        Me.Label30.Visible = False
         '
         'grouppatientprevies
         '
@@ -407,7 +412,7 @@ Partial Class registrationnewerp
         Me.grouppatientprevies.Name = "grouppatientprevies"
         Me.grouppatientprevies.Size = New System.Drawing.Size(330, 90)
         Me.grouppatientprevies.TabIndex = 20
-        Me.grouppatientprevies.Text = "grouppatientprevies"
+        Me.grouppatientprevies.Text = ""
         '
         'Label73
         '
@@ -415,7 +420,7 @@ Partial Class registrationnewerp
         Me.Label73.Name = "Label73"
         Me.Label73.Size = New System.Drawing.Size(160, 20)
         Me.Label73.TabIndex = 21
-        Me.Label73.Text = "Label73"
+        Me.Label73.Text = ""
         '
         'lbl21cmbregprevies
         '
@@ -463,7 +468,7 @@ Partial Class registrationnewerp
         Me.RadioButton1ref.Name = "RadioButton1ref"
         Me.RadioButton1ref.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1ref.TabIndex = 25
-        Me.RadioButton1ref.Text = "RadioButton1ref"
+        Me.RadioButton1ref.Text = "Ref By"
         Me.RadioButton1ref.UseVisualStyleBackColor = True
         '
         'RadioButton2con
@@ -472,7 +477,7 @@ Partial Class registrationnewerp
         Me.RadioButton2con.Name = "RadioButton2con"
         Me.RadioButton2con.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton2con.TabIndex = 26
-        Me.RadioButton2con.Text = "RadioButton2con"
+        Me.RadioButton2con.Text = "Consultant"
         Me.RadioButton2con.UseVisualStyleBackColor = True
         '
         'RadioButton3dia
@@ -481,7 +486,7 @@ Partial Class registrationnewerp
         Me.RadioButton3dia.Name = "RadioButton3dia"
         Me.RadioButton3dia.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton3dia.TabIndex = 27
-        Me.RadioButton3dia.Text = "RadioButton3dia"
+        Me.RadioButton3dia.Text = "Diagnosis"
         Me.RadioButton3dia.UseVisualStyleBackColor = True
         '
         'RadioButton5
@@ -491,6 +496,7 @@ Partial Class registrationnewerp
         Me.RadioButton5.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton5.TabIndex = 28
         Me.RadioButton5.Text = "RadioButton5"
+        Me.RadioButton5.Visible = False
         Me.RadioButton5.UseVisualStyleBackColor = True
         '
         'lbl21cmbbarcodeserach
@@ -514,7 +520,7 @@ Partial Class registrationnewerp
         Me.lblusermake.Name = "lblusermake"
         Me.lblusermake.Size = New System.Drawing.Size(160, 20)
         Me.lblusermake.TabIndex = 30
-        Me.lblusermake.Text = "Usermake"
+        Me.lblusermake.Text = ""
         '
         'lbl21txttimeedit
         '
@@ -680,7 +686,7 @@ Partial Class registrationnewerp
         Me.Label141.Name = "Label141"
         Me.Label141.Size = New System.Drawing.Size(160, 20)
         Me.Label141.TabIndex = 44
-        Me.Label141.Text = "Label141"
+        Me.Label141.Text = ""
         '
         'lbl21txtrighteye
         '
@@ -760,6 +766,7 @@ Partial Class registrationnewerp
         Me.Label9.Size = New System.Drawing.Size(160, 20)
         Me.Label9.TabIndex = 50
         Me.Label9.Text = "Label9"
+        Me.Label9.Visible = False
         '
         'Label10
         '
@@ -768,6 +775,7 @@ Partial Class registrationnewerp
         Me.Label10.Size = New System.Drawing.Size(160, 20)
         Me.Label10.TabIndex = 51
         Me.Label10.Text = "Label10"
+        Me.Label10.Visible = False
         '
         'Label8
         '
@@ -776,6 +784,7 @@ Partial Class registrationnewerp
         Me.Label8.Size = New System.Drawing.Size(160, 20)
         Me.Label8.TabIndex = 52
         Me.Label8.Text = "Label8"
+        Me.Label8.Visible = False
         '
         'Label7
         '
@@ -784,6 +793,7 @@ Partial Class registrationnewerp
         Me.Label7.Size = New System.Drawing.Size(160, 20)
         Me.Label7.TabIndex = 53
         Me.Label7.Text = "Label7"
+        Me.Label7.Visible = False
         '
         'Label5
         '
@@ -792,6 +802,7 @@ Partial Class registrationnewerp
         Me.Label5.Size = New System.Drawing.Size(160, 20)
         Me.Label5.TabIndex = 54
         Me.Label5.Text = "Label5"
+        Me.Label5.Visible = False
         '
         'lbl21txtmanualregno
         '
@@ -828,7 +839,7 @@ Partial Class registrationnewerp
         Me.Label74.Name = "Label74"
         Me.Label74.Size = New System.Drawing.Size(160, 20)
         Me.Label74.TabIndex = 57
-        Me.Label74.Text = "Label74"
+        Me.Label74.Text = ""
         '
         'lbl21cmbtitle
         '
@@ -866,7 +877,7 @@ Partial Class registrationnewerp
         Me.Label50.Name = "Label50"
         Me.Label50.Size = New System.Drawing.Size(160, 20)
         Me.Label50.TabIndex = 60
-        Me.Label50.Text = "Label50"
+        Me.Label50.Text = ""
         '
         'lbl21txtstate
         '
@@ -947,6 +958,7 @@ Partial Class registrationnewerp
         Me.Label12.Size = New System.Drawing.Size(160, 20)
         Me.Label12.TabIndex = 66
         Me.Label12.Text = "Label12"
+        Me.Label12.Visible = False
         '
         'lbl21txtnameofrelation
         '
@@ -1028,6 +1040,7 @@ Partial Class registrationnewerp
         Me.Label11.Size = New System.Drawing.Size(160, 20)
         Me.Label11.TabIndex = 72
         Me.Label11.Text = "Label11"
+        Me.Label11.Visible = False
         '
         'Label13
         '
@@ -1036,6 +1049,7 @@ Partial Class registrationnewerp
         Me.Label13.Size = New System.Drawing.Size(160, 20)
         Me.Label13.TabIndex = 73
         Me.Label13.Text = "Label13"
+        Me.Label13.Visible = False
         '
         'Label15
         '
@@ -1044,6 +1058,7 @@ Partial Class registrationnewerp
         Me.Label15.Size = New System.Drawing.Size(160, 20)
         Me.Label15.TabIndex = 74
         Me.Label15.Text = "Label15"
+        Me.Label15.Visible = False
         '
         'Label16
         '
@@ -1052,6 +1067,7 @@ Partial Class registrationnewerp
         Me.Label16.Size = New System.Drawing.Size(160, 20)
         Me.Label16.TabIndex = 75
         Me.Label16.Text = "Label16"
+        Me.Label16.Visible = False
         '
         'Label17
         '
@@ -1060,6 +1076,7 @@ Partial Class registrationnewerp
         Me.Label17.Size = New System.Drawing.Size(160, 20)
         Me.Label17.TabIndex = 76
         Me.Label17.Text = "Label17"
+        Me.Label17.Visible = False
         '
         'Label18
         '
@@ -1068,6 +1085,7 @@ Partial Class registrationnewerp
         Me.Label18.Size = New System.Drawing.Size(160, 20)
         Me.Label18.TabIndex = 77
         Me.Label18.Text = "Label18"
+        Me.Label18.Visible = False
         '
         'Label19
         '
@@ -1076,6 +1094,7 @@ Partial Class registrationnewerp
         Me.Label19.Size = New System.Drawing.Size(160, 20)
         Me.Label19.TabIndex = 78
         Me.Label19.Text = "Label19"
+        Me.Label19.Visible = False
         '
         'Label20
         '
@@ -1084,6 +1103,7 @@ Partial Class registrationnewerp
         Me.Label20.Size = New System.Drawing.Size(160, 20)
         Me.Label20.TabIndex = 79
         Me.Label20.Text = "Label20"
+        Me.Label20.Visible = False
         '
         'lbl21datetimetxtdateofbirth
         '
@@ -1120,7 +1140,7 @@ Partial Class registrationnewerp
         Me.Label70.Name = "Label70"
         Me.Label70.Size = New System.Drawing.Size(160, 20)
         Me.Label70.TabIndex = 82
-        Me.Label70.Text = "Label70"
+        Me.Label70.Text = ""
         '
         'lbl21txtspo2
         '
@@ -1142,7 +1162,7 @@ Partial Class registrationnewerp
         Me.Label69.Name = "Label69"
         Me.Label69.Size = New System.Drawing.Size(160, 20)
         Me.Label69.TabIndex = 84
-        Me.Label69.Text = "Label69"
+        Me.Label69.Text = ""
         '
         'lbl21txtyearmode
         '
@@ -1180,6 +1200,7 @@ Partial Class registrationnewerp
         Me.Label48.Size = New System.Drawing.Size(160, 20)
         Me.Label48.TabIndex = 87
         Me.Label48.Text = "Label48"
+        Me.Label48.Visible = False
         '
         'Label24
         '
@@ -1188,6 +1209,7 @@ Partial Class registrationnewerp
         Me.Label24.Size = New System.Drawing.Size(160, 20)
         Me.Label24.TabIndex = 88
         Me.Label24.Text = "Label24"
+        Me.Label24.Visible = False
         '
         'lbl21cmbgender
         '
@@ -1211,6 +1233,7 @@ Partial Class registrationnewerp
         Me.Label36.Size = New System.Drawing.Size(160, 20)
         Me.Label36.TabIndex = 90
         Me.Label36.Text = "Label36"
+        Me.Label36.Visible = False
         '
         'lbl21txtweight
         '
@@ -1262,6 +1285,7 @@ Partial Class registrationnewerp
         Me.Label23.Size = New System.Drawing.Size(160, 20)
         Me.Label23.TabIndex = 94
         Me.Label23.Text = "Label23"
+        Me.Label23.Visible = False
         '
         'Label25
         '
@@ -1270,6 +1294,7 @@ Partial Class registrationnewerp
         Me.Label25.Size = New System.Drawing.Size(160, 20)
         Me.Label25.TabIndex = 95
         Me.Label25.Text = "Label25"
+        Me.Label25.Visible = False
         '
         'lbl21cmbconsltantby
         '
@@ -1382,6 +1407,7 @@ Partial Class registrationnewerp
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 102
         Me.Button2.Text = "Button2"
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'lbl21txtduesamt

@@ -146,6 +146,7 @@ Partial Class registrationoldnouse
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 120)
         Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Visible = False
         '
         'lbl21txtdisper
         '
@@ -300,6 +301,7 @@ Partial Class registrationoldnouse
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.Text = "Button7"
+        Me.Button7.Visible = False
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button2
@@ -316,6 +318,7 @@ Partial Class registrationoldnouse
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(160, 20)
         Me.Label35.Text = "Label35"
+        Me.Label35.Visible = False
         '
         'Button1
         '
@@ -323,6 +326,7 @@ Partial Class registrationoldnouse
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.Text = "Button1"
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Label18
@@ -331,6 +335,7 @@ Partial Class registrationoldnouse
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(160, 20)
         Me.Label18.Text = "Label18"
+        Me.Label18.Visible = False
         '
         'lbl21txtpaidfee
         '
@@ -377,6 +382,7 @@ Partial Class registrationoldnouse
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(160, 20)
         Me.Label27.Text = "Label27"
+        Me.Label27.Visible = False
         '
         'lbl21txtbarcode
         '
@@ -417,7 +423,7 @@ Partial Class registrationoldnouse
         Me.Label74.Location = New System.Drawing.Point(690, 874)
         Me.Label74.Name = "Label74"
         Me.Label74.Size = New System.Drawing.Size(160, 20)
-        Me.Label74.Text = "Label74"
+        Me.Label74.Text = ""
         '
         'Label17
         '
@@ -425,6 +431,7 @@ Partial Class registrationoldnouse
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(160, 20)
         Me.Label17.Text = "Label17"
+        Me.Label17.Visible = False
         '
         'lbl21txtremarks
         '
@@ -457,7 +464,7 @@ Partial Class registrationoldnouse
         Me.Label70.Location = New System.Drawing.Point(180, 922)
         Me.Label70.Name = "Label70"
         Me.Label70.Size = New System.Drawing.Size(160, 20)
-        Me.Label70.Text = "Label70"
+        Me.Label70.Text = ""
         '
         'lbl21txtspo2
         '
@@ -477,14 +484,14 @@ Partial Class registrationoldnouse
         Me.Label69.Location = New System.Drawing.Point(520, 922)
         Me.Label69.Name = "Label69"
         Me.Label69.Size = New System.Drawing.Size(160, 20)
-        Me.Label69.Text = "Label69"
+        Me.Label69.Text = ""
         '
         'txtregnodublicate
         '
         Me.txtregnodublicate.Location = New System.Drawing.Point(690, 922)
         Me.txtregnodublicate.Name = "txtregnodublicate"
         Me.txtregnodublicate.Size = New System.Drawing.Size(160, 20)
-        Me.txtregnodublicate.Text = "txtregnodublicate"
+        Me.txtregnodublicate.Text = ""
         '
         'lblopdprint
         '
@@ -492,6 +499,7 @@ Partial Class registrationoldnouse
         Me.lblopdprint.Name = "lblopdprint"
         Me.lblopdprint.Size = New System.Drawing.Size(160, 20)
         Me.lblopdprint.Text = "opdprint"
+        Me.lblopdprint.Visible = False
         '
         'lbl21cmbmarotalstatus
         '
@@ -512,7 +520,7 @@ Partial Class registrationoldnouse
         Me.Label50.Location = New System.Drawing.Point(180, 970)
         Me.Label50.Name = "Label50"
         Me.Label50.Size = New System.Drawing.Size(160, 20)
-        Me.Label50.Text = "Label50"
+        Me.Label50.Text = ""
         '
         'lbl21txtmob2
         '
@@ -596,6 +604,7 @@ Partial Class registrationoldnouse
         Me.Label48.Name = "Label48"
         Me.Label48.Size = New System.Drawing.Size(160, 20)
         Me.Label48.Text = "Label48"
+        Me.Label48.Visible = False
         '
         'lbl21txtno
         '
@@ -623,6 +632,7 @@ Partial Class registrationoldnouse
         Me.lblsize.Name = "lblsize"
         Me.lblsize.Size = New System.Drawing.Size(160, 20)
         Me.lblsize.Text = "size"
+        Me.lblsize.Visible = False
         '
         'lblmrp
         '
@@ -630,6 +640,7 @@ Partial Class registrationoldnouse
         Me.lblmrp.Name = "lblmrp"
         Me.lblmrp.Size = New System.Drawing.Size(160, 20)
         Me.lblmrp.Text = "mrp"
+        Me.lblmrp.Visible = False
         '
         'lblbcode
         '
@@ -637,6 +648,7 @@ Partial Class registrationoldnouse
         Me.lblbcode.Name = "lblbcode"
         Me.lblbcode.Size = New System.Drawing.Size(160, 20)
         Me.lblbcode.Text = "bcode"
+        Me.lblbcode.Visible = False
         '
         'txtrecno
         '
@@ -664,6 +676,7 @@ Partial Class registrationoldnouse
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(160, 20)
         Me.Label32.Text = "Label32"
+        Me.Label32.Visible = False
         '
         'lbl21DATETIMEPIKERreg
         '
@@ -698,6 +711,7 @@ Partial Class registrationoldnouse
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(160, 20)
         Me.Label36.Text = "Label36"
+        Me.Label36.Visible = False
         '
         'lbl21txtweight
         '
@@ -745,6 +759,7 @@ Partial Class registrationoldnouse
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(160, 20)
         Me.Label16.Text = "Label16"
+        Me.Label16.Visible = False
         '
         'Label15
         '
@@ -752,6 +767,7 @@ Partial Class registrationoldnouse
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(160, 20)
         Me.Label15.Text = "Label15"
+        Me.Label15.Visible = False
         '
         'Label14
         '
@@ -759,6 +775,7 @@ Partial Class registrationoldnouse
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(160, 20)
         Me.Label14.Text = "Label14"
+        Me.Label14.Visible = False
         '
         'Label13
         '
@@ -766,6 +783,7 @@ Partial Class registrationoldnouse
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(160, 20)
         Me.Label13.Text = "Label13"
+        Me.Label13.Visible = False
         '
         'lbl21txtmob1
         '
@@ -812,6 +830,7 @@ Partial Class registrationoldnouse
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(160, 20)
         Me.Label12.Text = "Label12"
+        Me.Label12.Visible = False
         '
         'lbl21txtnameofrelation
         '

@@ -37,7 +37,7 @@ Partial Class regview
         Me.lblprintsetup.Name = "lblprintsetup"
         Me.lblprintsetup.Size = New System.Drawing.Size(60, 13)
         Me.lblprintsetup.TabIndex = 0
-        Me.lblprintsetup.Text = "lblprintsetup"
+        Me.lblprintsetup.Text = ""
         '
         'btnopdupdate
         '
@@ -45,7 +45,8 @@ Partial Class regview
         Me.btnopdupdate.Name = "btnopdupdate"
         Me.btnopdupdate.Size = New System.Drawing.Size(100, 23)
         Me.btnopdupdate.TabIndex = 1
-        Me.btnopdupdate.Text = "btnopdupdate"
+        Me.btnopdupdate.Text = ""
+        Me.btnopdupdate.Visible = False
         Me.btnopdupdate.UseVisualStyleBackColor = True
         '
         'btnopdnew
@@ -55,6 +56,7 @@ Partial Class regview
         Me.btnopdnew.Size = New System.Drawing.Size(100, 23)
         Me.btnopdnew.TabIndex = 2
         Me.btnopdnew.Text = "btnopdnew"
+        Me.btnopdnew.Visible = False
         Me.btnopdnew.UseVisualStyleBackColor = True
         '
         'lblopdbillno
@@ -64,7 +66,7 @@ Partial Class regview
         Me.lblopdbillno.Name = "lblopdbillno"
         Me.lblopdbillno.Size = New System.Drawing.Size(60, 13)
         Me.lblopdbillno.TabIndex = 3
-        Me.lblopdbillno.Text = "lblopdbillno"
+        Me.lblopdbillno.Text = ""
         '
         'lblpatientno
         '
@@ -73,7 +75,7 @@ Partial Class regview
         Me.lblpatientno.Name = "lblpatientno"
         Me.lblpatientno.Size = New System.Drawing.Size(60, 13)
         Me.lblpatientno.TabIndex = 4
-        Me.lblpatientno.Text = "lblpatientno"
+        Me.lblpatientno.Text = ""
         '
         'lblregnoopd
         '
@@ -82,7 +84,7 @@ Partial Class regview
         Me.lblregnoopd.Name = "lblregnoopd"
         Me.lblregnoopd.Size = New System.Drawing.Size(60, 13)
         Me.lblregnoopd.TabIndex = 5
-        Me.lblregnoopd.Text = "lblregnoopd"
+        Me.lblregnoopd.Text = ""
         '
         'regview
         '

@@ -39,7 +39,7 @@ Partial Class retailpartyfind
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(230, 20)
         Me.Label30.TabIndex = 0
-        Me.Label30.Text = "Label30"
+        Me.Label30.Text = ""
         Me.Label30.AutoSize = False
         '
         'lbl21txtaddress1

@@ -192,6 +192,7 @@ Partial Class salebillprint
         Me.Label16.Size = New System.Drawing.Size(155, 24)
         Me.Label16.TabIndex = 0
         Me.Label16.Text = "Label16"
+        Me.Label16.Visible = False
         '
         'Label33
         '
@@ -199,7 +200,7 @@ Partial Class salebillprint
         Me.Label33.Name = "Label33"
         Me.Label33.Size = New System.Drawing.Size(155, 24)
         Me.Label33.TabIndex = 1
-        Me.Label33.Text = "Label33"
+        Me.Label33.Text = ""
         '
         'Label64
         '
@@ -208,6 +209,7 @@ Partial Class salebillprint
         Me.Label64.Size = New System.Drawing.Size(155, 24)
         Me.Label64.TabIndex = 2
         Me.Label64.Text = "Label64"
+        Me.Label64.Visible = False
         '
         'lblreturnamt
         '
@@ -215,7 +217,7 @@ Partial Class salebillprint
         Me.lblreturnamt.Name = "lblreturnamt"
         Me.lblreturnamt.Size = New System.Drawing.Size(155, 24)
         Me.lblreturnamt.TabIndex = 3
-        Me.lblreturnamt.Text = "Returnamt"
+        Me.lblreturnamt.Text = ""
         '
         'lbl21cmbinvtype
         '
@@ -1154,7 +1156,7 @@ Partial Class salebillprint
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 77
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Edit Contact"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'CheckBox1rounded
@@ -1412,7 +1414,7 @@ Partial Class salebillprint
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 106
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox3
         '
@@ -1421,7 +1423,7 @@ Partial Class salebillprint
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 107
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = ""
         '
         'GroupBox4
         '

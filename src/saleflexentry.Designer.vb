@@ -136,7 +136,7 @@ Partial Class saleflexentry
         Me.Label64.Name = "Label64"
         Me.Label64.Size = New System.Drawing.Size(230, 20)
         Me.Label64.TabIndex = 2
-        Me.Label64.Text = "Label64"
+        Me.Label64.Text = ""
         Me.Label64.AutoSize = False
         '
         'lbl21txtheight
@@ -623,6 +623,7 @@ Partial Class saleflexentry
         Me.Button1.Size = New System.Drawing.Size(230, 28)
         Me.Button1.TabIndex = 37
         Me.Button1.Text = "Button1"
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Label17
@@ -631,7 +632,7 @@ Partial Class saleflexentry
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(230, 20)
         Me.Label17.TabIndex = 38
-        Me.Label17.Text = "Label17"
+        Me.Label17.Text = ""
         Me.Label17.AutoSize = False
         '
         'Button2
@@ -640,7 +641,7 @@ Partial Class saleflexentry
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(230, 28)
         Me.Button2.TabIndex = 39
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = ""
         Me.Button2.UseVisualStyleBackColor = True
         Me.Button2.Visible = False
         '

@@ -134,6 +134,7 @@ Partial Class salegrennvegreturn
         Me.Label20.Size = New System.Drawing.Size(155, 24)
         Me.Label20.TabIndex = 0
         Me.Label20.Text = "Label20"
+        Me.Label20.Visible = False
         '
         'lbl21TextBox1
         '
@@ -835,7 +836,7 @@ Partial Class salegrennvegreturn
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox3.TabIndex = 50
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "Print"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -844,7 +845,7 @@ Partial Class salegrennvegreturn
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox4.TabIndex = 51
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Freight"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'CheckBox5
@@ -853,7 +854,7 @@ Partial Class salegrennvegreturn
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox5.TabIndex = 52
-        Me.CheckBox5.Text = "CheckBox5"
+        Me.CheckBox5.Text = "Show Stock"
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
         'chkcarring
@@ -953,7 +954,7 @@ Partial Class salegrennvegreturn
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 63
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'DataGridView1
         '

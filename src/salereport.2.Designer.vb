@@ -89,7 +89,7 @@ Partial Class salereport
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(155, 24)
         Me.Label3.TabIndex = 0
-        Me.Label3.Text = "Label3"
+        Me.Label3.Text = ""
         '
         'lblcommissionamt
         '
@@ -97,7 +97,7 @@ Partial Class salereport
         Me.lblcommissionamt.Name = "lblcommissionamt"
         Me.lblcommissionamt.Size = New System.Drawing.Size(155, 24)
         Me.lblcommissionamt.TabIndex = 1
-        Me.lblcommissionamt.Text = "Commissionamt"
+        Me.lblcommissionamt.Text = ""
         '
         'lblcommissionper
         '
@@ -105,7 +105,7 @@ Partial Class salereport
         Me.lblcommissionper.Name = "lblcommissionper"
         Me.lblcommissionper.Size = New System.Drawing.Size(155, 24)
         Me.lblcommissionper.TabIndex = 2
-        Me.lblcommissionper.Text = "Commissionper"
+        Me.lblcommissionper.Text = ""
         '
         'lbltime
         '
@@ -113,7 +113,7 @@ Partial Class salereport
         Me.lbltime.Name = "lbltime"
         Me.lbltime.Size = New System.Drawing.Size(155, 24)
         Me.lbltime.TabIndex = 3
-        Me.lbltime.Text = "Time"
+        Me.lbltime.Text = ""
         '
         'lbluser
         '
@@ -121,7 +121,7 @@ Partial Class salereport
         Me.lbluser.Name = "lbluser"
         Me.lbluser.Size = New System.Drawing.Size(155, 24)
         Me.lbluser.TabIndex = 4
-        Me.lbluser.Text = "User"
+        Me.lbluser.Text = ""
         '
         'TextBox1
         '
@@ -498,7 +498,7 @@ Partial Class salereport
         Me.LinkLabel1.Name = "LinkLabel1"
         Me.LinkLabel1.Size = New System.Drawing.Size(155, 24)
         Me.LinkLabel1.TabIndex = 36
-        Me.LinkLabel1.Text = "Label1"
+        Me.LinkLabel1.Text = "Select Dates"
         '
         'Button1
         '
@@ -586,7 +586,7 @@ Partial Class salereport
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 46
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'GroupBox2
         '
@@ -595,7 +595,7 @@ Partial Class salereport
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 47
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox3
         '
@@ -604,7 +604,7 @@ Partial Class salereport
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 48
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = ""
         '
         'GroupBox4
         '
@@ -613,7 +613,7 @@ Partial Class salereport
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 49
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'datagrideview1itemname
         '

@@ -80,7 +80,7 @@ Partial Class salereportwholsale
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(155, 24)
         Me.Label3.TabIndex = 0
-        Me.Label3.Text = "Label3"
+        Me.Label3.Text = ""
         '
         'TextBox2
         '
@@ -406,6 +406,7 @@ Partial Class salereportwholsale
         Me.CheckBox2.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox2.TabIndex = 26
         Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Visible = False
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'chkerrorhighlight
@@ -432,7 +433,7 @@ Partial Class salereportwholsale
         Me.LinkLabel1.Name = "LinkLabel1"
         Me.LinkLabel1.Size = New System.Drawing.Size(155, 24)
         Me.LinkLabel1.TabIndex = 29
-        Me.LinkLabel1.Text = "Label1"
+        Me.LinkLabel1.Text = "Select Dates"
         '
         'Button2
         '
@@ -502,7 +503,7 @@ Partial Class salereportwholsale
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 37
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'GroupBox2
         '
@@ -511,7 +512,7 @@ Partial Class salereportwholsale
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 38
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox3
         '
@@ -520,7 +521,7 @@ Partial Class salereportwholsale
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 39
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = ""
         '
         'GroupBox4
         '
@@ -529,7 +530,7 @@ Partial Class salereportwholsale
         Me.GroupBox4.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox4.TabIndex = 40
         Me.GroupBox4.TabStop = False
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'datagrideview1itemname
         '

@@ -136,6 +136,7 @@ Partial Class salevegetable
         Me.Label20.Size = New System.Drawing.Size(155, 24)
         Me.Label20.TabIndex = 0
         Me.Label20.Text = "Label20"
+        Me.Label20.Visible = False
         '
         'lbl21TextBox1
         '
@@ -917,6 +918,7 @@ Partial Class salevegetable
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 60
         Me.Button4.Text = "Button4"
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5

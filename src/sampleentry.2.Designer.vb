@@ -607,7 +607,7 @@ Partial Class sampleentry
         Me.lblusermake.Name = "lblusermake"
         Me.lblusermake.Size = New System.Drawing.Size(160, 20)
         Me.lblusermake.TabIndex = 32
-        Me.lblusermake.Text = "Usermake"
+        Me.lblusermake.Text = ""
         '
         'lbl21txttokenno
         '
@@ -629,7 +629,7 @@ Partial Class sampleentry
         Me.Label53.Name = "Label53"
         Me.Label53.Size = New System.Drawing.Size(160, 20)
         Me.Label53.TabIndex = 34
-        Me.Label53.Text = "Label53"
+        Me.Label53.Text = "-"
         '
         'lbl21txtmanualregno
         '
@@ -718,7 +718,7 @@ Partial Class sampleentry
         Me.Label62.Name = "Label62"
         Me.Label62.Size = New System.Drawing.Size(160, 20)
         Me.Label62.TabIndex = 41
-        Me.Label62.Text = "Label62"
+        Me.Label62.Text = ""
         '
         'Label63
         '
@@ -727,6 +727,7 @@ Partial Class sampleentry
         Me.Label63.Size = New System.Drawing.Size(160, 20)
         Me.Label63.TabIndex = 42
         Me.Label63.Text = "Label63"
+        Me.Label63.Visible = False
         '
         'lbl21txtdrdisnew
         '
@@ -1088,7 +1089,7 @@ Partial Class sampleentry
         Me.lblcashexpcted.Name = "lblcashexpcted"
         Me.lblcashexpcted.Size = New System.Drawing.Size(160, 20)
         Me.lblcashexpcted.TabIndex = 74
-        Me.lblcashexpcted.Text = "Cashexpcted"
+        Me.lblcashexpcted.Text = ""
         '
         'lblotherexpected
         '
@@ -1096,7 +1097,7 @@ Partial Class sampleentry
         Me.lblotherexpected.Name = "lblotherexpected"
         Me.lblotherexpected.Size = New System.Drawing.Size(160, 20)
         Me.lblotherexpected.TabIndex = 75
-        Me.lblotherexpected.Text = "Otherexpected"
+        Me.lblotherexpected.Text = ""
         '
         'DataGridView2showsamplentry
         '
@@ -1147,7 +1148,7 @@ Partial Class sampleentry
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(160, 20)
         Me.Label23.TabIndex = 80
-        Me.Label23.Text = "Label23"
+        Me.Label23.Text = ""
         '
         'lbl21DateTimePicker3dob
         '
@@ -1193,7 +1194,7 @@ Partial Class sampleentry
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(160, 20)
         Me.Label19.TabIndex = 84
-        Me.Label19.Text = "Label19"
+        Me.Label19.Text = ""
         '
         'Label24
         '
@@ -1201,7 +1202,7 @@ Partial Class sampleentry
         Me.Label24.Name = "Label24"
         Me.Label24.Size = New System.Drawing.Size(160, 20)
         Me.Label24.TabIndex = 85
-        Me.Label24.Text = "Label24"
+        Me.Label24.Text = ""
         '
         'Label55
         '
@@ -1209,7 +1210,7 @@ Partial Class sampleentry
         Me.Label55.Name = "Label55"
         Me.Label55.Size = New System.Drawing.Size(160, 20)
         Me.Label55.TabIndex = 86
-        Me.Label55.Text = "Label55"
+        Me.Label55.Text = ""
         '
         'Label56
         '
@@ -1217,7 +1218,7 @@ Partial Class sampleentry
         Me.Label56.Name = "Label56"
         Me.Label56.Size = New System.Drawing.Size(160, 20)
         Me.Label56.TabIndex = 87
-        Me.Label56.Text = "Label56"
+        Me.Label56.Text = ""
         '
         'RadioButton1
         '
@@ -1291,7 +1292,7 @@ Partial Class sampleentry
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox4.TabIndex = 94
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'TextBox4
         '
@@ -1307,6 +1308,7 @@ Partial Class sampleentry
         Me.Label47.Size = New System.Drawing.Size(160, 20)
         Me.Label47.TabIndex = 96
         Me.Label47.Text = "Label47"
+        Me.Label47.Visible = False
         '
         'Label50
         '
@@ -1315,6 +1317,7 @@ Partial Class sampleentry
         Me.Label50.Size = New System.Drawing.Size(160, 20)
         Me.Label50.TabIndex = 97
         Me.Label50.Text = "Label50"
+        Me.Label50.Visible = False
         '
         'Label4time
         '
@@ -1322,7 +1325,7 @@ Partial Class sampleentry
         Me.Label4time.Name = "Label4time"
         Me.Label4time.Size = New System.Drawing.Size(160, 20)
         Me.Label4time.TabIndex = 98
-        Me.Label4time.Text = "Label4time"
+        Me.Label4time.Text = ""
         '
         'Column12
         '
@@ -1449,6 +1452,7 @@ Partial Class sampleentry
         Me.CheckBox6.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox6.TabIndex = 100
         Me.CheckBox6.Text = "CheckBox6"
+        Me.CheckBox6.Visible = False
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'TextBox3
@@ -1457,6 +1461,7 @@ Partial Class sampleentry
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(160, 20)
         Me.TextBox3.TabIndex = 101
+        Me.TextBox3.Visible = False
         '
         'Button4
         '
@@ -1465,6 +1470,7 @@ Partial Class sampleentry
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 102
         Me.Button4.Text = "Button4"
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'sampleentry

@@ -485,7 +485,7 @@ Partial Class sampleentryold
         Me.Label4time.Name = "Label4time"
         Me.Label4time.Size = New System.Drawing.Size(160, 20)
         Me.Label4time.TabIndex = 30
-        Me.Label4time.Text = "Label4time"
+        Me.Label4time.Text = ""
         '
         'btndel
         '
@@ -512,6 +512,7 @@ Partial Class sampleentryold
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 33
         Me.Button1.Text = "Button1"
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'lbl21DateTimePicker1
@@ -558,6 +559,7 @@ Partial Class sampleentryold
         Me.RadioButton1.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1.TabIndex = 37
         Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Visible = False
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'RadioButton2

@@ -44,7 +44,7 @@ Partial Class stockreportshort
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(155, 24)
         Me.Label3.TabIndex = 0
-        Me.Label3.Text = "Label3"
+        Me.Label3.Text = ""
         '
         'lblbarcode
         '
@@ -52,7 +52,7 @@ Partial Class stockreportshort
         Me.lblbarcode.Name = "lblbarcode"
         Me.lblbarcode.Size = New System.Drawing.Size(155, 24)
         Me.lblbarcode.TabIndex = 1
-        Me.lblbarcode.Text = "Barcode"
+        Me.lblbarcode.Text = ""
         '
         'lblconvpack
         '
@@ -60,7 +60,7 @@ Partial Class stockreportshort
         Me.lblconvpack.Name = "lblconvpack"
         Me.lblconvpack.Size = New System.Drawing.Size(155, 24)
         Me.lblconvpack.TabIndex = 2
-        Me.lblconvpack.Text = "Convpack"
+        Me.lblconvpack.Text = ""
         '
         'lblgstper
         '
@@ -68,7 +68,7 @@ Partial Class stockreportshort
         Me.lblgstper.Name = "lblgstper"
         Me.lblgstper.Size = New System.Drawing.Size(155, 24)
         Me.lblgstper.TabIndex = 3
-        Me.lblgstper.Text = "Gstper"
+        Me.lblgstper.Text = ""
         '
         'lblhsncode
         '
@@ -76,7 +76,7 @@ Partial Class stockreportshort
         Me.lblhsncode.Name = "lblhsncode"
         Me.lblhsncode.Size = New System.Drawing.Size(155, 24)
         Me.lblhsncode.TabIndex = 4
-        Me.lblhsncode.Text = "Hsncode"
+        Me.lblhsncode.Text = ""
         '
         'lblminqty
         '
@@ -84,7 +84,7 @@ Partial Class stockreportshort
         Me.lblminqty.Name = "lblminqty"
         Me.lblminqty.Size = New System.Drawing.Size(155, 24)
         Me.lblminqty.TabIndex = 5
-        Me.lblminqty.Text = "Minqty"
+        Me.lblminqty.Text = ""
         '
         'lblmrprate
         '
@@ -92,7 +92,7 @@ Partial Class stockreportshort
         Me.lblmrprate.Name = "lblmrprate"
         Me.lblmrprate.Size = New System.Drawing.Size(155, 24)
         Me.lblmrprate.TabIndex = 6
-        Me.lblmrprate.Text = "Mrprate"
+        Me.lblmrprate.Text = ""
         '
         'lblperbox
         '
@@ -100,7 +100,7 @@ Partial Class stockreportshort
         Me.lblperbox.Name = "lblperbox"
         Me.lblperbox.Size = New System.Drawing.Size(155, 24)
         Me.lblperbox.TabIndex = 7
-        Me.lblperbox.Text = "Perbox"
+        Me.lblperbox.Text = ""
         '
         'lblprofitper
         '
@@ -108,7 +108,7 @@ Partial Class stockreportshort
         Me.lblprofitper.Name = "lblprofitper"
         Me.lblprofitper.Size = New System.Drawing.Size(155, 24)
         Me.lblprofitper.TabIndex = 8
-        Me.lblprofitper.Text = "Profitper"
+        Me.lblprofitper.Text = ""
         '
         'lblpurrate
         '
@@ -116,7 +116,7 @@ Partial Class stockreportshort
         Me.lblpurrate.Name = "lblpurrate"
         Me.lblpurrate.Size = New System.Drawing.Size(155, 24)
         Me.lblpurrate.TabIndex = 9
-        Me.lblpurrate.Text = "Purrate"
+        Me.lblpurrate.Text = ""
         '
         'lblrackno
         '
@@ -124,7 +124,7 @@ Partial Class stockreportshort
         Me.lblrackno.Name = "lblrackno"
         Me.lblrackno.Size = New System.Drawing.Size(155, 24)
         Me.lblrackno.TabIndex = 10
-        Me.lblrackno.Text = "Rackno"
+        Me.lblrackno.Text = ""
         '
         'lblsalerate
         '
@@ -132,7 +132,7 @@ Partial Class stockreportshort
         Me.lblsalerate.Name = "lblsalerate"
         Me.lblsalerate.Size = New System.Drawing.Size(155, 24)
         Me.lblsalerate.TabIndex = 11
-        Me.lblsalerate.Text = "Salerate"
+        Me.lblsalerate.Text = ""
         '
         'lblsalt
         '
@@ -140,7 +140,7 @@ Partial Class stockreportshort
         Me.lblsalt.Name = "lblsalt"
         Me.lblsalt.Size = New System.Drawing.Size(155, 24)
         Me.lblsalt.TabIndex = 12
-        Me.lblsalt.Text = "Salt"
+        Me.lblsalt.Text = ""
         '
         'lblscheme
         '
@@ -148,7 +148,7 @@ Partial Class stockreportshort
         Me.lblscheme.Name = "lblscheme"
         Me.lblscheme.Size = New System.Drawing.Size(155, 24)
         Me.lblscheme.TabIndex = 13
-        Me.lblscheme.Text = "Scheme"
+        Me.lblscheme.Text = ""
         '
         'lblsearch
         '
@@ -164,7 +164,7 @@ Partial Class stockreportshort
         Me.lblserialno.Name = "lblserialno"
         Me.lblserialno.Size = New System.Drawing.Size(155, 24)
         Me.lblserialno.TabIndex = 15
-        Me.lblserialno.Text = "Serialno"
+        Me.lblserialno.Text = ""
         '
         'TextBox1
         '
@@ -225,7 +225,8 @@ Partial Class stockreportshort
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(155, 24)
         Me.Button10.TabIndex = 21
-        Me.Button10.Text = "Button10"
+        Me.Button10.Text = ""
+        Me.Button10.Visible = False
         Me.Button10.UseVisualStyleBackColor = True
         '
         'GroupBox3
@@ -235,7 +236,7 @@ Partial Class stockreportshort
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 22
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = ""
         '
         'DataGridView1productlist
         '

@@ -32,7 +32,7 @@ Partial Class stockreportshortwhoerp2025
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(155, 24)
         Me.Label5.TabIndex = 0
-        Me.Label5.Text = "Label5"
+        Me.Label5.Text = ""
         '
         'lblqtydata
         '
@@ -40,7 +40,7 @@ Partial Class stockreportshortwhoerp2025
         Me.lblqtydata.Name = "lblqtydata"
         Me.lblqtydata.Size = New System.Drawing.Size(155, 24)
         Me.lblqtydata.TabIndex = 1
-        Me.lblqtydata.Text = "Qtydata"
+        Me.lblqtydata.Text = ""
         '
         'TextBox1
         '
@@ -87,7 +87,7 @@ Partial Class stockreportshortwhoerp2025
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 6
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'GroupBox2
         '
@@ -98,7 +98,7 @@ Partial Class stockreportshortwhoerp2025
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 7
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'lblhsncode
         '
@@ -106,7 +106,7 @@ Partial Class stockreportshortwhoerp2025
         Me.lblhsncode.Name = "lblhsncode"
         Me.lblhsncode.Size = New System.Drawing.Size(143, 20)
         Me.lblhsncode.TabIndex = 0
-        Me.lblhsncode.Text = "Hsncode"
+        Me.lblhsncode.Text = ""
         '
         'lblgstper
         '
@@ -114,7 +114,7 @@ Partial Class stockreportshortwhoerp2025
         Me.lblgstper.Name = "lblgstper"
         Me.lblgstper.Size = New System.Drawing.Size(143, 20)
         Me.lblgstper.TabIndex = 1
-        Me.lblgstper.Text = "Gstper"
+        Me.lblgstper.Text = ""
         '
         'DataGridView1itemlist
         '

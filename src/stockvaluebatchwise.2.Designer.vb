@@ -66,6 +66,7 @@ Partial Class stockvaluebatchwise
         Me.Label42.Size = New System.Drawing.Size(155, 24)
         Me.Label42.TabIndex = 0
         Me.Label42.Text = "Label42"
+        Me.Label42.Visible = False
         '
         'Label46
         '
@@ -73,7 +74,7 @@ Partial Class stockvaluebatchwise
         Me.Label46.Name = "Label46"
         Me.Label46.Size = New System.Drawing.Size(155, 24)
         Me.Label46.TabIndex = 1
-        Me.Label46.Text = "Label46"
+        Me.Label46.Text = ""
         '
         'Label47
         '
@@ -81,7 +82,7 @@ Partial Class stockvaluebatchwise
         Me.Label47.Name = "Label47"
         Me.Label47.Size = New System.Drawing.Size(155, 24)
         Me.Label47.TabIndex = 2
-        Me.Label47.Text = "Label47"
+        Me.Label47.Text = ""
         '
         'lblbarcode
         '
@@ -90,6 +91,7 @@ Partial Class stockvaluebatchwise
         Me.lblbarcode.Size = New System.Drawing.Size(155, 24)
         Me.lblbarcode.TabIndex = 3
         Me.lblbarcode.Text = "Barcode"
+        Me.lblbarcode.Visible = False
         '
         'lblcompanyname
         '
@@ -98,6 +100,7 @@ Partial Class stockvaluebatchwise
         Me.lblcompanyname.Size = New System.Drawing.Size(155, 24)
         Me.lblcompanyname.TabIndex = 4
         Me.lblcompanyname.Text = "Companyname"
+        Me.lblcompanyname.Visible = False
         '
         'lblconvpack
         '
@@ -106,6 +109,7 @@ Partial Class stockvaluebatchwise
         Me.lblconvpack.Size = New System.Drawing.Size(155, 24)
         Me.lblconvpack.TabIndex = 5
         Me.lblconvpack.Text = "Convpack"
+        Me.lblconvpack.Visible = False
         '
         'lblgstper
         '
@@ -114,6 +118,7 @@ Partial Class stockvaluebatchwise
         Me.lblgstper.Size = New System.Drawing.Size(155, 24)
         Me.lblgstper.TabIndex = 6
         Me.lblgstper.Text = "Gstper"
+        Me.lblgstper.Visible = False
         '
         'lblhsncode
         '
@@ -122,6 +127,7 @@ Partial Class stockvaluebatchwise
         Me.lblhsncode.Size = New System.Drawing.Size(155, 24)
         Me.lblhsncode.TabIndex = 7
         Me.lblhsncode.Text = "Hsncode"
+        Me.lblhsncode.Visible = False
         '
         'lblmrp
         '
@@ -130,6 +136,7 @@ Partial Class stockvaluebatchwise
         Me.lblmrp.Size = New System.Drawing.Size(155, 24)
         Me.lblmrp.TabIndex = 8
         Me.lblmrp.Text = "Mrp"
+        Me.lblmrp.Visible = False
         '
         'lblmrpstock
         '
@@ -137,7 +144,7 @@ Partial Class stockvaluebatchwise
         Me.lblmrpstock.Name = "lblmrpstock"
         Me.lblmrpstock.Size = New System.Drawing.Size(155, 24)
         Me.lblmrpstock.TabIndex = 9
-        Me.lblmrpstock.Text = "Mrpstock"
+        Me.lblmrpstock.Text = ""
         '
         'lblperbox
         '
@@ -146,6 +153,7 @@ Partial Class stockvaluebatchwise
         Me.lblperbox.Size = New System.Drawing.Size(155, 24)
         Me.lblperbox.TabIndex = 10
         Me.lblperbox.Text = "Perbox"
+        Me.lblperbox.Visible = False
         '
         'lblprofitper
         '
@@ -154,6 +162,7 @@ Partial Class stockvaluebatchwise
         Me.lblprofitper.Size = New System.Drawing.Size(155, 24)
         Me.lblprofitper.TabIndex = 11
         Me.lblprofitper.Text = "Profitper"
+        Me.lblprofitper.Visible = False
         '
         'lblpurrate
         '
@@ -169,7 +178,7 @@ Partial Class stockvaluebatchwise
         Me.lblpurstock.Name = "lblpurstock"
         Me.lblpurstock.Size = New System.Drawing.Size(155, 24)
         Me.lblpurstock.TabIndex = 13
-        Me.lblpurstock.Text = "Purstock"
+        Me.lblpurstock.Text = ""
         '
         'lblqtyloose
         '
@@ -178,6 +187,7 @@ Partial Class stockvaluebatchwise
         Me.lblqtyloose.Size = New System.Drawing.Size(155, 24)
         Me.lblqtyloose.TabIndex = 14
         Me.lblqtyloose.Text = "Qtyloose"
+        Me.lblqtyloose.Visible = False
         '
         'lblrackno
         '
@@ -186,6 +196,7 @@ Partial Class stockvaluebatchwise
         Me.lblrackno.Size = New System.Drawing.Size(155, 24)
         Me.lblrackno.TabIndex = 15
         Me.lblrackno.Text = "Rackno"
+        Me.lblrackno.Visible = False
         '
         'lblsalerate
         '
@@ -201,7 +212,7 @@ Partial Class stockvaluebatchwise
         Me.lblsalestock.Name = "lblsalestock"
         Me.lblsalestock.Size = New System.Drawing.Size(155, 24)
         Me.lblsalestock.TabIndex = 17
-        Me.lblsalestock.Text = "Salestock"
+        Me.lblsalestock.Text = ""
         '
         'lblsalt
         '
@@ -210,6 +221,7 @@ Partial Class stockvaluebatchwise
         Me.lblsalt.Size = New System.Drawing.Size(155, 24)
         Me.lblsalt.TabIndex = 18
         Me.lblsalt.Text = "Salt"
+        Me.lblsalt.Visible = False
         '
         'lblscheme
         '
@@ -218,6 +230,7 @@ Partial Class stockvaluebatchwise
         Me.lblscheme.Size = New System.Drawing.Size(155, 24)
         Me.lblscheme.TabIndex = 19
         Me.lblscheme.Text = "Scheme"
+        Me.lblscheme.Visible = False
         '
         'lbl21lblsearch
         '
@@ -424,7 +437,7 @@ Partial Class stockvaluebatchwise
         Me.GroupBox1.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox1.TabIndex = 38
         Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'GroupBox2
         '
@@ -433,7 +446,7 @@ Partial Class stockvaluebatchwise
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox2.TabIndex = 39
         Me.GroupBox2.TabStop = False
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox3
         '
@@ -442,7 +455,7 @@ Partial Class stockvaluebatchwise
         Me.GroupBox3.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox3.TabIndex = 40
         Me.GroupBox3.TabStop = False
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = ""
         '
         'DataGridView1itemsale
         '

@@ -282,7 +282,7 @@ Partial Class testname
         Me.lbl21txttestname.AutoSize = True
         Me.lbl21txttestname.Location = New System.Drawing.Point(10, 54)
         Me.lbl21txttestname.Name = "lbl21txttestname"
-        Me.lbl21txttestname.Text = "Testname"
+        Me.lbl21txttestname.Text = "New Test Name"
         '
         'txttestname
         '
@@ -311,7 +311,7 @@ Partial Class testname
         Me.lbl21txttestid.AutoSize = True
         Me.lbl21txttestid.Location = New System.Drawing.Point(350, 54)
         Me.lbl21txttestid.Name = "lbl21txttestid"
-        Me.lbl21txttestid.Text = "Test Id"
+        Me.lbl21txttestid.Text = "New Test Id"
         '
         'txttestid
         '
@@ -335,7 +335,7 @@ Partial Class testname
         Me.lbl21txttestnameedit.AutoSize = True
         Me.lbl21txttestnameedit.Location = New System.Drawing.Point(520, 54)
         Me.lbl21txttestnameedit.Name = "lbl21txttestnameedit"
-        Me.lbl21txttestnameedit.Text = "Testname"
+        Me.lbl21txttestnameedit.Text = "Edited Test Name"
         '
         'txttestnameedit
         '
@@ -349,7 +349,7 @@ Partial Class testname
         Me.lbl21cmbtestnameedit.AutoSize = True
         Me.lbl21cmbtestnameedit.Location = New System.Drawing.Point(690, 54)
         Me.lbl21cmbtestnameedit.Name = "lbl21cmbtestnameedit"
-        Me.lbl21cmbtestnameedit.Text = "Testname"
+        Me.lbl21cmbtestnameedit.Text = "Test to Edit"
         '
         'cmbtestnameedit
         '
@@ -454,7 +454,7 @@ Partial Class testname
         Me.lbl21txttestidedit.AutoSize = True
         Me.lbl21txttestidedit.Location = New System.Drawing.Point(10, 144)
         Me.lbl21txttestidedit.Name = "lbl21txttestidedit"
-        Me.lbl21txttestidedit.Text = "Test Id"
+        Me.lbl21txttestidedit.Text = "Edit Test Id"
         '
         'txttestidedit
         '
@@ -469,7 +469,7 @@ Partial Class testname
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(160, 20)
         Me.Label20.TabIndex = 21
-        Me.Label20.Text = "Label20"
+        Me.Label20.Text = ""
         '
         'Label21
         '
@@ -477,7 +477,7 @@ Partial Class testname
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(160, 20)
         Me.Label21.TabIndex = 22
-        Me.Label21.Text = "Label21"
+        Me.Label21.Text = ""
         '
         'DataGridView1testname
         '
@@ -512,7 +512,7 @@ Partial Class testname
         Me.lbl21cmbtestnamedelete.AutoSize = True
         Me.lbl21cmbtestnamedelete.Location = New System.Drawing.Point(860, 144)
         Me.lbl21cmbtestnamedelete.Name = "lbl21cmbtestnamedelete"
-        Me.lbl21cmbtestnamedelete.Text = "Testname"
+        Me.lbl21cmbtestnamedelete.Text = "Test to Delete"
         '
         'cmbtestnamedelete
         '
@@ -527,7 +527,7 @@ Partial Class testname
         Me.lbl21txtidnodelete.AutoSize = True
         Me.lbl21txtidnodelete.Location = New System.Drawing.Point(10, 189)
         Me.lbl21txtidnodelete.Name = "lbl21txtidnodelete"
-        Me.lbl21txtidnodelete.Text = "Test Id"
+        Me.lbl21txtidnodelete.Text = "Delete Test Id"
         '
         'txtidnodelete
         '
@@ -542,7 +542,7 @@ Partial Class testname
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(160, 20)
         Me.Label7.TabIndex = 28
-        Me.Label7.Text = "Label7"
+        Me.Label7.Text = ""
         '
         'Label8
         '
@@ -550,7 +550,7 @@ Partial Class testname
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(160, 20)
         Me.Label8.TabIndex = 29
-        Me.Label8.Text = "Label8"
+        Me.Label8.Text = ""
         '
         'GroupBox1
         '
@@ -558,7 +558,7 @@ Partial Class testname
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 30
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'GroupBox2
         '
@@ -590,6 +590,7 @@ Partial Class testname
         Me.Label28.Size = New System.Drawing.Size(160, 20)
         Me.Label28.TabIndex = 33
         Me.Label28.Text = "Label28"
+        Me.Label28.Visible = False
         '
         'lbl21cmbtestheadingedit
         '
@@ -669,6 +670,7 @@ Partial Class testname
         Me.Label12.Size = New System.Drawing.Size(160, 20)
         Me.Label12.TabIndex = 41
         Me.Label12.Text = "Label12"
+        Me.Label12.Visible = False
         '
         'TextBox1
         '
@@ -933,7 +935,7 @@ Partial Class testname
         Me.lbl21ComboBox1.AutoSize = True
         Me.lbl21ComboBox1.Location = New System.Drawing.Point(10, 399)
         Me.lbl21ComboBox1.Name = "lbl21ComboBox1"
-        Me.lbl21ComboBox1.Text = "Testname"
+        Me.lbl21ComboBox1.Text = "Parameter Test Name"
         '
         'ComboBox1
         '
@@ -985,7 +987,7 @@ Partial Class testname
         Me.lbl21TextBox9.AutoSize = True
         Me.lbl21TextBox9.Location = New System.Drawing.Point(690, 399)
         Me.lbl21TextBox9.Name = "lbl21TextBox9"
-        Me.lbl21TextBox9.Text = "Test Id"
+        Me.lbl21TextBox9.Text = "Parameter Test Id"
         '
         'TextBox9
         '
@@ -1053,7 +1055,7 @@ Partial Class testname
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(160, 20)
         Me.Label30.TabIndex = 75
-        Me.Label30.Text = "Label30"
+        Me.Label30.Text = ""
         '
         'Label29
         '
@@ -1061,7 +1063,7 @@ Partial Class testname
         Me.Label29.Name = "Label29"
         Me.Label29.Size = New System.Drawing.Size(160, 20)
         Me.Label29.TabIndex = 76
-        Me.Label29.Text = "Label29"
+        Me.Label29.Text = ""
         '
         'Label31
         '
@@ -1069,7 +1071,7 @@ Partial Class testname
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(160, 20)
         Me.Label31.TabIndex = 77
-        Me.Label31.Text = "Label31"
+        Me.Label31.Text = ""
         '
         'Label5
         '
@@ -1077,7 +1079,7 @@ Partial Class testname
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(160, 20)
         Me.Label5.TabIndex = 78
-        Me.Label5.Text = "Label5"
+        Me.Label5.Text = ""
         '
         'Label4
         '
@@ -1085,7 +1087,7 @@ Partial Class testname
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(160, 20)
         Me.Label4.TabIndex = 79
-        Me.Label4.Text = "Label4"
+        Me.Label4.Text = ""
         '
         'CheckBox3
         '
@@ -1394,6 +1396,7 @@ Partial Class testname
         Me.TextBox76.Name = "TextBox76"
         Me.TextBox76.Size = New System.Drawing.Size(160, 20)
         Me.TextBox76.TabIndex = 92
+        Me.TextBox76.Visible = False
         '
         'lbl21cmbnameof
         '
@@ -1432,6 +1435,7 @@ Partial Class testname
         Me.chkzeroparameterprint.Size = New System.Drawing.Size(160, 20)
         Me.chkzeroparameterprint.TabIndex = 95
         Me.chkzeroparameterprint.Text = "Zeroparameterprint"
+        Me.chkzeroparameterprint.Visible = False
         Me.chkzeroparameterprint.UseVisualStyleBackColor = True
         '
         'TabControl1
@@ -1442,6 +1446,7 @@ Partial Class testname
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.Size = New System.Drawing.Size(500, 180)
         Me.TabControl1.TabIndex = 96
+        Me.TabControl1.Visible = False
         '
         'testname
         '

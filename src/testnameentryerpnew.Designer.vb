@@ -33,6 +33,7 @@ Partial Class testnameentryerpnew
         Me.Button3.Size = New System.Drawing.Size(100, 23)
         Me.Button3.TabIndex = 0
         Me.Button3.Text = "Button3"
+        Me.Button3.Visible = False
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -42,6 +43,7 @@ Partial Class testnameentryerpnew
         Me.Button4.Size = New System.Drawing.Size(100, 23)
         Me.Button4.TabIndex = 1
         Me.Button4.Text = "Button4"
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'testnameentryerpnew

@@ -165,6 +165,7 @@ Partial Class testreportentrysingle
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 5
         Me.Button5.Text = "Button5"
+        Me.Button5.Visible = False
         Me.Button5.UseVisualStyleBackColor = True
         '
         'lbl21txtpaidamt
@@ -187,7 +188,7 @@ Partial Class testreportentrysingle
         Me.RadioButton5.Name = "RadioButton5"
         Me.RadioButton5.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton5.TabIndex = 7
-        Me.RadioButton5.Text = "RadioButton5"
+        Me.RadioButton5.Text = "Cash + Other Pay"
         Me.RadioButton5.UseVisualStyleBackColor = True
         '
         'lbl21txtotherpay
@@ -364,7 +365,7 @@ Partial Class testreportentrysingle
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(160, 20)
         Me.Label10.TabIndex = 20
-        Me.Label10.Text = "Label10"
+        Me.Label10.Text = "Date of Birth"
         '
         'TextBox2
         '
@@ -389,7 +390,7 @@ Partial Class testreportentrysingle
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5.TabIndex = 23
-        Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Text = ""
         '
         'btnsave
         '
@@ -421,7 +422,7 @@ Partial Class testreportentrysingle
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(160, 20)
         Me.Label11.TabIndex = 26
-        Me.Label11.Text = "Label11"
+        Me.Label11.Text = "Collection Person"
         '
         'GroupBox6
         '
@@ -429,7 +430,7 @@ Partial Class testreportentrysingle
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6.TabIndex = 27
-        Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Text = ""
         '
         'DataGridView2parameter
         '
@@ -475,7 +476,7 @@ Partial Class testreportentrysingle
         Me.checkbox2.Name = "checkbox2"
         Me.checkbox2.Size = New System.Drawing.Size(160, 20)
         Me.checkbox2.TabIndex = 32
-        Me.checkbox2.Text = "checkbox2"
+        Me.checkbox2.Text = "Search Test Name"
         Me.checkbox2.UseVisualStyleBackColor = True
         '
         'GroupBox7
@@ -484,7 +485,7 @@ Partial Class testreportentrysingle
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7.TabIndex = 33
-        Me.GroupBox7.Text = "GroupBox7"
+        Me.GroupBox7.Text = ""
         '
         'lbl21cmbotherpaytype
         '
@@ -522,7 +523,7 @@ Partial Class testreportentrysingle
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(160, 20)
         Me.Label20.TabIndex = 36
-        Me.Label20.Text = "Label20"
+        Me.Label20.Text = "Collection Center"
         '
         'lbl21cmbpatienttype
         '
@@ -545,7 +546,7 @@ Partial Class testreportentrysingle
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(160, 20)
         Me.Label19.TabIndex = 38
-        Me.Label19.Text = "Label19"
+        Me.Label19.Text = "Patient Type"
         '
         'DataGridView1
         '
@@ -576,7 +577,7 @@ Partial Class testreportentrysingle
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(160, 20)
         Me.Label21.TabIndex = 41
-        Me.Label21.Text = "Label21"
+        Me.Label21.Text = "Search By"
         '
         'ComboBox1
         '
@@ -606,7 +607,7 @@ Partial Class testreportentrysingle
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 44
-        Me.Button6.Text = "Button6"
+        Me.Button6.Text = "Update"
         Me.Button6.UseVisualStyleBackColor = True
         '
         'lbl21lblcollectiontime
@@ -630,7 +631,7 @@ Partial Class testreportentrysingle
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 46
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Auto Collection Time"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'lbl21lblreporttime
@@ -654,7 +655,7 @@ Partial Class testreportentrysingle
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(160, 20)
         Me.Label5.TabIndex = 48
-        Me.Label5.Text = "Label5"
+        Me.Label5.Text = ""
         '
         'lbl21DateTimePicker3receivedate
         '
@@ -692,7 +693,7 @@ Partial Class testreportentrysingle
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(160, 20)
         Me.Label12.TabIndex = 51
-        Me.Label12.Text = "Label12"
+        Me.Label12.Text = "Receive Time"
         '
         'lbl21txtpatientemtail
         '
@@ -714,7 +715,7 @@ Partial Class testreportentrysingle
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(160, 20)
         Me.Label13.TabIndex = 53
-        Me.Label13.Text = "Label13"
+        Me.Label13.Text = "Patient Email"
         '
         'Label34
         '
@@ -722,7 +723,7 @@ Partial Class testreportentrysingle
         Me.Label34.Name = "Label34"
         Me.Label34.Size = New System.Drawing.Size(160, 20)
         Me.Label34.TabIndex = 54
-        Me.Label34.Text = "Label34"
+        Me.Label34.Text = ""
         '
         'Label35
         '
@@ -730,7 +731,7 @@ Partial Class testreportentrysingle
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(160, 20)
         Me.Label35.TabIndex = 55
-        Me.Label35.Text = "Label35"
+        Me.Label35.Text = ""
         '
         'Label23
         '
@@ -739,6 +740,7 @@ Partial Class testreportentrysingle
         Me.Label23.Size = New System.Drawing.Size(160, 20)
         Me.Label23.TabIndex = 56
         Me.Label23.Text = "Label23"
+        Me.Label23.Visible = False
         '
         'RadioButton3
         '

@@ -127,7 +127,7 @@ Partial Class testreportfindingsingle
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(160, 20)
         Me.Label18.TabIndex = 1
-        Me.Label18.Text = "Label18"
+        Me.Label18.Text = ""
         '
         'lbl21txttestidno
         '
@@ -190,7 +190,7 @@ Partial Class testreportfindingsingle
         Me.lblusermake.Name = "lblusermake"
         Me.lblusermake.Size = New System.Drawing.Size(160, 20)
         Me.lblusermake.TabIndex = 7
-        Me.lblusermake.Text = "Usermake"
+        Me.lblusermake.Text = ""
         '
         'Button5
         '
@@ -207,7 +207,7 @@ Partial Class testreportfindingsingle
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 9
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'lbl21txtreportdate
         '
@@ -422,7 +422,7 @@ Partial Class testreportfindingsingle
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox3.TabIndex = 26
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = ""
         '
         'chkupdate
         '
@@ -574,7 +574,7 @@ Partial Class testreportfindingsingle
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6.TabIndex = 40
-        Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Text = ""
         '
         'CheckBox2
         '
@@ -647,7 +647,7 @@ Partial Class testreportfindingsingle
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7.TabIndex = 48
-        Me.GroupBox7.Text = "GroupBox7"
+        Me.GroupBox7.Text = ""
         '
         'RichTextBox2
         '
@@ -669,7 +669,7 @@ Partial Class testreportfindingsingle
         Me.checktoactivehbper.Name = "checktoactivehbper"
         Me.checktoactivehbper.Size = New System.Drawing.Size(160, 20)
         Me.checktoactivehbper.TabIndex = 51
-        Me.checktoactivehbper.Text = "checktoactivehbper"
+        Me.checktoactivehbper.Text = "Hb % from Haemoglobin"
         Me.checktoactivehbper.UseVisualStyleBackColor = True
         '
         'chkonebyoneprint
@@ -753,7 +753,7 @@ Partial Class testreportfindingsingle
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 58
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "2nd Copy"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'Label11
@@ -762,7 +762,7 @@ Partial Class testreportfindingsingle
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(160, 20)
         Me.Label11.TabIndex = 59
-        Me.Label11.Text = "Label11"
+        Me.Label11.Text = ""
         '
         'CheckBox4
         '
@@ -780,6 +780,7 @@ Partial Class testreportfindingsingle
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 61
         Me.Button8.Text = "Button8"
+        Me.Button8.Visible = False
         Me.Button8.UseVisualStyleBackColor = True
         '
         'CheckBox6
@@ -789,6 +790,7 @@ Partial Class testreportfindingsingle
         Me.CheckBox6.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox6.TabIndex = 62
         Me.CheckBox6.Text = "CheckBox6"
+        Me.CheckBox6.Visible = False
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'RadioButton1
@@ -798,6 +800,7 @@ Partial Class testreportfindingsingle
         Me.RadioButton1.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1.TabIndex = 63
         Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Visible = False
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'RadioButton3
@@ -807,6 +810,7 @@ Partial Class testreportfindingsingle
         Me.RadioButton3.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton3.TabIndex = 64
         Me.RadioButton3.Text = "RadioButton3"
+        Me.RadioButton3.Visible = False
         Me.RadioButton3.UseVisualStyleBackColor = True
         '
         'DataGridView1
@@ -843,6 +847,7 @@ Partial Class testreportfindingsingle
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 68
         Me.Button2.Text = "Button2"
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'testreportfindingsingle

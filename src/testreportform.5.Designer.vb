@@ -399,7 +399,7 @@ Partial Class testreportform
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 1
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'lblasc1
         '
@@ -423,7 +423,7 @@ Partial Class testreportform
         Me.lblnormal1.Name = "lblnormal1"
         Me.lblnormal1.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal1.TabIndex = 4
-        Me.lblnormal1.Text = "Normal1"
+        Me.lblnormal1.Text = ""
         '
         'GroupBox2
         '
@@ -431,7 +431,7 @@ Partial Class testreportform
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 5
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'lblasc2
         '
@@ -447,7 +447,7 @@ Partial Class testreportform
         Me.lblnormal2.Name = "lblnormal2"
         Me.lblnormal2.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal2.TabIndex = 7
-        Me.lblnormal2.Text = "Normal2"
+        Me.lblnormal2.Text = ""
         '
         'lblp2
         '
@@ -463,7 +463,7 @@ Partial Class testreportform
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox3.TabIndex = 9
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = ""
         '
         'lblasc3
         '
@@ -479,7 +479,7 @@ Partial Class testreportform
         Me.lblnormal3.Name = "lblnormal3"
         Me.lblnormal3.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal3.TabIndex = 11
-        Me.lblnormal3.Text = "Normal3"
+        Me.lblnormal3.Text = ""
         '
         'lblp3
         '
@@ -495,7 +495,7 @@ Partial Class testreportform
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox4.TabIndex = 13
-        Me.GroupBox4.Text = "GroupBox4"
+        Me.GroupBox4.Text = ""
         '
         'lblasc4
         '
@@ -511,7 +511,7 @@ Partial Class testreportform
         Me.lblnormal4.Name = "lblnormal4"
         Me.lblnormal4.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal4.TabIndex = 15
-        Me.lblnormal4.Text = "Normal4"
+        Me.lblnormal4.Text = ""
         '
         'lblp4
         '
@@ -527,7 +527,7 @@ Partial Class testreportform
         Me.GroupBox8.Name = "GroupBox8"
         Me.GroupBox8.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox8.TabIndex = 17
-        Me.GroupBox8.Text = "GroupBox8"
+        Me.GroupBox8.Text = ""
         '
         'lblasc8
         '
@@ -543,7 +543,7 @@ Partial Class testreportform
         Me.lblnormal8.Name = "lblnormal8"
         Me.lblnormal8.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal8.TabIndex = 19
-        Me.lblnormal8.Text = "Normal8"
+        Me.lblnormal8.Text = ""
         '
         'lblp8
         '
@@ -559,7 +559,7 @@ Partial Class testreportform
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7.TabIndex = 21
-        Me.GroupBox7.Text = "GroupBox7"
+        Me.GroupBox7.Text = ""
         '
         'lblasc7
         '
@@ -575,7 +575,7 @@ Partial Class testreportform
         Me.lblnormal7.Name = "lblnormal7"
         Me.lblnormal7.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal7.TabIndex = 23
-        Me.lblnormal7.Text = "Normal7"
+        Me.lblnormal7.Text = ""
         '
         'lblp7
         '
@@ -591,7 +591,7 @@ Partial Class testreportform
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6.TabIndex = 25
-        Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Text = ""
         '
         'lblasc6
         '
@@ -607,7 +607,7 @@ Partial Class testreportform
         Me.lblnormal6.Name = "lblnormal6"
         Me.lblnormal6.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal6.TabIndex = 27
-        Me.lblnormal6.Text = "Normal6"
+        Me.lblnormal6.Text = ""
         '
         'lblp6
         '
@@ -623,7 +623,7 @@ Partial Class testreportform
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5.TabIndex = 29
-        Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Text = ""
         '
         'lblasc5
         '
@@ -639,7 +639,7 @@ Partial Class testreportform
         Me.lblnormal5.Name = "lblnormal5"
         Me.lblnormal5.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal5.TabIndex = 31
-        Me.lblnormal5.Text = "Normal5"
+        Me.lblnormal5.Text = ""
         '
         'lblp5
         '
@@ -655,7 +655,7 @@ Partial Class testreportform
         Me.GroupBox1616.Name = "GroupBox1616"
         Me.GroupBox1616.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1616.TabIndex = 33
-        Me.GroupBox1616.Text = "GroupBox1616"
+        Me.GroupBox1616.Text = ""
         '
         'lblasc16
         '
@@ -671,7 +671,7 @@ Partial Class testreportform
         Me.lblnormal16.Name = "lblnormal16"
         Me.lblnormal16.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal16.TabIndex = 35
-        Me.lblnormal16.Text = "Normal16"
+        Me.lblnormal16.Text = ""
         '
         'lblp16
         '
@@ -687,7 +687,7 @@ Partial Class testreportform
         Me.GroupBox12.Name = "GroupBox12"
         Me.GroupBox12.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox12.TabIndex = 37
-        Me.GroupBox12.Text = "GroupBox12"
+        Me.GroupBox12.Text = ""
         '
         'lbl12
         '
@@ -703,7 +703,7 @@ Partial Class testreportform
         Me.lblnormal12.Name = "lblnormal12"
         Me.lblnormal12.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal12.TabIndex = 39
-        Me.lblnormal12.Text = "Normal12"
+        Me.lblnormal12.Text = ""
         '
         'lblp12
         '
@@ -719,7 +719,7 @@ Partial Class testreportform
         Me.GroupBox1515.Name = "GroupBox1515"
         Me.GroupBox1515.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1515.TabIndex = 41
-        Me.GroupBox1515.Text = "GroupBox1515"
+        Me.GroupBox1515.Text = ""
         '
         'lblasc15
         '
@@ -735,7 +735,7 @@ Partial Class testreportform
         Me.lblnormal15.Name = "lblnormal15"
         Me.lblnormal15.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal15.TabIndex = 43
-        Me.lblnormal15.Text = "Normal15"
+        Me.lblnormal15.Text = ""
         '
         'lblp15
         '
@@ -751,7 +751,7 @@ Partial Class testreportform
         Me.GroupBox1111.Name = "GroupBox1111"
         Me.GroupBox1111.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1111.TabIndex = 45
-        Me.GroupBox1111.Text = "GroupBox1111"
+        Me.GroupBox1111.Text = ""
         '
         'lblasc11
         '
@@ -767,7 +767,7 @@ Partial Class testreportform
         Me.lblnormal11.Name = "lblnormal11"
         Me.lblnormal11.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal11.TabIndex = 47
-        Me.lblnormal11.Text = "Normal11"
+        Me.lblnormal11.Text = ""
         '
         'lblp11
         '
@@ -783,7 +783,7 @@ Partial Class testreportform
         Me.GroupBox1414.Name = "GroupBox1414"
         Me.GroupBox1414.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1414.TabIndex = 49
-        Me.GroupBox1414.Text = "GroupBox1414"
+        Me.GroupBox1414.Text = ""
         '
         'lblasc14
         '
@@ -799,7 +799,7 @@ Partial Class testreportform
         Me.lblnormal14.Name = "lblnormal14"
         Me.lblnormal14.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal14.TabIndex = 51
-        Me.lblnormal14.Text = "Normal14"
+        Me.lblnormal14.Text = ""
         '
         'lblp14
         '
@@ -815,7 +815,7 @@ Partial Class testreportform
         Me.GroupBox1010.Name = "GroupBox1010"
         Me.GroupBox1010.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1010.TabIndex = 53
-        Me.GroupBox1010.Text = "GroupBox1010"
+        Me.GroupBox1010.Text = ""
         '
         'lblasc10
         '
@@ -831,7 +831,7 @@ Partial Class testreportform
         Me.lblnormal10.Name = "lblnormal10"
         Me.lblnormal10.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal10.TabIndex = 55
-        Me.lblnormal10.Text = "Normal10"
+        Me.lblnormal10.Text = ""
         '
         'lblp10
         '
@@ -847,7 +847,7 @@ Partial Class testreportform
         Me.GroupBox1313.Name = "GroupBox1313"
         Me.GroupBox1313.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1313.TabIndex = 57
-        Me.GroupBox1313.Text = "GroupBox1313"
+        Me.GroupBox1313.Text = ""
         '
         'lbl13
         '
@@ -863,7 +863,7 @@ Partial Class testreportform
         Me.lblnormal13.Name = "lblnormal13"
         Me.lblnormal13.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal13.TabIndex = 59
-        Me.lblnormal13.Text = "Normal13"
+        Me.lblnormal13.Text = ""
         '
         'lblp13
         '
@@ -879,7 +879,7 @@ Partial Class testreportform
         Me.GroupBox99.Name = "GroupBox99"
         Me.GroupBox99.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox99.TabIndex = 61
-        Me.GroupBox99.Text = "GroupBox99"
+        Me.GroupBox99.Text = ""
         '
         'lblasc9
         '
@@ -895,7 +895,7 @@ Partial Class testreportform
         Me.lblnormal9.Name = "lblnormal9"
         Me.lblnormal9.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal9.TabIndex = 63
-        Me.lblnormal9.Text = "Normal9"
+        Me.lblnormal9.Text = ""
         '
         'lblp9
         '
@@ -911,7 +911,7 @@ Partial Class testreportform
         Me.GroupBox17.Name = "GroupBox17"
         Me.GroupBox17.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox17.TabIndex = 65
-        Me.GroupBox17.Text = "GroupBox17"
+        Me.GroupBox17.Text = ""
         '
         'lblasc17
         '
@@ -927,7 +927,7 @@ Partial Class testreportform
         Me.lblnormal17.Name = "lblnormal17"
         Me.lblnormal17.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal17.TabIndex = 67
-        Me.lblnormal17.Text = "Normal17"
+        Me.lblnormal17.Text = ""
         '
         'lblp17
         '
@@ -943,7 +943,7 @@ Partial Class testreportform
         Me.GroupBox18.Name = "GroupBox18"
         Me.GroupBox18.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox18.TabIndex = 69
-        Me.GroupBox18.Text = "GroupBox18"
+        Me.GroupBox18.Text = ""
         '
         'lblasc18
         '
@@ -959,7 +959,7 @@ Partial Class testreportform
         Me.lblnormal18.Name = "lblnormal18"
         Me.lblnormal18.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal18.TabIndex = 71
-        Me.lblnormal18.Text = "Normal18"
+        Me.lblnormal18.Text = ""
         '
         'lblp18
         '
@@ -975,7 +975,7 @@ Partial Class testreportform
         Me.GroupBox19.Name = "GroupBox19"
         Me.GroupBox19.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox19.TabIndex = 73
-        Me.GroupBox19.Text = "GroupBox19"
+        Me.GroupBox19.Text = ""
         '
         'lblasc19
         '
@@ -991,7 +991,7 @@ Partial Class testreportform
         Me.lblnormal19.Name = "lblnormal19"
         Me.lblnormal19.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal19.TabIndex = 75
-        Me.lblnormal19.Text = "Normal19"
+        Me.lblnormal19.Text = ""
         '
         'lblp19
         '
@@ -1007,7 +1007,7 @@ Partial Class testreportform
         Me.GroupBox20.Name = "GroupBox20"
         Me.GroupBox20.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox20.TabIndex = 77
-        Me.GroupBox20.Text = "GroupBox20"
+        Me.GroupBox20.Text = ""
         '
         'lblasc20
         '
@@ -1023,7 +1023,7 @@ Partial Class testreportform
         Me.lblnormal20.Name = "lblnormal20"
         Me.lblnormal20.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal20.TabIndex = 79
-        Me.lblnormal20.Text = "Normal20"
+        Me.lblnormal20.Text = ""
         '
         'lblp20
         '
@@ -1039,7 +1039,7 @@ Partial Class testreportform
         Me.GroupBox21.Name = "GroupBox21"
         Me.GroupBox21.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox21.TabIndex = 81
-        Me.GroupBox21.Text = "GroupBox21"
+        Me.GroupBox21.Text = ""
         '
         'lblasc21
         '
@@ -1055,7 +1055,7 @@ Partial Class testreportform
         Me.lblnormal21.Name = "lblnormal21"
         Me.lblnormal21.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal21.TabIndex = 83
-        Me.lblnormal21.Text = "Normal21"
+        Me.lblnormal21.Text = ""
         '
         'lblp21
         '
@@ -1071,7 +1071,7 @@ Partial Class testreportform
         Me.GroupBox22.Name = "GroupBox22"
         Me.GroupBox22.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox22.TabIndex = 85
-        Me.GroupBox22.Text = "GroupBox22"
+        Me.GroupBox22.Text = ""
         '
         'lblasc22
         '
@@ -1087,7 +1087,7 @@ Partial Class testreportform
         Me.lblnormal22.Name = "lblnormal22"
         Me.lblnormal22.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal22.TabIndex = 87
-        Me.lblnormal22.Text = "Normal22"
+        Me.lblnormal22.Text = ""
         '
         'lblp22
         '
@@ -1103,7 +1103,7 @@ Partial Class testreportform
         Me.GroupBox23.Name = "GroupBox23"
         Me.GroupBox23.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox23.TabIndex = 89
-        Me.GroupBox23.Text = "GroupBox23"
+        Me.GroupBox23.Text = ""
         '
         'lblasc23
         '
@@ -1119,7 +1119,7 @@ Partial Class testreportform
         Me.lblnormal23.Name = "lblnormal23"
         Me.lblnormal23.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal23.TabIndex = 91
-        Me.lblnormal23.Text = "Normal23"
+        Me.lblnormal23.Text = ""
         '
         'lblp23
         '
@@ -1135,7 +1135,7 @@ Partial Class testreportform
         Me.GroupBox24.Name = "GroupBox24"
         Me.GroupBox24.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox24.TabIndex = 93
-        Me.GroupBox24.Text = "GroupBox24"
+        Me.GroupBox24.Text = ""
         '
         'lblasc24
         '
@@ -1151,7 +1151,7 @@ Partial Class testreportform
         Me.lblnormal24.Name = "lblnormal24"
         Me.lblnormal24.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal24.TabIndex = 95
-        Me.lblnormal24.Text = "Normal24"
+        Me.lblnormal24.Text = ""
         '
         'lblp24
         '
@@ -1167,7 +1167,7 @@ Partial Class testreportform
         Me.GroupBox25.Name = "GroupBox25"
         Me.GroupBox25.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox25.TabIndex = 97
-        Me.GroupBox25.Text = "GroupBox25"
+        Me.GroupBox25.Text = ""
         '
         'lblasc25
         '
@@ -1183,7 +1183,7 @@ Partial Class testreportform
         Me.lblnormal25.Name = "lblnormal25"
         Me.lblnormal25.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal25.TabIndex = 99
-        Me.lblnormal25.Text = "Normal25"
+        Me.lblnormal25.Text = ""
         '
         'lblp25
         '
@@ -1199,7 +1199,7 @@ Partial Class testreportform
         Me.GroupBox26.Name = "GroupBox26"
         Me.GroupBox26.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox26.TabIndex = 101
-        Me.GroupBox26.Text = "GroupBox26"
+        Me.GroupBox26.Text = ""
         '
         'lblasc26
         '
@@ -1215,7 +1215,7 @@ Partial Class testreportform
         Me.lblnormal26.Name = "lblnormal26"
         Me.lblnormal26.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal26.TabIndex = 103
-        Me.lblnormal26.Text = "Normal26"
+        Me.lblnormal26.Text = ""
         '
         'lblp26
         '
@@ -1231,7 +1231,7 @@ Partial Class testreportform
         Me.GroupBox27.Name = "GroupBox27"
         Me.GroupBox27.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox27.TabIndex = 105
-        Me.GroupBox27.Text = "GroupBox27"
+        Me.GroupBox27.Text = ""
         '
         'lblasc27
         '
@@ -1247,7 +1247,7 @@ Partial Class testreportform
         Me.lblnormal27.Name = "lblnormal27"
         Me.lblnormal27.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal27.TabIndex = 107
-        Me.lblnormal27.Text = "Normal27"
+        Me.lblnormal27.Text = ""
         '
         'lblp27
         '
@@ -1263,7 +1263,7 @@ Partial Class testreportform
         Me.GroupBox28.Name = "GroupBox28"
         Me.GroupBox28.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox28.TabIndex = 109
-        Me.GroupBox28.Text = "GroupBox28"
+        Me.GroupBox28.Text = ""
         '
         'lblasc28
         '
@@ -1279,7 +1279,7 @@ Partial Class testreportform
         Me.lblnormal28.Name = "lblnormal28"
         Me.lblnormal28.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal28.TabIndex = 111
-        Me.lblnormal28.Text = "Normal28"
+        Me.lblnormal28.Text = ""
         '
         'lblp28
         '
@@ -1295,7 +1295,7 @@ Partial Class testreportform
         Me.GroupBox29.Name = "GroupBox29"
         Me.GroupBox29.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox29.TabIndex = 113
-        Me.GroupBox29.Text = "GroupBox29"
+        Me.GroupBox29.Text = ""
         '
         'lblasc29
         '
@@ -1311,7 +1311,7 @@ Partial Class testreportform
         Me.lblnormal29.Name = "lblnormal29"
         Me.lblnormal29.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal29.TabIndex = 115
-        Me.lblnormal29.Text = "Normal29"
+        Me.lblnormal29.Text = ""
         '
         'lblp29
         '
@@ -1327,7 +1327,7 @@ Partial Class testreportform
         Me.GroupBox30.Name = "GroupBox30"
         Me.GroupBox30.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox30.TabIndex = 117
-        Me.GroupBox30.Text = "GroupBox30"
+        Me.GroupBox30.Text = ""
         '
         'lblasc30
         '
@@ -1343,7 +1343,7 @@ Partial Class testreportform
         Me.lblnormal30.Name = "lblnormal30"
         Me.lblnormal30.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal30.TabIndex = 119
-        Me.lblnormal30.Text = "Normal30"
+        Me.lblnormal30.Text = ""
         '
         'lblp30
         '
@@ -1359,7 +1359,7 @@ Partial Class testreportform
         Me.GroupBox31.Name = "GroupBox31"
         Me.GroupBox31.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox31.TabIndex = 121
-        Me.GroupBox31.Text = "GroupBox31"
+        Me.GroupBox31.Text = ""
         '
         'lblasc31
         '
@@ -1375,7 +1375,7 @@ Partial Class testreportform
         Me.lblnormal31.Name = "lblnormal31"
         Me.lblnormal31.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal31.TabIndex = 123
-        Me.lblnormal31.Text = "Normal31"
+        Me.lblnormal31.Text = ""
         '
         'lblp31
         '
@@ -1391,7 +1391,7 @@ Partial Class testreportform
         Me.GroupBox32.Name = "GroupBox32"
         Me.GroupBox32.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox32.TabIndex = 125
-        Me.GroupBox32.Text = "GroupBox32"
+        Me.GroupBox32.Text = ""
         '
         'lblasc32
         '
@@ -1407,7 +1407,7 @@ Partial Class testreportform
         Me.lblnormal32.Name = "lblnormal32"
         Me.lblnormal32.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal32.TabIndex = 127
-        Me.lblnormal32.Text = "Normal32"
+        Me.lblnormal32.Text = ""
         '
         'lblp32
         '
@@ -1423,7 +1423,7 @@ Partial Class testreportform
         Me.GroupBox33.Name = "GroupBox33"
         Me.GroupBox33.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox33.TabIndex = 129
-        Me.GroupBox33.Text = "GroupBox33"
+        Me.GroupBox33.Text = ""
         '
         'lblasc33
         '
@@ -1439,7 +1439,7 @@ Partial Class testreportform
         Me.lblnormal33.Name = "lblnormal33"
         Me.lblnormal33.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal33.TabIndex = 131
-        Me.lblnormal33.Text = "Normal33"
+        Me.lblnormal33.Text = ""
         '
         'lblp33
         '
@@ -1455,7 +1455,7 @@ Partial Class testreportform
         Me.GroupBox34.Name = "GroupBox34"
         Me.GroupBox34.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox34.TabIndex = 133
-        Me.GroupBox34.Text = "GroupBox34"
+        Me.GroupBox34.Text = ""
         '
         'lblasc34
         '
@@ -1471,7 +1471,7 @@ Partial Class testreportform
         Me.lblnormal34.Name = "lblnormal34"
         Me.lblnormal34.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal34.TabIndex = 135
-        Me.lblnormal34.Text = "Normal34"
+        Me.lblnormal34.Text = ""
         '
         'lblp34
         '
@@ -1487,7 +1487,7 @@ Partial Class testreportform
         Me.GroupBox35.Name = "GroupBox35"
         Me.GroupBox35.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox35.TabIndex = 137
-        Me.GroupBox35.Text = "GroupBox35"
+        Me.GroupBox35.Text = ""
         '
         'lblasc35
         '
@@ -1503,7 +1503,7 @@ Partial Class testreportform
         Me.lblnormal35.Name = "lblnormal35"
         Me.lblnormal35.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal35.TabIndex = 139
-        Me.lblnormal35.Text = "Normal35"
+        Me.lblnormal35.Text = ""
         '
         'lblp35
         '
@@ -1519,7 +1519,7 @@ Partial Class testreportform
         Me.GroupBox36.Name = "GroupBox36"
         Me.GroupBox36.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox36.TabIndex = 141
-        Me.GroupBox36.Text = "GroupBox36"
+        Me.GroupBox36.Text = ""
         '
         'lblasc36
         '
@@ -1535,7 +1535,7 @@ Partial Class testreportform
         Me.lblnormal36.Name = "lblnormal36"
         Me.lblnormal36.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal36.TabIndex = 143
-        Me.lblnormal36.Text = "Normal36"
+        Me.lblnormal36.Text = ""
         '
         'lblp36
         '
@@ -1551,7 +1551,7 @@ Partial Class testreportform
         Me.GroupBox37.Name = "GroupBox37"
         Me.GroupBox37.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox37.TabIndex = 145
-        Me.GroupBox37.Text = "GroupBox37"
+        Me.GroupBox37.Text = ""
         '
         'lblasc37
         '
@@ -1567,7 +1567,7 @@ Partial Class testreportform
         Me.lblnormal37.Name = "lblnormal37"
         Me.lblnormal37.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal37.TabIndex = 147
-        Me.lblnormal37.Text = "Normal37"
+        Me.lblnormal37.Text = ""
         '
         'lblp37
         '
@@ -1583,7 +1583,7 @@ Partial Class testreportform
         Me.GroupBox38.Name = "GroupBox38"
         Me.GroupBox38.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox38.TabIndex = 149
-        Me.GroupBox38.Text = "GroupBox38"
+        Me.GroupBox38.Text = ""
         '
         'lblasc38
         '
@@ -1599,7 +1599,7 @@ Partial Class testreportform
         Me.lblnormal38.Name = "lblnormal38"
         Me.lblnormal38.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal38.TabIndex = 151
-        Me.lblnormal38.Text = "Normal38"
+        Me.lblnormal38.Text = ""
         '
         'lblp38
         '
@@ -1615,7 +1615,7 @@ Partial Class testreportform
         Me.GroupBox39.Name = "GroupBox39"
         Me.GroupBox39.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox39.TabIndex = 153
-        Me.GroupBox39.Text = "GroupBox39"
+        Me.GroupBox39.Text = ""
         '
         'lblasc39
         '
@@ -1631,7 +1631,7 @@ Partial Class testreportform
         Me.lblnormal39.Name = "lblnormal39"
         Me.lblnormal39.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal39.TabIndex = 155
-        Me.lblnormal39.Text = "Normal39"
+        Me.lblnormal39.Text = ""
         '
         'lblp39
         '
@@ -1647,7 +1647,7 @@ Partial Class testreportform
         Me.GroupBox40.Name = "GroupBox40"
         Me.GroupBox40.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox40.TabIndex = 157
-        Me.GroupBox40.Text = "GroupBox40"
+        Me.GroupBox40.Text = ""
         '
         'lblasc40
         '
@@ -1663,7 +1663,7 @@ Partial Class testreportform
         Me.lblnormal40.Name = "lblnormal40"
         Me.lblnormal40.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal40.TabIndex = 159
-        Me.lblnormal40.Text = "Normal40"
+        Me.lblnormal40.Text = ""
         '
         'lblp40
         '
@@ -1679,7 +1679,7 @@ Partial Class testreportform
         Me.GroupBox41.Name = "GroupBox41"
         Me.GroupBox41.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox41.TabIndex = 161
-        Me.GroupBox41.Text = "GroupBox41"
+        Me.GroupBox41.Text = ""
         '
         'lblasc41
         '
@@ -1695,7 +1695,7 @@ Partial Class testreportform
         Me.lblnormal41.Name = "lblnormal41"
         Me.lblnormal41.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal41.TabIndex = 163
-        Me.lblnormal41.Text = "Normal41"
+        Me.lblnormal41.Text = ""
         '
         'lblp41
         '
@@ -1711,7 +1711,7 @@ Partial Class testreportform
         Me.GroupBox42.Name = "GroupBox42"
         Me.GroupBox42.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox42.TabIndex = 165
-        Me.GroupBox42.Text = "GroupBox42"
+        Me.GroupBox42.Text = ""
         '
         'lblasc42
         '
@@ -1727,7 +1727,7 @@ Partial Class testreportform
         Me.lblnormal42.Name = "lblnormal42"
         Me.lblnormal42.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal42.TabIndex = 167
-        Me.lblnormal42.Text = "Normal42"
+        Me.lblnormal42.Text = ""
         '
         'lblp42
         '
@@ -1743,7 +1743,7 @@ Partial Class testreportform
         Me.GroupBox43.Name = "GroupBox43"
         Me.GroupBox43.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox43.TabIndex = 169
-        Me.GroupBox43.Text = "GroupBox43"
+        Me.GroupBox43.Text = ""
         '
         'lblasc43
         '
@@ -1759,7 +1759,7 @@ Partial Class testreportform
         Me.lblnormal43.Name = "lblnormal43"
         Me.lblnormal43.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal43.TabIndex = 171
-        Me.lblnormal43.Text = "Normal43"
+        Me.lblnormal43.Text = ""
         '
         'lblp43
         '
@@ -1775,7 +1775,7 @@ Partial Class testreportform
         Me.GroupBox44.Name = "GroupBox44"
         Me.GroupBox44.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox44.TabIndex = 173
-        Me.GroupBox44.Text = "GroupBox44"
+        Me.GroupBox44.Text = ""
         '
         'lblasc44
         '
@@ -1791,7 +1791,7 @@ Partial Class testreportform
         Me.lblnormal44.Name = "lblnormal44"
         Me.lblnormal44.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal44.TabIndex = 175
-        Me.lblnormal44.Text = "Normal44"
+        Me.lblnormal44.Text = ""
         '
         'lblp44
         '
@@ -1807,7 +1807,7 @@ Partial Class testreportform
         Me.GroupBox45.Name = "GroupBox45"
         Me.GroupBox45.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox45.TabIndex = 177
-        Me.GroupBox45.Text = "GroupBox45"
+        Me.GroupBox45.Text = ""
         '
         'lblasc45
         '
@@ -1823,7 +1823,7 @@ Partial Class testreportform
         Me.lblnormal45.Name = "lblnormal45"
         Me.lblnormal45.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal45.TabIndex = 179
-        Me.lblnormal45.Text = "Normal45"
+        Me.lblnormal45.Text = ""
         '
         'lblp45
         '
@@ -1839,7 +1839,7 @@ Partial Class testreportform
         Me.GroupBox46.Name = "GroupBox46"
         Me.GroupBox46.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox46.TabIndex = 181
-        Me.GroupBox46.Text = "GroupBox46"
+        Me.GroupBox46.Text = ""
         '
         'lblasc46
         '
@@ -1855,7 +1855,7 @@ Partial Class testreportform
         Me.lblnormal46.Name = "lblnormal46"
         Me.lblnormal46.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal46.TabIndex = 183
-        Me.lblnormal46.Text = "Normal46"
+        Me.lblnormal46.Text = ""
         '
         'lblp46
         '
@@ -1871,7 +1871,7 @@ Partial Class testreportform
         Me.GroupBox47.Name = "GroupBox47"
         Me.GroupBox47.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox47.TabIndex = 185
-        Me.GroupBox47.Text = "GroupBox47"
+        Me.GroupBox47.Text = ""
         '
         'lblasc47
         '
@@ -1887,7 +1887,7 @@ Partial Class testreportform
         Me.lblnormal47.Name = "lblnormal47"
         Me.lblnormal47.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal47.TabIndex = 187
-        Me.lblnormal47.Text = "Normal47"
+        Me.lblnormal47.Text = ""
         '
         'lblp47
         '
@@ -1903,7 +1903,7 @@ Partial Class testreportform
         Me.GroupBox48.Name = "GroupBox48"
         Me.GroupBox48.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox48.TabIndex = 189
-        Me.GroupBox48.Text = "GroupBox48"
+        Me.GroupBox48.Text = ""
         '
         'lblasc48
         '
@@ -1919,7 +1919,7 @@ Partial Class testreportform
         Me.lblnormal48.Name = "lblnormal48"
         Me.lblnormal48.Size = New System.Drawing.Size(160, 20)
         Me.lblnormal48.TabIndex = 191
-        Me.lblnormal48.Text = "Normal48"
+        Me.lblnormal48.Text = ""
         '
         'lblp48
         '
@@ -2616,7 +2616,7 @@ Partial Class testreportform
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(160, 20)
         Me.Label3.TabIndex = 242
-        Me.Label3.Text = "Label3"
+        Me.Label3.Text = "0"
         '
         'chkaskprintonebyone
         '
@@ -2660,7 +2660,7 @@ Partial Class testreportform
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(160, 20)
         Me.Label6.TabIndex = 247
-        Me.Label6.Text = "Label6"
+        Me.Label6.Text = "Hb %"
         '
         'ComboBox1
         '
@@ -2842,7 +2842,7 @@ Partial Class testreportform
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(160, 20)
         Me.Label5.TabIndex = 269
-        Me.Label5.Text = "Label5"
+        Me.Label5.Text = "Hb %"
         '
         'Label7
         '
@@ -2850,7 +2850,8 @@ Partial Class testreportform
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(160, 20)
         Me.Label7.TabIndex = 270
-        Me.Label7.Text = "Label7"
+        Me.Label7.Text = "0"
+        Me.Label7.Visible = False
         '
         'chkautonexttest
         '
@@ -2867,7 +2868,7 @@ Partial Class testreportform
         Me.lbltesttitlename.Name = "lbltesttitlename"
         Me.lbltesttitlename.Size = New System.Drawing.Size(160, 20)
         Me.lbltesttitlename.TabIndex = 272
-        Me.lbltesttitlename.Text = "Testtitlename"
+        Me.lbltesttitlename.Text = ""
         '
         'Column1
         '

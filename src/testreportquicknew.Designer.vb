@@ -386,7 +386,7 @@ Partial Class testreportquicknew
         Me.lblusermake.Name = "lblusermake"
         Me.lblusermake.Size = New System.Drawing.Size(160, 20)
         Me.lblusermake.TabIndex = 24
-        Me.lblusermake.Text = "Usermake"
+        Me.lblusermake.Text = ""
         '
         'CheckBox2
         '
@@ -437,7 +437,7 @@ Partial Class testreportquicknew
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 30
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "2nd Copy"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -464,6 +464,7 @@ Partial Class testreportquicknew
         Me.CheckBox5.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox5.TabIndex = 33
         Me.CheckBox5.Text = "CheckBox5"
+        Me.CheckBox5.Visible = False
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
         'lbl21txtgender
@@ -543,7 +544,7 @@ Partial Class testreportquicknew
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6.TabIndex = 40
-        Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Text = ""
         '
         'chkformulaon
         '
@@ -579,6 +580,7 @@ Partial Class testreportquicknew
         Me.CheckBox6.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox6.TabIndex = 44
         Me.CheckBox6.Text = "CheckBox6"
+        Me.CheckBox6.Visible = False
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'RadioButton1
@@ -588,6 +590,7 @@ Partial Class testreportquicknew
         Me.RadioButton1.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1.TabIndex = 45
         Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Visible = False
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'RadioButton3
@@ -597,6 +600,7 @@ Partial Class testreportquicknew
         Me.RadioButton3.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton3.TabIndex = 46
         Me.RadioButton3.Text = "RadioButton3"
+        Me.RadioButton3.Visible = False
         Me.RadioButton3.UseVisualStyleBackColor = True
         '
         'Button2
