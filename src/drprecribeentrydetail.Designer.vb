@@ -149,7 +149,7 @@ Partial Class drprecribeentrydetail
         Me.lbl21DATETIMEPIKERreg.AutoSize = True
         Me.lbl21DATETIMEPIKERreg.Location = New System.Drawing.Point(180, 9)
         Me.lbl21DATETIMEPIKERreg.Name = "lbl21DATETIMEPIKERreg"
-        Me.lbl21DATETIMEPIKERreg.Text = "Reg"
+        Me.lbl21DATETIMEPIKERreg.Text = "Reg Date"
         '
         'DATETIMEPIKERreg
         '
@@ -179,7 +179,7 @@ Partial Class drprecribeentrydetail
         Me.lbl21txtprbpm.AutoSize = True
         Me.lbl21txtprbpm.Location = New System.Drawing.Point(520, 9)
         Me.lbl21txtprbpm.Name = "lbl21txtprbpm"
-        Me.lbl21txtprbpm.Text = "Prbpm"
+        Me.lbl21txtprbpm.Text = "Pulse (bpm)"
         '
         'txtprbpm
         '
@@ -336,7 +336,7 @@ Partial Class drprecribeentrydetail
         Me.lbl21cmbcatogryofpatient.AutoSize = True
         Me.lbl21cmbcatogryofpatient.Location = New System.Drawing.Point(350, 99)
         Me.lbl21cmbcatogryofpatient.Name = "lbl21cmbcatogryofpatient"
-        Me.lbl21cmbcatogryofpatient.Text = "Catogryofpatient"
+        Me.lbl21cmbcatogryofpatient.Text = "Patient Category"
         '
         'cmbcatogryofpatient
         '
@@ -549,7 +549,7 @@ Partial Class drprecribeentrydetail
         Me.btnsavenew.Name = "btnsavenew"
         Me.btnsavenew.Size = New System.Drawing.Size(160, 25)
         Me.btnsavenew.TabIndex = 33
-        Me.btnsavenew.Text = "Savenew"
+        Me.btnsavenew.Text = "Save New"
         Me.btnsavenew.UseVisualStyleBackColor = True
         '
         'Button6
@@ -584,7 +584,7 @@ Partial Class drprecribeentrydetail
         Me.lbl21txtnameofrelation.AutoSize = True
         Me.lbl21txtnameofrelation.Location = New System.Drawing.Point(520, 234)
         Me.lbl21txtnameofrelation.Name = "lbl21txtnameofrelation"
-        Me.lbl21txtnameofrelation.Text = "Nameof Relation"
+        Me.lbl21txtnameofrelation.Text = "Name of Relation"
         '
         'txtnameofrelation
         '
@@ -684,7 +684,7 @@ Partial Class drprecribeentrydetail
         Me.btnsaveold.Name = "btnsaveold"
         Me.btnsaveold.Size = New System.Drawing.Size(160, 25)
         Me.btnsaveold.TabIndex = 47
-        Me.btnsaveold.Text = "Saveold"
+        Me.btnsaveold.Text = "Save Old"
         Me.btnsaveold.UseVisualStyleBackColor = True
         '
         'lbl21txtentryno

@@ -695,7 +695,7 @@ Partial Class estimateoutwhosalepos
         Me.chkgodownbranch.Name = "chkgodownbranch"
         Me.chkgodownbranch.Size = New System.Drawing.Size(155, 24)
         Me.chkgodownbranch.TabIndex = 529
-        Me.chkgodownbranch.Text = "Godownbranch"
+        Me.chkgodownbranch.Text = "Godown / Branch"
         Me.chkgodownbranch.UseVisualStyleBackColor = True
         '
         'chkitemserialno
@@ -704,7 +704,7 @@ Partial Class estimateoutwhosalepos
         Me.chkitemserialno.Name = "chkitemserialno"
         Me.chkitemserialno.Size = New System.Drawing.Size(155, 24)
         Me.chkitemserialno.TabIndex = 530
-        Me.chkitemserialno.Text = "Itemserialno"
+        Me.chkitemserialno.Text = "Item Serial No"
         Me.chkitemserialno.UseVisualStyleBackColor = True
         '
         'chkpartymobno
@@ -713,7 +713,7 @@ Partial Class estimateoutwhosalepos
         Me.chkpartymobno.Name = "chkpartymobno"
         Me.chkpartymobno.Size = New System.Drawing.Size(155, 24)
         Me.chkpartymobno.TabIndex = 531
-        Me.chkpartymobno.Text = "Partymobno"
+        Me.chkpartymobno.Text = "Party Mobile No"
         Me.chkpartymobno.UseVisualStyleBackColor = True
         '
         'RichTextBox1

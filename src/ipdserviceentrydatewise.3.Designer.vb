@@ -246,7 +246,7 @@ Partial Class ipdserviceentrydatewise
         Me.chkreg.Name = "chkreg"
         Me.chkreg.Size = New System.Drawing.Size(160, 20)
         Me.chkreg.TabIndex = 9
-        Me.chkreg.Text = "Reg"
+        Me.chkreg.Text = "Registration"
         Me.chkreg.UseVisualStyleBackColor = True
         '
         'chkroom

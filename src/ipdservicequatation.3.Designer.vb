@@ -258,7 +258,7 @@ Partial Class ipdservicequatation
         Me.chkreg.Name = "chkreg"
         Me.chkreg.Size = New System.Drawing.Size(160, 20)
         Me.chkreg.TabIndex = 8
-        Me.chkreg.Text = "Reg"
+        Me.chkreg.Text = "Registration"
         Me.chkreg.UseVisualStyleBackColor = True
         '
         'chkroom

@@ -256,7 +256,7 @@ Partial Class labreportingquick
         Me.chkautocalculation.Name = "chkautocalculation"
         Me.chkautocalculation.Size = New System.Drawing.Size(160, 20)
         Me.chkautocalculation.TabIndex = 9
-        Me.chkautocalculation.Text = "Autocalculation"
+        Me.chkautocalculation.Text = "Auto Calculation"
         Me.chkautocalculation.UseVisualStyleBackColor = True
         '
         'lbl21txtmobileno
@@ -661,7 +661,7 @@ Partial Class labreportingquick
         Me.chkremarksprintauto.Name = "chkremarksprintauto"
         Me.chkremarksprintauto.Size = New System.Drawing.Size(160, 20)
         Me.chkremarksprintauto.TabIndex = 44
-        Me.chkremarksprintauto.Text = "Remarksprintauto"
+        Me.chkremarksprintauto.Text = "Print Remarks Auto"
         Me.chkremarksprintauto.UseVisualStyleBackColor = True
         '
         'chkadvanceprinton
@@ -670,7 +670,7 @@ Partial Class labreportingquick
         Me.chkadvanceprinton.Name = "chkadvanceprinton"
         Me.chkadvanceprinton.Size = New System.Drawing.Size(160, 20)
         Me.chkadvanceprinton.TabIndex = 45
-        Me.chkadvanceprinton.Text = "Advanceprinton"
+        Me.chkadvanceprinton.Text = "Advance Print"
         Me.chkadvanceprinton.UseVisualStyleBackColor = True
         '
         'DataGridView2selectedtest
@@ -697,7 +697,7 @@ Partial Class labreportingquick
         Me.chkselectprint.Name = "chkselectprint"
         Me.chkselectprint.Size = New System.Drawing.Size(160, 20)
         Me.chkselectprint.TabIndex = 48
-        Me.chkselectprint.Text = "Selectprint"
+        Me.chkselectprint.Text = "Select Print"
         Me.chkselectprint.UseVisualStyleBackColor = True
         '
         'CheckBox3

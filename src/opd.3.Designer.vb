@@ -423,7 +423,7 @@ Partial Class opd
         Me.Chkpic.Name = "Chkpic"
         Me.Chkpic.Size = New System.Drawing.Size(160, 20)
         Me.Chkpic.TabIndex = 28
-        Me.Chkpic.Text = "Pic"
+        Me.Chkpic.Text = "Photo"
         Me.Chkpic.UseVisualStyleBackColor = True
         '
         'lbl21cmboldregno
@@ -772,7 +772,7 @@ Partial Class opd
         Me.chkcurrentmedi.Name = "chkcurrentmedi"
         Me.chkcurrentmedi.Size = New System.Drawing.Size(160, 20)
         Me.chkcurrentmedi.TabIndex = 56
-        Me.chkcurrentmedi.Text = "Currentmedi"
+        Me.chkcurrentmedi.Text = "Current Medicine"
         Me.chkcurrentmedi.UseVisualStyleBackColor = True
         '
         'lbl21cmbdiagnosisname
@@ -955,7 +955,7 @@ Partial Class opd
         Me.chkpatientdocupload.Name = "chkpatientdocupload"
         Me.chkpatientdocupload.Size = New System.Drawing.Size(160, 20)
         Me.chkpatientdocupload.TabIndex = 71
-        Me.chkpatientdocupload.Text = "Patientdocupload"
+        Me.chkpatientdocupload.Text = "Upload Patient Document"
         Me.chkpatientdocupload.UseVisualStyleBackColor = True
         '
         'lbl21txtuploaddocname

@@ -252,7 +252,7 @@ Partial Class paymentreceipt
         Me.chkbillwholsale.Name = "chkbillwholsale"
         Me.chkbillwholsale.Size = New System.Drawing.Size(155, 24)
         Me.chkbillwholsale.TabIndex = 32
-        Me.chkbillwholsale.Text = "Billwholsale"
+        Me.chkbillwholsale.Text = "Wholesale Bill"
         Me.chkbillwholsale.UseVisualStyleBackColor = True
         '
         'chkestimatesale
@@ -261,7 +261,7 @@ Partial Class paymentreceipt
         Me.chkestimatesale.Name = "chkestimatesale"
         Me.chkestimatesale.Size = New System.Drawing.Size(155, 24)
         Me.chkestimatesale.TabIndex = 33
-        Me.chkestimatesale.Text = "Estimatesale"
+        Me.chkestimatesale.Text = "Estimate Sale"
         Me.chkestimatesale.UseVisualStyleBackColor = True
         '
         'GroupBox6

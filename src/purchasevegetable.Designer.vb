@@ -475,7 +475,7 @@ Partial Class purchasevegetable
         Me.btndel.Name = "btndel"
         Me.btndel.Size = New System.Drawing.Size(155, 24)
         Me.btndel.TabIndex = 29
-        Me.btndel.Text = "Del"
+        Me.btndel.Text = "Delete"
         Me.btndel.UseVisualStyleBackColor = True
         '
         'Button1

@@ -104,7 +104,7 @@ Partial Class qrcodepatient
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(75, 23)
         Me.Button2.TabIndex = 1649
-        Me.Button2.Text = "Button2"
+        Me.Button2.Text = "Print"
         Me.Button2.UseVisualStyleBackColor = True
         '
         'TextBox1

@@ -921,7 +921,7 @@ Partial Class quotationentry
         Me.chkbarcodebill.Name = "chkbarcodebill"
         Me.chkbarcodebill.Size = New System.Drawing.Size(155, 24)
         Me.chkbarcodebill.TabIndex = 71
-        Me.chkbarcodebill.Text = "Barcodebill"
+        Me.chkbarcodebill.Text = "Barcode Bill"
         Me.chkbarcodebill.UseVisualStyleBackColor = True
         '
         'chkitemsearchtype
@@ -930,7 +930,7 @@ Partial Class quotationentry
         Me.chkitemsearchtype.Name = "chkitemsearchtype"
         Me.chkitemsearchtype.Size = New System.Drawing.Size(155, 24)
         Me.chkitemsearchtype.TabIndex = 72
-        Me.chkitemsearchtype.Text = "Itemsearchtype"
+        Me.chkitemsearchtype.Text = "Item Search Type"
         Me.chkitemsearchtype.UseVisualStyleBackColor = True
         '
         'chkitemserialno
@@ -939,7 +939,7 @@ Partial Class quotationentry
         Me.chkitemserialno.Name = "chkitemserialno"
         Me.chkitemserialno.Size = New System.Drawing.Size(155, 24)
         Me.chkitemserialno.TabIndex = 73
-        Me.chkitemserialno.Text = "Itemserialno"
+        Me.chkitemserialno.Text = "Item Serial No"
         Me.chkitemserialno.UseVisualStyleBackColor = True
         '
         'ckhqrcode
@@ -975,7 +975,7 @@ Partial Class quotationentry
         Me.btndel.Name = "btndel"
         Me.btndel.Size = New System.Drawing.Size(155, 24)
         Me.btndel.TabIndex = 77
-        Me.btndel.Text = "Del"
+        Me.btndel.Text = "Delete"
         Me.btndel.UseVisualStyleBackColor = True
         '
         'Button1

@@ -570,7 +570,7 @@ Partial Class registrationnewerp
         Me.chkautoregno.Name = "chkautoregno"
         Me.chkautoregno.Size = New System.Drawing.Size(160, 20)
         Me.chkautoregno.TabIndex = 34
-        Me.chkautoregno.Text = "Autoregno"
+        Me.chkautoregno.Text = "Auto Reg No"
         Me.chkautoregno.UseVisualStyleBackColor = True
         '
         'Button10
@@ -595,7 +595,7 @@ Partial Class registrationnewerp
         Me.chkdefultpicture.Name = "chkdefultpicture"
         Me.chkdefultpicture.Size = New System.Drawing.Size(160, 20)
         Me.chkdefultpicture.TabIndex = 37
-        Me.chkdefultpicture.Text = "Defultpicture"
+        Me.chkdefultpicture.Text = "Default Picture"
         Me.chkdefultpicture.UseVisualStyleBackColor = True
         '
         'lbl21DateTimePicker1validupto

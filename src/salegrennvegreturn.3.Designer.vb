@@ -863,7 +863,7 @@ Partial Class salegrennvegreturn
         Me.chkcarring.Name = "chkcarring"
         Me.chkcarring.Size = New System.Drawing.Size(155, 24)
         Me.chkcarring.TabIndex = 53
-        Me.chkcarring.Text = "Carring"
+        Me.chkcarring.Text = "Carrying"
         Me.chkcarring.UseVisualStyleBackColor = True
         '
         'chkfare
@@ -881,7 +881,7 @@ Partial Class salegrennvegreturn
         Me.btndel.Name = "btndel"
         Me.btndel.Size = New System.Drawing.Size(155, 24)
         Me.btndel.TabIndex = 55
-        Me.btndel.Text = "Del"
+        Me.btndel.Text = "Delete"
         Me.btndel.UseVisualStyleBackColor = True
         '
         'Button1

@@ -453,7 +453,7 @@ Partial Class salereport
         Me.chkcreditnote.Name = "chkcreditnote"
         Me.chkcreditnote.Size = New System.Drawing.Size(155, 24)
         Me.chkcreditnote.TabIndex = 31
-        Me.chkcreditnote.Text = "Creditnote"
+        Me.chkcreditnote.Text = "Credit Note"
         Me.chkcreditnote.UseVisualStyleBackColor = True
         '
         'chkerrorhighlight
@@ -462,7 +462,7 @@ Partial Class salereport
         Me.chkerrorhighlight.Name = "chkerrorhighlight"
         Me.chkerrorhighlight.Size = New System.Drawing.Size(155, 24)
         Me.chkerrorhighlight.TabIndex = 32
-        Me.chkerrorhighlight.Text = "Errorhighlight"
+        Me.chkerrorhighlight.Text = "Highlight Errors"
         Me.chkerrorhighlight.UseVisualStyleBackColor = True
         '
         'chkestimatesale
@@ -471,7 +471,7 @@ Partial Class salereport
         Me.chkestimatesale.Name = "chkestimatesale"
         Me.chkestimatesale.Size = New System.Drawing.Size(155, 24)
         Me.chkestimatesale.TabIndex = 33
-        Me.chkestimatesale.Text = "Estimatesale"
+        Me.chkestimatesale.Text = "Estimate Sale"
         Me.chkestimatesale.UseVisualStyleBackColor = True
         '
         'chkinclusivevalue
@@ -480,7 +480,7 @@ Partial Class salereport
         Me.chkinclusivevalue.Name = "chkinclusivevalue"
         Me.chkinclusivevalue.Size = New System.Drawing.Size(155, 24)
         Me.chkinclusivevalue.TabIndex = 34
-        Me.chkinclusivevalue.Text = "Inclusivevalue"
+        Me.chkinclusivevalue.Text = "Inclusive Value"
         Me.chkinclusivevalue.UseVisualStyleBackColor = True
         '
         'chksale

@@ -415,7 +415,7 @@ Partial Class salereportwholsale
         Me.chkerrorhighlight.Name = "chkerrorhighlight"
         Me.chkerrorhighlight.Size = New System.Drawing.Size(155, 24)
         Me.chkerrorhighlight.TabIndex = 27
-        Me.chkerrorhighlight.Text = "Errorhighlight"
+        Me.chkerrorhighlight.Text = "Highlight Errors"
         Me.chkerrorhighlight.UseVisualStyleBackColor = True
         '
         'chkinclusivevalue
@@ -424,7 +424,7 @@ Partial Class salereportwholsale
         Me.chkinclusivevalue.Name = "chkinclusivevalue"
         Me.chkinclusivevalue.Size = New System.Drawing.Size(155, 24)
         Me.chkinclusivevalue.TabIndex = 28
-        Me.chkinclusivevalue.Text = "Inclusivevalue"
+        Me.chkinclusivevalue.Text = "Inclusive Value"
         Me.chkinclusivevalue.UseVisualStyleBackColor = True
         '
         'LinkLabel1

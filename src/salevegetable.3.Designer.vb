@@ -845,7 +845,7 @@ Partial Class salevegetable
         Me.chkcarring.Name = "chkcarring"
         Me.chkcarring.Size = New System.Drawing.Size(155, 24)
         Me.chkcarring.TabIndex = 52
-        Me.chkcarring.Text = "Carring"
+        Me.chkcarring.Text = "Carrying"
         Me.chkcarring.UseVisualStyleBackColor = True
         '
         'chkfare
@@ -863,7 +863,7 @@ Partial Class salevegetable
         Me.chkroundedoff.Name = "chkroundedoff"
         Me.chkroundedoff.Size = New System.Drawing.Size(155, 24)
         Me.chkroundedoff.TabIndex = 54
-        Me.chkroundedoff.Text = "Roundedoff"
+        Me.chkroundedoff.Text = "Rounded Off"
         Me.chkroundedoff.UseVisualStyleBackColor = True
         '
         'chkzerostock
@@ -872,7 +872,7 @@ Partial Class salevegetable
         Me.chkzerostock.Name = "chkzerostock"
         Me.chkzerostock.Size = New System.Drawing.Size(155, 24)
         Me.chkzerostock.TabIndex = 55
-        Me.chkzerostock.Text = "Zerostock"
+        Me.chkzerostock.Text = "Zero Stock"
         Me.chkzerostock.UseVisualStyleBackColor = True
         '
         'btndel
@@ -881,7 +881,7 @@ Partial Class salevegetable
         Me.btndel.Name = "btndel"
         Me.btndel.Size = New System.Drawing.Size(155, 24)
         Me.btndel.TabIndex = 56
-        Me.btndel.Text = "Del"
+        Me.btndel.Text = "Delete"
         Me.btndel.UseVisualStyleBackColor = True
         '
         'Button1

@@ -409,7 +409,7 @@ Partial Class sampleentry
         Me.btndel.Name = "btndel"
         Me.btndel.Size = New System.Drawing.Size(160, 25)
         Me.btndel.TabIndex = 15
-        Me.btndel.Text = "Del"
+        Me.btndel.Text = "Delete"
         Me.btndel.UseVisualStyleBackColor = True
         '
         'btnupdate
@@ -904,7 +904,7 @@ Partial Class sampleentry
         Me.Chkpic.Name = "Chkpic"
         Me.Chkpic.Size = New System.Drawing.Size(160, 20)
         Me.Chkpic.TabIndex = 56
-        Me.Chkpic.Text = "Pic"
+        Me.Chkpic.Text = "Photo"
         Me.Chkpic.UseVisualStyleBackColor = True
         '
         'lbl21txtregmaxbillno
@@ -973,7 +973,7 @@ Partial Class sampleentry
         Me.chkautoregno.Name = "chkautoregno"
         Me.chkautoregno.Size = New System.Drawing.Size(160, 20)
         Me.chkautoregno.TabIndex = 62
-        Me.chkautoregno.Text = "Autoregno"
+        Me.chkautoregno.Text = "Auto Reg No"
         Me.chkautoregno.UseVisualStyleBackColor = True
         '
         'btnreprint

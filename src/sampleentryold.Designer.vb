@@ -493,7 +493,7 @@ Partial Class sampleentryold
         Me.btndel.Name = "btndel"
         Me.btndel.Size = New System.Drawing.Size(160, 25)
         Me.btndel.TabIndex = 31
-        Me.btndel.Text = "Del"
+        Me.btndel.Text = "Delete"
         Me.btndel.UseVisualStyleBackColor = True
         '
         'btnupdate

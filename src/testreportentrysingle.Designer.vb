@@ -458,7 +458,7 @@ Partial Class testreportentrysingle
         Me.btndel.Name = "btndel"
         Me.btndel.Size = New System.Drawing.Size(160, 25)
         Me.btndel.TabIndex = 30
-        Me.btndel.Text = "Del"
+        Me.btndel.Text = "Delete"
         Me.btndel.UseVisualStyleBackColor = True
         '
         'btnupdate

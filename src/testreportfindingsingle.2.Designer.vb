@@ -181,7 +181,7 @@ Partial Class testreportfindingsingle
         Me.chkremarksprint.Name = "chkremarksprint"
         Me.chkremarksprint.Size = New System.Drawing.Size(160, 20)
         Me.chkremarksprint.TabIndex = 6
-        Me.chkremarksprint.Text = "Remarksprint"
+        Me.chkremarksprint.Text = "Print Remarks"
         Me.chkremarksprint.UseVisualStyleBackColor = True
         '
         'lblusermake
@@ -500,7 +500,7 @@ Partial Class testreportfindingsingle
         Me.chkadvanceprinton.Name = "chkadvanceprinton"
         Me.chkadvanceprinton.Size = New System.Drawing.Size(160, 20)
         Me.chkadvanceprinton.TabIndex = 33
-        Me.chkadvanceprinton.Text = "Advanceprinton"
+        Me.chkadvanceprinton.Text = "Advance Print"
         Me.chkadvanceprinton.UseVisualStyleBackColor = True
         '
         'lbl21txttimename
@@ -533,7 +533,7 @@ Partial Class testreportfindingsingle
         Me.chkremarksprintauto.Name = "chkremarksprintauto"
         Me.chkremarksprintauto.Size = New System.Drawing.Size(160, 20)
         Me.chkremarksprintauto.TabIndex = 36
-        Me.chkremarksprintauto.Text = "Remarksprintauto"
+        Me.chkremarksprintauto.Text = "Print Remarks Auto"
         Me.chkremarksprintauto.UseVisualStyleBackColor = True
         '
         'Button1
@@ -565,7 +565,7 @@ Partial Class testreportfindingsingle
         Me.chkformulaon.Name = "chkformulaon"
         Me.chkformulaon.Size = New System.Drawing.Size(160, 20)
         Me.chkformulaon.TabIndex = 39
-        Me.chkformulaon.Text = "Formulaon"
+        Me.chkformulaon.Text = "Formula On"
         Me.chkformulaon.UseVisualStyleBackColor = True
         '
         'GroupBox6
@@ -629,7 +629,7 @@ Partial Class testreportfindingsingle
         Me.chkqrcodeprint.Name = "chkqrcodeprint"
         Me.chkqrcodeprint.Size = New System.Drawing.Size(160, 20)
         Me.chkqrcodeprint.TabIndex = 46
-        Me.chkqrcodeprint.Text = "Qrcodeprint"
+        Me.chkqrcodeprint.Text = "Print QR Code"
         Me.chkqrcodeprint.UseVisualStyleBackColor = True
         '
         'chktestformopn

@@ -289,7 +289,7 @@ Partial Class testreportquicknew
         Me.chkadvanceprinton.Name = "chkadvanceprinton"
         Me.chkadvanceprinton.Size = New System.Drawing.Size(160, 20)
         Me.chkadvanceprinton.TabIndex = 15
-        Me.chkadvanceprinton.Text = "Advanceprinton"
+        Me.chkadvanceprinton.Text = "Advance Print"
         Me.chkadvanceprinton.UseVisualStyleBackColor = True
         '
         'lbl21txttimename
@@ -312,7 +312,7 @@ Partial Class testreportquicknew
         Me.chkremarksprintauto.Name = "chkremarksprintauto"
         Me.chkremarksprintauto.Size = New System.Drawing.Size(160, 20)
         Me.chkremarksprintauto.TabIndex = 17
-        Me.chkremarksprintauto.Text = "Remarksprintauto"
+        Me.chkremarksprintauto.Text = "Print Remarks Auto"
         Me.chkremarksprintauto.UseVisualStyleBackColor = True
         '
         'lbl21txtpateintmob
@@ -552,7 +552,7 @@ Partial Class testreportquicknew
         Me.chkformulaon.Name = "chkformulaon"
         Me.chkformulaon.Size = New System.Drawing.Size(160, 20)
         Me.chkformulaon.TabIndex = 41
-        Me.chkformulaon.Text = "Formulaon"
+        Me.chkformulaon.Text = "Formula On"
         Me.chkformulaon.UseVisualStyleBackColor = True
         '
         'Button7
