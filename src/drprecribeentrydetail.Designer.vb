@@ -193,7 +193,7 @@ Partial Class drprecribeentrydetail
         Me.lbl21txtspo2.AutoSize = True
         Me.lbl21txtspo2.Location = New System.Drawing.Point(690, 9)
         Me.lbl21txtspo2.Name = "lbl21txtspo2"
-        Me.lbl21txtspo2.Text = "Spo2"
+        Me.lbl21txtspo2.Text = "SpO2"
         '
         'txtspo2
         '
@@ -308,7 +308,7 @@ Partial Class drprecribeentrydetail
         Me.lbl21txtaddress1.AutoSize = True
         Me.lbl21txtaddress1.Location = New System.Drawing.Point(10, 99)
         Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
-        Me.lbl21txtaddress1.Text = "Address1"
+        Me.lbl21txtaddress1.Text = "Address"
         '
         'txtaddress1
         '
@@ -388,7 +388,7 @@ Partial Class drprecribeentrydetail
         Me.lbl21txttestname.AutoSize = True
         Me.lbl21txttestname.Location = New System.Drawing.Point(10, 144)
         Me.lbl21txttestname.Name = "lbl21txttestname"
-        Me.lbl21txttestname.Text = "Testname"
+        Me.lbl21txttestname.Text = "Test Name"
         '
         'txttestname
         '

@@ -404,7 +404,7 @@ Partial Class ipdserviceentrydatewise
         Me.lbl21cmbrednoedit.AutoSize = True
         Me.lbl21cmbrednoedit.Location = New System.Drawing.Point(520, 144)
         Me.lbl21cmbrednoedit.Name = "lbl21cmbrednoedit"
-        Me.lbl21cmbrednoedit.Text = "Rednoedit"
+        Me.lbl21cmbrednoedit.Text = "Reg No (Edit)"
         '
         'cmbrednoedit
         '
@@ -612,7 +612,7 @@ Partial Class ipdserviceentrydatewise
         Me.lbl21txtdoctorconsult.AutoSize = True
         Me.lbl21txtdoctorconsult.Location = New System.Drawing.Point(180, 279)
         Me.lbl21txtdoctorconsult.Name = "lbl21txtdoctorconsult"
-        Me.lbl21txtdoctorconsult.Text = "Doctorconsult"
+        Me.lbl21txtdoctorconsult.Text = "Doctor Consult"
         '
         'txtdoctorconsult
         '
@@ -705,7 +705,7 @@ Partial Class ipdserviceentrydatewise
         Me.lbl21cmbdoctorcons.AutoSize = True
         Me.lbl21cmbdoctorcons.Location = New System.Drawing.Point(350, 324)
         Me.lbl21cmbdoctorcons.Name = "lbl21cmbdoctorcons"
-        Me.lbl21cmbdoctorcons.Text = "Doctorcons"
+        Me.lbl21cmbdoctorcons.Text = "Consulting Doctor"
         '
         'cmbdoctorcons
         '

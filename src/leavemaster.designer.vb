@@ -170,7 +170,7 @@ Partial Class leavemaster
         Me.txtdes.ForeColor = System.Drawing.Color.Black
         Me.txtdes.Location = New System.Drawing.Point(202, 120)
         Me.txtdes.Name = "txtdes"
-        Me.txtdes.Size = New System.Drawing.Size(220, 20)
+        Me.txtdes.Size = New System.Drawing.Size(138, 20)
         Me.txtdes.TabIndex = 212
         Me.txtdes.Text = " "
         '
@@ -180,9 +180,9 @@ Partial Class leavemaster
         Me.txtdep.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.txtdep.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtdep.ForeColor = System.Drawing.Color.Black
-        Me.txtdep.Location = New System.Drawing.Point(518, 120)
+        Me.txtdep.Location = New System.Drawing.Point(445, 120)
         Me.txtdep.Name = "txtdep"
-        Me.txtdep.Size = New System.Drawing.Size(337, 20)
+        Me.txtdep.Size = New System.Drawing.Size(410, 20)
         Me.txtdep.TabIndex = 213
         Me.txtdep.Text = " "
         '
@@ -226,7 +226,7 @@ Partial Class leavemaster
         Me.txtcl.ForeColor = System.Drawing.Color.Black
         Me.txtcl.Location = New System.Drawing.Point(82, 257)
         Me.txtcl.Name = "txtcl"
-        Me.txtcl.Size = New System.Drawing.Size(136, 20)
+        Me.txtcl.Size = New System.Drawing.Size(98, 20)
         Me.txtcl.TabIndex = 217
         Me.txtcl.Text = " "
         '
@@ -236,9 +236,9 @@ Partial Class leavemaster
         Me.txtcpl.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.txtcpl.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtcpl.ForeColor = System.Drawing.Color.Black
-        Me.txtcpl.Location = New System.Drawing.Point(264, 257)
+        Me.txtcpl.Location = New System.Drawing.Point(215, 257)
         Me.txtcpl.Name = "txtcpl"
-        Me.txtcpl.Size = New System.Drawing.Size(181, 20)
+        Me.txtcpl.Size = New System.Drawing.Size(145, 20)
         Me.txtcpl.TabIndex = 218
         Me.txtcpl.Text = " "
         '
@@ -248,9 +248,9 @@ Partial Class leavemaster
         Me.txtblleave.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
         Me.txtblleave.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtblleave.ForeColor = System.Drawing.Color.Black
-        Me.txtblleave.Location = New System.Drawing.Point(535, 256)
+        Me.txtblleave.Location = New System.Drawing.Point(440, 256)
         Me.txtblleave.Name = "txtblleave"
-        Me.txtblleave.Size = New System.Drawing.Size(314, 20)
+        Me.txtblleave.Size = New System.Drawing.Size(409, 20)
         Me.txtblleave.TabIndex = 219
         Me.txtblleave.Text = " "
         '

@@ -103,7 +103,7 @@ Partial Class newtestdone
         Me.lbl21txtaddress1.AutoSize = True
         Me.lbl21txtaddress1.Location = New System.Drawing.Point(180, 9)
         Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
-        Me.lbl21txtaddress1.Text = "Address1"
+        Me.lbl21txtaddress1.Text = "Address"
         '
         'txtaddress1
         '
@@ -176,7 +176,7 @@ Partial Class newtestdone
         Me.lbl21txtadd2.AutoSize = True
         Me.lbl21txtadd2.Location = New System.Drawing.Point(10, 54)
         Me.lbl21txtadd2.Name = "lbl21txtadd2"
-        Me.lbl21txtadd2.Text = "Add2"
+        Me.lbl21txtadd2.Text = "Lab Address 2"
         '
         'txtadd2
         '
@@ -190,7 +190,7 @@ Partial Class newtestdone
         Me.lbl21txtadd1.AutoSize = True
         Me.lbl21txtadd1.Location = New System.Drawing.Point(180, 54)
         Me.lbl21txtadd1.Name = "lbl21txtadd1"
-        Me.lbl21txtadd1.Text = "Add1"
+        Me.lbl21txtadd1.Text = "Lab Address 1"
         '
         'txtadd1
         '
@@ -204,7 +204,7 @@ Partial Class newtestdone
         Me.lbl21txtname1.AutoSize = True
         Me.lbl21txtname1.Location = New System.Drawing.Point(350, 54)
         Me.lbl21txtname1.Name = "lbl21txtname1"
-        Me.lbl21txtname1.Text = "Name 1"
+        Me.lbl21txtname1.Text = "Lab Name"
         '
         'txtname1
         '
@@ -272,7 +272,7 @@ Partial Class newtestdone
         Me.lbl21cmbtestname.AutoSize = True
         Me.lbl21cmbtestname.Location = New System.Drawing.Point(180, 99)
         Me.lbl21cmbtestname.Name = "lbl21cmbtestname"
-        Me.lbl21cmbtestname.Text = "Testname"
+        Me.lbl21cmbtestname.Text = "Test Name"
         '
         'cmbtestname
         '

@@ -531,7 +531,7 @@ Partial Class opd
         Me.lbl21datetimetxtdateofbirth.AutoSize = True
         Me.lbl21datetimetxtdateofbirth.Location = New System.Drawing.Point(180, 144)
         Me.lbl21datetimetxtdateofbirth.Name = "lbl21datetimetxtdateofbirth"
-        Me.lbl21datetimetxtdateofbirth.Text = "Datetimetxtdateofbirth"
+        Me.lbl21datetimetxtdateofbirth.Text = "Date of Birth"
         '
         'datetimetxtdateofbirth
         '
@@ -603,7 +603,7 @@ Partial Class opd
         Me.lbl21txtaddress1.AutoSize = True
         Me.lbl21txtaddress1.Location = New System.Drawing.Point(10, 189)
         Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
-        Me.lbl21txtaddress1.Text = "Address1"
+        Me.lbl21txtaddress1.Text = "Address"
         '
         'txtaddress1
         '
@@ -732,7 +732,7 @@ Partial Class opd
         Me.lbl21txttestname.AutoSize = True
         Me.lbl21txttestname.Location = New System.Drawing.Point(520, 234)
         Me.lbl21txttestname.Name = "lbl21txttestname"
-        Me.lbl21txttestname.Text = "Testname"
+        Me.lbl21txttestname.Text = "Test Name"
         '
         'txttestname
         '
@@ -859,7 +859,7 @@ Partial Class opd
         Me.lbl21txtspo2.AutoSize = True
         Me.lbl21txtspo2.Location = New System.Drawing.Point(860, 279)
         Me.lbl21txtspo2.Name = "lbl21txtspo2"
-        Me.lbl21txtspo2.Text = "Spo2"
+        Me.lbl21txtspo2.Text = "SpO2"
         '
         'txtspo2
         '
@@ -963,7 +963,7 @@ Partial Class opd
         Me.lbl21txtuploaddocname.AutoSize = True
         Me.lbl21txtuploaddocname.Location = New System.Drawing.Point(350, 369)
         Me.lbl21txtuploaddocname.Name = "lbl21txtuploaddocname"
-        Me.lbl21txtuploaddocname.Text = "Uploaddocname"
+        Me.lbl21txtuploaddocname.Text = "Document Name"
         '
         'txtuploaddocname
         '
@@ -1027,7 +1027,7 @@ Partial Class opd
         Me.lbl21cmbtestname.AutoSize = True
         Me.lbl21cmbtestname.Location = New System.Drawing.Point(860, 369)
         Me.lbl21cmbtestname.Name = "lbl21cmbtestname"
-        Me.lbl21cmbtestname.Text = "Testname"
+        Me.lbl21cmbtestname.Text = "Test Name"
         '
         'cmbtestname
         '

@@ -91,7 +91,7 @@ Partial Class opdbillentry
         Me.lbl21txttotaldues.AutoSize = True
         Me.lbl21txttotaldues.Location = New System.Drawing.Point(10, 9)
         Me.lbl21txttotaldues.Name = "lbl21txttotaldues"
-        Me.lbl21txttotaldues.Text = "Totaldues"
+        Me.lbl21txttotaldues.Text = "Total Dues"
         '
         'txttotaldues
         '
@@ -404,7 +404,7 @@ Partial Class opdbillentry
         Me.lbl21txtdoctorconsult.AutoSize = True
         Me.lbl21txtdoctorconsult.Location = New System.Drawing.Point(690, 144)
         Me.lbl21txtdoctorconsult.Name = "lbl21txtdoctorconsult"
-        Me.lbl21txtdoctorconsult.Text = "Doctorconsult"
+        Me.lbl21txtdoctorconsult.Text = "Doctor Consult"
         '
         'txtdoctorconsult
         '
@@ -587,7 +587,7 @@ Partial Class opdbillentry
         Me.lbl21cmbrednoedit.AutoSize = True
         Me.lbl21cmbrednoedit.Location = New System.Drawing.Point(690, 234)
         Me.lbl21cmbrednoedit.Name = "lbl21cmbrednoedit"
-        Me.lbl21cmbrednoedit.Text = "Rednoedit"
+        Me.lbl21cmbrednoedit.Text = "Reg No (Edit)"
         '
         'cmbrednoedit
         '

@@ -296,7 +296,7 @@ Partial Class patientstatus
         Me.lbl21Label25.AutoSize = True
         Me.lbl21Label25.Location = New System.Drawing.Point(180, 54)
         Me.lbl21Label25.Name = "lbl21Label25"
-        Me.lbl21Label25.Text = "Label25"
+        Me.lbl21Label25.Text = "Mobile Nos"
         Me.lbl21Label25.Visible = False
         '
         'Label25
@@ -374,7 +374,7 @@ Partial Class patientstatus
         Me.lbl21txttestsearch.AutoSize = True
         Me.lbl21txttestsearch.Location = New System.Drawing.Point(520, 99)
         Me.lbl21txttestsearch.Name = "lbl21txttestsearch"
-        Me.lbl21txttestsearch.Text = "Testname"
+        Me.lbl21txttestsearch.Text = "Test Name"
         '
         'txttestsearch
         '
@@ -727,7 +727,7 @@ Partial Class patientstatus
         Me.lbl21txtdoctorconsult.AutoSize = True
         Me.lbl21txtdoctorconsult.Location = New System.Drawing.Point(350, 279)
         Me.lbl21txtdoctorconsult.Name = "lbl21txtdoctorconsult"
-        Me.lbl21txtdoctorconsult.Text = "Doctorconsult"
+        Me.lbl21txtdoctorconsult.Text = "Doctor Consult"
         '
         'txtdoctorconsult
         '

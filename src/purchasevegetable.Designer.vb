@@ -84,7 +84,7 @@ Partial Class purchasevegetable
         Me.lbl21txtaddress1.AutoSize = True
         Me.lbl21txtaddress1.Location = New System.Drawing.Point(12, 13)
         Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
-        Me.lbl21txtaddress1.Text = "Address1"
+        Me.lbl21txtaddress1.Text = "Address"
         '
         'txtaddress1
         '
@@ -98,7 +98,7 @@ Partial Class purchasevegetable
         Me.lbl21txtamountmid.AutoSize = True
         Me.lbl21txtamountmid.Location = New System.Drawing.Point(177, 13)
         Me.lbl21txtamountmid.Name = "lbl21txtamountmid"
-        Me.lbl21txtamountmid.Text = "Amountmid"
+        Me.lbl21txtamountmid.Text = "Amount"
         '
         'txtamountmid
         '
@@ -168,7 +168,7 @@ Partial Class purchasevegetable
         Me.lbl21txtinvnoauoto.AutoSize = True
         Me.lbl21txtinvnoauoto.Location = New System.Drawing.Point(12, 58)
         Me.lbl21txtinvnoauoto.Name = "lbl21txtinvnoauoto"
-        Me.lbl21txtinvnoauoto.Text = "Invnoauoto"
+        Me.lbl21txtinvnoauoto.Text = "Entry No"
         '
         'txtinvnoauoto
         '
@@ -252,7 +252,7 @@ Partial Class purchasevegetable
         Me.lbl21txtnetamtformula.AutoSize = True
         Me.lbl21txtnetamtformula.Location = New System.Drawing.Point(12, 103)
         Me.lbl21txtnetamtformula.Name = "lbl21txtnetamtformula"
-        Me.lbl21txtnetamtformula.Text = "Netamtformula"
+        Me.lbl21txtnetamtformula.Text = "Net Amount"
         '
         'txtnetamtformula
         '
@@ -266,7 +266,7 @@ Partial Class purchasevegetable
         Me.lbl21txtnetpurratemid.AutoSize = True
         Me.lbl21txtnetpurratemid.Location = New System.Drawing.Point(177, 103)
         Me.lbl21txtnetpurratemid.Name = "lbl21txtnetpurratemid"
-        Me.lbl21txtnetpurratemid.Text = "Netpurratemid"
+        Me.lbl21txtnetpurratemid.Text = "Net Purchase Rate"
         '
         'txtnetpurratemid
         '

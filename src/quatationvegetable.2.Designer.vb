@@ -110,7 +110,7 @@ Partial Class quatationvegetable
         Me.lbl21txtaddress1.AutoSize = True
         Me.lbl21txtaddress1.Location = New System.Drawing.Point(177, 13)
         Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
-        Me.lbl21txtaddress1.Text = "Address1"
+        Me.lbl21txtaddress1.Text = "Address"
         '
         'txtaddress1
         '
@@ -124,7 +124,7 @@ Partial Class quatationvegetable
         Me.lbl21txtamountmid.AutoSize = True
         Me.lbl21txtamountmid.Location = New System.Drawing.Point(342, 13)
         Me.lbl21txtamountmid.Name = "lbl21txtamountmid"
-        Me.lbl21txtamountmid.Text = "Amountmid"
+        Me.lbl21txtamountmid.Text = "Amount"
         '
         'txtamountmid
         '
@@ -138,7 +138,7 @@ Partial Class quatationvegetable
         Me.lbl21txtamounttotalmid.AutoSize = True
         Me.lbl21txtamounttotalmid.Location = New System.Drawing.Point(507, 13)
         Me.lbl21txtamounttotalmid.Name = "lbl21txtamounttotalmid"
-        Me.lbl21txtamounttotalmid.Text = "Amounttotalmid"
+        Me.lbl21txtamounttotalmid.Text = "Total Amount"
         '
         'txtamounttotalmid
         '
@@ -267,7 +267,7 @@ Partial Class quatationvegetable
         Me.lbl21txtinvnoauoto.AutoSize = True
         Me.lbl21txtinvnoauoto.Location = New System.Drawing.Point(12, 103)
         Me.lbl21txtinvnoauoto.Name = "lbl21txtinvnoauoto"
-        Me.lbl21txtinvnoauoto.Text = "Invnoauoto"
+        Me.lbl21txtinvnoauoto.Text = "Entry No"
         '
         'txtinvnoauoto
         '

@@ -213,7 +213,7 @@ Partial Class sampleentry
         Me.lbl21DATETIMEPIKER1testbooking.AutoSize = True
         Me.lbl21DATETIMEPIKER1testbooking.Location = New System.Drawing.Point(180, 9)
         Me.lbl21DATETIMEPIKER1testbooking.Name = "lbl21DATETIMEPIKER1testbooking"
-        Me.lbl21DATETIMEPIKER1testbooking.Text = "Testbooking"
+        Me.lbl21DATETIMEPIKER1testbooking.Text = "Booking Date"
         '
         'DATETIMEPIKER1testbooking
         '
@@ -324,7 +324,7 @@ Partial Class sampleentry
         Me.lbl21txttotalamt.AutoSize = True
         Me.lbl21txttotalamt.Location = New System.Drawing.Point(350, 54)
         Me.lbl21txttotalamt.Name = "lbl21txttotalamt"
-        Me.lbl21txttotalamt.Text = "Totalamt"
+        Me.lbl21txttotalamt.Text = "Total Amount"
         '
         'txttotalamt
         '
@@ -526,7 +526,7 @@ Partial Class sampleentry
         Me.lbl21cmbtestname.AutoSize = True
         Me.lbl21cmbtestname.Location = New System.Drawing.Point(10, 189)
         Me.lbl21cmbtestname.Name = "lbl21cmbtestname"
-        Me.lbl21cmbtestname.Text = "Testname"
+        Me.lbl21cmbtestname.Text = "Test Name"
         '
         'cmbtestname
         '
@@ -776,7 +776,7 @@ Partial Class sampleentry
         Me.lbl21txtchergenew.AutoSize = True
         Me.lbl21txtchergenew.Location = New System.Drawing.Point(350, 324)
         Me.lbl21txtchergenew.Name = "lbl21txtchergenew"
-        Me.lbl21txtchergenew.Text = "Chergenew"
+        Me.lbl21txtchergenew.Text = "Charge"
         '
         'txtchergenew
         '
@@ -1276,7 +1276,7 @@ Partial Class sampleentry
         Me.lbl21ComboBox3.AutoSize = True
         Me.lbl21ComboBox3.Location = New System.Drawing.Point(180, 624)
         Me.lbl21ComboBox3.Name = "lbl21ComboBox3"
-        Me.lbl21ComboBox3.Text = "Testname"
+        Me.lbl21ComboBox3.Text = "Test Name"
         '
         'ComboBox3
         '

@@ -1253,7 +1253,7 @@ Partial Class testname
         Me.lbl21txttextname.AutoSize = True
         Me.lbl21txttextname.Location = New System.Drawing.Point(690, 489)
         Me.lbl21txttextname.Name = "lbl21txttextname"
-        Me.lbl21txttextname.Text = "Textname"
+        Me.lbl21txttextname.Text = "Text Name"
         '
         'txttextname
         '
@@ -1267,7 +1267,7 @@ Partial Class testname
         Me.lbl21txttexscharge.AutoSize = True
         Me.lbl21txttexscharge.Location = New System.Drawing.Point(860, 489)
         Me.lbl21txttexscharge.Name = "lbl21txttexscharge"
-        Me.lbl21txttexscharge.Text = "Texscharge"
+        Me.lbl21txttexscharge.Text = "Text Charge"
         '
         'txttexscharge
         '

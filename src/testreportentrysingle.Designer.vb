@@ -238,7 +238,7 @@ Partial Class testreportentrysingle
         Me.lbl21txtaddress1.AutoSize = True
         Me.lbl21txtaddress1.Location = New System.Drawing.Point(860, 54)
         Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
-        Me.lbl21txtaddress1.Text = "Address1"
+        Me.lbl21txtaddress1.Text = "Address"
         '
         'txtaddress1
         '
@@ -615,7 +615,7 @@ Partial Class testreportentrysingle
         Me.lbl21lblcollectiontime.AutoSize = True
         Me.lbl21lblcollectiontime.Location = New System.Drawing.Point(350, 279)
         Me.lbl21lblcollectiontime.Name = "lbl21lblcollectiontime"
-        Me.lbl21lblcollectiontime.Text = "Lblcollectiontime"
+        Me.lbl21lblcollectiontime.Text = "Collection Time"
         '
         'lblcollectiontime
         '
@@ -639,7 +639,7 @@ Partial Class testreportentrysingle
         Me.lbl21lblreporttime.AutoSize = True
         Me.lbl21lblreporttime.Location = New System.Drawing.Point(690, 279)
         Me.lbl21lblreporttime.Name = "lbl21lblreporttime"
-        Me.lbl21lblreporttime.Text = "Lblreporttime"
+        Me.lbl21lblreporttime.Text = "Report Time"
         '
         'lblreporttime
         '

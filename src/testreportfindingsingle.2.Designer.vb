@@ -242,7 +242,7 @@ Partial Class testreportfindingsingle
         Me.lbl21txtaddress.AutoSize = True
         Me.lbl21txtaddress.Location = New System.Drawing.Point(860, 54)
         Me.lbl21txtaddress.Name = "lbl21txtaddress"
-        Me.lbl21txtaddress.Text = "Address1"
+        Me.lbl21txtaddress.Text = "Address"
         '
         'txtaddress
         '
@@ -350,7 +350,7 @@ Partial Class testreportfindingsingle
         Me.lbl21txttestname.AutoSize = True
         Me.lbl21txttestname.Location = New System.Drawing.Point(10, 144)
         Me.lbl21txttestname.Name = "lbl21txttestname"
-        Me.lbl21txttestname.Text = "Testname"
+        Me.lbl21txttestname.Text = "Test Name"
         '
         'txttestname
         '
@@ -484,7 +484,7 @@ Partial Class testreportfindingsingle
         Me.lbl21ComboBox1.AutoSize = True
         Me.lbl21ComboBox1.Location = New System.Drawing.Point(520, 189)
         Me.lbl21ComboBox1.Name = "lbl21ComboBox1"
-        Me.lbl21ComboBox1.Text = "Testname"
+        Me.lbl21ComboBox1.Text = "Test Name"
         '
         'ComboBox1
         '
