@@ -724,22 +724,22 @@ Partial Class drprecribeentrydetail
         '
         'DataGridViewTextBoxColumn11
         '
-        Me.DataGridViewTextBoxColumn11.HeaderText = "DataGridViewTextBoxColumn11"
+        Me.DataGridViewTextBoxColumn11.HeaderText = "Medicine"
         Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
         '
         'DataGridViewTextBoxColumn12
         '
-        Me.DataGridViewTextBoxColumn12.HeaderText = "DataGridViewTextBoxColumn12"
+        Me.DataGridViewTextBoxColumn12.HeaderText = "Days"
         Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
         '
         'DataGridViewTextBoxColumn13
         '
-        Me.DataGridViewTextBoxColumn13.HeaderText = "DataGridViewTextBoxColumn13"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "Time"
         Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
         '
         'DataGridViewTextBoxColumn14
         '
-        Me.DataGridViewTextBoxColumn14.HeaderText = "DataGridViewTextBoxColumn14"
+        Me.DataGridViewTextBoxColumn14.HeaderText = "Dose"
         Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
         '
         'DataGridViewTextBoxColumn9

@@ -945,22 +945,22 @@ Partial Class ipdserviceentrydatewise
         '
         'Column19
         '
-        Me.Column19.HeaderText = "Column19"
+        Me.Column19.HeaderText = "Service"
         Me.Column19.Name = "Column19"
         '
         'DataGridViewTextBoxColumn1
         '
-        Me.DataGridViewTextBoxColumn1.HeaderText = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "Entry No"
         Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
         '
         'DataGridViewTextBoxColumn2
         '
-        Me.DataGridViewTextBoxColumn2.HeaderText = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Receipt Date"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         '
         'DataGridViewTextBoxColumn3
         '
-        Me.DataGridViewTextBoxColumn3.HeaderText = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "Amount"
         Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
         '
         'Column21
@@ -970,37 +970,37 @@ Partial Class ipdserviceentrydatewise
         '
         'DataGridViewTextBoxColumn4
         '
-        Me.DataGridViewTextBoxColumn4.HeaderText = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Receipt No"
         Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
         '
         'DataGridViewTextBoxColumn5
         '
-        Me.DataGridViewTextBoxColumn5.HeaderText = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "Receipt Date"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
         '
         'DataGridViewTextBoxColumn6
         '
-        Me.DataGridViewTextBoxColumn6.HeaderText = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Amount"
         Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
         '
         'Column15
         '
-        Me.Column15.HeaderText = "Column15"
+        Me.Column15.HeaderText = "Type"
         Me.Column15.Name = "Column15"
         '
         'Column16
         '
-        Me.Column16.HeaderText = "Column16"
+        Me.Column16.HeaderText = "Remarks"
         Me.Column16.Name = "Column16"
         '
         'Column18
         '
-        Me.Column18.HeaderText = "Column18"
+        Me.Column18.HeaderText = "Bank"
         Me.Column18.Name = "Column18"
         '
         'Column17
         '
-        Me.Column17.HeaderText = "Column17"
+        Me.Column17.HeaderText = "DD / Cheque / Card No"
         Me.Column17.Name = "Column17"
         '
         'Column14

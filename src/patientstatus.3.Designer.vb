@@ -1201,22 +1201,22 @@ Partial Class patientstatus
         '
         'DataGridViewTextBoxColumn4
         '
-        Me.DataGridViewTextBoxColumn4.HeaderText = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Date"
         Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
         '
         'DataGridViewTextBoxColumn5
         '
-        Me.DataGridViewTextBoxColumn5.HeaderText = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "Doctor"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
         '
         'DataGridViewTextBoxColumn6
         '
-        Me.DataGridViewTextBoxColumn6.HeaderText = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Time"
         Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
         '
         'Column15
         '
-        Me.Column15.HeaderText = "Column15"
+        Me.Column15.HeaderText = "Remarks"
         Me.Column15.Name = "Column15"
         '
         'Column16
@@ -1256,62 +1256,62 @@ Partial Class patientstatus
         '
         'DataGridViewTextBoxColumn8
         '
-        Me.DataGridViewTextBoxColumn8.HeaderText = "DataGridViewTextBoxColumn8"
+        Me.DataGridViewTextBoxColumn8.HeaderText = "Service"
         Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
         '
         'DataGridViewTextBoxColumn9
         '
-        Me.DataGridViewTextBoxColumn9.HeaderText = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "Remarks"
         Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
         '
         'DataGridViewTextBoxColumn10
         '
-        Me.DataGridViewTextBoxColumn10.HeaderText = "DataGridViewTextBoxColumn10"
+        Me.DataGridViewTextBoxColumn10.HeaderText = "Time"
         Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
         '
         'DataGridViewTextBoxColumn11
         '
-        Me.DataGridViewTextBoxColumn11.HeaderText = "DataGridViewTextBoxColumn11"
+        Me.DataGridViewTextBoxColumn11.HeaderText = "Reg No"
         Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
         '
         'DataGridViewTextBoxColumn12
         '
-        Me.DataGridViewTextBoxColumn12.HeaderText = "DataGridViewTextBoxColumn12"
+        Me.DataGridViewTextBoxColumn12.HeaderText = "Date"
         Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
         '
         'DataGridViewTextBoxColumn13
         '
-        Me.DataGridViewTextBoxColumn13.HeaderText = "DataGridViewTextBoxColumn13"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "Doctor"
         Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
         '
         'DataGridViewTextBoxColumn14
         '
-        Me.DataGridViewTextBoxColumn14.HeaderText = "DataGridViewTextBoxColumn14"
+        Me.DataGridViewTextBoxColumn14.HeaderText = "Service"
         Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
         '
         'DataGridViewTextBoxColumn15
         '
-        Me.DataGridViewTextBoxColumn15.HeaderText = "DataGridViewTextBoxColumn15"
+        Me.DataGridViewTextBoxColumn15.HeaderText = "Remarks"
         Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
         '
         'DataGridViewTextBoxColumn16
         '
-        Me.DataGridViewTextBoxColumn16.HeaderText = "DataGridViewTextBoxColumn16"
+        Me.DataGridViewTextBoxColumn16.HeaderText = "Time"
         Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
         '
         'DataGridViewTextBoxColumn17
         '
-        Me.DataGridViewTextBoxColumn17.HeaderText = "DataGridViewTextBoxColumn17"
+        Me.DataGridViewTextBoxColumn17.HeaderText = "Reg No"
         Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
         '
         'DataGridViewTextBoxColumn18
         '
-        Me.DataGridViewTextBoxColumn18.HeaderText = "DataGridViewTextBoxColumn18"
+        Me.DataGridViewTextBoxColumn18.HeaderText = "Date"
         Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
         '
         'DataGridViewTextBoxColumn19
         '
-        Me.DataGridViewTextBoxColumn19.HeaderText = "DataGridViewTextBoxColumn19"
+        Me.DataGridViewTextBoxColumn19.HeaderText = "Doctor"
         Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
         '
         'Column1

@@ -1329,17 +1329,17 @@ Partial Class sampleentry
         '
         'Column12
         '
-        Me.Column12.HeaderText = "Column12"
+        Me.Column12.HeaderText = "Doctor"
         Me.Column12.Name = "Column12"
         '
         'Column13
         '
-        Me.Column13.HeaderText = "Column13"
+        Me.Column13.HeaderText = "Qualification"
         Me.Column13.Name = "Column13"
         '
         'Column14
         '
-        Me.Column14.HeaderText = "Column14"
+        Me.Column14.HeaderText = "Mobile 2"
         Me.Column14.Name = "Column14"
         '
         'DataGridViewTextBoxColumn9
@@ -1419,22 +1419,22 @@ Partial Class sampleentry
         '
         'Column17
         '
-        Me.Column17.HeaderText = "Column17"
+        Me.Column17.HeaderText = "Id No"
         Me.Column17.Name = "Column17"
         '
         'Column18
         '
-        Me.Column18.HeaderText = "Column18"
+        Me.Column18.HeaderText = "Receive Date"
         Me.Column18.Name = "Column18"
         '
         'Column20
         '
-        Me.Column20.HeaderText = "Column20"
+        Me.Column20.HeaderText = "Reg No"
         Me.Column20.Name = "Column20"
         '
         'Column21
         '
-        Me.Column21.HeaderText = "Column21"
+        Me.Column21.HeaderText = "Patient Name"
         Me.Column21.Name = "Column21"
         '
         'Label4

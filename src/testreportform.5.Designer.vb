@@ -2872,7 +2872,7 @@ Partial Class testreportform
         '
         'Column1
         '
-        Me.Column1.HeaderText = "Column1"
+        Me.Column1.HeaderText = "Default Value"
         Me.Column1.Name = "Column1"
         '
         'lbl21cmbdefultvalue
