@@ -361,9 +361,9 @@ Partial Class testreportentrysingle
         '
         'Label10
         '
-        Me.Label10.Location = New System.Drawing.Point(350, 158)
+        Me.Label10.Location = New System.Drawing.Point(180, 142)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(160, 20)
+        Me.Label10.Size = New System.Drawing.Size(160, 15)
         Me.Label10.TabIndex = 20
         Me.Label10.Text = "Date of Birth"
         '
@@ -406,7 +406,7 @@ Partial Class testreportentrysingle
         Me.lbl21cmbperson.AutoSize = True
         Me.lbl21cmbperson.Location = New System.Drawing.Point(860, 144)
         Me.lbl21cmbperson.Name = "lbl21cmbperson"
-        Me.lbl21cmbperson.Text = "Person"
+        Me.lbl21cmbperson.Text = "Collection Person"
         '
         'cmbperson
         '
@@ -422,7 +422,7 @@ Partial Class testreportentrysingle
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(160, 20)
         Me.Label11.TabIndex = 26
-        Me.Label11.Text = "Collection Person"
+        Me.Label11.Text = ""
         '
         'GroupBox6
         '
@@ -472,7 +472,7 @@ Partial Class testreportentrysingle
         '
         'checkbox2
         '
-        Me.checkbox2.Location = New System.Drawing.Point(520, 203)
+        Me.checkbox2.Location = New System.Drawing.Point(520, 137)
         Me.checkbox2.Name = "checkbox2"
         Me.checkbox2.Size = New System.Drawing.Size(160, 20)
         Me.checkbox2.TabIndex = 32
@@ -523,7 +523,7 @@ Partial Class testreportentrysingle
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(160, 20)
         Me.Label20.TabIndex = 36
-        Me.Label20.Text = "Collection Center"
+        Me.Label20.Text = ""
         '
         'lbl21cmbpatienttype
         '
@@ -546,7 +546,7 @@ Partial Class testreportentrysingle
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(160, 20)
         Me.Label19.TabIndex = 38
-        Me.Label19.Text = "Patient Type"
+        Me.Label19.Text = ""
         '
         'DataGridView1
         '
@@ -693,14 +693,14 @@ Partial Class testreportentrysingle
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(160, 20)
         Me.Label12.TabIndex = 51
-        Me.Label12.Text = "Receive Time"
+        Me.Label12.Text = ""
         '
         'lbl21txtpatientemtail
         '
         Me.lbl21txtpatientemtail.AutoSize = True
         Me.lbl21txtpatientemtail.Location = New System.Drawing.Point(520, 324)
         Me.lbl21txtpatientemtail.Name = "lbl21txtpatientemtail"
-        Me.lbl21txtpatientemtail.Text = "Patient Emtail"
+        Me.lbl21txtpatientemtail.Text = "Patient Email"
         '
         'txtpatientemtail
         '
@@ -715,7 +715,7 @@ Partial Class testreportentrysingle
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(160, 20)
         Me.Label13.TabIndex = 53
-        Me.Label13.Text = "Patient Email"
+        Me.Label13.Text = ""
         '
         'Label34
         '
