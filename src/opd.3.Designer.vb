@@ -271,7 +271,7 @@ Partial Class opd
         Me.lbl21txtremarks1.AutoSize = True
         Me.lbl21txtremarks1.Location = New System.Drawing.Point(10, 54)
         Me.lbl21txtremarks1.Name = "lbl21txtremarks1"
-        Me.lbl21txtremarks1.Text = "Remarks 1"
+        Me.lbl21txtremarks1.Text = "Remarks Date"
         '
         'txtremarks1
         '
@@ -625,7 +625,7 @@ Partial Class opd
         Me.lbl21txtnameofrelation.AutoSize = True
         Me.lbl21txtnameofrelation.Location = New System.Drawing.Point(350, 189)
         Me.lbl21txtnameofrelation.Name = "lbl21txtnameofrelation"
-        Me.lbl21txtnameofrelation.Text = "Nameof Relation"
+        Me.lbl21txtnameofrelation.Text = "Name of Relation"
         '
         'txtnameofrelation
         '
@@ -981,7 +981,7 @@ Partial Class opd
         '
         'DataGridViewTextBoxColumn9
         '
-        Me.DataGridViewTextBoxColumn9.HeaderText = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "Test Name"
         Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
         '
         'Button2
@@ -1103,7 +1103,7 @@ Partial Class opd
         Me.lbl21MaskedTextimetime.AutoSize = True
         Me.lbl21MaskedTextimetime.Location = New System.Drawing.Point(690, 414)
         Me.lbl21MaskedTextimetime.Name = "lbl21MaskedTextimetime"
-        Me.lbl21MaskedTextimetime.Text = "EdTextimetime"
+        Me.lbl21MaskedTextimetime.Text = "Time"
         '
         'MaskedTextimetime
         '

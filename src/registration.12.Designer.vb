@@ -1617,11 +1617,11 @@ Partial Class registration
         'DataGridView2showregdetails
         '
         Me.DataGridView2showregdetails.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column18, Me.Column20, Me.Column17, Me.Column21})
-        Me.Column18.HeaderText = "Column18"
+        Me.Column18.HeaderText = "Reg Date"
         Me.Column18.Name = "Column18"
-        Me.Column20.HeaderText = "Column20"
+        Me.Column20.HeaderText = "Reg Id"
         Me.Column20.Name = "Column20"
-        Me.Column17.HeaderText = "Column17"
+        Me.Column17.HeaderText = "Reg Bill No"
         Me.Column17.Name = "Column17"
         Me.Column21.HeaderText = "Column21"
         Me.Column21.Name = "Column21"
