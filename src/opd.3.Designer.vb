@@ -1104,6 +1104,7 @@ Partial Class opd
         Me.lbl21MaskedTextimetime.Location = New System.Drawing.Point(690, 414)
         Me.lbl21MaskedTextimetime.Name = "lbl21MaskedTextimetime"
         Me.lbl21MaskedTextimetime.Text = "Time"
+        Me.lbl21MaskedTextimetime.Visible = False
         '
         'MaskedTextimetime
         '
@@ -1111,6 +1112,7 @@ Partial Class opd
         Me.MaskedTextimetime.Name = "MaskedTextimetime"
         Me.MaskedTextimetime.Size = New System.Drawing.Size(160, 20)
         Me.MaskedTextimetime.TabIndex = 85
+        Me.MaskedTextimetime.Visible = False
         '
         'PictureBox1
         '
@@ -1125,6 +1127,7 @@ Partial Class opd
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(160, 20)
         Me.TextBox1.TabIndex = 87
+        Me.TextBox1.Visible = False
         '
         'groupparyinfo1
         '

@@ -905,6 +905,7 @@ Partial Class testname
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(160, 20)
         Me.TextBox8.TabIndex = 62
+        Me.TextBox8.Visible = False
         '
         'Button13
         '
