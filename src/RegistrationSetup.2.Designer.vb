@@ -791,6 +791,7 @@ Partial Class registrationsetup
         Me.ComboBox15.Name = "ComboBox15"
         Me.ComboBox15.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox15.TabIndex = 46
+        Me.ComboBox15.Visible = False
         '
         'ComboBox16
         '
@@ -799,6 +800,7 @@ Partial Class registrationsetup
         Me.ComboBox16.Name = "ComboBox16"
         Me.ComboBox16.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox16.TabIndex = 47
+        Me.ComboBox16.Visible = False
         '
         'ComboBox17
         '
@@ -807,6 +809,7 @@ Partial Class registrationsetup
         Me.ComboBox17.Name = "ComboBox17"
         Me.ComboBox17.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox17.TabIndex = 48
+        Me.ComboBox17.Visible = False
         '
         'ComboBox18
         '
@@ -815,6 +818,7 @@ Partial Class registrationsetup
         Me.ComboBox18.Name = "ComboBox18"
         Me.ComboBox18.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox18.TabIndex = 49
+        Me.ComboBox18.Visible = False
         '
         'ComboBox19
         '
@@ -823,6 +827,7 @@ Partial Class registrationsetup
         Me.ComboBox19.Name = "ComboBox19"
         Me.ComboBox19.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox19.TabIndex = 50
+        Me.ComboBox19.Visible = False
         '
         'lbl21Cmbbgroup
         '
@@ -830,6 +835,7 @@ Partial Class registrationsetup
         Me.lbl21Cmbbgroup.Location = New System.Drawing.Point(520, 369)
         Me.lbl21Cmbbgroup.Name = "lbl21Cmbbgroup"
         Me.lbl21Cmbbgroup.Text = "Bgroup"
+        Me.lbl21Cmbbgroup.Visible = False
         '
         'Cmbbgroup
         '
@@ -838,6 +844,7 @@ Partial Class registrationsetup
         Me.Cmbbgroup.Name = "Cmbbgroup"
         Me.Cmbbgroup.Size = New System.Drawing.Size(160, 21)
         Me.Cmbbgroup.TabIndex = 51
+        Me.Cmbbgroup.Visible = False
         '
         'ComboBox1
         '
@@ -846,6 +853,7 @@ Partial Class registrationsetup
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox1.TabIndex = 52
+        Me.ComboBox1.Visible = False
         '
         'ComboBox2
         '
@@ -854,6 +862,7 @@ Partial Class registrationsetup
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox2.TabIndex = 53
+        Me.ComboBox2.Visible = False
         '
         'ComboBox3
         '
@@ -862,6 +871,7 @@ Partial Class registrationsetup
         Me.ComboBox3.Name = "ComboBox3"
         Me.ComboBox3.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox3.TabIndex = 54
+        Me.ComboBox3.Visible = False
         '
         'ComboBox4
         '
@@ -870,6 +880,7 @@ Partial Class registrationsetup
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox4.TabIndex = 55
+        Me.ComboBox4.Visible = False
         '
         'ComboBox5
         '
@@ -878,6 +889,7 @@ Partial Class registrationsetup
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox5.TabIndex = 56
+        Me.ComboBox5.Visible = False
         '
         'ComboBox6
         '
@@ -886,6 +898,7 @@ Partial Class registrationsetup
         Me.ComboBox6.Name = "ComboBox6"
         Me.ComboBox6.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox6.TabIndex = 57
+        Me.ComboBox6.Visible = False
         '
         'ComboBox7
         '
@@ -894,6 +907,7 @@ Partial Class registrationsetup
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox7.TabIndex = 58
+        Me.ComboBox7.Visible = False
         '
         'ComboBox8
         '
@@ -902,6 +916,7 @@ Partial Class registrationsetup
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox8.TabIndex = 59
+        Me.ComboBox8.Visible = False
         '
         'ComboBox9
         '
@@ -910,6 +925,7 @@ Partial Class registrationsetup
         Me.ComboBox9.Name = "ComboBox9"
         Me.ComboBox9.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox9.TabIndex = 60
+        Me.ComboBox9.Visible = False
         '
         'ComboBox10
         '
@@ -918,6 +934,7 @@ Partial Class registrationsetup
         Me.ComboBox10.Name = "ComboBox10"
         Me.ComboBox10.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox10.TabIndex = 61
+        Me.ComboBox10.Visible = False
         '
         'ComboBox11
         '
@@ -926,6 +943,7 @@ Partial Class registrationsetup
         Me.ComboBox11.Name = "ComboBox11"
         Me.ComboBox11.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox11.TabIndex = 62
+        Me.ComboBox11.Visible = False
         '
         'ComboBox12
         '
@@ -934,6 +952,7 @@ Partial Class registrationsetup
         Me.ComboBox12.Name = "ComboBox12"
         Me.ComboBox12.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox12.TabIndex = 63
+        Me.ComboBox12.Visible = False
         '
         'ComboBox13
         '
@@ -942,6 +961,7 @@ Partial Class registrationsetup
         Me.ComboBox13.Name = "ComboBox13"
         Me.ComboBox13.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox13.TabIndex = 64
+        Me.ComboBox13.Visible = False
         '
         'ComboBox14
         '
@@ -950,6 +970,7 @@ Partial Class registrationsetup
         Me.ComboBox14.Name = "ComboBox14"
         Me.ComboBox14.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox14.TabIndex = 65
+        Me.ComboBox14.Visible = False
         '
         'registrationsetup
         '

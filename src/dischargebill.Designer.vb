@@ -1026,6 +1026,7 @@ Partial Class dischargebill
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox1.TabIndex = 62
+        Me.ComboBox1.Visible = False
         '
         'Button14
         '

@@ -19,6 +19,7 @@ Partial Class inventoryproductlistpur
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(155, 24)
         Me.TextBox2.TabIndex = 0
+        Me.TextBox2.Visible = False
         '
         'lbl21txtcessamt
         '

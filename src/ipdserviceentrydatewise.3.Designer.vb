@@ -536,6 +536,7 @@ Partial Class ipdserviceentrydatewise
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
         Me.TextBox2.TabIndex = 35
+        Me.TextBox2.Visible = False
         '
         'lbl21txtaddress
         '
@@ -1029,6 +1030,7 @@ Partial Class ipdserviceentrydatewise
         Me.lbl21cmbdoctor.Location = New System.Drawing.Point(520, 459)
         Me.lbl21cmbdoctor.Name = "lbl21cmbdoctor"
         Me.lbl21cmbdoctor.Text = "Doctor"
+        Me.lbl21cmbdoctor.Visible = False
         '
         'cmbdoctor
         '
@@ -1037,6 +1039,7 @@ Partial Class ipdserviceentrydatewise
         Me.cmbdoctor.Name = "cmbdoctor"
         Me.cmbdoctor.Size = New System.Drawing.Size(160, 21)
         Me.cmbdoctor.TabIndex = 69
+        Me.cmbdoctor.Visible = False
         '
         'lbl21cmbipdno
         '
@@ -1044,6 +1047,7 @@ Partial Class ipdserviceentrydatewise
         Me.lbl21cmbipdno.Location = New System.Drawing.Point(690, 459)
         Me.lbl21cmbipdno.Name = "lbl21cmbipdno"
         Me.lbl21cmbipdno.Text = "Ipd No"
+        Me.lbl21cmbipdno.Visible = False
         '
         'cmbipdno
         '
@@ -1052,6 +1056,7 @@ Partial Class ipdserviceentrydatewise
         Me.cmbipdno.Name = "cmbipdno"
         Me.cmbipdno.Size = New System.Drawing.Size(160, 21)
         Me.cmbipdno.TabIndex = 70
+        Me.cmbipdno.Visible = False
         '
         'ComboBox4
         '

@@ -1219,6 +1219,7 @@ Partial Class ipdservicequatation
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox1.TabIndex = 86
+        Me.ComboBox1.Visible = False
         '
         'ComboBox2
         '
@@ -1227,6 +1228,7 @@ Partial Class ipdservicequatation
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox2.TabIndex = 87
+        Me.ComboBox2.Visible = False
         '
         'ComboBox4
         '
@@ -1235,6 +1237,7 @@ Partial Class ipdservicequatation
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox4.TabIndex = 88
+        Me.ComboBox4.Visible = False
         '
         'lbl21cmbipdno
         '
@@ -1242,6 +1245,7 @@ Partial Class ipdservicequatation
         Me.lbl21cmbipdno.Location = New System.Drawing.Point(520, 594)
         Me.lbl21cmbipdno.Name = "lbl21cmbipdno"
         Me.lbl21cmbipdno.Text = "Ipd No"
+        Me.lbl21cmbipdno.Visible = False
         '
         'cmbipdno
         '
@@ -1250,6 +1254,7 @@ Partial Class ipdservicequatation
         Me.cmbipdno.Name = "cmbipdno"
         Me.cmbipdno.Size = New System.Drawing.Size(160, 21)
         Me.cmbipdno.TabIndex = 89
+        Me.cmbipdno.Visible = False
         '
         'lbl21cmbdoctor
         '
@@ -1257,6 +1262,7 @@ Partial Class ipdservicequatation
         Me.lbl21cmbdoctor.Location = New System.Drawing.Point(690, 594)
         Me.lbl21cmbdoctor.Name = "lbl21cmbdoctor"
         Me.lbl21cmbdoctor.Text = "Doctor"
+        Me.lbl21cmbdoctor.Visible = False
         '
         'cmbdoctor
         '
@@ -1265,6 +1271,7 @@ Partial Class ipdservicequatation
         Me.cmbdoctor.Name = "cmbdoctor"
         Me.cmbdoctor.Size = New System.Drawing.Size(160, 21)
         Me.cmbdoctor.TabIndex = 90
+        Me.cmbdoctor.Visible = False
         '
         'ipdservicequatation
         '

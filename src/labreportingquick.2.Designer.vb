@@ -883,6 +883,7 @@ Partial Class labreportingquick
         Me.lbl21txtcollectiondate.Location = New System.Drawing.Point(860, 324)
         Me.lbl21txtcollectiondate.Name = "lbl21txtcollectiondate"
         Me.lbl21txtcollectiondate.Text = "Collection Date"
+        Me.lbl21txtcollectiondate.Visible = False
         '
         'txtcollectiondate
         '
@@ -891,6 +892,7 @@ Partial Class labreportingquick
         Me.txtcollectiondate.Name = "txtcollectiondate"
         Me.txtcollectiondate.Size = New System.Drawing.Size(160, 20)
         Me.txtcollectiondate.TabIndex = 54
+        Me.txtcollectiondate.Visible = False
         '
         'DataGridView2
         '
@@ -916,6 +918,7 @@ Partial Class labreportingquick
         Me.lbl21cmbsamplebillno.Location = New System.Drawing.Point(10, 369)
         Me.lbl21cmbsamplebillno.Name = "lbl21cmbsamplebillno"
         Me.lbl21cmbsamplebillno.Text = "Sample Bill No"
+        Me.lbl21cmbsamplebillno.Visible = False
         '
         'cmbsamplebillno
         '
@@ -924,6 +927,7 @@ Partial Class labreportingquick
         Me.cmbsamplebillno.Name = "cmbsamplebillno"
         Me.cmbsamplebillno.Size = New System.Drawing.Size(160, 21)
         Me.cmbsamplebillno.TabIndex = 57
+        Me.cmbsamplebillno.Visible = False
         '
         'chkupdate
         '

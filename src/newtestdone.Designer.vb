@@ -552,6 +552,7 @@ Partial Class newtestdone
         Me.lbl21txtpid.Location = New System.Drawing.Point(860, 219)
         Me.lbl21txtpid.Name = "lbl21txtpid"
         Me.lbl21txtpid.Text = "Pid"
+        Me.lbl21txtpid.Visible = False
         '
         'txtpid
         '
@@ -559,6 +560,7 @@ Partial Class newtestdone
         Me.txtpid.Name = "txtpid"
         Me.txtpid.Size = New System.Drawing.Size(160, 20)
         Me.txtpid.TabIndex = 40
+        Me.txtpid.Visible = False
         '
         'btndone
         '

@@ -1028,6 +1028,7 @@ Partial Class opd
         Me.lbl21cmbtestname.Location = New System.Drawing.Point(860, 369)
         Me.lbl21cmbtestname.Name = "lbl21cmbtestname"
         Me.lbl21cmbtestname.Text = "Test Name"
+        Me.lbl21cmbtestname.Visible = False
         '
         'cmbtestname
         '
@@ -1036,6 +1037,7 @@ Partial Class opd
         Me.cmbtestname.Name = "cmbtestname"
         Me.cmbtestname.Size = New System.Drawing.Size(160, 21)
         Me.cmbtestname.TabIndex = 78
+        Me.cmbtestname.Visible = False
         '
         'lbl21cmbtestcode
         '
@@ -1043,6 +1045,7 @@ Partial Class opd
         Me.lbl21cmbtestcode.Location = New System.Drawing.Point(10, 414)
         Me.lbl21cmbtestcode.Name = "lbl21cmbtestcode"
         Me.lbl21cmbtestcode.Text = "Test Code"
+        Me.lbl21cmbtestcode.Visible = False
         '
         'cmbtestcode
         '
@@ -1051,6 +1054,7 @@ Partial Class opd
         Me.cmbtestcode.Name = "cmbtestcode"
         Me.cmbtestcode.Size = New System.Drawing.Size(160, 21)
         Me.cmbtestcode.TabIndex = 79
+        Me.cmbtestcode.Visible = False
         '
         'Button1
         '

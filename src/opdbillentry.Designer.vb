@@ -588,6 +588,7 @@ Partial Class opdbillentry
         Me.lbl21cmbrednoedit.Location = New System.Drawing.Point(690, 234)
         Me.lbl21cmbrednoedit.Name = "lbl21cmbrednoedit"
         Me.lbl21cmbrednoedit.Text = "Reg No (Edit)"
+        Me.lbl21cmbrednoedit.Visible = False
         '
         'cmbrednoedit
         '
@@ -596,6 +597,7 @@ Partial Class opdbillentry
         Me.cmbrednoedit.Name = "cmbrednoedit"
         Me.cmbrednoedit.Size = New System.Drawing.Size(160, 21)
         Me.cmbrednoedit.TabIndex = 38
+        Me.cmbrednoedit.Visible = False
         '
         'CheckBox1
         '
@@ -621,6 +623,7 @@ Partial Class opdbillentry
         Me.lbl21cmbregno.Location = New System.Drawing.Point(180, 279)
         Me.lbl21cmbregno.Name = "lbl21cmbregno"
         Me.lbl21cmbregno.Text = "Reg No"
+        Me.lbl21cmbregno.Visible = False
         '
         'cmbregno
         '
@@ -629,6 +632,7 @@ Partial Class opdbillentry
         Me.cmbregno.Name = "cmbregno"
         Me.cmbregno.Size = New System.Drawing.Size(160, 21)
         Me.cmbregno.TabIndex = 41
+        Me.cmbregno.Visible = False
         '
         'opdbillentry
         '

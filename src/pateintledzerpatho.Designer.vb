@@ -223,6 +223,7 @@ Partial Class pateintledzerpatho
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 14
         Me.Button7.Text = "Show Bookings"
+        Me.Button7.Visible = False
         Me.Button7.UseVisualStyleBackColor = True
         '
         'pateintledzerpatho

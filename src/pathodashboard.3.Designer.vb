@@ -644,6 +644,7 @@ Partial Class pathodashboard
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox2.TabIndex = 30
+        Me.ComboBox2.Visible = False
         '
         'pathodashboard
         '

@@ -1386,6 +1386,7 @@ Partial Class patientstatus
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 80
         Me.Button2.Text = "Open Ipd Service"
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'TabControl1

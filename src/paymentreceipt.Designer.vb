@@ -91,6 +91,7 @@ Partial Class paymentreceipt
         Me.txtbillamt.Name = "txtbillamt"
         Me.txtbillamt.Size = New System.Drawing.Size(155, 24)
         Me.txtbillamt.TabIndex = 9
+        Me.txtbillamt.Visible = False
         '
         'txtbilldate
         '
@@ -98,6 +99,7 @@ Partial Class paymentreceipt
         Me.txtbilldate.Name = "txtbilldate"
         Me.txtbilldate.Size = New System.Drawing.Size(155, 24)
         Me.txtbilldate.TabIndex = 10
+        Me.txtbilldate.Visible = False
         '
         'txtbillno
         '
@@ -154,6 +156,7 @@ Partial Class paymentreceipt
         Me.txtentrytype.Name = "txtentrytype"
         Me.txtentrytype.Size = New System.Drawing.Size(155, 24)
         Me.txtentrytype.TabIndex = 18
+        Me.txtentrytype.Visible = False
         '
         'txtregbillno
         '

@@ -581,6 +581,7 @@ Partial Class receiptentrypathoerp
         Me.lbl21cmbregno.Location = New System.Drawing.Point(860, 189)
         Me.lbl21cmbregno.Name = "lbl21cmbregno"
         Me.lbl21cmbregno.Text = "Reg No (Search)"
+        Me.lbl21cmbregno.Visible = False
         '
         'cmbregno
         '
@@ -589,6 +590,7 @@ Partial Class receiptentrypathoerp
         Me.cmbregno.Name = "cmbregno"
         Me.cmbregno.Size = New System.Drawing.Size(160, 21)
         Me.cmbregno.TabIndex = 34
+        Me.cmbregno.Visible = False
         '
         'TextBox3
         '

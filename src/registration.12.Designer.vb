@@ -90,6 +90,7 @@ Partial Class registration
         Me.TextBox2.Location = New System.Drawing.Point(690, 155)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox2.Visible = False
         '
         'lbl21DateTimePicker2pre
         '
@@ -539,6 +540,7 @@ Partial Class registration
         Me.txtregnoextra.Location = New System.Drawing.Point(180, 874)
         Me.txtregnoextra.Name = "txtregnoextra"
         Me.txtregnoextra.Size = New System.Drawing.Size(160, 20)
+        Me.txtregnoextra.Visible = False
         '
         'Button7
         '
@@ -896,6 +898,7 @@ Partial Class registration
         Me.txtrecno.Location = New System.Drawing.Point(10, 1162)
         Me.txtrecno.Name = "txtrecno"
         Me.txtrecno.Size = New System.Drawing.Size(160, 20)
+        Me.txtrecno.Visible = False
         '
         'lbl21cmbpatienttype
         '
@@ -1170,12 +1173,14 @@ Partial Class registration
         Me.RichTextBox1.Location = New System.Drawing.Point(10, 2244)
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(330, 90)
+        Me.RichTextBox1.Visible = False
         '
         'TextBox13
         '
         Me.TextBox13.Location = New System.Drawing.Point(180, 1700)
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox13.Visible = False
         '
         'Label100
         '
@@ -1189,6 +1194,7 @@ Partial Class registration
         Me.TextBox14.Location = New System.Drawing.Point(520, 1700)
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox14.Visible = False
         '
         'Label101
         '
@@ -1217,6 +1223,7 @@ Partial Class registration
         Me.ComboBox4.Location = New System.Drawing.Point(180, 1748)
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox4.Visible = False
         '
         'Label104
         '
@@ -1231,12 +1238,14 @@ Partial Class registration
         Me.ComboBox5.Location = New System.Drawing.Point(520, 1748)
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox5.Visible = False
         '
         'TextBox15
         '
         Me.TextBox15.Location = New System.Drawing.Point(690, 1748)
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox15.Visible = False
         '
         'ComboBox6
         '
@@ -1244,6 +1253,7 @@ Partial Class registration
         Me.ComboBox6.Location = New System.Drawing.Point(860, 1748)
         Me.ComboBox6.Name = "ComboBox6"
         Me.ComboBox6.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox6.Visible = False
         '
         'ComboBox7
         '
@@ -1251,6 +1261,7 @@ Partial Class registration
         Me.ComboBox7.Location = New System.Drawing.Point(10, 1796)
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox7.Visible = False
         '
         'ComboBox8
         '
@@ -1258,6 +1269,7 @@ Partial Class registration
         Me.ComboBox8.Location = New System.Drawing.Point(180, 1796)
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox8.Visible = False
         '
         'Label105
         '
@@ -1278,6 +1290,7 @@ Partial Class registration
         Me.TextBox16.Location = New System.Drawing.Point(690, 1796)
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox16.Visible = False
         '
         'Label107
         '
@@ -1325,12 +1338,14 @@ Partial Class registration
         Me.TextBox17.Location = New System.Drawing.Point(690, 1844)
         Me.TextBox17.Name = "TextBox17"
         Me.TextBox17.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox17.Visible = False
         '
         'TextBox18
         '
         Me.TextBox18.Location = New System.Drawing.Point(860, 1844)
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox18.Visible = False
         '
         'ComboBox9
         '
@@ -1338,6 +1353,7 @@ Partial Class registration
         Me.ComboBox9.Location = New System.Drawing.Point(10, 1892)
         Me.ComboBox9.Name = "ComboBox9"
         Me.ComboBox9.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox9.Visible = False
         '
         'Label112
         '
@@ -1359,6 +1375,7 @@ Partial Class registration
         Me.ComboBox10.Location = New System.Drawing.Point(520, 1892)
         Me.ComboBox10.Name = "ComboBox10"
         Me.ComboBox10.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox10.Visible = False
         '
         'Label114
         '
@@ -1372,6 +1389,7 @@ Partial Class registration
         Me.DateTimePicker3.Location = New System.Drawing.Point(860, 1892)
         Me.DateTimePicker3.Name = "DateTimePicker3"
         Me.DateTimePicker3.Size = New System.Drawing.Size(160, 20)
+        Me.DateTimePicker3.Visible = False
         '
         'Label115
         '
@@ -1386,6 +1404,7 @@ Partial Class registration
         Me.ComboBox11.Location = New System.Drawing.Point(180, 1940)
         Me.ComboBox11.Name = "ComboBox11"
         Me.ComboBox11.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox11.Visible = False
         '
         'Label116
         '
@@ -1413,12 +1432,14 @@ Partial Class registration
         Me.ComboBox12.Location = New System.Drawing.Point(690, 1940)
         Me.ComboBox12.Name = "ComboBox12"
         Me.ComboBox12.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox12.Visible = False
         '
         'TextBox20
         '
         Me.TextBox20.Location = New System.Drawing.Point(860, 1940)
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox20.Visible = False
         '
         'Label117
         '
@@ -1453,18 +1474,21 @@ Partial Class registration
         Me.TextBox21.Location = New System.Drawing.Point(690, 1988)
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox21.Visible = False
         '
         'TextBox22
         '
         Me.TextBox22.Location = New System.Drawing.Point(860, 1988)
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox22.Visible = False
         '
         'TextBox23
         '
         Me.TextBox23.Location = New System.Drawing.Point(10, 2036)
         Me.TextBox23.Name = "TextBox23"
         Me.TextBox23.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox23.Visible = False
         '
         'Label121
         '
@@ -1478,6 +1502,7 @@ Partial Class registration
         Me.TextBox24.Location = New System.Drawing.Point(350, 2036)
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox24.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox24.Visible = False
         '
         'ComboBox13
         '
@@ -1485,12 +1510,14 @@ Partial Class registration
         Me.ComboBox13.Location = New System.Drawing.Point(520, 2036)
         Me.ComboBox13.Name = "ComboBox13"
         Me.ComboBox13.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox13.Visible = False
         '
         'TextBox25
         '
         Me.TextBox25.Location = New System.Drawing.Point(690, 2036)
         Me.TextBox25.Name = "TextBox25"
         Me.TextBox25.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox25.Visible = False
         '
         'ComboBox14
         '
@@ -1498,6 +1525,7 @@ Partial Class registration
         Me.ComboBox14.Location = New System.Drawing.Point(860, 2036)
         Me.ComboBox14.Name = "ComboBox14"
         Me.ComboBox14.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox14.Visible = False
         '
         'ComboBox15
         '
@@ -1505,12 +1533,14 @@ Partial Class registration
         Me.ComboBox15.Location = New System.Drawing.Point(10, 2084)
         Me.ComboBox15.Name = "ComboBox15"
         Me.ComboBox15.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox15.Visible = False
         '
         'TextBox26
         '
         Me.TextBox26.Location = New System.Drawing.Point(180, 2084)
         Me.TextBox26.Name = "TextBox26"
         Me.TextBox26.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox26.Visible = False
         '
         'ComboBox16
         '
@@ -1518,6 +1548,7 @@ Partial Class registration
         Me.ComboBox16.Location = New System.Drawing.Point(350, 2084)
         Me.ComboBox16.Name = "ComboBox16"
         Me.ComboBox16.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox16.Visible = False
         '
         'Label122
         '

@@ -1392,6 +1392,7 @@ Partial Class registrationnewerp
         Me.lbl21txtage.Location = New System.Drawing.Point(10, 729)
         Me.lbl21txtage.Name = "lbl21txtage"
         Me.lbl21txtage.Text = "Age"
+        Me.lbl21txtage.Visible = False
         '
         'txtage
         '
@@ -1399,6 +1400,7 @@ Partial Class registrationnewerp
         Me.txtage.Name = "txtage"
         Me.txtage.Size = New System.Drawing.Size(160, 20)
         Me.txtage.TabIndex = 101
+        Me.txtage.Visible = False
         '
         'Button2
         '

@@ -920,6 +920,7 @@ Partial Class registrationoldnouse
         Me.ComboBox7.Location = New System.Drawing.Point(350, 1621)
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox7.Visible = False
         '
         'ComboBox8
         '
@@ -927,6 +928,7 @@ Partial Class registrationoldnouse
         Me.ComboBox8.Location = New System.Drawing.Point(520, 1621)
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox8.Visible = False
         '
         'Label105
         '
@@ -947,6 +949,7 @@ Partial Class registrationoldnouse
         Me.TextBox16.Location = New System.Drawing.Point(10, 1669)
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox16.Visible = False
         '
         'Label107
         '
@@ -994,12 +997,14 @@ Partial Class registrationoldnouse
         Me.TextBox17.Location = New System.Drawing.Point(10, 1717)
         Me.TextBox17.Name = "TextBox17"
         Me.TextBox17.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox17.Visible = False
         '
         'TextBox18
         '
         Me.TextBox18.Location = New System.Drawing.Point(180, 1717)
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox18.Visible = False
         '
         'ComboBox9
         '
@@ -1007,6 +1012,7 @@ Partial Class registrationoldnouse
         Me.ComboBox9.Location = New System.Drawing.Point(350, 1717)
         Me.ComboBox9.Name = "ComboBox9"
         Me.ComboBox9.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox9.Visible = False
         '
         'Label112
         '
@@ -1028,6 +1034,7 @@ Partial Class registrationoldnouse
         Me.ComboBox10.Location = New System.Drawing.Point(860, 1717)
         Me.ComboBox10.Name = "ComboBox10"
         Me.ComboBox10.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox10.Visible = False
         '
         'Label114
         '
@@ -1041,6 +1048,7 @@ Partial Class registrationoldnouse
         Me.DateTimePicker3.Location = New System.Drawing.Point(180, 1765)
         Me.DateTimePicker3.Name = "DateTimePicker3"
         Me.DateTimePicker3.Size = New System.Drawing.Size(160, 20)
+        Me.DateTimePicker3.Visible = False
         '
         'Label115
         '
@@ -1055,6 +1063,7 @@ Partial Class registrationoldnouse
         Me.ComboBox11.Location = New System.Drawing.Point(520, 1765)
         Me.ComboBox11.Name = "ComboBox11"
         Me.ComboBox11.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox11.Visible = False
         '
         'Label116
         '
@@ -1082,12 +1091,14 @@ Partial Class registrationoldnouse
         Me.ComboBox12.Location = New System.Drawing.Point(10, 1813)
         Me.ComboBox12.Name = "ComboBox12"
         Me.ComboBox12.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox12.Visible = False
         '
         'TextBox20
         '
         Me.TextBox20.Location = New System.Drawing.Point(180, 1813)
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox20.Visible = False
         '
         'Label117
         '
@@ -1122,18 +1133,21 @@ Partial Class registrationoldnouse
         Me.TextBox21.Location = New System.Drawing.Point(10, 1861)
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox21.Visible = False
         '
         'TextBox22
         '
         Me.TextBox22.Location = New System.Drawing.Point(180, 1861)
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox22.Visible = False
         '
         'TextBox23
         '
         Me.TextBox23.Location = New System.Drawing.Point(350, 1861)
         Me.TextBox23.Name = "TextBox23"
         Me.TextBox23.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox23.Visible = False
         '
         'Label121
         '
@@ -1147,6 +1161,7 @@ Partial Class registrationoldnouse
         Me.TextBox24.Location = New System.Drawing.Point(690, 1861)
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox24.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox24.Visible = False
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -76,6 +76,7 @@ Partial Class retailpartyfind
         Me.lbl21txtaccountname.Location = New System.Drawing.Point(745, 11)
         Me.lbl21txtaccountname.Name = "lbl21txtaccountname"
         Me.lbl21txtaccountname.Text = "Account Name"
+        Me.lbl21txtaccountname.Visible = False
         '
         'txtaccountname
         '
@@ -83,6 +84,7 @@ Partial Class retailpartyfind
         Me.txtaccountname.Name = "txtaccountname"
         Me.txtaccountname.Size = New System.Drawing.Size(230, 22)
         Me.txtaccountname.TabIndex = 3
+        Me.txtaccountname.Visible = False
         '
         'DataGridView1registrationrpt
         '

@@ -679,6 +679,7 @@ Partial Class sampleentryold
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 48
         Me.Button4.Text = "Delete"
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button3
@@ -688,6 +689,7 @@ Partial Class sampleentryold
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 49
         Me.Button3.Text = "Save and Print"
+        Me.Button3.Visible = False
         Me.Button3.UseVisualStyleBackColor = True
         '
         'sampleentryold

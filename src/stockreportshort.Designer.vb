@@ -193,6 +193,7 @@ Partial Class stockreportshort
         Me.lbl21txttotalstockvalue.Location = New System.Drawing.Point(12, 118)
         Me.lbl21txttotalstockvalue.Name = "lbl21txttotalstockvalue"
         Me.lbl21txttotalstockvalue.Text = "Total Stock Value"
+        Me.lbl21txttotalstockvalue.Visible = False
         '
         'txttotalstockvalue
         '
@@ -200,6 +201,7 @@ Partial Class stockreportshort
         Me.txttotalstockvalue.Name = "txttotalstockvalue"
         Me.txttotalstockvalue.Size = New System.Drawing.Size(155, 24)
         Me.txttotalstockvalue.TabIndex = 18
+        Me.txttotalstockvalue.Visible = False
         '
         'Button2
         '

@@ -1240,6 +1240,7 @@ Partial Class testname
         Me.lbl21cmbedittestname.Location = New System.Drawing.Point(520, 489)
         Me.lbl21cmbedittestname.Name = "lbl21cmbedittestname"
         Me.lbl21cmbedittestname.Text = "Edit Testname"
+        Me.lbl21cmbedittestname.Visible = False
         '
         'cmbedittestname
         '
@@ -1248,6 +1249,7 @@ Partial Class testname
         Me.cmbedittestname.Name = "cmbedittestname"
         Me.cmbedittestname.Size = New System.Drawing.Size(160, 21)
         Me.cmbedittestname.TabIndex = 81
+        Me.cmbedittestname.Visible = False
         '
         'lbl21txttextname
         '
@@ -1255,6 +1257,7 @@ Partial Class testname
         Me.lbl21txttextname.Location = New System.Drawing.Point(690, 489)
         Me.lbl21txttextname.Name = "lbl21txttextname"
         Me.lbl21txttextname.Text = "Text Name"
+        Me.lbl21txttextname.Visible = False
         '
         'txttextname
         '
@@ -1262,6 +1265,7 @@ Partial Class testname
         Me.txttextname.Name = "txttextname"
         Me.txttextname.Size = New System.Drawing.Size(160, 20)
         Me.txttextname.TabIndex = 82
+        Me.txttextname.Visible = False
         '
         'lbl21txttexscharge
         '
@@ -1269,6 +1273,7 @@ Partial Class testname
         Me.lbl21txttexscharge.Location = New System.Drawing.Point(860, 489)
         Me.lbl21txttexscharge.Name = "lbl21txttexscharge"
         Me.lbl21txttexscharge.Text = "Text Charge"
+        Me.lbl21txttexscharge.Visible = False
         '
         'txttexscharge
         '
@@ -1276,6 +1281,7 @@ Partial Class testname
         Me.txttexscharge.Name = "txttexscharge"
         Me.txttexscharge.Size = New System.Drawing.Size(160, 20)
         Me.txttexscharge.TabIndex = 83
+        Me.txttexscharge.Visible = False
         '
         'lbl21txtedittestname
         '
@@ -1283,6 +1289,7 @@ Partial Class testname
         Me.lbl21txtedittestname.Location = New System.Drawing.Point(10, 534)
         Me.lbl21txtedittestname.Name = "lbl21txtedittestname"
         Me.lbl21txtedittestname.Text = "Edit Testname"
+        Me.lbl21txtedittestname.Visible = False
         '
         'txtedittestname
         '
@@ -1290,6 +1297,7 @@ Partial Class testname
         Me.txtedittestname.Name = "txtedittestname"
         Me.txtedittestname.Size = New System.Drawing.Size(160, 20)
         Me.txtedittestname.TabIndex = 84
+        Me.txtedittestname.Visible = False
         '
         'lbl21cmbeditgroup
         '
@@ -1297,6 +1305,7 @@ Partial Class testname
         Me.lbl21cmbeditgroup.Location = New System.Drawing.Point(180, 534)
         Me.lbl21cmbeditgroup.Name = "lbl21cmbeditgroup"
         Me.lbl21cmbeditgroup.Text = "Edit Group"
+        Me.lbl21cmbeditgroup.Visible = False
         '
         'cmbeditgroup
         '
@@ -1305,6 +1314,7 @@ Partial Class testname
         Me.cmbeditgroup.Name = "cmbeditgroup"
         Me.cmbeditgroup.Size = New System.Drawing.Size(160, 21)
         Me.cmbeditgroup.TabIndex = 85
+        Me.cmbeditgroup.Visible = False
         '
         'lbl21txteditcode
         '
@@ -1312,6 +1322,7 @@ Partial Class testname
         Me.lbl21txteditcode.Location = New System.Drawing.Point(350, 534)
         Me.lbl21txteditcode.Name = "lbl21txteditcode"
         Me.lbl21txteditcode.Text = "Edit Code"
+        Me.lbl21txteditcode.Visible = False
         '
         'txteditcode
         '
@@ -1319,6 +1330,7 @@ Partial Class testname
         Me.txteditcode.Name = "txteditcode"
         Me.txteditcode.Size = New System.Drawing.Size(160, 20)
         Me.txteditcode.TabIndex = 86
+        Me.txteditcode.Visible = False
         '
         'lbl21txteditcharge
         '
@@ -1326,6 +1338,7 @@ Partial Class testname
         Me.lbl21txteditcharge.Location = New System.Drawing.Point(520, 534)
         Me.lbl21txteditcharge.Name = "lbl21txteditcharge"
         Me.lbl21txteditcharge.Text = "Edit Charge"
+        Me.lbl21txteditcharge.Visible = False
         '
         'txteditcharge
         '
@@ -1333,6 +1346,7 @@ Partial Class testname
         Me.txteditcharge.Name = "txteditcharge"
         Me.txteditcharge.Size = New System.Drawing.Size(160, 20)
         Me.txteditcharge.TabIndex = 87
+        Me.txteditcharge.Visible = False
         '
         'lbl21cmbedittax
         '
@@ -1355,6 +1369,7 @@ Partial Class testname
         Me.lbl21txteditnet.Location = New System.Drawing.Point(860, 534)
         Me.lbl21txteditnet.Name = "lbl21txteditnet"
         Me.lbl21txteditnet.Text = "Edit Net"
+        Me.lbl21txteditnet.Visible = False
         '
         'txteditnet
         '
@@ -1362,6 +1377,7 @@ Partial Class testname
         Me.txteditnet.Name = "txteditnet"
         Me.txteditnet.Size = New System.Drawing.Size(160, 20)
         Me.txteditnet.TabIndex = 89
+        Me.txteditnet.Visible = False
         '
         'lbl21txteditid
         '
@@ -1369,6 +1385,7 @@ Partial Class testname
         Me.lbl21txteditid.Location = New System.Drawing.Point(10, 579)
         Me.lbl21txteditid.Name = "lbl21txteditid"
         Me.lbl21txteditid.Text = "Edit Id"
+        Me.lbl21txteditid.Visible = False
         '
         'txteditid
         '
@@ -1376,6 +1393,7 @@ Partial Class testname
         Me.txteditid.Name = "txteditid"
         Me.txteditid.Size = New System.Drawing.Size(160, 20)
         Me.txteditid.TabIndex = 90
+        Me.txteditid.Visible = False
         '
         'lbl21TextBox22aa
         '
@@ -1383,6 +1401,7 @@ Partial Class testname
         Me.lbl21TextBox22aa.Location = New System.Drawing.Point(180, 579)
         Me.lbl21TextBox22aa.Name = "lbl21TextBox22aa"
         Me.lbl21TextBox22aa.Text = "Aa"
+        Me.lbl21TextBox22aa.Visible = False
         '
         'TextBox22aa
         '
@@ -1390,6 +1409,7 @@ Partial Class testname
         Me.TextBox22aa.Name = "TextBox22aa"
         Me.TextBox22aa.Size = New System.Drawing.Size(160, 20)
         Me.TextBox22aa.TabIndex = 91
+        Me.TextBox22aa.Visible = False
         '
         'TextBox76
         '
@@ -1405,6 +1425,7 @@ Partial Class testname
         Me.lbl21cmbnameof.Location = New System.Drawing.Point(520, 579)
         Me.lbl21cmbnameof.Name = "lbl21cmbnameof"
         Me.lbl21cmbnameof.Text = "Nameof"
+        Me.lbl21cmbnameof.Visible = False
         '
         'cmbnameof
         '
@@ -1413,6 +1434,7 @@ Partial Class testname
         Me.cmbnameof.Name = "cmbnameof"
         Me.cmbnameof.Size = New System.Drawing.Size(160, 21)
         Me.cmbnameof.TabIndex = 93
+        Me.cmbnameof.Visible = False
         '
         'lbl21cmbnameofedit
         '
@@ -1420,6 +1442,7 @@ Partial Class testname
         Me.lbl21cmbnameofedit.Location = New System.Drawing.Point(690, 579)
         Me.lbl21cmbnameofedit.Name = "lbl21cmbnameofedit"
         Me.lbl21cmbnameofedit.Text = "Nameof Edit"
+        Me.lbl21cmbnameofedit.Visible = False
         '
         'cmbnameofedit
         '
@@ -1428,6 +1451,7 @@ Partial Class testname
         Me.cmbnameofedit.Name = "cmbnameofedit"
         Me.cmbnameofedit.Size = New System.Drawing.Size(160, 21)
         Me.cmbnameofedit.TabIndex = 94
+        Me.cmbnameofedit.Visible = False
         '
         'chkzeroparameterprint
         '

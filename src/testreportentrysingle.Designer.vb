@@ -749,6 +749,7 @@ Partial Class testreportentrysingle
         Me.RadioButton3.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton3.TabIndex = 57
         Me.RadioButton3.Text = "Parameters"
+        Me.RadioButton3.Visible = False
         Me.RadioButton3.UseVisualStyleBackColor = True
         '
         'DataGridView3patientname
@@ -766,6 +767,7 @@ Partial Class testreportentrysingle
         Me.lbl21txtname.Location = New System.Drawing.Point(520, 369)
         Me.lbl21txtname.Name = "lbl21txtname"
         Me.lbl21txtname.Text = "Name"
+        Me.lbl21txtname.Visible = False
         '
         'txtname
         '
@@ -773,6 +775,7 @@ Partial Class testreportentrysingle
         Me.txtname.Name = "txtname"
         Me.txtname.Size = New System.Drawing.Size(160, 20)
         Me.txtname.TabIndex = 59
+        Me.txtname.Visible = False
         '
         'testreportentrysingle
         '

@@ -838,6 +838,7 @@ Partial Class testreportfindingsingle
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 67
         Me.Button7.Text = "Open Test Booking Report"
+        Me.Button7.Visible = False
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button2

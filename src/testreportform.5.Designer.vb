@@ -2881,6 +2881,7 @@ Partial Class testreportform
         Me.lbl21cmbdefultvalue.Location = New System.Drawing.Point(350, 1269)
         Me.lbl21cmbdefultvalue.Name = "lbl21cmbdefultvalue"
         Me.lbl21cmbdefultvalue.Text = "Defult Value"
+        Me.lbl21cmbdefultvalue.Visible = False
         '
         'cmbdefultvalue
         '
@@ -2889,6 +2890,7 @@ Partial Class testreportform
         Me.cmbdefultvalue.Name = "cmbdefultvalue"
         Me.cmbdefultvalue.Size = New System.Drawing.Size(160, 21)
         Me.cmbdefultvalue.TabIndex = 273
+        Me.cmbdefultvalue.Visible = False
         '
         'Label23
         '
@@ -2905,6 +2907,7 @@ Partial Class testreportform
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 275
         Me.Button3.Text = "Close"
+        Me.Button3.Visible = False
         Me.Button3.UseVisualStyleBackColor = True
         '
         'Button4
@@ -2914,6 +2917,7 @@ Partial Class testreportform
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 276
         Me.Button4.Text = "Close"
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'testreportform

@@ -562,6 +562,7 @@ Partial Class testreportquicknew
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 42
         Me.Button7.Text = "Open Test Booking Report"
+        Me.Button7.Visible = False
         Me.Button7.UseVisualStyleBackColor = True
         '
         'DataGridView1fillreport
@@ -610,6 +611,7 @@ Partial Class testreportquicknew
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 47
         Me.Button2.Text = "Close"
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button8
@@ -619,6 +621,7 @@ Partial Class testreportquicknew
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 48
         Me.Button8.Text = "Print"
+        Me.Button8.Visible = False
         Me.Button8.UseVisualStyleBackColor = True
         '
         'testreportquicknew
