@@ -119,7 +119,7 @@ Partial Class drprecribeentrydetail
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 0
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'GroupBox4
         '
@@ -149,7 +149,7 @@ Partial Class drprecribeentrydetail
         Me.lbl21DATETIMEPIKERreg.AutoSize = True
         Me.lbl21DATETIMEPIKERreg.Location = New System.Drawing.Point(180, 9)
         Me.lbl21DATETIMEPIKERreg.Name = "lbl21DATETIMEPIKERreg"
-        Me.lbl21DATETIMEPIKERreg.Text = "Reg"
+        Me.lbl21DATETIMEPIKERreg.Text = "Reg Date"
         '
         'DATETIMEPIKERreg
         '
@@ -179,7 +179,7 @@ Partial Class drprecribeentrydetail
         Me.lbl21txtprbpm.AutoSize = True
         Me.lbl21txtprbpm.Location = New System.Drawing.Point(520, 9)
         Me.lbl21txtprbpm.Name = "lbl21txtprbpm"
-        Me.lbl21txtprbpm.Text = "Prbpm"
+        Me.lbl21txtprbpm.Text = "Pulse (bpm)"
         '
         'txtprbpm
         '
@@ -193,7 +193,7 @@ Partial Class drprecribeentrydetail
         Me.lbl21txtspo2.AutoSize = True
         Me.lbl21txtspo2.Location = New System.Drawing.Point(690, 9)
         Me.lbl21txtspo2.Name = "lbl21txtspo2"
-        Me.lbl21txtspo2.Text = "Spo2"
+        Me.lbl21txtspo2.Text = "SpO2"
         '
         'txtspo2
         '
@@ -308,7 +308,7 @@ Partial Class drprecribeentrydetail
         Me.lbl21txtaddress1.AutoSize = True
         Me.lbl21txtaddress1.Location = New System.Drawing.Point(10, 99)
         Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
-        Me.lbl21txtaddress1.Text = "Address1"
+        Me.lbl21txtaddress1.Text = "Address"
         '
         'txtaddress1
         '
@@ -336,7 +336,7 @@ Partial Class drprecribeentrydetail
         Me.lbl21cmbcatogryofpatient.AutoSize = True
         Me.lbl21cmbcatogryofpatient.Location = New System.Drawing.Point(350, 99)
         Me.lbl21cmbcatogryofpatient.Name = "lbl21cmbcatogryofpatient"
-        Me.lbl21cmbcatogryofpatient.Text = "Catogryofpatient"
+        Me.lbl21cmbcatogryofpatient.Text = "Patient Category"
         '
         'cmbcatogryofpatient
         '
@@ -381,14 +381,14 @@ Partial Class drprecribeentrydetail
         Me.regno.Name = "regno"
         Me.regno.Size = New System.Drawing.Size(160, 20)
         Me.regno.TabIndex = 19
-        Me.regno.Text = "regno"
+        Me.regno.Text = ""
         '
         'lbl21txttestname
         '
         Me.lbl21txttestname.AutoSize = True
         Me.lbl21txttestname.Location = New System.Drawing.Point(10, 144)
         Me.lbl21txttestname.Name = "lbl21txttestname"
-        Me.lbl21txttestname.Text = "Testname"
+        Me.lbl21txttestname.Text = "Test Name"
         '
         'txttestname
         '
@@ -549,7 +549,7 @@ Partial Class drprecribeentrydetail
         Me.btnsavenew.Name = "btnsavenew"
         Me.btnsavenew.Size = New System.Drawing.Size(160, 25)
         Me.btnsavenew.TabIndex = 33
-        Me.btnsavenew.Text = "Savenew"
+        Me.btnsavenew.Text = "Save New"
         Me.btnsavenew.UseVisualStyleBackColor = True
         '
         'Button6
@@ -584,7 +584,7 @@ Partial Class drprecribeentrydetail
         Me.lbl21txtnameofrelation.AutoSize = True
         Me.lbl21txtnameofrelation.Location = New System.Drawing.Point(520, 234)
         Me.lbl21txtnameofrelation.Name = "lbl21txtnameofrelation"
-        Me.lbl21txtnameofrelation.Text = "Nameof Relation"
+        Me.lbl21txtnameofrelation.Text = "Name of Relation"
         '
         'txtnameofrelation
         '
@@ -684,7 +684,7 @@ Partial Class drprecribeentrydetail
         Me.btnsaveold.Name = "btnsaveold"
         Me.btnsaveold.Size = New System.Drawing.Size(160, 25)
         Me.btnsaveold.TabIndex = 47
-        Me.btnsaveold.Text = "Saveold"
+        Me.btnsaveold.Text = "Save Old"
         Me.btnsaveold.UseVisualStyleBackColor = True
         '
         'lbl21txtentryno
@@ -724,22 +724,22 @@ Partial Class drprecribeentrydetail
         '
         'DataGridViewTextBoxColumn11
         '
-        Me.DataGridViewTextBoxColumn11.HeaderText = "DataGridViewTextBoxColumn11"
+        Me.DataGridViewTextBoxColumn11.HeaderText = "Medicine"
         Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
         '
         'DataGridViewTextBoxColumn12
         '
-        Me.DataGridViewTextBoxColumn12.HeaderText = "DataGridViewTextBoxColumn12"
+        Me.DataGridViewTextBoxColumn12.HeaderText = "Days"
         Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
         '
         'DataGridViewTextBoxColumn13
         '
-        Me.DataGridViewTextBoxColumn13.HeaderText = "DataGridViewTextBoxColumn13"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "Time"
         Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
         '
         'DataGridViewTextBoxColumn14
         '
-        Me.DataGridViewTextBoxColumn14.HeaderText = "DataGridViewTextBoxColumn14"
+        Me.DataGridViewTextBoxColumn14.HeaderText = "Dose"
         Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
         '
         'DataGridViewTextBoxColumn9
@@ -779,6 +779,7 @@ Partial Class drprecribeentrydetail
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 49
         Me.Button8.Text = "Button8"
+        Me.Button8.Visible = False
         Me.Button8.UseVisualStyleBackColor = True
         '
         'TextBox1
@@ -787,6 +788,7 @@ Partial Class drprecribeentrydetail
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(160, 20)
         Me.TextBox1.TabIndex = 50
+        Me.TextBox1.Visible = False
         '
         'TextBox2
         '
@@ -794,6 +796,7 @@ Partial Class drprecribeentrydetail
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
         Me.TextBox2.TabIndex = 51
+        Me.TextBox2.Visible = False
         '
         'Button7
         '
@@ -802,6 +805,7 @@ Partial Class drprecribeentrydetail
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 52
         Me.Button7.Text = "Button7"
+        Me.Button7.Visible = False
         Me.Button7.UseVisualStyleBackColor = True
         '
         'TextBox3
@@ -810,6 +814,7 @@ Partial Class drprecribeentrydetail
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(160, 20)
         Me.TextBox3.TabIndex = 53
+        Me.TextBox3.Visible = False
         '
         'drprecribeentrydetail
         '

@@ -166,7 +166,7 @@ Partial Class ipdserviceentrydatewise
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(160, 20)
         Me.Label26.TabIndex = 1
-        Me.Label26.Text = "Label26"
+        Me.Label26.Text = "Patient Discharged"
         '
         'Label27
         '
@@ -174,7 +174,7 @@ Partial Class ipdserviceentrydatewise
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(160, 20)
         Me.Label27.TabIndex = 2
-        Me.Label27.Text = "Label27"
+        Me.Label27.Text = "IPD Service Entered"
         '
         'ComboBox3
         '
@@ -224,7 +224,7 @@ Partial Class ipdserviceentrydatewise
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(160, 20)
         Me.Label31.TabIndex = 7
-        Me.Label31.Text = "Label31"
+        Me.Label31.Text = ""
         '
         'lbl21txtdues
         '
@@ -246,7 +246,7 @@ Partial Class ipdserviceentrydatewise
         Me.chkreg.Name = "chkreg"
         Me.chkreg.Size = New System.Drawing.Size(160, 20)
         Me.chkreg.TabIndex = 9
-        Me.chkreg.Text = "Reg"
+        Me.chkreg.Text = "Registration"
         Me.chkreg.UseVisualStyleBackColor = True
         '
         'chkroom
@@ -296,7 +296,8 @@ Partial Class ipdserviceentrydatewise
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 14
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = ""
+        Me.CheckBox3.Visible = False
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -368,7 +369,8 @@ Partial Class ipdserviceentrydatewise
         Me.CheckBox7.Name = "CheckBox7"
         Me.CheckBox7.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox7.TabIndex = 21
-        Me.CheckBox7.Text = "CheckBox7"
+        Me.CheckBox7.Text = ""
+        Me.CheckBox7.Visible = False
         Me.CheckBox7.UseVisualStyleBackColor = True
         '
         'CheckBox8
@@ -395,14 +397,14 @@ Partial Class ipdserviceentrydatewise
         Me.Label34.Name = "Label34"
         Me.Label34.Size = New System.Drawing.Size(160, 20)
         Me.Label34.TabIndex = 24
-        Me.Label34.Text = "Label34"
+        Me.Label34.Text = ""
         '
         'lbl21cmbrednoedit
         '
         Me.lbl21cmbrednoedit.AutoSize = True
         Me.lbl21cmbrednoedit.Location = New System.Drawing.Point(520, 144)
         Me.lbl21cmbrednoedit.Name = "lbl21cmbrednoedit"
-        Me.lbl21cmbrednoedit.Text = "Rednoedit"
+        Me.lbl21cmbrednoedit.Text = "Reg No (Edit)"
         '
         'cmbrednoedit
         '
@@ -534,6 +536,7 @@ Partial Class ipdserviceentrydatewise
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
         Me.TextBox2.TabIndex = 35
+        Me.TextBox2.Visible = False
         '
         'lbl21txtaddress
         '
@@ -610,7 +613,7 @@ Partial Class ipdserviceentrydatewise
         Me.lbl21txtdoctorconsult.AutoSize = True
         Me.lbl21txtdoctorconsult.Location = New System.Drawing.Point(180, 279)
         Me.lbl21txtdoctorconsult.Name = "lbl21txtdoctorconsult"
-        Me.lbl21txtdoctorconsult.Text = "Doctorconsult"
+        Me.lbl21txtdoctorconsult.Text = "Doctor Consult"
         '
         'txtdoctorconsult
         '
@@ -639,7 +642,7 @@ Partial Class ipdserviceentrydatewise
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(160, 20)
         Me.Label9.TabIndex = 43
-        Me.Label9.Text = "Label9"
+        Me.Label9.Text = ""
         '
         'lbl21txtcategory
         '
@@ -703,7 +706,7 @@ Partial Class ipdserviceentrydatewise
         Me.lbl21cmbdoctorcons.AutoSize = True
         Me.lbl21cmbdoctorcons.Location = New System.Drawing.Point(350, 324)
         Me.lbl21cmbdoctorcons.Name = "lbl21cmbdoctorcons"
-        Me.lbl21cmbdoctorcons.Text = "Doctorcons"
+        Me.lbl21cmbdoctorcons.Text = "Consulting Doctor"
         '
         'cmbdoctorcons
         '
@@ -729,6 +732,7 @@ Partial Class ipdserviceentrydatewise
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 50
         Me.Button5.Text = "Button5"
+        Me.Button5.Visible = False
         Me.Button5.UseVisualStyleBackColor = True
         '
         'DataGridView1ipd
@@ -819,7 +823,7 @@ Partial Class ipdserviceentrydatewise
         Me.txtno.Name = "txtno"
         Me.txtno.Size = New System.Drawing.Size(160, 20)
         Me.txtno.TabIndex = 57
-        Me.txtno.Text = "txtno"
+        Me.txtno.Text = ""
         '
         'lbl21txtamounttotal
         '
@@ -841,7 +845,7 @@ Partial Class ipdserviceentrydatewise
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox2.TabIndex = 59
-        Me.GroupBox2.Text = "GroupBox2"
+        Me.GroupBox2.Text = ""
         '
         'lbl21txtservicename
         '
@@ -938,26 +942,26 @@ Partial Class ipdserviceentrydatewise
         Me.lbladmittime.Name = "lbladmittime"
         Me.lbladmittime.Size = New System.Drawing.Size(160, 20)
         Me.lbladmittime.TabIndex = 68
-        Me.lbladmittime.Text = "Admittime"
+        Me.lbladmittime.Text = ""
         '
         'Column19
         '
-        Me.Column19.HeaderText = "Column19"
+        Me.Column19.HeaderText = "Service"
         Me.Column19.Name = "Column19"
         '
         'DataGridViewTextBoxColumn1
         '
-        Me.DataGridViewTextBoxColumn1.HeaderText = "DataGridViewTextBoxColumn1"
+        Me.DataGridViewTextBoxColumn1.HeaderText = "Entry No"
         Me.DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
         '
         'DataGridViewTextBoxColumn2
         '
-        Me.DataGridViewTextBoxColumn2.HeaderText = "DataGridViewTextBoxColumn2"
+        Me.DataGridViewTextBoxColumn2.HeaderText = "Receipt Date"
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         '
         'DataGridViewTextBoxColumn3
         '
-        Me.DataGridViewTextBoxColumn3.HeaderText = "DataGridViewTextBoxColumn3"
+        Me.DataGridViewTextBoxColumn3.HeaderText = "Amount"
         Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
         '
         'Column21
@@ -967,37 +971,37 @@ Partial Class ipdserviceentrydatewise
         '
         'DataGridViewTextBoxColumn4
         '
-        Me.DataGridViewTextBoxColumn4.HeaderText = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Receipt No"
         Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
         '
         'DataGridViewTextBoxColumn5
         '
-        Me.DataGridViewTextBoxColumn5.HeaderText = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "Receipt Date"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
         '
         'DataGridViewTextBoxColumn6
         '
-        Me.DataGridViewTextBoxColumn6.HeaderText = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Amount"
         Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
         '
         'Column15
         '
-        Me.Column15.HeaderText = "Column15"
+        Me.Column15.HeaderText = "Type"
         Me.Column15.Name = "Column15"
         '
         'Column16
         '
-        Me.Column16.HeaderText = "Column16"
+        Me.Column16.HeaderText = "Remarks"
         Me.Column16.Name = "Column16"
         '
         'Column18
         '
-        Me.Column18.HeaderText = "Column18"
+        Me.Column18.HeaderText = "Bank"
         Me.Column18.Name = "Column18"
         '
         'Column17
         '
-        Me.Column17.HeaderText = "Column17"
+        Me.Column17.HeaderText = "DD / Cheque / Card No"
         Me.Column17.Name = "Column17"
         '
         'Column14
@@ -1026,6 +1030,7 @@ Partial Class ipdserviceentrydatewise
         Me.lbl21cmbdoctor.Location = New System.Drawing.Point(520, 459)
         Me.lbl21cmbdoctor.Name = "lbl21cmbdoctor"
         Me.lbl21cmbdoctor.Text = "Doctor"
+        Me.lbl21cmbdoctor.Visible = False
         '
         'cmbdoctor
         '
@@ -1034,6 +1039,7 @@ Partial Class ipdserviceentrydatewise
         Me.cmbdoctor.Name = "cmbdoctor"
         Me.cmbdoctor.Size = New System.Drawing.Size(160, 21)
         Me.cmbdoctor.TabIndex = 69
+        Me.cmbdoctor.Visible = False
         '
         'lbl21cmbipdno
         '
@@ -1041,6 +1047,7 @@ Partial Class ipdserviceentrydatewise
         Me.lbl21cmbipdno.Location = New System.Drawing.Point(690, 459)
         Me.lbl21cmbipdno.Name = "lbl21cmbipdno"
         Me.lbl21cmbipdno.Text = "Ipd No"
+        Me.lbl21cmbipdno.Visible = False
         '
         'cmbipdno
         '
@@ -1049,6 +1056,7 @@ Partial Class ipdserviceentrydatewise
         Me.cmbipdno.Name = "cmbipdno"
         Me.cmbipdno.Size = New System.Drawing.Size(160, 21)
         Me.cmbipdno.TabIndex = 70
+        Me.cmbipdno.Visible = False
         '
         'ComboBox4
         '
@@ -1057,6 +1065,7 @@ Partial Class ipdserviceentrydatewise
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox4.TabIndex = 71
+        Me.ComboBox4.Visible = False
         '
         'Button1
         '
@@ -1065,6 +1074,7 @@ Partial Class ipdserviceentrydatewise
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 72
         Me.Button1.Text = "Button1"
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button6
@@ -1074,6 +1084,7 @@ Partial Class ipdserviceentrydatewise
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 73
         Me.Button6.Text = "Button6"
+        Me.Button6.Visible = False
         Me.Button6.UseVisualStyleBackColor = True
         '
         'CheckBox1
@@ -1083,6 +1094,7 @@ Partial Class ipdserviceentrydatewise
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 74
         Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Visible = False
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'btndelete
@@ -1092,6 +1104,7 @@ Partial Class ipdserviceentrydatewise
         Me.btndelete.Size = New System.Drawing.Size(160, 25)
         Me.btndelete.TabIndex = 75
         Me.btndelete.Text = "Delete"
+        Me.btndelete.Visible = False
         Me.btndelete.UseVisualStyleBackColor = True
         '
         'lbl21txtamount

@@ -210,7 +210,7 @@ Partial Class opd
         Me.grouptestname.Name = "grouptestname"
         Me.grouptestname.Size = New System.Drawing.Size(330, 90)
         Me.grouptestname.TabIndex = 4
-        Me.grouptestname.Text = "grouptestname"
+        Me.grouptestname.Text = ""
         '
         'Button3
         '
@@ -271,7 +271,7 @@ Partial Class opd
         Me.lbl21txtremarks1.AutoSize = True
         Me.lbl21txtremarks1.Location = New System.Drawing.Point(10, 54)
         Me.lbl21txtremarks1.Name = "lbl21txtremarks1"
-        Me.lbl21txtremarks1.Text = "Remarks 1"
+        Me.lbl21txtremarks1.Text = "Remarks Date"
         '
         'txtremarks1
         '
@@ -287,7 +287,7 @@ Partial Class opd
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 11
-        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Text = "Print Preview"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'h1
@@ -423,7 +423,7 @@ Partial Class opd
         Me.Chkpic.Name = "Chkpic"
         Me.Chkpic.Size = New System.Drawing.Size(160, 20)
         Me.Chkpic.TabIndex = 28
-        Me.Chkpic.Text = "Pic"
+        Me.Chkpic.Text = "Photo"
         Me.Chkpic.UseVisualStyleBackColor = True
         '
         'lbl21cmboldregno
@@ -531,7 +531,7 @@ Partial Class opd
         Me.lbl21datetimetxtdateofbirth.AutoSize = True
         Me.lbl21datetimetxtdateofbirth.Location = New System.Drawing.Point(180, 144)
         Me.lbl21datetimetxtdateofbirth.Name = "lbl21datetimetxtdateofbirth"
-        Me.lbl21datetimetxtdateofbirth.Text = "Datetimetxtdateofbirth"
+        Me.lbl21datetimetxtdateofbirth.Text = "Date of Birth"
         '
         'datetimetxtdateofbirth
         '
@@ -603,7 +603,7 @@ Partial Class opd
         Me.lbl21txtaddress1.AutoSize = True
         Me.lbl21txtaddress1.Location = New System.Drawing.Point(10, 189)
         Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
-        Me.lbl21txtaddress1.Text = "Address1"
+        Me.lbl21txtaddress1.Text = "Address"
         '
         'txtaddress1
         '
@@ -618,14 +618,14 @@ Partial Class opd
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(160, 20)
         Me.Label21.TabIndex = 42
-        Me.Label21.Text = "Label21"
+        Me.Label21.Text = ""
         '
         'lbl21txtnameofrelation
         '
         Me.lbl21txtnameofrelation.AutoSize = True
         Me.lbl21txtnameofrelation.Location = New System.Drawing.Point(350, 189)
         Me.lbl21txtnameofrelation.Name = "lbl21txtnameofrelation"
-        Me.lbl21txtnameofrelation.Text = "Nameof Relation"
+        Me.lbl21txtnameofrelation.Text = "Name of Relation"
         '
         'txtnameofrelation
         '
@@ -732,7 +732,7 @@ Partial Class opd
         Me.lbl21txttestname.AutoSize = True
         Me.lbl21txttestname.Location = New System.Drawing.Point(520, 234)
         Me.lbl21txttestname.Name = "lbl21txttestname"
-        Me.lbl21txttestname.Text = "Testname"
+        Me.lbl21txttestname.Text = "Test Name"
         '
         'txttestname
         '
@@ -772,7 +772,7 @@ Partial Class opd
         Me.chkcurrentmedi.Name = "chkcurrentmedi"
         Me.chkcurrentmedi.Size = New System.Drawing.Size(160, 20)
         Me.chkcurrentmedi.TabIndex = 56
-        Me.chkcurrentmedi.Text = "Currentmedi"
+        Me.chkcurrentmedi.Text = "Current Medicine"
         Me.chkcurrentmedi.UseVisualStyleBackColor = True
         '
         'lbl21cmbdiagnosisname
@@ -859,7 +859,7 @@ Partial Class opd
         Me.lbl21txtspo2.AutoSize = True
         Me.lbl21txtspo2.Location = New System.Drawing.Point(860, 279)
         Me.lbl21txtspo2.Name = "lbl21txtspo2"
-        Me.lbl21txtspo2.Text = "Spo2"
+        Me.lbl21txtspo2.Text = "SpO2"
         '
         'txtspo2
         '
@@ -946,7 +946,7 @@ Partial Class opd
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox4.TabIndex = 70
-        Me.CheckBox4.Text = "CheckBox4"
+        Me.CheckBox4.Text = "Hindi Dose"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'chkpatientdocupload
@@ -955,7 +955,7 @@ Partial Class opd
         Me.chkpatientdocupload.Name = "chkpatientdocupload"
         Me.chkpatientdocupload.Size = New System.Drawing.Size(160, 20)
         Me.chkpatientdocupload.TabIndex = 71
-        Me.chkpatientdocupload.Text = "Patientdocupload"
+        Me.chkpatientdocupload.Text = "Upload Patient Document"
         Me.chkpatientdocupload.UseVisualStyleBackColor = True
         '
         'lbl21txtuploaddocname
@@ -963,7 +963,7 @@ Partial Class opd
         Me.lbl21txtuploaddocname.AutoSize = True
         Me.lbl21txtuploaddocname.Location = New System.Drawing.Point(350, 369)
         Me.lbl21txtuploaddocname.Name = "lbl21txtuploaddocname"
-        Me.lbl21txtuploaddocname.Text = "Uploaddocname"
+        Me.lbl21txtuploaddocname.Text = "Document Name"
         '
         'txtuploaddocname
         '
@@ -981,7 +981,7 @@ Partial Class opd
         '
         'DataGridViewTextBoxColumn9
         '
-        Me.DataGridViewTextBoxColumn9.HeaderText = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "Test Name"
         Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
         '
         'Button2
@@ -991,6 +991,7 @@ Partial Class opd
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 74
         Me.Button2.Text = "Button2"
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'DataGridView1regidnumber
@@ -1018,6 +1019,7 @@ Partial Class opd
         Me.BTNDELETE.Size = New System.Drawing.Size(160, 25)
         Me.BTNDELETE.TabIndex = 77
         Me.BTNDELETE.Text = "DELETE"
+        Me.BTNDELETE.Visible = False
         Me.BTNDELETE.UseVisualStyleBackColor = True
         '
         'lbl21cmbtestname
@@ -1025,7 +1027,8 @@ Partial Class opd
         Me.lbl21cmbtestname.AutoSize = True
         Me.lbl21cmbtestname.Location = New System.Drawing.Point(860, 369)
         Me.lbl21cmbtestname.Name = "lbl21cmbtestname"
-        Me.lbl21cmbtestname.Text = "Testname"
+        Me.lbl21cmbtestname.Text = "Test Name"
+        Me.lbl21cmbtestname.Visible = False
         '
         'cmbtestname
         '
@@ -1034,6 +1037,7 @@ Partial Class opd
         Me.cmbtestname.Name = "cmbtestname"
         Me.cmbtestname.Size = New System.Drawing.Size(160, 21)
         Me.cmbtestname.TabIndex = 78
+        Me.cmbtestname.Visible = False
         '
         'lbl21cmbtestcode
         '
@@ -1041,6 +1045,7 @@ Partial Class opd
         Me.lbl21cmbtestcode.Location = New System.Drawing.Point(10, 414)
         Me.lbl21cmbtestcode.Name = "lbl21cmbtestcode"
         Me.lbl21cmbtestcode.Text = "Test Code"
+        Me.lbl21cmbtestcode.Visible = False
         '
         'cmbtestcode
         '
@@ -1049,6 +1054,7 @@ Partial Class opd
         Me.cmbtestcode.Name = "cmbtestcode"
         Me.cmbtestcode.Size = New System.Drawing.Size(160, 21)
         Me.cmbtestcode.TabIndex = 79
+        Me.cmbtestcode.Visible = False
         '
         'Button1
         '
@@ -1057,6 +1063,7 @@ Partial Class opd
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 80
         Me.Button1.Text = "Button1"
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'CheckBox2
@@ -1066,6 +1073,7 @@ Partial Class opd
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.TabIndex = 81
         Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Visible = False
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'GroupBox1
@@ -1075,6 +1083,7 @@ Partial Class opd
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 82
         Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Visible = False
         '
         'GroupBox3
         '
@@ -1083,6 +1092,7 @@ Partial Class opd
         Me.GroupBox3.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox3.TabIndex = 83
         Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Visible = False
         '
         'LinkLabel1
         '
@@ -1097,7 +1107,8 @@ Partial Class opd
         Me.lbl21MaskedTextimetime.AutoSize = True
         Me.lbl21MaskedTextimetime.Location = New System.Drawing.Point(690, 414)
         Me.lbl21MaskedTextimetime.Name = "lbl21MaskedTextimetime"
-        Me.lbl21MaskedTextimetime.Text = "EdTextimetime"
+        Me.lbl21MaskedTextimetime.Text = "Time"
+        Me.lbl21MaskedTextimetime.Visible = False
         '
         'MaskedTextimetime
         '
@@ -1105,6 +1116,7 @@ Partial Class opd
         Me.MaskedTextimetime.Name = "MaskedTextimetime"
         Me.MaskedTextimetime.Size = New System.Drawing.Size(160, 20)
         Me.MaskedTextimetime.TabIndex = 85
+        Me.MaskedTextimetime.Visible = False
         '
         'PictureBox1
         '
@@ -1119,6 +1131,7 @@ Partial Class opd
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(160, 20)
         Me.TextBox1.TabIndex = 87
+        Me.TextBox1.Visible = False
         '
         'groupparyinfo1
         '
@@ -1127,6 +1140,7 @@ Partial Class opd
         Me.groupparyinfo1.Size = New System.Drawing.Size(330, 90)
         Me.groupparyinfo1.TabIndex = 88
         Me.groupparyinfo1.Text = "groupparyinfo1"
+        Me.groupparyinfo1.Visible = False
         '
         'opd
         '

@@ -91,7 +91,7 @@ Partial Class opdbillentry
         Me.lbl21txttotaldues.AutoSize = True
         Me.lbl21txttotaldues.Location = New System.Drawing.Point(10, 9)
         Me.lbl21txttotaldues.Name = "lbl21txttotaldues"
-        Me.lbl21txttotaldues.Text = "Totaldues"
+        Me.lbl21txttotaldues.Text = "Total Dues"
         '
         'txttotaldues
         '
@@ -358,6 +358,7 @@ Partial Class opdbillentry
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 19
         Me.Button2.Text = "Button2"
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button3
@@ -366,7 +367,8 @@ Partial Class opdbillentry
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 20
-        Me.Button3.Text = "Button3"
+        Me.Button3.Text = "Update"
+        Me.Button3.Visible = False
         Me.Button3.UseVisualStyleBackColor = True
         '
         'lbl21txtopdno
@@ -402,7 +404,7 @@ Partial Class opdbillentry
         Me.lbl21txtdoctorconsult.AutoSize = True
         Me.lbl21txtdoctorconsult.Location = New System.Drawing.Point(690, 144)
         Me.lbl21txtdoctorconsult.Name = "lbl21txtdoctorconsult"
-        Me.lbl21txtdoctorconsult.Text = "Doctorconsult"
+        Me.lbl21txtdoctorconsult.Text = "Doctor Consult"
         '
         'txtdoctorconsult
         '
@@ -507,7 +509,7 @@ Partial Class opdbillentry
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5.TabIndex = 31
-        Me.GroupBox5.Text = "GroupBox5"
+        Me.GroupBox5.Text = ""
         '
         'DataGridView1
         '
@@ -585,7 +587,8 @@ Partial Class opdbillentry
         Me.lbl21cmbrednoedit.AutoSize = True
         Me.lbl21cmbrednoedit.Location = New System.Drawing.Point(690, 234)
         Me.lbl21cmbrednoedit.Name = "lbl21cmbrednoedit"
-        Me.lbl21cmbrednoedit.Text = "Rednoedit"
+        Me.lbl21cmbrednoedit.Text = "Reg No (Edit)"
+        Me.lbl21cmbrednoedit.Visible = False
         '
         'cmbrednoedit
         '
@@ -594,6 +597,7 @@ Partial Class opdbillentry
         Me.cmbrednoedit.Name = "cmbrednoedit"
         Me.cmbrednoedit.Size = New System.Drawing.Size(160, 21)
         Me.cmbrednoedit.TabIndex = 38
+        Me.cmbrednoedit.Visible = False
         '
         'CheckBox1
         '
@@ -602,6 +606,7 @@ Partial Class opdbillentry
         Me.CheckBox1.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox1.TabIndex = 39
         Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Visible = False
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'TextBox2
@@ -610,6 +615,7 @@ Partial Class opdbillentry
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
         Me.TextBox2.TabIndex = 40
+        Me.TextBox2.Visible = False
         '
         'lbl21cmbregno
         '
@@ -617,6 +623,7 @@ Partial Class opdbillentry
         Me.lbl21cmbregno.Location = New System.Drawing.Point(180, 279)
         Me.lbl21cmbregno.Name = "lbl21cmbregno"
         Me.lbl21cmbregno.Text = "Reg No"
+        Me.lbl21cmbregno.Visible = False
         '
         'cmbregno
         '
@@ -625,6 +632,7 @@ Partial Class opdbillentry
         Me.cmbregno.Name = "cmbregno"
         Me.cmbregno.Size = New System.Drawing.Size(160, 21)
         Me.cmbregno.TabIndex = 41
+        Me.cmbregno.Visible = False
         '
         'opdbillentry
         '

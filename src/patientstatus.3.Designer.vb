@@ -296,7 +296,8 @@ Partial Class patientstatus
         Me.lbl21Label25.AutoSize = True
         Me.lbl21Label25.Location = New System.Drawing.Point(180, 54)
         Me.lbl21Label25.Name = "lbl21Label25"
-        Me.lbl21Label25.Text = "Label25"
+        Me.lbl21Label25.Text = "Mobile Nos"
+        Me.lbl21Label25.Visible = False
         '
         'Label25
         '
@@ -373,7 +374,7 @@ Partial Class patientstatus
         Me.lbl21txttestsearch.AutoSize = True
         Me.lbl21txttestsearch.Location = New System.Drawing.Point(520, 99)
         Me.lbl21txttestsearch.Name = "lbl21txttestsearch"
-        Me.lbl21txttestsearch.Text = "Testname"
+        Me.lbl21txttestsearch.Text = "Test Name"
         '
         'txttestsearch
         '
@@ -418,7 +419,7 @@ Partial Class patientstatus
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7.TabIndex = 18
-        Me.GroupBox7.Text = "GroupBox7"
+        Me.GroupBox7.Text = ""
         '
         'TextBox2
         '
@@ -726,7 +727,7 @@ Partial Class patientstatus
         Me.lbl21txtdoctorconsult.AutoSize = True
         Me.lbl21txtdoctorconsult.Location = New System.Drawing.Point(350, 279)
         Me.lbl21txtdoctorconsult.Name = "lbl21txtdoctorconsult"
-        Me.lbl21txtdoctorconsult.Text = "Doctorconsult"
+        Me.lbl21txtdoctorconsult.Text = "Doctor Consult"
         '
         'txtdoctorconsult
         '
@@ -769,7 +770,7 @@ Partial Class patientstatus
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(160, 20)
         Me.Label27.TabIndex = 46
-        Me.Label27.Text = "Label27"
+        Me.Label27.Text = "IPD Patient"
         '
         'lbl21txtdues
         '
@@ -840,6 +841,7 @@ Partial Class patientstatus
         Me.Label13.Size = New System.Drawing.Size(160, 20)
         Me.Label13.TabIndex = 52
         Me.Label13.Text = "Label13"
+        Me.Label13.Visible = False
         '
         'Label15
         '
@@ -848,6 +850,7 @@ Partial Class patientstatus
         Me.Label15.Size = New System.Drawing.Size(160, 20)
         Me.Label15.TabIndex = 53
         Me.Label15.Text = "Label15"
+        Me.Label15.Visible = False
         '
         'DataGridView1m
         '
@@ -883,7 +886,7 @@ Partial Class patientstatus
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(160, 20)
         Me.Label26.TabIndex = 57
-        Me.Label26.Text = "Label26"
+        Me.Label26.Text = ""
         '
         'Label32
         '
@@ -892,6 +895,7 @@ Partial Class patientstatus
         Me.Label32.Size = New System.Drawing.Size(160, 20)
         Me.Label32.TabIndex = 58
         Me.Label32.Text = "Label32"
+        Me.Label32.Visible = False
         '
         'Button12
         '
@@ -1197,22 +1201,22 @@ Partial Class patientstatus
         '
         'DataGridViewTextBoxColumn4
         '
-        Me.DataGridViewTextBoxColumn4.HeaderText = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Date"
         Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
         '
         'DataGridViewTextBoxColumn5
         '
-        Me.DataGridViewTextBoxColumn5.HeaderText = "DataGridViewTextBoxColumn5"
+        Me.DataGridViewTextBoxColumn5.HeaderText = "Doctor"
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
         '
         'DataGridViewTextBoxColumn6
         '
-        Me.DataGridViewTextBoxColumn6.HeaderText = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Time"
         Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
         '
         'Column15
         '
-        Me.Column15.HeaderText = "Column15"
+        Me.Column15.HeaderText = "Remarks"
         Me.Column15.Name = "Column15"
         '
         'Column16
@@ -1252,62 +1256,62 @@ Partial Class patientstatus
         '
         'DataGridViewTextBoxColumn8
         '
-        Me.DataGridViewTextBoxColumn8.HeaderText = "DataGridViewTextBoxColumn8"
+        Me.DataGridViewTextBoxColumn8.HeaderText = "Service"
         Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
         '
         'DataGridViewTextBoxColumn9
         '
-        Me.DataGridViewTextBoxColumn9.HeaderText = "DataGridViewTextBoxColumn9"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "Remarks"
         Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
         '
         'DataGridViewTextBoxColumn10
         '
-        Me.DataGridViewTextBoxColumn10.HeaderText = "DataGridViewTextBoxColumn10"
+        Me.DataGridViewTextBoxColumn10.HeaderText = "Time"
         Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
         '
         'DataGridViewTextBoxColumn11
         '
-        Me.DataGridViewTextBoxColumn11.HeaderText = "DataGridViewTextBoxColumn11"
+        Me.DataGridViewTextBoxColumn11.HeaderText = "Reg No"
         Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
         '
         'DataGridViewTextBoxColumn12
         '
-        Me.DataGridViewTextBoxColumn12.HeaderText = "DataGridViewTextBoxColumn12"
+        Me.DataGridViewTextBoxColumn12.HeaderText = "Date"
         Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
         '
         'DataGridViewTextBoxColumn13
         '
-        Me.DataGridViewTextBoxColumn13.HeaderText = "DataGridViewTextBoxColumn13"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "Doctor"
         Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
         '
         'DataGridViewTextBoxColumn14
         '
-        Me.DataGridViewTextBoxColumn14.HeaderText = "DataGridViewTextBoxColumn14"
+        Me.DataGridViewTextBoxColumn14.HeaderText = "Service"
         Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
         '
         'DataGridViewTextBoxColumn15
         '
-        Me.DataGridViewTextBoxColumn15.HeaderText = "DataGridViewTextBoxColumn15"
+        Me.DataGridViewTextBoxColumn15.HeaderText = "Remarks"
         Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
         '
         'DataGridViewTextBoxColumn16
         '
-        Me.DataGridViewTextBoxColumn16.HeaderText = "DataGridViewTextBoxColumn16"
+        Me.DataGridViewTextBoxColumn16.HeaderText = "Time"
         Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
         '
         'DataGridViewTextBoxColumn17
         '
-        Me.DataGridViewTextBoxColumn17.HeaderText = "DataGridViewTextBoxColumn17"
+        Me.DataGridViewTextBoxColumn17.HeaderText = "Reg No"
         Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
         '
         'DataGridViewTextBoxColumn18
         '
-        Me.DataGridViewTextBoxColumn18.HeaderText = "DataGridViewTextBoxColumn18"
+        Me.DataGridViewTextBoxColumn18.HeaderText = "Date"
         Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
         '
         'DataGridViewTextBoxColumn19
         '
-        Me.DataGridViewTextBoxColumn19.HeaderText = "DataGridViewTextBoxColumn19"
+        Me.DataGridViewTextBoxColumn19.HeaderText = "Doctor"
         Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
         '
         'Column1
@@ -1382,6 +1386,7 @@ Partial Class patientstatus
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 80
         Me.Button2.Text = "Open Ipd Service"
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'TabControl1
@@ -1391,6 +1396,7 @@ Partial Class patientstatus
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.Size = New System.Drawing.Size(500, 180)
         Me.TabControl1.TabIndex = 81
+        Me.TabControl1.Visible = False
         '
         'patientstatus
         '

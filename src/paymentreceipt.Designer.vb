@@ -91,6 +91,7 @@ Partial Class paymentreceipt
         Me.txtbillamt.Name = "txtbillamt"
         Me.txtbillamt.Size = New System.Drawing.Size(155, 24)
         Me.txtbillamt.TabIndex = 9
+        Me.txtbillamt.Visible = False
         '
         'txtbilldate
         '
@@ -98,6 +99,7 @@ Partial Class paymentreceipt
         Me.txtbilldate.Name = "txtbilldate"
         Me.txtbilldate.Size = New System.Drawing.Size(155, 24)
         Me.txtbilldate.TabIndex = 10
+        Me.txtbilldate.Visible = False
         '
         'txtbillno
         '
@@ -154,6 +156,7 @@ Partial Class paymentreceipt
         Me.txtentrytype.Name = "txtentrytype"
         Me.txtentrytype.Size = New System.Drawing.Size(155, 24)
         Me.txtentrytype.TabIndex = 18
+        Me.txtentrytype.Visible = False
         '
         'txtregbillno
         '
@@ -252,7 +255,7 @@ Partial Class paymentreceipt
         Me.chkbillwholsale.Name = "chkbillwholsale"
         Me.chkbillwholsale.Size = New System.Drawing.Size(155, 24)
         Me.chkbillwholsale.TabIndex = 32
-        Me.chkbillwholsale.Text = "Billwholsale"
+        Me.chkbillwholsale.Text = "Wholesale Bill"
         Me.chkbillwholsale.UseVisualStyleBackColor = True
         '
         'chkestimatesale
@@ -261,7 +264,7 @@ Partial Class paymentreceipt
         Me.chkestimatesale.Name = "chkestimatesale"
         Me.chkestimatesale.Size = New System.Drawing.Size(155, 24)
         Me.chkestimatesale.TabIndex = 33
-        Me.chkestimatesale.Text = "Estimatesale"
+        Me.chkestimatesale.Text = "Estimate Sale"
         Me.chkestimatesale.UseVisualStyleBackColor = True
         '
         'GroupBox6
@@ -271,7 +274,7 @@ Partial Class paymentreceipt
         Me.GroupBox6.Size = New System.Drawing.Size(155, 60)
         Me.GroupBox6.TabIndex = 38
         Me.GroupBox6.TabStop = False
-        Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Text = ""
         '
         'DataGridView4recdetail
         '

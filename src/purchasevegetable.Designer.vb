@@ -84,7 +84,7 @@ Partial Class purchasevegetable
         Me.lbl21txtaddress1.AutoSize = True
         Me.lbl21txtaddress1.Location = New System.Drawing.Point(12, 13)
         Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
-        Me.lbl21txtaddress1.Text = "Address1"
+        Me.lbl21txtaddress1.Text = "Address"
         '
         'txtaddress1
         '
@@ -98,7 +98,7 @@ Partial Class purchasevegetable
         Me.lbl21txtamountmid.AutoSize = True
         Me.lbl21txtamountmid.Location = New System.Drawing.Point(177, 13)
         Me.lbl21txtamountmid.Name = "lbl21txtamountmid"
-        Me.lbl21txtamountmid.Text = "Amountmid"
+        Me.lbl21txtamountmid.Text = "Amount"
         '
         'txtamountmid
         '
@@ -168,7 +168,7 @@ Partial Class purchasevegetable
         Me.lbl21txtinvnoauoto.AutoSize = True
         Me.lbl21txtinvnoauoto.Location = New System.Drawing.Point(12, 58)
         Me.lbl21txtinvnoauoto.Name = "lbl21txtinvnoauoto"
-        Me.lbl21txtinvnoauoto.Text = "Invnoauoto"
+        Me.lbl21txtinvnoauoto.Text = "Entry No"
         '
         'txtinvnoauoto
         '
@@ -252,7 +252,7 @@ Partial Class purchasevegetable
         Me.lbl21txtnetamtformula.AutoSize = True
         Me.lbl21txtnetamtformula.Location = New System.Drawing.Point(12, 103)
         Me.lbl21txtnetamtformula.Name = "lbl21txtnetamtformula"
-        Me.lbl21txtnetamtformula.Text = "Netamtformula"
+        Me.lbl21txtnetamtformula.Text = "Net Amount"
         '
         'txtnetamtformula
         '
@@ -266,7 +266,7 @@ Partial Class purchasevegetable
         Me.lbl21txtnetpurratemid.AutoSize = True
         Me.lbl21txtnetpurratemid.Location = New System.Drawing.Point(177, 103)
         Me.lbl21txtnetpurratemid.Name = "lbl21txtnetpurratemid"
-        Me.lbl21txtnetpurratemid.Text = "Netpurratemid"
+        Me.lbl21txtnetpurratemid.Text = "Net Purchase Rate"
         '
         'txtnetpurratemid
         '
@@ -457,6 +457,7 @@ Partial Class purchasevegetable
         Me.CheckBox1.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox1.TabIndex = 27
         Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Visible = False
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -474,7 +475,7 @@ Partial Class purchasevegetable
         Me.btndel.Name = "btndel"
         Me.btndel.Size = New System.Drawing.Size(155, 24)
         Me.btndel.TabIndex = 29
-        Me.btndel.Text = "Del"
+        Me.btndel.Text = "Delete"
         Me.btndel.UseVisualStyleBackColor = True
         '
         'Button1
@@ -510,7 +511,7 @@ Partial Class purchasevegetable
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 33
-        Me.Button4.Text = "Button4"
+        Me.Button4.Text = "Update"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button5
@@ -519,7 +520,7 @@ Partial Class purchasevegetable
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(155, 24)
         Me.Button5.TabIndex = 34
-        Me.Button5.Text = "Button5"
+        Me.Button5.Text = "Save"
         Me.Button5.UseVisualStyleBackColor = True
         '
         'Button7

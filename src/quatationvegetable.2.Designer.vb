@@ -103,13 +103,14 @@ Partial Class quatationvegetable
         Me.Label20.Size = New System.Drawing.Size(155, 24)
         Me.Label20.TabIndex = 0
         Me.Label20.Text = "Label20"
+        Me.Label20.Visible = False
         '
         'lbl21txtaddress1
         '
         Me.lbl21txtaddress1.AutoSize = True
         Me.lbl21txtaddress1.Location = New System.Drawing.Point(177, 13)
         Me.lbl21txtaddress1.Name = "lbl21txtaddress1"
-        Me.lbl21txtaddress1.Text = "Address1"
+        Me.lbl21txtaddress1.Text = "Address"
         '
         'txtaddress1
         '
@@ -123,7 +124,7 @@ Partial Class quatationvegetable
         Me.lbl21txtamountmid.AutoSize = True
         Me.lbl21txtamountmid.Location = New System.Drawing.Point(342, 13)
         Me.lbl21txtamountmid.Name = "lbl21txtamountmid"
-        Me.lbl21txtamountmid.Text = "Amountmid"
+        Me.lbl21txtamountmid.Text = "Amount"
         '
         'txtamountmid
         '
@@ -137,7 +138,7 @@ Partial Class quatationvegetable
         Me.lbl21txtamounttotalmid.AutoSize = True
         Me.lbl21txtamounttotalmid.Location = New System.Drawing.Point(507, 13)
         Me.lbl21txtamounttotalmid.Name = "lbl21txtamounttotalmid"
-        Me.lbl21txtamounttotalmid.Text = "Amounttotalmid"
+        Me.lbl21txtamounttotalmid.Text = "Total Amount"
         '
         'txtamounttotalmid
         '
@@ -266,7 +267,7 @@ Partial Class quatationvegetable
         Me.lbl21txtinvnoauoto.AutoSize = True
         Me.lbl21txtinvnoauoto.Location = New System.Drawing.Point(12, 103)
         Me.lbl21txtinvnoauoto.Name = "lbl21txtinvnoauoto"
-        Me.lbl21txtinvnoauoto.Text = "Invnoauoto"
+        Me.lbl21txtinvnoauoto.Text = "Entry No"
         '
         'txtinvnoauoto
         '
@@ -617,7 +618,7 @@ Partial Class quatationvegetable
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(155, 24)
         Me.CheckBox3.TabIndex = 38
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "Print"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'Button1
@@ -626,7 +627,7 @@ Partial Class quatationvegetable
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(155, 24)
         Me.Button1.TabIndex = 39
-        Me.Button1.Text = "Button1"
+        Me.Button1.Text = "Add"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Button2

@@ -573,6 +573,7 @@ Partial Class receiptentrypathoerp
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(160, 20)
         Me.TextBox1.TabIndex = 33
+        Me.TextBox1.Visible = False
         '
         'lbl21cmbregno
         '
@@ -580,6 +581,7 @@ Partial Class receiptentrypathoerp
         Me.lbl21cmbregno.Location = New System.Drawing.Point(860, 189)
         Me.lbl21cmbregno.Name = "lbl21cmbregno"
         Me.lbl21cmbregno.Text = "Reg No (Search)"
+        Me.lbl21cmbregno.Visible = False
         '
         'cmbregno
         '
@@ -588,6 +590,7 @@ Partial Class receiptentrypathoerp
         Me.cmbregno.Name = "cmbregno"
         Me.cmbregno.Size = New System.Drawing.Size(160, 21)
         Me.cmbregno.TabIndex = 34
+        Me.cmbregno.Visible = False
         '
         'TextBox3
         '
@@ -595,6 +598,7 @@ Partial Class receiptentrypathoerp
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(160, 20)
         Me.TextBox3.TabIndex = 35
+        Me.TextBox3.Visible = False
         '
         'TextBox2
         '
@@ -602,6 +606,7 @@ Partial Class receiptentrypathoerp
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
         Me.TextBox2.TabIndex = 36
+        Me.TextBox2.Visible = False
         '
         'Button3
         '
@@ -610,6 +615,7 @@ Partial Class receiptentrypathoerp
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 37
         Me.Button3.Text = "Button3"
+        Me.Button3.Visible = False
         Me.Button3.UseVisualStyleBackColor = True
         '
         'TextBox4
@@ -618,6 +624,7 @@ Partial Class receiptentrypathoerp
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(160, 20)
         Me.TextBox4.TabIndex = 38
+        Me.TextBox4.Visible = False
         '
         'Button4
         '
@@ -626,6 +633,7 @@ Partial Class receiptentrypathoerp
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 39
         Me.Button4.Text = "Button4"
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'TextBox5
@@ -634,6 +642,7 @@ Partial Class receiptentrypathoerp
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(160, 20)
         Me.TextBox5.TabIndex = 40
+        Me.TextBox5.Visible = False
         '
         'lblpatient21
         '

@@ -67,6 +67,7 @@ Partial Class registration
         Me.lblmaxregno.Name = "lblmaxregno"
         Me.lblmaxregno.Size = New System.Drawing.Size(160, 20)
         Me.lblmaxregno.Text = "maxregno"
+        Me.lblmaxregno.Visible = False
         '
         'CheckBox2
         '
@@ -74,6 +75,7 @@ Partial Class registration
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox2.Text = "CheckBox2"
+        Me.CheckBox2.Visible = False
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'Label135
@@ -88,6 +90,7 @@ Partial Class registration
         Me.TextBox2.Location = New System.Drawing.Point(690, 155)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox2.Visible = False
         '
         'lbl21DateTimePicker2pre
         '
@@ -107,7 +110,8 @@ Partial Class registration
         Me.Label73.Location = New System.Drawing.Point(10, 185)
         Me.Label73.Name = "Label73"
         Me.Label73.Size = New System.Drawing.Size(160, 20)
-        Me.Label73.Text = "Label73"
+        Me.Label73.Text = "0"
+        Me.Label73.Visible = False
         '
         'Label65
         '
@@ -191,6 +195,7 @@ Partial Class registration
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(330, 120)
         Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Visible = False
         '
         'lbl21txtlefteye
         '
@@ -211,6 +216,7 @@ Partial Class registration
         Me.Label141le.Name = "Label141le"
         Me.Label141le.Size = New System.Drawing.Size(160, 20)
         Me.Label141le.Text = "Label141le"
+        Me.Label141le.Visible = False
         '
         'lbl21txtrighteye
         '
@@ -231,6 +237,7 @@ Partial Class registration
         Me.Label140re.Name = "Label140re"
         Me.Label140re.Size = New System.Drawing.Size(160, 20)
         Me.Label140re.Text = "Label140re"
+        Me.Label140re.Visible = False
         '
         'lbldoctorwisepatientno
         '
@@ -238,6 +245,7 @@ Partial Class registration
         Me.lbldoctorwisepatientno.Name = "lbldoctorwisepatientno"
         Me.lbldoctorwisepatientno.Size = New System.Drawing.Size(160, 20)
         Me.lbldoctorwisepatientno.Text = "doctorwisepatientno"
+        Me.lbldoctorwisepatientno.Visible = False
         '
         'Button14
         '
@@ -245,6 +253,7 @@ Partial Class registration
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(160, 25)
         Me.Button14.Text = "Button14"
+        Me.Button14.Visible = False
         Me.Button14.UseVisualStyleBackColor = True
         '
         'lbl21lblregtime
@@ -281,6 +290,7 @@ Partial Class registration
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Visible = False
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'lbl21txtdays
@@ -382,6 +392,7 @@ Partial Class registration
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 120)
         Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Visible = False
         '
         'lbl21txtdisper
         '
@@ -529,6 +540,7 @@ Partial Class registration
         Me.txtregnoextra.Location = New System.Drawing.Point(180, 874)
         Me.txtregnoextra.Name = "txtregnoextra"
         Me.txtregnoextra.Size = New System.Drawing.Size(160, 20)
+        Me.txtregnoextra.Visible = False
         '
         'Button7
         '
@@ -536,6 +548,7 @@ Partial Class registration
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.Text = "Button7"
+        Me.Button7.Visible = False
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button2
@@ -559,6 +572,7 @@ Partial Class registration
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.Text = "Button1"
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Label18
@@ -721,6 +735,7 @@ Partial Class registration
         Me.txtregnodublicate.Name = "txtregnodublicate"
         Me.txtregnodublicate.Size = New System.Drawing.Size(160, 20)
         Me.txtregnodublicate.Text = "txtregnodublicate"
+        Me.txtregnodublicate.Visible = False
         '
         'lblopdprint
         '
@@ -728,6 +743,7 @@ Partial Class registration
         Me.lblopdprint.Name = "lblopdprint"
         Me.lblopdprint.Size = New System.Drawing.Size(160, 20)
         Me.lblopdprint.Text = "opdprint"
+        Me.lblopdprint.Visible = False
         '
         'lbl21cmbmarotalstatus
         '
@@ -859,6 +875,7 @@ Partial Class registration
         Me.lblsize.Name = "lblsize"
         Me.lblsize.Size = New System.Drawing.Size(160, 20)
         Me.lblsize.Text = "size"
+        Me.lblsize.Visible = False
         '
         'lblmrp
         '
@@ -866,6 +883,7 @@ Partial Class registration
         Me.lblmrp.Name = "lblmrp"
         Me.lblmrp.Size = New System.Drawing.Size(160, 20)
         Me.lblmrp.Text = "mrp"
+        Me.lblmrp.Visible = False
         '
         'lblbcode
         '
@@ -873,12 +891,14 @@ Partial Class registration
         Me.lblbcode.Name = "lblbcode"
         Me.lblbcode.Size = New System.Drawing.Size(160, 20)
         Me.lblbcode.Text = "bcode"
+        Me.lblbcode.Visible = False
         '
         'txtrecno
         '
         Me.txtrecno.Location = New System.Drawing.Point(10, 1162)
         Me.txtrecno.Name = "txtrecno"
         Me.txtrecno.Size = New System.Drawing.Size(160, 20)
+        Me.txtrecno.Visible = False
         '
         'lbl21cmbpatienttype
         '
@@ -1153,12 +1173,14 @@ Partial Class registration
         Me.RichTextBox1.Location = New System.Drawing.Point(10, 2244)
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(330, 90)
+        Me.RichTextBox1.Visible = False
         '
         'TextBox13
         '
         Me.TextBox13.Location = New System.Drawing.Point(180, 1700)
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox13.Visible = False
         '
         'Label100
         '
@@ -1172,6 +1194,7 @@ Partial Class registration
         Me.TextBox14.Location = New System.Drawing.Point(520, 1700)
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox14.Visible = False
         '
         'Label101
         '
@@ -1200,6 +1223,7 @@ Partial Class registration
         Me.ComboBox4.Location = New System.Drawing.Point(180, 1748)
         Me.ComboBox4.Name = "ComboBox4"
         Me.ComboBox4.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox4.Visible = False
         '
         'Label104
         '
@@ -1214,12 +1238,14 @@ Partial Class registration
         Me.ComboBox5.Location = New System.Drawing.Point(520, 1748)
         Me.ComboBox5.Name = "ComboBox5"
         Me.ComboBox5.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox5.Visible = False
         '
         'TextBox15
         '
         Me.TextBox15.Location = New System.Drawing.Point(690, 1748)
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox15.Visible = False
         '
         'ComboBox6
         '
@@ -1227,6 +1253,7 @@ Partial Class registration
         Me.ComboBox6.Location = New System.Drawing.Point(860, 1748)
         Me.ComboBox6.Name = "ComboBox6"
         Me.ComboBox6.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox6.Visible = False
         '
         'ComboBox7
         '
@@ -1234,6 +1261,7 @@ Partial Class registration
         Me.ComboBox7.Location = New System.Drawing.Point(10, 1796)
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox7.Visible = False
         '
         'ComboBox8
         '
@@ -1241,6 +1269,7 @@ Partial Class registration
         Me.ComboBox8.Location = New System.Drawing.Point(180, 1796)
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox8.Visible = False
         '
         'Label105
         '
@@ -1261,6 +1290,7 @@ Partial Class registration
         Me.TextBox16.Location = New System.Drawing.Point(690, 1796)
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox16.Visible = False
         '
         'Label107
         '
@@ -1308,12 +1338,14 @@ Partial Class registration
         Me.TextBox17.Location = New System.Drawing.Point(690, 1844)
         Me.TextBox17.Name = "TextBox17"
         Me.TextBox17.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox17.Visible = False
         '
         'TextBox18
         '
         Me.TextBox18.Location = New System.Drawing.Point(860, 1844)
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox18.Visible = False
         '
         'ComboBox9
         '
@@ -1321,6 +1353,7 @@ Partial Class registration
         Me.ComboBox9.Location = New System.Drawing.Point(10, 1892)
         Me.ComboBox9.Name = "ComboBox9"
         Me.ComboBox9.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox9.Visible = False
         '
         'Label112
         '
@@ -1342,6 +1375,7 @@ Partial Class registration
         Me.ComboBox10.Location = New System.Drawing.Point(520, 1892)
         Me.ComboBox10.Name = "ComboBox10"
         Me.ComboBox10.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox10.Visible = False
         '
         'Label114
         '
@@ -1355,6 +1389,7 @@ Partial Class registration
         Me.DateTimePicker3.Location = New System.Drawing.Point(860, 1892)
         Me.DateTimePicker3.Name = "DateTimePicker3"
         Me.DateTimePicker3.Size = New System.Drawing.Size(160, 20)
+        Me.DateTimePicker3.Visible = False
         '
         'Label115
         '
@@ -1369,6 +1404,7 @@ Partial Class registration
         Me.ComboBox11.Location = New System.Drawing.Point(180, 1940)
         Me.ComboBox11.Name = "ComboBox11"
         Me.ComboBox11.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox11.Visible = False
         '
         'Label116
         '
@@ -1396,12 +1432,14 @@ Partial Class registration
         Me.ComboBox12.Location = New System.Drawing.Point(690, 1940)
         Me.ComboBox12.Name = "ComboBox12"
         Me.ComboBox12.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox12.Visible = False
         '
         'TextBox20
         '
         Me.TextBox20.Location = New System.Drawing.Point(860, 1940)
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox20.Visible = False
         '
         'Label117
         '
@@ -1436,18 +1474,21 @@ Partial Class registration
         Me.TextBox21.Location = New System.Drawing.Point(690, 1988)
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox21.Visible = False
         '
         'TextBox22
         '
         Me.TextBox22.Location = New System.Drawing.Point(860, 1988)
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox22.Visible = False
         '
         'TextBox23
         '
         Me.TextBox23.Location = New System.Drawing.Point(10, 2036)
         Me.TextBox23.Name = "TextBox23"
         Me.TextBox23.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox23.Visible = False
         '
         'Label121
         '
@@ -1461,6 +1502,7 @@ Partial Class registration
         Me.TextBox24.Location = New System.Drawing.Point(350, 2036)
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox24.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox24.Visible = False
         '
         'ComboBox13
         '
@@ -1468,12 +1510,14 @@ Partial Class registration
         Me.ComboBox13.Location = New System.Drawing.Point(520, 2036)
         Me.ComboBox13.Name = "ComboBox13"
         Me.ComboBox13.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox13.Visible = False
         '
         'TextBox25
         '
         Me.TextBox25.Location = New System.Drawing.Point(690, 2036)
         Me.TextBox25.Name = "TextBox25"
         Me.TextBox25.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox25.Visible = False
         '
         'ComboBox14
         '
@@ -1481,6 +1525,7 @@ Partial Class registration
         Me.ComboBox14.Location = New System.Drawing.Point(860, 2036)
         Me.ComboBox14.Name = "ComboBox14"
         Me.ComboBox14.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox14.Visible = False
         '
         'ComboBox15
         '
@@ -1488,12 +1533,14 @@ Partial Class registration
         Me.ComboBox15.Location = New System.Drawing.Point(10, 2084)
         Me.ComboBox15.Name = "ComboBox15"
         Me.ComboBox15.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox15.Visible = False
         '
         'TextBox26
         '
         Me.TextBox26.Location = New System.Drawing.Point(180, 2084)
         Me.TextBox26.Name = "TextBox26"
         Me.TextBox26.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox26.Visible = False
         '
         'ComboBox16
         '
@@ -1501,6 +1548,7 @@ Partial Class registration
         Me.ComboBox16.Location = New System.Drawing.Point(350, 2084)
         Me.ComboBox16.Name = "ComboBox16"
         Me.ComboBox16.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox16.Visible = False
         '
         'Label122
         '
@@ -1585,6 +1633,7 @@ Partial Class registration
         Me.lblregnew.Name = "lblregnew"
         Me.lblregnew.Size = New System.Drawing.Size(160, 20)
         Me.lblregnew.Text = "regnew"
+        Me.lblregnew.Visible = False
         '
         'DataGridView2showregdetails
         '
@@ -1599,11 +1648,11 @@ Partial Class registration
         'DataGridView2showregdetails
         '
         Me.DataGridView2showregdetails.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column18, Me.Column20, Me.Column17, Me.Column21})
-        Me.Column18.HeaderText = "Column18"
+        Me.Column18.HeaderText = "Reg Date"
         Me.Column18.Name = "Column18"
-        Me.Column20.HeaderText = "Column20"
+        Me.Column20.HeaderText = "Reg Id"
         Me.Column20.Name = "Column20"
-        Me.Column17.HeaderText = "Column17"
+        Me.Column17.HeaderText = "Reg Bill No"
         Me.Column17.Name = "Column17"
         Me.Column21.HeaderText = "Column21"
         Me.Column21.Name = "Column21"

@@ -146,6 +146,7 @@ Partial Class registrationoldnouse
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 120)
         Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Visible = False
         '
         'lbl21txtdisper
         '
@@ -300,6 +301,7 @@ Partial Class registrationoldnouse
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.Text = "Button7"
+        Me.Button7.Visible = False
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button2
@@ -316,6 +318,7 @@ Partial Class registrationoldnouse
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(160, 20)
         Me.Label35.Text = "Label35"
+        Me.Label35.Visible = False
         '
         'Button1
         '
@@ -323,6 +326,7 @@ Partial Class registrationoldnouse
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.Text = "Button1"
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Label18
@@ -331,6 +335,7 @@ Partial Class registrationoldnouse
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(160, 20)
         Me.Label18.Text = "Label18"
+        Me.Label18.Visible = False
         '
         'lbl21txtpaidfee
         '
@@ -377,6 +382,7 @@ Partial Class registrationoldnouse
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(160, 20)
         Me.Label27.Text = "Label27"
+        Me.Label27.Visible = False
         '
         'lbl21txtbarcode
         '
@@ -417,7 +423,7 @@ Partial Class registrationoldnouse
         Me.Label74.Location = New System.Drawing.Point(690, 874)
         Me.Label74.Name = "Label74"
         Me.Label74.Size = New System.Drawing.Size(160, 20)
-        Me.Label74.Text = "Label74"
+        Me.Label74.Text = ""
         '
         'Label17
         '
@@ -425,6 +431,7 @@ Partial Class registrationoldnouse
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(160, 20)
         Me.Label17.Text = "Label17"
+        Me.Label17.Visible = False
         '
         'lbl21txtremarks
         '
@@ -457,7 +464,7 @@ Partial Class registrationoldnouse
         Me.Label70.Location = New System.Drawing.Point(180, 922)
         Me.Label70.Name = "Label70"
         Me.Label70.Size = New System.Drawing.Size(160, 20)
-        Me.Label70.Text = "Label70"
+        Me.Label70.Text = ""
         '
         'lbl21txtspo2
         '
@@ -477,14 +484,14 @@ Partial Class registrationoldnouse
         Me.Label69.Location = New System.Drawing.Point(520, 922)
         Me.Label69.Name = "Label69"
         Me.Label69.Size = New System.Drawing.Size(160, 20)
-        Me.Label69.Text = "Label69"
+        Me.Label69.Text = ""
         '
         'txtregnodublicate
         '
         Me.txtregnodublicate.Location = New System.Drawing.Point(690, 922)
         Me.txtregnodublicate.Name = "txtregnodublicate"
         Me.txtregnodublicate.Size = New System.Drawing.Size(160, 20)
-        Me.txtregnodublicate.Text = "txtregnodublicate"
+        Me.txtregnodublicate.Text = ""
         '
         'lblopdprint
         '
@@ -492,6 +499,7 @@ Partial Class registrationoldnouse
         Me.lblopdprint.Name = "lblopdprint"
         Me.lblopdprint.Size = New System.Drawing.Size(160, 20)
         Me.lblopdprint.Text = "opdprint"
+        Me.lblopdprint.Visible = False
         '
         'lbl21cmbmarotalstatus
         '
@@ -512,7 +520,7 @@ Partial Class registrationoldnouse
         Me.Label50.Location = New System.Drawing.Point(180, 970)
         Me.Label50.Name = "Label50"
         Me.Label50.Size = New System.Drawing.Size(160, 20)
-        Me.Label50.Text = "Label50"
+        Me.Label50.Text = ""
         '
         'lbl21txtmob2
         '
@@ -596,6 +604,7 @@ Partial Class registrationoldnouse
         Me.Label48.Name = "Label48"
         Me.Label48.Size = New System.Drawing.Size(160, 20)
         Me.Label48.Text = "Label48"
+        Me.Label48.Visible = False
         '
         'lbl21txtno
         '
@@ -623,6 +632,7 @@ Partial Class registrationoldnouse
         Me.lblsize.Name = "lblsize"
         Me.lblsize.Size = New System.Drawing.Size(160, 20)
         Me.lblsize.Text = "size"
+        Me.lblsize.Visible = False
         '
         'lblmrp
         '
@@ -630,6 +640,7 @@ Partial Class registrationoldnouse
         Me.lblmrp.Name = "lblmrp"
         Me.lblmrp.Size = New System.Drawing.Size(160, 20)
         Me.lblmrp.Text = "mrp"
+        Me.lblmrp.Visible = False
         '
         'lblbcode
         '
@@ -637,6 +648,7 @@ Partial Class registrationoldnouse
         Me.lblbcode.Name = "lblbcode"
         Me.lblbcode.Size = New System.Drawing.Size(160, 20)
         Me.lblbcode.Text = "bcode"
+        Me.lblbcode.Visible = False
         '
         'txtrecno
         '
@@ -664,6 +676,7 @@ Partial Class registrationoldnouse
         Me.Label32.Name = "Label32"
         Me.Label32.Size = New System.Drawing.Size(160, 20)
         Me.Label32.Text = "Label32"
+        Me.Label32.Visible = False
         '
         'lbl21DATETIMEPIKERreg
         '
@@ -698,6 +711,7 @@ Partial Class registrationoldnouse
         Me.Label36.Name = "Label36"
         Me.Label36.Size = New System.Drawing.Size(160, 20)
         Me.Label36.Text = "Label36"
+        Me.Label36.Visible = False
         '
         'lbl21txtweight
         '
@@ -745,6 +759,7 @@ Partial Class registrationoldnouse
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(160, 20)
         Me.Label16.Text = "Label16"
+        Me.Label16.Visible = False
         '
         'Label15
         '
@@ -752,6 +767,7 @@ Partial Class registrationoldnouse
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(160, 20)
         Me.Label15.Text = "Label15"
+        Me.Label15.Visible = False
         '
         'Label14
         '
@@ -759,6 +775,7 @@ Partial Class registrationoldnouse
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(160, 20)
         Me.Label14.Text = "Label14"
+        Me.Label14.Visible = False
         '
         'Label13
         '
@@ -766,6 +783,7 @@ Partial Class registrationoldnouse
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(160, 20)
         Me.Label13.Text = "Label13"
+        Me.Label13.Visible = False
         '
         'lbl21txtmob1
         '
@@ -812,6 +830,7 @@ Partial Class registrationoldnouse
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(160, 20)
         Me.Label12.Text = "Label12"
+        Me.Label12.Visible = False
         '
         'lbl21txtnameofrelation
         '
@@ -901,6 +920,7 @@ Partial Class registrationoldnouse
         Me.ComboBox7.Location = New System.Drawing.Point(350, 1621)
         Me.ComboBox7.Name = "ComboBox7"
         Me.ComboBox7.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox7.Visible = False
         '
         'ComboBox8
         '
@@ -908,6 +928,7 @@ Partial Class registrationoldnouse
         Me.ComboBox8.Location = New System.Drawing.Point(520, 1621)
         Me.ComboBox8.Name = "ComboBox8"
         Me.ComboBox8.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox8.Visible = False
         '
         'Label105
         '
@@ -928,6 +949,7 @@ Partial Class registrationoldnouse
         Me.TextBox16.Location = New System.Drawing.Point(10, 1669)
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox16.Visible = False
         '
         'Label107
         '
@@ -975,12 +997,14 @@ Partial Class registrationoldnouse
         Me.TextBox17.Location = New System.Drawing.Point(10, 1717)
         Me.TextBox17.Name = "TextBox17"
         Me.TextBox17.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox17.Visible = False
         '
         'TextBox18
         '
         Me.TextBox18.Location = New System.Drawing.Point(180, 1717)
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox18.Visible = False
         '
         'ComboBox9
         '
@@ -988,6 +1012,7 @@ Partial Class registrationoldnouse
         Me.ComboBox9.Location = New System.Drawing.Point(350, 1717)
         Me.ComboBox9.Name = "ComboBox9"
         Me.ComboBox9.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox9.Visible = False
         '
         'Label112
         '
@@ -1009,6 +1034,7 @@ Partial Class registrationoldnouse
         Me.ComboBox10.Location = New System.Drawing.Point(860, 1717)
         Me.ComboBox10.Name = "ComboBox10"
         Me.ComboBox10.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox10.Visible = False
         '
         'Label114
         '
@@ -1022,6 +1048,7 @@ Partial Class registrationoldnouse
         Me.DateTimePicker3.Location = New System.Drawing.Point(180, 1765)
         Me.DateTimePicker3.Name = "DateTimePicker3"
         Me.DateTimePicker3.Size = New System.Drawing.Size(160, 20)
+        Me.DateTimePicker3.Visible = False
         '
         'Label115
         '
@@ -1036,6 +1063,7 @@ Partial Class registrationoldnouse
         Me.ComboBox11.Location = New System.Drawing.Point(520, 1765)
         Me.ComboBox11.Name = "ComboBox11"
         Me.ComboBox11.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox11.Visible = False
         '
         'Label116
         '
@@ -1063,12 +1091,14 @@ Partial Class registrationoldnouse
         Me.ComboBox12.Location = New System.Drawing.Point(10, 1813)
         Me.ComboBox12.Name = "ComboBox12"
         Me.ComboBox12.Size = New System.Drawing.Size(160, 21)
+        Me.ComboBox12.Visible = False
         '
         'TextBox20
         '
         Me.TextBox20.Location = New System.Drawing.Point(180, 1813)
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox20.Visible = False
         '
         'Label117
         '
@@ -1103,18 +1133,21 @@ Partial Class registrationoldnouse
         Me.TextBox21.Location = New System.Drawing.Point(10, 1861)
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox21.Visible = False
         '
         'TextBox22
         '
         Me.TextBox22.Location = New System.Drawing.Point(180, 1861)
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox22.Visible = False
         '
         'TextBox23
         '
         Me.TextBox23.Location = New System.Drawing.Point(350, 1861)
         Me.TextBox23.Name = "TextBox23"
         Me.TextBox23.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox23.Visible = False
         '
         'Label121
         '
@@ -1128,6 +1161,7 @@ Partial Class registrationoldnouse
         Me.TextBox24.Location = New System.Drawing.Point(690, 1861)
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox24.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox24.Visible = False
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -39,7 +39,7 @@ Partial Class retailpartyfind
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(230, 20)
         Me.Label30.TabIndex = 0
-        Me.Label30.Text = "Label30"
+        Me.Label30.Text = ""
         Me.Label30.AutoSize = False
         '
         'lbl21txtaddress1
@@ -76,6 +76,7 @@ Partial Class retailpartyfind
         Me.lbl21txtaccountname.Location = New System.Drawing.Point(745, 11)
         Me.lbl21txtaccountname.Name = "lbl21txtaccountname"
         Me.lbl21txtaccountname.Text = "Account Name"
+        Me.lbl21txtaccountname.Visible = False
         '
         'txtaccountname
         '
@@ -83,6 +84,7 @@ Partial Class retailpartyfind
         Me.txtaccountname.Name = "txtaccountname"
         Me.txtaccountname.Size = New System.Drawing.Size(230, 22)
         Me.txtaccountname.TabIndex = 3
+        Me.txtaccountname.Visible = False
         '
         'DataGridView1registrationrpt
         '

@@ -485,7 +485,7 @@ Partial Class sampleentryold
         Me.Label4time.Name = "Label4time"
         Me.Label4time.Size = New System.Drawing.Size(160, 20)
         Me.Label4time.TabIndex = 30
-        Me.Label4time.Text = "Label4time"
+        Me.Label4time.Text = ""
         '
         'btndel
         '
@@ -493,7 +493,7 @@ Partial Class sampleentryold
         Me.btndel.Name = "btndel"
         Me.btndel.Size = New System.Drawing.Size(160, 25)
         Me.btndel.TabIndex = 31
-        Me.btndel.Text = "Del"
+        Me.btndel.Text = "Delete"
         Me.btndel.UseVisualStyleBackColor = True
         '
         'btnupdate
@@ -512,6 +512,7 @@ Partial Class sampleentryold
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 33
         Me.Button1.Text = "Button1"
+        Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
         'lbl21DateTimePicker1
@@ -558,6 +559,7 @@ Partial Class sampleentryold
         Me.RadioButton1.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1.TabIndex = 37
         Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Visible = False
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'RadioButton2
@@ -677,6 +679,7 @@ Partial Class sampleentryold
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 48
         Me.Button4.Text = "Delete"
+        Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button3
@@ -686,6 +689,7 @@ Partial Class sampleentryold
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 49
         Me.Button3.Text = "Save and Print"
+        Me.Button3.Visible = False
         Me.Button3.UseVisualStyleBackColor = True
         '
         'sampleentryold

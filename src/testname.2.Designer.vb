@@ -283,7 +283,7 @@ Partial Class testname
         Me.lbl21txttestname.AutoSize = True
         Me.lbl21txttestname.Location = New System.Drawing.Point(10, 54)
         Me.lbl21txttestname.Name = "lbl21txttestname"
-        Me.lbl21txttestname.Text = "Testname"
+        Me.lbl21txttestname.Text = "New Test Name"
         '
         'txttestname
         '
@@ -312,7 +312,7 @@ Partial Class testname
         Me.lbl21txttestid.AutoSize = True
         Me.lbl21txttestid.Location = New System.Drawing.Point(350, 54)
         Me.lbl21txttestid.Name = "lbl21txttestid"
-        Me.lbl21txttestid.Text = "Test Id"
+        Me.lbl21txttestid.Text = "New Test Id"
         '
         'txttestid
         '
@@ -336,7 +336,7 @@ Partial Class testname
         Me.lbl21txttestnameedit.AutoSize = True
         Me.lbl21txttestnameedit.Location = New System.Drawing.Point(520, 54)
         Me.lbl21txttestnameedit.Name = "lbl21txttestnameedit"
-        Me.lbl21txttestnameedit.Text = "Testname"
+        Me.lbl21txttestnameedit.Text = "Edited Test Name"
         '
         'txttestnameedit
         '
@@ -350,7 +350,7 @@ Partial Class testname
         Me.lbl21cmbtestnameedit.AutoSize = True
         Me.lbl21cmbtestnameedit.Location = New System.Drawing.Point(690, 54)
         Me.lbl21cmbtestnameedit.Name = "lbl21cmbtestnameedit"
-        Me.lbl21cmbtestnameedit.Text = "Testname"
+        Me.lbl21cmbtestnameedit.Text = "Test to Edit"
         '
         'cmbtestnameedit
         '
@@ -455,7 +455,7 @@ Partial Class testname
         Me.lbl21txttestidedit.AutoSize = True
         Me.lbl21txttestidedit.Location = New System.Drawing.Point(10, 144)
         Me.lbl21txttestidedit.Name = "lbl21txttestidedit"
-        Me.lbl21txttestidedit.Text = "Test Id"
+        Me.lbl21txttestidedit.Text = "Edit Test Id"
         '
         'txttestidedit
         '
@@ -470,7 +470,7 @@ Partial Class testname
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(160, 20)
         Me.Label20.TabIndex = 21
-        Me.Label20.Text = "Label20"
+        Me.Label20.Text = ""
         '
         'Label21
         '
@@ -478,7 +478,7 @@ Partial Class testname
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(160, 20)
         Me.Label21.TabIndex = 22
-        Me.Label21.Text = "Label21"
+        Me.Label21.Text = ""
         '
         'DataGridView1testname
         '
@@ -513,7 +513,7 @@ Partial Class testname
         Me.lbl21cmbtestnamedelete.AutoSize = True
         Me.lbl21cmbtestnamedelete.Location = New System.Drawing.Point(860, 144)
         Me.lbl21cmbtestnamedelete.Name = "lbl21cmbtestnamedelete"
-        Me.lbl21cmbtestnamedelete.Text = "Testname"
+        Me.lbl21cmbtestnamedelete.Text = "Test to Delete"
         '
         'cmbtestnamedelete
         '
@@ -528,7 +528,7 @@ Partial Class testname
         Me.lbl21txtidnodelete.AutoSize = True
         Me.lbl21txtidnodelete.Location = New System.Drawing.Point(10, 189)
         Me.lbl21txtidnodelete.Name = "lbl21txtidnodelete"
-        Me.lbl21txtidnodelete.Text = "Test Id"
+        Me.lbl21txtidnodelete.Text = "Delete Test Id"
         '
         'txtidnodelete
         '
@@ -543,7 +543,7 @@ Partial Class testname
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(160, 20)
         Me.Label7.TabIndex = 28
-        Me.Label7.Text = "Label7"
+        Me.Label7.Text = ""
         '
         'Label8
         '
@@ -551,7 +551,7 @@ Partial Class testname
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(160, 20)
         Me.Label8.TabIndex = 29
-        Me.Label8.Text = "Label8"
+        Me.Label8.Text = ""
         '
         'GroupBox1
         '
@@ -559,7 +559,7 @@ Partial Class testname
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 30
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'GroupBox2
         '
@@ -591,6 +591,7 @@ Partial Class testname
         Me.Label28.Size = New System.Drawing.Size(160, 20)
         Me.Label28.TabIndex = 33
         Me.Label28.Text = "Label28"
+        Me.Label28.Visible = False
         '
         'lbl21cmbtestheadingedit
         '
@@ -670,6 +671,7 @@ Partial Class testname
         Me.Label12.Size = New System.Drawing.Size(160, 20)
         Me.Label12.TabIndex = 41
         Me.Label12.Text = "Label12"
+        Me.Label12.Visible = False
         '
         'TextBox1
         '
@@ -904,6 +906,7 @@ Partial Class testname
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(160, 20)
         Me.TextBox8.TabIndex = 62
+        Me.TextBox8.Visible = False
         '
         'Button13
         '
@@ -934,7 +937,7 @@ Partial Class testname
         Me.lbl21ComboBox1.AutoSize = True
         Me.lbl21ComboBox1.Location = New System.Drawing.Point(10, 399)
         Me.lbl21ComboBox1.Name = "lbl21ComboBox1"
-        Me.lbl21ComboBox1.Text = "Testname"
+        Me.lbl21ComboBox1.Text = "Parameter Test Name"
         '
         'ComboBox1
         '
@@ -986,7 +989,7 @@ Partial Class testname
         Me.lbl21TextBox9.AutoSize = True
         Me.lbl21TextBox9.Location = New System.Drawing.Point(690, 399)
         Me.lbl21TextBox9.Name = "lbl21TextBox9"
-        Me.lbl21TextBox9.Text = "Test Id"
+        Me.lbl21TextBox9.Text = "Parameter Test Id"
         '
         'TextBox9
         '
@@ -1054,7 +1057,7 @@ Partial Class testname
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(160, 20)
         Me.Label30.TabIndex = 75
-        Me.Label30.Text = "Label30"
+        Me.Label30.Text = ""
         '
         'Label29
         '
@@ -1062,7 +1065,7 @@ Partial Class testname
         Me.Label29.Name = "Label29"
         Me.Label29.Size = New System.Drawing.Size(160, 20)
         Me.Label29.TabIndex = 76
-        Me.Label29.Text = "Label29"
+        Me.Label29.Text = ""
         '
         'Label31
         '
@@ -1070,7 +1073,7 @@ Partial Class testname
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(160, 20)
         Me.Label31.TabIndex = 77
-        Me.Label31.Text = "Label31"
+        Me.Label31.Text = ""
         '
         'Label5
         '
@@ -1078,7 +1081,7 @@ Partial Class testname
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(160, 20)
         Me.Label5.TabIndex = 78
-        Me.Label5.Text = "Label5"
+        Me.Label5.Text = ""
         '
         'Label4
         '
@@ -1086,7 +1089,7 @@ Partial Class testname
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(160, 20)
         Me.Label4.TabIndex = 79
-        Me.Label4.Text = "Label4"
+        Me.Label4.Text = ""
         '
         'CheckBox3
         '
@@ -1238,6 +1241,7 @@ Partial Class testname
         Me.lbl21cmbedittestname.Location = New System.Drawing.Point(520, 489)
         Me.lbl21cmbedittestname.Name = "lbl21cmbedittestname"
         Me.lbl21cmbedittestname.Text = "Edit Testname"
+        Me.lbl21cmbedittestname.Visible = False
         '
         'cmbedittestname
         '
@@ -1246,13 +1250,15 @@ Partial Class testname
         Me.cmbedittestname.Name = "cmbedittestname"
         Me.cmbedittestname.Size = New System.Drawing.Size(160, 21)
         Me.cmbedittestname.TabIndex = 81
+        Me.cmbedittestname.Visible = False
         '
         'lbl21txttextname
         '
         Me.lbl21txttextname.AutoSize = True
         Me.lbl21txttextname.Location = New System.Drawing.Point(690, 489)
         Me.lbl21txttextname.Name = "lbl21txttextname"
-        Me.lbl21txttextname.Text = "Textname"
+        Me.lbl21txttextname.Text = "Text Name"
+        Me.lbl21txttextname.Visible = False
         '
         'txttextname
         '
@@ -1260,13 +1266,15 @@ Partial Class testname
         Me.txttextname.Name = "txttextname"
         Me.txttextname.Size = New System.Drawing.Size(160, 20)
         Me.txttextname.TabIndex = 82
+        Me.txttextname.Visible = False
         '
         'lbl21txttexscharge
         '
         Me.lbl21txttexscharge.AutoSize = True
         Me.lbl21txttexscharge.Location = New System.Drawing.Point(860, 489)
         Me.lbl21txttexscharge.Name = "lbl21txttexscharge"
-        Me.lbl21txttexscharge.Text = "Texscharge"
+        Me.lbl21txttexscharge.Text = "Text Charge"
+        Me.lbl21txttexscharge.Visible = False
         '
         'txttexscharge
         '
@@ -1274,6 +1282,7 @@ Partial Class testname
         Me.txttexscharge.Name = "txttexscharge"
         Me.txttexscharge.Size = New System.Drawing.Size(160, 20)
         Me.txttexscharge.TabIndex = 83
+        Me.txttexscharge.Visible = False
         '
         'lbl21txtedittestname
         '
@@ -1281,6 +1290,7 @@ Partial Class testname
         Me.lbl21txtedittestname.Location = New System.Drawing.Point(10, 534)
         Me.lbl21txtedittestname.Name = "lbl21txtedittestname"
         Me.lbl21txtedittestname.Text = "Edit Testname"
+        Me.lbl21txtedittestname.Visible = False
         '
         'txtedittestname
         '
@@ -1288,6 +1298,7 @@ Partial Class testname
         Me.txtedittestname.Name = "txtedittestname"
         Me.txtedittestname.Size = New System.Drawing.Size(160, 20)
         Me.txtedittestname.TabIndex = 84
+        Me.txtedittestname.Visible = False
         '
         'lbl21cmbeditgroup
         '
@@ -1295,6 +1306,7 @@ Partial Class testname
         Me.lbl21cmbeditgroup.Location = New System.Drawing.Point(180, 534)
         Me.lbl21cmbeditgroup.Name = "lbl21cmbeditgroup"
         Me.lbl21cmbeditgroup.Text = "Edit Group"
+        Me.lbl21cmbeditgroup.Visible = False
         '
         'cmbeditgroup
         '
@@ -1303,6 +1315,7 @@ Partial Class testname
         Me.cmbeditgroup.Name = "cmbeditgroup"
         Me.cmbeditgroup.Size = New System.Drawing.Size(160, 21)
         Me.cmbeditgroup.TabIndex = 85
+        Me.cmbeditgroup.Visible = False
         '
         'lbl21txteditcode
         '
@@ -1310,6 +1323,7 @@ Partial Class testname
         Me.lbl21txteditcode.Location = New System.Drawing.Point(350, 534)
         Me.lbl21txteditcode.Name = "lbl21txteditcode"
         Me.lbl21txteditcode.Text = "Edit Code"
+        Me.lbl21txteditcode.Visible = False
         '
         'txteditcode
         '
@@ -1317,6 +1331,7 @@ Partial Class testname
         Me.txteditcode.Name = "txteditcode"
         Me.txteditcode.Size = New System.Drawing.Size(160, 20)
         Me.txteditcode.TabIndex = 86
+        Me.txteditcode.Visible = False
         '
         'lbl21txteditcharge
         '
@@ -1324,6 +1339,7 @@ Partial Class testname
         Me.lbl21txteditcharge.Location = New System.Drawing.Point(520, 534)
         Me.lbl21txteditcharge.Name = "lbl21txteditcharge"
         Me.lbl21txteditcharge.Text = "Edit Charge"
+        Me.lbl21txteditcharge.Visible = False
         '
         'txteditcharge
         '
@@ -1331,6 +1347,7 @@ Partial Class testname
         Me.txteditcharge.Name = "txteditcharge"
         Me.txteditcharge.Size = New System.Drawing.Size(160, 20)
         Me.txteditcharge.TabIndex = 87
+        Me.txteditcharge.Visible = False
         '
         'lbl21cmbedittax
         '
@@ -1353,6 +1370,7 @@ Partial Class testname
         Me.lbl21txteditnet.Location = New System.Drawing.Point(860, 534)
         Me.lbl21txteditnet.Name = "lbl21txteditnet"
         Me.lbl21txteditnet.Text = "Edit Net"
+        Me.lbl21txteditnet.Visible = False
         '
         'txteditnet
         '
@@ -1360,6 +1378,7 @@ Partial Class testname
         Me.txteditnet.Name = "txteditnet"
         Me.txteditnet.Size = New System.Drawing.Size(160, 20)
         Me.txteditnet.TabIndex = 89
+        Me.txteditnet.Visible = False
         '
         'lbl21txteditid
         '
@@ -1367,6 +1386,7 @@ Partial Class testname
         Me.lbl21txteditid.Location = New System.Drawing.Point(10, 579)
         Me.lbl21txteditid.Name = "lbl21txteditid"
         Me.lbl21txteditid.Text = "Edit Id"
+        Me.lbl21txteditid.Visible = False
         '
         'txteditid
         '
@@ -1374,6 +1394,7 @@ Partial Class testname
         Me.txteditid.Name = "txteditid"
         Me.txteditid.Size = New System.Drawing.Size(160, 20)
         Me.txteditid.TabIndex = 90
+        Me.txteditid.Visible = False
         '
         'lbl21TextBox22aa
         '
@@ -1381,6 +1402,7 @@ Partial Class testname
         Me.lbl21TextBox22aa.Location = New System.Drawing.Point(180, 579)
         Me.lbl21TextBox22aa.Name = "lbl21TextBox22aa"
         Me.lbl21TextBox22aa.Text = "Aa"
+        Me.lbl21TextBox22aa.Visible = False
         '
         'TextBox22aa
         '
@@ -1388,6 +1410,7 @@ Partial Class testname
         Me.TextBox22aa.Name = "TextBox22aa"
         Me.TextBox22aa.Size = New System.Drawing.Size(160, 20)
         Me.TextBox22aa.TabIndex = 91
+        Me.TextBox22aa.Visible = False
         '
         'TextBox76
         '
@@ -1395,6 +1418,7 @@ Partial Class testname
         Me.TextBox76.Name = "TextBox76"
         Me.TextBox76.Size = New System.Drawing.Size(160, 20)
         Me.TextBox76.TabIndex = 92
+        Me.TextBox76.Visible = False
         '
         'lbl21cmbnameof
         '
@@ -1402,6 +1426,7 @@ Partial Class testname
         Me.lbl21cmbnameof.Location = New System.Drawing.Point(520, 579)
         Me.lbl21cmbnameof.Name = "lbl21cmbnameof"
         Me.lbl21cmbnameof.Text = "Nameof"
+        Me.lbl21cmbnameof.Visible = False
         '
         'cmbnameof
         '
@@ -1410,6 +1435,7 @@ Partial Class testname
         Me.cmbnameof.Name = "cmbnameof"
         Me.cmbnameof.Size = New System.Drawing.Size(160, 21)
         Me.cmbnameof.TabIndex = 93
+        Me.cmbnameof.Visible = False
         '
         'lbl21cmbnameofedit
         '
@@ -1417,6 +1443,7 @@ Partial Class testname
         Me.lbl21cmbnameofedit.Location = New System.Drawing.Point(690, 579)
         Me.lbl21cmbnameofedit.Name = "lbl21cmbnameofedit"
         Me.lbl21cmbnameofedit.Text = "Nameof Edit"
+        Me.lbl21cmbnameofedit.Visible = False
         '
         'cmbnameofedit
         '
@@ -1425,6 +1452,7 @@ Partial Class testname
         Me.cmbnameofedit.Name = "cmbnameofedit"
         Me.cmbnameofedit.Size = New System.Drawing.Size(160, 21)
         Me.cmbnameofedit.TabIndex = 94
+        Me.cmbnameofedit.Visible = False
         '
         'chkzeroparameterprint
         '
@@ -1433,6 +1461,7 @@ Partial Class testname
         Me.chkzeroparameterprint.Size = New System.Drawing.Size(160, 20)
         Me.chkzeroparameterprint.TabIndex = 95
         Me.chkzeroparameterprint.Text = "Zeroparameterprint"
+        Me.chkzeroparameterprint.Visible = False
         Me.chkzeroparameterprint.UseVisualStyleBackColor = True
         '
         'TabControl1
@@ -1443,6 +1472,7 @@ Partial Class testname
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.Size = New System.Drawing.Size(500, 180)
         Me.TabControl1.TabIndex = 96
+        Me.TabControl1.Visible = False
         '
         'testname
         '

@@ -127,7 +127,7 @@ Partial Class testreportfindingsingle
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(160, 20)
         Me.Label18.TabIndex = 1
-        Me.Label18.Text = "Label18"
+        Me.Label18.Text = ""
         '
         'lbl21txttestidno
         '
@@ -181,7 +181,7 @@ Partial Class testreportfindingsingle
         Me.chkremarksprint.Name = "chkremarksprint"
         Me.chkremarksprint.Size = New System.Drawing.Size(160, 20)
         Me.chkremarksprint.TabIndex = 6
-        Me.chkremarksprint.Text = "Remarksprint"
+        Me.chkremarksprint.Text = "Print Remarks"
         Me.chkremarksprint.UseVisualStyleBackColor = True
         '
         'lblusermake
@@ -190,7 +190,7 @@ Partial Class testreportfindingsingle
         Me.lblusermake.Name = "lblusermake"
         Me.lblusermake.Size = New System.Drawing.Size(160, 20)
         Me.lblusermake.TabIndex = 7
-        Me.lblusermake.Text = "Usermake"
+        Me.lblusermake.Text = ""
         '
         'Button5
         '
@@ -207,7 +207,7 @@ Partial Class testreportfindingsingle
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 9
-        Me.GroupBox1.Text = "GroupBox1"
+        Me.GroupBox1.Text = ""
         '
         'lbl21txtreportdate
         '
@@ -242,7 +242,7 @@ Partial Class testreportfindingsingle
         Me.lbl21txtaddress.AutoSize = True
         Me.lbl21txtaddress.Location = New System.Drawing.Point(860, 54)
         Me.lbl21txtaddress.Name = "lbl21txtaddress"
-        Me.lbl21txtaddress.Text = "Address1"
+        Me.lbl21txtaddress.Text = "Address"
         '
         'txtaddress
         '
@@ -350,7 +350,7 @@ Partial Class testreportfindingsingle
         Me.lbl21txttestname.AutoSize = True
         Me.lbl21txttestname.Location = New System.Drawing.Point(10, 144)
         Me.lbl21txttestname.Name = "lbl21txttestname"
-        Me.lbl21txttestname.Text = "Testname"
+        Me.lbl21txttestname.Text = "Test Name"
         '
         'txttestname
         '
@@ -422,7 +422,7 @@ Partial Class testreportfindingsingle
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox3.TabIndex = 26
-        Me.GroupBox3.Text = "GroupBox3"
+        Me.GroupBox3.Text = ""
         '
         'chkupdate
         '
@@ -484,7 +484,7 @@ Partial Class testreportfindingsingle
         Me.lbl21ComboBox1.AutoSize = True
         Me.lbl21ComboBox1.Location = New System.Drawing.Point(520, 189)
         Me.lbl21ComboBox1.Name = "lbl21ComboBox1"
-        Me.lbl21ComboBox1.Text = "Testname"
+        Me.lbl21ComboBox1.Text = "Test Name"
         '
         'ComboBox1
         '
@@ -500,7 +500,7 @@ Partial Class testreportfindingsingle
         Me.chkadvanceprinton.Name = "chkadvanceprinton"
         Me.chkadvanceprinton.Size = New System.Drawing.Size(160, 20)
         Me.chkadvanceprinton.TabIndex = 33
-        Me.chkadvanceprinton.Text = "Advanceprinton"
+        Me.chkadvanceprinton.Text = "Advance Print"
         Me.chkadvanceprinton.UseVisualStyleBackColor = True
         '
         'lbl21txttimename
@@ -533,7 +533,7 @@ Partial Class testreportfindingsingle
         Me.chkremarksprintauto.Name = "chkremarksprintauto"
         Me.chkremarksprintauto.Size = New System.Drawing.Size(160, 20)
         Me.chkremarksprintauto.TabIndex = 36
-        Me.chkremarksprintauto.Text = "Remarksprintauto"
+        Me.chkremarksprintauto.Text = "Print Remarks Auto"
         Me.chkremarksprintauto.UseVisualStyleBackColor = True
         '
         'Button1
@@ -565,7 +565,7 @@ Partial Class testreportfindingsingle
         Me.chkformulaon.Name = "chkformulaon"
         Me.chkformulaon.Size = New System.Drawing.Size(160, 20)
         Me.chkformulaon.TabIndex = 39
-        Me.chkformulaon.Text = "Formulaon"
+        Me.chkformulaon.Text = "Formula On"
         Me.chkformulaon.UseVisualStyleBackColor = True
         '
         'GroupBox6
@@ -574,7 +574,7 @@ Partial Class testreportfindingsingle
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6.TabIndex = 40
-        Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Text = ""
         '
         'CheckBox2
         '
@@ -629,7 +629,7 @@ Partial Class testreportfindingsingle
         Me.chkqrcodeprint.Name = "chkqrcodeprint"
         Me.chkqrcodeprint.Size = New System.Drawing.Size(160, 20)
         Me.chkqrcodeprint.TabIndex = 46
-        Me.chkqrcodeprint.Text = "Qrcodeprint"
+        Me.chkqrcodeprint.Text = "Print QR Code"
         Me.chkqrcodeprint.UseVisualStyleBackColor = True
         '
         'chktestformopn
@@ -647,7 +647,7 @@ Partial Class testreportfindingsingle
         Me.GroupBox7.Name = "GroupBox7"
         Me.GroupBox7.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7.TabIndex = 48
-        Me.GroupBox7.Text = "GroupBox7"
+        Me.GroupBox7.Text = ""
         '
         'RichTextBox2
         '
@@ -669,7 +669,7 @@ Partial Class testreportfindingsingle
         Me.checktoactivehbper.Name = "checktoactivehbper"
         Me.checktoactivehbper.Size = New System.Drawing.Size(160, 20)
         Me.checktoactivehbper.TabIndex = 51
-        Me.checktoactivehbper.Text = "checktoactivehbper"
+        Me.checktoactivehbper.Text = "Hb % from Haemoglobin"
         Me.checktoactivehbper.UseVisualStyleBackColor = True
         '
         'chkonebyoneprint
@@ -753,7 +753,7 @@ Partial Class testreportfindingsingle
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 58
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "2nd Copy"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'Label11
@@ -762,7 +762,7 @@ Partial Class testreportfindingsingle
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(160, 20)
         Me.Label11.TabIndex = 59
-        Me.Label11.Text = "Label11"
+        Me.Label11.Text = ""
         '
         'CheckBox4
         '
@@ -780,6 +780,7 @@ Partial Class testreportfindingsingle
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 61
         Me.Button8.Text = "Button8"
+        Me.Button8.Visible = False
         Me.Button8.UseVisualStyleBackColor = True
         '
         'CheckBox6
@@ -789,6 +790,7 @@ Partial Class testreportfindingsingle
         Me.CheckBox6.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox6.TabIndex = 62
         Me.CheckBox6.Text = "CheckBox6"
+        Me.CheckBox6.Visible = False
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'RadioButton1
@@ -798,6 +800,7 @@ Partial Class testreportfindingsingle
         Me.RadioButton1.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1.TabIndex = 63
         Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Visible = False
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'RadioButton3
@@ -807,6 +810,7 @@ Partial Class testreportfindingsingle
         Me.RadioButton3.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton3.TabIndex = 64
         Me.RadioButton3.Text = "RadioButton3"
+        Me.RadioButton3.Visible = False
         Me.RadioButton3.UseVisualStyleBackColor = True
         '
         'DataGridView1
@@ -834,6 +838,7 @@ Partial Class testreportfindingsingle
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 67
         Me.Button7.Text = "Open Test Booking Report"
+        Me.Button7.Visible = False
         Me.Button7.UseVisualStyleBackColor = True
         '
         'Button2
@@ -843,6 +848,7 @@ Partial Class testreportfindingsingle
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 68
         Me.Button2.Text = "Button2"
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'testreportfindingsingle

@@ -289,7 +289,7 @@ Partial Class testreportquicknew
         Me.chkadvanceprinton.Name = "chkadvanceprinton"
         Me.chkadvanceprinton.Size = New System.Drawing.Size(160, 20)
         Me.chkadvanceprinton.TabIndex = 15
-        Me.chkadvanceprinton.Text = "Advanceprinton"
+        Me.chkadvanceprinton.Text = "Advance Print"
         Me.chkadvanceprinton.UseVisualStyleBackColor = True
         '
         'lbl21txttimename
@@ -312,7 +312,7 @@ Partial Class testreportquicknew
         Me.chkremarksprintauto.Name = "chkremarksprintauto"
         Me.chkremarksprintauto.Size = New System.Drawing.Size(160, 20)
         Me.chkremarksprintauto.TabIndex = 17
-        Me.chkremarksprintauto.Text = "Remarksprintauto"
+        Me.chkremarksprintauto.Text = "Print Remarks Auto"
         Me.chkremarksprintauto.UseVisualStyleBackColor = True
         '
         'lbl21txtpateintmob
@@ -386,7 +386,7 @@ Partial Class testreportquicknew
         Me.lblusermake.Name = "lblusermake"
         Me.lblusermake.Size = New System.Drawing.Size(160, 20)
         Me.lblusermake.TabIndex = 24
-        Me.lblusermake.Text = "Usermake"
+        Me.lblusermake.Text = ""
         '
         'CheckBox2
         '
@@ -437,7 +437,7 @@ Partial Class testreportquicknew
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox3.TabIndex = 30
-        Me.CheckBox3.Text = "CheckBox3"
+        Me.CheckBox3.Text = "2nd Copy"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -464,6 +464,7 @@ Partial Class testreportquicknew
         Me.CheckBox5.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox5.TabIndex = 33
         Me.CheckBox5.Text = "CheckBox5"
+        Me.CheckBox5.Visible = False
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
         'lbl21txtgender
@@ -543,7 +544,7 @@ Partial Class testreportquicknew
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6.TabIndex = 40
-        Me.GroupBox6.Text = "GroupBox6"
+        Me.GroupBox6.Text = ""
         '
         'chkformulaon
         '
@@ -551,7 +552,7 @@ Partial Class testreportquicknew
         Me.chkformulaon.Name = "chkformulaon"
         Me.chkformulaon.Size = New System.Drawing.Size(160, 20)
         Me.chkformulaon.TabIndex = 41
-        Me.chkformulaon.Text = "Formulaon"
+        Me.chkformulaon.Text = "Formula On"
         Me.chkformulaon.UseVisualStyleBackColor = True
         '
         'Button7
@@ -561,6 +562,7 @@ Partial Class testreportquicknew
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 42
         Me.Button7.Text = "Open Test Booking Report"
+        Me.Button7.Visible = False
         Me.Button7.UseVisualStyleBackColor = True
         '
         'DataGridView1fillreport
@@ -579,6 +581,7 @@ Partial Class testreportquicknew
         Me.CheckBox6.Size = New System.Drawing.Size(160, 20)
         Me.CheckBox6.TabIndex = 44
         Me.CheckBox6.Text = "CheckBox6"
+        Me.CheckBox6.Visible = False
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'RadioButton1
@@ -588,6 +591,7 @@ Partial Class testreportquicknew
         Me.RadioButton1.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton1.TabIndex = 45
         Me.RadioButton1.Text = "RadioButton1"
+        Me.RadioButton1.Visible = False
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'RadioButton3
@@ -597,6 +601,7 @@ Partial Class testreportquicknew
         Me.RadioButton3.Size = New System.Drawing.Size(160, 20)
         Me.RadioButton3.TabIndex = 46
         Me.RadioButton3.Text = "RadioButton3"
+        Me.RadioButton3.Visible = False
         Me.RadioButton3.UseVisualStyleBackColor = True
         '
         'Button2
@@ -606,6 +611,7 @@ Partial Class testreportquicknew
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 47
         Me.Button2.Text = "Close"
+        Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
         'Button8
@@ -615,6 +621,7 @@ Partial Class testreportquicknew
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 48
         Me.Button8.Text = "Print"
+        Me.Button8.Visible = False
         Me.Button8.UseVisualStyleBackColor = True
         '
         'testreportquicknew
