@@ -36,16 +36,7 @@ Partial Public Class moneyreceipt
             Exit Sub
         End If
         Try
-            cmd = New OleDbCommand("select max(recno)+1 from moneyreceiptamt", cnt)
-            reader = cmd.ExecuteReader
-            While reader.Read
-                If IsDBNull(reader(0)) Then
-                    txtrecno.Text = 1
-                Else
-                    txtrecno.Text = reader(0)
-                End If
-            End While
-            reader.Close()
+            nextrecno()
             receiptsave()
             If MsgBox("DO YOU WANT TO PRINT .....", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 receiptprint()
@@ -153,6 +144,18 @@ Partial Public Class moneyreceipt
     ' The entry is cleared for the next receipt, which takes the next free number, as the lab
     ' receipt screen does after its save.
     Private Sub receiptclear()
+        nextrecno()
+        DataGridView1.Rows.Clear()
+        txttotalamttest.Text = 0
+        txtrecamt.Text = 0
+        txtdisamt.Text = 0
+        txtbalancerec.Text = 0
+        txtremarks.Text = ""
+        txtchddno.Text = ""
+    End Sub
+
+    ' The next free receipt number.
+    Private Sub nextrecno()
         cmd = New OleDbCommand("select max(recno)+1 from moneyreceiptamt", cnt)
         reader = cmd.ExecuteReader
         While reader.Read
@@ -163,13 +166,6 @@ Partial Public Class moneyreceipt
             End If
         End While
         reader.Close()
-        DataGridView1.Rows.Clear()
-        txttotalamttest.Text = 0
-        txtrecamt.Text = 0
-        txtdisamt.Text = 0
-        txtbalancerec.Text = 0
-        txtremarks.Text = ""
-        txtchddno.Text = ""
     End Sub
 
     Private Sub receiptdelete()

@@ -88,8 +88,10 @@ Public Class purchaseentry
         If r.Cells(27).Value Is Nothing Then Exit Sub
         Dim v = r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value).ToArray()
         r.Cells(27).Value = Nothing
-        If e.RowIndex = 0 Then openedbill = txtentryno.Text
-        billheader()
+        If e.RowIndex = 0 Then
+            openedbill = txtentryno.Text
+            billheader()
+        End If
         r.Cells(17).Value = txtseries.Text
         r.SetValues(v(0), v(1), v(2), v(3), v(4), v(6), v(7), v(8), v(9), v(12), v(13), v(14), v(15), "", v(5), 0, v(10), txtseries.Text, v(26), v(27), v(9), "", v(23), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
     End Sub

@@ -86,26 +86,7 @@ Public Class saleentry
 
     ' The header values from the series to the e-way bill number, in saleentry's column order.
     Sub saleentryheader()
-        cmd.Parameters.AddWithValue("@series", txtseries.Text)
-        cmd.Parameters.AddWithValue("@date", DATETIMEPIKERreg.Text)
-        cmd.Parameters.AddWithValue("@time", txttime.Text)
-        cmd.Parameters.AddWithValue("@name", txtname.Text)
-        cmd.Parameters.AddWithValue("@address1", txtaddress1.Text)
-        cmd.Parameters.AddWithValue("@address2", txtaddress2.Text)
-        cmd.Parameters.AddWithValue("@mobno", txtmobno.Text)
-        cmd.Parameters.AddWithValue("@refby", cmbrefby.Text)
-        cmd.Parameters.AddWithValue("@notes", txtnotes.Text)
-        cmd.Parameters.AddWithValue("@amt", Val(txtamt.Text))
-        cmd.Parameters.AddWithValue("@dis", Val(txtdis.Text))
-        cmd.Parameters.AddWithValue("@tax", Val(txttax.Text))
-        cmd.Parameters.AddWithValue("@adj", Val(txtadj.Text))
-        cmd.Parameters.AddWithValue("@frieghtamt", Val(txtfrieghtamt.Text))
-        cmd.Parameters.AddWithValue("@cashdisper", Val(txtcashdisper.Text))
-        cmd.Parameters.AddWithValue("@cashdisamt", Val(txtcashdisamt.Text))
-        cmd.Parameters.AddWithValue("@rounded", Val(txtrounded.Text))
-        cmd.Parameters.AddWithValue("@netamt", Val(txtnetamt.Text))
-        cmd.Parameters.AddWithValue("@receiveamt", Val(txtreceiveamt.Text))
-        cmd.Parameters.AddWithValue("@invmode", cmbinvmode.Text)
+        billheadervalues()
         cmd.Parameters.AddWithValue("@tranportname", txttranportname.Text)
         cmd.Parameters.AddWithValue("@vehicalno", txtvehicalno.Text)
         cmd.Parameters.AddWithValue("@ewaybillno", txtewaybillno.Text)
@@ -116,15 +97,7 @@ Public Class saleentry
     Sub saleentrylines()
         For Each row As DataGridViewRow In DataGridView1itemsale.Rows
             cmd = New OleDbCommand("insert into saleentrydetail values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
-            For Each c In {23, 0, 1, 2, 3, 4, 5, 6, 7, 9, 12, 13, 8, 14, 10, 15, 16, 17, 18, 19, 20}
-                cmd.Parameters.AddWithValue("@c" & c, "" & row.Cells(c).Value)
-            Next
-            cmd.Parameters.AddWithValue("@entryno", txtentryno.Text)
-            cmd.Parameters.AddWithValue("@date", DATETIMEPIKERreg.Text)
-            cmd.Parameters.AddWithValue("@name", txtname.Text)
-            For Each c In {28, 24, 11, 25}
-                cmd.Parameters.AddWithValue("@c" & c, "" & row.Cells(c).Value)
-            Next
+            billlinevalues(row)
             cmd.Parameters.AddWithValue("@regno", Val(txtpatientregno.Text))
             cmd.Parameters.AddWithValue("@c27", "" & row.Cells(27).Value)
             cmd.Parameters.AddWithValue("@regbillno", Val(txtregbillno.Text))

@@ -26,26 +26,7 @@ Partial Public Class saleentrywhopos
         If txtentryno.Text = "" Or DataGridView1itemsale.Rows.Count = 0 Then Exit Sub
         Try
             cmd = New OleDbCommand("update saleentrywho set invseries=?,invdate=?,invtime=?,accountname=?,address1=?,address2=?,mobileno=?,drname=?,invnotes=?,totalamt=?,totaldis=?,totaltax=?,adjamt=?,frieghtamt=?,cashdisper=?,cashdisamt=?,roundedamt=?,netamt=?,receiveamt=?,invmode=? where entryno=?", cnt)
-            cmd.Parameters.AddWithValue("@series", txtseries.Text)
-            cmd.Parameters.AddWithValue("@date", DATETIMEPIKERreg.Text)
-            cmd.Parameters.AddWithValue("@time", txttime.Text)
-            cmd.Parameters.AddWithValue("@name", txtname.Text)
-            cmd.Parameters.AddWithValue("@address1", txtaddress1.Text)
-            cmd.Parameters.AddWithValue("@address2", txtaddress2.Text)
-            cmd.Parameters.AddWithValue("@mobno", txtmobno.Text)
-            cmd.Parameters.AddWithValue("@refby", cmbrefby.Text)
-            cmd.Parameters.AddWithValue("@notes", txtnotes.Text)
-            cmd.Parameters.AddWithValue("@amt", Val(txtamt.Text))
-            cmd.Parameters.AddWithValue("@dis", Val(txtdis.Text))
-            cmd.Parameters.AddWithValue("@tax", Val(txttax.Text))
-            cmd.Parameters.AddWithValue("@adj", Val(txtadj.Text))
-            cmd.Parameters.AddWithValue("@frieghtamt", Val(txtfrieghtamt.Text))
-            cmd.Parameters.AddWithValue("@cashdisper", Val(txtcashdisper.Text))
-            cmd.Parameters.AddWithValue("@cashdisamt", Val(txtcashdisamt.Text))
-            cmd.Parameters.AddWithValue("@rounded", Val(txtrounded.Text))
-            cmd.Parameters.AddWithValue("@netamt", Val(txtnetamt.Text))
-            cmd.Parameters.AddWithValue("@receiveamt", Val(txtreceiveamt.Text))
-            cmd.Parameters.AddWithValue("@invmode", cmbinvmode.Text)
+            billheadervalues()
             cmd.Parameters.AddWithValue("@entryno", Val(txtentryno.Text))
             cmd.ExecuteNonQuery()
             cmd = New OleDbCommand("delete from salewhosaledetail where entryno=?", cnt)
@@ -53,13 +34,8 @@ Partial Public Class saleentrywhopos
             cmd.ExecuteNonQuery()
             For Each row As DataGridViewRow In DataGridView1itemsale.Rows
                 cmd = New OleDbCommand("insert into salewhosaledetail values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
-                For Each c In {23, 0, 1, 2, 3, 4, 5, 6, 7, 9, 12, 13, 8, 14, 10, 15, 16, 17, 18, 19, 20}
-                    cmd.Parameters.AddWithValue("@c" & c, "" & row.Cells(c).Value)
-                Next
-                cmd.Parameters.AddWithValue("@entryno", txtentryno.Text)
-                cmd.Parameters.AddWithValue("@date", DATETIMEPIKERreg.Text)
-                cmd.Parameters.AddWithValue("@name", txtname.Text)
-                For Each c In {28, 24, 11, 25, 26, 21, 22, 27, 29}
+                billlinevalues(row)
+                For Each c In {26, 21, 22, 27, 29}
                     cmd.Parameters.AddWithValue("@c" & c, "" & row.Cells(c).Value)
                 Next
                 cmd.ExecuteNonQuery()
@@ -69,6 +45,44 @@ Partial Public Class saleentrywhopos
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+    End Sub
+
+    ' The bill's header values from the series to the bill mode, in the column order of saleentrywho and saleentry.
+    Sub billheadervalues()
+        cmd.Parameters.AddWithValue("@series", txtseries.Text)
+        cmd.Parameters.AddWithValue("@date", DATETIMEPIKERreg.Text)
+        cmd.Parameters.AddWithValue("@time", txttime.Text)
+        cmd.Parameters.AddWithValue("@name", txtname.Text)
+        cmd.Parameters.AddWithValue("@address1", txtaddress1.Text)
+        cmd.Parameters.AddWithValue("@address2", txtaddress2.Text)
+        cmd.Parameters.AddWithValue("@mobno", txtmobno.Text)
+        cmd.Parameters.AddWithValue("@refby", cmbrefby.Text)
+        cmd.Parameters.AddWithValue("@notes", txtnotes.Text)
+        cmd.Parameters.AddWithValue("@amt", Val(txtamt.Text))
+        cmd.Parameters.AddWithValue("@dis", Val(txtdis.Text))
+        cmd.Parameters.AddWithValue("@tax", Val(txttax.Text))
+        cmd.Parameters.AddWithValue("@adj", Val(txtadj.Text))
+        cmd.Parameters.AddWithValue("@frieghtamt", Val(txtfrieghtamt.Text))
+        cmd.Parameters.AddWithValue("@cashdisper", Val(txtcashdisper.Text))
+        cmd.Parameters.AddWithValue("@cashdisamt", Val(txtcashdisamt.Text))
+        cmd.Parameters.AddWithValue("@rounded", Val(txtrounded.Text))
+        cmd.Parameters.AddWithValue("@netamt", Val(txtnetamt.Text))
+        cmd.Parameters.AddWithValue("@receiveamt", Val(txtreceiveamt.Text))
+        cmd.Parameters.AddWithValue("@invmode", cmbinvmode.Text)
+    End Sub
+
+    ' A line's values as both detail tables begin: its cells in the order the save writes them, the bill's entry number,
+    ' date and party, then its cells 28, 24, 11 and 25.
+    Sub billlinevalues(row As DataGridViewRow)
+        For Each c In {23, 0, 1, 2, 3, 4, 5, 6, 7, 9, 12, 13, 8, 14, 10, 15, 16, 17, 18, 19, 20}
+            cmd.Parameters.AddWithValue("@c" & c, "" & row.Cells(c).Value)
+        Next
+        cmd.Parameters.AddWithValue("@entryno", txtentryno.Text)
+        cmd.Parameters.AddWithValue("@date", DATETIMEPIKERreg.Text)
+        cmd.Parameters.AddWithValue("@name", txtname.Text)
+        For Each c In {28, 24, 11, 25}
+            cmd.Parameters.AddWithValue("@c" & c, "" & row.Cells(c).Value)
+        Next
     End Sub
 
     ' Enter on the item name lists its batches with stock in DataGridView1ALLNOBATCH, in the order
