@@ -29,7 +29,7 @@ Partial Class newtestlistview
         Me.Column4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column5 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column7 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -47,37 +47,43 @@ Partial Class newtestlistview
         '
         'Column1
         '
-        Me.Column1.HeaderText = "Column1"
+        Me.Column1.HeaderText = "Reg No"
+        Me.Column1.ReadOnly = True
         Me.Column1.Name = "Column1"
         '
         'Column2
         '
-        Me.Column2.HeaderText = "Column2"
+        Me.Column2.HeaderText = "Entry No"
+        Me.Column2.ReadOnly = True
         Me.Column2.Name = "Column2"
         '
         'Column3
         '
-        Me.Column3.HeaderText = "Column3"
+        Me.Column3.HeaderText = "Test Id"
+        Me.Column3.ReadOnly = True
         Me.Column3.Name = "Column3"
         '
         'Column4
         '
-        Me.Column4.HeaderText = "Column4"
+        Me.Column4.HeaderText = "Test Name"
+        Me.Column4.ReadOnly = True
         Me.Column4.Name = "Column4"
         '
         'Column5
         '
-        Me.Column5.HeaderText = "Column5"
+        Me.Column5.HeaderText = "Check Name"
+        Me.Column5.ReadOnly = True
         Me.Column5.Name = "Column5"
         '
         'Column6
         '
-        Me.Column6.HeaderText = "Column6"
+        Me.Column6.HeaderText = "Test Group"
+        Me.Column6.ReadOnly = True
         Me.Column6.Name = "Column6"
         '
         'Column7
         '
-        Me.Column7.HeaderText = "Column7"
+        Me.Column7.HeaderText = "Print"
         Me.Column7.Name = "Column7"
         '
         'Button1
@@ -86,7 +92,7 @@ Partial Class newtestlistview
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(100, 23)
         Me.Button1.TabIndex = 1
-        Me.Button1.Text = ""
+        Me.Button1.Text = "&Print"
         Me.Button1.Visible = False
         Me.Button1.UseVisualStyleBackColor = True
         '
@@ -96,7 +102,7 @@ Partial Class newtestlistview
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(100, 23)
         Me.Button2.TabIndex = 2
-        Me.Button2.Text = ""
+        Me.Button2.Text = "&Print"
         Me.Button2.Visible = False
         Me.Button2.UseVisualStyleBackColor = True
         '
@@ -122,7 +128,7 @@ Partial Class newtestlistview
     Friend WithEvents Column4 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column5 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column7 As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
 End Class

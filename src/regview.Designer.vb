@@ -28,6 +28,7 @@ Partial Class regview
         Me.lblopdbillno = New System.Windows.Forms.Label()
         Me.lblpatientno = New System.Windows.Forms.Label()
         Me.lblregnoopd = New System.Windows.Forms.Label()
+        Me.CrystalReportViewer1 = New CrystalDecisions.Windows.Forms.CrystalReportViewer()
         Me.SuspendLayout()
         '
         'lblprintsetup
@@ -86,11 +87,27 @@ Partial Class regview
         Me.lblregnoopd.TabIndex = 5
         Me.lblregnoopd.Text = ""
         '
+        'CrystalReportViewer1
+        '
+        Me.CrystalReportViewer1.ActiveViewIndex = -1
+        Me.CrystalReportViewer1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.CrystalReportViewer1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CrystalReportViewer1.DisplayGroupTree = False
+        Me.CrystalReportViewer1.Location = New System.Drawing.Point(0, 70)
+        Me.CrystalReportViewer1.Name = "CrystalReportViewer1"
+        Me.CrystalReportViewer1.SelectionFormula = ""
+        Me.CrystalReportViewer1.Size = New System.Drawing.Size(800, 530)
+        Me.CrystalReportViewer1.TabIndex = 6
+        Me.CrystalReportViewer1.ViewTimeSelectionFormula = ""
+        '
         'regview
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(800, 120)
+        Me.ClientSize = New System.Drawing.Size(800, 600)
+        Me.Controls.Add(Me.CrystalReportViewer1)
         Me.Controls.Add(Me.lblregnoopd)
         Me.Controls.Add(Me.lblpatientno)
         Me.Controls.Add(Me.lblopdbillno)
@@ -100,6 +117,7 @@ Partial Class regview
         Me.Name = "regview"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "regview"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -110,4 +128,5 @@ Partial Class regview
     Friend WithEvents lblopdbillno As System.Windows.Forms.Label
     Friend WithEvents lblpatientno As System.Windows.Forms.Label
     Friend WithEvents lblregnoopd As System.Windows.Forms.Label
+    Friend WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
 End Class

@@ -1,0 +1,192 @@
+Imports System.Reflection
+Imports Xunit
+
+' The lab and registration forms their callers open: the registration slip viewer, the test list's
+' print, the registration pick list and the commission rate master, each from its caller.
+Public Class LabFormTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST CLINIC', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("insert into testname (testid, testname, nameofchech, testgroup) values (1, 'HAEMOGLOBIN', 'HAEMATOLOGY', 'BLOOD'), (2, 'BLOOD SUGAR', 'BIOCHEMISTRY', 'SUGAR'), (3, 'URINE ROUTINE', 'CLINICAL PATHOLOGY', 'URINE')")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+        data.Messages.Clear()
+    End Sub
+
+    Private Shared Sub Press(c As Control, k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    Private Shared Sub Click(g As DataGridView, row As Integer)
+        g.CurrentCell = g.Rows(row).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
+    ' The viewer's title (the layout loaded) and the texts of the rows it shows.
+    Private Shared Function Shown(v As CrystalDecisions.Windows.Forms.CrystalReportViewer) As String()
+        Dim texts As New List(Of String) From {v.Controls.OfType(Of Label)().First().Text}
+        Dim todo As New Queue(Of Control)({v})
+        While todo.Count > 0
+            Dim c = todo.Dequeue()
+            For Each x As Control In c.Controls
+                todo.Enqueue(x)
+            Next
+            If TypeOf c Is DataGridView Then texts.AddRange(DirectCast(c, DataGridView).Rows.Cast(Of DataGridViewRow).SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell).Select(Function(x) Convert.ToString(x.Value))))
+        End While
+        Return texts.ToArray()
+    End Function
+
+    ' Registration's Save & Print shows the slip in the format picked on the screen ("REG"), the
+    ' old registration screen's in its own ("REGERP").
+    <Fact>
+    Public Sub RegistrationSlipsAreShownInTheirFormat()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem10.PerformClick()
+        Dim f = fs.registration
+        f.cmbnewoldgroup.Text = "NEW"
+        f.txtname.Text = "RAVI KUMAR"
+        f.txtviewfee.Text = "350"
+        f.Button13.PerformClick()
+        Dim v = fs.regview
+        Assert.True(v.Visible)
+        Dim s = Shown(v.CrystalReportViewer1)
+        Assert.Equal("registration", s(0))
+        Assert.Contains("RAVI KUMAR", s)
+        Dim e = fs.registrationnewerp
+        e.Show()
+        e.cmbondnewgroup.Text = "NEW"
+        e.cmbformatname.Text = "regslip"
+        e.txtname.Text = "SITA DEVI"
+        e.txtviewfee.Text = "350"
+        e.Button1.PerformClick()
+        Assert.Equal("REGERP", v.lblprintsetup.Text)
+        s = Shown(v.CrystalReportViewer1)
+        Assert.Equal("regslip", s(0))
+        Assert.Contains("SITA DEVI", s)
+        Assert.DoesNotContain("RAVI KUMAR", s)
+    End Sub
+
+    ' The test list of the results screen prints both tests; the patient-wise list prints the two
+    ' left ticked of three.
+    <Fact>
+    Public Sub TestListsPrintTheTickedTests()
+        data.Sql("insert into newtestdonereport (reportregno, patientname, datereport, idno, address1, mobno, age, sex, doctorname) values (5, 'SITA DEVI', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 2, 'MG ROAD', '98765', '32', 'FEMALE', 'DR MEHTA')")
+        For Each t In {"'HB', '12 - 16', '11.5', 1", "'GLUCOSE', '70 - 110', '98', 2", "'PUS CELLS', '0 - 5', '2', 3"}
+            data.Sql("insert into newtestdonedetail (parameter, normalvalue, result, testidno, testdonreg, regno, unitname, patientname) values (" & t & ", '5', '2', '', 'SITA DEVI')")
+        Next
+        LogIn("PATHO")
+        fs.pathodashboard.TestReportEntryToolStripMenuItem.PerformClick()
+        Dim d = fs.newtestdone
+        d.txtname.Text = "RAVI KUMAR"
+        d.txtage.Text = "46"
+        d.cmbtestregnumber.Text = "1"
+        d.txtmobileno.Text = "1"
+        d.MaskedTextimetime.Rows.Add("HAEMOGLOBIN", "13 - 17", "14.2", "", 1)
+        d.MaskedTextimetime.Rows.Add("GLUCOSE", "70 - 110", "95", "", 2)
+        d.Button2.PerformClick()
+        Dim l = fs.newtestlistview
+        Assert.Equal(2, l.DataGridView1.Rows.Count)
+        l.Button1.PerformClick()
+        Assert.True(fs.testreportmultireportview.Visible)
+        Assert.False(l.Visible)
+        Assert.Equal(2L, data.Sql("select count(*) from reporta where r1='RAVI KUMAR' and r2='46' and r4='1' and r9='TEST CLINIC'"))
+        Assert.Equal("14.2 HAEMATOLOGY BLOOD", data.Sql("select r17 || ' ' || r11 || ' ' || r13 from reporta where r14='HAEMOGLOBIN'"))
+        fs.testreportmultireportview.Close()
+
+        fs.pathodashboard.PatientWiseTestReportToolStripMenuItem.PerformClick()
+        Click(fs.patientwisetest.DataGridView1, 0)
+        l = fs.newtestlistview
+        Assert.True(l.Button2.Visible)
+        Assert.Equal(3, l.DataGridView1.Rows.Count)
+        l.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(2).Value) = 1).Cells(6).Value = False
+        l.Button2.PerformClick()
+        Assert.True(fs.testreportmultireportview.Visible)
+        Assert.Equal(2L, data.Sql("select count(*) from reporta where r1='SITA DEVI' and r4='5' and r6='2'"))
+        Assert.Equal("98 BIOCHEMISTRY SUGAR", data.Sql("select r17 || ' ' || r11 || ' ' || r13 from reporta where r14='GLUCOSE'"))
+        Assert.Equal(0L, data.Sql("select count(*) from reporta where r14='HB'"))
+    End Sub
+
+    ' Enter on an empty name opens the registration list over the locked results screen: Escape
+    ' gives it back as it was, a row picked gives it back with the row's reg no.
+    <Fact>
+    Public Sub RegNoPickedFromTheListGoesBackToTheResultsScreen()
+        data.Sql("insert into registration (regid, namepatient, mob1) values (1, 'RAVI KUMAR', '9876543210'), (2, 'SITA DEVI', '9123456780')")
+        LogIn("PATHO")
+        fs.pathodashboard.TestReportEntryToolStripMenuItem.PerformClick()
+        Dim d = fs.newtestdone
+        Press(d.txtname, Keys.Enter)
+        Assert.False(d.Enabled)
+        Press(fs.advancesearchreg.TextBox1, Keys.Escape)
+        Assert.True(d.Enabled)
+        Assert.Equal("0", d.cmbregno.Text)
+        Press(d.txtname, Keys.Enter)
+        Dim l = fs.advancesearchreg
+        Assert.Equal(2, l.DataGridView1.Rows.Count)
+        l.TextBox1.Text = "SITA"
+        Assert.Equal(1, l.DataGridView1.Rows.Count)
+        l.DataGridView1.CurrentCell = l.DataGridView1.Rows(0).Cells(0)
+        Press(l.DataGridView1, Keys.Enter)
+        Assert.False(l.Visible)
+        Assert.True(d.Enabled)
+        Assert.Equal("2", d.cmbregno.Text)
+    End Sub
+
+    ' Two rates saved for a doctor, one updated and the other deleted through the update menu; the
+    ' sample bill lists the doctor's commission tests.
+    <Fact>
+    Public Sub CommissionRatesAreSavedAndReadByTheSampleBill()
+        data.Sql("insert into doctornameentry (doctorname, qualification, mob2) values ('DR MEHTA', 'MD', '98765')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem3.PerformClick()
+        Dim c = fs.commissionentry
+        Assert.False(c.Button3.Visible)
+        For Each r In {"HAEMOGLOBIN=50", "BLOOD SUGAR=30"}
+            c.cmbaccountname.Text = "DR MEHTA"
+            c.cmbtestname.Text = r.Split("="c)(0)
+            c.txttestamt.Text = r.Split("="c)(1)
+            c.Button4.PerformClick()
+        Next
+        Assert.Equal(50.0, data.Sql("select testamt from commissionentry where entryno=1 and accountname='DR MEHTA' and testname='HAEMOGLOBIN'"))
+        Assert.Equal(30.0, data.Sql("select testamt from commissionentry where entryno=2 and testname='BLOOD SUGAR'"))
+        c.Close()
+
+        fs.homepage.NewToolStripMenuItem7.PerformClick()
+        Dim s = fs.sampleentry
+        s.CheckBox8.Checked = True
+        s.cmbdoctor.Text = "MEHTA"
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s.cmbdoctor, {New KeyPressEventArgs("A"c)})
+        s.DataGridView1.CurrentCell = s.DataGridView1.Rows(0).Cells(0)
+        Press(s.cmbdoctor, Keys.Enter)
+        Assert.Equal("DR MEHTA", s.cmbdoctor.Text)
+        Assert.Equal({"HAEMOGLOBIN", "BLOOD SUGAR"}, s.ComboBox3.Items.Cast(Of Object).Select(Function(x) CStr(x)).ToArray())
+
+        fs.homepage.UpdateToolStripMenuItem.PerformClick()
+        c = fs.commissionentry
+        Assert.False(c.Button4.Visible)
+        Click(c.DataGridView1, 1)
+        Assert.Equal("BLOOD SUGAR", c.cmbtestname.Text)
+        c.txttestamt.Text = "40"
+        c.Button3.PerformClick()
+        Click(c.DataGridView1, 0)
+        c.Button5.PerformClick()
+        Assert.Equal(40.0, data.Sql("select testamt from commissionentry where entryno=2 and testname='BLOOD SUGAR'"))
+        Assert.Equal(1L, data.Sql("select count(*) from commissionentry"))
+    End Sub
+End Class
