@@ -99,6 +99,8 @@ Partial Class saleflexentry
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.Button2 = New System.Windows.Forms.Button()
+        Me.txtqty = New System.Windows.Forms.TextBox()
+        Me.lbl21txtqty = New System.Windows.Forms.Label()
         CType(Me.DataGridView1itemsale, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -622,8 +624,7 @@ Partial Class saleflexentry
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(230, 28)
         Me.Button1.TabIndex = 37
-        Me.Button1.Text = "Button1"
-        Me.Button1.Visible = False
+        Me.Button1.Text = "Save"
         Me.Button1.UseVisualStyleBackColor = True
         '
         'Label17
@@ -641,16 +642,30 @@ Partial Class saleflexentry
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(230, 28)
         Me.Button2.TabIndex = 39
-        Me.Button2.Text = ""
+        Me.Button2.Text = "Update"
         Me.Button2.UseVisualStyleBackColor = True
         Me.Button2.Visible = False
+        '
+        'lbl21txtqty
+        '
+        Me.lbl21txtqty.AutoSize = True
+        Me.lbl21txtqty.Location = New System.Drawing.Point(10, 461)
+        Me.lbl21txtqty.Name = "lbl21txtqty"
+        Me.lbl21txtqty.Text = "Qty"
+        '
+        'txtqty
+        '
+        Me.txtqty.Location = New System.Drawing.Point(10, 475)
+        Me.txtqty.Name = "txtqty"
+        Me.txtqty.Size = New System.Drawing.Size(230, 22)
+        Me.txtqty.TabIndex = 41
         '
         'DataGridView1itemsale
         '
         Me.DataGridView1itemsale.AllowUserToAddRows = False
         Me.DataGridView1itemsale.ColumnCount = 29
         Me.DataGridView1itemsale.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1itemsale.Location = New System.Drawing.Point(10, 470)
+        Me.DataGridView1itemsale.Location = New System.Drawing.Point(10, 515)
         Me.DataGridView1itemsale.Name = "DataGridView1itemsale"
         Me.DataGridView1itemsale.Size = New System.Drawing.Size(980, 250)
         Me.DataGridView1itemsale.TabIndex = 40
@@ -660,7 +675,9 @@ Partial Class saleflexentry
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1000, 740)
+        Me.ClientSize = New System.Drawing.Size(1000, 785)
+        Me.Controls.Add(Me.txtqty)
+        Me.Controls.Add(Me.lbl21txtqty)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Label17)
         Me.Controls.Add(Me.Button1)
@@ -740,7 +757,7 @@ Partial Class saleflexentry
         Me.Controls.Add(Me.lbl21txtproductname)
         Me.Name = "saleflexentry"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "saleflexentry"
+        Me.Text = "Flex Sale Entry"
         CType(Me.DataGridView1itemsale, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -823,4 +840,6 @@ Partial Class saleflexentry
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents txtqty As System.Windows.Forms.TextBox
+    Friend WithEvents lbl21txtqty As System.Windows.Forms.Label
 End Class

@@ -1,0 +1,149 @@
+Imports System.Reflection
+Imports Xunit
+
+' Forms the first commit opened but lacked: the print-format master, the sample bill's lab picker, the property-deal
+' dashboard and the flex sale bill, each run from its caller on a data file set up by the setup screen.
+Public Class MasterFormTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST SHOP', 'MAIN ROAD', 'CITY')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    Private Shared Sub Enter(f As Form, ParamArray steps As String())
+        For Each s In steps
+            Dim p = s.Split("="c)
+            Dim c = f.Controls.Find(p(0), True)(0)
+            If p.Length > 1 Then c.Text = p(1)
+            Key(c, Keys.Enter)
+        Next
+    End Sub
+
+    Private Shared Function Items(c As ComboBox) As String()
+        Return c.Items.Cast(Of Object).Select(Function(i) CStr(i)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub TwoFormatsSavedAreListedByTheirType()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.InvoiceBillFoToolStripMenuItem.PerformClick()
+        Dim f = fs.invoicebillformat
+        f.cmbtype.Text = "VACCINE"
+        For Each name In {"vaccinecert", "vaccinecert2"}
+            f.TextBox1.Text = name
+            f.Button1.PerformClick()
+        Next
+        Assert.Equal({"vaccinecert", "vaccinecert2"}, Items(f.ComboBox1))
+        fs.homepage.VaccineCertificateToolStripMenuItem.PerformClick()
+        Assert.Equal({"vaccinecert", "vaccinecert2"}, Items(fs.vaccinecertificatemenigitis.ComboBox2).Skip(1)) ' after the layout's own item
+    End Sub
+
+    <Fact>
+    Public Sub TestsAddedWithTheirLabAreSavedWithIt()
+        data.Sql("insert into registration (regid, namepatient, age, mob1, sex, consltant, refby, address1, manualregno, agemonth, ageday) values (1, 'RAVI KUMAR', '46', '9876543210', 'MALE', 'DR SHARMA', 'DR MEHTA', '12 MG ROAD', '', 0, 0)")
+        data.Sql("insert into testname (testid, testname, codeoftest, nettestcost, testgroup, nameofchech) values (1, 'HAEMOGLOBIN', 'HB', 150, 'HAEMATOLOGY', 'HAEMATOLOGY')")
+        data.Sql("insert into testname (testid, testname, codeoftest, nettestcost, testgroup, nameofchech) values (2, 'ESR', 'ESR', 80, 'HAEMATOLOGY', 'HAEMATOLOGY')")
+        data.Sql("insert into accountnameentry (idno, accgroup, accname) values (1, 'BRANCH', 'CITY LAB')")
+        data.Sql("insert into accountnameentry (idno, accgroup, accname) values (2, 'BRANCH', 'CARE LAB')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem7.PerformClick()
+        Dim f = fs.sampleentry
+        f.cmbregnoday.Text = "1"
+        Key(f.cmbregnoday, Keys.Enter)
+        For Each i In {0, 1}
+            f.cmbtestname.Text = ""
+            Key(f.cmbtestname, Keys.Enter)
+            Dim picker = fs.inventortestnamesample
+            picker.chklabname.Checked = True
+            picker.DataGridView1.CurrentCell = picker.DataGridView1.Rows(i).Cells(0)
+            Key(picker.DataGridView1, Keys.Enter)
+            Assert.True(fs.labname.Visible)
+            Assert.Equal({"CITY LAB", "CARE LAB"}, Items(fs.labname.cmblabname))
+            Enter(fs.labname, "cmblabname=" & {"CITY LAB", "CARE LAB"}(i))
+        Next
+        Assert.Equal(2, f.DataGridView1username.Rows.Count)
+        Key(f.cmbtestname, Keys.Escape)
+        Assert.Equal("HB CITY LAB 150,ESR CARE LAB 80", data.Sql("select group_concat(testcode || ' ' || labname || ' ' || cast(testcharge as int)) from sampledetails"))
+    End Sub
+
+    <Fact>
+    Public Sub PropertyDashboardOpensItsScreensAndHeadsThePrint()
+        data.Sql("update salessetup set showsaletype='P'")
+        data.Sql("insert into moneyreceiptamt (recno, recdate, type, pateintname, recamt) values (1, '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 'CASH', 'RAM TRADERS', 500)")
+        LogIn("ACCOUNTS")
+        Dim d = fs.propertiesdeal
+        Assert.True(d.Visible)
+        Assert.Equal({"TEST SHOP", "MAIN ROAD", "CITY"}, {d.Label1.Text, d.Label2.Text, d.Label3.Text})
+        For Each b In {d.Button1, d.Button2, d.Button3, d.Button4}
+            b.PerformClick()
+        Next
+        Assert.True(fs.saleproperties.Visible And fs.PurchaseEntryProperties.Visible And fs.sidewiseprofitreport.Visible And fs.receiptpropertiesreport.Visible)
+        Dim r = fs.receiptpropertiesreport
+        r.cmbparty.Text = "ALL"
+        r.Button7.PerformClick()
+        r.Button3.PerformClick()
+        Assert.Equal("TEST SHOP|MAIN ROAD|CITY|1", data.Sql("select r1 || '|' || r2 || '|' || r3 || '|' || r5 from reporta"))
+    End Sub
+
+    ' A bill of the items typed on the flex screen, picked through the flex item list.
+    Private Sub FlexLine(f As tortanix.saleflexentry, item As String, ParamArray steps As String())
+        Enter(f, "txtproductname=" & item)
+        Dim picker = fs.inventoryproductlistflexwork.DataGridView1
+        picker.CurrentCell = picker.Rows(0).Cells(0)
+        Key(picker, Keys.Enter)
+        Enter(f, steps)
+    End Sub
+
+    <Fact>
+    Public Sub TwoFlexBillsAreListedByTheSaleReportAndOneUpdated()
+        data.Sql("insert into productname (serialno, groupname, productname, unitname, pack2, saletax, SaleRate) values (1, 'GENERAL', 'FLEX BANNER', 'SQFT', 1, '10', 10)")
+        data.Sql("insert into productname (serialno, groupname, productname, unitname, pack2, saletax, SaleRate) values (2, 'GENERAL', 'VINYL STICKER', 'PCS', 1, '10', 25)")
+        LogIn("ACCOUNTS")
+        fs.accountwork.EntryToolStripMenuItem8.PerformClick()
+        Dim f = fs.saleflexentry
+        For Each bill In {({"FLEX", "txtheight=3", "txtwight=2", "txtsalerate", "txtqty=1"}), ({"VINYL", "txtsalerate", "txtqty=4"})}
+            f.txtname.Text = "RAM TRADERS"
+            f.cmbinvmode.Text = "CASH"
+            FlexLine(f, bill(0), bill.Skip(1).ToArray())
+            f.Button1.PerformClick()
+        Next
+        Assert.Equal("1:1:66:66:SALE-F 2:2:110:110:SALE-F", data.Sql("select group_concat(cast(entryno as int) || ':' || cast(invno as int) || ':' || cast(netamt as int) || ':' || cast(receiveamt as int) || ':' || entrytype, ' ') from saleentryflex"))
+        Assert.Equal("1 FLEX BANNER 3 2 6 60 66,2 VINYL STICKER 1 1 4 100 110", data.Sql("select group_concat(cast(entryno as int) || ' ' || productname || ' ' || heighttotal || ' ' || cast(weighttotal as int) || ' ' || cast(sqfttotal as int) || ' ' || cast(amount as int) || ' ' || cast(netamt as int)) from saleentryflexdetail"))
+        fs.accountwork.btnsalereportwhosale.PerformClick()
+        Dim rpt = fs.salereportwholsale
+        Enter(rpt, "cmbinvmode=CASH")
+        Dim g = rpt.DataGridView1registrationrpt
+        Assert.Equal({"1 RAM TRADERS 66 SALE-F", "2 RAM TRADERS 110 SALE-F"}, g.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(5).Value & " " & r.Cells(9).Value).ToArray())
+        g.CurrentCell = g.Rows(0).Cells(0)
+        Key(g, Keys.Enter)
+        Assert.True(f.Button2.Visible)
+        Assert.Equal("66", f.txtnetamt.Text)
+        FlexLine(f, "VINYL", "txtsalerate", "txtqty=2")
+        f.Button2.PerformClick()
+        Assert.Equal(121.0, data.Sql("select netamt from saleentryflex where entryno=1"))
+        Assert.Equal("FLEX BANNER 66,VINYL STICKER 55", data.Sql("select group_concat(productname || ' ' || cast(netamt as int)) from saleentryflexdetail where entryno=1"))
+    End Sub
+End Class
