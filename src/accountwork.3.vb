@@ -87,6 +87,19 @@ Partial Public Class accountwork
         productexpiryupdate.Show()
     End Sub
 
+    Private Sub FinencialYearDateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FinencialYearDateToolStripMenuItem.Click
+        ' The dashboard reads the new year at its next Load.
+        Try
+            cmd = New OleDbCommand("update financialyeardate set startdate=?,enddate=?", cnt)
+            cmd.Parameters.AddWithValue("@startdate", InputBox("Start Date", "Financial Year Date", DateTimePicker4startfinan.Text))
+            cmd.Parameters.AddWithValue("@enddate", InputBox("End Date", "Financial Year Date", DateTimePicker1endfinan.Text))
+            cmd.ExecuteNonQuery()
+            MsgBox("<---- Success ---->")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
     Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
         ' A new productmonitor is created on every click, so several can be open at once, each

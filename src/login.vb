@@ -41,7 +41,8 @@ Public Class login
 
                 greenvegetablework.lblusername.Text = txtuserid.Text
                 greenvegetablework.Labelcompany.Text = ComboBox1.Text
-                cmd = New OleDbCommand("select address1,address2,emailid,website,regno,mobileno,cityname,statename from companyinfo where companyname=?", cnt)
+                accountwork.Labelcompany.Text = ComboBox1.Text
+                cmd = New OleDbCommand("select address1,address2,emailid,website,regno,mobileno,cityname,statename,companygstno,upiidno,payername from companyinfo where companyname=?", cnt)
                 cmd.Parameters.AddWithValue("@companyname", ComboBox1.Text)
                 reader = cmd.ExecuteReader
                 While (reader.Read())
@@ -54,6 +55,12 @@ Public Class login
                     homepage.Labelmob1.Text = reader(5) & ""
                     homepage.lblcityname.Text = reader(6) & ""
                     homepage.lblstatename.Text = reader(7) & ""
+                    accountwork.Labeladdress1.Text = reader(0) & ", " & reader(1)
+                    accountwork.Labelmobileno.Text = reader(5) & ""
+                    accountwork.Labelstate.Text = reader(7) & ""
+                    accountwork.Labelgstno.Text = reader(8) & ""
+                    accountwork.txtupiname.Text = reader(9) & ""
+                    accountwork.txtpayername.Text = reader(10) & ""
                 End While
                 reader.Close()
                 Try

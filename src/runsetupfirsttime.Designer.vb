@@ -22,7 +22,13 @@ Partial Class runsetupfirsttime
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
+        '
+        'Timer1
+        '
+        Me.Timer1.Interval = 100
         '
         'runsetupfirsttime
         '
@@ -35,4 +41,5 @@ Partial Class runsetupfirsttime
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 End Class
