@@ -427,6 +427,7 @@ Partial Class posquotationentry
         Me.txtbillfrieght.Name = "txtbillfrieght"
         Me.txtbillfrieght.Size = New System.Drawing.Size(155, 24)
         Me.txtbillfrieght.TabIndex = 22
+        Me.txtbillfrieght.Text = "0"
         '
         'lbl21txtcashdisamt
         '
@@ -441,6 +442,7 @@ Partial Class posquotationentry
         Me.txtcashdisamt.Name = "txtcashdisamt"
         Me.txtcashdisamt.Size = New System.Drawing.Size(155, 24)
         Me.txtcashdisamt.TabIndex = 23
+        Me.txtcashdisamt.Text = "0"
         '
         'lbl21txtchallanno
         '
@@ -497,6 +499,7 @@ Partial Class posquotationentry
         Me.txtfrieght.Name = "txtfrieght"
         Me.txtfrieght.Size = New System.Drawing.Size(155, 24)
         Me.txtfrieght.TabIndex = 27
+        Me.txtfrieght.Text = "0"
         '
         'lbl21txthsn
         '
@@ -610,6 +613,7 @@ Partial Class posquotationentry
         Me.txtonamt.Name = "txtonamt"
         Me.txtonamt.Size = New System.Drawing.Size(155, 24)
         Me.txtonamt.TabIndex = 35
+        Me.txtonamt.Text = "0"
         '
         'lbl21txtpartydetals
         '
@@ -638,6 +642,7 @@ Partial Class posquotationentry
         Me.txtper.Name = "txtper"
         Me.txtper.Size = New System.Drawing.Size(155, 24)
         Me.txtper.TabIndex = 37
+        Me.txtper.Text = "0"
         '
         'lbl21txtpno
         '
@@ -722,6 +727,7 @@ Partial Class posquotationentry
         Me.txtreceiveamt.Name = "txtreceiveamt"
         Me.txtreceiveamt.Size = New System.Drawing.Size(155, 24)
         Me.txtreceiveamt.TabIndex = 43
+        Me.txtreceiveamt.Text = "0"
         '
         'lbl21txtremarks
         '
@@ -764,6 +770,7 @@ Partial Class posquotationentry
         Me.txtroundedoffsale.Name = "txtroundedoffsale"
         Me.txtroundedoffsale.Size = New System.Drawing.Size(155, 24)
         Me.txtroundedoffsale.TabIndex = 46
+        Me.txtroundedoffsale.Text = "0"
         '
         'lbl21txttaxamt
         '

@@ -57,6 +57,7 @@ Public Class saleentry
         salestockupdatewho()
         casesprint()
         salebillprintold()
+        accountbalace()
         DataGridView1itemsale.Rows.Clear()
         For Each t In {txtreceiveamt, txtnetamt, txtamt, txtdis, txtadj, txtrounded, txtmrpvalue, txttotalqty, txtfrieghtamt, txtcashdisper, txtcashdisamt, txttax, txtotherrec}
             t.Text = 0
@@ -78,6 +79,7 @@ Public Class saleentry
             cmd.ExecuteNonQuery()
             saleentrylines()
             salestockupdatewho()
+            accountbalace()
             MsgBox("U P D A T E - E N T R Y")
         Catch ex As Exception
             MsgBox(ex.Message)

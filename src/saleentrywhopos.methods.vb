@@ -105,6 +105,20 @@ Partial Public Class saleentrywhopos
         End If
     End Sub
 
+    ' The reports, ledgers and lists that open a bill here put a line's net amount in cell 15 and its net rate in 16, the
+    ' other way to this screen's own lines, its totals and its save (net rate 15, net amount 16), so an opened line is put
+    ' into the screen's order as it comes in (.NET raises RowsAdded with the line's cells set, Mono sets them one by one
+    ' after it, cell 28 the last they all fill).
+    Private ownline As Boolean
+    Private Sub openedline(sender As Object, e As Object) Handles DataGridView1itemsale.RowsAdded, DataGridView1itemsale.CellValueChanged
+        If ownline OrElse (TypeOf e Is DataGridViewCellEventArgs AndAlso e.ColumnIndex <> 28) Then Exit Sub
+        Dim r = DataGridView1itemsale.Rows(e.RowIndex)
+        If r.Cells(28).Value Is Nothing Then Exit Sub
+        Dim v = r.Cells(15).Value
+        r.Cells(15).Value = r.Cells(16).Value
+        r.Cells(16).Value = v
+    End Sub
+
     Private Sub txtsalerate_KeyDown(sender As Object, e As KeyEventArgs) Handles txtsalerate.KeyDown
         If e.KeyCode = Keys.Enter Then txtqty.Select()
     End Sub
@@ -138,9 +152,11 @@ Partial Public Class saleentrywhopos
             MsgBox(ex.Message)
         End Try
         Dim batch As DataGridViewRow = DataGridView1ALLNOBATCH.CurrentRow
+        ownline = True
         DataGridView1itemsale.Rows.Add(txtproductname.Text, txtbatchno.Text, txtmrp.Text, txtsalerate.Text, txtqty.Text, Val(txtfree.Text), Val(txtdisper.Text), Val(txtdisamt.Text), Val(txtgstper.Text), amount,
                                        batch.Cells(7).Value, Val(txtqty.Text) + Val(txtfree.Text), disamt, amount - disamt, gstamt, Math.Round(netamt / Val(txtqty.Text), 2), netamt, 0, 0, 0,
                                        0, "0", txtsalerate.Text, ascno, pack2, batch.Cells(4).Value, txtsalerate.Text, txtitemnotes1.Text, txtseries.Text, txtitemnotes2.Text)
+        ownline = False
         Dim amt, dis, tax, net, qty, mrpvalue As Decimal
         For Each row As DataGridViewRow In DataGridView1itemsale.Rows
             amt = amt + Val(row.Cells(9).Value)

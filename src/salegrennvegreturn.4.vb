@@ -137,7 +137,7 @@ Partial Public Class salegrennvegreturn
                         Exit Sub
                     End Try
                     For I As Integer = 0 To DataGridView1.Rows.Count - 1
-                        ' Stock is reduced only for product and batch pairs already present in
+                        ' Stock is raised only for product and batch pairs already present in
                         ' stockentry. Rows without a match are passed over without a message.
                         cmd = New OleDbCommand("select * from stockentry where productname=? and batchno=?", cnt)
                         cmd.Parameters.AddWithValue("?", DataGridView1.Rows(I).Cells(0).Value & "")
@@ -146,8 +146,8 @@ Partial Public Class salegrennvegreturn
                         If reader.HasRows Then
                             reader.Close()
                             ' The quantity comes from cell 4 through Val, so a blank or
-                            ' non-numeric cell subtracts 0.
-                            cmd = New OleDbCommand("update stockentry set totalstock=totalstock -" & Val(DataGridView1.Rows(I).Cells(4).Value) & " where productname=? and batchno=?", cnt)
+                            ' non-numeric cell adds 0.
+                            cmd = New OleDbCommand("update stockentry set totalstock=totalstock +" & Val(DataGridView1.Rows(I).Cells(4).Value) & " where productname=? and batchno=?", cnt)
                             cmd.Parameters.AddWithValue("?", DataGridView1.Rows(I).Cells(0).Value & "")
                             cmd.Parameters.AddWithValue("?", DataGridView1.Rows(I).Cells(1).Value & "")
                             cmd.ExecuteNonQuery()

@@ -144,7 +144,7 @@ Partial Public Class salegrennvegreturn
                     reader.Close()
                     ' The quantity from cell 4 goes into the SQL through Val, which always yields
                     ' a number, so the text cannot alter the statement.
-                    cmd = New OleDbCommand("update stockentry set totalstock=totalstock +" & Val(DataGridView1.Rows(z).Cells(4).Value) & " where productname=? and batchno=?", cnt)
+                    cmd = New OleDbCommand("update stockentry set totalstock=totalstock -" & Val(DataGridView1.Rows(z).Cells(4).Value) & " where productname=? and batchno=?", cnt)
                     cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(z).Cells(0).Value))
                     cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(z).Cells(1).Value))
                     cmd.ExecuteNonQuery()
@@ -157,7 +157,7 @@ Partial Public Class salegrennvegreturn
                 reader = cmd.ExecuteReader
                 If reader.HasRows = True Then
                     reader.Close()
-                    cmd = New OleDbCommand("update stockentry set totalstock=totalstock -" & Val(DataGridView1.Rows(z).Cells(4).Value) & " where productname=? and batchno=?", cnt)
+                    cmd = New OleDbCommand("update stockentry set totalstock=totalstock +" & Val(DataGridView1.Rows(z).Cells(4).Value) & " where productname=? and batchno=?", cnt)
                     cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(z).Cells(0).Value))
                     cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(z).Cells(1).Value))
                     cmd.ExecuteNonQuery()

@@ -247,7 +247,7 @@ Partial Public Class salereportwholsale
             cmd.Parameters.AddWithValue("?", "%" & TextBox3.Text & "%")
             reader = cmd.ExecuteReader
             While reader.Read
-                DataGridView1registrationrpt.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3) & ", " & reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7), reader.Item(8), reader.Item(9))
+                DataGridView1registrationrpt.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3) & ", " & reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7), reader.Item(8), reader.Item(9), "SALE-W")
                 txtcramt.Text = Math.Round(Val(txtcramt.Text) + Val(reader.Item(6)), 2)
             End While
             reader.Close()

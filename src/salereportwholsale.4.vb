@@ -204,7 +204,7 @@ Partial Public Class salereportwholsale
 
                 Do While reader.Read
 
-                    DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3) & ", " & reader(4), reader(5), reader(6), reader(7), reader(8), reader(9))
+                    DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3) & ", " & reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), "SALE-W")
                     ' The running total is rounded after every addition, which can differ slightly
                     ' from rounding the final sum once.
                     txtcramt.Text = Math.Round(Val(txtcramt.Text) + Val(reader(6)), 2)

@@ -185,10 +185,10 @@ Partial Public Class salewhosaleposcreditnote
             ' Only a row whose product and batch both exist in stockentry is updated. Other sale
             ' rows are skipped without a message.
             If connection.reader.HasRows Then
-                ' Sold quantity (column 4) plus free quantity (column 14) is deducted from the
-                ' matching product and batch. For example, 10 sold and 2 free take 12 off
+                ' Returned quantity (column 4) plus free quantity (column 14) goes back into the
+                ' matching product and batch. For example, 10 returned and 2 free add 12 to
                 ' totalstock.
-                cmd = New OleDbCommand("update stockentry set totalstock=totalstock -" & Val(Val(DataGridView1sale.Rows(i).Cells(4).Value) + Val(DataGridView1sale.Rows(i).Cells(14).Value)) & " where productname=? and batchno=?", cnt)
+                cmd = New OleDbCommand("update stockentry set totalstock=totalstock +" & Val(Val(DataGridView1sale.Rows(i).Cells(4).Value) + Val(DataGridView1sale.Rows(i).Cells(14).Value)) & " where productname=? and batchno=?", cnt)
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(1).Value))
                 cmd.ExecuteNonQuery()

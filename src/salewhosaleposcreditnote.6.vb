@@ -7,7 +7,7 @@ Partial Public Class salewhosaleposcreditnote
 
     ''' <summary>
     ''' Saves edits to an existing credit note. The user must have a userlock row whose saledelmed
-    ''' is 0. The old lines' quantities are put back into stock before the new lines are saved.
+    ''' is 0. The old lines' quantities are taken back out of stock before the new lines are saved.
     ''' Printing and the userwork log entry follow, then the form closes.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -64,14 +64,14 @@ Partial Public Class salewhosaleposcreditnote
 
 
                         ' The stored lines are read before salebillupdateset overwrites them, so
-                        ' the stock added back is the old quantities, not the edited ones.
+                        ' the stock taken back out is the old quantities, not the edited ones.
                         cmd = New OleDb.OleDbCommand("select saleqty,salefree,productname,batchno from creditnotedetail where entryno=?", cnt)
                         cmd.Parameters.AddWithValue("@entryno", txtentryno.Text)
                         reader = cmd.ExecuteReader
                         While reader.Read
-                            cmd = New OleDb.OleDbCommand("update stockentry set totalstock=totalstock + ? where productname=? and batchno=?", cnt)
-                            ' Free units were taken from stock along with sold ones, so both are
-                            ' returned. For example, 10 sold plus 2 free adds 12 to totalstock.
+                            cmd = New OleDb.OleDbCommand("update stockentry set totalstock=totalstock - ? where productname=? and batchno=?", cnt)
+                            ' Free units were put into stock along with returned ones, so both are
+                            ' taken out. For example, 10 returned plus 2 free take 12 off totalstock.
                             cmd.Parameters.AddWithValue("@qty", Val(reader(0)) + Val(reader(1)))
                             cmd.Parameters.AddWithValue("@productname", reader(2) & "")
                             cmd.Parameters.AddWithValue("@batchno", reader(3) & "")

@@ -69,9 +69,9 @@ Partial Public Class salewhosaleposcreditnote
             reader = cmd.ExecuteReader
             Do While reader.Read
                 ' In VB, + binds tighter than &, so sold and free quantities are added before
-                ' being put into the SQL text. For example, 10 sold and 2 free adds 12 to
+                ' being put into the SQL text. For example, 10 sold and 2 free take 12 off
                 ' totalstock.
-                cmd = New OleDbCommand("update stockentry set totalstock=totalstock + " & Val(reader.Item(0)) + Val(reader.Item(1)) & " where productname=? and batchno=?", cnt)
+                cmd = New OleDbCommand("update stockentry set totalstock=totalstock - " & Val(reader.Item(0)) + Val(reader.Item(1)) & " where productname=? and batchno=?", cnt)
                 cmd.Parameters.AddWithValue("?", reader.Item(2))
                 cmd.Parameters.AddWithValue("?", reader.Item(3))
                 cmd.ExecuteNonQuery()

@@ -79,15 +79,16 @@ Public Class RetailSaleTests
     <Fact>
     Public Sub RetailBillOpenedFromTheSaleReportIsUpdated()
         fs.accountwork.EntryToolStripMenuItem.PerformClick()
-        SaveBills(fs.saleentry, 1)
+        SaveBills(fs.saleentry, 2)
         fs.accountwork.btnsalereportretail.PerformClick()
         fs.salereport.Button1.PerformClick()
         Key(fs.salereport.DataGridView1registrationrpt, Keys.Enter)
         Dim f = fs.saleentry
-        Assert.Equal("123", f.txtnetamt.Text)
-        Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=2")
+        Assert.Equal("246", f.txtnetamt.Text)
+        Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=1")
         f.Button2.PerformClick()
         Assert.Equal(370.0, data.Sql("select netamt from saleentry where entryno=1"))
+        Assert.Equal("123.2 246.4, 123.2 123.2", data.Sql("select group_concat(netrate || ' ' || netamt, ', ') from saleentrydetail where entryno=1"))
         Assert.Equal(3.0, data.Sql("select sum(saleqty) from saleentrydetail where entryno=1"))
         Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub

@@ -1,0 +1,159 @@
+Imports System.Reflection
+Imports Xunit
+
+' Sale returns, opened bills, the retail sale's party balance and the quotation (issue 35, items
+' 1-5), each through its menu on a data file set up by the setup screen, with an account, a product
+' and a stock batch of 10.
+Public Class TradeSlipTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST SHOP', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+        data.Sql("insert into accountnameentry values (1, 'PARTY-SUNDRY DEB', 'RAM TRADERS', 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        data.Sql("insert into productname (serialno, groupname, productname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, barcodeno, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (1, 'GENERAL', 'TOMATO KETCHUP', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', '890100001', 1, 0, '0', 0, 0, 110, 0, 0)")
+        data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values ('TOMATO KETCHUP', 0, 'B1', '2027-03-10 00:00:00', 10, 0, 120, 110, 100, 80, '0', 0, '0', 10, 800, 'B1', 110, 80, 80)")
+        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        c.Focus()
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' Types each "control=value" pair's value (when one is given) and presses Enter there.
+    Private Shared Sub Enter(f As Form, ParamArray steps As String())
+        For Each s In steps
+            Dim p = s.Split("="c)
+            Dim c = f.Controls.Find(p(0), True)(0)
+            If p.Length > 1 Then c.Text = p(1)
+            Key(c, Keys.Enter)
+        Next
+    End Sub
+
+    Private Function Stock() As Object
+        Return data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'")
+    End Function
+
+    ' Two medicine returns of 2 and 3 put 5 back into stock; the first, opened from the sale
+    ' report and updated to 4, takes its 2 out again and puts the 4 in.
+    <Fact>
+    Public Sub MedicineReturnsPutTheirQuantityBackIntoStock()
+        LogIn("ACCOUNTS")
+        For Each q In {2, 3}
+            fs.homepage.NewToolStripMenuItem4.PerformClick()
+            Enter(fs.creditnoteentry, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
+                  "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=" & q, "txtdisper", "txtdisamt", "txttaxper")
+            fs.creditnoteentry.Button6.PerformClick()
+            fs.creditnoteentry.Button1save.PerformClick()
+            fs.creditnoteentry.Close()
+        Next
+        Assert.Equal(15.0, Stock())
+        fs.accountwork.btnsalereportretail.PerformClick()
+        fs.salereport.Button1.PerformClick()
+        Dim g = fs.salereport.DataGridView1registrationrpt
+        g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(r) "" & r.Cells(9).Value = "CN").Cells(0)
+        Key(g, Keys.Enter)
+        fs.creditnoteentry.DataGridView1itemsale.Rows(0).Cells(4).Value = 4
+        fs.creditnoteentry.Button2update.PerformClick()
+        Assert.Equal(17.0, Stock())
+    End Sub
+
+    ' Two vegetable returns of 2 and 3 put 5 back into stock; an update of the first from the
+    ' return list keeps it.
+    <Fact>
+    Public Sub VegetableReturnsPutTheirQuantityBackIntoStock()
+        LogIn("VEG_WORK")
+        For Each q In {2, 3}
+            fs.greenvegetablework.SaleReturnCnToolStripMenuItem.PerformClick()
+            Dim f = fs.salegrennvegreturn
+            f.txtinvnoparty.Text = "7" & q
+            f.txtname.Text = "RAM TRADERS"
+            f.txtproductname.Text = "TOMATO KETCHUP"
+            f.txtcode.Text = "B1"
+            f.txtcarry.Text = "PCS"
+            f.txtqty.Text = q
+            f.txtsalerate.Text = "100"
+            f.Button1.PerformClick()
+            f.Button5.PerformClick()
+            f.Close()
+        Next
+        Assert.Equal(15.0, Stock())
+        Assert.Equal(5.0, data.Sql("select sum(qty) from salegreenvegdetailsreturn where productname='TOMATO KETCHUP'"))
+        fs.greenvegetablework.SaleReturnCnEditToolStripMenuItem.PerformClick()
+        Key(fs.saleupdatevegetablereturn.DataGridView1registrationrpt, Keys.Enter)
+        fs.salegrennvegreturn.txtnameedit.Text = "RAM"
+        fs.salegrennvegreturn.Button4.PerformClick()
+        Assert.Equal(15.0, Stock())
+    End Sub
+
+    ' A wholesale bill of 2 listed by Sale Report (W)'s party search opens on Enter, its line in the
+    ' screen's order (net rate 123.2, net amount 246.4), and a line of 1 added updates it to 370.
+    <Fact>
+    Public Sub WholesaleBillOpensFromSaleReportW()
+        LogIn("ACCOUNTS")
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.accountwork.linksalewho, {New LinkLabelLinkClickedEventArgs(fs.accountwork.linksalewho.Links(0))})
+        Dim f = fs.saleentrywho
+        f.txtname.Text = "RAM TRADERS"
+        f.cmbinvmode.Text = "CREDIT"
+        Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=2")
+        f.Button1.PerformClick()
+        f.Close()
+        fs.accountwork.SaleReportToolStripMenuItem3.PerformClick()
+        fs.salereportwholsale.TextBox3.Text = "RAM"
+        Key(fs.salereportwholsale.DataGridView1registrationrpt, Keys.Enter)
+        f = fs.saleentrywho
+        Assert.Equal({"1", "246", "123.2 246.4"}, {f.txtentryno.Text, f.txtnetamt.Text, f.DataGridView1.Rows(0).Cells(15).Value & " " & f.DataGridView1.Rows(0).Cells(16).Value})
+        Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=1")
+        f.Button2.PerformClick()
+        Assert.Equal(370.0, data.Sql("select netamt from saleentrywho where entryno=1"))
+        Assert.Equal("123.2 246.4, 123.2 123.2", data.Sql("select group_concat(netrate || ' ' || netamt, ', ') from salewhosaledetail where entryno=1"))
+    End Sub
+
+    ' Two medicine sales on credit (123 and 246) put the party's balance at 369.
+    <Fact>
+    Public Sub RetailSalesRaiseThePartysBalance()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem1.PerformClick()
+        Dim f = fs.saleentry
+        For Each q In {1, 2}
+            f.txtname.Text = "RAM TRADERS"
+            f.cmbinvmode.Text = "CREDIT"
+            Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=" & q)
+            f.Button1.PerformClick()
+        Next
+        Assert.Equal(369.0, data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'"))
+    End Sub
+
+    ' Two quotations of 2 and 3, the product's rate of 110 from its stock, are saved with their lines.
+    <Fact>
+    Public Sub TwoQuotationsAreSaved()
+        LogIn("ACCOUNTS")
+        fs.accountwork.QuotationToolStripMenuItem.PerformClick()
+        Dim f = fs.posquotationentry
+        For Each q In {2, 3}
+            Enter(f, "cmbproductname=TOMATO KETCHUP", "txtqty=" & q)
+            f.Button6.PerformClick()
+        Next
+        Assert.Equal("220 330", data.Sql("select group_concat(cast(salebillamt as int), ' ') from saleposdetailsqtn"))
+        Assert.Equal(2L, data.Sql("select count(*) from saleposqnt"))
+    End Sub
+End Class
