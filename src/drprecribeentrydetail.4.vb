@@ -31,12 +31,13 @@ Partial Public Class drprecribeentrydetail
                 ' There is no column list, so the values must follow the opd table's own column
                 ' order. Only the bare ? marks take parameters; the quoted entries are stored as
                 ' the fixed text written here and use no parameter slot.
-                cmd = New OleDbCommand("insert into opd values(?,'" & Val(0) & "',?,?,?,?,'txtremarks1.Text',?,?,?,'txtstate.Text',?,?,?,?,?,?,?,'txtmail.Text',?,?,?,'RichTextBox3.Text',?,'h1.Text','h2.Text','h3.Text','h4.Text','h5.Text','h6.Text','h7.Text','h8.Text','OLD','h10.Text','h11.Text','h12.Text',?,'txtayshmanopdno.Text',?,'0','0')", cnt)
+                cmd = New OleDbCommand("insert into opd values(?,'" & Val(0) & "',?,?,?,?,?,?,?,?,'',?,?,?,?,?,?,?,'',?,?,?,'',?,'','','','','','','','','OLD','','','',?,'',?,'0','0')", cnt)
                 cmd.Parameters.AddWithValue("?", txtentryno.Text)
                 cmd.Parameters.AddWithValue("?", txtregno.Text)
                 cmd.Parameters.AddWithValue("?", DATETIMEPIKERreg.Text)
                 cmd.Parameters.AddWithValue("?", cmbrefby.Text)
                 cmd.Parameters.AddWithValue("?", txtregno.Text)
+                cmd.Parameters.AddWithValue("?", txtremarks1.Text)
                 cmd.Parameters.AddWithValue("?", txtname.Text)
                 cmd.Parameters.AddWithValue("?", txtaddress1.Text)
                 cmd.Parameters.AddWithValue("?", txtcity.Text)
@@ -65,7 +66,7 @@ Partial Public Class drprecribeentrydetail
                     cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1diagnocis.Rows(i).Cells(2).Value))
                     cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1diagnocis.Rows(i).Cells(3).Value))
                     cmd.Parameters.AddWithValue("?", txtregno.Text)
-                    cmd.Parameters.AddWithValue("?", txtregno.Text)
+                    cmd.Parameters.AddWithValue("?", txtentryno.Text)
                     cmd.Parameters.AddWithValue("?", txtname.Text)
                     cmd.Parameters.AddWithValue("?", DATETIMEPIKERreg.Text)
                     cmd.Parameters.AddWithValue("?", cmbrefby.Text)
@@ -92,7 +93,7 @@ Partial Public Class drprecribeentrydetail
             ' Each grid row becomes one reporta row that repeats the header fields. The column
             ' list leaves out r15 and r47, and the parameters must follow the ? marks in order,
             ' which here is not the order of the column names.
-            cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45,r46,r48) values(?,?,?,?,?,?,?,?,?,'txtroomno.Text',?,?,'RichTextBox3.Text',?,?,?,?,?,?,?,'txtbarcode.Text','txtremarks1.Text',?,?,?,?,?,?,?,'& h1.Text','h2.Text','h3.Text','h4.Text','h5.Text','h6.Text','h7.Text','h8.Text','h9.Text','h10.Text','h11.Text','h12.Text','txtweight.Text','txtopdno.Text','txtayshmanopdno.Text',?,?)", cnt)
+            cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45,r46,r48) values(?,?,?,?,?,?,?,?,?,'',?,?,'',?,?,?,?,?,?,?,'',?,?,?,?,?,?,?,?,'','','','','','','','','','','','',?,'','',?,?)", cnt)
             cmd.Parameters.AddWithValue("?", txtname.Text)
             cmd.Parameters.AddWithValue("?", txtage.Text)
             cmd.Parameters.AddWithValue("?", cmbgender.Text)
@@ -111,6 +112,7 @@ Partial Public Class drprecribeentrydetail
             cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1diagnocis.Rows(k).Cells(3).Value))
             cmd.Parameters.AddWithValue("?", txtaddress1.Text)
             cmd.Parameters.AddWithValue("?", txtregno.Text)
+            cmd.Parameters.AddWithValue("?", txtremarks1.Text)
             cmd.Parameters.AddWithValue("?", homepage.Labeladd1.Text)
             cmd.Parameters.AddWithValue("?", homepage.Labeladd2.Text)
             cmd.Parameters.AddWithValue("?", homepage.lblemailid.Text)
@@ -118,6 +120,7 @@ Partial Public Class drprecribeentrydetail
             cmd.Parameters.AddWithValue("?", homepage.lblregno.Text)
             cmd.Parameters.AddWithValue("?", homepage.lblmobileno1.Text)
             cmd.Parameters.AddWithValue("?", homepage.Labelcompany.Text)
+            cmd.Parameters.AddWithValue("?", txtweight.Text)
             cmd.Parameters.AddWithValue("?", homepage.Label2user.Text)
             cmd.Parameters.AddWithValue("?", txtmob1.Text)
             cmd.ExecuteNonQuery()
@@ -250,12 +253,13 @@ Partial Public Class drprecribeentrydetail
 
                 ' Must match the insert in the new-entry handler column for column. A change to
                 ' the opd table needs both places updated.
-                cmd = New OleDbCommand("insert into opd values(?,'" & Val(0) & "',?,?,?,?,'txtremarks1.Text',?,?,?,'txtstate.Text',?,?,?,?,?,?,?,'txtmail.Text',?,?,?,'RichTextBox3.Text',?,'h1.Text','h2.Text','h3.Text','h4.Text','h5.Text','h6.Text','h7.Text','h8.Text','OLD','h10.Text','h11.Text','h12.Text',?,'txtayshmanopdno.Text',?,'0','0')", cnt)
+                cmd = New OleDbCommand("insert into opd values(?,'" & Val(0) & "',?,?,?,?,?,?,?,?,'',?,?,?,?,?,?,?,'',?,?,?,'',?,'','','','','','','','','OLD','','','',?,'',?,'0','0')", cnt)
                 cmd.Parameters.AddWithValue("?", txtentryno.Text)
                 cmd.Parameters.AddWithValue("?", txtregno.Text)
                 cmd.Parameters.AddWithValue("?", DATETIMEPIKERreg.Text)
                 cmd.Parameters.AddWithValue("?", cmbrefby.Text)
                 cmd.Parameters.AddWithValue("?", txtregno.Text)
+                cmd.Parameters.AddWithValue("?", txtremarks1.Text)
                 cmd.Parameters.AddWithValue("?", txtname.Text)
                 cmd.Parameters.AddWithValue("?", txtaddress1.Text)
                 cmd.Parameters.AddWithValue("?", txtcity.Text)
@@ -280,7 +284,7 @@ Partial Public Class drprecribeentrydetail
                     cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1diagnocis.Rows(i).Cells(2).Value))
                     cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1diagnocis.Rows(i).Cells(3).Value))
                     cmd.Parameters.AddWithValue("?", txtregno.Text)
-                    cmd.Parameters.AddWithValue("?", txtregno.Text)
+                    cmd.Parameters.AddWithValue("?", txtentryno.Text)
                     cmd.Parameters.AddWithValue("?", txtname.Text)
                     cmd.Parameters.AddWithValue("?", DATETIMEPIKERreg.Text)
                     cmd.Parameters.AddWithValue("?", cmbrefby.Text)
@@ -301,7 +305,7 @@ Partial Public Class drprecribeentrydetail
         cmd.ExecuteNonQuery()
 
         For k = 0 To DataGridView1diagnocis.Rows.Count - 1
-            cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45,r46,r48) values(?,?,?,?,?,?,?,?,?,'txtroomno.Text',?,?,'RichTextBox3.Text',?,?,?,?,?,?,?,'txtbarcode.Text','txtremarks1.Text',?,?,?,?,?,?,?,'& h1.Text','h2.Text','h3.Text','h4.Text','h5.Text','h6.Text','h7.Text','h8.Text','h9.Text','h10.Text','h11.Text','h12.Text','txtweight.Text','txtopdno.Text','txtayshmanopdno.Text',?,?)", cnt)
+            cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45,r46,r48) values(?,?,?,?,?,?,?,?,?,'',?,?,'',?,?,?,?,?,?,?,'',?,?,?,?,?,?,?,?,'','','','','','','','','','','','',?,'','',?,?)", cnt)
             cmd.Parameters.AddWithValue("?", txtname.Text)
             cmd.Parameters.AddWithValue("?", txtage.Text)
             cmd.Parameters.AddWithValue("?", cmbgender.Text)
@@ -320,6 +324,7 @@ Partial Public Class drprecribeentrydetail
             cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1diagnocis.Rows(k).Cells(3).Value))
             cmd.Parameters.AddWithValue("?", txtaddress1.Text)
             cmd.Parameters.AddWithValue("?", txtregno.Text)
+            cmd.Parameters.AddWithValue("?", txtremarks1.Text)
             cmd.Parameters.AddWithValue("?", homepage.Labeladd1.Text)
             cmd.Parameters.AddWithValue("?", homepage.Labeladd2.Text)
             cmd.Parameters.AddWithValue("?", homepage.lblemailid.Text)
@@ -327,6 +332,7 @@ Partial Public Class drprecribeentrydetail
             cmd.Parameters.AddWithValue("?", homepage.lblregno.Text)
             cmd.Parameters.AddWithValue("?", homepage.lblmobileno1.Text)
             cmd.Parameters.AddWithValue("?", homepage.Labelcompany.Text)
+            cmd.Parameters.AddWithValue("?", txtweight.Text)
             cmd.Parameters.AddWithValue("?", homepage.Label2user.Text)
             cmd.Parameters.AddWithValue("?", txtmob1.Text)
             cmd.ExecuteNonQuery()

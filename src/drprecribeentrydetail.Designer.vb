@@ -102,6 +102,8 @@ Partial Class drprecribeentrydetail
         Me.TextBox2 = New System.Windows.Forms.TextBox()
         Me.Button7 = New System.Windows.Forms.Button()
         Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.txtremarks1 = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21txtremarks1 = New System.Windows.Forms.Label()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox4.SuspendLayout()
         Me.GroupBox7.SuspendLayout()
@@ -816,12 +818,29 @@ Partial Class drprecribeentrydetail
         Me.TextBox3.TabIndex = 53
         Me.TextBox3.Visible = False
         '
+        'lbl21txtremarks1
+        '
+        Me.lbl21txtremarks1.AutoSize = True
+        Me.lbl21txtremarks1.Location = New System.Drawing.Point(690, 318)
+        Me.lbl21txtremarks1.Name = "lbl21txtremarks1"
+        Me.lbl21txtremarks1.Text = "Next Visit Date"
+        '
+        'txtremarks1
+        '
+        Me.txtremarks1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.txtremarks1.Location = New System.Drawing.Point(690, 332)
+        Me.txtremarks1.Name = "txtremarks1"
+        Me.txtremarks1.Size = New System.Drawing.Size(160, 20)
+        Me.txtremarks1.TabIndex = 54
+        '
         'drprecribeentrydetail
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1040, 805)
+        Me.Controls.Add(Me.txtremarks1)
+        Me.Controls.Add(Me.lbl21txtremarks1)
         Me.Controls.Add(Me.TextBox3)
         Me.Controls.Add(Me.Button7)
         Me.Controls.Add(Me.TextBox2)
@@ -950,4 +969,6 @@ Partial Class drprecribeentrydetail
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents Button7 As System.Windows.Forms.Button
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtremarks1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lbl21txtremarks1 As System.Windows.Forms.Label
 End Class

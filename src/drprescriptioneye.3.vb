@@ -88,7 +88,7 @@ Partial Public Class drprescriptioneye
             cmd = New Data.OleDb.OleDbCommand("delete from reporta", cnt)
             cmd.ExecuteNonQuery()
             For cc As Integer = 0 To DataGridView1diagnocis.Rows.Count - 1
-                cmd = New Data.OleDb.OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45,r46,r48,r49,r50,r51,r52,r53,r54,r55,r56,r57) values(?,?,?,?,?,?,?,?,?,'txtroomno.Text',?,?,?,?,?,?,?,?,?,?,'txtbarcode.Text','txtremarks1.Text',?,?,?,?,?,?,?,'& h1.Text',?,?,?,'h5.Text','h6.Text','h7.Text','h8.Text','h9.Text',?,?,?,?,'txtopdno.Text','txtayshmanopdno.Text',?,?,'0','0','0','0','0','0','0','0','0')", cnt)
+                cmd = New Data.OleDb.OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45,r46,r48,r49,r50,r51,r52,r53,r54,r55,r56,r57) values(?,?,?,?,?,?,?,?,?,'',?,?,?,?,?,?,?,?,?,?,'','',?,?,?,?,?,?,?,'',?,?,?,'','','','','',?,?,?,?,'','',?,?,'0','0','0','0','0','0','0','0','0')", cnt)
                 cmd.Parameters.AddWithValue("?", txtname.Text)
                 cmd.Parameters.AddWithValue("?", txtage.Text)
                 cmd.Parameters.AddWithValue("?", cmbgender.Text)
@@ -285,6 +285,10 @@ Partial Public Class drprescriptioneye
 
             reader = cmd.ExecuteReader
             cmd = New Data.OleDb.OleDbCommand("delete from opddetail where opdno=?", cnt)
+            cmd.Parameters.AddWithValue("?", txtentryno.Text)
+
+            reader = cmd.ExecuteReader
+            cmd = New Data.OleDb.OleDbCommand("delete from drprescriptioneye where entryno=?", cnt)
             cmd.Parameters.AddWithValue("?", txtentryno.Text)
 
             reader = cmd.ExecuteReader

@@ -105,6 +105,22 @@ Partial Class ipdpatientdirect
         Me.Button4 = New System.Windows.Forms.Button()
         Me.Button5 = New System.Windows.Forms.Button()
         Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.txtaddress2 = New System.Windows.Forms.TextBox()
+        Me.lbl21txtaddress2 = New System.Windows.Forms.Label()
+        Me.cmboccupation = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmboccupation = New System.Windows.Forms.Label()
+        Me.datetimetxtdateofbirth = New System.Windows.Forms.DateTimePicker()
+        Me.lbl21datetimetxtdateofbirth = New System.Windows.Forms.Label()
+        Me.txtremarks = New System.Windows.Forms.TextBox()
+        Me.lbl21txtremarks = New System.Windows.Forms.Label()
+        Me.txtbarcode = New System.Windows.Forms.TextBox()
+        Me.lbl21txtbarcode = New System.Windows.Forms.Label()
+        Me.cmbmarotalstatus = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbmarotalstatus = New System.Windows.Forms.Label()
+        Me.txtrighteye = New System.Windows.Forms.TextBox()
+        Me.lbl21txtrighteye = New System.Windows.Forms.Label()
+        Me.txtlefteye = New System.Windows.Forms.TextBox()
+        Me.lbl21txtlefteye = New System.Windows.Forms.Label()
         CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -833,12 +849,143 @@ Partial Class ipdpatientdirect
         Me.lbl21TextBox2.Name = "lbl21TextBox2"
         Me.lbl21TextBox2.Text = "Find Reg No (Enter)"
         '
+        'lbl21txtaddress2
+        '
+        Me.lbl21txtaddress2.AutoSize = True
+        Me.lbl21txtaddress2.Location = New System.Drawing.Point(520, 408)
+        Me.lbl21txtaddress2.Name = "lbl21txtaddress2"
+        Me.lbl21txtaddress2.Text = "Address 2"
+        '
+        'txtaddress2
+        '
+        Me.txtaddress2.Location = New System.Drawing.Point(520, 422)
+        Me.txtaddress2.Name = "txtaddress2"
+        Me.txtaddress2.Size = New System.Drawing.Size(160, 20)
+        Me.txtaddress2.TabIndex = 60
+        '
+        'lbl21cmboccupation
+        '
+        Me.lbl21cmboccupation.AutoSize = True
+        Me.lbl21cmboccupation.Location = New System.Drawing.Point(690, 408)
+        Me.lbl21cmboccupation.Name = "lbl21cmboccupation"
+        Me.lbl21cmboccupation.Text = "Occupation"
+        '
+        'cmboccupation
+        '
+        Me.cmboccupation.FormattingEnabled = True
+        Me.cmboccupation.Location = New System.Drawing.Point(690, 422)
+        Me.cmboccupation.Name = "cmboccupation"
+        Me.cmboccupation.Size = New System.Drawing.Size(160, 21)
+        Me.cmboccupation.TabIndex = 61
+        '
+        'lbl21datetimetxtdateofbirth
+        '
+        Me.lbl21datetimetxtdateofbirth.AutoSize = True
+        Me.lbl21datetimetxtdateofbirth.Location = New System.Drawing.Point(860, 408)
+        Me.lbl21datetimetxtdateofbirth.Name = "lbl21datetimetxtdateofbirth"
+        Me.lbl21datetimetxtdateofbirth.Text = "Date of Birth"
+        '
+        'datetimetxtdateofbirth
+        '
+        Me.datetimetxtdateofbirth.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.datetimetxtdateofbirth.Location = New System.Drawing.Point(860, 422)
+        Me.datetimetxtdateofbirth.Name = "datetimetxtdateofbirth"
+        Me.datetimetxtdateofbirth.Size = New System.Drawing.Size(160, 20)
+        Me.datetimetxtdateofbirth.TabIndex = 62
+        '
+        'lbl21txtremarks
+        '
+        Me.lbl21txtremarks.AutoSize = True
+        Me.lbl21txtremarks.Location = New System.Drawing.Point(520, 453)
+        Me.lbl21txtremarks.Name = "lbl21txtremarks"
+        Me.lbl21txtremarks.Text = "Remarks"
+        '
+        'txtremarks
+        '
+        Me.txtremarks.Location = New System.Drawing.Point(520, 467)
+        Me.txtremarks.Name = "txtremarks"
+        Me.txtremarks.Size = New System.Drawing.Size(160, 20)
+        Me.txtremarks.TabIndex = 63
+        '
+        'lbl21txtbarcode
+        '
+        Me.lbl21txtbarcode.AutoSize = True
+        Me.lbl21txtbarcode.Location = New System.Drawing.Point(690, 453)
+        Me.lbl21txtbarcode.Name = "lbl21txtbarcode"
+        Me.lbl21txtbarcode.Text = "Barcode"
+        '
+        'txtbarcode
+        '
+        Me.txtbarcode.Location = New System.Drawing.Point(690, 467)
+        Me.txtbarcode.Name = "txtbarcode"
+        Me.txtbarcode.Size = New System.Drawing.Size(160, 20)
+        Me.txtbarcode.TabIndex = 64
+        '
+        'lbl21cmbmarotalstatus
+        '
+        Me.lbl21cmbmarotalstatus.AutoSize = True
+        Me.lbl21cmbmarotalstatus.Location = New System.Drawing.Point(860, 453)
+        Me.lbl21cmbmarotalstatus.Name = "lbl21cmbmarotalstatus"
+        Me.lbl21cmbmarotalstatus.Text = "Marital Status"
+        '
+        'cmbmarotalstatus
+        '
+        Me.cmbmarotalstatus.FormattingEnabled = True
+        Me.cmbmarotalstatus.Location = New System.Drawing.Point(860, 467)
+        Me.cmbmarotalstatus.Name = "cmbmarotalstatus"
+        Me.cmbmarotalstatus.Size = New System.Drawing.Size(160, 21)
+        Me.cmbmarotalstatus.TabIndex = 65
+        '
+        'lbl21txtrighteye
+        '
+        Me.lbl21txtrighteye.AutoSize = True
+        Me.lbl21txtrighteye.Location = New System.Drawing.Point(520, 498)
+        Me.lbl21txtrighteye.Name = "lbl21txtrighteye"
+        Me.lbl21txtrighteye.Text = "Right Eye"
+        '
+        'txtrighteye
+        '
+        Me.txtrighteye.Location = New System.Drawing.Point(520, 512)
+        Me.txtrighteye.Name = "txtrighteye"
+        Me.txtrighteye.Size = New System.Drawing.Size(160, 20)
+        Me.txtrighteye.TabIndex = 66
+        '
+        'lbl21txtlefteye
+        '
+        Me.lbl21txtlefteye.AutoSize = True
+        Me.lbl21txtlefteye.Location = New System.Drawing.Point(690, 498)
+        Me.lbl21txtlefteye.Name = "lbl21txtlefteye"
+        Me.lbl21txtlefteye.Text = "Left Eye"
+        '
+        'txtlefteye
+        '
+        Me.txtlefteye.Location = New System.Drawing.Point(690, 512)
+        Me.txtlefteye.Name = "txtlefteye"
+        Me.txtlefteye.Size = New System.Drawing.Size(160, 20)
+        Me.txtlefteye.TabIndex = 67
+        '
         'ipdpatientdirect
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1040, 598)
+        Me.Controls.Add(Me.txtaddress2)
+        Me.Controls.Add(Me.lbl21txtaddress2)
+        Me.Controls.Add(Me.cmboccupation)
+        Me.Controls.Add(Me.lbl21cmboccupation)
+        Me.Controls.Add(Me.datetimetxtdateofbirth)
+        Me.Controls.Add(Me.lbl21datetimetxtdateofbirth)
+        Me.Controls.Add(Me.txtremarks)
+        Me.Controls.Add(Me.lbl21txtremarks)
+        Me.Controls.Add(Me.txtbarcode)
+        Me.Controls.Add(Me.lbl21txtbarcode)
+        Me.Controls.Add(Me.cmbmarotalstatus)
+        Me.Controls.Add(Me.lbl21cmbmarotalstatus)
+        Me.Controls.Add(Me.txtrighteye)
+        Me.Controls.Add(Me.lbl21txtrighteye)
+        Me.Controls.Add(Me.txtlefteye)
+        Me.Controls.Add(Me.lbl21txtlefteye)
         Me.Controls.Add(Me.TextBox2)
         Me.Controls.Add(Me.lbl21TextBox2)
         Me.Controls.Add(Me.Button5)
@@ -984,4 +1131,20 @@ Partial Class ipdpatientdirect
     Friend WithEvents lbl21txtbillno As System.Windows.Forms.Label
     Friend WithEvents lbl21txtmanualregno As System.Windows.Forms.Label
     Friend WithEvents lbl21DATETIMEPIKERreg As System.Windows.Forms.Label
+    Friend WithEvents txtaddress2 As System.Windows.Forms.TextBox
+    Friend WithEvents lbl21txtaddress2 As System.Windows.Forms.Label
+    Friend WithEvents cmboccupation As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl21cmboccupation As System.Windows.Forms.Label
+    Friend WithEvents datetimetxtdateofbirth As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lbl21datetimetxtdateofbirth As System.Windows.Forms.Label
+    Friend WithEvents txtremarks As System.Windows.Forms.TextBox
+    Friend WithEvents lbl21txtremarks As System.Windows.Forms.Label
+    Friend WithEvents txtbarcode As System.Windows.Forms.TextBox
+    Friend WithEvents lbl21txtbarcode As System.Windows.Forms.Label
+    Friend WithEvents cmbmarotalstatus As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl21cmbmarotalstatus As System.Windows.Forms.Label
+    Friend WithEvents txtrighteye As System.Windows.Forms.TextBox
+    Friend WithEvents lbl21txtrighteye As System.Windows.Forms.Label
+    Friend WithEvents txtlefteye As System.Windows.Forms.TextBox
+    Friend WithEvents lbl21txtlefteye As System.Windows.Forms.Label
 End Class

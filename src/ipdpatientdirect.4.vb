@@ -128,12 +128,12 @@ Partial Public Class ipdpatientdirect
         If MsgBox("DO YOU WANT TO UPDATE", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Dim command As String
             Try
-                command = "update registration set `group`=?,regdate=?,regid=?,refby=?,typeofpatient=?,namepatient=?,selectgroup=?,nameofgroup=?,address1=?,address2='txtaddress2.Text',city=?,state=?,mob1=?,mob2=?,occupation='cmboccupation.Text',dateofbirth=?,age=?,sex=?,height=?,weight=?,remarks='txtremarks.Text',paidfee=?,refroomno=?,diagnosis=?,consltant=?,patienttype=?,barcodeno='txtbarcode.Text',patientno=?,maritalstatus='cmbmarotalstatus.Text',entrytime=?,spo2=?,prbpm=?,viewfee=?,titlename=?,countryname=?,manualregno=?,cashreceive=?,otherreceive=?,othertype=?,chddno=?,regbillno=?,agemonth=?,ageday=?,righteye='txtrighteye.Text',lefteye='txtlefteye.Text',disamt=?,disper=? where regid=? and regbillno=?"
+                command = "update registration set `group`=?,regdate=?,regid=?,refby=?,typeofpatient=?,namepatient=?,selectgroup=?,nameofgroup=?,address1=?,address2=?,city=?,state=?,mob1=?,mob2=?,occupation=?,dateofbirth=?,age=?,sex=?,height=?,weight=?,remarks=?,paidfee=?,refroomno=?,diagnosis=?,consltant=?,patienttype=?,barcodeno=?,patientno=?,maritalstatus=?,entrytime=?,spo2=?,prbpm=?,viewfee=?,titlename=?,countryname=?,manualregno=?,cashreceive=?,otherreceive=?,othertype=?,chddno=?,regbillno=?,agemonth=?,ageday=?,righteye=?,lefteye=?,disamt=?,disper=? where regid=? and regbillno=?"
                 cmd = New OleDb.OleDbCommand(command, cnt)
                 ' OleDb binds parameters by position, not by name. This list must follow the ?
                 ' order in the command exactly, and the last two values feed the WHERE on regid
                 ' and regbillno.
-                For Each value As Object In New Object() {cmbnewoldgroup.Text, DATETIMEPIKERreg.Value.ToString("dd-MM-yyyy"), Val(txtregno.Text), cmbrefby.Text, cmbcatogryofpatient.Text, txtname.Text, cmbselectrelation.Text, txtnameofrelation.Text, txtaddress1.Text, txtcity.Text, txtstate.Text, txtmob1.Text, txtmob2.Text, DATETIMEPIKERreg.Value.ToString("dd-MM-yyyy"), txtyear.Text, cmbgender.Text, Val(txtheight.Text), Val(txtweight.Text), Val(txtpaidfee.Text), Cmbroomname.Text, cmbdiagnosis.Text, cmbconsltantby.Text, cmbpatienttype.Text, Val(txtno.Text), lblregtime.Text, txtspo2.Text, txtprbpm.Text, Val(txtviewfee.Text), cmbtitle.Text, cmbcountryname.Text, txtmanualregno.Text, Val(txtcashpay.Text), Val(txtotherpay.Text), cmbbank.Text, txtchddno.Text, Val(txtbillno.Text), Val(txtmonth.Text), Val(txtdays.Text), Val(txtdiscountamt.Text), Val(txtdisper.Text), Val(txtregno.Text), Val(txtbillno.Text)}
+                For Each value As Object In New Object() {cmbnewoldgroup.Text, DATETIMEPIKERreg.Value.ToString("dd-MM-yyyy"), Val(txtregno.Text), cmbrefby.Text, cmbcatogryofpatient.Text, txtname.Text, cmbselectrelation.Text, txtnameofrelation.Text, txtaddress1.Text, txtaddress2.Text, txtcity.Text, txtstate.Text, txtmob1.Text, txtmob2.Text, cmboccupation.Text, datetimetxtdateofbirth.Value.ToString("dd-MM-yyyy"), txtyear.Text, cmbgender.Text, Val(txtheight.Text), Val(txtweight.Text), txtremarks.Text, Val(txtpaidfee.Text), Cmbroomname.Text, cmbdiagnosis.Text, cmbconsltantby.Text, cmbpatienttype.Text, txtbarcode.Text, Val(txtno.Text), cmbmarotalstatus.Text, lblregtime.Text, txtspo2.Text, txtprbpm.Text, Val(txtviewfee.Text), cmbtitle.Text, cmbcountryname.Text, txtmanualregno.Text, Val(txtcashpay.Text), Val(txtotherpay.Text), cmbbank.Text, txtchddno.Text, Val(txtbillno.Text), Val(txtmonth.Text), Val(txtdays.Text), txtrighteye.Text, txtlefteye.Text, Val(txtdiscountamt.Text), Val(txtdisper.Text), Val(txtregno.Text), Val(txtbillno.Text)}
                     cmd.Parameters.AddWithValue("?", value)
                 Next
                 cmd.ExecuteNonQuery()
@@ -211,11 +211,17 @@ Partial Public Class ipdpatientdirect
                 ' Re-creates the booking with the bill number taken from the same grid row, so the
                 ' bill link is kept. Values are positional against the table's column order. Room
                 ' charge and room name come from the form as they stand now.
-                command = "insert into roombooking values(?,?,?,?,?,?,'" & 0 & "',?,?, ?, ?, ?, ?,?,?,'txtmail.Text',?,?,?,?,?,?,?," & Val(DataGridView3.CurrentRow.Cells(2).Value) & ")"
+                command = "insert into roombooking values(?,?,?,?,?,?,'" & 0 & "',?,?, ?, ?, ?, ?,?,?,'',?,?,?,?,?,?,?," & Val(DataGridView3.CurrentRow.Cells(2).Value) & ")"
                 cmd = New OleDb.OleDbCommand(command, cnt)
-                For Each value As Object In New Object() {Val(cmbipdentrynumber.Text), DATETIMEPIKERreg.Value.ToString("dd-MMM-yyyy"), Val(txtregno.Text), cmbroomtype.Text, Cmbroomname.Text, Val(txtroomcharge.Text), txtname.Text, txtaddress1.Text, txtcity.Text, txtstate.Text, txtmob1.Text, txtnameofrelation.Text, DATETIMEPIKERreg.Value.ToString("dd-MMM-yyyy"), Val(txtheight.Text), txtyear.Text, cmbgender.Text, Val(txtweight.Text), Cmbroomname.Text, homepage.Label2user.Text, lblregtime.Text, txtmanualregno.Text}
+                For Each value As Object In New Object() {Val(cmbipdentrynumber.Text), DATETIMEPIKERreg.Value.ToString("dd-MMM-yyyy"), Val(txtregno.Text), cmbroomtype.Text, Cmbroomname.Text, Val(txtroomcharge.Text), txtname.Text, txtaddress1.Text, txtcity.Text, txtstate.Text, txtmob1.Text, txtnameofrelation.Text, datetimetxtdateofbirth.Value.ToString("dd-MMM-yyyy"), Val(txtheight.Text), txtyear.Text, cmbgender.Text, Val(txtweight.Text), Cmbroomname.Text, homepage.Label2user.Text, lblregtime.Text, txtmanualregno.Text}
                     cmd.Parameters.AddWithValue("?", value)
                 Next
+                cmd.ExecuteNonQuery()
+
+                ' The bed is marked booked, as the room booking screen marks it.
+                command = "update roomname set booked=" & 1 & " where roomname=?"
+                cmd = New OleDb.OleDbCommand(command, cnt)
+                cmd.Parameters.AddWithValue("?", Cmbroomname.Text)
                 cmd.ExecuteNonQuery()
 
                 command = "update roombooking set mob=? where regnumber=?"

@@ -83,7 +83,7 @@ Partial Public Class ipdpatientdirect
             Exit Sub
         End If
         Try
-            cmd = New OleDbCommand("select [group],regdate,regid,refby,typeofpatient,namepatient,selectgroup,nameofgroup,address1,city,state,mob1,mob2,age,sex,height,weight,paidfee,diagnosis,consltant,patienttype,patientno,spo2,prbpm,viewfee,titlename,countryname,manualregno,cashreceive,otherreceive,othertype,chddno,regbillno,agemonth,ageday,disamt,disper from registration where regid=? and regbillno=?", cnt)
+            cmd = New OleDbCommand("select [group],regdate,regid,refby,typeofpatient,namepatient,selectgroup,nameofgroup,address1,city,state,mob1,mob2,age,sex,height,weight,paidfee,diagnosis,consltant,patienttype,patientno,spo2,prbpm,viewfee,titlename,countryname,manualregno,cashreceive,otherreceive,othertype,chddno,regbillno,agemonth,ageday,disamt,disper,address2,occupation,dateofbirth,remarks,barcodeno,maritalstatus,righteye,lefteye from registration where regid=? and regbillno=?", cnt)
             cmd.Parameters.AddWithValue("?", Val(DataGridView3.CurrentRow.Cells(1).Value))
             cmd.Parameters.AddWithValue("?", Val(DataGridView3.CurrentRow.Cells(2).Value))
             reader = cmd.ExecuteReader
@@ -127,6 +127,14 @@ Partial Public Class ipdpatientdirect
                 txtdays.Text = reader(34) & ""
                 txtdiscountamt.Text = reader(35) & ""
                 txtdisper.Text = reader(36) & ""
+                txtaddress2.Text = reader(37) & ""
+                cmboccupation.Text = reader(38) & ""
+                If Not IsDBNull(reader(39)) Then datetimetxtdateofbirth.Value = reader(39)
+                txtremarks.Text = reader(40) & ""
+                txtbarcode.Text = reader(41) & ""
+                cmbmarotalstatus.Text = reader(42) & ""
+                txtrighteye.Text = reader(43) & ""
+                txtlefteye.Text = reader(44) & ""
             End While
             reader.Close()
             ipdnext()

@@ -95,7 +95,7 @@ Partial Public Class ipdservicequatation
             ' Values bind by position. 22 parameters fill r1-r14 and r16-r23. r25-r30 and r40 get
             ' placeholders that the notes updates below overwrite. The next 9 fill r31-r39 and the
             ' last 8 fill r41-r48. r60 is the 1-based grid position, so the first row gets 1.
-            connection.cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45,r46,r47,r48,r60) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'cmbpatientstatus.Text',0,0,0,0,0,0,?,?,?,?,?,?,?,?,?,'0',?,?,?,?,?,?,?,?," & j + 1 & ")", connection.cnt)
+            connection.cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45,r46,r47,r48,r60) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'',0,0,0,0,0,0,?,?,?,?,?,?,?,?,?,'0',?,?,?,?,?,?,?,?," & j + 1 & ")", connection.cnt)
             connection.cmd.Parameters.AddWithValue("?", homepage.Labelcompany.Text)
             connection.cmd.Parameters.AddWithValue("?", homepage.Labeladd1.Text)
             connection.cmd.Parameters.AddWithValue("?", homepage.Labeladd2.Text)

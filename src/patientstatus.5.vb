@@ -168,7 +168,7 @@ Partial Public Class patientstatus
         For i1 = 0 To DataGridView1ipd.Rows.Count - 1
             ' Each "?" takes the next AddWithValue below in order; the quoted and zero literals
             ' take no parameter. Adding or moving a column means changing both lists together.
-            cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'0',?,?,?,?,?,?,'cmbpatientstatus.Text',0,0,0,0,0,0,?,?,?,?,?,?,?,'0',?,'0',?)", cnt)
+            cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'0',?,?,?,?,?,?,'',0,0,0,0,0,0,?,?,?,?,?,?,?,'0',?,'0',?)", cnt)
             cmd.Parameters.AddWithValue("@r1", homepage.Labelcompany.Text)
             cmd.Parameters.AddWithValue("@r2", homepage.Labeladd1.Text)
             cmd.Parameters.AddWithValue("@r3", homepage.Labeladd2.Text)

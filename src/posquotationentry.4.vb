@@ -211,7 +211,7 @@ Partial Public Class posquotationentry
                 ' calls below must stay in the same order as the placeholders. r15 is not in the
                 ' column list. r4, r10, r13, r23, r29 and r31 are fixed literals, which leaves 38
                 ' placeholders for the 38 values added below.
-                cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45) values(?,?,?,'DL NO',?,?,?,?,?,'patient reg no',?,?,'cmbrefby.Text',?,?,?,?,?,?,?,?,'0',?,?,?,?,?,'0',?,'0',?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45) values(?,?,?,'DL NO',?,?,?,?,?,'patient reg no',?,?,'',?,?,?,?,?,?,?,?,'0',?,?,?,?,?,'0',?,'0',?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
                 cmd.Parameters.AddWithValue("@r1", Convert.ToString(homepage.Labelcompany.Text))
                 cmd.Parameters.AddWithValue("@r2", Convert.ToString(homepage.Labeladd1.Text))
                 cmd.Parameters.AddWithValue("@r3", Convert.ToString(homepage.Labeladd2.Text))

@@ -117,7 +117,7 @@ Partial Public Class posquotationentry
 
                 ' OleDb binds ? by position, so the value array below must keep this placeholder
                 ' order: 38 values for 44 columns, with six columns filled by literals in the SQL.
-                cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45) values(?,?,?,'DL NO',?,?,?,?,?,'patient reg no',?,?,'cmbrefby.Text',?,?,?,?,?,?,?,?,'0',?,?,?,?,?,'0',?,'0',?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r43,r44,r45) values(?,?,?,'DL NO',?,?,?,?,?,'patient reg no',?,?,'',?,?,?,?,?,?,?,?,'0',?,?,?,?,?,'0',?,'0',?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
                 ' k + 1 is the 1-based line serial; Cells(12) / Val(Cells(2)) gives net per unit,
                 ' e.g. 250 / 5 = 50, and a blank or zero qty yields Infinity or NaN rather than an
                 ' error; the last value is net minus received, e.g. 1000 - 600 = 400.

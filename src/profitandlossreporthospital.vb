@@ -423,8 +423,8 @@ Public Class profitandlossreporthospital
         ' Trading credit side is both sale tables + estimate sales + debit notes + closing stock.
         ' For example 7000 + 0 + 0 + 100 + 1500 = 8600.
         trdingout = Val(saleentrypakka) + Val(saleentrypakkaret) + Val(saleestout) + Val(debit) + Val(closing)
-        ' Debit side minus credit side, so with the numbers above this is 6500 - 8600 = -2100.
-        grosprofit = Val(trdingin) - Val(trdingout)
+        ' Credit side minus debit side, so with the numbers above this is 8600 - 6500 = 2100.
+        grosprofit = Val(trdingout) - Val(trdingin)
         ' Math.Round on a Double rounds half to even by default, so a value exactly halfway
         ' between two cents goes to the even one.
         DataGridView1.Rows.Add("Gross Profit", Math.Round(Val(grosprofit), 2), "  | ", ".", ".")
@@ -434,8 +434,8 @@ Public Class profitandlossreporthospital
 
         DataGridView1.Rows.Add("Indirect Expenses", indirectexp, "  | ", "Gross Profit", Math.Round(Val(grosprofit), 2))
         DataGridView1.Rows.Add(".", "--------", "  | ", ".", "--------")
-        ' With gross -2100, indirect income 400 and direct expenses 300, this row shows (-2100 +
-        ' 400) - 300 = -2000.
+        ' With gross 2100, indirect income 400 and direct expenses 300, this row shows (2100 +
+        ' 400) - 300 = 2200.
         DataGridView1.Rows.Add("Net Profit", Math.Round((grosprofit + indirectincome) - directexp, 2), "  | ", "Indirect Income", indirectincome)
     End Sub
 

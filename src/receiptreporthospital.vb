@@ -2,6 +2,8 @@ Imports System.Data.OleDb
 Imports excel = Microsoft.Office.Interop.Excel
 Public Class receiptreporthospital
     Dim total, dis, pay, netamt As Decimal
+    ' True while the grid holds the receipts Button7 lists: Delete then removes a receipt.
+    Dim receiptlist As Boolean
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
@@ -141,6 +143,7 @@ Public Class receiptreporthospital
         txtaccountnameexid.BackColor = Color.LightGray
 
         DataGridView1registrationrpt.Rows.Clear()
+        receiptlist = False
         total = 0
         dis = 0
         pay = 0
@@ -189,10 +192,26 @@ Public Class receiptreporthospital
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         DataGridView1registrationrpt.Rows.Clear()
+        receiptlist = False
         total = 0
         dis = 0
         pay = 0
         netamt = 0
+        If TypeOf Me Is expensesreporthospital Then
+            ' The voucher list (expensesreporthospital) shows the vouchers of the dates.
+            cmd = New OleDbCommand("select entryno,entrydate,accountname,expamount,paymenttype,chddno,remarks,username,cashpay,otherpay,otherpaytype from voucherhospital where entrydate between ? and ? order by entryno asc", cnt)
+            cmd.Parameters.AddWithValue("?", DateTimePicker1from.Value.Date)
+            cmd.Parameters.AddWithValue("?", DateTimePicker1to.Value.Date)
+            reader = cmd.ExecuteReader
+            While reader.Read
+                Me.DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), reader(10))
+                total = total + reader(3)
+            End While
+            Me.DataGridView1registrationrpt.Rows.Add("", "", "Total", total)
+            reader.Close()
+            Exit Sub
+        End If
+        receiptlist = True
 
         cmd = New OleDbCommand("select recno,recdate,pateintname,recamt,disamt,balanceamt,type,ddchcardno,remarks,username,cashpay,otherpay from moneyreceiptamt where recdate between #" + DateTimePicker1from.Value.ToString("MM-dd-yyyy") + "# and #" + DateTimePicker1to.Value.ToString("MM-dd-yyyy") + "# order by recno asc", cnt)
         reader = cmd.ExecuteReader
@@ -250,6 +269,7 @@ Public Class receiptreporthospital
     Private Sub txtaccountnameexid_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtaccountnameexid.TextChanged
 
         DataGridView1registrationrpt.Rows.Clear()
+        receiptlist = False
         total = 0
         dis = 0
         pay = 0
@@ -291,6 +311,7 @@ Public Class receiptreporthospital
     Private Sub txtmobedit_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtentryno.TextChanged
 
         DataGridView1registrationrpt.Rows.Clear()
+        receiptlist = False
         total = 0
         dis = 0
         pay = 0
@@ -338,9 +359,13 @@ Public Class receiptreporthospital
 
         If e.KeyCode = Keys.Delete Then
             ' The prompt names cell 2 (account name), but the delete matches on cell 0 (entry
-            ' number).
+            ' number), in the table the grid was filled from.
             If MsgBox("DO YOU WANT TO REMOVE : " & DataGridView1registrationrpt.CurrentRow.Cells(2).Value & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = vbYes Then
-                cmd = New OleDbCommand("delete from voucherhospital where entryno=?", cnt)
+                If receiptlist Then
+                    cmd = New OleDbCommand("delete from moneyreceiptamt where recno=?", cnt)
+                Else
+                    cmd = New OleDbCommand("delete from voucherhospital where entryno=?", cnt)
+                End If
                 cmd.Parameters.AddWithValue("?", DataGridView1registrationrpt.CurrentRow.Cells(0).Value)
                 cmd.ExecuteNonQuery()
                 ' The row is removed from the grid only after the database delete has run.
@@ -427,6 +452,7 @@ Public Class receiptreporthospital
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         DataGridView1registrationrpt.Rows.Clear()
+        receiptlist = False
         total = 0
         dis = 0
         pay = 0
@@ -452,6 +478,7 @@ Public Class receiptreporthospital
         ' exact match on otherpaytype.
         If cmbotherpaytype.Text = "CASH" Then
             DataGridView1registrationrpt.Rows.Clear()
+            receiptlist = False
             total = 0
             dis = 0
             pay = 0
@@ -471,6 +498,7 @@ Public Class receiptreporthospital
         Else
 
             DataGridView1registrationrpt.Rows.Clear()
+            receiptlist = False
             total = 0
             dis = 0
             pay = 0

@@ -81,11 +81,15 @@ Public Class registrationentryeye
         End If
         If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Try
-                cmd = New OleDbCommand("insert into registration (regid,regbillno,regdate,patientno,namepatient,[group],age,sex,mob1,address1,refby,patienttype,viewfee,paidfee,cashreceive,balanceamt,username,otherreceive,disamt,disper,agemonth,ageday,entrytime) values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,0,0,0,0,0,?)", cnt)
+                cmd = New OleDbCommand("insert into registration (regid,regbillno,regdate,patientno,namepatient,[group],age,sex,mob1,address1,refby,patienttype,viewfee,paidfee,cashreceive,balanceamt,username,otherreceive,disamt,disper,agemonth,ageday,entrytime,dateofbirth,consltant,barcodeno,manualregno) values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,0,0,0,0,0,?,?,?,'','')", cnt)
                 cmd.Parameters.AddWithValue("?", Val(txtregid.Text))
                 cmd.Parameters.AddWithValue("?", Val(txtregbillno.Text))
                 registrationvalues()
                 cmd.Parameters.AddWithValue("?", Now.ToString("hh:mm:ss tt"))
+                ' Date of birth from the age and the doctor as consultant, as the registration
+                ' and prescription screens save them; no barcode or manual reg no here.
+                cmd.Parameters.AddWithValue("?", DateTimePicker1reg.Value.Date.AddYears(-Val(txtage.Text)))
+                cmd.Parameters.AddWithValue("?", cmbrefby.Text)
                 cmd.ExecuteNonQuery()
                 registrationclear()
             Catch ex As Exception

@@ -309,10 +309,10 @@ Public Class salereportitemwiseveg
 
             Loop
             reader.Close()
-            ' OleDb binds ? by position, not by name. The 26 AddWithValue calls below fill r1–r14,
-            ' r16–r18, r20 and r25–r32 in that order. Adding or removing a column here means
+            ' OleDb binds ? by position, not by name. The 27 AddWithValue calls below fill r1–r14,
+            ' r16–r18, r20 and r24–r32 in that order. Adding or removing a column here means
             ' moving the matching call too.
-            cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'txttransportcharge.Text',?,'txtgaddicharge.Text','txtlabourcharge.Text','txtothercharge.Text','txttotalcharge.Text',?,?,?,?,?,?,?,?)", cnt)
+            cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'',?,'','','',?,?,?,?,?,?,?,?,?)", cnt)
             cmd.Parameters.AddWithValue("?", accountwork.Labelcompany.Text)
             cmd.Parameters.AddWithValue("?", accountwork.Labeladdress1.Text)
             cmd.Parameters.AddWithValue("?", accountwork.Labeladdress1.Text)
@@ -335,6 +335,7 @@ Public Class salereportitemwiseveg
             ' The report-wide totals are repeated on every line row.
             cmd.Parameters.AddWithValue("?", txtnetamt.Text)
             cmd.Parameters.AddWithValue("?", txtcarringcharge.Text)
+            cmd.Parameters.AddWithValue("?", txttotalcharge.Text)
             cmd.Parameters.AddWithValue("?", txtfareamt.Text)
             cmd.Parameters.AddWithValue("?", DataGridView1registrationrpt.Rows.Item(z).Cells(9).Value & "")
             cmd.Parameters.AddWithValue("?", DataGridView1registrationrpt.Rows.Item(z).Cells(11).Value & "")

@@ -316,14 +316,14 @@ Partial Public Class testreportfindingsingle
 
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
         connection.cmd = New OleDbCommand("delete from newtestdonereport where reportregno=?", connection.cnt)
-        connection.cmd.Parameters.AddWithValue("?", DataGridView2.CurrentRow.Cells(1).Value)
+        connection.cmd.Parameters.AddWithValue("?", txtentryno.Text)
         connection.cmd.ExecuteNonQuery()
         ' Detail rows are removed only when the reg no and patient name boxes also match. The
         ' header row above is removed by report number alone.
         connection.cmd = New OleDbCommand("delete from newtestdonedetail where regno=? and patientname=? and testdonreg=?", connection.cnt)
         connection.cmd.Parameters.AddWithValue("?", txtregno.Text)
         connection.cmd.Parameters.AddWithValue("?", txtpatient.Text)
-        connection.cmd.Parameters.AddWithValue("?", DataGridView2.CurrentRow.Cells(1).Value & "")
+        connection.cmd.Parameters.AddWithValue("?", txtentryno.Text)
         connection.cmd.ExecuteNonQuery()
 
         ' userwork is filled without a column list, so these values must follow that table's

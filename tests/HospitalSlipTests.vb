@@ -1,0 +1,250 @@
+Imports System.Reflection
+Imports Xunit
+
+' Issue 34: hospital, doctor, eye and lab jobs that stored or showed a wrong result, each from its
+' dashboard's menu, on two items.
+Public Class HospitalSlipTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+    Private ReadOnly today As String = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST CLINIC', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+        data.Messages.Clear()
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' A patient as the registration screen saves one, with the columns the other screens keep.
+    Private Sub Register(regno As Integer, name As String)
+        data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, address2, city, state, mob1, mob2, occupation, dateofbirth, age, sex, height, weight, remarks, paidfee, diagnosis, consltant, patienttype, barcodeno, maritalstatus, manualregno, regbillno, righteye, lefteye, viewfee) values ('NEW', '" & today & "', " & regno & ", 'DR MEHTA', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', 'NEAR PARK " & regno & "', 'NAGPUR', 'MH', '9876543210', '', 'TEACHER', '1980-03-0" & regno & " 00:00:00', '46', 'MALE', 0, 0, 'DIABETIC', 0, '', 'DR SHARMA', 'GENERAL', 'RA00" & regno & "', 'MARRIED', '', " & regno & ", '6/6', '6/9', 0)")
+    End Sub
+
+    ' Two new patients' OPD visits and a second visit of each as an old patient, from Doctor
+    ' Prescribe With History: each keeps its next-visit date, which the OPD reminder lists, and its
+    ' own medicine, which the visit shows again.
+    <Fact>
+    Public Sub OpdVisitsKeepTheirNextVisitDateAndMedicines()
+        Dim nextvisit = Date.Today.AddDays(7)
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.DoctorPrecribeWithHistoryToolStripMenuItem.PerformClick()
+        Dim f = fs.drprecribeentrydetail
+        For Each p In {"RAVI KUMAR|PARACETAMOL", "SITA DEVI|CETIRIZINE", "1|AMOXYCILLIN", "2|PANTOPRAZOLE"}
+            Dim v = p.Split("|"c)
+            If v(0).Length > 1 Then
+                f.Button1.PerformClick()
+                f.txtname.Text = v(0)
+                f.txtpaidfee.Text = "300"
+            Else
+                f.Button2.PerformClick()
+                f.txtregno.Text = v(0)
+                Key(f.txtregno, Keys.Enter)
+            End If
+            f.txtremarks1.Value = nextvisit
+            f.cmbmedicine.Text = v(1)
+            f.Button3.PerformClick()
+            If v(0).Length > 1 Then f.btnsavenew.PerformClick() Else f.btnsaveold.PerformClick()
+        Next
+        Assert.Empty(data.Messages.Where(Function(m) Not m.StartsWith("S U C C E S S")))
+        Assert.Equal(4L, data.Sql("select count(*) from opd where remarks='" & nextvisit.ToString("dd-MM-yyyy") & "'"))
+        Assert.Equal("RAVI KUMAR", data.Sql("select patientname from opddetail where opdno=3 and reegno=1 and medicinename='AMOXYCILLIN'"))
+        Assert.Equal(1L, data.Sql("select count(*) from opddetail where opdno=4"))
+        f.Close()
+        fs.homepage.DoctorPrecribeWithHistoryToolStripMenuItem.PerformClick()
+        f = fs.drprecribeentrydetail
+        f.txtentryno.SelectedIndex = f.txtentryno.Items.IndexOf(4.0)
+        Assert.Equal({"PANTOPRAZOLE"}, f.DataGridView1diagnocis.Rows.Cast(Of DataGridViewRow).Select(Function(x) CStr(x.Cells(0).Value)).ToArray())
+        fs.homepage.Button5.PerformClick()
+        Dim r = fs.remindernextvisit
+        r.DateTimePicker1from.Value = nextvisit
+        r.DateTimePicker1to.Value = nextvisit
+        r.Button1.PerformClick()
+        Assert.Equal(4, r.DataGridView1registrationrpt.Rows.Count)
+        Assert.Equal("SITA DEVI", r.DataGridView1registrationrpt.Rows(3).Cells(3).Value)
+    End Sub
+
+    ' Two registered patients admitted from IPD Registration Direct keep their registration (address
+    ' line 2, occupation, date of birth, remarks, barcode, marital status, eyes), and each bed is booked.
+    <Fact>
+    Public Sub DirectAdmissionsKeepTheRegistrationAndBookTheBed()
+        Register(1, "RAVI KUMAR")
+        Register(2, "SITA DEVI")
+        data.Sql("insert into roomname values (1, 'BED 1', 'GENERAL', '', 500, 500, '', 0), (2, 'BED 2', 'GENERAL', '', 800, 800, '', 0)")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.IPDRegistrationDirectToolStripMenuItem.PerformClick()
+        Dim f = fs.ipdpatientdirect
+        For i = 1 To 2
+            f.TextBox2.Text = CStr(i)
+            Key(f.TextBox2, Keys.Enter)
+            f.DataGridView3.CurrentCell = f.DataGridView3.Rows(0).Cells(1)
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView3, {New DataGridViewCellEventArgs(1, 0)})
+            f.cmbroomtype.Text = "GENERAL"
+            f.Cmbroomname.Text = "BED " & i
+            f.Button2.PerformClick()
+        Next
+        For i = 1 To 2
+            Assert.Equal(1L, data.Sql("select count(*) from registration where regid=" & i & " and address2='NEAR PARK " & i & "' and occupation='TEACHER' and dateofbirth='1980-03-0" & i & " 00:00:00' and remarks='DIABETIC' and barcodeno='RA00" & i & "' and maritalstatus='MARRIED' and righteye='6/6' and lefteye='6/9' and refroomno='BED " & i & "'"))
+            Assert.Equal(New Date(1980, 3, i), CDate(data.Sql("select dateofbirth from roombooking where regnumber=" & i)))
+            Assert.Equal(1.0, data.Sql("select booked from roomname where roomname='BED " & i & "'"))
+        Next
+    End Sub
+
+    ' Previous Reg No + Enter on Registration > New fills each box from its own column, and the
+    ' revisit is saved under the old reg no.
+    <Fact>
+    Public Sub RevisitOfTwoPatientsFillsEachBox()
+        Register(1, "RAVI KUMAR")
+        Register(2, "SITA DEVI")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem10.PerformClick()
+        Dim f = fs.registration
+        For Each p In {"1|RAVI KUMAR", "2|SITA DEVI"}
+            Dim v = p.Split("|"c)
+            f.cmbnewoldgroup.Text = "OLD"
+            f.chkautoregno.Checked = True
+            f.cmbregprevies.Text = v(0)
+            Try
+                Key(f.cmbregprevies, Keys.Enter)
+            Catch ex As TargetInvocationException When TypeOf ex.InnerException Is ArgumentOutOfRangeException
+                ' Every key in the box then opens the old-patient picker, whose list
+                ' (suggest.ds "registration") no screen of this dashboard fills.
+            End Try
+            Assert.Equal({v(1), "MG ROAD", v(0), "DR MEHTA"}, {f.txtname.Text, f.txtaddress1.Text, f.txtregno.Text, f.cmbrefby.Text})
+            f.Button11.PerformClick()
+        Next
+        Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("S U C C E S S")))
+        Assert.Equal(2L, data.Sql("select count(*) from registration where regid=2 and namepatient='SITA DEVI' and refby='DR MEHTA'"))
+    End Sub
+
+    ' The eye prescription's delete removes the visit's refraction rows with the visit.
+    <Fact>
+    Public Sub EyeVisitIsDeletedWithItsRefraction()
+        data.Sql("update settingoption set drprescribeon='2'")
+        LogIn("DR_PRESCRIBE")
+        fs.drprescribewindow.Button1eye.PerformClick()
+        Dim f = fs.drprescriptioneye
+        For Each name In {"RAVI KUMAR", "SITA DEVI"}
+            f.Button1.PerformClick()
+            f.txtname.Text = name
+            f.txtpaidfee.Text = "0"
+            f.DataGridView10.Rows(0).Cells(1).Value = "-1.25"
+            f.btnsavenew.PerformClick()
+        Next
+        f.Close()
+        fs.drprescribewindow.Button1eye.PerformClick()
+        f = fs.drprescriptioneye
+        f.txtentryno.SelectedIndex = f.txtentryno.Items.IndexOf(1.0)
+        f.Button5.PerformClick()
+        Assert.Equal(0L, data.Sql("select count(*) from drprescriptioneye where entryno='1'"))
+        Assert.Equal(0L, data.Sql("select count(*) from opd where opdidno=1"))
+        Assert.Equal(2L, data.Sql("select count(*) from drprescriptioneye where entryno='2'"))
+    End Sub
+
+    ' A receipt deleted from the receipt list (Receipts > Update/Delete, date Show) and a voucher
+    ' from the voucher list (Voucher Report/Update, date Show), each from its own table.
+    <Fact>
+    Public Sub ReceiptAndVoucherAreDeletedFromTheirOwnLists()
+        For i = 1 To 2
+            data.Sql("insert into moneyreceiptamt (recno, recdate, pateintname, recamt, disamt, balanceamt, ""type"", cashpay, otherpay, typeof) values (" & i & ", '" & today & "', 'PATIENT " & i & "', 100, 0, 100, 'CASH', 100, 0, 'RECEIPT')")
+            data.Sql("insert into voucherhospital (entryno, entrydate, accountname, expamount, paymenttype, cashpay, otherpay, otherpaytype) values (" & i & ", '" & today & "', 'ACCOUNT " & i & "', 50, 'CASH', 50, 0, '')")
+        Next
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.UpdateDeleteToolStripMenuItem1.PerformClick()
+        fs.homepage.VoucherReportUpdateToolStripMenuItem.PerformClick()
+        For Each l As tortanix.receiptreporthospital In {fs.receiptreporthospital, fs.expensesreporthospital}
+            l.DateTimePicker1from.Value = Date.Today
+            l.DateTimePicker1to.Value = Date.Today
+            l.Button7.PerformClick()
+            Assert.Equal(3, l.DataGridView1registrationrpt.Rows.Count)
+            l.DataGridView1registrationrpt.CurrentCell = l.DataGridView1registrationrpt.Rows(0).Cells(0)
+            Key(l.DataGridView1registrationrpt, Keys.Delete)
+        Next
+        Assert.Equal("PATIENT 2", data.Sql("select group_concat(pateintname) from moneyreceiptamt"))
+        Assert.Equal("ACCOUNT 2", data.Sql("select group_concat(accountname) from voucherhospital"))
+    End Sub
+
+    ' Reports > Profit and Loss: sales above purchases show a gross profit, below them a loss, and
+    ' the debit side then totals the credit side.
+    <Fact>
+    Public Sub ProfitAndLossShowsGrossProfitAndLossWithTheirSign()
+        data.Sql("insert into saleentrydetail (productname, onamt, invdate) values ('TOMATO', 1000, '" & today & "')")
+        data.Sql("insert into purchaseentrydetail (productname, onamt, invdate) values ('TOMATO', 600, '" & today & "')")
+        data.Sql("insert into stockentry (productname, oppqty, purrate, netpurrate, totalstock) values ('TOMATO', 0, 0, 0, 0)")
+        LogIn("HOSPITAL_PATHO")
+        For Each expected In {400.0, -200.0}
+            fs.homepage.ProfitAndLossToolStripMenuItem.PerformClick()
+            Dim f = fs.profitandlossreporthospital
+            f.Button6.PerformClick()
+            Dim rows = f.DataGridView1.Rows.Cast(Of DataGridViewRow).ToList()
+            Dim gross = rows.FindIndex(Function(r) CStr(r.Cells(0).Value) = "Gross Profit")
+            Assert.Equal(expected, CDbl(rows(gross).Cells(1).Value))
+            Assert.Equal(1000.0, CDbl(rows(gross + 2).Cells(4).Value))
+            f.Close()
+            data.Sql("insert into purchaseentrydetail (productname, onamt, invdate) values ('TOMATO', 600, '" & today & "')")
+        Next
+    End Sub
+
+    ' A found lab report (Updae, report no picked) is deleted with its results; the other stays.
+    <Fact>
+    Public Sub FoundLabReportIsDeleted()
+        For Each p In {"1|RAVI KUMAR", "2|SITA DEVI"}
+            Dim v = p.Split("|"c)
+            data.Sql("insert into newtestdonereport (reportregno, customerid, datereport, reporttime, doctorname, remarks, patientname, address1, col13, age, sex, testname, idno, col28) values (" & v(0) & ", " & v(0) & ", '" & today & "', '10:00', 'DR MEHTA', '', '" & v(1) & "', 'MG ROAD', '" & today & "', '46', 'MALE', 'HAEMOGLOBIN', '" & v(0) & "', '')")
+            data.Sql("insert into newtestdonedetail values ('HAEMOGLOBIN', '13.0 - 17.0', '13.5', '" & v(0) & "', '1', '" & v(0) & "', '17', '13', 'g/dL', '1', '0', '', '" & v(1) & "', '')")
+        Next
+        LogIn("PATHO")
+        fs.pathodashboard.UpdaeToolStripMenuItem.PerformClick()
+        Dim f = fs.testreportfindingsingle
+        f.cmbtestregnumber.SelectedIndex = f.cmbtestregnumber.Items.IndexOf(1.0)
+        Assert.Equal("RAVI KUMAR", f.txtpatient.Text)
+        f.Button4.PerformClick()
+        Assert.Equal({"<--- Success Delete --->"}, data.Messages)
+        Assert.Equal(2.0, data.Sql("select reportregno from newtestdonereport"))
+        Assert.Equal("SITA DEVI", data.Sql("select group_concat(patientname) from newtestdonedetail"))
+    End Sub
+
+    ' Two eye registrations, then a money receipt from the eye dashboard finds each by reg no
+    ' with no message.
+    <Fact>
+    Public Sub EyePatientsAreFoundByTheMoneyReceipt()
+        LogIn("HOSPITAL_EYE")
+        fs.evlazoeyehomepage.OPDRegistrationToolStripMenuItem.PerformClick()
+        fs.registrationreporteye.Button2.PerformClick()
+        Dim f = fs.registrationentryeye
+        For Each name In {"RAVI KUMAR", "SITA DEVI"}
+            f.txtname.Text = name
+            f.txtage.Text = "46"
+            f.cmbrefby.Text = "DR MEHTA"
+            f.btnsave.PerformClick()
+        Next
+        fs.evlazoeyehomepage.NewToolStripMenuItem2.PerformClick()
+        Dim m = fs.moneyreceipt
+        For Each p In {"1|RAVI KUMAR", "2|SITA DEVI"}
+            m.TextBox1.Text = p.Split("|"c)(0)
+            Key(m.TextBox1, Keys.Enter)
+            Assert.Equal(p.Split("|"c)(1), m.txtpatient.Text)
+            Assert.Equal("DR MEHTA", m.txtconslant.Text)
+        Next
+        Assert.Empty(data.Messages.Where(Function(x) Not x.StartsWith("S U C C E S S")))
+        Assert.Equal(Date.Today.AddYears(-46), CDate(data.Sql("select dateofbirth from registration where regid=2")))
+    End Sub
+End Class
