@@ -85,6 +85,7 @@ Public Class drprescribewindow
         ' Closing here frees cnt for later commands, since an OleDb connection generally allows
         ' only one open reader.
         reader.Close()
+        homepage.stockreportcurrent()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1eye.Click

@@ -191,10 +191,6 @@ Partial Public Class quatationvegetable
                         While connection.reader.Read
                             If IsDBNull(connection.reader(0)) Then
                                 txtinvnoauoto.Text = 1
-                                ' When the table is empty, the entry number becomes the party
-                                ' invoice number with "1" appended as text, so party invoice 45
-                                ' gives 451, not 46.
-                                txtinvnoauoto.Text = txtinvnoparty.Text & 1
                             Else
                                 txtinvnoauoto.Text = connection.reader(0)
                             End If

@@ -414,6 +414,7 @@ Partial Class salebillprint
         Me.txtbillfrieght.Name = "txtbillfrieght"
         Me.txtbillfrieght.Size = New System.Drawing.Size(155, 24)
         Me.txtbillfrieght.TabIndex = 23
+        Me.txtbillfrieght.Text = "0"
         '
         'lbl21txtcashdisamt
         '
@@ -428,6 +429,7 @@ Partial Class salebillprint
         Me.txtcashdisamt.Name = "txtcashdisamt"
         Me.txtcashdisamt.Size = New System.Drawing.Size(155, 24)
         Me.txtcashdisamt.TabIndex = 24
+        Me.txtcashdisamt.Text = "0"
         '
         'lbl21txtchallanno
         '
@@ -484,6 +486,7 @@ Partial Class salebillprint
         Me.txtfrieght.Name = "txtfrieght"
         Me.txtfrieght.Size = New System.Drawing.Size(155, 24)
         Me.txtfrieght.TabIndex = 28
+        Me.txtfrieght.Text = "0"
         '
         'lbl21txthsn
         '
@@ -582,6 +585,7 @@ Partial Class salebillprint
         Me.Txtnoofitemsale.Name = "Txtnoofitemsale"
         Me.Txtnoofitemsale.Size = New System.Drawing.Size(155, 24)
         Me.Txtnoofitemsale.TabIndex = 35
+        Me.Txtnoofitemsale.Text = "0"
         '
         'lbl21txtnoofreppies
         '
@@ -610,6 +614,7 @@ Partial Class salebillprint
         Me.txtonamt.Name = "txtonamt"
         Me.txtonamt.Size = New System.Drawing.Size(155, 24)
         Me.txtonamt.TabIndex = 37
+        Me.txtonamt.Text = "0"
         '
         'lbl21txtpartydetals
         '
@@ -638,6 +643,7 @@ Partial Class salebillprint
         Me.txtper.Name = "txtper"
         Me.txtper.Size = New System.Drawing.Size(155, 24)
         Me.txtper.TabIndex = 39
+        Me.txtper.Text = "0"
         '
         'lbl21txtpno
         '
@@ -680,6 +686,7 @@ Partial Class salebillprint
         Me.txtqty.Name = "txtqty"
         Me.txtqty.Size = New System.Drawing.Size(155, 24)
         Me.txtqty.TabIndex = 42
+        Me.txtqty.Text = "0"
         '
         'lbl21txtrate
         '
@@ -694,6 +701,7 @@ Partial Class salebillprint
         Me.txtrate.Name = "txtrate"
         Me.txtrate.Size = New System.Drawing.Size(155, 24)
         Me.txtrate.TabIndex = 43
+        Me.txtrate.Text = "0"
         '
         'lbl21txtrecamt
         '
@@ -722,6 +730,7 @@ Partial Class salebillprint
         Me.txtreceiveamt.Name = "txtreceiveamt"
         Me.txtreceiveamt.Size = New System.Drawing.Size(155, 24)
         Me.txtreceiveamt.TabIndex = 45
+        Me.txtreceiveamt.Text = "0"
         '
         'lbl21txtremarks
         '
@@ -764,6 +773,7 @@ Partial Class salebillprint
         Me.txtroundedoffsale.Name = "txtroundedoffsale"
         Me.txtroundedoffsale.Size = New System.Drawing.Size(155, 24)
         Me.txtroundedoffsale.TabIndex = 48
+        Me.txtroundedoffsale.Text = "0"
         '
         'lbl21txttaxamt
         '

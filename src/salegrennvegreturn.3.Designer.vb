@@ -807,6 +807,7 @@ Partial Class salegrennvegreturn
         '
         'DATETIMEPIKERreg
         '
+        Me.DATETIMEPIKERreg.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DATETIMEPIKERreg.Location = New System.Drawing.Point(837, 342)
         Me.DATETIMEPIKERreg.Name = "DATETIMEPIKERreg"
         Me.DATETIMEPIKERreg.Size = New System.Drawing.Size(155, 24)

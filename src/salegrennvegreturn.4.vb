@@ -4,7 +4,7 @@ Partial Public Class salegrennvegreturn
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' A mismatched bill date only warns; the save still goes ahead after the message.
-        If Not DATETIMEPIKERreg.Text = homepage.DATETIMEPIKER1today.Text Then
+        If Not DATETIMEPIKERreg.Text = Today.ToShortDateString Then
             MsgBox("<-- Please Check BIll Date -->")
         End If
         If txtinvnoparty.Text = "" Then
@@ -59,9 +59,6 @@ Partial Public Class salegrennvegreturn
                     While reader.Read()
                         If IsDBNull(reader.Item(0)) Then
                             txtinvnoauoto.Text = 1
-                            ' On an empty table the entry number becomes the party invoice number
-                            ' followed by "1". For example, party invoice 45 gives 451.
-                            txtinvnoauoto.Text = txtinvnoparty.Text & 1
                         Else
                             txtinvnoauoto.Text = reader.Item(0)
                         End If

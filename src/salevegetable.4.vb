@@ -83,12 +83,9 @@ Partial Public Class salevegetable
                         reader = cmd.ExecuteReader
                         While reader.Read
 
-                            ' max(entryno)+1 is NULL only when the table is empty. The first
-                            ' number is then the party invoice number with "1" appended, so "25"
-                            ' becomes "251".
+                            ' max(entryno)+1 is NULL only when the table is empty.
                             If IsDBNull(reader.Item(0)) Then
                                 txtinvnoauoto.Text = 1
-                                txtinvnoauoto.Text = txtinvnoparty.Text & 1
 
                             Else
                                 txtinvnoauoto.Text = (reader.Item(0))

@@ -156,7 +156,7 @@ Partial Class stockreportshort
         Me.lblsearch.Name = "lblsearch"
         Me.lblsearch.Size = New System.Drawing.Size(155, 24)
         Me.lblsearch.TabIndex = 14
-        Me.lblsearch.Text = "Search"
+        Me.lblsearch.Text = ""
         '
         'lblserialno
         '

@@ -10,9 +10,8 @@ Imports System.Data.OleDb
 Public Class stockstatment
     Dim totalrec As Decimal
     Private Sub samplereportpatientwise_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Only the from-date is taken from accountwork's start date; the to-date keeps its own
-        ' value.
         DateTimePicker1from.Text = accountwork.DateTimePicker1start.Text
+        DateTimePicker1to.Text = accountwork.DateTimePicker2end.Text
         RichTextBox1.Hide()
     End Sub
 

@@ -263,6 +263,7 @@ Partial Class testname
         Me.txttestcharge.Name = "txttestcharge"
         Me.txttestcharge.Size = New System.Drawing.Size(160, 20)
         Me.txttestcharge.TabIndex = 5
+        Me.txttestcharge.Text = "0"
         '
         'lbl21txttestcode
         '

@@ -1019,6 +1019,34 @@ CREATE TABLE saleposqtn (
   ascno DOUBLE,
   maxno DOUBLE
 );
+-- saleposdetails whole, in the column order of setup's steps (updatesoftware.45.vb), which then
+-- leave it as it is: their last step adds deliverydate as date/time, no Jet type, and fails.
+CREATE TABLE saleposdetails (
+  saledate DATETIME,
+  invno DOUBLE,
+  partyname TEXT(255) COLLATE NOCASE,
+  partyid DOUBLE,
+  salebillamt DOUBLE,
+  mode TEXT(255) COLLATE NOCASE,
+  paymentdetails TEXT(255) COLLATE NOCASE,
+  recamt DOUBLE,
+  person TEXT(255) COLLATE NOCASE,
+  transport TEXT(255) COLLATE NOCASE,
+  lrno TEXT(255) COLLATE NOCASE,
+  remarks TEXT(255) COLLATE NOCASE,
+  onamt DOUBLE,
+  per DOUBLE,
+  cashdis DOUBLE,
+  frieght DOUBLE,
+  add1 TEXT(255) COLLATE NOCASE,
+  mob1 TEXT(255) COLLATE NOCASE,
+  roundedoff DOUBLE,
+  challanno TEXT(255) COLLATE NOCASE,
+  roadpermitno TEXT(255) COLLATE NOCASE,
+  totalbillfrieght DECIMAL,
+  adjno DECIMAL,
+  deliverydate DATETIME
+);
 CREATE TABLE staffattandancechkout (
   col1 TEXT(255) COLLATE NOCASE,
   col2 TEXT(255) COLLATE NOCASE,

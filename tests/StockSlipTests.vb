@@ -1,0 +1,177 @@
+Imports System.Reflection
+Imports Xunit
+
+' Issue 35, items 6-11: the POS retail bill, the stock statement, the vegetable entry numbers, Item
+' Edit/Delete, Medicine > Update under DR_PRESCRIBE and the test master's empty save, each through
+' the screen its menu opens, on a data file set up by the setup screen with a company, a financial
+' year, two accounts and two products in stock put in as test data.
+Public Class StockSlipTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST SHOP', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+        For Each acc In {"1, 'PARTY-SUNDRY DEB', 'RAM TRADERS'", "2, 'PARTY-SUNDRY CRE', 'SHYAM SUPPLIERS'"}
+            data.Sql("insert into accountnameentry values (" & acc & ", 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        Next
+        For Each p In {"1, 'TOMATO KETCHUP', '890100001'", "2, 'TOMATO PUREE', '890100002'"}
+            data.Sql("insert into productname (serialno, productname, barcodeno, groupname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (" & p & ", 'GENERAL', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', 1, 0, '0', 0, 0, 110, 0, 0)")
+            data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values (" & p.Split(","c)(1) & ", " & p.Split(","c)(0) & ", '0', '2026-12-10 00:00:00', 0, 10, 120, 110, 100, 80, '0', 0, '0', 10, 800, '1PB-50" & p.Split(","c)(0) & "', 89.6, 80, 80)")
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        c.Focus()
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+        If k = Keys.Enter Then GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ChrW(13))})
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' Types each "control=value" pair's value (when one is given) into the named control and
+    ' presses Enter there.
+    Private Shared Sub Enter(f As Form, ParamArray steps As String())
+        For Each s In steps
+            Dim p = s.Split("="c)
+            Dim c = f.Controls.Find(p(0), True)(0)
+            If p.Length > 1 Then c.Text = p(1)
+            Key(c, Keys.Enter)
+        Next
+    End Sub
+
+    ' Pos Retail Bill > New: a bill of 2 ketchup saved, a bill of 3 puree printed (which saves it
+    ' too); Update lists both and opens the first.
+    <Fact>
+    Public Sub TwoPosRetailBillsAreSavedListedAndPrinted()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem17.PerformClick()
+        Dim f = fs.salebillprint
+        For Each b In {"TOMATO KETCHUP=2", "TOMATO PUREE=3"}
+            Enter(f, "cmbproductname=" & b.Split("="c)(0), "txtqty=" & b.Split("="c)(1))
+            If b.EndsWith("2") Then f.Button6.PerformClick() Else f.Button3.PerformClick()
+        Next
+        Assert.Equal("1 246.0 2 370.0", data.Sql("select group_concat(cast(invno as int) || ' ' || salebillamt, ' ') from saleposdetails"))
+        Assert.Equal("1 TOMATO KETCHUP 2 TOMATO PUREE", data.Sql("select group_concat(cast(invno as int) || ' ' || productname, ' ') from salepos"))
+        Assert.Equal("TOMATO PUREE 2 3", data.Sql("select r17 || ' ' || r12 || ' ' || r28 from reporta"))
+        Assert.True(fs.printshow.Visible)
+        f.Close()
+        fs.accountwork.UpdateToolStripMenuItem8.PerformClick()
+        f = fs.salebillprint
+        Assert.Equal({1.0, 2.0}, f.txtinvno.Items.Cast(Of Object).Select(Function(o) CDbl(o)).ToArray())
+        f.txtinvno.SelectedIndex = 0
+        Assert.Equal("TOMATO KETCHUP 2", f.DataGridView1saleentry.Rows(0).Cells(0).Value & " " & f.DataGridView1saleentry.Rows(0).Cells(2).Value)
+    End Sub
+
+    ' Stock Statement, as it opens: a purchase of 5 ketchup at 80 and a retail sale of 2 at 110
+    ' come into its purchase and sale quantities and its in and out values.
+    <Fact>
+    Public Sub StockStatementShowsThePurchaseAndTheSale()
+        LogIn("ACCOUNTS")
+        fs.accountwork.PurchaseToolStripMenuItem1.PerformClick()
+        fs.pointofpurchaseupdate.Button8.PerformClick()
+        Dim p = fs.purwhosalepos
+        p.DateTimePicker3entry.Value = Date.Today
+        Enter(p, "DateTimePicker3entry", "txtname=SHYAM SUPPLIERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1", "txtproductname=TOMATO KETCHUP",
+              "txtmrp=120", "txtpurrate=80", "txtqty=5", "txtdisper", "txtdisamt", "txttaxper=12", "txtsaleratepur=110", "txttraderate=100")
+        p.Button6.PerformClick()
+        p.txtinvnopur.Text = "PB-501"
+        p.btnsave.PerformClick()
+        fs.accountwork.EntryToolStripMenuItem.PerformClick()
+        Dim s = fs.saleentry
+        s.txtname.Text = "RAM TRADERS"
+        s.cmbinvmode.Text = "CREDIT"
+        Enter(s, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=2")
+        s.Button1.PerformClick()
+        fs.accountwork.StockStatmentToolStripMenuItem.PerformClick()
+        fs.stockstatment.Button7.PerformClick()
+        Dim r = fs.stockstatment.DataGridView1registrationrpt.Rows(0)
+        Assert.Equal("TOMATO KETCHUP P.Q 5 S.Q 2 in 400 out 220", r.Cells(0).Value & " P.Q " & r.Cells(22).Value & " S.Q " & r.Cells(18).Value & " in " & r.Cells(12).Value & " out " & r.Cells(15).Value)
+    End Sub
+
+    ' Vegetable quotation "Q-1", sale return "CN-1" (dated today, saved with no date warning) and a
+    ' sale (party invoice 1, as the screen proposes) each take entry number 1 on their empty tables.
+    <Fact>
+    Public Sub VegetableBillsAreNumberedFrom1()
+        LogIn("VEG_WORK")
+        Dim g = fs.greenvegetablework
+        g.QuatationBillToolStripMenuItem.PerformClick()
+        Dim q = fs.quatationvegetable
+        q.txtinvnoparty.Text = "Q-1"
+        q.txtname.Text = "RAM TRADERS"
+        q.txtproductname.Text = "TOMATO"
+        Key(q.txtproductname, Keys.Down)
+        Enter(q, "DataGridView2", "DataGridView3productname", "txtqty=2", "txtweight=2", "txtsalerate=105")
+        q.Button1.PerformClick()
+        q.Button5.PerformClick()
+        g.SaleReturnCnToolStripMenuItem.PerformClick()
+        Dim r = fs.salegrennvegreturn
+        Enter(r, "txtname=RAM TRADERS")
+        r.txtinvnoparty.Text = "CN-1"
+        r.txtproductname.Text = "TOMATO KETCHUP"
+        r.txtcarry.Text = "1"
+        r.txtqty.Text = "1"
+        r.txtweight.Text = "1"
+        r.txtsalerate.Text = "105"
+        r.Button1.PerformClick()
+        r.Button5.PerformClick()
+        g.SaleToolStripMenuItem.PerformClick()
+        Dim v = fs.salevegetable
+        Enter(v, "DATETIMEPIKERreg", "txtname=RAM TRADERS", "txtnotes=FRESH LOT")
+        v.txtproductname.Text = "TOMATO KETCHUP"
+        Key(v.txtproductname, Keys.Down)
+        Enter(v, "DataGridView2", "DataGridView3productname", "txtcode", "txttrademarkcompany", "txtcarry", "txtqty=2", "txtweight=2",
+              "txtsalerate=105", "txtgexp", "txtlabour", "txtlessamt")
+        v.Button1.PerformClick()
+        v.Button5.PerformClick()
+        Assert.Equal("1 Q-1", data.Sql("select cast(entryno as int) || ' ' || invno from quagreenveg"))
+        Assert.Equal("1 CN-1", data.Sql("select cast(entryno as int) || ' ' || invno from salegreenvegreturn"))
+        Assert.Equal("1 1", data.Sql("select cast(entryno as int) || ' ' || invno from salegreenveg"))
+        Assert.DoesNotContain("<-- Please Check BIll Date -->", data.Messages)
+    End Sub
+
+    ' Item Edit/Delete (Master Creation > Entry): its search lists both items.
+    <Fact>
+    Public Sub ItemEditDeleteFindsTheItems()
+        LogIn("ACCOUNTS")
+        fs.accountwork.EntryToolStripMenuItem10.PerformClick()
+        Dim f = Application.OpenForms.OfType(Of tortanix.stockreportshort)().First(Function(o) o.Visible)
+        f.Button2.PerformClick()
+        Assert.Equal({"TOMATO KETCHUP", "TOMATO PUREE"}, f.DataGridView1productlist.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).ToArray())
+    End Sub
+
+    ' Medicine > Update on the doctor's dashboard lists the two medicines in stock.
+    <Fact>
+    Public Sub MedicineUpdateUnderDrPrescribeListsTheStock()
+        LogIn("DR_PRESCRIBE")
+        fs.drprescribewindow.UpdateToolStripMenuItem.PerformClick()
+        Dim f = Application.OpenForms.OfType(Of tortanix.stockreportshort)().First(Function(o) o.Visible)
+        Assert.Equal({"TOMATO KETCHUP 10", "TOMATO PUREE 10"}, f.DataGridView1productlist.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(1).Value & " " & r.Cells(5).Value).ToArray())
+    End Sub
+
+    ' The test master refuses a save with no test name by its message.
+    <Fact>
+    Public Sub EmptyTestSaveIsRefused()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.TestNameToolStripMenuItem.PerformClick()
+        fs.testname.Button1.PerformClick()
+        Assert.Equal("PLEASE TYPE OF TEST NAME", data.Messages.Last())
+        Assert.Equal(0L, data.Sql("select count(*) from testname"))
+    End Sub
+End Class
