@@ -21,7 +21,8 @@ Partial Public Class saleentrywhopos
     End Sub
 
     ' The opened wholesale bill is written again under its own entry number: the header columns the
-    ' save writes, its lines in salewhosaledetail in the save's order, then the stock of its lines.
+    ' save writes, its lines in salewhosaledetail in the save's order, then the stock of its lines
+    ' and the party's balance.
     Protected Overridable Sub updatebill()
         If txtentryno.Text = "" Or DataGridView1itemsale.Rows.Count = 0 Then Exit Sub
         Try
@@ -41,6 +42,7 @@ Partial Public Class saleentrywhopos
                 cmd.ExecuteNonQuery()
             Next
             salestockupdatewho()
+            accountbalace()
             MsgBox("U P D A T E - E N T R Y")
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -107,11 +109,10 @@ Partial Public Class saleentrywhopos
 
     ' The reports, ledgers and lists that open a bill here put a line's net amount in cell 15 and its net rate in 16, the
     ' other way to this screen's own lines, its totals and its save (net rate 15, net amount 16), so an opened line is put
-    ' into the screen's order as it comes in (.NET raises RowsAdded with the line's cells set, Mono sets them one by one
-    ' after it, cell 28 the last they all fill).
+    ' into the screen's order once, as it comes in (RowsAdded is raised with the line's cells set).
     Private ownline As Boolean
-    Private Sub openedline(sender As Object, e As Object) Handles DataGridView1itemsale.RowsAdded, DataGridView1itemsale.CellValueChanged
-        If ownline OrElse (TypeOf e Is DataGridViewCellEventArgs AndAlso e.ColumnIndex <> 28) Then Exit Sub
+    Private Sub openedline(sender As Object, e As DataGridViewRowsAddedEventArgs) Handles DataGridView1itemsale.RowsAdded
+        If ownline Then Exit Sub
         Dim r = DataGridView1itemsale.Rows(e.RowIndex)
         If r.Cells(28).Value Is Nothing Then Exit Sub
         Dim v = r.Cells(15).Value

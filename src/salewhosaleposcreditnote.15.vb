@@ -259,10 +259,11 @@ Partial Public Class salewhosaleposcreditnote
     End Sub
     Sub accountbalace()
         Try
-            ' This overwrites the balance instead of adding to it in SQL, so lblbackdues must
-            ' already hold this account's current dues. For example, 500 back dues plus 120 on
-            ' this bill stores 620. The account is matched on the exact text of txtname.
-            cmd = New OleDbCommand("update accountnameentry set balanceamt=" & Val(lblbackdues.Text) + Val(txtdusesamt.Text) & " where accname=?", connection.cnt)
+            ' This overwrites the balance instead of taking from it in SQL, so lblbackdues must
+            ' already hold this account's current dues. A return lowers them: for example, 500
+            ' back dues less 120 on this note stores 380. The account is matched on the exact
+            ' text of txtname.
+            cmd = New OleDbCommand("update accountnameentry set balanceamt=" & Val(lblbackdues.Text) - Val(txtdusesamt.Text) & " where accname=?", connection.cnt)
             cmd.Parameters.AddWithValue("?", txtname.Text)
             cmd.ExecuteNonQuery()
         Catch ex As Exception

@@ -17,7 +17,15 @@ Partial Public Class salewhosaleposcreditnote
                 ' nothing happens.
                 If reader.Item(0) = 0 Then
                     If (MsgBox("DO YOU WANT TO BILL DELETE : " & txtentryno.Text & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes) Then
-                        accountbalace()
+                        ' The note's dues as saved (net less received) go back onto the party's
+                        ' balance, which its save lowered by them.
+                        cmd = New OleDbCommand("select netamt-receiveamt from creditnoteentry where entryno=?", cnt)
+                        cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
+                        Dim dues = Val(cmd.ExecuteScalar() & "")
+                        cmd = New OleDbCommand("update accountnameentry set balanceamt=balanceamt+? where accname=?", cnt)
+                        cmd.Parameters.AddWithValue("?", dues)
+                        cmd.Parameters.AddWithValue("?", txtname.Text)
+                        cmd.ExecuteNonQuery()
                         stockless()
                         Try
                             ' The shared reader is closed before further commands are run on cnt.
@@ -64,13 +72,13 @@ Partial Public Class salewhosaleposcreditnote
         Try
             ' This also closes the permission reader still open in the caller.
             reader.Close()
-            cmd = New OleDbCommand("select saleqty,salefree,productname,batchno from salewhosaledetail where entryno=?", cnt)
+            cmd = New OleDbCommand("select saleqty,salefree,productname,batchno from creditnotedetail where entryno=?", cnt)
             cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
             reader = cmd.ExecuteReader
             Do While reader.Read
-                ' In VB, + binds tighter than &, so sold and free quantities are added before
-                ' being put into the SQL text. For example, 10 sold and 2 free take 12 off
-                ' totalstock.
+                ' In VB, + binds tighter than &, so the note's returned and free quantities are
+                ' added before being put into the SQL text. For example, 10 returned and 2 free
+                ' take 12 off totalstock.
                 cmd = New OleDbCommand("update stockentry set totalstock=totalstock - " & Val(reader.Item(0)) + Val(reader.Item(1)) & " where productname=? and batchno=?", cnt)
                 cmd.Parameters.AddWithValue("?", reader.Item(2))
                 cmd.Parameters.AddWithValue("?", reader.Item(3))

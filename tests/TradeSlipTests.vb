@@ -2,8 +2,9 @@ Imports System.Reflection
 Imports Xunit
 
 ' Sale returns, opened bills, the retail sale's party balance and the quotation (issue 35, items
-' 1-5), each through its menu on a data file set up by the setup screen, with an account, a product
-' and a stock batch of 10.
+' 1-5), the return's and the wholesale bill's party balance and the lab bill's net (issue 40), each
+' through its menu on a data file set up by the setup screen, with an account, a product and a
+' stock batch of 10.
 Public Class TradeSlipTests
     Implements IDisposable
 
@@ -53,20 +54,33 @@ Public Class TradeSlipTests
         Return data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'")
     End Function
 
-    ' Two medicine returns of 2 and 3 put 5 back into stock; the first, opened from the sale
-    ' report and updated to 4, takes its 2 out again and puts the 4 in.
+    ' Two medicine returns of 2 and 3 (246 and 370) from Accounts' Sale Return menu put 5 back into
+    ' stock and take their amounts off the party's balance of 1000; the second, deleted from the
+    ' Credinote list, takes its 3 out and puts its 370 back; the first, opened from the sale report
+    ' and updated to 4, takes its 2 out again and puts the 4 in.
     <Fact>
     Public Sub MedicineReturnsPutTheirQuantityBackIntoStock()
+        data.Sql("update accountnameentry set balanceamt=1000")
         LogIn("ACCOUNTS")
         For Each q In {2, 3}
-            fs.homepage.NewToolStripMenuItem4.PerformClick()
+            fs.accountwork.NewToolStripMenuItem7.PerformClick()
             Enter(fs.creditnoteentry, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
                   "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=" & q, "txtdisper", "txtdisamt", "txttaxper")
             fs.creditnoteentry.Button6.PerformClick()
             fs.creditnoteentry.Button1save.PerformClick()
             fs.creditnoteentry.Close()
         Next
-        Assert.Equal(15.0, Stock())
+        Dim balance = Function() data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'")
+        Assert.Equal({15.0, 384.0}, {Stock(), balance()})
+        fs.accountwork.CredinoteToolStripMenuItem.PerformClick()
+        Dim l = fs.pointofcreditnoteupdate
+        l.cmbsearchtype.Text = "NAME"
+        l.txtsearchname.Text = "RAM TRADERS"
+        l.Button7.PerformClick()
+        l.DataGridView1registrationrpt.CurrentCell = l.DataGridView1registrationrpt.Rows(0).Cells(0)
+        Key(l.DataGridView1registrationrpt, Keys.Delete)
+        fs.salewhosaleposcreditnote.btndel.PerformClick()
+        Assert.Equal({12.0, 754.0}, {Stock(), balance()})
         fs.accountwork.btnsalereportretail.PerformClick()
         fs.salereport.Button1.PerformClick()
         Dim g = fs.salereport.DataGridView1registrationrpt
@@ -74,7 +88,7 @@ Public Class TradeSlipTests
         Key(g, Keys.Enter)
         fs.creditnoteentry.DataGridView1itemsale.Rows(0).Cells(4).Value = 4
         fs.creditnoteentry.Button2update.PerformClick()
-        Assert.Equal(17.0, Stock())
+        Assert.Equal(14.0, Stock())
     End Sub
 
     ' Two vegetable returns of 2 and 3 put 5 back into stock; an update of the first from the
@@ -106,7 +120,8 @@ Public Class TradeSlipTests
     End Sub
 
     ' A wholesale bill of 2 listed by Sale Report (W)'s party search opens on Enter, its line in the
-    ' screen's order (net rate 123.2, net amount 246.4), and a line of 1 added updates it to 370.
+    ' screen's order (net rate 123.2, net amount 246.4) and kept so when its series cell is edited,
+    ' and a line of 1 added updates it, and the party's balance, to 370.
     <Fact>
     Public Sub WholesaleBillOpensFromSaleReportW()
         LogIn("ACCOUNTS")
@@ -122,9 +137,10 @@ Public Class TradeSlipTests
         Key(fs.salereportwholsale.DataGridView1registrationrpt, Keys.Enter)
         f = fs.saleentrywho
         Assert.Equal({"1", "246", "123.2 246.4"}, {f.txtentryno.Text, f.txtnetamt.Text, f.DataGridView1.Rows(0).Cells(15).Value & " " & f.DataGridView1.Rows(0).Cells(16).Value})
+        f.DataGridView1.Rows(0).Cells(28).Value = "B"
         Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=1")
         f.Button2.PerformClick()
-        Assert.Equal(370.0, data.Sql("select netamt from saleentrywho where entryno=1"))
+        Assert.Equal({370.0, 370.0}, {data.Sql("select netamt from saleentrywho where entryno=1"), data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'")})
         Assert.Equal("123.2 246.4, 123.2 123.2", data.Sql("select group_concat(netrate || ' ' || netamt, ', ') from salewhosaledetail where entryno=1"))
     End Sub
 
@@ -155,5 +171,22 @@ Public Class TradeSlipTests
         Next
         Assert.Equal("220 330", data.Sql("select group_concat(cast(salebillamt as int), ' ') from saleposdetailsqtn"))
         Assert.Equal(2L, data.Sql("select count(*) from saleposqnt"))
+    End Sub
+
+    ' A lab bill of two tests picked from the test list (150 and 80) shows their sum, 230, as its net.
+    <Fact>
+    Public Sub SampleBillShowsTheSumOfItsTests()
+        data.Sql("insert into samplesetup (billwisecalc) values ('N')")
+        data.Sql("insert into registration (regid, namepatient, age, mob1, sex, consltant, refby, address1, manualregno, agemonth, ageday) values (1, 'RAVI KUMAR', '46', '9876543210', 'MALE', 'DR SHARMA', 'DR MEHTA', '12 MG ROAD', '', 0, 0)")
+        data.Sql("insert into testname (testid, testname, codeoftest, nettestcost, testgroup, nameofchech) values (1, 'HAEMOGLOBIN', 'HB', 150, 'HAEMATOLOGY', 'HAEMATOLOGY'), (2, 'ESR', 'ESR', 80, 'HAEMATOLOGY', 'HAEMATOLOGY')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem7.PerformClick()
+        Enter(fs.sampleentry, "cmbregnoday=1")
+        For i = 0 To 1
+            Enter(fs.sampleentry, "cmbtestname=")
+            fs.inventortestnamesample.DataGridView1.CurrentCell = fs.inventortestnamesample.DataGridView1.Rows(i).Cells(0)
+            Key(fs.inventortestnamesample.DataGridView1, Keys.Enter)
+        Next
+        Assert.Equal("230", fs.sampleentry.txtnetamt.Text)
     End Sub
 End Class

@@ -51,6 +51,35 @@ Namespace WinFormsControls
             End If
             MyBase.OnColumnAdded(e)
         End Sub
+
+        Protected Overrides Function CreateRowsInstance() As System.Windows.Forms.DataGridViewRowCollection
+            Return New FilledRowCollection(Me)
+        End Function
+    End Class
+
+    ' Stands in for the .NET Framework's rule for a row added to a grid with its values: .NET fills
+    ' the row before it joins the grid, so RowsAdded is raised with its cells set and no
+    ' CellValueChanged is raised for them; Mono adds the row, then sets its cells one by one, each
+    ' raising CellValueChanged. Rows of bound or virtual grids are left to Mono.
+    Public Class FilledRowCollection
+        Inherits System.Windows.Forms.DataGridViewRowCollection
+
+        Public Sub New(grid As System.Windows.Forms.DataGridView)
+            MyBase.New(grid)
+        End Sub
+
+        Public Overrides Function Add(ParamArray values() As Object) As Integer
+            If values Is Nothing OrElse DataGridView.DataSource IsNot Nothing OrElse DataGridView.VirtualMode Then Return MyBase.Add(values)
+            Dim row = CType(DataGridView.RowTemplate.Clone(), System.Windows.Forms.DataGridViewRow)
+            row.CreateCells(DataGridView)
+            For i = 0 To Math.Min(values.Length, row.Cells.Count) - 1
+                row.Cells(i).Value = values(i)
+            Next
+            Dim index = MyBase.Add(row)
+            ' Values past the grid's columns go into cells that Mono adds to the row, as before.
+            If values.Length > row.Cells.Count Then row.SetValues(values)
+            Return index
+        End Function
     End Class
 
     Public Class BoundTextBoxCell
