@@ -110,7 +110,7 @@ Partial Public Class ladgeraccountsingle
                     dasale.Fill(dtsale, "saleentryflex")
 
                     saleflexentry.txtentryno.Text = dtsale.Tables(0).Rows(0).Item(0)
-                    saleflexentry.txtinvno.Text = DataGridView1.CurrentRow.Cells(1).Value
+                    saleflexentry.txtinvno.Text = dtsale.Tables(0).Rows(0).Item(1)
                     saleflexentry.txtseries.Text = dtsale.Tables(0).Rows(0).Item(2)
                     saleflexentry.DATETIMEPIKERreg.Text = dtsale.Tables(0).Rows(0).Item(3)
                     saleflexentry.txttime.Text = dtsale.Tables(0).Rows(0).Item(4)

@@ -78,7 +78,7 @@ Partial Public Class ladgeraccountsingle
             dr.Close()
 
 
-            connection.cmd = New OleDb.OleDbCommand("select sa.invdate,sa.entrytype,sa.invno,sa.netamt,0,sa.invnotes,sa.vehicalname,sa.accountname from saleentrywho sa where sa.accountname=? and sa.invdate between #" + datefromsale.Value.ToString("MM-dd-yyyy") + "# and #" + datetosale.Value.ToString("MM-dd-yyyy") + "#", conn)
+            connection.cmd = New OleDb.OleDbCommand("select sa.invdate,sa.entrytype,sa.invno,sa.netamt,0,sa.invnotes,sa.entryno,sa.accountname from saleentrywho sa where sa.accountname=? and sa.invdate between #" + datefromsale.Value.ToString("MM-dd-yyyy") + "# and #" + datetosale.Value.ToString("MM-dd-yyyy") + "#", conn)
             connection.cmd.Parameters.AddWithValue("?", txtname.Text)
             dr = connection.cmd.ExecuteReader
             Do While dr.Read
@@ -103,19 +103,19 @@ Partial Public Class ladgeraccountsingle
                 dr.Close()
             End If
 
-            connection.cmd = New OleDb.OleDbCommand("select sa.invdate,sa.entrytype,sa.invno,sa.netamt,0,sa.invnotes,sa.vehicalname,sa.accountname from saleentryflex sa where sa.accountname=? and sa.invdate between #" + datefromsale.Value.ToString("MM-dd-yyyy") + "# and #" + datetosale.Value.ToString("MM-dd-yyyy") + "#", conn)
+            connection.cmd = New OleDb.OleDbCommand("select sa.invdate,sa.entrytype,sa.invno,sa.netamt,0,sa.invnotes,sa.entryno,sa.accountname from saleentryflex sa where sa.accountname=? and sa.invdate between #" + datefromsale.Value.ToString("MM-dd-yyyy") + "# and #" + datetosale.Value.ToString("MM-dd-yyyy") + "#", conn)
             connection.cmd.Parameters.AddWithValue("?", txtname.Text)
             dr = connection.cmd.ExecuteReader
             Do While dr.Read
-                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0, dr(5), "Dr | ", " ", " ", " ", " ", dr(7))
+                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0, dr(5), dr(6), " ", " ", " ", " ", dr(7))
             Loop
             dr.Close()
 
-            connection.cmd = New OleDb.OleDbCommand("select sa.invdate,sa.entrytype,sa.invno,sa.netamt,0,sa.invnotes,sa.vehicalname,sa.accountname from saleentrywhoest sa where sa.accountname=? and sa.invdate between #" + datefromsale.Value.ToString("MM-dd-yyyy") + "# and #" + datetosale.Value.ToString("MM-dd-yyyy") + "#", conn)
+            connection.cmd = New OleDb.OleDbCommand("select sa.invdate,sa.entrytype,sa.invno,sa.netamt,0,sa.invnotes,sa.vehicalname,sa.accountname,sa.entryno from saleentrywhoest sa where sa.accountname=? and sa.invdate between #" + datefromsale.Value.ToString("MM-dd-yyyy") + "# and #" + datetosale.Value.ToString("MM-dd-yyyy") + "#", conn)
             connection.cmd.Parameters.AddWithValue("?", txtname.Text)
             dr = connection.cmd.ExecuteReader
             Do While dr.Read
-                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0, dr(5), 0, dr(6), dr(7))
+                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0, dr(5), dr(8), dr(6), dr(7))
             Loop
             dr.Close()
 
@@ -197,7 +197,7 @@ Partial Public Class ladgeraccountsingle
             connection.cmd.Parameters.AddWithValue("?", txtname.Text)
             dr = connection.cmd.ExecuteReader
             Do While dr.Read
-                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0)
+                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0, dr(5), dr(2))
             Loop
             dr.Close()
 
@@ -206,7 +206,7 @@ Partial Public Class ladgeraccountsingle
             connection.cmd.Parameters.AddWithValue("?", txtname.Text)
             dr = connection.cmd.ExecuteReader
             Do While dr.Read
-                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0, dr(5), dr(6))
+                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0, dr(5), dr(2))
                 ' Rows.Count here counts every grid row loaded so far, not only purchases.
                 Label12.Text = "No Of Pur :" & DataGridView1.Rows.Count
             Loop
@@ -216,7 +216,7 @@ Partial Public Class ladgeraccountsingle
             connection.cmd.Parameters.AddWithValue("?", txtname.Text)
             dr = connection.cmd.ExecuteReader
             Do While dr.Read
-                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0, dr(5), dr(6))
+                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0, dr(5), dr(2))
                 Label12.Text = "No Of Pur :" & DataGridView1.Rows.Count
             Loop
             dr.Close()
@@ -287,7 +287,7 @@ Partial Public Class ladgeraccountsingle
             connection.cmd.Parameters.AddWithValue("?", txtname.Text)
             dr = connection.cmd.ExecuteReader
             Do While dr.Read
-                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0, dr(5), dr(6))
+                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0, dr(5), dr(2))
             Loop
             dr.Close()
 

@@ -117,11 +117,11 @@ Partial Public Class ladgeraccountsingle
             reader1.Close()
 
             '''sale work
-            cmd = New OleDbCommand("select sa.invdate,sa.entrytype,sa.invno,sa.netamt,0,sa.invnotes,sa.vehicalname from saleentrywho sa where sa.accountname=?", cnt1)
+            cmd = New OleDbCommand("select sa.invdate,sa.entrytype,sa.invno,sa.netamt,0,sa.invnotes,sa.vehicalname,sa.entryno from saleentrywho sa where sa.accountname=?", cnt1)
             cmd.Parameters.AddWithValue("?", txtname.Text)
             reader1 = cmd.ExecuteReader
             While reader1.Read
-                DataGridView1.Rows.Add(reader1(0) & " ", reader1(1), reader1(2), reader1(3), reader1(4), 0, reader1(5), 0, reader1(6))
+                DataGridView1.Rows.Add(reader1(0) & " ", reader1(1), reader1(2), reader1(3), reader1(4), 0, reader1(5), reader1(7), reader1(6))
             End While
             reader1.Close()
             '''sale work
@@ -140,7 +140,7 @@ Partial Public Class ladgeraccountsingle
             cmd.Parameters.AddWithValue("?", txtname.Text)
             reader1 = cmd.ExecuteReader
             While reader1.Read
-                DataGridView1.Rows.Add(reader1(0) & " ", reader1(1), reader1(2), reader1(3), reader1(4), 0)
+                DataGridView1.Rows.Add(reader1(0) & " ", reader1(1), reader1(2), reader1(3), reader1(4), 0, reader1(5), reader1(2))
             End While
             reader1.Close()
             ' Purchases and purchase estimates go to the credit column, so they raise what is owed
@@ -149,7 +149,7 @@ Partial Public Class ladgeraccountsingle
             cmd.Parameters.AddWithValue("?", txtname.Text)
             reader1 = cmd.ExecuteReader
             While reader1.Read
-                DataGridView1.Rows.Add(reader1(0) & " ", reader1(1), reader1(2), reader1(3), reader1(4), 0, reader1(5), reader1(6))
+                DataGridView1.Rows.Add(reader1(0) & " ", reader1(1), reader1(2), reader1(3), reader1(4), 0, reader1(5), reader1(2))
                 Label12.Text = "No Of Pur :" & DataGridView1.Rows.Count
             End While
             reader1.Close()
@@ -158,7 +158,7 @@ Partial Public Class ladgeraccountsingle
             cmd.Parameters.AddWithValue("?", txtname.Text)
             reader1 = cmd.ExecuteReader
             While reader1.Read
-                DataGridView1.Rows.Add(reader1(0) & " ", reader1(1), reader1(2), reader1(3), reader1(4), 0, reader1(5), reader1(6))
+                DataGridView1.Rows.Add(reader1(0) & " ", reader1(1), reader1(2), reader1(3), reader1(4), 0, reader1(5), reader1(2))
                 Label12.Text = "No Of Pur :" & DataGridView1.Rows.Count
             End While
             reader1.Close()
@@ -202,7 +202,7 @@ Partial Public Class ladgeraccountsingle
             cmd.Parameters.AddWithValue("?", txtname.Text)
             reader1 = cmd.ExecuteReader
             While reader1.Read
-                DataGridView1.Rows.Add(reader1(0) & " ", reader1(1), reader1(2), reader1(3), reader1(4), 0, reader1(5), reader1(6))
+                DataGridView1.Rows.Add(reader1(0) & " ", reader1(1), reader1(2), reader1(3), reader1(4), 0, reader1(5), reader1(2))
             End While
             reader1.Close()
             ' These tax lines are matched only when the account name is a rate, such as 18. For

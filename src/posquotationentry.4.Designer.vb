@@ -1261,7 +1261,7 @@ Partial Class posquotationentry
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 87
-        Me.Button4.Text = ""
+        Me.Button4.Text = "Delete"
         Me.Button4.Visible = False
         Me.Button4.UseVisualStyleBackColor = True
         '

@@ -72,7 +72,7 @@ Partial Public Class posquotationentry
         cmd = New OleDbCommand("delete from reporta", cnt)
         cmd.ExecuteNonQuery()
         '---------------------------------------------------------------
-        cmd = New OleDbCommand("select * from saleposdetails", cnt)
+        cmd = New OleDbCommand("select * from saleposdetailsqtn", cnt)
         reader = cmd.ExecuteReader
         While reader.Read
             txtinvno.Items.Add(reader(1))
@@ -215,7 +215,7 @@ Partial Public Class posquotationentry
                 cmd.Parameters.AddWithValue("@r1", Convert.ToString(homepage.Labelcompany.Text))
                 cmd.Parameters.AddWithValue("@r2", Convert.ToString(homepage.Labeladd1.Text))
                 cmd.Parameters.AddWithValue("@r3", Convert.ToString(homepage.Labeladd2.Text))
-                cmd.Parameters.AddWithValue("@r5", Convert.ToString(gstno))
+                cmd.Parameters.AddWithValue("@r5", If(gstno, ""))
                 cmd.Parameters.AddWithValue("@r6", cmbpartyname.Text)
                 cmd.Parameters.AddWithValue("@r7", txtpartydetals.Text)
                 cmd.Parameters.AddWithValue("@r8", txtaddress1.Text)
@@ -294,11 +294,6 @@ Partial Public Class posquotationentry
 
 
             '-----------------------------------------------------
-            printshow.Label1printshow.Text = cmbinvformat.Text
-
-            ' The preview is owned by this form, so it stays above it and closes together with it.
-            Me.AddOwnedForm(printshow)
-            printshow.Show()
             CheckBox1rounded.Checked = True
 
 
@@ -331,11 +326,41 @@ Partial Public Class posquotationentry
             ' calculated here and not read again from the table.
             txtinvno.Text = (Val(txtinvno.Text)) + 1
             CheckBox1rounded.Checked = True
+            ' The preview comes last, once the quotation is saved: with a default printer it prints
+            ' and closes itself as it loads, and Show then stops on the closed form.
+            printshow.Label1printshow.Text = cmbinvformat.Text
+
+            ' The preview is owned by this form, so it stays above it and closes together with it.
+            Me.AddOwnedForm(printshow)
+            printshow.Show()
         Catch ex As Exception
             MsgBox(ex.Message)
 
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Deletes the loaded quotation, header and lines, by its number, after a backup copy of the
+    ''' data file, as the POS retail bill's Delete does.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Try
+            Dim db As String = Application.StartupPath & "\tortanix1.mdb"
+            System.IO.File.Copy(db, Application.StartupPath & "\BACKUP\" & CStr(Now.Day) & "-" & CStr(Now.Month) & "-" & CStr(Now.Year) & "-" & CStr(Now.Hour) & "-" & CStr(Now.Minute) & "-" & CStr(Now.Second) & "POS_DELETE.mdb")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            cmd = New OleDbCommand("delete from saleposqnt where invno=?", cnt)
+            cmd.Parameters.AddWithValue("?", txtinvno.Text)
+            cmd.ExecuteNonQuery()
+            cmd = New OleDbCommand("delete from saleposdetailsqtn where invno=?", cnt)
+            cmd.Parameters.AddWithValue("?", txtinvno.Text)
+            cmd.ExecuteNonQuery()
+            DataGridView1saleentry.Rows.Clear()
+            txtbillamt.Text = 0
+            cmbproductname.Select()
+        End If
+    End Sub
     '----------------------------------------------------------------
 End Class

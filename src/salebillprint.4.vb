@@ -237,7 +237,7 @@ Partial Public Class salebillprint
                 cmd.Parameters.AddWithValue("?", "patient reg no")
                 cmd.Parameters.AddWithValue("?", DateTimePicker1.Text)
                 cmd.Parameters.AddWithValue("?", txtinvno.Text)
-                cmd.Parameters.AddWithValue("?", "cmbrefby.Text")
+                cmd.Parameters.AddWithValue("?", "")
                 cmd.Parameters.AddWithValue("?", txtremarks.Text)
                 ' r16 holds the line's serial number on the bill, counting from 1.
                 cmd.Parameters.AddWithValue("?", CStr(i + 1))

@@ -55,6 +55,19 @@ Partial Public Class salegrennvegreturn
         txtnetamt.Text = Val(txtnetamt.Text) + Val(txttotalcharge.Text) + Val(txtfareamt.Text) + Val(txtcarringcharge.Text)
         If MsgBox("DO YOU WANT TO UPDATE", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
             Try
+                ' The stored lines are read before the update overwrites them, so the stock taken
+                ' back out is the old quantities, and the edited ones go in below.
+                cmd = New OleDbCommand("select qty,productname,batchno from salegreenvegdetailsreturn where entryno=?", cnt)
+                cmd.Parameters.AddWithValue("?", txtinvnoauoto.Text)
+                reader = cmd.ExecuteReader
+                While reader.Read
+                    cmd = New OleDbCommand("update stockentry set totalstock=totalstock - ? where productname=? and batchno=?", cnt)
+                    cmd.Parameters.AddWithValue("?", Val(reader(0)))
+                    cmd.Parameters.AddWithValue("?", reader(1) & "")
+                    cmd.Parameters.AddWithValue("?", reader(2) & "")
+                    cmd.ExecuteNonQuery()
+                End While
+                reader.Close()
                 ' OleDb binds "?" placeholders by position, not by name, so the AddWithValue calls
                 ' below must stay in exactly the column order of this statement. The last one
                 ' fills the WHERE entryno.
@@ -144,19 +157,6 @@ Partial Public Class salegrennvegreturn
                     reader.Close()
                     ' The quantity from cell 4 goes into the SQL through Val, which always yields
                     ' a number, so the text cannot alter the statement.
-                    cmd = New OleDbCommand("update stockentry set totalstock=totalstock -" & Val(DataGridView1.Rows(z).Cells(4).Value) & " where productname=? and batchno=?", cnt)
-                    cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(z).Cells(0).Value))
-                    cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(z).Cells(1).Value))
-                    cmd.ExecuteNonQuery()
-                End If
-                reader.Close()
-
-                cmd = New OleDbCommand("select * from stockentry where productname=? and batchno=?", cnt)
-                cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(z).Cells(0).Value))
-                cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(z).Cells(1).Value))
-                reader = cmd.ExecuteReader
-                If reader.HasRows = True Then
-                    reader.Close()
                     cmd = New OleDbCommand("update stockentry set totalstock=totalstock +" & Val(DataGridView1.Rows(z).Cells(4).Value) & " where productname=? and batchno=?", cnt)
                     cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(z).Cells(0).Value))
                     cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(z).Cells(1).Value))

@@ -349,14 +349,14 @@ Public Class stockstatment
 
             Loop
             reader.Close()
-            ' In Qty is opening plus the S, D and P quantities: 5 + 10 + 0 + 20 = 35.
-            DataGridView1registrationrpt.Rows(no1).Cells(10).Value = Val(Val(DataGridView1registrationrpt.Rows(no1).Cells(27).Value) + Val(DataGridView1registrationrpt.Rows(no1).Cells(18).Value) + Val(DataGridView1registrationrpt.Rows(no1).Cells(20).Value) + Val(DataGridView1registrationrpt.Rows(no1).Cells(22).Value))
+            ' In Qty is opening plus the P and C quantities: 5 + 20 + 3 = 28.
+            DataGridView1registrationrpt.Rows(no1).Cells(10).Value = Val(Val(DataGridView1registrationrpt.Rows(no1).Cells(27).Value) + Val(DataGridView1registrationrpt.Rows(no1).Cells(22).Value) + Val(DataGridView1registrationrpt.Rows(no1).Cells(24).Value))
 
-            ' In Free is the S, D and P free quantities added together.
-            DataGridView1registrationrpt.Rows(no1).Cells(11).Value = Val(Val(DataGridView1registrationrpt.Rows(no1).Cells(19).Value) + Val(DataGridView1registrationrpt.Rows(no1).Cells(21).Value) + Val(DataGridView1registrationrpt.Rows(no1).Cells(23).Value))
-            ' total.S is P qty + C qty + P free + C free, e.g. 20 + 3 + 2 + 1 = 26. The Out Qty
+            ' In Free is the P and C free quantities added together.
+            DataGridView1registrationrpt.Rows(no1).Cells(11).Value = Val(Val(DataGridView1registrationrpt.Rows(no1).Cells(23).Value) + Val(DataGridView1registrationrpt.Rows(no1).Cells(25).Value))
+            ' total.S is S qty + D qty + S free + D free, e.g. 20 + 3 + 2 + 1 = 26. The Out Qty
             ' text in cell 13 is split from this value.
-            DataGridView1registrationrpt.Rows(no1).Cells(28).Value = Val(Val(DataGridView1registrationrpt.Rows(no1).Cells(22).Value) + Val(DataGridView1registrationrpt.Rows(no1).Cells(24).Value)) + Val(Val(DataGridView1registrationrpt.Rows(no1).Cells(23).Value) + Val(DataGridView1registrationrpt.Rows(no1).Cells(25).Value))
+            DataGridView1registrationrpt.Rows(no1).Cells(28).Value = Val(Val(DataGridView1registrationrpt.Rows(no1).Cells(18).Value) + Val(DataGridView1registrationrpt.Rows(no1).Cells(20).Value)) + Val(Val(DataGridView1registrationrpt.Rows(no1).Cells(19).Value) + Val(DataGridView1registrationrpt.Rows(no1).Cells(21).Value))
             Try
                 str2 = ""
 

@@ -80,7 +80,8 @@ Public Class StockSlipTests
     End Sub
 
     ' Stock Statement, as it opens: a purchase of 5 ketchup at 80 and a retail sale of 2 at 110
-    ' come into its purchase and sale quantities and its in and out values.
+    ' come into its purchase and sale quantities, its in and out values, and its in (5), out (2)
+    ' and stock (3) quantities.
     <Fact>
     Public Sub StockStatementShowsThePurchaseAndTheSale()
         LogIn("ACCOUNTS")
@@ -103,6 +104,7 @@ Public Class StockSlipTests
         fs.stockstatment.Button7.PerformClick()
         Dim r = fs.stockstatment.DataGridView1registrationrpt.Rows(0)
         Assert.Equal("TOMATO KETCHUP P.Q 5 S.Q 2 in 400 out 220", r.Cells(0).Value & " P.Q " & r.Cells(22).Value & " S.Q " & r.Cells(18).Value & " in " & r.Cells(12).Value & " out " & r.Cells(15).Value)
+        Assert.Equal("in 5 out 2 - 0 stock 3 - 0", "in " & r.Cells(10).Value & " out " & r.Cells(13).Value & " stock " & r.Cells(16).Value)
     End Sub
 
     ' Vegetable quotation "Q-1", sale return "CN-1" (dated today, saved with no date warning) and a

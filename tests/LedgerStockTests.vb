@@ -1,0 +1,168 @@
+Imports System.Reflection
+Imports Xunit
+
+' Issue 40, items 6-11 (and issue 42's quotation Delete): bills opened from the party ledger, the
+' quotation's bill list, Save and Print and Delete, the POS print, the vegetable return's update
+' and Item Edit/Delete, each through the screen its menu opens, on a data file set up by the setup
+' screen with a company, a financial year, an account and two products in stock put in as test data.
+Public Class LedgerStockTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST SHOP', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+        data.Sql("insert into accountnameentry values (1, 'PARTY-SUNDRY DEB', 'RAM TRADERS', 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        For Each p In {"1, 'TOMATO KETCHUP', '890100001'", "2, 'MANGO PICKLE', '890100002'"}
+            data.Sql("insert into productname (serialno, productname, barcodeno, groupname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (" & p & ", 'GENERAL', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', 1, 0, '0', 0, 0, 110, 0, 0)")
+            data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values (" & p.Split(","c)(1) & ", " & p.Split(","c)(0) & ", 'B1', '2027-03-10 00:00:00', 10, 0, 120, 110, 100, 80, '0', 0, '0', 10, 800, 'B1', 110, 80, 80)")
+        Next
+        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        c.Focus()
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' Types each "control=value" pair's value (when one is given) and presses Enter there.
+    Private Shared Sub Enter(f As Form, ParamArray steps As String())
+        For Each s In steps
+            Dim p = s.Split("="c)
+            Dim c = f.Controls.Find(p(0), True)(0)
+            If p.Length > 1 Then c.Text = p(1)
+            Key(c, Keys.Enter)
+        Next
+    End Sub
+
+    Private Function Stock() As Object
+        Return data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'")
+    End Function
+
+    ' A wholesale bill of 2 (246) and a flex bill of 3 (370) for RAM TRADERS, listed by the party's
+    ' ledger (Account Update & Delete, F5, Show), each open on Enter with their own header and line.
+    <Fact>
+    Public Sub BillsOpenFromThePartyLedger()
+        LogIn("VEG_WORK")
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.accountwork.linksalewho, {New LinkLabelLinkClickedEventArgs(fs.accountwork.linksalewho.Links(0))})
+        Dim w = fs.saleentrywho
+        w.txtname.Text = "RAM TRADERS"
+        w.cmbinvmode.Text = "CREDIT"
+        Enter(w, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=2")
+        w.Button1.PerformClick()
+        w.Close()
+        fs.accountwork.EntryToolStripMenuItem8.PerformClick()
+        Dim x = fs.saleflexentry
+        x.txtname.Text = "RAM TRADERS"
+        x.cmbinvmode.Text = "CREDIT"
+        x.txtproductname.Text = "MANGO PICKLE"
+        Enter(x, "txtheight=1", "txtwight=1", "txtsalerate=110", "txtqty=3")
+        x.Button1.PerformClick()
+        x.Close()
+        fs.greenvegetablework.UpdateDeleteToolStripMenuItem.PerformClick()
+        Dim u = fs.ladzerenteryupdate.DataGridView1
+        u.CurrentCell = u.Rows.Cast(Of DataGridViewRow).First(Function(r) "" & r.Cells(1).Value = "RAM TRADERS").Cells(1)
+        Key(u, Keys.F5)
+        Dim l = fs.ladgeraccountsingle
+        l.datefromsale.Value = Date.Today.AddDays(-1)
+        l.datetosale.Value = Date.Today.AddDays(1)
+        l.Button2.PerformClick()
+        For Each t In {"SALE-W", "SALE-F"}
+            l.DataGridView1.CurrentCell = l.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) "" & r.Cells(1).Value = t).Cells(0)
+            Key(l.DataGridView1, Keys.Enter)
+        Next
+        w = fs.saleentrywho
+        x = fs.saleflexentry
+        Assert.Equal("1 246 TOMATO KETCHUP 2", w.txtentryno.Text & " " & w.txtnetamt.Text & " " & w.DataGridView1.Rows(0).Cells(0).Value & " " & w.DataGridView1.Rows(0).Cells(4).Value)
+        Assert.Equal("1 1 370 MANGO PICKLE 3", x.txtentryno.Text & " " & x.txtinvno.Text & " " & x.txtnetamt.Text & " " & x.DataGridView1itemsale.Rows(0).Cells(0).Value & " " & x.DataGridView1itemsale.Rows(0).Cells(4).Value)
+        Assert.DoesNotContain("There is no row at position 0.", data.Messages)
+    End Sub
+
+    ' Quotation: one of 2 saved, one of 3 saved by Save and Print with the print-option screen open
+    ' (as a wholesale bill's print leaves it), which prints straight away on a default printer;
+    ' reopened, its bill list holds both, and Delete on the first loaded leaves the second.
+    <Fact>
+    Public Sub QuotationsAreListedAndDeleted()
+        LogIn("ACCOUNTS")
+        fs.accountwork.QuotationToolStripMenuItem.PerformClick()
+        Dim f = fs.posquotationentry
+        For Each q In {2, 3}
+            Enter(f, "cmbproductname=TOMATO KETCHUP", "txtqty=" & q)
+            If q = 2 Then f.Button6.PerformClick() Else fs.printoptionpos.Show() : f.Button3.PerformClick()
+        Next
+        f.Close()
+        fs.accountwork.QuotationToolStripMenuItem.PerformClick()
+        f = fs.posquotationentry
+        Assert.Equal({1.0, 2.0}, f.txtinvno.Items.Cast(Of Object).Select(Function(o) CDbl(o)).ToArray())
+        f.txtinvno.SelectedIndex = 0
+        f.Button4.PerformClick()
+        Assert.Equal("2 330", data.Sql("select group_concat(cast(invno as int) || ' ' || cast(salebillamt as int), ' ') from saleposdetailsqtn"))
+        Assert.Equal("2 3", data.Sql("select group_concat(cast(invno as int) || ' ' || cast(qty as int), ' ') from saleposqnt"))
+    End Sub
+
+    ' Pos Retail Bill: a printed bill of 2 puts no control name into the print rows.
+    <Fact>
+    Public Sub PosPrintHasNoControlName()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem17.PerformClick()
+        Enter(fs.salebillprint, "cmbproductname=TOMATO KETCHUP", "txtqty=2")
+        fs.salebillprint.Button3.PerformClick()
+        Assert.Equal("TOMATO KETCHUP ", data.Sql("select r17 || ' ' || r13 from reporta"))
+    End Sub
+
+    ' Vegetable sale return of 1, opened from the return list and updated to 3: stock rises by 2.
+    <Fact>
+    Public Sub VegetableReturnUpdateAppliesTheNewQuantity()
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.SaleReturnCnToolStripMenuItem.PerformClick()
+        Dim f = fs.salegrennvegreturn
+        f.txtinvnoparty.Text = "71"
+        f.txtname.Text = "RAM TRADERS"
+        f.txtproductname.Text = "TOMATO KETCHUP"
+        f.txtcode.Text = "B1"
+        f.txtcarry.Text = "PCS"
+        f.txtqty.Text = "1"
+        f.txtsalerate.Text = "100"
+        f.Button1.PerformClick()
+        f.Button5.PerformClick()
+        f.Close()
+        Assert.Equal(11.0, Stock())
+        fs.greenvegetablework.SaleReturnCnEditToolStripMenuItem.PerformClick()
+        Key(fs.saleupdatevegetablereturn.DataGridView1registrationrpt, Keys.Enter)
+        fs.salegrennvegreturn.DataGridView1.Rows(0).Cells(4).Value = 3
+        fs.salegrennvegreturn.txtnameedit.Text = "RAM"
+        fs.salegrennvegreturn.Button4.PerformClick()
+        Assert.Equal(13.0, Stock())
+        Assert.Equal(3.0, data.Sql("select qty from salegreenvegdetailsreturn"))
+    End Sub
+
+    ' Item Edit/Delete (Master Creation > Entry): with its blank last row clicked (its current cell
+    ' then on the grid's new row), Show with an empty search lists both items.
+    <Fact>
+    Public Sub ItemEditDeleteListsEveryItem()
+        LogIn("ACCOUNTS")
+        fs.accountwork.EntryToolStripMenuItem10.PerformClick()
+        Dim f = Application.OpenForms.OfType(Of tortanix.stockreportshort)().First(Function(o) o.Visible)
+        Dim g = f.DataGridView1productlist
+        g.CurrentCell = g.Rows(g.NewRowIndex).Cells(0)
+        f.Button2.PerformClick()
+        Assert.Equal({"MANGO PICKLE", "TOMATO KETCHUP"}, g.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).OrderBy(Function(s) s).ToArray())
+    End Sub
+End Class
