@@ -113,6 +113,10 @@ Partial Public Class gstr1hospital
         lblsofwaretype.Text = lblsofwaretype.Text
     End Sub
 
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.Close()
+    End Sub
+
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ''''''''''''''''''EMAIL ID'''''''''''''''''''''
         lblemailid.Text = ""

@@ -194,6 +194,21 @@ Partial Public Class labreportingquick
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' Deletes the report shown, header and results, by its report number, as testreportquicknew's
+    ''' Button4 does.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        cmd = New OleDbCommand("delete from newtestdonereport where reportregno=?", cnt)
+        cmd.Parameters.AddWithValue("?", cmbtestregnumber.Text)
+        cmd.ExecuteNonQuery()
+        cmd = New OleDbCommand("delete from newtestdonedetail where testdonreg=?", cnt)
+        cmd.Parameters.AddWithValue("?", cmbtestregnumber.Text)
+        cmd.ExecuteNonQuery()
+        DataGridView1result.Rows.Clear()
+        MsgBox("<--- Success Delete --->")
+    End Sub
+
     Private Sub cmbtestregnumber_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbtestregnumber.SelectedIndexChanged
         If CheckBox1.Checked = True Then
             Button5.Hide()

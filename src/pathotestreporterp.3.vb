@@ -202,4 +202,7 @@ Partial Public Class pathotestreporterp
 
     End Sub
 
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
 End Class

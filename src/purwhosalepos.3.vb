@@ -691,4 +691,81 @@ Partial Public Class purwhosalepos
 
     End Sub
 
+    ''' <summary>
+    ''' Deletes the purchase bill opened for delete, as salewhosalepos's Delete deletes a sale bill:
+    ''' its quantity plus free quantity is taken back out of stock before its rows are deleted.
+    ''' </summary>
+    Private Sub btndel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndel.Click
+        cmd = New OleDbCommand("select entrytype from purchaseentry where entryno=?", cnt)
+        cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
+        reader = cmd.ExecuteReader()
+        While reader.Read
+            If reader(0) = "Cancel" Then
+                MsgBox("Sorry Bill Cancel So No Any Action ")
+                Exit Sub
+            End If
+        End While
+        reader.Close()
+        cmd = New OleDbCommand("select * from accountnameentry where accname=?", cnt)
+        cmd.Parameters.AddWithValue("?", txtname.Text)
+        reader = cmd.ExecuteReader()
+        If reader.HasRows Then
+        Else
+            MsgBox("<-- Please Select Correct Account Name -->")
+            txtname.Select()
+            Exit Sub
+        End If
+        Try
+            cmd = New OleDbCommand("select purdelmed from userlock where username=?", cnt)
+            cmd.Parameters.AddWithValue("?", accountwork.txtusername.Text)
+            reader = cmd.ExecuteReader()
+            While reader.Read
+                If reader(0) = 0 Then
+                    If MsgBox("DO YOU WANT TO BILL DELETE : " & txtentryno.Text & " ", MsgBoxStyle.Information Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                        Call realtimepartydues()
+                        Try
+                            reader.Close()
+                            cmd = New OleDbCommand("select saleqty,salefree,productname,batchno from purchaseentrydetail where entryno=?", cnt)
+                            cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
+                            reader = cmd.ExecuteReader()
+                            While reader.Read
+                                cmd = New OleDbCommand("update stockentry set totalstock=totalstock-? where productname=? and batchno=?", cnt)
+                                cmd.Parameters.AddWithValue("?", Val(reader(0)) + Val(reader(1)))
+                                cmd.Parameters.AddWithValue("?", Convert.ToString(reader(2)))
+                                cmd.Parameters.AddWithValue("?", Convert.ToString(reader(3)))
+                                cmd.ExecuteNonQuery()
+                            End While
+                            reader.Close()
+                            cmd = New OleDbCommand("insert into userwork values('POS-PUR','DELETE',?,?,?,?,?,?,?,?)", cnt)
+                            cmd.Parameters.AddWithValue("?", txtentryno.Text)
+                            cmd.Parameters.AddWithValue("?", DateTimePicker3entry.Text)
+                            cmd.Parameters.AddWithValue("?", txtentryno.Text)
+                            cmd.Parameters.AddWithValue("?", txtname.Text)
+                            cmd.Parameters.AddWithValue("?", Val(txtnetamt.Text))
+                            cmd.Parameters.AddWithValue("?", accountwork.lblusername.Text)
+                            cmd.Parameters.AddWithValue("?", accountwork.lbltime.Text)
+                            cmd.Parameters.AddWithValue("?", accountwork.DATETIMEPIKER1today.Text)
+                            cmd.ExecuteNonQuery()
+                            cmd = New OleDbCommand("delete from purchaseentry where entryno=?", cnt)
+                            cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
+                            cmd.ExecuteNonQuery()
+                            cmd = New OleDbCommand("delete from purchaseentrydetail where entryno=?", cnt)
+                            cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
+                            cmd.ExecuteNonQuery()
+                        Catch ex As Exception
+                            MsgBox(ex.Message)
+                        End Try
+                    End If
+                Else
+                    MsgBox("< Sorry Bill Delete Lock,Please Open Admin -->")
+                    Exit Sub
+                End If
+                reader.Close()
+                Me.Close()
+                Exit While
+            End While
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
 End Class

@@ -641,4 +641,26 @@ Partial Public Class receiptentrypathoerp
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' Delete removes the receipt opened from the IPD screen and its service line, by its entry
+    ''' number, as moneyreceipt's Delete removes a receipt.
+    ''' </summary>
+    Private Sub btndelete_Click(sender As Object, e As EventArgs) Handles btndelete.Click
+        If MsgBox("DO YOU WANT TO DELETE", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Try
+                cmd = New OleDbCommand("delete from moneyreceiptamt where recno=?", cnt)
+                cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
+                cmd.ExecuteNonQuery()
+                cmd = New OleDbCommand("delete from receipttype where entryno=?", cnt)
+                cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
+                cmd.ExecuteNonQuery()
+                btnupdate.Hide()
+                btndelete.Hide()
+                btnok.Show()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+        End If
+    End Sub
 End Class

@@ -186,4 +186,38 @@ Partial Public Class registration
         End If
         patientinfosearch()
     End Sub
+
+    ''' <summary>
+    ''' Today Registation lists the day's registrations in the Delete tab, as registrationoldnouse's
+    ''' Button16 does.
+    ''' </summary>
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+        Me.DataGridView1registrationrpt.Rows.Clear()
+        cmd = New OleDbCommand("select regdate,regid,namepatient,regbillno,mob1 from registration where regdate between ? and ?", cnt)
+        cmd.Parameters.Add("?", OleDbType.Date).Value = homepage.DATETIMEPIKER1today.Value.Date
+        cmd.Parameters.Add("?", OleDbType.Date).Value = homepage.DATETIMEPIKER1today.Value.Date
+        reader = cmd.ExecuteReader()
+        While reader.Read()
+            DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4))
+        End While
+        reader.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Delete removes the registration chosen in the Delete tab's list (Reg No and Reg Bill No), as
+    ''' registrationentryeye's Delete does, and takes it off the list.
+    ''' </summary>
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        If MsgBox("S U C C E S S - D E L E T E", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Try
+                cmd = New OleDbCommand("delete from registration where regid=? and regbillno=?", cnt)
+                cmd.Parameters.AddWithValue("?", Val(DataGridView1registrationrpt.CurrentRow.Cells(1).Value))
+                cmd.Parameters.AddWithValue("?", Val(DataGridView1registrationrpt.CurrentRow.Cells(3).Value))
+                cmd.ExecuteNonQuery()
+                DataGridView1registrationrpt.Rows.Remove(DataGridView1registrationrpt.CurrentRow)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+        End If
+    End Sub
 End Class

@@ -254,6 +254,14 @@ Partial Public Class stockreportretail
     Private Sub Button8_KeyDown(sender As Object, e As KeyEventArgs) Handles Button8.KeyDown
 
     End Sub
+
+    ''' <summary>
+    ''' Update Product opens the product editor in update mode on the chosen item, as F4 on the item
+    ''' list does.
+    ''' </summary>
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        DataGridView1_KeyDown(DataGridView1itemlist, New KeyEventArgs(Keys.F4))
+    End Sub
     ''' <summary>
     ''' With the loose-quantity box ticked, shows the selected product's stock total and its split
     ''' into full packs and loose units.

@@ -126,6 +126,10 @@ Partial Public Class stockstatmentmain2023
         Me.Close()
     End Sub
 
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        Me.Close()
+    End Sub
+
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Only an exact "N" or "n" prints the full list. Any other text, including empty, prints
         ' the manufacturer-filtered grid DataGridView1.

@@ -67,4 +67,103 @@ Partial Public Class userpaymentreport2
             DataGridView2user.Hide()
         End If
     End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        dailyreportall()
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim ExcelApp As New Microsoft.Office.Interop.Excel.ApplicationClass
+        Dim ExcelBook As Microsoft.Office.Interop.Excel._Workbook = ExcelApp.Workbooks.Add
+        Dim ExcelSheet As Microsoft.Office.Interop.Excel._Worksheet = Nothing
+
+        Try
+            ExcelSheet = ExcelBook.ActiveSheet()
+            ExcelSheet.Name = "ExportedFromDatGrid"
+
+            Dim Startrow As Integer = 1
+            Dim startcol As Integer = 1
+            Dim ctrl_row As Integer = 0
+            Dim ctrl_col As Integer = 0
+
+            ' If any cell in the first grid row has an orange back colour, only orange columns are
+            ' exported. Otherwise all columns are exported.
+            For ctrl_col = 0 To DataGridView1all.Columns.Count - 1
+                If DataGridView1all.Rows(0).Cells(ctrl_col).Style.BackColor = Color.Orange Then
+                    ctrl_row = 1
+
+                End If
+
+            Next
+
+            For ctrl_col = 0 To DataGridView1all.Columns.Count - 1
+                If DataGridView1all.Rows(0).Cells(ctrl_col).Style.BackColor = Color.Orange Then
+                    If Startrow = 1 Then
+                        ExcelSheet.Cells(Startrow, startcol) = DataGridView1all.Columns(ctrl_col).HeaderText
+                    End If
+                    startcol = startcol + 1
+                End If
+
+                If ctrl_row = 0 Then
+                    If Startrow = 1 Then
+                        ExcelSheet.Cells(Startrow, startcol) = DataGridView1all.Columns(ctrl_col).HeaderText
+                    End If
+                    startcol = startcol + 1
+
+                End If
+
+
+            Next
+            startcol = 1
+            Startrow = Startrow + 1
+
+            For row As Integer = 0 To DataGridView1all.Rows.Count - 1
+                For col As Integer = 0 To DataGridView1all.Columns.Count - 1
+                    If DataGridView1all.Rows(0).Cells(col).Style.BackColor = Color.Orange Then
+                        If DataGridView1all.Rows(row).Cells(col).Value <> Nothing Then
+                            ExcelSheet.Cells(Startrow, startcol) = DataGridView1all.Rows(row).Cells(col).Value.ToString
+                            startcol = startcol + 1
+
+                        Else
+                            ExcelSheet.Cells(Startrow, startcol) = "0.00"
+                            startcol = startcol + 1
+
+                        End If
+                    End If
+
+                    If ctrl_row = 0 Then
+                        If DataGridView1all.Rows(row).Cells(col).Value <> Nothing Then
+                            ExcelSheet.Cells(Startrow, startcol) = DataGridView1all.Rows(row).Cells(col).Value.ToString
+                            startcol = startcol + 1
+
+                        Else
+                            ExcelSheet.Cells(Startrow, startcol) = "0.00"
+                            startcol = startcol + 1
+
+                        End If
+                    End If
+
+                Next
+                startcol = 1
+                Startrow = Startrow + 1
+            Next
+
+
+            ExcelBook.SaveAs(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\USER_PAYMENT_REPORT.xlsx")
+
+            MessageBox.Show("Export Successfull-> USER PAYMENT REPORT")
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        Finally
+            ExcelApp.Quit()
+            ExcelBook = Nothing
+            ExcelApp = Nothing
+        End Try
+
+    End Sub
 End Class

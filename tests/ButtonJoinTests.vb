@@ -1,0 +1,79 @@
+Imports System.Reflection
+Imports Xunit
+
+' Buttons joined to the work their captions name (issue 42, buttons on other screens), each on the
+' screen its dashboard opens, on a data file set up by the setup screen.
+Public Class ButtonJoinTests
+    Implements IDisposable
+
+    Private ReadOnly data As New ProgramData(runSetup:=True)
+    Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+    Private ReadOnly today As String = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+
+    Public Sub New()
+        data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST CLINIC', 'ADDRESS 1', 'ADDRESS 2')")
+        data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
+        data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
+        data.Sql("insert into userlock (username, saledelmed, purdelmed) values ('Admin', 0, 0)")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        data.Dispose()
+    End Sub
+
+    Private Sub LogIn(type As String)
+        data.Sql("update login set type='" & type & "'")
+        data.Answer = DialogResult.No
+        fs.login.Show()
+        fs.login.txtuserid.Text = "Admin"
+        fs.login.Txtpassword.Text = "Admin"
+        fs.login.btnform1ok.PerformClick()
+        data.Answer = DialogResult.Yes
+    End Sub
+
+    Private Shared Sub Key(c As Control, k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' Quick lab reports 2 and 1, each picked first in its screen's report list, are deleted from
+    ' the two quick report screens, 2 leaving 1; of purchase bills 1 (3 pcs) and 2 (4 pcs), 2 is deleted from the purchase
+    ' list and its 4 taken out of stock; the Back buttons close their screens.
+    <Fact>
+    Public Sub JoinedDeletesRemoveTheShownReportAndBill()
+        For Each n In {1, 2}
+            data.Sql("insert into newtestdonereport (reportregno, customerid, datereport, doctorname, patientname, address1, age, sex, testname) values (" & n & ", " & n & ", '" & today & "', 'SELF', 'PATIENT " & n & "', 'CBC', '30', 'MALE', 'CBC')")
+            data.Sql("insert into newtestdonedetail values ('HB', '12-16', '13', '" & n & "', '1', '" & n & "', '16', '12', 'g/dl', '1', 'HB', '', 'PATIENT " & n & "', 'testreport')")
+            data.Sql("insert into purchaseentry (entryno, invno, invseries, invdate, invtime, accountname, address1, address2, mobileno, drname, invnotes, totalamt, totaldis, totaltax, adjamt, frieghtamt, cashdisper, cashdisamt, roundedamt, netamt, invmode, entrytype) values (" & n & ", 'P" & n & "', '', '" & today & "', '10:00', 'RAM TRADERS', '', '', '', '', '', 100, 0, 0, 0, 0, 0, 0, 0, 100, 'CASH', 'PUR')")
+            data.Sql("insert into purchaseentrydetail (ascno, productname, batchno, saleqty, salefree, entryno) values (1, 'TOMATO KETCHUP', 'B1', " & n + 2 & ", 0, " & n & ")")
+        Next
+        data.Sql("insert into accountnameentry values (1, 'PARTY-SUNDRY CRE', 'RAM TRADERS', 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        data.Sql("insert into stockentry (productname, batchno, totalstock) values ('TOMATO KETCHUP', 'B1', 17)")
+        data.Sql("update companyinfo set [" & data.ColumnName("companyinfo", 4) & "]='" & Date.Today.AddYears(1).ToString("dd-MM-yyyy") & "'")
+        LogIn("PATHO")
+        fs.pathodashboard.CkToolStripMenuItem.PerformClick()
+        fs.lanviniapathoerp.Button10.PerformClick()
+        fs.labreportingquickerpnew.CheckBox1.Checked = True
+        fs.labreportingquickerpnew.cmbtestregnumber.SelectedIndex = 0
+        fs.labreportingquickerpnew.Button4.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from newtestdonereport"))
+        Assert.Equal("1", data.Sql("select testdonreg from newtestdonedetail"))
+        fs.lanviniapathoerp.Button5.PerformClick()
+        fs.labreportingquick.CheckBox1.Checked = True
+        fs.labreportingquick.cmbtestregnumber.SelectedIndex = 0
+        fs.labreportingquick.Button4.PerformClick()
+        Assert.Equal(0L, data.Sql("select count(*) from newtestdonereport") + data.Sql("select count(*) from newtestdonedetail"))
+        fs.lanviniapathoerp.ErrorCheckToolStripMenuItem.PerformClick()
+        fs.pathotestreporterp.Button2.PerformClick()
+        Assert.False(fs.pathotestreporterp.Visible)
+
+        LogIn("ACCOUNTS")
+        fs.accountwork.PurchaseToolStripMenuItem1.PerformClick()
+        Key(fs.pointofpurchaseupdate.DataGridView1registrationrpt, Keys.Delete)
+        fs.purwhosalepos.btndel.PerformClick()
+        Assert.Equal("1.0/1.0", data.Sql("select group_concat(entryno) from purchaseentry") & "/" & data.Sql("select group_concat(entryno) from purchaseentrydetail"))
+        Assert.Equal(13.0, data.Sql("select totalstock from stockentry"))
+        fs.accountwork.StockStatmentToolStripMenuItem1.PerformClick()
+        fs.stockstatmentmain2023.Button9.PerformClick()
+        Assert.False(fs.stockstatmentmain2023.Visible)
+    End Sub
+End Class
