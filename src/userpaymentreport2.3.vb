@@ -110,7 +110,7 @@ Partial Public Class userpaymentreport2
             ' consultant; rows with no match keep their own values.
             For j As Integer = 0 To DataGridView1all.Rows.Count - 1
                 cmd = New OleDbCommand("select namepatient,consltant from registration where regid=?", cnt)
-                cmd.Parameters.AddWithValue("?", Val(datagrideview1.Rows(j).Cells(10).Value))
+                cmd.Parameters.AddWithValue("?", Val(DataGridView1all.Rows(j).Cells(10).Value))
                 reader = cmd.ExecuteReader
                 Do While reader.Read
                     DataGridView1all.Rows(j).Cells(3).Value = reader(0)
@@ -142,11 +142,11 @@ Partial Public Class userpaymentreport2
 
             DataGridView1all.Columns(0).DefaultCellStyle.Format = "dd/MM/yyyy"
             For i As Integer = 0 To DataGridView1all.Rows.Count - 1
-                textdate = datagrideview1.Rows(i).Cells(0).Value
+                textdate = DataGridView1all.Rows(i).Cells(0).Value
                 Dim datefrm As Date = Date.Parse(textdate)
                 DataGridView1all.Rows(i).Cells(0).Value = datefrm
             Next
-            DataGridView1all.Sort(Me.Column1, System.ComponentModel.ListSortDirection.Ascending)
+            DataGridView1all.Sort(Me.DataGridViewTextBoxColumn9, System.ComponentModel.ListSortDirection.Ascending)
             ' This is added after the sort so the total row stays at the bottom. cashsampleamt is
             ' never changed in this method, so it always adds 0.
             DataGridView1all.Rows.Add("", "", "", "Total Amount :", CDec(CDec(cashsampleamt) + CDec(recamt) + CDec(opdamt)), vocamt)
@@ -213,12 +213,13 @@ Partial Public Class userpaymentreport2
                 reader.Close()
             Next
             DataGridView1all.Columns(0).DefaultCellStyle.Format = "dd/MM/yyyy"
-            For i As Integer = 0 To DataGridView1all.Rows.Count - 1
+            ' The last row is the total row added above, which has no date to read.
+            For i As Integer = 0 To DataGridView1all.Rows.Count - 2
                 textdate = DataGridView1all.Rows(i).Cells(0).Value
                 Dim datefrmm As Date = Date.Parse(textdate)
                 DataGridView1all.Rows(i).Cells(0).Value = datefrmm
             Next
-            DataGridView1all.Sort(Me.Column1, System.ComponentModel.ListSortDirection.Ascending)
+            DataGridView1all.Sort(Me.DataGridViewTextBoxColumn9, System.ComponentModel.ListSortDirection.Ascending)
             DataGridView1all.Rows.Add(" ", "", "", "Total Amount :", cashsampleamt, vocamt)
 
             ' txtopdamt shows the registration fee total and txtreceiptamt the money-receipt
@@ -240,7 +241,7 @@ Partial Public Class userpaymentreport2
             ' amounts are marked red. For example, paid 500 against tests 300 + 150 = 450 turns
             ' red.
             For i As Integer = 0 To DataGridView1all.Rows.Count - 1
-                If datagrideview1.Rows(i).Cells(2).Value = "SAMPLE_RECEIPT" Then
+                If DataGridView1all.Rows(i).Cells(2).Value = "SAMPLE_RECEIPT" Then
                     cmd = New OleDbCommand("select sum(receivetestamt) from sampledetails where idno=?", cnt)
                     cmd.Parameters.AddWithValue("?", Val(DataGridView1all.Rows(i).Cells(1).Value))
                     reader = cmd.ExecuteReader

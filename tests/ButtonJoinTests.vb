@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Reflection
 Imports Xunit
 
@@ -36,8 +37,8 @@ Public Class ButtonJoinTests
     End Sub
 
     ' Quick lab reports 2 and 1, each picked first in its screen's report list, are deleted from
-    ' the two quick report screens, 2 leaving 1; of purchase bills 1 (3 pcs) and 2 (4 pcs), 2 is deleted from the purchase
-    ' list and its 4 taken out of stock; the Back buttons close their screens.
+    ' the two quick report screens, 2 leaving 1; of purchase bills 1 (3 pcs) and 2 (4 pcs), 2, first
+    ' in the purchase list, is deleted and its 4 taken out of stock; the Back buttons close.
     <Fact>
     Public Sub JoinedDeletesRemoveTheShownReportAndBill()
         For Each n In {1, 2}
@@ -75,5 +76,52 @@ Public Class ButtonJoinTests
         fs.accountwork.StockStatmentToolStripMenuItem1.PerformClick()
         fs.stockstatmentmain2023.Button9.PerformClick()
         Assert.False(fs.stockstatmentmain2023.Visible)
+    End Sub
+
+    ' Show lists today's patients 1 and 2 in the user collection report, Excel writes it out and
+    ' Back closes it; of the two, listed by the registration screen's Today Registation, 2 is
+    ' deleted; Update Product opens the chosen stock item in the product editor.
+    <Fact>
+    Public Sub JoinedButtonsListExportDeleteAndOpen()
+        For Each n In {1, 2}
+            data.Sql("insert into registration (regdate, regid, namepatient, regbillno, mob1, paidfee, cashreceive, otherreceive, remarks, consltant, username, entrytime, patientno, refby) values ('" & today & "', " & n & ", 'PATIENT " & n & "', " & n & ", '98765', 100, 100, 0, '', 'DR MEHTA', 'Admin', '10:00', " & n & ", 'SELF')")
+            data.Sql("insert into productname (serialno, groupname, productname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, barcodeno, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (" & n & ", 'GENERAL', '" & {"MANGO JAM", "TOMATO KETCHUP"}(n - 1) & "', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', '89010000" & n & "', 1, 0, '0', 0, 0, 110, 0, 0)")
+        Next
+        Dim xf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "USER_PAYMENT_REPORT.xlsx")
+        Directory.CreateDirectory(Path.GetDirectoryName(xf))
+        If File.Exists(xf) Then File.Delete(xf)
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.DailyCollectionAndExpenseToolStripMenuItem.PerformClick()
+        fs.dailycollection.Button12.PerformClick()
+        Dim u = fs.userpaymentreport2
+        u.datetimepicker1estbooking.Value = Date.Today
+        u.DateTimePicker1.Value = Date.Today
+        u.Button2.PerformClick()
+        Assert.Equal({"PATIENT 1", "PATIENT 2"}, u.DataGridView1all.Rows.Cast(Of DataGridViewRow).Where(Function(x) "" & x.Cells(2).Value = "REG_RECEIPT").Select(Function(x) "" & x.Cells(3).Value))
+        Assert.Equal("200", u.txttotalamt.Text)
+        u.Button4.PerformClick()
+        Assert.True(File.Exists(xf))
+        u.Button3.PerformClick()
+        Assert.False(u.Visible)
+
+        fs.homepage.NewToolStripMenuItem10.PerformClick()
+        Dim r = fs.registration
+        r.TabControl1.SelectedTab = r.TabPage3
+        r.Button16.PerformClick()
+        Assert.Equal(2, r.DataGridView1registrationrpt.Rows.Count)
+        r.DataGridView1registrationrpt.CurrentCell = r.DataGridView1registrationrpt.Rows(1).Cells(0)
+        r.Button5.PerformClick()
+        Assert.Equal("PATIENT 1", data.Sql("select group_concat(namepatient) from registration"))
+        Assert.Equal(1, r.DataGridView1registrationrpt.Rows.Count)
+
+        fs.homepage.CurrentStockToolStripMenuItem.PerformClick()
+        Dim g = fs.stockreportretail.DataGridView1itemlist
+        g.CurrentCell = g.Rows(1).Cells(1)
+        fs.stockreportretail.Button8.PerformClick()
+        Assert.True(fs.productnameentry.Visible)
+        Assert.Equal("TOMATO KETCHUP", fs.productnameentry.txtproductnamedit.Text)
+        fs.homepage.Gstr1ToolStripMenuItem.PerformClick()
+        fs.gstr1hospital.Button3.PerformClick()
+        Assert.False(fs.gstr1hospital.Visible)
     End Sub
 End Class
