@@ -643,8 +643,8 @@ Partial Public Class receiptentrypathoerp
     End Sub
 
     ''' <summary>
-    ''' Delete removes the receipt opened from the IPD screen and its service line, by its entry
-    ''' number, as moneyreceipt's Delete removes a receipt.
+    ''' Delete removes the receipt loaded for update and its service line, by its entry number, as
+    ''' moneyreceipt's Delete removes a receipt.
     ''' </summary>
     Private Sub btndelete_Click(sender As Object, e As EventArgs) Handles btndelete.Click
         If MsgBox("DO YOU WANT TO DELETE", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
