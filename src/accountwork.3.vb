@@ -8,7 +8,7 @@ Partial Public Class accountwork
     ''' rows apart, so a temporary autonumber column sno is added, used to choose which copy to
     ''' keep, and then dropped.
     ''' </summary>
-    Private Sub ProductNameDbnullUpdateToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProductNameDbnullUpdateToolStripMenuItem1.Click
+    Private Sub ProductNameDbnullUpdateToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProductNameDbnullUpdateToolStripMenuItem1.Click, DeleteDublicateItemNameToolStripMenuItem.Click
         ' Null names become 0 first, so all of them fall into one group and only one such row
         ' survives. This statement is outside any Try, so an error here ends the handler before
         ' the cleanup starts.

@@ -81,4 +81,69 @@ Partial Public Class accountwork
         Me.AddOwnedForm(stockimportfrompur)
         stockimportfrompur.Show()
     End Sub
+
+    Private Sub DeletePurchaseItemDublicateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeletePurchaseItemDublicateToolStripMenuItem.Click
+        Me.AddOwnedForm(errorsetupmain)
+        errorsetupmain.Show()
+        errorsetupmain.Button4.PerformClick()
+    End Sub
+
+    Private Sub IfBillAmtAndHsnAmtNoMatchRetailToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IfBillAmtAndHsnAmtNoMatchRetailToolStripMenuItem.Click
+        Me.AddOwnedForm(errorsetupmain)
+        errorsetupmain.Show()
+        errorsetupmain.Button5.PerformClick()
+    End Sub
+
+    Private Sub ProductPackConvert1ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProductPackConvert1ToolStripMenuItem.Click
+        Me.AddOwnedForm(gsthsnproduct)
+        gsthsnproduct.Show()
+    End Sub
+
+    Private Sub ProductConvtStrip0To1ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProductConvtStrip0To1ToolStripMenuItem.Click
+        Me.AddOwnedForm(stockpurnetrateupdate)
+        stockpurnetrateupdate.Show()
+    End Sub
+
+    Private Sub VenderAccountToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles VenderAccountToolStripMenuItem.Click
+        Me.AddOwnedForm(ladzerentery)
+        ladzerentery.Show()
+        ladzerentery.cmbgroup.Text = "VENDER"
+    End Sub
+
+    Private Sub TakeJobToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TakeJobToolStripMenuItem.Click
+        Me.AddOwnedForm(newjobentry)
+        newjobentry.Show()
+    End Sub
+
+    Private Sub RetailBillGstAmtToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RetailBillGstAmtToolStripMenuItem.Click
+        Me.AddOwnedForm(saleentryretailerror)
+        saleentryretailerror.Show()
+    End Sub
+
+    Private Sub AllToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AllToolStripMenuItem.Click
+        Me.AddOwnedForm(veryficitionaccountandstock)
+        veryficitionaccountandstock.Show()
+    End Sub
+
+    Private Sub UpdateDeleteToolStripMenuItem12_Click(sender As Object, e As EventArgs) Handles UpdateDeleteToolStripMenuItem12.Click
+        Me.AddOwnedForm(salereport)
+        salereport.Show()
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem6_Click(sender As Object, e As EventArgs) Handles UpdateToolStripMenuItem6.Click
+        Me.AddOwnedForm(salereportwholsale)
+        salereportwholsale.Show()
+    End Sub
+
+    Private Sub OpeningStockImportByExcelToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpeningStockImportByExcelToolStripMenuItem.Click
+        Me.AddOwnedForm(stockimportfrompur)
+        stockimportfrompur.Show()
+        stockimportfrompur.ComboBox1.Text = "STOCKIN_OPP"
+    End Sub
+
+    Private Sub PurBillImportStockoutTransferToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PurBillImportStockoutTransferToolStripMenuItem.Click
+        Me.AddOwnedForm(stockimportfrompur)
+        stockimportfrompur.Show()
+        stockimportfrompur.ComboBox1.Text = "EVLAZO_2_EVLAZO STOCKOUT_2_PURBILL_IMPORT"
+    End Sub
 End Class
