@@ -247,7 +247,7 @@ Partial Public Class sampleentry
                 reader = cmd.ExecuteReader
 
                 While reader.Read()
-                    Me.DataGridView1username.Rows.Add("DEL", reader(0), reader(1), reader(2), reader(2), Me.txtidno.Text, Me.DATETIMEPIKER1testbooking.Text, Me.cmbpatient.Text, Me.cmbregno.Text, 0)
+                    Me.DataGridView1username.Rows.Add("DEL", reader(0), reader(1), reader(2), reader(2), Me.txtidno.Text, Me.DATETIMEPIKER1testbooking.Text, Me.cmbpatient.Text, Me.cmbregno.Text, 0, "No Any", 0, 0, 0, Me.txtregmaxbillno.Text)
                     Me.txttotalamt.Text = Val(Me.txttotalamt.Text) + reader(2)
                     Me.txtnetamt.Text = Val(Me.txtnetamt.Text) + reader(2)
                     Me.txtpaidamt.Text = Val(Me.txtpaidamt.Text) + reader(2)

@@ -18,7 +18,7 @@ Partial Public Class drprescriptioneye
                     cmd.Parameters.AddWithValue("?", txtentryno.Text)
 
                     reader = cmd.ExecuteReader
-                    cmd = New Data.OleDb.OleDbCommand("update `opd` set testserise=?,idnumber=?,testdate=?,doctorname=?,patienqueno=?,remarks='txtremarks1.text',nameofpaintent=?,add=?,city=?,state='txtstate.text',mob=?,nameofrelation=?,dateofbirth=?,age=?,sex=?,height=?,weight=?,mail='txtmail.text',paidfee=?,doctorremarks=?,clinicremarks=?,xrayeguccg=?,labteest=?,h1='h1.text',h2='h2.text',h3='h3.text',h4='h4.text',h5='h5.text',h6='h6.text',h7='h7.text',h8='h8.text',h9='old',h10=?,h11=?,h12=?,opdno=?,ayshmanno='txtayshmanopdno.text',username=?,diagnosisentry=?,patientremarks=? where opdidno=?", cnt)
+                    cmd = New Data.OleDb.OleDbCommand("update `opd` set testserise=?,idnumber=?,testdate=?,doctorname=?,patienqueno=?,remarks='',nameofpaintent=?,add=?,city=?,state='',mob=?,nameofrelation=?,dateofbirth=?,age=?,sex=?,height=?,weight=?,mail='',paidfee=?,doctorremarks=?,clinicremarks=?,xrayeguccg=?,labteest=?,h1='',h2='',h3='',h4='',h5='',h6='',h7='',h8='',h9='old',h10=?,h11=?,h12=?,opdno=?,ayshmanno='',username=?,diagnosisentry=?,patientremarks=? where opdidno=?", cnt)
                     cmd.Parameters.AddWithValue("?", CStr(0))
                     cmd.Parameters.AddWithValue("?", txtregno.Text)
                     cmd.Parameters.AddWithValue("?", DATETIMEPIKERreg.Text)

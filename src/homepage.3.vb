@@ -2,6 +2,16 @@ Imports tortanix.connection
 Partial Public Class homepage
     Inherits System.Windows.Forms.Form
 
+    ' Fills suggest.ds for the pick lists, as accountwork's Load fills its own.
+    Private Sub homepage_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        stockreportall()
+        stockreportcurrent()
+        accountnameentry()
+        patientreglist()
+        testnamesetup()
+        patientregistration()
+    End Sub
+
     Private Sub homepage_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
     End Sub

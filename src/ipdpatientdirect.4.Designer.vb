@@ -890,6 +890,7 @@ Partial Class ipdpatientdirect
         Me.datetimetxtdateofbirth.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.datetimetxtdateofbirth.Location = New System.Drawing.Point(860, 422)
         Me.datetimetxtdateofbirth.Name = "datetimetxtdateofbirth"
+        Me.datetimetxtdateofbirth.ShowCheckBox = True
         Me.datetimetxtdateofbirth.Size = New System.Drawing.Size(160, 20)
         Me.datetimetxtdateofbirth.TabIndex = 62
         '

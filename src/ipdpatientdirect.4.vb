@@ -133,7 +133,7 @@ Partial Public Class ipdpatientdirect
                 ' OleDb binds parameters by position, not by name. This list must follow the ?
                 ' order in the command exactly, and the last two values feed the WHERE on regid
                 ' and regbillno.
-                For Each value As Object In New Object() {cmbnewoldgroup.Text, DATETIMEPIKERreg.Value.ToString("dd-MM-yyyy"), Val(txtregno.Text), cmbrefby.Text, cmbcatogryofpatient.Text, txtname.Text, cmbselectrelation.Text, txtnameofrelation.Text, txtaddress1.Text, txtaddress2.Text, txtcity.Text, txtstate.Text, txtmob1.Text, txtmob2.Text, cmboccupation.Text, datetimetxtdateofbirth.Value.ToString("dd-MM-yyyy"), txtyear.Text, cmbgender.Text, Val(txtheight.Text), Val(txtweight.Text), txtremarks.Text, Val(txtpaidfee.Text), Cmbroomname.Text, cmbdiagnosis.Text, cmbconsltantby.Text, cmbpatienttype.Text, txtbarcode.Text, Val(txtno.Text), cmbmarotalstatus.Text, lblregtime.Text, txtspo2.Text, txtprbpm.Text, Val(txtviewfee.Text), cmbtitle.Text, cmbcountryname.Text, txtmanualregno.Text, Val(txtcashpay.Text), Val(txtotherpay.Text), cmbbank.Text, txtchddno.Text, Val(txtbillno.Text), Val(txtmonth.Text), Val(txtdays.Text), txtrighteye.Text, txtlefteye.Text, Val(txtdiscountamt.Text), Val(txtdisper.Text), Val(txtregno.Text), Val(txtbillno.Text)}
+                For Each value As Object In New Object() {cmbnewoldgroup.Text, DATETIMEPIKERreg.Value.ToString("dd-MM-yyyy"), Val(txtregno.Text), cmbrefby.Text, cmbcatogryofpatient.Text, txtname.Text, cmbselectrelation.Text, txtnameofrelation.Text, txtaddress1.Text, txtaddress2.Text, txtcity.Text, txtstate.Text, txtmob1.Text, txtmob2.Text, cmboccupation.Text, If(datetimetxtdateofbirth.Checked, datetimetxtdateofbirth.Value.ToString("dd-MM-yyyy"), DBNull.Value), txtyear.Text, cmbgender.Text, Val(txtheight.Text), Val(txtweight.Text), txtremarks.Text, Val(txtpaidfee.Text), Cmbroomname.Text, cmbdiagnosis.Text, cmbconsltantby.Text, cmbpatienttype.Text, txtbarcode.Text, Val(txtno.Text), cmbmarotalstatus.Text, lblregtime.Text, txtspo2.Text, txtprbpm.Text, Val(txtviewfee.Text), cmbtitle.Text, cmbcountryname.Text, txtmanualregno.Text, Val(txtcashpay.Text), Val(txtotherpay.Text), cmbbank.Text, txtchddno.Text, Val(txtbillno.Text), Val(txtmonth.Text), Val(txtdays.Text), txtrighteye.Text, txtlefteye.Text, Val(txtdiscountamt.Text), Val(txtdisper.Text), Val(txtregno.Text), Val(txtbillno.Text)}
                     cmd.Parameters.AddWithValue("?", value)
                 Next
                 cmd.ExecuteNonQuery()
@@ -199,6 +199,12 @@ Partial Public Class ipdpatientdirect
                 cmd.Parameters.AddWithValue("?", Val(txtregno.Text))
                 cmd.ExecuteNonQuery()
 
+                ' Frees the bed of the booking removed below, as the discharge bill frees it.
+                command = "update roomname set booked=" & 0 & " where roomname in (select nameofroom from roombooking where regbillno=" & Val(DataGridView3.CurrentRow.Cells(2).Value) & " and regnumber=" & Val(DataGridView3.CurrentRow.Cells(1).Value) & " and patientname=?)"
+                cmd = New OleDb.OleDbCommand(command, cnt)
+                cmd.Parameters.AddWithValue("?", txtname.Text)
+                cmd.ExecuteNonQuery()
+
                 ' Removes the booking for the row selected in DataGridView3, where column 1 holds
                 ' the registration number and column 2 the bill number. With no current row,
                 ' CurrentRow is Nothing and the outer Catch ends the save. The statements above
@@ -213,7 +219,7 @@ Partial Public Class ipdpatientdirect
                 ' charge and room name come from the form as they stand now.
                 command = "insert into roombooking values(?,?,?,?,?,?,'" & 0 & "',?,?, ?, ?, ?, ?,?,?,'',?,?,?,?,?,?,?," & Val(DataGridView3.CurrentRow.Cells(2).Value) & ")"
                 cmd = New OleDb.OleDbCommand(command, cnt)
-                For Each value As Object In New Object() {Val(cmbipdentrynumber.Text), DATETIMEPIKERreg.Value.ToString("dd-MMM-yyyy"), Val(txtregno.Text), cmbroomtype.Text, Cmbroomname.Text, Val(txtroomcharge.Text), txtname.Text, txtaddress1.Text, txtcity.Text, txtstate.Text, txtmob1.Text, txtnameofrelation.Text, datetimetxtdateofbirth.Value.ToString("dd-MMM-yyyy"), Val(txtheight.Text), txtyear.Text, cmbgender.Text, Val(txtweight.Text), Cmbroomname.Text, homepage.Label2user.Text, lblregtime.Text, txtmanualregno.Text}
+                For Each value As Object In New Object() {Val(cmbipdentrynumber.Text), DATETIMEPIKERreg.Value.ToString("dd-MMM-yyyy"), Val(txtregno.Text), cmbroomtype.Text, Cmbroomname.Text, Val(txtroomcharge.Text), txtname.Text, txtaddress1.Text, txtcity.Text, txtstate.Text, txtmob1.Text, txtnameofrelation.Text, If(datetimetxtdateofbirth.Checked, datetimetxtdateofbirth.Value.ToString("dd-MMM-yyyy"), DBNull.Value), Val(txtheight.Text), txtyear.Text, cmbgender.Text, Val(txtweight.Text), Cmbroomname.Text, homepage.Label2user.Text, lblregtime.Text, txtmanualregno.Text}
                     cmd.Parameters.AddWithValue("?", value)
                 Next
                 cmd.ExecuteNonQuery()

@@ -130,6 +130,7 @@ Partial Public Class ipdpatientdirect
                 txtaddress2.Text = reader(37) & ""
                 cmboccupation.Text = reader(38) & ""
                 If Not IsDBNull(reader(39)) Then datetimetxtdateofbirth.Value = reader(39)
+                datetimetxtdateofbirth.Checked = Not IsDBNull(reader(39))
                 txtremarks.Text = reader(40) & ""
                 txtbarcode.Text = reader(41) & ""
                 cmbmarotalstatus.Text = reader(42) & ""

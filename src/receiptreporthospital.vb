@@ -362,6 +362,9 @@ Public Class receiptreporthospital
             ' number), in the table the grid was filled from.
             If MsgBox("DO YOU WANT TO REMOVE : " & DataGridView1registrationrpt.CurrentRow.Cells(2).Value & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = vbYes Then
                 If receiptlist Then
+                    cmd = New OleDbCommand("delete from receipttype where entryno=?", cnt)
+                    cmd.Parameters.AddWithValue("?", DataGridView1registrationrpt.CurrentRow.Cells(0).Value)
+                    cmd.ExecuteNonQuery()
                     cmd = New OleDbCommand("delete from moneyreceiptamt where recno=?", cnt)
                 Else
                     cmd = New OleDbCommand("delete from voucherhospital where entryno=?", cnt)

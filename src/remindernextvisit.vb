@@ -39,15 +39,16 @@ Public Class remindernextvisit
 
             DataGridView1registrationrpt.Rows.Clear()
 
-            cmd = New OleDbCommand("select testdate,0,opdidno,nameofpaintent,mob,add,remarks from opd where remarks between ? and ?", cnt)
-            ' A from date after the to date returns no rows.
-            cmd.Parameters.Add("?", OleDbType.Date).Value = DateTimePicker1from.Value.Date
-            cmd.Parameters.Add("?", OleDbType.Date).Value = DateTimePicker1to.Value.Date
+            cmd = New OleDbCommand("select testdate,0,opdidno,nameofpaintent,mob,add,remarks from opd", cnt)
             reader = cmd.ExecuteReader
 
             Do While reader.Read
-                Dim row As Object() = New Object() {reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6)}
-                DataGridView1registrationrpt.Rows.Add(row)
+                ' remarks holds the next-visit date as "dd-MM-yyyy" text, so it is read as a date
+                ' to compare with the range. A from date after the to date lists no rows.
+                If IsDate(reader(6)) AndAlso CDate(reader(6)) >= DateTimePicker1from.Value.Date AndAlso CDate(reader(6)) <= DateTimePicker1to.Value.Date Then
+                    Dim row As Object() = New Object() {reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6)}
+                    DataGridView1registrationrpt.Rows.Add(row)
+                End If
             Loop
             reader.Close()
 

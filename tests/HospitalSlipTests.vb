@@ -34,6 +34,11 @@ Public Class HospitalSlipTests
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
     End Sub
 
+    Private Shared Sub Click(g As DataGridView, row As Integer)
+        g.CurrentCell = g.Rows(row).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
     ' A patient as the registration screen saves one, with the columns the other screens keep.
     Private Sub Register(regno As Integer, name As String)
         data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, address2, city, state, mob1, mob2, occupation, dateofbirth, age, sex, height, weight, remarks, paidfee, diagnosis, consltant, patienttype, barcodeno, maritalstatus, manualregno, regbillno, righteye, lefteye, viewfee) values ('NEW', '" & today & "', " & regno & ", 'DR MEHTA', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', 'NEAR PARK " & regno & "', 'NAGPUR', 'MH', '9876543210', '', 'TEACHER', '1980-03-0" & regno & " 00:00:00', '46', 'MALE', 0, 0, 'DIABETIC', 0, '', 'DR SHARMA', 'GENERAL', 'RA00" & regno & "', 'MARRIED', '', " & regno & ", '6/6', '6/9', 0)")
@@ -108,8 +113,8 @@ Public Class HospitalSlipTests
         Next
     End Sub
 
-    ' Previous Reg No + Enter on Registration > New fills each box from its own column, and the
-    ' revisit is saved under the old reg no.
+    ' Previous Reg No + Enter on Registration > New fills each box from its own column, with the
+    ' old-patient picker listing the patients, and the revisit is saved under the old reg no.
     <Fact>
     Public Sub RevisitOfTwoPatientsFillsEachBox()
         Register(1, "RAVI KUMAR")
@@ -122,12 +127,8 @@ Public Class HospitalSlipTests
             f.cmbnewoldgroup.Text = "OLD"
             f.chkautoregno.Checked = True
             f.cmbregprevies.Text = v(0)
-            Try
-                Key(f.cmbregprevies, Keys.Enter)
-            Catch ex As TargetInvocationException When TypeOf ex.InnerException Is ArgumentOutOfRangeException
-                ' Every key in the box then opens the old-patient picker, whose list
-                ' (suggest.ds "registration") no screen of this dashboard fills.
-            End Try
+            Key(f.cmbregprevies, Keys.Enter)
+            Assert.Equal({"RAVI KUMAR", "SITA DEVI"}, Application.OpenForms.OfType(Of tortanix.patientregnoold)().Last().DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(x) Not x.IsNewRow).Select(Function(x) CStr(x.Cells(1).Value)).ToArray())
             Assert.Equal({v(1), "MG ROAD", v(0), "DR MEHTA"}, {f.txtname.Text, f.txtaddress1.Text, f.txtregno.Text, f.cmbrefby.Text})
             f.Button11.PerformClick()
         Next
@@ -135,7 +136,8 @@ Public Class HospitalSlipTests
         Assert.Equal(2L, data.Sql("select count(*) from registration where regid=2 and namepatient='SITA DEVI' and refby='DR MEHTA'"))
     End Sub
 
-    ' The eye prescription's delete removes the visit's refraction rows with the visit.
+    ' Two eye visits saved with no control name in opd; the delete removes the visit's refraction
+    ' rows with the visit.
     <Fact>
     Public Sub EyeVisitIsDeletedWithItsRefraction()
         data.Sql("update settingoption set drprescribeon='2'")
@@ -149,6 +151,7 @@ Public Class HospitalSlipTests
             f.DataGridView10.Rows(0).Cells(1).Value = "-1.25"
             f.btnsavenew.PerformClick()
         Next
+        Assert.Equal("|", data.Sql("select group_concat(remarks || state || mail || h1 || h8 || ayshmanno, '|') from opd"))
         f.Close()
         fs.drprescribewindow.Button1eye.PerformClick()
         f = fs.drprescriptioneye
@@ -159,13 +162,15 @@ Public Class HospitalSlipTests
         Assert.Equal(2L, data.Sql("select count(*) from drprescriptioneye where entryno='2'"))
     End Sub
 
-    ' A receipt deleted from the receipt list (Receipts > Update/Delete, date Show) and a voucher
-    ' from the voucher list (Voucher Report/Update, date Show), each from its own table.
+    ' A receipt deleted from the receipt list (Receipts > Update/Delete, date Show) with its service
+    ' lines, and a voucher from the voucher list (Voucher Report/Update, date Show), each from its
+    ' own table.
     <Fact>
     Public Sub ReceiptAndVoucherAreDeletedFromTheirOwnLists()
         For i = 1 To 2
             data.Sql("insert into moneyreceiptamt (recno, recdate, pateintname, recamt, disamt, balanceamt, ""type"", cashpay, otherpay, typeof) values (" & i & ", '" & today & "', 'PATIENT " & i & "', 100, 0, 100, 'CASH', 100, 0, 'RECEIPT')")
             data.Sql("insert into voucherhospital (entryno, entrydate, accountname, expamount, paymenttype, cashpay, otherpay, otherpaytype) values (" & i & ", '" & today & "', 'ACCOUNT " & i & "', 50, 'CASH', 50, 0, '')")
+            data.Sql("insert into receipttype values ('DRESSING', 100, " & i & ", " & i & ", '" & today & "', 'PATIENT " & i & "', 'RECEIPT', 1)")
         Next
         LogIn("HOSPITAL_PATHO")
         fs.homepage.UpdateDeleteToolStripMenuItem1.PerformClick()
@@ -179,6 +184,7 @@ Public Class HospitalSlipTests
             Key(l.DataGridView1registrationrpt, Keys.Delete)
         Next
         Assert.Equal("PATIENT 2", data.Sql("select group_concat(pateintname) from moneyreceiptamt"))
+        Assert.Equal("PATIENT 2", data.Sql("select group_concat(patientname) from receipttype"))
         Assert.Equal("ACCOUNT 2", data.Sql("select group_concat(accountname) from voucherhospital"))
     End Sub
 
@@ -246,5 +252,114 @@ Public Class HospitalSlipTests
         Next
         Assert.Empty(data.Messages.Where(Function(x) Not x.StartsWith("S U C C E S S")))
         Assert.Equal(Date.Today.AddYears(-46), CDate(data.Sql("select dateofbirth from registration where regid=2")))
+    End Sub
+    ' Two new patients from the doctor's prescription (DR_PRESCRIBE): the registration holds ''
+    ' where the screen has no box, and the print rows hold the typed next-visit date and weight.
+    <Fact>
+    Public Sub NewPrescriptionPatientsKeepTypedValuesOrNone()
+        data.Sql("update settingoption set drprescribeon='1'")
+        LogIn("DR_PRESCRIBE")
+        fs.drprescribewindow.Button2general.PerformClick()
+        Dim f = fs.drprecribeentrydetail
+        For i = 1 To 2
+            f.Button1.PerformClick()
+            f.txtname.Text = "PATIENT " & i
+            f.txtpaidfee.Text = "300"
+            f.txtweight.Text = CStr(60 + i)
+            f.txtremarks1.Value = Date.Today.AddDays(i)
+            f.btnsavenew.PerformClick()
+            Assert.Equal(f.txtremarks1.Text & "|" & (60 + i), data.Sql("select r23 || '|' || r43 from reporta"))
+        Next
+        Assert.Equal("|", data.Sql("select group_concat(selectgroup || address2 || state || occupation || remarks || refroomno || diagnosis || patienttype || barcodeno || maritalstatus || countryname || manualregno, '|') from registration"))
+    End Sub
+
+    ' Direct IPD: a patient moved to another bed frees the old one, and a patient with no date of
+    ' birth, picked after one with a date, keeps none.
+    <Fact>
+    Public Sub DirectRoomChangeFreesTheOldBedAndNoBirthDateStaysNone()
+        Register(1, "RAVI KUMAR")
+        Register(2, "SITA DEVI")
+        data.Sql("update registration set dateofbirth=null where regid=2")
+        data.Sql("insert into roomname values (1, 'BED 1', 'GENERAL', '', 500, 500, '', 0), (2, 'BED 2', 'GENERAL', '', 800, 800, '', 0), (3, 'BED 3', 'GENERAL', '', 800, 800, '', 0)")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.IPDRegistrationDirectToolStripMenuItem.PerformClick()
+        Dim f = fs.ipdpatientdirect
+        For Each p In {"1|BED 1", "2|BED 2", "1|BED 3"}
+            f.TextBox2.Text = p.Split("|"c)(0)
+            Key(f.TextBox2, Keys.Enter)
+            Click(f.DataGridView3, 0)
+            f.cmbroomtype.Text = "GENERAL"
+            f.Cmbroomname.Text = p.Split("|"c)(1)
+            f.Button2.PerformClick()
+        Next
+        Assert.Equal("BED 2,BED 3", data.Sql("select group_concat(roomname) from roomname where booked=1"))
+        Assert.Equal("BED 3", data.Sql("select group_concat(nameofroom) from roombooking where regnumber=1"))
+        Assert.Equal(0L, data.Sql("select count(dateofbirth) from registration where regid=2"))
+        Assert.Equal(0L, data.Sql("select count(dateofbirth) from roombooking where regnumber=2"))
+    End Sub
+
+    ' The next-visit reminder over a range across two months lists just the visits due in it.
+    <Fact>
+    Public Sub ReminderOverTwoMonthsListsTheVisitsDueInIt()
+        For Each p In {"1|25-01-2027", "2|05-02-2027", "3|10-03-2027", "4|15-01-2027"}
+            data.Sql("insert into opd (opdidno, testdate, nameofpaintent, remarks) values (" & p.Split("|"c)(0) & ", '" & today & "', 'PATIENT " & p.Split("|"c)(0) & "', '" & p.Split("|"c)(1) & "')")
+        Next
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.Button5.PerformClick()
+        Dim r = fs.remindernextvisit
+        r.DateTimePicker1from.Value = #1/20/2027#
+        r.DateTimePicker1to.Value = #2/20/2027#
+        r.Button1.PerformClick()
+        Assert.Equal({"PATIENT 1", "PATIENT 2"}, r.DataGridView1registrationrpt.Rows.Cast(Of DataGridViewRow).Select(Function(x) CStr(x.Cells(3).Value)).ToArray())
+    End Sub
+
+    ' A sample bill of two tests picked from the doctor's commission-test list is saved with both
+    ' rows.
+    <Fact>
+    Public Sub CommissionListSampleBillIsSavedWithItsRows()
+        Register(1, "RAVI KUMAR")
+        data.Sql("insert into samplesetup (billwisecalc) values ('N')")
+        data.Sql("insert into doctornameentry (doctorname, qualification, mob2) values ('DR MEHTA', 'MD', '98765')")
+        data.Sql("insert into testname (testid, testname, codeoftest, nettestcost, testgroup, nameofchech) values (1, 'HAEMOGLOBIN', 'HB', 150, 'BLOOD', 'HAEMATOLOGY'), (2, 'ESR', 'ESR', 80, 'BLOOD', 'HAEMATOLOGY')")
+        data.Sql("insert into commissionentry (entryno, accountname, testname, testpercentage, testamt) values (1, 'DR MEHTA', 'HAEMOGLOBIN', 0, 50), (2, 'DR MEHTA', 'ESR', 0, 20)")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem7.PerformClick()
+        Dim f = fs.sampleentry
+        f.cmbregnoday.Text = "1"
+        Key(f.cmbregnoday, Keys.Enter)
+        f.CheckBox8.Checked = True
+        f.cmbdoctor.Text = "MEHTA"
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.cmbdoctor, {New KeyPressEventArgs("A"c)})
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)
+        Key(f.cmbdoctor, Keys.Enter)
+        For Each t In {"HAEMOGLOBIN", "ESR"}
+            f.ComboBox3.Text = t
+            Key(f.ComboBox3, Keys.Enter)
+        Next
+        Key(f.cmbtestname, Keys.Escape)
+        Assert.Equal("ESR,HAEMOGLOBIN", data.Sql("select group_concat(testname) from (select testname from sampledetails order by testname)"))
+    End Sub
+
+    ' Master Entry > Service Name Entry: three services saved, one's charge updated and one deleted
+    ' from the list; the IPD service screen lists the two kept.
+    <Fact>
+    Public Sub ServiceNamesAreKeptAndListedByTheIpdService()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.ServiceNameEntryToolStripMenuItem.PerformClick()
+        Dim f = fs.servicenameentry
+        For Each v In {"DRESSING=200", "NEBULIZATION=150", "OXYGEN=300"}
+            f.txtservicename.Text = v.Split("="c)(0)
+            f.txtcharge.Text = v.Split("="c)(1)
+            f.btnsave.PerformClick()
+        Next
+        Click(f.DataGridView1service, 1)
+        f.txtcharge.Text = "250"
+        f.btnupdate.PerformClick()
+        Click(f.DataGridView1service, 2)
+        f.btndelete.PerformClick()
+        Assert.Equal({"DRESSING=200", "NEBULIZATION=250"}, f.DataGridView1service.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(0).Value & "=" & x.Cells(1).Value).ToArray())
+        Assert.Equal("DRESSING=200.0,NEBULIZATION=250.0", data.Sql("select group_concat(servicename || '=' || charge) from servicename"))
+        fs.homepage.NewToolStripMenuItem17.PerformClick()
+        Assert.Equal({"DRESSING", "NEBULIZATION"}, fs.ipdservice.cmbservicename.Items.Cast(Of Object).Select(Function(x) CStr(x)).ToArray())
     End Sub
 End Class
