@@ -87,7 +87,7 @@ Partial Public Class sampleentry
                     ' The row layout is: action text, id, name, the amount twice, id no, booking
                     ' date, patient, reg no, and 0. The third column read from the query fills
                     ' both amount cells.
-                    Me.DataGridView1username.Rows.Add("DEL", reader(0), reader(1), reader(2), reader(2), Me.txtidno.Text, Me.DATETIMEPIKER1testbooking.Text, Me.cmbpatient.Text, Me.cmbregno.Text, 0)
+                    Me.DataGridView1username.Rows.Add("DEL", reader(0), reader(1), reader(2), reader(2), Me.txtidno.Text, Me.DATETIMEPIKER1testbooking.Text, Me.cmbpatient.Text, Me.cmbregno.Text, 0, "No Any", 0, 0, 0, Me.txtregmaxbillno.Text)
                     ' Total, net and paid all rise by the same amount. For example, a total of 300
                     ' plus a row of 150 gives 450 in each box.
                     Me.txttotalamt.Text = Val(Me.txttotalamt.Text) + reader(2)
@@ -108,7 +108,7 @@ Partial Public Class sampleentry
                 While reader.Read()
                     ' Unlike the detail lookup, this loop adds a row for every match, and it marks
                     ' those rows "Edit" instead of "DEL".
-                    Me.DataGridView1username.Rows.Add("Edit", reader(0), reader(1), reader(2), reader(2), Me.txtidno.Text, Me.DATETIMEPIKER1testbooking.Text, Me.cmbpatient.Text, Me.cmbregno.Text, 0)
+                    Me.DataGridView1username.Rows.Add("Edit", reader(0), reader(1), reader(2), reader(2), Me.txtidno.Text, Me.DATETIMEPIKER1testbooking.Text, Me.cmbpatient.Text, Me.cmbregno.Text, 0, "No Any", 0, 0, 0, Me.txtregmaxbillno.Text)
                     Me.txttotalamt.Text = Val(Me.txttotalamt.Text) + reader(2)
                     Me.txtnetamt.Text = Val(Me.txtnetamt.Text) + reader(2)
                     Me.txtpaidamt.Text = Val(Me.txtpaidamt.Text) + reader(2)

@@ -62,7 +62,6 @@ Public Class MenuJoinTests
     Public Sub JoinedDashboardItemsOpenTheirScreensAndRunTheirRoutines()
         LogIn("HOSPITAL_PATHO")
         Dim h = fs.homepage
-        If tortanix.suggest.ds.Tables("stockentrycurrent") Is Nothing Then h.stockreportcurrent()
         h.MedicineUpdateToolStripMenuItem.PerformClick()
         Dim m = Application.OpenForms.OfType(Of tortanix.stockreportshort)().Last().DataGridView1productlist
         Assert.Equal({"CROCIN", "PARACETAMOL"}, m.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)).Distinct().ToArray())
