@@ -309,14 +309,6 @@ Partial Public Class salebillprint
             cmd.ExecuteNonQuery()
 
 
-            ' The chosen invoice format is handed to the print preview through its label.
-            printshow.Label1printshow.Text = cmbinvformat.Text
-
-            ' As an owned form, the preview stays above this form and closes with it.
-            AddOwnedForm(printshow)
-            ' The preview opens without blocking. The reporta rows stay until the next print or
-            ' the next load of this form.
-            printshow.Show()
             CheckBox1rounded.Checked = True
 
             ' These three steps run while the grid and totals still hold the finished bill. The
@@ -351,6 +343,15 @@ Partial Public Class salebillprint
             ' reopened.
             txtinvno.Text = Val(txtinvno.Text) + 1
             CheckBox1rounded.Checked = True
+            ' The preview comes last, once the bill is saved: with a default printer it prints and
+            ' closes itself as it loads. The chosen invoice format is handed to it through its label.
+            printshow.Label1printshow.Text = cmbinvformat.Text
+
+            ' As an owned form, the preview stays above this form and closes with it.
+            AddOwnedForm(printshow)
+            ' The preview opens without blocking. The reporta rows stay until the next print or
+            ' the next load of this form.
+            printshow.Show()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -117,14 +117,16 @@ Public Class LedgerStockTests
         Assert.Equal("2 3", data.Sql("select group_concat(cast(invno as int) || ' ' || cast(qty as int), ' ') from saleposqnt"))
     End Sub
 
-    ' Pos Retail Bill: a printed bill of 2 puts no control name into the print rows.
+    ' Pos Retail Bill: a bill of 2 by Save and Print with the print-option screen open (which prints
+    ' straight away on a default printer) is saved, and its print rows hold no control name.
     <Fact>
     Public Sub PosPrintHasNoControlName()
         LogIn("ACCOUNTS")
         fs.accountwork.NewToolStripMenuItem17.PerformClick()
         Enter(fs.salebillprint, "cmbproductname=TOMATO KETCHUP", "txtqty=2")
-        fs.salebillprint.Button3.PerformClick()
+        fs.printoptionpos.Show() : fs.salebillprint.Button3.PerformClick()
         Assert.Equal("TOMATO KETCHUP ", data.Sql("select r17 || ' ' || r13 from reporta"))
+        Assert.Equal(1L, data.Sql("select count(*) from saleposdetails"))
     End Sub
 
     ' Vegetable sale return of 1, opened from the return list and updated to 3: stock rises by 2.
