@@ -87,7 +87,7 @@ Public Class debitnoteentry
             End While
             reader.Close()
             txtinvnoauoto.Text = txtentryno.Text
-            cmd = New OleDbCommand("insert into debitnoteentry values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'','','',?,'','','DEBITNOTE','','0')", cnt)
+            cmd = New OleDbCommand("insert into debitnoteentry values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'','','',?,'','','DEBIT NOTE','','0')", cnt)
             For Each v As Object In {txtentryno.Text, txtentryno.Text, txtseriesinvnomanual.Text, DATETIMEPIKERreg.Text, txttime.Text, txtname.Text, txtaddress1.Text, txtaddress2.Text, txtmobno.Text, cmbrefby.Text, txtnotes.Text,
                                      Val(txtamt.Text), Val(txtdis.Text), Val(txttax.Text), Val(txtadj.Text), Val(txtfrieghtamt.Text), Val(txtcashdisper.Text), Val(txtcashdisamt.Text), Val(txtrounded.Text), Val(txtnetamt.Text), Val(txtreceiveamt.Text), ComboBox1.Text, homepage.Label2user.Text}
                 cmd.Parameters.AddWithValue("?", v)

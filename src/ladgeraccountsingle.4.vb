@@ -542,10 +542,9 @@ Partial Public Class ladgeraccountsingle
                 End Try
             End If
 
-            ' Debit notes are recognised by column 9 holding "DEBIT NOTE", not by the type code in
-            ' column 1 that every other branch tests. This test is therefore made for every row,
-            ' whatever column 1 holds.
-            If DataGridView1.CurrentRow.Cells(9).Value = "DEBIT NOTE" Then ''debitnote entry
+            ' Debit notes are recognised by the type code "DEBIT NOTE" in column 1, as every other
+            ' branch tests its own.
+            If DataGridView1.CurrentRow.Cells(1).Value = "DEBIT NOTE" Then ''debitnote entry
 
                 Try
                     Dim dtdn As DataSet = New DataSet

@@ -95,6 +95,31 @@ Public Class LedgerStockTests
         Assert.DoesNotContain("There is no row at position 0.", data.Messages)
     End Sub
 
+    ' A purchase return of 2 from RAM TRADERS, listed by the party's ledger, opens on Enter with its line.
+    <Fact>
+    Public Sub DebitNoteOpensFromThePartyLedger()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem5.PerformClick()
+        Dim f = fs.debitnoteentry
+        f.txtname.Text = "RAM TRADERS"
+        Key(f.txtproductname, Keys.Enter)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.inventoryproductlistdn.DataGridView1, {New KeyPressEventArgs("T"c)})
+        Key(fs.inventoryproductlistdn.DataGridView1, Keys.Enter)
+        Enter(f, "DataGridView1ALLNOBATCH", "txtqty=2")
+        f.Button1.PerformClick()
+        f.Close()
+        fs.homepage.UpdateAndDeleteToolStripMenuItem.PerformClick()
+        Dim u = fs.ladzerenteryupdate.DataGridView1
+        u.CurrentCell = u.Rows.Cast(Of DataGridViewRow).First(Function(r) "" & r.Cells(1).Value = "RAM TRADERS").Cells(1)
+        Key(u, Keys.F5)
+        Dim l = fs.ladgeraccountsingle
+        l.Button2.PerformClick()
+        l.DataGridView1.CurrentCell = l.DataGridView1.Rows(0).Cells(0)
+        Key(l.DataGridView1, Keys.Enter)
+        f = fs.debitnoteentry
+        Assert.Equal("1 179 TOMATO KETCHUP 2", f.txtentryno.Text & " " & f.txtnetamt.Text & " " & f.DataGridView1debitnoteitemdetail.Rows(0).Cells(0).Value & " " & f.DataGridView1debitnoteitemdetail.Rows(0).Cells(4).Value)
+    End Sub
+
     ' Quotation: one of 2 saved, one of 3 saved by Save and Print with the print-option screen open
     ' (as a wholesale bill's print leaves it), which prints straight away on a default printer;
     ' reopened, its bill list holds both, and Delete on the first loaded leaves the second.

@@ -57,7 +57,8 @@ Public Class TradeSlipTests
     ' Two medicine returns of 2 and 3 (246 and 370) from Accounts' Sale Return menu put 5 back into
     ' stock and take their amounts off the party's balance of 1000; the second, deleted from the
     ' Credinote list, takes its 3 out and puts its 370 back; the first, opened from the sale report
-    ' and updated to 4, takes its 2 out again and puts the 4 in.
+    ' and updated to 4 (493), takes its 2 out again and puts the 4 in, and its 246 back onto the
+    ' balance and the 493 off.
     <Fact>
     Public Sub MedicineReturnsPutTheirQuantityBackIntoStock()
         data.Sql("update accountnameentry set balanceamt=1000")
@@ -88,7 +89,7 @@ Public Class TradeSlipTests
         Key(g, Keys.Enter)
         fs.creditnoteentry.DataGridView1itemsale.Rows(0).Cells(4).Value = 4
         fs.creditnoteentry.Button2update.PerformClick()
-        Assert.Equal(14.0, Stock())
+        Assert.Equal({14.0, 507.0}, {Stock(), balance()})
     End Sub
 
     ' Two vegetable returns of 2 and 3 put 5 back into stock; an update of the first from the
