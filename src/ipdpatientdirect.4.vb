@@ -200,8 +200,9 @@ Partial Public Class ipdpatientdirect
                 cmd.ExecuteNonQuery()
 
                 ' Frees the bed of the booking removed below, as the discharge bill frees it.
-                command = "update roomname set booked=" & 0 & " where roomname in (select nameofroom from roombooking where regbillno=" & Val(DataGridView3.CurrentRow.Cells(2).Value) & " and regnumber=" & Val(DataGridView3.CurrentRow.Cells(1).Value) & " and patientname=?)"
-                cmd = New OleDb.OleDbCommand(command, cnt)
+                cmd = New OleDb.OleDbCommand("update roomname set booked=0 where roomname in (select nameofroom from roombooking where regbillno=? and regnumber=? and patientname=?)", cnt)
+                cmd.Parameters.AddWithValue("?", Val(DataGridView3.CurrentRow.Cells(2).Value))
+                cmd.Parameters.AddWithValue("?", Val(DataGridView3.CurrentRow.Cells(1).Value))
                 cmd.Parameters.AddWithValue("?", txtname.Text)
                 cmd.ExecuteNonQuery()
 

@@ -271,6 +271,21 @@ Partial Public Class salewhosaleposcreditnote
         End Try
     End Sub
 
+    ' The note's dues as saved (net less received), read by its entry number.
+    Function storeddues() As Double
+        cmd = New OleDbCommand("select netamt-receiveamt from creditnoteentry where entryno=?", connection.cnt)
+        cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
+        Return Val(cmd.ExecuteScalar() & "")
+    End Function
+
+    ' Adds an amount to the party's balance in SQL; the account is matched on txtname.
+    Sub addbalance(amount As Double)
+        cmd = New OleDbCommand("update accountnameentry set balanceamt=balanceamt+? where accname=?", connection.cnt)
+        cmd.Parameters.AddWithValue("?", amount)
+        cmd.Parameters.AddWithValue("?", txtname.Text)
+        cmd.ExecuteNonQuery()
+    End Sub
+
     Sub casesprint()
         Try
             Dim var As String = ""

@@ -78,18 +78,12 @@ Partial Public Class salewhosaleposcreditnote
                             cmd.ExecuteNonQuery()
                         End While
                         reader.Close()
-                        ' The stored note's dues (net less received) go back onto the party's
-                        ' balance and the updated note's dues come off, as salebillupdateset saves them.
-                        cmd = New OleDb.OleDbCommand("select netamt-receiveamt from creditnoteentry where entryno=?", cnt)
-                        cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
-                        Dim dues = Val(cmd.ExecuteScalar() & "")
+                        ' The stored note's dues go back onto the party's balance and the updated
+                        ' note's dues (net less received, as salebillupdateset saves them) come off.
+                        Dim dues = storeddues()
                         salebillupdateset()
                         salestockupdatewho()
-                        cmd = New OleDb.OleDbCommand("update accountnameentry set balanceamt=balanceamt+?-? where accname=?", cnt)
-                        cmd.Parameters.AddWithValue("?", dues)
-                        cmd.Parameters.AddWithValue("?", Val(txtnetamt.Text) - Val(txtcash.Text) - Val(txtonline.Text))
-                        cmd.Parameters.AddWithValue("?", txtname.Text)
-                        cmd.ExecuteNonQuery()
+                        addbalance(dues - (Val(txtnetamt.Text) - Val(txtcash.Text) - Val(txtonline.Text)))
                         lblnoofitem.Text = DataGridView1sale.Rows.Count
                     End If
                     ' Only WIN, DOS or CUI leads to a print prompt. Any other value skips

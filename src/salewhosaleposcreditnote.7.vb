@@ -17,15 +17,9 @@ Partial Public Class salewhosaleposcreditnote
                 ' nothing happens.
                 If reader.Item(0) = 0 Then
                     If (MsgBox("DO YOU WANT TO BILL DELETE : " & txtentryno.Text & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes) Then
-                        ' The note's dues as saved (net less received) go back onto the party's
-                        ' balance, which its save lowered by them.
-                        cmd = New OleDbCommand("select netamt-receiveamt from creditnoteentry where entryno=?", cnt)
-                        cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
-                        Dim dues = Val(cmd.ExecuteScalar() & "")
-                        cmd = New OleDbCommand("update accountnameentry set balanceamt=balanceamt+? where accname=?", cnt)
-                        cmd.Parameters.AddWithValue("?", dues)
-                        cmd.Parameters.AddWithValue("?", txtname.Text)
-                        cmd.ExecuteNonQuery()
+                        ' The note's dues as saved go back onto the party's balance, which its
+                        ' save lowered by them.
+                        addbalance(storeddues())
                         stockless()
                         Try
                             ' The shared reader is closed before further commands are run on cnt.
