@@ -142,17 +142,24 @@ Partial Public Class ipdpatientdirect
             cmbroomtype.Text = ""
             Cmbroomname.Text = ""
             txtroomcharge.Text = 0
+            ' The booking is read before the boxes are set: the room type's and the room's
+            ' SelectedIndexChanged run their own reads on the shared reader.
+            Dim ipdno$ = cmbipdentrynumber.Text, roomtype$ = "", roomname$ = "", roomcharge$ = 0
             cmd = New OleDbCommand("select ipdno,typeofroom,nameofroom,roomcharge from roombooking where regnumber=? and regbillno=?", cnt)
             cmd.Parameters.AddWithValue("?", Val(txtregno.Text))
             cmd.Parameters.AddWithValue("?", Val(txtbillno.Text))
             reader = cmd.ExecuteReader
             While reader.Read
-                cmbipdentrynumber.Text = reader(0)
-                cmbroomtype.Text = reader(1) & ""
-                Cmbroomname.Text = reader(2) & ""
-                txtroomcharge.Text = reader(3) & ""
+                ipdno = reader(0)
+                roomtype = reader(1) & ""
+                roomname = reader(2) & ""
+                roomcharge = reader(3) & ""
             End While
             reader.Close()
+            cmbipdentrynumber.Text = ipdno
+            cmbroomtype.Text = roomtype
+            Cmbroomname.Text = roomname
+            txtroomcharge.Text = roomcharge
             cmbroomtype.Select()
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -7,7 +7,7 @@ Partial Public Class userpaymentreport2
         cmd = New OleDbCommand("delete from reporta", cnt)
         cmd.ExecuteNonQuery()
         Dim i As Integer
-        For i = 0 To datagrideview1.Rows.Count - 1
+        For i = 0 To DataGridView1all.Rows.Count - 1
             ' OleDb parameters bind by position, so the order of AddWithValue calls must match the
             ' column list: r1 and r2 take the two header labels, r3 to r14 and r16 take the 13
             ' grid cells, and r60 takes the 1-based row number.
@@ -16,7 +16,7 @@ Partial Public Class userpaymentreport2
             cmd.Parameters.AddWithValue("?", homepage.Labeladd1.Text)
             For Each col As Integer In New Integer() {0, 2, 3, 4, 5, 6, 7, 8, 9, 10, 14, 15, 16}
                 ' Prefixing "" turns a Nothing cell into an empty string.
-                cmd.Parameters.AddWithValue("?", "" & datagrideview1.Rows(i).Cells(col).Value)
+                cmd.Parameters.AddWithValue("?", "" & DataGridView1all.Rows(i).Cells(col).Value)
             Next
 
             cmd.ExecuteNonQuery()

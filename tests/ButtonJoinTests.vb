@@ -78,13 +78,14 @@ Public Class ButtonJoinTests
         Assert.False(fs.stockstatmentmain2023.Visible)
     End Sub
 
-    ' Show lists today's patients 1 and 2 in the user collection report, Excel writes it out and
-    ' Back closes it; of the two, listed by the registration screen's Today Registation, 2 is
-    ' deleted; Update Product opens the chosen stock item in the product editor.
+    ' Show lists today's patients 1 and 2, of two users, in the user collection report, Print puts
+    ' the shown rows into the print table reporta, Excel writes it out and Back closes it; of the
+    ' two, listed by the registration screen's Today Registation, 2 is deleted; Update Product
+    ' opens the chosen stock item in the product editor.
     <Fact>
     Public Sub JoinedButtonsListExportDeleteAndOpen()
         For Each n In {1, 2}
-            data.Sql("insert into registration (regdate, regid, namepatient, regbillno, mob1, paidfee, cashreceive, otherreceive, remarks, consltant, username, entrytime, patientno, refby) values ('" & today & "', " & n & ", 'PATIENT " & n & "', " & n & ", '98765', 100, 100, 0, '', 'DR MEHTA', 'Admin', '10:00', " & n & ", 'SELF')")
+            data.Sql("insert into registration (regdate, regid, namepatient, regbillno, mob1, paidfee, cashreceive, otherreceive, remarks, consltant, username, entrytime, patientno, refby) values ('" & today & "', " & n & ", 'PATIENT " & n & "', " & n & ", '98765', 100, 100, 0, '', 'DR MEHTA', '" & {"Admin", "RECEPTION"}(n - 1) & "', '10:00', " & n & ", 'SELF')")
             data.Sql("insert into productname (serialno, groupname, productname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, barcodeno, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (" & n & ", 'GENERAL', '" & {"MANGO JAM", "TOMATO KETCHUP"}(n - 1) & "', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', '89010000" & n & "', 1, 0, '0', 0, 0, 110, 0, 0)")
         Next
         Dim xf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "USER_PAYMENT_REPORT.xlsx")
@@ -99,6 +100,8 @@ Public Class ButtonJoinTests
         u.Button2.PerformClick()
         Assert.Equal({"PATIENT 1", "PATIENT 2"}, u.DataGridView1all.Rows.Cast(Of DataGridViewRow).Where(Function(x) "" & x.Cells(2).Value = "REG_RECEIPT").Select(Function(x) "" & x.Cells(3).Value))
         Assert.Equal("200", u.txttotalamt.Text)
+        u.Button1.PerformClick()
+        Assert.Equal(String.Join("|", u.DataGridView1all.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(2).Value & ":" & x.Cells(3).Value & ":" & x.Cells(4).Value)), data.Sql("select group_concat(r4 || ':' || r5 || ':' || r6, '|') from (select * from reporta order by r60)"))
         u.Button4.PerformClick()
         Assert.True(File.Exists(xf))
         u.Button3.PerformClick()

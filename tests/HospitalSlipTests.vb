@@ -88,12 +88,13 @@ Public Class HospitalSlipTests
     End Sub
 
     ' Two registered patients admitted from IPD Registration Direct keep their registration (address
-    ' line 2, occupation, date of birth, remarks, barcode, marital status, eyes), and each bed is booked.
+    ' line 2, occupation, date of birth, remarks, barcode, marital status, eyes), and each bed is booked;
+    ' each, picked again in turn, shows its own IPD number, room type, room and charge.
     <Fact>
     Public Sub DirectAdmissionsKeepTheRegistrationAndBookTheBed()
         Register(1, "RAVI KUMAR")
         Register(2, "SITA DEVI")
-        data.Sql("insert into roomname values (1, 'BED 1', 'GENERAL', '', 500, 500, '', 0), (2, 'BED 2', 'GENERAL', '', 800, 800, '', 0)")
+        data.Sql("insert into roomname values (1, 'BED 1', 'GENERAL', '', 500, 500, '', 0), (2, 'BED 2', 'PRIVATE', '', 800, 800, '', 0)")
         LogIn("HOSPITAL_PATHO")
         fs.homepage.IPDRegistrationDirectToolStripMenuItem.PerformClick()
         Dim f = fs.ipdpatientdirect
@@ -102,10 +103,18 @@ Public Class HospitalSlipTests
             Key(f.TextBox2, Keys.Enter)
             f.DataGridView3.CurrentCell = f.DataGridView3.Rows(0).Cells(1)
             GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView3, {New DataGridViewCellEventArgs(1, 0)})
-            f.cmbroomtype.Text = "GENERAL"
+            f.cmbroomtype.Text = {"GENERAL", "PRIVATE"}(i - 1)
             f.Cmbroomname.Text = "BED " & i
             f.Button2.PerformClick()
         Next
+        data.Messages.Clear()
+        For i = 1 To 2
+            f.TextBox2.Text = CStr(i)
+            Key(f.TextBox2, Keys.Enter)
+            Click(f.DataGridView3, 0)
+            Assert.Equal({CStr(i), {"GENERAL", "PRIVATE"}(i - 1), "BED " & i, {"500", "800"}(i - 1)}, {f.cmbipdentrynumber.Text, f.cmbroomtype.Text, f.Cmbroomname.Text, f.txtroomcharge.Text})
+        Next
+        Assert.Empty(data.Messages)
         For i = 1 To 2
             Assert.Equal(1L, data.Sql("select count(*) from registration where regid=" & i & " and address2='NEAR PARK " & i & "' and occupation='TEACHER' and dateofbirth='1980-03-0" & i & " 00:00:00' and remarks='DIABETIC' and barcodeno='RA00" & i & "' and maritalstatus='MARRIED' and righteye='6/6' and lefteye='6/9' and refroomno='BED " & i & "'"))
             Assert.Equal(New Date(1980, 3, i), CDate(data.Sql("select dateofbirth from roombooking where regnumber=" & i)))
