@@ -78,11 +78,11 @@ Partial Public Class ladgeraccountsingle
             dr.Close()
 
 
-            connection.cmd = New OleDb.OleDbCommand("select sa.invdate,sa.entrytype,sa.invno,sa.netamt,0,sa.invnotes,sa.entryno,sa.accountname from saleentrywho sa where sa.accountname=? and sa.invdate between #" + datefromsale.Value.ToString("MM-dd-yyyy") + "# and #" + datetosale.Value.ToString("MM-dd-yyyy") + "#", conn)
+            connection.cmd = New OleDb.OleDbCommand("select sa.invdate,sa.entrytype,sa.invno,sa.netamt,0,sa.invnotes,sa.entryno,sa.accountname,sa.vehicalname from saleentrywho sa where sa.accountname=? and sa.invdate between #" + datefromsale.Value.ToString("MM-dd-yyyy") + "# and #" + datetosale.Value.ToString("MM-dd-yyyy") + "#", conn)
             connection.cmd.Parameters.AddWithValue("?", txtname.Text)
             dr = connection.cmd.ExecuteReader
             Do While dr.Read
-                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0, "Dr | " & dr(5), dr(6), " ", dr(7))
+                DataGridView1.Rows.Add(dr(0) & " ", dr(1), dr(2), dr(3), dr(4), 0, "Dr | " & dr(5), dr(6), dr(8), dr(7))
             Loop
             dr.Close()
             connection.cmd = New OleDb.OleDbCommand("select mo.invdate,mo.entrytype,mo.invno,0,mo.receiveamt,mo.entryno,mo.accountname,mo.cashreceiveamt,mo.otherreceiveamt from saleentrywho mo where  mo.accountname=? and mo.invdate between #" + datefromsale.Value.ToString("MM-dd-yyyy") + "# and #" + datetosale.Value.ToString("MM-dd-yyyy") + "# and mo.receiveamt>0", conn)

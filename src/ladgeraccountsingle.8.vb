@@ -14,8 +14,7 @@ Partial Public Class ladgeraccountsingle
 
         If DataGridView1.Rows.Count > 0 Then
 
-            ' SALE rows take their entry number from Cells(7), while SALE-F and SALE-W below take
-            ' it from Cells(2).
+            ' SALE, SALE-F and SALE-W rows all take their entry number from Cells(7).
             If DataGridView1.CurrentRow.Cells(1).Value = "SALE" Then
                 cmd = New OleDbCommand("select * from salewhosaledetail where entryno=" & Val(DataGridView1.CurrentRow.Cells(7).Value) & "", cnt)
                 reader = cmd.ExecuteReader
@@ -30,7 +29,7 @@ Partial Public Class ladgeraccountsingle
                 reader.Close()
             End If
             If DataGridView1.CurrentRow.Cells(1).Value = "SALE-F" Then
-                cmd = New OleDbCommand("select * from saleentryflexdetail where entryno=" & Val(DataGridView1.CurrentRow.Cells(2).Value) & "", cnt)
+                cmd = New OleDbCommand("select * from saleentryflexdetail where entryno=" & Val(DataGridView1.CurrentRow.Cells(7).Value) & "", cnt)
                 reader = cmd.ExecuteReader
                 While reader.Read
 
@@ -42,7 +41,7 @@ Partial Public Class ladgeraccountsingle
                 reader.Close()
             End If
             If DataGridView1.CurrentRow.Cells(1).Value = "SALE-W" Then
-                cmd = New OleDbCommand("select * from salewhosaledetail where entryno=" & Val(DataGridView1.CurrentRow.Cells(2).Value) & "", cnt)
+                cmd = New OleDbCommand("select * from salewhosaledetail where entryno=" & Val(DataGridView1.CurrentRow.Cells(7).Value) & "", cnt)
                 reader = cmd.ExecuteReader
                 While reader.Read
 

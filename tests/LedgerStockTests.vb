@@ -56,15 +56,19 @@ Public Class LedgerStockTests
         Return data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'")
     End Function
 
-    ' A wholesale bill of 2 (246) and a flex bill of 3 (370) for RAM TRADERS, listed by the party's
-    ' ledger (Account Update & Delete, F5, Show), each open on Enter with their own header and line.
+    ' A wholesale bill of 2 (246, vehicle MH12, invoice 71 of its series) and a flex bill of 3 (370) for
+    ' RAM TRADERS, listed by the party's ledger (Account Update & Delete, F5, Show) with the wholesale
+    ' bill's vehicle, each showing its own line at the foot when a key is let go on it, and open on Enter
+    ' with their own header and line.
     <Fact>
     Public Sub BillsOpenFromThePartyLedger()
+        data.Sql("update invno set invno=70 where invname='T/'")
         LogIn("VEG_WORK")
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.accountwork.linksalewho, {New LinkLabelLinkClickedEventArgs(fs.accountwork.linksalewho.Links(0))})
         Dim w = fs.saleentrywho
         w.txtname.Text = "RAM TRADERS"
         w.cmbinvmode.Text = "CREDIT"
+        w.txtvehicalno.Text = "MH12"
         Enter(w, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=2")
         w.Button1.PerformClick()
         w.Close()
@@ -84,10 +88,15 @@ Public Class LedgerStockTests
         l.datefromsale.Value = Date.Today.AddDays(-1)
         l.datetosale.Value = Date.Today.AddDays(1)
         l.Button2.PerformClick()
+        Dim foot = ""
         For Each t In {"SALE-W", "SALE-F"}
             l.DataGridView1.CurrentCell = l.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) "" & r.Cells(1).Value = t).Cells(0)
+            GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l.DataGridView1, {New KeyEventArgs(Keys.Down)})
+            foot &= String.Join(",", l.datagrideview1itemname.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(4).Value)) & ";"
+            If t = "SALE-W" Then foot &= l.DataGridView1.CurrentRow.Cells(8).Value & ";"
             Key(l.DataGridView1, Keys.Enter)
         Next
+        Assert.Equal("TOMATO KETCHUP 2;MH12;MANGO PICKLE 3;", foot)
         w = fs.saleentrywho
         x = fs.saleflexentry
         Assert.Equal("1 246 TOMATO KETCHUP 2", w.txtentryno.Text & " " & w.txtnetamt.Text & " " & w.DataGridView1.Rows(0).Cells(0).Value & " " & w.DataGridView1.Rows(0).Cells(4).Value)
