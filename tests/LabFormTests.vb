@@ -2,7 +2,8 @@ Imports System.Reflection
 Imports Xunit
 
 ' The lab and registration forms their callers open: the registration slip viewer, the test list's
-' print, the registration pick list and the commission rate master, each from its caller.
+' print, the registration pick list, the quick lab report and the commission rate master, each from
+' its caller.
 Public Class LabFormTests
     Implements IDisposable
 
@@ -146,6 +147,32 @@ Public Class LabFormTests
         Assert.False(l.Visible)
         Assert.True(d.Enabled)
         Assert.Equal("2", d.cmbregno.Text)
+    End Sub
+
+    ' A quick lab report of a patient's two booked tests, saved on the quick report screen that the
+    ' PATHO_ERP screen opens, comes back with both test lines when picked from the report list.
+    <Fact>
+    Public Sub QuickReportOfTwoTestsLoadsBothLines()
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        data.Sql("update companyinfo set [" & data.ColumnName("companyinfo", 4) & "]='" & Date.Today.AddYears(1).ToString("dd-MM-yyyy") & "'")
+        data.Sql("insert into testnamedetail (parameter, normalvalue, testid, lowervalue, uppervalue, unit, ascno, parameter2print, remarks, remarks2, savepametertestname) values ('HAEMOGLOBIN', '13 - 17', 1, '13', '17', 'g/dL', 1, 'HAEMOGLOBIN', '', '', 'HAEMOGLOBIN'), ('GLUCOSE', '70 - 110', 2, '70', '110', 'mg/dL', 1, 'GLUCOSE', '', '', 'BLOOD SUGAR')")
+        data.Sql("insert into sampleentry (idno, receivedate, paitentname, ageday, ageyeear, geneder, phone1, nic, add1, selectdoctor, person, totalamt, disper, disamt, netamt, paidamt, dueamt, reportdate, patientregno, username, cashpay, otherpay, otherpaytype) values (1, '" & today & "', 'RAVI KUMAR', 40, 'YEAR', 'MALE', '98765', '', 'MG ROAD', 'DR MEHTA', '', 250, 0, 0, 250, 250, 0, '" & today & "', 1, 'Admin', 250, 0, 'CASH')")
+        data.Sql("insert into sampledetails values ('HB', 'HAEMOGLOBIN', 150, 150, 1, '" & today & "', 'RAVI KUMAR', '1', 'Admin', 'PATHO', 0, 0, 0, 1), ('BSF', 'BLOOD SUGAR', 100, 100, 1, '" & today & "', 'RAVI KUMAR', '1', 'Admin', 'PATHO', 0, 0, 0, 1)")
+        LogIn("PATHO")
+        fs.pathodashboard.CkToolStripMenuItem.PerformClick()
+        fs.lanviniapathoerp.Button10.PerformClick()
+        Dim f = fs.labreportingquickerpnew
+        f.txtpatientname.Text = "RAVI"
+        Press(f.txtpatientname, Keys.Enter)
+        Assert.Equal(2, f.DataGridView1result.Rows.Count)
+        f.DataGridView1result.Rows(0).Cells(2).Value = "14"
+        f.DataGridView1result.Rows(1).Cells(2).Value = "95"
+        f.Button5.PerformClick()
+        f.CheckBox1.Checked = True
+        f.cmbtestregnumber.SelectedIndex = 0
+        Assert.Empty(data.Messages)
+        Assert.Equal({"HAEMOGLOBIN", "BLOOD SUGAR"}, f.DataGridView1username.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(2).Value)).ToArray())
+        Assert.Equal("95", data.Sql("select result from newtestdonedetail where parameter='GLUCOSE' and testdonreg='1'"))
     End Sub
 
     ' Two rates saved for a doctor, one updated and the other deleted through the update menu; the

@@ -59,8 +59,9 @@ Namespace WinFormsControls
 
     ' Stands in for the .NET Framework's rule for a row added to a grid with its values: .NET fills
     ' the row before it joins the grid, so RowsAdded is raised with its cells set and no
-    ' CellValueChanged is raised for them; Mono adds the row, then sets its cells one by one, each
-    ' raising CellValueChanged. Rows of bound or virtual grids are left to Mono.
+    ' CellValueChanged is raised for them, and values past the grid's columns are dropped; Mono adds
+    ' the row, then sets its cells one by one, each raising CellValueChanged, and adds cells for
+    ' the values past the columns. Rows of bound or virtual grids are left to Mono.
     Public Class FilledRowCollection
         Inherits System.Windows.Forms.DataGridViewRowCollection
 
@@ -75,10 +76,7 @@ Namespace WinFormsControls
             For i = 0 To Math.Min(values.Length, row.Cells.Count) - 1
                 row.Cells(i).Value = values(i)
             Next
-            Dim index = MyBase.Add(row)
-            ' Values past the grid's columns go into cells that Mono adds to the row, as before.
-            If values.Length > row.Cells.Count Then row.SetValues(values)
-            Return index
+            Return MyBase.Add(row)
         End Function
     End Class
 
