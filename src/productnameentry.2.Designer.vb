@@ -481,6 +481,7 @@ Partial Class productnameentry
         Me.txtpack1.Name = "txtpack1"
         Me.txtpack1.Size = New System.Drawing.Size(155, 24)
         Me.txtpack1.TabIndex = 29
+        Me.txtpack1.Text = "1"
         '
         'lbl21txtpack2loose
         '

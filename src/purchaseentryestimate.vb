@@ -76,24 +76,24 @@ Public Class purchaseentryestimate
             For Each row As DataGridViewRow In DataGridView1.Rows
                 cmd = New OleDbCommand("insert into " & detailtable & " values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'0',0,?,'PURCHASE')", cnt)
                 For Each c As Integer In {23, 0, 1, 2, 3, 4, 5, 6, 7, 9, 12, 13, 8, 14, 10, 16, 15, 17, 18, 19, 20}
-                    cmd.Parameters.AddWithValue("?", "" & row.Cells(c).Value)
+                    cmd.Parameters.AddWithValue("?", If(row.Cells(c).Value, DBNull.Value))
                 Next
                 For Each v As Object In {txtentryno.Text, DATETIMEPIKERreg.Text, txtname.Text, txtinvnoparty.Text}
                     cmd.Parameters.AddWithValue("?", v)
                 Next
                 For Each c As Integer In {24, 11, 25, 26, 27}
-                    cmd.Parameters.AddWithValue("?", "" & row.Cells(c).Value)
+                    cmd.Parameters.AddWithValue("?", If(row.Cells(c).Value, DBNull.Value))
                 Next
                 cmd.ExecuteNonQuery()
                 If stockin Then
                     cmd = New OleDbCommand("update stockentry set totalstock=totalstock+? where productname=? and batchno=?", cnt)
-                    cmd.Parameters.AddWithValue("?", Val(row.Cells(11).Value))
+                    cmd.Parameters.AddWithValue("?", Val(row.Cells(4).Value) + Val(row.Cells(5).Value))
                     cmd.Parameters.AddWithValue("?", "" & row.Cells(0).Value)
                     cmd.Parameters.AddWithValue("?", "" & row.Cells(1).Value)
                     If cmd.ExecuteNonQuery() = 0 Then
                         cmd = New OleDbCommand("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values (?, 0, ?, ?, 0, 0, ?, ?, ?, ?, '0', 0, '0', ?, ?, ?, ?, ?, ?)", cnt)
                         For Each v As Object In {"" & row.Cells(0).Value, "" & row.Cells(1).Value, DATETIMEPIKERreg.Text, Val(row.Cells(2).Value), Val(row.Cells(3).Value), Val(row.Cells(3).Value), Val(row.Cells(3).Value),
-                                                 Val(row.Cells(11).Value), Val(row.Cells(9).Value), txtentryno.Text & txtinvnoparty.Text, Val(row.Cells(3).Value), Val(row.Cells(3).Value), Val(row.Cells(3).Value)}
+                                                 Val(row.Cells(4).Value) + Val(row.Cells(5).Value), Val(row.Cells(9).Value), txtentryno.Text & txtinvnoparty.Text, Val(row.Cells(3).Value), Val(row.Cells(3).Value), Val(row.Cells(3).Value)}
                             cmd.Parameters.AddWithValue("?", v)
                         Next
                         cmd.ExecuteNonQuery()

@@ -185,6 +185,7 @@ Partial Class stockreportshortwho
         '
         'cmbrate
         '
+        Me.cmbrate.Items.AddRange(New Object() {"PUR", "SALE", "MRP", "N.PUR"})
         Me.cmbrate.Location = New System.Drawing.Point(507, 87)
         Me.cmbrate.Name = "cmbrate"
         Me.cmbrate.Size = New System.Drawing.Size(155, 24)
@@ -199,6 +200,7 @@ Partial Class stockreportshortwho
         '
         'cmbrealtimestock
         '
+        Me.cmbrealtimestock.Items.AddRange(New Object() {"Y", "N"})
         Me.cmbrealtimestock.Location = New System.Drawing.Point(672, 87)
         Me.cmbrealtimestock.Name = "cmbrealtimestock"
         Me.cmbrealtimestock.Size = New System.Drawing.Size(155, 24)
@@ -213,6 +215,7 @@ Partial Class stockreportshortwho
         '
         'cmbstockcolourshow
         '
+        Me.cmbstockcolourshow.Items.AddRange(New Object() {"Y", "N"})
         Me.cmbstockcolourshow.Location = New System.Drawing.Point(837, 87)
         Me.cmbstockcolourshow.Name = "cmbstockcolourshow"
         Me.cmbstockcolourshow.Size = New System.Drawing.Size(155, 24)
@@ -220,6 +223,7 @@ Partial Class stockreportshortwho
         '
         'ComboBox1
         '
+        Me.ComboBox1.Items.AddRange(New Object() {"All", "Available", "Zero"})
         Me.ComboBox1.Location = New System.Drawing.Point(12, 117)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(155, 24)
@@ -352,11 +356,21 @@ Partial Class stockreportshortwho
         '
         'DataGridView1itemlist
         '
+        Me.DataGridView1itemlist.AllowUserToAddRows = False
+        Me.DataGridView1itemlist.ColumnCount = 8
         Me.DataGridView1itemlist.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1itemlist.Location = New System.Drawing.Point(12, 285)
         Me.DataGridView1itemlist.Name = "DataGridView1itemlist"
         Me.DataGridView1itemlist.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1itemlist.TabIndex = 33
+        Me.DataGridView1itemlist.Columns(0).DataPropertyName = "productname"
+        Me.DataGridView1itemlist.Columns(1).DataPropertyName = "qty"
+        Me.DataGridView1itemlist.Columns(2).DataPropertyName = "SaleRate"
+        Me.DataGridView1itemlist.Columns(3).DataPropertyName = "unitname"
+        Me.DataGridView1itemlist.Columns(4).DataPropertyName = "companyname"
+        Me.DataGridView1itemlist.Columns(5).DataPropertyName = "serialno"
+        Me.DataGridView1itemlist.Columns(6).DataPropertyName = "packing"
+        Me.DataGridView1itemlist.Columns(7).DataPropertyName = "0"
         '
         'DataGridView2
         '

@@ -68,7 +68,8 @@ Public Class AccountsJobTests
         Assert.Equal(2L, data.Sql("select count(*) from salewhosaledetail where productname='TOMATO KETCHUP' and saleqty=2"))
     End Sub
 
-    ' Two items with an opening batch each, from Master Creation > Item Name, are in stock.
+    ' Two items with an opening batch each, from Master Creation > Item Name, are in stock, each
+    ' saved with pack 1 as the screen starts it.
     <Fact>
     Public Sub OpeningStockOfTwoItemsIsSaved()
         LogIn("ACCOUNTS")
@@ -94,6 +95,7 @@ Public Class AccountsJobTests
             f.Button7.PerformClick()
         Next
         Assert.Equal(2L, data.Sql("select count(*) from stockentry where productname like '%PICKLE' and batchno='B1' and oppqty=5 and purrate=40"))
+        Assert.Equal(2L, data.Sql("select count(*) from productname where productname like '%PICKLE' and pack1=1"))
     End Sub
 
     ' A purchase return of 2 of a batch bought at 80 (sale rate 110) goes back at 80.

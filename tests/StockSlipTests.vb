@@ -1,15 +1,19 @@
+Imports System.IO
 Imports System.Reflection
 Imports Xunit
 
 ' Issue 35, items 6-11: the POS retail bill, the stock statement, the vegetable entry numbers, Item
 ' Edit/Delete, Medicine > Update under DR_PRESCRIBE and the test master's empty save, each through
 ' the screen its menu opens, on a data file set up by the setup screen with a company, a financial
-' year, two accounts and two products in stock put in as test data.
+' year, two accounts and two products in stock put in as test data. Issue 47, items 1 and 2: the
+' opening stock imported from Excel and the Stock > Whosale list.
 Public Class StockSlipTests
     Implements IDisposable
 
     Private ReadOnly data As New ProgramData(runSetup:=True)
     Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
+    Private WithEvents picker As New Timer() With {.Interval = 50}
+    Private pickfile As String
 
     Public Sub New()
         data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST SHOP', 'ADDRESS 1', 'ADDRESS 2')")
@@ -25,7 +29,32 @@ Public Class StockSlipTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        picker.Stop()
         data.Dispose()
+    End Sub
+
+    Private Shared Iterator Function All(c As Control) As IEnumerable(Of Control)
+        For Each x As Control In c.Controls
+            Yield x
+            For Each y In All(x)
+                Yield y
+            Next
+        Next
+    End Function
+
+    ' Answers the open-file dialog (Mono's own form) by typing pickfile and pressing Open.
+    Private Sub picker_Tick(sender As Object, e As EventArgs) Handles picker.Tick
+        If pickfile Is Nothing Then Return
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            Dim name = All(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Parent Is f AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+            Dim open = All(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open")
+            If name IsNot Nothing AndAlso open IsNot Nothing Then
+                name.Text = pickfile
+                pickfile = Nothing
+                open.PerformClick()
+                Return
+            End If
+        Next
     End Sub
 
     Private Sub LogIn(type As String)
@@ -175,5 +204,56 @@ Public Class StockSlipTests
         fs.testname.Button1.PerformClick()
         Assert.Equal("PLEASE TYPE OF TEST NAME", data.Messages.Last())
         Assert.Equal(0L, data.Sql("select count(*) from testname"))
+    End Sub
+
+    ' Import > Opening Stock Import By Excel: a sheet of 5 ketchup (10 in stock) and 7 of a new mango
+    ' pickle, loaded and saved as stock-in, raises their stock by 5 and 7.
+    <Fact>
+    Public Sub OpeningStockImportedFromExcelRaisesTheStock()
+        Dim xf = Path.Combine(Path.GetTempPath(), "openingstock47.xlsx")
+        Dim wb = New Microsoft.Office.Interop.Excel.ApplicationClass().Workbooks.Add()
+        Dim ws As Microsoft.Office.Interop.Excel._Worksheet = wb.ActiveSheet
+        ws.Name = "ExportedFromDatGrid"
+        Dim sheet = {New Object() {"ascno", "productname", "Batch", "Mrp Rate", "Pur Rate", "Qty", "Free", "Dis%-1", "Dis Amt-1", "Gst%", "Amount", "Expiry", "Cess%", "Cess Amt", "Item Scheme", "Actual Rate", "Trade Rate", "Sale Rate"},
+                     New Object() {1, "TOMATO KETCHUP", "0", 120, 80, 5, 0, 0, 0, 12, 400, "10-12-2026", 0, 0, 0, 80, 100, 110},
+                     New Object() {2, "MANGO PICKLE", "B1", 60, 40, 7, 0, 0, 0, 12, 280, "31-12-2028", 0, 0, 0, 40, 50, 55}}
+        For r = 0 To 2
+            For c = 0 To 17
+                ws.Cells(r + 1, c + 1) = sheet(r)(c)
+            Next
+        Next
+        wb.SaveAs(xf)
+        Try
+            LogIn("ACCOUNTS")
+            fs.accountwork.OpeningStockImportByExcelToolStripMenuItem.PerformClick()
+            pickfile = xf
+            picker.Start()
+            fs.stockimportfrompur.Button1.PerformClick()
+            fs.stockimportfrompur.Button2.PerformClick()
+            Dim p = fs.purchaseentryestimate
+            p.txtname.Text = "SHYAM SUPPLIERS"
+            p.Button1save.PerformClick()
+            Assert.Equal("<---- Success ---->", data.Messages.Last())
+            Assert.Equal("15.0 7.0", data.Sql("select (select totalstock from stockentry where productname='TOMATO KETCHUP') || ' ' || (select totalstock from stockentry where productname='MANGO PICKLE' and batchno='B1')"))
+        Finally
+            File.Delete(xf)
+        End Try
+    End Sub
+
+    ' Stock > Whosale: Show as opened lists nothing; the two items found by typing "T" into the list
+    ' show, with real-time stock at purchase rate, their stock, rate and value.
+    <Fact>
+    Public Sub WhosaleStockListsTheItemsWithStockRateAndValue()
+        LogIn("ACCOUNTS")
+        fs.accountwork.WhosaleToolStripMenuItem.PerformClick()
+        Dim f = fs.stockreportshortwho
+        f.Button7.PerformClick()
+        Assert.Equal(0, f.DataGridView1itemlist.Rows.Count)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1itemlist, {New KeyPressEventArgs("T"c)})
+        f.cmbrealtimestock.SelectedItem = "Y"
+        f.cmbrate.SelectedItem = "PUR"
+        f.Button7.PerformClick()
+        Assert.Equal({"TOMATO KETCHUP 10 80 800", "TOMATO PUREE 10 80 800"}, f.DataGridView1itemlist.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(7).Value).ToArray())
+        Assert.Equal("1600", f.txttotalstockvalue.Text)
     End Sub
 End Class
