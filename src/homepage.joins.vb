@@ -76,7 +76,7 @@ Partial Public Class homepage
     End Sub
 
     Private Sub UpdateDeleteToolStripMenuItem4_Click(sender As Object, e As EventArgs) Handles UpdateDeleteToolStripMenuItem4.Click
-        Me.AddOwnedForm(salereport)
-        salereport.Show()
+        Me.AddOwnedForm(estimateoutpointofsaleupdate)
+        estimateoutpointofsaleupdate.Show()
     End Sub
 End Class

@@ -129,19 +129,13 @@ Partial Public Class posquotationentry
             Next
 
             cmd = New OleDbCommand("update saleposdetailsqtn set saledate=?,invno=?,partyname=?,partyid=?,salebillamt=?,mode=?,paymentdetails=?,recamt=?,person=?,transport=?,lrno=?,remarks=?,onamt=?,per=?,cashdis=?,frieght=?,add1=?,mob1=?,roundedoff=?,challanno=?,roadpermitno=?,totalbillfrieght=? where invno=?", cnt)
-            For Each paramValue As Object In New Object() {DateTimePicker1.Text, txtinvno.Text, cmbpartyname.Text, txtpno.Text, txtnetamt.Text, cmbpaydetail.Text, txtpartydetals.Text, txtreceiveamt.Text, cmbperson.Text, cmbtransport.Text, cmbvehıcla.Text, txtremarks.Text, txtonamt.Text, txtper.Text, txtcashdisamt.Text, txtfrieght.Text, txtaddress1.Text, txtmob1.Text, txtroundedoffsale.Text, txtchallanno.Text, txtroadpermitno.Text, txtbillfrieght.Text}
-                cmd.Parameters.AddWithValue("?", "" & paramValue)
+            ' The number columns take numbers through Val, so a blank box (the party id is left
+            ' empty when a quotation is loaded) is stored as 0.
+            For Each paramValue As Object In New Object() {DateTimePicker1.Text, Val(txtinvno.Text), cmbpartyname.Text, Val(txtpno.Text), Val(txtnetamt.Text), cmbpaydetail.Text, txtpartydetals.Text, Val(txtreceiveamt.Text), cmbperson.Text, cmbtransport.Text, cmbvehıcla.Text, txtremarks.Text, Val(txtonamt.Text), Val(txtper.Text), Val(txtcashdisamt.Text), Val(txtfrieght.Text), txtaddress1.Text, txtmob1.Text, Val(txtroundedoffsale.Text), txtchallanno.Text, txtroadpermitno.Text, Val(txtbillfrieght.Text)}
+                cmd.Parameters.AddWithValue("?", paramValue)
             Next
-            ' The key is passed as a number, while every other value goes in as text.
             cmd.Parameters.AddWithValue("?", Val(txtinvno.Text))
             cmd.ExecuteNonQuery()
-
-            ' The preview opens before the line items are saved; it reads reporta, which is
-            ' already filled, so a later failure leaves the preview open.
-            printshow.Label1printshow.Text = cmbinvformat.Text
-            ' An owned form stays above this form and minimises with it.
-            AddOwnedForm(printshow)
-            printshow.Show()
 
 
             '******************************** insert data in sale pos qnt*****************************
@@ -183,6 +177,12 @@ Partial Public Class posquotationentry
             ' Reached only when every step above succeeded.
             Button12edit.Hide() 'edit button click enabale false
             Button12edit.Enabled = False
+            ' The preview opens last, once the line items are saved: with a default printer it
+            ' prints and closes itself as it loads.
+            printshow.Label1printshow.Text = cmbinvformat.Text
+            ' An owned form stays above this form and minimises with it.
+            AddOwnedForm(printshow)
+            printshow.Show()
 
         Catch ex As Exception
             MsgBox(ex.Message)
