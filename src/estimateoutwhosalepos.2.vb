@@ -125,13 +125,13 @@ Partial Public Class estimateoutwhosalepos
             saleetrywhosetup()
 
 
-            ' Stock, printing, balance and the log run only when erroshow is still 0 after
+            ' Stock, balance, printing and the log run only when erroshow is still 0 after
             ' saleetrywhosetup. It is cleared afterwards so the next save starts at 0.
             If erroshow = 0 Then
                 salestockupdatewho()
 
-                winprint()
                 accountbalace()
+                winprint()
                 ' OleDb binds "?" markers by position, not by name, so these values must stay in
                 ' the table's column order after the two fixed values.
                 connection.cmd = New OleDbCommand("insert into userwork values('POS-SALE EST','NEW',?,?,?,?,?,?,?,?)", cnt)

@@ -693,7 +693,8 @@ Partial Public Class purwhosalepos
 
     ''' <summary>
     ''' Deletes the purchase bill opened for delete, as salewhosalepos's Delete deletes a sale bill:
-    ''' its quantity plus free quantity is taken back out of stock before its rows are deleted.
+    ''' its quantity plus free quantity is taken back out of stock before its rows are deleted, and the
+    ''' party's dues are recomputed from the bills left after.
     ''' </summary>
     Private Sub btndel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndel.Click
         cmd = New OleDbCommand("select entrytype from purchaseentry where entryno=?", cnt)
@@ -722,7 +723,6 @@ Partial Public Class purwhosalepos
             While reader.Read
                 If reader(0) = 0 Then
                     If MsgBox("DO YOU WANT TO BILL DELETE : " & txtentryno.Text & " ", MsgBoxStyle.Information Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                        Call realtimepartydues()
                         Try
                             reader.Close()
                             cmd = New OleDbCommand("select saleqty,salefree,productname,batchno from purchaseentrydetail where entryno=?", cnt)
@@ -752,6 +752,7 @@ Partial Public Class purwhosalepos
                             cmd = New OleDbCommand("delete from purchaseentrydetail where entryno=?", cnt)
                             cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
                             cmd.ExecuteNonQuery()
+                            Call realtimepartydues()
                         Catch ex As Exception
                             MsgBox(ex.Message)
                         End Try

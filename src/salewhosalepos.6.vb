@@ -37,10 +37,9 @@ Partial Public Class salewhosalepos
             While reader.Read
                 If reader(0) = 0 Then
                     If MsgBox("DO YOU WANT TO BILL DELETE : " & txtentryno.Text & " ", MsgBoxStyle.Information Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                        ' Both calls run before the bill rows are deleted, because stockless reads
+                        ' stockless runs before the bill rows are deleted, because it reads
                         ' salewhosaledetail to find the quantities to put back. Once those rows
                         ' are gone there is nothing left to restore.
-                        Call realtimepartydues()
                         Call stockless()
 
                         Try
@@ -64,6 +63,8 @@ Partial Public Class salewhosalepos
                             cmd = New OleDbCommand("delete from productlistforstock where entryno=? and billtype='SALE-POS'", cnt)
                             cmd.Parameters.AddWithValue("?", txtentryno.Text)
                             cmd.ExecuteNonQuery()
+                            ' The party's dues are recomputed from the bills left once this one is gone.
+                            Call realtimepartydues()
                         Catch ex As Exception
                             MsgBox(ex.Message)
                         End Try

@@ -106,6 +106,9 @@ Partial Public Class salewhosaleposcreditnote
             ' reset, so the entry stays on screen.
             If erroshow = 0 Then
                 salestockupdatewho()
+                ' The balance is stored before the print: with a default printer the preview
+                ' prints and closes itself as it loads.
+                accountbalace()
                 If printdoswin = "WIN" Then
                     winprint()
                 End If
@@ -115,7 +118,6 @@ Partial Public Class salewhosaleposcreditnote
                 If printdoswin = "CUI" Then
                     cuiprint()
                 End If
-                accountbalace()
                 ' OleDb binds ? placeholders by position, not by name, so the AddWithValue calls
                 ' must stay in this order. The entry number fills two slots.
                 connection.cmd = New OleDbCommand("insert into userwork values('POS-SALE','NEW',?,?,?,?,?,?,?,? )", connection.cnt)

@@ -2,7 +2,8 @@ Imports System.Reflection
 Imports Xunit
 
 ' Sale returns, opened bills, the retail sale's party balance and the quotation (issue 35, items
-' 1-5), the return's and the wholesale bill's party balance and the lab bill's net (issue 40), each
+' 1-5), the return's and the wholesale bill's party balance and the lab bill's net (issue 40), the
+' balance after bill deletes, returns and stock-out bills saved on a default printer (issue 45), each
 ' through its menu on a data file set up by the setup screen, with an account, a product and a
 ' stock batch of 10.
 Public Class TradeSlipTests
@@ -18,7 +19,7 @@ Public Class TradeSlipTests
         data.Sql("insert into accountnameentry values (1, 'PARTY-SUNDRY DEB', 'RAM TRADERS', 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
         data.Sql("insert into productname (serialno, groupname, productname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, barcodeno, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (1, 'GENERAL', 'TOMATO KETCHUP', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', '890100001', 1, 0, '0', 0, 0, 110, 0, 0)")
         data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values ('TOMATO KETCHUP', 0, 'B1', '2027-03-10 00:00:00', 10, 0, 120, 110, 100, 80, '0', 0, '0', 10, 800, 'B1', 110, 80, 80)")
-        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+        data.Sql("insert into userlock (username, saledelmed, purdelmed) values ('Admin', 0, 0)")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -54,7 +55,9 @@ Public Class TradeSlipTests
         Return data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'")
     End Function
 
-    ' Two medicine returns of 2 and 3 (246 and 370) from Accounts' Sale Return menu put 5 back into
+    ' Two medicine returns of 2 and 3 (246 and 370) from Accounts' Sale Return menu, saved with the
+    ' print-option screen open (on a default printer the preview prints and closes itself as it
+    ' loads, and its Show then stops the save, as the program's error box does), put 5 back into
     ' stock and take their amounts off the party's balance of 1000; the second, deleted from the
     ' Credinote list, takes its 3 out and puts its 370 back; the first, opened from the sale report
     ' and updated to 4 (493), takes its 2 out again and puts the 4 in, and its 246 back onto the
@@ -68,7 +71,8 @@ Public Class TradeSlipTests
             Enter(fs.creditnoteentry, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
                   "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=" & q, "txtdisper", "txtdisamt", "txttaxper")
             fs.creditnoteentry.Button6.PerformClick()
-            fs.creditnoteentry.Button1save.PerformClick()
+            fs.printoptionpos.Show()
+            Record.Exception(Sub() fs.creditnoteentry.Button1save.PerformClick())
             fs.creditnoteentry.Close()
         Next
         Dim balance = Function() data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'")
@@ -143,6 +147,60 @@ Public Class TradeSlipTests
         f.Button2.PerformClick()
         Assert.Equal({370.0, 370.0}, {data.Sql("select netamt from saleentrywho where entryno=1"), data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'")})
         Assert.Equal("123.2 246.4, 123.2 123.2", data.Sql("select group_concat(netrate || ' ' || netamt, ', ') from salewhosaledetail where entryno=1"))
+    End Sub
+
+    ' Two point-of-sale bills of 1 and 2 and two purchases of 1 and 2 for the party; the second
+    ' bill, deleted from the sale list, and the second purchase, from the purchase list, leave the
+    ' balance at the remaining bills: 123 less the purchases' 269, then 123 less 90.
+    <Fact>
+    Public Sub DeletedBillsLeaveTheRemainingBillsInTheBalance()
+        LogIn("ACCOUNTS")
+        For Each q In {1, 2}
+            fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+            fs.salepointofsaleupdate.Button8.PerformClick()
+            Enter(fs.salewhosalepos, "txtname=RAM TRADERS", "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=" & q, "txtdisper", "txtdisamt", "txttaxper")
+            fs.salewhosalepos.Button6.PerformClick()
+            fs.salewhosalepos.btnsave.PerformClick()
+            fs.salewhosalepos.Close()
+            fs.accountwork.PurchaseToolStripMenuItem1.PerformClick()
+            fs.pointofpurchaseupdate.Button8.PerformClick()
+            Enter(fs.purwhosalepos, "txtname=RAM TRADERS", "txtproductname=TOMATO KETCHUP", "txtmrp=120", "txtpurrate=80", "txtqty=" & q, "txtdisper", "txtdisamt", "txttaxper=12", "txtsaleratepur=110", "txttraderate=100")
+            fs.purwhosalepos.Button6.PerformClick()
+            fs.purwhosalepos.txtinvnopur.Text = "PB-" & q
+            fs.purwhosalepos.btnsave.PerformClick()
+            fs.pointofpurchaseupdate.Close()
+        Next
+        Dim balance = Function() data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'")
+        Dim l = fs.salepointofsaleupdate
+        l.cmbsearchtype.Text = "NAME"
+        l.txtsearchname.Text = "RAM TRADERS"
+        l.Button7.PerformClick()
+        l.DataGridView1registrationrpt.CurrentCell = l.DataGridView1registrationrpt.Rows(0).Cells(0)
+        l.Button6.PerformClick()
+        fs.salewhosalepos.btndel.PerformClick()
+        Dim afterSale = balance()
+        fs.accountwork.PurchaseToolStripMenuItem1.PerformClick()
+        Key(fs.pointofpurchaseupdate.DataGridView1registrationrpt, Keys.Delete)
+        fs.purwhosalepos.btndel.PerformClick()
+        Assert.Equal({-146.0, 33.0}, {afterSale, balance()})
+    End Sub
+
+    ' Two stock-out bills of 1 and 2 (110 and 220) from Stock Out Retail > New, saved with the
+    ' print-option screen open as the returns above, put the party's balance at 330.
+    <Fact>
+    Public Sub StockOutBillsRaiseThePartysBalance()
+        LogIn("ACCOUNTS")
+        For Each q In {1, 2}
+            fs.accountwork.NewToolStripMenuItem13.PerformClick()
+            Dim f = fs.saleentryretailest
+            f.cmbinvmode.Text = "CREDIT"
+            Enter(f, "txtname=RAM TRADERS", "txtproductname=TOMATO KETCHUP", "txtbatchno=B1", "txtsalerate=110", "txtqty=" & q, "txtdisper", "txtdisamt", "txttaxper", "txtfreeqty=0")
+            f.Button6.PerformClick()
+            fs.printoptionpos.Show()
+            Record.Exception(Sub() f.Button1.PerformClick())
+            f.Close()
+        Next
+        Assert.Equal(330.0, data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'"))
     End Sub
 
     ' Two medicine sales on credit (123 and 246) put the party's balance at 369.
