@@ -56,23 +56,6 @@ Public Class MenuJoinTests
         Next
     End Sub
 
-    Private Shared Sub Key(c As Control, k As Keys)
-        c.Focus()
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
-        If k = Keys.Enter Then GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyPressEventArgs(ChrW(13))})
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
-    End Sub
-
-    ' Types each "control=value" pair's value (when one is given) and presses Enter there.
-    Private Shared Sub Enter(f As Form, ParamArray steps As String())
-        For Each s In steps
-            Dim p = s.Split("="c)
-            Dim c = f.Controls.Find(p(0), True)(0)
-            If p.Length > 1 Then c.Text = p(1)
-            Key(c, Keys.Enter)
-        Next
-    End Sub
-
     ' Medicine Update lists the two medicines in stock, Branch/Lab Name saves two accounts under
     ' BRANCH, &Refresh shows the room, and the clean-ups leave one of each twice-entered row.
     <Fact>
@@ -107,39 +90,5 @@ Public Class MenuJoinTests
               a.PurBillImportStockoutTransferToolStripMenuItem, "stockimportfrompur", "ComboBox1=EVLAZO_2_EVLAZO STOCKOUT_2_PURBILL_IMPORT")
         a.DeleteDublicateItemNameToolStripMenuItem.PerformClick()
         Assert.Equal("1 1 3", data.Sql("select (select count(*) from purchaseentrydetail) || ' ' || (select count(*) from saleentrydetail) || ' ' || (select count(*) from productname)"))
-    End Sub
-
-    ' Stock Out ▸ New saves two stock-out bills of today, of 2 and 3 at 110, from a stock of 10;
-    ' Stock Out ▸ Update & Delete lists both, and the first, opened from the list and given a
-    ' quantity of 4, is updated. The accounts dashboard is opened first, as the stock-out screen
-    ' logs its work with that dashboard's date.
-    <Fact>
-    Public Sub StockOutBillsAreListedAndOneUpdated()
-        data.Sql("insert into accountnameentry values (1, 'PARTY-SUNDRY DEB', 'RAM TRADERS', 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
-        data.Sql("insert into productname (serialno, groupname, productname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, barcodeno, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (5, 'GENERAL', 'TOMATO KETCHUP', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', '890100001', 1, 0, '0', 0, 0, 110, 0, 0)")
-        data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values ('TOMATO KETCHUP', 5, 'B1', '2027-03-10 00:00:00', 0, 10, 120, 110, 100, 80, '0', 0, '0', 10, 800, 'B1', 110, 80, 80)")
-        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
-        LogIn("ACCOUNTS")
-        LogIn("HOSPITAL_PATHO")
-        Dim h = fs.homepage
-        h.NewToolStripMenuItem22.PerformClick()
-        Dim f = fs.saleentryretailest
-        For Each q In {2, 3}
-            Enter(f, "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtaddress2", "txtmobileno=9876500002", "ComboBox1",
-                  "txtproductname=TOMATO KETCHUP", "txtbatchno=B1", "txtsalerate=110", "txtqty=" & q, "txtdisper", "txtdisamt", "txttaxper", "txtfreeqty=0")
-            f.cmbbilltype.Text = "Credit"
-            f.Button6.PerformClick()
-            f.btnsave.PerformClick()
-        Next
-        h.UpdateDeleteToolStripMenuItem4.PerformClick()
-        Dim u = fs.estimateoutpointofsaleupdate.DataGridView1registrationrpt
-        Assert.Equal({"2 330", "1 220"}, u.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(4).Value & " " & r.Cells(2).Value).ToArray())
-        u.CurrentCell = u.Rows(1).Cells(0)
-        Key(u, Keys.Enter)
-        Dim e = fs.estimateoutwhosalepos
-        e.DataGridView1sale.Rows(0).Cells(4).Value = 4
-        e.btnupdate.PerformClick()
-        Assert.Equal("1 440 4, 2 330 3", data.Sql("select group_concat(cast(h.entryno as int) || ' ' || cast(h.netamt as int) || ' ' || cast(d.saleqty as int), ', ') from saleentrywhoest h join salewholsaleestmatedetail d on d.entryno = h.entryno"))
-        Assert.Equal(3.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 End Class

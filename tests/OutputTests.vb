@@ -8,36 +8,9 @@ Public Class OutputTests
     Implements IDisposable
 
     Private ReadOnly data As New ProgramData(runSetup:=True)
-    Private WithEvents picker As New Timer() With {.Interval = 50}
-    Private pickfile As String
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        picker.Stop()
         data.Dispose()
-    End Sub
-
-    Private Shared Iterator Function All(c As Control) As IEnumerable(Of Control)
-        For Each x As Control In c.Controls
-            Yield x
-            For Each y In All(x)
-                Yield y
-            Next
-        Next
-    End Function
-
-    ' Answers the open-file dialog (Mono's own form) by typing pickfile and pressing Open.
-    Private Sub picker_Tick(sender As Object, e As EventArgs) Handles picker.Tick
-        If pickfile Is Nothing Then Return
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            Dim name = All(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Parent Is f AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-            Dim open = All(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open")
-            If name IsNot Nothing AndAlso open IsNot Nothing Then
-                name.Text = pickfile
-                pickfile = Nothing
-                open.PerformClick()
-                Return
-            End If
-        Next
     End Sub
 
     <Fact>
@@ -56,7 +29,7 @@ Public Class OutputTests
         Dim viewer = show.CrystalReportViewer1
         Assert.NotNull(viewer.ReportSource)
         Assert.Equal("gatepass", viewer.Controls.OfType(Of Label)().First().Text)
-        Dim shown = All(viewer).OfType(Of DataGridView)().SelectMany(Function(g) g.Rows.Cast(Of DataGridViewRow)()).
+        Dim shown = ProgramData.All(viewer).OfType(Of DataGridView)().SelectMany(Function(g) g.Rows.Cast(Of DataGridViewRow)()).
             SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Select(Function(c) Convert.ToString(c.Value)).ToList()
         Assert.Contains("SITA DEVI", shown)
         Assert.Contains("WARD-2", shown)
@@ -82,8 +55,7 @@ Public Class OutputTests
             Assert.Contains("Export Successfull", data.Messages)
             Assert.True(File.Exists(xf))
 
-            pickfile = xf
-            picker.Start()
+            data.PickFile = xf
             f.Button1.PerformClick()
             Assert.Equal(xf, f.TextBox1.Text)
             Dim d = f.DataGridView1

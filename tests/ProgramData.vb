@@ -13,6 +13,8 @@ Public Class ProgramData
     Public ReadOnly Messages As New List(Of String)
     Private WithEvents answerer As New Timer() With {.Interval = 50}
     Public Answer As DialogResult = DialogResult.Yes
+    ' The file the next open-file dialog is answered with.
+    Public PickFile As String
 
     ' Makes the data file; with runSetup, the setup screen's Button1 then builds the tables it makes.
     Public Sub New(Optional runSetup As Boolean = False)
@@ -37,15 +39,33 @@ Public Class ProgramData
         End If
     End Sub
 
-    ' Closes each message box the program opens, with Answer, and keeps its text.
+    ' Closes each message box the program opens, with Answer, and keeps its text; answers an
+    ' open-file dialog (Mono's own form) by typing PickFile and pressing Open.
     Private Sub answerer_Tick(sender As Object, e As EventArgs) Handles answerer.Tick
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = Answer
+            ElseIf PickFile IsNot Nothing Then
+                Dim name = All(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Parent Is f AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                Dim open = All(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open")
+                If name IsNot Nothing AndAlso open IsNot Nothing Then
+                    name.Text = PickFile
+                    PickFile = Nothing
+                    open.PerformClick()
+                End If
             End If
         Next
     End Sub
+
+    Public Shared Iterator Function All(c As Control) As IEnumerable(Of Control)
+        For Each x As Control In c.Controls
+            Yield x
+            For Each y In All(x)
+                Yield y
+            Next
+        Next
+    End Function
 
     Public Function Sql(text As String) As Object
         Using c As New SqliteConnection("Data Source=" & DataFile)

@@ -12,8 +12,6 @@ Public Class StockSlipTests
 
     Private ReadOnly data As New ProgramData(runSetup:=True)
     Private ReadOnly fs As tortanix.My.MyProject.MyForms = tortanix.My.MyProject.Forms
-    Private WithEvents picker As New Timer() With {.Interval = 50}
-    Private pickfile As String
 
     Public Sub New()
         data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST SHOP', 'ADDRESS 1', 'ADDRESS 2')")
@@ -29,32 +27,7 @@ Public Class StockSlipTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        picker.Stop()
         data.Dispose()
-    End Sub
-
-    Private Shared Iterator Function All(c As Control) As IEnumerable(Of Control)
-        For Each x As Control In c.Controls
-            Yield x
-            For Each y In All(x)
-                Yield y
-            Next
-        Next
-    End Function
-
-    ' Answers the open-file dialog (Mono's own form) by typing pickfile and pressing Open.
-    Private Sub picker_Tick(sender As Object, e As EventArgs) Handles picker.Tick
-        If pickfile Is Nothing Then Return
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            Dim name = All(f).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Parent Is f AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-            Dim open = All(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open")
-            If name IsNot Nothing AndAlso open IsNot Nothing Then
-                name.Text = pickfile
-                pickfile = Nothing
-                open.PerformClick()
-                Return
-            End If
-        Next
     End Sub
 
     Private Sub LogIn(type As String)
@@ -226,8 +199,7 @@ Public Class StockSlipTests
         Try
             LogIn("ACCOUNTS")
             fs.accountwork.OpeningStockImportByExcelToolStripMenuItem.PerformClick()
-            pickfile = xf
-            picker.Start()
+            data.PickFile = xf
             fs.stockimportfrompur.Button1.PerformClick()
             fs.stockimportfrompur.Button2.PerformClick()
             Dim p = fs.purchaseentryestimate

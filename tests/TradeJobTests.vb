@@ -73,6 +73,37 @@ Public Class TradeJobTests
         Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
+    ' homepage's Stock Out ▸ New saves two stock-out bills of today, of 2 and 3 at 110, from a stock
+    ' of 10; its Stock Out ▸ Update & Delete lists both, and the first, opened from the list and
+    ' given a quantity of 4, is updated. The accounts dashboard is opened first, as the stock-out screen
+    ' logs its work with that dashboard's date.
+    <Fact>
+    Public Sub StockOutBillsAreListedAndOneUpdated()
+        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+        LogIn("ACCOUNTS")
+        LogIn("HOSPITAL_PATHO")
+        Dim h = fs.homepage
+        h.NewToolStripMenuItem22.PerformClick()
+        Dim f = fs.saleentryretailest
+        For Each q In {2, 3}
+            Enter(f, "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtaddress2", "txtmobileno=9876500002", "ComboBox1",
+                  "txtproductname=TOMATO KETCHUP", "txtbatchno=0", "txtsalerate=110", "txtqty=" & q, "txtdisper", "txtdisamt", "txttaxper", "txtfreeqty=0")
+            f.cmbbilltype.Text = "Credit"
+            f.Button6.PerformClick()
+            f.btnsave.PerformClick()
+        Next
+        h.UpdateDeleteToolStripMenuItem4.PerformClick()
+        Dim u = fs.estimateoutpointofsaleupdate.DataGridView1registrationrpt
+        Assert.Equal({"2 330", "1 220"}, u.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(4).Value & " " & r.Cells(2).Value).ToArray())
+        u.CurrentCell = u.Rows(1).Cells(0)
+        Key(u, Keys.Enter)
+        Dim e = fs.estimateoutwhosalepos
+        e.DataGridView1sale.Rows(0).Cells(4).Value = 4
+        e.btnupdate.PerformClick()
+        Assert.Equal("1 440 4, 2 330 3", data.Sql("select group_concat(cast(h.entryno as int) || ' ' || cast(h.netamt as int) || ' ' || cast(d.saleqty as int), ', ') from saleentrywhoest h join salewholsaleestmatedetail d on d.entryno = h.entryno"))
+        Assert.Equal(3.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
     ' A receipt and a payment voucher from the Receipt / Payment menus, each for an account picked
     ' in the screen's list, come into the voucher list.
     <Fact>
