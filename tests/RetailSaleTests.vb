@@ -112,30 +112,6 @@ Public Class RetailSaleTests
         Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
-    ' Quotations of 2 and 3 saved; the first, loaded from the bill list and given yesterday's date
-    ' and a party, is updated by Update and Print with its header and line stored under that date,
-    ' and its preview opened.
-    <Fact>
-    Public Sub LoadedQuotationIsUpdatedAndPrinted()
-        fs.accountwork.QuotationToolStripMenuItem.PerformClick()
-        Dim f = fs.posquotationentry
-        For Each q In {2, 3}
-            Enter(f, "cmbproductname=TOMATO KETCHUP", "txtqty=" & q)
-            f.Button6.PerformClick()
-        Next
-        f.Close()
-        fs.accountwork.QuotationToolStripMenuItem.PerformClick()
-        f = fs.posquotationentry
-        f.txtinvno.SelectedIndex = 0
-        f.DateTimePicker1.Value = Date.Today.AddDays(-1)
-        Enter(f, "cmbpartyname=RAM TRADERS")
-        f.Button2.PerformClick()
-        Dim d = "'" & Date.Today.AddDays(-1).ToString("yyyy-MM-dd") & "'"
-        Assert.Equal("1 RAM TRADERS 220 1, 2 COUNTER SALE 330 0", data.Sql("select group_concat(cast(invno as int) || ' ' || partyname || ' ' || cast(salebillamt as int) || ' ' || (date(saledate) = " & d & "), ', ') from saleposdetailsqtn"))
-        Assert.Equal("1 2 1, 2 3 0", data.Sql("select group_concat(cast(invno as int) || ' ' || cast(qty as int) || ' ' || (date(saledate) = " & d & "), ', ') from saleposqnt"))
-        Assert.True(fs.printshow.Visible)
-    End Sub
-
     <Fact>
     Public Sub TwoClassicBillsAreNumbered1And2()
         Click(fs.accountwork.linksalewho)

@@ -3,9 +3,9 @@ Imports Xunit
 
 ' Sale returns, opened bills, the retail sale's party balance and the quotation (issue 35, items
 ' 1-5), the return's and the wholesale bill's party balance and the lab bill's net (issue 40), the
-' balance after bill deletes, returns and stock-out bills saved on a default printer (issue 45), each
-' through its menu on a data file set up by the setup screen, with an account, a product and a
-' stock batch of 10.
+' balance after bill deletes, returns and stock-out bills saved on a default printer and the
+' quotation's update (issue 45), each through its menu on a data file set up by the setup screen,
+' with an account, a product and a stock batch of 10.
 Public Class TradeSlipTests
     Implements IDisposable
 
@@ -218,9 +218,11 @@ Public Class TradeSlipTests
         Assert.Equal(369.0, data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'"))
     End Sub
 
-    ' Two quotations of 2 and 3, the product's rate of 110 from its stock, are saved with their lines.
+    ' Two quotations of 2 and 3, the product's rate of 110 from its stock, are saved with their
+    ' lines; the first, loaded from the bill list and given yesterday's date and a party, is updated
+    ' by Update and Print with its header and line stored under that date, and its preview opened.
     <Fact>
-    Public Sub TwoQuotationsAreSaved()
+    Public Sub TwoQuotationsAreSavedAndOneUpdated()
         LogIn("ACCOUNTS")
         fs.accountwork.QuotationToolStripMenuItem.PerformClick()
         Dim f = fs.posquotationentry
@@ -230,6 +232,17 @@ Public Class TradeSlipTests
         Next
         Assert.Equal("220 330", data.Sql("select group_concat(cast(salebillamt as int), ' ') from saleposdetailsqtn"))
         Assert.Equal(2L, data.Sql("select count(*) from saleposqnt"))
+        f.Close()
+        fs.accountwork.QuotationToolStripMenuItem.PerformClick()
+        f = fs.posquotationentry
+        f.txtinvno.SelectedIndex = 0
+        f.DateTimePicker1.Value = Date.Today.AddDays(-1)
+        Enter(f, "cmbpartyname=RAM TRADERS")
+        f.Button2.PerformClick()
+        Dim d = "'" & Date.Today.AddDays(-1).ToString("yyyy-MM-dd") & "'"
+        Assert.Equal("1 RAM TRADERS 220 1, 2 COUNTER SALE 330 0", data.Sql("select group_concat(cast(invno as int) || ' ' || partyname || ' ' || cast(salebillamt as int) || ' ' || (date(saledate) = " & d & "), ', ') from saleposdetailsqtn"))
+        Assert.Equal("1 2 1, 2 3 0", data.Sql("select group_concat(cast(invno as int) || ' ' || cast(qty as int) || ' ' || (date(saledate) = " & d & "), ', ') from saleposqnt"))
+        Assert.True(fs.printshow.Visible)
     End Sub
 
     ' A lab bill of two tests picked from the test list (150 and 80) shows their sum, 230, as its net.
