@@ -4,8 +4,9 @@ Imports Xunit
 ' Sale returns, opened bills, the retail sale's party balance and the quotation (issue 35, items
 ' 1-5), the return's and the wholesale bill's party balance and the lab bill's net (issue 40), the
 ' balance after bill deletes, returns and stock-out bills saved on a default printer and the
-' quotation's update (issue 45), each through its menu on a data file set up by the setup screen,
-' with an account, a product and a stock batch of 10.
+' quotation's update (issue 45) and a quantity changed in an opened quotation's grid (issue 51),
+' each through its menu on a data file set up by the setup screen, with an account, a product and
+' a stock batch of 10.
 Public Class TradeSlipTests
     Implements IDisposable
 
@@ -218,31 +219,46 @@ Public Class TradeSlipTests
         Assert.Equal(369.0, data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'"))
     End Sub
 
-    ' Two quotations of 2 and 3, the product's rate of 110 from its stock, are saved with their
-    ' lines; the first, loaded from the bill list and given yesterday's date and a party, is updated
-    ' by Update and Print with its header and line stored under that date, and its preview opened.
+    ' Two quotations, each of a line of 2 or 3 and a line of 1 at the product's rate of 110 from its
+    ' stock, are saved with their lines; each, loaded from the bill list, has its second line's
+    ' quantity typed as 4 in the grid (the line's amount and the bill follow) and is updated by Update
+    ' and Print with its lines stored; the first, given yesterday's date and a party, is stored under
+    ' that date, and its preview opened.
     <Fact>
-    Public Sub TwoQuotationsAreSavedAndOneUpdated()
+    Public Sub TwoQuotationsAreSavedAndUpdated()
         LogIn("ACCOUNTS")
         fs.accountwork.QuotationToolStripMenuItem.PerformClick()
         Dim f = fs.posquotationentry
         For Each q In {2, 3}
-            Enter(f, "cmbproductname=TOMATO KETCHUP", "txtqty=" & q)
+            Enter(f, "cmbproductname=TOMATO KETCHUP", "txtqty=" & q, "cmbproductname=TOMATO KETCHUP", "txtqty=1")
             f.Button6.PerformClick()
         Next
-        Assert.Equal("220 330", data.Sql("select group_concat(cast(salebillamt as int), ' ') from saleposdetailsqtn"))
-        Assert.Equal(2L, data.Sql("select count(*) from saleposqnt"))
+        Assert.Equal("330 440", data.Sql("select group_concat(cast(salebillamt as int), ' ') from saleposdetailsqtn"))
+        Assert.Equal(4L, data.Sql("select count(*) from saleposqnt"))
         f.Close()
-        fs.accountwork.QuotationToolStripMenuItem.PerformClick()
-        f = fs.posquotationentry
-        f.txtinvno.SelectedIndex = 0
-        f.DateTimePicker1.Value = Date.Today.AddDays(-1)
-        Enter(f, "cmbpartyname=RAM TRADERS")
-        f.Button2.PerformClick()
+        For n = 0 To 1
+            fs.accountwork.QuotationToolStripMenuItem.PerformClick()
+            f = fs.posquotationentry
+            f.txtinvno.SelectedIndex = n
+            If n = 0 Then
+                f.DateTimePicker1.Value = Date.Today.AddDays(-1)
+                Enter(f, "cmbpartyname=RAM TRADERS")
+            End If
+            Dim g = f.DataGridView1saleentry
+            g.CurrentCell = g.Rows(1).Cells(2)
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(2, 1)})
+            g.BeginEdit(True)
+            g.EditingControl.Text = "4"
+            g.EndEdit()
+            Assert.Equal("440", "" & g.Rows(1).Cells(3).Value)
+            Assert.Equal({"660", "770"}(n), f.txtbillamt.Text)
+            f.Button2.PerformClick()
+            If n = 0 Then Assert.True(fs.printshow.Visible)
+            f.Close()
+        Next
         Dim d = "'" & Date.Today.AddDays(-1).ToString("yyyy-MM-dd") & "'"
-        Assert.Equal("1 RAM TRADERS 220 1, 2 COUNTER SALE 330 0", data.Sql("select group_concat(cast(invno as int) || ' ' || partyname || ' ' || cast(salebillamt as int) || ' ' || (date(saledate) = " & d & "), ', ') from saleposdetailsqtn"))
-        Assert.Equal("1 2 1, 2 3 0", data.Sql("select group_concat(cast(invno as int) || ' ' || cast(qty as int) || ' ' || (date(saledate) = " & d & "), ', ') from saleposqnt"))
-        Assert.True(fs.printshow.Visible)
+        Assert.Equal("1 RAM TRADERS 1, 2 COUNTER SALE 0", data.Sql("select group_concat(cast(invno as int) || ' ' || partyname || ' ' || (date(saledate) = " & d & "), ', ') from saleposdetailsqtn"))
+        Assert.Equal("1 2 220 1, 1 4 440 1, 2 3 330 0, 2 4 440 0", data.Sql("select group_concat(cast(invno as int) || ' ' || cast(qty as int) || ' ' || cast(amountsale as int) || ' ' || (date(saledate) = " & d & "), ', ') from saleposqnt"))
     End Sub
 
     ' A lab bill of two tests picked from the test list (150 and 80) shows their sum, 230, as its net.

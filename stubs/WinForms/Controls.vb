@@ -41,13 +41,16 @@ Namespace WinFormsControls
     ' is past the bound list (the grid's new row): .NET keeps a value written into such a cell in
     ' the cell itself and reads it back from there; Mono's cell hands the missing row to the
     ' column's property and throws. The grid's bound text columns take a cell that keeps .NET's
-    ' rule; everything else is Mono's.
+    ' rule; its other text columns take the cell of CellValue.vb, whose rule the bound cell keeps
+    ' too; everything else is Mono's.
     Public Class DataGridView
         Inherits System.Windows.Forms.DataGridView
 
         Protected Overrides Sub OnColumnAdded(e As System.Windows.Forms.DataGridViewColumnEventArgs)
             If e.Column.DataPropertyName <> "" AndAlso e.Column.CellTemplate IsNot Nothing AndAlso e.Column.CellTemplate.GetType() Is GetType(System.Windows.Forms.DataGridViewTextBoxCell) Then
                 e.Column.CellTemplate = New BoundTextBoxCell()
+            ElseIf e.Column.CellTemplate IsNot Nothing AndAlso e.Column.CellTemplate.GetType() Is GetType(System.Windows.Forms.DataGridViewTextBoxCell) Then
+                e.Column.CellTemplate = New ValueTextBoxCell()
             End If
             MyBase.OnColumnAdded(e)
         End Sub
@@ -81,7 +84,7 @@ Namespace WinFormsControls
     End Class
 
     Public Class BoundTextBoxCell
-        Inherits System.Windows.Forms.DataGridViewTextBoxCell
+        Inherits ValueTextBoxCell
 
         Private rowValue As Object
 
