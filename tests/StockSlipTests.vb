@@ -213,7 +213,9 @@ Public Class StockSlipTests
     End Sub
 
     ' Stock > Whosale: Show as opened lists nothing; the two items found by typing "T" into the list
-    ' show, with real-time stock at purchase rate, their stock, rate and value.
+    ' show, with real-time stock at purchase rate, their stock, rate and value. With TOMATO KETCHUP's
+    ' stock down to 0 and TOMATO SAUCE (no stock) added, "Zero" lists those two and "Available" the
+    ' one between them with stock, each with its own figures.
     <Fact>
     Public Sub WhosaleStockListsTheItemsWithStockRateAndValue()
         LogIn("ACCOUNTS")
@@ -227,5 +229,17 @@ Public Class StockSlipTests
         f.Button7.PerformClick()
         Assert.Equal({"TOMATO KETCHUP 10 80 800", "TOMATO PUREE 10 80 800"}, f.DataGridView1itemlist.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(7).Value).ToArray())
         Assert.Equal("1600", f.txttotalstockvalue.Text)
+        data.Sql("update stockentry set totalstock=0 where productname='TOMATO KETCHUP'")
+        data.Sql("insert into productname (serialno, productname, SaleRate) values (3, 'TOMATO SAUCE', 0)")
+        Dim listed = ""
+        For Each choice In {"Zero", "Available"}
+            For Each c In {ChrW(8), "T"c}
+                GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1itemlist, {New KeyPressEventArgs(c)})
+            Next
+            f.ComboBox1.SelectedItem = choice
+            f.Button7.PerformClick()
+            listed &= String.Join(",", f.DataGridView1itemlist.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(7).Value)) & ";"
+        Next
+        Assert.Equal("TOMATO KETCHUP 0 0,TOMATO SAUCE 0 0;TOMATO PUREE 10 800;", listed)
     End Sub
 End Class
