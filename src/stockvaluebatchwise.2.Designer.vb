@@ -56,6 +56,12 @@ Partial Class stockvaluebatchwise
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.DataGridView1itemsale = New System.Windows.Forms.DataGridView()
+        Me.Column1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column9 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Column10 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         CType(Me.DataGridView1itemsale, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -459,11 +465,49 @@ Partial Class stockvaluebatchwise
         '
         'DataGridView1itemsale
         '
+        Me.DataGridView1itemsale.AllowUserToAddRows = False
         Me.DataGridView1itemsale.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView1itemsale.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.Column6, Me.Column7, Me.Column8, Me.Column9, Me.Column10})
         Me.DataGridView1itemsale.Location = New System.Drawing.Point(12, 294)
         Me.DataGridView1itemsale.Name = "DataGridView1itemsale"
         Me.DataGridView1itemsale.Size = New System.Drawing.Size(980, 180)
         Me.DataGridView1itemsale.TabIndex = 41
+        '
+        'Column1
+        '
+        Me.Column1.DataPropertyName = "productname"
+        Me.Column1.HeaderText = "Product"
+        Me.Column1.Name = "Column1"
+        '
+        'Column6
+        '
+        Me.Column6.DataPropertyName = "batchno"
+        Me.Column6.HeaderText = "Batch"
+        Me.Column6.Name = "Column6"
+        '
+        'Column7
+        '
+        Me.Column7.DataPropertyName = "mrprate"
+        Me.Column7.HeaderText = "MRP"
+        Me.Column7.Name = "Column7"
+        '
+        'Column8
+        '
+        Me.Column8.DataPropertyName = "salerate"
+        Me.Column8.HeaderText = "Sale Rate"
+        Me.Column8.Name = "Column8"
+        '
+        'Column9
+        '
+        Me.Column9.DataPropertyName = "purrate"
+        Me.Column9.HeaderText = "Pur Rate"
+        Me.Column9.Name = "Column9"
+        '
+        'Column10
+        '
+        Me.Column10.DataPropertyName = "totalstock"
+        Me.Column10.HeaderText = "Stock"
+        Me.Column10.Name = "Column10"
         '
         'stockvaluebatchwise
         '

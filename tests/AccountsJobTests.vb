@@ -155,18 +155,23 @@ Public Class AccountsJobTests
         Assert.Equal({"TOMATO KETCHUP 10", "TOMATO PUREE 10"}, g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(5).Value).ToArray())
     End Sub
 
-    ' Stock Valuation lists both items with their stock read afresh (real-time stock), written into
-    ' its table-bound grid, whose new row takes a value too.
+    ' Stock Valuation (Stock Value Batch Wise): Show as opened lists nothing; after a search it lists
+    ' both items with their batch, their stock read afresh (real-time stock), written into its
+    ' table-bound grid, and their value at purchase rate, with the purchase total.
     <Fact>
     Public Sub StockValuationListsTheItems()
         LogIn("ACCOUNTS")
         fs.accountwork.StockValueBatchWiseToolStripMenuItem.PerformClick()
         Dim v = fs.stockvaluebatchwise
+        v.Button4.PerformClick()
+        Assert.Equal(0, v.DataGridView1itemsale.Rows.Count)
         v.ComboBox2.Text = "PRODUCT"
         v.lblsearch.Text = "T"
         v.cmbrealtimestock.Text = "Y"
+        v.cmbrate.Text = "PUR"
         v.Button4.PerformClick()
-        Assert.Equal({"TOMATO KETCHUP 10", "TOMATO PUREE 10", " 0"}, v.DataGridView1itemsale.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(5).Value).ToArray())
+        Assert.Equal({"TOMATO KETCHUP 0 10 800", "TOMATO PUREE 0 10 800"}, v.DataGridView1itemsale.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(5).Value & " " & r.Cells(6).Value).ToArray())
+        Assert.Equal("1600", v.lblpurstock.Text)
     End Sub
 
     ' Stock Whosale lists both items found by their first letter with their names and stock.
