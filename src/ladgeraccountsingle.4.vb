@@ -66,6 +66,8 @@ Partial Public Class ladgeraccountsingle
                     ' this handler can write it back.
                     recamt = dtsal.Tables(0).Rows(0).Item(20)
                     saleentrywho.cmbinvmode.Text = dtsal.Tables(0).Rows(0).Item(21)
+                    saleentrywho.txttranportname.Text = dtsal.Tables(0).Rows(0).Item(22)
+                    saleentrywho.txtvehicalno.Text = dtsal.Tables(0).Rows(0).Item(23)
 
                     ' Existing rows are cleared first so lines from a previously opened entry do
                     ' not mix with this one.

@@ -56,22 +56,27 @@ Public Class LedgerStockTests
         Return data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'")
     End Function
 
-    ' A wholesale bill of 2 (246, vehicle MH12, invoice 71 of its series) and a flex bill of 3 (370) for
-    ' RAM TRADERS, listed by the party's ledger (Account Update & Delete, F5, Show) with the wholesale
-    ' bill's vehicle, each showing its own line at the foot when a key is let go on it, and open on Enter
-    ' with their own header and line.
+    ' A wholesale bill of 2 (246, ROAD LINES, vehicle MH12, invoice 71 of its series), one of 1 (123,
+    ' SPEED CARGO, MH14) and a flex bill of 3 (370) for RAM TRADERS, listed by the party's ledger (Account
+    ' Update & Delete, F5, Show) with the wholesale bill's vehicle, each showing its own line at the foot
+    ' when a key is let go on it, and open on Enter with their own header (the wholesale bills with their
+    ' own transport and vehicle) and line.
     <Fact>
     Public Sub BillsOpenFromThePartyLedger()
         data.Sql("update invno set invno=70 where invname='T/'")
         LogIn("VEG_WORK")
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.accountwork.linksalewho, {New LinkLabelLinkClickedEventArgs(fs.accountwork.linksalewho.Links(0))})
-        Dim w = fs.saleentrywho
-        w.txtname.Text = "RAM TRADERS"
-        w.cmbinvmode.Text = "CREDIT"
-        w.txtvehicalno.Text = "MH12"
-        Enter(w, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=2")
-        w.Button1.PerformClick()
-        w.Close()
+        Dim w As tortanix.saleentrywho
+        For Each b In {"2,ROAD LINES,MH12", "1,SPEED CARGO,MH14"}
+            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.accountwork.linksalewho, {New LinkLabelLinkClickedEventArgs(fs.accountwork.linksalewho.Links(0))})
+            w = fs.saleentrywho
+            w.txtname.Text = "RAM TRADERS"
+            w.cmbinvmode.Text = "CREDIT"
+            w.txttranportname.Text = b.Split(","c)(1)
+            w.txtvehicalno.Text = b.Split(","c)(2)
+            Enter(w, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=" & b.Split(","c)(0))
+            w.Button1.PerformClick()
+            w.Close()
+        Next
         fs.accountwork.EntryToolStripMenuItem8.PerformClick()
         Dim x = fs.saleflexentry
         x.txtname.Text = "RAM TRADERS"
@@ -99,9 +104,12 @@ Public Class LedgerStockTests
         Assert.Equal("TOMATO KETCHUP 2;MH12;MANGO PICKLE 3;", foot)
         w = fs.saleentrywho
         x = fs.saleflexentry
-        Assert.Equal("1 246 TOMATO KETCHUP 2", w.txtentryno.Text & " " & w.txtnetamt.Text & " " & w.DataGridView1.Rows(0).Cells(0).Value & " " & w.DataGridView1.Rows(0).Cells(4).Value)
+        Assert.Equal("1 246 TOMATO KETCHUP 2 ROAD LINES MH12", w.txtentryno.Text & " " & w.txtnetamt.Text & " " & w.DataGridView1.Rows(0).Cells(0).Value & " " & w.DataGridView1.Rows(0).Cells(4).Value & " " & w.txttranportname.Text & " " & w.txtvehicalno.Text)
         Assert.Equal("1 1 370 MANGO PICKLE 3", x.txtentryno.Text & " " & x.txtinvno.Text & " " & x.txtnetamt.Text & " " & x.DataGridView1itemsale.Rows(0).Cells(0).Value & " " & x.DataGridView1itemsale.Rows(0).Cells(4).Value)
         Assert.DoesNotContain("There is no row at position 0.", data.Messages)
+        l.DataGridView1.CurrentCell = l.DataGridView1.Rows.Cast(Of DataGridViewRow).Last(Function(r) "" & r.Cells(1).Value = "SALE-W").Cells(0)
+        Key(l.DataGridView1, Keys.Enter)
+        Assert.Equal("2 123 TOMATO KETCHUP 1 SPEED CARGO MH14", w.txtentryno.Text & " " & w.txtnetamt.Text & " " & w.DataGridView1.Rows(0).Cells(0).Value & " " & w.DataGridView1.Rows(0).Cells(4).Value & " " & w.txttranportname.Text & " " & w.txtvehicalno.Text)
     End Sub
 
     ' A purchase return of 2 from RAM TRADERS, listed by the party's ledger, opens on Enter with its line.
