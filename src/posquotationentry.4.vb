@@ -326,8 +326,7 @@ Partial Public Class posquotationentry
             ' calculated here and not read again from the table.
             txtinvno.Text = (Val(txtinvno.Text)) + 1
             CheckBox1rounded.Checked = True
-            ' The preview comes last, once the quotation is saved: with a default printer it prints
-            ' and closes itself as it loads, and Show then stops on the closed form.
+            ' The preview comes last, once the quotation is saved.
             printshow.Label1printshow.Text = cmbinvformat.Text
 
             ' The preview is owned by this form, so it stays above it and closes together with it.

@@ -177,8 +177,7 @@ Partial Public Class posquotationentry
             ' Reached only when every step above succeeded.
             Button12edit.Hide() 'edit button click enabale false
             Button12edit.Enabled = False
-            ' The preview opens last, once the line items are saved: with a default printer it
-            ' prints and closes itself as it loads.
+            ' The preview opens last, once the line items are saved.
             printshow.Label1printshow.Text = cmbinvformat.Text
             ' An owned form stays above this form and minimises with it.
             AddOwnedForm(printshow)

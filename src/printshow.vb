@@ -51,12 +51,14 @@ Public Class printshow
             cmd = New OleDb.OleDbCommand("select fastprint from settingoption", cnt)
             reader = cmd.ExecuteReader
             ' Every settingoption row is acted on. A Y row prints, closes the form and ends Load.
-            ' Any other value runs printing once for that row.
+            ' Any other value runs printing once for that row. The closes on both routes are queued
+            ' until the caller's Show has returned: this form is Maximized, and closed inside its
+            ' own Load it would make that Show throw.
             While reader.Read
                 Dim fastprintyes As String = reader.Item(0)
                 If fastprintyes = "Y" Then
                     fastprintset()
-                    ' fastprintset has already printed and closed the form, so the path setting
+                    ' fastprintset has already printed and queued the close, so the path setting
                     ' below is skipped on this route.
                     Exit Sub
                 Else
@@ -107,7 +109,7 @@ Public Class printshow
             If Label1printshow.Text = "posbill" Then
                 salewhosalepos.DateTimePicker3entry.Select()
             End If
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -179,7 +181,7 @@ Public Class printshow
             If newtestdone.CheckBox1.Checked = True Then
                 CrystalReportViewer1.PrintReport()
                 newtestdone.txtname.Select()
-                Me.Close()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
             End If
 
             ' Only an empty box, "Enter" or "ENTER" triggers direct printing; other casing does
@@ -192,7 +194,7 @@ Public Class printshow
                 Else
                     printoptionsale.Close()
                     saleentrywho.DATETIMEPIKERreg.Select()
-                    Me.Close()
+                    Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
                 End If
             End If
 
@@ -201,7 +203,7 @@ Public Class printshow
                 CrystalReportViewer1.PrintReport()
                 printoptionpos.Close()
                 saleentrywhopos.txtproductname.Select()
-                Me.Close()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
             End If
 
             'printoptionsaleretail
@@ -215,7 +217,7 @@ Public Class printshow
                     saleentry.DATETIMEPIKERreg.Focus()
                 End If
 
-                Me.Close()
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
 
             End If
 

@@ -343,8 +343,8 @@ Partial Public Class salebillprint
             ' reopened.
             txtinvno.Text = Val(txtinvno.Text) + 1
             CheckBox1rounded.Checked = True
-            ' The preview comes last, once the bill is saved: with a default printer it prints and
-            ' closes itself as it loads. The chosen invoice format is handed to it through its label.
+            ' The preview comes last, once the bill is saved. The chosen invoice format is handed to
+            ' it through its label.
             printshow.Label1printshow.Text = cmbinvformat.Text
 
             ' As an owned form, the preview stays above this form and closes with it.

@@ -106,8 +106,6 @@ Partial Public Class salewhosaleposcreditnote
             ' reset, so the entry stays on screen.
             If erroshow = 0 Then
                 salestockupdatewho()
-                ' The balance is stored before the print: with a default printer the preview
-                ' prints and closes itself as it loads.
                 accountbalace()
                 If printdoswin = "WIN" Then
                     winprint()

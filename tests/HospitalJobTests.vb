@@ -2,7 +2,8 @@ Imports System.Reflection
 Imports Xunit
 
 ' The hospital jobs of a HOSPITAL_PATHO login, each from the dashboard menu that opens it: money
-' receipts and their re-print, the day register, a bed transfer and a direct IPD admission.
+' receipts and their re-print, the day register, a blood request, a bed transfer and a direct IPD
+' admission.
 Public Class HospitalJobTests
     Implements IDisposable
 
@@ -75,6 +76,29 @@ Public Class HospitalJobTests
         fs.homepage.NormalToolStripMenuItem.PerformClick()
         fs.moneyreceiptreport.Button1.PerformClick()
         Assert.Equal(2, fs.moneyreceiptreport.DataGridView1registrationrpt.Rows.Count)
+    End Sub
+
+    ' With fast print on (as Setting > Software Setup stores it), a blood request for a patient
+    ' registered today is saved from Blood Request Form; opened again, picked by its entry number
+    ' and given another blood bank, Update stores it in its place.
+    <Fact>
+    Public Sub BloodRequestIsSavedAndUpdated()
+        Register(1, "RAVI KUMAR")
+        data.Sql("update settingoption set fastprint='Y'")
+        fs.homepage.BloodRequestFormToolStripMenuItem.PerformClick()
+        Dim f = fs.bloodrequestformat
+        f.cmbregno.SelectedIndex = 0
+        f.txtbloodbank.Text = "CITY BLOOD BANK"
+        f.cmbbloodbank.Text = "B+"
+        f.btndone.PerformClick()
+        Assert.Equal("1 RAVI KUMAR CITY BLOOD BANK B+", data.Sql("select group_concat(cast(entryno as int) || ' ' || patientname || ' ' || bloodbank || ' ' || bloodgroup, ', ') from bloodrequerestform"))
+        f.Close()
+        fs.homepage.BloodRequestFormToolStripMenuItem.PerformClick()
+        f = fs.bloodrequestformat
+        f.txtentryno.SelectedIndex = 0
+        f.txtbloodbank.Text = "RED CROSS"
+        f.BTNEDIT.PerformClick()
+        Assert.Equal("1 RAVI KUMAR RED CROSS B+", data.Sql("select group_concat(cast(entryno as int) || ' ' || patientname || ' ' || bloodbank || ' ' || bloodgroup, ', ') from bloodrequerestform"))
     End Sub
 
     ' Two patients registered from Registration > New, then Close lists the day's register.

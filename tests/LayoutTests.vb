@@ -105,21 +105,33 @@ Public Class LayoutTests
         Assert.Equal(1L, data.Sql("select count(*) from salegreenvegdetailsreturn where productname='TOMATO'"))
     End Sub
 
-    ' A saved report opened on the classic result screen takes a corrected result.
+    ' Two saved reports opened on the classic result screen take corrected results with its Fast
+    ' Print tick on: the first with fast print on (as Setting > Software Setup stores it), which
+    ' ticks it, the second with fast print off and the tick left on. No box shows but the print's
+    ' own where no printer is installed.
     <Fact>
     Public Sub ClassicTestResultIsSaved()
-        data.Sql("insert into registration (regid, namepatient, age, mob1, sex, consltant, refby, address1, manualregno, agemonth, ageday) values (1, 'RAVI KUMAR', '46', '9876543210', 'MALE', 'DR SHARMA', 'DR MEHTA', '12 MG ROAD', '', 0, 0)")
-        data.Sql("insert into newtestdonereport (reportregno, customerid, datereport, reporttime, doctorname, remarks, patientname, address1, col13, age, sex, testname, idno, col28) values (1, 1, '2026-11-03 00:00:00', '10:00', 'DR MEHTA', '', 'RAVI KUMAR', '12 MG ROAD', '2026-11-05 00:00:00', '46', 'MALE', 'HAEMOGLOBIN', '1', '')")
-        data.Sql("insert into newtestdonedetail values ('HAEMOGLOBIN', '13.0 - 17.0', '13.5', '1', '1', '1', '17', '13', 'g/dL', '1', '0', '', 'RAVI KUMAR', '')")
+        For Each p In {"1,RAVI KUMAR", "2,SITA DEVI"}
+            Dim n = p.Split(","c)(0), name = p.Split(","c)(1)
+            data.Sql("insert into registration (regid, namepatient, age, mob1, sex, consltant, refby, address1, manualregno, agemonth, ageday) values (" & n & ", '" & name & "', '46', '9876543210', 'MALE', 'DR SHARMA', 'DR MEHTA', '12 MG ROAD', '', 0, 0)")
+            data.Sql("insert into newtestdonereport (reportregno, customerid, datereport, reporttime, doctorname, remarks, patientname, address1, col13, age, sex, testname, idno, col28) values (" & n & ", " & n & ", '2026-11-03 00:00:00', '10:00', 'DR MEHTA', '', '" & name & "', '12 MG ROAD', '2026-11-05 00:00:00', '46', 'MALE', 'HAEMOGLOBIN', '" & n & "', '')")
+            data.Sql("insert into newtestdonedetail values ('HAEMOGLOBIN', '13.0 - 17.0', '13.5', '" & n & "', '1', '" & n & "', '17', '13', 'g/dL', '1', '0', '', '" & name & "', '')")
+        Next
+        data.Sql("update settingoption set fastprint='Y'")
         LogIn("HOSPITAL_PATHO")
         Dim f = fs.newtestdone
         f.Show()
-        f.cmbtestregnumber.SelectedIndex = 0
-        Assert.Equal("RAVI KUMAR", f.txtname.Text)
-        f.MaskedTextimetime.Rows(0).Cells(2).Value = "14.2"
-        f.Button3.PerformClick()
-        Assert.Empty(data.Messages)
-        Assert.Equal("14.2", data.Sql("select result from newtestdonedetail where testdonreg='1' and parameter='HAEMOGLOBIN'"))
+        Assert.True(f.CheckBox1.Checked)
+        For i = 0 To 1
+            f.cmbtestregnumber.SelectedIndex = i
+            Assert.Equal({"RAVI KUMAR", "SITA DEVI"}(i), f.txtname.Text)
+            f.MaskedTextimetime.Rows(0).Cells(2).Value = {"14.2", "12.8"}(i)
+            f.Button3.PerformClick()
+            data.Sql("update settingoption set fastprint='N'")
+            Application.DoEvents()
+        Next
+        Assert.Empty(data.Messages.Where(Function(m) m <> "No printers are installed."))
+        Assert.Equal("1 14.2, 2 12.8", data.Sql("select group_concat(testdonreg || ' ' || result, ', ') from newtestdonedetail where parameter='HAEMOGLOBIN'"))
     End Sub
 
     ' A patient's receipt from the hospital menu is saved with its service line.

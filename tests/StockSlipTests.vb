@@ -59,7 +59,9 @@ Public Class StockSlipTests
     End Sub
 
     ' Pos Retail Bill > New: a bill of 2 ketchup saved, a bill of 3 puree printed (which saves it
-    ' too); Update lists both and opens the first.
+    ' too); Update lists both and opens the first. With fast print on and the POS stock kept (as the
+    ' settings store them), the first given a party and its line's quantity changed to 4, Update and
+    ' Print stores the line and takes the 4 out of stock.
     <Fact>
     Public Sub TwoPosRetailBillsAreSavedListedAndPrinted()
         LogIn("ACCOUNTS")
@@ -73,12 +75,20 @@ Public Class StockSlipTests
         Assert.Equal("1 TOMATO KETCHUP 2 TOMATO PUREE", data.Sql("select group_concat(cast(invno as int) || ' ' || productname, ' ') from salepos"))
         Assert.Equal("TOMATO PUREE 2 3", data.Sql("select r17 || ' ' || r12 || ' ' || r28 from reporta"))
         Assert.True(fs.printshow.Visible)
+        fs.printshow.Close()
         f.Close()
         fs.accountwork.UpdateToolStripMenuItem8.PerformClick()
         f = fs.salebillprint
         Assert.Equal({1.0, 2.0}, f.txtinvno.Items.Cast(Of Object).Select(Function(o) CDbl(o)).ToArray())
         f.txtinvno.SelectedIndex = 0
         Assert.Equal("TOMATO KETCHUP 2", f.DataGridView1saleentry.Rows(0).Cells(0).Value & " " & f.DataGridView1saleentry.Rows(0).Cells(2).Value)
+        data.Sql("update settingoption set fastprint='Y'")
+        data.Sql("update salessetup set posstockmaintain='1'")
+        f.cmbpartyname.Text = "RAM TRADERS"
+        f.DataGridView1saleentry.Rows(0).Cells(2).Value = 4
+        f.Button2.PerformClick()
+        Assert.Equal("1 TOMATO KETCHUP 4", data.Sql("select group_concat(cast(invno as int) || ' ' || productname || ' ' || cast(qty as int), ' ') from salepos where invno=1"))
+        Assert.Equal(6.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
     ' Stock Statement, as it opens: a purchase of 5 ketchup at 80 and a retail sale of 2 at 110

@@ -4,8 +4,9 @@ Imports Xunit
 ' Sale returns, opened bills, the retail sale's party balance and the quotation (issue 35, items
 ' 1-5), the return's and the wholesale bill's party balance and the lab bill's net (issue 40), the
 ' balance after bill deletes, returns and stock-out bills saved on a default printer and the
-' quotation's update (issue 45), each through its menu on a data file set up by the setup screen,
-' with an account, a product and a stock batch of 10.
+' quotation's update (issue 45) and point-of-sale bills saved with fast print on (issue 50), each
+' through its menu on a data file set up by the setup screen, with an account, a product and a
+' stock batch of 10.
 Public Class TradeSlipTests
     Implements IDisposable
 
@@ -56,8 +57,8 @@ Public Class TradeSlipTests
     End Function
 
     ' Two medicine returns of 2 and 3 (246 and 370) from Accounts' Sale Return menu, saved with the
-    ' print-option screen open (on a default printer the preview prints and closes itself as it
-    ' loads, and its Show then stops the save, as the program's error box does), put 5 back into
+    ' print-option screen open (on a default printer the preview prints and closes itself once its
+    ' Show has returned, and the save goes on to its log row and reset), put 5 back into
     ' stock and take their amounts off the party's balance of 1000; the second, deleted from the
     ' Credinote list, takes its 3 out and puts its 370 back; the first, opened from the sale report
     ' and updated to 4 (493), takes its 2 out again and puts the 4 in, and its 246 back onto the
@@ -72,7 +73,7 @@ Public Class TradeSlipTests
                   "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=" & q, "txtdisper", "txtdisamt", "txttaxper")
             fs.creditnoteentry.Button6.PerformClick()
             fs.printoptionpos.Show()
-            Record.Exception(Sub() fs.creditnoteentry.Button1save.PerformClick())
+            fs.creditnoteentry.Button1save.PerformClick()
             fs.creditnoteentry.Close()
         Next
         Dim balance = Function() data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'")
@@ -185,6 +186,27 @@ Public Class TradeSlipTests
         Assert.Equal({-146.0, 33.0}, {afterSale, balance()})
     End Sub
 
+    ' With fast print on (as Setting > Software Setup stores it), two point-of-sale bills of 1 and 2
+    ' (123 and 246) each raise the party's balance, each with its log row, "Success" and the reset
+    ' to a blank bill under the next entry number.
+    <Fact>
+    Public Sub FastPrintedBillsRaiseThePartysBalance()
+        data.Sql("update settingoption set fastprint='Y'")
+        LogIn("ACCOUNTS")
+        fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+        fs.salepointofsaleupdate.Button8.PerformClick()
+        Dim f = fs.salewhosalepos
+        For Each q In {1, 2}
+            data.Messages.Clear()
+            Enter(f, "txtname=RAM TRADERS", "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=" & q, "txtdisper", "txtdisamt", "txttaxper")
+            f.Button6.PerformClick()
+            f.btnsave.PerformClick()
+            Assert.Equal({If(q = 1, 123.0, 369.0), CLng(q)}, {data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'"), data.Sql("select count(*) from userwork where entrytype='POS-SALE'")})
+            Assert.Contains("<---- Success ---->", data.Messages)
+            Assert.Equal({" ", "0", CStr(q + 1)}, {f.txtname.Text, f.txtnetamt.Text, f.txtentryno.Text})
+        Next
+    End Sub
+
     ' Two stock-out bills of 1 and 2 (110 and 220) from Stock Out Retail > New, saved with the
     ' print-option screen open as the returns above, put the party's balance at 330.
     <Fact>
@@ -197,7 +219,7 @@ Public Class TradeSlipTests
             Enter(f, "txtname=RAM TRADERS", "txtproductname=TOMATO KETCHUP", "txtbatchno=B1", "txtsalerate=110", "txtqty=" & q, "txtdisper", "txtdisamt", "txttaxper", "txtfreeqty=0")
             f.Button6.PerformClick()
             fs.printoptionpos.Show()
-            Record.Exception(Sub() f.Button1.PerformClick())
+            f.Button1.PerformClick()
             f.Close()
         Next
         Assert.Equal(330.0, data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'"))
