@@ -86,7 +86,7 @@ Partial Public Class estimateoutwhosalepos
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles btnsave.Click
         Label12.Hide()
-        If accountwork.DATETIMEPIKER1today.Text = DateTimePicker3entry.Text Then
+        If accountwork.DATETIMEPIKER1today.Value.ToShortDateString = DateTimePicker3entry.Text Then
         Else
             If MsgBox("Do You Want To Change Date", vbYesNo + vbInformation) = vbNo Then
                 DateTimePicker3entry.Select()
@@ -142,7 +142,7 @@ Partial Public Class estimateoutwhosalepos
                 connection.cmd.Parameters.AddWithValue("?", Val(txtnetamt.Text))
                 connection.cmd.Parameters.AddWithValue("?", accountwork.lblusername.Text)
                 connection.cmd.Parameters.AddWithValue("?", accountwork.lbltime.Text)
-                connection.cmd.Parameters.AddWithValue("?", accountwork.DATETIMEPIKER1today.Text)
+                connection.cmd.Parameters.AddWithValue("?", accountwork.DATETIMEPIKER1today.Value.ToShortDateString)
                 connection.cmd.ExecuteNonQuery()
                 MsgBox("<---- Success ---->")
                 ' Default walk-in names are kept for the next bill, and any other party is

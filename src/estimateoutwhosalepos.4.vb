@@ -88,7 +88,7 @@ Partial Public Class estimateoutwhosalepos
                     cmd.Parameters.AddWithValue("@netamt", Me.txtnetamt.Text)
                     cmd.Parameters.AddWithValue("@username", accountwork.lblusername.Text)
                     cmd.Parameters.AddWithValue("@worktime", accountwork.lbltime.Text)
-                    cmd.Parameters.AddWithValue("@workdate", accountwork.DATETIMEPIKER1today.Text)
+                    cmd.Parameters.AddWithValue("@workdate", accountwork.DATETIMEPIKER1today.Value.ToShortDateString)
                     cmd.ExecuteNonQuery()
                     ' Only the first userlock row for the user is acted on.
                     Exit While

@@ -56,7 +56,7 @@ Partial Public Class estimateoutwhosalepos
                         cmd.Parameters.AddWithValue("@netamt", Val(txtnetamt.Text))
                         cmd.Parameters.AddWithValue("@username", accountwork.lblusername.Text)
                         cmd.Parameters.AddWithValue("@worktime", accountwork.lbltime.Text)
-                        cmd.Parameters.AddWithValue("@workdate", accountwork.DATETIMEPIKER1today.Text)
+                        cmd.Parameters.AddWithValue("@workdate", accountwork.DATETIMEPIKER1today.Value.ToShortDateString)
                         cmd.ExecuteNonQuery()
                         ' The header is removed first, then the detail lines, both by the
                         ' numeric entry number.

@@ -356,11 +356,11 @@ Partial Public Class productnameentry
                 ' The first, third and fifth values are fixed text. The five parameters fill the
                 ' remaining placeholders in order, and the old product name is the one logged.
                 cmd = New OleDbCommand("insert into userwork values('" & "PRODUCT" & "','" & "UPDATE" & "','" & 0 & "',?,'" & 0 & "',?,'" & 0 & "',?,?,? )", cnt)
-                cmd.Parameters.AddWithValue("@workdate", accountwork.DATETIMEPIKER1today.Text)
+                cmd.Parameters.AddWithValue("@workdate", accountwork.DATETIMEPIKER1today.Value.ToShortDateString)
                 cmd.Parameters.AddWithValue("@productname", txtproductnamedit.Text)
                 cmd.Parameters.AddWithValue("@userid", login.txtuserid.Text)
                 cmd.Parameters.AddWithValue("@worktime", accountwork.lbltime.Text)
-                cmd.Parameters.AddWithValue("@entrydate", accountwork.DATETIMEPIKER1today.Text)
+                cmd.Parameters.AddWithValue("@entrydate", accountwork.DATETIMEPIKER1today.Value.ToShortDateString)
                 cmd.ExecuteNonQuery()
                 cmbgroup.Text = "GENERAL"
                 cmbproductname.Text = ""

@@ -96,13 +96,13 @@ Partial Public Class productnameentry
                 'put on userwork
                 cmd = New OleDbCommand("insert into userwork values('PRODUCT','DELETE',?,?,?,?,?,?,?,? )", cnt)
                 cmd.Parameters.AddWithValue("?", CStr(0))
-                cmd.Parameters.AddWithValue("?", accountwork.DATETIMEPIKER1today.Text)
+                cmd.Parameters.AddWithValue("?", accountwork.DATETIMEPIKER1today.Value.ToShortDateString)
                 cmd.Parameters.AddWithValue("?", CStr(0))
                 cmd.Parameters.AddWithValue("?", txtproductnamedit.Text)
                 cmd.Parameters.AddWithValue("?", CStr(0))
                 cmd.Parameters.AddWithValue("?", login.txtuserid.Text)
                 cmd.Parameters.AddWithValue("?", accountwork.lbltime.Text)
-                cmd.Parameters.AddWithValue("?", accountwork.DATETIMEPIKER1today.Text)
+                cmd.Parameters.AddWithValue("?", accountwork.DATETIMEPIKER1today.Value.ToShortDateString)
                 cmd.ExecuteNonQuery()
                 ' After a delete the form returns to its default values for a new entry.
                 cmbgroup.Text = "GENERAL"

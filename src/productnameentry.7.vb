@@ -22,11 +22,11 @@ Partial Public Class productnameentry
             ' must stay in the order of the ?s. The columns run: type, action, '0', date, '0',
             ' product, '0', user, time, date.
             cmd = New OleDb.OleDbCommand("insert into userwork values('PRODUCT BATCH','UPDATE','0',?,'0',?,'0',?,?,? )", cnt)
-            cmd.Parameters.AddWithValue("@date1", accountwork.DATETIMEPIKER1today.Text)
+            cmd.Parameters.AddWithValue("@date1", accountwork.DATETIMEPIKER1today.Value.ToShortDateString)
             cmd.Parameters.AddWithValue("@productname", txtproductnamedit.Text)
             cmd.Parameters.AddWithValue("@userid", login.txtuserid.Text)
             cmd.Parameters.AddWithValue("@time", accountwork.lbltime.Text)
-            cmd.Parameters.AddWithValue("@date2", accountwork.DATETIMEPIKER1today.Text)
+            cmd.Parameters.AddWithValue("@date2", accountwork.DATETIMEPIKER1today.Value.ToShortDateString)
             cmd.ExecuteNonQuery()
         End If
 
@@ -121,11 +121,11 @@ Partial Public Class productnameentry
                 cmd.Parameters.AddWithValue("@productname", txtproductnamedit.Text)
                 cmd.ExecuteNonQuery()
                 cmd = New OleDb.OleDbCommand("insert into userwork values('PRODUCT BATCH','DELETE','0',?,'0',?,'0',?,?,? )", cnt)
-                cmd.Parameters.AddWithValue("@date1", accountwork.DATETIMEPIKER1today.Text)
+                cmd.Parameters.AddWithValue("@date1", accountwork.DATETIMEPIKER1today.Value.ToShortDateString)
                 cmd.Parameters.AddWithValue("@productname", txtproductnamedit.Text)
                 cmd.Parameters.AddWithValue("@userid", login.txtuserid.Text)
                 cmd.Parameters.AddWithValue("@time", accountwork.lbltime.Text)
-                cmd.Parameters.AddWithValue("@date2", accountwork.DATETIMEPIKER1today.Text)
+                cmd.Parameters.AddWithValue("@date2", accountwork.DATETIMEPIKER1today.Value.ToShortDateString)
                 cmd.ExecuteNonQuery()
                 ' The grid row is removed only after the stock delete and the DELETE log entry
                 ' have run. CurrentRow is still the row that was checked.

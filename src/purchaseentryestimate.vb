@@ -93,7 +93,7 @@ Public Class purchaseentryestimate
                     cmd.Parameters.AddWithValue("?", "" & row.Cells(1).Value)
                     If cmd.ExecuteNonQuery() = 0 Then
                         cmd = New OleDbCommand("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values (?, 0, ?, ?, 0, 0, ?, ?, ?, ?, '0', 0, '0', ?, ?, ?, ?, ?, ?)", cnt)
-                        For Each v As Object In {"" & row.Cells(0).Value, "" & row.Cells(1).Value, DATETIMEPIKERreg.Text, Val(row.Cells(2).Value), Val(row.Cells(3).Value), Val(row.Cells(3).Value), Val(row.Cells(3).Value),
+                        For Each v As Object In {"" & row.Cells(0).Value, "" & row.Cells(1).Value, If(row.Cells(10).Value, DBNull.Value), Val(row.Cells(2).Value), Val(row.Cells(27).Value), Val(row.Cells(26).Value), Val(row.Cells(3).Value),
                                                  qty, Val(row.Cells(9).Value), txtentryno.Text & txtinvnoparty.Text, Val(row.Cells(3).Value), Val(row.Cells(3).Value), Val(row.Cells(3).Value)}
                             cmd.Parameters.AddWithValue("?", v)
                         Next

@@ -123,7 +123,7 @@ Partial Public Class quotationentry
 
         ' A date other than today's asks for confirmation. Answering No returns focus to the date
         ' without saving.
-        If accountwork.DATETIMEPIKER1today.Text = DateTimePicker3entry.Text Then
+        If accountwork.DATETIMEPIKER1today.Value.ToShortDateString = DateTimePicker3entry.Text Then
         Else
 
             If MsgBox("Do You Want To Change Date", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.No Then
@@ -182,7 +182,7 @@ Partial Public Class quotationentry
                 cmd.Parameters.AddWithValue("?", Val(txtnetamt.Text))
                 cmd.Parameters.AddWithValue("?", accountwork.lblusername.Text)
                 cmd.Parameters.AddWithValue("?", accountwork.lbltime.Text)
-                cmd.Parameters.AddWithValue("?", accountwork.DATETIMEPIKER1today.Text)
+                cmd.Parameters.AddWithValue("?", accountwork.DATETIMEPIKER1today.Value.ToShortDateString)
                 cmd.ExecuteNonQuery()
 
                 MsgBox("<---- Success ---->")

@@ -68,7 +68,7 @@ Partial Public Class quotationentry
                     cmd.Parameters.AddWithValue("@netamt", Val(txtnetamt.Text))
                     cmd.Parameters.AddWithValue("@username", accountwork.lblusername.Text)
                     cmd.Parameters.AddWithValue("@worktime", accountwork.lbltime.Text)
-                    cmd.Parameters.AddWithValue("@workdate", accountwork.DATETIMEPIKER1today.Text)
+                    cmd.Parameters.AddWithValue("@workdate", accountwork.DATETIMEPIKER1today.Value.ToShortDateString)
                     cmd.ExecuteNonQuery()
                 Else
                     MsgBox("< Sorry Bill Update Lock,Please Open Admin -->")

@@ -179,8 +179,9 @@ Public Class StockSlipTests
         Assert.Equal(0L, data.Sql("select count(*) from testname"))
     End Sub
 
-    ' Import > Opening Stock Import By Excel: a sheet of 5 ketchup (10 in stock) and 7 of a new mango
-    ' pickle, loaded and saved as stock-in, raises their stock by 5 and 7.
+    ' Import > Opening Stock Import By Excel: a sheet of 5 ketchup (10 in stock), 7 of a new mango
+    ' pickle and 4 puree in a new batch, loaded and saved as stock-in, raises their stock by 5, 7
+    ' and 4; the new batches take the sheet's sale rate, trade rate and expiry.
     <Fact>
     Public Sub OpeningStockImportedFromExcelRaisesTheStock()
         Dim xf = Path.Combine(Path.GetTempPath(), "openingstock47.xlsx")
@@ -189,8 +190,9 @@ Public Class StockSlipTests
         ws.Name = "ExportedFromDatGrid"
         Dim sheet = {New Object() {"ascno", "productname", "Batch", "Mrp Rate", "Pur Rate", "Qty", "Free", "Dis%-1", "Dis Amt-1", "Gst%", "Amount", "Expiry", "Cess%", "Cess Amt", "Item Scheme", "Actual Rate", "Trade Rate", "Sale Rate"},
                      New Object() {1, "TOMATO KETCHUP", "0", 120, 80, 5, 0, 0, 0, 12, 400, "10-12-2026", 0, 0, 0, 80, 100, 110},
-                     New Object() {2, "MANGO PICKLE", "B1", 60, 40, 7, 0, 0, 0, 12, 280, "31-12-2028", 0, 0, 0, 40, 50, 55}}
-        For r = 0 To 2
+                     New Object() {2, "MANGO PICKLE", "B1", 60, 40, 7, 0, 0, 0, 12, 280, "31-12-2028", 0, 0, 0, 40, 50, 55},
+                     New Object() {3, "TOMATO PUREE", "B2", 120, 80, 4, 0, 0, 0, 12, 320, "31-12-2027", 0, 0, 0, 80, 100, 110}}
+        For r = 0 To 3
             For c = 0 To 17
                 ws.Cells(r + 1, c + 1) = sheet(r)(c)
             Next
@@ -207,6 +209,7 @@ Public Class StockSlipTests
             p.Button1save.PerformClick()
             Assert.Equal("<---- Success ---->", data.Messages.Last())
             Assert.Equal("15.0 7.0", data.Sql("select (select totalstock from stockentry where productname='TOMATO KETCHUP') || ' ' || (select totalstock from stockentry where productname='MANGO PICKLE' and batchno='B1')"))
+            Assert.Equal("B1 55.0 50.0 2028-12-31 7.0, B2 110.0 100.0 2027-12-31 4.0", data.Sql("select group_concat(batchno || ' ' || salerate || ' ' || traderate || ' ' || date(expirydate) || ' ' || totalstock, ', ') from (select * from stockentry where batchno like 'B%' order by batchno)"))
         Finally
             File.Delete(xf)
         End Try

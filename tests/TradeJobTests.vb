@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Xunit
 
-' Stock out, receipt and payment vouchers, the vegetable purchase and quotation and the sale
+' Stock out, the product update, receipt and payment vouchers, the vegetable purchase and quotation and the sale
 ' reports, each through the screen its menu opens, on a data file set up by the setup screen with
 ' a company, a financial year, two accounts and two products put in as test data.
 Public Class TradeJobTests
@@ -71,16 +71,17 @@ Public Class TradeJobTests
         Assert.Contains("<---- Success ---->", data.Messages)
         Assert.Equal(330.0, data.Sql("select netamt from saleentrywhoest where accountname='RAM TRADERS' and invmode='Credit'"))
         Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+        Assert.Equal(1L, data.Sql("select count(*) from userwork where entrytype='POS-SALE EST' and systemdate='" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"))
     End Sub
 
     ' homepage's Stock Out ▸ New saves two stock-out bills of today, of 2 and 3 at 110, from a stock
-    ' of 10; its Stock Out ▸ Update & Delete lists both, and the first, opened from the list and
-    ' given a quantity of 4, is updated. The accounts dashboard is opened first, as the stock-out screen
-    ' logs its work with that dashboard's date.
+    ' of 10, each without a date question and logged with today's date, the form reset after each;
+    ' its Stock Out ▸ Update & Delete lists both, and the first, opened from the list and given a
+    ' quantity of 4, is updated; the second, opened from the list, is deleted and its 3 put back
+    ' once. The accounts dashboard is never opened.
     <Fact>
     Public Sub StockOutBillsAreListedAndOneUpdated()
         data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
-        LogIn("ACCOUNTS")
         LogIn("HOSPITAL_PATHO")
         Dim h = fs.homepage
         h.NewToolStripMenuItem22.PerformClick()
@@ -91,7 +92,12 @@ Public Class TradeJobTests
             f.cmbbilltype.Text = "Credit"
             f.Button6.PerformClick()
             f.btnsave.PerformClick()
+            Assert.Equal("0 " & q, f.DataGridView1sale.Rows.Count & " " & f.txtentryno.Text)
         Next
+        Assert.DoesNotContain("Do You Want To Change Date", data.Messages)
+        Assert.Equal(2, data.Messages.Where(Function(m) m = "<---- Success ---->").Count())
+        Assert.Equal(2L, data.Sql("select count(*) from userwork where entrytype='POS-SALE EST' and workname='NEW' and systemdate='" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"))
+        Assert.Equal("5.0 550.0", data.Sql("select (select totalstock from stockentry where productname='TOMATO KETCHUP') || ' ' || (select balanceamt from accountnameentry where accname='RAM TRADERS')"))
         h.UpdateDeleteToolStripMenuItem4.PerformClick()
         Dim u = fs.estimateoutpointofsaleupdate.DataGridView1registrationrpt
         Assert.Equal({"2 330", "1 220"}, u.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(4).Value & " " & r.Cells(2).Value).ToArray())
@@ -102,6 +108,29 @@ Public Class TradeJobTests
         e.btnupdate.PerformClick()
         Assert.Equal("1 440 4, 2 330 3", data.Sql("select group_concat(cast(h.entryno as int) || ' ' || cast(h.netamt as int) || ' ' || cast(d.saleqty as int), ', ') from saleentrywhoest h join salewholsaleestmatedetail d on d.entryno = h.entryno"))
         Assert.Equal(3.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+        h.UpdateDeleteToolStripMenuItem4.PerformClick()
+        u = fs.estimateoutpointofsaleupdate.DataGridView1registrationrpt
+        u.CurrentCell = u.Rows(0).Cells(0)
+        Key(u, Keys.Delete)
+        fs.estimateoutwhosalepos.btndel.PerformClick()
+        Assert.Equal("1 440", data.Sql("select group_concat(cast(entryno as int) || ' ' || cast(netamt as int)) from saleentrywhoest"))
+        Assert.Equal("1", data.Sql("select group_concat(cast(entryno as int)) from salewholsaleestmatedetail"))
+        Assert.Equal(6.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+        Assert.Equal(4L, data.Sql("select count(*) from userwork where entrytype='POS-SALE EST' and systemdate='" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"))
+    End Sub
+
+    ' homepage's Current Stock opens a listed item in the product editor (Update Product), whose
+    ' update is logged with today's date; the accounts dashboard is never opened.
+    <Fact>
+    Public Sub MedicineUpdatedFromHomepageIsLogged()
+        data.Sql("update productname set " & String.Join(", ", {4, 11, 12, 13, 14}.Select(Function(i) "[" & data.ColumnName("productname", i) & "]='0'")))
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.CurrentStockToolStripMenuItem.PerformClick()
+        Dim g = fs.stockreportretail.DataGridView1itemlist
+        g.CurrentCell = g.Rows(1).Cells(1)
+        fs.stockreportretail.Button8.PerformClick()
+        fs.productnameentry.Button1.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from userwork where entrytype='PRODUCT' and workname='UPDATE' and systemdate='" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"))
     End Sub
 
     ' A receipt and a payment voucher from the Receipt / Payment menus, each for an account picked
