@@ -1,9 +1,10 @@
 Imports System.Data.OleDb
 ''' <summary>
 ''' A test's parameters and ranges: the testnamedetail rows of the test whose id testname puts in
-''' lbltestidno (its Buttons 11 and 12). The result screens read them by position, ordered by ascno:
-''' parameter, normal range, test id, lower, upper, unit, order, print name, method; sample entry
-''' books a single parameter at the rate in remarks2.
+''' lbltestidno (its Buttons 11 and 12), each saved also as the test's testnameerp row. The result
+''' screens read them by position, ordered by ascno: parameter, normal range, test id, lower,
+''' upper, unit, order, print name, method; sample entry books a single parameter at the rate in
+''' remarks2.
 ''' </summary>
 Public Class pathoparameterdetails
 
@@ -69,6 +70,21 @@ Public Class pathoparameterdetails
                 cmd.Parameters.AddWithValue("?", txtremarks.Text)
                 cmd.Parameters.AddWithValue("?", txtremarks2.Text)
                 cmd.Parameters.AddWithValue("?", testname)
+                cmd.ExecuteNonQuery()
+                ' The ERP screens read the same parameter from testnameerp, under the test's name,
+                ' with the normal range and limits for each sex and age group.
+                cmd = New OleDbCommand("insert into testnameerp (id,ascno,testgroupname,testname,unitname,defultvalue,malevalue,malelower,maleupper,femalevalue,femalelower,femaleupper,malechaildvalue,malechildlower,malechildupper,femalechildvalue,femalechildlower,femalechildupper,remarks1,remarks2,testmethod) values (?,?,?,?,?,'',?,?,?,?,?,?,?,?,?,?,?,?,'','',?)", cnt)
+                cmd.Parameters.AddWithValue("?", Val(lbltestidno.Text))
+                cmd.Parameters.AddWithValue("?", Val(txtascno.Text))
+                cmd.Parameters.AddWithValue("?", testname)
+                cmd.Parameters.AddWithValue("?", TextBox12.Text)
+                cmd.Parameters.AddWithValue("?", txtunit.Text)
+                For g As Integer = 1 To 4
+                    cmd.Parameters.AddWithValue("?", txtnormalvalue.Text)
+                    cmd.Parameters.AddWithValue("?", txtlowervalue.Text)
+                    cmd.Parameters.AddWithValue("?", txtuppervalue.Text)
+                Next
+                cmd.Parameters.AddWithValue("?", txtremarks.Text)
                 cmd.ExecuteNonQuery()
                 parameterclear()
             Catch ex As Exception

@@ -142,6 +142,7 @@ Public Class EntryScreenTests
             f.Button1.PerformClick()
         Next
         Assert.Equal(2, f.DataGridView1parameter.Rows.Count)
+        Assert.Equal("1 BLOOD SUGAR FASTING 70 - 110|2 BLOOD SUGAR PP 100 - 140", data.Sql("select group_concat(ascno || ' ' || testgroupname || ' ' || testname || ' ' || femalevalue, '|') from testnameerp where id=1"))
         fs.homepage.NewToolStripMenuItem7.PerformClick()
         Dim s = fs.sampleentry
         Assert.Equal({"FASTING", "PP"}, Texts(s.ComboBox2.Items))
