@@ -202,8 +202,8 @@ Partial Public Class labreportingquickerpnew
         DataGridView1testbooking.Rows.Clear()
     End Sub
     ''' <summary>
-    ''' Saves every result row as a detail record, then one report header, then reloads this
-    ''' patient's report list.
+    ''' Saves every result row as a detail record, then one report header per booked test, then
+    ''' reloads this patient's report list.
     ''' </summary>
     Sub saveprint()
         cmd = New OleDbCommand("select autoboldresult from settingoption ", cnt)
@@ -243,21 +243,23 @@ Partial Public Class labreportingquickerpnew
             Next
 
 
-            ' The quoted values are fixed literals stored on every header, and the placeholders
-            ' fill the remaining columns in table order.
-            cmd = New OleDbCommand("insert into newtestdonereport values(?,?,?,'time',?,'not defult remarks save',?,?,'CITY','STATE','mob','no any',?,?,?,'0','0','0','0','0',?,?,'no any','0','0','0','0','0','no person')", cnt)
-            cmd.Parameters.AddWithValue("?", cmbtestregnumber.Text)
-            cmd.Parameters.AddWithValue("?", cmbregno.Text)
-            cmd.Parameters.AddWithValue("?", datetimepicker1estbooking.Text)
-            cmd.Parameters.AddWithValue("?", cmbrefby.Text)
-            cmd.Parameters.AddWithValue("?", txtpatientname.Text)
-            cmd.Parameters.AddWithValue("?", txtnameoftest.Text)
-            cmd.Parameters.AddWithValue("?", DateTimePicker1.Text)
-            cmd.Parameters.AddWithValue("?", txtage.Text)
-            cmd.Parameters.AddWithValue("?", cmbgender.Text)
-            cmd.Parameters.AddWithValue("?", lblnexttest.Text)
-            cmd.Parameters.AddWithValue("?", cmbregno.Text)
-            cmd.ExecuteNonQuery()
+            ' One header per booked test. The quoted values are fixed literals stored on every
+            ' header, and the placeholders fill the remaining columns in table order.
+            For j As Integer = 0 To DataGridView1confirmtest.Rows.Count - 1
+                cmd = New OleDbCommand("insert into newtestdonereport values(?,?,?,'time',?,'not defult remarks save',?,?,'CITY','STATE','mob','no any',?,?,?,'0','0','0','0','0',?,?,'no any','0','0','0','0','0','no person')", cnt)
+                cmd.Parameters.AddWithValue("?", cmbtestregnumber.Text)
+                cmd.Parameters.AddWithValue("?", cmbregno.Text)
+                cmd.Parameters.AddWithValue("?", datetimepicker1estbooking.Text)
+                cmd.Parameters.AddWithValue("?", cmbrefby.Text)
+                cmd.Parameters.AddWithValue("?", txtpatientname.Text)
+                cmd.Parameters.AddWithValue("?", txtnameoftest.Text)
+                cmd.Parameters.AddWithValue("?", DateTimePicker1.Text)
+                cmd.Parameters.AddWithValue("?", txtage.Text)
+                cmd.Parameters.AddWithValue("?", cmbgender.Text)
+                cmd.Parameters.AddWithValue("?", DataGridView1confirmtest.Rows(j).Cells(0).Value & "")
+                cmd.Parameters.AddWithValue("?", cmbregno.Text)
+                cmd.ExecuteNonQuery()
+            Next
             ' This is reached only if every insert above succeeded. There is no transaction, so a
             ' failure part-way leaves the earlier detail rows in the database, and execution
             ' carries on to the list refresh.

@@ -15,7 +15,7 @@ Partial Class labreportingquickerpnew
     ''' <summary>
     ''' Adds the parameters of every confirmed test (DataGridView1confirmtest) to DataGridView1result
     ''' as the test master keeps them (testname, its parameters in testnamedetail, in their order),
-    ''' and names the report by the first booked test (lblnexttest, saved as the report's test).
+    ''' and shows the first booked test in lblnexttest.
     ''' </summary>
     Sub newaddtest()
         For t As Integer = 0 To DataGridView1confirmtest.Rows.Count - 1

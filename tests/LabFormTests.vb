@@ -150,14 +150,17 @@ Public Class LabFormTests
     End Sub
 
     ' A quick lab report of a patient's two booked tests, saved on the quick report screen that the
-    ' PATHO_ERP screen opens, comes back with both test lines when picked from the report list.
+    ' PATHO_ERP screen opens, comes back with both test lines when picked from the report list, one
+    ' report header per test, and prints both tests' results.
     <Fact>
     Public Sub QuickReportOfTwoTestsLoadsBothLines()
         Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
         data.Sql("update companyinfo set [" & data.ColumnName("companyinfo", 4) & "]='" & Date.Today.AddYears(1).ToString("dd-MM-yyyy") & "'")
         data.Sql("insert into testnamedetail (parameter, normalvalue, testid, lowervalue, uppervalue, unit, ascno, parameter2print, remarks, remarks2, savepametertestname) values ('HAEMOGLOBIN', '13 - 17', 1, '13', '17', 'g/dL', 1, 'HAEMOGLOBIN', '', '', 'HAEMOGLOBIN'), ('GLUCOSE', '70 - 110', 2, '70', '110', 'mg/dL', 1, 'GLUCOSE', '', '', 'BLOOD SUGAR')")
+        data.Sql("insert into testnameerp (id, ascno, testgroupname, testname) values (1, 1, 'HAEMOGLOBIN', 'HAEMOGLOBIN'), (2, 1, 'BLOOD SUGAR', 'GLUCOSE')")
+        data.Sql("insert into testgroupname values (1, 'HAEMOGLOBIN', 1, 150, 'testprint'), (2, 'BLOOD SUGAR', 2, 100, 'testprint')")
         data.Sql("insert into sampleentry (idno, receivedate, paitentname, ageday, ageyeear, geneder, phone1, nic, add1, selectdoctor, person, totalamt, disper, disamt, netamt, paidamt, dueamt, reportdate, patientregno, username, cashpay, otherpay, otherpaytype) values (1, '" & today & "', 'RAVI KUMAR', 40, 'YEAR', 'MALE', '98765', '', 'MG ROAD', 'DR MEHTA', '', 250, 0, 0, 250, 250, 0, '" & today & "', 1, 'Admin', 250, 0, 'CASH')")
-        data.Sql("insert into sampledetails values ('HB', 'HAEMOGLOBIN', 150, 150, 1, '" & today & "', 'RAVI KUMAR', '1', 'Admin', 'PATHO', 0, 0, 0, 1), ('BSF', 'BLOOD SUGAR', 100, 100, 1, '" & today & "', 'RAVI KUMAR', '1', 'Admin', 'PATHO', 0, 0, 0, 1)")
+        data.Sql("insert into sampledetails values ('1', 'HAEMOGLOBIN', 150, 150, 1, '" & today & "', 'RAVI KUMAR', '1', 'Admin', 'PATHO', 0, 0, 0, 1), ('2', 'BLOOD SUGAR', 100, 100, 1, '" & today & "', 'RAVI KUMAR', '1', 'Admin', 'PATHO', 0, 0, 0, 1)")
         LogIn("PATHO")
         fs.pathodashboard.CkToolStripMenuItem.PerformClick()
         fs.lanviniapathoerp.Button10.PerformClick()
@@ -173,6 +176,10 @@ Public Class LabFormTests
         Assert.Empty(data.Messages)
         Assert.Equal({"HAEMOGLOBIN", "BLOOD SUGAR"}, f.DataGridView1username.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(2).Value)).ToArray())
         Assert.Equal("95", data.Sql("select result from newtestdonedetail where parameter='GLUCOSE' and testdonreg='1'"))
+        Assert.Equal("HAEMOGLOBIN|BLOOD SUGAR", data.Sql("select group_concat(testname, '|') from newtestdonereport where reportregno=1"))
+        f.Button6.PerformClick()
+        Assert.Equal("testreportmulti", fs.printshow.Label1printshow.Text)
+        Assert.Equal("HAEMOGLOBIN 14|GLUCOSE 95", data.Sql("select group_concat(r14 || ' ' || r17, '|') from reporta"))
     End Sub
 
     ' Two rates saved for a doctor, one updated and the other deleted through the update menu; the

@@ -101,6 +101,7 @@ Public Class LabTests
     Public Sub SavingATestResultSavesTheReport()
         AddPatientAndTest()
         data.Sql("insert into sampleentry (idno, receivedate, paitentname, ageday, ageyeear, geneder, phone1, add1, selectdoctor, reportdate, patientregno) values (1, '2026-11-03 00:00:00', 'RAVI KUMAR', 46, 'YEAR', 'MALE', '9876543210', '12 MG ROAD', 'DR MEHTA', '2026-11-05 00:00:00', 1)")
+        data.Sql("insert into sampledetails (testcode, testname, testcharge, receivetestamt, idno, entrydate, patientname, regno) values ('1', 'HAEMOGLOBIN', 150, 150, 1, '2026-11-03 00:00:00', 'RAVI KUMAR', '1')")
         Dim f = tortanix.My.MyProject.Forms.labreportingquickerpnew
         f.Show()
         f.datetimepicker1estbooking.Text = "03-11-2026"
@@ -113,7 +114,7 @@ Public Class LabTests
         f.Button5.PerformClick()
         Assert.Equal("13.5", data.Sql("select result from newtestdonedetail where parameter='HAEMOGLOBIN' and regno='1'"))
         Assert.Equal("RAVI KUMAR", data.Sql("select patientname from newtestdonedetail"))
-        Assert.Equal(1L, data.Sql("select count(*) from newtestdonereport where customerid=1 and reportregno=1 and patientname='RAVI KUMAR'"))
+        Assert.Equal(1L, data.Sql("select count(*) from newtestdonereport where customerid=1 and reportregno=1 and patientname='RAVI KUMAR' and testname='HAEMOGLOBIN'"))
         Assert.Equal(#11/3/2026#, CDate(data.Sql("select datereport from newtestdonereport")))
         Assert.Equal(#11/5/2026#, CDate(data.Sql("select col13 from newtestdonereport")))
         Assert.Equal("2", f.cmbtestregnumber.Text)
