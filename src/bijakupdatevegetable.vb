@@ -231,7 +231,6 @@ Public Class bijakupdatevegetable
                 bijakentry.txtkachibikri.Text = ds.Tables(0).Rows(0)(10)
                 bijakentry.txtnettexp.Text = ds.Tables(0).Rows(0)(11)
                 bijakentry.txtnetsale.Text = ds.Tables(0).Rows(0)(12)
-                bijakentry.txtadvance.Text = ds.Tables(0).Rows(0)(13)
                 bijakentry.txtbankpwawana.Text = ds.Tables(0).Rows(0)(14)
 
                 bijakentry.DataGridView1.Rows.Clear()
@@ -241,6 +240,7 @@ Public Class bijakupdatevegetable
                     bijakentry.DataGridView1.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7), reader.Item(8), reader.Item(9), reader.Item(10))
                 End While
                 reader.Close()
+                bijakentry.txtadvance.Text = ds.Tables(0).Rows(0)(13)
 
                 ' This is the only path that leaves bijakentry.Button5 visible. The Delete key and
                 ' Button6 hide it and otherwise load the entry screen the same way.
@@ -286,7 +286,6 @@ Public Class bijakupdatevegetable
 
                 bijakentry.txtnettexp.Text = ds.Tables(0).Rows(0)(11)
                 bijakentry.txtnetsale.Text = ds.Tables(0).Rows(0)(12)
-                bijakentry.txtadvance.Text = ds.Tables(0).Rows(0)(13)
                 bijakentry.txtbankpwawana.Text = ds.Tables(0).Rows(0)(14)
 
                 bijakentry.DataGridView1.Rows.Clear()
@@ -296,6 +295,7 @@ Public Class bijakupdatevegetable
                     bijakentry.DataGridView1.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7), reader.Item(8), reader.Item(9), reader.Item(10))
                 End While
                 reader.Close()
+                bijakentry.txtadvance.Text = ds.Tables(0).Rows(0)(13)
 
                 bijakentry.DataGridView2accountname.Hide()
                 bijakentry.Button7.Hide()
@@ -499,7 +499,6 @@ Public Class bijakupdatevegetable
             bijakentry.txtkachibikri.Text = ds.Tables(0).Rows(0)(10)
             bijakentry.txtnettexp.Text = ds.Tables(0).Rows(0)(11)
             bijakentry.txtnetsale.Text = ds.Tables(0).Rows(0)(12)
-            bijakentry.txtadvance.Text = ds.Tables(0).Rows(0)(13)
             bijakentry.txtbankpwawana.Text = ds.Tables(0).Rows(0)(14)
 
             bijakentry.DataGridView1.Rows.Clear()
@@ -509,6 +508,7 @@ Public Class bijakupdatevegetable
                 bijakentry.DataGridView1.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7), reader.Item(8), reader.Item(9), reader.Item(10))
             End While
             reader.Close()
+            bijakentry.txtadvance.Text = ds.Tables(0).Rows(0)(13)
 
             bijakentry.DataGridView2accountname.Hide()
             bijakentry.Button7.Hide()

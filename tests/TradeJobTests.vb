@@ -159,6 +159,39 @@ Public Class TradeJobTests
         Assert.Equal("GREEN CHILLI", b.DataGridView2.Rows(0).Cells(0).Value)
     End Sub
 
+    ' Bijak Edit opens two bijaks of today (2930 and 1200 of sale) and updates them unchanged: each
+    ' keeps its gross and net sale; the first, opened again with its labour changed, stores the new net.
+    <Fact>
+    Public Sub BijaksUpdatedKeepTheirSale()
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        For Each b In {"1, 'TOMATO KETCHUP', 20, 146.5, 2930, 500, 2430, 400, 2030", "2, 'GREEN CHILLI', 40, 30, 1200, 300, 900, 100, 800"}
+            Dim v = b.Split(","c)
+            data.Sql("insert into bijakentryshort (entryno, entrydate, accountname, vanno, stationexp, labourexp, arhatexp, truckbusexp, otherexp, miscellanceousexp, kachibikriexp, nettexp, nettsale, advanceamt, duesamt) values (" & v(0) & ", '" & today & "', 'SHYAM SUPPLIERS', 'UP32AB1234', 0, " & v(5) & ", 0, 0, 0, 0, " & v(4) & ", " & v(5) & ", " & v(6) & ", " & v(7) & ", " & v(8) & ")")
+            data.Sql("insert into bijakentrydetail values (" & v(1) & ", 0, 1, " & v(2) & ", " & v(3) & ", " & v(4) & ", '1', " & v(0) & ", '" & today & "', 'SHYAM SUPPLIERS', 'UP32AB1234')")
+        Next
+        LogIn("VEG_WORK")
+        data.Messages.Clear()
+        fs.greenvegetablework.BijakEditToolStripMenuItem.PerformClick()
+        Dim l = fs.bijakupdatevegetable
+        Dim sale = Function(n As Integer) data.Sql("select printf('%g %g %g', kachibikriexp, nettsale, duesamt) from bijakentryshort where entryno=" & n)
+        Dim open = Sub(r As Integer)
+                       l.DataGridView1registrationrpt.CurrentCell = l.DataGridView1registrationrpt.Rows(r).Cells(0)
+                       Key(l.DataGridView1registrationrpt, Keys.Enter)
+                       Assert.Equal(CStr(r + 1), fs.bijakentry.txtentryno.Text)
+                   End Sub
+        open(0)
+        fs.bijakentry.Button5.PerformClick()
+        Assert.Equal("2930 2430 2030", sale(1))
+        open(1)
+        fs.bijakentry.Button5.PerformClick()
+        Assert.Equal("1200 900 800", sale(2))
+        open(0)
+        fs.bijakentry.txtlabouramt.Text = "600"
+        fs.bijakentry.Button5.PerformClick()
+        Assert.Equal("2930 2330 1930", sale(1))
+        Assert.Equal(Enumerable.Repeat("S U C C E S S - U P D A T E ", 3), data.Messages)
+    End Sub
+
     ' On the vegetable quotation the item box lists the products, the product's lots follow, and
     ' the line goes into the bill and is saved with it.
     <Fact>
