@@ -36,6 +36,7 @@ Partial Class quotationentry
         Me.lblsalerate = New System.Windows.Forms.Label()
         Me.lblsalt = New System.Windows.Forms.Label()
         Me.lblscheme = New System.Windows.Forms.Label()
+        Me.lblstatename = New System.Windows.Forms.Label()
         Me.lblstocktotal = New System.Windows.Forms.Label()
         Me.lblsupplier = New System.Windows.Forms.Label()
         Me.txtaddless = New System.Windows.Forms.TextBox()
@@ -96,6 +97,8 @@ Partial Class quotationentry
         Me.lbl21txttime = New System.Windows.Forms.Label()
         Me.cmbbilltype = New System.Windows.Forms.ComboBox()
         Me.lbl21cmbbilltype = New System.Windows.Forms.Label()
+        Me.cmbformatname = New System.Windows.Forms.ComboBox()
+        Me.lbl21cmbformatname = New System.Windows.Forms.Label()
         Me.cmbitemsearch = New System.Windows.Forms.ComboBox()
         Me.lbl21cmbitemsearch = New System.Windows.Forms.Label()
         Me.cmbonlinetype = New System.Windows.Forms.ComboBox()
@@ -121,6 +124,7 @@ Partial Class quotationentry
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
         Me.Button6 = New System.Windows.Forms.Button()
         Me.Button7 = New System.Windows.Forms.Button()
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox()
@@ -407,7 +411,7 @@ Partial Class quotationentry
         Me.lbl21txtaddless.AutoSize = True
         Me.lbl21txtaddless.Location = New System.Drawing.Point(342, 163)
         Me.lbl21txtaddless.Name = "lbl21txtaddless"
-        Me.lbl21txtaddless.Text = "Address Less"
+        Me.lbl21txtaddless.Text = "Add/Less"
         '
         'txtaddless
         '
@@ -415,6 +419,7 @@ Partial Class quotationentry
         Me.txtaddless.Name = "txtaddless"
         Me.txtaddless.Size = New System.Drawing.Size(155, 24)
         Me.txtaddless.TabIndex = 32
+        Me.txtaddless.Text = "0"
         '
         'lbl21txtaddress1
         '
@@ -527,6 +532,7 @@ Partial Class quotationentry
         Me.txtcash.Name = "txtcash"
         Me.txtcash.Size = New System.Drawing.Size(155, 24)
         Me.txtcash.TabIndex = 40
+        Me.txtcash.Text = "0"
         '
         'lbl21txtdisamt
         '
@@ -597,6 +603,7 @@ Partial Class quotationentry
         Me.txtfreeqty.Name = "txtfreeqty"
         Me.txtfreeqty.Size = New System.Drawing.Size(155, 24)
         Me.txtfreeqty.TabIndex = 45
+        Me.txtfreeqty.Text = "0"
         '
         'lbl21txtgstno
         '
@@ -681,6 +688,7 @@ Partial Class quotationentry
         Me.txtonline.Name = "txtonline"
         Me.txtonline.Size = New System.Drawing.Size(155, 24)
         Me.txtonline.TabIndex = 51
+        Me.txtonline.Text = "0"
         '
         'lbl21txtproductname
         '
@@ -723,6 +731,7 @@ Partial Class quotationentry
         Me.txtrounded.Name = "txtrounded"
         Me.txtrounded.Size = New System.Drawing.Size(155, 24)
         Me.txtrounded.TabIndex = 54
+        Me.txtrounded.Text = "0"
         '
         'lbl21txtsalerate
         '
@@ -803,10 +812,12 @@ Partial Class quotationentry
         '
         'cmbbilltype
         '
+        Me.cmbbilltype.Items.AddRange(New Object() {"Credit", "Cash", "OTHER"})
         Me.cmbbilltype.Location = New System.Drawing.Point(12, 402)
         Me.cmbbilltype.Name = "cmbbilltype"
         Me.cmbbilltype.Size = New System.Drawing.Size(155, 24)
         Me.cmbbilltype.TabIndex = 60
+        Me.cmbbilltype.Text = "Credit"
         '
         'lbl21cmbitemsearch
         '
@@ -859,6 +870,7 @@ Partial Class quotationentry
         '
         'DateTimePicker1
         '
+        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateTimePicker1.Location = New System.Drawing.Point(837, 402)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Size = New System.Drawing.Size(155, 24)
@@ -873,6 +885,7 @@ Partial Class quotationentry
         '
         'DateTimePicker3entry
         '
+        Me.DateTimePicker3entry.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.DateTimePicker3entry.Location = New System.Drawing.Point(12, 447)
         Me.DateTimePicker3entry.Name = "DateTimePicker3entry"
         Me.DateTimePicker3entry.Size = New System.Drawing.Size(155, 24)
@@ -1011,7 +1024,7 @@ Partial Class quotationentry
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(155, 24)
         Me.Button4.TabIndex = 81
-        Me.Button4.Text = "Print"
+        Me.Button4.Text = "Save and Print"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Button6
@@ -1041,6 +1054,7 @@ Partial Class quotationentry
         '
         'GroupBox2
         '
+        Me.GroupBox2.Controls.Add(Me.Button5)
         Me.GroupBox2.Location = New System.Drawing.Point(177, 537)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(155, 60)
@@ -1111,6 +1125,40 @@ Partial Class quotationentry
         Me.GroupBox7itemgride.TabStop = False
         Me.GroupBox7itemgride.Text = ""
         '
+        'lblstatename
+        '
+        Me.lblstatename.Location = New System.Drawing.Point(507, 603)
+        Me.lblstatename.Name = "lblstatename"
+        Me.lblstatename.Size = New System.Drawing.Size(155, 24)
+        Me.lblstatename.TabIndex = 98
+        Me.lblstatename.Text = ""
+        '
+        'lbl21cmbformatname
+        '
+        Me.lbl21cmbformatname.AutoSize = True
+        Me.lbl21cmbformatname.Location = New System.Drawing.Point(672, 603)
+        Me.lbl21cmbformatname.Name = "lbl21cmbformatname"
+        Me.lbl21cmbformatname.Text = "Format Name"
+        '
+        'cmbformatname
+        '
+        Me.cmbformatname.FormattingEnabled = True
+        Me.cmbformatname.Items.AddRange(New Object() {"posbillest"})
+        Me.cmbformatname.Location = New System.Drawing.Point(672, 617)
+        Me.cmbformatname.Name = "cmbformatname"
+        Me.cmbformatname.Size = New System.Drawing.Size(155, 24)
+        Me.cmbformatname.TabIndex = 99
+        Me.cmbformatname.Text = "posbillest"
+        '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(6, 24)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(143, 24)
+        Me.Button5.TabIndex = 0
+        Me.Button5.Text = "&Add To Item"
+        Me.Button5.UseVisualStyleBackColor = True
+        '
         'DataGridView1
         '
         Me.DataGridView1.AllowUserToAddRows = False
@@ -1170,6 +1218,9 @@ Partial Class quotationentry
         Me.Controls.Add(Me.DataGridView3)
         Me.Controls.Add(Me.DataGridView1sale)
         Me.Controls.Add(Me.DataGridView1)
+        Me.Controls.Add(Me.cmbformatname)
+        Me.Controls.Add(Me.lbl21cmbformatname)
+        Me.Controls.Add(Me.lblstatename)
         Me.Controls.Add(Me.GroupBox7itemgride)
         Me.Controls.Add(Me.GroupBox7item)
         Me.Controls.Add(Me.GroupBox7batchdetails)
@@ -1336,6 +1387,7 @@ Partial Class quotationentry
     Friend WithEvents lbl21txttaxper As System.Windows.Forms.Label
     Friend WithEvents lbl21txttime As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbbilltype As System.Windows.Forms.Label
+    Friend WithEvents lbl21cmbformatname As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbitemsearch As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbonlinetype As System.Windows.Forms.Label
     Friend WithEvents lbl21txtname As System.Windows.Forms.Label

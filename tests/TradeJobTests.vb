@@ -1,9 +1,10 @@
 Imports System.Reflection
 Imports Xunit
 
-' Stock out, the product update, receipt and payment vouchers, the vegetable purchase and quotation and the sale
-' reports, each through the screen its menu opens, on a data file set up by the setup screen with
-' a company, a financial year, two accounts and two products put in as test data.
+' Stock out, the product update, the quotation, receipt and payment vouchers, the vegetable
+' purchase and quotation and the sale reports, each through the screen its menu opens, on a data
+' file set up by the setup screen with a company, a financial year, two accounts and two products
+' put in as test data.
 Public Class TradeJobTests
     Implements IDisposable
 
@@ -131,6 +132,28 @@ Public Class TradeJobTests
         fs.stockreportretail.Button8.PerformClick()
         fs.productnameentry.Button1.PerformClick()
         Assert.Equal(1L, data.Sql("select count(*) from userwork where entrytype='PRODUCT' and workname='UPDATE' and systemdate='" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"))
+    End Sub
+
+    ' homepage's Quotation Entry saves two quotations for RAM TRADERS, of 2 and 3 at 110, each
+    ' without a date question, its header, line and today's log row stored and the form reset; the
+    ' accounts dashboard is never opened.
+    <Fact>
+    Public Sub QuotationsAreSavedFromHomepage()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.QuatationEntryToolStripMenuItem.PerformClick()
+        Dim f = fs.quotationentry
+        For Each q In {2, 3}
+            Enter(f, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtmobileno=9876500002",
+                  "txtproductname=TOMATO KETCHUP", "txtbatchno=0", "txtmrp=120", "txtsalerate=110", "txtqty=" & q, "txtdisper=0", "txtdisamt=0", "txttaxper=0")
+            f.Button6.PerformClick()
+            f.Button4.PerformClick()
+            Assert.Equal("0 " & q, f.DataGridView1sale.Rows.Count & " " & f.txtentryno.Text)
+        Next
+        Assert.DoesNotContain("Do You Want To Change Date", data.Messages)
+        Assert.Equal(2, data.Messages.Where(Function(m) m = "<---- Success ---->").Count())
+        Assert.Equal("posbillest", fs.printshow.Label1printshow.Text)
+        Assert.Equal("1 220 2 " & Date.Today.ToString("yyyy-MM-dd") & ", 2 330 3 " & Date.Today.ToString("yyyy-MM-dd"), data.Sql("select group_concat(cast(h.entryno as int) || ' ' || cast(h.netamt as int) || ' ' || cast(d.saleqty as int) || ' ' || substr(h.invdate, 1, 10), ', ') from quatationentry h join quatationdetails d on d.entryno = h.entryno"))
+        Assert.Equal(2L, data.Sql("select count(*) from userwork where entrytype='QUATATION' and workname='NEW' and systemdate='" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"))
     End Sub
 
     ' A receipt and a payment voucher from the Receipt / Payment menus, each for an account picked
