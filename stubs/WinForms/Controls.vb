@@ -47,10 +47,8 @@ Namespace WinFormsControls
         Inherits System.Windows.Forms.DataGridView
 
         Protected Overrides Sub OnColumnAdded(e As System.Windows.Forms.DataGridViewColumnEventArgs)
-            If e.Column.DataPropertyName <> "" AndAlso e.Column.CellTemplate IsNot Nothing AndAlso e.Column.CellTemplate.GetType() Is GetType(System.Windows.Forms.DataGridViewTextBoxCell) Then
-                e.Column.CellTemplate = New BoundTextBoxCell()
-            ElseIf e.Column.CellTemplate IsNot Nothing AndAlso e.Column.CellTemplate.GetType() Is GetType(System.Windows.Forms.DataGridViewTextBoxCell) Then
-                e.Column.CellTemplate = New ValueTextBoxCell()
+            If e.Column.CellTemplate IsNot Nothing AndAlso e.Column.CellTemplate.GetType() Is GetType(System.Windows.Forms.DataGridViewTextBoxCell) Then
+                e.Column.CellTemplate = If(e.Column.DataPropertyName <> "", New BoundTextBoxCell(), New ValueTextBoxCell())
             End If
             MyBase.OnColumnAdded(e)
         End Sub
