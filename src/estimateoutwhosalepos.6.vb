@@ -25,7 +25,6 @@ Partial Public Class estimateoutwhosalepos
 
                     If MsgBoxresult Then
 
-                        accountbalace()
                         reader.Close()
                         ' Stock must be restored from the detail rows before they are deleted
                         ' further down. Otherwise the quantities to return are lost.
@@ -66,6 +65,8 @@ Partial Public Class estimateoutwhosalepos
                         cmd = New OleDbCommand("delete from salewholsaleestmatedetail where entryno=?", cnt)
                         cmd.Parameters.AddWithValue("@entryno", Val(txtentryno.Text))
                         cmd.ExecuteNonQuery()
+                        ' The party's dues are recomputed from the bills left once this one is gone.
+                        accountbalace()
 
                     End If
                 Else

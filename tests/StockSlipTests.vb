@@ -60,8 +60,8 @@ Public Class StockSlipTests
 
     ' Pos Retail Bill > New: a bill of 2 ketchup saved, a bill of 3 puree printed (which saves it
     ' too); Update lists both and opens the first. With fast print on and the POS stock kept (as the
-    ' settings store them), the first given a party and its line's quantity changed to 4, Update and
-    ' Print stores the line and takes the 4 out of stock.
+    ' settings store them), each, with no party, its line's quantity changed to 4 and 5, Update and
+    ' Print prints and stores the line and takes the quantity out of stock.
     <Fact>
     Public Sub TwoPosRetailBillsAreSavedListedAndPrinted()
         LogIn("ACCOUNTS")
@@ -84,11 +84,14 @@ Public Class StockSlipTests
         Assert.Equal("TOMATO KETCHUP 2", f.DataGridView1saleentry.Rows(0).Cells(0).Value & " " & f.DataGridView1saleentry.Rows(0).Cells(2).Value)
         data.Sql("update settingoption set fastprint='Y'")
         data.Sql("update salessetup set posstockmaintain='1'")
-        f.cmbpartyname.Text = "RAM TRADERS"
-        f.DataGridView1saleentry.Rows(0).Cells(2).Value = 4
-        f.Button2.PerformClick()
-        Assert.Equal("1 TOMATO KETCHUP 4", data.Sql("select group_concat(cast(invno as int) || ' ' || productname || ' ' || cast(qty as int), ' ') from salepos where invno=1"))
-        Assert.Equal(6.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
+        For Each b In {0, 1}
+            f.txtinvno.SelectedIndex = b
+            f.DataGridView1saleentry.Rows(0).Cells(2).Value = 4 + b
+            f.Button2.PerformClick()
+            Assert.Equal(If(b = 0, "TOMATO KETCHUP 1 4", "TOMATO PUREE 2 5"), data.Sql("select r17 || ' ' || r12 || ' ' || r28 from reporta"))
+        Next
+        Assert.Equal("1 TOMATO KETCHUP 4 2 TOMATO PUREE 5", data.Sql("select group_concat(cast(invno as int) || ' ' || productname || ' ' || cast(qty as int), ' ') from salepos"))
+        Assert.Equal("6.0 5.0", data.Sql("select group_concat(totalstock, ' ') from stockentry"))
     End Sub
 
     ' Stock Statement, as it opens: a purchase of 5 ketchup at 80 and a retail sale of 2 at 110

@@ -79,7 +79,8 @@ Public Class TradeJobTests
     ' of 10, each without a date question and logged with today's date, the form reset after each;
     ' its Stock Out ▸ Update & Delete lists both, and the first, opened from the list and given a
     ' quantity of 4, is updated; the second, opened from the list, is deleted and its 3 put back
-    ' once. The accounts dashboard is never opened.
+    ' once, then the first, the party's balance falling by each. The accounts dashboard is never
+    ' opened.
     <Fact>
     Public Sub StockOutBillsAreListedAndOneUpdated()
         data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
@@ -108,16 +109,17 @@ Public Class TradeJobTests
         e.DataGridView1sale.Rows(0).Cells(4).Value = 4
         e.btnupdate.PerformClick()
         Assert.Equal("1 440 4, 2 330 3", data.Sql("select group_concat(cast(h.entryno as int) || ' ' || cast(h.netamt as int) || ' ' || cast(d.saleqty as int), ', ') from saleentrywhoest h join salewholsaleestmatedetail d on d.entryno = h.entryno"))
-        Assert.Equal(3.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
-        h.UpdateDeleteToolStripMenuItem4.PerformClick()
-        u = fs.estimateoutpointofsaleupdate.DataGridView1registrationrpt
-        u.CurrentCell = u.Rows(0).Cells(0)
-        Key(u, Keys.Delete)
-        fs.estimateoutwhosalepos.btndel.PerformClick()
-        Assert.Equal("1 440", data.Sql("select group_concat(cast(entryno as int) || ' ' || cast(netamt as int)) from saleentrywhoest"))
-        Assert.Equal("1", data.Sql("select group_concat(cast(entryno as int)) from salewholsaleestmatedetail"))
-        Assert.Equal(6.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
-        Assert.Equal(4L, data.Sql("select count(*) from userwork where entrytype='POS-SALE EST' and systemdate='" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"))
+        Assert.Equal("3.0 770.0", data.Sql("select (select totalstock from stockentry where productname='TOMATO KETCHUP') || ' ' || (select balanceamt from accountnameentry where accname='RAM TRADERS')"))
+        For Each b In {"1 440 1 6.0 440.0", "  10.0 0.0"}
+            h.UpdateDeleteToolStripMenuItem4.PerformClick()
+            u = fs.estimateoutpointofsaleupdate.DataGridView1registrationrpt
+            u.CurrentCell = u.Rows(0).Cells(0)
+            Key(u, Keys.Delete)
+            fs.estimateoutwhosalepos.btndel.PerformClick()
+            fs.estimateoutpointofsaleupdate.Close()
+            Assert.Equal(b, data.Sql("select ifnull((select group_concat(cast(entryno as int) || ' ' || cast(netamt as int)) from saleentrywhoest), '') || ' ' || ifnull((select group_concat(cast(entryno as int)) from salewholsaleestmatedetail), '') || ' ' || (select totalstock from stockentry where productname='TOMATO KETCHUP') || ' ' || (select balanceamt from accountnameentry where accname='RAM TRADERS')"))
+        Next
+        Assert.Equal(5L, data.Sql("select count(*) from userwork where entrytype='POS-SALE EST' and systemdate='" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"))
     End Sub
 
     ' homepage's Current Stock opens a listed item in the product editor (Update Product), whose
