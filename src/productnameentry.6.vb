@@ -31,6 +31,7 @@ Partial Public Class productnameentry
                 txtserialno.Text = dataset.Tables(0).Rows(0)(0)
                 cmbgroup.Text = dataset.Tables(0).Rows(0)(1)
                 cmbproductname.Text = dataset.Tables(0).Rows(0)(2)
+                txtproductnamedit.Text = dataset.Tables(0).Rows(0)(2)
                 txtcompanyname.Text = dataset.Tables(0).Rows(0)(3)
                 txtmfg.Text = dataset.Tables(0).Rows(0)(4)
                 cmbunit.Text = dataset.Tables(0).Rows(0)(5)

@@ -81,7 +81,7 @@ Public Class purchaseentryestimate
                 For Each v As Object In {txtentryno.Text, DATETIMEPIKERreg.Text, txtname.Text, txtinvnoparty.Text}
                     cmd.Parameters.AddWithValue("?", v)
                 Next
-                For Each c As Integer In {24, 11, 25, 26, 27}
+                For Each c As Integer In {24, 11, 25, 27, 26}
                     cmd.Parameters.AddWithValue("?", If(row.Cells(c).Value, DBNull.Value))
                 Next
                 cmd.ExecuteNonQuery()

@@ -69,7 +69,8 @@ Public Class AccountsJobTests
     End Sub
 
     ' Two items with an opening batch each, from Master Creation > Item Name, are in stock, each
-    ' saved with pack 1 as the screen starts it.
+    ' saved with pack 1 as the screen starts it; each loaded from Saved Items and given a new
+    ' company changes its own row and no other.
     <Fact>
     Public Sub OpeningStockOfTwoItemsIsSaved()
         LogIn("ACCOUNTS")
@@ -96,6 +97,18 @@ Public Class AccountsJobTests
         Next
         Assert.Equal(2L, data.Sql("select count(*) from stockentry where productname like '%PICKLE' and batchno='B1' and oppqty=5 and purrate=40"))
         Assert.Equal(2L, data.Sql("select count(*) from productname where productname like '%PICKLE' and pack1=1"))
+        For Each p In {"MANGO PICKLE", "LIME PICKLE"}
+            fs.accountwork.ItemNameToolStripMenuItem.PerformClick()
+            f = fs.productnameentry
+            f.CheckBox3.Checked = False
+            f.CheckBox1.Checked = True
+            f.cmbproductname.Text = p
+            f.DataGridView1showitem.CurrentCell = f.DataGridView1showitem.Rows(0).Cells(0)
+            GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1showitem, {New DataGridViewCellEventArgs(0, 0)})
+            f.txtcompanyname.Text = "SHYAM TRADERS"
+            f.Button1.PerformClick()
+        Next
+        Assert.Equal("LIME PICKLE SHYAM TRADERS, MANGO PICKLE SHYAM TRADERS, TOMATO KETCHUP RAM TRADERS, TOMATO PUREE RAM TRADERS", data.Sql("select group_concat(productname || ' ' || companyname, ', ') from (select * from productname order by productname)"))
     End Sub
 
     ' A purchase return of 2 of a batch bought at 80 (sale rate 110) goes back at 80.

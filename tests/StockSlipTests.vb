@@ -191,7 +191,7 @@ Public Class StockSlipTests
 
     ' Import > Opening Stock Import By Excel: a sheet of 5 ketchup (10 in stock), 7 of a new mango
     ' pickle and 4 puree in a new batch, loaded and saved as stock-in, raises their stock by 5, 7
-    ' and 4; the new batches take the sheet's sale rate, trade rate and expiry.
+    ' and 4; the new batches take the sheet's sale rate, trade rate and expiry, as do the stored lines.
     <Fact>
     Public Sub OpeningStockImportedFromExcelRaisesTheStock()
         Dim xf = Path.Combine(Path.GetTempPath(), "openingstock47.xlsx")
@@ -220,6 +220,7 @@ Public Class StockSlipTests
             Assert.Equal("<---- Success ---->", data.Messages.Last())
             Assert.Equal("15.0 7.0", data.Sql("select (select totalstock from stockentry where productname='TOMATO KETCHUP') || ' ' || (select totalstock from stockentry where productname='MANGO PICKLE' and batchno='B1')"))
             Assert.Equal("B1 55.0 50.0 2028-12-31 7.0, B2 110.0 100.0 2027-12-31 4.0", data.Sql("select group_concat(batchno || ' ' || salerate || ' ' || traderate || ' ' || date(expirydate) || ' ' || totalstock, ', ') from (select * from stockentry where batchno like 'B%' order by batchno)"))
+            Assert.Equal("B1 55.0 50.0, B2 110.0 100.0", data.Sql("select group_concat(batchno || ' ' || salerate || ' ' || traderate, ', ') from (select * from purchaseentrydetailest where batchno like 'B%' order by batchno)"))
         Finally
             File.Delete(xf)
         End Try
