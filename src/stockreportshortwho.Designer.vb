@@ -371,6 +371,14 @@ Partial Class stockreportshortwho
         Me.DataGridView1itemlist.Columns(5).DataPropertyName = "serialno"
         Me.DataGridView1itemlist.Columns(6).DataPropertyName = "packing"
         Me.DataGridView1itemlist.Columns(7).DataPropertyName = "0"
+        Me.DataGridView1itemlist.Columns(0).HeaderText = "Product Name"
+        Me.DataGridView1itemlist.Columns(1).HeaderText = "Qty"
+        Me.DataGridView1itemlist.Columns(2).HeaderText = "Sale Rate"
+        Me.DataGridView1itemlist.Columns(3).HeaderText = "Unit"
+        Me.DataGridView1itemlist.Columns(4).HeaderText = "Company"
+        Me.DataGridView1itemlist.Columns(5).HeaderText = "Serial No"
+        Me.DataGridView1itemlist.Columns(6).HeaderText = "Packing"
+        Me.DataGridView1itemlist.Columns(7).HeaderText = "Value"
         '
         'DataGridView2
         '

@@ -41,7 +41,9 @@ Partial Class stockvaluebatchwise
         Me.cmbrealtimestock = New System.Windows.Forms.ComboBox()
         Me.lbl21cmbrealtimestock = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.lbl21ComboBox1 = New System.Windows.Forms.Label()
         Me.ComboBox2 = New System.Windows.Forms.ComboBox()
+        Me.lbl21ComboBox2 = New System.Windows.Forms.Label()
         Me.DateTimePicker1to = New System.Windows.Forms.DateTimePicker()
         Me.lbl21DateTimePicker1to = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
@@ -289,6 +291,7 @@ Partial Class stockvaluebatchwise
         '
         'cmbdaterange
         '
+        Me.cmbdaterange.Items.AddRange(New Object() {"Y", "N"})
         Me.cmbdaterange.Location = New System.Drawing.Point(837, 117)
         Me.cmbdaterange.Name = "cmbdaterange"
         Me.cmbdaterange.Size = New System.Drawing.Size(155, 24)
@@ -303,6 +306,7 @@ Partial Class stockvaluebatchwise
         '
         'cmbqtyloose
         '
+        Me.cmbqtyloose.Items.AddRange(New Object() {"Y", "N"})
         Me.cmbqtyloose.Location = New System.Drawing.Point(12, 162)
         Me.cmbqtyloose.Name = "cmbqtyloose"
         Me.cmbqtyloose.Size = New System.Drawing.Size(155, 24)
@@ -317,6 +321,7 @@ Partial Class stockvaluebatchwise
         '
         'cmbrate
         '
+        Me.cmbrate.Items.AddRange(New Object() {"ALL RATES", "PUR", "SALE", "MRP", "N.PUR"})
         Me.cmbrate.Location = New System.Drawing.Point(177, 162)
         Me.cmbrate.Name = "cmbrate"
         Me.cmbrate.Size = New System.Drawing.Size(155, 24)
@@ -331,20 +336,37 @@ Partial Class stockvaluebatchwise
         '
         'cmbrealtimestock
         '
+        Me.cmbrealtimestock.Items.AddRange(New Object() {"Y", "N"})
         Me.cmbrealtimestock.Location = New System.Drawing.Point(342, 162)
         Me.cmbrealtimestock.Name = "cmbrealtimestock"
         Me.cmbrealtimestock.Size = New System.Drawing.Size(155, 24)
         Me.cmbrealtimestock.TabIndex = 26
         '
+        'lbl21ComboBox1
+        '
+        Me.lbl21ComboBox1.AutoSize = True
+        Me.lbl21ComboBox1.Location = New System.Drawing.Point(507, 148)
+        Me.lbl21ComboBox1.Name = "lbl21ComboBox1"
+        Me.lbl21ComboBox1.Text = "Stock"
+        '
         'ComboBox1
         '
+        Me.ComboBox1.Items.AddRange(New Object() {"Available", "Zero"})
         Me.ComboBox1.Location = New System.Drawing.Point(507, 162)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(155, 24)
         Me.ComboBox1.TabIndex = 27
         '
+        'lbl21ComboBox2
+        '
+        Me.lbl21ComboBox2.AutoSize = True
+        Me.lbl21ComboBox2.Location = New System.Drawing.Point(672, 148)
+        Me.lbl21ComboBox2.Name = "lbl21ComboBox2"
+        Me.lbl21ComboBox2.Text = "Search By"
+        '
         'ComboBox2
         '
+        Me.ComboBox2.Items.AddRange(New Object() {"PRODUCT", "RACK", "COMPSITION/SALT", "COMPANY", "ENTER QTY"})
         Me.ComboBox2.Location = New System.Drawing.Point(672, 162)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(155, 24)
@@ -530,7 +552,9 @@ Partial Class stockvaluebatchwise
         Me.Controls.Add(Me.DateTimePicker1to)
         Me.Controls.Add(Me.lbl21DateTimePicker1to)
         Me.Controls.Add(Me.ComboBox2)
+        Me.Controls.Add(Me.lbl21ComboBox2)
         Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.lbl21ComboBox1)
         Me.Controls.Add(Me.cmbrealtimestock)
         Me.Controls.Add(Me.lbl21cmbrealtimestock)
         Me.Controls.Add(Me.cmbrate)
@@ -580,4 +604,6 @@ Partial Class stockvaluebatchwise
     Friend WithEvents lbl21cmbrate As System.Windows.Forms.Label
     Friend WithEvents lbl21cmbrealtimestock As System.Windows.Forms.Label
     Friend WithEvents lbl21DateTimePicker1to As System.Windows.Forms.Label
+    Friend WithEvents lbl21ComboBox1 As System.Windows.Forms.Label
+    Friend WithEvents lbl21ComboBox2 As System.Windows.Forms.Label
 End Class

@@ -404,7 +404,7 @@ Partial Public Class stockvaluebatchwise
                                 End If
 
                                 If cmbrate.Text = "SALE" Then
-                                    DataGridView1itemsale.Rows(qty).Cells(6).Value = Math.Round(Val(Val(DataGridView1itemsale.Rows(qty).Cells(2).Value) / connection.reader(0)) * Val(DataGridView1itemsale.Rows(qty).Cells(5).Value), 2)
+                                    DataGridView1itemsale.Rows(qty).Cells(6).Value = Math.Round(Val(Val(DataGridView1itemsale.Rows(qty).Cells(3).Value) / connection.reader(0)) * Val(DataGridView1itemsale.Rows(qty).Cells(5).Value), 2)
                                 End If
 
                                 If cmbrate.Text = "MRP" Then

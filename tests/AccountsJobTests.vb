@@ -157,7 +157,8 @@ Public Class AccountsJobTests
 
     ' Stock Valuation (Stock Value Batch Wise): Show as opened lists nothing; after a search it lists
     ' both items with their batch, their stock read afresh (real-time stock), written into its
-    ' table-bound grid, and their value at purchase rate, with the purchase total.
+    ' table-bound grid, and their value at purchase rate, with the purchase total. Searched again by
+    ' PRODUCT and the rate picked from their boxes, each batch is valued at sale rate, then purchase rate.
     <Fact>
     Public Sub StockValuationListsTheItems()
         LogIn("ACCOUNTS")
@@ -165,13 +166,20 @@ Public Class AccountsJobTests
         Dim v = fs.stockvaluebatchwise
         v.Button4.PerformClick()
         Assert.Equal(0, v.DataGridView1itemsale.Rows.Count)
-        v.ComboBox2.Text = "PRODUCT"
+        v.ComboBox2.SelectedItem = "PRODUCT"
         v.lblsearch.Text = "T"
-        v.cmbrealtimestock.Text = "Y"
-        v.cmbrate.Text = "PUR"
+        v.cmbrealtimestock.SelectedItem = "Y"
+        v.cmbrate.SelectedItem = "PUR"
         v.Button4.PerformClick()
         Assert.Equal({"TOMATO KETCHUP 0 10 800", "TOMATO PUREE 0 10 800"}, v.DataGridView1itemsale.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(5).Value & " " & r.Cells(6).Value).ToArray())
         Assert.Equal("1600", v.lblpurstock.Text)
+        Dim listed = ""
+        For Each choice In {"SALE", "PUR"}
+            v.cmbrate.SelectedItem = choice
+            v.lblsearch.Text = "TOMATO".Substring(0, v.lblsearch.Text.Length + 1)
+            listed &= String.Join(",", v.DataGridView1itemsale.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(6).Value)) & " " & v.lblsalestock.Text & "/" & v.lblpurstock.Text & ";"
+        Next
+        Assert.Equal("TOMATO KETCHUP 1100,TOMATO PUREE 1100 2200/0;TOMATO KETCHUP 800,TOMATO PUREE 800 0/1600;", listed)
     End Sub
 
     ' Stock Whosale lists both items found by their first letter with their names and stock.

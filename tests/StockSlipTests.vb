@@ -226,9 +226,9 @@ Public Class StockSlipTests
     End Sub
 
     ' Stock > Whosale: Show as opened lists nothing; the two items found by typing "T" into the list
-    ' show, with real-time stock at purchase rate, their stock, rate and value. With TOMATO KETCHUP's
-    ' stock down to 0 and TOMATO SAUCE (no stock) added, "Zero" lists those two and "Available" the
-    ' one between them with stock, each with its own figures.
+    ' show, with real-time stock at purchase rate, their stock, rate and value, under a header naming
+    ' each column. With TOMATO KETCHUP's stock down to 0 and TOMATO SAUCE (no stock) added, "Zero"
+    ' lists those two and "Available" the one between them with stock, each with its own figures.
     <Fact>
     Public Sub WhosaleStockListsTheItemsWithStockRateAndValue()
         LogIn("ACCOUNTS")
@@ -242,6 +242,7 @@ Public Class StockSlipTests
         f.Button7.PerformClick()
         Assert.Equal({"TOMATO KETCHUP 10 80 800", "TOMATO PUREE 10 80 800"}, f.DataGridView1itemlist.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(7).Value).ToArray())
         Assert.Equal("1600", f.txttotalstockvalue.Text)
+        Assert.Equal("Product Name,Qty,PUR,Unit,Company,Serial No,Packing,Value", String.Join(",", f.DataGridView1itemlist.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.HeaderText)))
         data.Sql("update stockentry set totalstock=0 where productname='TOMATO KETCHUP'")
         data.Sql("insert into productname (serialno, productname, SaleRate) values (3, 'TOMATO SAUCE', 0)")
         Dim listed = ""
