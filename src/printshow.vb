@@ -53,7 +53,8 @@ Public Class printshow
             ' Every settingoption row is acted on. A Y row prints, closes the form and ends Load.
             ' Any other value runs printing once for that row. The closes on both routes are queued
             ' until the caller's Show has returned: this form is Maximized, and closed inside its
-            ' own Load it would make that Show throw.
+            ' own Load it would make that Show throw. Each is a Dispose: Mono drops a Close that comes
+            ' while a message box is open, as the caller's "Success" box after the print.
             While reader.Read
                 Dim fastprintyes As String = reader.Item(0)
                 If fastprintyes = "Y" Then
@@ -109,7 +110,7 @@ Public Class printshow
             If Label1printshow.Text = "posbill" Then
                 salewhosalepos.DateTimePicker3entry.Select()
             End If
-            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -181,7 +182,7 @@ Public Class printshow
             If newtestdone.CheckBox1.Checked = True Then
                 CrystalReportViewer1.PrintReport()
                 newtestdone.txtname.Select()
-                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
             End If
 
             ' Only an empty box, "Enter" or "ENTER" triggers direct printing; other casing does
@@ -194,7 +195,7 @@ Public Class printshow
                 Else
                     printoptionsale.Close()
                     saleentrywho.DATETIMEPIKERreg.Select()
-                    Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
+                    Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
                 End If
             End If
 
@@ -203,7 +204,7 @@ Public Class printshow
                 CrystalReportViewer1.PrintReport()
                 printoptionpos.Close()
                 saleentrywhopos.txtproductname.Select()
-                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
             End If
 
             'printoptionsaleretail
@@ -217,7 +218,7 @@ Public Class printshow
                     saleentry.DATETIMEPIKERreg.Focus()
                 End If
 
-                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
+                Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
 
             End If
 

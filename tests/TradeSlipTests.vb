@@ -188,7 +188,8 @@ Public Class TradeSlipTests
 
     ' With fast print on (as Setting > Software Setup stores it), two point-of-sale bills of 1 and 2
     ' (123 and 246) each raise the party's balance, each with its log row, "Success" and the reset
-    ' to a blank bill under the next entry number.
+    ' to a blank bill under the next entry number; on a default printer each bill's preview has
+    ' printed and closed (with no printer its print fails and it stays open).
     <Fact>
     Public Sub FastPrintedBillsRaiseThePartysBalance()
         data.Sql("update settingoption set fastprint='Y'")
@@ -203,6 +204,7 @@ Public Class TradeSlipTests
             f.btnsave.PerformClick()
             Assert.Equal({If(q = 1, 123.0, 369.0), CLng(q)}, {data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'"), data.Sql("select count(*) from userwork where entrytype='POS-SALE'")})
             Assert.Contains("<---- Success ---->", data.Messages)
+            Assert.Equal(Drawing.Printing.PrinterSettings.InstalledPrinters.Count = 0, Application.OpenForms.OfType(Of tortanix.printshow)().Any())
             Assert.Equal({" ", "0", CStr(q + 1)}, {f.txtname.Text, f.txtnetamt.Text, f.txtentryno.Text})
         Next
     End Sub
