@@ -190,8 +190,9 @@ Public Class StockSlipTests
     End Sub
 
     ' Import > Opening Stock Import By Excel: a sheet of 5 ketchup (10 in stock), 7 of a new mango
-    ' pickle and 4 puree in a new batch, loaded and saved as stock-in, raises their stock by 5, 7
-    ' and 4; the new batches take the sheet's sale rate, trade rate and expiry.
+    ' pickle and 4 puree in a new batch, loaded, the pickle's row deleted with the Delete key, and
+    ' saved as stock-in, raises ketchup's and puree's stock by 5 and 4 and adds no pickle; the new
+    ' batch takes the sheet's sale rate, trade rate and expiry.
     <Fact>
     Public Sub OpeningStockImportedFromExcelRaisesTheStock()
         Dim xf = Path.Combine(Path.GetTempPath(), "openingstock47.xlsx")
@@ -213,13 +214,15 @@ Public Class StockSlipTests
             fs.accountwork.OpeningStockImportByExcelToolStripMenuItem.PerformClick()
             data.PickFile = xf
             fs.stockimportfrompur.Button1.PerformClick()
+            fs.stockimportfrompur.DataGridView1.CurrentCell = fs.stockimportfrompur.DataGridView1.Rows(1).Cells(1)
+            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.stockimportfrompur.DataGridView1, {New KeyEventArgs(Keys.Delete)})
             fs.stockimportfrompur.Button2.PerformClick()
             Dim p = fs.purchaseentryestimate
             p.txtname.Text = "SHYAM SUPPLIERS"
             p.Button1save.PerformClick()
             Assert.Equal("<---- Success ---->", data.Messages.Last())
-            Assert.Equal("15.0 7.0", data.Sql("select (select totalstock from stockentry where productname='TOMATO KETCHUP') || ' ' || (select totalstock from stockentry where productname='MANGO PICKLE' and batchno='B1')"))
-            Assert.Equal("B1 55.0 50.0 2028-12-31 7.0, B2 110.0 100.0 2027-12-31 4.0", data.Sql("select group_concat(batchno || ' ' || salerate || ' ' || traderate || ' ' || date(expirydate) || ' ' || totalstock, ', ') from (select * from stockentry where batchno like 'B%' order by batchno)"))
+            Assert.Equal("15.0 0", data.Sql("select (select totalstock from stockentry where productname='TOMATO KETCHUP') || ' ' || (select count(*) from stockentry where productname='MANGO PICKLE')"))
+            Assert.Equal("B2 110.0 100.0 2027-12-31 4.0", data.Sql("select group_concat(batchno || ' ' || salerate || ' ' || traderate || ' ' || date(expirydate) || ' ' || totalstock, ', ') from (select * from stockentry where batchno like 'B%' order by batchno)"))
         Finally
             File.Delete(xf)
         End Try
@@ -228,7 +231,8 @@ Public Class StockSlipTests
     ' Stock > Whosale: Show as opened lists nothing; the two items found by typing "T" into the list
     ' show, with real-time stock at purchase rate, their stock, rate and value. With TOMATO KETCHUP's
     ' stock down to 0 and TOMATO SAUCE (no stock) added, "Zero" lists those two and "Available" the
-    ' one between them with stock, each with its own figures.
+    ' one between them with stock, each with its own figures. With TOMATO SOUP (no stock) added,
+    ' "All" with TOMATO SAUCE deleted by the Delete key lists the other three with their own figures.
     <Fact>
     Public Sub WhosaleStockListsTheItemsWithStockRateAndValue()
         LogIn("ACCOUNTS")
@@ -254,5 +258,14 @@ Public Class StockSlipTests
             listed &= String.Join(",", f.DataGridView1itemlist.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(7).Value)) & ";"
         Next
         Assert.Equal("TOMATO KETCHUP 0 0,TOMATO SAUCE 0 0;TOMATO PUREE 10 800;", listed)
+        data.Sql("insert into productname (serialno, productname, SaleRate) values (4, 'TOMATO SOUP', 45)")
+        For Each c In {ChrW(8), "T"c}
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1itemlist, {New KeyPressEventArgs(c)})
+        Next
+        f.ComboBox1.SelectedItem = "All"
+        f.Button7.PerformClick()
+        f.DataGridView1itemlist.CurrentCell = f.DataGridView1itemlist.Rows(2).Cells(0)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1itemlist, {New KeyEventArgs(Keys.Delete)})
+        Assert.Equal("TOMATO KETCHUP 0 80 0,TOMATO PUREE 10 80 800,TOMATO SOUP 0 45 0", String.Join(",", f.DataGridView1itemlist.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(7).Value)))
     End Sub
 End Class
