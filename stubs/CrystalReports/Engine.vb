@@ -149,7 +149,8 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
         End Function
 
         ' Prints the same lines on the default printer through System.Drawing.Printing, in a monospaced
-        ' font, each line cut to the width of the page.
+        ' font, each line cut to the width of the page. The page's bounds are in hundredths of an inch and
+        ' Mono's printer Graphics draws one unit to a point, whatever its PageUnit: it is scaled to match.
         Friend Sub PrintOut()
             Dim lines As List(Of String) = TextLines()
             Dim i As Integer = 0
@@ -158,6 +159,7 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
             Using f As New Font(FontFamily.GenericMonospace, 9), fb As New Font(FontFamily.GenericMonospace, 9, FontStyle.Bold)
                 AddHandler doc.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
+                        e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
                         Dim h As Single = f.GetHeight(e.Graphics)
                         Dim n As Integer = CInt(Math.Floor(e.MarginBounds.Width / (e.Graphics.MeasureString(New String("0"c, 20), f).Width / 20)))
                         Dim y As Single = e.MarginBounds.Top
