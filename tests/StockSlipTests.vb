@@ -218,7 +218,7 @@ Public Class StockSlipTests
             data.PickFile = xf
             fs.stockimportfrompur.Button1.PerformClick()
             fs.stockimportfrompur.DataGridView1.CurrentCell = fs.stockimportfrompur.DataGridView1.Rows(1).Cells(1)
-            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.stockimportfrompur.DataGridView1, {New KeyEventArgs(Keys.Delete)})
+            Key(fs.stockimportfrompur.DataGridView1, Keys.Delete)
             fs.stockimportfrompur.Button2.PerformClick()
             Dim p = fs.purchaseentryestimate
             p.txtname.Text = "SHYAM SUPPLIERS"
@@ -271,7 +271,7 @@ Public Class StockSlipTests
         f.ComboBox1.SelectedItem = "All"
         f.Button7.PerformClick()
         f.DataGridView1itemlist.CurrentCell = f.DataGridView1itemlist.Rows(2).Cells(0)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1itemlist, {New KeyEventArgs(Keys.Delete)})
+        Key(f.DataGridView1itemlist, Keys.Delete)
         Assert.Equal("TOMATO KETCHUP 0 80 0,TOMATO PUREE 10 80 800,TOMATO SOUP 0 45 0", String.Join(",", f.DataGridView1itemlist.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(7).Value)))
     End Sub
 End Class
