@@ -37,6 +37,7 @@ Partial Public Class productnameentry
                 cmbunit.Text = dataset.Tables(0).Rows(0)(5)
                 txtpack1.Text = dataset.Tables(0).Rows(0)(6)
                 txtpack2loose.Text = dataset.Tables(0).Rows(0)(7)
+                txtoldpack.Text = dataset.Tables(0).Rows(0)(7)
                 txthsncode.Text = dataset.Tables(0).Rows(0)(8)
                 cmbpurtax.Text = dataset.Tables(0).Rows(0)(9)
                 cmbsaletax.Text = dataset.Tables(0).Rows(0)(10)
@@ -44,6 +45,14 @@ Partial Public Class productnameentry
                 cmbdays.Text = dataset.Tables(0).Rows(0)(12)
                 cmbtime.Text = dataset.Tables(0).Rows(0)(13)
                 cnbdose.Text = dataset.Tables(0).Rows(0)(14)
+                txtbarcodeno.Text = dataset.Tables(0).Rows(0)(15)
+                txtboxqty.Text = dataset.Tables(0).Rows(0)(16)
+                txtcomposition.Text = dataset.Tables(0).Rows(0)(17)
+                txtminqty.Text = dataset.Tables(0).Rows(0)(18)
+                txtsalerate.Text = dataset.Tables(0).Rows(0)(22)
+                txtcessper.Text = dataset.Tables(0).Rows(0)(23)
+                txtcessamt.Text = dataset.Tables(0).Rows(0)(24)
+                txtrackno.Text = dataset.Tables(0).Rows(0)(25)
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

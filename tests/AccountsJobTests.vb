@@ -70,7 +70,8 @@ Public Class AccountsJobTests
 
     ' Two items with an opening batch each, from Master Creation > Item Name, are in stock, each
     ' saved with pack 1 as the screen starts it; each loaded from Saved Items and given a new
-    ' company changes its own row and no other.
+    ' company changes its own row and no other, keeping its barcode, sale rate, composition and
+    ' rack; a new item saved after them takes the next barcode.
     <Fact>
     Public Sub OpeningStockOfTwoItemsIsSaved()
         LogIn("ACCOUNTS")
@@ -82,6 +83,8 @@ Public Class AccountsJobTests
             f.cmbunit.Text = "PCS"
             f.cmbsaletax.Text = "12"
             f.cmbpurtax.Text = "12"
+            f.txtcomposition.Text = p.Split(" "c)(0)
+            f.txtrackno.Text = "R" & p.Length
             f.CheckBox3.Checked = True
             Assert.True(f.GroupBox4.Visible)
             f.txtbatch.Text = "B1"
@@ -109,6 +112,15 @@ Public Class AccountsJobTests
             f.Button1.PerformClick()
         Next
         Assert.Equal("LIME PICKLE SHYAM TRADERS, MANGO PICKLE SHYAM TRADERS, TOMATO KETCHUP RAM TRADERS, TOMATO PUREE RAM TRADERS", data.Sql("select group_concat(productname || ' ' || companyname, ', ') from (select * from productname order by productname)"))
+        fs.accountwork.ItemNameToolStripMenuItem.PerformClick()
+        f = fs.productnameentry
+        f.cmbproductname.Text = "AMLA PICKLE"
+        f.txtcompanyname.Text = "RAM TRADERS"
+        f.cmbunit.Text = "PCS"
+        f.cmbsaletax.Text = "12"
+        f.cmbpurtax.Text = "12"
+        f.Button7.PerformClick()
+        Assert.Equal("AMLA PICKLE 50005 0.0  , LIME PICKLE 40004 55.0 LIME R11, MANGO PICKLE 30003 55.0 MANGO R12", data.Sql("select group_concat(productname || ' ' || barcodeno || ' ' || SaleRate || ' ' || compositionname || ' ' || rackno, ', ') from (select * from productname where productname like '%PICKLE' order by productname)"))
     End Sub
 
     ' A purchase return of 2 of a batch bought at 80 (sale rate 110) goes back at 80.
