@@ -46,7 +46,7 @@ Partial Public Class newtestdone
             ' with a range of 13 to 17 becomes "<b>12</b>". A non-numeric result leaves cell 14 as
             ' it was.
             If IsNumeric(MaskedTextimetime.Rows(i).Cells(2).Value) Then
-                If MaskedTextimetime.Rows(i).Cells(2).Value < MaskedTextimetime.Rows(i).Cells(6).Value Or MaskedTextimetime.Rows(i).Cells(2).Value > MaskedTextimetime.Rows(i).Cells(7).Value Then
+                If Val(MaskedTextimetime.Rows(i).Cells(2).Value) < Val(MaskedTextimetime.Rows(i).Cells(6).Value) Or Val(MaskedTextimetime.Rows(i).Cells(2).Value) > Val(MaskedTextimetime.Rows(i).Cells(7).Value) Then
                     MaskedTextimetime.Rows(i).Cells(14).Value = "<b>" & MaskedTextimetime.Rows(i).Cells(2).Value & "</b>"
                 Else
                     MaskedTextimetime.Rows(i).Cells(14).Value = MaskedTextimetime.Rows(i).Cells(2).Value

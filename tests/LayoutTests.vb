@@ -108,14 +108,16 @@ Public Class LayoutTests
     ' Two saved reports opened on the classic result screen take corrected results with its Fast
     ' Print tick on: the first with fast print on (as Setting > Software Setup stores it), which
     ' ticks it, the second with fast print off and the tick left on. No box shows but the print's
-    ' own where no printer is installed.
+    ' own where no printer is installed. Each range is stored as the lab screens store it, the lower
+    ' bound in uppervalue (cell 6).
     <Fact>
     Public Sub ClassicTestResultIsSaved()
         For Each p In {"1,RAVI KUMAR", "2,SITA DEVI"}
             Dim n = p.Split(","c)(0), name = p.Split(","c)(1)
             data.Sql("insert into registration (regid, namepatient, age, mob1, sex, consltant, refby, address1, manualregno, agemonth, ageday) values (" & n & ", '" & name & "', '46', '9876543210', 'MALE', 'DR SHARMA', 'DR MEHTA', '12 MG ROAD', '', 0, 0)")
             data.Sql("insert into newtestdonereport (reportregno, customerid, datereport, reporttime, doctorname, remarks, patientname, address1, col13, age, sex, testname, idno, col28) values (" & n & ", " & n & ", '2026-11-03 00:00:00', '10:00', 'DR MEHTA', '', '" & name & "', '12 MG ROAD', '2026-11-05 00:00:00', '46', 'MALE', 'HAEMOGLOBIN', '" & n & "', '')")
-            data.Sql("insert into newtestdonedetail values ('HAEMOGLOBIN', '13.0 - 17.0', '13.5', '" & n & "', '1', '" & n & "', '17', '13', 'g/dL', '1', '0', '', '" & name & "', '')")
+            data.Sql("insert into newtestdonedetail values ('HAEMOGLOBIN', '13.0 - 17.0', '13.5', '" & n & "', '1', '" & n & "', '13', '17', 'g/dL', '1', '0', '', '" & name & "', '')")
+            data.Sql("insert into newtestdonedetail values ('TRIGLYCERIDES', '25 - 150', '100', '" & n & "', '1', '" & n & "', '25', '150', 'mg/dL', '2', '0', '', '" & name & "', '')")
         Next
         data.Sql("update settingoption set fastprint='Y'")
         LogIn("HOSPITAL_PATHO")
@@ -126,7 +128,10 @@ Public Class LayoutTests
             f.cmbtestregnumber.SelectedIndex = i
             Assert.Equal({"RAVI KUMAR", "SITA DEVI"}(i), f.txtname.Text)
             f.MaskedTextimetime.Rows(0).Cells(2).Value = {"14.2", "12.8"}(i)
+            f.MaskedTextimetime.Rows(1).Cells(2).Value = {"143", "160"}(i)
             f.Button3.PerformClick()
+            ' Only the results outside their range print in bold (143 is inside 25-150, though "143" < "25" as text).
+            Assert.Equal({"14.2, 143", "<b>12.8</b>, <b>160</b>"}(i), data.Sql("select group_concat(r40, ', ') from reporta"))
             data.Sql("update settingoption set fastprint='N'")
             Application.DoEvents()
         Next
