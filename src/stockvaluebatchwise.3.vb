@@ -276,7 +276,7 @@ ZROND:
                     End If
 
                     If cmbrate.Text = "N.PUR" Then
-                        Me.DataGridView1itemsale.Rows(rwcont).Cells(6).Value = Math.Round(Val(Val(DataGridView1itemsale.Rows(rwcont).Cells(15).Value) / reader(0)) * Val(DataGridView1itemsale.Rows(rwcont).Cells(5).Value), 2)
+                        Me.DataGridView1itemsale.Rows(rwcont).Cells(6).Value = Math.Round(Val(Val(DataGridView1itemsale.Rows(rwcont).Cells(4).Value) / reader(0)) * Val(DataGridView1itemsale.Rows(rwcont).Cells(5).Value), 2)
                     End If
                 End While
             Next

@@ -171,7 +171,8 @@ Public Class AccountsJobTests
     ' Stock Valuation (Stock Value Batch Wise): Show as opened lists nothing; after a search it lists
     ' both items with their batch, their stock read afresh (real-time stock), written into its
     ' table-bound grid, and their value at purchase rate, with the purchase total. Searched again by
-    ' PRODUCT and the rate picked from their boxes, each batch is valued at sale rate, then purchase rate.
+    ' PRODUCT and the rate picked from their boxes, each batch is valued at sale rate, then purchase rate;
+    ' Show at SALE, then at N.PUR, values each batch at its purchase rate again, with no message box.
     <Fact>
     Public Sub StockValuationListsTheItems()
         LogIn("ACCOUNTS")
@@ -193,6 +194,13 @@ Public Class AccountsJobTests
             listed &= String.Join(",", v.DataGridView1itemsale.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(6).Value)) & " " & v.lblsalestock.Text & "/" & v.lblpurstock.Text & ";"
         Next
         Assert.Equal("TOMATO KETCHUP 1100,TOMATO PUREE 1100 2200/0;TOMATO KETCHUP 800,TOMATO PUREE 800 0/1600;", listed)
+        data.Messages.Clear()
+        For Each choice In {"SALE", "N.PUR"}
+            v.cmbrate.SelectedItem = choice
+            v.Button4.PerformClick()
+        Next
+        Assert.Equal("TOMATO KETCHUP 800,TOMATO PUREE 800 1600", String.Join(",", v.DataGridView1itemsale.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(6).Value)) & " " & v.lblpurstock.Text)
+        Assert.Empty(data.Messages)
     End Sub
 
     ' Stock Whosale lists both items found by their first letter with their names and stock.
