@@ -199,11 +199,12 @@ Public Class AccountsJobTests
         v.Button4.PerformClick()
         Assert.Equal({"TOMATO KETCHUP 0 10 800", "TOMATO PUREE 0 10 800"}, v.DataGridView1itemsale.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(5).Value & " " & r.Cells(6).Value).ToArray())
         Assert.Equal("1600", v.lblpurstock.Text)
+        Dim values = Function() String.Join(",", v.DataGridView1itemsale.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(6).Value))
         Dim listed = ""
         For Each choice In {"SALE", "PUR"}
             v.cmbrate.SelectedItem = choice
             v.lblsearch.Text = "TOMATO".Substring(0, v.lblsearch.Text.Length + 1)
-            listed &= String.Join(",", v.DataGridView1itemsale.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(6).Value)) & " " & v.lblsalestock.Text & "/" & v.lblpurstock.Text & ";"
+            listed &= values() & " " & v.lblsalestock.Text & "/" & v.lblpurstock.Text & ";"
         Next
         Assert.Equal("TOMATO KETCHUP 1100,TOMATO PUREE 1100 2200/0;TOMATO KETCHUP 800,TOMATO PUREE 800 0/1600;", listed)
         data.Messages.Clear()
@@ -211,7 +212,7 @@ Public Class AccountsJobTests
             v.cmbrate.SelectedItem = choice
             v.Button4.PerformClick()
         Next
-        Assert.Equal("TOMATO KETCHUP 800,TOMATO PUREE 800 1600", String.Join(",", v.DataGridView1itemsale.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(6).Value)) & " " & v.lblpurstock.Text)
+        Assert.Equal("TOMATO KETCHUP 800,TOMATO PUREE 800 1600", values() & " " & v.lblpurstock.Text)
         Assert.Empty(data.Messages)
     End Sub
 
