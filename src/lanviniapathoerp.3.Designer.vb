@@ -135,7 +135,7 @@ Partial Class lanviniapathoerp
         '
         'lblusernamepatho
         '
-        Me.lblusernamepatho.Location = New System.Drawing.Point(10, 30)
+        Me.lblusernamepatho.Location = New System.Drawing.Point(10, 150)
         Me.lblusernamepatho.Name = "lblusernamepatho"
         Me.lblusernamepatho.Size = New System.Drawing.Size(160, 20)
         Me.lblusernamepatho.TabIndex = 0
@@ -161,7 +161,7 @@ Partial Class lanviniapathoerp
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(180, 30)
+        Me.Label16.Location = New System.Drawing.Point(180, 150)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(160, 20)
         Me.Label16.TabIndex = 1
@@ -260,7 +260,7 @@ Partial Class lanviniapathoerp
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(350, 30)
+        Me.Button2.Location = New System.Drawing.Point(350, 150)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 2
@@ -269,7 +269,7 @@ Partial Class lanviniapathoerp
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(520, 30)
+        Me.Button1.Location = New System.Drawing.Point(520, 150)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 3
@@ -278,7 +278,7 @@ Partial Class lanviniapathoerp
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(690, 30)
+        Me.Button3.Location = New System.Drawing.Point(690, 150)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 4
@@ -287,7 +287,7 @@ Partial Class lanviniapathoerp
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(860, 30)
+        Me.Button4.Location = New System.Drawing.Point(860, 150)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 5
@@ -333,14 +333,14 @@ Partial Class lanviniapathoerp
         '
         'PictureBox7foradd
         '
-        Me.PictureBox7foradd.Location = New System.Drawing.Point(10, 235)
+        Me.PictureBox7foradd.Location = New System.Drawing.Point(10, 355)
         Me.PictureBox7foradd.Name = "PictureBox7foradd"
         Me.PictureBox7foradd.Size = New System.Drawing.Size(160, 120)
         Me.PictureBox7foradd.TabIndex = 6
         '
         'homepicadd1
         '
-        Me.homepicadd1.Location = New System.Drawing.Point(10, 60)
+        Me.homepicadd1.Location = New System.Drawing.Point(10, 180)
         Me.homepicadd1.Name = "homepicadd1"
         Me.homepicadd1.Size = New System.Drawing.Size(160, 20)
         Me.homepicadd1.TabIndex = 7
@@ -348,7 +348,7 @@ Partial Class lanviniapathoerp
         '
         'GroupBox6gold
         '
-        Me.GroupBox6gold.Location = New System.Drawing.Point(180, 235)
+        Me.GroupBox6gold.Location = New System.Drawing.Point(180, 355)
         Me.GroupBox6gold.Name = "GroupBox6gold"
         Me.GroupBox6gold.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox6gold.TabIndex = 8
@@ -356,7 +356,7 @@ Partial Class lanviniapathoerp
         '
         'GroupBox7silver
         '
-        Me.GroupBox7silver.Location = New System.Drawing.Point(520, 235)
+        Me.GroupBox7silver.Location = New System.Drawing.Point(520, 355)
         Me.GroupBox7silver.Name = "GroupBox7silver"
         Me.GroupBox7silver.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox7silver.TabIndex = 9
@@ -364,7 +364,7 @@ Partial Class lanviniapathoerp
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(180, 60)
+        Me.Button5.Location = New System.Drawing.Point(180, 180)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 10
@@ -373,7 +373,7 @@ Partial Class lanviniapathoerp
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(350, 60)
+        Me.Button6.Location = New System.Drawing.Point(350, 180)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 11
@@ -382,7 +382,7 @@ Partial Class lanviniapathoerp
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(520, 60)
+        Me.Button7.Location = New System.Drawing.Point(520, 180)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 12
@@ -413,7 +413,7 @@ Partial Class lanviniapathoerp
         '
         'GroupBox1
         '
-        Me.GroupBox1.Location = New System.Drawing.Point(10, 365)
+        Me.GroupBox1.Location = New System.Drawing.Point(10, 485)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox1.TabIndex = 14
@@ -483,7 +483,7 @@ Partial Class lanviniapathoerp
         '
         'GroupBox4
         '
-        Me.GroupBox4.Location = New System.Drawing.Point(350, 365)
+        Me.GroupBox4.Location = New System.Drawing.Point(350, 485)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox4.TabIndex = 15
@@ -491,21 +491,21 @@ Partial Class lanviniapathoerp
         '
         'PictureBox6
         '
-        Me.PictureBox6.Location = New System.Drawing.Point(690, 365)
+        Me.PictureBox6.Location = New System.Drawing.Point(690, 485)
         Me.PictureBox6.Name = "PictureBox6"
         Me.PictureBox6.Size = New System.Drawing.Size(160, 120)
         Me.PictureBox6.TabIndex = 16
         '
         'PictureBox2
         '
-        Me.PictureBox2.Location = New System.Drawing.Point(860, 365)
+        Me.PictureBox2.Location = New System.Drawing.Point(860, 485)
         Me.PictureBox2.Name = "PictureBox2"
         Me.PictureBox2.Size = New System.Drawing.Size(160, 120)
         Me.PictureBox2.TabIndex = 17
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(690, 60)
+        Me.Label3.Location = New System.Drawing.Point(690, 180)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(160, 20)
         Me.Label3.TabIndex = 18
@@ -513,7 +513,7 @@ Partial Class lanviniapathoerp
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(860, 60)
+        Me.Label2.Location = New System.Drawing.Point(860, 180)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(160, 20)
         Me.Label2.TabIndex = 19
@@ -521,7 +521,7 @@ Partial Class lanviniapathoerp
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(10, 105)
+        Me.Label1.Location = New System.Drawing.Point(10, 225)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(160, 20)
         Me.Label1.TabIndex = 20
@@ -529,7 +529,7 @@ Partial Class lanviniapathoerp
         '
         'PictureBox3
         '
-        Me.PictureBox3.Location = New System.Drawing.Point(10, 495)
+        Me.PictureBox3.Location = New System.Drawing.Point(10, 615)
         Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(160, 120)
         Me.PictureBox3.TabIndex = 21
@@ -542,7 +542,7 @@ Partial Class lanviniapathoerp
         '
         'Labeldays
         '
-        Me.Labeldays.Location = New System.Drawing.Point(180, 105)
+        Me.Labeldays.Location = New System.Drawing.Point(180, 225)
         Me.Labeldays.Name = "Labeldays"
         Me.Labeldays.Size = New System.Drawing.Size(160, 20)
         Me.Labeldays.TabIndex = 22
@@ -550,7 +550,7 @@ Partial Class lanviniapathoerp
         '
         'Label4ip
         '
-        Me.Label4ip.Location = New System.Drawing.Point(350, 105)
+        Me.Label4ip.Location = New System.Drawing.Point(350, 225)
         Me.Label4ip.Name = "Label4ip"
         Me.Label4ip.Size = New System.Drawing.Size(160, 20)
         Me.Label4ip.TabIndex = 23
@@ -559,7 +559,7 @@ Partial Class lanviniapathoerp
         'DateTimePicker2
         '
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DateTimePicker2.Location = New System.Drawing.Point(520, 105)
+        Me.DateTimePicker2.Location = New System.Drawing.Point(520, 225)
         Me.DateTimePicker2.Name = "DateTimePicker2"
         Me.DateTimePicker2.Size = New System.Drawing.Size(160, 20)
         Me.DateTimePicker2.TabIndex = 24
@@ -567,7 +567,7 @@ Partial Class lanviniapathoerp
         'DateTimePicker1
         '
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DateTimePicker1.Location = New System.Drawing.Point(690, 105)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(690, 225)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Size = New System.Drawing.Size(160, 20)
         Me.DateTimePicker1.TabIndex = 25
@@ -575,21 +575,21 @@ Partial Class lanviniapathoerp
         'lbl21DATETIMEPIKER1today
         '
         Me.lbl21DATETIMEPIKER1today.AutoSize = True
-        Me.lbl21DATETIMEPIKER1today.Location = New System.Drawing.Point(860, 91)
+        Me.lbl21DATETIMEPIKER1today.Location = New System.Drawing.Point(860, 211)
         Me.lbl21DATETIMEPIKER1today.Name = "lbl21DATETIMEPIKER1today"
         Me.lbl21DATETIMEPIKER1today.Text = "To Day"
         '
         'DATETIMEPIKER1today
         '
         Me.DATETIMEPIKER1today.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DATETIMEPIKER1today.Location = New System.Drawing.Point(860, 105)
+        Me.DATETIMEPIKER1today.Location = New System.Drawing.Point(860, 225)
         Me.DATETIMEPIKER1today.Name = "DATETIMEPIKER1today"
         Me.DATETIMEPIKER1today.Size = New System.Drawing.Size(160, 20)
         Me.DATETIMEPIKER1today.TabIndex = 26
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(10, 150)
+        Me.Label7.Location = New System.Drawing.Point(10, 270)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(160, 20)
         Me.Label7.TabIndex = 27
@@ -597,7 +597,7 @@ Partial Class lanviniapathoerp
         '
         'lblpcnamepatho
         '
-        Me.lblpcnamepatho.Location = New System.Drawing.Point(180, 150)
+        Me.lblpcnamepatho.Location = New System.Drawing.Point(180, 270)
         Me.lblpcnamepatho.Name = "lblpcnamepatho"
         Me.lblpcnamepatho.Size = New System.Drawing.Size(160, 20)
         Me.lblpcnamepatho.TabIndex = 28
@@ -647,7 +647,7 @@ Partial Class lanviniapathoerp
         '
         'lbltime
         '
-        Me.lbltime.Location = New System.Drawing.Point(350, 150)
+        Me.lbltime.Location = New System.Drawing.Point(350, 270)
         Me.lbltime.Name = "lbltime"
         Me.lbltime.Size = New System.Drawing.Size(160, 20)
         Me.lbltime.TabIndex = 29
@@ -655,7 +655,7 @@ Partial Class lanviniapathoerp
         '
         'Button8
         '
-        Me.Button8.Location = New System.Drawing.Point(520, 150)
+        Me.Button8.Location = New System.Drawing.Point(520, 270)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 30
@@ -664,7 +664,7 @@ Partial Class lanviniapathoerp
         '
         'Button9
         '
-        Me.Button9.Location = New System.Drawing.Point(690, 150)
+        Me.Button9.Location = New System.Drawing.Point(690, 270)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(160, 25)
         Me.Button9.TabIndex = 31
@@ -674,14 +674,14 @@ Partial Class lanviniapathoerp
         'lbl21cmbversion
         '
         Me.lbl21cmbversion.AutoSize = True
-        Me.lbl21cmbversion.Location = New System.Drawing.Point(860, 136)
+        Me.lbl21cmbversion.Location = New System.Drawing.Point(860, 256)
         Me.lbl21cmbversion.Name = "lbl21cmbversion"
         Me.lbl21cmbversion.Text = "Version"
         '
         'cmbversion
         '
         Me.cmbversion.FormattingEnabled = True
-        Me.cmbversion.Location = New System.Drawing.Point(860, 150)
+        Me.cmbversion.Location = New System.Drawing.Point(860, 270)
         Me.cmbversion.Name = "cmbversion"
         Me.cmbversion.Size = New System.Drawing.Size(160, 21)
         Me.cmbversion.TabIndex = 32
@@ -700,7 +700,7 @@ Partial Class lanviniapathoerp
         '
         'Button10
         '
-        Me.Button10.Location = New System.Drawing.Point(10, 195)
+        Me.Button10.Location = New System.Drawing.Point(10, 315)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(160, 25)
         Me.Button10.TabIndex = 33
@@ -764,13 +764,13 @@ Partial Class lanviniapathoerp
         'lbl21lblproviderdetails
         '
         Me.lbl21lblproviderdetails.AutoSize = True
-        Me.lbl21lblproviderdetails.Location = New System.Drawing.Point(180, 181)
+        Me.lbl21lblproviderdetails.Location = New System.Drawing.Point(180, 301)
         Me.lbl21lblproviderdetails.Name = "lbl21lblproviderdetails"
         Me.lbl21lblproviderdetails.Text = "Lblproviderdetails"
         '
         'lblproviderdetails
         '
-        Me.lblproviderdetails.Location = New System.Drawing.Point(180, 195)
+        Me.lblproviderdetails.Location = New System.Drawing.Point(180, 315)
         Me.lblproviderdetails.Name = "lblproviderdetails"
         Me.lblproviderdetails.Size = New System.Drawing.Size(160, 20)
         Me.lblproviderdetails.TabIndex = 34
@@ -795,7 +795,7 @@ Partial Class lanviniapathoerp
         '
         'lblwebsite
         '
-        Me.lblwebsite.Location = New System.Drawing.Point(350, 195)
+        Me.lblwebsite.Location = New System.Drawing.Point(350, 315)
         Me.lblwebsite.Name = "lblwebsite"
         Me.lblwebsite.Size = New System.Drawing.Size(160, 20)
         Me.lblwebsite.TabIndex = 35
@@ -803,7 +803,7 @@ Partial Class lanviniapathoerp
         '
         'lbllabregno
         '
-        Me.lbllabregno.Location = New System.Drawing.Point(520, 195)
+        Me.lbllabregno.Location = New System.Drawing.Point(520, 315)
         Me.lbllabregno.Name = "lbllabregno"
         Me.lbllabregno.Size = New System.Drawing.Size(160, 20)
         Me.lbllabregno.TabIndex = 36
@@ -920,7 +920,7 @@ Partial Class lanviniapathoerp
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1040, 625)
+        Me.ClientSize = New System.Drawing.Size(1040, 745)
         Me.Controls.Add(Me.lbllabregno)
         Me.Controls.Add(Me.lblwebsite)
         Me.Controls.Add(Me.lblproviderdetails)
@@ -960,6 +960,7 @@ Partial Class lanviniapathoerp
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Label16)
         Me.Controls.Add(Me.lblusernamepatho)
+        Me.Controls.Add(Me.MenuStrip1)
         Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "lanviniapathoerp"
         Me.Text = "lanviniapathoerp"

@@ -97,7 +97,7 @@ Partial Class pathodashboard
         '
         'Button4
         '
-        Me.Button4.Location = New System.Drawing.Point(10, 45)
+        Me.Button4.Location = New System.Drawing.Point(10, 145)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(160, 25)
         Me.Button4.TabIndex = 0
@@ -106,7 +106,7 @@ Partial Class pathodashboard
         '
         'Button3
         '
-        Me.Button3.Location = New System.Drawing.Point(180, 45)
+        Me.Button3.Location = New System.Drawing.Point(180, 145)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(160, 25)
         Me.Button3.TabIndex = 1
@@ -121,7 +121,7 @@ Partial Class pathodashboard
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(350, 45)
+        Me.Button1.Location = New System.Drawing.Point(350, 145)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(160, 25)
         Me.Button1.TabIndex = 2
@@ -130,7 +130,7 @@ Partial Class pathodashboard
         '
         'Label11
         '
-        Me.Label11.Location = New System.Drawing.Point(520, 45)
+        Me.Label11.Location = New System.Drawing.Point(520, 145)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(160, 20)
         Me.Label11.TabIndex = 3
@@ -138,7 +138,7 @@ Partial Class pathodashboard
         '
         'Button2
         '
-        Me.Button2.Location = New System.Drawing.Point(690, 45)
+        Me.Button2.Location = New System.Drawing.Point(690, 145)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(160, 25)
         Me.Button2.TabIndex = 4
@@ -154,14 +154,14 @@ Partial Class pathodashboard
         'lbl21cmbtestname
         '
         Me.lbl21cmbtestname.AutoSize = True
-        Me.lbl21cmbtestname.Location = New System.Drawing.Point(860, 31)
+        Me.lbl21cmbtestname.Location = New System.Drawing.Point(860, 131)
         Me.lbl21cmbtestname.Name = "lbl21cmbtestname"
         Me.lbl21cmbtestname.Text = "Testname"
         '
         'cmbtestname
         '
         Me.cmbtestname.FormattingEnabled = True
-        Me.cmbtestname.Location = New System.Drawing.Point(860, 45)
+        Me.cmbtestname.Location = New System.Drawing.Point(860, 145)
         Me.cmbtestname.Name = "cmbtestname"
         Me.cmbtestname.Size = New System.Drawing.Size(160, 21)
         Me.cmbtestname.TabIndex = 5
@@ -171,7 +171,7 @@ Partial Class pathodashboard
         Me.DataGridView2testname.AllowUserToAddRows = False
         Me.DataGridView2testname.ColumnCount = 3
         Me.DataGridView2testname.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView2testname.Location = New System.Drawing.Point(10, 220)
+        Me.DataGridView2testname.Location = New System.Drawing.Point(10, 320)
         Me.DataGridView2testname.Name = "DataGridView2testname"
         Me.DataGridView2testname.Size = New System.Drawing.Size(500, 180)
         Me.DataGridView2testname.TabIndex = 6
@@ -181,14 +181,14 @@ Partial Class pathodashboard
         Me.DataGridView1testgroup.AllowUserToAddRows = False
         Me.DataGridView1testgroup.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1testgroup.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1, Me.DataGridViewTextBoxColumn1, Me.Column2, Me.Column3})
-        Me.DataGridView1testgroup.Location = New System.Drawing.Point(520, 220)
+        Me.DataGridView1testgroup.Location = New System.Drawing.Point(520, 320)
         Me.DataGridView1testgroup.Name = "DataGridView1testgroup"
         Me.DataGridView1testgroup.Size = New System.Drawing.Size(500, 180)
         Me.DataGridView1testgroup.TabIndex = 7
         '
         'GroupBox4
         '
-        Me.GroupBox4.Location = New System.Drawing.Point(10, 410)
+        Me.GroupBox4.Location = New System.Drawing.Point(10, 510)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox4.TabIndex = 8
@@ -196,7 +196,7 @@ Partial Class pathodashboard
         '
         'Button6
         '
-        Me.Button6.Location = New System.Drawing.Point(10, 75)
+        Me.Button6.Location = New System.Drawing.Point(10, 175)
         Me.Button6.Name = "Button6"
         Me.Button6.Size = New System.Drawing.Size(160, 25)
         Me.Button6.TabIndex = 9
@@ -205,7 +205,7 @@ Partial Class pathodashboard
         '
         'Button5
         '
-        Me.Button5.Location = New System.Drawing.Point(180, 75)
+        Me.Button5.Location = New System.Drawing.Point(180, 175)
         Me.Button5.Name = "Button5"
         Me.Button5.Size = New System.Drawing.Size(160, 25)
         Me.Button5.TabIndex = 10
@@ -214,7 +214,7 @@ Partial Class pathodashboard
         '
         'Button7
         '
-        Me.Button7.Location = New System.Drawing.Point(350, 75)
+        Me.Button7.Location = New System.Drawing.Point(350, 175)
         Me.Button7.Name = "Button7"
         Me.Button7.Size = New System.Drawing.Size(160, 25)
         Me.Button7.TabIndex = 11
@@ -235,7 +235,7 @@ Partial Class pathodashboard
         '
         'Button8
         '
-        Me.Button8.Location = New System.Drawing.Point(520, 75)
+        Me.Button8.Location = New System.Drawing.Point(520, 175)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(160, 25)
         Me.Button8.TabIndex = 12
@@ -262,14 +262,14 @@ Partial Class pathodashboard
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(690, 75)
+        Me.TextBox1.Location = New System.Drawing.Point(690, 175)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(160, 20)
         Me.TextBox1.TabIndex = 13
         '
         'lblpath
         '
-        Me.lblpath.Location = New System.Drawing.Point(860, 75)
+        Me.lblpath.Location = New System.Drawing.Point(860, 175)
         Me.lblpath.Name = "lblpath"
         Me.lblpath.Size = New System.Drawing.Size(160, 20)
         Me.lblpath.TabIndex = 14
@@ -289,7 +289,7 @@ Partial Class pathodashboard
         '
         'Label7
         '
-        Me.Label7.Location = New System.Drawing.Point(10, 105)
+        Me.Label7.Location = New System.Drawing.Point(10, 205)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(160, 20)
         Me.Label7.TabIndex = 15
@@ -327,7 +327,7 @@ Partial Class pathodashboard
         '
         'GroupBox5
         '
-        Me.GroupBox5.Location = New System.Drawing.Point(350, 410)
+        Me.GroupBox5.Location = New System.Drawing.Point(350, 510)
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(330, 90)
         Me.GroupBox5.TabIndex = 16
@@ -453,7 +453,7 @@ Partial Class pathodashboard
         '
         'Labeldays
         '
-        Me.Labeldays.Location = New System.Drawing.Point(180, 105)
+        Me.Labeldays.Location = New System.Drawing.Point(180, 205)
         Me.Labeldays.Name = "Labeldays"
         Me.Labeldays.Size = New System.Drawing.Size(160, 20)
         Me.Labeldays.TabIndex = 18
@@ -461,7 +461,7 @@ Partial Class pathodashboard
         '
         'Label8
         '
-        Me.Label8.Location = New System.Drawing.Point(350, 105)
+        Me.Label8.Location = New System.Drawing.Point(350, 205)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(160, 20)
         Me.Label8.TabIndex = 19
@@ -469,7 +469,7 @@ Partial Class pathodashboard
         '
         'Label4ip
         '
-        Me.Label4ip.Location = New System.Drawing.Point(520, 105)
+        Me.Label4ip.Location = New System.Drawing.Point(520, 205)
         Me.Label4ip.Name = "Label4ip"
         Me.Label4ip.Size = New System.Drawing.Size(160, 20)
         Me.Label4ip.TabIndex = 20
@@ -478,7 +478,7 @@ Partial Class pathodashboard
         'DateTimePicker2
         '
         Me.DateTimePicker2.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DateTimePicker2.Location = New System.Drawing.Point(690, 105)
+        Me.DateTimePicker2.Location = New System.Drawing.Point(690, 205)
         Me.DateTimePicker2.Name = "DateTimePicker2"
         Me.DateTimePicker2.Size = New System.Drawing.Size(160, 20)
         Me.DateTimePicker2.TabIndex = 21
@@ -486,7 +486,7 @@ Partial Class pathodashboard
         'DateTimePicker1
         '
         Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DateTimePicker1.Location = New System.Drawing.Point(860, 105)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(860, 205)
         Me.DateTimePicker1.Name = "DateTimePicker1"
         Me.DateTimePicker1.Size = New System.Drawing.Size(160, 20)
         Me.DateTimePicker1.TabIndex = 22
@@ -494,21 +494,21 @@ Partial Class pathodashboard
         'lbl21DATETIMEPIKER1today
         '
         Me.lbl21DATETIMEPIKER1today.AutoSize = True
-        Me.lbl21DATETIMEPIKER1today.Location = New System.Drawing.Point(10, 136)
+        Me.lbl21DATETIMEPIKER1today.Location = New System.Drawing.Point(10, 236)
         Me.lbl21DATETIMEPIKER1today.Name = "lbl21DATETIMEPIKER1today"
         Me.lbl21DATETIMEPIKER1today.Text = "To Day"
         '
         'DATETIMEPIKER1today
         '
         Me.DATETIMEPIKER1today.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-        Me.DATETIMEPIKER1today.Location = New System.Drawing.Point(10, 150)
+        Me.DATETIMEPIKER1today.Location = New System.Drawing.Point(10, 250)
         Me.DATETIMEPIKER1today.Name = "DATETIMEPIKER1today"
         Me.DATETIMEPIKER1today.Size = New System.Drawing.Size(160, 20)
         Me.DATETIMEPIKER1today.TabIndex = 23
         '
         'Labeladd2
         '
-        Me.Labeladd2.Location = New System.Drawing.Point(180, 150)
+        Me.Labeladd2.Location = New System.Drawing.Point(180, 250)
         Me.Labeladd2.Name = "Labeladd2"
         Me.Labeladd2.Size = New System.Drawing.Size(160, 20)
         Me.Labeladd2.TabIndex = 24
@@ -516,7 +516,7 @@ Partial Class pathodashboard
         '
         'Labeladd1
         '
-        Me.Labeladd1.Location = New System.Drawing.Point(350, 150)
+        Me.Labeladd1.Location = New System.Drawing.Point(350, 250)
         Me.Labeladd1.Name = "Labeladd1"
         Me.Labeladd1.Size = New System.Drawing.Size(160, 20)
         Me.Labeladd1.TabIndex = 25
@@ -524,7 +524,7 @@ Partial Class pathodashboard
         '
         'Labelcompany
         '
-        Me.Labelcompany.Location = New System.Drawing.Point(520, 150)
+        Me.Labelcompany.Location = New System.Drawing.Point(520, 250)
         Me.Labelcompany.Name = "Labelcompany"
         Me.Labelcompany.Size = New System.Drawing.Size(160, 20)
         Me.Labelcompany.TabIndex = 26
@@ -545,14 +545,14 @@ Partial Class pathodashboard
         'lbl21ComboBox1
         '
         Me.lbl21ComboBox1.AutoSize = True
-        Me.lbl21ComboBox1.Location = New System.Drawing.Point(690, 136)
+        Me.lbl21ComboBox1.Location = New System.Drawing.Point(690, 236)
         Me.lbl21ComboBox1.Name = "lbl21ComboBox1"
         Me.lbl21ComboBox1.Text = "Testname"
         '
         'ComboBox1
         '
         Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Location = New System.Drawing.Point(690, 150)
+        Me.ComboBox1.Location = New System.Drawing.Point(690, 250)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox1.TabIndex = 27
@@ -589,7 +589,7 @@ Partial Class pathodashboard
         '
         'Button9
         '
-        Me.Button9.Location = New System.Drawing.Point(860, 150)
+        Me.Button9.Location = New System.Drawing.Point(860, 250)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(160, 25)
         Me.Button9.TabIndex = 28
@@ -632,7 +632,7 @@ Partial Class pathodashboard
         '
         Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Location = New System.Drawing.Point(10, 510)
+        Me.DataGridView1.Location = New System.Drawing.Point(10, 610)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.Size = New System.Drawing.Size(500, 180)
         Me.DataGridView1.TabIndex = 29
@@ -640,7 +640,7 @@ Partial Class pathodashboard
         'ComboBox2
         '
         Me.ComboBox2.FormattingEnabled = True
-        Me.ComboBox2.Location = New System.Drawing.Point(10, 180)
+        Me.ComboBox2.Location = New System.Drawing.Point(10, 280)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(160, 21)
         Me.ComboBox2.TabIndex = 30
@@ -651,7 +651,7 @@ Partial Class pathodashboard
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.AutoScroll = True
-        Me.ClientSize = New System.Drawing.Size(1040, 700)
+        Me.ClientSize = New System.Drawing.Size(1040, 800)
         Me.Controls.Add(Me.ComboBox2)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.Button9)
@@ -685,6 +685,7 @@ Partial Class pathodashboard
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button4)
+        Me.Controls.Add(Me.MenuStrip1)
         Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "pathodashboard"
         Me.Text = "pathodashboard"

@@ -282,6 +282,7 @@ Partial Class productnameentry
         Me.txtboxqty.Name = "txtboxqty"
         Me.txtboxqty.Size = New System.Drawing.Size(155, 24)
         Me.txtboxqty.TabIndex = 15
+        Me.txtboxqty.Text = "1"
         '
         'lbl21txtcessamt
         '

@@ -114,13 +114,18 @@ Public Class AccountsJobTests
         Assert.Equal("LIME PICKLE SHYAM TRADERS, MANGO PICKLE SHYAM TRADERS, TOMATO KETCHUP RAM TRADERS, TOMATO PUREE RAM TRADERS", data.Sql("select group_concat(productname || ' ' || companyname, ', ') from (select * from productname order by productname)"))
         fs.accountwork.ItemNameToolStripMenuItem.PerformClick()
         f = fs.productnameentry
-        f.cmbproductname.Text = "AMLA PICKLE"
-        f.txtcompanyname.Text = "RAM TRADERS"
-        f.cmbunit.Text = "PCS"
-        f.cmbsaletax.Text = "12"
-        f.cmbpurtax.Text = "12"
-        f.Button7.PerformClick()
-        Assert.Equal("AMLA PICKLE 50005 0.0  , LIME PICKLE 40004 55.0 LIME R11, MANGO PICKLE 30003 55.0 MANGO R12", data.Sql("select group_concat(productname || ' ' || barcodeno || ' ' || SaleRate || ' ' || compositionname || ' ' || rackno, ', ') from (select * from productname where productname like '%PICKLE' order by productname)"))
+        f.chkpack1.Checked = False
+        For Each p In {"AMLA PICKLE=10", "KOKUM PICKLE=6"}
+            f.cmbproductname.Text = p.Split("="c)(0)
+            f.txtcompanyname.Text = "RAM TRADERS"
+            f.cmbunit.Text = "PCS"
+            f.cmbsaletax.Text = "12"
+            f.cmbpurtax.Text = "12"
+            f.txtpack1.Text = p.Split("="c)(1)
+            f.Button7.PerformClick()
+        Next
+        Assert.Equal("AMLA PICKLE 10 1.0, KOKUM PICKLE 6 1.0", data.Sql("select group_concat(productname || ' ' || pack1 || ' ' || packqty, ', ') from (select * from productname where productname in ('AMLA PICKLE', 'KOKUM PICKLE') order by productname)"))
+        Assert.Equal("AMLA PICKLE 50005 0.0  , KOKUM PICKLE 60006 0.0 0 0, LIME PICKLE 40004 55.0 LIME R11, MANGO PICKLE 30003 55.0 MANGO R12", data.Sql("select group_concat(productname || ' ' || barcodeno || ' ' || SaleRate || ' ' || compositionname || ' ' || rackno, ', ') from (select * from productname where productname like '%PICKLE' order by productname)"))
     End Sub
 
     ' A purchase return of 2 of a batch bought at 80 (sale rate 110) goes back at 80.

@@ -106,4 +106,19 @@ Public Class DashboardTests
         Assert.Equal(opens, Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = dashboard AndAlso f.Visible))
         Assert.Equal(Not opens, data.Messages.Any(Function(m) m.Contains("Your Valid Date '0'")))
     End Sub
+
+    ' The two pathology dashboards, on a company whose validity date passes, show their menu bar
+    ' with every top-level item inside it, and none of their visible controls lies under the bar.
+    <Theory>
+    <InlineData("PATHO", "pathodashboard")>
+    <InlineData("PATHO_ERP", "softwizpathoerp")>
+    Public Sub PathologyDashboardsShowTheirMenuBar(type As String, dashboard As String)
+        data.Sql("update companyinfo set [" & data.ColumnName("companyinfo", 4) & "]='" & Date.Today.AddYears(1).ToString("yyyy-MM-dd") & " 00:00:00'")
+        LogIn(type)
+        Dim d = Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = dashboard AndAlso f.Visible)
+        Dim bar = d.MainMenuStrip
+        Assert.True(d.Controls.Contains(bar))
+        Assert.All(bar.Items.Cast(Of ToolStripItem)(), Sub(i) Assert.True(i.Visible AndAlso bar.ClientRectangle.Contains(i.Bounds), i.Text))
+        Assert.Empty(d.Controls.Cast(Of Control)().Where(Function(c) c IsNot bar AndAlso c.Visible AndAlso c.Bounds.IntersectsWith(bar.Bounds)).Select(Function(c) c.Name))
+    End Sub
 End Class
