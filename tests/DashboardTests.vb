@@ -113,7 +113,7 @@ Public Class DashboardTests
     <InlineData("PATHO", "pathodashboard")>
     <InlineData("PATHO_ERP", "softwizpathoerp")>
     Public Sub PathologyDashboardsShowTheirMenuBar(type As String, dashboard As String)
-        data.Sql("update companyinfo set [" & data.ColumnName("companyinfo", 4) & "]='" & Date.Today.AddYears(1).ToString("yyyy-MM-dd") & " 00:00:00'")
+        data.Sql("update companyinfo set [" & data.ColumnName("companyinfo", 4) & "]='" & Date.Today.AddYears(1).ToString("dd-MM-yyyy") & "'")
         LogIn(type)
         Dim d = Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = dashboard AndAlso f.Visible)
         Dim bar = d.MainMenuStrip
