@@ -70,6 +70,12 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
 
+        ' Unloads the report: its layout name and data go.
+        Public Sub Close()
+            filename = Nothing
+            data = Nothing
+        End Sub
+
         ' The stand-in reads no database itself: its rows come from SetDataSource only.
         Public Sub SetDatabaseLogon(ByVal user As String, ByVal password As String)
         End Sub

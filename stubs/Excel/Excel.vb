@@ -51,7 +51,7 @@ Namespace Microsoft.Office.Interop.Excel
 
         ' A new workbook has one empty sheet, Sheet1.
         Public Function Add(Optional Template As Object = Nothing) As Workbook
-            Dim wb As New Workbook(New XSSFWorkbook(), Nothing)
+            Dim wb As New Workbook(New XSSFWorkbook(), Nothing) With {.owner = Me}
             wb.book.CreateSheet("Sheet1")
             books.Add(wb)
             Return wb
@@ -61,7 +61,7 @@ Namespace Microsoft.Office.Interop.Excel
             Dim wb As Workbook
             Dim full = onDisk(Filename)
             Using fs As New FileStream(full, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
-                wb = New Workbook(New XSSFWorkbook(fs), full)
+                wb = New Workbook(New XSSFWorkbook(fs), full) With {.owner = Me}
             End Using
             books.Add(wb)
             Return wb
@@ -85,6 +85,7 @@ Namespace Microsoft.Office.Interop.Excel
     Public Class _Workbook
         Friend ReadOnly book As XSSFWorkbook
         Friend FullName As String
+        Friend owner As Workbooks
 
         Friend Sub New(book As XSSFWorkbook, fullName As String)
             Me.book = book
@@ -126,6 +127,16 @@ Namespace Microsoft.Office.Interop.Excel
             End Using
             FullName = onDisk(CStr(Filename))
             File.WriteAllBytes(FullName, bytes)
+        End Sub
+
+        Public Sub Save()
+            SaveAs(FullName)
+        End Sub
+
+        ' Closing with SaveChanges True saves the workbook under its name first.
+        Public Sub Close(Optional SaveChanges As Object = Nothing, Optional Filename As Object = Nothing, Optional RouteWorkbook As Object = Nothing)
+            If SaveChanges IsNot Nothing AndAlso CBool(SaveChanges) Then SaveAs(If(Filename, FullName))
+            owner.books.Remove(CType(Me, Workbook))
         End Sub
     End Class
 

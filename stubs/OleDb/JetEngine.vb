@@ -317,6 +317,11 @@ Namespace Global.System.Data.OleDb
             Return GetType(Byte())
         End Function
 
+        ' BEGIN, COMMIT or ROLLBACK of an OleDbTransaction.
+        Friend Sub Transact(word As String)
+            Using cm As New SqliteCommand(word, db) : cm.ExecuteNonQuery() : End Using
+        End Sub
+
         ' The stored value; Mono.Data.Sqlite's own reading by declared type fails on some.
         Private Shared Function Raw(rd As SqliteDataReader, i As Integer) As Object
             Try

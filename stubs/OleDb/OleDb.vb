@@ -21,6 +21,7 @@ Namespace Global.System.Data.OleDb
         Public Property ConnectionString As String
         Friend db As JetFile
         Friend xls As String
+        Friend tx As OleDbTransaction
 
         Public Sub New()
         End Sub
@@ -57,13 +58,54 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Sub Close()
+            If tx IsNot Nothing Then tx.Rollback()
             db = Nothing
             xls = Nothing
         End Sub
 
+        Public Function BeginTransaction() As OleDbTransaction
+            If db Is Nothing Then Throw New InvalidOperationException("BeginTransaction requires an open and available Connection. The connection's current state is closed.")
+            If tx IsNot Nothing Then Throw New InvalidOperationException("OleDbConnection does not support parallel transactions.")
+            Return New OleDbTransaction(Me)
+        End Function
+
         Protected Overrides Sub Dispose(disposing As Boolean)
             Close()
             MyBase.Dispose(disposing)
+        End Sub
+    End Class
+
+    ' Every OleDbConnection to a file shares its one SQLite connection, so a statement run on another
+    ' connection while a transaction is pending runs inside it, where Jet ran it outside.
+    Public NotInheritable Class OleDbTransaction
+        Private cn As OleDbConnection
+
+        Friend Sub New(connection As OleDbConnection)
+            connection.db.Transact("BEGIN")
+            cn = connection
+            cn.tx = Me
+        End Sub
+
+        ' Nothing once the transaction has ended.
+        Public ReadOnly Property Connection As OleDbConnection
+            Get
+                Return cn
+            End Get
+        End Property
+
+        Public Sub Commit()
+            Finish("COMMIT")
+        End Sub
+
+        Public Sub Rollback()
+            Finish("ROLLBACK")
+        End Sub
+
+        Private Sub Finish(word As String)
+            If cn Is Nothing Then Throw New InvalidOperationException("This OleDbTransaction has completed; it is no longer usable.")
+            cn.tx = Nothing
+            cn.db.Transact(word)
+            cn = Nothing
         End Sub
     End Class
 
@@ -91,6 +133,7 @@ Namespace Global.System.Data.OleDb
         Inherits Component
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
+        Public Property Transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Sub New()
@@ -102,10 +145,16 @@ Namespace Global.System.Data.OleDb
             CommandText = cmdText
             Me.Connection = connection
         End Sub
+        Public Sub New(cmdText As String, connection As OleDbConnection, transaction As OleDbTransaction)
+            Me.New(cmdText, connection)
+            Me.Transaction = transaction
+        End Sub
 
         Friend Function Run() As JetResult
             If Connection IsNot Nothing AndAlso Connection.xls IsNot Nothing Then Return ExcelSheet.Run(Connection.xls, CommandText)
             If Connection Is Nothing OrElse Connection.db Is Nothing Then Throw New InvalidOperationException("The command requires an open and available Connection. The connection's current state is closed.")
+            If Transaction IsNot Connection.tx Then Throw New InvalidOperationException(If(Connection.tx Is Nothing, "The transaction is either not associated with the current connection or has been completed.",
+                "Execute requires the command to have a transaction when the connection assigned to the command is in a pending local transaction.  The Transaction property of the command has not been initialized."))
             Return Connection.db.Run(CommandText, Parameters)
         End Function
 
