@@ -81,9 +81,10 @@ Public Class Doctortype
 
 
             Try
-                ' OLE DB binds ? by position, not by name, so the id goes into the text and the
-                ' name fills the only ?.
-                cmd = New OleDb.OleDbCommand("insert into doctortype values(" & txtidno.Text & ",? )", cnt)
+                ' OLE DB binds ? by position, not by name, so the id fills the first ? and the
+                ' name fills the second.
+                cmd = New OleDb.OleDbCommand("insert into doctortype values(?,? )", cnt)
+                cmd.Parameters.AddWithValue("@typeid", txtidno.Text)
                 cmd.Parameters.AddWithValue("@typename", txtdoctortype.Text)
                 cmd.ExecuteNonQuery()
                 ' Also adds the new name to the doctor registration screen's lists, so it shows
@@ -155,8 +156,11 @@ Public Class Doctortype
                 cmd = New OleDb.OleDbCommand("update doctortype set typename=? where typeid=" & txtidnoedit.Text & "", cnt)
                 cmd.Parameters.AddWithValue("@typename", txttypeedit.Text)
                 cmd.ExecuteNonQuery()
+                Dim oldname As String = cmbtypeedit.Text
+                cmbtypeedit.Items.Remove(oldname)
+                cmbtypedelete.Items.Remove(oldname)
                 cmbtypeedit.Items.Add(txttypeedit.Text)
-                cmbtypedelete.Items.Add(cmbtypedelete.Text)
+                cmbtypedelete.Items.Add(txttypeedit.Text)
                 gridfill()
             Catch ex As Exception
                 MsgBox(ex.Message)
