@@ -260,6 +260,7 @@ Partial Public Class gstr1allnew
             Next
             MsgBox("< ----------- SUCCESS OPEN REPORT ---------- >")
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 

@@ -297,6 +297,7 @@ Partial Public Class gstr1allnew
 
         Catch ex As Exception
             ' Any failure shows only the message and leaves the grid as filled so far.
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -268,6 +268,7 @@ Partial Public Class gstr1allnew
             lblprintnamegst.Text = "REG-UNREGISTER GSTR 1"
             MsgBox("< ----------- SUCCESS OPEN REPORT ---------- >")
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -313,6 +314,7 @@ Partial Public Class gstr1allnew
 
             MsgBox("< ----------- SUCCESS OPEN REPORT ---------- >")
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

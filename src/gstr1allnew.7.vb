@@ -253,6 +253,7 @@ Partial Public Class gstr1allnew
             MsgBox("< ----------- SUCCESS OPEN REPORT ---------- >")
         Catch ex As Exception
             ' Rows filled before the error stay in the grid, so the report can be incomplete.
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

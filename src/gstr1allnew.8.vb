@@ -244,6 +244,7 @@ Partial Public Class gstr1allnew
         Catch ex As Exception
             ' Any database or conversion error stops the report at that point. The rows filled so
             ' far stay in the grid, and the success message and print label are skipped.
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -201,6 +201,7 @@ Partial Public Class gstr1allnew
             PictureBox2.Hide()
             MsgBox("< ----------- SUCCESS OPEN REPORT ---------- >")
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
