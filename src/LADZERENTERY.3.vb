@@ -151,6 +151,9 @@ Partial Public Class ladzerentery
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
+        Finally
+            If reader IsNot Nothing Then reader.Close()
         End Try
         Try
             Dim mypath As String
@@ -160,7 +163,7 @@ Partial Public Class ladzerentery
             ' zero padding, followed by the account name. At 09:05:07 the time part reads "9-5-7".
             ' File.Copy without an overwrite flag throws if that file already exists or the BACKUP
             ' folder is missing. The error is shown and the delete below still runs.
-            System.IO.File.Copy(current, Application.StartupPath & "\BACKUP\" & Now.Day & "-" & Now.Month & "-" & Now.Year & "-" & Now.Hour & "-" & Now.Minute & "-" & Now.Second & "" & "Account name Delete" & txtname.Text & ".mdb")
+            System.IO.File.Copy(current, Application.StartupPath & "\BACKUP\" & Now.Day & "-" & Now.Month & "-" & Now.Year & "-" & Now.Hour & "-" & Now.Minute & "-" & Now.Second & "" & "Account name Delete" & System.String.Join("_", txtname.Text.Split(System.IO.Path.GetInvalidFileNameChars())) & ".mdb")
         Catch ex As System.Exception
             MsgBox(ex.Message)
         End Try
@@ -170,7 +173,10 @@ Partial Public Class ladzerentery
             ' both fields must describe the same account.
             cmd = New OleDbCommand("delete from accountnameentry where idno=?", cnt)
             cmd.Parameters.AddWithValue("?", TextBox5.Text)
-            cmd.ExecuteNonQuery()
+            If cmd.ExecuteNonQuery() = 0 Then
+                MsgBox("NO ACCOUNT FOUND FOR THIS ID")
+                Exit Sub
+            End If
 
             ' The name is kept before the field is cleared so the success message can still show
             ' it.
@@ -394,6 +400,7 @@ Partial Public Class ladzerentery
                     ' stops the scan.
                     If reader.Item(0) = TextBox5.Text Then
                         Button2.Select()
+                        reader.Close()
                         Exit Sub
                     End If
 
