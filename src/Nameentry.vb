@@ -11,22 +11,26 @@ Public Class Nameentry
             Dim A As Integer = MsgBox("S U C C E S S - E D I T", MsgBoxStyle.YesNo + MsgBoxStyle.Information)
             If A = vbYes Then
 
+                Dim trn As OleDbTransaction = Nothing
                 Try
                     ' An edit replaces the row: it deletes by id, then inserts again under the
-                    ' same id. If the insert throws, the delete has already run and the old entry
-                    ' is not restored.
-                    cmd = New OleDbCommand("delete from generalexaname where nameid=?", cnt)
+                    ' same id. If the insert throws, the delete is rolled back and the old entry
+                    ' stays.
+                    trn = cnt.BeginTransaction()
+                    cmd = New OleDbCommand("delete from generalexaname where nameid=?", cnt, trn)
                     cmd.Parameters.AddWithValue("?", cmbidno.Text)
                     cmd.ExecuteNonQuery()
 
                     ' The values go in by column position: id, name, remarks.
-                    cmd = New OleDbCommand("insert into generalexaname values(?,?,?)", cnt)
+                    cmd = New OleDbCommand("insert into generalexaname values(?,?,?)", cnt, trn)
                     cmd.Parameters.AddWithValue("?", cmbidno.Text)
                     cmd.Parameters.AddWithValue("?", txtname.Text)
                     cmd.Parameters.AddWithValue("?", txtremarks.Text)
                     cmd.ExecuteNonQuery()
+                    trn.Commit()
 
                 Catch ex As Exception
+                    If trn IsNot Nothing Then trn.Rollback()
                     MsgBox(ex.Message)
                 End Try
 
@@ -177,7 +181,7 @@ Public Class Nameentry
             cmd.Parameters.AddWithValue("?", cmbidno.Text)
             reader = cmd.ExecuteReader()
             While reader.Read = True
-                cmbidno.Items.Add(reader.Item(0))
+                If Not cmbidno.Items.Contains(reader.Item(0)) Then cmbidno.Items.Add(reader.Item(0))
 
                 txtname.Text = reader(1)
                 txtremarks.Text = reader(2)
@@ -185,6 +189,7 @@ Public Class Nameentry
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
