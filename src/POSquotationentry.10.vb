@@ -26,6 +26,7 @@ Partial Public Class posquotationentry
         Next
         Dim coninsale As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\tortanix1.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>")
         coninsale.Open()
+        coninsale.Close()
         ' This empties the whole print table, so the printout holds only this quotation's
         ' lines. It runs outside the Try, so a failure here is not caught by the handler
         ' below.
@@ -35,8 +36,10 @@ Partial Public Class posquotationentry
             cmd = New OleDbCommand("select dlno,GSTIN from accmaster where accname=?", cnt)
             cmd.Parameters.AddWithValue("?", cmbpartyname.Text)
             reader = cmd.ExecuteReader
+            dlno = Nothing
+            gstno = Nothing
             ' If several accounts match, the last one read wins. If none match, dlno and gstno
-            ' keep what an earlier click left, because they are form-level fields.
+            ' stay empty, because they are cleared just above.
             While reader.Read
                 dlno = reader.Item(0)
                 gstno = reader.Item(1)
@@ -46,6 +49,10 @@ Partial Public Class posquotationentry
                 cmd = New OleDbCommand("select mfg,pack1,pack2,hsncode,cases from product where product_name=?", cnt)
                 cmd.Parameters.AddWithValue("?", DataGridView1saleentry.Rows(i).Cells(0).Value & "")
                 reader = cmd.ExecuteReader
+                mfgname = 0
+                pack = 0
+                hsncode = 0
+                noofcase = 0
                 While reader.Read
                     ' Only mfg is tested for null. When it is null, all four fields become
                     ' "0". Otherwise pack1, pack2, hsncode and cases are read as they are.
@@ -69,8 +76,10 @@ Partial Public Class posquotationentry
                 cmd.Parameters.AddWithValue("?", Val(DataGridView1saleentry.Rows(i).Cells(10).Value))
                 reader = cmd.ExecuteReader
                 ' The stock row is found by batch (cell 13) and numeric product code (cell
-                ' 10). If nothing matches, expdate and mrprate keep their values from the
-                ' previous grid row.
+                ' 10). If nothing matches, expdate and mrprate stay at 0, because they are
+                ' cleared just below.
+                expdate = 0
+                mrprate = 0
                 While reader.Read
                     If IsDBNull(reader.Item(0)) Then
                         expdate = 0

@@ -204,9 +204,12 @@ Partial Public Class salebillprint
         cmd = New OleDbCommand("select address2,phone1,dlno,GSTIN from accmaster where accname=?", cnt)
         cmd.Parameters.AddWithValue("?", cmbpartyname.Text)
         reader = cmd.ExecuteReader
+        add2 = Nothing
+        mob1 = Nothing
+        dlno = Nothing
+        gstno = Nothing
 
-        ' If several parties match, the last row wins. If none match, the values from the previous
-        ' print stay.
+        ' If several parties match, the last row wins. If none match, the values stay empty.
         While reader.Read
 
             add2 = reader(0)
@@ -220,7 +223,7 @@ Partial Public Class salebillprint
 
 
         ' Expiry and MRP are looked up by batch (column 13) and product code (column 10). When no
-        ' stock row matches, the values left from the previous line are used.
+        ' stock row matches, they stay 0.
         For i As Integer = 0 To DataGridView1saleentry.Rows.Count - 1
 
             unitname = DataGridView1saleentry.Rows(i).Cells(7).Value
@@ -233,6 +236,8 @@ Partial Public Class salebillprint
             cmd.Parameters.AddWithValue("?", Val(DataGridView1saleentry.Rows(i).Cells(10).Value))
 
             reader = cmd.ExecuteReader
+            expdate = 0
+            mrprate = 0
             While reader.Read = True
 
                 ' Only the expiry is tested for null. A null expiry also sets MRP to 0, whatever

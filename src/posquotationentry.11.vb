@@ -19,10 +19,12 @@ Partial Public Class posquotationentry
         Try
 
             ' If several accounts share the name, the last row read wins. If none match, dlno and
-            ' gstno keep whatever an earlier save left in them.
+            ' gstno stay empty, because they are cleared before the read.
             cmd = New OleDbCommand("select dlno,gstin from accmaster where accname=?", cnt)
             cmd.Parameters.AddWithValue("?", cmbpartyname.Text)
             reader = cmd.ExecuteReader
+            dlno = Nothing
+            gstno = Nothing
             While reader.Read
                 dlno = reader(0)
                 gstno = reader(1)
@@ -30,11 +32,15 @@ Partial Public Class posquotationentry
             reader.Close()
 
             For i As Integer = 0 To DataGridView1saleentry.Rows.Count - 1
-                ' The product fields are form-level, so a product name with no match keeps the
-                ' previous row's values. Only a null mfg resets all four to "0".
+                ' The product fields are cleared to "0" before the read, so a product name with no
+                ' match prints "0", as a null mfg does.
                 cmd = New OleDbCommand("select mfg,pack1,pack2,hsncode,cases from product where product_name=?", cnt)
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1saleentry.Rows(i).Cells(0).Value))
                 reader = cmd.ExecuteReader
+                mfgname = 0
+                pack = 0
+                hsncode = 0
+                noofcase = 0
                 While reader.Read
                     If IsDBNull(reader(0)) = True Then
                         mfgname = 0
@@ -51,11 +57,14 @@ Partial Public Class posquotationentry
                 End While
                 reader.Close()
                 ' The stock row is matched by batch (cell 13) and numeric product code (cell 10).
-                ' When no row matches, expdate and mrprate carry over from the previous grid row.
+                ' When no row matches, expdate and mrprate stay at 0, because they are cleared
+                ' before the read.
                 cmd = New OleDbCommand("select exp,mrp from productstock where batch=? and procode=?", cnt)
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1saleentry.Rows(i).Cells(13).Value))
                 cmd.Parameters.AddWithValue("?", Val(DataGridView1saleentry.Rows(i).Cells(10).Value))
                 reader = cmd.ExecuteReader
+                expdate = 0
+                mrprate = 0
                 While reader.Read
                     If IsDBNull(reader(0)) = True Then
                         expdate = 0

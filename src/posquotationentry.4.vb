@@ -148,11 +148,12 @@ Partial Public Class posquotationentry
         cmd.ExecuteNonQuery()
 
         Try
-            ' dlno and gstno are class fields. If no account matches the party name, they keep
-            ' whatever the previous print left in them.
+            ' dlno and gstno are class fields. gstno, the one printed, is cleared first, so if no
+            ' account matches the party name it stays empty.
             cmd = New OleDbCommand("select dlno,gstin from accountnameentry where accname=?", cnt)
             cmd.Parameters.AddWithValue("@accname", cmbpartyname.Text)
             reader = cmd.ExecuteReader
+            gstno = Nothing
             While reader.Read
                 dlno = reader(0)
                 gstno = reader(1)
@@ -168,9 +169,10 @@ Partial Public Class posquotationentry
 
                 ' pack2 is selected twice. Index 2 builds the pack text, for example pack1 10 and
                 ' pack2 15 give "10*15", and index 4 fills noofcase. When mfgname is null, all
-                ' four fields become "0". When no product row matches, they keep the previous
-                ' row's values.
+                ' four fields become "0". When no product row matches, hsncode, the one printed,
+                ' stays "0" too, because it is cleared first.
                 reader = cmd.ExecuteReader
+                hsncode = 0
                 While reader.Read
                     If IsDBNull(reader(0)) = True Then
                         mfgname = 0

@@ -56,9 +56,9 @@ Partial Public Class posquotationentry
             cmd = New OleDbCommand("select dlno,gstin from accountnameentry where accname=?", cnt)
             cmd.Parameters.AddWithValue("?", cmbpartyname.Text)
             reader = cmd.ExecuteReader
+            gstno = Nothing
 
-            ' When several accounts match, the last row wins; with none, gstno keeps its earlier
-            ' value.
+            ' When several accounts match, the last row wins; with none, gstno stays empty.
             While reader.Read
                 dlno = reader(0)
                 gstno = reader(1)
@@ -70,10 +70,11 @@ Partial Public Class posquotationentry
                 cmd = New OleDbCommand("select mfgname,pack1,pack2,hsncode,pack2 from productname where productname=?", cnt)
                 cmd.Parameters.AddWithValue("?", "" & DataGridView1saleentry.Rows(k).Cells(0).Value)
                 reader = cmd.ExecuteReader
+                hsncode = 0
 
 
-                ' With no matching product row these four keep the previous line's values; a null
-                ' mfgname sets all four to 0.
+                ' With no matching product row these four keep the previous line's values, but
+                ' hsncode, the one printed, is 0; a null mfgname sets all four to 0.
                 While reader.Read
                     If IsDBNull(reader(0)) Then
                         mfgname = 0

@@ -136,8 +136,12 @@ Partial Public Class posquotationentry
         cmd = New OleDb.OleDbCommand("select address2,phone1,dlno,GSTIN from accmaster where accname=?", cnt)
         cmd.Parameters.AddWithValue("?", cmbpartyname.Text)
         reader = cmd.ExecuteReader
-        ' The last matching account wins. With none, the fields keep values from an earlier call,
-        ' and a null column raises an exception in CStr.
+        add2 = Nothing
+        mob1 = Nothing
+        dlno = Nothing
+        gstno = Nothing
+        ' The last matching account wins. With none, the fields stay empty, and a null column
+        ' raises an exception in CStr.
         While reader.Read
             add2 = CStr(reader.Item(0))
             mob1 = CStr(reader.Item(1))
@@ -154,8 +158,10 @@ Partial Public Class posquotationentry
             cmd.Parameters.AddWithValue("?", "" & DataGridView1saleentry.Rows(i).Cells(13).Value)
             cmd.Parameters.AddWithValue("?", "" & DataGridView1saleentry.Rows(i).Cells(10).Value)
             reader = cmd.ExecuteReader
-            ' With no matching stock row, expdate and mrprate keep the values of the previous
-            ' item. A null expiry sets both to 0 even if mrp is present.
+            expdate = 0
+            mrprate = 0
+            ' With no matching stock row, expdate and mrprate stay 0. A null expiry sets both to 0
+            ' even if mrp is present.
             While reader.Read
                 If IsDBNull(reader.Item(0)) Then
                     expdate = 0

@@ -47,8 +47,10 @@ Partial Public Class salebillprint
                 cmd = New OleDbCommand("select dlno,GSTIN from accmaster where accname=?", cnt)
                 addparams(cmd, cmbpartyname.Text)
                 reader = cmd.ExecuteReader
+                dlno = Nothing
+                gstno = Nothing
                 ' If several accounts share the name, the last row read wins. If none match, dlno
-                ' and gstno keep their earlier values.
+                ' and gstno stay empty.
                 While reader.Read()
                     dlno = reader.Item(0)
                     gstno = reader.Item(1)
@@ -61,10 +63,14 @@ Partial Public Class salebillprint
                     cmd = New OleDbCommand("select mfg,pack1,pack2,hsncode,cases from product where product_name=?", cnt)
                     addparams(cmd, DataGridView1saleentry.Rows(i).Cells(0).Value)
                     reader = cmd.ExecuteReader
+                    mfgname = 0
+                    pack = 0
+                    hsncode = 0
+                    noofcase = 0
                     While reader.Read()
                         ' Only the mfg column is tested for null. When it is null, pack, HSN code
                         ' and case count are also set to 0. If no product row matches, these
-                        ' form-level fields keep the previous line's values.
+                        ' form-level fields stay at 0.
                         If IsDBNull(reader.Item(0)) Then
                             mfgname = 0
                             pack = 0
@@ -83,6 +89,8 @@ Partial Public Class salebillprint
                     cmd = New OleDbCommand("select exp,mrp from productstock where batch=? and procode=?", cnt)
                     addparams(cmd, DataGridView1saleentry.Rows(i).Cells(13).Value, DataGridView1saleentry.Rows(i).Cells(10).Value)
                     reader = cmd.ExecuteReader
+                    expdate = 0
+                    mrprate = 0
                     While reader.Read()
                         If IsDBNull(reader.Item(0)) Then
                             expdate = 0

@@ -19,8 +19,10 @@ Partial Public Class salebillprint
             cmd = New OleDbCommand("select dlno,gstin from accmaster where accname=?", cnt)
             cmd.Parameters.AddWithValue("?", cmbpartyname.Text)
             reader = cmd.ExecuteReader
+            dlno = Nothing
+            gstno = Nothing
             ' If several accounts share the name, the last row read wins. If none match, dlno and
-            ' gstno keep the previous bill's values because they are class fields.
+            ' gstno stay empty.
             While reader.Read
                 dlno = reader(0)
                 gstno = reader(1)
@@ -33,9 +35,12 @@ Partial Public Class salebillprint
                 cmd = New OleDbCommand("select mfg,pack1,pack2,hsncode,cases from product where product_name=?", cnt)
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1saleentry.Rows(d).Cells(0).Value))
                 reader = cmd.ExecuteReader
+                mfgname = 0
+                pack = 0
+                hsncode = 0
+                noofcase = 0
 
-                ' If no product row matches, mfgname, pack, hsncode and noofcase keep the previous
-                ' line's values.
+                ' If no product row matches, mfgname, pack, hsncode and noofcase stay "0".
                 While reader.Read
                     ' Only mfg is tested for null. When it is null, all four fields become the
                     ' text "0".
@@ -59,6 +64,8 @@ Partial Public Class salebillprint
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1saleentry.Rows(d).Cells(13).Value))
                 cmd.Parameters.AddWithValue("?", DataGridView1saleentry.Rows(d).Cells(10).Value)
                 reader = cmd.ExecuteReader
+                expdate = 0
+                mrprate = 0
                 While reader.Read
                     ' Only exp is tested for null. When it is null, both fields become "0".
                     If IsDBNull(reader(0)) Then

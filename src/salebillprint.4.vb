@@ -163,10 +163,12 @@ Partial Public Class salebillprint
 
         Try
             ' Drug licence and GST numbers come from the party's account. If the name matches no
-            ' account, dlno and gstno keep their earlier values.
+            ' account, dlno and gstno stay empty, because they are cleared before the read.
             cmd = New OleDb.OleDbCommand("select dlno,gstin from accountnameentry where accname=?", cnt)
             cmd.Parameters.AddWithValue("?", cmbpartyname.Text)
             reader = cmd.ExecuteReader
+            dlno = Nothing
+            gstno = Nothing
             While reader.Read
                 dlno = reader(0)
                 gstno = reader(1)
@@ -180,6 +182,8 @@ Partial Public Class salebillprint
                 ' Nothing.
                 cmd.Parameters.AddWithValue("?", DataGridView1saleentry.Rows(i).Cells(0).Value & "")
                 reader = cmd.ExecuteReader
+                ' hsncode, the one printed, is "0" when no product row matches.
+                hsncode = 0
                 While reader.Read
                     ' Only mfgname is tested for NULL. When it is NULL, all four values become "0"
                     ' even if the other columns are filled.

@@ -51,8 +51,10 @@ Partial Public Class salebillprint
                 cmd = New OleDbCommand("select dlno,gstin from accountnameentry where accname=?", cnt)
                 cmd.Parameters.AddWithValue("?", cmbpartyname.Text)
                 reader = cmd.ExecuteReader()
+                dlno = Nothing
+                gstno = Nothing
                 ' If several accounts match, the last row read wins. If none match, dlno and gstno
-                ' keep their values from an earlier run.
+                ' stay empty.
                 While reader.Read()
                     dlno = (reader(0))
                     gstno = (reader(1))
@@ -64,9 +66,10 @@ Partial Public Class salebillprint
                     cmd = New OleDbCommand("select mfgname,pack1,pack2,hsncode,pack2 from productname where productname=?", cnt)
                     cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1saleentry.Rows(r).Cells(0).Value))
                     reader = cmd.ExecuteReader()
+                    hsncode = 0
                     While reader.Read()
                         ' Only a null mfgname resets all four fields to 0. A product with no row
-                        ' keeps the previous grid row's values.
+                        ' keeps the previous grid row's values, but hsncode, the one printed, is 0.
                         If IsDBNull(reader(0)) Then
                             mfgname = 0
                             pack = 0

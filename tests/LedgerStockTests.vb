@@ -159,6 +159,22 @@ Public Class LedgerStockTests
         Assert.Equal("2 3", data.Sql("select group_concat(cast(invno as int) || ' ' || cast(qty as int), ' ') from saleposqnt"))
     End Sub
 
+    ' Quotation: one for RAM TRADERS, whose account holds a GST number, then one for the counter
+    ' (no account), each by Save and Print: the second's print rows carry no GST number.
+    <Fact>
+    Public Sub QuotationPrintTakesNoGstNumberFromTheLastParty()
+        data.Sql("update accountnameentry set gstin='27AAAPR1234A1Z5' where accname='RAM TRADERS'")
+        LogIn("ACCOUNTS")
+        fs.accountwork.QuotationToolStripMenuItem.PerformClick()
+        Dim f = fs.posquotationentry
+        Enter(f, "cmbpartyname=RAM TRADERS", "cmbproductname=TOMATO KETCHUP", "txtqty=2")
+        fs.printoptionpos.Show() : f.Button3.PerformClick()
+        Assert.Equal("RAM TRADERS 27AAAPR1234A1Z5", data.Sql("select r6 || ' ' || r5 from reporta"))
+        Enter(f, "cmbproductname=TOMATO KETCHUP", "txtqty=3")
+        fs.printoptionpos.Show() : f.Button3.PerformClick()
+        Assert.Equal("COUNTER SALE ", data.Sql("select r6 || ' ' || r5 from reporta"))
+    End Sub
+
     ' Pos Retail Bill: a bill of 2 by Save and Print with the print-option screen open (which prints
     ' straight away on a default printer) is saved, and its print rows hold no control name.
     <Fact>
