@@ -7,6 +7,8 @@ Partial Public Class pathodashboard
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
+        If DataGridView2testname.CurrentRow Is Nothing Then Exit Sub
+        Label7.Text = Convert.ToString(DataGridView2testname.CurrentRow.Cells(2).Value)
         newtestdone.cmbtestregnumber.Enabled = False
         newtestdone.cmbtestname.Text = DataGridView2testname.CurrentRow.Cells(0).Value
         newtestdone.TextBox1.Text = DataGridView2testname.CurrentRow.Cells(1).Value
@@ -28,6 +30,7 @@ Partial Public Class pathodashboard
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -185,8 +188,8 @@ Partial Public Class pathodashboard
 
     Private Sub DataGridView2testname_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2testname.CellContentClick
         If DataGridView2testname.CurrentRow.Cells(0).Selected = True Then
-            ' Only this handler stores the third column in Label7. CellClick and Enter leave the
-            ' value set by the search.
+            ' This handler and Button5 store the third column in Label7. CellClick and Enter leave
+            ' the value set by the search.
             Label7.Text = DataGridView2testname.CurrentRow.Cells(2).Value
             GroupBox4.Show()
 
@@ -284,11 +287,11 @@ Partial Public Class pathodashboard
             ' The name parts are not zero-padded (day 5, month 3 gives "5-3-"). File.Copy does not
             ' overwrite, so two backups within the same second collide on the same file name.
             IO.File.Copy(deletefr, Application.StartupPath & "\" & Now.Day & "-" & Now.Month & "-" & Now.Year & "-" & Now.Hour & "-" & Now.Minute & "-" & Now.Second & "-Backup.mdb")
+
+            MsgBox("<- - - Success Backup- - - >")
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
-
-        MsgBox("<- - - Success Backup- - - >")
     End Sub
 
     Private Sub MultiReportPrint1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MultiReportPrint1ToolStripMenuItem.Click
