@@ -77,6 +77,7 @@ Partial Public Class posquotationentry
                 End If
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
             ' This runs even after an error message, so focus always moves on to the next control.
