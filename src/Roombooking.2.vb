@@ -52,6 +52,7 @@ Partial Public Class Roombooking
                 ' discharged.
                 If connection.reader(0) = txtregnumber.Text Then
                     MsgBox(" <- Sorry No Bed Allow Becouse Patient ' DISCHARGE ' ->")
+                    connection.reader.Close()
                     Exit Sub
 
                 End If
@@ -60,6 +61,7 @@ Partial Public Class Roombooking
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
@@ -407,6 +409,7 @@ Partial Public Class Roombooking
             While connection.reader.Read
                 If connection.reader(0) = txtregnumber.Text Then
                     MsgBox(" <- Sorry No Update/Delete Becouse Patient ' Discharge ' ->")
+                    connection.reader.Close()
                     Exit Sub
 
                 End If
@@ -415,6 +418,7 @@ Partial Public Class Roombooking
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         Try
@@ -425,6 +429,7 @@ Partial Public Class Roombooking
             While connection.reader.Read
                 If connection.reader(0) = txtregnumber.Text Then
                     MsgBox(" <- Sorry No Update/Delete Becouse Patient ' ipdservice ' ->")
+                    connection.reader.Close()
                     Exit Sub
 
                 End If
@@ -433,6 +438,7 @@ Partial Public Class Roombooking
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         ' This Yes/No prompt is the only confirmation; answering No deletes nothing and leaves the

@@ -66,8 +66,8 @@ Partial Public Class Roombooking
 
     ''' <summary>
     ''' Saves a booking by deleting the row for this ipdno and inserting it again with every field.
-    ''' A booking is refused only when dischargebill has a row for the current bill number whose
-    ''' regnoipd equals the entered registration number.
+    ''' A booking is refused when dischargebill has a row for the current bill number whose
+    ''' regnoipd equals the entered registration number, or when that check fails.
     ''' </summary>
     Private Sub BTNEDIT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNEDIT.Click
         If txtregnumber.Text = "" Then
@@ -88,6 +88,7 @@ Partial Public Class Roombooking
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return
         End Try
 
 
