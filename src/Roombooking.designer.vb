@@ -667,7 +667,7 @@ Partial Class Roombooking
         Me.datetimetxtdateofbirth.DropDownAlign = System.Windows.Forms.LeftRightAlignment.Right
         Me.datetimetxtdateofbirth.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.datetimetxtdateofbirth.Location = New System.Drawing.Point(477, 45)
-        Me.datetimetxtdateofbirth.MaxDate = New Date(2024, 1, 12, 14, 34, 19, 0)
+        Me.datetimetxtdateofbirth.MaxDate = System.Windows.Forms.DateTimePicker.MaximumDateTime
         Me.datetimetxtdateofbirth.Name = "datetimetxtdateofbirth"
         Me.datetimetxtdateofbirth.Size = New System.Drawing.Size(112, 20)
         Me.datetimetxtdateofbirth.TabIndex = 39

@@ -349,7 +349,7 @@ Partial Class testdonereport
         Me.datetimetxtdateofbirth.DropDownAlign = System.Windows.Forms.LeftRightAlignment.Right
         Me.datetimetxtdateofbirth.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.datetimetxtdateofbirth.Location = New System.Drawing.Point(477, 49)
-        Me.datetimetxtdateofbirth.MaxDate = New Date(2015, 5, 31, 0, 0, 0, 0)
+        Me.datetimetxtdateofbirth.MaxDate = System.Windows.Forms.DateTimePicker.MaximumDateTime
         Me.datetimetxtdateofbirth.Name = "datetimetxtdateofbirth"
         Me.datetimetxtdateofbirth.Size = New System.Drawing.Size(112, 20)
         Me.datetimetxtdateofbirth.TabIndex = 7
