@@ -72,9 +72,9 @@ Partial Public Class salebillprint
         ' Grid columns used elsewhere: 2 qty, 3 gross, 6 tax %, 7 unit key, 9 invoice no, 10
         ' product code, 11 discount, 12 line net, 13 batch, 14 tax amount, 17 row number. Removal
         ' and printing read these indexes, so the order here must not change.
-        DataGridView1saleentry.Rows.Add(cmbproductname.Text, txtrate.Text, txtqty.Text, Val(txtrate.Text * txtqty.Text), txtdisper.Text, txtdisamt.Text, cmbtaxper.Text, TextBox1.Text, DateTimePicker1.Text, txtinvno.Text, txtpno.Text, Val(c), Val(Val(txtrate.Text) * Val(txtqty.Text)) - Val(c) + Val(txttaxamt.Text), txtbcode.Text, txttaxamt.Text, txthsn.Text, 0, maxnodecimal, txtmrprate.Text)
+        DataGridView1saleentry.Rows.Add(cmbproductname.Text, txtrate.Text, txtqty.Text, Val(txtrate.Text) * Val(txtqty.Text), txtdisper.Text, txtdisamt.Text, cmbtaxper.Text, TextBox1.Text, DateTimePicker1.Text, txtinvno.Text, txtpno.Text, Val(c), Val(Val(txtrate.Text) * Val(txtqty.Text)) - Val(c) + Val(txttaxamt.Text), txtbcode.Text, txttaxamt.Text, txthsn.Text, 0, maxnodecimal, txtmrprate.Text)
 
-        txtbillamt.Text = Val(txtbillamt.Text) + Val(txtrate.Text * txtqty.Text)
+        txtbillamt.Text = Val(txtbillamt.Text) + Val(txtrate.Text) * Val(txtqty.Text)
         txtproductdis.Text = Val(txtproductdis.Text) + Val(c)
         txttaxamtfooter.Text = Val(txttaxamtfooter.Text) + Val(txttaxamt.Text)
 
@@ -154,7 +154,7 @@ Partial Public Class salebillprint
                 cmd = New OleDbCommand("delete from salepos where invno=? and maxno=?", cnt)
                 cmd.Parameters.AddWithValue("?", Val(DataGridView1saleentry.CurrentRow.Cells(9).Value))
                 cmd.Parameters.AddWithValue("?", Val(DataGridView1saleentry.CurrentRow.Cells(17).Value))
-                reader = cmd.ExecuteReader
+                cmd.ExecuteNonQuery()
                 ' The totals are read from the row before Rows.Remove. After removal CurrentRow
                 ' points at another line.
                 txtbillamt.Text = Val(txtbillamt.Text) - Val(DataGridView1saleentry.CurrentRow.Cells(3).Value)

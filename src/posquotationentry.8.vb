@@ -45,8 +45,8 @@ Partial Public Class posquotationentry
         ' 11, 14 and 12 from the footers, so these cells must hold exactly what the totals below
         ' add. Column 17 carries the row number that removal uses, together with column 9, to find
         ' the salepos row.
-        DataGridView1saleentry.Rows.Add(cmbproductname.Text, txtrate.Text, txtqty.Text, Val(txtrate.Text * txtqty.Text), txtdisper.Text, txtdisamt.Text, cmbtaxper.Text, TextBox1.Text, DateTimePicker1.Text, txtinvno.Text, txtpno.Text, Val(c), Val(Val(txtrate.Text) * Val(txtqty.Text)) - Val(c) + Val(txttaxamt.Text), txtbcode.Text, txttaxamt.Text, txthsn.Text, 0, maxnodecimal, txtmrprate.Text)
-        txtbillamt.Text = Val(txtbillamt.Text) + Val(txtrate.Text * txtqty.Text)
+        DataGridView1saleentry.Rows.Add(cmbproductname.Text, txtrate.Text, txtqty.Text, Val(txtrate.Text) * Val(txtqty.Text), txtdisper.Text, txtdisamt.Text, cmbtaxper.Text, TextBox1.Text, DateTimePicker1.Text, txtinvno.Text, txtpno.Text, Val(c), Val(Val(txtrate.Text) * Val(txtqty.Text)) - Val(c) + Val(txttaxamt.Text), txtbcode.Text, txttaxamt.Text, txthsn.Text, 0, maxnodecimal, txtmrprate.Text)
+        txtbillamt.Text = Val(txtbillamt.Text) + Val(txtrate.Text) * Val(txtqty.Text)
         txtproductdis.Text = Val(txtproductdis.Text) + Val(c)
         txttaxamtfooter.Text = Val(txttaxamtfooter.Text) + Val(txttaxamt.Text)
         ' Net total is bill plus tax minus discount, recomputed from the running footers rather

@@ -94,6 +94,18 @@ Public Class StockSlipTests
         Assert.Equal("6.0 5.0", data.Sql("select group_concat(totalstock, ' ') from stockentry"))
     End Sub
 
+    ' Pos Retail Bill > New: a line of ketchup entered with its quantity left empty goes into the
+    ' bill at an amount of 0.
+    <Fact>
+    Public Sub PosLineWithAnEmptyQuantityGoesInAtZero()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem17.PerformClick()
+        Dim f = fs.salebillprint
+        Enter(f, "cmbproductname=TOMATO KETCHUP", "txtqty=")
+        Assert.Equal("TOMATO KETCHUP 0", f.DataGridView1saleentry.Rows(0).Cells(0).Value & " " & f.DataGridView1saleentry.Rows(0).Cells(3).Value)
+        Assert.Equal("0", f.txtbillamt.Text)
+    End Sub
+
     ' Stock Statement, as it opens: a purchase of 5 ketchup at 80 and a retail sale of 2 at 110
     ' come into its purchase and sale quantities, its in and out values, and its in (5), out (2)
     ' and stock (3) quantities.
