@@ -39,6 +39,8 @@ Partial Public Class salepointofsaleupdatejms
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
 
         For i As Integer = 0 To DataGridView1registrationrpt.Rows.Count - 1
