@@ -94,6 +94,7 @@ Partial Public Class sampleentry
                     Me.txtnetamt.Text = Val(Me.txtnetamt.Text) + reader(2)
                     Me.txtpaidamt.Text = Val(Me.txtpaidamt.Text) + reader(2)
                     Me.ComboBox2.Select()
+                    reader.Close()
                     Exit Sub
                 End While
 
@@ -256,6 +257,7 @@ Partial Public Class sampleentry
                     ' second cell. Text that is not a number reads as 0, so the due date then
                     ' equals the booking date.
                     DateTimePicker2.Value = (DATETIMEPIKER1testbooking.Value).AddDays(Val(DataGridView1username.CurrentRow.Cells(1).Value))
+                    reader.Close()
                     Exit Sub
                 End While
 
@@ -586,17 +588,17 @@ Partial Public Class sampleentry
             ' The fields are filled from each matching row, so if there is more than one row, the
             ' last one read stays in the boxes.
             While reader.Read()
-                Me.txtage.Text = reader(0)
-                Me.txtmob.Text = reader(1)
-                Me.cmbgender.Text = reader(2)
-                Me.txtconsl.Text = reader(3)
-                Me.cmbdoctor.Text = reader(4)
+                Me.txtage.Text = reader(0).ToString()
+                Me.txtmob.Text = reader(1).ToString()
+                Me.cmbgender.Text = reader(2).ToString()
+                Me.txtconsl.Text = reader(3).ToString()
+                Me.cmbdoctor.Text = reader(4).ToString()
                 Me.cmbregno.Text = Me.cmbregnoday.Text
-                Me.cmbpatient.Text = reader(5)
-                Me.Label53.Text = reader(5)
+                Me.cmbpatient.Text = reader(5).ToString()
+                Me.Label53.Text = reader(5).ToString()
 
-                Me.txtaddress.Text = reader(6)
-                Me.txtmanualregno.Text = reader(7)
+                Me.txtaddress.Text = reader(6).ToString()
+                Me.txtmanualregno.Text = reader(7).ToString()
                 ' This builds the age text from its three parts. For example, 34, 2 and 5 give "34
                 ' Y ,2 M ,5 D".
                 Me.txtyearmonthday.Text = reader(0) & " Y ," & reader(8) & " M ," & reader(9) & " D"
@@ -605,7 +607,7 @@ Partial Public Class sampleentry
 
             ' A reg no above 0 locks the patient fields to the loaded record. Otherwise they are
             ' opened for manual entry and focus goes to the name.
-            If Me.cmbregnoday.Text > 0 Then
+            If Val(Me.cmbregnoday.Text) > 0 Then
 
                 Me.cmbpatient.Enabled = False
                 Me.txtage.Enabled = False

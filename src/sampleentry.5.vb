@@ -11,16 +11,16 @@ Partial Public Class sampleentry
         ' If several rows match, the last one wins. If none match, the fields keep their previous
         ' values.
         While reader.Read
-            txtage.Text = reader.Item(0)
-            txtmob.Text = reader.Item(1)
-            cmbgender.Text = reader.Item(2)
-            txtconsl.Text = reader.Item(3)
-            cmbdoctor.Text = reader.Item(4)
+            txtage.Text = reader.Item(0).ToString()
+            txtmob.Text = reader.Item(1).ToString()
+            cmbgender.Text = reader.Item(2).ToString()
+            txtconsl.Text = reader.Item(3).ToString()
+            cmbdoctor.Text = reader.Item(4).ToString()
             cmbregno.Text = cmbregnoday.Text
-            cmbpatient.Text = reader.Item(5)
-            Label53.Text = reader.Item(5)
-            txtaddress.Text = reader.Item(6)
-            txtmanualregno.Text = reader.Item(7)
+            cmbpatient.Text = reader.Item(5).ToString()
+            Label53.Text = reader.Item(5).ToString()
+            txtaddress.Text = reader.Item(6).ToString()
+            txtmanualregno.Text = reader.Item(7).ToString()
             ' Example: age 34, agemonth 2, ageday 10 gives "34 Y ,2 M ,10 D".
             txtyearmonthday.Text = reader.Item(0) & " Y ," & reader.Item(8) & " M ," & reader.Item(9) & " D"
         End While

@@ -300,4 +300,16 @@ Public Class TradeSlipTests
         Next
         Assert.Equal("230", fs.sampleentry.txtnetamt.Text)
     End Sub
+
+    ' A patient registered as the eye prescription writes it (src/drprescriptioneye.events.vb:17: no
+    ' consultant, manual number or age in months and days) is loaded into a lab bill by number.
+    <Fact>
+    Public Sub SampleBillLoadsAPatientWithEmptyFields()
+        data.Sql("insert into samplesetup (billwisecalc) values ('N')")
+        data.Sql("insert into registration (regid, namepatient, refby, address1, mob1, age, sex) values (1, 'RAVI KUMAR', 'DR MEHTA', '12 MG ROAD', '9876543210', '46', 'MALE')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem7.PerformClick()
+        Enter(fs.sampleentry, "cmbregnoday=1")
+        Assert.Equal("RAVI KUMAR 12 MG ROAD ", fs.sampleentry.cmbpatient.Text & " " & fs.sampleentry.txtaddress.Text & " " & fs.sampleentry.txtconsl.Text)
+    End Sub
 End Class
