@@ -34,6 +34,7 @@ Partial Public Class testreportform
                             ' Not the last test, so focus moves to the next box and the handler
                             ' returns at once.
                             cmbrst46.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -73,6 +74,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst47.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -111,6 +113,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst48.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -149,6 +152,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst48.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
