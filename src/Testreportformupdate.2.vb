@@ -51,6 +51,7 @@ Partial Public Class testreportformupdate
                     combobox0.DataSource = ary0
                 End If
             End While
+            reader.Close()
 
             ' Dropdown names are one lower than the line number. Here ascno 2 feeds ComboBox1; in
             ' general ascno N feeds ComboBox N-1, and ascno 1 feeds combobox0.
@@ -70,6 +71,7 @@ Partial Public Class testreportformupdate
                     ComboBox1.DataSource = ary1
                 End If
             End While
+            reader.Close()
 
             cmd = New OleDb.OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 3 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", lbltestname.Text)
@@ -87,6 +89,7 @@ Partial Public Class testreportformupdate
                     ComboBox2.DataSource = ary2
                 End If
             End While
+            reader.Close()
 
             cmd = New OleDb.OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 4 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", lbltestname.Text)
@@ -104,6 +107,7 @@ Partial Public Class testreportformupdate
                     ComboBox3.DataSource = ary3
                 End If
             End While
+            reader.Close()
             cmd = New OleDb.OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 5 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", lbltestname.Text)
             reader = cmd.ExecuteReader
@@ -120,6 +124,7 @@ Partial Public Class testreportformupdate
                     ComboBox4.DataSource = ary4
                 End If
             End While
+            reader.Close()
             cmd = New OleDb.OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 6 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", lbltestname.Text)
             reader = cmd.ExecuteReader
@@ -136,6 +141,7 @@ Partial Public Class testreportformupdate
                     ComboBox5.DataSource = ary5
                 End If
             End While
+            reader.Close()
 
 
             ' Suggestion controls use the line number itself. list5 holds the rows of ascno 6 and
@@ -157,6 +163,7 @@ Partial Public Class testreportformupdate
                     ComboBox6.DataSource = ary6
                 End If
             End While
+            reader.Close()
 
 
             cmbrst7.AutoCompleteCustomSource = list6
@@ -176,6 +183,7 @@ Partial Public Class testreportformupdate
                     ComboBox7.DataSource = ary7
                 End If
             End While
+            reader.Close()
 
 
             cmbrst8.AutoCompleteCustomSource = list7
@@ -195,6 +203,7 @@ Partial Public Class testreportformupdate
                     ComboBox8.DataSource = ary8
                 End If
             End While
+            reader.Close()
 
 
             cmbrst9.AutoCompleteCustomSource = list8
@@ -214,6 +223,7 @@ Partial Public Class testreportformupdate
                     ComboBox9.DataSource = ary9
                 End If
             End While
+            reader.Close()
 
 
             cmbrst10.AutoCompleteCustomSource = list9
@@ -233,6 +243,7 @@ Partial Public Class testreportformupdate
                     ComboBox10.DataSource = ary10
                 End If
             End While
+            reader.Close()
             cmbrst11.AutoCompleteCustomSource = list10
 
             cmd = New OleDb.OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 12 & "", cnt)
@@ -251,6 +262,7 @@ Partial Public Class testreportformupdate
                     ComboBox11.DataSource = ary11
                 End If
             End While
+            reader.Close()
             cmbrst12.AutoCompleteCustomSource = list11
 
             cmd = New OleDb.OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 13 & "", cnt)
@@ -269,6 +281,7 @@ Partial Public Class testreportformupdate
                     ComboBox12.DataSource = ary12
                 End If
             End While
+            reader.Close()
             cmbrst13.AutoCompleteCustomSource = list12
             cmd = New OleDb.OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 14 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", lbltestname.Text)
@@ -286,6 +299,7 @@ Partial Public Class testreportformupdate
                     ComboBox13.DataSource = ary13
                 End If
             End While
+            reader.Close()
 
 
             cmbrst14.AutoCompleteCustomSource = list13
@@ -305,6 +319,7 @@ Partial Public Class testreportformupdate
                     ComboBox14.DataSource = ary14
                 End If
             End While
+            reader.Close()
 
             cmbrst15.AutoCompleteCustomSource = list14
             cmd = New OleDb.OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 16 & "", cnt)
@@ -323,6 +338,7 @@ Partial Public Class testreportformupdate
                     ComboBox15.DataSource = ary15
                 End If
             End While
+            reader.Close()
 
 
             cmbrst16.AutoCompleteCustomSource = list15
@@ -343,6 +359,7 @@ Partial Public Class testreportformupdate
                     ComboBox16.DataSource = ary16
                 End If
             End While
+            reader.Close()
 
 
             cmbrst17.AutoCompleteCustomSource = list16
@@ -363,6 +380,7 @@ Partial Public Class testreportformupdate
                     ComboBox17.DataSource = ary17
                 End If
             End While
+            reader.Close()
 
             cmbrst18.AutoCompleteCustomSource = list17
 
@@ -382,6 +400,7 @@ Partial Public Class testreportformupdate
                     ComboBox18.DataSource = ary18
                 End If
             End While
+            reader.Close()
 
 
             cmbrst19.AutoCompleteCustomSource = list18
@@ -402,6 +421,7 @@ Partial Public Class testreportformupdate
                     ComboBox19.DataSource = ary19
                 End If
             End While
+            reader.Close()
 
             cmbrst20.AutoCompleteCustomSource = list19
             cmd = New OleDb.OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 21 & "", cnt)
@@ -420,12 +440,14 @@ Partial Public Class testreportformupdate
                     ComboBox20.DataSource = ary20
                 End If
             End While
+            reader.Close()
 
             ' ascno 21 is the last line handled: it feeds ComboBox20 and cmbrst21. Lines beyond 21
             ' are never read.
             cmbrst21.AutoCompleteCustomSource = list20
 
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             ' A failure shows only its message. Nothing already set is undone, so the screen can
             ' be left partly filled, up to the line that failed.
             MsgBox(ex.Message)
