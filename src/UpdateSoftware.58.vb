@@ -230,7 +230,7 @@ Partial Public Class updatesoftware
 
             cmd = New OleDbCommand("alter table salegreenveg add column carringheadingname text(225)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update salegreenveg set fareheadingname='Fare'", cnt)
+            cmd = New OleDbCommand("update salegreenveg set carringheadingname='Carring'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
