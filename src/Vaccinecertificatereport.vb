@@ -156,7 +156,9 @@ Public Class Vaccinecertificatereport
             MessageBox.Show(ex.Message)
         Finally
             ' Quit runs in Finally so the Excel instance is closed even when the export fails.
+            xlWorkBook.Close(False)
             xlApp.Quit()
+            xlWorkSheet = Nothing
             xlWorkBook = Nothing
             xlApp = Nothing
         End Try
