@@ -23,7 +23,7 @@ Public Class Vanloadingreport
         Try
             ' The product header is an ordinary data row, so its cells line up with the invoice
             ' columns; QTY falls in column 3.
-            DataGridView1.Rows.Add("P.CODE", "---", "PRODUCT NAME ", "QTY", "NO OF CASES")
+            Dim firstProductRow As Integer = DataGridView1.Rows.Add("P.CODE", "---", "PRODUCT NAME ", "QTY", "NO OF CASES") + 1
             connection.cmd = New OleDb.OleDbCommand("select distinct sd.procode,sd.product from saleentrydetail sd where sd.saledate between #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and #" & datetosale.Value.ToString("MM-dd-yyyy") & "#", connection.cnt)
             connection.reader = connection.cmd.ExecuteReader
             While connection.reader.Read = True
@@ -31,8 +31,8 @@ Public Class Vanloadingreport
             End While
             connection.reader.Close()
             Dim i As Integer
-            For i = 0 To DataGridView1.Rows.Count - 1
-                connection.cmd = New OleDb.OleDbCommand("select sum(sd.qty) from saleentrydetail sd where sd.procode like ?", connection.cnt)
+            For i = firstProductRow To DataGridView1.Rows.Count - 1
+                connection.cmd = New OleDb.OleDbCommand("select sum(sd.qty) from saleentrydetail sd where sd.procode like ? and sd.saledate between #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and #" & datetosale.Value.ToString("MM-dd-yyyy") & "#", connection.cnt)
                 connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(i).Cells(0).Value)
                 connection.reader = connection.cmd.ExecuteReader
                 While connection.reader.Read = True
