@@ -139,6 +139,7 @@ Partial Public Class accountwork
                 End If
 
             End While
+            reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -298,6 +299,7 @@ Partial Public Class accountwork
                 End If
 
             End While
+            reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
