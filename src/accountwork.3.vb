@@ -41,6 +41,7 @@ Partial Public Class accountwork
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         MsgBox("<-- Success -->")
     End Sub
@@ -199,9 +200,9 @@ Partial Public Class accountwork
         frm.DataGridView1productlist.CurrentCell = frm.DataGridView1productlist.Rows(0).Cells(0)
         frm.Label3.Hide()
         frm.txttotalstockvalue.Hide()
-        stockreportshort.DataGridView1productlist.Select()
-        stockreportshort.Button10.Show()
-        stockreportshort.Button8.Hide()
+        frm.DataGridView1productlist.Select()
+        frm.Button10.Show()
+        frm.Button8.Hide()
     End Sub
 
     Private Sub ProductCompanyGroupWiseSummaryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProductCompanyGroupWiseSummaryToolStripMenuItem.Click
