@@ -561,7 +561,7 @@ Partial Class accountwork
         'NewToolStripMenuItem23
         '
         Me.NewToolStripMenuItem23.Name = "NewToolStripMenuItem23"
-        Me.NewToolStripMenuItem23.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Q), System.Windows.Forms.Keys)
+        Me.NewToolStripMenuItem23.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) Or System.Windows.Forms.Keys.Q), System.Windows.Forms.Keys)
         Me.NewToolStripMenuItem23.Size = New System.Drawing.Size(153, 22)
         Me.NewToolStripMenuItem23.Text = "New"
         '
