@@ -16,11 +16,13 @@ Partial Public Class accountworkprintsetup
             ' The style flags are added together. YesNo is 4 and Information is 64, which gives
             ' 68: Yes and No buttons with an information icon.
             If (MsgBox("DO YOU WANT TO SAVE : " & ComboBox1.Text & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information)) = MsgBoxResult.Yes Then
+                Dim tr As OleDbTransaction = Nothing
                 Try
                     ' Saving through this form first removes every row with this format name, so
                     ' the insert that follows replaces the layout rather than adding a second
                     ' copy.
-                    cmd = New OleDbCommand("delete * from printsetupcui where formatname=?", cnt)
+                    tr = cnt.BeginTransaction()
+                    cmd = New OleDbCommand("delete * from printsetupcui where formatname=?", cnt, tr)
                     ' The parameter name is not used for binding; only its position against the
                     ' "?" counts.
                     cmd.Parameters.AddWithValue("@formatname", ComboBox1.Text)
@@ -35,13 +37,16 @@ Partial Public Class accountworkprintsetup
                     ' table order. OleDb binds each "?" by position, not by name. One placeholder
                     ' is built per entry in fieldValues, so the count always matches the array.
                     ' For example, 71 entries give 71 placeholders.
-                    cmd = New OleDbCommand("insert into printsetupcui values(" & String.Join(",", Enumerable.Repeat("?", fieldValues.Length)) & ")", cnt)
+                    cmd = New OleDbCommand("insert into printsetupcui values(" & String.Join(",", Enumerable.Repeat("?", fieldValues.Length)) & ")", cnt, tr)
                     For Each fieldValue As String In fieldValues
                         cmd.Parameters.AddWithValue("?", fieldValue)
                     Next
                     cmd.ExecuteNonQuery()
+                    tr.Commit()
+                    tr = Nothing
                     MsgBox("<----------------- SUCCESS PRINT CUI SETTING   ------------->")
                 Catch x As Exception
+                    If tr IsNot Nothing Then tr.Rollback()
                     MsgBox(x.Message)
                 End Try
             End If
@@ -170,6 +175,7 @@ Partial Public Class accountworkprintsetup
                 Loop
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If
