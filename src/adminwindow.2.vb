@@ -62,8 +62,7 @@ Partial Public Class adminwindow
 
                         ' The highest regbillno marks the patient's latest bill; later queries
                         ' filter on it. With no matching row, max gives DBNull, assigning it
-                        ' raises, the Catch below reports it, and txtregmaxbillno keeps its
-                        ' earlier text.
+                        ' raises, the Catch below reports it, and the handler stops there.
                         cmd = New OleDbCommand("select max(regbillno) from registration where regid=?", cnt)
                         cmd.Parameters.AddWithValue("?", CDbl(DataGridView3ipd.CurrentRow.Cells(0).Value))
                         reader = cmd.ExecuteReader
@@ -75,7 +74,9 @@ Partial Public Class adminwindow
                         reader.Close()
 
                     Catch ex As Exception
+                        If reader IsNot Nothing Then reader.Close()
                         MsgBox(ex.Message)
+                        Exit Sub
                     End Try
 
                     Try
@@ -136,6 +137,7 @@ Partial Public Class adminwindow
 
                             ipdservice.txtmanualregno.Text = " "
 
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -261,7 +263,7 @@ Partial Public Class adminwindow
                     reader.Close()
 
                     For I As Integer = 0 To ipdservice.DataGridView1ipd.Rows.Count - 1
-                        recamtser = recamtser + reader(0)
+                        recamtser = recamtser + Val(ipdservice.DataGridView1ipd.Rows(I).Cells(4).Value)
                     Next
 
                     cmd = New OleDbCommand("select consltant from registration where regid=? and regbillno=?", cnt)
@@ -281,6 +283,7 @@ Partial Public Class adminwindow
                     While reader.Read
                         If reader(0) = ipdservice.txtipdno.Text And reader(1) = ipdservice.txtregno.Text Then
                             ipdservice.Label26.Show()
+                            Exit While
                         Else
                             ipdservice.Label26.Hide()
                         End If
@@ -294,6 +297,7 @@ Partial Public Class adminwindow
                     While reader.Read
                         If reader(0) = ipdservice.txtregno.Text Then
                             ipdservice.Label27.Show()
+                            Exit While
                         Else
                             ipdservice.Label27.Hide()
                         End If
@@ -302,7 +306,7 @@ Partial Public Class adminwindow
 
                     ipdservice.DataGridView3testwise.Rows.Clear()
                     cmd = New OleDbCommand("select rt.servicename,rt.entryno,rt.receiptdate,rt.amount from receipttype rt where rt.regno=?", cnt)
-                    cmd.Parameters.AddWithValue("?", CStr(DataGridView3ipd.CurrentRow.Cells(5).Value))
+                    cmd.Parameters.AddWithValue("?", CStr(DataGridView3ipd.CurrentRow.Cells(0).Value))
                     reader = cmd.ExecuteReader
                     While reader.Read
                         ipdservice.DataGridView3testwise.Rows.Add(reader(0), reader(1), reader(2), reader(3), 0)
@@ -370,6 +374,7 @@ Partial Public Class adminwindow
 
 
                 Catch ex As Exception
+                    If reader IsNot Nothing Then reader.Close()
                     MsgBox(ex.Message)
                 End Try
 

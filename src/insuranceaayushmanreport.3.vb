@@ -54,8 +54,7 @@ Partial Public Class insuranceaayushmanreport
                     Try
                         ' The highest regbillno is taken as this patient's current bill. Every
                         ' later room, registration, sample and service query is filtered by it
-                        ' through txtregmaxbillno. Any error here is only shown, and loading goes
-                        ' on.
+                        ' through txtregmaxbillno. Any error here is shown, and loading stops.
                         cmd = New OleDbCommand("select max(regbillno) from registration where regid=?", cnt)
                         cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1ipdpatient.CurrentRow.Cells(0).Value))
                         reader = cmd.ExecuteReader()
@@ -67,6 +66,7 @@ Partial Public Class insuranceaayushmanreport
                         reader.Close()
                     Catch ex As Exception
                         MsgBox(ex.Message)
+                        Exit Sub
                     End Try
                     Try
                         ' A NULL maximum means no in-patient service row exists yet for this
@@ -237,7 +237,7 @@ Partial Public Class insuranceaayushmanreport
                     reader.Close()
                     'SERVICE_QTY
                     For i = 0 To ipdservice.DataGridView1ipd.Rows.Count - 1
-                        recamtser += reader(0)
+                        recamtser += Val(ipdservice.DataGridView1ipd.Rows(i).Cells(4).Value)
                     Next
 
                     cmd = New OleDbCommand("select consltant from registration where regid=? and regbillno=?", cnt)
@@ -256,6 +256,7 @@ Partial Public Class insuranceaayushmanreport
                     While reader.Read()
                         If reader(0) = ipdservice.txtipdno.Text And reader(1) = ipdservice.txtregno.Text Then
                             ipdservice.Label26.Show()
+                            Exit While
                         Else
                             ipdservice.Label26.Hide()
                         End If
@@ -267,6 +268,7 @@ Partial Public Class insuranceaayushmanreport
                     While reader.Read()
                         If reader(0) = ipdservice.txtregno.Text Then
                             ipdservice.Label27.Show()
+                            Exit While
                         Else
                             ipdservice.Label27.Hide()
                         End If
@@ -276,7 +278,7 @@ Partial Public Class insuranceaayushmanreport
 
                     ipdservice.DataGridView3testwise.Rows.Clear()
                     cmd = New OleDbCommand("select rt.servicename,rt.entryno,rt.receiptdate,rt.amount from receipttype rt where rt.regno=?", cnt)
-                    cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1ipdpatient.CurrentRow.Cells(5).Value))
+                    cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1ipdpatient.CurrentRow.Cells(0).Value))
                     reader = cmd.ExecuteReader()
                     While reader.Read()
                         ipdservice.DataGridView3testwise.Rows.Add(reader(0), reader(1), reader(2), reader(3), 0)

@@ -148,6 +148,7 @@ Partial Public Class ipdpatientdirect
             While reader.Read
                 If reader(0) = ipdservice.txtipdno.Text And reader(1) = ipdservice.txtregno.Text Then
                     ipdservice.Label26.Show()
+                    Exit While
                 Else
                     ipdservice.Label26.Hide()
                 End If
@@ -158,6 +159,7 @@ Partial Public Class ipdpatientdirect
             While reader.Read
                 If reader(0) = ipdservice.txtregno.Text Then
                     ipdservice.Label27.Show()
+                    Exit While
                 Else
                     ipdservice.Label27.Hide()
                 End If

@@ -168,6 +168,7 @@ Partial Public Class ipdservice
                 While connection.reader.Read
                     If connection.reader(0) = txtregno.Text Then
                         Label27.Show()
+                        Exit While
                     Else
                         Label27.Hide()
                     End If

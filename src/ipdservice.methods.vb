@@ -140,6 +140,7 @@ Partial Class ipdservice
             While reader.Read = True
                 If reader(0) = txtregno.Text Then
                     Label27.Show()
+                    Exit While
                 Else
                     Label27.Hide()
                 End If

@@ -200,7 +200,7 @@ Partial Public Class ipdserviceentrydatewise
             End While
             reader.Close()
             For i As Integer = 0 To (DataGridView1ipd.Rows.Count - 1)
-                recamtser += reader.Item(0)
+                recamtser += Val(DataGridView1ipd.Rows(i).Cells(4).Value)
             Next
 
 
@@ -217,29 +217,29 @@ Partial Public Class ipdserviceentrydatewise
             ' ipdamt, recamttest and recamtmoney are never added to in this method, so they
             ' contribute 0 here.
             txtamounttotal.Text = Val(txtamounttotal.Text) + roombookamt + regamt + ipdamt + sampleamt + recamtser + recamttest + recamtmoney
-            ' Label26 ends up reflecting only the last dischargebill row read, because every row
-            ' shows or hides it in turn. It is visible only when that final row matches both the
-            ' IPD and registration numbers.
+            ' Label26 is shown at the first dischargebill row that matches both the IPD and
+            ' registration numbers, and hidden when no row matches.
             cmd = New OleDbCommand("select ipdno,regnoipd from dischargebill", cnt)
             reader = cmd.ExecuteReader
             While reader.Read
 
                 If reader.Item(0) = txtipdno.Text And reader.Item(1) = txtregno.Text Then
                     Label26.Show()
+                    Exit While
                 Else
                     Label26.Hide()
                 End If
 
             End While
             reader.Close()
-            ' As with Label26, Label27 is left as set by the last ipdservice row, not by whether
-            ' any row matches.
+            ' As with Label26, Label27 is shown when any ipdservice row matches.
             cmd = New OleDbCommand("select regnoipd from ipdservice", cnt)
             reader = cmd.ExecuteReader
             While reader.Read
 
                 If reader.Item(0) = txtregno.Text Then
                     Label27.Show()
+                    Exit While
                 Else
                     Label27.Hide()
                 End If

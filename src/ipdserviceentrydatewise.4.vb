@@ -186,10 +186,11 @@ Partial Public Class ipdserviceentrydatewise
             cmd = New OleDbCommand("select regnoipd from ipdservice", cnt)
             reader = cmd.ExecuteReader
             While reader.Read = True
-                ' Every row in ipdservice is checked and each one overwrites the visibility, so
-                ' the label ends up reflecting only the last row returned.
+                ' The label is shown at the first ipdservice row that matches, and hidden when
+                ' none does.
                 If reader(0) = txtregno.Text Then
                     Label27.Show()
+                    Exit While
                 Else
                     Label27.Hide()
                 End If

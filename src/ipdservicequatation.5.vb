@@ -176,6 +176,7 @@ Partial Public Class ipdservicequatation
             While reader.Read
                 If reader.Item(0) = txtregno.Text Then
                     Label27.Show()
+                    Exit While
                 Else
                     Label27.Hide()
                 End If
@@ -336,6 +337,7 @@ Partial Public Class ipdservicequatation
             While reader.Read
                 If reader.Item(0) = txtregno.Text Then
                     Label27.Show()
+                    Exit While
                 Else
                     Label27.Hide()
                 End If

@@ -203,10 +203,11 @@ Partial Public Class ipdservicequatation
                 While reader.Read
 
 
-                    ' The label is shown or hidden for every row read, so only the last row
-                    ' returned decides its final state.
+                    ' The label is shown at the first row that matches, and hidden when none
+                    ' does.
                     If reader(0) = txtregno.Text Then
                         Label27.Show()
+                        Exit While
                     Else
                         Label27.Hide()
                     End If
