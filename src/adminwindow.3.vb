@@ -40,7 +40,7 @@ Partial Public Class adminwindow
                 reader = cmd.ExecuteReader
 
                 While reader.Read
-                    DataGridView1staff.Rows(i).Cells(2).Value = reader(1)
+                    DataGridView1staff.Rows(i).Cells(2).Value = Convert.ToString(reader(1))
 
                 End While
                 reader.Close()
@@ -76,6 +76,7 @@ Partial Public Class adminwindow
                 cmd.Parameters.AddWithValue("?", DataGridView3ipd.Rows(i).Cells(0).Value)
                 reader = cmd.ExecuteReader
                 While reader.Read
+                    If IsDBNull(reader(0)) Then Continue While
                     ' The room booking admission date replaces the IPD date. With several
                     ' bookings, the last one read wins.
                     DataGridView3ipd.Rows(i).Cells(2).Value = reader(0)
