@@ -2,15 +2,20 @@ Imports System.Data.OleDb
 Public Class advicemedicineqtymaster
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        DataGridView2.Rows.Add(TextBox1.Text, txtpaidfee.Text, cmbpatienttype.Text, "Delete")
         ' OleDb ignores parameter names and binds by position, so these three must stay in the
         ' table's column order, which Load also relies on.
         cmd = New OleDbCommand("insert into advicemedicineqty values(?, ?, ?)", cnt)
         cmd.Parameters.AddWithValue("?", TextBox1.Text)
         cmd.Parameters.AddWithValue("?", txtpaidfee.Text)
         cmd.Parameters.AddWithValue("?", cmbpatienttype.Text)
-        cmd.ExecuteNonQuery()
-        TextBox1.Text = " "
+        Try
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
+        DataGridView2.Rows.Add(TextBox1.Text, txtpaidfee.Text, cmbpatienttype.Text, "Delete")
+        TextBox1.Text = ""
         txtpaidfee.Text = "NO"
         cmbpatienttype.Text = "N"
         TextBox1.Select()
