@@ -68,7 +68,11 @@ Public Class apisetup
 
     Private Sub txtotp_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtmobileno.KeyDown
         If e.KeyCode = Keys.Enter Then
-            smssuccesssetup()
+            Try
+                smssuccesssetup()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
         End If
     End Sub
     Public Sub smssuccesssetup()
