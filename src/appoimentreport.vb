@@ -263,10 +263,11 @@ Public Class appoimentreport
             If MsgBox("S U C C E S S - D E L E T E", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Try
                     cmd = New OleDb.OleDbCommand("delete from appointmententry where serialno=?", cnt)
-                    ' serialno is matched to column 8 of the current row. The grid is left as it
-                    ' is after the delete.
+                    ' serialno is matched to column 8 of the current row. The row is removed from
+                    ' the grid after the delete.
                     cmd.Parameters.AddWithValue("?", DataGridView1registrationrpt.CurrentRow.Cells(8).Value)
                     cmd.ExecuteNonQuery()
+                    DataGridView1registrationrpt.Rows.Remove(DataGridView1registrationrpt.CurrentRow)
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try
@@ -277,21 +278,21 @@ Public Class appoimentreport
             txtaccountnameexid.Select()
         End If
 
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1registrationrpt.CurrentRow IsNot Nothing Then
 
             ' The entry form is shown first, and then its fields are filled from the current row
             ' in grid column order.
             Me.AddOwnedForm(appointmententry)
             appointmententry.Show()
-            appointmententry.txtidno.Text = DataGridView1registrationrpt.CurrentRow.Cells(8).Value
-            appointmententry.DATETIMEPIKER1testbooking.Text = DataGridView1registrationrpt.CurrentRow.Cells(0).Value
-            appointmententry.txtaccountname.Text = DataGridView1registrationrpt.CurrentRow.Cells(1).Value
-            appointmententry.ComboBox3.Text = DataGridView1registrationrpt.CurrentRow.Cells(2).Value
-            appointmententry.cmbaccounttype.Text = DataGridView1registrationrpt.CurrentRow.Cells(3).Value
-            appointmententry.txtmob1.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
-            appointmententry.cmbselectdoct.Text = DataGridView1registrationrpt.CurrentRow.Cells(5).Value
-            appointmententry.cmbmeettime.Text = DataGridView1registrationrpt.CurrentRow.Cells(6).Value
-            appointmententry.txtremarks.Text = DataGridView1registrationrpt.CurrentRow.Cells(7).Value
+            appointmententry.txtidno.Text = "" & DataGridView1registrationrpt.CurrentRow.Cells(8).Value
+            appointmententry.DATETIMEPIKER1testbooking.Text = "" & DataGridView1registrationrpt.CurrentRow.Cells(0).Value
+            appointmententry.txtaccountname.Text = "" & DataGridView1registrationrpt.CurrentRow.Cells(1).Value
+            appointmententry.ComboBox3.Text = "" & DataGridView1registrationrpt.CurrentRow.Cells(2).Value
+            appointmententry.cmbaccounttype.Text = "" & DataGridView1registrationrpt.CurrentRow.Cells(3).Value
+            appointmententry.txtmob1.Text = "" & DataGridView1registrationrpt.CurrentRow.Cells(4).Value
+            appointmententry.cmbselectdoct.Text = "" & DataGridView1registrationrpt.CurrentRow.Cells(5).Value
+            appointmententry.cmbmeettime.Text = "" & DataGridView1registrationrpt.CurrentRow.Cells(6).Value
+            appointmententry.txtremarks.Text = "" & DataGridView1registrationrpt.CurrentRow.Cells(7).Value
 
             ' These buttons are switched for editing an existing row.
             appointmententry.Button1.Hide()

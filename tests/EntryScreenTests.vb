@@ -126,6 +126,26 @@ Public Class EntryScreenTests
         Assert.Equal(Today, CDate(r.DataGridView1registrationrpt.Rows(0).Cells(0).Value))
     End Sub
 
+    ' Delete on the appointment report, answered Yes, removes the row from the table and the list.
+    <Fact>
+    Public Sub AppointmentDeletedFromTheReportLeavesItsList()
+        LogIn()
+        fs.homepage.EntryToolStripMenuItem.PerformClick()
+        Dim f = fs.appointmententry
+        For Each name In {"RAVI KUMAR", "SITA DEVI"}
+            f.txtaccountname.Text = name
+            f.cmbmeettime.Text = "10:30 AM"
+            f.txtmob1.Text = "9876543210"
+            f.Button1.PerformClick()
+        Next
+        fs.homepage.ReportAndUpdateToolStripMenuItem.PerformClick()
+        Dim g = fs.appoimentreport.DataGridView1registrationrpt
+        g.CurrentCell = g.Rows(0).Cells(1)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New KeyEventArgs(Keys.Delete)})
+        Assert.Equal("SITA DEVI", data.Sql("select group_concat(accountname) from appointmententry"))
+        Assert.Equal({"SITA DEVI"}, g.Rows.Cast(Of DataGridViewRow).Select(Function(x) CStr(x.Cells(1).Value)).ToArray())
+    End Sub
+
     <Fact>
     Public Sub ParametersEnteredAreBookedBySampleEntry()
         data.Sql("insert into testname (testid, testname, codeoftest, nettestcost, testgroup, nameofchech) values (1, 'BLOOD SUGAR', 'BS', 100, 'BIOCHEMISTRY', 'BIOCHEMISTRY')")
