@@ -100,6 +100,7 @@ Partial Public Class areawisesalereport
                     saleentry.Label17.Text = "Update"
 
                 Catch ex As Exception
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                     MsgBox(ex.Message)
                 End Try
             End If
