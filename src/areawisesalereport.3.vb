@@ -224,6 +224,7 @@ Partial Public Class areawisesalereport
             ' range, and the export file name uses that range.
             Label3.Text = DateTimePicker1from.Text & " TO " & DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -268,6 +269,7 @@ Partial Public Class areawisesalereport
 
             Label3.Text = DateTimePicker1from.Text & " TO " & DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
