@@ -204,8 +204,8 @@ Partial Public Class areawisesalereport
             cmd.Parameters.AddWithValue("?", "%" & TextBox2.Text & "%")
             reader = cmd.ExecuteReader
             While reader.Read
-                ' SUM returns a single row, and it is null when no invoice matches. Only the first
-                ' column is checked; the other sums are assumed to be null along with it.
+                ' SUM returns a single row, and it is null when no invoice matches. The other sums
+                ' can be null on their own, and a null one shows 0.
                 If IsDBNull(reader(0)) Then
                     txttotalamt.Text = 0
                     txttotaldis.Text = 0
@@ -213,9 +213,9 @@ Partial Public Class areawisesalereport
                     txttotaladj.Text = 0
                 Else
                     txttotalamt.Text = Math.Round(reader(0), 2)
-                    txttotaldis.Text = Math.Round(reader(1), 2)
-                    txttotaltax.Text = Math.Round(reader(2), 2)
-                    txttotaladj.Text = Math.Round(reader(3), 2)
+                    txttotaldis.Text = Math.Round(If(IsDBNull(reader(1)), 0, reader(1)), 2)
+                    txttotaltax.Text = Math.Round(If(IsDBNull(reader(2)), 0, reader(2)), 2)
+                    txttotaladj.Text = Math.Round(If(IsDBNull(reader(3)), 0, reader(3)), 2)
                 End If
             End While
             reader.Close()
@@ -260,9 +260,9 @@ Partial Public Class areawisesalereport
                     txttotaladj.Text = 0
                 Else
                     txttotalamt.Text = Math.Round(reader(0), 2)
-                    txttotaldis.Text = Math.Round(reader(1), 2)
-                    txttotaltax.Text = Math.Round(reader(2), 2)
-                    txttotaladj.Text = Math.Round(reader(3), 2)
+                    txttotaldis.Text = Math.Round(If(IsDBNull(reader(1)), 0, reader(1)), 2)
+                    txttotaltax.Text = Math.Round(If(IsDBNull(reader(2)), 0, reader(2)), 2)
+                    txttotaladj.Text = Math.Round(If(IsDBNull(reader(3)), 0, reader(3)), 2)
                 End If
             End While
             reader.Close()

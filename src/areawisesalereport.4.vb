@@ -63,9 +63,9 @@ Partial Public Class areawisesalereport
 
                 Else
                     txttotalamt.Text = Math.Round(reader.Item(0), 2)
-                    txttotaldis.Text = Math.Round(reader.Item(1), 2)
-                    txttotaltax.Text = Math.Round(reader.Item(2), 2)
-                    txttotaladj.Text = Math.Round(reader.Item(3), 2)
+                    txttotaldis.Text = Math.Round(If(IsDBNull(reader.Item(1)), 0, reader.Item(1)), 2)
+                    txttotaltax.Text = Math.Round(If(IsDBNull(reader.Item(2)), 0, reader.Item(2)), 2)
+                    txttotaladj.Text = Math.Round(If(IsDBNull(reader.Item(3)), 0, reader.Item(3)), 2)
                 End If
             Loop
             reader.Close()
@@ -73,6 +73,7 @@ Partial Public Class areawisesalereport
             ' the query's MM-dd-yyyy.
             Label3.Text = DateTimePicker1from.Text & " TO " & DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -111,14 +112,15 @@ Partial Public Class areawisesalereport
 
                 Else
                     txttotalamt.Text = Math.Round(reader.Item(0), 2)
-                    txttotaldis.Text = Math.Round(reader.Item(1), 2)
-                    txttotaltax.Text = Math.Round(reader.Item(2), 2)
-                    txttotaladj.Text = Math.Round(reader.Item(3), 2)
+                    txttotaldis.Text = Math.Round(If(IsDBNull(reader.Item(1)), 0, reader.Item(1)), 2)
+                    txttotaltax.Text = Math.Round(If(IsDBNull(reader.Item(2)), 0, reader.Item(2)), 2)
+                    txttotaladj.Text = Math.Round(If(IsDBNull(reader.Item(3)), 0, reader.Item(3)), 2)
                 End If
             Loop
             reader.Close()
             Label3.Text = DateTimePicker1from.Text & " TO " & DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -168,14 +170,15 @@ Partial Public Class areawisesalereport
 
                 Else
                     txttotalamt.Text = Math.Round(reader.Item(0), 2)
-                    txttotaldis.Text = Math.Round(reader.Item(1), 2)
-                    txttotaltax.Text = Math.Round(reader.Item(2), 2)
-                    txttotaladj.Text = Math.Round(reader.Item(3), 2)
+                    txttotaldis.Text = Math.Round(If(IsDBNull(reader.Item(1)), 0, reader.Item(1)), 2)
+                    txttotaltax.Text = Math.Round(If(IsDBNull(reader.Item(2)), 0, reader.Item(2)), 2)
+                    txttotaladj.Text = Math.Round(If(IsDBNull(reader.Item(3)), 0, reader.Item(3)), 2)
                 End If
             Loop
             reader.Close()
             Label3.Text = DateTimePicker1from.Text & " TO " & DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -177,11 +177,11 @@ Partial Public Class areawisesalereport
 
                     Else
                         totalamtpk = Math.Round(reader.Item(0), 2)
-                        totaldispk = Math.Round(reader.Item(1), 2)
-                        totaltaxpk = Math.Round(reader.Item(2), 2)
-                        totaladjpk = Math.Round(reader.Item(3), 2)
-                        totalfireghtpk = Math.Round(reader.Item(4), 2)
-                        totalroundpk = Math.Round(reader.Item(5), 2)
+                        totaldispk = Math.Round(If(IsDBNull(reader.Item(1)), 0, reader.Item(1)), 2)
+                        totaltaxpk = Math.Round(If(IsDBNull(reader.Item(2)), 0, reader.Item(2)), 2)
+                        totaladjpk = Math.Round(If(IsDBNull(reader.Item(3)), 0, reader.Item(3)), 2)
+                        totalfireghtpk = Math.Round(If(IsDBNull(reader.Item(4)), 0, reader.Item(4)), 2)
+                        totalroundpk = Math.Round(If(IsDBNull(reader.Item(5)), 0, reader.Item(5)), 2)
                         ' The net amount is not rounded here; it is rounded once it has been added
                         ' to the other net total below.
                         netamtpk = reader.Item(6)
