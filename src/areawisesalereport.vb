@@ -136,7 +136,7 @@ Partial Public Class areawisesalereport
                 End If
             Next
 
-            If chksale.Checked = True Then
+            If chksale.Checked = True And accountname <> "" Then
                 ' address1 is selected twice and the zeros fill grid columns, so the ten values
                 ' line up with the grid's columns; each row is then tagged "SALE-W".
                 cmd = New OleDbCommand("select invdate,invno,accountname,address1,address1,0,netamt,0,0,entryno from saleentrywho where accountname in(" & accountname & ") and invdate between ? and ? order by entryno asc", cnt)
