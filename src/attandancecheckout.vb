@@ -23,21 +23,28 @@ Public Class attandancecheckout
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim tran As OleDbTransaction = Nothing
         Try
+            tran = cnt.BeginTransaction()
             For advancerep As Integer = 0 To DataGridView1.Rows.Count - 1
                 ' OleDb binds ? by position, so the parameter order must match the table's column
                 ' order.
                 cmd = New OleDbCommand("insert into staffattandancechkout values(?,?,?,?)", cnt)
+                cmd.Transaction = tran
                 cmd.Parameters.AddWithValue("@p1", Convert.ToString(DataGridView1.Rows(advancerep).Cells(0).Value))
                 cmd.Parameters.AddWithValue("@p2", Convert.ToString(DataGridView1.Rows(advancerep).Cells(1).Value))
                 cmd.Parameters.AddWithValue("@p3", Convert.ToString(DataGridView1.Rows(advancerep).Cells(2).Value))
                 cmd.Parameters.AddWithValue("@p4", Convert.ToString(DataGridView1.Rows(advancerep).Cells(3).Value))
                 cmd.ExecuteNonQuery()
             Next
-            ' If an insert throws, earlier rows stay saved and the grid is kept.
+            tran.Commit()
+            ' If an insert throws, no rows are saved and the grid is kept.
             DataGridView1.Rows.Clear()
             MsgBox("TODAY ATTANTANCE CHECK OUT SUCCESS")
         Catch ex As Exception
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then
+                tran.Rollback()
+            End If
             MsgBox(ex.Message)
         End Try
     End Sub

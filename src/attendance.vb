@@ -37,12 +37,15 @@ Public Class attendance
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+            Dim tran As OleDbTransaction = Nothing
             Try
+                tran = connection.cnt.BeginTransaction()
                 For datain As Integer = 0 To DataGridView1att.Rows.Count - 1
                    
                     ' OleDb binds "?" placeholders by position, so the grid's seven columns must
                     ' stay in the same order as the table's columns.
                     connection.cmd = New Data.OleDb.OleDbCommand("insert into attanedance values(?,?,?,?,?,?,?)", connection.cnt)
+                    connection.cmd.Transaction = tran
                     For cellIndex As Integer = 0 To 6
                         Dim cellValue As Object = DataGridView1att.Rows(datain).Cells(cellIndex).Value
                         connection.cmd.Parameters.AddWithValue("?", If(cellValue, DBNull.Value))
@@ -51,10 +54,14 @@ Public Class attendance
 
                    
                 Next datain
-                ' The grid is cleared only after every row is inserted. On an error, rows already
-                ' inserted stay saved.
+                tran.Commit()
+                ' The grid is cleared only after every row is inserted. On an error, no rows are
+                ' saved and the grid is kept.
                 DataGridView1att.Rows.Clear()
             Catch ex As Exception
+                If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then
+                    tran.Rollback()
+                End If
                 MsgBox(ex.Message)
             End Try
 
