@@ -34,12 +34,15 @@ Public Class attandancein
                 ' third insert value, so a stored date in any other text format will not match.
                 If (DateTimePicker1depa.Text = connection.reader.Item(0)) Then
                     MsgBox("NO ALLOW ATTANDANCE ALL READY CREATED")
+                    connection.reader.Close()
                     Exit Sub
                 End If
             End While
             connection.reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
+            Exit Sub
         End Try
         Try
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
