@@ -69,6 +69,7 @@ Public Class attandancein
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         ' A click on any cell toggles the row's status: "A" becomes "P", anything else becomes
         ' "A".
+        If e.RowIndex < 0 Then Exit Sub
         If DataGridView1.CurrentRow.Cells(1).Value = "A" Then
             DataGridView1.CurrentRow.Cells(1).Value = "P"
         Else

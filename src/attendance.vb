@@ -21,6 +21,7 @@ Public Class attendance
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1att.CellClick
         ' A click on any cell in a row flips its status. Any value other than "A" becomes "A".
+        If e.RowIndex < 0 Then Exit Sub
         If DataGridView1att.CurrentRow.Cells(6).Value = "A" Then
             DataGridView1att.CurrentRow.Cells(6).Value = "P"
         Else
@@ -88,6 +89,7 @@ Public Class attendance
 
         Try
 
+            DataGridView1att.Rows.Clear()
             ' The Access date literal is read month first. Using the same date at both ends lists
             ' a single day.
             connection.cmd = New Data.OleDb.OleDbCommand("select * from attanedance where dateatt between #" & DateTimePicker2report.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2report.Value.ToString("MM-dd-yyyy") & "#", connection.cnt)

@@ -78,4 +78,18 @@ Public Class DataRulesTests
         Assert.StartsWith("Data type mismatch", ex.Message)
         Assert.Equal(before, data.Sql("select count(*) from feesetup"))
     End Sub
+
+    ' The attendance report run twice for one day lists that day's row once, so Save does not
+    ' store it twice.
+    <Fact>
+    Public Sub AttendanceReportRunTwiceListsTheDayOnce()
+        data.Sql("insert into attanedance values ('2026-01-02 00:00:00', 'RAVI', 'STAFF', '02-Jan-2026', '10:00:00 AM', '06:00:00 PM', 'P')")
+        Dim f = tortanix.My.MyProject.Forms.attendance
+        f.Show()
+        f.DateTimePicker2report.Value = #1/2/2026#
+        f.Button3.PerformClick()
+        f.Button3.PerformClick()
+        Assert.Equal(1, f.DataGridView1att.Rows.Count)
+        Assert.Equal("RAVI", f.DataGridView1att.Rows(0).Cells(1).Value)
+    End Sub
 End Class
