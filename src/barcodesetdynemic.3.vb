@@ -84,20 +84,22 @@ Partial Public Class barcodesetdynemic
             Exit Sub
         Else
             If MsgBox("DO YOU WANT TO SAVE : " & ComboBox1.Text & " ", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                Dim tran As OleDbTransaction = Nothing
                 Try
+                    tran = cnt.BeginTransaction()
 
                     ' Rows for this format are deleted from both tables first, so saving an
                     ' existing name replaces its layout instead of adding a duplicate.
-                    cmd = New OleDbCommand("delete * from barcodesetting where formatname=?", cnt)
+                    cmd = New OleDbCommand("delete * from barcodesetting where formatname=?", cnt, tran)
                     cmd.Parameters.AddWithValue("?", ComboBox1.Text)
                     cmd.ExecuteNonQuery()
-                    cmd = New OleDbCommand("delete * from barcodesettingupdown where formatname=?", cnt)
+                    cmd = New OleDbCommand("delete * from barcodesettingupdown where formatname=?", cnt, tran)
                     cmd.Parameters.AddWithValue("?", ComboBox1.Text)
                     cmd.ExecuteNonQuery()
 
                     ' The insert has no column list, so these 17 values must stay in the table's
                     ' column order. OleDb binds "?" by position, not by name.
-                    cmd = New OleDbCommand("insert into barcodesetting values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                    cmd = New OleDbCommand("insert into barcodesetting values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt, tran)
                     For Each value As String In {txtcompanyleft.Text, txtproductleft.Text, txtmrpleft.Text, txtsizeleft.Text, txtbarcodeleft.Text, txtcomoany2nd.Text, txtproduct2nd.Text, txtmrp2nd.Text, txtsize2nd.Text, txtbarcode2nd.Text, txtcomapnyheaderrside.Text, txtproductheaderrside.Text, txtbarcodenoleft1stside.Text, txtbarcodeno2ndside.Text, txtsalerate1stside.Text, txtsalerate2ndside.Text, ComboBox1.Text}
                         cmd.Parameters.AddWithValue("?", value)
                     Next
@@ -105,15 +107,17 @@ Partial Public Class barcodesetdynemic
 
                     ' The 22 values must also match this table's column order, with the format
                     ' name at position 15 here rather than last.
-                    cmd = New OleDbCommand("insert into barcodesettingupdown values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                    cmd = New OleDbCommand("insert into barcodesettingupdown values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt, tran)
                     For Each value As String In {txtcompanyup.Text, txtproductnameup.Text, txtmrpup.Text, txtsizeup.Text, txtbarcodeup.Text, txtbarcodeno.Text, txtsalerateup.Text, txtcompanyonoff.Text, txtproductonoff.Text, txtmrponoff.Text, txtsizeonoff.Text, txtbarcodepnoff.Text, txtbarcodenoonoff.Text, txtsalerateonoff.Text, ComboBox1.Text, txtcompanysize.Text, txtproductsize.Text, txtmrpsize.Text, txtsaleratesize.Text, txtmrpname.Text, txtsaleratename.Text, txtcompanyprintname.Text}
                         cmd.Parameters.AddWithValue("?", value)
                     Next
                     cmd.ExecuteNonQuery()
+                    tran.Commit()
 
                     MsgBox("<----------------- SUCCESS BARCODE SETTING   ------------->")
 
                 Catch ex As Exception
+                    If tran IsNot Nothing Then tran.Rollback()
                     MsgBox(ex.Message)
                 End Try
 
@@ -160,6 +164,9 @@ Partial Public Class barcodesetdynemic
                 cmd.Parameters.AddWithValue("?", DataGridView1.Rows(0).Cells(1).Value)
                 reader = cmd.ExecuteReader
                 While reader.Read
+                    txtsize.Text = reader(0)
+                    txtmrp.Text = Math.Round(reader(1), 2)
+                    txtsalerate.Text = Math.Round(reader(3), 2)
                     ' A null expirydate cannot convert to Date and throws here, before the
                     ' quantity is filled in. The print step below still runs.
                     Dim bestbefore2 As Date = reader(6)
@@ -171,15 +178,16 @@ Partial Public Class barcodesetdynemic
             End If
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
 
         Try
             count = 0
-            ' With a value of exactly 3 characters neither branch runs. With 3 or fewer, totalqty
+            ' With 3 or fewer characters only the warning runs, and totalqty
             ' keeps the 0 left by the last reset, so nothing prints.
-            If DataGridView1.CurrentRow.Cells.Item(16).Value.ToString().Count < 3 Then
+            If DataGridView1.CurrentRow.Cells.Item(16).Value.ToString().Count <= 3 Then
                 MsgBox("{ Be Care Full No Print Multi Page Becouse Barcode No  Count Above Digit 4 Please Check }")
             End If
             If DataGridView1.CurrentRow.Cells.Item(16).Value.ToString().Count > 3 Then

@@ -85,6 +85,12 @@ Public Class OutputTests
         Assert.NotNull(res)
         Assert.Equal(ZXing.BarcodeFormat.CODE_128, res.BarcodeFormat)
         Assert.Equal("PCM500-8901", res.Text)
+
+        ' The label takes the looked-up product's batch, MRP and sale rate from its stock.
+        data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, mrprate, salerate, totalstock, disper) values ('PARACETAMOL 500', 501, 'B-7', '2027-06-30 00:00:00', 25, 22, 40, 0)")
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.Button7, {EventArgs.Empty})
+        Assert.Equal({"B-7", "25", "22", "40"}, {f.txtsize.Text, f.txtmrp.Text, f.txtsalerate.Text, f.txtcurrentqty.Text})
+        Assert.Equal(f.Label29.Text & ":22", f.lblsize.Text)
     End Sub
 
     <Fact>
