@@ -150,6 +150,7 @@ Partial Public Class barcodesetdynemic
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
 
@@ -229,9 +230,12 @@ Partial Public Class barcodesetdynemic
     End Sub
 
     ''' <summary>
-    ''' Runs for each character key, and each press creates and shows a separate owned picker.
+    ''' Runs for each character key, and shows an owned picker unless one is already open.
     ''' </summary>
     Private Sub cmbproductshow_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbproductshow.KeyPress
+        For Each f As Form In Me.OwnedForms
+            If TypeOf f Is inventoryproductlistbarcode AndAlso Not f.IsDisposed AndAlso f.Visible Then Return
+        Next
         Dim frm As New inventoryproductlistbarcode()
         Me.AddOwnedForm(frm)
         frm.Show()
