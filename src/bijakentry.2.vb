@@ -144,6 +144,7 @@ Partial Public Class bijakentry
             txtsulationamt.Text = 0
             txtlabouramt.Text = 0
             txtarhatamt.Text = 0
+            txttruckbusamt.Text = 0
             txtfairamt.Text = 0
             txtmiscellaneousamt.Text = 0
             txtkachibikri.Text = 0
@@ -175,12 +176,12 @@ Partial Public Class bijakentry
             connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(i).Cells(0).Value)
             connection.reader = connection.cmd.ExecuteReader()
             While (connection.reader.Read())
-                hsn = connection.reader(0)
-                unitname = connection.reader(1)
-                COMPANY = connection.reader(2)
-                PACK = connection.reader(3)
-                bcode = connection.reader(4)
-                mfgname = connection.reader(5)
+                hsn = "" & connection.reader(0)
+                unitname = "" & connection.reader(1)
+                COMPANY = "" & connection.reader(2)
+                PACK = "" & connection.reader(3)
+                bcode = "" & connection.reader(4)
+                mfgname = "" & connection.reader(5)
             End While
             connection.reader.Close()
 
@@ -225,6 +226,9 @@ Partial Public Class bijakentry
                 connection.cmd.Parameters.AddWithValue("?", Val(txtnetsale.Text))
                 connection.cmd.Parameters.AddWithValue("?", Val(txtadvance.Text))
                 connection.cmd.Parameters.AddWithValue("?", Val(txtbankpwawana.Text))
+                connection.cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
+                connection.cmd.ExecuteNonQuery()
+                connection.cmd = New OleDb.OleDbCommand("delete from bijakentrydetail where entryno=?", connection.cnt)
                 connection.cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
                 connection.cmd.ExecuteNonQuery()
                 For m = 0 To DataGridView1.Rows.Count - 1

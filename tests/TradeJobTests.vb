@@ -214,7 +214,8 @@ Public Class TradeJobTests
     End Sub
 
     ' Bijak Edit opens two bijaks of today (2930 and 1200 of sale) and updates them unchanged: each
-    ' keeps its gross and net sale; the first, opened again with its labour changed, stores the new net.
+    ' keeps its gross and net sale; the first, opened again with its labour changed, stores the new net;
+    ' the second, opened again with its line's rate changed, keeps one line, at the new rate.
     <Fact>
     Public Sub BijaksUpdatedKeepTheirSale()
         Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
@@ -244,6 +245,10 @@ Public Class TradeJobTests
         fs.bijakentry.Button5.PerformClick()
         Assert.Equal("2930 2330 1930", sale(1))
         Assert.Equal(Enumerable.Repeat("S U C C E S S - U P D A T E ", 3), data.Messages)
+        open(1)
+        fs.bijakentry.DataGridView1.Rows(0).Cells(4).Value = 35
+        fs.bijakentry.Button5.PerformClick()
+        Assert.Equal("GREEN CHILLI 35", data.Sql("select group_concat(printf('%s %g', productname, salerate)) from bijakentrydetail where entryno=2"))
     End Sub
 
     ' On the vegetable quotation the item box lists the products, the product's lots follow, and
