@@ -6,7 +6,7 @@ Partial Public Class bijakentry
     Inherits System.Windows.Forms.Form
 
     Private Sub DataGridView2accountname_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView2accountname.KeyUp
-        If CheckBox2.Checked = True Then
+        If CheckBox2.Checked = True AndAlso DataGridView2accountname.CurrentRow IsNot Nothing Then
             DataGridView2.Rows.Clear()
             connection.cmd = New OleDb.OleDbCommand("select productname,batchno,purrate,qty,weight,amount,0,disper,gstper,itemdisamt,onamt,taxamt,netrate,netamt from purchasegreenveg where entrydate between ? and ? and accountname=?", connection.cnt)
             ' OleDb binds parameters by position, not name, so they must be added in the order of
@@ -59,7 +59,7 @@ Partial Public Class bijakentry
         End If
     End Sub
     Private Sub DataGridView1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso DataGridView1.CurrentRow IsNot Nothing Then
             If MsgBox("DO YOU WANT TO ITEM DELETE : " & txtentryno.Text & " ", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 ' Every row of this entry with the same product name and sale rate is deleted
                 ' together, so duplicate lines go at once, while the grid loses only one.
