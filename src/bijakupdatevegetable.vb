@@ -125,6 +125,7 @@ Public Class bijakupdatevegetable
                 txtnetamt.Text = Math.Round(Val(txtnetamt.Text) + reader.Item(2), 2)
 
             End While
+            reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -158,6 +159,7 @@ Public Class bijakupdatevegetable
         Next i
 
         DataGridView1.Rows.Clear()
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
         ' Val turns an empty or non-numeric key into 0, which queries entryno 0 instead of raising
         ' a conversion error.
         cmd = New OleDb.OleDbCommand("select * from salegreenvegdetails where entryno=" & Val(DataGridView1registrationrpt.CurrentRow.Cells(4).Value) & "", cnt)
@@ -177,6 +179,7 @@ Public Class bijakupdatevegetable
 
 
         DataGridView1.Rows.Clear()
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
         cmd = New OleDb.OleDbCommand("select * from salegreenvegdetails where entryno=" & Val(DataGridView1registrationrpt.CurrentRow.Cells(4).Value) & "", cnt)
         reader = cmd.ExecuteReader
         While reader.Read
@@ -191,6 +194,7 @@ Public Class bijakupdatevegetable
             For i As Integer = 0 To DataGridView1registrationrpt.Rows.Count - 1
                 If (DataGridView1registrationrpt.Rows(i).Cells(0).Selected Or DataGridView1registrationrpt.Rows(i).Cells(1).Selected Or DataGridView1registrationrpt.Rows(i).Cells(2).Selected Or DataGridView1registrationrpt.Rows(i).Cells(3).Selected Or DataGridView1registrationrpt.Rows(i).Cells(4).Selected) Then
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.BackColor = Color.White
+                    DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 Else
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 End If
@@ -431,6 +435,7 @@ Public Class bijakupdatevegetable
         Finally
             ' Quit runs in Finally so Excel is asked to close on success and on failure alike.
             app.Quit()
+            sheet = Nothing
             book = Nothing
             app = Nothing
         End Try
@@ -457,6 +462,7 @@ Public Class bijakupdatevegetable
         Next i
 
         DataGridView1.Rows.Clear()
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
         cmd = New OleDb.OleDbCommand("select * from salegreenvegdetails where entryno=" & Val(DataGridView1registrationrpt.CurrentRow.Cells(4).Value) & "", cnt)
         reader = cmd.ExecuteReader
         While reader.Read
