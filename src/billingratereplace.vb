@@ -19,8 +19,10 @@ Public Class billingratereplace
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' AllowUserToAddRows is False, so Rows.Count holds only loaded products and no blank new
-        ' row. An empty grid skips both loops but still asks and reports success.
+        ' row. An empty grid skips both loops but still asks and reports success. Only products
+        ' whose sale rate is zero are taken, as the button says.
         For j As Integer = 0 To Me.DataGridView1.Rows.Count - 1
+            If Val(DataGridView1.Rows(j).Cells(1).Value & "") <> 0 Then Continue For
             cmd = New OleDbCommand("select SaleRate from stockentry where productname=?", cnt)
             cmd.Parameters.AddWithValue("@productname", DataGridView1.Rows(j).Cells(0).Value)
             reader = cmd.ExecuteReader
@@ -43,7 +45,7 @@ Public Class billingratereplace
         ' grid is not reverted.
         If MsgBox("DO YOU WANT TO UPDATE", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
             For j As Integer = 0 To Me.DataGridView1.Rows.Count - 1
-                cmd = New OleDbCommand("update productname set SaleRate=? where productname=?", cnt)
+                cmd = New OleDbCommand("update productname set SaleRate=? where productname=? and (SaleRate=0 or SaleRate is null)", cnt)
                 ' OleDb binds ? placeholders by position, not by name, so the rate must be added
                 ' before the product name.
                 cmd.Parameters.AddWithValue("@salerate", DataGridView1.Rows(j).Cells(1).Value)
@@ -57,10 +59,12 @@ Public Class billingratereplace
     End Sub
 
     ''' <summary>
-    ''' Same steps as Button3_Click, but takes mrprate from stock entries.
+    ''' Same steps as Button3_Click, but takes mrprate from stock entries and only for products
+    ''' whose sale rate is zero.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         For j As Integer = 0 To Me.DataGridView1.Rows.Count - 1
+            If Val(DataGridView1.Rows(j).Cells(1).Value & "") <> 0 Then Continue For
             cmd = New OleDbCommand("select mrprate from stockentry where productname=?", cnt)
             cmd.Parameters.AddWithValue("@productname", DataGridView1.Rows(j).Cells(0).Value)
             reader = cmd.ExecuteReader
@@ -76,7 +80,7 @@ Public Class billingratereplace
 
         If MsgBox("DO YOU WANT TO UPDATE", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
             For j As Integer = 0 To Me.DataGridView1.Rows.Count - 1
-                cmd = New OleDbCommand("update productname set SaleRate=? where productname=?", cnt)
+                cmd = New OleDbCommand("update productname set SaleRate=? where productname=? and (SaleRate=0 or SaleRate is null)", cnt)
                 cmd.Parameters.AddWithValue("@salerate", DataGridView1.Rows(j).Cells(1).Value)
                 cmd.Parameters.AddWithValue("@productname", DataGridView1.Rows(j).Cells(0).Value)
                 cmd.ExecuteNonQuery()
@@ -88,7 +92,7 @@ Public Class billingratereplace
     End Sub
 
     ''' <summary>
-    ''' Same steps as Button3_Click, but takes purrate.
+    ''' Same steps as Button3_Click, but takes purrate, for every product whatever its sale rate.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         For j As Integer = 0 To Me.DataGridView1.Rows.Count - 1
@@ -120,7 +124,7 @@ Public Class billingratereplace
     End Sub
 
     ''' <summary>
-    ''' Same steps as Button3_Click, but takes mrprate.
+    ''' Same steps as Button3_Click, but takes mrprate, for every product whatever its sale rate.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         For j As Integer = 0 To Me.DataGridView1.Rows.Count - 1

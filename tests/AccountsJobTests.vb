@@ -128,6 +128,19 @@ Public Class AccountsJobTests
         Assert.Equal("AMLA PICKLE 50005 0.0  , KOKUM PICKLE 60006 0.0 0 0, LIME PICKLE 40004 55.0 LIME R11, MANGO PICKLE 30003 55.0 MANGO R12", data.Sql("select group_concat(productname || ' ' || barcodeno || ' ' || SaleRate || ' ' || compositionname || ' ' || rackno, ', ') from (select * from productname where productname like '%PICKLE' order by productname)"))
     End Sub
 
+    ' Bill Rate's "Update Zero Rate To Actual Mrp Rate" gives the zero-rate product its stock MRP of
+    ' 120 and leaves the other product's sale rate of 110.
+    <Fact>
+    Public Sub ZeroSaleRateIsReplacedByMrp()
+        data.Sql("update productname set SaleRate=0 where productname='TOMATO PUREE'")
+        LogIn("ACCOUNTS")
+        fs.accountwork.BillRateToolStripMenuItem.PerformClick()
+        Dim f = fs.billingratereplace
+        f.Button1.PerformClick()
+        f.Button4.PerformClick()
+        Assert.Equal("TOMATO KETCHUP 110, TOMATO PUREE 120", data.Sql("select group_concat(printf('%s %g', productname, SaleRate), ', ') from (select * from productname order by productname)"))
+    End Sub
+
     ' A purchase return of 2 of a batch bought at 80 (sale rate 110) goes back at 80.
     <Fact>
     Public Sub DebitNoteIsAtPurchaseRate()
