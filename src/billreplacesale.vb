@@ -83,6 +83,7 @@ Public Class billreplacesale
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
