@@ -70,7 +70,7 @@ Partial Public Class billwiseduesshort
             cmd = New OleDb.OleDbCommand("select sum(adjamt) from saleadjentry where entrytype=? and billno=?", cnt)
             ' OleDb binds "?" placeholders by position, so the entrytype value must be added
             ' before billno.
-            cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1.Rows.Item(i).Cells(10).Value))
+            cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1.Rows.Item(i).Cells(13).Value))
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows.Item(i).Cells(1).Value))
             reader = cmd.ExecuteReader
             While reader.Read = True
@@ -155,7 +155,7 @@ Partial Public Class billwiseduesshort
         reader.Close()
         For i = 0 To Me.DataGridView1.Rows.Count - 1
             cmd = New OleDb.OleDbCommand("select sum(adjamt) from saleadjentry where entrytype=? and billno=?", cnt)
-            cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1.Rows.Item(i).Cells(10).Value))
+            cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1.Rows.Item(i).Cells(13).Value))
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows.Item(i).Cells(1).Value))
             reader = cmd.ExecuteReader
             While reader.Read = True
