@@ -59,7 +59,7 @@ Partial Public Class billwiseduesshort
             End With
         Loop
         reader.Close()
-        cmd = New OleDbCommand("select invdate,invno,0,netamt,receiveamt,cashreceiveamt,otherreceiveamt,accountname,entrytype,address1,address2,mobileno from saleentrywhoest where mobileno=?  and invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
+        cmd = New OleDbCommand("select invdate,invno,0,netamt,receiveamt,cashreceiveamt,otherreceiveamt,accountname,entrytype,address1,address2,mobileno from saleentrywhoest where accountname=?  and invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
         cmd.Parameters.AddWithValue("?", txtname.Text)
         reader = cmd.ExecuteReader
         Do While reader.Read
@@ -73,7 +73,7 @@ Partial Public Class billwiseduesshort
             cmd = New OleDbCommand("select sum(adjamt) from saleadjentry where entrytype=? and billno=?", cnt)
             ' Prefixing with "" turns an empty cell into an empty string rather than Nothing.
             ' Parameter order must match entrytype then billno.
-            cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(i).Cells(10).Value)
+            cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(i).Cells(13).Value)
             cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(i).Cells(1).Value)
             reader = cmd.ExecuteReader
             Do While reader.Read
