@@ -56,6 +56,7 @@ Partial Public Class billwiseduesshort
         Me.txtnetduesamt.Text = "0"
 
         Dim i As Integer
+        Dim whocount As Integer = 0
 
         If chkcproductdetails.Checked = True Then
 
@@ -100,6 +101,7 @@ Partial Public Class billwiseduesshort
                 ' address, mobile, receipt text, account, blank, entry type. The 0 placeholders
                 ' for due and adjustments are filled in by the loop below.
                 Me.DataGridView1.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), 0, reader(9) & "," & reader(10), reader(11), "", reader(7), "", reader(8))
+                whocount = whocount + 1
 
             End While
             reader.Close()
@@ -185,10 +187,9 @@ Partial Public Class billwiseduesshort
             End While
             reader.Close()
 
-            ' Both this block and the estimate block run for every row, whichever table it came
-            ' from. When both boxes are ticked, the estimate block runs second, so its quantity
-            ' and notes replace the values written here.
-            If chksale.Checked = True Then
+            ' This block runs only for wholesale rows and the estimate block only for estimate
+            ' rows. Wholesale rows are added first, so the row index tells them apart.
+            If chksale.Checked = True AndAlso i < whocount Then
 
                 cmd = New OleDbCommand("select sum(saleqty),sum(salefree) from salewhosaledetail where entryno=" & Val(DataGridView1.Rows(i).Cells(1).Value) & "", cnt)
                 reader = cmd.ExecuteReader
@@ -201,7 +202,7 @@ Partial Public Class billwiseduesshort
                         Me.DataGridView1.Rows(i).Cells(15).Value = 0
                     Else
                         ' Shown quantity counts free units, so 10 sold plus 2 free shows 12.
-                        Me.DataGridView1.Rows(i).Cells(15).Value = reader(0) + reader(1)
+                        Me.DataGridView1.Rows(i).Cells(15).Value = reader(0) + IIf(IsDBNull(reader(1)), 0, reader(1))
 
 
                     End If
@@ -239,7 +240,7 @@ Partial Public Class billwiseduesshort
 
             End If
 
-            If chkestimatesale.Checked = True Then
+            If chkestimatesale.Checked = True AndAlso i >= whocount Then
                 cmd = New OleDbCommand("select sum(saleqty),sum(salefree) from salewholsaleestmatedetail where entryno=" & Val(DataGridView1.Rows(i).Cells(1).Value) & "", cnt)
                 reader = cmd.ExecuteReader
 
@@ -250,7 +251,7 @@ Partial Public Class billwiseduesshort
 
                         Me.DataGridView1.Rows(i).Cells(15).Value = 0
                     Else
-                        Me.DataGridView1.Rows(i).Cells(15).Value = reader(0) + reader(1)
+                        Me.DataGridView1.Rows(i).Cells(15).Value = reader(0) + IIf(IsDBNull(reader(1)), 0, reader(1))
 
 
                     End If
