@@ -71,11 +71,13 @@ Public Class billwiseoutstanding
             End Select
         Next
         DataGridView1.Rows.Clear()
+        If accparams.Count = 0 Then Exit Sub
         Dim acckp As String = ""
         ' Sale tables are read through this connection; accounts and incomeexp go through
         ' connection.cnt.
         Dim con11 As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" & accountwork.txtdataname.Text & ".mdb;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>")
         con11.Open()
+        Try
 
         connection.cmd = New OleDb.OleDbCommand("select acc.accname,acc.hqtname,acc.mob1 from accountnameentry acc where acc.accname in(" & accname & ")", connection.cnt)
         For Each accparam As String In accparams
@@ -91,19 +93,19 @@ Public Class billwiseoutstanding
                 ' 0.
                 Me.DataGridView1.Rows.Add(connection.reader(0), connection.reader(1), connection.reader(2), DateTimePicker1.Value.ToString("dd-MM-yyyy"), 0, 0, 0, 0, 0, 0, 0, connection.reader(0), connection.reader(1))
                 DataGridView1.Rows(DataGridView1.Rows.Count - 1).DefaultCellStyle.BackColor = Color.Yellow
+
+                ' Jet date literals inside # are read month first, so the SQL uses MM-dd-yyyy even though
+                ' the grid shows dd/MM/yyyy.
+                connection.cmd = New System.Data.OleDb.OleDbCommand("select sa.invdate,sa.invno,sa.netamt,0,sa.accountname from saleentrywho sa where sa.invdate between #" & Me.DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & Me.DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and sa.accountname= ? order by sa.invdate asc", con11)
+                connection.cmd.Parameters.AddWithValue("?", Convert.ToString(connection.reader(0)))
+                drs = connection.cmd.ExecuteReader()
+                While drs.Read() = True
+                    Me.DataGridView1.Rows.Add("", "", "", drs(0), "WHOSALE-SA", drs(1), drs(2), drs(3), 0, 0, 0, drs(4), connection.reader(1))
+                End While
+                drs.Close()
             End If
         End While
         connection.reader.Close()
-
-        ' Jet date literals inside # are read month first, so the SQL uses MM-dd-yyyy even though
-        ' the grid shows dd/MM/yyyy.
-        connection.cmd = New System.Data.OleDb.OleDbCommand("select sa.invdate,sa.invno,sa.netamt,0,sa.accountname from saleentrywho sa where sa.invdate between #" & Me.DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & Me.DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and sa.accountname= ? order by sa.invdate asc", con11)
-        connection.cmd.Parameters.AddWithValue("?", Convert.ToString(connection.reader(0)))
-        drs = connection.cmd.ExecuteReader()
-        While drs.Read() = True
-            Me.DataGridView1.Rows.Add("", "", "", drs(0), "WHOSALE-SA", drs(1), drs(2), drs(3), 0, 0, 0, drs(4), connection.reader(1))
-        End While
-        drs.Close()
 
 
         Dim tcount1 As Integer
@@ -171,6 +173,7 @@ Public Class billwiseoutstanding
             connection.cmd = New OleDb.OleDbCommand("select sum(incomeamt) from incomeexp where billadj=? and accountname=? and billadj>'0'", connection.cnt)
             connection.cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(tcount1).Cells(5).Value))
             connection.cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(tcount1).Cells(11).Value))
+            DataGridView1.Rows(tcount1).Cells(7).Value = 0
             drs = connection.cmd.ExecuteReader()
             While drs.Read = True
                 If (IsDBNull((drs(0)))) Then
@@ -180,7 +183,6 @@ Public Class billwiseoutstanding
                     DataGridView1.Rows(tcount1).Cells(7).Value = (drs(0)) + salewithrec
                 End If
             End While
-            DataGridView1.CurrentRow.Cells(7).Value = 0
             drs.Close()
             connection.cmd = New OleDb.OleDbCommand("select adj.dateentry,adj.incomeamt from incomeexp adj where adj.billadj=? and adj.accountname=? and adj.billadj>'0'", connection.cnt)
             connection.cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(tcount1).Cells(5).Value))
@@ -219,6 +221,9 @@ Public Class billwiseoutstanding
         ' Hiding the selection panel reveals the grid. The Re-Open link shows the panel again.
         GroupBox1.Hide()
         DataGridView1.Select()
+        Finally
+            con11.Close()
+        End Try
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
@@ -314,12 +319,15 @@ Public Class billwiseoutstanding
             oSheet.Cells(a, 8).value = DataGridView1.Rows(i).Cells(8).Value
             oSheet.Cells(a, 9).value = DataGridView1.Rows(i).Cells(9).Value
             oSheet.Cells(a, 10).value = DataGridView1.Rows(i).Cells(10).Value
+            totaltot = totaltot + CDec(Val(DataGridView1.Rows(i).Cells(6).Value))
+            totaltot1 = totaltot1 + CDec(Val(DataGridView1.Rows(i).Cells(7).Value))
             a = a + 1
         Next
         oSheet.Cells(3, 6).value = totaltot
         oSheet.Cells(3, 7).value = totaltot1
         ' With alerts off, SaveWorkspace and Quit run without prompting the user.
         oExcel.DisplayAlerts = False
+        oBook.Save()
         oExcel.SaveWorkspace()
 
         oExcel.Application.Quit()
@@ -377,8 +385,8 @@ Public Class billwiseoutstanding
 
         Try
             Me.CheckedListBox1NAME.Items.Clear()
-            ' This filters on city, while the combo items come from hqtname.
-            connection.cmd = New OleDb.OleDbCommand("select * from accountnameentry where city like ? ", connection.cnt)
+            ' This filters on hqtname, the column the combo items come from.
+            connection.cmd = New OleDb.OleDbCommand("select * from accountnameentry where hqtname like ? ", connection.cnt)
             connection.cmd.Parameters.AddWithValue("?", "%" & ComboBox1.Text & "%")
             connection.reader = connection.cmd.ExecuteReader()
             While connection.reader.Read = True
@@ -401,7 +409,7 @@ Public Class billwiseoutstanding
     Private Sub ComboBox1_TextChanged(sender As Object, e As EventArgs) Handles ComboBox1.TextChanged
         Try
             Me.CheckedListBox1NAME.Items.Clear()
-            connection.cmd = New OleDb.OleDbCommand("select * from accountnameentry where city like ? ", connection.cnt)
+            connection.cmd = New OleDb.OleDbCommand("select * from accountnameentry where hqtname like ? ", connection.cnt)
             connection.cmd.Parameters.AddWithValue("?", "%" & ComboBox1.Text & "%")
             connection.reader = connection.cmd.ExecuteReader()
             While connection.reader.Read = True
