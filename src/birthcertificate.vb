@@ -274,9 +274,9 @@ Public Class birthcertificate
                 birthcertificateprintview.Show()
                 cmbregno.Text = 0
                 txtthisis.Text = 0
-                cmbgender.Text = 0
-                txtplace.Text = 0
-                DateTimePicker2.Text = 0
+                cmbgender.SelectedIndex = -1
+                txtplace.Text = ""
+                DateTimePicker2.Value = DateTime.Now
                 txtweight.Text = 0
                 txtheight.Text = 0
                 txtcolour.Text = "-"
@@ -418,12 +418,21 @@ Public Class birthcertificate
                 ' An update is a delete followed by a fresh insert under the same entry number, so
                 ' every column is rewritten from the form. Every row sharing that entry number is
                 ' removed first.
-                cmd = CreateCommand("delete from birthcer where entryno=?", Val(cmbentryno.Text))
-                cmd.ExecuteNonQuery()
-                ' The values follow the column order of birthcer, the same as in the save handler.
-                ' The index-based load in cmbentryno_SelectedIndexChanged depends on that order.
-                cmd = CreateCommand("insert into birthcer values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", datetimepicker1entry.Value.ToString("dd-MMM-yyyy"), Val(cmbentryno.Text), cmbregno.Text, txtthisis.Text, cmbgender.Text, txtplace.Text, DateTimePicker1birthdate.Text, DateTimePicker2.Text, Val(txtweight.Text), Val(txtheight.Text), txtcolour.Text, txtbloodg.Text, txtmothern.Text, txtfathern.Text, txtcity.Text, ComboBox1.Text, cmbcountry.Text, cmbweightkggrm.Text, cmbheightcm.Text)
-                cmd.ExecuteNonQuery()
+                Dim tr As OleDbTransaction = cnt.BeginTransaction()
+                Try
+                    cmd = CreateCommand("delete from birthcer where entryno=?", Val(cmbentryno.Text))
+                    cmd.Transaction = tr
+                    cmd.ExecuteNonQuery()
+                    ' The values follow the column order of birthcer, the same as in the save handler.
+                    ' The index-based load in cmbentryno_SelectedIndexChanged depends on that order.
+                    cmd = CreateCommand("insert into birthcer values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", datetimepicker1entry.Value.ToString("dd-MMM-yyyy"), Val(cmbentryno.Text), cmbregno.Text, txtthisis.Text, cmbgender.Text, txtplace.Text, DateTimePicker1birthdate.Text, DateTimePicker2.Text, Val(txtweight.Text), Val(txtheight.Text), txtcolour.Text, txtbloodg.Text, txtmothern.Text, txtfathern.Text, txtcity.Text, ComboBox1.Text, cmbcountry.Text, cmbweightkggrm.Text, cmbheightcm.Text)
+                    cmd.Transaction = tr
+                    cmd.ExecuteNonQuery()
+                    tr.Commit()
+                Catch
+                    tr.Rollback()
+                    Throw
+                End Try
                 Call printon()
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -448,12 +457,15 @@ Public Class birthcertificate
         ' keep the values from the previous print.
         cmd = CreateCommand("select address1,address2,mob1 from registration where regid=?", Val(cmbregno.Text))
         reader = cmd.ExecuteReader
-        While reader.Read()
-            pateintadd1 = reader(0)
-            patientadd2 = reader(1)
-            patientmob1 = reader(2)
-        End While
-        reader.Close()
+        Try
+            While reader.Read()
+                pateintadd1 = reader(0).ToString()
+                patientadd2 = reader(1).ToString()
+                patientmob1 = reader(2).ToString()
+            End While
+        Finally
+            reader.Close()
+        End Try
         ' reporta is emptied on every print so that it only ever holds the certificate being
         ' printed.
         cmd = New OleDb.OleDbCommand("delete from reporta", cnt)
