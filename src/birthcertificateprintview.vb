@@ -2,6 +2,7 @@ Imports System.Data.OleDb
 
 Public Class birthcertificateprintview
 
+    Private shownReport As CrystalDecisions.CrystalReports.Engine.ReportDocument
 
     Private Sub ReportaBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
@@ -13,11 +14,11 @@ Public Class birthcertificateprintview
 
     Private Sub birthcertificateprintview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        Dim rp As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Try
 
             Dim cb As OleDbCommandBuilder
             Dim ad As OleDbDataAdapter
-            Dim rp As New CrystalDecisions.CrystalReports.Engine.ReportDocument
             Dim q As String
 
             q = "select * from reporta"
@@ -33,14 +34,23 @@ Public Class birthcertificateprintview
             rp.SetDatabaseLogon("admin", "<DB_PASSWORD>")
             rp.SetDataSource(Me.Tortanix1DataSet)
             Me.CrystalReportViewer1.ReportSource = rp
+            shownReport = rp
             Me.CrystalReportViewer1.Refresh()
 
 
         Catch ex As Exception
             ' Any failure only shows its message; the form still opens.
             MsgBox(ex.Message)
+            If rp IsNot shownReport Then rp.Dispose()
         End Try
 
+    End Sub
+
+    Private Sub birthcertificateprintview_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If shownReport IsNot Nothing Then
+            shownReport.Dispose()
+            shownReport = Nothing
+        End If
     End Sub
 
 End Class
