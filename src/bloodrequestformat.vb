@@ -104,6 +104,10 @@ Public Class bloodrequestformat
         ' Nothing is written unless the user answers Yes.
         If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Try
+                'entry
+                connection.cmd = New OleDbCommand("insert into bloodrequerestform values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", connection.cnt)
+                AddParameters(CDbl(txtentryno.Text), DATETIMEPIKER1testbooking.Text, txtmo.Text, txtbloodbank.Text, RichTextBox1.Text, cmbbloodbank.Text, txtaso.Text, txtrh.Text, CDbl(cmbregno.Text), txtpatientname.Text, txtwo.Text, txtat.Text, txtadd1.Text, txtpo.Text, txtps.Text, cmbdist.Text)
+                connection.cmd.ExecuteNonQuery()
                 'entry in rpt
                 connection.cmd = New OleDbCommand("delete from reporta", connection.cnt)
                 connection.cmd.ExecuteNonQuery()
@@ -114,14 +118,9 @@ Public Class bloodrequestformat
                 connection.cmd.ExecuteNonQuery()
                 'print
                 printshow.Label1printshow.Text = "bloodrequestformat"
-                ' The letter is shown before the request row is inserted. If the insert fails, the
-                ' letter is still open.
+                ' The letter is shown only after the request row has been inserted.
                 Me.AddOwnedForm(printshow)
                 printshow.Show()
-                'entry
-                connection.cmd = New OleDbCommand("insert into bloodrequerestform values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", connection.cnt)
-                AddParameters(CDbl(txtentryno.Text), DATETIMEPIKER1testbooking.Text, txtmo.Text, txtbloodbank.Text, RichTextBox1.Text, cmbbloodbank.Text, txtaso.Text, txtrh.Text, CDbl(cmbregno.Text), txtpatientname.Text, txtwo.Text, txtat.Text, txtadd1.Text, txtpo.Text, txtps.Text, cmbdist.Text)
-                connection.cmd.ExecuteNonQuery()
                 ' VB converts the text to a number before adding. For example, "8" + 1 gives 9.
                 txtentryno.Text = txtentryno.Text + 1
                 ' The entry date is not cleared, so it carries over to the next request.
@@ -178,7 +177,7 @@ Public Class bloodrequestformat
 
     ''' <summary>
     ''' An update is done as a delete followed by an insert under the same entry number. These steps
-    ''' are not in a transaction, so a failed insert leaves the entry deleted.
+    ''' run in one transaction, so a failed insert keeps the entry.
     ''' </summary>
     Private Sub BTNEDIT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNEDIT.Click
         If MsgBox("S U C C E S S - U P D A T E", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
@@ -194,15 +193,22 @@ Public Class bloodrequestformat
                 Me.AddOwnedForm(printshow)
                 printshow.Show()
                 'delete update
-                connection.cmd = New OleDbCommand("delete from bloodrequerestform where entryno=?", connection.cnt)
-                ' The entry number is read from the box, so editing that text before updating
-                ' targets a different row.
-                AddParameters(CDbl(txtentryno.Text))
-                connection.cmd.ExecuteNonQuery()
-                'inser new
-                connection.cmd = New OleDbCommand("insert into bloodrequerestform values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", connection.cnt)
-                AddParameters(CDbl(txtentryno.Text), DATETIMEPIKER1testbooking.Text, txtmo.Text, txtbloodbank.Text, RichTextBox1.Text, cmbbloodbank.Text, txtaso.Text, txtrh.Text, CDbl(cmbregno.Text), txtpatientname.Text, txtwo.Text, txtat.Text, txtadd1.Text, txtpo.Text, txtps.Text, cmbdist.Text)
-                connection.cmd.ExecuteNonQuery()
+                Dim tx As OleDbTransaction = connection.cnt.BeginTransaction()
+                Try
+                    connection.cmd = New OleDbCommand("delete from bloodrequerestform where entryno=?", connection.cnt, tx)
+                    ' The entry number is read from the box, so editing that text before updating
+                    ' targets a different row.
+                    AddParameters(CDbl(txtentryno.Text))
+                    connection.cmd.ExecuteNonQuery()
+                    'inser new
+                    connection.cmd = New OleDbCommand("insert into bloodrequerestform values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", connection.cnt, tx)
+                    AddParameters(CDbl(txtentryno.Text), DATETIMEPIKER1testbooking.Text, txtmo.Text, txtbloodbank.Text, RichTextBox1.Text, cmbbloodbank.Text, txtaso.Text, txtrh.Text, CDbl(cmbregno.Text), txtpatientname.Text, txtwo.Text, txtat.Text, txtadd1.Text, txtpo.Text, txtps.Text, cmbdist.Text)
+                    connection.cmd.ExecuteNonQuery()
+                    tx.Commit()
+                Catch
+                    tx.Rollback()
+                    Throw
+                End Try
                 'entry in crystal reports
                 connection.cmd = New OleDbCommand("delete from reporta", connection.cnt)
                 connection.cmd.ExecuteNonQuery()

@@ -99,6 +99,10 @@ Public Class HospitalJobTests
         f.txtbloodbank.Text = "RED CROSS"
         f.BTNEDIT.PerformClick()
         Assert.Equal("1 RAVI KUMAR RED CROSS B+", data.Sql("select group_concat(cast(entryno as int) || ' ' || patientname || ' ' || bloodbank || ' ' || bloodgroup, ', ') from bloodrequerestform"))
+        ' An update whose insert fails (registration box left empty) keeps the stored request.
+        f.cmbregno.Text = ""
+        f.BTNEDIT.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from bloodrequerestform where entryno=1 and patientname='RAVI KUMAR' and bloodbank='RED CROSS'"))
     End Sub
 
     ' Two patients registered from Registration > New, then Close lists the day's register.
