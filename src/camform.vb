@@ -32,6 +32,9 @@ Public Class camform
             If e.Button = Windows.Forms.MouseButtons.Left Then
                 cropX = e.X
                 cropY = e.Y
+                cropWidth = 0
+                cropHeight = 0
+                If cropPen IsNot Nothing Then cropPen.Dispose()
                 cropPen = New Pen(cropPenColor, cropPenSize)
                 cropPen.DashStyle = Drawing2D.DashStyle.DashDotDot
                 Me.Cursor = Cursors.Cross
@@ -54,7 +57,9 @@ Public Class camform
                 ' (140,130) gives 100x100.
                 cropWidth = e.X - cropX
                 cropHeight = e.Y - cropY
-                crobPictureBox.CreateGraphics.DrawRectangle(cropPen, cropX, cropY, cropWidth, cropHeight)
+                Using g As Graphics = crobPictureBox.CreateGraphics
+                    g.DrawRectangle(cropPen, cropX, cropY, cropWidth, cropHeight)
+                End Using
             End If
 
         Catch ex As Exception
@@ -77,13 +82,17 @@ Public Class camform
                 ' screen. For example, with a 640x480 frame, a drag from (50,50) to (150,150)
                 ' takes the 100x100 box pixels shown there.
                 Dim ori_Image As New Bitmap(Me.crobPictureBox.Image, crobPictureBox.Width, crobPictureBox.Height)
+                Dim oldCrop As Bitmap = cropBitmap
                 cropBitmap = New Bitmap(cropWidth, cropHeight)
                 Dim cropGraphic As Graphics = System.Drawing.Graphics.FromImage(cropBitmap)
                 cropGraphic.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic
                 cropGraphic.PixelOffsetMode = Drawing2D.PixelOffsetMode.HighQuality
                 cropGraphic.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
                 cropGraphic.DrawImage(ori_Image, 0, 0, cropRect, GraphicsUnit.Pixel)
+                cropGraphic.Dispose()
+                ori_Image.Dispose()
                 Me.pcbpreview.Image = cropBitmap
+                If oldCrop IsNot Nothing Then oldCrop.Dispose()
             Catch ex As Exception
                 'No image
             End Try
