@@ -116,7 +116,7 @@ Public Class collectionreport
                         Do While reader.Read = True
                             If DataGridView2res.Rows(i).Cells(0).Value = "CASH-IN-HAND" Then
                                 DataGridView2res.Rows(i).Cells(1).Value = reader(0)
-                                salerecamt = salerecamt + reader(0)
+                                salerecamt = If(IsDBNull(reader(0)), 0, reader(0))
 
                             End If
                         Loop
@@ -129,7 +129,7 @@ Public Class collectionreport
                         Do While reader.Read = True
                             If DataGridView2res.Rows(i).Cells(0).Value = "CASH-IN-HAND" Then
                                 DataGridView2res.Rows(i).Cells(1).Value = reader(0)
-                                receiptamt = reader(0)
+                                receiptamt = If(IsDBNull(reader(0)), 0, reader(0))
                             End If
                         Loop
                         reader.Close()
@@ -145,7 +145,7 @@ Public Class collectionreport
 
                             Else
                                 If DataGridView2res.Rows(i).Cells(0).Value = "CASH-IN-HAND" Then
-                                    DataGridView2res.Rows(i).Cells(1).Value = reader(0) + receiptamt + salerecamt
+                                    DataGridView2res.Rows(i).Cells(1).Value = reader(0) + receiptamt
 
                                 End If
                             End If
@@ -535,7 +535,7 @@ Public Class collectionreport
                         Do While reader.Read = True
                             If DataGridView1ho.Rows(i).Cells(0).Value = "CASH-IN-HAND" Then
                                 DataGridView1ho.Rows(i).Cells(1).Value = reader(0)
-                                expamt = reader(0)
+                                expamt = If(IsDBNull(reader(0)), 0, reader(0))
                             End If
                         Loop
                         reader.Close()
@@ -636,7 +636,7 @@ Public Class collectionreport
                                 DataGridView1ho.Rows(i).Cells(1).Value = reader(0)
                                 ' expamt now holds the cash sum instead of the list total. The
                                 ' total row was added above, so the list does not change.
-                                expamt = reader(0)
+                                expamt = If(IsDBNull(reader(0)), 0, reader(0))
                             End If
                         Loop
                         reader.Close()
@@ -646,7 +646,7 @@ Public Class collectionreport
                             If DataGridView1ho.Rows(i).Cells(0).Value = "CASH-IN-HAND" Then
                                 ' The cash row becomes the Cr cash sum plus the purchase payment
                                 ' sum. For example, 300 + 800 gives 1100.
-                                DataGridView1ho.Rows(i).Cells(1).Value = reader(0) + expamt
+                                DataGridView1ho.Rows(i).Cells(1).Value = If(IsDBNull(reader(0)), 0, reader(0)) + expamt
 
                             End If
                         Loop
