@@ -69,12 +69,14 @@ Public Class conformbooking
                 While reader.Read = True
 
                     MsgBox(" <- This Test Conform Entry No->" & reader(0) & "")
+                    reader.Close()
                     Exit Sub
                 End While
                 reader.Close()
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
 
 
             End Try
