@@ -38,6 +38,8 @@ Public Class creditnotewhosaleupdate
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
 
@@ -138,20 +140,6 @@ Public Class creditnotewhosaleupdate
             End While
             reader.Close()
 
-            cmd = New OleDb.OleDbCommand("select invdate,invno,netamt,accountname,entryno from creditnoteentry where invno=?", cnt)
-            cmd.Parameters.AddWithValue("@invno", TextBox1.Text)
-
-            reader = cmd.ExecuteReader
-
-            While reader.Read
-                With DataGridView1registrationrpt.Rows
-                    .Add(reader(0), reader(1), reader(2), reader(3), reader(4))
-                    txtnetamt.Text = Math.Round(Val(txtnetamt.Text) + reader(2), 2)
-                End With
-
-            End While
-            reader.Close()
-
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -211,6 +199,7 @@ Public Class creditnotewhosaleupdate
                 If DataGridView1registrationrpt.Rows(i).Cells(0).Selected Or DataGridView1registrationrpt.Rows(i).Cells(1).Selected Or DataGridView1registrationrpt.Rows(i).Cells(2).Selected Or DataGridView1registrationrpt.Rows(i).Cells(3).Selected Or DataGridView1registrationrpt.Rows(i).Cells(4).Selected Then
 
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.BackColor = Color.White
+                    DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
 
                 Else
 

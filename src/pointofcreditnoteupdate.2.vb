@@ -17,9 +17,10 @@ Partial Public Class pointofcreditnoteupdate
                 ' Only the first five cells are checked, so a row selected only in a later column
                 ' counts as unselected.
                 If DataGridView1registrationrpt.Rows(i).Cells(0).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(1).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(2).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(3).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(4).Selected = True Then
-                    ' Selected rows get a white background. The others only get black text, and
-                    ' their background is left as it was.
+                    ' Selected rows get a white background and black text. The others only get black
+                    ' text, and their background is left as it was.
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.BackColor = Color.White
+                    DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 Else
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 End If

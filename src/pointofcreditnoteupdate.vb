@@ -26,6 +26,7 @@ Partial Public Class pointofcreditnoteupdate
                 If DataGridView1registrationrpt.Rows(i).Cells(0).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(1).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(2).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(3).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(4).Selected = True Then
 
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.BackColor = Color.White
+                    DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 Else
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 End If
