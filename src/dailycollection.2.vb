@@ -233,8 +233,8 @@ Partial Public Class dailycollection
                     ' Unlike the all-test branch, entryno is shown without the "MONEY REC-"
                     ' prefix.
                     datagrideview1.Rows.Add(connection.reader(0), connection.reader(1), connection.reader(2), connection.reader(3), connection.reader(4), 0, "", 0, 0, 0, connection.reader(5))
-                    ' In this branch only receipttype amounts go into recsmt. Sample rows added
-                    ' below are shown but not summed.
+                    ' In this branch recsmt is summed as rows are read, here and in the sample
+                    ' rows loop below.
                     recsmt += connection.reader(4)
                 End While
                 connection.reader.Close()
@@ -245,6 +245,7 @@ Partial Public Class dailycollection
                 connection.reader = connection.cmd.ExecuteReader()
                 While (connection.reader.Read())
                     datagrideview1.Rows.Add(connection.reader(0) & " ", "SAMPLE_REC-" & connection.reader(1), connection.reader(2), connection.reader(3), connection.reader(4), 0, 0, 0, 0, connection.reader(1), 0)
+                    recsmt += connection.reader(4)
                 End While
                 connection.reader.Close()
 

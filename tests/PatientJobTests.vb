@@ -198,4 +198,19 @@ Public Class PatientJobTests
         Assert.Equal(5, f.datagrideview1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
         Assert.Empty(data.Messages)
     End Sub
+
+    ' One test's collection for the day: a money receipt and a lab bill line for HAEMOGLOBIN both
+    ' count in its Total Amount row.
+    <Fact>
+    Public Sub SingleTestCollectionTotalsReceiptsAndLabBills()
+        Dim today = "'" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"
+        data.Sql("insert into receipttype (servicename, amount, entryno, regno, receiptdate, patientname) values ('HAEMOGLOBIN', 100, 1, 1, " & today & ", 'RAVI KUMAR')")
+        data.Sql("insert into sampledetails (testcode, testname, testcharge, receivetestamt, idno, entrydate, patientname, regno) values ('1', 'HAEMOGLOBIN', 150, 150, 1, " & today & ", 'SITA DEVI', '2')")
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.homepage.Linkdailyreg, {New LinkLabelLinkClickedEventArgs(fs.homepage.Linkdailyreg.Links(0))})
+        Dim f = fs.dailycollection
+        f.RadioButton2.Checked = True
+        f.cmbtestname.Text = "HAEMOGLOBIN"
+        f.Button5.PerformClick()
+        Assert.Equal("250", CStr(f.datagrideview1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(3).Value) = "Total Amount :").Cells(4).Value))
+    End Sub
 End Class
