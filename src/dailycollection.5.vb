@@ -72,7 +72,7 @@ Partial Public Class dailycollection
             While (reader.Read())
                 datagrideview1.Rows.Add(reader(0) & " ", "Reg No.-" & reader(1), "DISCHARGE_RECEIPT", reader(2), reader(3), 0, 0, 0, 0, 0, reader(1), reader(4), reader(5), reader(6))
 
-                discamt = discamt + Val(reader(2))
+                discamt = discamt + Val(reader(3))
             End While
             reader.Close()
             cmd = New OleDbCommand("select op.opddate,op.entryno,op.totalpay from opdbillshort op,opddetail d where op.entryno=d.opdno and d.doctorname=? and op.opddate between #" & datetimepicker1start.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1end.Value.ToString("MM-dd-yyyy") & "# and op.totalpay>0", cnt)
@@ -168,7 +168,7 @@ Partial Public Class dailycollection
             ' The total row is added after parsing and sorting. Its empty cell 0 would make
             ' Date.Parse throw, and adding it earlier would let the sort move it out of last
             ' place. Voucher totals go in column 5, the column voucher rows use for their amount.
-            datagrideview1.Rows.Add("", "", "", "Total Amount :", dischargeamt + regamt + opdamt, totalvamt)
+            datagrideview1.Rows.Add("", "", "", "Total Amount :", discamt + regamt + advamt + opdbillamt + opdgrpbillamt, totalvamt)
             DataGridView1samplegroupreport.Rows.Clear()
             ' One row per test group with any sample detail in the range, with 0 as a placeholder
             ' until the sums below fill it in.
@@ -221,7 +221,7 @@ Partial Public Class dailycollection
                     End If
                 End While
                 reader.Close()
-                cmd = New OleDbCommand("select count(acc.testgroup) from sampledetails se,testname acc where se.testname=acc.testname and se.testname=? and se.entrydate between #" & datetimepicker1start.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1end.Value.ToString("MM-dd-yyyy") & "#", cnt)
+                cmd = New OleDbCommand("select count(acc.testgroup) from sampledetails se,testname acc where se.testname=acc.testname and acc.testgroup=? and se.entrydate between #" & datetimepicker1start.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1end.Value.ToString("MM-dd-yyyy") & "#", cnt)
                 cmd.Parameters.AddWithValue("@testgroup", DataGridView1samplegroupreport.Rows(I2).Cells(0).Value)
                 reader = cmd.ExecuteReader
                 While (reader.Read())
@@ -270,6 +270,9 @@ Partial Public Class dailycollection
             txtcashtotal.Text = Val(txtregcash.Text) + Val(txtsamplecash.Text) + Val(txtadvreccash.Text) + Val(txtopdbillcash.Text) + Val(txtdischargecash.Text)
             txtonlinetotal.Text = Val(txtopdregonline.Text) + Val(txtonlinerecsample.Text) + Val(txtadvreconline.Text) + Val(txtopdbillonline.Text) + Val(txtdischargeonline.Text)
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                reader.Close()
+            End If
             MsgBox(ex.Message)
         End Try
     End Sub

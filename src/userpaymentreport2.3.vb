@@ -200,7 +200,7 @@ Partial Public Class userpaymentreport2
                     End If
                 Loop
                 reader.Close()
-                cmd = New OleDbCommand("select count(acc.testgroup) from sampledetails se,testname acc where se.testname=acc.testname and se.testname=? and se.entrydate between #" + Me.datetimepicker1estbooking.Value.ToString("MM-dd-yyyy") + "# and #" + Me.DateTimePicker1.Value.ToString("MM-dd-yyyy") + "#", cnt)
+                cmd = New OleDbCommand("select count(acc.testgroup) from sampledetails se,testname acc where se.testname=acc.testname and acc.testgroup=? and se.entrydate between #" + Me.datetimepicker1estbooking.Value.ToString("MM-dd-yyyy") + "# and #" + Me.DateTimePicker1.Value.ToString("MM-dd-yyyy") + "#", cnt)
                 cmd.Parameters.AddWithValue("?", DataGridView1sample.Rows(i).Cells(0).Value & "")
                 reader = cmd.ExecuteReader
                 Do While reader.Read

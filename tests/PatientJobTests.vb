@@ -199,6 +199,21 @@ Public Class PatientJobTests
         Assert.Empty(data.Messages)
     End Sub
 
+    ' One consultant's collection for the day: a registration fee, an IPD receipt and a discharge
+    ' bill of DR SHARMA all count in its Total Amount row.
+    <Fact>
+    Public Sub ConsultantCollectionTotalsRegistrationIpdAndDischarge()
+        Dim today = "'" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"
+        data.Sql("insert into registration (regdate, regid, namepatient, paidfee, consltant) values (" & today & ", 1, 'RAVI KUMAR', 300, 'DR SHARMA')")
+        data.Sql("insert into ipdservice (servicedate, regnoipd, patientname, receiveamt, doctocrname) values (" & today & ", 1, 'RAVI KUMAR', 200, 'DR SHARMA')")
+        data.Sql("insert into dischargebill (dischargedate, regnoipd, patientname, cashamt, cardamt, doctocrname, sponsarname) values (" & today & ", 1, 'RAVI KUMAR', 400, 100, 'DR SHARMA', 'GENERAL')")
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.homepage.Linkdailyreg, {New LinkLabelLinkClickedEventArgs(fs.homepage.Linkdailyreg.Links(0))})
+        Dim f = fs.dailycollection
+        f.cmbdoctorconstlat.Text = "DR SHARMA"
+        f.Button9.PerformClick()
+        Assert.Equal("1000", CStr(f.datagrideview1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(3).Value) = "Total Amount :").Cells(4).Value))
+    End Sub
+
     ' One test's collection for the day: a money receipt and a lab bill line for HAEMOGLOBIN both
     ' count in its Total Amount row.
     <Fact>
