@@ -95,9 +95,9 @@ Partial Public Class dailycollection
                 disventricard = 0
             Else
                 disventricard = disventricard + Val(reader(2))
-                ' Each row overwrites this box, so it holds the figure for the last row read, set
-                ' against whatever the two discharge boxes show at that moment.
-                txtdischargeamtdiff.Text = Val(reader(2)) - Val(Val(txtdischargeonline.Text) + Val(txtdischargecash.Text))
+                ' Each row overwrites this box, so it ends with the running bill total after the last
+                ' row, set against whatever the two discharge boxes show at that moment.
+                txtdischargeamtdiff.Text = disventricard - Val(Val(txtdischargeonline.Text) + Val(txtdischargecash.Text))
             End If
         Loop
         reader.Close()
@@ -202,7 +202,7 @@ Partial Public Class dailycollection
                 disventricard = 0
             Else
                 disventricard = disventricard + Val(reader(2))
-                txtdischargeamtdiff.Text = Val(reader(2)) - Val(Val(txtdischargeonline.Text) + Val(txtdischargecash.Text))
+                txtdischargeamtdiff.Text = disventricard - Val(Val(txtdischargeonline.Text) + Val(txtdischargecash.Text))
             End If
         Loop
         reader.Close()
