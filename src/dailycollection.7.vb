@@ -111,7 +111,7 @@ Partial Public Class dailycollection
                 ' cash.
                 txtdischargecash.Text += Val(reader(7))
                 txtdischargeonline.Text += Val(reader(8))
-                txtdischargeamtdiff.Text = Val(txtdischargeamt.Text) - Val(Val(txtdischargeonline.Text) + Val(txtdischargecash.Text))
+                txtdischargeamtdiff.Text = dischargeamt - Val(Val(txtdischargeonline.Text) + Val(txtdischargecash.Text))
             End While
             ' The reader must be closed before the lookups below reuse the same connection.
             reader.Close()
