@@ -182,6 +182,7 @@ C:      For b = 0 To DataGridView1testname.Rows.Count - 1
                     ' When a stored date for today matches the start picker text, the current
                     ' highest refno is reused and Load ends without inserting a new reference row.
                     If datetimepicker1start.Text = reader(0) Then
+                        reader.Close()
                         cmd = New OleDb.OleDbCommand("select max(refno) from reportrefrenceno", cnt)
                         reader = cmd.ExecuteReader
                         While reader.Read = True
@@ -194,9 +195,6 @@ C:      For b = 0 To DataGridView1testname.Rows.Count - 1
                         reader.Close()
                         Exit Sub
                     End If
-                    cmd = New OleDb.OleDbCommand("insert into reportrefrenceno values(" & max & ",'" & datetimepicker1start.Text & "')", cnt)
-                    cmd.ExecuteNonQuery()
-                    txtrefnodaily.Text = max
                 End While
                 reader.Close()
                 ' Reached only when no row matched the start date text. The next reference number
