@@ -191,13 +191,16 @@ Public Class dailyopeningcashentry
             Next
 
             ' The file always has the same name on the current user's desktop.
+            xlApp.DisplayAlerts = False
             xlWorkBook.SaveAs(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\DAILY_OPENING_CASH.xlsx")
             MessageBox.Show("Export Successfull-> DAILY OPENING CASH REPORT ")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
             ' Quit runs in Finally so Excel is closed even when the export fails.
+            xlWorkBook.Close(False)
             xlApp.Quit()
+            xlWorkSheet = Nothing
             xlWorkBook = Nothing
             xlApp = Nothing
         End Try
