@@ -207,12 +207,10 @@ Public Class daysetup
     Private Sub Button3_Click(sender As Object, e As System.EventArgs) Handles Button3.Click
         If MsgBox("S U C C E S S - U P D A T E", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Try
-                ' An update is a delete followed by a fresh insert. The delete matches both the
-                ' current name and type, so a type changed on screen finds no old row and the
-                ' insert adds a second one.
-                cmd = New OleDb.OleDbCommand("delete from dayssetup where accname=? and acctype=?", cnt)
+                ' An update is a delete followed by a fresh insert. The delete matches the
+                ' current name only, so a type changed on screen still replaces the old row.
+                cmd = New OleDb.OleDbCommand("delete from dayssetup where accname=?", cnt)
                 cmd.Parameters.AddWithValue("@accname", cmbaccountname.Text)
-                cmd.Parameters.AddWithValue("@acctype", cmbtype.Text)
                 cmd.ExecuteNonQuery()
                 cmd = New OleDb.OleDbCommand("insert into dayssetup values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
                 AddEntryParameters()
