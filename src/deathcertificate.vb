@@ -110,7 +110,7 @@ Public Class deathcertificate
             txtagedays.Text = ds.Tables(0).Rows(0).Item(10)
             txtagedays.Text = ds.Tables(0).Rows(0).Item(10)
 
-            txtpatientadd1.Text = txtpatientadd1.Text + ", " & ds.Tables(0).Rows(0).Item(11)
+            txtpatientadd1.Text = ds.Tables(0).Rows(0).Item(1) & " ," & ds.Tables(0).Rows(0).Item(11)
             cmd = New OleDbCommand("select dateadmitt,nameofroom,roomcharge,entrytime from roombooking where regnumber=?", cnt)
             cmd.Parameters.AddWithValue("?", cmbregno.Text)
             reader = cmd.ExecuteReader
@@ -379,7 +379,7 @@ Public Class deathcertificate
             Button4.Hide()
             cmd = New OleDbCommand("select * from deathcer where entryno=?", cnt)
             cmd.Parameters.AddWithValue("?", cmbentryno.Text)
-            reader = cmd.ExecuteReader
+            Dim reader As OleDbDataReader = cmd.ExecuteReader
             While reader.Read
                 datetimepicker1entry.Text = reader.Item(0)
                 cmbentryno.Text = reader.Item(1)
@@ -422,14 +422,21 @@ Public Class deathcertificate
             Try
 
                 ' An update deletes the row and inserts it again under the same entry number. If
-                ' the insert throws, the catch only shows the message, and the old row has already
-                ' been deleted.
-                cmd = New OleDbCommand("delete from deathcer where entryno=?", cnt)
-                cmd.Parameters.AddWithValue("?", cmbentryno.Text)
-                cmd.ExecuteNonQuery()
-                cmd = New OleDbCommand("insert into deathcer values(?,?,?,?,?,?,?,?,?," & "?,?,?,?,?,?,?,?,?," & "?,?,?,?,?,?,?,?,?)", cnt)
-                AddParameters(cmd, datetimepicker1entry.Value.ToString("dd-MMM-yyyy"), cmbentryno.Text, cmbregno.Text, txtthisis.Text, cmbgender.Text, DateTimePicker1deathdate.Text, txtplace.Text, txtfather.Text, txtmother.Text, txtdeasease.Text, txtcouseofdeath.Text, txtnameofapplicant.Text, txtaddressofapp.Text, txtmob.Text, txtregno.Text, DateTimePicker1.Text, txtdist.Text, cmbstatename.Text, cmbcountry.Text, DateTimePicker2.Text, txthusbandname.Text, cmbpatienttype.Text, txtaadharno.Text, txtidnoother.Text, cmbotheridtype.Text, txtremarks.Text, RichTextBox2dia.Text)
-                cmd.ExecuteNonQuery()
+                ' either step throws, both are rolled back and the old row stays, then the catch
+                ' shows the message.
+                Dim tr As OleDbTransaction = cnt.BeginTransaction()
+                Try
+                    cmd = New OleDbCommand("delete from deathcer where entryno=?", cnt, tr)
+                    cmd.Parameters.AddWithValue("?", cmbentryno.Text)
+                    cmd.ExecuteNonQuery()
+                    cmd = New OleDbCommand("insert into deathcer values(?,?,?,?,?,?,?,?,?," & "?,?,?,?,?,?,?,?,?," & "?,?,?,?,?,?,?,?,?)", cnt, tr)
+                    AddParameters(cmd, datetimepicker1entry.Value.ToString("dd-MMM-yyyy"), cmbentryno.Text, cmbregno.Text, txtthisis.Text, cmbgender.Text, DateTimePicker1deathdate.Text, txtplace.Text, txtfather.Text, txtmother.Text, txtdeasease.Text, txtcouseofdeath.Text, txtnameofapplicant.Text, txtaddressofapp.Text, txtmob.Text, txtregno.Text, DateTimePicker1.Text, txtdist.Text, cmbstatename.Text, cmbcountry.Text, DateTimePicker2.Text, txthusbandname.Text, cmbpatienttype.Text, txtaadharno.Text, txtidnoother.Text, cmbotheridtype.Text, txtremarks.Text, RichTextBox2dia.Text)
+                    cmd.ExecuteNonQuery()
+                    tr.Commit()
+                Catch
+                    tr.Rollback()
+                    Throw
+                End Try
                 cmd = New OleDbCommand("delete from reporta", cnt)
                 cmd.ExecuteNonQuery()
                 cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35) values(?,?,?,?,?,?,?,?,?,?," & "?,?,?,?,?,?,?,?,?,?," & "?,?,?,?,?,?,?,?,?,?," & "?,?,?,?)", cnt)
