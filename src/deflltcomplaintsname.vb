@@ -30,8 +30,8 @@ Public Class deflltcomplaintsname
         ' load time, not at save time.
         DataGridView1diagnosis.Rows.Clear()
         ' New ids continue after the highest diagnosticid already stored; with an empty table MAX
-        ' returns NULL, so numbering starts at 1. With a stored maximum of 40, the 29 rows below
-        ' get ids 41 to 69.
+        ' returns NULL, so numbering starts at 1. With a stored maximum of 40, the 28 rows below
+        ' get ids from 41 up to 69.
         cmd = New OleDb.OleDbCommand("select max(diagnosticid) from diagnosticname", cnt)
 
         reader = cmd.ExecuteReader
@@ -65,8 +65,7 @@ Public Class deflltcomplaintsname
         DataGridView1diagnosis.Rows.Add(sno + 18, "PAIN OF BACK", 1, 0, 0, 0, "COMPLAINTS", "पीठ का दर्द ", "No")
         DataGridView1diagnosis.Rows.Add(sno + 19, "PAIN OF PALATE", 1, 0, 0, 0, "COMPLAINTS", "तालु का दर्द ", "No")
         DataGridView1diagnosis.Rows.Add(sno + 20, "PAIN OF TOOTH", 1, 0, 0, 0, "COMPLAINTS", "दांत का दर्द", "No")
-        DataGridView1diagnosis.Rows.Add(sno + 21, "PAIN OF BRAIN", 1, 0, 0, 0, "COMPLAINTS", "मुंह का दर्द", "No")
-        DataGridView1diagnosis.Rows.Add(sno + 22, "PAIN OF FINGER", 1, 0, 0, 0, "COMPLAINTS", "दिमाग(मस्तिष्क)का दर्द", "No")
+        DataGridView1diagnosis.Rows.Add(sno + 21, "PAIN OF BRAIN", 1, 0, 0, 0, "COMPLAINTS", "दिमाग(मस्तिष्क)का दर्द", "No")
 
 
 
@@ -120,7 +119,6 @@ Public Class deflltcomplaintsname
         DataGridView2use.Rows.Add("खाने से पहले")
         DataGridView2use.Rows.Add("सुबह खाली पेट")
         DataGridView2use.Rows.Add("सुबह नास्ते के बाद")
-        DataGridView2use.Rows.Add("खाने के बाद")
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
