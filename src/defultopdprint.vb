@@ -10,6 +10,15 @@ Public Class defultopdprint
         If e.KeyCode = Keys.Escape Then Me.Close()
     End Sub
 
+    Private Sub defultopdprint_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        rpt.Close()
+    End Sub
+
+    Private Sub defultopdprint_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        rpt.Dispose()
+    End Sub
+
 
     Private Sub defultprintnew_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
