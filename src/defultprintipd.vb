@@ -250,4 +250,10 @@ Public Class defultprintipd
         End If
 
     End Sub
+
+    Private Sub defultprintipd_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        rpt.Close()
+        rpt.Dispose()
+    End Sub
 End Class
