@@ -6,18 +6,20 @@ Public Class deflltcomplaintsname
         If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Try
                 ' AllowUserToAddRows is off for this grid, so Rows.Count counts only real rows and
-                ' no blank row is inserted.
-                For i As Integer = 0 To DataGridView1diagnosis.Rows.Count - 1
+                ' no blank row is inserted. Each saved row leaves the grid, so the first row left is
+                ' the next one, and saving again sends only rows not yet stored.
+                Do While DataGridView1diagnosis.Rows.Count > 0
                     ' OleDb binds "?" by position, so the grid's nine columns must stay in the
                     ' same order as the columns of diagnosticname.
                     cmd = New OleDbCommand("insert into diagnosticname values(?,?,?,?,?,?,?,?,? )", cnt)
                     For c As Integer = 0 To 8
-                        cmd.Parameters.AddWithValue("?", DataGridView1diagnosis.Rows(i).Cells(c).Value)
+                        cmd.Parameters.AddWithValue("?", DataGridView1diagnosis.Rows(0).Cells(c).Value)
                     Next
                     ' Each row is inserted on its own, so rows saved before a failing one stay
                     ' stored when the loop stops.
                     cmd.ExecuteNonQuery()
-                Next
+                    DataGridView1diagnosis.Rows.RemoveAt(0)
+                Loop
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

@@ -50,17 +50,20 @@ Public Class diagnosisnamedefult
         If MsgBox("S U C C E S S - E N T R Y", vbYesNo + vbInformation) = vbYes Then
             Try
                 ' The grid does not allow user-added rows, so every row is one listed item.
-                For i As Integer = 0 To DataGridView1diagnosis.Rows.Count - 1
+                ' Each saved row leaves the grid, so the first row left is always the next one,
+                ' the rows go in the listed order, and saving again sends only rows not yet stored.
+                Do While DataGridView1diagnosis.Rows.Count > 0
                     ' OleDb binds "?" parameters by position, so the nine grid cells must stay in
                     ' the same order as the table's columns.
                     cmd = New OleDbCommand("insert into diagnosticname values(?,?,?,?,?,?,?,?,? )", cnt)
                     For j As Integer = 0 To 8
                         ' An empty cell is sent as DBNull, because a Nothing value would not give
                         ' a usable parameter.
-                        cmd.Parameters.AddWithValue("?", If(DataGridView1diagnosis.Rows(i).Cells(j).Value, DBNull.Value))
+                        cmd.Parameters.AddWithValue("?", If(DataGridView1diagnosis.Rows(0).Cells(j).Value, DBNull.Value))
                     Next
                     cmd.ExecuteNonQuery()
-                Next
+                    DataGridView1diagnosis.Rows.RemoveAt(0)
+                Loop
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
