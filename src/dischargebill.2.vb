@@ -65,8 +65,8 @@ Partial Public Class dischargebill
     Sub discharge()
 
 
-        ' If any statement in this block fails, only the message is shown. The report, bill view
-        ' and log steps after End Try still run.
+        ' If any statement in this block fails, the message is shown and the report, bill view
+        ' and log steps after End Try are skipped.
         Try
 
             Dim c, cc As Integer
@@ -137,6 +137,7 @@ Partial Public Class dischargebill
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         ' reporta holds only the bill being printed, so all earlier rows are cleared.
@@ -281,7 +282,7 @@ Partial Public Class dischargebill
         cmd.Parameters.AddWithValue("?", txtbillno.Text)
         reader = cmd.ExecuteReader
         Do While reader.Read
-            If reader(0) <> txtbillno.Text Then
+            If reader(0) = txtbillno.Text Then
                 txtbillno.Text = Val(txtbillno.Text) + 1
             End If
 

@@ -124,9 +124,10 @@ Partial Public Class dischargebill
             cmd.Parameters.AddWithValue("@regnoipd", txtregno.Text)
             cmd.ExecuteNonQuery()
         Catch ex As Exception
-            ' After the message, execution carries on below, so the report and print view are
-            ' built even when the save failed.
+            ' After the message the update stops, so no report, print view or log row is made
+            ' for a save that failed.
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' reporta is a scratch table for the print view. It is emptied on every print and gets one
         ' row per bill line.
