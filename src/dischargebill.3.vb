@@ -32,7 +32,7 @@ Partial Public Class dischargebill
         cal = (Val(txtcashamt.Text) + Val(txtcardamt.Text)) + Val(txtadjamt.Text)
         ' Example: previous 200, cash 500, card 300, adjustment 0 and interest blank give a total
         ' received of 1000.
-        txttotalrec.Text = Val(txtpreviesreceive.Text) + Val(cal) + Val(txtintamt.Text) + Val(txtintamt.Text)
+        txttotalrec.Text = Val(txtpreviesreceive.Text) + Val(cal) + Val(txtintamt.Text)
         ' This reads the total back from txttotalrec, so it must run after the total is written.
         ' With a bill of 1500 and 1000 received, the dues are 500.
         txtdues.Text = Val(TextBox3.Text) - Val(txttotalrec.Text)

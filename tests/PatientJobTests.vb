@@ -132,8 +132,15 @@ Public Class PatientJobTests
             Key(f.cmbregno, Keys.Enter)
             f.cmbpatientstatus.Text = "RECOVERED"
             f.Button3.PerformClick()
+            f.txtintamt.Text = "50"
             f.txtcashamt.Text = "100"
             f.Button7.PerformClick()
+            If p = "1" Then
+                ' RAVI KUMAR's printed bill: 100 received before, 100 cash and 50 interest, each
+                ' counted once against his 900.
+                Assert.Equal("250", data.Sql("select distinct r32 from reporta"))
+                Assert.Equal("650", data.Sql("select distinct r33 from reporta"))
+            End If
         Next
         Assert.Equal(2L, data.Sql("select count(*) from dischargebill where regnoipd=1"))
         Assert.Equal(900.0, data.Sql("select sum(amount) from dischargebill where regnoipd=1"))
