@@ -178,9 +178,9 @@ Partial Public Class dischargebill
                 ' Values go in by table column order: the two literals, then eight parameters. The
                 ' registration number fills two of those columns.
                 cmd = New OleDbCommand("insert into userwork values('DISCHARGE','DELETE',?,?,?,?,?,?,?,? )", cnt)
-                cmd.Parameters.AddWithValue("@regno", cmbregno.Text)
+                cmd.Parameters.AddWithValue("@regno", cmbrednoedit.Text)
                 cmd.Parameters.AddWithValue("@workdate", DateTimePicker1dischargedate.Text)
-                cmd.Parameters.AddWithValue("@regno2", cmbregno.Text)
+                cmd.Parameters.AddWithValue("@regno2", cmbrednoedit.Text)
                 cmd.Parameters.AddWithValue("@name", txtname.Text)
                 cmd.Parameters.AddWithValue("@amount", txtamounttotal.Text)
                 ' The user name and time are read from labels on the homepage form, so that form
