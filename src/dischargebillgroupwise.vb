@@ -88,19 +88,22 @@ Partial Public Class dischargebillgroupwise
         cmd = New OleDbCommand("select namepatient,age,sex,address1,regid,nameofgroup,paidfee,consltant,nameofgroup,manualregno from registration where regid=?", cnt)
         cmd.Parameters.AddWithValue("?", cmbrednoedit.Text)
         reader = cmd.ExecuteReader
-        While reader.Read
-            txtname.Text = reader.Item(0)
-            txtage.Text = reader.Item(1)
-            txtgender.Text = reader.Item(2)
-            txtaddress.Text = reader.Item(3)
-            txtregno.Text = reader.Item(4)
-            txtparentname.Text = reader.Item(5)
-            txtpayment.Text = reader.Item(6)
-            txtdoctorconsult.Text = reader.Item(7)
-            txtreletivename.Text = reader.Item(8)
-            txtmanualregno.Text = reader.Item(9)
-        End While
-        reader.Close()
+        Try
+            While reader.Read
+                txtname.Text = reader.Item(0)
+                txtage.Text = reader.Item(1)
+                txtgender.Text = reader.Item(2)
+                txtaddress.Text = reader.Item(3)
+                txtregno.Text = reader.Item(4)
+                txtparentname.Text = reader.Item(5)
+                txtpayment.Text = reader.Item(6)
+                txtdoctorconsult.Text = reader.Item(7)
+                txtreletivename.Text = reader.Item(8)
+                txtmanualregno.Text = reader.Item(9)
+            End While
+        Finally
+            reader.Close()
+        End Try
         ' The grids are cleared before reloading so lines from the previously picked registration
         ' do not remain.
         DataGridView1roombed.Rows.Clear()
