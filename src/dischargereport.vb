@@ -601,12 +601,13 @@ Public Class dischargereport
                 End While
                 reader.Close()
 
+                If IsDBNull(DataGridView1.Rows(c).Cells(10).Value) = True Then DataGridView1.Rows(c).Cells(10).Value = 0
                 txtamounttotal.Text = Val(txtamounttotal.Text) + Val(DataGridView1.Rows(c).Cells(10).Value)
 
                 ' Cell 0 starts as "" in this search, so a regnoipd with no discharge date fails
                 ' to convert and ends the fill through the Catch.
-                Dim startDate As DateTime = Convert.ToDateTime(DataGridView1.Rows(c).Cells(0).Value)
-                Dim endDate As DateTime = Convert.ToDateTime(DataGridView1.Rows(c).Cells(1).Value)
+                Dim startDate As DateTime = Convert.ToDateTime(DataGridView1.Rows(c).Cells(1).Value)
+                Dim endDate As DateTime = Convert.ToDateTime(DataGridView1.Rows(c).Cells(0).Value)
                 Dim startTime As TimeSpan = endDate.Subtract(startDate)
                 DataGridView1.Rows(c).Cells(2).Value = Convert.ToInt32(startTime.Days)
             Next
@@ -653,7 +654,7 @@ Public Class dischargereport
                     DataGridView1.Rows(c).Cells(1).Value = reader(3)
                 End While
                 reader.Close()
-                cmd = keyedcommand("select  r.mob1,r.address1,r.consltant from registration r where r.regbillno=?", DataGridView1.Rows(c).Cells(12).Value)
+                cmd = keyedcommand("select  r.mob1,r.address1,r.consltant from registration r where r.regid=?", DataGridView1.Rows(c).Cells(4).Value)
                 reader = cmd.ExecuteReader
                 While reader.Read = True
                     DataGridView1.Rows(c).Cells(8).Value = reader(0)
@@ -693,8 +694,8 @@ Public Class dischargereport
 
                 txtamounttotal.Text = Val(txtamounttotal.Text) + Val(DataGridView1.Rows(c).Cells(10).Value)
 
-                Dim startDate As DateTime = Convert.ToDateTime(DataGridView1.Rows(c).Cells(0).Value)
-                Dim endDate As DateTime = Convert.ToDateTime(DataGridView1.Rows(c).Cells(1).Value)
+                Dim startDate As DateTime = Convert.ToDateTime(DataGridView1.Rows(c).Cells(1).Value)
+                Dim endDate As DateTime = Convert.ToDateTime(DataGridView1.Rows(c).Cells(0).Value)
                 Dim startTime As TimeSpan = endDate.Subtract(startDate)
                 DataGridView1.Rows(c).Cells(2).Value = Convert.ToInt32(startTime.Days)
 
