@@ -51,6 +51,7 @@ Partial Public Class dischargesummary
         While reader.Read
             MsgBox("Please Close Box Becouse Entry No Dublicate")
             txtname.Select()
+            reader.Close()
             Exit Sub
         End While : reader.Close()
 
@@ -172,16 +173,20 @@ Partial Public Class dischargesummary
 
         ' Answering No leaves the stored summary and medicines untouched.
         If MsgBox("S U C C E S S - E N T R Y ", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Dim tran As OleDbTransaction = Nothing
 
             Try
                 ' Medicine rows are replaced, not merged. Every row for this discharge number is
                 ' deleted, then the whole grid is inserted again below, so the grid must hold the
                 ' complete list. The delete filters on the label's text, while reinserted rows
                 ' take the combo's entry number.
+                tran = cnt.BeginTransaction()
                 cmd = New OleDbCommand("delete from dischargemedicine where dischargeno=?", cnt)
+                cmd.Transaction = tran
                 cmd.Parameters.AddWithValue("@dischargeno", txtentryno.Text)
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
+                If tran IsNot Nothing Then tran.Rollback()
                 MsgBox("<-- Please Check Discharge Summary [ Entry no,Discgarge No ] -->")
                 Exit Sub
             End Try
@@ -191,6 +196,7 @@ Partial Public Class dischargesummary
                 ' last for the WHERE clause. If no row has this entry number, zero rows change, no
                 ' error is raised, and the update is still logged.
                 cmd = New OleDbCommand("update dischargesummary set regno=?,admittdate=?,operationdate=?,dischargedate=?,casetype=?,treatmentgiven=?,conditiondisch=?,furtheradvice=?,operationtype=?,admitttime=?,dischtime=?,drconsultant=?,Diagnosis=?,patienthistory=?,patientce=?,patientremarks=?,patientsurgery=?,patientanesthesia=?,patienthospitalcourse=? where entryno=?", cnt)
+                cmd.Transaction = tran
                 cmd.Parameters.AddWithValue("@regno", txtregno.Text)
                 ' This date is sent as text in dd-MMM-yyyy form. The insert instead passes the
                 ' picker's Text, which follows the control's display format.
@@ -215,6 +221,7 @@ Partial Public Class dischargesummary
                 cmd.Parameters.AddWithValue("@entryno", cmbentryno.Text)
                 cmd.ExecuteNonQuery() 'UPDATE-ing record'
                 cmd = New OleDbCommand("insert into userwork values('DISCHARGE SUMMARY','UPDATE',?,?,?,?,'0',?,?,? )", cnt)
+                cmd.Transaction = tran
                 cmd.Parameters.AddWithValue("@entryno", cmbentryno.Text)
                 cmd.Parameters.AddWithValue("@workdate", homepage.DATETIMEPIKER1today.Text)
                 cmd.Parameters.AddWithValue("@regno", txtregno.Text)
@@ -228,12 +235,13 @@ Partial Public Class dischargesummary
             End Try
 
             If DataGridView1diagnocis.Rows.Count > 0 Then
-                ' If a row fails, the method exits. Because the old rows were already deleted, the
-                ' list is left with only the rows inserted so far. The medicine log row and the
+                ' If a row fails, the whole update, including the deletion of the old rows, is
+                ' rolled back and the method exits. The medicine log row and the
                 ' print are skipped.
                 For inti As Integer = 0 To DataGridView1diagnocis.Rows.Count - 1
                     Try
                         cmd = New OleDbCommand("insert into dischargemedicine values(?,?, ?,?,?,?,?, ?,?,?)", cnt)
+                        cmd.Transaction = tran
                         cmd.Parameters.AddWithValue("@col1", DataGridView1diagnocis.Rows(inti).Cells(1).Value & "")
                         cmd.Parameters.AddWithValue("@col2", DataGridView1diagnocis.Rows(inti).Cells(2).Value & "")
                         cmd.Parameters.AddWithValue("@col3", DataGridView1diagnocis.Rows(inti).Cells(3).Value & "")
@@ -248,9 +256,11 @@ Partial Public Class dischargesummary
                         cmd.Parameters.AddWithValue("@col10", DataGridView1diagnocis.Rows(inti).Cells(10).Value & "")
                         cmd.ExecuteNonQuery()
                     Catch ex As Exception
+                        tran.Rollback()
                         MsgBox("<-- Please Check Discharge Summary [ Medicine ] -->") : Exit Sub
                     End Try
                 Next
+                tran.Commit()
                 cmd = New OleDbCommand("insert into userwork values('DISCHARGE SUMMARY-MEDICINE','UPDATE',?,?,?,?,'0',?,?,? )", cnt)
                 cmd.Parameters.AddWithValue("@entryno", cmbentryno.Text)
                 cmd.Parameters.AddWithValue("@workdate", homepage.DATETIMEPIKER1today.Text)
@@ -261,6 +271,7 @@ Partial Public Class dischargesummary
                 cmd.Parameters.AddWithValue("@today", homepage.DATETIMEPIKER1today.Text)
                 cmd.ExecuteNonQuery() ' storing new record'
             End If
+            If tran.Connection IsNot Nothing Then tran.Commit()
 
             If chkadvanceprint.Checked = True Then
                 advanceprintsetup()
