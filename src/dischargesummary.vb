@@ -186,7 +186,7 @@ Partial Public Class dischargesummary
                 reader.Close()
                 DataGridView1.Rows.Clear()
                 cmd = New OleDb.OleDbCommand("select consltant from registration where regid=?", cnt)
-                cmd.Parameters.AddWithValue("?", txtipdno.Text)
+                cmd.Parameters.AddWithValue("?", cmbregno.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
                     txtdoctorconsult.Text = reader(0)
@@ -232,6 +232,8 @@ Partial Public Class dischargesummary
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         End If
     End Sub
@@ -272,7 +274,7 @@ Partial Public Class dischargesummary
 
             DataGridView1.Rows.Clear()
             cmd = New OleDb.OleDbCommand("select consltant from registration where regid=?", cnt)
-            cmd.Parameters.AddWithValue("?", txtipdno.Text)
+            cmd.Parameters.AddWithValue("?", cmbregno.Text)
             reader = cmd.ExecuteReader
             While reader.Read
                 txtdoctorconsult.Text = reader(0)
@@ -306,6 +308,8 @@ Partial Public Class dischargesummary
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
 
     End Sub
