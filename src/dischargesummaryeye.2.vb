@@ -133,7 +133,6 @@ Partial Public Class dischargesummaryeye
                 MsgBox(ex.Message)
 
             End Try
-            cmbentryno.Text = cmbentryno.Text + 1
 
         End If
     End Sub
@@ -184,6 +183,8 @@ Partial Public Class dischargesummaryeye
                 txtregmaxbillno.Text = reader(2)
                 lblrighteye.Text = reader(3)
                 lbllefteye.Text = reader(4)
+                txtrighteye.Text = reader(3)
+                txtlefteye.Text = reader(4)
                 RichTextBox1treatmentgiven.Text = reader(5)
                 txttypeofsurgery.Text = reader(6)
                 DateTimePicker1.Text = reader(7)
@@ -219,6 +220,9 @@ Partial Public Class dischargesummaryeye
             reader.Close()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                reader.Close()
+            End If
             MsgBox(ex.Message)
         End Try
 
