@@ -61,11 +61,12 @@ Partial Public Class dischargesummaryeye
     Private Sub cmbregno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Enter Then
             If CheckBox2.Checked = True Then
-                patientinfoshow()
-
                 Try
 
-                    cmd = New OleDbCommand("select max(regbillno) from registration where regid=" & lblregno.Text & "", cnt)
+                    ' The stay's bill number is read first, because patientinfoshow looks up the
+                    ' room booking by it.
+                    cmd = New OleDbCommand("select max(regbillno) from registration where regid=?", cnt)
+                    cmd.Parameters.AddWithValue("?", Val(cmbregno.Text))
                     reader = cmd.ExecuteReader
                     While reader.Read
                         txtregmaxbillno.Text = reader(0)
@@ -76,6 +77,7 @@ Partial Public Class dischargesummaryeye
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try
+                patientinfoshow()
 
             Else
             End If
@@ -91,14 +93,12 @@ Partial Public Class dischargesummaryeye
 
     Private Sub cmbregno_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If CheckBox2.Checked = True Then
-            patientinfoshow()
-
             Try
 
-                ' This runs after patientinfoshow because it reads lblregno, which patientinfoshow
-                ' fills; if that lookup failed, lblregno is "-" and this query fails into the
-                ' catch.
-                cmd = New OleDbCommand("select max(regbillno) from registration where regid=" & lblregno.Text & "", cnt)
+                ' This runs before patientinfoshow because patientinfoshow looks up the room
+                ' booking by this bill number. Val gives the same registration id as there.
+                cmd = New OleDbCommand("select max(regbillno) from registration where regid=?", cnt)
+                cmd.Parameters.AddWithValue("?", Val(cmbregno.Text))
                 reader = cmd.ExecuteReader
                 While reader.Read
                     txtregmaxbillno.Text = reader(0)
@@ -109,6 +109,7 @@ Partial Public Class dischargesummaryeye
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
+            patientinfoshow()
 
         Else
         End If
@@ -468,6 +469,10 @@ Partial Public Class dischargesummaryeye
             cmd.Parameters.AddWithValue("?", txtfirstreview.Text)
             cmd.Parameters.AddWithValue("?", txtsecondreveiw.Text)
             ' An entry number with no saved row updates nothing and raises no error.
+            cmd.Parameters.AddWithValue("?", Val(cmbentryno.Text))
+            cmd.ExecuteNonQuery()
+
+            cmd = New OleDbCommand("delete from dischargesummarydetailseye where entryno=?", cnt)
             cmd.Parameters.AddWithValue("?", Val(cmbentryno.Text))
             cmd.ExecuteNonQuery()
 
