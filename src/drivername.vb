@@ -105,6 +105,9 @@ Public Class drivername
         cmbdrivername.Select()
         Try
             cmbdrivername.Items.Clear()
+            cmbdriverdelete.Items.Clear()
+            txtvanname.Items.Clear()
+            cmbvanedit.Items.Clear()
             ' Reads by column position: 0 is the ID, 1 is the name and 9 is the van. Changing the
             ' table's column order breaks these reads and the insert below.
             cmd = New OleDbCommand("select * from drivername", cnt)
@@ -126,6 +129,7 @@ Public Class drivername
             ' same connection.
             reader.Close()
         Catch ex As Exception
+            reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -192,7 +196,11 @@ Public Class drivername
                     txtdriveridno.Text = CDbl(txtdriveridno.Text) + 1
                     ' Reloading the form replaces the ID set just above with MAX+1 read from the
                     ' table.
+                    Dim editid As String = txtdriveriidedit.Text
+                    Dim editvan As String = cmbvanedit.Text
                     drivername_Load(sender, e)
+                    txtdriveriidedit.Text = editid
+                    cmbvanedit.Text = editvan
                     gridfill()
                     txtdriveridno.Focus()
                 Catch ex As Exception
@@ -235,6 +243,7 @@ Public Class drivername
             End While
             reader.Close()
         Catch ex As Exception
+            reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -281,6 +290,7 @@ Public Class drivername
                     ' non-numeric value there throws and the Catch reports it.
                     cmd.Parameters.AddWithValue("@driverid", CDbl(txtdriveriidedit.Text))
                     cmd.ExecuteNonQuery() 'command execute
+                    cmbdrivername.Items.Remove(cmbdrivername.Text)
                     cmbdrivername.Items.Add(txtdrivernameedit.Text)
                     gridfill()
                 Catch ex As Exception

@@ -371,4 +371,29 @@ Public Class HospitalSlipTests
         fs.homepage.NewToolStripMenuItem17.PerformClick()
         Assert.Equal({"DRESSING", "NEBULIZATION"}, fs.ipdservice.cmbservicename.Items.Cast(Of Object).Select(Function(x) CStr(x)).ToArray())
     End Sub
+
+    ' Transporting > Driver Name: a driver picked on the edit tab, a new driver added, then the edit
+    ' saved: the edit goes to the picked driver with its own van, and the new driver stays as typed.
+    <Fact>
+    Public Sub DriverEditAfterAnAddUpdatesThePickedDriver()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.DriverNameToolStripMenuItem.PerformClick()
+        Dim f = fs.drivername
+        For Each v In {"RAMESH|VAN 1", "SURESH|VAN 2"}
+            f.txtdrivername.Text = v.Split("|"c)(0)
+            f.txtvanname.Text = v.Split("|"c)(1)
+            f.Button1.PerformClick()
+        Next
+        f.TabControl1.SelectedTab = f.TabPage2
+        f.cmbdrivername.SelectedIndex = f.cmbdrivername.Items.IndexOf("RAMESH")
+        f.TabControl1.SelectedTab = f.TabPage1
+        f.txtdrivername.Text = "MAHESH"
+        f.txtvanname.Text = "VAN 3"
+        f.Button1.PerformClick()
+        f.TabControl1.SelectedTab = f.TabPage2
+        f.txtmob1edit.Text = "9876500001"
+        f.btnedit.PerformClick()
+        Assert.Empty(data.Messages.Where(Function(m) Not m.StartsWith("S U C C E S S")))
+        Assert.Equal("1 RAMESH VAN 1 9876500001,2 SURESH VAN 2 0,3 MAHESH VAN 3 0", data.Sql("select group_concat(x) from (select cast(driverid as int) || ' ' || drivername || ' ' || usevan || ' ' || mob1 as x from drivername order by driverid)"))
+    End Sub
 End Class
