@@ -13,11 +13,14 @@ Partial Public Class drprecribeentrydetail
     ''' </summary>
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsaveold.Click
         If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+            Dim tran As OleDbTransaction = Nothing
             Try
+                tran = cnt.BeginTransaction()
 
                 ' OleDb binds ? marks by position, not by name, so the AddWithValue calls below
                 ' must stay in the same order as the marks.
                 cmd = New OleDbCommand("insert into userwork values('REG','NEW',?,?,?,?,?,?,?,?)", cnt)
+                cmd.Transaction = tran
                 cmd.Parameters.AddWithValue("?", txtregno.Text)
                 cmd.Parameters.AddWithValue("?", DATETIMEPIKERreg.Text)
                 cmd.Parameters.AddWithValue("?", txtregno.Text)
@@ -32,6 +35,7 @@ Partial Public Class drprecribeentrydetail
                 ' order. Only the bare ? marks take parameters; the quoted entries are stored as
                 ' the fixed text written here and use no parameter slot.
                 cmd = New OleDbCommand("insert into opd values(?,'" & Val(0) & "',?,?,?,?,?,?,?,?,'',?,?,?,?,?,?,?,'',?,?,?,'',?,'','','','','','','','','OLD','','','',?,'',?,'0','0')", cnt)
+                cmd.Transaction = tran
                 cmd.Parameters.AddWithValue("?", txtentryno.Text)
                 cmd.Parameters.AddWithValue("?", txtregno.Text)
                 cmd.Parameters.AddWithValue("?", DATETIMEPIKERreg.Text)
@@ -59,6 +63,7 @@ Partial Public Class drprecribeentrydetail
                 ' visit fields repeated after them.
                 For i = 0 To DataGridView1diagnocis.Rows.Count - 1
                     cmd = New OleDbCommand("insert into opddetail values(?,?,?,?,?,?,?,?,?)", cnt)
+                    cmd.Transaction = tran
                     ' Convert.ToString turns an empty (Nothing) cell into an empty string, so
                     ' blank cells are stored as "" and not as Null.
                     cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1diagnocis.Rows(i).Cells(0).Value))
@@ -73,8 +78,12 @@ Partial Public Class drprecribeentrydetail
                     cmd.ExecuteNonQuery()
                 Next i
 
+                tran.Commit()
+
             Catch ex As Exception
+                If tran IsNot Nothing Then tran.Rollback()
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
 
@@ -240,20 +249,25 @@ Partial Public Class drprecribeentrydetail
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If MsgBox("S U C C E S S - U P D A T E", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+            Dim tran As OleDbTransaction = Nothing
             Try
+                tran = cnt.BeginTransaction()
 
                 ' The detail lines are deleted before the header, and the header is written again
                 ' before its lines, following the order of the opd and opddetail tables.
                 cmd = New OleDbCommand("delete from opddetail where opdno=?", cnt)
+                cmd.Transaction = tran
                 cmd.Parameters.AddWithValue("?", txtentryno.Text)
                 reader = cmd.ExecuteReader()
                 cmd = New OleDbCommand("delete from opd where opdidno=?", cnt)
+                cmd.Transaction = tran
                 cmd.Parameters.AddWithValue("?", txtentryno.Text)
                 reader = cmd.ExecuteReader()
 
                 ' Must match the insert in the new-entry handler column for column. A change to
                 ' the opd table needs both places updated.
                 cmd = New OleDbCommand("insert into opd values(?,'" & Val(0) & "',?,?,?,?,?,?,?,?,'',?,?,?,?,?,?,?,'',?,?,?,'',?,'','','','','','','','','OLD','','','',?,'',?,'0','0')", cnt)
+                cmd.Transaction = tran
                 cmd.Parameters.AddWithValue("?", txtentryno.Text)
                 cmd.Parameters.AddWithValue("?", txtregno.Text)
                 cmd.Parameters.AddWithValue("?", DATETIMEPIKERreg.Text)
@@ -279,6 +293,7 @@ Partial Public Class drprecribeentrydetail
                 cmd.ExecuteNonQuery()
                 For i = 0 To DataGridView1diagnocis.Rows.Count - 1
                     cmd = New OleDbCommand("insert into opddetail values(?,?,?,?,?,?,?,?,?)", cnt)
+                    cmd.Transaction = tran
                     cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1diagnocis.Rows(i).Cells(0).Value))
                     cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1diagnocis.Rows(i).Cells(1).Value))
                     cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1diagnocis.Rows(i).Cells(2).Value))
@@ -291,8 +306,12 @@ Partial Public Class drprecribeentrydetail
                     cmd.ExecuteNonQuery()
                 Next i
 
+                tran.Commit()
+
             Catch ex As Exception
+                If tran IsNot Nothing Then tran.Rollback()
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
 

@@ -396,4 +396,28 @@ Public Class HospitalSlipTests
         Assert.Empty(data.Messages.Where(Function(m) Not m.StartsWith("S U C C E S S")))
         Assert.Equal("1 RAMESH VAN 1 9876500001,2 SURESH VAN 2 0,3 MAHESH VAN 3 0", data.Sql("select group_concat(x) from (select cast(driverid as int) || ' ' || drivername || ' ' || usevan || ' ' || mob1 as x from drivername order by driverid)"))
     End Sub
+
+    ' The doctor's prescription (DR_PRESCRIBE): a new patient saved with the fee box left empty is
+    ' refused, stays on screen with its medicine and is not printed; saved again with the fee, the
+    ' visit is written once, with its medicine.
+    <Fact>
+    Public Sub PrescriptionRefusedForAnEmptyFeeStaysOnScreen()
+        data.Sql("update settingoption set drprescribeon='1'")
+        LogIn("DR_PRESCRIBE")
+        fs.drprescribewindow.Button2general.PerformClick()
+        Dim f = fs.drprecribeentrydetail
+        f.Button1.PerformClick()
+        f.txtname.Text = "RAVI KUMAR"
+        f.cmbmedicine.Text = "PARACETAMOL 500"
+        f.cmbdays.Text = "5 DAYS"
+        f.Button3.PerformClick()
+        f.btnsavenew.PerformClick()
+        Assert.Equal(0L, data.Sql("select count(*) from reporta"))
+        Assert.Equal("RAVI KUMAR", f.txtname.Text)
+        f.txtpaidfee.Text = "300"
+        f.btnsavenew.PerformClick()
+        Assert.Single(data.Messages.Where(Function(m) Not m.StartsWith("S U C C E S S")))
+        Assert.Equal("1 RAVI KUMAR", data.Sql("select group_concat(cast(regid as int) || ' ' || namepatient) from registration"))
+        Assert.Equal("1 RAVI KUMAR PARACETAMOL 500", data.Sql("select group_concat(cast(opdno as int) || ' ' || patientname || ' ' || medicinename) from opddetail"))
+    End Sub
 End Class
