@@ -97,6 +97,7 @@ Partial Public Class drprecribeentrydetail
 
         Catch ex As Exception
 
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
 
         End Try
@@ -181,7 +182,9 @@ Partial Public Class drprecribeentrydetail
 
             If RadioButton3med.Checked = True Then
                 ' Column 0 is productname in the medicine queries.
-                cmbmedicine.Text = DataGridView5.CurrentRow.Cells(0).Value
+                If DataGridView5.CurrentRow IsNot Nothing Then
+                    cmbmedicine.Text = DataGridView5.CurrentRow.Cells(0).Value
+                End If
 
                 cmbdays.Select()
                 Exit Sub
