@@ -269,13 +269,12 @@ Partial Public Class drprecribeentrydetail
             ' last one wins. If none match, the boxes keep their previous text, and that includes
             ' txtregno, which the next query uses.
             While reader.Read
-                ' A DBNull column value cannot be converted to String. It throws, and the Catch
-                ' below ends the load.
-                txtregno.Text = reader.Item(0)
-                txtcase.Text = reader.Item(1)
-                txtadvice.Text = reader.Item(2)
-                RichTextBox1test.Text = reader.Item(3)
-                txtpaidfee.Text = reader.Item(4)
+                ' A DBNull column value is shown as empty text.
+                txtregno.Text = reader.Item(0).ToString()
+                txtcase.Text = reader.Item(1).ToString()
+                txtadvice.Text = reader.Item(2).ToString()
+                RichTextBox1test.Text = reader.Item(3).ToString()
+                txtpaidfee.Text = reader.Item(4).ToString()
             End While
             ' Each reader is closed before cmd and reader are reassigned for the next query on the
             ' same connection cnt.
@@ -322,6 +321,7 @@ Partial Public Class drprecribeentrydetail
 
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
