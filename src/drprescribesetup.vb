@@ -52,6 +52,8 @@ Public Class drprescribesetup
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
     End Sub
 End Class
