@@ -74,23 +74,22 @@ Partial Public Class drprecribeentrydetail
             cmd.Parameters.AddWithValue("?", txtregno.Text)
             reader = cmd.ExecuteReader
 
-            ' A Null column cannot be assigned to Text and raises an exception, which the Catch
-            ' below reports. Fields filled before it keep their values and the rest stay blank.
+            ' A Null column is shown as empty text.
             Do While reader.Read
-                cmbtitle.Text = reader(0)
-                txtname.Text = reader(1)
-                cmbrefby.Text = reader(2)
+                cmbtitle.Text = reader(0).ToString()
+                txtname.Text = reader(1).ToString()
+                cmbrefby.Text = reader(2).ToString()
 
-                txtnameofrelation.Text = reader(3)
-                txtaddress1.Text = reader(4)
-                txtcity.Text = reader(5)
-                txtmob1.Text = reader(6)
-                txtage.Text = reader(7)
-                cmbgender.Text = reader(8)
-                txtheight.Text = reader(9)
-                txtweight.Text = reader(10)
-                txtspo2.Text = reader(11)
-                txtprbpm.Text = reader(12)
+                txtnameofrelation.Text = reader(3).ToString()
+                txtaddress1.Text = reader(4).ToString()
+                txtcity.Text = reader(5).ToString()
+                txtmob1.Text = reader(6).ToString()
+                txtage.Text = reader(7).ToString()
+                cmbgender.Text = reader(8).ToString()
+                txtheight.Text = reader(9).ToString()
+                txtweight.Text = reader(10).ToString()
+                txtspo2.Text = reader(11).ToString()
+                txtprbpm.Text = reader(12).ToString()
 
             Loop
             reader.Close()

@@ -287,19 +287,19 @@ Partial Public Class drprecribeentrydetail
             reader = cmd.ExecuteReader
             While reader.Read
 
-                cmbtitle.Text = reader.Item(0)
-                txtname.Text = reader.Item(1)
-                cmbrefby.Text = reader.Item(2)
-                txtnameofrelation.Text = reader.Item(3)
-                txtaddress1.Text = reader.Item(4)
-                txtcity.Text = reader.Item(5)
-                txtmob1.Text = reader.Item(6)
-                txtage.Text = reader.Item(7)
-                cmbgender.Text = reader.Item(8)
-                txtheight.Text = reader.Item(9)
-                txtweight.Text = reader.Item(10)
-                txtspo2.Text = reader.Item(11)
-                txtprbpm.Text = reader.Item(12)
+                cmbtitle.Text = reader.Item(0).ToString()
+                txtname.Text = reader.Item(1).ToString()
+                cmbrefby.Text = reader.Item(2).ToString()
+                txtnameofrelation.Text = reader.Item(3).ToString()
+                txtaddress1.Text = reader.Item(4).ToString()
+                txtcity.Text = reader.Item(5).ToString()
+                txtmob1.Text = reader.Item(6).ToString()
+                txtage.Text = reader.Item(7).ToString()
+                cmbgender.Text = reader.Item(8).ToString()
+                txtheight.Text = reader.Item(9).ToString()
+                txtweight.Text = reader.Item(10).ToString()
+                txtspo2.Text = reader.Item(11).ToString()
+                txtprbpm.Text = reader.Item(12).ToString()
 
             End While
             reader.Close()

@@ -13,6 +13,10 @@ Partial Public Class drprescriptioneye
             DataGridView2.Rows.Clear()
             DataGridView3.Rows.Clear()
             DataGridView4.Rows.Clear()
+            DataGridView6.Rows.Clear()
+            DataGridView7.Rows.Clear()
+            DataGridView8.Rows.Clear()
+            DataGridView9.Rows.Clear()
             GroupBox7.Show()
             ' Each history query pairs opdidno and testdate with a single remarks column, so rows
             ' in the different grids can be matched by visit.
@@ -97,22 +101,23 @@ Partial Public Class drprescriptioneye
             ' If several registration rows share the regid, the last one read is what stays on
             ' screen.
             Do While reader.Read = True
-                cmbtitle.Text = reader(0)
-                txtname.Text = reader(1)
-                cmbrefby.Text = reader(2)
-                txtnameofrelation.Text = reader(3)
-                txtaddress1.Text = reader(4)
-                txtcity.Text = reader(5)
-                txtmob1.Text = reader(6)
-                txtage.Text = reader(7)
-                cmbgender.Text = reader(8)
-                txtheight.Text = reader(9)
-                txtweight.Text = reader(10)
-                txtspo2.Text = reader(11)
-                txtprbpm.Text = reader(12)
+                cmbtitle.Text = reader(0).ToString()
+                txtname.Text = reader(1).ToString()
+                cmbrefby.Text = reader(2).ToString()
+                txtnameofrelation.Text = reader(3).ToString()
+                txtaddress1.Text = reader(4).ToString()
+                txtcity.Text = reader(5).ToString()
+                txtmob1.Text = reader(6).ToString()
+                txtage.Text = reader(7).ToString()
+                cmbgender.Text = reader(8).ToString()
+                txtheight.Text = reader(9).ToString()
+                txtweight.Text = reader(10).ToString()
+                txtspo2.Text = reader(11).ToString()
+                txtprbpm.Text = reader(12).ToString()
             Loop
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -333,7 +338,9 @@ Partial Public Class drprescriptioneye
     Private Sub DataGridView5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView5.KeyDown
         If e.KeyCode = Keys.Enter Then
             If RadioButton3med.Checked = True Then
-                cmbmedicine.Text = DataGridView5.CurrentRow.Cells(0).Value
+                If DataGridView5.CurrentRow IsNot Nothing Then
+                    cmbmedicine.Text = DataGridView5.CurrentRow.Cells(0).Value
+                End If
                 cmbdays.Select()
                 Exit Sub
             End If
