@@ -3,9 +3,9 @@ Partial Public Class employename
     Inherits System.Windows.Forms.Form
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        ' Saving is blocked only when company and full name are both empty. Filling either one
-        ' lets the insert run.
-        If (cmbcompanyid.Text = "" And txtfullname.Text = "") Then
+        ' Saving is blocked whenever the full name is empty, whether or not a company is
+        ' chosen.
+        If (txtfullname.Text = "") Then
             MsgBox("<------------- PLS FILL NAME ------------------- >")
         Else
             ' Answering No skips every insert, so nothing at all is written.
@@ -54,9 +54,8 @@ Partial Public Class employename
                     cmd.Parameters.AddWithValue("?", txtleaveallowno.Text)
                     cmd.Parameters.AddWithValue("?", txtremarkstiming.Text)
                     cmd.ExecuteNonQuery()
-                    ' This reset runs only when the insert succeeded. Each Try block stands alone,
-                    ' so the education, account, deduction and salary inserts still run after a
-                    ' failed employee insert.
+                    ' This reset runs only when the insert succeeded. A failed employee insert ends
+                    ' the save before the education, account, deduction and salary inserts.
                     cmbprimarypost.Text = "NO ANY"
                     cmbsecondrypost.Text = "NO ANY"
                     txtfullname.Text = "NO ANY"
@@ -86,11 +85,13 @@ Partial Public Class employename
 
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    Exit Sub
                 End Try
 
 
                 '-----------EDUCATION----------------
 
+                Dim eduWritten As Integer = 0
                 Try
                     Dim sub1 As Integer
                     For sub1 = 0 To DataGridView2edu.Rows.Count - 1
@@ -105,12 +106,15 @@ Partial Public Class employename
                         ' passed as is, not coerced to a string.
                         cmd.Parameters.AddWithValue("?", DataGridView2edu.Rows(sub1).Cells(5).Value)
                         cmd.ExecuteNonQuery()
+                        eduWritten = sub1 + 1
                     Next
                     ' The grid is cleared only if every row was written. After a failure the rows
-                    ' stay, and saving again inserts the rows that already succeeded a second
-                    ' time.
+                    ' already written are removed, so saving again inserts only the rest.
                     DataGridView2edu.Rows.Clear()
                 Catch ex As Exception
+                    For i As Integer = 1 To eduWritten
+                        DataGridView2edu.Rows.RemoveAt(0)
+                    Next
                     MsgBox(ex.Message)
                 End Try
 
@@ -239,6 +243,7 @@ Partial Public Class employename
             reader.Close()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 

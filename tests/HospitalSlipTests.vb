@@ -397,6 +397,27 @@ Public Class HospitalSlipTests
         Assert.Equal("1 RAMESH VAN 1 9876500001,2 SURESH VAN 2 0,3 MAHESH VAN 3 0", data.Sql("select group_concat(x) from (select cast(driverid as int) || ' ' || drivername || ' ' || usevan || ' ' || mob1 as x from drivername order by driverid)"))
     End Sub
 
+    ' HR > Employ Name Entry: an employee saved with the basic salary box left empty is refused and
+    ' writes none of its rows; saved again with the salary, it is written once, with its salary
+    ' head and deduction under its own id.
+    <Fact>
+    Public Sub EmployeeRefusedForAnEmptySalaryLeavesNoRowsOfIt()
+        data.Sql("insert into salarymaster values ('BASIC')")
+        data.Sql("insert into deducationmaster values ('PF', '500')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.EmployNameEntryToolStripMenuItem.PerformClick()
+        Dim f = fs.employename
+        f.txtfullname.Text = "RAVI KUMAR"
+        f.txtbesicsalary.Text = ""
+        f.btnSave.PerformClick()
+        f.txtbesicsalary.Text = "15000"
+        f.btnSave.PerformClick()
+        Assert.Single(data.Messages.Where(Function(m) Not m.StartsWith("S U C C E S S")))
+        Assert.Equal("1 RAVI KUMAR 15000", data.Sql("select group_concat(cast(empolynameid as int) || ' ' || fullname || ' ' || cast(basicsalary as int)) from employname"))
+        Assert.Equal("BASIC 1", data.Sql("select group_concat(col1 || ' ' || regid) from employsalarymaster"))
+        Assert.Equal("PF 500 1", data.Sql("select group_concat(col1 || ' ' || col2 || ' ' || regid) from employdeductionmaster"))
+    End Sub
+
     ' The doctor's prescription (DR_PRESCRIBE): a new patient saved with the fee box left empty is
     ' refused, stays on screen with its medicine and is not printed; saved again with the fee, the
     ' visit is written once, with its medicine.
