@@ -8,9 +8,9 @@ Partial Public Class employename
     ''' instead.
     ''' </summary>
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        ' Both conditions must hold, so the update is blocked only when company and name are both
-        ' empty. Either one filled lets it run.
-        If cmbcompanyid.Text = "" And txtfullname.Text = "" Then
+        ' The update is blocked whenever the full name is empty, whether or not a company is
+        ' chosen.
+        If txtfullname.Text = "" Then
             MsgBox("<------------- PLS FILL NAME ------------------- >")
             Exit Sub
         End If
@@ -234,6 +234,7 @@ Partial Public Class employename
             DataGridView2edu.Rows.Clear()
             DataGridView1acdetail.Rows.Clear()
             DataGridView2salaryhead.Rows.Clear()
+            DataGridView1deducation.Rows.Clear()
 
         End If
     End Sub
