@@ -26,6 +26,7 @@ Public Class enquartydashboard
                 reader = cmd.ExecuteReader
                 While reader.Read
                     DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6) & " , " & reader(7), reader(8), reader(9), reader(10), reader(11), reader(12))
+                    txtnetamt.Text = Math.Round(Val(txtnetamt.Text) + reader(2), 2)
 
                 End While
                 reader.Close()
@@ -33,6 +34,8 @@ Public Class enquartydashboard
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         End If
         If cmbshowtype.Text = "NO" Then
@@ -60,6 +63,8 @@ Public Class enquartydashboard
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         End If
     End Sub
