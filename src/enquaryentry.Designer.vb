@@ -331,7 +331,7 @@ Partial Class enquaryentry
         'DateTimePicker1time
         '
         Me.DateTimePicker1time.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateTimePicker1time.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.DateTimePicker1time.Format = System.Windows.Forms.DateTimePickerFormat.Time
         Me.DateTimePicker1time.Location = New System.Drawing.Point(364, 80)
         Me.DateTimePicker1time.Margin = New System.Windows.Forms.Padding(6)
         Me.DateTimePicker1time.Name = "DateTimePicker1time"
