@@ -7,8 +7,13 @@ Public Class errorsetupmain
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Try
-            ' There is no drop beforehand here, so a leftover sno column makes this add fail and
-            ' the delete is skipped.
+            ' Any sno left by an earlier run that stopped midway is removed first; if there is
+            ' none, the error is ignored.
+            cmd = New OleDbCommand("alter table receipttype drop  column sno", cnt)
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+        End Try
+        Try
             cmd = New OleDbCommand("alter table receipttype add  column sno autoincrement", cnt)
             cmd.ExecuteNonQuery()
             ' Three identical rows numbered 1, 2, 3 leave only row 1; the other two are deleted.

@@ -281,6 +281,13 @@ Partial Public Class homepage
 
     Private Sub DublicateReceiptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DublicateReceiptToolStripMenuItem.Click
         Try
+            ' Any sno left by an earlier run that stopped midway is removed first; if there is
+            ' none, the error is ignored.
+            cmd = New OleDbCommand("alter table receipttype drop  column sno", cnt)
+            cmd.ExecuteNonQuery()
+        Catch ex As Exception
+        End Try
+        Try
             ' Rows in receipttype have no key of their own, so an autoincrement column is added to
             ' give every row a distinct number. Exact copies can then be told apart. It must come
             ' before the delete and be dropped after it.
