@@ -26,10 +26,13 @@ Partial Public Class estimateoutpointofsaleupdate
                 ' gives 19.75.
                 txtnetamt.Text = Math.Round(Val(txtnetamt.Text) + connection.reader(2), 2)
             Loop
-            connection.reader.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then
+                connection.reader.Close()
+            End If
         End Try
         ' This runs even if the lookup failed. A row is highlighted only when one of its first
         ' five cells is selected.
