@@ -107,8 +107,8 @@ Partial Class estimateoutpointofsaleupdate
                 Dim ds As New DataSet
                 Dim sql As String
                 ' The header fields below are read by column position, so reordering the table's
-                ' columns shifts every field. With no header row, Rows(0) throws and the empty
-                ' Catch leaves the editor partly filled.
+                ' columns shifts every field. With no header row, Rows(0) throws and the Catch
+                ' shows the error and leaves the editor partly filled.
                 sql = "select * from saleentrywhoest where entryno=" & Val(DataGridView1registrationrpt.CurrentRow.Cells(4).Value) & ""
                 Dim da As New OleDb.OleDbDataAdapter(sql, cnt)
                 Dim cb As New OleDb.OleDbCommandBuilder(da)
@@ -141,6 +141,7 @@ Partial Class estimateoutpointofsaleupdate
 
                 reader.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
 
@@ -204,6 +205,7 @@ Partial Class estimateoutpointofsaleupdate
 
                 reader.Close()
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
 
 

@@ -146,9 +146,10 @@ Partial Public Class estimateoutpointofsaleupdate
 
         DataGridView1itemdetails.Show()
         DataGridView1itemdetails.Rows.Clear()
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
 
         ' Cell 4 of the current row holds entryno and links the estimate to its item lines.
-        cmd = New OleDbCommand("select productname,batchno,mrprate,purrate,saleqty,salefree,disper1 from salewhosaledetail  where entryno=?", cnt)
+        cmd = New OleDbCommand("select productname,batchno,mrprate,purrate,saleqty,salefree,disper1 from salewholsaleestmatedetail  where entryno=?", cnt)
         cmd.Parameters.AddWithValue("?", DataGridView1registrationrpt.CurrentRow.Cells(4).Value)
         reader = cmd.ExecuteReader
         Do While reader.Read
@@ -187,6 +188,7 @@ Partial Public Class estimateoutpointofsaleupdate
             Loop
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         Try
@@ -204,8 +206,8 @@ Partial Public Class estimateoutpointofsaleupdate
             builder = New OleDbCommandBuilder(da)
             da.Fill(namedt, "saleentrywhoest")
 
-            ' If no header row matches, Rows(0) throws and the empty Catch skips the rest without
-            ' any message.
+            ' If no header row matches, Rows(0) throws and the Catch skips the rest and shows the
+            ' error as a message.
             estimateoutwhosalepos.txtentryno.Text = namedt.Tables(0).Rows(0)(0)
             estimateoutwhosalepos.txtinvno.Text = DataGridView1registrationrpt.CurrentRow.Cells(1).Value
             estimateoutwhosalepos.txtseries.Text = namedt.Tables(0).Rows(0)(2)
@@ -227,6 +229,7 @@ Partial Public Class estimateoutpointofsaleupdate
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -285,6 +288,7 @@ Partial Public Class estimateoutpointofsaleupdate
             End If
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         ' The row highlight is reapplied after loading, because the grid was cleared and refilled.

@@ -186,6 +186,7 @@ Partial Public Class pointofcreditnoteupdate
 
         DataGridView1itemdetails.Show()
         DataGridView1itemdetails.Rows.Clear()
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
 
         cmd = New OleDbCommand("select productname,batchno,mrprate,purrate,saleqty,salefree,disper1 from salewhosaledetail  where entryno=?", cnt)
         ' Cell 4 holds entryno, the fifth column selected by the search queries in Button7_Click.

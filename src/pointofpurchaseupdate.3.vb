@@ -154,6 +154,7 @@ Partial Public Class pointofpurchaseupdate
 
         DataGridView1itemdetails.Show()
         DataGridView1itemdetails.Rows.Clear()
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
         ' Shows the items of the entry in the current row's cell 4. The quantity cell joins sale
         ' and free quantities, for example 10 and 2 give "10+2".
         cmd = New OleDbCommand("select productname,batchno,mrprate,purrate,saleqty,salefree,disper1 from purchaseentrydetail  where entryno=?", cnt)
@@ -221,6 +222,7 @@ Partial Public Class pointofpurchaseupdate
             purwhosalepos.txtnetamt.Text = ds.Tables(0).Rows(0).Item(19)
             reader.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

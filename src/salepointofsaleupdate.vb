@@ -178,6 +178,7 @@ Partial Public Class salepointofsaleupdate
         DataGridView1itemdetails.Show()
         ' Clearing first keeps the previous entry's items from staying in the list.
         DataGridView1itemdetails.Rows.Clear()
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
         ' OleDb binds "?" parameters by position, so the name "@entryno" is not used for matching.
         ' Parameter order must follow the placeholders.
         cmd = New OleDb.OleDbCommand("select productname,batchno,mrprate,purrate,saleqty,salefree,disper1 from salewhosaledetail  where entryno=?", cnt)

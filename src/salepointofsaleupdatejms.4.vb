@@ -153,6 +153,7 @@ Partial Public Class salepointofsaleupdatejms
         Next
         DataGridView1itemdetails.Show()
         DataGridView1itemdetails.Rows.Clear()
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
         Dim sql As String
         sql = "select productname,batchno,mrprate,purrate,saleqty,salefree,disper1 from salewhosaledetail  where entryno=?"
         connection.cmd = New OleDb.OleDbCommand(sql, connection.cnt)
@@ -200,8 +201,8 @@ Partial Public Class salepointofsaleupdatejms
             cb = New OleDbCommandBuilder(da)
             da.Fill(ds, "saleentrywho")
             ' Fields are read by position from select *, so they depend on the saleentrywho column
-            ' order. If no header row matches, Rows(0) throws, the empty Catch swallows it, and
-            ' the header boxes keep whatever they held before.
+            ' order. If no header row matches, Rows(0) throws, the Catch shows it, and the
+            ' header boxes keep whatever they held before.
             salewhosalepos.txtentryno.Text = ds.Tables(0).Rows(0).Item(0)
             ' The invoice number comes from grid column 1, not from the fetched row.
             salewhosalepos.txtinvno.Text = DataGridView1registrationrpt.CurrentRow.Cells(1).Value
@@ -220,6 +221,7 @@ Partial Public Class salepointofsaleupdatejms
             salewhosalepos.txtnetamt.Text = ds.Tables(0).Rows(0).Item(19)
             connection.reader.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
         ' Only these exact spellings count as a walk-in sale. Any other casing takes the Else
         ' branch and shows the named-party labels.
