@@ -301,8 +301,8 @@ Partial Public Class estimateoutpointofsaleupdate
                 DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
             End If
         Next
-        paymentdetailstotal()
         invmodeamtshow()
+        paymentdetailstotal()
         DataGridView1registrationrpt.Select()
     End Sub
 

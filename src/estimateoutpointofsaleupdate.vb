@@ -111,8 +111,8 @@ Partial Public Class estimateoutpointofsaleupdate
         Next
         ' This must run after the bill grid is filled, because it writes each bill's item count
         ' into column 7 of those rows.
-        Call paymentdetailstotal()
         Call invmodeamtshow()
+        Call paymentdetailstotal()
         DataGridView1registrationrpt.Select()
     End Sub
     Sub paymentdetailstotal()
@@ -169,6 +169,7 @@ Partial Public Class estimateoutpointofsaleupdate
                     DataGridView1.Rows.Add("CASH-IN-HAND", reader(0), reader(1))
                 End If
             Loop
+            reader.Close()
             ' Label6 shows the total received across all bills in the range, whatever the payment
             ' type.
             cmd = New OleDbCommand("select sum(receiveamt) from saleentrywhoest where invdate between #" & DateTimePicker1start.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1end.Value.ToString("MM-dd-yyyy") & "#", cnt)
@@ -180,6 +181,7 @@ Partial Public Class estimateoutpointofsaleupdate
                     Label6.Text = reader(0)
                 End If
             Loop
+            reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

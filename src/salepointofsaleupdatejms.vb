@@ -247,7 +247,6 @@ Partial Public Class salepointofsaleupdatejms
         Try
             DataGridView2invmode.Show()
             DataGridView2invmode.Rows.Clear()
-            Label6.Text = "0.00"
             connection.cmd = New OleDbCommand("select distinct invmode from saleentrywho where invdate between #" & DateTimePicker1start.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1end.Value.ToString("MM-dd-yyyy") & "#", connection.cnt)
             connection.reader = connection.cmd.ExecuteReader
             Do While connection.reader.Read = True

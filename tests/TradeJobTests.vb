@@ -122,6 +122,28 @@ Public Class TradeJobTests
         Assert.Equal(5L, data.Sql("select count(*) from userwork where entrytype='POS-SALE EST' and systemdate='" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"))
     End Sub
 
+    ' The stock-out list's date search shows the total received beside its summaries: a cash
+    ' bill of 3 at 110 gives 330.
+    <Fact>
+    Public Sub StockOutListShowsTheTotalReceived()
+        LogIn("ACCOUNTS")
+        fs.accountwork.StockOutPosToolStripMenuItem.PerformClick()
+        fs.estimateoutpointofsaleupdate.Button8.PerformClick()
+        Dim f = fs.estimateoutwhosalepos
+        f.DateTimePicker3entry.Value = New Date(2026, 12, 11)
+        Enter(f, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtaddress2", "txtmobileno=9876500002",
+              "ComboBox1", "txtproductname=TOMATO KETCHUP", "txtbatchno=0", "txtsalerate=110", "txtqty=3", "txtdisper", "txtdisamt", "txttaxper", "txtfreeqty=0")
+        f.cmbbilltype.Text = "Cash"
+        f.txtonline.Text = "0"
+        f.Button6.PerformClick()
+        f.btnsave.PerformClick()
+        Dim u = fs.estimateoutpointofsaleupdate
+        u.DateTimePicker1start.Value = New Date(2026, 12, 11)
+        u.DateTimePicker1end.Value = New Date(2026, 12, 11)
+        u.Button2.PerformClick()
+        Assert.Equal("330", u.Label6.Text)
+    End Sub
+
     ' homepage's Current Stock opens a listed item in the product editor (Update Product), whose
     ' update is logged with today's date; the accounts dashboard is never opened.
     <Fact>
