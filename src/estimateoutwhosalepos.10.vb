@@ -106,6 +106,7 @@ Partial Public Class estimateoutwhosalepos
                             If reader(0) = 0 Then
                             Else
                                 MsgBox("< Sorry Bill Delete Lock,Please Open Admin -->")
+                                reader.Close()
                                 Exit Sub
                             End If
                         Loop
