@@ -39,7 +39,7 @@ Partial Public Class estimateoutwhosalepos
                     ' If several purchase rows match, the last godown/branch read is the one left
                     ' in the box.
                     While reader.Read
-                        cmbgodownbranchname.Text = reader(0)
+                        cmbgodownbranchname.Text = Convert.ToString(reader(0))
                     End While
 
                     reader.Close()
@@ -150,6 +150,9 @@ Partial Public Class estimateoutwhosalepos
             da01.Fill(ds, "productname")
             ' The first product row matching the barcode supplies the name and sale tax
             ' percentage.
+            If ds.Tables(0).Rows.Count = 0 Then
+                Exit Sub
+            End If
             txtproductname.Text = ds.Tables(0).Rows(0).Item(0)
             txttaxper.Text = ds.Tables(0).Rows(0).Item(1)
 

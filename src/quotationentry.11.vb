@@ -70,8 +70,11 @@ Partial Public Class quotationentry
             da10.SelectCommand.Parameters.AddWithValue("?", txtbarcodeno.Text)
             Dim cb10 As OleDbCommandBuilder = New OleDbCommandBuilder(da10)
             da10.Fill(ds3, "productname")
-            ' An unknown barcode leaves the table empty, so Rows(0) throws here instead of
-            ' clearing the fields.
+            ' An unknown barcode leaves the table empty, and the handler then leaves the fields
+            ' as they are.
+            If ds3.Tables(0).Rows.Count = 0 Then
+                Exit Sub
+            End If
             txtproductname.Text = ds3.Tables(0).Rows(0).Item(0)
             txttaxper.Text = ds3.Tables(0).Rows(0).Item(1)
             txtsalerate.Select()

@@ -128,7 +128,7 @@ Partial Public Class salewhosaleposcreditnote
                     reader = cmd.ExecuteReader
                     ' If several purchase rows match, the last branch read is the one kept.
                     While reader.Read
-                        cmbgodownbranchname.Text = reader.Item(0)
+                        cmbgodownbranchname.Text = Convert.ToString(reader.Item(0))
 
                     End While
                     reader.Close()
@@ -252,6 +252,9 @@ Partial Public Class salewhosaleposcreditnote
             cb = New OleDbCommandBuilder(adp)
             adp.Fill(ds, "productname")
             ' Only the first product matching the barcode is used.
+            If ds.Tables(0).Rows.Count = 0 Then
+                Exit Sub
+            End If
             txtproductname.Text = ds.Tables(0).Rows(0).Item(0)
             txttaxper.Text = ds.Tables(0).Rows(0).Item(1)
             txtsalerate.Select()

@@ -140,7 +140,7 @@ Partial Public Class salewhosaleposjms
 
                     ' When several purchase rows match, the godown of the last one read is kept.
                     While reader.Read
-                        cmbgodownbranchname.Text = reader(0)
+                        cmbgodownbranchname.Text = Convert.ToString(reader(0))
 
 
                     End While
@@ -270,8 +270,11 @@ Partial Public Class salewhosaleposjms
             adp.SelectCommand.Parameters.AddWithValue("@barcodeno", txtbarcodeno.Text)
             Dim builder = New OleDbCommandBuilder(adp)
             adp.Fill(dt, "productname")
-            ' An unknown barcode returns no row, so Rows(0) raises an exception. This handler has
-            ' no Try around it.
+            ' An unknown barcode returns no row, and the handler then leaves the fields as they
+            ' are.
+            If dt.Tables(0).Rows.Count = 0 Then
+                Exit Sub
+            End If
             txtproductname.Text = dt.Tables(0).Rows(0).Item(0)
             txttaxper.Text = dt.Tables(0).Rows(0).Item(1)
             txtsalerate.Select()
