@@ -41,7 +41,7 @@ Partial Public Class estimateoutwhosalepos
 
             End If
             If DataGridView1sale.Rows(j).Cells(17).Value = "RETURN" Then
-                DataGridView1sale.Rows(j).Cells(8).Value = Val(DataGridView1sale.Rows(j).Cells(3).Value) * Val(DataGridView1sale.Rows(j).Cells(4).Value)
+                DataGridView1sale.Rows(j).Cells(18).Value = Val(DataGridView1sale.Rows(j).Cells(3).Value) * Val(DataGridView1sale.Rows(j).Cells(4).Value)
                 DataGridView1sale.Rows(j).Cells(9).Value = Val(DataGridView1sale.Rows(j).Cells(18).Value) * Val(DataGridView1sale.Rows(j).Cells(5).Value) / 100 + Val(DataGridView1sale.Rows(j).Cells(6).Value)
                 DataGridView1sale.Rows(j).Cells(10).Value = Val(DataGridView1sale.Rows(j).Cells(18).Value) - Val(DataGridView1sale.Rows(j).Cells(9).Value)
                 DataGridView1sale.Rows(j).Cells(11).Value = Val(DataGridView1sale.Rows(j).Cells(10).Value) * Val(DataGridView1sale.Rows(j).Cells(7).Value) / 100
@@ -241,6 +241,7 @@ Partial Public Class estimateoutwhosalepos
                 txtseries.Text = "Seires"
                 If txtseries.Text = "Seires" Then
                     MsgBox("< Please Add Series Name Sale Entry >")
+                    connection.reader.Close()
                     Exit Sub
                 End If
             Else
@@ -382,6 +383,8 @@ Partial Public Class estimateoutwhosalepos
             End While
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            connection.reader.Close()
         End Try
         btnupdate.Hide()
         btndel.Hide()

@@ -122,6 +122,27 @@ Public Class TradeJobTests
         Assert.Equal(5L, data.Sql("select count(*) from userwork where entrytype='POS-SALE EST' and systemdate='" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"))
     End Sub
 
+    ' A stock-out bill of 3 at 110 with 1 at 110 taken back as a return line (R in the bill's
+    ' grid) is saved owing 220: the return comes off the bill.
+    <Fact>
+    Public Sub StockOutBillWithAReturnLineIsSavedLessTheReturn()
+        LogIn("ACCOUNTS")
+        fs.accountwork.StockOutPosToolStripMenuItem.PerformClick()
+        fs.estimateoutpointofsaleupdate.Button8.PerformClick()
+        Dim f = fs.estimateoutwhosalepos
+        f.DateTimePicker3entry.Value = New Date(2026, 12, 11)
+        Enter(f, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtaddress2", "txtmobileno=9876500002", "ComboBox1")
+        For Each q In {3, 1}
+            Enter(f, "txtproductname=TOMATO KETCHUP", "txtbatchno=0", "txtsalerate=110", "txtqty=" & q, "txtdisper", "txtdisamt", "txttaxper", "txtfreeqty=0")
+            f.Button6.PerformClick()
+            If q = 3 Then Key(f.DataGridView1sale, Keys.R)
+        Next
+        f.cmbbilltype.Text = "Credit"
+        f.btnsave.PerformClick()
+        Assert.Contains("<---- Success ---->", data.Messages)
+        Assert.Equal(220.0, data.Sql("select netamt from saleentrywhoest where accountname='RAM TRADERS'"))
+    End Sub
+
     ' The stock-out list's date search shows the total received beside its summaries: a cash
     ' bill of 3 at 110 gives 330.
     <Fact>
