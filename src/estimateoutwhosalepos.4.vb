@@ -32,6 +32,7 @@ Partial Public Class estimateoutwhosalepos
             If reader.HasRows = True Then
             Else
                 MsgBox("<-- Please Created User In User Control -->")
+                reader.Close()
                 Exit Sub
             End If
             reader.Close()
@@ -73,6 +74,9 @@ Partial Public Class estimateoutwhosalepos
                         Call accountbalace()
                         Me.lblnoofitem.Text = CStr(Me.DataGridView1sale.Rows.Count)
 
+                    Else
+                        reader.Close()
+                        Exit Sub
                     End If
                     If MsgBox("SAVE SUCCESS [ DO YOU WANT TO PRINT ]... ", MsgBoxStyle.Information Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         Call winprint()
@@ -94,6 +98,7 @@ Partial Public Class estimateoutwhosalepos
                     Exit While
                 Else
                     MsgBox("< Sorry Bill Update Lock,Please Open Admin -->")
+                    reader.Close()
                     Exit Sub
                 End If
             End While

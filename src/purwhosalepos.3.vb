@@ -654,6 +654,8 @@ Partial Public Class purwhosalepos
 
                         ' The item count is taken from the grid rows after the bill is rewritten.
                         lblnoofitem.Text = DataGridView1sale.Rows.Count
+                    Else
+                        Exit Sub
                     End If
                     '-----------------------pos sale print-------------------------
                     If CheckBox5.Checked = True Then       '----PRINT CHECK ON OR OF---

@@ -52,8 +52,10 @@ Partial Public Class quotationentry
                         End If
                         salebillupdateset()
                         lblnoofitem.Text = DataGridView1sale.Rows.Count
+                    Else
+                        Exit Sub
                     End If
-                    ' The print prompt and the log insert below run whether or not the update was
+                    ' The print prompt and the log insert below run only once the update is
                     ' confirmed.
                     If MsgBox("SAVE SUCCESS [ DO YOU WANT TO PRINT ]... ", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         winprint()

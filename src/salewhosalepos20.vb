@@ -111,6 +111,8 @@ Partial Public Class salewhosalepos
                         realtimepartydues()
                         ' The item count reflects the grid row count after the save.
                         lblnoofitem.Text = DataGridView1sale.Rows.Count
+                    Else
+                        Exit Sub
                     End If
                     ' printdoswin picks the print route ("WIN", "DOS" or "CUI"). Any other value
                     ' skips the print prompt.

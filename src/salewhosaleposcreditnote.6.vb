@@ -53,8 +53,7 @@ Partial Public Class salewhosaleposcreditnote
                 ' leaves the form open without saving.
                 If reader(0) = 0 Then
 
-                    ' Answering No skips the save, but the print prompts and the log entry below
-                    ' still run.
+                    ' Answering No skips the save, the print prompts and the log entry below.
                     If MsgBox("DO YOU WANT TO UPDATE", MsgBoxStyle.Information + vbYesNo) = vbYes Then
 
                         If casebox = 1 Then
@@ -85,6 +84,8 @@ Partial Public Class salewhosaleposcreditnote
                         salestockupdatewho()
                         addbalance(dues - (Val(txtnetamt.Text) - Val(txtcash.Text) - Val(txtonline.Text)))
                         lblnoofitem.Text = DataGridView1sale.Rows.Count
+                    Else
+                        Exit Sub
                     End If
                     ' Only WIN, DOS or CUI leads to a print prompt. Any other value skips
                     ' printing.

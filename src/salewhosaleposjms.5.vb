@@ -77,9 +77,11 @@ Partial Public Class salewhosaleposjms
                         salestockupdatewho()
                         realtimepartydues()
                         lblnoofitem.Text = DataGridView1sale.Rows.Count
+                    Else
+                        Exit Sub
                     End If
-                    ' The print prompts and the userwork log below run even when the update was
-                    ' declined at the prompt above.
+                    ' The print prompts and the userwork log below run only once the update is
+                    ' confirmed at the prompt above.
                     If printdoswin = "WIN" Then
                         If MsgBox("SAVE SUCCESS [ DO YOU WANT TO PRINT ]... ", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then winprint()
                     End If
@@ -113,7 +115,7 @@ Partial Public Class salewhosaleposjms
                 End If
             End While
             lockreader.Close()
-            ' The form closes once the loop ends, whether or not the update was confirmed.
+            ' The form closes once the loop ends after a confirmed update.
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -165,6 +165,34 @@ Public Class TradeJobTests
         Assert.Equal("330", u.Label6.Text)
     End Sub
 
+    ' A stock-out bill opened from the list, given a quantity of 4 and its update answered No,
+    ' stays as saved, with no update logged, and stays open with the edit.
+    <Fact>
+    Public Sub StockOutUpdateAnsweredNoKeepsTheBill()
+        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+        LogIn("HOSPITAL_PATHO")
+        Dim h = fs.homepage
+        h.NewToolStripMenuItem22.PerformClick()
+        Dim f = fs.saleentryretailest
+        Enter(f, "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtaddress2", "txtmobileno=9876500002", "ComboBox1",
+              "txtproductname=TOMATO KETCHUP", "txtbatchno=0", "txtsalerate=110", "txtqty=2", "txtdisper", "txtdisamt", "txttaxper", "txtfreeqty=0")
+        f.cmbbilltype.Text = "Credit"
+        f.Button6.PerformClick()
+        f.btnsave.PerformClick()
+        h.UpdateDeleteToolStripMenuItem4.PerformClick()
+        Dim u = fs.estimateoutpointofsaleupdate.DataGridView1registrationrpt
+        u.CurrentCell = u.Rows(0).Cells(0)
+        Key(u, Keys.Enter)
+        Dim e = fs.estimateoutwhosalepos
+        e.DataGridView1sale.Rows(0).Cells(4).Value = 4
+        data.Answer = DialogResult.No
+        e.btnupdate.PerformClick()
+        data.Answer = DialogResult.Yes
+        Assert.True(e.Visible)
+        Assert.Equal(0L, data.Sql("select count(*) from userwork where entrytype='POS-SALE EST' and workname='UPDATE'"))
+        Assert.Equal("220 2 8.0", data.Sql("select (select cast(netamt as int) from saleentrywhoest) || ' ' || (select cast(saleqty as int) from salewholsaleestmatedetail) || ' ' || (select totalstock from stockentry where productname='TOMATO KETCHUP')"))
+    End Sub
+
     ' homepage's Current Stock opens a listed item in the product editor (Update Product), whose
     ' update is logged with today's date; the accounts dashboard is never opened.
     <Fact>
