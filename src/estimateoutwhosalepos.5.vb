@@ -32,26 +32,30 @@ Partial Public Class estimateoutwhosalepos
         cmd = New OleDbCommand("select gstin,statename,pincode,emailno,panno,adharno,regno,hqtname,city,printingname from accountnameentry where accname=?", cnt)
         cmd.Parameters.AddWithValue("?", txtname.Text)
         reader = cmd.ExecuteReader
-        ' Each column is assigned to a String or text property, so a DBNull value raises an
-        ' invalid cast here.
-        While reader.Read
-            txtgstno.Text = reader(0)
-            lblstatename.Text = reader(1)
-            streetads = reader(2)
-            emailadd = reader(3)
-            panadd = reader(4)
-            adharadd = reader(5)
-            Pincodenoadd = reader(6)
-            hqadd = reader(7)
-            cityadd = reader(8)
-            printingnameis = reader(9)
-        End While
-        reader.Close()
+        ' Each column is converted to a String, so a DBNull value becomes an empty string.
+        Try
+            While reader.Read
+                txtgstno.Text = Convert.ToString(reader(0))
+                lblstatename.Text = Convert.ToString(reader(1))
+                streetads = Convert.ToString(reader(2))
+                emailadd = Convert.ToString(reader(3))
+                panadd = Convert.ToString(reader(4))
+                adharadd = Convert.ToString(reader(5))
+                Pincodenoadd = Convert.ToString(reader(6))
+                hqadd = Convert.ToString(reader(7))
+                cityadd = Convert.ToString(reader(8))
+                printingnameis = Convert.ToString(reader(9))
+            End While
+        Finally
+            reader.Close()
+        End Try
         For i As Integer = 0 To DataGridView1sale.Rows.Count - 1
             ' The product name from cell 0 is the key for the unit name and HSN code.
             cmd = New OleDbCommand("select unitname,hsncode from productname where productname=? ", cnt)
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
             reader = cmd.ExecuteReader
+            React4 = ""
+            React5 = ""
             While reader.Read
                 React4 = reader(0)
                 React5 = reader(1)
@@ -63,10 +67,10 @@ Partial Public Class estimateoutwhosalepos
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(1).Value))
             reader = cmd.ExecuteReader
-            Dim bdate As Date
-            Dim traderate As String
-            Dim str1 As String
-            Dim str2 As String
+            Dim bdate As Date = Nothing
+            Dim traderate As String = Nothing
+            Dim str1 As String = Nothing
+            Dim str2 As String = Nothing
             While reader.Read
                 bdate = reader(0)
                 traderate = reader(1)
@@ -174,8 +178,8 @@ Partial Public Class estimateoutwhosalepos
                 strupiamt = Val(txtnetamt.Text)
                 strcodeinr = "INR"
                 ' A UPI payment link with payee address (pa), payee name (pn), amount (am) and
-                ' currency (cu). Values are inserted as typed, without URL escaping.
-                upilinkimage = "upi://pay?pa=" & strcodeupiname & "&pn=" & strcodepayeename & "&am=" & strupiamt & "&cu=" & strcodeinr & ""
+                ' currency (cu). The payee name is URL-escaped; other values are inserted as typed.
+                upilinkimage = "upi://pay?pa=" & strcodeupiname & "&pn=" & Uri.EscapeDataString(strcodepayeename) & "&am=" & strupiamt & "&cu=" & strcodeinr & ""
 
                 ' The three codes depend only on bill-level values, so every row stores identical
                 ' images, and the report can take them from any row.

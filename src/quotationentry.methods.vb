@@ -19,22 +19,24 @@ Partial Class quotationentry
         cmd.Parameters.AddWithValue("?", txtname.Text)
         reader = cmd.ExecuteReader
         While reader.Read
-            txtgstno.Text = reader(0)
-            lblstatename.Text = reader(1)
-            streetads = reader(2)
-            emailadd = reader(3)
-            panadd = reader(4)
-            adharadd = reader(5)
-            Pincodenoadd = reader(6)
-            hqadd = reader(7)
-            cityadd = reader(8)
-            printingnameis = reader(9)
+            txtgstno.Text = Convert.ToString(reader(0))
+            lblstatename.Text = Convert.ToString(reader(1))
+            streetads = Convert.ToString(reader(2))
+            emailadd = Convert.ToString(reader(3))
+            panadd = Convert.ToString(reader(4))
+            adharadd = Convert.ToString(reader(5))
+            Pincodenoadd = Convert.ToString(reader(6))
+            hqadd = Convert.ToString(reader(7))
+            cityadd = Convert.ToString(reader(8))
+            printingnameis = Convert.ToString(reader(9))
         End While
         reader.Close()
         For i As Integer = 0 To DataGridView1sale.Rows.Count - 1
             cmd = New OleDbCommand("select unitname,hsncode from productname where productname=? ", cnt)
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
             reader = cmd.ExecuteReader
+            React4 = ""
+            React5 = ""
             While reader.Read
                 React4 = reader(0)
                 React5 = reader(1)
@@ -44,10 +46,10 @@ Partial Class quotationentry
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(1).Value))
             reader = cmd.ExecuteReader
-            Dim bdate As Date
-            Dim traderate As String
-            Dim str1 As String
-            Dim str2 As String
+            Dim bdate As Date = Nothing
+            Dim traderate As String = Nothing
+            Dim str1 As String = Nothing
+            Dim str2 As String = Nothing
             While reader.Read
                 bdate = reader(0)
                 traderate = reader(1)
@@ -135,7 +137,7 @@ Partial Class quotationentry
                 strcodepayeename = accountwork.txtpayername.Text
                 strupiamt = Val(txtnetamt.Text)
                 strcodeinr = "INR"
-                upilinkimage = "upi://pay?pa=" & strcodeupiname & "&pn=" & strcodepayeename & "&am=" & strupiamt & "&cu=" & strcodeinr & ""
+                upilinkimage = "upi://pay?pa=" & strcodeupiname & "&pn=" & Uri.EscapeDataString(strcodepayeename) & "&am=" & strupiamt & "&cu=" & strcodeinr & ""
                 Dim qrCodeData() As Byte = QRCodeGeneratorModule.GenerateQRCode(upilinkimage)
                 urlAddress1 = "Bill No.=" & txtentryno.Text & "  " & ",Date.=" & DateTimePicker3entry.Text & " " & ",Bill Amt.=" & txtnetamt.Text & " ,No Of item.=" & lblnoofitem.Text & "  " & ",Account Name.=" & txtname.Text & " ,Reguard :=" & accountwork.Labelcompany.Text & ""
                 Dim qrCodeData1() As Byte = QRCodeGeneratorModule.GenerateQRCode(urlAddress1)

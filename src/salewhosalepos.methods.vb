@@ -500,7 +500,7 @@ Partial Class salewhosalepos
                 Dim VAmount As String = Val(txtnetamt.Text)
                 Dim Vcurrency As String = "INR"
                 Dim vallinput As String
-                vallinput = "upi://pay?pa=" & upiid & "&pn=" & VnamePayee & "&am=" & VAmount & "&cu=" & Vcurrency
+                vallinput = "upi://pay?pa=" & upiid & "&pn=" & Uri.EscapeDataString(VnamePayee) & "&am=" & VAmount & "&cu=" & Vcurrency
                 Dim sInput As String = "Bill No.=" & txtentryno.Text & "  ,Date.=" & DateTimePicker3entry.Text & " ,Bill Amt.=" & txtnetamt.Text & " ,No Of item.=" & lblnoofitem.Text & "  ,Account Name.=" & txtname.Text & " ,Reguard :=" & accountwork.Labelcompany.Text
                 Dim SInput2 As String = "https://drive.example/file/d/billdetails/view"
                 Dim qrcode0 As Byte() = GenerateQRCode(vallinput)

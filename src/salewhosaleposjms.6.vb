@@ -87,7 +87,7 @@ Partial Public Class salewhosaleposjms
                 Dim vallinput As String
                 ' pa is the payee address, pn the payee name, am the amount and cu the currency of
                 ' the payment request.
-                vallinput = "upi://pay?pa=" & upiid & "&pn=" & VnamePayee & "&am=" & VAmount & "&cu=" & Vcurrency
+                vallinput = "upi://pay?pa=" & upiid & "&pn=" & Uri.EscapeDataString(VnamePayee) & "&am=" & VAmount & "&cu=" & Vcurrency
 
                 Dim sInput As String = "Bill No.=" & txtentryno.Text & "  ,Date.=" & DateTimePicker3entry.Text & " ,Bill Amt.=" & txtnetamt.Text & " ,No Of item.=" & lblnoofitem.Text & "  ,Account Name.=" & txtname.Text & " ,Reguard :=" & accountwork.Labelcompany.Text
                 Dim SInput2 As String = "https://drive.example/file/d/billdetails/view"
