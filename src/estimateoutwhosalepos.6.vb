@@ -83,6 +83,8 @@ Partial Public Class estimateoutwhosalepos
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
     End Sub
@@ -185,7 +187,7 @@ Partial Public Class estimateoutwhosalepos
                         txtmrp.Text = reader(1)
                         salerateitem = reader(2)
                         txtsalerate.Text = reader(2)
-                        lblstocktotal.Text = reader(3)
+                        lblstocktotal.Text = reader(4)
 
                         txtqty.Select()
                         txtqty.Text = 1

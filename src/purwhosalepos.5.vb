@@ -109,7 +109,7 @@ Partial Public Class purwhosalepos
                         txtmrp.Text = reader.Item(1)
                         salerateitem = reader.Item(2)
                         txtpurrate.Text = reader.Item(2)
-                        lblstocktotal.Text = reader.Item(3)
+                        lblstocktotal.Text = reader.Item(4)
                         txtbatchno.Select()
                         txtqty.Text = 1
                         If incusiverate = 1 Then

@@ -202,7 +202,7 @@ Partial Public Class salewhosalepos
                         txtmrp.Text = reader(1)
                         salerateitem = reader(2)
                         txtsalerate.Text = reader(2)
-                        lblstocktotal.Text = reader(3)
+                        lblstocktotal.Text = reader(4)
                         txtqty.Select()
                         txtqty.Text = 1
 

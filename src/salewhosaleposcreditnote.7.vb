@@ -163,7 +163,7 @@ Partial Public Class salewhosaleposcreditnote
                         txtmrp.Text = reader.Item(1)
                         salerateitem = reader.Item(2)
                         txtsalerate.Text = reader.Item(2)
-                        lblstocktotal.Text = reader.Item(3)
+                        lblstocktotal.Text = reader.Item(4)
                         txtqty.Select()
                         txtqty.Text = 1
                         ' Only the value 1 switches to the inclusive calculation. Any other value

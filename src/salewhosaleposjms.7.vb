@@ -197,7 +197,7 @@ Partial Public Class salewhosaleposjms
                         salerateitem = (reader.Item(2))
                         txtsalerate.Text = reader.Item(2)
 
-                        lblstocktotal.Text = reader.Item(3)
+                        lblstocktotal.Text = reader.Item(4)
                         txtqty.Select()
                         txtqty.Text = 1
                         ' For tax-inclusive pricing the tax share is taken out of the rate. For
