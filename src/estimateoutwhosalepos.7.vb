@@ -20,12 +20,16 @@ Partial Public Class estimateoutwhosalepos
     ''' </summary>
     Public Sub middlecal()
         txtbatchno.Enabled = True
-        ' With an empty grid the footers start again from zero before this line is added.
+        ' With an empty grid the footers and return totals start again from zero before this line is added.
         If DataGridView1sale.Rows.Count = 0 Then
             txtamountfooter.Text = 0
             txtdisfooter.Text = 0
             txttaxamtfooter.Text = 0
             txtnetamt.Text = 0
+            totalamtreturn = Nothing
+            totaldisreturn = Nothing
+            totaltaxreturn = Nothing
+            netamtreturn = Nothing
         End If
 
         If txtproductname.Text = "" Then
@@ -69,9 +73,9 @@ Partial Public Class estimateoutwhosalepos
                     If negativeqtysetup = 0 Then
                         If Val(txtqty.Text) + Val(txtfreeqty.Text) > Val(lblstocktotal.Text) Then
                             MsgBox("< Sorry Negative Stock >")
-                            ' Puts the quantity back to the available stock so the line can be
-                            ' re-entered without going over.
-                            txtqty.Text = lblstocktotal.Text
+                            ' Puts the quantity back to the available stock less the free quantity
+                            ' so the line can be re-entered without going over.
+                            txtqty.Text = Val(lblstocktotal.Text) - Val(txtfreeqty.Text)
                             txtqty.Select()
                             Return
                         ElseIf Val(lblstocktotal.Text) < 0 Or Val(txtqty.Text) < 0 Then
@@ -162,13 +166,6 @@ Partial Public Class estimateoutwhosalepos
                     DataGridView3.Hide()
                     RichTextBox1.Text = "-"
                     txtbarcodeno.Text = ""
-
-                    ' Return totals go back to zero after every line, so lblreturn reflects the
-                    ' line just added.
-                    totalamtreturn = Nothing
-                    totaldisreturn = Nothing
-                    totaltaxreturn = Nothing
-                    netamtreturn = Nothing
 
                     lblactualrate.Text = 0
 

@@ -2,13 +2,17 @@ Partial Public Class salewhosalepos
     Inherits System.Windows.Forms.Form
 
     Sub middlecal()
-        ' With an empty grid the footers are zeroed first, which happens even if the checks below
-        ' reject the line.
+        ' With an empty grid the footers and return totals are zeroed first, which happens even if
+        ' the checks below reject the line.
         If Me.DataGridView1sale.Rows.Count = 0 Then
             Me.txtamountfooter.Text = 0
             Me.txtdisfooter.Text = 0
             Me.txttaxamtfooter.Text = 0
             Me.txtnetamt.Text = 0
+            totalamtreturn = Nothing
+            totaldisreturn = Nothing
+            totaltaxreturn = Nothing
+            netamtreturn = Nothing
         End If
 
         If Me.txtproductname.Text = "" Then
@@ -251,11 +255,6 @@ Partial Public Class salewhosalepos
         Me.RichTextBox1.Text = "-"
         Me.txtbarcodeno.Text = ""
 
-        ' Return accumulators are cleared after each line, so every call starts them from zero.
-        totalamtreturn = Nothing
-        totaldisreturn = Nothing
-        totaltaxreturn = Nothing
-        netamtreturn = Nothing
         Me.lblacualrate.Text = 0
         Me.txtproductname.BackColor = Color.Yellow
         Me.DataGridView1.Rows.Clear()

@@ -4,13 +4,17 @@ Partial Public Class salewhosaleposcreditnote
     Inherits System.Windows.Forms.Form
 
     Sub middlecal()
-        ' An empty grid means a fresh bill, so the footers start at zero before this line is
-        ' added.
+        ' An empty grid means a fresh bill, so the footers and return totals start at zero
+        ' before this line is added.
         If DataGridView1sale.Rows.Count = 0 Then
             txtamountfooter.Text = 0
             txtdisfooter.Text = 0
             txttaxamtfooter.Text = 0
             txtnetamt.Text = 0
+            totalamtreturn = Nothing
+            totaldisreturn = Nothing
+            totaltaxreturn = Nothing
+            netamtreturn = Nothing
         End If
         If txtproductname.Text = "" Then
             MsgBox("< -- Please Check Batch No -->")
@@ -91,13 +95,13 @@ Partial Public Class salewhosaleposcreditnote
         ' zero.
         If negativeqtysetup = 0 Then
             ' Charged and free quantity together must fit in the stock shown. On failure qty is
-            ' set to the stock total and the line must be entered again.
+            ' set to the stock total less the free quantity and the line must be entered again.
             stockqty = Val((Val(txtqty.Text) + Val(txtfreeqty.Text))) > Val(lblstocktotal.Text)
             If stockqty Then
 
                 MsgBox("< Sorry Negative Stock >")
 
-                txtqty.Text = lblstocktotal.Text
+                txtqty.Text = Val(lblstocktotal.Text) - Val(txtfreeqty.Text)
 
                 txtqty.Select()
 
@@ -226,10 +230,6 @@ Partial Public Class salewhosaleposcreditnote
 
         txtbarcodeno.Text = ""
 
-        totalamtreturn = Nothing
-        totaldisreturn = Nothing
-        totaltaxreturn = Nothing
-        netamtreturn = Nothing
         lblacualrate.Text = 0
 
         txtproductname.BackColor = Color.Yellow

@@ -7,12 +7,17 @@ Partial Public Class salewhosaleposjms
     ''' nothing.
     ''' </summary>
     Sub middlecal()
-        ' With no rows in the grid, the footers restart from zero before this line is added.
+        ' With no rows in the grid, the footers and return totals restart from zero before this
+        ' line is added.
         If (DataGridView1sale.Rows.Count = 0) Then
             txtamountfooter.Text = 0
             txtdisfooter.Text = 0
             txttaxamtfooter.Text = 0
             txtnetamt.Text = 0
+            totalamtreturn = 0
+            totaldisreturn = 0
+            totaltaxreturn = 0
+            netamtreturn = 0
         End If
         If (txtproductname.Text = "") Then
             MsgBox("< -- Please Check Batch No -->")
@@ -73,10 +78,10 @@ Partial Public Class salewhosaleposjms
         ' stock.
         If negativeqtysetup = 0 Then
             ' Free quantity also draws on stock. Example: stock 10, qty 8 and free 3 make 11,
-            ' which is refused, and qty is set to 10.
+            ' which is refused, and qty is set to 7.
             If Val(Val(txtqty.Text) + Val(txtfreeqty.Text)) > Val(lblstocktotal.Text) Then
                 MsgBox("< Sorry Negative Stock >")
-                txtqty.Text = lblstocktotal.Text
+                txtqty.Text = Val(lblstocktotal.Text) - Val(txtfreeqty.Text)
                 txtqty.Select()
                 Exit Sub
             End If
@@ -178,12 +183,6 @@ Partial Public Class salewhosaleposjms
         DataGridView3.Hide()
         RichTextBox1.Text = "-"
         txtbarcodeno.Text = ""
-        ' Return totals are zeroed after every line, so lblreturn shows only what the line just
-        ' added contributed.
-        totalamtreturn = 0
-        totaldisreturn = 0
-        totaltaxreturn = 0
-        netamtreturn = 0
         lblacualrate.Text = 0
         txtproductname.BackColor = Color.Yellow
         DataGridView1.Rows.Clear()
