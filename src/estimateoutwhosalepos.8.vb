@@ -13,11 +13,11 @@ Partial Public Class estimateoutwhosalepos
         If e.KeyCode = Keys.F2 Then
             productsalesingle()
         End If
-        If e.KeyCode = Keys.Alt Then
+        If e.KeyCode = Keys.Menu Then
             AddOwnedForm(saleorderquick)
             saleorderquick.Show()
         End If
-        If e.KeyCode = Keys.Shift Then
+        If e.KeyCode = Keys.ShiftKey Then
             GroupBox7item.Show()
         End If
         If e.KeyCode = Keys.F9 Then
@@ -97,6 +97,7 @@ Partial Public Class estimateoutwhosalepos
                     DataGridView4posgride.Show()
                     DataGridView4batch.Show()
                     DataGridView4batch.Rows.Clear()
+                    reader.Close()
                     cmd = New OleDb.OleDbCommand("select batchno,totalstock,mrprate,SaleRate,purrate,traderate,scheme,expirydate from stockentry where productname=?", cnt)
                     cmd.Parameters.AddWithValue("?", txtproductname.Text)
                     reader = cmd.ExecuteReader
@@ -276,6 +277,7 @@ Partial Public Class estimateoutwhosalepos
                     Do While reader.Read()
                         productnameentry.DataGridView1opening.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7))
                     Loop
+                    reader.Close()
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try
@@ -288,6 +290,7 @@ Partial Public Class estimateoutwhosalepos
             Do While reader.Read()
                 productnameentry.txtboxqty.Enabled = False
             Loop
+            reader.Close()
         End If
         ' This is checked after every key. F9 sets CheckBox4, Enter clears it, but the Enter paths
         ' that exit early never reach this point.

@@ -10,13 +10,13 @@ Partial Public Class purwhosalepos
     ''' Every branch that reads CurrentRow needs a selected row in the list.
     ''' </summary>
     Private Sub DataGridView3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView3.KeyDown
-        If e.KeyCode = Keys.Alt Then
+        If e.KeyCode = Keys.Menu Then
             AddOwnedForm(saleorderquick)
             saleorderquick.Show()
         End If
 
 
-        If e.KeyCode = Keys.Shift Then
+        If e.KeyCode = Keys.ShiftKey Then
             GroupBox7item.Show()
         End If
 

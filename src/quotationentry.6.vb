@@ -3,11 +3,11 @@ Partial Public Class quotationentry
     Inherits System.Windows.Forms.Form
 
     Private Sub DataGridView3_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView3.KeyDown
-        If e.KeyCode = Keys.Alt Then
+        If e.KeyCode = Keys.Menu Then
             Me.AddOwnedForm(saleorderquick)
             saleorderquick.Show()
         End If
-        If e.KeyCode = Keys.Shift Then
+        If e.KeyCode = Keys.ShiftKey Then
             GroupBox7item.Show()
         End If
         If e.KeyCode = Keys.F7 Then

@@ -9,12 +9,12 @@ Partial Public Class salewhosalepos
     ''' F10 and Alt open related screens, and Escape hides the list.
     ''' </summary>
     Private Sub DataGridView3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView3.KeyDown
-        If e.KeyCode = Keys.Alt Then
+        If e.KeyCode = Keys.Menu Then
             Me.AddOwnedForm(saleorderquick)
             saleorderquick.Show()
         End If
 
-        If e.KeyCode = Keys.Shift Then
+        If e.KeyCode = Keys.ShiftKey Then
             GroupBox7item.Show()
 
         End If

@@ -3,11 +3,11 @@ Partial Public Class salewhosaleposcreditnote
     Inherits System.Windows.Forms.Form
 
     Private Sub DataGridView3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView3.KeyDown
-        If e.KeyCode = Keys.Alt Then
+        If e.KeyCode = Keys.Menu Then
             Me.AddOwnedForm(saleorderquick)
             saleorderquick.Show()
         End If
-        If e.KeyCode = Keys.Shift Then
+        If e.KeyCode = Keys.ShiftKey Then
             GroupBox7item.Show()
         End If
         ' F9 checks the batch option. F4 then opens the item group.
