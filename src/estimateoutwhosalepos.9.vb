@@ -48,7 +48,7 @@ Partial Public Class estimateoutwhosalepos
             cmd = New OleDbCommand("update invno set invno=? where invname=?", cnt)
             cmd.Parameters.AddWithValue("@invno", CDec(txtinvno.Text))
             cmd.Parameters.AddWithValue("@invname", txtseries.Text)
-            reader = cmd.ExecuteReader
+            cmd.ExecuteNonQuery()
             ' OLE DB binds ? by position, so the AddWithValue calls below must follow the
             ' placeholder order; the parameter names are not used. Cash plus online is written
             ' into the text as one sum, and every row gets the tag SALE-WEO.
@@ -97,8 +97,8 @@ Partial Public Class estimateoutwhosalepos
                 If DataGridView1sale.Rows(a).Cells(19).Value = "0" Then
                     DataGridView1sale.Rows(a).Cells(19).Value = DataGridView1sale.Rows(a).Cells(3).Value
                 End If
-                ' The inline value is cell 12 divided by cell 4. For example, 118 / 2 gives 59.
-                cmd = New OleDbCommand("insert into salewholsaleestmatedetail values(" & a + 1 & ",?,?,?,?,?," & Val(0) & ",?,?,?,?,?,?,?,?," & Val(DataGridView1sale.Rows(a).Cells(12).Value) / Val(DataGridView1sale.Rows(a).Cells(4).Value) & ",?," & Val(0) & "," & Val(0) & "," & Val(0) & "," & Val(0) & ",?,?,?,?," & Val(1) & ",?,?," & Val(0) & ",'" & Val(0) & "',?,?,?," & Val(0) & ",?)", cnt)
+                ' The inline value is cell 12 divided by cell 4, or 0 when cell 4 is zero. For example, 118 / 2 gives 59.
+                cmd = New OleDbCommand("insert into salewholsaleestmatedetail values(" & a + 1 & ",?,?,?,?,?," & Val(0) & ",?,?,?,?,?,?,?,?," & IIf(Val(DataGridView1sale.Rows(a).Cells(4).Value) = 0, Val(0), Val(DataGridView1sale.Rows(a).Cells(12).Value) / Val(DataGridView1sale.Rows(a).Cells(4).Value)) & ",?," & Val(0) & "," & Val(0) & "," & Val(0) & "," & Val(0) & ",?,?,?,?," & Val(1) & ",?,?," & Val(0) & ",'" & Val(0) & "',?,?,?," & Val(0) & ",?)", cnt)
                 ' These follow the placeholder order, not the cell order. That is why 18 comes
                 ' before 9 and 7 comes after 10.
                 cmd.Parameters.AddWithValue("@p0", DataGridView1sale.Rows(a).Cells(0).Value & "")

@@ -415,7 +415,7 @@ Partial Class salewhosalepos
                 If DataGridView1sale.Rows(ii).Cells(20).Value = "0" Then
                     DataGridView1sale.Rows(ii).Cells(20).Value = DataGridView1sale.Rows(ii).Cells(3).Value
                 End If
-                cmd = New OleDbCommand("insert into salewhosaledetail values(" & ii + 1 & ",?,?,?,?,?," & 0 & ",?,?,?,?,?,?,?,?," & Val(DataGridView1sale.Rows(ii).Cells(12).Value) / Val(DataGridView1sale.Rows(ii).Cells(4).Value) & ",?," & 0 & "," & 0 & "," & 0 & "," & 0 & ",?,?,?,?," & 1 & ",?,?," & 0 & ",'" & 0 & "',?,?,?," & 0 & ",?)", cnt)
+                cmd = New OleDbCommand("insert into salewhosaledetail values(" & ii + 1 & ",?,?,?,?,?," & 0 & ",?,?,?,?,?,?,?,?," & IIf(Val(DataGridView1sale.Rows(ii).Cells(4).Value) = 0, Val(0), Val(DataGridView1sale.Rows(ii).Cells(12).Value) / Val(DataGridView1sale.Rows(ii).Cells(4).Value)) & ",?," & 0 & "," & 0 & "," & 0 & "," & 0 & ",?,?,?,?," & 1 & ",?,?," & 0 & ",'" & 0 & "',?,?,?," & 0 & ",?)", cnt)
                 cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(ii).Cells(0).Value)
                 cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(ii).Cells(1).Value)
                 cmd.Parameters.AddWithValue("?", Val(DataGridView1sale.Rows(ii).Cells(2).Value))

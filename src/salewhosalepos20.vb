@@ -222,7 +222,7 @@ Partial Public Class salewhosalepos
                 reader.Close()
                 ' netrate is the line net amount divided by the sale quantity, for example 1180 /
                 ' 10 = 118.
-                cmd = New OleDbCommand("update salewhosaledetail set productname=?,batchno=?,mrprate=?,purrate=?,saleqty=?,salefree=?,disper1=?,disamt1=?,amount=?,totaldis=?,onamt=?,gstper=?,gstamt=?,netrate=" & Val(DataGridView1sale.Rows(i).Cells(12).Value) / Val(DataGridView1sale.Rows(i).Cells(4).Value) & ",netamt=?,itemnotes=?,invdate=?,accountname=?,seriesname=?,godownbranch=?,actualrate=? where entryno=? and productname=? and ascno=?", cnt)
+                cmd = New OleDbCommand("update salewhosaledetail set productname=?,batchno=?,mrprate=?,purrate=?,saleqty=?,salefree=?,disper1=?,disamt1=?,amount=?,totaldis=?,onamt=?,gstper=?,gstamt=?,netrate=" & IIf(Val(DataGridView1sale.Rows(i).Cells(4).Value) = 0, Val(0), Val(DataGridView1sale.Rows(i).Cells(12).Value) / Val(DataGridView1sale.Rows(i).Cells(4).Value)) & ",netamt=?,itemnotes=?,invdate=?,accountname=?,seriesname=?,godownbranch=?,actualrate=? where entryno=? and productname=? and ascno=?", cnt)
                 cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
                 cmd.Parameters.AddWithValue("@batchno", Convert.ToString(DataGridView1sale.Rows(i).Cells(1).Value))
                 cmd.Parameters.AddWithValue("@mrprate", Val(DataGridView1sale.Rows(i).Cells(2).Value))
@@ -256,7 +256,7 @@ Partial Public Class salewhosalepos
                 ' 0s and 1 fill the columns the grid does not supply.
                 cmd = New OleDbCommand("insert into salewhosaledetail values(" & i + 1 & ",?,?,?" _
                                       & ",?,?,?,?,?,?,?,?" _
-                                       & ",?,?,?," & Val(DataGridView1sale.Rows(i).Cells(12).Value) / Val(DataGridView1sale.Rows(i).Cells(4).Value) & ",?," & 0 & "," & 0 & "," & 0 & "," & 0 & ",?" & _
+                                       & ",?,?,?," & IIf(Val(DataGridView1sale.Rows(i).Cells(4).Value) = 0, Val(0), Val(DataGridView1sale.Rows(i).Cells(12).Value) / Val(DataGridView1sale.Rows(i).Cells(4).Value)) & ",?," & 0 & "," & 0 & "," & 0 & "," & 0 & ",?" & _
                                ",?,?,?," & 1 & ",?," & 0 & "," & 0 & ",'" & 0 & "',?,?,?," & 0 & ",?)", cnt)
                 cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
                 cmd.Parameters.AddWithValue("@batchno", Convert.ToString(DataGridView1sale.Rows(i).Cells(1).Value))

@@ -87,7 +87,7 @@ Partial Public Class salewhosaleposcreditnote
                 ' Line numbers start at 1 (a + 1). The inlined value is the amount per unit, cell
                 ' 12 divided by cell 4; for example, an amount of 236 on a quantity of 2 gives
                 ' 118.
-                cmd = New OleDbCommand("insert into creditnotedetail values(" & a + 1 & ",?,?,?,?,?," & 0 & ",?,?,?,?,?,?,?,?," & Val(DataGridView1sale.Rows(a).Cells(12).Value) / Val(DataGridView1sale.Rows(a).Cells(4).Value) & ",?," & 0 & "," & 0 & "," & 0 & "," & 0 & ",?,?,?,?," & 1 & ",?,?," & 0 & ",'" & 0 & "',?,?,?," & 0 & ",?)", cnt)
+                cmd = New OleDbCommand("insert into creditnotedetail values(" & a + 1 & ",?,?,?,?,?," & 0 & ",?,?,?,?,?,?,?,?," & IIf(Val(DataGridView1sale.Rows(a).Cells(4).Value) = 0, Val(0), Val(DataGridView1sale.Rows(a).Cells(12).Value) / Val(DataGridView1sale.Rows(a).Cells(4).Value)) & ",?," & 0 & "," & 0 & "," & 0 & "," & 0 & ",?,?,?,?," & 1 & ",?,?," & 0 & ",'" & 0 & "',?,?,?," & 0 & ",?)", cnt)
                 ' These follow the ? order, not the grid's column order: cells 8, 9 and 10 come
                 ' before 7 and 11, and cell 14 is bound twice.
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(a).Cells(0).Value))

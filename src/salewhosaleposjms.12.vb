@@ -88,7 +88,7 @@ Partial Public Class salewhosaleposjms
                 End If
                 ' Line numbers start at 1 per invoice. The inlined column is net amount over
                 ' quantity. For example, net 110 on quantity 2 stores 55.
-                cmd = New OleDbCommand("insert into salewhosaledetail values(" & ii + 1 & ",?,?,?,?,?," & 0 & ",?,?,?,?,?,?,?,?," & Val(DataGridView1sale.Rows(ii).Cells(12).Value) / Val(DataGridView1sale.Rows(ii).Cells(4).Value) & ",?," & 0 & "," & 0 & "," & 0 & "," & 0 & ",?,?,?,?," & 1 & ",?,?," & 0 & ",'" & 0 & "',?,?,?," & 0 & ",?)", cnt)
+                cmd = New OleDbCommand("insert into salewhosaledetail values(" & ii + 1 & ",?,?,?,?,?," & 0 & ",?,?,?,?,?,?,?,?," & IIf(Val(DataGridView1sale.Rows(ii).Cells(4).Value) = 0, Val(0), Val(DataGridView1sale.Rows(ii).Cells(12).Value) / Val(DataGridView1sale.Rows(ii).Cells(4).Value)) & ",?," & 0 & "," & 0 & "," & 0 & "," & 0 & ",?,?,?,?," & 1 & ",?,?," & 0 & ",'" & 0 & "',?,?,?," & 0 & ",?)", cnt)
                 cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(ii).Cells(0).Value)
                 cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(ii).Cells(1).Value)
                 cmd.Parameters.AddWithValue("?", Val(DataGridView1sale.Rows(ii).Cells(2).Value))
