@@ -39,20 +39,25 @@ Public Class feesetup
             reader.Close()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        ' The grid row is added before the insert runs.
-        DataGridView2.Rows.Add(Me.cmbpatienttype.Text, txtpaidfee.Text, ComboBox1.Text, "Delete")
-        ' OLE DB binds the ? markers by position, so the values must follow the table's column
-        ' order: name, amount, type.
-        cmd = New OleDb.OleDbCommand("insert into feesetup values(?, ?, ?)", cnt)
-        cmd.Parameters.AddWithValue("@nameoffee", Me.cmbpatienttype.Text)
-        cmd.Parameters.AddWithValue("@feeamount", txtpaidfee.Text)
-        cmd.Parameters.AddWithValue("@feetype", ComboBox1.Text)
-        cmd.ExecuteNonQuery()
+        ' The grid row is added after the insert succeeds.
+        Try
+            ' OLE DB binds the ? markers by position, so the values must follow the table's column
+            ' order: name, amount, type.
+            cmd = New OleDb.OleDbCommand("insert into feesetup values(?, ?, ?)", cnt)
+            cmd.Parameters.AddWithValue("@nameoffee", Me.cmbpatienttype.Text)
+            cmd.Parameters.AddWithValue("@feeamount", txtpaidfee.Text)
+            cmd.Parameters.AddWithValue("@feetype", ComboBox1.Text)
+            cmd.ExecuteNonQuery()
+            DataGridView2.Rows.Add(Me.cmbpatienttype.Text, txtpaidfee.Text, ComboBox1.Text, "Delete")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick
@@ -60,14 +65,19 @@ Public Class feesetup
         ' nothing.
         If DataGridView2.CurrentRow.Cells(3).Selected = True Then
             If MsgBox("DO YOU WANT TO REMOVE : " & DataGridView2.CurrentRow.Cells(0).Value & " ", MsgBoxStyle.YesNo Or MsgBoxStyle.Information) = MsgBoxResult.Yes Then
-                ' Every row with this fee name is deleted from the table, but only the current
-                ' grid row is removed.
+                ' Every row with this fee name is deleted from the table and from the grid.
                 cmd = New OleDb.OleDbCommand("delete from feesetup where nameoffee=?", cnt)
                 ' Appending an empty string makes the parameter a string even when the cell is
                 ' empty.
                 cmd.Parameters.AddWithValue("@nameoffee", DataGridView2.CurrentRow.Cells(0).Value & "")
                 cmd.ExecuteNonQuery()
+                Dim feeName As String = DataGridView2.CurrentRow.Cells(0).Value & ""
                 DataGridView2.Rows.Remove(DataGridView2.CurrentRow())
+                For i As Integer = DataGridView2.Rows.Count - 1 To 0 Step -1
+                    If Not DataGridView2.Rows(i).IsNewRow AndAlso String.Equals(DataGridView2.Rows(i).Cells(0).Value & "", feeName, StringComparison.OrdinalIgnoreCase) Then
+                        DataGridView2.Rows.RemoveAt(i)
+                    End If
+                Next
             End If
         End If
     End Sub

@@ -21,16 +21,21 @@ Public Class godownbranchname
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        With DataGridView2.Rows
-            .Add(cmbpatienttype.Text, txtselfstock.Text, TextBox1.Text, "Delete")
-        End With
-        ' The first column always gets 0. OLE DB binds "?" by position, so the three parameters
-        ' must stay in the order name, stock, remarks.
-        cmd = New OleDbCommand("insert into godownname values(" & 0 & ",?, ?,?)", cnt)
-        cmd.Parameters.AddWithValue("?", cmbpatienttype.Text)
-        cmd.Parameters.AddWithValue("?", txtselfstock.Text)
-        cmd.Parameters.AddWithValue("?", TextBox1.Text)
-        cmd.ExecuteNonQuery()
+        Try
+            ' The first column always gets 0. OLE DB binds "?" by position, so the three parameters
+            ' must stay in the order name, stock, remarks.
+            cmd = New OleDbCommand("insert into godownname values(" & 0 & ",?, ?,?)", cnt)
+            cmd.Parameters.AddWithValue("?", cmbpatienttype.Text)
+            cmd.Parameters.AddWithValue("?", txtselfstock.Text)
+            cmd.Parameters.AddWithValue("?", TextBox1.Text)
+            cmd.ExecuteNonQuery()
+            ' The grid row is added only after the insert succeeds.
+            With DataGridView2.Rows
+                .Add(cmbpatienttype.Text, txtselfstock.Text, TextBox1.Text, "Delete")
+            End With
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub DataGridView2_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellContentClick

@@ -66,17 +66,20 @@ Public Class DataRulesTests
         Assert.Equal("1100", book.txtbalance.Text)
     End Sub
 
-    ' A fee saved with its amount left empty: Jet refuses '' in the number column.
+    ' A fee saved with its amount left empty: Jet refuses '' in the number column; the screen
+    ' shows the message and lists no fee that was not saved.
     <Fact>
     Public Sub EmptyAmountIsRefusedByTheNumberColumn()
         Dim before = data.Sql("select count(*) from feesetup")
         Dim f = tortanix.My.MyProject.Forms.feesetup
         f.Show()
+        Dim rows = f.DataGridView2.Rows.Count
         f.cmbpatienttype.Text = "NIGHT EMERGENCY"
         f.txtpaidfee.Text = ""
-        Dim ex = Assert.ThrowsAny(Of Exception)(Sub() f.Button5.PerformClick())
-        Assert.StartsWith("Data type mismatch", ex.Message)
+        f.Button5.PerformClick()
+        Assert.StartsWith("Data type mismatch", data.Messages.Last())
         Assert.Equal(before, data.Sql("select count(*) from feesetup"))
+        Assert.Equal(rows, f.DataGridView2.Rows.Count)
     End Sub
 
     ' The attendance report run twice for one day lists that day's row once, so Save does not
