@@ -79,12 +79,12 @@ Public Class fetalstudyreport
             cmd.Parameters.AddWithValue("?", CDbl(cmbregno.Text))
             reader = cmd.ExecuteReader
             While reader.Read = True
-                txtname.Text = reader(0)
-                txtage.Text = reader(1)
-                txtgender.Text = reader(2)
-                txtaddress.Text = reader(3)
-                txtregno.Text = reader(4)
-                txtpayment.Text = reader(5)
+                txtname.Text = reader(0).ToString()
+                txtage.Text = reader(1).ToString()
+                txtgender.Text = reader(2).ToString()
+                txtaddress.Text = reader(3).ToString()
+                txtregno.Text = reader(4).ToString()
+                txtpayment.Text = reader(5).ToString()
             End While
             reader.Close()
         Catch ex As Exception
@@ -186,24 +186,28 @@ Public Class fetalstudyreport
         If MsgBox("S U C C E S S - U P D A T E", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.No Then
             Exit Sub
         End If
+        Dim tx As OleDbTransaction = Nothing
         Try
             ' An update removes the row picked in ComboBox2 and inserts the screen values again.
             ' The entry number kept is txtentryno, which the load from ComboBox2 filled with that
             ' same number unless it was edited.
-            cmd = New OleDbCommand("delete from fetalstudy where entryno=?", cnt)
+            tx = cnt.BeginTransaction()
+            cmd = New OleDbCommand("delete from fetalstudy where entryno=?", cnt, tx)
             cmd.Parameters.AddWithValue("?", CDbl(ComboBox2.Text))
 
             cmd.ExecuteNonQuery()
 
 
-            cmd = New OleDbCommand("insert into fetalstudy values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+            cmd = New OleDbCommand("insert into fetalstudy values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt, tx)
             addfetalstudyvalues()
 
             cmd.ExecuteNonQuery()
+            tx.Commit()
             '---FOR REPORT PURPOSES-----
             fetalstudyprint()
             '-----END OF REPORT PURPOSES-----
         Catch ex As Exception
+            If tx IsNot Nothing AndAlso tx.Connection IsNot Nothing Then tx.Rollback()
             MsgBox(ex.Message)
 
         End Try

@@ -22,9 +22,8 @@ Public Class lowerabdomenreport
             cmd.Parameters.AddWithValue("?", cmbregno.Text)
             reader = cmd.ExecuteReader
             While reader.Read
-                ' If several rows match, the last one wins. A NULL column fails the conversion to
-                ' text, and the catch below shows the message.
-                txtname.Text = reader(0) : txtage.Text = reader(1) : txtgender.Text = reader(2) : txtaddress.Text = reader(3) : txtregno.Text = reader(4) : txtpayment.Text = reader(5)
+                ' If several rows match, the last one wins. A NULL column gives an empty field.
+                txtname.Text = reader(0).ToString() : txtage.Text = reader(1).ToString() : txtgender.Text = reader(2).ToString() : txtaddress.Text = reader(3).ToString() : txtregno.Text = reader(4).ToString() : txtpayment.Text = reader(5).ToString()
             End While
             reader.Close()
         Catch ex As Exception

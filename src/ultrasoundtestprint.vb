@@ -81,12 +81,12 @@ Public Class ultrasoundtestprint
             connection.cmd.Parameters.AddWithValue("?", Val(cmbregno.Text))
             connection.reader = connection.cmd.ExecuteReader()
             While connection.reader.Read
-                txtname.Text = connection.reader(0)
-                txtage.Text = connection.reader(1)
-                txtgender.Text = connection.reader(2)
-                txtaddress.Text = connection.reader(3)
-                txtregno.Text = connection.reader(4)
-                txtpayment.Text = connection.reader(5)
+                txtname.Text = connection.reader(0).ToString()
+                txtage.Text = connection.reader(1).ToString()
+                txtgender.Text = connection.reader(2).ToString()
+                txtaddress.Text = connection.reader(3).ToString()
+                txtregno.Text = connection.reader(4).ToString()
+                txtpayment.Text = connection.reader(5).ToString()
             End While
             connection.reader.Close()
 

@@ -69,12 +69,12 @@ Public Class wholeabdomnewithpregnancy
             cmd.Parameters.AddWithValue("?", cmbregno.Text)
             reader = cmd.ExecuteReader
             Do While reader.Read = True
-                txtname.Text = reader.Item(0)
-                txtage.Text = reader.Item(1)
-                txtgender.Text = reader.Item(2)
-                txtaddress.Text = reader.Item(3)
-                txtregno.Text = reader.Item(4)
-                txtpayment.Text = reader.Item(5)
+                txtname.Text = reader.Item(0).ToString()
+                txtage.Text = reader.Item(1).ToString()
+                txtgender.Text = reader.Item(2).ToString()
+                txtaddress.Text = reader.Item(3).ToString()
+                txtregno.Text = reader.Item(4).ToString()
+                txtpayment.Text = reader.Item(5).ToString()
             Loop
             reader.Close()
         Catch ex As Exception

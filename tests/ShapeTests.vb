@@ -85,6 +85,30 @@ Public Class ShapeTests
         Assert.Equal("2", f.txtentryno.Text)
     End Sub
 
+    ' An update of a saved study that cannot be saved (its payment left empty) keeps the study.
+    <Fact>
+    Public Sub FetalStudyUpdateThatFailsKeepsTheSavedStudy()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.UltrasoundToolStripMenuItem.PerformClick()
+        fs.ultrasoundpage.Button4.PerformClick()
+        Dim f = fs.fetalstudyreport
+        f.txtname.Text = "SITA DEVI"
+        f.txtftheartrate.Text = "142 B/M"
+        data.Answer = DialogResult.Yes
+        f.Button3.PerformClick()
+        f.Close()
+        fs.ultrasoundpage.Button4.PerformClick()
+        f = fs.fetalstudyreport
+        f.cmbrednoedit.SelectedIndex = 0
+        f.ComboBox2.SelectedIndex = 0
+        Assert.Equal("142 B/M", f.txtftheartrate.Text)
+        f.txtftheartrate.Text = "150 B/M"
+        f.txtpayment.Text = ""
+        f.Button4.PerformClick()
+        Assert.Equal("Conversion from string """" to type 'Double' is not valid.", data.Messages.Last())
+        Assert.Equal("142 B/M", data.Sql("select ftheartrate from fetalstudy where entryno=1 and patientname='SITA DEVI'"))
+    End Sub
+
     ' The van loading report offers the series of the sale bills, each ticked.
     <Fact>
     Public Sub VanLoadingReportListsTheSaleSeries()
