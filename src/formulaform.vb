@@ -9,7 +9,6 @@ Public Class formulaform
         DataGridView1.Rows.Add("p3")
         DataGridView1.Rows.Add("p4")
         DataGridView1.Rows.Add("p5")
-        DataGridView1.Rows.Add("p5")
         DataGridView1.Rows.Add("p6")
 
     End Sub
