@@ -134,6 +134,7 @@ Public Class gatepass
                 End While
                 connection.reader.Close()
             Catch ex As Exception
+                If connection.reader IsNot Nothing Then connection.reader.Close()
                 MsgBox(ex.Message)
             End Try
 
@@ -484,7 +485,11 @@ Public Class gatepass
                 connection.cmd.Parameters.AddWithValue("@entryno", ComboBox2.Text)
                 connection.cmd.ExecuteNonQuery()
 
-                ComboBox2.Items.Remove(ComboBox2.Text)
+                ' Mono raises SelectedIndexChanged when the selected item is removed; the entry just
+                ' deleted is not loaded again.
+                RemoveHandler ComboBox2.SelectedIndexChanged, AddressOf ComboBox2_SelectedIndexChanged_1
+                ComboBox2.Items.Remove(ComboBox2.SelectedItem)
+                AddHandler ComboBox2.SelectedIndexChanged, AddressOf ComboBox2_SelectedIndexChanged_1
 
 
                 txtpatientname.Text = ""

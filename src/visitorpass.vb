@@ -136,6 +136,7 @@ Public Class visitorpass
                 reader.Close()
 
             Catch ex As Exception
+                If connection.reader IsNot Nothing Then connection.reader.Close()
                 MsgBox(ex.Message)
             End Try
 
@@ -492,7 +493,11 @@ Public Class visitorpass
                 ' item is then removed from the list so it can't be picked again.
                 connection.cmd.Parameters.AddWithValue("@entryno", ComboBox2.Text)
                 connection.cmd.ExecuteNonQuery()
-                ComboBox2.Items.Remove(ComboBox2.Text)
+                ' Mono raises SelectedIndexChanged when the selected item is removed; the entry just
+                ' deleted is not loaded again.
+                RemoveHandler ComboBox2.SelectedIndexChanged, AddressOf ComboBox2_SelectedIndexChanged_1
+                ComboBox2.Items.Remove(ComboBox2.SelectedItem)
+                AddHandler ComboBox2.SelectedIndexChanged, AddressOf ComboBox2_SelectedIndexChanged_1
 
                 txtpatientname.Text = ""
                 txtage.Text = ""
