@@ -44,9 +44,15 @@ Public Class godownbranchname
             If MsgBox("DO YOU WANT TO REMOVE : " & DataGridView2.CurrentRow.Cells(0).Value & " ", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 ' Rows are matched by name, so every table row with that name is deleted.
                 cmd = New OleDbCommand("delete from godownname where godownname=?", cnt)
-                cmd.Parameters.AddWithValue("?", DataGridView2.CurrentRow.Cells(0).Value)
+                Dim godown As Object = DataGridView2.CurrentRow.Cells(0).Value
+                cmd.Parameters.AddWithValue("?", godown)
                 cmd.ExecuteNonQuery()
-                DataGridView2.Rows.Remove(DataGridView2.CurrentRow)
+                ' Every grid row with that name is removed too, so the grid matches the table.
+                For i As Integer = DataGridView2.Rows.Count - 1 To 0 Step -1
+                    If Not DataGridView2.Rows(i).IsNewRow AndAlso String.Compare(Convert.ToString(DataGridView2.Rows(i).Cells(0).Value), Convert.ToString(godown), True) = 0 Then
+                        DataGridView2.Rows.RemoveAt(i)
+                    End If
+                Next
             End If
         End If
     End Sub
