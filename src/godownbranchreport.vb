@@ -307,6 +307,7 @@ Public Class godownbranchreport
             'Sale Details
             DataGridView2sale.Rows.Clear()
             DataGridView2pur.Rows.Clear()
+            If DataGridView1.CurrentRow Is Nothing Then Exit Sub
 
 
             cmd = New OleDbCommand("select productname,saleqty,salefree,godownbranch,invdate,entryno from salewhosaledetail where productname=? and godownbranch=? ", cnt)
