@@ -25,13 +25,13 @@ Partial Public Class greenvegetablework
             reader = cmd.ExecuteReader
             While reader.Read
                 ' SUM over no matching rows still returns one row, holding nulls, and these show
-                ' as 0. Only the first column is tested.
+                ' as 0. The first column is tested for both, and the second is also tested alone.
                 If IsDBNull(reader.Item(0)) = True Then
                     lblincometotal.Text = 0
                     lblexptotal.Text = 0
                 Else
                     lblincometotal.Text = reader.Item(0)
-                    lblexptotal.Text = reader.Item(1)
+                    lblexptotal.Text = If(IsDBNull(reader.Item(1)), 0, reader.Item(1))
                 End If
 
             End While
@@ -45,7 +45,7 @@ Partial Public Class greenvegetablework
                     lbljournaldrtotal.Text = 0
                 Else
                     lbljournalcrtotal.Text = reader.Item(0)
-                    lbljournaldrtotal.Text = reader.Item(1)
+                    lbljournaldrtotal.Text = If(IsDBNull(reader.Item(1)), 0, reader.Item(1))
                 End If
 
             End While
@@ -95,6 +95,7 @@ Partial Public Class greenvegetablework
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -123,7 +124,7 @@ Partial Public Class greenvegetablework
                     lblexptotal.Text = 0
                 Else
                     lblincometotal.Text = reader.Item(0)
-                    lblexptotal.Text = reader.Item(1)
+                    lblexptotal.Text = If(IsDBNull(reader.Item(1)), 0, reader.Item(1))
                 End If
 
             End While
@@ -137,7 +138,7 @@ Partial Public Class greenvegetablework
                     lbljournaldrtotal.Text = 0
                 Else
                     lbljournalcrtotal.Text = reader.Item(0)
-                    lbljournaldrtotal.Text = reader.Item(1)
+                    lbljournaldrtotal.Text = If(IsDBNull(reader.Item(1)), 0, reader.Item(1))
                 End If
             End While
             reader.Close()
@@ -164,6 +165,7 @@ Partial Public Class greenvegetablework
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -227,11 +229,11 @@ Partial Public Class greenvegetablework
             ' of the next run removes it.
             cmd = New OleDb.OleDbCommand("alter table salegreenvegdetails drop  column sno", cnt)
             cmd.ExecuteNonQuery()
+            ' This message sits inside the Try, so it appears only when every step has run.
+            MsgBox("<--- Success ---->")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        ' This message sits outside the Try, so it also appears after an error message.
-        MsgBox("<--- Success ---->")
     End Sub
 
     Private Sub DeleteSnoSaleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteSnoSaleToolStripMenuItem.Click

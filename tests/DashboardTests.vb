@@ -107,6 +107,23 @@ Public Class DashboardTests
         Assert.Equal(Not opens, data.Messages.Any(Function(m) m.Contains("Your Valid Date '0'")))
     End Sub
 
+    ' The vegetable dashboard's range totals show an income with no expense, and a journal credit
+    ' with no debit, with 0 for the side that has none and no error box.
+    <Fact>
+    Public Sub VegetableDashboardTotalsARangeWithOneSideOnly()
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        data.Sql("insert into incomeexp (dateentry, incomeamt) values ('" & today & "', 500)")
+        data.Sql("insert into journalentry (dateentry, cramt) values ('" & today & "', 300)")
+        LogIn("VEG_WORK")
+        Dim g = fs.greenvegetablework
+        g.DateTimePicker3.Value = Date.Today.AddDays(-1)
+        g.DateTimePicker2.Value = Date.Today.AddDays(1)
+        data.Messages.Clear()
+        g.Button17.PerformClick()
+        Assert.Equal("500 0 300 0", String.Join(" ", {g.lblincometotal, g.lblexptotal, g.lbljournalcrtotal, g.lbljournaldrtotal}.Select(Function(l) l.Text)))
+        Assert.Empty(data.Messages)
+    End Sub
+
     ' The two pathology dashboards, on a company whose validity date passes, show their menu bar
     ' with every top-level item inside it, and none of their visible controls lies under the bar.
     <Theory>
