@@ -83,8 +83,21 @@ Public Class groupnameunderentry
         cmd = New OleDb.OleDbCommand("select * from departmententry", cnt)
         reader = cmd.ExecuteReader
         Do While reader.Read = True
-            ' Order matches the grid columns: button text, name, code. Under Entry is left blank.
-            DataGridView1dipartment.Rows.Add("Edit", reader(1), reader(0))
+            ' Order matches the grid columns: button text, name, code, under entry.
+            DataGridView1dipartment.Rows.Add("Edit", reader(1), reader(0), reader(2))
+        Loop
+        reader.Close()
+    End Sub
+
+    Private Sub nextcode()
+        cmd = New OleDb.OleDbCommand("select max(code)+1 from departmententry", cnt)
+        reader = cmd.ExecuteReader
+        Do While reader.Read = True
+            If IsDBNull(reader(0)) Then
+                txtcode.Text = 1
+            Else
+                txtcode.Text = reader(0)
+            End If
         Loop
         reader.Close()
     End Sub
@@ -101,9 +114,9 @@ Public Class groupnameunderentry
         Button4.Hide()
         Try
             DataGridView1dipartment.Rows.Clear()
-            ' Load fills all four columns, including Under Entry, from groupnamehospital. Later
-            ' refreshes go through gridfill, which reads departmententry.
-            cmd = New OleDb.OleDbCommand("select * from groupnamehospital", cnt)
+            ' Load fills all four columns, including Under Entry, from departmententry. Later
+            ' refreshes go through gridfill, which reads the same table.
+            cmd = New OleDb.OleDbCommand("select * from departmententry", cnt)
             reader = cmd.ExecuteReader
             Do While reader.Read = True
                 DataGridView1dipartment.Rows.Add("Edit", reader(1), reader(0), reader(2))
@@ -135,7 +148,7 @@ Public Class groupnameunderentry
 
         End If
         For i As Integer = 0 To DataGridView1dipartment.Rows.Count - 1
-            If txtdeprtmentname.Text = DataGridView1dipartment.Rows(i).Cells(1).Value Then
+            If txtdeprtmentname.Text = DataGridView1dipartment.Rows(i).Cells(1).Value AndAlso txtcode.Text <> DataGridView1dipartment.Rows(i).Cells(2).Value Then
                 MsgBox("NO DUBLICATE NAME ENTRY")
                 Exit Sub
             End If
@@ -145,10 +158,10 @@ Public Class groupnameunderentry
 
                 ' Update replaces the row with the same code by deleting it and then inserting the
                 ' edited values.
-                cmd = New OleDb.OleDbCommand("delete from groupnamehospital where code=?", cnt)
+                cmd = New OleDb.OleDbCommand("delete from departmententry where code=?", cnt)
                 cmd.Parameters.AddWithValue("@code", txtcode.Text)
                 cmd.ExecuteNonQuery()
-                cmd = New OleDb.OleDbCommand("insert into groupnamehospital values(?,?,?)", cnt)
+                cmd = New OleDb.OleDbCommand("insert into departmententry values(?,?,?)", cnt)
                 cmd.Parameters.AddWithValue("@code", txtcode.Text)
                 cmd.Parameters.AddWithValue("@name", txtdeprtmentname.Text)
                 cmd.Parameters.AddWithValue("@under", cmbrednoedit.Text)
@@ -158,6 +171,7 @@ Public Class groupnameunderentry
                 Button3.Hide()
                 Button4.Hide()
                 gridfill()
+                nextcode()
                 If cmbrednoedit.Text = "TREATMENT/DIAGNOSIS" Then
                     tortanix.diagnosticname.cmbgroupedit.Text = txtdeprtmentname.Text
                     tortanix.diagnosticname.cmbdiagnosticgroup.Text = txtdeprtmentname.Text
@@ -199,7 +213,7 @@ Public Class groupnameunderentry
             Exit Sub
         End If
         For i As Integer = 0 To DataGridView1dipartment.Rows.Count - 1
-            If txtdeprtmentname.Text = DataGridView1dipartment.Rows(i).Cells(1).Value Then
+            If txtdeprtmentname.Text = DataGridView1dipartment.Rows(i).Cells(1).Value AndAlso txtcode.Text <> DataGridView1dipartment.Rows(i).Cells(2).Value Then
                 MsgBox("NO DUBLICATE NAME ENTRY")
                 Exit Sub
             End If
@@ -209,13 +223,14 @@ Public Class groupnameunderentry
             Try
 
 
-                cmd = New OleDb.OleDbCommand("delete from groupnamehospital where code=?", cnt)
+                cmd = New OleDb.OleDbCommand("delete from departmententry where code=?", cnt)
                 cmd.Parameters.AddWithValue("@code", txtcode.Text)
                 cmd.ExecuteNonQuery()
                 Button1.Show()
                 Button3.Hide()
                 Button4.Hide()
                 gridfill()
+                nextcode()
                 txtdeprtmentname.Text = ""
                 txtdeprtmentname.Focus()
             Catch ex As Exception

@@ -89,6 +89,35 @@ Public Class EntryScreenTests
         Assert.Equal("15000", s.TextBox1.Text)
     End Sub
 
+    ' Groups entered under TREATMENT/DIAGNOSIS are offered by the diagnosis screen; a group loaded
+    ' from the list is updated under its own name, another is deleted, and the next code follows.
+    <Fact>
+    Public Sub GroupsEnteredAreOfferedByTheDiagnosisScreen()
+        LogIn()
+        fs.homepage.GroupNameUnderEntryToolStripMenuItem.PerformClick()
+        Dim f = fs.groupnameunderentry
+        For Each name In {"ORTHO", "SKIN", "DENTAL"}
+            f.txtdeprtmentname.Text = name
+            f.cmbrednoedit.Text = "TREATMENT/DIAGNOSIS"
+            f.Button1.PerformClick()
+        Next
+        Dim g = f.DataGridView1dipartment
+        Dim load = Sub(name As String)
+                       Dim r = g.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(1).Value) = name).Index
+                       g.CurrentCell = g.Rows(r).Cells(1)
+                       GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(1, r)})
+                   End Sub
+        load("SKIN")
+        f.cmbrednoedit.Text = "TEST NAME"
+        f.Button3.PerformClick()
+        load("DENTAL")
+        f.Button4.PerformClick()
+        Assert.Equal("1 ORTHO TREATMENT/DIAGNOSIS|2 SKIN TEST NAME", data.Sql("select group_concat(cast(code as int) || ' ' || deprtmentname || ' ' || rednoedit, '|') from (select * from departmententry order by code)"))
+        Assert.Equal("3", f.txtcode.Text)
+        fs.homepage.DiagnosticNameToolStripMenuItem.PerformClick()
+        Assert.Equal({"ORTHO"}, Texts(fs.diagnosticname.cmbdiagnosticgroup.Items))
+    End Sub
+
     <Fact>
     Public Sub VouchersEnteredAreSubtractedInTheDailyCollection()
         LogIn()
