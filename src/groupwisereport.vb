@@ -70,10 +70,9 @@ Public Class groupwisereport
 
                     ' Dates go into the SQL as #MM-dd-yyyy# literals, which the Access database
                     ' engine always reads month first, so the pickers' locale never shifts the
-                    ' range. BETWEEN includes both end dates. The last column multiplies two sums
-                    ' rather than summing line values. For example, lines of 2 at 10.00 and 3 at
-                    ' 12.00 give 5 × 22.00 = 110.00.
-                    cmd = New OleDb.OleDbCommand("select sum(saleqty),sum(salefree),sum(amount),sum(totaldis),sum(gstamt),sum(saleqty)*sum(netrate) from salewhosaledetail where productname=? and invdate between #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and #" & datetosale.Value.ToString("MM-dd-yyyy") & "#", cnt)
+                    ' range. BETWEEN includes both end dates. The last column sums the stored net
+                    ' amount of each line.
+                    cmd = New OleDb.OleDbCommand("select sum(saleqty),sum(salefree),sum(amount),sum(totaldis),sum(gstamt),sum(netamt) from salewhosaledetail where productname=? and invdate between #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and #" & datetosale.Value.ToString("MM-dd-yyyy") & "#", cnt)
                     ' OleDb ignores parameter names and binds by position to each ?, so parameters
                     ' must be added in the order the placeholders appear.
                     cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1item.Rows(i).Cells(1).Value))
@@ -105,8 +104,8 @@ Public Class groupwisereport
                 Next
 
                 DataGridView1.Rows.Clear()
-                ' The side grid gets a single row named from cmbsinglegroup.
-                DataGridView1.Rows.Add(cmbsinglegroup.Text, 0, 0)
+                ' The side grid gets a single row named from cmbitemgroup.
+                DataGridView1.Rows.Add(cmbitemgroup.Text, 0, 0)
                 Dim ij As Integer
                 For ij = 0 To DataGridView1.Rows.Count - 1
 
@@ -593,6 +592,7 @@ Public Class groupwisereport
             Loop
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -616,6 +616,7 @@ Public Class groupwisereport
             Loop
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

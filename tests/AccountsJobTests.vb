@@ -274,4 +274,24 @@ Public Class AccountsJobTests
             f.Close()
         Next
     End Sub
+
+    ' Item Group Wise Summary by item group: an item's net amount is the sum of its lines' net
+    ' amounts, and the side grid totals the chosen group.
+    <Fact>
+    Public Sub ItemGroupSummaryTotalsTheGroup()
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        For Each l In {"2, 10, 20, 20", "3, 12, 36, 36"}
+            data.Sql("insert into salewhosaledetail (productname, saleqty, netrate, amount, netamt, salefree, totaldis, gstamt, invdate, accountname) values ('TOMATO KETCHUP', " & l & ", 0, 0, 0, '" & today & "', 'RAM TRADERS')")
+        Next
+        LogIn("ACCOUNTS")
+        fs.accountwork.ItemGroupWiseSummaryToolStripMenuItem.PerformClick()
+        Dim r = fs.groupwisereport
+        r.RadioButton1.Checked = True
+        r.cmbitemgroup.Text = "GENERAL"
+        r.datefromsale.Value = Date.Today.AddDays(-1)
+        r.datetosale.Value = Date.Today
+        r.Button1.PerformClick()
+        Assert.Equal({"TOMATO KETCHUP 5 56", "TOMATO PUREE 0 0"}, r.DataGridView1item.Rows.Cast(Of DataGridViewRow)().Select(Function(x) x.Cells(1).Value & " " & x.Cells(6).Value & " " & x.Cells(11).Value).ToArray())
+        Assert.Equal("GENERAL 56 5", String.Join(" ", r.DataGridView1.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value)))
+    End Sub
 End Class
