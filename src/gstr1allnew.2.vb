@@ -47,6 +47,7 @@ Partial Public Class gstr1allnew
                 reader.Close()
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If
@@ -66,7 +67,7 @@ Partial Public Class gstr1allnew
                 bldr = New OleDbCommandBuilder(adp)
                 adp.Fill(ds, "saleentry")
                 saleentry.txtentryno.Text = ds.Tables(0).Rows(0).Item(0)
-                saleentry.txtinvno.Text = ds.Tables(0).Rows(0).Item(0)
+                saleentry.txtinvno.Text = ds.Tables(0).Rows(0).Item(1)
                 saleentry.txtseries.Text = ds.Tables(0).Rows(0).Item(2)
                 saleentry.DATETIMEPIKERreg.Text = ds.Tables(0).Rows(0).Item(3)
                 saleentry.txttime.Text = ds.Tables(0).Rows(0).Item(4)
