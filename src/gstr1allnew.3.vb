@@ -43,7 +43,7 @@ mm:
         reader = cmd.ExecuteReader
         ' If several accounts share the name, the last row read wins.
         While reader.Read
-            gstr1.lblemailid.Text = reader(0)
+            gstr1.lblemailid.Text = "" & reader(0)
         End While
         reader.Close()
         printshow.txtmailidreceiver.Text = gstr1.lblemailid.Text
