@@ -280,9 +280,9 @@ Partial Public Class gstr1allnew
 
             DataGridView1.Rows.Clear()
 
-            ' Joining to the detail table lists an invoice once for each of its lines at rate 0.
+            ' Joining to the detail table lists each invoice that has lines at rate 0 once.
             ' Columns 1 and 2 are constant zeros.
-            cmd = New OleDbCommand("select sa.accountname,0,0,sa.entryno,sa.invdate from saleentry sa,saleentrydetail s where sa.entryno=s.entryno and sa.invdate between #" & datefromgstr1.Value.ToString("MM-dd-yyyy") & "# and #" & datetogstr1.Value.ToString("MM-dd-yyyy") & "# and s.gstper=" & 0 & " order by sa.entryno asc", cnt)
+            cmd = New OleDbCommand("select distinct sa.accountname,0,0,sa.entryno,sa.invdate from saleentry sa,saleentrydetail s where sa.entryno=s.entryno and sa.invdate between #" & datefromgstr1.Value.ToString("MM-dd-yyyy") & "# and #" & datetogstr1.Value.ToString("MM-dd-yyyy") & "# and s.gstper=" & 0 & " order by sa.entryno asc", cnt)
             reader = cmd.ExecuteReader
             While reader.Read
                 Me.DataGridView1.Rows.Add(reader(0), reader(1), reader(2), reader(3), " " & reader(4))
