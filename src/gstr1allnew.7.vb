@@ -59,9 +59,9 @@ Partial Public Class gstr1allnew
                 reader = cmd.ExecuteReader
                 Do While reader.Read = True
                     If IsDBNull(reader(0)) = True Then
-                        DataGridView1.Rows(i).Cells(5).Value = 0
-                        DataGridView1.Rows(i).Cells(6).Value = 0
-                        DataGridView1.Rows(i).Cells(7).Value = 0
+                        DataGridView1.Rows(i).Cells(5).Value = -v5
+                        DataGridView1.Rows(i).Cells(6).Value = -Val(sss / 2)
+                        DataGridView1.Rows(i).Cells(7).Value = -Val(sss / 2)
                         v05 = 0
                         v15 = 0
                     Else
@@ -98,9 +98,9 @@ Partial Public Class gstr1allnew
                 reader = cmd.ExecuteReader
                 Do While reader.Read = True
                     If IsDBNull(reader(0)) = True Then
-                        DataGridView1.Rows(i).Cells(8).Value = 0
-                        DataGridView1.Rows(i).Cells(9).Value = 0
-                        DataGridView1.Rows(i).Cells(10).Value = 0
+                        DataGridView1.Rows(i).Cells(8).Value = -v12
+                        DataGridView1.Rows(i).Cells(9).Value = -Val(sss1 / 2)
+                        DataGridView1.Rows(i).Cells(10).Value = -Val(sss1 / 2)
                         v012 = 0
                         v112 = 0
                     Else
@@ -133,9 +133,9 @@ Partial Public Class gstr1allnew
                 reader = cmd.ExecuteReader
                 Do While reader.Read = True
                     If IsDBNull(reader(0)) = True Then
-                        DataGridView1.Rows(i).Cells(11).Value = 0
-                        DataGridView1.Rows(i).Cells(12).Value = 0
-                        DataGridView1.Rows(i).Cells(13).Value = 0
+                        DataGridView1.Rows(i).Cells(11).Value = -v18
+                        DataGridView1.Rows(i).Cells(12).Value = -Val(sss2 / 2)
+                        DataGridView1.Rows(i).Cells(13).Value = -Val(sss2 / 2)
                         v018 = 0
                         v118 = 0
                     Else
@@ -168,9 +168,9 @@ Partial Public Class gstr1allnew
                 reader = cmd.ExecuteReader
                 Do While reader.Read = True
                     If IsDBNull(reader(0)) = True Then
-                        DataGridView1.Rows(i).Cells(14).Value = 0
-                        DataGridView1.Rows(i).Cells(15).Value = 0
-                        DataGridView1.Rows(i).Cells(16).Value = 0
+                        DataGridView1.Rows(i).Cells(14).Value = -v28
+                        DataGridView1.Rows(i).Cells(15).Value = -Val(sss01 / 2)
+                        DataGridView1.Rows(i).Cells(16).Value = -Val(sss01 / 2)
                         v028 = 0
                         v128 = 0
                     Else
