@@ -51,9 +51,9 @@ Partial Public Class gstr1allnew
                 reader = cmd.ExecuteReader
                 Do While reader.Read
                     If IsDBNull(reader.Item(0)) Then
-                        DataGridView1.Rows(ro).Cells(5).Value = 0
-                        DataGridView1.Rows(ro).Cells(6).Value = 0
-                        DataGridView1.Rows(ro).Cells(7).Value = 0
+                        DataGridView1.Rows(ro).Cells(5).Value = 0 - sampleamt
+                        DataGridView1.Rows(ro).Cells(6).Value = 0 - Val((sampletax) / 2)
+                        DataGridView1.Rows(ro).Cells(7).Value = 0 - Val((sampletax) / 2)
                         ' Setting a Decimal to Nothing makes it 0, so this invoice adds no gross
                         ' sale at this rate to the totals.
                         s4sold = Nothing
@@ -92,9 +92,9 @@ Partial Public Class gstr1allnew
                 reader = cmd.ExecuteReader
                 Do While reader.Read
                     If IsDBNull(reader.Item(0)) Then
-                        DataGridView1.Rows(ro).Cells(8).Value = 0
-                        DataGridView1.Rows(ro).Cells(9).Value = 0
-                        DataGridView1.Rows(ro).Cells(10).Value = 0
+                        DataGridView1.Rows(ro).Cells(8).Value = 0 - preownedamt
+                        DataGridView1.Rows(ro).Cells(9).Value = 0 - Val((preownedtax) / 2)
+                        DataGridView1.Rows(ro).Cells(10).Value = 0 - Val((preownedtax) / 2)
                         s8sold = Nothing
                         s8tax = Nothing
                     Else
@@ -126,9 +126,9 @@ Partial Public Class gstr1allnew
                 reader = cmd.ExecuteReader
                 Do While reader.Read
                     If IsDBNull(reader.Item(0)) Then
-                        DataGridView1.Rows(ro).Cells(11).Value = 0
-                        DataGridView1.Rows(ro).Cells(12).Value = 0
-                        DataGridView1.Rows(ro).Cells(13).Value = 0
+                        DataGridView1.Rows(ro).Cells(11).Value = 0 - computeramt
+                        DataGridView1.Rows(ro).Cells(12).Value = 0 - Val((computertax) / 2)
+                        DataGridView1.Rows(ro).Cells(13).Value = 0 - Val((computertax) / 2)
                         s12sold = Nothing
                         s12tax = Nothing
                     Else
@@ -160,9 +160,9 @@ Partial Public Class gstr1allnew
                 reader = cmd.ExecuteReader
                 Do While reader.Read
                     If IsDBNull(reader.Item(0)) Then
-                        DataGridView1.Rows(ro).Cells(14).Value = 0
-                        DataGridView1.Rows(ro).Cells(15).Value = 0
-                        DataGridView1.Rows(ro).Cells(16).Value = 0
+                        DataGridView1.Rows(ro).Cells(14).Value = 0 - sparesamt
+                        DataGridView1.Rows(ro).Cells(15).Value = 0 - Val((sparestax) / 2)
+                        DataGridView1.Rows(ro).Cells(16).Value = 0 - Val((sparestax) / 2)
                         s28sold = Nothing
                         s28tax = Nothing
                     Else

@@ -207,6 +207,25 @@ Public Class AccountsJobTests
         Assert.Equal({"1 100 6 6", "2 -50 -3 -3", " 50 3 3"}, g.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(3).Value & " " & r.Cells(8).Value & " " & r.Cells(9).Value & " " & r.Cells(10).Value).ToArray())
     End Sub
 
+    ' GSTR-1's Reg report (Whosale And All Trade) shows a return bill of a registered party with a
+    ' negative taxable value and tax at its rate, so that its rows add up to the TOTAL row.
+    <Fact>
+    Public Sub Gstr1RegShowsAReturnBillNegative()
+        data.Sql("update accountnameentry set gstin='27ABCDE1234F1Z5'")
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        For Each b In {"1, 'SALE', 100, 12", "2, 'RETURN', 50, 6"}
+            data.Sql("insert into saleentrywho (entryno, accountname, invdate, totaltax) values (" & b.Split(","c)(0) & ", 'RAM TRADERS', '" & today & "', 0)")
+            data.Sql("insert into salewhosaledetail (entryno, seriesname, onamt, gstamt, gstper, netamt, invdate, accountname) values (" & b & ", 12, 0, '" & today & "', 'RAM TRADERS')")
+        Next
+        LogIn("ACCOUNTS")
+        fs.accountwork.Gstr1ToolStripMenuItem.PerformClick()
+        Dim g = fs.gstr1allnew
+        g.datefromgstr1.Value = Date.Today.AddDays(-1)
+        g.datetogstr1.Value = Date.Today
+        g.Button11.PerformClick()
+        Assert.Equal({"1 100 6 6", "2 -50 -3 -3", " 50 3 3"}, g.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(3).Value & " " & r.Cells(8).Value & " " & r.Cells(9).Value & " " & r.Cells(10).Value).ToArray())
+    End Sub
+
     ' Stock Whosale 2025 lists each item in stock with its stock.
     <Fact>
     Public Sub StockWhosale2025ListsTheItems()
