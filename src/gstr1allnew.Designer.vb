@@ -278,7 +278,7 @@ Partial Class gstr1allnew
         '
         'Column14
         '
-        Me.Column14.HeaderText = "CGST9"
+        Me.Column14.HeaderText = "SGST9"
         Me.Column14.Name = "Column14"
         '
         'Column15
