@@ -149,6 +149,7 @@ Partial Public Class gstr1gov
             Next
 
 
+            xlApp.DisplayAlerts = False
             workbook.SaveAs(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\GSTR-1 hsn.xlsx")
 
             picwatch1.Hide()
@@ -158,6 +159,8 @@ Partial Public Class gstr1gov
             MessageBox.Show(ex.Message)
         Finally
             ' Quitting in Finally closes the Excel instance even when the export fails.
+            picwatch1.Hide()
+            workbook.Close(False)
             xlApp.Quit()
 
             workbook = Nothing
@@ -207,6 +210,7 @@ Partial Public Class gstr1gov
             datetosale.Text = gstr1hospital.DateTimePicker1to.Text
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -296,6 +300,7 @@ Partial Public Class gstr1gov
     Sub saleinfohsn()
         DataGridView1saleentry.Rows.Clear()
         picwatch1.Show()
+        Try
         ' The "SALE" and "RETURN" marker rows split the grid into two sections.
         DataGridView1saleentry.Rows.Add("SALE")
         Dim sql As Object
@@ -339,7 +344,10 @@ Partial Public Class gstr1gov
             ' The reader is closed before the next command runs on the same connection.
             reader.Close()
         Next
-        picwatch1.Hide()
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+            picwatch1.Hide()
+        End Try
 
     End Sub
 
@@ -356,7 +364,7 @@ Partial Public Class gstr1gov
 
     Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
         ' Pressing Shift on the summary grid loads the detail for the current HSN row.
-        If e.KeyCode = Keys.ShiftKey Then
+        If e.KeyCode = Keys.ShiftKey AndAlso DataGridView1.CurrentRow IsNot Nothing Then
             saleinfohsn()
         End If
 
