@@ -126,12 +126,15 @@ Partial Public Class gstr1hospital
         ' placeholder.
         cmd.Parameters.AddWithValue("?", ComboBox1.Text)
         reader = cmd.ExecuteReader
-        While reader.Read()
-            ' If several rows match, the last one read is what stays shown.
-            lblemailid.Text = reader(0)
-        End While
-        ' Closing the reader frees the shared command and connection for their next use.
-        reader.Close()
+        Try
+            While reader.Read()
+                ' If several rows match, the last one read is what stays shown.
+                lblemailid.Text = reader(0).ToString()
+            End While
+        Finally
+            ' Closing the reader frees the shared command and connection for their next use.
+            reader.Close()
+        End Try
         ''''''''''''''''''EMAIL ID'''''''''''''''''''''
     End Sub
 End Class
