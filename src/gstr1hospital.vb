@@ -71,6 +71,7 @@ Partial Public Class gstr1hospital
                     saleentry.Button2.Show()
                     saleentry.Label17.Text = "Update"
                 Catch ex As Exception
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                     MsgBox(ex.Message)
                 End Try
             End If
@@ -125,6 +126,7 @@ Partial Public Class gstr1hospital
                     creditnoteentry.txtentryno.Text = DataGridView1registrationrpt.CurrentRow.Cells(12).Value
                     creditnoteentry.txtinvnosearch.Text = DataGridView1registrationrpt.CurrentRow.Cells(12).Value
                 Catch ex As Exception
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                     MsgBox(ex.Message)
                 End Try
             End If
