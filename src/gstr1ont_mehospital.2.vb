@@ -57,6 +57,8 @@ Partial Public Class gstr1ontımehospital
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
 
     End Sub
