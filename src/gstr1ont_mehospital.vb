@@ -7,6 +7,7 @@ Partial Public Class gstr1ontımehospital
         ' template must sit beside the executable.
         FileSystem.FileCopy(Application.StartupPath & "\GSTR1.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\GSTR1.xlsx")
         Dim excelApp As New Microsoft.Office.Interop.Excel.Application
+        Try
         excelApp.Visible = True
         excelApp.Workbooks.Add()
         Dim excelBook As Microsoft.Office.Interop.Excel.Workbook
@@ -48,8 +49,9 @@ Partial Public Class gstr1ontımehospital
         Next
         ' With alerts off, the save and quit below run without Excel asking the user anything.
         excelApp.DisplayAlerts = False
-        excelApp.SaveWorkspace()
+        excelBook.Save()
         excelApp.Application.Quit()
+        excelApp = New Microsoft.Office.Interop.Excel.Application
         excelApp.Visible = True
         excelApp.Workbooks.Add()
         ' Every section reopens the same desktop copy by path, then selects its own sheet.
@@ -73,9 +75,10 @@ Partial Public Class gstr1ontımehospital
             excelrow2 = excelrow2 + 1
         Next
         excelApp.DisplayAlerts = False
-        excelApp.SaveWorkspace()
+        excelBook.Save()
         excelApp.Application.Quit()
 
+        excelApp = New Microsoft.Office.Interop.Excel.Application
         excelApp.Visible = True
         excelApp.Workbooks.Add()
         excelBook = excelApp.Workbooks.Open(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\GSTR1.xlsx")
@@ -99,8 +102,9 @@ Partial Public Class gstr1ontımehospital
             excelrow3 = excelrow3 + 1
         Next
         excelApp.DisplayAlerts = False
-        excelApp.SaveWorkspace()
+        excelBook.Save()
         excelApp.Application.Quit()
+        excelApp = New Microsoft.Office.Interop.Excel.Application
         excelApp.Visible = True
         excelApp.Workbooks.Add()
         excelBook = excelApp.Workbooks.Open(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\GSTR1.xlsx")
@@ -140,8 +144,9 @@ Partial Public Class gstr1ontımehospital
             excelrow4 = excelrow4 + 1
         Next
         excelApp.DisplayAlerts = False
-        excelApp.SaveWorkspace()
+        excelBook.Save()
         excelApp.Application.Quit()
+        excelApp = New Microsoft.Office.Interop.Excel.Application
         excelApp.Visible = True
         excelApp.Workbooks.Add()
         excelBook = excelApp.Workbooks.Open(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\GSTR1.xlsx")
@@ -163,8 +168,9 @@ Partial Public Class gstr1ontımehospital
             excelrow5 = excelrow5 + 1
         Next
         excelApp.DisplayAlerts = False
-        excelApp.SaveWorkspace()
+        excelBook.Save()
         excelApp.Application.Quit()
+        excelApp = New Microsoft.Office.Interop.Excel.Application
         excelApp.Visible = True
         excelApp.Workbooks.Add()
         excelBook = excelApp.Workbooks.Open(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\GSTR1.xlsx")
@@ -189,8 +195,13 @@ Partial Public Class gstr1ontımehospital
             excelrow6 = excelrow6 + 1
         Next
         excelApp.DisplayAlerts = False
-        excelApp.SaveWorkspace()
+        excelBook.Save()
         excelApp.Application.Quit()
+        Catch
+            excelApp.DisplayAlerts = False
+            excelApp.Quit()
+            Throw
+        End Try
 
         ' This is reached only when every section finishes. An exception earlier leaves the
         ' indicator showing.
