@@ -224,7 +224,7 @@ Public Class gstr1summaryretail
         End While
         connection.reader.Close()
 
-        ' Both sums are read here and added in code below. Only the first one is tested for NULL.
+        ' Both sums are read here and added in code below. A NULL gst sum is counted as 0.
         connection.cmd = New OleDb.OleDbCommand("select sum(onamt),sum(gstamt) from creditnotedetail where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# ", connection.cnt)
         connection.reader = connection.cmd.ExecuteReader
 
@@ -232,7 +232,7 @@ Public Class gstr1summaryretail
             If IsDBNull(connection.reader(0)) = True Then
                 DataGridView1creditnote.Rows.Add("Total CN", 0)
             Else
-                DataGridView1creditnote.Rows.Add("Total CN", Math.Round(connection.reader(0) + connection.reader(1), 2))
+                DataGridView1creditnote.Rows.Add("Total CN", Math.Round(connection.reader(0) + If(IsDBNull(connection.reader(1)), 0, connection.reader(1)), 2))
             End If
         End While
         connection.reader.Close()

@@ -206,15 +206,15 @@ Public Class gstr1summarywhosale
         End While
         connection.reader.Close()
 
-        ' Both sums come back in one row and are added here, for example 500 + 60 = 560. Only the
-        ' first column is checked for NULL.
+        ' Both sums come back in one row and are added here, for example 500 + 60 = 560. A NULL
+        ' gst sum is counted as 0.
         connection.cmd = New OleDb.OleDbCommand("select sum(onamt),sum(gstamt) from creditnotedetail where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# ", connection.cnt)
         connection.reader = connection.cmd.ExecuteReader
         While connection.reader.Read
             If IsDBNull(connection.reader(0)) Then
                 DataGridView1creditnote.Rows.Add("Total CN", 0)
             Else
-                DataGridView1creditnote.Rows.Add("Total CN", Math.Round(connection.reader(0) + connection.reader(1), 2))
+                DataGridView1creditnote.Rows.Add("Total CN", Math.Round(connection.reader(0) + If(IsDBNull(connection.reader(1)), 0, connection.reader(1)), 2))
             End If
         End While
         connection.reader.Close()
