@@ -31,7 +31,7 @@ Public Class gstr1summarywhosale
         For jai As Integer = 0 To DataGridView1taxwise.Rows.Count - 1
             ' The rate cell text goes into the SQL as a bare number, so it must stay numeric.
             ' Dates are written as #MM-dd-yyyy# literals, and between includes both end dates.
-            connection.cmd = New OleDb.OleDbCommand("select sum(onamt),sum(saleqty),sum(salefree),sum(gstamt) from creditnotedetail where seriesname='RETURN' and gstper=" & DataGridView1taxwise.Rows(jai).Cells(0).Value & " and invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# ", connection.cnt)
+            connection.cmd = New OleDb.OleDbCommand("select sum(onamt),sum(saleqty),sum(salefree),sum(gstamt) from salewhosaledetail where seriesname='RETURN' and gstper=" & DataGridView1taxwise.Rows(jai).Cells(0).Value & " and invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# ", connection.cnt)
             connection.reader = connection.cmd.ExecuteReader
             While connection.reader.Read
                 ' A sum over no matching rows comes back as one NULL row, so a rate with no

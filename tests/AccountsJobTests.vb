@@ -226,6 +226,25 @@ Public Class AccountsJobTests
         Assert.Equal({"1 100 6 6", "2 -50 -3 -3", " 50 3 3"}, g.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(3).Value & " " & r.Cells(8).Value & " " & r.Cells(9).Value & " " & r.Cells(10).Value).ToArray())
     End Sub
 
+    ' GSTR-1 Summary (the dashboard's link), Next: a sale return at 12% on a wholesale bill is listed
+    ' under its rate in the bill return table, and a credit note whose line has no gst amount is
+    ' totalled at its taxable value.
+    <Fact>
+    Public Sub Gstr1SummaryListsTheBillReturnAndTheCreditNote()
+        Dim today = "'" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"
+        data.Sql("insert into salewhosaledetail (seriesname, gstper, onamt, saleqty, salefree, gstamt, invdate) values ('RETURN', 12, 200, 2, 0, 24, " & today & ")")
+        data.Sql("insert into creditnotedetail (seriesname, gstper, onamt, saleqty, salefree, invdate) values ('SALE', 12, 50, 1, 0, " & today & ")")
+        LogIn("ACCOUNTS")
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.accountwork.LinkLabel12, {New LinkLabelLinkClickedEventArgs(Nothing)})
+        Dim g = fs.gstr1summarywhosale
+        g.DateTimePicker1from.Value = Date.Today.AddDays(-1)
+        g.DateTimePicker1to.Value = Date.Today
+        g.Button1.PerformClick()
+        Dim r = g.DataGridView1registrationrpt.Rows(2)
+        Assert.Equal("12 200 2-0 12 12", r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(3).Value & " " & r.Cells(4).Value)
+        Assert.Equal({"50"}, g.DataGridView1creditnote.Rows.Cast(Of DataGridViewRow)().Where(Function(x) CStr(x.Cells(0).Value) = "Total CN").Select(Function(x) CStr(x.Cells(1).Value)).ToArray())
+    End Sub
+
     ' Stock Whosale 2025 lists each item in stock with its stock.
     <Fact>
     Public Sub StockWhosale2025ListsTheItems()
