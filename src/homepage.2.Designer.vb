@@ -17,7 +17,7 @@ Partial Class homepage
         '
         Me.AdviceMedicineTimeTableToolStripMenuItem.Name = "AdviceMedicineTimeTableToolStripMenuItem"
         Me.AdviceMedicineTimeTableToolStripMenuItem.Size = New System.Drawing.Size(339, 22)
-        Me.AdviceMedicineTimeTableToolStripMenuItem.Text = "Opening Stock"
+        Me.AdviceMedicineTimeTableToolStripMenuItem.Text = "Advice Medicine Time Table"
         '
         'OpdAdviceMedicineAutoSetToolStripMenuItem
         '
