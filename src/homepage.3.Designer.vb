@@ -343,7 +343,7 @@ Partial Class homepage
         '
         Me.MedicalCertificateToolStripMenuItem1.Name = "MedicalCertificateToolStripMenuItem1"
         Me.MedicalCertificateToolStripMenuItem1.Size = New System.Drawing.Size(224, 22)
-        Me.MedicalCertificateToolStripMenuItem1.Text = "Risk Bond"
+        Me.MedicalCertificateToolStripMenuItem1.Text = "Medical Certificate"
         '
         'RiskBondToolStripMenuItem1
         '
