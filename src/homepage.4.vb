@@ -303,7 +303,9 @@ Partial Public Class homepage
         Me.AddOwnedForm(wardentry)
         wardentry.Show()
         ' In entry mode the form is limited to saving. The update and delete buttons and the group
-        ' box are hidden, and the grid is disabled so no existing row can be picked.
+        ' box are hidden, and the grid is disabled so no existing row can be picked. The save
+        ' button is shown again in case edit mode left it hidden.
+        wardentry.Button3save.Show()
         wardentry.Button4update.Hide()
         wardentry.Button5del.Hide()
         wardentry.GroupBox1.Hide()
@@ -313,10 +315,12 @@ Partial Public Class homepage
     Private Sub EditAndDeleteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditAndDeleteToolStripMenuItem1.Click
         Me.AddOwnedForm(wardentry)
         wardentry.Show()
-        ' In edit mode only the save button is hidden. Neither menu item shows again what the
-        ' other hid. If the form is still open from one mode, choosing the other leaves both sets
-        ' of controls hidden or the grid disabled.
+        ' In edit mode only the save button is hidden. The update and delete buttons and the grid
+        ' are made usable again in case entry mode left them hidden or disabled.
         wardentry.Button3save.Hide()
+        wardentry.Button4update.Show()
+        wardentry.Button5del.Show()
+        wardentry.DataGridView1ward.Enabled = True
     End Sub
 
     Private Sub UsernameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsernameToolStripMenuItem.Click
@@ -460,20 +464,19 @@ Partial Public Class homepage
             PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
             pathname = OpenFileDialog1.FileName
 
-        End If
-
-        ' pathname keeps the last chosen file for the life of the form. If the user cancels after
-        ' an earlier pick, that earlier file is copied over the logo again. Before any pick it is
-        ' Nothing, which VB compares equal to "", so nothing is copied.
-        If pathname <> "" Then
-            ' The old logo file is deleted first because File.Copy without an overwrite flag
-            ' throws when the target already exists. A missing file is not an error for
-            ' File.Delete, but a missing setup folder still throws.
-            File.Delete(Application.StartupPath + "\setup\" + Labelcompany.Text + ".jpg")
-            ' The logo is stored under the company label's text with a .jpg extension whatever the
-            ' source format. For example, if the label reads ABC, a chosen .png is copied byte for
-            ' byte to setup\ABC.jpg.
-            File.Copy(pathname, Application.StartupPath + "\setup\" + Labelcompany.Text + ".jpg")
+            ' pathname keeps the last chosen file for the life of the form. The logo is copied
+            ' only right after a pick, so cancelling leaves the logo as it is. Before any pick it is
+            ' Nothing, which VB compares equal to "", so nothing is copied.
+            If pathname <> "" Then
+                ' The old logo file is deleted first because File.Copy without an overwrite flag
+                ' throws when the target already exists. A missing file is not an error for
+                ' File.Delete, but a missing setup folder still throws.
+                File.Delete(Application.StartupPath + "\setup\" + Labelcompany.Text + ".jpg")
+                ' The logo is stored under the company label's text with a .jpg extension whatever the
+                ' source format. For example, if the label reads ABC, a chosen .png is copied byte for
+                ' byte to setup\ABC.jpg.
+                File.Copy(pathname, Application.StartupPath + "\setup\" + Labelcompany.Text + ".jpg")
+            End If
         End If
 
 
