@@ -431,7 +431,7 @@ Partial Public Class homepage
             reader = cmd.ExecuteReader()
             While reader.Read
                 If IsDBNull((reader.Item(0))) Then
-                    TextBox8.Text = 0
+                    TextBox8.Text = ipdpay
                 Else
                     TextBox8.Text = reader.Item(0) + ipdpay
                 End If
@@ -441,6 +441,7 @@ Partial Public Class homepage
             ' of 1200 + 800 give 3000. Val reads an empty or non-numeric box as 0.
             TextBox9.Text = Val(TextBox7.Text) - Val(TextBox8.Text)
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

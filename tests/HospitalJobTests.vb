@@ -144,6 +144,18 @@ Public Class HospitalJobTests
         Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("Success")))
     End Sub
 
+    ' The dashboard's bed panel for BED 1, whose patient has IPD services of 1000 with 400 received
+    ' on them and no money receipt: paid 400, balance 600.
+    <Fact>
+    Public Sub BedPanelCountsIpdPaymentsWithoutReceipts()
+        Register(1, "RAVI KUMAR")
+        data.Sql("insert into roomname values (1, 'BED 1', 'GENERAL', '', 500, 500, '', 1)")
+        data.Sql("insert into roombooking values (1, '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 1, 'GENERAL', 'BED 1', 500, '0', 'RAVI KUMAR', 'MG ROAD', 'NAGPUR', 'MH', '9876543210', 'RAM', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '0', '', '40', 'MALE', '0', 'BED 1', 'Admin', '10:00', '', 1)")
+        data.Sql("insert into ipdservice (servicename, amount, receiveamt, regnoipd, dischargeyesno) values ('DRESSING', 1000, 400, 1, 0)")
+        fs.homepage.TextBox1.Text = "BED 1"
+        Assert.Equal("1000 400 600", fs.homepage.TextBox7.Text & " " & fs.homepage.TextBox8.Text & " " & fs.homepage.TextBox9.Text)
+    End Sub
+
     ' Two registered patients admitted to beds from Indoor > IPD Registration Direct: each found
     ' by reg no, picked from the visit list and saved with Save Room Booking.
     <Fact>
