@@ -39,8 +39,9 @@ Partial Public Class homepage
 
     Private Sub NewToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem3.Click
         ' Opening for a new commission disables the grid and hides Button3 and Button5. The update
-        ' menu hides Button4 instead.
+        ' menu hides Button4 instead, so it is shown again here.
         commissionentry.DataGridView1.Enabled = False
+        commissionentry.Button4.Show()
         commissionentry.Button3.Hide()
         commissionentry.Button5.Hide()
         Me.AddOwnedForm(commissionentry)
@@ -50,6 +51,9 @@ Partial Public Class homepage
     Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem.Click
         ' Update mode hides Button4, the button the new-entry menu leaves visible.
         commissionentry.Button4.Hide()
+        commissionentry.DataGridView1.Enabled = True
+        commissionentry.Button3.Show()
+        commissionentry.Button5.Show()
         Me.AddOwnedForm(commissionentry)
         commissionentry.Show()
     End Sub
@@ -65,6 +69,7 @@ Partial Public Class homepage
         ' The same report form serves two menus. This one hides GroupBox4, while the
         ' person-and-test-wise menu hides GroupBox3 instead.
         commissionreporttestwise.GroupBox4.Hide()
+        commissionreporttestwise.GroupBox3.Show()
     End Sub
 
     Private Sub DayBookToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DayBookToolStripMenuItem1.Click
@@ -288,13 +293,14 @@ Partial Public Class homepage
     End Sub
 
     Private Sub DublicateRegNoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DublicateRegNoToolStripMenuItem.Click
-
+        Dim snoAdded As Boolean = False
         Try
             ' Duplicate cleanup, step one: add a temporary autoincrement column sno so that every
             ' row, including rows with the same regid, gets its own number. The delete below
             ' cannot tell identical duplicates apart without it.
             cmd = New OleDbCommand("alter table registration add  column sno autoincrement", cnt)
             cmd.ExecuteNonQuery()
+            snoAdded = True
             ' Keep only the lowest-numbered row within each regid and delete the rest. Example:
             ' three rows with regid 7 numbered 3, 9 and 12 keep row 3 and lose rows 9 and 12. Rows
             ' whose regid occurs once are untouched, because their own sno is the group minimum.
@@ -305,10 +311,18 @@ Partial Public Class homepage
             ' statements after it do not run.
             cmd = New OleDbCommand("alter table registration drop  column sno", cnt)
             cmd.ExecuteNonQuery()
+            snoAdded = False
+            MsgBox("<----- success ----->")
         Catch ex As Exception
             MsgBox(ex.Message)
+            If snoAdded Then
+                Try
+                    cmd = New OleDbCommand("alter table registration drop  column sno", cnt)
+                    cmd.ExecuteNonQuery()
+                Catch
+                End Try
+            End If
         End Try
-        MsgBox("<----- success ----->")
     End Sub
 
     Private Sub NewToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -386,6 +400,9 @@ Partial Public Class homepage
     End Sub
 
     Private Sub NewToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem14.Click
+        ' A receipt screen still open in re-print mode is closed first, so that it opens afresh,
+        ' set by its Load for a new receipt under the user's locks.
+        If moneyreceipt.txtprinttype.Text = "RE-PRINT" Then moneyreceipt.Close()
         moneyreceipt.cmbname.Enabled = True
         ' Select has no effect while the form is not yet visible. On the first open, the call
         ' repeated after Show is the one that puts focus on the receipt date.
@@ -629,6 +646,7 @@ Partial Public Class homepage
         commissionreporttestwise.Show()
         ' Counterpart of the doctor-and-test-wise menu, which hides GroupBox4 on this same form.
         commissionreporttestwise.GroupBox3.Hide()
+        commissionreporttestwise.GroupBox4.Show()
 
     End Sub
     Private Sub DoctorNameToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoctorNameToolStripMenuItem1.Click

@@ -78,6 +78,25 @@ Public Class HospitalJobTests
         Assert.Equal(2, fs.moneyreceiptreport.DataGridView1registrationrpt.Rows.Count)
     End Sub
 
+    ' Receipts > New chosen while the receipt screen is still open from Re-Print: the screen is
+    ' set for a new receipt again, and the receipt is saved.
+    <Fact>
+    Public Sub NewReceiptAfterReprintIsSaved()
+        Register(1, "RAVI KUMAR")
+        fs.homepage.RePrintToolStripMenuItem.PerformClick()
+        fs.homepage.NewToolStripMenuItem14.PerformClick()
+        Dim f = fs.moneyreceipt
+        Assert.True(f.TextBox1.Enabled)
+        f.TextBox1.Text = "1"
+        Key(f.TextBox1, Keys.Enter)
+        f.ComboBox1.Text = "DRESSING"
+        f.txtrecamttest.Text = "300"
+        f.Button7.PerformClick()
+        f.cmbtype.Text = "CASH"
+        f.btnok.PerformClick()
+        Assert.Equal("RAVI KUMAR", data.Sql("select pateintname from moneyreceiptamt where recno=1 and regno=1 and recamt=300 and typeof='RECEIPT'"))
+    End Sub
+
     ' With fast print on (as Setting > Software Setup stores it), a blood request for a patient
     ' registered today is saved from Blood Request Form; opened again, picked by its entry number
     ' and given another blood bank, Update stores it in its place.
