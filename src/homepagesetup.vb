@@ -99,10 +99,14 @@ Public Class homepagesetup
     End Sub
 
     ''' <summary>
-    ''' Unlike the other flags, this list opens on drag feedback rather than when the box gets
-    ''' focus.
+    ''' Like the other flags, this list opens when the box gets focus; it also opens on drag
+    ''' feedback.
     ''' </summary>
     Private Sub cmbpatientreg_GiveFeedback(ByVal sender As Object, ByVal e As System.Windows.Forms.GiveFeedbackEventArgs) Handles cmbpatientreg.GiveFeedback
+        cmbpatientreg.DroppedDown = True
+    End Sub
+
+    Private Sub cmbpatientreg_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbpatientreg.GotFocus
         cmbpatientreg.DroppedDown = True
     End Sub
 
@@ -248,6 +252,7 @@ Public Class homepagesetup
             ' If the table holds several rows, the combos end up with the last row's values while
             ' the grid gets one row per record.
             While reader.Read
+                DataGridView1.Rows.Add(reader.Item(0), reader.Item(1))
                 ' A null column cannot be converted to text and raises an error. The message is
                 ' shown, and boxes not yet filled keep their designer defaults.
                 cmbdailycolection.Text = reader.Item(0)
@@ -268,13 +273,14 @@ Public Class homepagesetup
                 cmbultrasound.Text = reader.Item(15)
                 cmbpathlogy.Text = reader.Item(16)
                 cmbregwithopddigitaldashboardshow.Text = reader.Item(17)
-                DataGridView1.Rows.Add(reader.Item(0), reader.Item(1))
 
 
             End While
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
     End Sub
 
@@ -288,6 +294,7 @@ Public Class homepagesetup
             ' This runs before the confirmation, so answering No still leaves the default row in
             ' the table.
             cmd.ExecuteNonQuery()
+            DataGridView1.Rows.Add("Y", "Y")
 
         End If
         If MsgBox("DO YOU WANT TO NEW - HOME-PAGE SET-UP", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then

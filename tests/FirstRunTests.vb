@@ -122,6 +122,20 @@ Public Class FirstRunTests
         Assert.Equal(1L, data.Sql("select count(*) from emailsetup where owneremailid='owner@example.com' and emailidpassword='secret'"))
     End Sub
 
+    ' Home Page Setup (Setting > Software Setup) saved twice on the fresh data file, whose table
+    ' has no row yet: one row of flags is stored, with the flag changed.
+    <Fact>
+    Public Sub HomePageSetupSavedTwiceKeepsOneRow()
+        LogIn("Admin", "Admin")
+        fs.ultrasoundpage.SettingToolStripMenuItem.PerformClick()
+        fs.softwaresetup.Button6.PerformClick()
+        Dim f = fs.homepagesetup
+        f.cmbopd.Text = "N"
+        f.Button7.PerformClick()
+        f.Button7.PerformClick()
+        Assert.Equal("1 N", data.Sql("select count(*) || ' ' || max(opd) from homepagesetup"))
+    End Sub
+
     <Fact>
     Public Sub ExportPdfWritesItsFile()
         data.Sql("update login set type='HOSPITAL'")
