@@ -9,6 +9,7 @@ Public Class hqtbillwisecollection
         GroupBox2.Show()
         DataGridView1hqtbillwiseparty.Show()
 
+        Dim cnt4 As OleDbConnection = Nothing
         Try
             Dim hqtname As String = ""
             ' Each checked headquarters adds one "?" to the IN list and one value here. OLE DB
@@ -42,7 +43,7 @@ Public Class hqtbillwisecollection
             Dim gtotaltaxamt As Decimal = 0
             Dim gtotalroundedoff As Decimal = 0
             Dim gtotalnetamt As Decimal = 0
-            Dim cnt4 As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\tortanix1.mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER")
+            cnt4 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\tortanix1.mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER")
             cnt4.Open()
             ' This party query runs on the shared cnt. The invoice queries run on cnt4, a separate
             ' connection, while this reader is still open.
@@ -114,6 +115,9 @@ Public Class hqtbillwisecollection
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            If cnt4 IsNot Nothing Then cnt4.Close()
         End Try
     End Sub
 
@@ -267,6 +271,7 @@ Public Class hqtbillwisecollection
             MessageBox.Show(ex.Message)
         Finally
             ' Quit runs in Finally so the Excel instance closes even when the export fails.
+            m_objBooks.Close(False)
             m_objExcel.Quit()
             m_objBooks = Nothing
             m_objExcel = Nothing
