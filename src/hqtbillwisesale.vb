@@ -6,6 +6,7 @@ Public Class hqtbillwisesale
         GroupBox1.Show()
         GroupBox2.Show()
         DataGridView1hqtbillwiseparty.Show()
+        Dim mycon As OleDb.OleDbConnection = Nothing
         Try
             Dim str As String = ""
             Dim hqtnames As New List(Of Object)
@@ -36,7 +37,7 @@ Public Class hqtbillwisesale
             Dim g_roundedoff As Decimal = 0
             Dim g_netamt As Decimal = 0
 
-            Dim mycon As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\tortanix1.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
+            mycon = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\tortanix1.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
             mycon.Open()
             ' This command runs on connection.cnt while each party's invoices are read through
             ' mycon. The outer reader stays open during the inner reads, and one OLE DB connection
@@ -105,6 +106,13 @@ Public Class hqtbillwisesale
             DataGridView1hqtbillwiseparty.Rows.Add("", "Grand Total:", "", "", Val(g_tamt) + Val(gt1), Val(Val(g_discount) + Val(gt2)), Val(Val(g_tax) + Val(gt3)), Val(Val(g_roundedoff) + Val(gt4)), Val(Val(g_netamt) + Val(gt5)))
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then
+                connection.reader.Close()
+            End If
+            If mycon IsNot Nothing Then
+                mycon.Close()
+            End If
         End Try
     End Sub
 
@@ -248,6 +256,7 @@ Public Class hqtbillwisesale
             MessageBox.Show(ex.Message)
         Finally
             ' Runs on success and on error, so Excel is always told to quit.
+            wbook.Close(False)
             xlapp.Quit()
             wbook = Nothing
             xlapp = Nothing
