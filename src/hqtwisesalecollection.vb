@@ -10,6 +10,7 @@ Public Class hqtwisesalecollection
         GroupBox1.Show()
         GroupBox2.Show()
         DataGridView1hqtbillwiseparty.Show()
+        Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\tortanix1.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>")
         Try
             Dim strhqtstep2, strhqtname As String
             Dim strstate2 As CheckState
@@ -44,7 +45,6 @@ Public Class hqtwisesalecollection
             Dim nettaxamtall As Decimal = 0
             Dim netroundedoffall As Decimal = 0
             Dim netcrdbsaletotall As Decimal = 0
-            Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\tortanix1.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>")
             cn.Open()
             cmd = New OleDbCommand("select acc.hqtname,acc.accname from accountnameentry acc where acc.hqtname in(" & strhqtstep2 & ")", cnt)
             For Each hqtname As Object In hqtnames
@@ -86,6 +86,7 @@ Public Class hqtwisesalecollection
                     reader1 = cmd.ExecuteReader
                     Do While reader1.Read
                         DataGridView1hqtbillwiseparty.Rows.Add("", "", reader1(0), reader1(1), reader1(2), reader1(3), reader1(4), reader1(5), reader1(6))
+                        netroundedoff = netroundedoff + If(IsDBNull(reader1(5)), 0D, CDec(reader1(5)))
                     Loop
                     reader1.Close()
 
@@ -96,12 +97,17 @@ Public Class hqtwisesalecollection
                     Next k
                 End If
             Loop
+            If intuntcount > 0 Then
+                DataGridView1hqtbillwiseparty.Rows.Add("", "Total:", "", "", Math.Round(netdecnetamt, 2), Val(netdisamt), Val(nettaxamt), Val(netroundedoff), Val(netcrdbsaletot))
+            End If
             reader.Close()
             groupinfosalehqtbillpaty.Hide()
             DataGridView1hqtbillwiseparty.Focus()
             cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            cn.Close()
         End Try
     End Sub
 
@@ -205,7 +211,7 @@ Public Class hqtwisesalecollection
             For i As Integer = 0 To DataGridView1hqtbillwiseparty.Rows.Count - 1
                 For j As Integer = 0 To DataGridView1hqtbillwiseparty.Columns.Count - 1
                     If DataGridView1hqtbillwiseparty.Rows(0).Cells(j).Style.BackColor = Color.Orange Then
-                        If DataGridView1hqtbillwiseparty.Rows(i).Cells(j).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1hqtbillwiseparty.Rows(i).Cells(j).Value) AndAlso DataGridView1hqtbillwiseparty.Rows(i).Cells(j).Value <> Nothing Then
                             ' The leading apostrophe makes Excel store the value as text instead
                             ' of converting it. This mode prefixes only column 3, while full
                             ' export prefixes columns 1, 4 and 6.
@@ -225,7 +231,7 @@ Public Class hqtwisesalecollection
                     End If
 
                     If gstk = 0 Then
-                        If DataGridView1hqtbillwiseparty.Rows(i).Cells(j).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1hqtbillwiseparty.Rows(i).Cells(j).Value) AndAlso DataGridView1hqtbillwiseparty.Rows(i).Cells(j).Value <> Nothing Then
                             If (j = 1 Or j = 4 Or j = 6) Then
                                 xlWorkSheet.Cells(StartX, StartY) = "'" & DataGridView1hqtbillwiseparty.Rows(i).Cells(j).Value.ToString()
 

@@ -303,6 +303,29 @@ Public Class AccountsJobTests
         Assert.Equal({"TOMATO KETCHUP 10", "TOMATO PUREE 10"}, w.DataGridView1itemlist.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value).ToArray())
     End Sub
 
+    ' Collection Head Quarter Wise lists each party of the checked territory with its sales in the
+    ' range and a total under it, the last party's too; the party with no sale is exported as 0.00.
+    <Fact>
+    Public Sub HqtWiseCollectionTotalsEachPartyAndIsExported()
+        data.Sql("update accountnameentry set hqtname='NORTH'")
+        data.Sql("insert into saleentrywho (invno, invdate, accountname, netamt, roundedamt) values (1, '2026-12-05 00:00:00', 'RAM TRADERS', 99.6, 0.4)")
+        Dim xf = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "hqt waie sale report.xlsx")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(xf))
+        If IO.File.Exists(xf) Then IO.File.Delete(xf)
+        LogIn("ACCOUNTS")
+        fs.accountwork.CollectionHeadQuaterWiseToolStripMenuItem.PerformClick()
+        Dim f = fs.hqtwisesalecollection
+        f.datefromsale.Value = New Date(2026, 12, 1)
+        f.datetosale.Value = New Date(2026, 12, 31)
+        f.chkstep2hqt.SetItemChecked(0, True)
+        f.Button1.PerformClick()
+        Assert.Equal({"100", "0"}, f.DataGridView1hqtbillwiseparty.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Convert.ToString(r.Cells(1).Value) = "Total:").Select(Function(r) Convert.ToString(r.Cells(7).Value)).ToArray())
+        f.Button4.PerformClick()
+        Assert.Contains("Export Successful", data.Messages)
+        Assert.True(IO.File.Exists(xf))
+        IO.File.Delete(xf)
+    End Sub
+
     ' The dashboard's joined items and buttons open the screens their captions name.
     <Fact>
     Public Sub JoinedDashboardItemsOpenTheirScreens()
