@@ -1,5 +1,8 @@
 Public Class hsncodelist
 
+    Private loadedhsncode As Object
+    Private loadedigstper As Object
+
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Close()
     End Sub
@@ -47,6 +50,8 @@ Public Class hsncodelist
             cmd = New OleDb.OleDbCommand("select * from hsnsaccodename where hsnsaccode=? and igstper=? ", cnt)
             cmd.Parameters.AddWithValue("@hsnsaccode", DataGridView1.CurrentRow.Cells(0).Value)
             cmd.Parameters.AddWithValue("@igstper", DataGridView1.CurrentRow.Cells(1).Value)
+            loadedhsncode = DataGridView1.CurrentRow.Cells(0).Value
+            loadedigstper = DataGridView1.CurrentRow.Cells(1).Value
             reader = cmd.ExecuteReader
             While reader.Read
                 ' These reader indexes rely on the same column order that select * returns. If
@@ -63,6 +68,7 @@ Public Class hsncodelist
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(ex.Message)
         End Try
         Button5.Hide()
@@ -86,6 +92,8 @@ Public Class hsncodelist
                 cmd = New OleDb.OleDbCommand("select * from hsnsaccodename where hsnsaccode=? and igstper=? ", cnt)
                 cmd.Parameters.AddWithValue("@hsnsaccode", DataGridView1.CurrentRow.Cells(0).Value)
                 cmd.Parameters.AddWithValue("@igstper", DataGridView1.CurrentRow.Cells(1).Value)
+                loadedhsncode = DataGridView1.CurrentRow.Cells(0).Value
+                loadedigstper = DataGridView1.CurrentRow.Cells(1).Value
                 reader = cmd.ExecuteReader
                 While reader.Read
                     txthsncodename.Text = reader(0)
@@ -100,6 +108,7 @@ Public Class hsncodelist
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
             Button5.Hide()
@@ -286,9 +295,14 @@ Public Class hsncodelist
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If MsgBox("DO YOU WANT TO D E L E T E", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             cmd = New OleDb.OleDbCommand("delete from hsnsaccodename where hsnsaccode=? and igstper=?", cnt)
-            cmd.Parameters.AddWithValue("@hsnsaccode", txthsncodename.Text)
-            cmd.Parameters.AddWithValue("@igstper", txtigstper.Text)
-            cmd.ExecuteNonQuery()
+            cmd.Parameters.AddWithValue("@hsnsaccode", loadedhsncode)
+            cmd.Parameters.AddWithValue("@igstper", loadedigstper)
+            Try
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                Exit Sub
+            End Try
             txthsncodename.Text = ""
             txtshortname.Text = ""
             txtunitname.Text = "PCS"
@@ -310,23 +324,34 @@ Public Class hsncodelist
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If MsgBox("DO YOU WANT TO UPDATE", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-            ' Update is a delete followed by an insert. The delete matches the code and IGST now
-            ' in the boxes, and that IGST comes from SGST.
-            cmd = New OleDb.OleDbCommand("delete from hsnsaccodename where hsnsaccode=? and igstper=?", cnt)
-            cmd.Parameters.AddWithValue("@hsnsaccode", txthsncodename.Text)
-            cmd.Parameters.AddWithValue("@igstper", txtigstper.Text)
-            cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("insert into hsnsaccodename values(?,?,?,?,?,?,?,?,? )", cnt)
-            cmd.Parameters.AddWithValue("@hsnsaccode", txthsncodename.Text)
-            cmd.Parameters.AddWithValue("@shortname", txtshortname.Text)
-            cmd.Parameters.AddWithValue("@unitname", txtunitname.Text)
-            cmd.Parameters.AddWithValue("@sgstper", txtsgstper.Text)
-            cmd.Parameters.AddWithValue("@cgstper", txtcgstper.Text)
-            cmd.Parameters.AddWithValue("@igstper", txtigstper.Text)
-            cmd.Parameters.AddWithValue("@cessper", txtcessper.Text)
-            cmd.Parameters.AddWithValue("@cessamt", txtcessamt.Text)
-            cmd.Parameters.AddWithValue("@gsttype", cmbgsttype.Text)
-            cmd.ExecuteNonQuery()
+            ' Update is a delete followed by an insert. The delete matches the code and IGST of
+            ' the record as it was loaded.
+            Dim tr As OleDb.OleDbTransaction = Nothing
+            Try
+                tr = cnt.BeginTransaction()
+                cmd = New OleDb.OleDbCommand("delete from hsnsaccodename where hsnsaccode=? and igstper=?", cnt)
+                cmd.Transaction = tr
+                cmd.Parameters.AddWithValue("@hsnsaccode", loadedhsncode)
+                cmd.Parameters.AddWithValue("@igstper", loadedigstper)
+                cmd.ExecuteNonQuery()
+                cmd = New OleDb.OleDbCommand("insert into hsnsaccodename values(?,?,?,?,?,?,?,?,? )", cnt)
+                cmd.Transaction = tr
+                cmd.Parameters.AddWithValue("@hsnsaccode", txthsncodename.Text)
+                cmd.Parameters.AddWithValue("@shortname", txtshortname.Text)
+                cmd.Parameters.AddWithValue("@unitname", txtunitname.Text)
+                cmd.Parameters.AddWithValue("@sgstper", txtsgstper.Text)
+                cmd.Parameters.AddWithValue("@cgstper", txtcgstper.Text)
+                cmd.Parameters.AddWithValue("@igstper", txtigstper.Text)
+                cmd.Parameters.AddWithValue("@cessper", txtcessper.Text)
+                cmd.Parameters.AddWithValue("@cessamt", txtcessamt.Text)
+                cmd.Parameters.AddWithValue("@gsttype", cmbgsttype.Text)
+                cmd.ExecuteNonQuery()
+                tr.Commit()
+            Catch ex As Exception
+                If tr IsNot Nothing Then tr.Rollback()
+                MsgBox("< Please Check HSN / SAC Entry >")
+                Exit Sub
+            End Try
             txthsncodename.Text = ""
             txtshortname.Text = ""
             txtunitname.Text = "PCS"

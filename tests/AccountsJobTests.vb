@@ -128,6 +128,28 @@ Public Class AccountsJobTests
         Assert.Equal("AMLA PICKLE 50005 0.0  , KOKUM PICKLE 60006 0.0 0 0, LIME PICKLE 40004 55.0 LIME R11, MANGO PICKLE 30003 55.0 MANGO R12", data.Sql("select group_concat(productname || ' ' || barcodeno || ' ' || SaleRate || ' ' || compositionname || ' ' || rackno, ', ') from (select * from productname where productname like '%PICKLE' order by productname)"))
     End Sub
 
+    ' An HSN code saved at SGST 6 from Master Creation > New HSN/SAC Code, loaded and updated to SGST 9,
+    ' is kept once, at IGST 18.
+    <Fact>
+    Public Sub HsnCodeUpdatedToNewRateIsKeptOnce()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewHsnHasCodeToolStripMenuItem.PerformClick()
+        Dim f = fs.hsncodelist
+        f.Button4.PerformClick()
+        f.txthsncodename.Text = "2106"
+        f.txtshortname.Text = "FOOD"
+        f.txtsgstper.Text = "6"
+        f.txtcessper.Text = "0"
+        f.txtcessamt.Text = "0"
+        f.Button5.PerformClick()
+        Assert.Equal("12.0", data.Sql("select group_concat(igstper) from hsnsaccodename where hsnsaccode='2106'").ToString())
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)
+        f.Button1.PerformClick()
+        f.txtsgstper.Text = "9"
+        f.Button7.PerformClick()
+        Assert.Equal("18.0", data.Sql("select group_concat(igstper) from hsnsaccodename where hsnsaccode='2106'").ToString())
+    End Sub
+
     ' Bill Rate's "Update Zero Rate To Actual Mrp Rate" gives the zero-rate product its stock MRP of
     ' 120 and leaves the other product's sale rate of 110.
     <Fact>
