@@ -31,7 +31,7 @@ Partial Public Class insuranceaayushmanreport
                     DataGridView1reg.Rows.Add(reader.Item(0), reader.Item(1) & " ", reader.Item(2), reader.Item(3), reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7), reader.Item(8), reader.Item(9), reader.Item(10), reader.Item(11), reader.Item(12), reader.Item(13))
                     ' The fee total is kept in the text box and reread with Val on each row, so it
                     ' adds up paidfee across all rows returned.
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader.Item(11)
+                    txtpaidfee.Text = Val(txtpaidfee.Text) + If(IsDBNull(reader.Item(11)), 0, reader.Item(11))
                     ' The count is taken from the grid after each add. With no rows it keeps the 0
                     ' set above.
                     txttotalreg.Text = DataGridView1reg.Rows.Count
@@ -39,6 +39,8 @@ Partial Public Class insuranceaayushmanreport
                 reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         Else
             Try
@@ -52,12 +54,14 @@ Partial Public Class insuranceaayushmanreport
                 reader = cmd.ExecuteReader
                 While reader.Read
                     DataGridView1reg.Rows.Add(reader.Item(0), reader.Item(1) & " ", reader.Item(2), reader.Item(3), reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7), reader.Item(8), reader.Item(9), reader.Item(10), reader.Item(11), reader.Item(12), reader.Item(13))
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader.Item(11)
+                    txtpaidfee.Text = Val(txtpaidfee.Text) + If(IsDBNull(reader.Item(11)), 0, reader.Item(11))
                     txttotalreg.Text = DataGridView1reg.Rows.Count
                 End While
                 reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         End If
     End Sub
@@ -103,7 +107,7 @@ Partial Public Class insuranceaayushmanreport
             For k As Integer = 0 To DataGridView1reg.Rows.Count - 1
                 For l As Integer = 0 To DataGridView1reg.Columns.Count - 1
                     If DataGridView1reg.Rows(0).Cells(l).Style.BackColor = Color.Orange Then
-                        If DataGridView1reg.Rows(k).Cells(l).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1reg.Rows(k).Cells(l).Value) AndAlso DataGridView1reg.Rows(k).Cells(l).Value <> Nothing Then
                             worksheet.Cells(cellrowindex, cellcolumnindex) = DataGridView1reg.Rows(k).Cells(l).Value.ToString
                             cellcolumnindex = cellcolumnindex + 1
                         Else
@@ -112,7 +116,7 @@ Partial Public Class insuranceaayushmanreport
                         End If
                     End If
                     If total = 0 Then
-                        If DataGridView1reg.Rows(k).Cells(l).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1reg.Rows(k).Cells(l).Value) AndAlso DataGridView1reg.Rows(k).Cells(l).Value <> Nothing Then
                             worksheet.Cells(cellrowindex, cellcolumnindex) = DataGridView1reg.Rows(k).Cells(l).Value.ToString
                             cellcolumnindex = cellcolumnindex + 1
                         Else

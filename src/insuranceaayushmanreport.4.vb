@@ -59,7 +59,7 @@ Partial Public Class insuranceaayushmanreport
                     If Me.DataGridView1ipdpatient.Rows(0).Cells(k).Style.BackColor = Color.Orange Then
                         ' An empty cell is written as "0.00" in every exported column, including
                         ' text columns.
-                        If Me.DataGridView1ipdpatient.Rows(j).Cells(k).Value <> Nothing Then
+                        If Not IsDBNull(Me.DataGridView1ipdpatient.Rows(j).Cells(k).Value) AndAlso Me.DataGridView1ipdpatient.Rows(j).Cells(k).Value <> Nothing Then
                             xlworksheet.Cells(rowIndex, colIndex) = Me.DataGridView1ipdpatient.Rows(j).Cells(k).Value.ToString()
                             colIndex = colIndex + 1
                         Else
@@ -68,7 +68,7 @@ Partial Public Class insuranceaayushmanreport
                         End If
                     End If
                     If fg = 0 Then
-                        If Me.DataGridView1ipdpatient.Rows(j).Cells(k).Value <> Nothing Then
+                        If Not IsDBNull(Me.DataGridView1ipdpatient.Rows(j).Cells(k).Value) AndAlso Me.DataGridView1ipdpatient.Rows(j).Cells(k).Value <> Nothing Then
                             xlworksheet.Cells(rowIndex, colIndex) = Me.DataGridView1ipdpatient.Rows(j).Cells(k).Value.ToString()
                             colIndex = colIndex + 1
                         Else
@@ -247,9 +247,8 @@ Partial Public Class insuranceaayushmanreport
                     ' Appending " " stores regdate as text in the grid.
                     DataGridView1reg.Rows.Add(reader(0), reader(1) & " ", reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), reader(10), reader(11), reader(12), reader(13))
                     ' The paid-fee total is built by re-reading the textbox each row, for example
-                    ' "150" + 200 gives 350. A null fee raises an exception, which stops the loop
-                    ' and leaves earlier rows and totals in place.
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader(11)
+                    ' "150" + 200 gives 350. A null fee adds 0.
+                    txtpaidfee.Text = Val(txtpaidfee.Text) + If(IsDBNull(reader(11)), 0, reader(11))
                     ' The count is updated on every row, so after the last row it equals the
                     ' number of rows read.
                     txttotalreg.Text = DataGridView1reg.Rows.Count
@@ -268,7 +267,7 @@ Partial Public Class insuranceaayushmanreport
                 reader = cmd.ExecuteReader
                 While reader.Read
                     DataGridView1reg.Rows.Add(reader(0), reader(1) & " ", reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), reader(10), reader(11), reader(12), reader(13))
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader(11)
+                    txtpaidfee.Text = Val(txtpaidfee.Text) + If(IsDBNull(reader(11)), 0, reader(11))
                     txttotalreg.Text = DataGridView1reg.Rows.Count
                 End While
                 reader.Close()
