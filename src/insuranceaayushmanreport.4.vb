@@ -255,6 +255,7 @@ Partial Public Class insuranceaayushmanreport
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         Else
@@ -272,6 +273,7 @@ Partial Public Class insuranceaayushmanreport
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If
