@@ -98,7 +98,7 @@ Partial Public Class insuranceaayushmanreport
                     ' The highlight test always uses row 0, so a column is kept or dropped for the
                     ' whole sheet, matching the header row.
                     If DataGridView1insuranceaayshman.Rows(0).Cells(j).Style.BackColor = Color.Orange Then
-                        If DataGridView1insuranceaayshman.Rows(i).Cells(j).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1insuranceaayshman.Rows(i).Cells(j).Value) AndAlso DataGridView1insuranceaayshman.Rows(i).Cells(j).Value <> Nothing Then
                             m_Sheet.Cells(rowIndex, colIndex) = DataGridView1insuranceaayshman.Rows(i).Cells(j).Value.ToString()
                             colIndex = colIndex + 1
                         Else
@@ -110,7 +110,7 @@ Partial Public Class insuranceaayushmanreport
                         End If
                     End If
                     If mystr = 0 Then
-                        If DataGridView1insuranceaayshman.Rows(i).Cells(j).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1insuranceaayshman.Rows(i).Cells(j).Value) AndAlso DataGridView1insuranceaayshman.Rows(i).Cells(j).Value <> Nothing Then
                             m_Sheet.Cells(rowIndex, colIndex) = DataGridView1insuranceaayshman.Rows(i).Cells(j).Value.ToString()
                             colIndex = colIndex + 1
                         Else
@@ -124,13 +124,14 @@ Partial Public Class insuranceaayushmanreport
                 colIndex = 1
                 rowIndex = rowIndex + 1
             Next
-            m_Book.SaveAs(System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\" + "INSURANCE/AAYUSHMAN_REPORT.xlsx")
+            m_Book.SaveAs(System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\" + "INSURANCE_AAYUSHMAN_REPORT.xlsx")
             MessageBox.Show("Export Successfull-> INSURANCE/AAYUSHMAN REPORT")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
             ' Excel is quit whether or not the save worked, so no Excel process is left running
             ' after a failure.
+            m_Book.Close(False)
             m_Excel.Quit()
             m_Book = Nothing
             m_Excel = Nothing

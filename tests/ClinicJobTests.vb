@@ -85,6 +85,28 @@ Public Class ClinicJobTests
         File.Delete(xf)
     End Sub
 
+    ' An AAYUSHMAN patient's OPD bill listed by the Insurance/Aayushman report and exported to Excel.
+    <Fact>
+    Public Sub InsuranceReportIsExported()
+        data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, address1, paidfee, consltant, regbillno) values ('NEW', '" & today & "', 1, 'SELF', 'AAYUSHMAN', 'RAVI KUMAR', 'MG ROAD', 0, 'DR SHARMA', 1)")
+        data.Sql("insert into opdbill (regno, regbillno, opddate, regdate, totalpay) values (1, 1, '" & today & "', '" & today & "', 300)")
+        Dim xf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "INSURANCE_AAYUSHMAN_REPORT.xlsx")
+        Directory.CreateDirectory(Path.GetDirectoryName(xf))
+        If File.Exists(xf) Then File.Delete(xf)
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.InsuranceInToolStripMenuItem.PerformClick()
+        Dim f = fs.insuranceaayushmanreport
+        f.cmbsearchtype.Text = "ALL"
+        f.DateTimePicker1start.Value = Date.Today
+        f.DateTimePicker1end.Value = Date.Today
+        f.Button2.PerformClick()
+        Assert.Equal("RAVI KUMAR", f.DataGridView1insuranceaayshman.Rows(0).Cells(3).Value)
+        f.Button4.PerformClick()
+        Assert.Contains("Export Successfull-> INSURANCE/AAYUSHMAN REPORT", data.Messages)
+        Assert.True(File.Exists(xf))
+        File.Delete(xf)
+    End Sub
+
     ' Two patients' booked tests listed from the test master, each result saved under its test.
     <Fact>
     Public Sub QuickReportsSaveEachBookedTest()
