@@ -6,6 +6,7 @@ Public Class inventortestnameopddr
     Dim CompanyName, groupname As String
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.RowIndex < 0 OrElse DataGridView1.CurrentRow Is Nothing Then Exit Sub
 
         opd.txttestname.BackColor = Color.Aquamarine
 
@@ -59,7 +60,7 @@ Public Class inventortestnameopddr
         End If
 
 
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1.CurrentRow IsNot Nothing Then
 
             opd.txttestname.BackColor = Color.Aquamarine
 
@@ -162,7 +163,7 @@ Public Class inventortestnameopddr
             ' Set to 1 on every key press, so the search below matches the typed text anywhere in
             ' the name. Typing "glu" queries "%glu%".
             likeproduct = 1
-            If Asc(e.KeyChar) = Keys.Up Or Asc(e.KeyChar) = Keys.Down Or Asc(e.KeyChar) = Keys.Left Or Asc(e.KeyChar) = Keys.Right Then
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> Keys.Back Then
             Else
                 ' Backspace arrives as character 8, equal to Keys.Back. It drops the last search
                 ' character and does nothing when the search text is already empty.
