@@ -51,6 +51,7 @@ Public Class inventortestnamesample
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If
@@ -179,6 +180,7 @@ Public Class inventortestnamesample
 
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If
