@@ -236,9 +236,8 @@ Partial Public Class drprecribeentrydetail
         If RadioButton1reg.Checked = True Then
             likeproduct = 1
 
-            ' Codes 37 to 40 are the characters %, &, ' and (. Typing one of them leaves both the
-            ' text and the list unchanged.
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            ' Control characters other than Backspace leave both the text and the list unchanged.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 ' Backspace (code 8) drops the last character. The empty check keeps Remove from
                 ' being called with index -1.
@@ -304,7 +303,7 @@ Partial Public Class drprecribeentrydetail
         If RadioButton3med.Checked = True Then
             likeproduct = 1
 
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 If Asc(e.KeyChar) = 8 Then
 
@@ -365,7 +364,7 @@ Partial Public Class drprecribeentrydetail
 
             likeproduct = 1
 
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 If Asc(e.KeyChar) = 8 Then
 

@@ -382,8 +382,8 @@ Partial Public Class drprescriptioneye
     Private Sub DataGridView5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView5.KeyPress
         If RadioButton1reg.Checked = True Then
             likeproduct = 1
-            ' Character codes 37 to 40 leave the search text unchanged.
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            ' Control characters other than Backspace leave the search text unchanged.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 ' Code 8 is Backspace. It drops the last character, and an empty box is left as it
                 ' is.
@@ -430,7 +430,7 @@ Partial Public Class drprescriptioneye
 
         If RadioButton3med.Checked = True Then
             likeproduct = 1
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 If Asc(e.KeyChar) = 8 Then
                     If cmbmedicine.Text <> "" Then
@@ -474,7 +474,7 @@ Partial Public Class drprescriptioneye
 
         If RadioButton2test.Checked = True Then
             likeproduct = 1
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 If Asc(e.KeyChar) = 8 Then
                     If txttestname.Text <> "" Then

@@ -249,9 +249,9 @@ Public Class inventortestnamesample
             ' Reset to 1 on every keypress, so the filter below always matches the typed text
             ' anywhere in the test name.
             likeproduct = 1
-            ' Characters with these codes are neither added to the search text nor used to reload
-            ' the list.
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            ' Control characters other than Backspace are neither added to the search text nor used
+            ' to reload the list.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 ' This branch drops the last search character; with an empty search text nothing
                 ' is dropped, and the reload with "%%" lists every test again.

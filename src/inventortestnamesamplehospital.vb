@@ -49,6 +49,7 @@ Public Class inventortestnamesamplehospital
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
             sampleentry.txtchergenew.Select()
@@ -128,6 +129,7 @@ Public Class inventortestnamesamplehospital
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -137,7 +139,7 @@ Public Class inventortestnamesamplehospital
             ' example, typing GLU matches any test name containing GLU, not only names starting
             ' with it.
             likeproduct = 1
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
                 'go ahead no thing
             Else
                 If Asc(e.KeyChar) = 8 Then
@@ -203,6 +205,7 @@ Public Class inventortestnamesamplehospital
                 End If
             End If
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -15,7 +15,7 @@ Partial Public Class inventoryaccountlist
     End Sub
 
     Private Sub DataGridView1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
-        If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+        If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 13 Then
             Exit Sub
         ElseIf Asc(e.KeyChar) = 8 Then
             If lblsearch.Text <> "" Then lblsearch.Text = lblsearch.Text.Remove(lblsearch.Text.Count - 1, 1)

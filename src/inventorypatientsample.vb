@@ -191,9 +191,9 @@ Public Class inventorypatientsample
             ' This is set to 1 on every key press, so the check below always takes the prefix
             ' branch.
             likeproduct = 1
-            ' Characters with codes 37 to 40 leave the search text and the grid unchanged; every
-            ' other key press edits lblsearch.Text and runs the search again.
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            ' Control characters other than Backspace leave the search text and the grid unchanged;
+            ' every other key press edits lblsearch.Text and runs the search again.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 ' Backspace trims one character and does nothing when the text is already empty.
                 If Asc(e.KeyChar) = 8 Then

@@ -174,9 +174,9 @@ Public Class inventoryproductlistdischargesummary
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
         Try
             likeproduct = 1
-            ' Characters with codes 37 to 40 are never added to the search text and never start a
-            ' query.
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            ' Control characters other than Backspace are never added to the search text and never
+            ' start a query.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
 
             Else
                 If Asc(e.KeyChar) = 8 Then

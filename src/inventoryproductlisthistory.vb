@@ -97,7 +97,7 @@ Public Class inventoryproductlisthistory
 
         Try
             likeproduct = 1
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
 
             Else
                 If Asc(e.KeyChar) = 8 Then

@@ -31,8 +31,8 @@ Partial Public Class ladgeraccount
     ''' case.
     ''' </summary>
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
-        If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 _
-                                                Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+        If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 _
+                                                AndAlso Asc(e.KeyChar) <> 13 Then
             Exit Sub
         Else
             If Asc(e.KeyChar) = 8 Then

@@ -365,10 +365,8 @@ Public Class ladgeraccountproperties
     End Sub
 
     Private Sub DataGridView1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DataGridView1.KeyPress
-        ' Keys.Left, Up, Right and Down are 37 to 40. KeyPress delivers those codes as the
-        ' characters %, &, ' and (, so typing one of these characters changes nothing and skips
-        ' the reload. Arrow keys themselves raise no KeyPress.
-        If Asc(e.KeyChar) = Windows.Forms.Keys.Up Or Asc(e.KeyChar) = Windows.Forms.Keys.Down Or Asc(e.KeyChar) = Windows.Forms.Keys.Left Or Asc(e.KeyChar) = Windows.Forms.Keys.Right Then
+        ' Control characters other than Backspace and Enter change nothing and skip the reload.
+        If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> Windows.Forms.Keys.Back AndAlso Asc(e.KeyChar) <> Windows.Forms.Keys.Return Then
             Exit Sub
         ElseIf Asc(e.KeyChar) = Windows.Forms.Keys.Back Then
             ' The guard keeps Remove from being called with index -1 when the search text is

@@ -7,9 +7,9 @@ Partial Public Class ladgeraccountvegetable
     Inherits System.Windows.Forms.Form
 
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
-        ' Characters with codes 37 to 40 leave the search text and the grid unchanged, so they are
-        ' never added to the LIKE pattern.
-        If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+        ' Control characters other than Backspace and Enter leave the search text and the grid
+        ' unchanged.
+        If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> Windows.Forms.Keys.Back AndAlso Asc(e.KeyChar) <> Windows.Forms.Keys.Enter Then
             Exit Sub
         End If
         ' Backspace drops the last search character, and an empty search stays empty. Enter adds

@@ -98,9 +98,9 @@ Partial Public Class ladzerenteryupdate
     ''' </summary>
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
         Try
-            ' Characters with codes 37 to 40 are not added to the search text and do not trigger a
-            ' search.
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            ' Control characters other than Backspace are not added to the search text and do not
+            ' trigger a search.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> Keys.Back Then
 
             Else
                 If Asc(e.KeyChar) = Keys.Back Then

@@ -16,7 +16,7 @@ Partial Public Class opdbillentry
         ' branch.
         likeproduct = 1
         RadioButton1.Checked = True
-        If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then Exit Sub
+        If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> Keys.Back Then Exit Sub
         ' Keys.Back is 8, so backspace trims one character from the search text, and does nothing
         ' once the text is empty.
         If Asc(e.KeyChar) = Keys.Back Then

@@ -176,8 +176,9 @@ Public Class openingbalaceentry
 
     Private Sub DataGridView1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
 
-        ' Characters with codes 37 to 40 leave the search text alone and skip the requery.
-        If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+        ' Control characters other than Backspace and Enter leave the search text alone and skip
+        ' the requery.
+        If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 13 Then
             Exit Sub
         ElseIf Asc(e.KeyChar) = 8 Then
             ' Backspace drops the last character. Empty text is left as it is.

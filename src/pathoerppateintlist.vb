@@ -85,8 +85,8 @@ Public Class pathoerppateintlist
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
         ' The REG search below takes its prefix branch only while this is nonzero.
         likeproduct = 1
-        ' Characters with codes 37 to 40 leave the search text and the results unchanged.
-        If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+        ' Control characters other than Backspace leave the search text and the results unchanged.
+        If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Exit Sub
         End If
         If Asc(e.KeyChar) = 8 Then

@@ -166,9 +166,9 @@ Partial Public Class stockreportretail
             likeproduct = reader.Item(0)
         Loop
 
-        ' Key codes 37 to 40 leave the search text and the list unchanged, while the breakdown and
-        ' colouring below still run.
-        If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+        ' Control characters other than Backspace and Enter leave the search text and the list
+        ' unchanged, while the breakdown and colouring below still run.
+        If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 AndAlso Asc(e.KeyChar) <> 13 Then
 
         Else
             ' Backspace removes the last search character, and an empty search stays empty.

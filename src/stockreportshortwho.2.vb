@@ -16,9 +16,9 @@ Partial Public Class stockreportshortwho
         Try
             ' Set to 1 on every key, so the branch that assigns the DataSource is the one taken.
             likeproduct = 1
-            ' These four character codes add nothing to the search text and skip the requery. The
-            ' pass below still runs.
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            ' Control characters other than Backspace add nothing to the search text and skip the
+            ' requery. The pass below still runs.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 ' Backspace drops the last character. On empty text it does nothing.
                 If Asc(e.KeyChar) = 8 Then

@@ -320,7 +320,7 @@ Partial Public Class testdonereport
     End Sub
 
     Private Sub DataGridView1idnumber_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1idnumber.KeyPress
-        If Asc(e.KeyChar) = Keys.Up Or Asc(e.KeyChar) = Keys.Down Or Asc(e.KeyChar) = Keys.Left Or Asc(e.KeyChar) = Keys.Right Then
+        If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> Keys.Back Then
             Exit Sub
         ElseIf Asc(e.KeyChar) = Keys.Back Then
             ' Backspace removes the last typed character. The check stops Remove from being called

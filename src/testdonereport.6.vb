@@ -8,9 +8,9 @@ Partial Public Class testdonereport
     ''' until the text is cleared.
     ''' </summary>
     Private Sub DataGridView1regno_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1regno.KeyPress
-        ' Keys with these character codes are ignored. They neither change the search text nor run
-        ' a search.
-        If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then Exit Sub
+        ' Control characters other than Backspace are ignored. They neither change the search text
+        ' nor run a search.
+        If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then Exit Sub
         ' Code 8 removes the last character instead of adding one. On empty text nothing is
         ' removed, and the full list is reloaded below.
         If Asc(e.KeyChar) = 8 Then

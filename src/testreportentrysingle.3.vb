@@ -192,10 +192,10 @@ Partial Public Class testreportentrysingle
     End Sub
 
     Private Sub DataGridView3patientname_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
-        ' Character codes 37 to 40 are dropped. Code 8 (Backspace) removes the last character, and
+        ' Other control characters are dropped. Code 8 (Backspace) removes the last character, and
         ' anything else is appended, so typing while the grid has focus still edits the search
         ' text.
-        If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+        If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
         Else
             If Asc(e.KeyChar) = 8 Then
                 ' With empty text, Remove would get index -1 and throw.
