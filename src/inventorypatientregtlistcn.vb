@@ -54,7 +54,7 @@ Public Class inventorypatientregtlistcn
                 AddOwnedForm(registration)
                 registration.Show()
             End If
-
+            Exit Sub
         End If
 
         ' The patient type is set before the empty-grid check, so it changes even when nothing is
@@ -82,24 +82,27 @@ Public Class inventorypatientregtlistcn
                     cmd = New OleDbCommand("select age,mob1,sex,refby from registration where regid=?", cnt)
                     cmd.Parameters.AddWithValue("?", DataGridView1.CurrentRow.Cells(0).Value)
                     reader = cmd.ExecuteReader
-                    Do While reader.Read
-                        ' Any NULL in age, mob1, sex or refby raises an InvalidCastException on
-                        ' assignment. This also fills the age box on testreportentrysingle's
-                        ' default instance.
-                        testreportentrysingle.txtage.Text = reader(0)
-                        creditnoteentry.txtageandgender.Text = reader(0) & " / " & reader(2)
-                        creditnoteentry.txtmobno.Text = reader(1)
-                        creditnoteentry.cmbrefby.Text = reader(3)
-                    Loop
-                    reader.Close()
+                    Try
+                        Do While reader.Read
+                            ' Any NULL in age, mob1, sex or refby is shown as an empty string.
+                            ' This also fills the age box on testreportentrysingle's
+                            ' default instance.
+                            testreportentrysingle.txtage.Text = reader(0).ToString()
+                            creditnoteentry.txtageandgender.Text = reader(0).ToString() & " / " & reader(2).ToString()
+                            creditnoteentry.txtmobno.Text = reader(1).ToString()
+                            creditnoteentry.cmbrefby.Text = reader(3).ToString()
+                        Loop
+                    Finally
+                        reader.Close()
+                    End Try
 
-                    ' An aggregate always returns one row. With no match that row holds NULL, and
-                    ' assigning NULL to Text raises an InvalidCastException.
+                    ' An aggregate always returns one row. With no match that row holds NULL, which
+                    ' is shown as an empty string.
                     cmd = New OleDbCommand("select max(regbillno) from registration where regid=?", cnt)
                     cmd.Parameters.AddWithValue("?", DataGridView1.CurrentRow.Cells(0).Value)
                     reader = cmd.ExecuteReader
                     Do While reader.Read
-                        creditnoteentry.txtregbillno.Text = reader(0)
+                        creditnoteentry.txtregbillno.Text = reader(0).ToString()
 
                     Loop
                     reader.Close()
@@ -148,9 +151,6 @@ Public Class inventorypatientregtlistcn
     ''' </summary>
     Private Sub DataGridView1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DataGridView1.KeyPress
         likeproduct = 1
-        If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
-            Exit Sub
-        End If
 
         ' Backspace drops the last character. For example, "AB" becomes "A". The guard skips this
         ' when the text is already empty.
