@@ -58,11 +58,11 @@ Public Class inventorypatientsample
 
                 reader = cmd.ExecuteReader
                 While reader.Read()
-                    sampleentry.txtage.Text = reader.Item(0)
-                    sampleentry.txtmob.Text = reader.Item(1)
-                    sampleentry.cmbgender.Text = reader.Item(2)
-                    sampleentry.txtconsl.Text = reader.Item(3)
-                    sampleentry.cmbdoctor.Text = reader.Item(4)
+                    sampleentry.txtage.Text = reader.Item(0).ToString()
+                    sampleentry.txtmob.Text = reader.Item(1).ToString()
+                    sampleentry.cmbgender.Text = reader.Item(2).ToString()
+                    sampleentry.txtconsl.Text = reader.Item(3).ToString()
+                    sampleentry.cmbdoctor.Text = reader.Item(4).ToString()
 
 
                 End While
