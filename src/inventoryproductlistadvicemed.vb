@@ -129,14 +129,14 @@ Public Class inventoryproductlistadvicemed
                 cmd.Parameters.AddWithValue("?", saleentry.txtproductname.Text)
                 reader = cmd.ExecuteReader()
                 While reader.Read()
-                    If IsDBNull(reader(0)) Then
+                    If IsDBNull(reader(1)) Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                         Else
                             saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = 0
                         End If
                     Else
-                        If reader(0) = 0 Then
+                        If reader(1) = 0 Then
                             If saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                                 saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                             Else
@@ -147,8 +147,8 @@ Public Class inventoryproductlistadvicemed
                             Dim cases As Integer = 0
                             Dim loose As Integer = 0
                             ' Counts units one at a time and rolls every full pack2 into a case.
-                            ' For example, stock 25 with pack2 10 gives "2 - 5". With pack2 0,
-                            ' loose never comes back to zero, so the result is "0 - 25".
+                            ' For example, stock 25 with pack2 10 gives "2 - 5". An empty or
+                            ' zero pack2 is handled by the branch above.
                             For j = 0 To Val(saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(9).Value) - 1
                                 loose = loose + 1
                                 If loose = reader(1) Then
@@ -166,6 +166,9 @@ Public Class inventoryproductlistadvicemed
                 reader.Close()
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                reader.Close()
+            End If
             MsgBox(ex.Message)
         End Try
     End Sub
