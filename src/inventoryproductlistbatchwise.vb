@@ -76,7 +76,7 @@ Public Class inventoryproductlistbatchwise
             likeproduct = 1
 
             ' Keys with these codes leave the search text unchanged and run no query.
-            If (Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39) Then
+            If (Char.IsControl(e.KeyChar) And Asc(e.KeyChar) <> 8) Then
 
             Else
 
@@ -149,6 +149,7 @@ Public Class inventoryproductlistbatchwise
                 connection.cmd = New OleDbCommand("select sum(totalstock) from stockentry where productname=?", connection.cnt)
                 connection.cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(slno).Cells(0).Value))
                 connection.reader = connection.cmd.ExecuteReader()
+                Try
 
                 While connection.reader.Read
 
@@ -157,9 +158,11 @@ Public Class inventoryproductlistbatchwise
                     DataGridView1.Rows(slno).Cells(1).Value = connection.reader.Item(0)
 
                 End While
+                Finally
                 ' Closed before the next row's command replaces connection.cmd and
                 ' connection.reader.
                 connection.reader.Close()
+                End Try
 
 
             Next
