@@ -32,7 +32,7 @@ Public Class inventoryproductlistbrkg
             Me.Close()
         End If
       
-        If e.KeyCode = Windows.Forms.Keys.F2 Then
+        If e.KeyCode = Windows.Forms.Keys.F2 AndAlso DataGridView1.CurrentRow IsNot Nothing Then
 
             Me.AddOwnedForm(producthistory)
             producthistory.Show()
@@ -115,7 +115,7 @@ Public Class inventoryproductlistbrkg
     Sub productbatchdetails()
         ' The batch list is built only when the chosen row shows stock. Otherwise the batch grid
         ' is hidden and focus goes to the batch number box.
-        If Me.DataGridView1.CurrentRow.Cells(1).Value > "0" Then
+        If Not IsDBNull(Me.DataGridView1.CurrentRow.Cells(1).Value) AndAlso Me.DataGridView1.CurrentRow.Cells(1).Value > "0" Then
             ' Cleared first so that calling this again does not repeat batch rows.
             saleentry.DataGridView1ALLNOBATCH.Rows.Clear()
             ' Only batches with stock above zero are listed. Column 0 gets a 0 placeholder that
@@ -159,7 +159,7 @@ Public Class inventoryproductlistbrkg
                 cmd.Parameters.AddWithValue("?", saleentry.txtproductname.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    If IsDBNull(reader.Item(0)) Then
+                    If IsDBNull(reader.Item(1)) Then
 
                         If saleentry.DataGridView1ALLNOBATCH.Rows(ulu).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(ulu).Cells(0).Value = ""
@@ -167,7 +167,7 @@ Public Class inventoryproductlistbrkg
                             saleentry.DataGridView1ALLNOBATCH.Rows(ulu).Cells(0).Value = 0
                         End If
                     Else
-                        If reader.Item(0) = 0 Then
+                        If reader.Item(1) = 0 Then
                             If saleentry.DataGridView1ALLNOBATCH.Rows(ulu).Cells(1).Value = "" Then
                                 saleentry.DataGridView1ALLNOBATCH.Rows(ulu).Cells(0).Value = ""
                             Else
@@ -178,8 +178,8 @@ Public Class inventoryproductlistbrkg
                             Dim bx As Integer = 0
                             Dim pc As Integer = 0
                             ' Counts units into full cases of pack2 and leftover units. Stock 25
-                            ' with pack2 12 gives "2 - 1". With pack2 0 no case ever fills, so 25
-                            ' gives "0 - 25".
+                            ' with pack2 12 gives "2 - 1". A null or 0 pack2 is handled above
+                            ' and never reaches this count.
                             For lop As Double = 0 To Val(saleentry.DataGridView1ALLNOBATCH.Rows(ulu).Cells(9).Value) - 1
                                 pc = pc + 1
                                 If pc = reader.Item(1) Then
@@ -195,6 +195,7 @@ Public Class inventoryproductlistbrkg
                 reader.Close()
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
