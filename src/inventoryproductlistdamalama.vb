@@ -135,9 +135,9 @@ Public Class inventoryproductlistdamalama
 
     ''' <summary>
     ''' Rewrites column 0 of each batch row as "cases - loose" using pack2 as units per case. For
-    ''' example, stock 25 with pack2 10 gives "2 - 5". A blank stock gives "0 - 0". A pack2 of 0
-    ''' never completes a case, so the whole stock shows as loose. A fractional stock counts only
-    ''' its whole units.
+    ''' example, stock 25 with pack2 10 gives "2 - 5". A blank stock gives "0 - 0". A null or 0
+    ''' pack2 gives 0, or "" on a row with no batch. A fractional stock counts only its whole
+    ''' units.
     ''' </summary>
     Sub casesprintbatch()
         Try
@@ -147,14 +147,14 @@ Public Class inventoryproductlistdamalama
                 connection.cmd.Parameters.AddWithValue("?", saleentry.txtproductname.Text)
                 connection.reader = connection.cmd.ExecuteReader
                 Do While connection.reader.Read = True
-                    If IsDBNull(connection.reader.Item(0)) Then
+                    If IsDBNull(connection.reader.Item(1)) Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(r).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(r).Cells(0).Value = ""
                         Else
                             saleentry.DataGridView1ALLNOBATCH.Rows(r).Cells(0).Value = 0
                         End If
                     Else
-                        If connection.reader.Item(0) = 0 Then
+                        If connection.reader.Item(1) = 0 Then
                             If saleentry.DataGridView1ALLNOBATCH.Rows(r).Cells(1).Value = "" Then
                                 saleentry.DataGridView1ALLNOBATCH.Rows(r).Cells(0).Value = ""
                             Else
@@ -183,6 +183,10 @@ Public Class inventoryproductlistdamalama
         Catch ex As Exception
             ' An error stops at the current row, and later rows keep their 0 placeholder.
             MsgBox(ex.Message)
+        Finally
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then
+                connection.reader.Close()
+            End If
         End Try
     End Sub
 
