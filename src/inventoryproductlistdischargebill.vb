@@ -166,7 +166,7 @@ Public Class inventoryproductlistdischargebill
                 cmd.Parameters.AddWithValue("@productname", saleentry.txtproductname.Text)
                 reader = cmd.ExecuteReader()
                 While (reader.Read() = True)
-                    If IsDBNull(reader(0)) Then
+                    If IsDBNull(reader(1)) Then
 
                         If saleentry.DataGridView1ALLNOBATCH.Rows(nopack1).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(nopack1).Cells(0).Value = ""
@@ -174,7 +174,7 @@ Public Class inventoryproductlistdischargebill
                             saleentry.DataGridView1ALLNOBATCH.Rows(nopack1).Cells(0).Value = 0
                         End If
 
-                    ElseIf reader(0) = 0 Then
+                    ElseIf reader(1) = 0 Then
 
                         If saleentry.DataGridView1ALLNOBATCH.Rows(nopack1).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(nopack1).Cells(0).Value = ""
@@ -202,6 +202,7 @@ Public Class inventoryproductlistdischargebill
                 reader.Close()
             Next
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -219,7 +220,7 @@ Public Class inventoryproductlistdischargebill
 
         Try
             likeproduct = 1
-            If Asc(e.KeyChar) = Keys.Up Or Asc(e.KeyChar) = Keys.Down Or Asc(e.KeyChar) = Keys.Left Or Asc(e.KeyChar) = Keys.Right Then
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> Keys.Back Then
                 Exit Sub
             Else
                 ' Backspace removes the last search character. An empty search text is left as it
