@@ -43,6 +43,7 @@ Public Class inventoryproductlistdischargesumaryeye
             Else
                 ' Column 0 holds the product name, which is the value the medicine box expects.
                 dischargesummaryeye.cmbmedicine.Text = DataGridView1.CurrentRow.Cells(0).Value
+                dischargesummaryeye.Enabled = True
                 dischargesummaryeye.cmbmedicine.Select()
                 ' Hidden rather than closed, so the form instance and its search text stay alive
                 ' for the next use.
@@ -168,6 +169,7 @@ Public Class inventoryproductlistdischargesumaryeye
                 reader.Close()
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -181,7 +183,7 @@ Public Class inventoryproductlistdischargesumaryeye
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
         Try
             likeproduct = 1
-            If Asc(e.KeyChar) = Keys.Up Or Asc(e.KeyChar) = Keys.Down Or Asc(e.KeyChar) = Keys.Left Or Asc(e.KeyChar) = Keys.Right Then
+            If Asc(e.KeyChar) = Keys.Enter Then
             Else
                 If Asc(e.KeyChar) = Keys.Back Then
                     If (lblsearch.Text <> "") Then
