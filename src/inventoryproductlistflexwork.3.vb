@@ -14,8 +14,8 @@ Partial Public Class inventoryproductlistflexwork
         If e.KeyCode = Keys.Escape Then
             ' Escape re-enables the sale entry form before closing, so focus returns to its
             ' product name.
-            saleentrywho.Enabled = True
-            saleentrywho.txtproductname.Select()
+            saleflexentry.Enabled = True
+            saleflexentry.txtproductname.Select()
             Me.Close()
 
         End If
@@ -43,6 +43,7 @@ Partial Public Class inventoryproductlistflexwork
 
                     Else
 
+                        saleflexentry.Enabled = True
                         saleflexentry.txtproductname.Select()
                         Me.Close()
                         Exit Sub
@@ -156,15 +157,20 @@ Partial Public Class inventoryproductlistflexwork
             Catch ex As Exception
                 MsgBox(ex.Message)
 
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
-            cmd = New OleDbCommand("select productname from stockentry where productname=?", cnt)
-            cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
-            reader = cmd.ExecuteReader
-            ' Any stock row for the product locks the box quantity in the editor.
-            Do While reader.Read
-                productnameentry.txtboxqty.Enabled = False
+            If DataGridView1.CurrentRow IsNot Nothing Then
+                cmd = New OleDbCommand("select productname from stockentry where productname=?", cnt)
+                cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
+                reader = cmd.ExecuteReader
+                ' Any stock row for the product locks the box quantity in the editor.
+                Do While reader.Read
+                    productnameentry.txtboxqty.Enabled = False
 
-            Loop
+                Loop
+                reader.Close()
+            End If
 
         End If
 

@@ -146,4 +146,16 @@ Public Class MasterFormTests
         Assert.Equal(121.0, data.Sql("select netamt from saleentryflex where entryno=1"))
         Assert.Equal("FLEX BANNER 66,VINYL STICKER 55", data.Sql("select group_concat(productname || ' ' || cast(netamt as int)) from saleentryflexdetail where entryno=1"))
     End Sub
+
+    ' F4 in the flex item list with no item listed opens the product editor and leaves the list open.
+    <Fact>
+    Public Sub FlexItemListTakesF4WithNoItemListed()
+        LogIn("ACCOUNTS")
+        fs.accountwork.EntryToolStripMenuItem8.PerformClick()
+        Enter(fs.saleflexentry, "txtproductname=VINYL")
+        Dim picker = fs.inventoryproductlistflexwork.DataGridView1
+        Assert.Equal(0, picker.Rows.Count)
+        Key(picker, Keys.F4)
+        Assert.True(fs.productnameentry.Visible And fs.inventoryproductlistflexwork.Visible)
+    End Sub
 End Class
