@@ -83,22 +83,21 @@ Public Class inventoryproductlistdamalama
                     builder = New OleDb.OleDbCommandBuilder(da)
                     da.Fill(dv, "productname")
                     ' Fields are read by column position in productname, and item 3 is skipped. No
-                    ' matching row, or a DBNull in any field, throws into the Catch and leaves the
-                    ' remaining boxes unfilled.
-                    productnameentry.txtserialno.Text = dv.Tables(0).Rows(0).Item(0)
-                    productnameentry.cmbgroup.Text = dv.Tables(0).Rows(0).Item(1)
-                    productnameentry.cmbproductname.Text = dv.Tables(0).Rows(0).Item(2)
-                    productnameentry.txtmfg.Text = dv.Tables(0).Rows(0).Item(4)
-                    productnameentry.cmbunit.Text = dv.Tables(0).Rows(0).Item(5)
-                    productnameentry.txtpack1.Text = dv.Tables(0).Rows(0).Item(6)
-                    productnameentry.txtpack2loose.Text = dv.Tables(0).Rows(0).Item(7)
-                    productnameentry.txthsncode.Text = dv.Tables(0).Rows(0).Item(8)
-                    productnameentry.cmbpurtax.Text = dv.Tables(0).Rows(0).Item(9)
-                    productnameentry.cmbsaletax.Text = dv.Tables(0).Rows(0).Item(10)
-                    productnameentry.cmbmedicine.Text = dv.Tables(0).Rows(0).Item(11)
-                    productnameentry.cmbdays.Text = dv.Tables(0).Rows(0).Item(12)
-                    productnameentry.cmbtime.Text = dv.Tables(0).Rows(0).Item(13)
-                    productnameentry.cnbdose.Text = dv.Tables(0).Rows(0).Item(14)
+                    ' matching row throws into the Catch; a DBNull field is copied as empty text.
+                    productnameentry.txtserialno.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(0))
+                    productnameentry.cmbgroup.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(1))
+                    productnameentry.cmbproductname.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(2))
+                    productnameentry.txtmfg.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(4))
+                    productnameentry.cmbunit.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(5))
+                    productnameentry.txtpack1.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(6))
+                    productnameentry.txtpack2loose.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(7))
+                    productnameentry.txthsncode.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(8))
+                    productnameentry.cmbpurtax.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(9))
+                    productnameentry.cmbsaletax.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(10))
+                    productnameentry.cmbmedicine.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(11))
+                    productnameentry.cmbdays.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(12))
+                    productnameentry.cmbtime.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(13))
+                    productnameentry.cnbdose.Text = Convert.ToString(dv.Tables(0).Rows(0).Item(14))
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try

@@ -73,24 +73,23 @@ Public Class inventoryproductlistdischargesumaryeye
                     cda.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
                     Dim cbldcds As New OleDbCommandBuilder(cda)
                     cda.Fill(cds, "productname")
-                    ' An empty result makes Rows(0) throw, and so does a null column converted to
-                    ' text. The copy then stops at that field, the fields already copied stay
-                    ' filled, and the message box shows the error. Column 3 is not copied.
-                    productnameentry.txtserialno.Text = cds.Tables(0).Rows(0).Item(0)
-                    productnameentry.cmbgroup.Text = cds.Tables(0).Rows(0).Item(1)
-                    productnameentry.cmbproductname.Text = cds.Tables(0).Rows(0).Item(2)
-                    productnameentry.txtmfg.Text = cds.Tables(0).Rows(0).Item(4)
-                    productnameentry.cmbunit.Text = cds.Tables(0).Rows(0).Item(5)
-                    productnameentry.txtpack1.Text = cds.Tables(0).Rows(0).Item(6)
-                    productnameentry.txtpack2loose.Text = cds.Tables(0).Rows(0).Item(7)
-                    productnameentry.txthsncode.Text = cds.Tables(0).Rows(0).Item(8)
-                    productnameentry.cmbpurtax.Text = cds.Tables(0).Rows(0).Item(9)
-                    productnameentry.cmbsaletax.Text = cds.Tables(0).Rows(0).Item(10)
+                    ' An empty result makes Rows(0) throw and the message box shows the error. A
+                    ' null column is copied as empty text. Column 3 is not copied.
+                    productnameentry.txtserialno.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(0))
+                    productnameentry.cmbgroup.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(1))
+                    productnameentry.cmbproductname.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(2))
+                    productnameentry.txtmfg.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(4))
+                    productnameentry.cmbunit.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(5))
+                    productnameentry.txtpack1.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(6))
+                    productnameentry.txtpack2loose.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(7))
+                    productnameentry.txthsncode.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(8))
+                    productnameentry.cmbpurtax.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(9))
+                    productnameentry.cmbsaletax.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(10))
 
-                    productnameentry.cmbmedicine.Text = cds.Tables(0).Rows(0).Item(11)
-                    productnameentry.cmbdays.Text = cds.Tables(0).Rows(0).Item(12)
-                    productnameentry.cmbtime.Text = cds.Tables(0).Rows(0).Item(13)
-                    productnameentry.cnbdose.Text = cds.Tables(0).Rows(0).Item(14)
+                    productnameentry.cmbmedicine.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(11))
+                    productnameentry.cmbdays.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(12))
+                    productnameentry.cmbtime.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(13))
+                    productnameentry.cnbdose.Text = Convert.ToString(cds.Tables(0).Rows(0).Item(14))
 
                 Catch ex As Exception
                     MsgBox(ex.Message)

@@ -133,23 +133,23 @@ Public Class inventoryproductlistdn
 
                     ' Fields are read by column position in the productname table. Position 3 is
                     ' not copied.
-                    productnameentry.txtserialno.Text = DS.Tables(0).Rows(0).Item(0)
-                    productnameentry.cmbgroup.Text = DS.Tables(0).Rows(0).Item(1)
-                    productnameentry.cmbproductname.Text = DS.Tables(0).Rows(0).Item(2)
+                    productnameentry.txtserialno.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(0))
+                    productnameentry.cmbgroup.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(1))
+                    productnameentry.cmbproductname.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(2))
 
-                    productnameentry.txtmfg.Text = DS.Tables(0).Rows(0).Item(4)
-                    productnameentry.cmbunit.Text = DS.Tables(0).Rows(0).Item(5)
-                    productnameentry.txtpack1.Text = DS.Tables(0).Rows(0).Item(6)
-                    productnameentry.txtpack2loose.Text = DS.Tables(0).Rows(0).Item(7)
-                    productnameentry.txthsncode.Text = DS.Tables(0).Rows(0).Item(8)
+                    productnameentry.txtmfg.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(4))
+                    productnameentry.cmbunit.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(5))
+                    productnameentry.txtpack1.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(6))
+                    productnameentry.txtpack2loose.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(7))
+                    productnameentry.txthsncode.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(8))
 
-                    productnameentry.cmbpurtax.Text = DS.Tables(0).Rows(0).Item(9)
-                    productnameentry.cmbsaletax.Text = DS.Tables(0).Rows(0).Item(10)
+                    productnameentry.cmbpurtax.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(9))
+                    productnameentry.cmbsaletax.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(10))
 
-                    productnameentry.cmbmedicine.Text = DS.Tables(0).Rows(0).Item(11)
-                    productnameentry.cmbdays.Text = DS.Tables(0).Rows(0).Item(12)
-                    productnameentry.cmbtime.Text = DS.Tables(0).Rows(0).Item(13)
-                    productnameentry.cnbdose.Text = DS.Tables(0).Rows(0).Item(14)
+                    productnameentry.cmbmedicine.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(11))
+                    productnameentry.cmbdays.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(12))
+                    productnameentry.cmbtime.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(13))
+                    productnameentry.cnbdose.Text = Convert.ToString(DS.Tables(0).Rows(0).Item(14))
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try

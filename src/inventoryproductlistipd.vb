@@ -71,22 +71,22 @@ Public Class inventoryproductlistipd
                 Dim cmdb As New OleDbCommandBuilder(da)
                 da.Fill(ds, "productname")
 
-                ' Rows(0) throws when no product matches. A null column also throws on assignment,
-                ' so later fields keep their old text. Item 3 is not copied.
-                productnameentry.txtserialno.Text = ds.Tables(0).Rows(0).Item(0)
-                productnameentry.cmbgroup.Text = ds.Tables(0).Rows(0).Item(1)
-                productnameentry.cmbproductname.Text = ds.Tables(0).Rows(0).Item(2)
-                productnameentry.txtmfg.Text = ds.Tables(0).Rows(0).Item(4)
-                productnameentry.cmbunit.Text = ds.Tables(0).Rows(0).Item(5)
-                productnameentry.txtpack1.Text = ds.Tables(0).Rows(0).Item(6)
-                productnameentry.txtpack2loose.Text = ds.Tables(0).Rows(0).Item(7)
-                productnameentry.txthsncode.Text = ds.Tables(0).Rows(0).Item(8)
-                productnameentry.cmbpurtax.Text = ds.Tables(0).Rows(0).Item(9)
-                productnameentry.cmbsaletax.Text = ds.Tables(0).Rows(0).Item(10)
-                productnameentry.cmbmedicine.Text = ds.Tables(0).Rows(0).Item(11)
-                productnameentry.cmbdays.Text = ds.Tables(0).Rows(0).Item(12)
-                productnameentry.cmbtime.Text = ds.Tables(0).Rows(0).Item(13)
-                productnameentry.cnbdose.Text = ds.Tables(0).Rows(0).Item(14)
+                ' Rows(0) throws when no product matches. A null column is copied as empty
+                ' text. Item 3 is not copied.
+                productnameentry.txtserialno.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(0))
+                productnameentry.cmbgroup.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(1))
+                productnameentry.cmbproductname.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(2))
+                productnameentry.txtmfg.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(4))
+                productnameentry.cmbunit.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(5))
+                productnameentry.txtpack1.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(6))
+                productnameentry.txtpack2loose.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(7))
+                productnameentry.txthsncode.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(8))
+                productnameentry.cmbpurtax.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(9))
+                productnameentry.cmbsaletax.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(10))
+                productnameentry.cmbmedicine.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(11))
+                productnameentry.cmbdays.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(12))
+                productnameentry.cmbtime.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(13))
+                productnameentry.cnbdose.Text = Convert.ToString(ds.Tables(0).Rows(0).Item(14))
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -125,14 +125,14 @@ Public Class inventoryproductlistipd
                 cmd.Parameters.AddWithValue("?", saleentry.txtproductname.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    If IsDBNull(reader(0)) Then
+                    If IsDBNull(reader(1)) Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(M).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(M).Cells(0).Value = ""
                         Else
                             saleentry.DataGridView1ALLNOBATCH.Rows(M).Cells(0).Value = 0
                         End If
                     Else
-                        If reader(0) = 0 Then
+                        If reader(1) = 0 Then
                             If saleentry.DataGridView1ALLNOBATCH.Rows(M).Cells(1).Value = "" Then
                                 saleentry.DataGridView1ALLNOBATCH.Rows(M).Cells(0).Value = ""
                             Else
@@ -143,9 +143,9 @@ Public Class inventoryproductlistipd
                             Dim cases1 As Integer = 0
                             Dim cases2 As Integer = 0
                             ' Counts loose units up to the stock quantity, turning each full pack2
-                            ' into one case. Example: stock 25 with pack2 10 gives "2 - 5". With
-                            ' pack2 of 0 no case is counted, giving "0 - 25". An empty or
-                            ' non-numeric stock cell gives Val 0 and "0 - 0".
+                            ' into one case. Example: stock 25 with pack2 10 gives "2 - 5". A null
+                            ' or 0 pack2 is handled above. An empty or non-numeric stock cell
+                            ' gives Val 0 and "0 - 0".
                             For J = 0 To Val(saleentry.DataGridView1ALLNOBATCH.Rows(M).Cells(9).Value) - 1
 
                                 cases2 = cases2 + 1
@@ -166,6 +166,7 @@ Public Class inventoryproductlistipd
                 reader.Close()
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -158,4 +158,18 @@ Public Class MasterFormTests
         Key(picker, Keys.F4)
         Assert.True(fs.productnameentry.Visible And fs.inventoryproductlistflexwork.Visible)
     End Sub
+
+    ' F4 in the flex item list opens an item saved without company, maker or HSN code in the product editor whole.
+    <Fact>
+    Public Sub FlexItemWithEmptyFieldsOpensWholeInTheProductEditor()
+        data.Sql("insert into productname (serialno, groupname, productname, unitname, pack2, saletax, SaleRate) values (1, 'GENERAL', 'FLEX BANNER', 'SQFT', 1, '10', 10)")
+        LogIn("ACCOUNTS")
+        fs.accountwork.EntryToolStripMenuItem8.PerformClick()
+        Enter(fs.saleflexentry, "txtproductname=FLEX")
+        Dim picker = fs.inventoryproductlistflexwork.DataGridView1
+        picker.CurrentCell = picker.Rows(0).Cells(0)
+        Key(picker, Keys.F4)
+        Dim p = fs.productnameentry
+        Assert.Equal("1 FLEX BANNER SQFT 1 10", p.txtserialno.Text & " " & p.cmbproductname.Text & " " & p.cmbunit.Text & " " & p.txtpack2loose.Text & " " & p.cmbsaletax.Text)
+    End Sub
 End Class
