@@ -180,8 +180,8 @@ Public Class inventoryproductlistadvicemed
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles DataGridView1.KeyPress
         Try
             likeproduct = 1
-            ' Characters with codes 37 to 40 are left out of the search text.
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            ' Control characters other than Backspace are left out of the search text.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 If Asc(e.KeyChar) = 8 Then
                     If lblsearch.Text <> "" Then

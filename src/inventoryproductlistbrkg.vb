@@ -211,9 +211,9 @@ Public Class inventoryproductlistbrkg
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
         Try
             likeproduct = 1
-            ' Characters with codes 37 to 40 leave the search text and the list as they are; only
-            ' the stock totals refresh.
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            ' Control characters other than Backspace leave the search text and the list as they
+            ' are; only the stock totals refresh.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 ' Code 8 is Backspace; it drops the last search character and does nothing when
                 ' the search is empty.

@@ -198,9 +198,9 @@ Public Class inventoryproductlistdamalama
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
         Try
             likeproduct = 1
-            ' Arrow keys raise no KeyPress. These codes equal the characters %, &, ' and (, so
-            ' those characters are never added to the search text.
-            If Asc(e.KeyChar) = Keys.Up Or Asc(e.KeyChar) = Keys.Down Or Asc(e.KeyChar) = Keys.Left Or Asc(e.KeyChar) = Keys.Right Then
+            ' Control characters other than Backspace, such as Enter, are never added to the
+            ' search text.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> Keys.Back Then
             Else
                 If Asc(e.KeyChar) = Keys.Back Then
                     If lblsearch.Text <> "" Then

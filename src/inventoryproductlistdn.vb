@@ -213,7 +213,7 @@ Public Class inventoryproductlistdn
         Try
             ' Always 1 here, so the branch that binds the grid's DataSource is the one that runs.
             likeproduct = 1
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
 
             Else
                 ' Backspace removes the last typed letter. On empty text it does nothing, so

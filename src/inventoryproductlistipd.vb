@@ -179,8 +179,9 @@ Public Class inventoryproductlistipd
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles DataGridView1.KeyPress
         Try
             likeproduct = 1
-            ' These character codes neither join the search text nor start a search.
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            ' Control characters other than Backspace neither join the search text nor start a
+            ' search.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 If Asc(e.KeyChar) = 8 Then
                     ' Guards Remove against an empty search text, where the index would be -1.

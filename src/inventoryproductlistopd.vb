@@ -10,7 +10,7 @@ Public Class inventoryproductlistopd
 
         ' Only a click in the name column transfers the medicine. Clicks in other columns only
         ' move the highlight.
-        If DataGridView1.CurrentRow.Cells(0).Selected = True Then
+        If DataGridView1.CurrentRow IsNot Nothing AndAlso DataGridView1.CurrentRow.Cells(0).Selected = True Then
             opd.cmbmedicine.Text = DataGridView1.CurrentRow.Cells(0).Value
             opd.cmbmedicine.Select()
             Me.Hide()
@@ -134,13 +134,13 @@ Public Class inventoryproductlistopd
                 cmd.Parameters.AddWithValue("?", saleentry.txtproductname.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    If IsDBNull(reader(0)) Then
+                    If IsDBNull(reader(1)) Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(r).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(r).Cells(0).Value = ""
                         Else
                             saleentry.DataGridView1ALLNOBATCH.Rows(r).Cells(0).Value = 0
                         End If
-                    ElseIf reader(0) = 0 Then
+                    ElseIf Val(reader(1) & "") = 0 Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(r).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(r).Cells(0).Value = ""
                         Else
@@ -151,8 +151,8 @@ Public Class inventoryproductlistopd
                         Dim case_no As Integer = 0
                         Dim loose_no As Integer = 0
                         ' Counts total stock (column 9) into cases of pack2 units. For example, 25
-                        ' units with pack2 = 10 gives "2 - 5", and 7 units gives "0 - 7". If pack2
-                        ' is 0, no case is ever completed and the result is "0 - stock".
+                        ' units with pack2 = 10 gives "2 - 5", and 7 units gives "0 - 7". A null or
+                        ' 0 pack2 is handled above.
                         For i = 0 To Val(saleentry.DataGridView1ALLNOBATCH.Rows(r).Cells(9).Value) - 1
                             loose_no = loose_no + 1
                             If loose_no = reader(1) Then
@@ -168,6 +168,7 @@ Public Class inventoryproductlistopd
             Next
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -182,7 +183,7 @@ Public Class inventoryproductlistopd
         Try
             likeproduct = 1
             ' These character codes are passed over without changing the search text.
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
 
             Else
                 ' Backspace removes the last search character, and does nothing on empty text. Any
