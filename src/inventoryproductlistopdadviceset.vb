@@ -127,13 +127,13 @@ Public Class inventoryproductlistopdadviceset
                 cmd.Parameters.AddWithValue("?", saleentry.txtproductname.Text)
                 reader = cmd.ExecuteReader
                 While (reader.Read())
-                    If IsDBNull(reader(0)) Then
+                    If IsDBNull(reader(1)) Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                         Else
                             saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = 0
                         End If
-                    ElseIf reader(0) = 0 Then
+                    ElseIf reader(1) = 0 Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                         Else
@@ -162,6 +162,9 @@ Public Class inventoryproductlistopdadviceset
                 reader.Close()
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                reader.Close()
+            End If
             MsgBox(ex.Message)
         End Try
     End Sub

@@ -144,8 +144,8 @@ Public Class inventoryproductlistopening
     End Sub
     ''' <summary>
     ''' Rewrites cell 0 of each batch row as "cases - loose", using pack2 as the case size. For
-    ''' example, stock 25 with pack2 10 gives "2 - 5". If pack2 is 0, the counter never matches and
-    ''' the result is "0 - 25".
+    ''' example, stock 25 with pack2 10 gives "2 - 5". A missing or zero pack2 gives 0, or "" when
+    ''' the batch number is empty.
     ''' </summary>
     Public Sub casesprintbatch()
         Try
@@ -158,14 +158,14 @@ Public Class inventoryproductlistopening
                 reader = cmd.ExecuteReader
                 Do While reader.Read = True
 
-                    If IsDBNull(reader.Item(0)) = True Then
+                    If IsDBNull(reader.Item(1)) = True Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                         Else
                             saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = 0
                         End If
                     Else
-                        If reader.Item(0) = 0 Then
+                        If reader.Item(1) = 0 Then
                             If saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                                 saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                             Else

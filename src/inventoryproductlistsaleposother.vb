@@ -398,6 +398,9 @@ Partial Public Class inventoryproductlistsaleposother
                     reader.Close()
                 Next
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                    reader.Close()
+                End If
                 MsgBox(ex.Message)
             End Try
         End If

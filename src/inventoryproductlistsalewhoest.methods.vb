@@ -48,6 +48,9 @@ Partial Class inventoryproductlistsalewhoest
                     connection.reader.Close()
                 Next
             Catch ex As Exception
+                If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then
+                    connection.reader.Close()
+                End If
                 MsgBox(ex.Message)
             End Try
         End If
