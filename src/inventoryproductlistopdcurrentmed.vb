@@ -146,14 +146,14 @@ Public Class inventoryproductlistopdcurrentmed
                 cmd.Parameters.AddWithValue("@productname", saleentry.txtproductname.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read = True
-                    If IsDBNull(reader(0)) Then
+                    If IsDBNull(reader(1)) Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                         Else
                             saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = 0
                         End If
                     Else
-                        If reader(0) = 0 Then
+                        If reader(1) = 0 Then
                             If saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                                 saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                             Else
@@ -180,6 +180,7 @@ Public Class inventoryproductlistopdcurrentmed
                 reader.Close()
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
