@@ -59,7 +59,7 @@ Public Class inventoryproductlistopening
 
                 openingstockentry.cmbproductname.Text = DataGridView1.CurrentRow.Cells(0).Value
                 openingstockentry.txtitemcode.Text = DataGridView1.CurrentRow.Cells(5).Value
-                saleentry.txtbatchno.Enabled = True
+                openingstockentry.txtbatch.Enabled = True
                 openingstockentry.txtbatch.Select()
                 Me.Close()
             End If
@@ -193,6 +193,9 @@ Public Class inventoryproductlistopening
                 reader.Close()
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                reader.Close()
+            End If
             MsgBox(ex.Message)
 
         End Try
