@@ -159,7 +159,6 @@ Partial Public Class inventoryproductlistsaleposother
                 End If
             End If
 
-            GroupBox2.Hide()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -202,6 +201,7 @@ Partial Public Class inventoryproductlistsaleposother
                             productaddapterwho.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")
                             Dim productcommandwho As New OleDbCommandBuilder(productaddapterwho)
                             productaddapterwho.Fill(productdatasetwho, "product")
+                            DataGridView1.DataSource = productdatasetwho.Tables(0)
                             DataGridView1.Columns(0).Width = 450
                             If DataGridView1.Rows.Count > 0 Then
                                 DataGridView1.CurrentCell = DataGridView1.Rows(0).Cells(0)
@@ -357,14 +357,14 @@ Partial Public Class inventoryproductlistsaleposother
 
                     Do While reader.Read = True
 
-                        If IsDBNull(reader.Item(0)) Then
+                        If IsDBNull(reader.Item(1)) Then
                             If saleposouick.DataGridView1ALLNOBATCH.Rows(a).Cells(1).Value = "" Then
                                 saleposouick.DataGridView1ALLNOBATCH.Rows(a).Cells(0).Value = ""
                             Else
                                 saleposouick.DataGridView1ALLNOBATCH.Rows(a).Cells(0).Value = 0
                             End If
 
-                        ElseIf reader.Item(0) = 0 Then
+                        ElseIf reader.Item(1) = 0 Then
                             If saleposouick.DataGridView1ALLNOBATCH.Rows(a).Cells(1).Value = "" Then
                                 saleposouick.DataGridView1ALLNOBATCH.Rows(a).Cells(0).Value = ""
                             Else
@@ -382,7 +382,7 @@ Partial Public Class inventoryproductlistsaleposother
                             ' and asig starts over. So q is quantity \ pack2 and asig is the
                             ' remainder. For example, 25 units with pack2 = 12 shows "2 - 1". A
                             ' blank or zero quantity skips the loop and shows "0 - 0". A pack2 of
-                            ' 0 is never reached, so everything stays loose.
+                            ' 0 or NULL is handled above and never reaches this loop.
                             For i As Double = 0 To Val(saleposouick.DataGridView1ALLNOBATCH.Rows(a).Cells(9).Value) - 1
                                 asig = asig + 1
                                 If asig = reader.Item(1) Then
