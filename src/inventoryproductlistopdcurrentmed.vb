@@ -193,7 +193,7 @@ Public Class inventoryproductlistopdcurrentmed
     Private Sub DataGridView1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DataGridView1.KeyPress
         Try
             likeproduct = 1
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 ' Backspace removes the last search character. The guard avoids Remove on an empty
                 ' string.

@@ -217,9 +217,9 @@ Public Class inventoryproductlistopening
             ' This is set to 1 on every key, so the branch that binds the grid to the results is
             ' the one taken.
             likeproduct = 1
-            ' Keys.Left, Up, Right and Down equal the codes of '%', '&', ''' and '('. Typing those
-            ' characters returns here without changing the search text.
-            If Asc(e.KeyChar) = Keys.Up Or Asc(e.KeyChar) = Keys.Down Or Asc(e.KeyChar) = Keys.Left Or Asc(e.KeyChar) = Keys.Right Then
+            ' Control characters other than Backspace return here without changing the search
+            ' text.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> Keys.Back Then
 
 
                 Exit Sub

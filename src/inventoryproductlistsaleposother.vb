@@ -169,9 +169,9 @@ Partial Public Class inventoryproductlistsaleposother
             ' The second column is relabelled "Stock" on every keypress, whatever the bound query
             ' named it.
             DataGridView1.Columns(1).HeaderText = "Stock"
-            ' In KeyPress these codes are the characters %, &, ' and (. They are ignored, so they
-            ' never reach the search text or the LIKE pattern.
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            ' Control characters other than Backspace (8) are ignored, so they never reach the
+            ' search text or the LIKE pattern.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
             Else
                 ' Backspace (8) removes the last search character. On an empty search it does
                 ' nothing.
@@ -318,7 +318,7 @@ Partial Public Class inventoryproductlistsaleposother
                     ' A minqty of 0 or less leaves the row's colours as they were. Otherwise a row
                     ' turns red when its stock is below minqty, e.g. minqty 5 with stock 3. Val
                     ' turns a blank stock cell into 0.
-                    If reader.Item(0) > 0 Then
+                    If Not IsDBNull(reader.Item(0)) AndAlso reader.Item(0) > 0 Then
                         If reader.Item(0) > Val(DataGridView1.Rows(a).Cells(1).Value) Then
                             DataGridView1.Rows(a).DefaultCellStyle.BackColor = Color.White
                             DataGridView1.Rows(a).DefaultCellStyle.ForeColor = Color.Red
@@ -471,7 +471,9 @@ Partial Public Class inventoryproductlistsaleposother
         ' name and adds the name and serial as rows.
         If CheckBox1.Checked = True Then
             Try
+                DataGridView1.DataSource = Nothing
                 DataGridView1.Rows.Clear()
+                If DataGridView1.ColumnCount = 0 Then DataGridView1.ColumnCount = 2
                 cmd = New OleDbCommand("select productname,serialno from productname where productname like ?", cnt)
                 cmd.Parameters.AddWithValue("?", "%" & cmbproductname.Text & "%")
                 reader = cmd.ExecuteReader

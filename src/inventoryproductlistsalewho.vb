@@ -158,7 +158,6 @@ Partial Public Class inventoryproductlistsalewho
                     Next
                 End If
             End If
-            GroupBox2.Hide()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -166,9 +165,7 @@ Partial Public Class inventoryproductlistsalewho
 
     Private Sub DataGridView1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         likeproduct = 1
-        If Asc(e.KeyChar) = Keys.Up Or Asc(e.KeyChar) = Keys.Down Or Asc(e.KeyChar) = Keys.Left Or Asc(e.KeyChar) = Keys.Right Then
-            Exit Sub
-        ElseIf Asc(e.KeyChar) = Keys.Back Then
+        If Asc(e.KeyChar) = Keys.Back Then
             ' Backspace trims one character, and the guard keeps Remove from running on an empty
             ' search.
             If Not lblsearch.Text = "" Then lblsearch.Text = lblsearch.Text.Remove(lblsearch.Text.Count - 1, 1)
@@ -265,7 +262,7 @@ Partial Public Class inventoryproductlistsalewho
                 Do While connection.reader.Read
                     ' A minqty of zero or less leaves the row colours unchanged. For example, with
                     ' minqty 10, a stock of 7 turns the row red and a stock of 10 turns it black.
-                    If connection.reader(0) > 0 Then
+                    If Not IsDBNull(connection.reader(0)) AndAlso connection.reader(0) > 0 Then
                         If connection.reader(0) > Val(DataGridView1itemlist.Rows(i).Cells(1).Value) Then
                             DataGridView1itemlist.Rows(i).DefaultCellStyle.BackColor = Color.White
                             DataGridView1itemlist.Rows(i).DefaultCellStyle.ForeColor = Color.Red
@@ -304,14 +301,14 @@ Partial Public Class inventoryproductlistsalewho
                     connection.cmd.Parameters.AddWithValue("?", "" & saleentrywho.txtproductname.Text)
                     connection.reader = connection.cmd.ExecuteReader
                     Do While connection.reader.Read
-                        If IsDBNull(connection.reader(0)) Then
+                        If IsDBNull(connection.reader(1)) Then
                             If saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                                 saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                             Else
                                 saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = 0
                             End If
                         Else
-                            If connection.reader(0) = 0 Then
+                            If connection.reader(1) = 0 Then
                                 If saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                                     saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                                 Else
@@ -324,8 +321,8 @@ Partial Public Class inventoryproductlistsalewho
                                 remain = 0
                                 ' Counts the entered quantity one unit at a time and rolls each
                                 ' full pack into the pack count. With quantity 27 and pack size 12
-                                ' the result is "2 - 3". A pack size of 0 never matches, which
-                                ' gives "0 - 27". A fractional quantity loses its fraction, so 2.5
+                                ' the result is "2 - 3". A pack size of 0 does not reach this
+                                ' loop. A fractional quantity loses its fraction, so 2.5
                                 ' runs two passes. An empty or non-numeric quantity gives "0 - 0".
                                 For qtfi As Double = 0 To (Val(saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(9).Value) - 1)
                                     remain = remain + 1
@@ -408,7 +405,9 @@ Partial Public Class inventoryproductlistsalewho
         ' The name search fills the grid only while CheckBox1 is checked.
         If CheckBox1.Checked = True Then
             Try
+                DataGridView1itemlist.DataSource = Nothing
                 DataGridView1itemlist.Rows.Clear()
+                If DataGridView1itemlist.ColumnCount = 0 Then DataGridView1itemlist.ColumnCount = 2
                 connection.cmd = New OleDbCommand("select productname,serialno from productname where productname like ?", connection.cnt)
                 ' Wrapping the text in % on both sides matches it anywhere in the name, unlike the
                 ' grid's starts-with search.

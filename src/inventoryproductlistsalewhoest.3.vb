@@ -330,7 +330,6 @@ Partial Public Class inventoryproductlistsalewhoest
 
             Loop
             reader.Close()
-            GroupBox2.Hide()
 
 
         Catch ex As Exception
@@ -344,7 +343,7 @@ Partial Public Class inventoryproductlistsalewhoest
             ' the new result.
             likeproduct = 1
             DataGridView1.Columns(1).HeaderText = "Stock"
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> Keys.Back Then
 
             Else
                 ' Backspace drops the last character of the search text. The guard keeps Remove
@@ -519,7 +518,9 @@ Partial Public Class inventoryproductlistsalewhoest
     Private Sub cmbproductname_TextChanged(sender As Object, e As EventArgs) Handles cmbproductname.TextChanged
         If CheckBox1.Checked = True Then
             Try
+                DataGridView1.DataSource = Nothing
                 DataGridView1.Rows.Clear()
+                If DataGridView1.ColumnCount = 0 Then DataGridView1.ColumnCount = 2
                 cmd = New OleDbCommand("select productname,serialno from productname where productname like ?", cnt)
                 cmd.Parameters.AddWithValue("?", "%" & cmbproductname.Text & "%")
                 reader = cmd.ExecuteReader

@@ -16,14 +16,14 @@ Partial Class inventoryproductlistsalewhoest
                     connection.cmd.Parameters.AddWithValue("?", "" & saleentrywho.txtproductname.Text)
                     connection.reader = connection.cmd.ExecuteReader
                     Do While connection.reader.Read
-                        If IsDBNull(connection.reader(0)) Then
+                        If IsDBNull(connection.reader(1)) Then
                             If saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                                 saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                             Else
                                 saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = 0
                             End If
                         Else
-                            If connection.reader(0) = 0 Then
+                            If connection.reader(1) = 0 Then
                                 If saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                                     saleentrywho.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                                 Else

@@ -310,8 +310,6 @@ Partial Public Class inventoryproductlistsalewhoestnouse
                 End If
             End While
             reader.Close()
-            ' GroupBox2 ends hidden whichever branch ran above.
-            GroupBox2.Hide()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -323,9 +321,8 @@ Partial Public Class inventoryproductlistsalewhoestnouse
             likeproduct = 1
             DataGridView1.Columns(1).HeaderText = "Stock"
 
-            ' KeyPress delivers characters, so these codes drop '%', '&', ''' and '(' from the
-            ' search text. A '%' would otherwise also act as a LIKE wildcard.
-            If Asc(e.KeyChar) = 38 Or Asc(e.KeyChar) = 40 Or Asc(e.KeyChar) = 37 Or Asc(e.KeyChar) = 39 Then
+            ' Control characters other than Backspace are left out of the search text.
+            If Char.IsControl(e.KeyChar) AndAlso Asc(e.KeyChar) <> 8 Then
                 Exit Sub
             End If
 
@@ -457,7 +454,9 @@ Partial Public Class inventoryproductlistsalewhoestnouse
     Private Sub cmbproductname_TextChanged(sender As Object, e As EventArgs) Handles cmbproductname.TextChanged
         If CheckBox1.Checked = True Then
             Try
+                DataGridView1.DataSource = Nothing
                 DataGridView1.Rows.Clear()
+                If DataGridView1.ColumnCount = 0 Then DataGridView1.ColumnCount = 2
                 cmd = New OleDbCommand("select productname,serialno from productname where productname like ?", cnt)
                 cmd.Parameters.AddWithValue("?", "%" & cmbproductname.Text & "%")
                 reader = cmd.ExecuteReader

@@ -430,7 +430,6 @@ Partial Public Class inventoryproductlistsalewhopos
                     Next itemshow
                 End If
             End If
-            GroupBox2.Hide()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

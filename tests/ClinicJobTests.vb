@@ -62,6 +62,20 @@ Public Class ClinicJobTests
         Assert.Equal("FEVER 1", data.Sql("select Diagnosis from dischargesummary where entryno=2 and regno='2'"))
         Assert.Equal("3", f.cmbentryno.Text)
     End Sub
+    ' The medicine picker of the OPD advice set lists a name with an ampersand as its name is typed.
+    <Fact>
+    Public Sub AdviceSetPickerFindsANameTypedWithAnAmpersand()
+        data.Sql("insert into productname (serialno, groupname, productname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, barcodeno, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (1, 'GENERAL', 'A&B SYRUP', 'RAM TRADERS', 'PCS', '1', 1, '3004', '12', '12', '890100001', 1, 0, '0', 0, 0, 110, 0, 0)")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.OpdAdviceMedicineAutoSetToolStripMenuItem.PerformClick()
+        Dim f = fs.opdadvicemedicineauto
+        Key(f.cmbmedicine, Keys.Enter)
+        Dim picker = f.OwnedForms.OfType(Of tortanix.inventoryproductlistopdadviceset)().Single()
+        For Each c In "A&B"
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(picker.DataGridView1, {New KeyPressEventArgs(c)})
+        Next
+        Assert.Equal({"A&B SYRUP"}, picker.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) "" & r.Cells(0).Value))
+    End Sub
     ' The admitted patients' dues shown, printed through the report viewer and exported to Excel.
     <Fact>
     Public Sub AdmittedReportIsPrintedAndExported()
