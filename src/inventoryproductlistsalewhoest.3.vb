@@ -20,7 +20,7 @@ Partial Public Class inventoryproductlistsalewhoest
             saleentrywhoest.DataGridView1.Select()
             Me.Close()
         End If
-        If e.KeyCode = Keys.F2 Then
+        If e.KeyCode = Keys.F2 AndAlso DataGridView1.CurrentRow IsNot Nothing Then
             ' As an owned form, the history screen stays above this list and closes when the list
             ' closes.
             Me.AddOwnedForm(producthistory)
@@ -41,6 +41,7 @@ Partial Public Class inventoryproductlistsalewhoest
             If DataGridView1.CurrentRow.Cells(0).Value <> "SELF_PRODUCT" Then
                 productbatchdetailswho()
             Else
+                saleentrywhoest.Enabled = True
                 saleentrywhoest.txtproductname.Select()
                 Me.Close()
                 Exit Sub
@@ -130,6 +131,7 @@ Partial Public Class inventoryproductlistsalewhoest
                     productnameentry.txttrade.Text = reader(4)
                     productnameentry.txtpur.Text = reader(5)
                 Loop
+                reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -141,6 +143,7 @@ Partial Public Class inventoryproductlistsalewhoest
             Do While reader.Read
                 productnameentry.txtboxqty.Enabled = False
             Loop
+            reader.Close()
 
         End If
 

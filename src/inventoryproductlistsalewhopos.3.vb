@@ -27,7 +27,7 @@ Partial Public Class inventoryproductlistsalewhopos
             Me.Close()
         End If
 
-        If e.KeyCode = Keys.F2 Then
+        If e.KeyCode = Keys.F2 AndAlso DataGridView1.CurrentRow IsNot Nothing Then
             Dim ds As DataSet
             Dim cmdstring As String
             Dim da As OleDbDataAdapter
@@ -65,6 +65,7 @@ Partial Public Class inventoryproductlistsalewhopos
                     If DataGridView1.CurrentRow.Cells(0).Value <> "SELF_PRODUCT" Then
                         productbatchdetailswho()
                     Else
+                        saleentrywhopos.Enabled = True
                         saleentrywhopos.txtproductname.Select()
                         Me.Close()
                         Exit Sub
