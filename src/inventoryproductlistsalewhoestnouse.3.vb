@@ -28,8 +28,10 @@ Partial Public Class inventoryproductlistsalewhoestnouse
             If DataGridView1.CurrentRow.Cells(0).Value <> "SELF_PRODUCT" Then
                 productbatchdetailswho()
             Else
+                saleentrywhoestnouse.Enabled = True
                 saleentrywhoestnouse.DataGridView1.Select()
                 Me.Close()
+                Exit Sub
             End If
             saleentrywhoestnouse.txtproductname.BackColor = Color.White
             saleentrywhoestnouse.Enabled = True
@@ -132,14 +134,21 @@ Partial Public Class inventoryproductlistsalewhoestnouse
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing Then reader.Close()
             End Try
             ' Any matching stockentry row locks the box quantity field on the product master.
-            cmd = New OleDbCommand("select productname from stockentry where productname=?", cnt)
-            cmd.Parameters.AddWithValue("?", DataGridView1.CurrentRow.Cells(1).Value & "")
-            reader = cmd.ExecuteReader
-            While reader.Read
-                productnameentry.txtboxqty.Enabled = False
-            End While
+            Try
+                cmd = New OleDbCommand("select productname from stockentry where productname=?", cnt)
+                cmd.Parameters.AddWithValue("?", DataGridView1.CurrentRow.Cells(0).Value & "")
+                reader = cmd.ExecuteReader
+                While reader.Read
+                    productnameentry.txtboxqty.Enabled = False
+                End While
+                reader.Close()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
         End If
 
     End Sub
