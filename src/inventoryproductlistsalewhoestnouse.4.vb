@@ -18,7 +18,7 @@ Partial Public Class inventoryproductlistsalewhoestnouse
             Exit Sub
         End If
         ' An empty or zero second pack value becomes 1, so zero is not saved for it.
-        If txtpack2.Text = "" OrElse txtpack2.Text = 0 Then
+        If txtpack2.Text = "" OrElse Val(txtpack2.Text) = 0 Then
             txtpack2.Text = 1
         End If
         If cmbunit.Text = "" Then
@@ -48,6 +48,7 @@ Partial Public Class inventoryproductlistsalewhoestnouse
                 ' save.
                 If connection.reader.Item(0) = cmbproductname.Text Then
                     MsgBox(" <- Dublicate Product Name. ->")
+                    connection.reader.Close()
                     Exit Sub
                 End If
             Loop
@@ -57,6 +58,7 @@ Partial Public Class inventoryproductlistsalewhoestnouse
         End Try
         ' Answering No leaves the form as it is and inserts nothing.
         If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+            Dim saved As Boolean = False
             Try
                 connection.reader.Close()
                 ' OleDb binds ? placeholders by position, not by name, so the parameter order
@@ -79,6 +81,7 @@ Partial Public Class inventoryproductlistsalewhoestnouse
                 connection.cmd.Parameters.AddWithValue("@compositionname", txtcomposition.Text)
                 connection.cmd.Parameters.AddWithValue("@minqty", txtminqty.Text)
                 connection.cmd.ExecuteNonQuery()
+                saved = True
                 DataGridView1.Rows.Add(cmbproductname.Text, txtserialno.Text)
                 ' The next serial number is the highest saved serial plus one.
                 connection.cmd = New OleDbCommand("select max(serialno)+1 from productname", connection.cnt)
@@ -102,6 +105,7 @@ Partial Public Class inventoryproductlistsalewhoestnouse
                 connection.reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                If Not saved Then Exit Sub
             End Try
             ' Copies the new name into the discharge summary's medicine box.
             dischargesummary.cmbmedicine.Text = cmbproductname.Text
@@ -196,7 +200,7 @@ Partial Public Class inventoryproductlistsalewhoestnouse
                         ' Only the first stock row returned supplies the rates.
                         lblpurrate.Text = ds.Tables(0).Rows(0).Item(0)
                         lblsalerate.Text = ds.Tables(0).Rows(0).Item(1)
-                        lblprofitper.Text = Math.Round(Val(Val(lblpurrate.Text) - Val(lblsalerate.Text)) * 100 / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblpurrate.Text) - Val(lblsalerate.Text) & ")"
+                        If Val(lblpurrate.Text) <> 0 Then lblprofitper.Text = Math.Round(Val(Val(lblsalerate.Text) - Val(lblpurrate.Text)) * 100 / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblsalerate.Text) - Val(lblpurrate.Text) & ")"
                         ' Shows the scheme followed by the discount, for example "10+1 Dis%:5".
                         lblscheme.Text = ds.Tables(0).Rows(0).Item(2) & " Dis%:" & ds.Tables(0).Rows(0).Item(3)
 
@@ -204,6 +208,7 @@ Partial Public Class inventoryproductlistsalewhoestnouse
                 Loop
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If

@@ -137,9 +137,8 @@ Partial Public Class inventoryproductlistsalewhopos
             cmbpurtax.Select()
             Exit Sub
         End If
-        ' OrElse stops at empty text, so the numeric comparison runs only on non-empty text. Text
-        ' that is not a number makes that comparison throw.
-        If txtpack2.Text = "" OrElse txtpack2.Text = 0 Then
+        ' An empty, zero or non-numeric second pack value becomes 1.
+        If txtpack2.Text = "" OrElse Val(txtpack2.Text) = 0 Then
             txtpack2.Text = 1
         End If
         If cmbunit.Text = "" Then
