@@ -162,17 +162,23 @@ Partial Public Class inventoryproductlistsalewhopos
                     productnameentry.txttrade.Text = reader(4)
                     productnameentry.txtpur.Text = reader(5)
                 End While
+                reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
 
-            cmd = New OleDbCommand("select productname from stockentry where productname=?", cnt)
-            cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
-            reader = cmd.ExecuteReader
-            ' Once any stock row exists for the product, box quantity can no longer be edited.
-            While reader.Read
-                productnameentry.txtboxqty.Enabled = False
-            End While
+            Try
+                cmd = New OleDbCommand("select productname from stockentry where productname=?", cnt)
+                cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value))
+                reader = cmd.ExecuteReader
+                ' Once any stock row exists for the product, box quantity can no longer be edited.
+                While reader.Read
+                    productnameentry.txtboxqty.Enabled = False
+                End While
+                reader.Close()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
 
         End If
 
