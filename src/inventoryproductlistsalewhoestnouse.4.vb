@@ -44,9 +44,9 @@ Partial Public Class inventoryproductlistsalewhoestnouse
             connection.cmd.Parameters.AddWithValue("@productname", cmbproductname.Text)
             connection.reader = connection.cmd.ExecuteReader
             Do While connection.reader.Read
-                ' Any returned row with exactly the same text counts as a duplicate and stops the
-                ' save.
-                If connection.reader.Item(0) = cmbproductname.Text Then
+                ' Any returned row with the same text, in any letter case, counts as a duplicate
+                ' and stops the save.
+                If String.Equals(connection.reader.Item(0).ToString(), cmbproductname.Text, StringComparison.CurrentCultureIgnoreCase) Then
                     MsgBox(" <- Dublicate Product Name. ->")
                     connection.reader.Close()
                     Exit Sub

@@ -165,8 +165,9 @@ Partial Public Class inventoryproductlistsalewhopos
             cmd.Parameters.AddWithValue("?", cmbproductname.Text)
             reader = cmd.ExecuteReader
             While reader.Read
-                If reader(0) = cmbproductname.Text Then
+                If String.Equals(reader(0).ToString(), cmbproductname.Text, StringComparison.CurrentCultureIgnoreCase) Then
                     MsgBox(" <- Dublicate Product Name. ->")
+                    reader.Close()
                     Exit Sub
                 End If
             End While
@@ -226,6 +227,7 @@ Partial Public Class inventoryproductlistsalewhopos
                 reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
             ' Hands the newly saved name to the medicine box on dischargesummary.
             dischargesummary.cmbmedicine.Text = cmbproductname.Text
@@ -345,12 +347,13 @@ Partial Public Class inventoryproductlistsalewhopos
                         odp1.Fill(ds1, "stockentry")
                         lblpurrate.Text = ds1.Tables(0).Rows(0).Item(0)
                         lblsalerate.Text = ds1.Tables(0).Rows(0).Item(1)
-                        lblprofitper.Text = Math.Round(Val(Val(lblpurrate.Text) - Val(lblsalerate.Text)) * 100 / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblpurrate.Text) - Val(lblsalerate.Text) & ")"
+                        If Val(lblpurrate.Text) <> 0 Then lblprofitper.Text = Math.Round(Val(Val(lblsalerate.Text) - Val(lblpurrate.Text)) * 100 / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblsalerate.Text) - Val(lblpurrate.Text) & ")"
                         lblscheme.Text = ds1.Tables(0).Rows(0).Item(2) & " Dis%:" & ds1.Tables(0).Rows(0).Item(3)
                     End If
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
 
