@@ -25,6 +25,12 @@ Partial Public Class ipdadmitreport
         lblprbpm.Text = "-"
         spo2.Text = "-"
         lblpatientcatogary.Text = "-"
+        lblheight.Text = "-"
+        lblweight.Text = "-"
+        meritalstatus.Text = "-"
+        lblcity.Text = "-"
+        lblstate.Text = "-"
+        lblconltantby.Text = "-"
         Try
             Dim ds As New DataSet
             Dim str As String
@@ -102,6 +108,7 @@ Partial Public Class ipdadmitreport
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
