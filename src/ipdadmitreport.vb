@@ -122,6 +122,7 @@ Partial Public Class ipdadmitreport
         Catch ex As Exception
             ' Any failure stops the loop. Rows already filled remain on screen, and the total
             ' covers only those rows.
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
