@@ -86,6 +86,7 @@ Public Class ipdconsolidatedbill
             End While
             reader.Close()
         Catch ex As Exception
+            reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -180,8 +181,8 @@ Public Class ipdconsolidatedbill
             reader.Close()
         Next
         txtamounttotal.Text = 0
-        txttotaltaxamt.Text = 0
-        ' The totals are rebuilt from the grid, replacing the tax sum read above. Val treats empty
+        txttotaltaxamt.Text = Val(txttotaltaxamt.Text)
+        ' The totals are rebuilt from the grid, starting the tax from the sum read above. Val treats empty
         ' cells as 0.
         For k = 0 To DataGridView1ipd.Rows.Count - 1
             txtamounttotal.Text = Val(txtamounttotal.Text) + Val((Me.DataGridView1ipd.Rows(k).Cells(4).Value))

@@ -160,6 +160,25 @@ Public Class PatientJobTests
         Assert.Equal("FEVER", data.Sql("select Diagnosis from dischargesummary where entryno=1 and regno='2'"))
     End Sub
 
+    ' The consolidated bill of a discharged patient whose IPD services carry tax: the bill shows
+    ' the tax of those services.
+    <Fact>
+    Public Sub ConsolidatedBillShowsTheTaxOfTheServices()
+        Admit(1, "RAVI KUMAR")
+        Service(1, "RAVI KUMAR", "DRESSING", 400)
+        data.Sql("update ipdservice set taxper=18, taxamt=72 where regnoipd=1")
+        data.Sql("insert into dischargebill (servicedate, servicename, doctocrname, chargername, qty, amount, ipdno, patientname, regnoipd, dischargedate, cardamt, cashamt, disamt, dischargeyesno, regbillno) values ('" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 'DRESSING', 'DR SHARMA', '400', 1, 400, '1', 'RAVI KUMAR', 1, '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 0, 0, 0, 1, 1)")
+        fs.homepage.ConsolidatedSummaryBillToolStripMenuItem1.PerformClick()
+        Dim f = fs.ipdconsolidatedbill
+        f.cmbrednoedit.SelectedIndex = 0
+        f.DataGridView3regietails.CurrentCell = f.DataGridView3regietails.Rows(0).Cells(1)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView3regietails, {New DataGridViewCellEventArgs(1, 0)})
+        Assert.Equal("RAVI KUMAR", f.txtname.Text)
+        Assert.Equal("400", f.txtamounttotal.Text)
+        Assert.Equal("72", f.txttotaltaxamt.Text)
+        Assert.Empty(data.Messages)
+    End Sub
+
     ' The ledger of two patients, each reg no typed and entered: lab bills, receipts and dues.
     <Fact>
     Public Sub PatientLedgerShowsEachPatientsBillsReceiptsAndDues()
