@@ -214,11 +214,11 @@ Partial Public Class ipdservice
             reader.Close()
 
 
+            cmbdoctorcons.Items.Clear()
             cmd = New OleDbCommand("select * from doctorconsltantnameentry", cnt)
             reader = cmd.ExecuteReader
             While reader.Read = True
-                ' cmbdoctorcons is not cleared in this branch, so each uncheck appends the doctor
-                ' names again.
+                ' cmbdoctorcons is cleared above, so each uncheck rebuilds the doctor names.
                 cmbdoctorcons.Items.Add(reader(1))
                 cmbservicename.Items.Add(reader(1))
             End While
@@ -274,8 +274,8 @@ Partial Public Class ipdservice
 
     Private Sub Button8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         ' The mobile number, parent name, reg no, dues and homepage company label are joined into
-        ' the message text exactly as typed.
-        Process.Start("https://api.whatsapp.com/send?phone=91Hi%20%'" & txtmobileno.Text & "'&text=Hi%20%20%20'Dear Sir : " & txtparentname.Text & " ,Reg No : " & cmbregno.Text & " ,Your Dues Amt : " & txtdues.Text & " ,Please Clear Dues Amt And Take Smooth Service , Reguard : " & homepage.Labelcompany.Text & "'%20%F0%9F%91%8B")
+        ' the message text, URL-encoded.
+        Process.Start("https://api.whatsapp.com/send?phone=91" & Uri.EscapeDataString(txtmobileno.Text.Trim()) & "&text=Hi%20%20%20" & Uri.EscapeDataString("Dear Sir : " & txtparentname.Text & " ,Reg No : " & cmbregno.Text & " ,Your Dues Amt : " & txtdues.Text & " ,Please Clear Dues Amt And Take Smooth Service , Reguard : " & homepage.Labelcompany.Text) & "%20%F0%9F%91%8B")
     End Sub
 
     Private Sub cmbformatname_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbformatname.SelectedIndexChanged
