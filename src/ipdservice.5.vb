@@ -143,6 +143,7 @@ Partial Public Class ipdservice
             Exit Sub
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -151,7 +152,7 @@ Partial Public Class ipdservice
         ' The empty-grid check comes first, so DataGridView4 is not read when no services exist.
         If Me.DataGridView1ipd.Rows.Count = 0 Then
             MsgBox("< Please Before Created Patient IPD Then Click Receipt >")
-        ElseIf Me.DataGridView4.CurrentRow.Cells(6).Value = "IPD NO ANY" Then
+        ElseIf Me.DataGridView4.CurrentRow Is Nothing OrElse Me.DataGridView4.CurrentRow.Cells(6).Value = "IPD NO ANY" Then
             MsgBox("< Sorry No Update ")
         Else
             ' Showing update and delete while hiding ok opens an existing receipt rather than
