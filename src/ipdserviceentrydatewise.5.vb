@@ -202,6 +202,7 @@ Partial Public Class ipdserviceentrydatewise
             End While
             reader.Close()
 
+            cmbdoctorcons.Items.Clear()
             cmd = New OleDbCommand("select * from doctorconsltantnameentry", cnt)
             reader = cmd.ExecuteReader
             While reader.Read
@@ -268,8 +269,8 @@ Partial Public Class ipdserviceentrydatewise
 
     Private Sub Button8_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         ' Opening the URL through Process.Start uses the default browser. The field values are
-        ' inserted as typed, and the company name shown on homepage is used to sign the message.
-        System.Diagnostics.Process.Start("https://api.whatsapp.com/send?phone=91Hi%20%'" & txtmobileno.Text & "'&text=Hi%20%20%20'" & "Dear Sir : " & txtparentname.Text & " ," & "Reg No : " & cmbregno.Text & " ," & "Your Dues Amt : " & txtdues.Text & " ," & "Please Clear Dues Amt And Take Smooth Service , " & "Reguard : " & homepage.Labelcompany.Text & "'" & "%20%F0%9F%91%8B")
+        ' URL-encoded, and the company name shown on homepage is used to sign the message.
+        System.Diagnostics.Process.Start("https://api.whatsapp.com/send?phone=91" & Uri.EscapeDataString(txtmobileno.Text) & "&text=" & Uri.EscapeDataString("Hi   " & "Dear Sir : " & txtparentname.Text & " ," & "Reg No : " & cmbregno.Text & " ," & "Your Dues Amt : " & txtdues.Text & " ," & "Please Clear Dues Amt And Take Smooth Service , " & "Reguard : " & homepage.Labelcompany.Text) & "%20%F0%9F%91%8B")
 
     End Sub
 End Class
