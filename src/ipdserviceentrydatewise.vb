@@ -246,6 +246,9 @@ Partial Public Class ipdserviceentrydatewise
             CheckBox7.Enabled = False
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                reader.Close()
+            End If
             MsgBox(ex.Message)
         End Try
 
@@ -362,6 +365,7 @@ Partial Public Class ipdserviceentrydatewise
             ' Reloads the service list from the same tables, in the same order as on load. Names
             ' added since the form opened then appear.
             cmbservicename.Items.Clear()
+            cmbdoctorcons.Items.Clear()
 
 
             cmd = New OleDbCommand("select * from testname", cnt)
