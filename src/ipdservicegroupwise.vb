@@ -57,6 +57,7 @@ Partial Public Class ipdservicegroupwise
         cmd.Parameters.AddWithValue("?", DataGridView7.CurrentRow.Cells(2).Value)
         ' Each reader is closed before the next ExecuteReader on cnt, as an OleDbConnection allows
         ' only one open data reader at a time.
+        Try
         reader = cmd.ExecuteReader
         ' If the bill has several room bookings, the last row read is the one left in the boxes.
         Do While reader.Read
@@ -204,6 +205,9 @@ Partial Public Class ipdservicegroupwise
             End If
         Loop
         reader.Close()
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+        End Try
         ' Dues = total - (payment + discount). Discount is reset to 0 above and not reloaded here.
         ' Example: 10000 - (3500 + 0) = 6500.
         txtduesamt.Text = txtamounttotal.Text - Val(Val(txtpayment.Text) + Val(txtdiscounttotal.Text))
