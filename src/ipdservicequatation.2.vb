@@ -124,6 +124,7 @@ Partial Public Class ipdservicequatation
                 cmbdoctorcons.Items.Add(reader(1))
                 cmbservicename.Items.Add(reader(1))
             Loop
+            reader.Close()
             cmd = New OleDbCommand("select distinct diagnosticgroup from diagnosticname", cnt)
             reader = cmd.ExecuteReader
             Do While reader.Read
@@ -295,7 +296,7 @@ Partial Public Class ipdservicequatation
             cmd = New OleDbCommand("select * from doctorconsltantnameentry", cnt)
             reader = cmd.ExecuteReader
             Do While reader.Read
-                cmbdoctorcons.Items.Add(reader(1))
+                If Not cmbdoctorcons.Items.Contains(reader(1)) Then cmbdoctorcons.Items.Add(reader(1))
                 cmbservicename.Items.Add(reader(1))
             Loop
             reader.Close()
