@@ -55,6 +55,7 @@ Partial Public Class ipdservice
     Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1ipd.KeyDown
         If e.KeyCode = Keys.Delete Then
             If MsgBox("DO YOU WANT TO REMOVE : " & DataGridView1ipd.CurrentRow.Cells(0).Value & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+                Dim billdate As Date = DateTimePicker1.Value
                 If chkcureentdate.Checked = True Then
                     datetimepickerservicedt.Text = homepage.DATETIMEPIKER1today.Text
                 Else
@@ -64,6 +65,7 @@ Partial Public Class ipdservice
                 cmd = New OleDbCommand("delete from ipdservice where servicedate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and regnoipd=" & DataGridView1ipd.CurrentRow.Cells(9).Value & " and regbillno=" & txtregmaxbillno.Text & " and servicename=?", cnt)
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1ipd.CurrentRow.Cells(0).Value))
                 cmd.ExecuteNonQuery()
+                DateTimePicker1.Value = billdate
 
                 Dim p As Integer
                 For p = 0 To DataGridView1ipd.Rows.Count - 1

@@ -17,6 +17,7 @@ Partial Public Class ipdservicequatation
         If txtqty.Text = "" Then
             txtqty.Text = "1"
         End If
+        Dim lineSaved As Boolean = False
         Try
             cmd = New OleDbCommand("select diagnosticgroup from diagnosticname where diagnosticname=?", cnt)
             cmd.Parameters.AddWithValue("?", cmbservicename.Text)
@@ -74,13 +75,6 @@ Partial Public Class ipdservicequatation
             ' 500 at 18 percent gives 90.
             txttaxamt.Text = Val((txtamount.Text)) * Val((txttaxper.Text)) / 100
 
-            ' The grid row is added before the insert runs, so if the insert throws, the row stays
-            ' visible while the totals below are skipped.
-            With DataGridView1ipd.Rows
-                ' Column order here is relied on elsewhere: 0 service, 4 amount, 5 the "Delete"
-                ' link, 7 service date, 9 reg no, 10 received amount, 11 service group.
-                .Add(cmbservicename.Text, cmbdoctorcons.Text, txtcharge.Text, txtqty.Text, txtamount.Text, "Delete", txtipdno.Text, datetimepickerservicedt.Text, txtname.Text, txtregno.Text, txtrecamt.Text, txtservicegroup.Text, Val((txtascno.Text)) + 1, (txttaxper.Text), (txttaxamt.Text))
-            End With
             ' OLE DB placeholders are positional, so the parameters below must follow the column
             ' order of ipdbillquatation exactly; adding or moving a column means reordering them.
             cmd = New OleDbCommand("insert into ipdbillquatation values(?, ?, ?, ?, ?, 'delete',?, '" & datetimepickerservicedt.Text & "','" & DateTimePicker1.Text & "',?,?,?," & 0 & ",?,?,?,?,?,?,?,?,?)", cnt)
@@ -105,6 +99,15 @@ Partial Public Class ipdservicequatation
             cmd.Parameters.AddWithValue("?", Val(txttaxper.Text))
             cmd.Parameters.AddWithValue("?", Val(txttaxamt.Text))
             cmd.ExecuteNonQuery()
+            lineSaved = True
+
+            ' The grid row is added only after the insert succeeds, so a failed insert leaves no
+            ' row behind.
+            With DataGridView1ipd.Rows
+                ' Column order here is relied on elsewhere: 0 service, 4 amount, 5 the "Delete"
+                ' link, 7 service date, 9 reg no, 10 received amount, 11 service group.
+                .Add(cmbservicename.Text, cmbdoctorcons.Text, txtcharge.Text, txtqty.Text, txtamount.Text, "Delete", txtipdno.Text, datetimepickerservicedt.Text, txtname.Text, txtregno.Text, txtrecamt.Text, txtservicegroup.Text, Val((txtascno.Text)) + 1, (txttaxper.Text), (txttaxamt.Text))
+            End With
 
             txtascno.Text = Val((txtascno.Text)) + 1
 
@@ -129,6 +132,7 @@ Partial Public Class ipdservicequatation
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            If Not lineSaved Then Exit Sub
         End Try
 
         If CheckBox7.Checked = True Then
@@ -230,6 +234,7 @@ Partial Public Class ipdservicequatation
             If MsgBox("DO YOU WANT TO REMOVE : " & DataGridView1ipd.CurrentRow.Cells(0).Value & " ", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 ' The date is routed through the picker so it can be written as a month-first
                 ' literal inside the # delimiters used for dates in the query.
+                Dim billdate As Date = DateTimePicker1.Value
                 DateTimePicker1.Text = DataGridView1ipd.CurrentRow.Cells(7).Value
                 ' Every stored line with this service date, patient, bill number and service name
                 ' is deleted together, so two identical services on one day leave the table
@@ -239,10 +244,12 @@ Partial Public Class ipdservicequatation
                 cmd.Parameters.AddWithValue("?", Val(txtregmaxbillno.Text))
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1ipd.CurrentRow.Cells(0).Value))
                 cmd.ExecuteNonQuery()
+                DateTimePicker1.Value = billdate
 
-                ' Both the amount and the received amount of the removed line come off the running
+                ' The amount, the tax and the received amount of the removed line come off the running
                 ' totals before dues are worked out again.
                 txtamounttotal.Text = Val((txtamounttotal.Text)) - DataGridView1ipd.CurrentRow.Cells(4).Value
+                txttotaltaxamt.Text = Val((txttotaltaxamt.Text)) - Val(Convert.ToString(DataGridView1ipd.CurrentRow.Cells(14).Value))
                 txtpay.Text = Val((txtpay.Text)) - Val((DataGridView1ipd.CurrentRow.Cells(10).Value))
                 txtdues.Text = Val((txtamounttotal.Text)) - Val((txtpay.Text))
                 ' The removed line's values are loaded back into the entry fields so it can be
@@ -288,8 +295,11 @@ Partial Public Class ipdservicequatation
             cmd.Parameters.AddWithValue("?", homepage.Label2user.Text)
             cmd.Parameters.AddWithValue("?", homepage.lbltime.Text)
             cmd.ExecuteNonQuery()
-            ' Only the amount total is cleared here; paid and dues keep their values.
+            ' The amount, tax, paid and dues totals are cleared here.
             txtamounttotal.Text = 0
+            txttotaltaxamt.Text = 0
+            txtpay.Text = 0
+            txtdues.Text = 0
             DataGridView1ipd.Rows.Clear()
         End If
     End Sub

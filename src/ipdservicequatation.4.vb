@@ -12,6 +12,7 @@ Partial Public Class ipdservicequatation
             If MsgBox("DO YOU WANT TO REMOVE : " & DataGridView1ipd.CurrentRow.Cells(0).Value & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
                 ' The row's service date (cell 7) goes through DateTimePicker1 so that Value.Date
                 ' can feed the date parameters below.
+                Dim billdate As Date = DateTimePicker1.Value
                 DateTimePicker1.Text = DataGridView1ipd.CurrentRow.Cells(7).Value
                 ' OLE DB binds "?" by position, so parameters must be added in exactly this order.
                 ' Both date bounds are the same midnight date.
@@ -26,6 +27,7 @@ Partial Public Class ipdservicequatation
                 ' passing a null parameter.
                 connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1ipd.CurrentRow.Cells(0).Value)
                 connection.cmd.ExecuteNonQuery()
+                DateTimePicker1.Value = billdate
                 For i = 0 To DataGridView1ipd.Rows.Count - 1
                     txtamounttotal.Text = Val(txtamounttotal.Text) - DataGridView1ipd.Rows(i).Cells(4).Value
                 Next

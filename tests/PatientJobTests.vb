@@ -109,6 +109,28 @@ Public Class PatientJobTests
         Assert.Equal("300", f.txtamounttotal.Text)
         Assert.Empty(data.Messages)
     End Sub
+
+    ' A service line of the day before removed with Delete: the line added next still carries the
+    ' bill's date, the admitted patient's registration date.
+    <Fact>
+    Public Sub IpdServiceLineAddedAfterARemovalKeepsTheBillDate()
+        Admit(1, "RAVI KUMAR")
+        fs.homepage.NewToolStripMenuItem17.PerformClick()
+        Dim f = fs.ipdservice
+        f.cmbregno.Text = "1"
+        Key(f.cmbregno, Keys.Enter)
+        f.datetimepickerservicedt.Value = Date.Today.AddDays(-1)
+        f.cmbservicename.Text = "DRESSING"
+        f.txtcharge.Text = "200"
+        f.txtqty.Text = "1"
+        f.Button5.PerformClick()
+        f.DataGridView1ipd.CurrentCell = f.DataGridView1ipd.Rows(0).Cells(0)
+        Key(f.DataGridView1ipd, Keys.Delete)
+        f.cmbservicename.Text = "OXYGEN"
+        f.txtcharge.Text = "300"
+        f.Button5.PerformClick()
+        Assert.Equal(Date.Today, CDate(data.Sql("select ipddate from ipdservice where regnoipd=1 and servicename='OXYGEN'")))
+    End Sub
     ' An IPD service line of an admitted patient, as the IPD service bill saves it.
     Private Sub Service(regno As Integer, name As String, service As String, amount As Integer, Optional received As Integer = 0)
         data.Sql("insert into ipdservice (servicename, doctocrname, chargername, qty, amount, col6, ipdno, servicedate, ipddate, patientname, regnoipd, roomname, dischargeyesno, receiveamt, username, entrytime, ayushmanopdno, servicegroup, regbillno, ascno, taxper, taxamt) values ('" & service & "', 'DR SHARMA', " & amount & ", 1, " & amount & ", 'delete', " & regno & ", '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '" & name & "', " & regno & ", 'GENERAL WARD', 0, " & received & ", 'Admin', '10:00', '0', 'NO GROUP', " & regno & ", 1, 0, 0)")
