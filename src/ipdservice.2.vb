@@ -69,7 +69,7 @@ Partial Public Class ipdservice
 
                 Dim p As Integer
                 For p = 0 To DataGridView1ipd.Rows.Count - 1
-                    txtamounttotal.Text = Val(txtamounttotal.Text) - DataGridView1ipd.Rows(p).Cells(4).Value
+                    If p = DataGridView1ipd.CurrentRow.Index Then txtamounttotal.Text = Val(txtamounttotal.Text) - DataGridView1ipd.Rows(p).Cells(4).Value
                 Next
                 cmbservicename.Text = DataGridView1ipd.CurrentRow.Cells(0).Value
                 cmbdoctorcons.Text = DataGridView1ipd.CurrentRow.Cells(1).Value

@@ -29,7 +29,7 @@ Partial Public Class ipdservicequatation
                 connection.cmd.ExecuteNonQuery()
                 DateTimePicker1.Value = billdate
                 For i = 0 To DataGridView1ipd.Rows.Count - 1
-                    txtamounttotal.Text = Val(txtamounttotal.Text) - DataGridView1ipd.Rows(i).Cells(4).Value
+                    If i = DataGridView1ipd.CurrentRow.Index Then txtamounttotal.Text = Val(txtamounttotal.Text) - DataGridView1ipd.Rows(i).Cells(4).Value
                 Next
                 ' The removed line's values are copied into the entry fields before Rows.Remove,
                 ' because CurrentRow points elsewhere once the row is gone.

@@ -131,6 +131,28 @@ Public Class PatientJobTests
         f.Button5.PerformClick()
         Assert.Equal(Date.Today, CDate(data.Sql("select ipddate from ipdservice where regnoipd=1 and servicename='OXYGEN'")))
     End Sub
+
+    ' An admitted patient's two service lines: the one removed with Delete leaves the other in the
+    ' bill's total.
+    <Fact>
+    Public Sub IpdServiceLineRemovedLeavesTheOtherInTheTotal()
+        Admit(1, "RAVI KUMAR")
+        fs.homepage.NewToolStripMenuItem17.PerformClick()
+        Dim f = fs.ipdservice
+        f.cmbregno.Text = "1"
+        Key(f.cmbregno, Keys.Enter)
+        For Each s In {"DRESSING|200", "OXYGEN|300"}
+            f.cmbservicename.Text = s.Split("|"c)(0)
+            f.txtcharge.Text = s.Split("|"c)(1)
+            f.txtqty.Text = "1"
+            f.Button5.PerformClick()
+        Next
+        Assert.Equal("500", f.txtamounttotal.Text)
+        f.DataGridView1ipd.CurrentCell = f.DataGridView1ipd.Rows(0).Cells(0)
+        Key(f.DataGridView1ipd, Keys.Delete)
+        Assert.Equal("300", f.txtamounttotal.Text)
+        Assert.Equal(1L, data.Sql("select count(*) from ipdservice where regnoipd=1"))
+    End Sub
     ' An IPD service line of an admitted patient, as the IPD service bill saves it.
     Private Sub Service(regno As Integer, name As String, service As String, amount As Integer, Optional received As Integer = 0)
         data.Sql("insert into ipdservice (servicename, doctocrname, chargername, qty, amount, col6, ipdno, servicedate, ipddate, patientname, regnoipd, roomname, dischargeyesno, receiveamt, username, entrytime, ayushmanopdno, servicegroup, regbillno, ascno, taxper, taxamt) values ('" & service & "', 'DR SHARMA', " & amount & ", 1, " & amount & ", 'delete', " & regno & ", '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '" & name & "', " & regno & ", 'GENERAL WARD', 0, " & received & ", 'Admin', '10:00', '0', 'NO GROUP', " & regno & ", 1, 0, 0)")
