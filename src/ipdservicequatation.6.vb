@@ -200,7 +200,7 @@ Partial Public Class ipdservicequatation
             cmd = New OleDb.OleDbCommand("select * from doctorconsltantnameentry", cnt)
             reader = cmd.ExecuteReader
             While reader.Read
-                cmbdoctorcons.Items.Add(reader(1))
+                If Not cmbdoctorcons.Items.Contains(reader(1)) Then cmbdoctorcons.Items.Add(reader(1))
                 cmbservicename.Items.Add(reader(1))
             End While
             reader.Close()
