@@ -21,7 +21,7 @@ Public Class ipdservicesetup
                     CheckBox1.Checked = False
                 End If
 
-                If reader(1) = 1 Then
+                If Not IsDBNull(reader(1)) AndAlso reader(1) = 1 Then
                     chkipdservice.Checked = True
                 Else
                     chkipdservice.Checked = False
@@ -30,6 +30,8 @@ Public Class ipdservicesetup
             End While
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
         End Try
     End Sub
 
