@@ -9,9 +9,11 @@ Public Class ipdserviceview
 
     End Sub
 
+    Private cr As CrystalDecisions.CrystalReports.Engine.ReportDocument
+
     Private Sub ipdserviceview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim cr As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+            cr = New CrystalDecisions.CrystalReports.Engine.ReportDocument
             Dim SQLstring = "select * from reporta"
             Dim MyCommand As New OleDbDataAdapter(SQLstring, cnt)
             Dim MyBuilder As New OleDbCommandBuilder(MyCommand) ' สร้าง Command
@@ -26,7 +28,22 @@ Public Class ipdserviceview
             CrystalReportViewer1.Refresh()
         Catch ex As Exception
             MsgBox(ex.Message)
+            CrystalReportViewer1.ReportSource = Nothing
+            CloseReport()
 
         End Try
+    End Sub
+
+    Private Sub ipdserviceview_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        CrystalReportViewer1.ReportSource = Nothing
+        CloseReport()
+    End Sub
+
+    Private Sub CloseReport()
+        If cr IsNot Nothing Then
+            cr.Close()
+            cr.Dispose()
+            cr = Nothing
+        End If
     End Sub
 End Class
