@@ -2,6 +2,7 @@ Imports System
 Imports System.DateTime
 Imports System.Data.OleDb
 Public Class ipdserviceviewdatewise
+    Private crystal As CrystalDecisions.CrystalReports.Engine.ReportDocument
 
     Private Sub ReportaBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()
@@ -13,7 +14,7 @@ Public Class ipdserviceviewdatewise
     Private Sub ipdserviceview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
 
-            Dim crystal As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+            crystal = New CrystalDecisions.CrystalReports.Engine.ReportDocument
             Dim sqlstring As String = ""
             sqlstring = "select * from reporta"
             Dim adp As New OleDb.OleDbDataAdapter(sqlstring, cnt)
@@ -33,6 +34,14 @@ Public Class ipdserviceviewdatewise
             MsgBox(ex.Message)
         End Try
 
+    End Sub
+
+    Private Sub ipdserviceview_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If crystal IsNot Nothing Then
+            crystal.Close()
+            crystal.Dispose()
+            crystal = Nothing
+        End If
     End Sub
 
 End Class
