@@ -41,7 +41,7 @@ Public Class itembatchupdateinsale
             Dim v As String = ""
             For i As Integer = 0 To saleentry.DataGridView1ALLNOBATCH.Rows.Count - 1
 
-                cmd = New OleDb.OleDbCommand("select 1,pr.pack2 from productname pr where pr.productname=?", cnt)
+                cmd = New OleDb.OleDbCommand("select pr.pack2,pr.pack2 from productname pr where pr.productname=?", cnt)
                 cmd.Parameters.AddWithValue("@productname", saleentry.txtproductname.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
@@ -67,8 +67,7 @@ Public Class itembatchupdateinsale
 
                             ' Splits the batch stock in cell 9 into whole packs and loose units,
                             ' using pack2 as the pack size. For example, stock 25 with pack2 10
-                            ' gives "2 - 5". If pack2 is 0, d1 never matches and the result is "0
-                            ' - 25".
+                            ' gives "2 - 5".
                             For d2 = 0 To Val(saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(9).Value) - 1
                                 d1 = d1 + 1
                                 If d1 = reader(1) Then
@@ -90,6 +89,8 @@ Public Class itembatchupdateinsale
             saleentry.DataGridView1ALLNOBATCH.Select()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
     End Sub
 
