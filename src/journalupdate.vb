@@ -45,6 +45,7 @@ Public Class journalupdate
                 reader.Close()
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -123,6 +124,7 @@ Public Class journalupdate
                 MsgBox(ex.Message)
             End Try
         End If
+        If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         ' After a reload all rows start white with gray text until a click or key repaints the
         ' selection.
         For i = 0 To DataGridView1registrationrpt.Rows.Count - 1
@@ -171,6 +173,7 @@ Public Class journalupdate
                 MsgBox(ex.Message)
             End Try
         
+        If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         DataGridView1registrationrpt.Select()
     End Sub
 
@@ -199,7 +202,7 @@ Public Class journalupdate
             ' is removed, because after Remove the CurrentRow points at another row. Val of an
             ' empty cell gives 0. The delete has no ascno filter, so every journalentry line with
             ' this billno goes, not only the line shown.
-            If MsgBox("DO YOU WANT TO DELETE ENTRY NO : " & DataGridView1registrationrpt.CurrentRow.Cells(1).Value & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+            If DataGridView1registrationrpt.CurrentRow IsNot Nothing AndAlso Not DataGridView1registrationrpt.CurrentRow.IsNewRow AndAlso DataGridView1registrationrpt.CurrentRow.Cells(1).Value IsNot Nothing AndAlso MsgBox("DO YOU WANT TO DELETE ENTRY NO : " & DataGridView1registrationrpt.CurrentRow.Cells(1).Value & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
                 txtcramt.Text = Val(txtcramt.Text) - Val(DataGridView1registrationrpt.CurrentRow.Cells(2).Value)
                 txtdramt.Text = Val(txtdramt.Text) - Val(DataGridView1registrationrpt.CurrentRow.Cells(3).Value)
                 cmd = New OleDbCommand("delete from journalentry where billno=" & DataGridView1registrationrpt.CurrentRow.Cells(1).Value & "", cnt)

@@ -225,6 +225,22 @@ Public Class EntryScreenTests
         Assert.Equal({"JOURNAL 1 500", "JOURNAL 2 200"}, fs.ladgeraccountsingleveg.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(1).Value) = "JOURNAL").Select(Function(r) r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(3).Value).ToArray())
     End Sub
 
+    ' Delete in the journal edit list on a day with no journal has no line to remove: the list stays
+    ' open and empty, and no question is asked.
+    <Fact>
+    Public Sub DeleteInAnEmptyJournalListRemovesNothing()
+        data.Answer = DialogResult.No
+        LogIn("VEG_WORK")
+        data.Answer = DialogResult.Yes
+        fs.greenvegetablework.EditDeleteToolStripMenuItem.PerformClick()
+        Dim f = fs.journalupdate
+        Assert.Equal(0, f.DataGridView1registrationrpt.Rows.Count)
+        Dim asked = data.Messages.Count
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1registrationrpt, {New KeyEventArgs(Keys.Delete)})
+        Assert.Equal(asked, data.Messages.Count)
+        Assert.True(f.Visible)
+    End Sub
+
     <Fact>
     Public Sub EyeRegistrationsEnteredAreInTheEyeRegister()
         LogIn("HOSPITAL_EYE")
