@@ -14,6 +14,7 @@ Partial Public Class labreportingquick
 
     Dim regno As String
     Dim testregno As Decimal
+    Dim saveok As Boolean
 
     Friend WithEvents cmbrefby As System.Windows.Forms.ComboBox
     Friend WithEvents txtage As System.Windows.Forms.TextBox
@@ -40,12 +41,13 @@ Partial Public Class labreportingquick
             Dim i As Integer
             For i = 0 To DataGridView1result.Rows.Count - 1
                 If DataGridView1result.Rows(i).Cells(1).Value = "-" Then
-                    DataGridView1result.Rows(i).Cells(1).Value = "<b><u>" & DataGridView1result.Rows(i).Cells(1).Value & "/<b></u>"
+                    DataGridView1result.Rows(i).Cells(1).Value = "<b><u>" & DataGridView1result.Rows(i).Cells(1).Value & "</u></b>"
                 End If
 
             Next
 
             saveprint()
+            If Not saveok Then Exit Sub
             Button5.Hide()
 
             ' The sample number just saved is added to the list before it is moved on.
@@ -88,7 +90,7 @@ Partial Public Class labreportingquick
             If DataGridView1result.CurrentRow.Cells(15).Value <> "0" Then
 
 
-                If DataGridView1result.CurrentRow.Cells(2).Selected = True And DataGridView1result.CurrentRow.Cells(15).Value <> "R1" Or DataGridView1result.CurrentRow.Cells(15).Value <> "r1" Then
+                If DataGridView1result.CurrentRow.Cells(2).Selected = True And DataGridView1result.CurrentRow.Cells(15).Value <> "R1" And DataGridView1result.CurrentRow.Cells(15).Value <> "r1" Then
                     testparametershow.lbltestname.Text = DataGridView1result.CurrentRow.Cells(17).Value
                     testparametershow.lbltestparameter.Text = DataGridView1result.CurrentRow.Cells(0).Value
                     AddOwnedForm(testparametershow)
@@ -193,12 +195,13 @@ Partial Public Class labreportingquick
             End If
 
             If DataGridView1result.Rows(i).Cells(1).Value = "-" Then
-                DataGridView1result.Rows(i).Cells(1).Value = "<b><u>" & DataGridView1result.Rows(i).Cells(1).Value & "/<b></u>"
+                DataGridView1result.Rows(i).Cells(1).Value = "<b><u>" & DataGridView1result.Rows(i).Cells(1).Value & "</u></b>"
             End If
 
         Next
 
         saveprint()
+        If Not saveok Then Exit Sub
         Button5.Hide()
 
         cmbtestregnumber.Items.Add(cmbsampleentryno.Text)
@@ -245,6 +248,7 @@ jump49:
         End While
         reader.Close()
 
+        saveok = True
         Try
             Dim i As Integer
             For i = 0 To DataGridView1result.Rows.Count - 1
@@ -296,6 +300,8 @@ jump49:
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            saveok = False
+            Exit Sub
         End Try
         Try
 
@@ -334,8 +340,7 @@ jump49:
             MsgBox(ex.Message)
         End Try
 
-        ' These run only after the grid has been reloaded and the group details filled in, and
-        ' they run even when an insert above failed.
+        ' These run only after the grid has been reloaded and the group details filled in.
         multireportsavenext()
         finalprinttest()
 

@@ -4,6 +4,7 @@ Partial Public Class labreportingquickerpnew
 
     Dim regno As String
     Dim testregno As Decimal
+    Dim saveok As Boolean
 
     Friend WithEvents cmbrefby As System.Windows.Forms.ComboBox
     Friend WithEvents txtage As System.Windows.Forms.TextBox
@@ -28,11 +29,12 @@ Partial Public Class labreportingquickerpnew
                 ' wrapped again. Each rewrite raises CellValueChanged, which calls
                 ' autocalculationon.
                 If DataGridView1result.Rows(i).Cells(1).Value = "-" Then
-                    DataGridView1result.Rows(i).Cells(1).Value = "<b><u>" & DataGridView1result.Rows(i).Cells(1).Value & "/<b></u>"
+                    DataGridView1result.Rows(i).Cells(1).Value = "<b><u>" & DataGridView1result.Rows(i).Cells(1).Value & "</u></b>"
                 End If
             Next
 
             saveprint()
+            If Not saveok Then Exit Sub
             Button5.Hide()
             cmbtestregnumber.Items.Add(cmbsampleentryno.Text)
             ' This runs after saveprint has inserted the header, so the saved report is counted:
@@ -74,10 +76,9 @@ Partial Public Class labreportingquickerpnew
         If (e.KeyCode = Keys.Enter) Then
             ' A column 15 value of "0" ignores Enter completely, with no message.
             If (DataGridView1result.CurrentRow.Cells(15).Value <> "0") Then
-                ' In VB, And binds tighter than Or, so this reads as (cell 2 selected and column
-                ' 15 not "R1") or (column 15 not "r1"), and the lookup opens whenever column 15 is
-                ' anything other than "r1".
-                If ((DataGridView1result.CurrentRow.Cells(2).Selected = True) And (DataGridView1result.CurrentRow.Cells(15).Value <> "R1") Or (DataGridView1result.CurrentRow.Cells(15).Value <> "r1")) Then
+                ' The lookup opens only when cell 2 is selected and column 15 is neither "R1"
+                ' nor "r1".
+                If ((DataGridView1result.CurrentRow.Cells(2).Selected = True) And (DataGridView1result.CurrentRow.Cells(15).Value <> "R1") And (DataGridView1result.CurrentRow.Cells(15).Value <> "r1")) Then
                     testparametershow.lbltestname.Text = DataGridView1result.CurrentRow.Cells(17).Value
                     testparametershow.lbltestparameter.Text = DataGridView1result.CurrentRow.Cells(0).Value
 
@@ -173,10 +174,11 @@ Partial Public Class labreportingquickerpnew
                 Exit Sub
             End If
             If DataGridView1result.Rows(i).Cells(1).Value = "-" Then
-                DataGridView1result.Rows(i).Cells(1).Value = "<b><u>" & DataGridView1result.Rows(i).Cells(1).Value & "/<b></u>"
+                DataGridView1result.Rows(i).Cells(1).Value = "<b><u>" & DataGridView1result.Rows(i).Cells(1).Value & "</u></b>"
             End If
         Next
         saveprint()
+        If Not saveok Then Exit Sub
         Button5.Hide()
         cmbtestregnumber.Items.Add(cmbsampleentryno.Text)
         cmd = New OleDbCommand("select max(reportregno)+1 from newtestdonereport", cnt)
@@ -216,6 +218,7 @@ Partial Public Class labreportingquickerpnew
             End If
         End While
         reader.Close()
+        saveok = True
         Try
 
             For i As Integer = 0 To DataGridView1result.Rows.Count() - 1
@@ -261,12 +264,13 @@ Partial Public Class labreportingquickerpnew
                 cmd.ExecuteNonQuery()
             Next
             ' This is reached only if every insert above succeeded. There is no transaction, so a
-            ' failure part-way leaves the earlier detail rows in the database, and execution
-            ' carries on to the list refresh.
+            ' failure part-way leaves the earlier detail rows in the database, and the save stops
+            ' there.
             testregno = testregno + 1
         Catch ex As Exception
             MsgBox(ex.Message)
-
+            saveok = False
+            Exit Sub
         End Try
         Try
             DataGridView2selectedtest.Show()
