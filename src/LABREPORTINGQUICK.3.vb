@@ -277,8 +277,8 @@ Partial Public Class labreportingquick
         Next
         For J = 0 To DataGridView1result.Rows.Count - 1
             DataGridView1result.Rows(J).Cells(14).Value = DataGridView1result.Rows(J).Cells(2).Value
-            If IsNumeric(Val(DataGridView1result.Rows(J).Cells(2).Value)) = True Then
-                ' Val turns non-numeric text into 0. Example: with a low of 4 and a high of 11, a
+            If IsNumeric(DataGridView1result.Rows(J).Cells(2).Value) = True Then
+                ' Only a numeric result is compared. Example: with a low of 4 and a high of 11, a
                 ' result of 12.5 is stored in cell 14 as "<b>12.5</b>", while 7 is stored
                 ' unchanged.
                 If (Val(DataGridView1result.Rows(J).Cells(2).Value) < Val(DataGridView1result.Rows(J).Cells(6).Value) Or Val(DataGridView1result.Rows(J).Cells(2).Value) > Val(DataGridView1result.Rows(J).Cells(7).Value)) Then

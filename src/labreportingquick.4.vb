@@ -55,18 +55,19 @@ Partial Public Class labreportingquick
         End While
         reader.Close()
         ' With bolding on, detail rows print cell 14 (the result, possibly tagged) and the remarks
-        ' for the parameter. If multical stopped at the format-name prompt, cells 14 and 11 keep
-        ' whatever they held before.
-        If autoboldonoff = 1 Then
+        ' for the parameter. If multical stopped at the format-name prompt, the raw result in
+        ' cell 2 is printed as with bolding off.
+        If autoboldonoff = 1 And cmbformatname.Text <> "0" And cmbformatname.Text <> "" Then
             For j = 0 To DataGridView1result.Rows.Count - 1
 
                 cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
                 cmd.Parameters.AddWithValue("?", "" & DataGridView1result.Rows(j).Cells(0).Value)
+                methodprint = ""
                 reader = cmd.ExecuteReader()
                 While reader.Read
 
-                    ' methodprint is not reset for each row, so a parameter with no remarks row
-                    ' prints the previous one's remarks.
+                    ' methodprint is reset for each row, so a parameter with no remarks row
+                    ' prints no remarks.
                     methodprint = reader(0)
 
                 End While
@@ -139,8 +140,8 @@ Partial Public Class labreportingquick
 ' bound was fixed when the loop began.
 startcheck:
             For i = 0 To DataGridView1result.Rows.Count - 1
-                resultvalue = DataGridView1result.Rows(i).Cells(2).Value
-                resultcheck = DataGridView1result.Rows(i).Cells(2).Value
+                resultvalue = "" & DataGridView1result.Rows(i).Cells(2).Value
+                resultcheck = "" & DataGridView1result.Rows(i).Cells(2).Value
                 ' Rows with "0000" in cell 8 are headings and survive the first two checks even
                 ' with no result.
                 If IsDBNull(DataGridView1result.Rows(i).Cells(2).Value) And DataGridView1result.Rows(i).Cells(8).Value <> "0000" Then
@@ -151,20 +152,21 @@ startcheck:
                     DataGridView1result.Rows.RemoveAt(i)
                     GoTo startcheck
                 End If
-                ' And binds tighter than Or here. A null or single-space result removes the row
-                ' even for "0000" rows. Only an empty string spares them.
-                If IsDBNull(DataGridView1result.Rows(i).Cells(2).Value) Or resultvalue = " " Or resultcheck = "" And DataGridView1result.Rows(i).Cells(8).Value <> "0000" Then
+                ' A null, single-space or empty result removes the row unless it is a "0000"
+                ' row.
+                If (IsDBNull(DataGridView1result.Rows(i).Cells(2).Value) Or resultvalue = " " Or resultcheck = "") And DataGridView1result.Rows(i).Cells(8).Value <> "0000" Then
                     DataGridView1result.Rows.RemoveAt(i)
                     GoTo startcheck
                 End If
             Next
 
-            ' Cells 6 and 7 hold uppervalue and lowervalue as loaded in reportupdatesetup. A
-            ' result below cell 6 or above cell 7 is bolded. Val reads leading digits and gives 0
-            ' for text: "12.5 mg" is 12.5, and "Positive" is 0.
+            ' Cells 6 and 7 hold uppervalue and lowervalue as loaded in reportupdatesetup, which
+            ' the saves fill from cells 6 and 7: the low and the high limit, as calculation1 reads
+            ' them. A numeric result below cell 6 or above cell 7 is bolded. Val reads leading
+            ' digits and gives 0 for text: "12.5 mg" is 12.5, and "Positive" is 0.
             For j = 0 To DataGridView1result.Rows.Count - 1
                 DataGridView1result.Rows(j).Cells(14).Value = DataGridView1result.Rows(j).Cells(2).Value
-                If IsNumeric(Val(DataGridView1result.Rows(j).Cells(2).Value)) Then
+                If IsNumeric(DataGridView1result.Rows(j).Cells(2).Value) Then
                     If Val(DataGridView1result.Rows(j).Cells(2).Value) < Val(DataGridView1result.Rows(j).Cells(6).Value) Or Val(DataGridView1result.Rows(j).Cells(2).Value) > Val(DataGridView1result.Rows(j).Cells(7).Value) Then
                         DataGridView1result.Rows(j).Cells(14).Value = "<b>" & DataGridView1result.Rows(j).Cells(2).Value & "</b>"
                     Else
@@ -256,6 +258,7 @@ startcheck:
             ' result grid. Otherwise the exception goes to the message box and the print form is
             ' not shown.
             For i = 0 To DataGridView1result.Rows.Count - 1
+                If testidseenbefore(i) Then Continue For
 
                 cmd = New OleDbCommand("select parameter,normalvalue,result from newtestdonereportdetailprint where testdonreg=? and testidno=?", cnt)
                 cmd.Parameters.AddWithValue("?", cmbregno.Text)
@@ -303,5 +306,12 @@ startcheck:
             Button6.Hide()
         End If
     End Sub
+
+    Private Function testidseenbefore(ByVal i As Integer) As Boolean
+        For k As Integer = 0 To i - 1
+            If ("" & DataGridView1result.Rows(k).Cells(4).Value) = ("" & DataGridView1result.Rows(i).Cells(4).Value) Then Return True
+        Next
+        Return False
+    End Function
 
 End Class

@@ -211,8 +211,8 @@ Partial Public Class labreportingquickerpnew
             ' Cell 14 starts as the raw result so rows that are not flagged still print a value.
             DataGridView1result.Rows(i).Cells(14).Value = DataGridView1result.Rows(i).Cells(2).Value
 
-            If IsNumeric(Val(DataGridView1result.Rows(i).Cells(2).Value)) Then
-                ' Val reads non-numeric text as 0, so a text result is compared as 0. With range
+            If IsNumeric(DataGridView1result.Rows(i).Cells(2).Value) Then
+                ' Only a numeric result is compared; text is left plain. With range
                 ' 3.5-5.0, 4.2 stays plain and 6.1 becomes "<b>6.1</b>".
                 If Val(DataGridView1result.Rows(i).Cells(2).Value) < Val(DataGridView1result.Rows(i).Cells(6).Value) Or _
                     Val(DataGridView1result.Rows(i).Cells(2).Value) > Val(DataGridView1result.Rows(i).Cells(7).Value) Then
