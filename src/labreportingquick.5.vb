@@ -55,13 +55,13 @@ Partial Public Class labreportingquick
             ' an earlier call loaded. Columns are read by position from select *, so they follow
             ' the companyinfo column order.
             While reader.Read
-                add1 = reader.Item(1)
-                add2 = reader.Item(2)
+                add1 = textvalue(reader.Item(1))
+                add2 = textvalue(reader.Item(2))
 
-                email = reader.Item(7)
-                website = reader.Item(8)
+                email = textvalue(reader.Item(7))
+                website = textvalue(reader.Item(8))
                 regno = reader.Item(9)
-                mobile1 = reader.Item(10)
+                mobile1 = textvalue(reader.Item(10))
             End While
             reader.Close()
 
@@ -76,24 +76,25 @@ Partial Public Class labreportingquick
             Dim f As Integer = 0
 
             For f = 0 To Me.DataGridView2selectedtest.Rows.Count - 1
+                rm1 = "" : rm2 = "" : rm3 = "" : rm4 = "" : rm5 = "" : rm6 = "" : rm7 = "" : rm8 = "" : rm9 = "" : rm10 = ""
                 If chkremarksprintauto.Checked = True Then
                     cmd = New OleDbCommand("select testremarks1,testremarks2,testremarks3,testremarks4,testremarks5,testremarks6,testremarks7,testremarks8,testremarks9,testremarks10 from testremarks where testgroup=?", cnt)
                     cmd.Parameters.AddWithValue("?", textvalue(DataGridView2selectedtest.Rows(f).Cells(3).Value))
                     reader = cmd.ExecuteReader
                     While reader.Read
-                        ' These fields are never cleared between tests or calls. If the box is
-                        ' unchecked, or a test group has no testremarks row, the remarks from the
-                        ' previous test are written again.
-                        rm1 = reader.Item(0)
-                        rm2 = reader.Item(1)
-                        rm3 = reader.Item(2)
-                        rm4 = reader.Item(3)
-                        rm5 = reader.Item(4)
-                        rm6 = reader.Item(5)
-                        rm7 = reader.Item(6)
-                        rm8 = reader.Item(7)
-                        rm9 = reader.Item(8)
-                        rm10 = reader.Item(9)
+                        ' These fields are cleared before each test. If the box is unchecked, or
+                        ' a test group has no testremarks row, no remarks are written for that
+                        ' test.
+                        rm1 = textvalue(reader.Item(0))
+                        rm2 = textvalue(reader.Item(1))
+                        rm3 = textvalue(reader.Item(2))
+                        rm4 = textvalue(reader.Item(3))
+                        rm5 = textvalue(reader.Item(4))
+                        rm6 = textvalue(reader.Item(5))
+                        rm7 = textvalue(reader.Item(6))
+                        rm8 = textvalue(reader.Item(7))
+                        rm9 = textvalue(reader.Item(8))
+                        rm10 = textvalue(reader.Item(9))
 
                     End While
                     reader.Close()
@@ -181,6 +182,7 @@ Partial Public Class labreportingquick
 
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
 
         End Try
@@ -357,7 +359,7 @@ Partial Public Class labreportingquick
 
                 ' Rows whose cell 8 is "0000" skip this green/white styling. The check below still
                 ' applies to them.
-                If DataGridView1result.Rows(j).Cells(8).Value <> "0000" Then
+                If textvalue(DataGridView1result.Rows(j).Cells(8).Value) <> "0000" Then
 
                     If DataGridView1result.Rows(j).Cells(1).Value = "+" Then
 

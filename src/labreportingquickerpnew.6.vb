@@ -27,12 +27,12 @@ Partial Public Class labreportingquickerpnew
             ' If several companies match, the last row wins. If none match, add1..mobile1 keep
             ' whatever the previous call left in these form fields.
             Do While reader.Read = True
-                add1 = reader(1)
-                add2 = reader(2)
-                email = reader(7)
-                website = reader(8)
+                add1 = reader(1) & ""
+                add2 = reader(2) & ""
+                email = reader(7) & ""
+                website = reader(8) & ""
                 regno = reader(9)
-                mobile1 = reader(10)
+                mobile1 = reader(10) & ""
             Loop
 
             reader.Close()
@@ -59,16 +59,16 @@ Partial Public Class labreportingquickerpnew
                     cmd.Parameters.AddWithValue("@testgroup", DataGridView2selectedtest.Rows(i).Cells(3).Value & "")
                     reader = cmd.ExecuteReader
                     Do While reader.Read = True
-                        rm1 = reader(0)
-                        rm2 = reader(1)
-                        rm3 = reader(2)
-                        rm4 = reader(3)
-                        rm5 = reader(4)
-                        rm6 = reader(5)
-                        rm7 = reader(6)
-                        rm8 = reader(7)
-                        rm9 = reader(8)
-                        rm10 = reader(9)
+                        rm1 = reader(0) & ""
+                        rm2 = reader(1) & ""
+                        rm3 = reader(2) & ""
+                        rm4 = reader(3) & ""
+                        rm5 = reader(4) & ""
+                        rm6 = reader(5) & ""
+                        rm7 = reader(6) & ""
+                        rm8 = reader(7) & ""
+                        rm9 = reader(8) & ""
+                        rm10 = reader(9) & ""
 
                     Loop
 
@@ -125,6 +125,7 @@ Partial Public Class labreportingquickerpnew
                 printshow.Show()
             End If
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -292,7 +293,7 @@ Partial Public Class labreportingquickerpnew
                 ' Rows marked "0000" in column 8 skip this step and keep their current styling.
                 ' Otherwise "+" rows turn green with a locked result, and the rest turn white and
                 ' stay editable.
-                If DataGridView1result.Rows(i).Cells(8).Value <> "0000" Then
+                If DataGridView1result.Rows(i).Cells(8).Value & "" <> "0000" Then
                     If DataGridView1result.Rows(i).Cells(1).Value = "+" Then
                         DataGridView1result.Rows(i).DefaultCellStyle.BackColor = Color.Green
                         DataGridView1result.Rows(i).DefaultCellStyle.ForeColor = Color.White
