@@ -85,8 +85,8 @@ Partial Public Class labreportingquick
                 DataGridView1username.Rows.Add(newrow)
                 ' These are overwritten on every row, so after the loop they hold the last
                 ' sampledetails row's values.
-                cmbregno.Text = reader(7)
-                txtregmaxbillno.Text = reader(13)
+                cmbregno.Text = Convert.ToString(reader(7))
+                txtregmaxbillno.Text = Convert.ToString(reader(13))
             Loop
             reader.Close()
         Catch ex As Exception
@@ -160,17 +160,19 @@ Partial Public Class labreportingquick
             cmd.Parameters.AddWithValue("?", datetimepicker1estbooking.Text)
             cmd.Parameters.AddWithValue("?", cmbrefby.Text)
             cmd.Parameters.AddWithValue("?", txtpatientname.Text)
+            ' address1 of a report header holds the name-of-test text: saveprint stores it there
+            ' and cmbtestregnumber_SelectedIndexChanged reads it back into txtnameoftest.
             cmd.Parameters.AddWithValue("?", txtnameoftest.Text)
             cmd.Parameters.AddWithValue("?", txtage.Text)
             cmd.Parameters.AddWithValue("?", cmbgender.Text)
             cmd.Parameters.AddWithValue("?", cmbregno.Text)
             cmd.Parameters.AddWithValue("?", cmbtestregnumber.Text)
             cmd.ExecuteNonQuery()
+            MsgBox("<-- Success -->")
+            Button6.Show()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        MsgBox("<-- Success -->")
-        Button6.Show()
 
 
     End Sub
