@@ -70,17 +70,19 @@ Partial Public Class labreportingquick
                 cmd.Parameters.AddWithValue("?", Me.cmbsampleentryno.Text)
                 reader = cmd.ExecuteReader
 
-                While reader.Read
-                    ' Values must follow the grid's column order. The column after Item(7) always
-                    ' gets 0 and Item(8) is not used.
-                    DataGridView1username.Rows.Add("DEL", reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7), 0, reader.Item(9), reader.Item(13))
-                    ' Set on every row, so these end up holding the last test row's values.
-                    cmbregno.Text = reader.Item(7)
-                    txtregmaxbillno.Text = reader.Item(13)
-                End While
-
-                ' Closed so that later commands can run on cnt.
-                reader.Close()
+                Try
+                    While reader.Read
+                        ' Values must follow the grid's column order. The column after Item(7) always
+                        ' gets 0 and Item(8) is not used.
+                        DataGridView1username.Rows.Add("DEL", reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7), 0, reader.Item(9), reader.Item(13))
+                        ' Set on every row, so these end up holding the last test row's values.
+                        cmbregno.Text = reader.Item(7)
+                        txtregmaxbillno.Text = reader.Item(13)
+                    End While
+                Finally
+                    ' Closed so that later commands can run on cnt.
+                    reader.Close()
+                End Try
 
 
             Catch ex As Exception
