@@ -42,17 +42,21 @@ Partial Public Class labreportingquick
             ' This runs before the confirmation, so it takes effect even when the user answers No.
             Call testcalu()
 
+            Dim saved As Boolean = False
+            Dim tr As OleDbTransaction = Nothing
             If MsgBox("DO YOU WANT TO UPDATE", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Try
+                    tr = cnt.BeginTransaction()
 
                     ' OleDb ignores parameter names and binds by position, so the AddWithValue
                     ' calls must follow the order of the ? marks. The literal '0' for
                     ' typeofpatient is not a parameter and takes no slot.
                     cmd = New OleDbCommand("update registration set regdate=?,namepatient=?,age=?,sex=?,mob1=?,address1=?,refby=?,regid=?,username=?,entrytime=?,dateofbirth=?,typeofpatient='" & 0 & "',selectgroup=? where regid=?", cnt)
+                    cmd.Transaction = tr
                     cmd.Parameters.AddWithValue("?", datetimepicker1estbooking.Text)
                     cmd.Parameters.AddWithValue("?", txtpatientname.Text)
                     cmd.Parameters.AddWithValue("?", txtage.Text)
-                    cmd.Parameters.AddWithValue("?", cmbyear.Text)
+                    cmd.Parameters.AddWithValue("?", cmbgender.Text)
                     cmd.Parameters.AddWithValue("?", txtmobileno.Text)
                     cmd.Parameters.AddWithValue("?", txtaddress1.Text)
                     cmd.Parameters.AddWithValue("?", cmbrefby.Text)
@@ -69,6 +73,7 @@ Partial Public Class labreportingquick
                     cmd = New OleDbCommand("update sampleentry set idno=?,receivedate=?,paitentname=?,ageday=?,ageyeear=?,geneder=?,phone1=?,nic=?,add1=?,selectdoctor=?,person='" & 0 & "',totalamt=?,disper=?,disamt=?,netamt=?,paidamt=?,dueamt=?,reportdate=?,patientregno=?,username=?," &
                                 "entrytime=?,nextdateon='" & 0 & "',nextdateshow=?,dateofbirth=?,tokenon='" & 0 & "',drconsltant=?," &
                                 "cashpay=?,otherpay=?,otherpaytype=?,regbillno=? where idno=?", cnt)
+                    cmd.Transaction = tr
                     cmd.Parameters.AddWithValue("?", cmbsampleentryno.Text)
                     cmd.Parameters.AddWithValue("?", datetimepicker1estbooking.Text)
                     cmd.Parameters.AddWithValue("?", txtpatientname.Text)
@@ -107,6 +112,7 @@ Partial Public Class labreportingquick
 
 
                         cmd = New OleDbCommand("select * from sampledetails where idno=? and testname=?", cnt)
+                        cmd.Transaction = tr
                         cmd.Parameters.AddWithValue("?", cmbsampleentryno.Text)
                         ' Convert.ToString turns an empty or DBNull cell into "", so the lookup
                         ' never receives Nothing.
@@ -119,6 +125,7 @@ Partial Public Class labreportingquick
                             ' Cells 1 to 8 map to testcode, testname, testcharge, receivetestamt,
                             ' idno, entrydate, patientname and regno. Cell 0 is not saved.
                             cmd = New OleDbCommand("update sampledetails set testcode=?,testname=?,testcharge=?,receivetestamt=?,idno=?,entrydate=?,patientname=?,regno=?,username=?,labname='LABNAME',regbillno=? where idno=? and testname=?", cnt)
+                            cmd.Transaction = tr
                             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(n).Cells(1).Value))
                             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(n).Cells(2).Value))
                             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(n).Cells(3).Value))
@@ -138,6 +145,7 @@ Partial Public Class labreportingquick
                             ' order: the 9 grid or user values, 'PATHO', three zeros, then the
                             ' bill number.
                             cmd = New OleDbCommand("insert into sampledetails values(?,?,?,?,?,?,?,?,?,'PATHO'," & 0 & "," & 0 & "," & 0 & ",?)", cnt)
+                            cmd.Transaction = tr
                             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(n).Cells(1).Value))
                             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(n).Cells(2).Value))
                             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(n).Cells(3).Value))
@@ -161,6 +169,7 @@ Partial Public Class labreportingquick
                     ' keep earlier values. A DBNull column throws on the String assignment and
                     ' lands in the Catch.
                     cmd = New OleDbCommand("select * from companyinfo where companyname=?", cnt)
+                    cmd.Transaction = tr
                     cmd.Parameters.AddWithValue("?", login.ComboBox1.Text)
                     reader = cmd.ExecuteReader
 
@@ -174,16 +183,19 @@ Partial Public Class labreportingquick
 
                     Loop
                     reader.Close()
+                    tr.Commit()
+                    saved = True
 
                 Catch ex As Exception
+                    If tr IsNot Nothing Then tr.Rollback()
                     MsgBox(ex.Message)
                 End Try
             End If
-            ' This block runs whether the user answered Yes or No above, and also after a failed
-            ' save, so the printout and log can go out without a saved update.
+            ' This block runs only after a confirmed and completed save, so the printout and log
+            ' always follow a saved update.
             Try
 
-                If (CheckBox5.Checked = True) Then
+                If (CheckBox5.Checked = True) And saved Then
 
                     ' This clears the whole table, so it holds only this entry's rows: one per
                     ' test.

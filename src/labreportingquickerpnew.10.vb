@@ -50,18 +50,22 @@ Partial Public Class labreportingquickerpnew
         testcalu()
         ' Nothing is written until the user answers Yes. Every field check above has already
         ' passed by this point.
+        Dim saved As Boolean = False
+        Dim tr As OleDb.OleDbTransaction = Nothing
         Dim qq As MsgBoxResult = MsgBox("DO YOU WANT TO UPDATE", MsgBoxStyle.Information + MsgBoxStyle.YesNo)
         If qq = MsgBoxResult.Yes Then
 
 
-            ' The statements here run without a transaction, so each one is saved on its own. If a
-            ' later statement fails, the earlier ones stay applied and only the message is shown.
+            ' The statements here run in one transaction. If a later statement fails, the earlier
+            ' ones are rolled back and the message is shown.
             Try
+                tr = cnt.BeginTransaction()
 
                 ' OLE DB ignores parameter names and binds each "?" in the order the values are
                 ' added. The AddWithValue calls must follow the placeholder order exactly.
                 ' cmbregno.Text is bound twice, once for the SET list and once for the WHERE key.
                 cmd = New OleDb.OleDbCommand("update registration set regdate=?,namepatient=?,age=?,sex=?,mob1=?,address1=?,refby=?,regid=?,username=?,entrytime=?,dateofbirth=?,typeofpatient='" & "0" & "',selectgroup=? where regid=?", cnt)
+                cmd.Transaction = tr
                 cmd.Parameters.AddWithValue("?", datetimepicker1estbooking.Text)
                 cmd.Parameters.AddWithValue("?", txtpatientname.Text)
                 cmd.Parameters.AddWithValue("?", txtage.Text)
@@ -81,6 +85,7 @@ Partial Public Class labreportingquickerpnew
                 'updating customer details
 
                 cmd = New OleDb.OleDbCommand("update sampleentry set idno=?,receivedate=?,paitentname=?,ageday=?,ageyeear=?,geneder=?,phone1=?,nic=?,add1=?,selectdoctor=?,person='" & "0" & "',totalamt=?,disper=?,disamt=?,netamt=?,paidamt=?,dueamt=?,reportdate=?,patientregno=?,username=?,entrytime=?,nextdateon='" & "0" & "',nextdateshow=?,dateofbirth=?,tokenon='" & "0" & "',drconsltant=?,cashpay=?,otherpay=?,otherpaytype=?,regbillno=? where idno=?", cnt)
+                cmd.Transaction = tr
                 cmd.Parameters.AddWithValue("?", cmbsampleentryno.Text)
                 cmd.Parameters.AddWithValue("?", datetimepicker1estbooking.Text)
                 cmd.Parameters.AddWithValue("?", txtpatientname.Text)
@@ -118,11 +123,13 @@ Partial Public Class labreportingquickerpnew
                 For i = 0 To DataGridView1username.Rows.Count - 1
 
                     cmd = New OleDb.OleDbCommand("select * from sampledetails where idno=? and testname=?", cnt)
+                    cmd.Transaction = tr
                     cmd.Parameters.AddWithValue("?", cmbsampleentryno.Text)
                     cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(i).Cells(2).Value))
                     reader = cmd.ExecuteReader()
                     If reader.Read Then
                         cmd = New OleDb.OleDbCommand("update sampledetails set testcode=?,testname=?,testcharge=?,receivetestamt=?,idno=?,entrydate=?,patientname=?,regno=?,username=?,labname='LABNAME',regbillno=? where idno=? and testname=?", cnt)
+                        cmd.Transaction = tr
                         cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(i).Cells(1).Value))
                         cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(i).Cells(2).Value))
                         cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(i).Cells(3).Value))
@@ -142,6 +149,7 @@ Partial Public Class labreportingquickerpnew
                         ' order. That order is grid cells 1 to 8, the user name, 'PATHO', three
                         ' zeros, then the bill number.
                         cmd = New OleDb.OleDbCommand("insert into sampledetails values(?,?,?,?,?,?,?,?,?,'" & "PATHO" & "'," & "0" & "," & "0" & "," & "0" & ",?)", cnt)
+                        cmd.Transaction = tr
                         cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(i).Cells(1).Value))
                         cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(i).Cells(2).Value))
                         cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(i).Cells(3).Value))
@@ -161,6 +169,7 @@ Partial Public Class labreportingquickerpnew
                 ' fields, so if no row matches they stay as left by an earlier call, or Nothing on
                 ' the first call.
                 cmd = New OleDb.OleDbCommand("select * from companyinfo where companyname=?", cnt)
+                cmd.Transaction = tr
                 cmd.Parameters.AddWithValue("?", login.ComboBox1.Text)
                 reader = cmd.ExecuteReader()
                 While reader.Read
@@ -173,19 +182,22 @@ Partial Public Class labreportingquickerpnew
                     mobile1 = reader(10)
                 End While
                 reader.Close()
+                tr.Commit()
+                saved = True
 
             Catch ex As Exception
+                If tr IsNot Nothing Then tr.Rollback()
                 MsgBox(ex.Message)
             End Try
 
 
         End If
 
-        ' The report rebuild depends only on CheckBox5, not on the Yes/No answer above. After a
-        ' No, the company fields have not been read in this call.
+        ' The report rebuild runs only after a confirmed and completed save, so the printout and
+        ' log always follow a saved update.
         Try
 
-            If CheckBox5.Checked = True Then
+            If CheckBox5.Checked = True And saved Then
 
                 ' Every row of reporta is removed, not only this entry's, so the table holds one
                 ' report at a time.
