@@ -85,7 +85,7 @@ Partial Public Class labreportingquick
                         LFTGLOBULIN = Val(DataGridView1result.Rows(i).Cells(2).Value)
                     End If
                     If DataGridView1result.Rows(i).Cells(0).Value = "A/G Ratio" Then
-                        DataGridView1result.Rows(i).Cells(2).Value = Math.Round(Val(LFTALBUMIN) / Val(LFTAST - LFTALBUMIN), 0)
+                        DataGridView1result.Rows(i).Cells(2).Value = Math.Round(Val(LFTALBUMIN) / Val(LFTAST - LFTALBUMIN), 2)
                     End If
                 End If
                 If Label1.Text = "RFT" Then 'RFT
@@ -105,7 +105,7 @@ Partial Public Class labreportingquick
                         DataGridView1result.Rows(i).Cells(2).Value = Val(KFTTP - KFTA)
                     End If
                     If DataGridView1result.Rows(i).Cells(0).Value = "A/G Ratio" Then
-                        DataGridView1result.Rows(i).Cells(2).Value = Math.Round(Val(KFTA) / Val(KFTTP - KFTA), 0)
+                        DataGridView1result.Rows(i).Cells(2).Value = Math.Round(Val(KFTA) / Val(KFTTP - KFTA), 2)
                     End If
                 End If
                 If Label1.Text = "LIPID PRIOFILE" Then

@@ -87,7 +87,7 @@ Partial Public Class labreportingquickerpnew
                         DataGridView1result.Rows(rowss).Cells(2).Value = CDec(lftProteins) - CDec(lftAlbumin)
                         lftGlobulin = Val(DataGridView1result.Rows(rowss).Cells(2).Value)
                     ElseIf DataGridView1result.Rows(rowss).Cells(0).Value = "A/G Ratio" Then
-                        DataGridView1result.Rows(rowss).Cells(2).Value = Math.Round(Val(lftAlbumin) / Val(CDec(lftProteins) - CDec(lftAlbumin)), 0)
+                        DataGridView1result.Rows(rowss).Cells(2).Value = Math.Round(Val(lftAlbumin) / Val(CDec(lftProteins) - CDec(lftAlbumin)), 2)
                     End If
                 End If
 
@@ -106,7 +106,7 @@ Partial Public Class labreportingquickerpnew
                     ElseIf DataGridView1result.Rows(rowss).Cells(0).Value = "S. Globulin" Then
                         DataGridView1result.Rows(rowss).Cells(2).Value = Val(rftProteins - rftAlbumin)
                     ElseIf DataGridView1result.Rows(rowss).Cells(0).Value = "A/G Ratio" Then
-                        DataGridView1result.Rows(rowss).Cells(2).Value = Math.Round(Val(rftAlbumin) / Val(rftProteins - rftAlbumin), 0)
+                        DataGridView1result.Rows(rowss).Cells(2).Value = Math.Round(Val(rftAlbumin) / Val(rftProteins - rftAlbumin), 2)
                     End If
                 End If
 
