@@ -120,6 +120,7 @@ Partial Public Class labreportingquick
                         reader = cmd.ExecuteReader
 
                         If reader.Read Then
+                            reader.Close()
 
 
                             ' Cells 1 to 8 map to testcode, testname, testcharge, receivetestamt,

@@ -69,7 +69,7 @@ Partial Public Class labreportingquickerpnew
                 cmd.Parameters.AddWithValue("?", datetimepicker1estbooking.Text)
                 cmd.Parameters.AddWithValue("?", txtpatientname.Text)
                 cmd.Parameters.AddWithValue("?", txtage.Text)
-                cmd.Parameters.AddWithValue("?", cmbyear.Text)
+                cmd.Parameters.AddWithValue("?", cmbgender.Text)
                 cmd.Parameters.AddWithValue("?", txtmobileno.Text)
                 cmd.Parameters.AddWithValue("?", txtaddress1.Text)
                 cmd.Parameters.AddWithValue("?", cmbrefby.Text)
@@ -128,6 +128,7 @@ Partial Public Class labreportingquickerpnew
                     cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(i).Cells(2).Value))
                     reader = cmd.ExecuteReader()
                     If reader.Read Then
+                        reader.Close()
                         cmd = New OleDb.OleDbCommand("update sampledetails set testcode=?,testname=?,testcharge=?,receivetestamt=?,idno=?,entrydate=?,patientname=?,regno=?,username=?,labname='LABNAME',regbillno=? where idno=? and testname=?", cnt)
                         cmd.Transaction = tr
                         cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(i).Cells(1).Value))

@@ -119,4 +119,22 @@ Public Class LabTests
         Assert.Equal(#11/5/2026#, CDate(data.Sql("select col13 from newtestdonereport")))
         Assert.Equal("2", f.cmbtestregnumber.Text)
     End Sub
+
+    ' A booked sample picked for editing and updated: the registration keeps the patient's gender.
+    <Fact>
+    Public Sub UpdatingASampleKeepsTheRegisteredGender()
+        AddPatientAndTest()
+        data.Sql("insert into sampleentry (idno, receivedate, paitentname, ageday, ageyeear, geneder, phone1, nic, add1, selectdoctor, person, totalamt, disper, disamt, netamt, paidamt, dueamt, reportdate, patientregno, username, cashpay, otherpay, otherpaytype) values (1, '2026-11-03 00:00:00', 'RAVI KUMAR', 46, 'YEAR', 'MALE', '9876543210', 'Mr', '12 MG ROAD', 'DR MEHTA', '', 150, 0, 0, 150, 150, 0, '2026-11-05 00:00:00', 1, 'Admin', 150, 0, 'CASH')")
+        data.Sql("insert into sampledetails values ('1', 'HAEMOGLOBIN', 150, 150, 1, '2026-11-03 00:00:00', 'RAVI KUMAR', '1', 'Admin', 'PATHO', 0, 0, 0, 1)")
+        Dim f = tortanix.My.MyProject.Forms.labreportingquickerpnew
+        f.Show()
+        f.CheckBox6.Checked = True
+        f.cmbsampleentryno.SelectedIndex = 0
+        Assert.Equal(1, f.DataGridView1username.Rows.Count)
+        f.txtage.Text = "47"
+        f.Button7.PerformClick()
+        Assert.Equal({"DO YOU WANT TO UPDATE"}, data.Messages)
+        Assert.Equal("47/MALE", data.Sql("select age || '/' || upper(sex) from registration where regid=1"))
+        Assert.Equal("47", "" & data.Sql("select ageday from sampleentry where idno=1"))
+    End Sub
 End Class
