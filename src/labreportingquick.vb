@@ -69,9 +69,6 @@ Partial Public Class labreportingquick
                     If DataGridView1result.Rows(i).Cells(0).Value = "Bilirubin (Indirect)" Then
                         DataGridView1result.Rows(i).Cells(2).Value = Val(LFTTOTALbilirubin - LFTDirectbilirubin)
                     End If
-                    If DataGridView1result.Rows(i).Cells(0).Value = "Aspartate Transaminase (AST/SGOT)" Then
-                        LFTAST = Val(DataGridView1result.Rows(i).Cells(2).Value)
-                    End If
                     If DataGridView1result.Rows(i).Cells(0).Value = "Total Proteins" Then
                         LFTAST = Val(DataGridView1result.Rows(i).Cells(2).Value)
                     End If

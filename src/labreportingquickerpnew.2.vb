@@ -20,7 +20,7 @@ Partial Public Class labreportingquickerpnew
     Sub autocalculationon()
         Dim firstvalue, firstvalue1 As Decimal
         Dim urea, creatinine, bun As Decimal
-        Dim lftBilirubinTotal, lftBilirubinDirect, lftProteins, lftAlbumin, lftGlobulin As Decimal
+        Dim lftBilirubinTotal, lftBilirubinDirect, lftProteins, lftAlbumin, lftGlobulin, lftAst As Decimal
         Dim bloodUrea, rftProteins, rftAlbumin As Decimal
         Dim total, triglyceride, hdl, ldl As Decimal
         Dim ptTime, controlTime As Decimal
@@ -77,7 +77,7 @@ Partial Public Class labreportingquickerpnew
                     ElseIf DataGridView1result.Rows(rowss).Cells(0).Value = "Bilirubin (Indirect)" Then
                         DataGridView1result.Rows(rowss).Cells(2).Value = Val(lftBilirubinTotal - lftBilirubinDirect)
                     ElseIf DataGridView1result.Rows(rowss).Cells(0).Value = "Aspartate Transaminase (AST/SGOT)" Then
-                        lftProteins = Val(DataGridView1result.Rows(rowss).Cells(2).Value)
+                        lftAst = Val(DataGridView1result.Rows(rowss).Cells(2).Value)
                     ElseIf DataGridView1result.Rows(rowss).Cells(0).Value = "Total Proteins" Then
                         lftProteins = Val(DataGridView1result.Rows(rowss).Cells(2).Value)
                     ElseIf DataGridView1result.Rows(rowss).Cells(0).Value = "Albumin" Then

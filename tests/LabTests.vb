@@ -137,4 +137,24 @@ Public Class LabTests
         Assert.Equal("47/MALE", data.Sql("select age || '/' || upper(sex) from registration where regid=1"))
         Assert.Equal("47", "" & data.Sql("select ageday from sampleentry where idno=1"))
     End Sub
+
+    ' An LFT panel typed in with AST below Total Proteins: Globulin is total proteins less albumin,
+    ' and the A/G ratio keeps two decimals.
+    <Fact>
+    Public Sub TypingALiverPanelWorksOutGlobulinAndTheRatio()
+        Dim f = tortanix.My.MyProject.Forms.labreportingquickerpnew
+        f.Show()
+        f.chkautocalculation.Checked = True
+        For Each p In {"Total Proteins", "Aspartate Transaminase (AST/SGOT)", "Albumin", "Globulin", "A/G Ratio"}
+            f.DataGridView1result.Rows.Add(p, "", "", f.cmbtestregnumber.Text, "LFT", "1", "", "", "g/dL", 1, "LIVER FUNCTION TESTS (LFT)", 0, 0, 0, 0, 0, 0, "LIVER FUNCTION TESTS (LFT)")
+        Next
+        ' The panel comes from the current row, as a key released in the grid reads it.
+        f.DataGridView1result.CurrentCell = f.DataGridView1result.Rows(0).Cells(2)
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1result, {New KeyEventArgs(Keys.D7)})
+        For Each r In {"0=7", "1=30", "2=4"}
+            f.DataGridView1result.Rows(CInt(r.Split("="c)(0))).Cells(2).Value = r.Split("="c)(1)
+        Next
+        Assert.Equal("3", "" & f.DataGridView1result.Rows(3).Cells(2).Value)
+        Assert.Equal("1.33", "" & f.DataGridView1result.Rows(4).Cells(2).Value)
+    End Sub
 End Class
