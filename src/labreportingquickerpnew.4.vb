@@ -29,7 +29,9 @@ Partial Public Class labreportingquickerpnew
             cmd.Parameters.AddWithValue("?", txttestname.Text)
             reader = cmd.ExecuteReader
             ' If several rows match, the last one's remarks are kept. With no match, rm1-rm10 are
-            ' not assigned here.
+            ' left empty.
+            rm1 = "" : rm2 = "" : rm3 = "" : rm4 = "" : rm5 = ""
+            rm6 = "" : rm7 = "" : rm8 = "" : rm9 = "" : rm10 = ""
             While reader.Read
                 rm1 = reader(0)
                 rm2 = reader(1)
@@ -89,8 +91,9 @@ Partial Public Class labreportingquickerpnew
                     cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
                     cmd.Parameters.AddWithValue("?", "" & DataGridView1result.Rows(j).Cells(0).Value)
                     reader = cmd.ExecuteReader
-                    ' If several rows match, the last one wins. With no match, methodprint is not
-                    ' reset and keeps the value from the previous row.
+                    ' If several rows match, the last one wins. With no match, methodprint is left
+                    ' empty.
+                    methodprint = ""
                     While reader.Read
                         methodprint = reader(0)
                     End While
@@ -164,6 +167,8 @@ Partial Public Class labreportingquickerpnew
             reader.Close()
 
         End If
+        cmd = New OleDbCommand("delete from reporta", cnt)
+        cmd.ExecuteNonQuery()
         For j = 0 To DataGridView1result.Rows.Count - 1
             cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
             cmd.Parameters.AddWithValue("?", "" & DataGridView1result.Rows(j).Cells(0).Value)
