@@ -86,9 +86,17 @@ Partial Public Class labreportingquick
             Next
         Else
 
-            ' With bolding off, the raw result in cell 2 is printed and methodprint keeps its last
-            ' value.
+            ' With bolding off, the raw result in cell 2 is printed with the remarks for the
+            ' parameter.
             For j = 0 To DataGridView1result.Rows.Count - 1
+                cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
+                cmd.Parameters.AddWithValue("?", "" & DataGridView1result.Rows(j).Cells(0).Value)
+                methodprint = ""
+                reader = cmd.ExecuteReader()
+                While reader.Read
+                    methodprint = reader(0)
+                End While
+                reader.Close()
                 cmd = New OleDbCommand("insert into newtestdonereportdetailprint values(?,?,?,?,?,?,?,?,'0','0','0','0')", cnt)
                 cmd.Parameters.AddWithValue("?", "" & DataGridView1result.Rows(j).Cells(0).Value)
                 cmd.Parameters.AddWithValue("?", "" & DataGridView1result.Rows(j).Cells(1).Value)
@@ -189,8 +197,8 @@ startcheck:
                 End If
                 ' Heading rows are matched both bare and padded, since cell 8 may carry trailing
                 ' spaces.
-                If DataGridView1result.Rows(j).Cells(8).Value = "0000" Or DataGridView1result.Rows(j).Cells(8).Value = "0000                     " Then
-                    DataGridView1result.Rows(j).Cells(0).Value = "<b><u>" & DataGridView1result.Rows(j).Cells(0).Value & "</b></u>"
+                If (DataGridView1result.Rows(j).Cells(8).Value = "0000" Or DataGridView1result.Rows(j).Cells(8).Value = "0000                     ") AndAlso Not ("" & DataGridView1result.Rows(j).Cells(0).Value).StartsWith("<b><u>") Then
+                    DataGridView1result.Rows(j).Cells(0).Value = "<b><u>" & DataGridView1result.Rows(j).Cells(0).Value & "</u></b>"
                 End If
             Next
         End If

@@ -39,16 +39,18 @@ Partial Public Class labreportingquickerpnew
             autoboldonoff = reader(0)
         End While
         reader.Close()
-        ' The setting is read again to pick the branch. With auto-bold on, cell 14 (which may hold
-        ' <b> tags) is saved as the result; otherwise cell 2, the plain result, is saved.
-        If autoboldonoff = 1 Then
+        ' The setting is read again to pick the branch. With auto-bold on and a format chosen, cell
+        ' 14 (which may hold <b> tags) is saved as the result; otherwise cell 2, the plain result,
+        ' is saved.
+        If autoboldonoff = 1 And cmbformatname.Text <> "0" And cmbformatname.Text <> "" Then
             For i = 0 To DataGridView1result.Rows.Count - 1
                 cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
                 cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(i).Cells(0).Value & "")
+                methodprint = ""
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    ' If a parameter has no testnamedetail row, methodprint keeps the value from
-                    ' the previous parameter.
+                    ' If a parameter has no testnamedetail row, methodprint stays empty for
+                    ' that parameter.
                     methodprint = reader(0)
                 End While
                 reader.Close()
@@ -65,6 +67,14 @@ Partial Public Class labreportingquickerpnew
             Next
         Else
             For i = 0 To DataGridView1result.Rows.Count - 1
+                cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
+                cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(i).Cells(0).Value & "")
+                methodprint = ""
+                reader = cmd.ExecuteReader
+                While reader.Read
+                    methodprint = reader(0)
+                End While
+                reader.Close()
                 cmd = New OleDbCommand("insert into newtestdonereportdetailprint values(?,?,?,?,?,?,?,?,'0','0','0','0')", cnt)
                 cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(i).Cells(0).Value & "")
                 cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(i).Cells(1).Value & "")
@@ -108,18 +118,18 @@ Partial Public Class labreportingquickerpnew
 ' scans again from row 0. The scan ends only after a full pass removes nothing.
 gonext:
         For i = 0 To DataGridView1result.Rows.Count - 1
-            resultisdb = DataGridView1result.Rows(i).Cells(2).Value
-            techparameter = DataGridView1result.Rows(i).Cells(2).Value
+            resultisdb = DataGridView1result.Rows(i).Cells(2).Value & ""
+            techparameter = DataGridView1result.Rows(i).Cells(2).Value & ""
             ' Rows whose cell 8 is "0000" are heading rows and are kept even with an empty result.
             If IsDBNull(DataGridView1result.Rows(i).Cells(2).Value) And DataGridView1result.Rows(i).Cells(8).Value <> "0000" Then DataGridView1result.Rows.RemoveAt(i) : GoTo gonext
             If resultisdb = " " And DataGridView1result.Rows(i).Cells(8).Value <> "0000" Then DataGridView1result.Rows.RemoveAt(i) : GoTo gonext
-            If IsDBNull(DataGridView1result.Rows(i).Cells(2).Value) Or resultisdb = " " Or techparameter = "" And DataGridView1result.Rows(i).Cells(8).Value <> "0000" Then DataGridView1result.Rows.RemoveAt(i) : GoTo gonext
+            If (IsDBNull(DataGridView1result.Rows(i).Cells(2).Value) Or resultisdb = " " Or techparameter = "") And DataGridView1result.Rows(i).Cells(8).Value <> "0000" Then DataGridView1result.Rows.RemoveAt(i) : GoTo gonext
         Next
         For i = 0 To DataGridView1result.Rows.Count - 1
             DataGridView1result.Rows(i).Cells(14).Value = DataGridView1result.Rows(i).Cells(2).Value
-            ' Val returns a Double, so this test is always true. Text such as "Positive" becomes 0
-            ' and is then compared like a number.
-            If IsNumeric(Val((DataGridView1result.Rows(i).Cells(2).Value))) Then
+            ' Only numeric results are compared with the range; text such as "Positive" is left
+            ' as it is.
+            If IsNumeric(DataGridView1result.Rows(i).Cells(2).Value) Then
                 ' Outside the cell 6 to cell 7 range the result is wrapped in bold tags. For
                 ' example, result "12.5" with cell 6 = "4" and cell 7 = "11" gives "<b>12.5</b>".
                 If Val((DataGridView1result.Rows(i).Cells(2).Value)) < Val((DataGridView1result.Rows(i).Cells(6).Value)) Or Val((DataGridView1result.Rows(i).Cells(2).Value)) > Val((DataGridView1result.Rows(i).Cells(7).Value)) Then DataGridView1result.Rows(i).Cells(14).Value = "<b>" & DataGridView1result.Rows(i).Cells(2).Value & "</b>" Else DataGridView1result.Rows(i).Cells(14).Value = DataGridView1result.Rows(i).Cells(2).Value
@@ -131,7 +141,7 @@ gonext:
             If Val((DataGridView1result.Rows(i).Cells(2).Value)) = Val((DataGridView1result.Rows(i).Cells(7).Value)) Then DataGridView1result.Rows(i).Cells(11).Value = " "
             ' Heading rows are matched both as bare "0000" and space-padded, and their name is
             ' wrapped in bold and underline tags.
-            If DataGridView1result.Rows(i).Cells(8).Value = "0000" Or DataGridView1result.Rows(i).Cells(8).Value = "0000                     " Then DataGridView1result.Rows(i).Cells(0).Value = "<b><u>" & DataGridView1result.Rows(i).Cells(0).Value & "</b></u>"
+            If (DataGridView1result.Rows(i).Cells(8).Value = "0000" Or DataGridView1result.Rows(i).Cells(8).Value = "0000                     ") AndAlso Not (DataGridView1result.Rows(i).Cells(0).Value & "").StartsWith("<b><u>") Then DataGridView1result.Rows(i).Cells(0).Value = "<b><u>" & DataGridView1result.Rows(i).Cells(0).Value & "</u></b>"
         Next
     End Sub
 
@@ -217,6 +227,7 @@ gonext:
             Next
             newtestdoneprintform.Show()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
