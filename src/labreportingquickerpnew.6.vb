@@ -51,8 +51,9 @@ Partial Public Class labreportingquickerpnew
 
 
             For i = 0 To DataGridView2selectedtest.Rows.Count - 1
-                ' When this box is unchecked, or no remarks row matches, rm1..rm10 keep the values
-                ' from the previous test or call.
+                ' rm1..rm10 are cleared for each test, so they stay empty when this box is
+                ' unchecked or no remarks row matches.
+                rm1 = "" : rm2 = "" : rm3 = "" : rm4 = "" : rm5 = "" : rm6 = "" : rm7 = "" : rm8 = "" : rm9 = "" : rm10 = ""
                 If chkremarksprintauto.Checked = True Then
 
                     cmd = New OleDbCommand("select testremarks1,testremarks2,testremarks3,testremarks4,testremarks5,testremarks6,testremarks7,testremarks8,testremarks9,testremarks10 from testremarks where testgroup=?", cnt)

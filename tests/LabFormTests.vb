@@ -182,6 +182,34 @@ Public Class LabFormTests
         Assert.Equal("HAEMOGLOBIN 14|GLUCOSE 95", data.Sql("select group_concat(r14 || ' ' || r17, '|') from reporta"))
     End Sub
 
+    ' The same two tests printed with auto remarks on: Haemoglobin's group remarks print on its
+    ' lines only, and Blood Sugar, whose group has none, prints none.
+    <Fact>
+    Public Sub QuickReportPrintsEachTestsOwnRemarks()
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        data.Sql("update companyinfo set [" & data.ColumnName("companyinfo", 4) & "]='" & Date.Today.AddYears(1).ToString("dd-MM-yyyy") & "'")
+        data.Sql("insert into testnamedetail (parameter, normalvalue, testid, lowervalue, uppervalue, unit, ascno, parameter2print, remarks, remarks2, savepametertestname) values ('HAEMOGLOBIN', '13 - 17', 1, '13', '17', 'g/dL', 1, 'HAEMOGLOBIN', '', '', 'HAEMOGLOBIN'), ('GLUCOSE', '70 - 110', 2, '70', '110', 'mg/dL', 1, 'GLUCOSE', '', '', 'BLOOD SUGAR')")
+        data.Sql("insert into testnameerp (id, ascno, testgroupname, testname) values (1, 1, 'HAEMOGLOBIN', 'HAEMOGLOBIN'), (2, 1, 'BLOOD SUGAR', 'GLUCOSE')")
+        data.Sql("insert into testgroupname values (1, 'HAEMOGLOBIN', 1, 150, 'testprint'), (2, 'BLOOD SUGAR', 2, 100, 'testprint')")
+        data.Sql("insert into testremarks (testidno, testgroup, testremarks1, testremarks2, testremarks3, testremarks4, testremarks5, testremarks6, testremarks7, testremarks8, testremarks9, testremarks10) values ('1', 'HAEMOGLOBIN', 'FASTING NOT NEEDED', '', '', '', '', '', '', '', '', '')")
+        data.Sql("insert into sampleentry (idno, receivedate, paitentname, ageday, ageyeear, geneder, phone1, nic, add1, selectdoctor, person, totalamt, disper, disamt, netamt, paidamt, dueamt, reportdate, patientregno, username, cashpay, otherpay, otherpaytype) values (1, '" & today & "', 'RAVI KUMAR', 40, 'YEAR', 'MALE', '98765', '', 'MG ROAD', 'DR MEHTA', '', 250, 0, 0, 250, 250, 0, '" & today & "', 1, 'Admin', 250, 0, 'CASH')")
+        data.Sql("insert into sampledetails values ('1', 'HAEMOGLOBIN', 150, 150, 1, '" & today & "', 'RAVI KUMAR', '1', 'Admin', 'PATHO', 0, 0, 0, 1), ('2', 'BLOOD SUGAR', 100, 100, 1, '" & today & "', 'RAVI KUMAR', '1', 'Admin', 'PATHO', 0, 0, 0, 1)")
+        LogIn("PATHO")
+        fs.pathodashboard.CkToolStripMenuItem.PerformClick()
+        fs.lanviniapathoerp.Button10.PerformClick()
+        Dim f = fs.labreportingquickerpnew
+        f.txtpatientname.Text = "RAVI"
+        Press(f.txtpatientname, Keys.Enter)
+        f.DataGridView1result.Rows(0).Cells(2).Value = "14"
+        f.DataGridView1result.Rows(1).Cells(2).Value = "95"
+        f.Button5.PerformClick()
+        f.CheckBox1.Checked = True
+        f.cmbtestregnumber.SelectedIndex = 0
+        f.chkremarksprintauto.Checked = True
+        f.Button6.PerformClick()
+        Assert.Equal("HAEMOGLOBIN:FASTING NOT NEEDED|GLUCOSE:", data.Sql("select group_concat(r14 || ':' || r45, '|') from reporta"))
+    End Sub
+
     ' Two rates saved for a doctor, one updated and the other deleted through the update menu; the
     ' sample bill lists the doctor's commission tests.
     <Fact>
