@@ -324,7 +324,7 @@ Partial Public Class labreportingquick
             testgroupname.Label5.Text = "New Group"
             testgroupname.DataGridView1.Enabled = False
         End If
-        If e.KeyCode = Keys.F4 Then
+        If e.KeyCode = Keys.F4 AndAlso DataGridView1group.CurrentRow IsNot Nothing Then
             Me.AddOwnedForm(testgroupname)
             testgroupname.Show()
             testgroupname.Label5.Text = "Update Group"
@@ -345,7 +345,7 @@ Partial Public Class labreportingquick
         End If
         ' Unlike Enter in the search box, this path does not check the entry number or offer the
         ' report search.
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1group.CurrentRow IsNot Nothing Then
             If DataGridView1group.CurrentRow.Cells(0).Selected = True Then
                 txtnameoftest.Text = "Test Under Of " & DataGridView1group.CurrentRow.Cells(0).Value
             End If

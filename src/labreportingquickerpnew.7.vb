@@ -100,6 +100,7 @@ Partial Public Class labreportingquickerpnew
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         DataGridView1testbooking.Hide()
@@ -186,14 +187,14 @@ Partial Public Class labreportingquickerpnew
             cmd.Parameters.AddWithValue("?", cmbregno.Text)
             cmd.Parameters.AddWithValue("?", cmbtestregnumber.Text)
             cmd.ExecuteNonQuery()
+            MsgBox("<-- Success -->")
+            Button6.Show()
 
         Catch ex As Exception
 
             MsgBox(ex.Message)
         End Try
-        MsgBox("<-- Success -->")
 
-        Button6.Show()
     End Sub
 
 
@@ -367,7 +368,7 @@ Partial Public Class labreportingquickerpnew
             testgroupname.DataGridView1.Enabled = False
         End If
         ' F4 opens testgroupname in update mode, filled from the selected group.
-        If e.KeyCode = Keys.F4 Then
+        If e.KeyCode = Keys.F4 AndAlso DataGridView1group.CurrentRow IsNot Nothing Then
 
             AddOwnedForm(testgroupname)
             testgroupname.Show()
@@ -391,7 +392,7 @@ Partial Public Class labreportingquickerpnew
 
         ' This Enter path skips the sample entry number check and the empty-search report prompt
         ' that TextBox5 applies.
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1group.CurrentRow IsNot Nothing Then
 
             If DataGridView1group.CurrentRow.Cells(0).Selected = True Then
                 txtnameoftest.Text = "Test Under Of " & DataGridView1group.CurrentRow.Cells(0).Value
