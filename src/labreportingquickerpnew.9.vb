@@ -84,6 +84,7 @@ Partial Public Class labreportingquickerpnew
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If
