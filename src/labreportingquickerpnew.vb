@@ -145,6 +145,7 @@ Partial Public Class labreportingquickerpnew
             cmbsampleentryno.Hide()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -213,9 +214,9 @@ Partial Public Class labreportingquickerpnew
                 reader = cmd.ExecuteReader
                 While reader.Read
                     If IsDBNull(reader.Item(0)) Then
-                        cmbsampleentryno.Text = 1
+                        cmbtestregnumber.Text = 1
                     Else
-                        cmbsampleentryno.Text = (reader.Item(0))
+                        cmbtestregnumber.Text = (reader.Item(0))
                     End If
                 End While
                 reader.Close()
@@ -230,6 +231,7 @@ Partial Public Class labreportingquickerpnew
     ''' without the latest key.
     ''' </summary>
     Private Sub txtpatient_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtpatientname.KeyPress
+        If e.KeyChar = ControlChars.Cr Then Exit Sub
         DataGridView1testbooking.Show()
         DataGridView1testbooking.Rows.Clear()
         cmd = New OleDbCommand("select idno,receivedate,reportdate,paitentname,ageday,ageyeear,geneder,phone1,nic,add1,selectdoctor,person,totalamt,disper,disamt+drdiscountamt,netamt,paidamt,dueamt,manualregno,patientregno,cashpay,otherpay,otherpaytype,drdiscountper,drdiscountamt from sampleentry where paitentname like ? and receivedate between #" + datetimepicker1estbooking.Value.ToString("MM-dd-yyyy") + "# and #" + datetimepicker1estbooking.Value.ToString("MM-dd-yyyy") + "# order by idno asc", cnt)
