@@ -177,6 +177,7 @@ Partial Public Class gstr1allnew
                 totgst28 = totgst28 + f22
                 ' Val reads a non-numeric or empty cell as 0.
                 a66 = a66 + Val(DataGridView1.Rows(i).Cells(17).Value)
+                totlast = totlast + Val(DataGridView1.Rows(i).Cells(18).Value)
             Next
 
             ' Tax totals are halved the same way as each row. For example, totgst5 of 90 gives 45
@@ -202,6 +203,7 @@ Partial Public Class gstr1allnew
             MsgBox("< ----------- SUCCESS OPEN REPORT ---------- >")
         Catch ex As Exception
             If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+            PictureBox2.Hide()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -215,6 +217,7 @@ Partial Public Class gstr1allnew
         Dim exBook As Excel._Workbook = exApp.Workbooks.Add
         Dim exSheet As Excel._Worksheet = Nothing
         Try
+            exApp.DisplayAlerts = False
 
             exSheet = exBook.ActiveSheet
             exSheet.Name = "ExportedFromDatGrid"

@@ -267,6 +267,26 @@ Public Class AccountsJobTests
         Assert.Equal({"50"}, g.DataGridView1creditnote.Rows.Cast(Of DataGridViewRow)().Where(Function(x) CStr(x.Cells(0).Value) = "Total CN").Select(Function(x) CStr(x.Cells(1).Value)).ToArray())
     End Sub
 
+    ' GSTR-1's SHOW (retail bills of the company's state) totals the taxed lines' net amount and
+    ' their whole tax in its TOTAL row.
+    <Fact>
+    Public Sub Gstr1ShowTotalsTheWholeTax()
+        data.Sql("update accountnameentry set statename=''")
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        For Each b In {"1, 100, 12, 112", "2, 200, 24, 224"}
+            Dim no = b.Split(","c)(0)
+            data.Sql("insert into saleentry (entryno, accountname, invdate, totaltax) values (" & no & ", 'RAM TRADERS', '" & today & "', " & b.Split(","c)(2) & ")")
+            data.Sql("insert into saleentrydetail (entryno, onamt, gstamt, netamt, gstper) values (" & b & ", 12)")
+        Next
+        LogIn("ACCOUNTS")
+        fs.accountwork.Gstr1ToolStripMenuItem.PerformClick()
+        Dim g = fs.gstr1allnew
+        g.datefromgstr1.Value = Date.Today.AddDays(-1)
+        g.datetogstr1.Value = Date.Today
+        g.Button1.PerformClick()
+        Assert.Equal({"1 100 112 12", "2 200 224 24", " 300 336 36"}, g.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(3).Value & " " & r.Cells(8).Value & " " & r.Cells(17).Value & " " & r.Cells(18).Value).ToArray())
+    End Sub
+
     ' Stock Whosale 2025 lists each item in stock with its stock.
     <Fact>
     Public Sub StockWhosale2025ListsTheItems()
