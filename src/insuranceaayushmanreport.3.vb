@@ -126,7 +126,7 @@ Partial Public Class insuranceaayushmanreport
                             ipdservice.txtdoctorconsult.Text = 0
                             ipdservice.txtmanualregno.Text = " "
 
-
+                            reader.Close()
                             Return
 
                         End If
