@@ -30,10 +30,11 @@ Partial Public Class ipdpatientdirect
             Try
                 ' The highest bill number for this registration is used below to test whether
                 ' services were already entered against it.
+                ipdservice.txtregmaxbillno.Text = 0
                 cmd = New OleDb.OleDbCommand("select max(regbillno) from registration where regid=" & Val(lblregno.Text) & "", cnt)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    ipdservice.txtregmaxbillno.Text = reader(0)
+                    If Not IsDBNull(reader(0)) Then ipdservice.txtregmaxbillno.Text = reader(0)
                 End While
                 reader.Close()
             Catch ex As Exception
@@ -67,6 +68,7 @@ Partial Public Class ipdpatientdirect
                     MsgBox(" <- Patient IPD SERVICE REGISTERED SO PLEASE CLICK -> 'Check To Edit' ->")
                     ' Leaving here skips all later steps, including setting cmbregno at the end,
                     ' so the user continues in edit mode.
+                    reader.Close()
                     Exit Sub
                 End If
             End While
