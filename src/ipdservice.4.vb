@@ -36,6 +36,7 @@ Partial Public Class ipdservice
                 txtpayment.Text = 0
                 txtdoctorconsult.Text = 0
                 txtmanualregno.Text = " "
+                txtipdno.Text = 0
                 ' OLE DB binds "?" parameters by position, not by name. The AddWithValue calls
                 ' must stay in the same order as the placeholders in the SQL.
                 connection.cmd = New OleDbCommand("select namepatient,age,sex,address1,regid,nameofgroup,paidfee,consltant,manualregno,mob1,regdate,selectgroup from registration where regid=?", connection.cnt)
@@ -108,6 +109,7 @@ Partial Public Class ipdservice
                             Button5.Enabled = False
                             datetimepickerservicedt.Enabled = False
                             MsgBox(" <- Patient Discharge So Please Don't Edit Ipd Service' ->")
+                            connection.reader.Close()
                             Exit Sub
                         Else
                             Label26.Hide()
@@ -263,6 +265,7 @@ Partial Public Class ipdservice
 
                 DataGridView1ipd.Sort(Column6, System.ComponentModel.ListSortDirection.Ascending)
             Catch ex As Exception
+                If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                 MsgBox(ex.Message)
             End Try
         Else

@@ -89,6 +89,7 @@ Partial Class ipdservice
                         Button5.Enabled = False
                         datetimepickerservicedt.Enabled = False
                         MsgBox(" <- Patient Discharge So Please Don't Edit Ipd Service' ->")
+                        reader.Close()
                         Exit Sub
                     Else
                         Label26.Hide()
