@@ -35,7 +35,11 @@ Partial Public Class ipdserviceentrydatewise
                 cmd.Parameters.AddWithValue("?", cmbregno.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    txtregmaxbillno.Text = reader.Item(0)
+                    If IsDBNull(reader.Item(0)) Then
+                        txtregmaxbillno.Text = 0
+                    Else
+                        txtregmaxbillno.Text = reader.Item(0)
+                    End If
                 End While
                 reader.Close()
             Catch ex As Exception
@@ -205,7 +209,7 @@ Partial Public Class ipdserviceentrydatewise
 
 
             cmd = New OleDbCommand("select consltant from registration where regid=? and regbillno=?", cnt)
-            cmd.Parameters.AddWithValue("?", txtipdno.Text)
+            cmd.Parameters.AddWithValue("?", txtregno.Text)
             cmd.Parameters.AddWithValue("?", txtregmaxbillno.Text)
             reader = cmd.ExecuteReader
             While reader.Read
@@ -317,6 +321,7 @@ Partial Public Class ipdserviceentrydatewise
             ' 500.
             txtdues.Text = txtamounttotal.Text - Val(txtpay.Text)
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
