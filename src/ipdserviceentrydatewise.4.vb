@@ -45,6 +45,7 @@ Partial Public Class ipdserviceentrydatewise
             txtpayment.Text = 0
             txtdoctorconsult.Text = 0
             txtmanualregno.Text = " "
+            txtipdno.Text = 0
 
             cmd = New OleDbCommand("select namepatient,age,sex,address1,regid,nameofgroup,paidfee,consltant,manualregno,mob1,regdate,selectgroup " &
                                    "from registration where regid=?", cnt)
@@ -123,6 +124,7 @@ Partial Public Class ipdserviceentrydatewise
                         Button5.Enabled = False
                         datetimepickerservicedt.Enabled = False
                         MsgBox(" <- Patient Discharge So Please Don't Edit Ipd Service' ->")
+                        reader.Close()
                         Exit Sub
                     Else
                         Label26.Hide()

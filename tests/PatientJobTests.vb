@@ -153,6 +153,25 @@ Public Class PatientJobTests
         Assert.Equal("300", f.txtamounttotal.Text)
         Assert.Equal(1L, data.Sql("select count(*) from ipdservice where regnoipd=1"))
     End Sub
+
+    ' The date-wise IPD service entry: an admitted patient's bill is picked, then a reg no with no
+    ' registration is entered; no bill is shown for it.
+    <Fact>
+    Public Sub IpdServiceDateWiseShowsNoBillForAnUnknownRegNo()
+        Admit(1, "RAVI KUMAR")
+        Service(1, "RAVI KUMAR", "DRESSING", 400)
+        fs.homepage.EntryDateWiseToolStripMenuItem.PerformClick()
+        Dim f = fs.ipdserviceentrydatewise
+        f.cmbrednoedit.Text = "1"
+        Key(f.cmbrednoedit, Keys.Enter)
+        Assert.Equal("RAVI KUMAR", f.txtname.Text)
+        Assert.Equal(1, f.DataGridView1ipd.Rows.Count)
+        f.cmbrednoedit.Text = "5"
+        Key(f.cmbrednoedit, Keys.Enter)
+        Assert.Equal(0, f.DataGridView1ipd.Rows.Count)
+        Assert.Equal("0", f.txtamounttotal.Text)
+        Assert.Contains("< Reg No Not Find Please Check Registration Edit >", data.Messages)
+    End Sub
     ' An IPD service line of an admitted patient, as the IPD service bill saves it.
     Private Sub Service(regno As Integer, name As String, service As String, amount As Integer, Optional received As Integer = 0)
         data.Sql("insert into ipdservice (servicename, doctocrname, chargername, qty, amount, col6, ipdno, servicedate, ipddate, patientname, regnoipd, roomname, dischargeyesno, receiveamt, username, entrytime, ayushmanopdno, servicegroup, regbillno, ascno, taxper, taxamt) values ('" & service & "', 'DR SHARMA', " & amount & ", 1, " & amount & ", 'delete', " & regno & ", '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '" & name & "', " & regno & ", 'GENERAL WARD', 0, " & received & ", 'Admin', '10:00', '0', 'NO GROUP', " & regno & ", 1, 0, 0)")
