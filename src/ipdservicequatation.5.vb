@@ -40,7 +40,11 @@ Partial Public Class ipdservicequatation
                 cmd.Parameters.AddWithValue("?", cmbregno.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    txtregmaxbillno.Text = reader.Item(0)
+                    If IsDBNull(reader.Item(0)) Then
+                        txtregmaxbillno.Text = 0
+                    Else
+                        txtregmaxbillno.Text = reader.Item(0)
+                    End If
                 End While
                 reader.Close()
             Catch ex As Exception
@@ -106,6 +110,7 @@ Partial Public Class ipdservicequatation
                     txtdoctorconsult.Text = 0
                     ' Set to a space rather than 0, unlike the other fields.
                     txtmanualregno.Text = " "
+                    reader.Close()
                     Exit Sub
                 End If
             End While
