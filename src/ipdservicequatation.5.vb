@@ -235,6 +235,7 @@ Partial Public Class ipdservicequatation
             txtgender.Text = 0
             txtaddress.Text = 0
             txtregno.Text = 0
+            txtipdno.Text = 0
             txtparentname.Text = 0
             txtpayment.Text = 0
             txtdoctorconsult.Text = 0

@@ -41,6 +41,7 @@ Partial Public Class ipdservicequatation
                 txtgender.Text = 0
                 txtaddress.Text = 0
                 txtregno.Text = 0
+                txtipdno.Text = 0
                 txtparentname.Text = 0
                 txtpayment.Text = 0
 
@@ -126,6 +127,7 @@ Partial Public Class ipdservicequatation
                             MsgBox(" <- Patient Discharge So Please Don't Edit Ipd Service' ->")
                             ' This leaves the whole handler, so for a discharged bill the room,
                             ' services and totals are not loaded.
+                            reader.Close()
                             Return
                         Else
                             Button5.Enabled = True
@@ -314,6 +316,7 @@ Partial Public Class ipdservicequatation
                 DataGridView1ipd.Sort(Column6, System.ComponentModel.ListSortDirection.Ascending)
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         Else
