@@ -90,6 +90,8 @@ Public Class groupnameunderentry
     End Sub
 
     Private Sub nextcode()
+        ' On an empty table max(code)+1 is DBNull, so the first code is 1. The query returns
+        ' one row, so the loop runs once.
         cmd = New OleDb.OleDbCommand("select max(code)+1 from departmententry", cnt)
         reader = cmd.ExecuteReader
         Do While reader.Read = True
@@ -113,27 +115,8 @@ Public Class groupnameunderentry
         Button3.Hide()
         Button4.Hide()
         Try
-            DataGridView1dipartment.Rows.Clear()
-            ' Load fills all four columns, including Under Entry, from departmententry. Later
-            ' refreshes go through gridfill, which reads the same table.
-            cmd = New OleDb.OleDbCommand("select * from departmententry", cnt)
-            reader = cmd.ExecuteReader
-            Do While reader.Read = True
-                DataGridView1dipartment.Rows.Add("Edit", reader(1), reader(0), reader(2))
-            Loop
-            reader.Close()
-            ' On an empty table max(code)+1 is DBNull, so the first code is 1. The query returns
-            ' one row, so the loop runs once.
-            cmd = New OleDb.OleDbCommand("select max(code)+1 from departmententry", cnt)
-            reader = cmd.ExecuteReader
-            Do While reader.Read = True
-                If IsDBNull(reader(0)) Then
-                    txtcode.Text = 1
-                Else
-                    txtcode.Text = reader(0)
-                End If
-            Loop
-            reader.Close()
+            gridfill()
+            nextcode()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
