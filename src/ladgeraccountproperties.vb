@@ -24,7 +24,12 @@ Public Class ladgeraccountproperties
 
         ' Export writes into a copy of the EXPORT_FILE template placed on the desktop. The
         ' template must exist under the startup folder.
-        FileCopy(Application.StartupPath & "\EXPORT_FILE\ladgerall.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & "ladgerall.xlsx")
+        Try
+            FileCopy(Application.StartupPath & "\EXPORT_FILE\ladgerall.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & "ladgerall.xlsx")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
 
         Dim opdr, per As Decimal
 
@@ -60,6 +65,7 @@ Public Class ladgeraccountproperties
 
         ' Suppresses Excel prompts so saving does not stop on a confirmation dialog.
         app.DisplayAlerts = False
+        wb.Save()
         app.SaveWorkspace()
         MsgBox("Success To Excel Export")
 
@@ -614,11 +620,13 @@ Start:
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
                 ' OleDb binds parameters by position, not by name. The AddWithValue calls must
                 ' stay in the same order as the ? marks.
-                cmd = New OleDb.OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,procode,r19,r20,r21,r22) values(?,?,?,?,'& homepage.gst.Text','mdi.Label16state.Text','0','0',?,?,?,'0',?,?,?,'0',?,?,0,?,?,?)", cnt)
+                cmd = New OleDb.OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,procode,r19,r20,r21,r22) values(?,?,?,?,?,?,'0','0',?,?,?,'0',?,?,?,'0',?,?,0,?,?,?)", cnt)
                 cmd.Parameters.AddWithValue("@r1", homepage.Labelcompany.Text)
                 cmd.Parameters.AddWithValue("@r2", homepage.Labeladd1.Text)
                 cmd.Parameters.AddWithValue("@r3", homepage.Labeladd2.Text)
                 cmd.Parameters.AddWithValue("@r4", homepage.Labelmob1.Text)
+                cmd.Parameters.AddWithValue("@r5", accountwork.Labelgstno.Text)
+                cmd.Parameters.AddWithValue("@r6", accountwork.Labelstate.Text)
                 ' This is the row's position in the grid after the total row is removed. The blank
                 ' spacer row is still sent as a numbered row.
                 cmd.Parameters.AddWithValue("@r9", CStr(i + 1))
