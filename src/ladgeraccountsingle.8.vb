@@ -65,12 +65,11 @@ Partial Public Class ladgeraccountsingle
             ' Builds the reminder from the name, the balance text (including its Cr or Dr suffix)
             ' and the company label on accountwork.
             Dim iMessage As String = Me.txtname.Text & " , Your Dues Amt : " & Me.txtbal.Text & " /- , Please Payment This Amt And Start Smooth Working. Reguard : " & accountwork.Labelcompany.Text & ""
-            ' Any failure while building or opening the link is caught and ignored, so the user
-            ' sees nothing.
-            System.Diagnostics.Process.Start("https://api.whatsapp.com/send?phone=91Hi%20%'" & Me.txtpartymob1.Text & "'&text=Hi%20%20%20'" & iMessage & "'%20%F0%9F%91%8B,%20%F0%9F%A5%BC%20+%20%20+%20+%20a%20+%20%F0%9F%92%8A%20+%20:%20+%20+%20%20.%20%20:%20")
+            ' Any failure while building or opening the link is caught and shown in a message.
+            System.Diagnostics.Process.Start("https://api.whatsapp.com/send?phone=91" & Uri.EscapeDataString(Me.txtpartymob1.Text.Trim()) & "&text=Hi%20%20%20" & Uri.EscapeDataString(iMessage) & "%20%F0%9F%91%8B,%20%F0%9F%A5%BC%20+%20%20+%20+%20a%20+%20%F0%9F%92%8A%20+%20:%20+%20+%20%20.%20%20:%20")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -265,7 +264,8 @@ Partial Public Class ladgeraccountsingle
                 cc1 = cc1 + 1
 
             Next
-            ' Saves to a fixed file name on the desktop.
+            ' Saves to a fixed file name on the desktop, replacing any earlier copy.
+            xl.DisplayAlerts = False
             wb.SaveAs(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\Single Ladger_REPORT" + ".xlsx")
             MessageBox.Show("Export Successfull-> Single Ladger REPORT")
 
@@ -274,7 +274,8 @@ Partial Public Class ladgeraccountsingle
             MessageBox.Show(ex.Message)
         Finally
 
-            ' Runs on success or failure, so the Excel instance is always told to quit.
+            ' Runs on success or failure, so the workbook is closed and the Excel instance is always told to quit.
+            If wb IsNot Nothing Then wb.Close(False)
             xl.Quit()
 
             wb = Nothing
