@@ -29,7 +29,7 @@ Public Class ladgeraccountsingleproperties
         ' This line only displays the range. None of the queries below filter by date.
         txtdaterange.Text = homepage.DateTimePicker1.Text & " TO " & homepage.DateTimePicker2.Text
         Dim taxamount, amou, amt, totaxamt As Decimal
-        Dim da As OleDbConnection
+        Dim da As OleDbConnection = Nothing
         Dim datee As String
         Dim i As Integer
         Dim dates As Date
@@ -53,10 +53,10 @@ Public Class ladgeraccountsingleproperties
             While (reader.Read = True)
                 txtaddress1.Text = reader(1)
                 txtpartymob1.Text = reader(3)
-                ' The opening balance's sign depends on this exact text. For this group it is
+                ' The opening balance's sign depends on this exact text. For these groups it is
                 ' credit minus debit, otherwise debit minus credit. For example, oppdr 200 and
                 ' oppcr 700 give 500 here and -500 otherwise.
-                If TextBox1.Text = "COMPANY-SUNDRY CRE" Then
+                If TextBox1.Text = "COMPANY-SUNDRY CRE" Or TextBox1.Text = "SUPPLIER-SUNDRY CRE" Then
                     txtopp.Text = reader(5) - reader(4)
                 Else
                     txtopp.Text = reader(4) - reader(5)
@@ -71,7 +71,7 @@ Public Class ladgeraccountsingleproperties
                 With DataGridView1.Rows
                     ' Grid cells are Date, Type, Bill No, Dr, Cr, Balance, Remarks, Agent, Side,
                     ' Bags. Cell 5 is always overwritten by the running balance loop.
-                    .Add(rd(0) & " ", "Sale", rd(1), rd(2), rd(3), rd(4), 0, rd(5), 0)
+                    .Add(rd(0) & " ", "Sale", rd(1), rd(2), rd(3), 0, 0, rd(4), rd(5), 0)
                 End With
             End While
             rd.Close()
@@ -101,7 +101,7 @@ Public Class ladgeraccountsingleproperties
             rd = cmd.ExecuteReader
             While (rd.Read = True)
                 With DataGridView1.Rows
-                    .Add(rd(0) & " ", "Pur", rd(1), rd(2), rd(3), rd(4), 0, rd(5), 0)
+                    .Add(rd(0) & " ", "Pur", rd(1), rd(2), rd(3), 0, 0, rd(4), rd(5), 0)
                 End With
             End While
             rd.Close()
@@ -110,7 +110,7 @@ Public Class ladgeraccountsingleproperties
             rd = cmd.ExecuteReader
             While (rd.Read = True)
                 With DataGridView1.Rows
-                    .Add(rd(0), "Vouchar", rd(1), rd(2), rd(3), rd(4), 0)
+                    .Add(rd(0), "Vouchar", rd(1), rd(2), rd(3), 0, rd(4))
                 End With
             End While
             rd.Close()
@@ -180,6 +180,10 @@ Public Class ladgeraccountsingleproperties
             DataGridView1.Select()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If rd IsNot Nothing AndAlso Not rd.IsClosed Then rd.Close()
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+            If da IsNot Nothing Then da.Close()
         End Try
     End Sub
 
@@ -201,7 +205,12 @@ Public Class ladgeraccountsingleproperties
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         ' The template is copied to the desktop and the copy is the one that gets filled, so the
         ' template itself is never written.
-        FileSystem.FileCopy(Application.StartupPath & "\EXPORT_FILE\" & "minist.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & "minist.xlsx")
+        Try
+            FileSystem.FileCopy(Application.StartupPath & "\EXPORT_FILE\" & "minist.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & "minist.xlsx")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         Dim xlsapp As New Microsoft.Office.Interop.Excel.Application
         xlsapp.Visible = True
         xlsapp.Workbooks.Add()
@@ -230,6 +239,7 @@ Public Class ladgeraccountsingleproperties
         sheet1.Cells(4, 6).value = txtbal.Text
         ' Turning alerts off keeps Excel from prompting during the save.
         xlsapp.DisplayAlerts = False
+        workbook.Save()
         xlsapp.SaveWorkspace()
     End Sub
 
