@@ -16,13 +16,14 @@ Partial Public Class ladgeraccountsingleveg
         GroupBox4.Hide()
         DateTimePicker2opp2nd.Text = Now.Date.AddYears(Val(-4))
         txtdaterange.Text = homepage.DateTimePicker1.Text + " TO " + homepage.DateTimePicker2.Text
+        Dim cnt As OleDbConnection = Nothing
         Try
             txtopp.Text = 0
             txtdramt.Text = 0
             txtbal.Text = 0
             DataGridView1.Rows.Clear()
             Dim bdate As String = ""
-            Dim cnt As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\tortanix1.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
+            cnt = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\tortanix1.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
             cnt.Open()
             ' This lookup runs on connection.cnt, while most later queries use the local cnt
             ' opened just above.
@@ -82,7 +83,7 @@ Partial Public Class ladgeraccountsingleveg
                 rd = connection.cmd.ExecuteReader
                 While rd.Read
                     If IsDBNull(rd(0)) = True Then
-                        Me.DataGridView1.Rows(g).Cells(3).Value = rd(0) + rd(1)
+                        Me.DataGridView1.Rows(g).Cells(3).Value = (Val(Me.DataGridView1.Rows(g).Cells(3).Value)) + If(IsDBNull(rd(1)), 0, rd(1))
                     Else
                         Me.DataGridView1.Rows(g).Cells(3).Value = (Val(Me.DataGridView1.Rows(g).Cells(3).Value)) + rd(0) + rd(1)
                     End If
@@ -237,9 +238,9 @@ Partial Public Class ladgeraccountsingleveg
             Else
                 txtbal.Text = Math.Abs(Math.Round(Val(txtopp.Text) + Val(txtdramt.Text) - Val(txtcramt.Text), 2))
             End If
-            ' txtopp appears on both sides and cancels, so this is credit total > debit total. A
-            ' tie is marked Dr.
-            If Val(Val(txtcramt.Text) + Val(txtopp.Text)) > Val(Val(txtopp.Text) + Val(txtdramt.Text)) Then
+            ' txtopp goes on the side matching its sign for the group, so Cr means the credit side
+            ' is larger. A tie is marked Dr.
+            If (TextBox1.Text = "COMPANY-SUNDRY CRE" And Val(Val(txtcramt.Text) + Val(txtopp.Text)) > Val(txtdramt.Text)) Or (TextBox1.Text <> "COMPANY-SUNDRY CRE" And Val(txtcramt.Text) > Val(Val(txtopp.Text) + Val(txtdramt.Text))) Then
                 txtbal.Text = txtbal.Text + "  Cr"
             Else
                 txtbal.Text = txtbal.Text + "  Dr"
@@ -278,6 +279,9 @@ Partial Public Class ladgeraccountsingleveg
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            If connection.reader IsNot Nothing Then connection.reader.Close()
+            If rd IsNot Nothing Then rd.Close()
+            If cnt IsNot Nothing Then cnt.Close()
         End Try
 
     End Sub

@@ -225,6 +225,32 @@ Public Class EntryScreenTests
         Assert.Equal({"JOURNAL 1 500", "JOURNAL 2 200"}, fs.ladgeraccountsingleveg.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(1).Value) = "JOURNAL").Select(Function(r) r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(3).Value).ToArray())
     End Sub
 
+    ' An opening of 300 Dr with journals of 100 Dr and 200 Cr leaves 200 Dr in the party's ledger.
+    <Fact>
+    Public Sub LedgerBalanceAfterAnOpeningDebitIsMarkedDr()
+        For Each acc In {"1, 'PARTY-SUNDRY DEB', 'RAM TRADERS'", "2, 'PARTY-SUNDRY CRE', 'SHYAM SUPPLIERS'"}
+            data.Sql("insert into accountnameentry values (" & acc & ", 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        Next
+        data.Sql("update accountnameentry set oppdr=300 where accname='RAM TRADERS'")
+        data.Answer = DialogResult.No
+        LogIn("VEG_WORK")
+        data.Answer = DialogResult.Yes
+        fs.greenvegetablework.NewToolStripMenuItem.PerformClick()
+        Dim f = fs.journalreceipt
+        For Each v In {"RAM TRADERS|SHYAM SUPPLIERS|100", "SHYAM SUPPLIERS|RAM TRADERS|200"}
+            f.cmbaccount1.Text = v.Split("|"c)(0)
+            f.txtdramt1.Text = v.Split("|"c)(2)
+            f.cmbaccount2.Text = v.Split("|"c)(1)
+            f.txtcramt2.Text = v.Split("|"c)(2)
+            f.Button1.PerformClick()
+        Next
+        fs.greenvegetablework.AccountNameWiseToolStripMenuItem.PerformClick()
+        Dim l = fs.ladgeraccountvegetable
+        l.DataGridView1.CurrentCell = l.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "RAM TRADERS").Cells(1)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l.DataGridView1, {New KeyEventArgs(Keys.Enter)})
+        Assert.Equal("200  Dr", fs.ladgeraccountsingleveg.txtbal.Text)
+    End Sub
+
     ' Delete in the journal edit list on a day with no journal has no line to remove: the list stays
     ' open and empty, and no question is asked.
     <Fact>
