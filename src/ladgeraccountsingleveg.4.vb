@@ -20,6 +20,7 @@ Partial Public Class ladgeraccountsingleveg
         ' This caption comes from the homepage pickers, while the queries below filter on
         ' datefromsale and datetosale.
         txtdaterange.Text = homepage.DateTimePicker1.Text & " TO " & homepage.DateTimePicker2.Text
+        Dim cnt As OleDbConnection = Nothing
         Try
             ' Totals are reset so that clicking again recomputes them instead of adding to the
             ' previous run.
@@ -28,7 +29,6 @@ Partial Public Class ladgeraccountsingleveg
             txtbal.Text = 0
             txtcramt.Text = 0
             DataGridView1.Rows.Clear()
-            Dim cnt As OleDbConnection
             Str = ""
             cnt = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\tortanix1.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>")
             cnt.Open()
@@ -62,7 +62,7 @@ Partial Public Class ladgeraccountsingleveg
                 ' Setting the picker to the row's date makes both ends of the range the same day,
                 ' so each sum covers that one date only.
                 DateTimePicker1.Text = DataGridView1.Rows(j).Cells(0).Value
-                cmd = New OleDbCommand("select sum(sd.totalamtmid) from salegreenvegdetails sd where sd.accountname and sd.entrydate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and sd.accountname=?", connection.cnt)
+                cmd = New OleDbCommand("select sum(sd.totalamtmid) from salegreenvegdetails sd where sd.entrydate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and sd.accountname=?", connection.cnt)
                 cmd.Parameters.AddWithValue("@name", txtname.Text)
                 rd = cmd.ExecuteReader
                 While rd.Read()
@@ -84,7 +84,7 @@ Partial Public Class ladgeraccountsingleveg
                 rd = cmd.ExecuteReader
                 While rd.Read()
                     If IsDBNull(rd.Item(0)) = True Then
-                        DataGridView1.Rows(j).Cells(3).Value = rd.Item(0) + rd.Item(1)
+                        DataGridView1.Rows(j).Cells(3).Value = Val(DataGridView1.Rows(j).Cells(3).Value) + If(IsDBNull(rd.Item(1)), 0, rd.Item(1))
                     Else
                         ' Fare and carrying for the day are added to the sale total already in
                         ' column 3. For example, a sale of 1000 with fare 50 and carrying 20 gives
@@ -103,7 +103,7 @@ Partial Public Class ladgeraccountsingleveg
             End While
             rd.Close()
             '--------------------------
-            cmd = New OleDbCommand("select sd.entrydate,sd.entryno,sd.fareamt from salegreenveg sd where sd.fareheadingname=? and sd.entrydate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and sd.fareamt>0", connection.cnt)
+            cmd = New OleDbCommand("select sd.entrydate,sd.entryno,sd.fareamt from salegreenveg sd where sd.fareheadingname=? and sd.entrydate between #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and #" & datetosale.Value.ToString("MM-dd-yyyy") & "# and sd.fareamt>0", connection.cnt)
             cmd.Parameters.AddWithValue("@name", txtname.Text)
             rd = cmd.ExecuteReader()
             While rd.Read()
@@ -111,7 +111,7 @@ Partial Public Class ladgeraccountsingleveg
                 DataGridView1.Rows.Add(New Object() {rd.Item(0) & " ", "Sale-G", rd.Item(1), rd.Item(2), 0, 0, 0, 0})
             End While
             rd.Close()
-            cmd = New OleDbCommand("select sd.entrydate,sd.entryno,sd.carringamt from salegreenveg sd where sd.carringheadingname=? and sd.entrydate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and sd.carringamt>0", connection.cnt)
+            cmd = New OleDbCommand("select sd.entrydate,sd.entryno,sd.carringamt from salegreenveg sd where sd.carringheadingname=? and sd.entrydate between #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and #" & datetosale.Value.ToString("MM-dd-yyyy") & "# and sd.carringamt>0", connection.cnt)
             cmd.Parameters.AddWithValue("@name", txtname.Text)
             rd = cmd.ExecuteReader()
             While rd.Read()
@@ -120,14 +120,14 @@ Partial Public Class ladgeraccountsingleveg
             rd.Close()
             ' Charges and labour booked to this account as heading land in the credit column,
             ' because the selected charge is item 3.
-            cmd = New OleDbCommand("select sd.entrydate,sd.entryno,0,sd.charge,0,0 from salegreenvegdetails sd where sd.gexphead=? and sd.entrydate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and sd.charge>0", connection.cnt)
+            cmd = New OleDbCommand("select sd.entrydate,sd.entryno,0,sd.charge,0,0 from salegreenvegdetails sd where sd.gexphead=? and sd.entrydate between #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and #" & datetosale.Value.ToString("MM-dd-yyyy") & "# and sd.charge>0", connection.cnt)
             cmd.Parameters.AddWithValue("@name", txtname.Text)
             rd = cmd.ExecuteReader()
             While rd.Read()
                 DataGridView1.Rows.Add(New Object() {rd.Item(0) & " ", "Sale-G", rd.Item(1), rd.Item(2), rd.Item(3), rd.Item(4), 0, rd.Item(5)})
             End While
             rd.Close()
-            cmd = New OleDbCommand("select sd.entrydate,sd.entryno,0,sd.labouramt,0,0 from salegreenvegdetails sd where sd.labourhead=? and sd.entrydate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and sd.labouramt>0", connection.cnt)
+            cmd = New OleDbCommand("select sd.entrydate,sd.entryno,0,sd.labouramt,0,0 from salegreenvegdetails sd where sd.labourhead=? and sd.entrydate between #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and #" & datetosale.Value.ToString("MM-dd-yyyy") & "# and sd.labouramt>0", connection.cnt)
             cmd.Parameters.AddWithValue("@name", txtname.Text)
             rd = cmd.ExecuteReader()
             While rd.Read()
@@ -135,7 +135,7 @@ Partial Public Class ladgeraccountsingleveg
             End While
             rd.Close()
             ' Sale returns are entered as credits.
-            cmd = New OleDbCommand("select sd.entrydate,sd.entryno,0,sd.totalnetamt,0,0 from salegreenvegreturn sd where sd.accountname=? and sd.entrydate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "#", connection.cnt)
+            cmd = New OleDbCommand("select sd.entrydate,sd.entryno,0,sd.totalnetamt,0,0 from salegreenvegreturn sd where sd.accountname=? and sd.entrydate between #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and #" & datetosale.Value.ToString("MM-dd-yyyy") & "#", connection.cnt)
             cmd.Parameters.AddWithValue("@name", txtname.Text)
             rd = cmd.ExecuteReader()
             While rd.Read()
@@ -237,6 +237,10 @@ Partial Public Class ladgeraccountsingleveg
             ' Any failure stops the build with a message. Rows and totals already set stay on
             ' screen.
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            If rd IsNot Nothing Then rd.Close()
+            If cnt IsNot Nothing Then cnt.Close()
         End Try
         ' This runs whether or not an error occurred.
         GroupBox4.Hide()

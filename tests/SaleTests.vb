@@ -116,6 +116,30 @@ Public Class SaleTests
         Assert.Equal(8.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
+    ' The vegetable sale of 210 shows as that day's Sale in the party's ledger for the month.
+    <Fact>
+    Public Sub VegetableSaleShowsInThePartyLedgerForThePeriod()
+        Stock(10)
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.SaleToolStripMenuItem.PerformClick()
+        Dim f = fs.salevegetable
+        f.DATETIMEPIKERreg.Value = New Date(2026, 12, 12)
+        Enter(f, "DATETIMEPIKERreg", "txtname=RAM TRADERS", "txtnotes=FRESH LOT")
+        f.txtproductname.Text = "TOMATO KETCHUP"
+        Key(f.txtproductname, Keys.Down)
+        Enter(f, "DataGridView2", "DataGridView3productname", "txtcode", "txttrademarkcompany", "txtcarry", "txtqty=2", "txtweight=2",
+              "txtsalerate=105", "txtgexp", "txtlabour", "txtlessamt")
+        f.Button1.PerformClick()
+        f.Button5.PerformClick()
+        Dim l = fs.ladgeraccountsingleveg
+        l.txtname.Text = "RAM TRADERS"
+        l.Show()
+        l.datefromsale.Value = New Date(2026, 12, 1)
+        l.datetosale.Value = New Date(2026, 12, 31)
+        l.Button2.PerformClick()
+        Assert.Equal({"Sale 210"}, l.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(1).Value) = "Sale").Select(Function(r) r.Cells(1).Value & " " & r.Cells(3).Value).ToArray())
+    End Sub
+
     ' With the inclusive-rate setting the point-of-sale screen carves the tax out of the rate
     ' (share 12/112 rounded to 0.107) instead of adding it, so the net stays at rate x qty.
     <Fact>
