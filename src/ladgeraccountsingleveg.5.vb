@@ -29,6 +29,7 @@ Partial Public Class ladgeraccountsingleveg
         ' Other queries run on connection.cnt.
         Dim openthead As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\tortanix1.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
         openthead.Open()
+        Try
 
         connection.cmd = New OleDb.OleDbCommand("select acc.accname,acc.add1,0,acc.mob1,acc.oppdr,acc.oppcr,acc.accgroup,acc.idno,acc.gstin from accountnameentry acc where acc.accname=?", connection.cnt)
         connection.cmd.Parameters.AddWithValue("?", txtname.Text)
@@ -43,10 +44,10 @@ Partial Public Class ladgeraccountsingleveg
             txtpartymob1.Text = connection.reader.Item(3)
 
 
-            ' A "COMPANY-SUNDRY CRE" account keeps its stored opening as credit minus debit, for
-            ' example oppcr 2000 and oppdr 500 give 1500. Every other group uses debit minus
-            ' credit.
-            If TextBox1.Text = "COMPANY-SUNDRY CRE" Then
+            ' A "COMPANY-SUNDRY CRE" or "SUPPLIER-SUNDRY CRE" account keeps its stored opening as
+            ' credit minus debit, for example oppcr 2000 and oppdr 500 give 1500. Every other group
+            ' uses debit minus credit.
+            If TextBox1.Text = "COMPANY-SUNDRY CRE" Or TextBox1.Text = "SUPPLIER-SUNDRY CRE" Then
                 txtoppmain.Text = connection.reader.Item(5) - connection.reader.Item(4)
             Else
                 txtoppmain.Text = connection.reader.Item(4) - connection.reader.Item(5)
@@ -83,7 +84,7 @@ Partial Public Class ladgeraccountsingleveg
             ' The picker converts the cell value to a date. Using it as both bounds limits the sum
             ' to that one day.
             DateTimePicker2.Text = DataGridView2.Rows(i).Cells(0).Value
-            connection.cmd = New OleDb.OleDbCommand("select sum(sd.totalamtmid) from salegreenvegdetails sd where sd.accountname and sd.entrydate between #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and sd.accountname=?", connection.cnt)
+            connection.cmd = New OleDb.OleDbCommand("select sum(sd.totalamtmid) from salegreenvegdetails sd where sd.entrydate between #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and sd.accountname=?", connection.cnt)
             connection.cmd.Parameters.AddWithValue("?", txtname.Text)
 
             rd = connection.cmd.ExecuteReader
@@ -110,7 +111,7 @@ Partial Public Class ladgeraccountsingleveg
             While rd.Read
 
                 If IsDBNull(rd.Item(0)) = True Then
-                    DataGridView2.Rows(i).Cells(3).Value = rd.Item(0) + rd.Item(1)
+                    DataGridView2.Rows(i).Cells(3).Value = Val(DataGridView2.Rows(i).Cells(3).Value) + If(IsDBNull(rd.Item(1)), 0, rd.Item(1))
                 Else
                     ' Fare and carrying are added onto the day's sale total in the debit column.
                     ' For example, sales 1000, fare 50 and carrying 20 give 1070.
@@ -135,9 +136,8 @@ Partial Public Class ladgeraccountsingleveg
         End While
         rd.Close()
 
-        ' These heading queries take their range from DateTimePicker2. It holds whichever date the
-        ' sale loop set last, not the opening range.
-        connection.cmd = New OleDb.OleDbCommand("select sd.entrydate,sd.entryno,sd.fareamt from salegreenveg sd where sd.fareheadingname=? and sd.entrydate between #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and sd.fareamt>0", connection.cnt)
+        ' These heading queries take their range from the opening range pickers.
+        connection.cmd = New OleDb.OleDbCommand("select sd.entrydate,sd.entryno,sd.fareamt from salegreenveg sd where sd.fareheadingname=? and sd.entrydate between #" & DateTimePicker2opp2nd.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2opp1st.Value.ToString("MM-dd-yyyy") & "# and sd.fareamt>0", connection.cnt)
         connection.cmd.Parameters.AddWithValue("?", txtname.Text)
 
         rd = connection.cmd.ExecuteReader
@@ -149,7 +149,7 @@ Partial Public Class ladgeraccountsingleveg
         rd.Close()
 
 
-        connection.cmd = New OleDb.OleDbCommand("select sd.entrydate,sd.entryno,sd.carringamt from salegreenveg sd where sd.carringheadingname=? and sd.entrydate between #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and sd.carringamt>0", connection.cnt)
+        connection.cmd = New OleDb.OleDbCommand("select sd.entrydate,sd.entryno,sd.carringamt from salegreenveg sd where sd.carringheadingname=? and sd.entrydate between #" & DateTimePicker2opp2nd.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2opp1st.Value.ToString("MM-dd-yyyy") & "# and sd.carringamt>0", connection.cnt)
         connection.cmd.Parameters.AddWithValue("?", txtname.Text)
 
         rd = connection.cmd.ExecuteReader
@@ -160,7 +160,7 @@ Partial Public Class ladgeraccountsingleveg
         rd.Close()
 
 
-        connection.cmd = New OleDb.OleDbCommand("select sd.entrydate,sd.entryno,0,sd.charge,0,0 from salegreenvegdetails sd where sd.gexphead=? and sd.entrydate between #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and sd.charge>0", connection.cnt)
+        connection.cmd = New OleDb.OleDbCommand("select sd.entrydate,sd.entryno,0,sd.charge,0,0 from salegreenvegdetails sd where sd.gexphead=? and sd.entrydate between #" & DateTimePicker2opp2nd.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2opp1st.Value.ToString("MM-dd-yyyy") & "# and sd.charge>0", connection.cnt)
         connection.cmd.Parameters.AddWithValue("?", txtname.Text)
 
         rd = connection.cmd.ExecuteReader
@@ -173,7 +173,7 @@ Partial Public Class ladgeraccountsingleveg
         End While
         rd.Close()
 
-        connection.cmd = New OleDb.OleDbCommand("select sd.entrydate,sd.entryno,0,sd.labouramt,0,0 from salegreenvegdetails sd where sd.labourhead=? and sd.entrydate between #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# and sd.labouramt>0", connection.cnt)
+        connection.cmd = New OleDb.OleDbCommand("select sd.entrydate,sd.entryno,0,sd.labouramt,0,0 from salegreenvegdetails sd where sd.labourhead=? and sd.entrydate between #" & DateTimePicker2opp2nd.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2opp1st.Value.ToString("MM-dd-yyyy") & "# and sd.labouramt>0", connection.cnt)
         connection.cmd.Parameters.AddWithValue("?", txtname.Text)
 
         rd = connection.cmd.ExecuteReader
@@ -287,8 +287,11 @@ Partial Public Class ladgeraccountsingleveg
         End If
 
 
-        connection.reader.Close()
-        openthead.Close()
+        Finally
+            If rd IsNot Nothing Then rd.Close()
+            If connection.reader IsNot Nothing Then connection.reader.Close()
+            openthead.Close()
+        End Try
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -319,9 +322,9 @@ Partial Public Class ladgeraccountsingleveg
             messg = txtname.Text & " , Your Dues Amt : " & txtbal.Text & " /- , Please Payment This Amt And Start Smooth Working. Reguard : " & accountwork.Labelcompany.Text
             ' Process.Start opens the link with the system's default handler, normally the
             ' browser.
-            Process.Start("https://api.whatsapp.com/send?phone=91Hi%20%'" & txtpartymob1.Text & "'&text=Hi%20%20%20'" & messg & "'%20%F0%9F%91%8B,%20%F0%9F%A5%BC%20+%20%20+%20+%20a%20+%20%F0%9F%92%8A%20+%20:%20+%20+%20%20.%20%20:%20")
+            Process.Start("https://api.whatsapp.com/send?phone=91" & Uri.EscapeDataString(txtpartymob1.Text.Trim()) & "&text=Hi%20%20%20" & Uri.EscapeDataString(messg) & "%20%F0%9F%91%8B,%20%F0%9F%A5%BC%20+%20%20+%20+%20a%20+%20%F0%9F%92%8A%20+%20:%20+%20+%20%20.%20%20:%20")
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
