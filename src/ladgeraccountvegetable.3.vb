@@ -81,14 +81,16 @@ Partial Public Class ladgeraccountvegetable
             ' Otherwise the grid is just the filtered list.
             If Label9.Text = "N" Then
                 ' This writes to the database on every keystroke. Each listed row's column 0
-                ' becomes accountcode for sale detail rows with that account name. In employee
-                ' mode column 0 is the employee id.
-                For tvr = 0 To DataGridView1.Rows.Count - 1
-                    cmd = New OleDbCommand("update saleentrydetail set accountcode=? where accountname=?", cnt)
-                    cmd.Parameters.AddWithValue("?", DataGridView1.Rows(tvr).Cells(0).Value)
-                    cmd.Parameters.AddWithValue("?", DataGridView1.Rows(tvr).Cells(1).Value)
-                    cmd.ExecuteNonQuery()
-                Next
+                ' becomes accountcode for sale detail rows with that account name. Employee
+                ' mode is skipped, since column 0 is the employee id there.
+                If cmbgroupname.Text <> "EMPLOY" Then
+                    For tvr = 0 To DataGridView1.Rows.Count - 1
+                        cmd = New OleDbCommand("update saleentrydetail set accountcode=? where accountname=?", cnt)
+                        cmd.Parameters.AddWithValue("?", DataGridView1.Rows(tvr).Cells(0).Value)
+                        cmd.Parameters.AddWithValue("?", DataGridView1.Rows(tvr).Cells(1).Value)
+                        cmd.ExecuteNonQuery()
+                    Next
+                End If
 
 
                 For aa = 0 To DataGridView1.Rows.Count - 1
@@ -103,12 +105,11 @@ Partial Public Class ladgeraccountvegetable
                         ' This expects a row for the name. If Read returns False, reading
                         ' reader(0) throws and the outer handler shows the message.
                         reader.Read()
-                        ' Only the first column is checked for null; oppcr is read whenever oppdr
-                        ' is present.
+                        ' oppcr is read whenever oppdr is present, and a null oppcr counts as 0.
                         If IsDBNull(reader(0)) Then
                         Else
                             iopdr = Val(reader(0))
-                            ioppcr = Val(reader(1))
+                            If Not IsDBNull(reader(1)) Then ioppcr = Val(reader(1))
                         End If
                         reader.Close()
                     End If
@@ -147,7 +148,7 @@ Partial Public Class ladgeraccountvegetable
                     reader.Read()
                     If IsDBNull(reader(0)) Then
                     Else
-                        ttgrossamt = Val(reader(0) + reader(1))
+                        ttgrossamt = Val(reader(0)) + If(IsDBNull(reader(1)), 0, Val(reader(1)))
                     End If
                     reader.Close()
 
@@ -436,9 +437,8 @@ Partial Public Class ladgeraccountvegetable
                 DataGridView1.Rows.Add(0, "Total :", "-", "-", Val(totdr), Val(totc))
                 txtdr.Text = Val(totdr)
                 txtcr.Text = Val(totc)
-                ' totb is reset above and never changed in this method, so the balance box shows
-                ' 0.
-                txtbal.Text = Val(totb)
+                ' The balance box shows total debit minus total credit.
+                txtbal.Text = Val(totdr - totc)
                 ' Setting the box to True first means column 0 is always hidden after a
                 ' recalculation.
                 CheckBox1.Checked = True
@@ -460,6 +460,8 @@ Partial Public Class ladgeraccountvegetable
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
     End Sub
 
