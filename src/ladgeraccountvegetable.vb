@@ -95,7 +95,7 @@ Partial Public Class ladgeraccountvegetable
                             crop = 0 : dropo = 0
                         Else
                             crop = Val(reader(0))
-                            dropo = Val(reader(1))
+                            dropo = If(IsDBNull(reader(1)), 0, Val(reader(1)))
                         End If
                         reader.Close()
                     End If
@@ -141,9 +141,9 @@ Partial Public Class ladgeraccountvegetable
                     cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(i).Cells(1).Value)
                     reader = cmd.ExecuteReader
                     reader.Read()
-                    If IsDBNull(reader(0)) Then
+                    If IsDBNull(reader(0)) And IsDBNull(reader(1)) Then
                     Else
-                        dramt19 = Val(reader(0) + reader(1))
+                        dramt19 = Val(If(IsDBNull(reader(0)), 0, reader(0)) + If(IsDBNull(reader(1)), 0, reader(1)))
                     End If
                     reader.Close()
                     cramtos = 0 : cramt8 = 0 : cramt9 = 0
@@ -299,7 +299,7 @@ Partial Public Class ladgeraccountvegetable
                 DataGridView1.Rows.Add(0, "Total :", "-", "-", Val(totdr), Val(totc))
                 txtdr.Text = Val(totdr)
                 txtcr.Text = Val(totc)
-                txtbal.Text = Val(totb)
+                txtbal.Text = Val(totdr - totc)
                 ' Ticking the box hides the id column. CheckedChanged also runs if this changes
                 ' the box's state.
                 CheckBox1.Checked = True
