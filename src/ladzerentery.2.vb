@@ -185,6 +185,7 @@ Partial Public Class ladzerentery
             ' Duplicates are caught only on an exact accname match, unlike the LIKE search run
             ' while typing.
             If (reader.Read = True) Then
+                reader.Close()
                 MsgBox("DUBLICATE ACCOUNT NAME ENTRY")
                 txtname.Select()
                 Exit Sub
