@@ -19,11 +19,11 @@ Partial Public Class ladzerenteryupdate
             Me.AddOwnedForm(ladzerentery)
             ladzerentery.Show()
         End If
-        If e.KeyCode = Keys.F5 Then
+        If e.KeyCode = Keys.F5 AndAlso DataGridView1.CurrentRow IsNot Nothing Then
             ' Column 1 of the grid holds the account name, which every lookup below also uses.
             ' Column 2 is passed through as it stands.
-            ladgeraccountsingle.txtname.Text = DataGridView1.CurrentRow.Cells(1).Value
-            ladgeraccountsingle.TextBox1.Text = DataGridView1.CurrentRow.Cells(2).Value
+            ladgeraccountsingle.txtname.Text = DataGridView1.CurrentRow.Cells(1).Value & ""
+            ladgeraccountsingle.TextBox1.Text = DataGridView1.CurrentRow.Cells(2).Value & ""
             Me.AddOwnedForm(ladgeraccountsingle)
             ladgeraccountsingle.Show()
         End If
@@ -240,12 +240,17 @@ Partial Public Class ladzerenteryupdate
                     Exit Sub
                 End While
                 connection.reader.Close()
-
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            Finally
+                If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
+            End Try
+            Try
                 ' Backup
                 Dim backup As String
                 backup = Application.StartupPath + "\BACKUP\" & Now.Day & "\" & Now.Month & "\" & Now.Year & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second & ".mdb"
                 Dim path As String
-                path = Application.StartupPath + "\BACKUP"
+                path = Application.StartupPath + "\tortanix1.mdb"
                 ' Hyphens separate the date and time parts because Windows file names cannot
                 ' contain colons. The parts are not zero-padded, and the account name is appended
                 ' as it stands.

@@ -137,6 +137,19 @@ Public Class LedgerStockTests
         Assert.Equal("1 179 TOMATO KETCHUP 2", f.txtentryno.Text & " " & f.txtnetamt.Text & " " & f.DataGridView1debitnoteitemdetail.Rows(0).Cells(0).Value & " " & f.DataGridView1debitnoteitemdetail.Rows(0).Cells(4).Value)
     End Sub
 
+    ' RAM TRADERS, with no bill, deleted from Account Update & Delete is deleted, and the data file
+    ' is first copied to BACKUP under its name.
+    <Fact>
+    Public Sub AccountDeletedIsBackedUpFirst()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.UpdateAndDeleteToolStripMenuItem.PerformClick()
+        Dim u = fs.ladzerenteryupdate.DataGridView1
+        u.CurrentCell = u.Rows.Cast(Of DataGridViewRow).First(Function(r) "" & r.Cells(1).Value = "RAM TRADERS").Cells(1)
+        Key(u, Keys.Delete)
+        Assert.Equal(0L, data.Sql("select count(*) from accountnameentry where accname='RAM TRADERS'"))
+        Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(Application.StartupPath, "BACKUP"), "*Account name DeleteRAM TRADERS.mdb"))
+    End Sub
+
     ' Quotation: one of 2 saved, one of 3 saved by Save and Print with the print-option screen open
     ' (as a wholesale bill's print leaves it), which prints straight away on a default printer;
     ' reopened, its bill list holds both, and Delete on the first loaded leaves the second.
