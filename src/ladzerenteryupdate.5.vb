@@ -111,8 +111,8 @@ Partial Public Class ladzerenteryupdate
             cmbgroupname.Select()
         Else
 
-            ' Only '0' is excluded here, so an empty mob1 counts as having a number.
-            cmd = New OleDb.OleDbCommand("select idno,accname,accgroup,add1,gstin,dlno,mob1,printingname from accountnameentry where accgroup=? and mob1<>'0'", cnt)
+            ' Both '0' and empty text are excluded here, so an empty mob1 counts as having no number.
+            cmd = New OleDb.OleDbCommand("select idno,accname,accgroup,add1,gstin,dlno,mob1,printingname from accountnameentry where accgroup=? and mob1<>'0' and mob1<>''", cnt)
             cmd.Parameters.AddWithValue("@accgroup", cmbgroupname.Text)
 
             reader = cmd.ExecuteReader
