@@ -33,6 +33,7 @@ Partial Public Class lanviniapathoerp
             ' A pathoautocal value of 1 means automatic calculation is on, and in that mode the
             ' group name box is locked so the name cannot be changed.
             If reader.Item(0) = 1 Then
+                testgroupname.DataGridView1.Enabled = True
                 testgroupname.txtgroupname.Enabled = False
                 MsgBox("Sorry No Change Test Group Name -> Auto Calculation On")
 
