@@ -14,6 +14,7 @@ Partial Public Class lanviniapathoerp
         cmd = New OleDb.OleDbCommand("select * from companyinfo where companyname=?", cnt)
         cmd.Parameters.AddWithValue("@companyname", Label1.Text)
         reader = cmd.ExecuteReader
+        Try
         ' Columns are read by position, so the companyinfo column order must match these indexes.
         ' If several rows match, the last one read sets the labels. If none match, the labels keep
         ' their designer text.
@@ -28,7 +29,9 @@ Partial Public Class lanviniapathoerp
             lblwebsite.Text = (reader.Item(8))
             lbllabregno.Text = (reader.Item(9))
         End While
+        Finally
         reader.Close()
+        End Try
         Dim currentPath As String = My.Application.Info.DirectoryPath
         Dim strHostName As String
         Dim strIPAddress As String
@@ -394,20 +397,24 @@ Partial Public Class lanviniapathoerp
     End Sub
 
     Private Sub PathoTestDublicateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PathoTestDublicateToolStripMenuItem.Click
+        Dim failed As Boolean = False
         Try
             cmd = New OleDb.OleDbCommand("alter table newtestdonedetail add  column sno autoincrement", cnt)
             cmd.ExecuteNonQuery()
 
             ' Removes duplicate result rows, keeping the one with the lowest sno in each group of
             ' parameter, regno, testidno and result. sno exists only for this step: it is added
-            ' just before, to give each row a distinct number, and dropped just after. All three
-            ' statements share one Try, so a failure at any step skips the rest for this table.
+            ' just before, to give each row a distinct number, and dropped just after. The drop
+            ' runs even if the delete fails; a failure at the add step skips the rest for this table.
+            Try
             cmd = New OleDb.OleDbCommand("delete from newtestdonedetail where sno not in( SELECT * FROM(select min(sno) from newtestdonedetail group by parameter,regno,testidno,result) AS temp_tab)", cnt)
             cmd.ExecuteNonQuery()
-
+            Finally
             cmd = New OleDb.OleDbCommand("alter table newtestdonedetail drop  column sno", cnt)
             cmd.ExecuteNonQuery()
+            End Try
         Catch ex As Exception
+            failed = True
             MsgBox(ex.Message)
         End Try
 
@@ -418,15 +425,21 @@ Partial Public Class lanviniapathoerp
             ' Same add, delete and drop sequence for report rows, grouped by reportregno,
             ' customerid, patientname and idno. It runs even if the detail table's block above
             ' failed.
+            Try
             cmd = New OleDb.OleDbCommand("delete from newtestdonereport where sno not in( SELECT * FROM(select min(sno) from newtestdonereport group by reportregno,customerid,patientname,idno) AS temp_tab)", cnt)
             cmd.ExecuteNonQuery()
+            Finally
             cmd = New OleDb.OleDbCommand("alter table newtestdonereport drop  column sno", cnt)
             cmd.ExecuteNonQuery()
+            End Try
         Catch ex As Exception
+            failed = True
             MsgBox(ex.Message)
         End Try
 
-        MsgBox("<-- Success -->")
+        If Not failed Then
+            MsgBox("<-- Success -->")
+        End If
     End Sub
 
     Private Sub DoctorAndTestWiseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DoctorAndTestWiseToolStripMenuItem.Click
