@@ -47,6 +47,7 @@ Partial Public Class lanviniapathoerp
         cmd.ExecuteNonQuery()
       Catch ex As Exception
         MsgBox(ex.Message)
+        Exit Sub
       End Try
       MsgBox("Success")
     End If
