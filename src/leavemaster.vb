@@ -167,6 +167,7 @@ Public Class leavemaster
             MsgBox(ex.Message)
 
         End Try
+        If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         Try
             txttakeleave.Text = 0
             txtbalanceleave.Text = 0
@@ -177,7 +178,7 @@ Public Class leavemaster
             reader = cmd.ExecuteReader
             Do While reader.Read()
 
-                txttakeleave.Text = reader(0)
+                If Not IsDBNull(reader(0)) Then txttakeleave.Text = reader(0)
 
 
             Loop
@@ -312,19 +313,21 @@ Public Class leavemaster
 
     ''' <summary>
     ''' Editing deletes the row with this entry number and inserts it again with the same number. If
-    ''' the insert fails, the delete has already removed the entry.
+    ''' the insert fails, the delete is rolled back.
     ''' </summary>
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         If MsgBox("S U C C E S S -   U P D A T E", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+            Dim tr As OleDbTransaction = Nothing
             Try
                 cmd = New OleDbCommand("delete from reporta", cnt)
                 cmd.ExecuteNonQuery()
-                cmd = New OleDbCommand("delete from leavemaster where idno=?", cnt)
+                tr = cnt.BeginTransaction()
+                cmd = New OleDbCommand("delete from leavemaster where idno=?", cnt, tr)
                 cmd.Parameters.AddWithValue("?", Val(cmbregid.Text))
                 cmd.ExecuteNonQuery()
                 ' The insert is positional, so the 14 values must follow the table's column order.
                 ' Entry number comes first and employee id last.
-                cmd = New OleDbCommand("insert into leavemaster values(?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                cmd = New OleDbCommand("insert into leavemaster values(?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt, tr)
                 cmd.Parameters.AddWithValue("?", Val(cmbregid.Text))
                 cmd.Parameters.AddWithValue("?", DateTimePicker1leaveapply.Value.ToString("dd-MMM-yyyy"))
                 cmd.Parameters.AddWithValue("?", cmbname.Text)
@@ -342,8 +345,10 @@ Public Class leavemaster
                 cmd.ExecuteNonQuery()
 
 
+                tr.Commit()
                 cmbregid.Select()
             Catch ex As Exception
+                If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
                 MsgBox(ex.Message)
             End Try
         End If
@@ -355,9 +360,7 @@ Public Class leavemaster
                 cmd = New OleDbCommand("delete from leavemaster where idno=?", cnt)
                 cmd.Parameters.AddWithValue("?", Val(Me.cmbregid.Text))
                 cmd.ExecuteNonQuery()
-                ' This empties the name list, so no name can be picked again until the form is
-                ' reopened. The entry-number list still holds the deleted number.
-                cmbname.Items.Clear()
+                ' The name list is kept. The entry-number list still holds the deleted number.
                 txtdes.Text = " "
                 txtdep.Text = " "
                 txtpurposeofleave.Text = " "

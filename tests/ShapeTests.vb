@@ -68,6 +68,30 @@ Public Class ShapeTests
         Assert.Equal("2", f.cmbregid.Text)
     End Sub
 
+    ' An employee with 12 days allowed and no leave yet, picked from the name list, shows a balance
+    ' of 12 with no error; an entry of 3 saved for her and then deleted leaves her in the name list.
+    <Fact>
+    Public Sub LeaveDeletedLeavesTheEmployeeToPick()
+        data.Sql("insert into employname (empolynameid, fullname, leaveallwono) values (1, 'ANITA SHARMA', '12')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.LeaveMasterToolStripMenuItem.PerformClick()
+        Dim f = fs.leavemaster
+        f.cmbname.SelectedIndex = 0
+        Assert.Empty(data.Messages)
+        Assert.Equal("12", f.txtbalanceleave.Text)
+        f.txtnoofdays.Text = "3"
+        data.Answer = DialogResult.Yes
+        f.btnSave.PerformClick()
+        f.Close()
+        fs.homepage.LeaveMasterToolStripMenuItem.PerformClick()
+        f = fs.leavemaster
+        f.cmbregid.SelectedIndex = 0
+        f.btnDelete.PerformClick()
+        Assert.Equal(0L, data.Sql("select count(*) from leavemaster"))
+        Assert.Equal({"ANITA SHARMA"}, f.cmbname.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
+        Assert.Equal({"S U C C E S S - E N T R Y", "S U C C E S S  D E L E T E"}, data.Messages.ToArray())
+    End Sub
+
     <Fact>
     Public Sub FetalStudyKeepsItsHeartRateText()
         LogIn("HOSPITAL_PATHO")
