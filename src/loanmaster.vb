@@ -9,8 +9,13 @@ Public Class loanmaster
         Dim profitamt As Decimal = Val(txtloanamt.Text) * Val(txtintrest.Text) / 100
         Dim profitamt1 As Decimal = Val(txtloanamt.Text) + Val(profitamt)
         Me.txttotalpaidamt.Text = Val(profitamt1)
-        ' Val gives Double, so zero months makes this division non-finite, and converting that to
-        ' Decimal throws; no Try surrounds it.
+        ' Val gives Double, so zero months would make this division non-finite, and converting that to
+        ' Decimal would throw; the month count is checked first.
+        If Val(txtnoofmonth.Text) = 0 Then
+            MsgBox(" PLEASE CHECK NO OF MONTH ")
+            txtnoofmonth.Select()
+            Exit Sub
+        End If
         Dim permonthpay As Decimal = Val(txttotalpaidamt.Text) / Val(txtnoofmonth.Text)
         txtpermonthpay.Text = Math.Round(Val(permonthpay), 2)
         ' The instalment becomes the default amount for the next schedule row added with Button4.
@@ -107,6 +112,7 @@ Public Class loanmaster
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
     End Sub
 
@@ -319,8 +325,12 @@ Public Class loanmaster
 
 
             Try
-                ' Only the loanmaster row is removed here; loanmasterdetail rows carrying this
-                ' entry number are not touched by this handler.
+                ' The loanmasterdetail rows carrying this entry number are removed first, then
+                ' the loanmaster row.
+                cmd = New OleDbCommand("delete from loanmasterdetail where empidno=?", cnt)
+                cmd.Parameters.AddWithValue("?", Val(cmbentryno.Text))
+                cmd.ExecuteNonQuery()
+
                 cmd = New OleDbCommand("delete from loanmaster where idno=?", cnt)
                 cmd.Parameters.AddWithValue("?", Val(cmbentryno.Text))
                 cmd.ExecuteNonQuery()
@@ -349,10 +359,10 @@ Public Class loanmaster
 
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        ' This is an exact text comparison. A running total that has passed the loan total, or one
-        ' that misses it by rounding (12 × 933.33 = 11199.96 against 11200), does not block
-        ' adding.
-        If txttotalpaidamt.Text = txttotal.Text Then
+        ' Adding is blocked when the new amount would bring the running total nearer to or past
+        ' the loan total than half of that amount, so a total that misses it by rounding
+        ' (12 × 933.33 = 11199.96 against 11200) also blocks further rows.
+        If Val(txttotal.Text) + Val(txttotamount.Text) / 2 >= Val(txttotalpaidamt.Text) Then
 
 
             MsgBox(" PLEASE CHECK TOTAL AMOUNT ")

@@ -418,6 +418,37 @@ Public Class HospitalSlipTests
         Assert.Equal("PF 500 1", data.Sql("select group_concat(col1 || ' ' || col2 || ' ' || regid) from employdeductionmaster"))
     End Sub
 
+    ' HR > Loan Master: 10000 at 12 worked out with the months left empty is refused, then over 12
+    ' months gives 933.33 a month; twelve instalments of it are added and a thirteenth refused; the
+    ' loan saved and deleted leaves none of its instalments.
+    <Fact>
+    Public Sub LoanDeletedLeavesNoInstalments()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.LoanMasterToolStripMenuItem.PerformClick()
+        Dim f = fs.loanmaster
+        f.txtloanamt.Text = "10000"
+        f.txtintrest.Text = "12"
+        f.txtnoofmonth.Text = ""
+        f.Button1.PerformClick()
+        f.txtnoofmonth.Text = "12"
+        f.Button1.PerformClick()
+        Assert.Equal("933.33", f.txttotamount.Text)
+        For i = 1 To 13
+            f.cmbmonth.SelectedIndex = (i - 1) Mod 12
+            f.year.Text = "2026"
+            f.Button4.PerformClick()
+        Next
+        Assert.Equal(12, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+        f.btnSave.PerformClick()
+        Assert.Equal(12L, data.Sql("select count(*) from loanmasterdetail where empidno=1"))
+        f.Close()
+        fs.homepage.LoanMasterToolStripMenuItem.PerformClick()
+        f = fs.loanmaster
+        f.cmbentryno.SelectedIndex = 0
+        f.btnDelete.PerformClick()
+        Assert.Equal(0L, data.Sql("select count(*) from loanmaster") + data.Sql("select count(*) from loanmasterdetail"))
+    End Sub
+
     ' The doctor's prescription (DR_PRESCRIBE): a new patient saved with the fee box left empty is
     ' refused, stays on screen with its medicine and is not printed; saved again with the fee, the
     ' visit is written once, with its medicine.
