@@ -313,7 +313,7 @@ Partial Class login
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.ActiveCaption
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.CancelButton = Me.btnform1ok
+        Me.CancelButton = Me.btnform1cancel
         Me.ClientSize = New System.Drawing.Size(678, 325)
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.DataGridView1)
