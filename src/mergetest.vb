@@ -29,11 +29,12 @@ Public Class mergetest
 
                     cmd = New OleDbCommand("select * from testname where testid=?", cnt)
                     cmd.Parameters.AddWithValue("@testid", DataGridView1.Rows(x).Cells(3).Value)
+                    a = ""
                     reader = cmd.ExecuteReader()
                     While reader.Read()
-                        ' Keeps column 7 of the last matching row. With no match, a keeps the
-                        ' previous checked test's value.
-                        a = reader(7)
+                        ' Keeps column 7 of the last matching row. With no match, a stays
+                        ' empty.
+                        a = reader(7) & ""
                     End While
                     reader.Close()
                     cmd = New OleDbCommand("select parameter,normalvalue,result from testdeonedetail where testdonreg=?", cnt)
@@ -74,6 +75,7 @@ Public Class mergetest
 
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
