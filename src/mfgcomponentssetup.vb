@@ -175,6 +175,7 @@ Public Class mfgcomponentssetup
 
     Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
         ' The delete key acts only when the first cell of the row is selected.
+        Try
         If DataGridView1.CurrentRow.Cells(0).Selected = True Then
 
             If e.KeyCode = Keys.Delete Then
@@ -188,9 +189,14 @@ Public Class mfgcomponentssetup
                     ' have been clicked before deleting.
                     cmd.Parameters.AddWithValue("?", cmbfinishgoods.Text)
                     cmd.ExecuteNonQuery()
+                    txttotalamtf.Text = Val(txttotalamtf.Text) - Val(DataGridView1.CurrentRow.Cells(5).Value)
                     DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
                 End If
             End If
         End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+
+        End Try
     End Sub
 End Class
