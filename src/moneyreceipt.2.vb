@@ -198,7 +198,7 @@ Partial Public Class moneyreceipt
                 cmd = New OleDbCommand("select namepatient,refby,age,sex,dateofbirth,address1,mob1,regid,consltant,patienttype,barcodeno,manualregno,regbillno from registration where regid=" & Val(txtregno.Text) & "", cnt)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    txtregnognomanual.Text = reader(11)
+                    txtregnognomanual.Text = reader(11) & ""
                     ' When a registration row matches, this replaces the bill number loaded from
                     ' column 19 of the receipt.
                     txtregmaxbillno.Text = reader(12)
@@ -354,7 +354,7 @@ Partial Public Class moneyreceipt
                 cmd = New OleDbCommand("select namepatient,refby,age,sex,dateofbirth,address1,mob1,regid,consltant,patienttype,barcodeno,manualregno from registration where regid=" & Val(txtregno.Text) & "", cnt)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    txtregnognomanual.Text = reader(11)
+                    txtregnognomanual.Text = reader(11) & ""
                 End While
                 reader.Close()
                 ' Same locking rule as the Enter-key load, except Button10 is not touched inside
