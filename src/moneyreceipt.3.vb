@@ -107,10 +107,11 @@ Partial Public Class moneyreceipt
                         Exit Sub
                     End If
                 End If
-                ' This branch does not reset txtregnook to 0. With no matching manual number, it
-                ' keeps its earlier value, and the detail, bill and receipt queries run against
-                ' that.
+                ' This branch also starts txtregnook at 0. With no matching manual number, the
+                ' detail, bill and receipt queries run against regid 0 instead of an earlier
+                ' patient.
                 If cmbsearchtype.Text = "M.REG" Then
+                    txtregnook.Text = 0
                     ' OLE DB matches "?" parameters by position, not by name. The manual number is
                     ' passed as text.
                     connection.cmd = New OleDbCommand("select * from registration where manualregno=?", connection.cnt)
@@ -156,6 +157,7 @@ Partial Public Class moneyreceipt
                     End If
                 End If
             Catch ex As Exception
+                If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                 MsgBox(ex.Message)
             End Try
             Try
@@ -236,6 +238,7 @@ Partial Public Class moneyreceipt
                 ' example, total charges 1200 minus total paid 800 gives a due amount of 400.
                 txtdueamt.Text = TextBox4.Text - TextBox5.Text
             Catch ex As Exception
+                If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If
