@@ -98,6 +98,7 @@ Partial Public Class moneyreceipt
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
         gridfill()
         txtrecno.Select()
@@ -163,6 +164,11 @@ Partial Public Class moneyreceipt
                 cmbname.Items.Add(reader(0))
             End While
             reader.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+        End Try
+        Try
 
             ' OleDb matches "?" parameters by position. A flag of 1 disables the matching control,
             ' and any other value enables it. If the user has no row, the controls keep their
@@ -212,8 +218,8 @@ Partial Public Class moneyreceipt
             End If
 
         Catch ex As Exception
-            ' Any failure skips the rest of this block, so later lists and the user locks are not
-            ' applied.
+            ' Any failure skips the rest of this block, so the remaining lock settings and the
+            ' re-print check are not applied.
             MsgBox(ex.Message)
         End Try
     End Sub
