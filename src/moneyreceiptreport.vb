@@ -117,7 +117,7 @@ Public Class moneyreceiptreport
                 ' diagnostic charge, then test cost, then service charge, then registration fee. A
                 ' name with no match leaves the cell empty.
                 For n = 0 To DataGridView1.Rows.Count - 1
-                    cmd = New OleDb.OleDbCommand("select f.feeamt from feesetup f,registration r where f.nameoffee=r.patienttype and r.regid=" & DataGridView1registrationrpt.Rows(n).Cells(10).Value & "", cnt)
+                    cmd = New OleDb.OleDbCommand("select f.feeamt from feesetup f,registration r where f.nameoffee=r.patienttype and r.regid=" & DataGridView1registrationrpt.CurrentRow.Cells(10).Value & "", cnt)
                     reader = cmd.ExecuteReader()
                     While reader.Read() = True
                         DataGridView1.Rows(n).Cells(4).Value = reader(0)
@@ -163,24 +163,25 @@ Public Class moneyreceiptreport
             moneyreceipt.btnok.Hide()
             moneyreceipt.btnupdate.Show()
             moneyreceipt.Button1.Show()
-            moneyreceipt.txtrecno.Text = DataGridView1registrationrpt.CurrentRow.Cells(0).Value
-            moneyreceipt.DateTimePicker1recdate.Text = DataGridView1registrationrpt.CurrentRow.Cells(1).Value
-            moneyreceipt.cmbtype.Text = DataGridView1registrationrpt.CurrentRow.Cells(2).Value
-            moneyreceipt.cmbname.Text = DataGridView1registrationrpt.CurrentRow.Cells(3).Value
-            moneyreceipt.txtrecamt.Text = DataGridView1registrationrpt.CurrentRow.Cells(5).Value
-            moneyreceipt.txtdisamt.Text = DataGridView1registrationrpt.CurrentRow.Cells(6).Value
-            moneyreceipt.txtbalancerec.Text = DataGridView1registrationrpt.CurrentRow.Cells(7).Value
-            moneyreceipt.txtremarks.Text = DataGridView1registrationrpt.CurrentRow.Cells(8).Value
-            moneyreceipt.Label3vou.Text = DataGridView1registrationrpt.CurrentRow.Cells(9).Value
-            moneyreceipt.cmbregno.Text = DataGridView1registrationrpt.CurrentRow.Cells(10).Value
+            moneyreceipt.txtrecno.Text = DataGridView1registrationrpt.CurrentRow.Cells(0).Value & ""
+            moneyreceipt.DateTimePicker1recdate.Text = DataGridView1registrationrpt.CurrentRow.Cells(1).Value & ""
+            moneyreceipt.cmbtype.Text = DataGridView1registrationrpt.CurrentRow.Cells(2).Value & ""
+            moneyreceipt.cmbname.Text = DataGridView1registrationrpt.CurrentRow.Cells(3).Value & ""
+            moneyreceipt.txtrecamt.Text = DataGridView1registrationrpt.CurrentRow.Cells(5).Value & ""
+            moneyreceipt.txtdisamt.Text = DataGridView1registrationrpt.CurrentRow.Cells(6).Value & ""
+            moneyreceipt.txtbalancerec.Text = DataGridView1registrationrpt.CurrentRow.Cells(7).Value & ""
+            moneyreceipt.txtremarks.Text = DataGridView1registrationrpt.CurrentRow.Cells(8).Value & ""
+            moneyreceipt.Label3vou.Text = DataGridView1registrationrpt.CurrentRow.Cells(9).Value & ""
+            moneyreceipt.cmbregno.Text = DataGridView1registrationrpt.CurrentRow.Cells(10).Value & ""
 
             moneyreceipt.DataGridView1.Rows.Clear()
+            moneyreceipt.txttotalamttest.Text = ""
             cmd = New OleDb.OleDbCommand("select * from receipttype where entryno=" & DataGridView1registrationrpt.CurrentRow.Cells(0).Value & "", cnt)
             reader = cmd.ExecuteReader()
             While reader.Read() = True
                 moneyreceipt.DataGridView1.Rows.Add(reader(0), reader(1), reader(2), reader(3))
-                ' The sum starts from what txttotalamttest already holds. Lines of 500 and 300
-                ' give 800 only when the box starts empty.
+                ' The sum starts from txttotalamttest, which is emptied above, so lines of 500
+                ' and 300 give 800.
                 moneyreceipt.txttotalamttest.Text = Val(moneyreceipt.txttotalamttest.Text) + reader(1)
             End While
             reader.Close()
@@ -202,6 +203,7 @@ Public Class moneyreceiptreport
 
         'Creating the excel application by calling the Microsoft.Office.Interop.Excel assemblies namespace
         Dim xla As New Microsoft.Office.Interop.Excel.Application
+        xla.DisplayAlerts = False
         'creating the workbook for ectual work on the application
         Dim xlWorkB As Microsoft.Office.Interop.Excel.Workbook = xla.Workbooks.Add
         Dim xlWorkS As Microsoft.Office.Interop.Excel.Worksheet = Nothing
@@ -241,7 +243,7 @@ Public Class moneyreceiptreport
                     'header check start --
                     If DataGridView1registrationrpt.Rows(0).Cells(iCol).Style.BackColor = Color.Orange Then
                         'adding check cell for null value so if null then set zero instaed nothing..
-                        If DataGridView1registrationrpt.Rows(iRow).Cells(iCol).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1registrationrpt.Rows(iRow).Cells(iCol).Value) AndAlso DataGridView1registrationrpt.Rows(iRow).Cells(iCol).Value <> Nothing Then
                             xlWorkS.Cells(StartRow, StartCol) = Me.DataGridView1registrationrpt.Rows(iRow).Cells(iCol).Value.ToString()
                             StartCol += 1
                         Else
@@ -251,7 +253,7 @@ Public Class moneyreceiptreport
                     End If
                     If Isheader = 0 Then
                         'adding check cell for null value so if null then set zero instaed nothing..
-                        If DataGridView1registrationrpt.Rows(iRow).Cells(iCol).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1registrationrpt.Rows(iRow).Cells(iCol).Value) AndAlso DataGridView1registrationrpt.Rows(iRow).Cells(iCol).Value <> Nothing Then
                             xlWorkS.Cells(StartRow, StartCol) = Me.DataGridView1registrationrpt.Rows(iRow).Cells(iCol).Value.ToString()
                             StartCol += 1
                         Else
@@ -271,6 +273,7 @@ Public Class moneyreceiptreport
         Finally
             ' Excel is quit after both success and failure, because the Excel instance is started
             ' before the Try.
+            xlWorkB.Close(False)
             xla.Quit()
             xlWorkB = Nothing
             xla = Nothing

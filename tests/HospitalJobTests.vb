@@ -78,6 +78,33 @@ Public Class HospitalJobTests
         Assert.Equal(2, fs.moneyreceiptreport.DataGridView1registrationrpt.Rows.Count)
     End Sub
 
+    ' The receipt register (Receipts > Normal, Show All): the patient cell of the second receipt
+    ' shows its own patient's fee under its line, and receipts opened one after the other from it
+    ' each total their own lines.
+    <Fact>
+    Public Sub ReceiptRegisterShowsTheClickedReceiptsFeeAndTotal()
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        Register(1, "RAVI KUMAR")
+        Register(2, "SITA DEVI")
+        data.Sql("update registration set patienttype='PRIVATE' where regid=2")
+        data.Sql("insert into feesetup values ('GENERAL', 100, 'OPD'), ('PRIVATE', 500, 'OPD')")
+        For i = 1 To 2
+            data.Sql("insert into moneyreceiptamt (recno, recdate, ""type"", pateintname, recamt, disamt, balanceamt, remarks, typeof, regno, bankname, ddchcardno, adjustno, adjusttype) values (" & i & ", '" & today & "', 'CASH', 'PATIENT " & i & "', " & 300 * i & ", 0, " & 300 * i & ", '', 'RECEIPT', " & i & ", '', '', 0, '')")
+            data.Sql("insert into receipttype values ('DRESSING', " & 300 * i & ", " & i & ", " & i & ", '" & today & "', 'PATIENT " & i & "', 'RECEIPT', " & i & ")")
+        Next
+        fs.homepage.NormalToolStripMenuItem.PerformClick()
+        Dim r = fs.moneyreceiptreport
+        r.Button1.PerformClick()
+        Dim g = r.DataGridView1registrationrpt
+        For Each c In {"1,3", "0,0", "1,0"}
+            Dim v = c.Split(","c).Select(Function(x) CInt(x)).ToArray()
+            g.CurrentCell = g.Rows(v(0)).Cells(v(1))
+            GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(v(1), v(0))})
+        Next
+        Assert.Equal(500.0, CDbl(r.DataGridView1.Rows(0).Cells(4).Value))
+        Assert.Equal("600", fs.moneyreceipt.txttotalamttest.Text)
+    End Sub
+
     ' Receipts > New chosen while the receipt screen is still open from Re-Print: the screen is
     ' set for a new receipt again, and the receipt is saved.
     <Fact>
