@@ -54,12 +54,14 @@ Public Class multideleteting
                 While connection.reader.Read
                     If connection.reader(0) = DataGridView1registrationrpt.CurrentRow.Cells(1).Value Then
                         MsgBox(" <- Sorry No Delete Becouse Patient Shift In ' IPD/DISCHARGE ' ->" & DataGridView1registrationrpt.CurrentRow.Cells(2).Value)
+                        connection.reader.Close()
                         Exit Sub
                     End If
                 End While
                 connection.reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
             If MsgBox("DO YOU WANT TO - D E L E T E REGISTRATION ALL", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Try
@@ -162,12 +164,14 @@ Public Class multideleteting
                     ' to in-patient care is refused without being asked.
                     If connection.reader(0) = DataGridView1registrationrpt.CurrentRow.Cells(1).Value Then
                         MsgBox(" <- Sorry No Delete Becouse Patient Shift In ' IPD/DISCHARGE ' ->" & DataGridView1registrationrpt.CurrentRow.Cells(2).Value)
+                        connection.reader.Close()
                         Exit Sub
                     End If
                 End While
                 connection.reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
 
 
@@ -184,7 +188,7 @@ Public Class multideleteting
                     connection.cmd.Parameters.AddWithValue("@p1", Convert.ToString(DataGridView1registrationrpt.CurrentRow.Cells(1).Value))
                     connection.cmd.Parameters.AddWithValue("@p2", homepage.DATETIMEPIKER1today.Text)
                     connection.cmd.Parameters.AddWithValue("@p3", Convert.ToString(DataGridView1registrationrpt.CurrentRow.Cells(1).Value))
-                    connection.cmd.Parameters.AddWithValue("@p4", Convert.ToString(DataGridView1registrationrpt.CurrentRow.Cells(1).Value))
+                    connection.cmd.Parameters.AddWithValue("@p4", Convert.ToString(DataGridView1registrationrpt.CurrentRow.Cells(3).Value))
                     connection.cmd.Parameters.AddWithValue("@p5", homepage.Label2user.Text)
                     connection.cmd.Parameters.AddWithValue("@p6", homepage.lbltime.Text)
                     connection.cmd.Parameters.AddWithValue("@p7", homepage.DATETIMEPIKER1today.Text)
