@@ -24,11 +24,11 @@ Partial Public Class newjobentry
         ' If several companyinfo rows match, the last row's values win; if none match, these
         ' variables stay Nothing.
         While reader.Read
-            vaddress2 = reader(0)
-            vemailid = reader(1)
-            vwebsite = reader(2)
-            vregno = reader(3)
-            vcityname = reader(4)
+            vaddress2 = reader(0).ToString()
+            vemailid = reader(1).ToString()
+            vwebsite = reader(2).ToString()
+            vregno = reader(3).ToString()
+            vcityname = reader(4).ToString()
         End While
         reader.Close()
 
@@ -52,7 +52,7 @@ Partial Public Class newjobentry
             Dim amount As String = Val(txtserviceamt.Text)
             Dim ssgtr As String = "INR"
             'Generate UPI payment link
-            Dim data As String = "upi://pay?pa=" & loadssg & "&pn=" & loadbnh & "&am=" & amount & "&cu=" & ssgtr
+            Dim data As String = "upi://pay?pa=" & loadssg & "&pn=" & Uri.EscapeDataString(loadbnh) & "&am=" & amount & "&cu=" & ssgtr
             Dim qrImageBytes1() As Byte = QRCodeGeneratorModule.GenerateQRCode(data)
 
             'textbox data
