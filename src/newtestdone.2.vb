@@ -216,6 +216,7 @@ Partial Public Class newtestdone
             End If
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
