@@ -101,10 +101,13 @@ Ehre:
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    Exit Sub
                 End Try
                 'end testall entry
 
-                connection.cmd = New OleDbCommand("delete from testnameparameterspl where entryno=?", Cnt)
+                Dim spltr As OleDbTransaction = Cnt.BeginTransaction()
+                Try
+                connection.cmd = New OleDbCommand("delete from testnameparameterspl where entryno=?", Cnt, spltr)
                 cmd.Parameters.AddWithValue("@entryno", cmbtestregnumber.Text)
                 cmd.ExecuteNonQuery()
 
@@ -114,7 +117,7 @@ Ehre:
                         ' column order. The serial number i + 1 is placed between the special
                         ' report text and TextBox1. For example, the third grid row is stored with
                         ' serial 3.
-                        connection.cmd = New OleDbCommand("insert into testnameparameterspl values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?," & i + 1 & ",?,?,?)", Cnt)
+                        connection.cmd = New OleDbCommand("insert into testnameparameterspl values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?," & i + 1 & ",?,?,?)", Cnt, spltr)
                         cmd.Parameters.AddWithValue("@c0", Convert.ToString(DataGridView1.Rows(i).Cells(0).Value))
                         cmd.Parameters.AddWithValue("@c1", Convert.ToString(DataGridView1.Rows(i).Cells(1).Value))
                         cmd.Parameters.AddWithValue("@c2", Convert.ToString(DataGridView1.Rows(i).Cells(2).Value))
@@ -136,6 +139,11 @@ Ehre:
                         cmd.ExecuteNonQuery()
                     Next
                 End If
+                spltr.Commit()
+                Catch
+                    spltr.Rollback()
+                    Throw
+                End Try
                 ' The log row holds fixed 'Test Report' and 'UPDATE' values and a literal 0 in the
                 ' middle. The parameters fill the other positions in order.
                 connection.cmd = New OleDbCommand("insert into userwork values('Test Report','UPDATE',?,?,?,?," & 0 & ",?,?,? )", Cnt)
