@@ -67,6 +67,9 @@ Partial Public Class newtestdone
                     End While
                     reader.Close()
                 Catch ex As Exception
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                        reader.Close()
+                    End If
                     MsgBox(ex.Message)
                 End Try
                 Try
@@ -104,7 +107,7 @@ Partial Public Class newtestdone
                         End While
                         reader.Close()
                     End If
-                    If ComboBox1.Text = "Child Male" Or ComboBox1.Text = "Child Male" Then
+                    If ComboBox1.Text = "Child Male" Or ComboBox1.Text = "CHILD MALE" Then
                         cmd = New OleDb.OleDbCommand("select * from testnameerp where testgroupname=?  order by ascno asc", cnt)
                         cmd.Parameters.AddWithValue("?", cmbtestname.Text)
                         reader = cmd.ExecuteReader
@@ -113,7 +116,7 @@ Partial Public Class newtestdone
                         End While
                         reader.Close()
                     End If
-                    If ComboBox1.Text = "Child Female" Or ComboBox1.Text = "Child Female" Then
+                    If ComboBox1.Text = "Child Female" Or ComboBox1.Text = "CHILD FEMALE" Then
                         cmd = New OleDb.OleDbCommand("select * from testnameerp where testgroupname=?  order by ascno asc", cnt)
                         cmd.Parameters.AddWithValue("?", cmbtestname.Text)
                         reader = cmd.ExecuteReader
@@ -169,18 +172,20 @@ Partial Public Class newtestdone
                 ' "-" in column 2 locks only column 2.
                 Dim k As Integer = 0
                 For k = 0 To MaskedTextimetime.Rows.Count - 1
-                    If MaskedTextimetime.Rows(k).Cells(1).Value = "0000" Then
+                    If Convert.ToString(MaskedTextimetime.Rows(k).Cells(1).Value) = "0000" Then
                         MaskedTextimetime.Rows(k).Cells(2).Value = "0000"
                         MaskedTextimetime.Rows(k).Cells(2).ReadOnly = True
                         MaskedTextimetime.Rows(k).Cells(1).ReadOnly = True
                         MaskedTextimetime.Rows(k).Cells(2).Style.BackColor = Color.Brown
                     End If
-                    If MaskedTextimetime.Rows(k).Cells(2).Value = "-" Then
+                    If Convert.ToString(MaskedTextimetime.Rows(k).Cells(2).Value) = "-" Then
                         MaskedTextimetime.Rows(k).Cells(2).ReadOnly = True
                     End If
                 Next
                 MaskedTextimetime.Select()
-                MaskedTextimetime.Rows(0).Cells(2).Selected = True
+                If MaskedTextimetime.Rows.Count > 0 Then
+                    MaskedTextimetime.Rows(0).Cells(2).Selected = True
+                End If
                 ' A missing or "0" report name defaults to "testreportmulti".
                 If ComboBox4.Text = "0" Or ComboBox4.Text = "" Then
                     ComboBox4.Text = "testreportmulti"

@@ -139,6 +139,24 @@ Public Class LayoutTests
         Assert.Equal("1 14.2, 2 12.8", data.Sql("select group_concat(testdonreg || ' ' || result, ', ') from newtestdonedetail where parameter='HAEMOGLOBIN'"))
     End Sub
 
+    ' A test group named on the classic result screen for a child (sex in capitals, as the
+    ' registration stores it) lists the group's lines; a test with no lines gets one line whose
+    ' result can be typed.
+    <Fact>
+    Public Sub ClassicResultScreenListsAChildsTestGroup()
+        data.Sql("insert into testnameerp (id, ascno, testgroupname, testname, unitname, defultvalue, malevalue, malelower, maleupper, femalevalue, femalelower, femaleupper) values (1, 1, 'CBC', 'HAEMOGLOBIN', 'g/dL', '0', '13 - 17', '13', '17', '11 - 16', '11', '16'), (1, 2, 'CBC', 'PLATELETS', 'lakh', '0', '1.5 - 4', '1.5', '4', '2 - 4.5', '2', '4.5')")
+        LogIn("HOSPITAL_PATHO")
+        Dim f = fs.newtestdone
+        f.Show()
+        f.ComboBox1.Text = "CHILD MALE"
+        f.cmbtestname.Text = "CBC"
+        Key(f.cmbtestname, Keys.Enter)
+        Assert.Equal("HAEMOGLOBIN 11 - 16|PLATELETS 2 - 4.5", String.Join("|", f.MaskedTextimetime.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value)))
+        f.cmbtestname.Text = "ESR"
+        Key(f.cmbtestname, Keys.Enter)
+        Assert.False(f.MaskedTextimetime.Rows(0).Cells(2).ReadOnly)
+    End Sub
+
     ' A patient's receipt from the hospital menu is saved with its service line.
     <Fact>
     Public Sub PatientReceiptIsSaved()
