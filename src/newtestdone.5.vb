@@ -141,6 +141,8 @@ Partial Public Class newtestdone
                 Catch ex As Exception
 
                     MsgBox(ex.Message)
+                Finally
+                    If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                 End Try
 
             End If
@@ -166,7 +168,7 @@ Partial Public Class newtestdone
                 ' Fields are blanked before the lookup. If no row matches, Rows(0) throws, the
                 ' message is shown and the fields stay blank.
                 txtmobileno.Text = " "
-                txtname.Text = " "
+                txtname.Text = ""
                 txtage.Text = " "
                 txtadd1.Text = " "
                 ComboBox1.Text = " "
