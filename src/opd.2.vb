@@ -55,20 +55,25 @@ Partial Public Class opd
         ' The update runs only on Yes. On No nothing is saved, but a placeholder row added above
         ' stays in the grid.
         If MsgBox("S U C C E S S -  U P D A T E ,OPD NO:->" & cmboldregno.Text & "", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+            Dim tx As OleDbTransaction = Nothing
             Try
 
                 ' All three tables are cleared for this OPD no before the inserts, so re-saving
                 ' replaces the visit's rows instead of adding to them. An exception at any step
                 ' shows its message and skips the remaining steps, including the print view.
+                tx = cnt.BeginTransaction()
                 cmd = New OleDbCommand("delete from opd where opdidno=?", cnt)
+                cmd.Transaction = tx
                 cmd.Parameters.AddWithValue("?", cmboldregno.Text)
                 cmd.ExecuteNonQuery()
 
                 cmd = New OleDbCommand("delete from opddetail where opdno=?", cnt)
+                cmd.Transaction = tx
                 cmd.Parameters.AddWithValue("?", cmboldregno.Text)
                 cmd.ExecuteNonQuery()
 
                 cmd = New OleDbCommand("delete from opdtestdetails where entryno=?", cnt)
+                cmd.Transaction = tx
                 cmd.Parameters.AddWithValue("?", cmboldregno.Text)
                 cmd.ExecuteNonQuery()
 
@@ -76,6 +81,7 @@ Partial Public Class opd
                 ' added to opd needs a value at the matching place here. The second column is
                 ' always written as "0".
                 cmd = New OleDbCommand("insert into opd values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                cmd.Transaction = tx
                 cmd.Parameters.AddWithValue("?", cmboldregno.Text)
                 cmd.Parameters.AddWithValue("?", "0")
                 cmd.Parameters.AddWithValue("?", txtsearchregno.Text)
@@ -126,6 +132,7 @@ Partial Public Class opd
                     ' Cells 1 to 10 are stored here. Cell 0 is used only as the productname lookup
                     ' key when the slip is built.
                     cmd = New OleDbCommand("insert into opddetail values(?,?,?,?,?,?,?,?,?,?)", cnt)
+                    cmd.Transaction = tx
                     cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1diagnocis.Rows(I).Cells(1).Value))
                     cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1diagnocis.Rows(I).Cells(2).Value))
                     cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1diagnocis.Rows(I).Cells(3).Value))
@@ -141,6 +148,7 @@ Partial Public Class opd
                 'insert into labtests
                 For I As Integer = 0 To DataGridView1labtest.Rows.Count - 1 Step 1
                     cmd = New OleDbCommand("insert into opdtestdetails values(?,?,?,?,?)", cnt)
+                    cmd.Transaction = tx
                     cmd.Parameters.AddWithValue("?", txtsearchregno.Text)
                     cmd.Parameters.AddWithValue("?", txtregmaxbillno.Text)
                     cmd.Parameters.AddWithValue("?", cmboldregno.Text)
@@ -150,6 +158,7 @@ Partial Public Class opd
                     cmd.Parameters.AddWithValue("?", DateTimePicker1opddate.Text)
                     cmd.ExecuteNonQuery()
                 Next
+                tx.Commit()
 
                 ' Every row is removed, so afterward reporta holds only this visit's slip rows.
                 cmd = New OleDbCommand("delete from reporta", cnt)
@@ -169,6 +178,7 @@ Partial Public Class opd
                 reader.Close()
 
                 For I As Integer = 0 To DataGridView1diagnocis.Rows.Count - 1 Step 1
+                    unitnameopd = ""
                     cmd = New OleDbCommand("select unitname from productname where productname=?", cnt)
                     cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1diagnocis.Rows(I).Cells(0).Value))
                     reader = cmd.ExecuteReader
@@ -248,6 +258,8 @@ Partial Public Class opd
                 Me.AddOwnedForm(opdprintview)
                 opdprintview.Show()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+                If tx IsNot Nothing AndAlso tx.Connection IsNot Nothing Then tx.Rollback()
                 MsgBox(ex.Message)
             End Try
 
@@ -422,7 +434,7 @@ Partial Public Class opd
 
             Me.grouptestname.Hide()
         End If
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1testname.CurrentRow IsNot Nothing Then
             ' Picked names are joined with commas and no leading comma. For example, "CBC"
             ' followed by "LFT" gives "CBC,LFT".
             If RichTextBox1.Text = "" Then
