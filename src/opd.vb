@@ -71,26 +71,27 @@ Partial Public Class opd
             End While
             reader.Close()
 
-            ' FileMode.Open throws when the photo file for txtregno is missing. This code sits
-            ' outside the Try below, so that error is not caught there.
-            If Chkpic.Checked = True Then
+            ' When the photo file for txtregno is missing, the insert without ro61 below is used
+            ' instead.
+            If Chkpic.Checked = True AndAlso File.Exists(AppDomain.CurrentDomain.BaseDirectory + "\patientpic\" & txtregno.Text & ".Jpg") Then
 
                 filestreamw = New FileStream(AppDomain.CurrentDomain.BaseDirectory + "\patientpic\" & txtregno.Text & ".Jpg", FileMode.Open)
                 binarywriterw = New BinaryReader(filestreamw)
                 ReDim imagedata(filestreamw.Length)
                 ' The bytes are read once and bound to every row inserted in the loop.
                 imagedata = binarywriterw.ReadBytes(filestreamw.Length)
+                binarywriterw.Close()
+                filestreamw.Close()
 
 
                 ' One reporta row per diagnosis line, each repeating the patient, clinic and
                 ' doctor fields.
                 For icount As Integer = 0 To DataGridView1diagnocis.Rows.Count() - 1
+                    unitnameopd = ""
                     cmd = New OleDbCommand("select unitname from productname where productname=?", cnt)
                     cmd.Parameters.AddWithValue("?", DataGridView1diagnocis.Rows(icount).Cells(0).Value & "")
                     reader = cmd.ExecuteReader
                     While reader.Read
-                        ' When no product matches cell 0, unitnameopd keeps the previous line's
-                        ' value.
                         unitnameopd = reader(0)
                     End While
                     reader.Close()
@@ -175,6 +176,7 @@ Partial Public Class opd
                 For i As Integer = 0 To DataGridView1diagnocis.Rows.Count() - 1
 
 
+                    unitnameopd = ""
                     cmd = New OleDbCommand("select unitname from productname where productname=?", cnt)
                     cmd.Parameters.AddWithValue("?", DataGridView1diagnocis.Rows(i).Cells(0).Value & "")
                     reader = cmd.ExecuteReader
