@@ -237,7 +237,9 @@ Public Class opdadvicemedicineauto
                 cmbmedicine.Text = DataGridView1diagnocis.CurrentRow.Cells(1).Value
                 cmbdays.Text = DataGridView1diagnocis.CurrentRow.Cells(2).Value
                 cmbtime.Text = DataGridView1diagnocis.CurrentRow.Cells(3).Value
-                cnbdose.Text = DataGridView1diagnocis.CurrentRow.Cells(4).Value
+                ComboBox3.Text = DataGridView1diagnocis.CurrentRow.Cells(4).Value
+                cnbdose.Text = DataGridView1diagnocis.CurrentRow.Cells(5).Value
+                ComboBox2.Text = DataGridView1diagnocis.CurrentRow.Cells(6).Value
 
                 DataGridView1diagnocis.Rows.Remove(DataGridView1diagnocis.CurrentRow)
             End If

@@ -76,6 +76,29 @@ Public Class ClinicJobTests
         Next
         Assert.Equal({"A&B SYRUP"}, picker.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) "" & r.Cells(0).Value))
     End Sub
+    ' Two lines of an advice set saved; the first taken back with Edit and saved again keeps its
+    ' quantity, dose and usage time.
+    <Fact>
+    Public Sub AdviceSetLineEditedKeepsItsDoseAndQuantity()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.OpdAdviceMedicineAutoSetToolStripMenuItem.PerformClick()
+        Dim f = fs.opdadvicemedicineauto
+        f.ComboBox1.Text = "FEVER"
+        For Each m In {"PARACETAMOL|10 TAB|1 -- 0 -- 1|MORNING NIGHT", "CETIRIZINE|5 TAB|0 -- 0 -- 1|NIGHT"}
+            Dim v = m.Split("|"c)
+            f.cmbmedicine.Text = v(0)
+            f.cmbdays.Text = "5 DAYS"
+            f.cmbtime.Text = "AFTER FOOD"
+            f.ComboBox3.Text = v(1)
+            f.cnbdose.Text = v(2)
+            f.ComboBox2.Text = v(3)
+            f.Button1.PerformClick()
+        Next
+        f.DataGridView1diagnocis.CurrentCell = f.DataGridView1diagnocis.Rows(0).Cells(0)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1diagnocis, {New DataGridViewCellEventArgs(0, 0)})
+        f.Button1.PerformClick()
+        Assert.Equal("CETIRIZINE 5 TAB 0 -- 0 -- 1 NIGHT|PARACETAMOL 10 TAB 1 -- 0 -- 1 MORNING NIGHT", data.Sql("select group_concat(x, '|') from (select medicinename || ' ' || qtyname || ' ' || dosename || ' ' || usetime as x from opdadvicemedicineauto order by medicinename)"))
+    End Sub
     ' The admitted patients' dues shown, printed through the report viewer and exported to Excel.
     <Fact>
     Public Sub AdmittedReportIsPrintedAndExported()
