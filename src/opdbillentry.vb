@@ -54,6 +54,10 @@ Partial Public Class opdbillentry
                 txtamounttotal.Text = Val(0)
                 TextBox1.Text = Val(0)
                 txtlastpayment.Text = Val(0)
+                txtpay.Text = Val(0)
+                txtdues.Text = Val(0)
+                txtregno.Text = Val(0)
+                txtremarks.Text = ""
 
                 txtopdno.Text = cmbentryno.Text
                 cmd = New OleDbCommand("select * from opdbill where entryno=?", cnt)
@@ -91,6 +95,7 @@ Partial Public Class opdbillentry
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
             ' Focus moves to the service list even when loading failed.
@@ -295,9 +300,6 @@ Partial Public Class opdbillentry
                 GroupBox5.Hide()
                 DataGridView1.Hide()
                 cmbservicename.Select()
-                ' After a successful lookup the handler ends here, so the Backspace, Escape and F3
-                ' checks below do not run for this key.
-                Exit Sub
 
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -311,8 +313,12 @@ Partial Public Class opdbillentry
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
+            ' After the lookup the handler ends here, so the Backspace, Escape and F3
+            ' checks below do not run for this key.
+            Exit Sub
 
         Else
             ' Any key other than Enter unlocks the patient fields for editing or new entry.
@@ -605,6 +611,7 @@ Partial Public Class opdbillentry
                     End While
                     reader.Close()
                 Catch ex As Exception
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                     MsgBox(ex.Message)
                 End Try
                 ' This Select runs after the one inside the Try above, so focus ends in the search
