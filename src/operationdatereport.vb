@@ -8,6 +8,7 @@ Public Class operationdatereport
         ' Unlike F3, this path leaves the entry form's button visibility unchanged.
         Me.AddOwnedForm(operationdateentryeye)
         operationdateentryeye.Show()
+        operationdateentryeye.txtentryno.Items.Clear()
         ' entryno+1 gives the next free entry number, for example 42 when the highest is 41. MAX
         ' over an empty table returns null, which starts numbering at 1.
         cmd = New OleDbCommand("select max(entryno+1) from operationdateentry", cnt)
@@ -72,7 +73,7 @@ Public Class operationdatereport
                 ' This is a running total of totalnetamt, not of a paid column. The box text is
                 ' re-read with Val on each row: "0" plus 1500 gives 1500, then 1500 plus 250 gives
                 ' 1750.
-                txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
+                If Not IsDBNull(reader(8)) Then txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
                 ' This is rewritten on every row, so it ends as the number of rows listed. With no
                 ' rows it keeps the "0" set above.
                 txttotalreg.Text = DataGridView1registrationrpt.Rows.Count()
@@ -81,6 +82,7 @@ Public Class operationdatereport
             reader.Close()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -126,7 +128,7 @@ Public Class operationdatereport
                     Dim sno As Date = reader(0)
                     DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), reader(10), reader(11), reader(12))
 
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
+                    If Not IsDBNull(reader(8)) Then txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
                     txttotalreg.Text = DataGridView1registrationrpt.Rows.Count()
 
                 End While
@@ -152,7 +154,7 @@ Public Class operationdatereport
                     Dim sno As Date = reader(0)
                     DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), reader(10), reader(11), reader(12))
 
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
+                    If Not IsDBNull(reader(8)) Then txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
                     txttotalreg.Text = DataGridView1registrationrpt.Rows.Count()
 
                 End While
@@ -186,7 +188,7 @@ Public Class operationdatereport
                     Dim sno As Date = reader(0)
                     DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), reader(10), reader(11), reader(12))
 
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
+                    If Not IsDBNull(reader(8)) Then txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
                     txttotalreg.Text = DataGridView1registrationrpt.Rows.Count()
 
                 End While
@@ -212,7 +214,7 @@ Public Class operationdatereport
                     Dim sno As Date = reader(0)
                     DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), reader(10), reader(11), reader(12))
 
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
+                    If Not IsDBNull(reader(8)) Then txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
                     txttotalreg.Text = DataGridView1registrationrpt.Rows.Count()
 
                 End While
@@ -255,7 +257,7 @@ Public Class operationdatereport
                     Dim sno As Date = reader(0)
                     DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), reader(10), reader(11), reader(12))
 
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
+                    If Not IsDBNull(reader(8)) Then txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
                     txttotalreg.Text = DataGridView1registrationrpt.Rows.Count()
 
                 End While
@@ -285,7 +287,7 @@ Public Class operationdatereport
                     Dim sno As Date = reader(0)
                     DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), reader(10), reader(11), reader(12))
 
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
+                    If Not IsDBNull(reader(8)) Then txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
                     txttotalreg.Text = DataGridView1registrationrpt.Rows.Count()
 
                 End While
@@ -319,7 +321,7 @@ Public Class operationdatereport
                     Dim sno As Date = reader(0)
                     DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), reader(10), reader(11), reader(12))
 
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
+                    If Not IsDBNull(reader(8)) Then txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
                     txttotalreg.Text = DataGridView1registrationrpt.Rows.Count()
 
                 End While
@@ -354,7 +356,7 @@ Public Class operationdatereport
                     Dim sno As Date = reader(0)
                     DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), reader(10), reader(11), reader(12))
 
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
+                    If Not IsDBNull(reader(8)) Then txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
                     txttotalreg.Text = DataGridView1registrationrpt.Rows.Count()
 
                 End While
@@ -386,7 +388,7 @@ Public Class operationdatereport
                     Dim sno As Date = reader(0)
                     DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), reader(10), reader(11), reader(12))
 
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
+                    If Not IsDBNull(reader(8)) Then txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
                     txttotalreg.Text = DataGridView1registrationrpt.Rows.Count()
 
                 End While
@@ -420,7 +422,7 @@ Public Class operationdatereport
                     Dim sno As Date = reader(0)
                     DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9), reader(10), reader(11), reader(12))
 
-                    txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
+                    If Not IsDBNull(reader(8)) Then txtpaidfee.Text = Val(txtpaidfee.Text) + reader(8)
                     txttotalreg.Text = DataGridView1registrationrpt.Rows.Count()
 
                 End While
@@ -542,6 +544,7 @@ Public Class operationdatereport
             operationdateentryeye.btnupdate.Hide()
             operationdateentryeye.btnsave.Show()
             operationdateentryeye.txtentryno.Enabled = False
+            operationdateentryeye.txtentryno.Items.Clear()
 
             cmd = New OleDbCommand("select max(entryno+1) from operationdateentry", cnt)
             reader = cmd.ExecuteReader
