@@ -174,18 +174,16 @@ Partial Public Class opticalbill
                 cmd.Parameters.AddWithValue("?", accountwork.lbltime.Text)
                 cmd.Parameters.AddWithValue("?", DateTimePicker3.Text)
                 cmd.ExecuteNonQuery()
-
+                salebillupdateset()
 
             Catch ex As Exception
                 MsgBox(ex.Message)
                 MsgBox("<-- Please Check sale Optical Entery -->")
                 Exit Sub
             End Try
-            ' This runs only when the optical update and the log insert both succeed. Errors
-            ' raised inside it are not handled by the Catch above.
-            salebillupdateset()
 
-
+        Else
+            Exit Sub
         End If
 
 
@@ -205,6 +203,12 @@ Partial Public Class opticalbill
             Return ""
         End If
         Return value
+    End Function
+
+    Private Function netrateval(ByVal row As DataGridViewRow) As Double
+        Dim qty As Double = Val(row.Cells(4).Value)
+        If qty = 0 Then Return 0
+        Return Val(row.Cells(12).Value) / qty
     End Function
 
     Sub salebillupdateset()
@@ -262,7 +266,7 @@ Partial Public Class opticalbill
                 cmd.Parameters.AddWithValue("?", sqlval(DataGridView1.Rows(i).Cells(11).Value))
                 ' netrate is net amount divided by quantity, for example cell 12 = 300 and cell 4
                 ' = 2 give 150.
-                cmd.Parameters.AddWithValue("?", Val(DataGridView1.Rows(i).Cells(12).Value) / Val(DataGridView1.Rows(i).Cells(4).Value))
+                cmd.Parameters.AddWithValue("?", netrateval(DataGridView1.Rows(i)))
                 cmd.Parameters.AddWithValue("?", sqlval(DataGridView1.Rows(i).Cells(12).Value))
                 cmd.Parameters.AddWithValue("?", DateTimePicker3entry.Text)
                 cmd.Parameters.AddWithValue("?", txtpatientname.Text)
@@ -291,7 +295,7 @@ Partial Public Class opticalbill
                 ' In the insert, the entry date sits before netrate and again after entryno,
                 ' unlike in the update above.
                 cmd.Parameters.AddWithValue("?", DateTimePicker3entry.Text)
-                cmd.Parameters.AddWithValue("?", Val(DataGridView1.Rows(i).Cells(12).Value) / Val(DataGridView1.Rows(i).Cells(4).Value))
+                cmd.Parameters.AddWithValue("?", netrateval(DataGridView1.Rows(i)))
                 cmd.Parameters.AddWithValue("?", sqlval(DataGridView1.Rows(i).Cells(12).Value))
                 cmd.Parameters.AddWithValue("?", txtentryno.Text)
                 cmd.Parameters.AddWithValue("?", DateTimePicker3entry.Text)
