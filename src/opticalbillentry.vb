@@ -63,6 +63,7 @@ Partial Public Class opticalbill
 
                 Else
                     MsgBox("<-- Please Select Correct Product Name -->")
+                    reader.Close()
                     txtproductname.Select()
                     Exit Sub
                 End If
@@ -80,6 +81,7 @@ Partial Public Class opticalbill
 
             Else
                 MsgBox("<-- Please Select Correct Product Name -->")
+                reader.Close()
                 txtproductname.Select()
                 Exit Sub
             End If
@@ -239,6 +241,7 @@ Partial Public Class opticalbill
                         productnameentry.DataGridView1opening.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7))
 
                     End While
+                    reader.Close()
 
                 Catch ex As Exception
                     MsgBox(ex.Message)
@@ -255,6 +258,7 @@ Partial Public Class opticalbill
                 productnameentry.txtboxqty.Enabled = False
 
             End While
+            reader.Close()
 
             ' The editor is marked as an update even when the answer was No.
             productnameentry.lblproductutentrytype.Text = "UPDATE.PRODUCT"
