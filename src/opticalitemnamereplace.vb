@@ -104,6 +104,7 @@ Public Class opticalitemnamereplace
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        If Me.txtitemnamenew.Text.Trim() = "" Then Exit Sub
         If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.YesNo Or MsgBoxStyle.Information) = MsgBoxResult.Yes Then
             Try
                 ' The shared reader is closed first because an OLE DB connection will not run a
