@@ -44,7 +44,12 @@ Public Class otnotesentry
         appath = My.Application.Info.DirectoryPath
         ' The workbook is named from the reg number. Button2 must build the same name, and its
         ' folder must resolve to this startup folder.
-        FileCopy(Application.StartupPath & "\EXPORT_FILE\otnotes.xlsx", Application.StartupPath & "\EXPORT_FILE\OT-" & cmbopdregnumber.Text & ".xlsx")
+        Try
+            FileCopy(Application.StartupPath & "\EXPORT_FILE\otnotes.xlsx", Application.StartupPath & "\EXPORT_FILE\OT-" & cmbopdregnumber.Text & ".xlsx")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         Dim dbls1, Weight_kg As Decimal
         Dim xlapp As New Excel.Application
         Dim xlwbook As Excel.Workbook
@@ -66,7 +71,7 @@ Public Class otnotesentry
         xlwsheet.Cells(10, 2).value = "Reg No & Date: " & lblregno.Text & " / " & DateTimePicker1opddate.Text
         xlwsheet.Cells(14, 2).value = RichTextBox1doctor.Text
         xlapp.DisplayAlerts = False
-        xlapp.SaveWorkspace()
+        xlwbook.Save()
     End Sub
 
     Private Sub cmbopdregnumber_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbopdregnumber.KeyDown
@@ -130,6 +135,7 @@ Public Class otnotesentry
 
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
