@@ -61,8 +61,7 @@ Public Class packagesetupentry
         If e.KeyCode = Keys.F5 Then
             cmbpackagename.Items.Clear()
             ' reader(1) assumes the package name is the second column of diagnosticname. This
-            ' refresh reloads packages and accounts only, so test group names loaded at startup
-            ' drop out of the list after F5.
+            ' refresh reloads packages, accounts and test group names, as loaded at startup.
             cmd = New OleDbCommand("select * from diagnosticname where diagnosticgroup='PACKAGE' order by diagnosticname asc", cnt)
             reader = cmd.ExecuteReader
             Do While reader.Read = True
@@ -71,6 +70,12 @@ Public Class packagesetupentry
             Loop
             reader.Close()
             cmd = New OleDbCommand("select accname from accountnameentry where accgroup='COMPANY-SUNDRY CRE'  order by accname asc", cnt)
+            reader = cmd.ExecuteReader
+            Do While reader.Read = True
+                cmbpackagename.Items.Add(reader(0))
+            Loop
+            reader.Close()
+            cmd = New OleDbCommand("select groupname from testgroupname", cnt)
             reader = cmd.ExecuteReader
             Do While reader.Read = True
                 cmbpackagename.Items.Add(reader(0))
@@ -105,6 +110,7 @@ Public Class packagesetupentry
             cmbpackagename.Select()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -185,11 +191,22 @@ Public Class packagesetupentry
             If MsgBox("DO YOU WANT TO REMOVE : " & DataGridView1ipd.CurrentRow.Cells(0).Value & " ", vbInformation + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
                 ' This matches on service and package name only, so every stored row for that
-                ' service in the package is deleted, though only the current grid row is removed.
+                ' service in the package is deleted; the other grid rows for that service are then
+                ' stored again, so only the current grid row is removed.
                 cmd = New OleDbCommand("delete from packageentry where servicename=? and treatmentname=?", cnt)
                 cmd.Parameters.AddWithValue("?", DataGridView1ipd.CurrentRow.Cells(0).Value & "")
                 cmd.Parameters.AddWithValue("?", cmbpackagename.Text)
                 cmd.ExecuteNonQuery()
+                For k = 0 To DataGridView1ipd.Rows.Count - 1
+                    If Not DataGridView1ipd.Rows(k).IsNewRow AndAlso k <> DataGridView1ipd.CurrentRow.Index AndAlso StrComp(DataGridView1ipd.Rows(k).Cells(0).Value & "", DataGridView1ipd.CurrentRow.Cells(0).Value & "", CompareMethod.Text) = 0 Then
+                        cmd = New OleDbCommand("insert into packageentry values(?,?, ?, ?, ?,?,?)", cnt)
+                        cmd.Parameters.AddWithValue("?", cmbpackagename.Text)
+                        For c = 0 To 5
+                            cmd.Parameters.AddWithValue("?", DataGridView1ipd.Rows(k).Cells(c).Value)
+                        Next
+                        cmd.ExecuteNonQuery()
+                    End If
+                Next
                 ' The removed row's values are copied back into the entry fields before the row
                 ' goes, so it can be re-added after editing.
                 cmbservicename.Text = DataGridView1ipd.CurrentRow.Cells(0).Value

@@ -89,6 +89,25 @@ Public Class EntryScreenTests
         Assert.Equal("15000", s.TextBox1.Text)
     End Sub
 
+    ' A package given the same service twice: removing one of its rows keeps the other stored.
+    <Fact>
+    Public Sub PackageServiceRemovedOnceKeepsItsTwin()
+        data.Sql("insert into diagnosticname (diagnosticid, diagnosticname, diagnosticgroup, netdiagnosticcost) values (1, 'DELIVERY PACKAGE', 'PACKAGE', 15000)")
+        LogIn()
+        fs.homepage.PackaeSeupToolStripMenuItem.PerformClick()
+        Dim s = fs.packagesetupentry
+        s.cmbpackagename.SelectedIndex = 0
+        For Each qty In {"1", "2"}
+            s.cmbservicename.Text = "ROOM"
+            s.txtcharge.Text = "5000"
+            s.txtqty.Text = qty
+            s.Button5.PerformClick()
+        Next
+        s.DataGridView1ipd.CurrentCell = s.DataGridView1ipd.Rows(1).Cells(6)
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.DataGridView1ipd, {New DataGridViewCellEventArgs(6, 1)})
+        Assert.Equal("ROOM 1", data.Sql("select group_concat(servicename || ' ' || cast(qty as int)) from packageentry") & "")
+    End Sub
+
     ' Groups entered under TREATMENT/DIAGNOSIS are offered by the diagnosis screen; a group loaded
     ' from the list is updated under its own name, another is deleted, and the next code follows.
     <Fact>
