@@ -54,7 +54,9 @@ Partial Public Class pateintledzerpatho
                 ' The literal zeros fill the total, discount, net and due columns so receipt rows
                 ' line up with booking rows. Only 14 values are added, so cells 14 to 20 stay
                 ' empty for receipts.
-                connection.cmd = New OleDbCommand("select recno,regno,recdate,pateintname,0,0,0,0,recamt,0,cashpay,otherpay,bankname,typeof from moneyreceiptamt where cashpay>0 order by recdate asc", connection.cnt)
+                connection.cmd = New OleDbCommand("select recno,regno,recdate,pateintname,0,0,0,0,recamt,0,cashpay,otherpay,bankname,typeof from moneyreceiptamt where cashpay>0 and recdate between ? and ? order by recdate asc", connection.cnt)
+                connection.cmd.Parameters.AddWithValue("@fromdate", DateTimePicker1from.Value.Date)
+                connection.cmd.Parameters.AddWithValue("@todate", DateTimePicker1to.Value.Date)
                 connection.reader = connection.cmd.ExecuteReader
                 Do While connection.reader.Read
 
@@ -111,8 +113,10 @@ Partial Public Class pateintledzerpatho
                 connection.reader.Close()
                 ' Receipts here are filtered by the bank chosen in ComboBox1, not by
                 ' cmbotherpaytype.
-                connection.cmd = New OleDbCommand("select recno,regno,recdate,pateintname,0,0,0,0,recamt,0,cashpay,otherpay,bankname,typeof from moneyreceiptamt where otherpay>0 and bankname=? order by recdate asc", connection.cnt)
+                connection.cmd = New OleDbCommand("select recno,regno,recdate,pateintname,0,0,0,0,recamt,0,cashpay,otherpay,bankname,typeof from moneyreceiptamt where otherpay>0 and bankname=? and recdate between ? and ? order by recdate asc", connection.cnt)
                 connection.cmd.Parameters.AddWithValue("@bankname", ComboBox1.Text)
+                connection.cmd.Parameters.AddWithValue("@fromdate", DateTimePicker1from.Value.Date)
+                connection.cmd.Parameters.AddWithValue("@todate", DateTimePicker1to.Value.Date)
                 connection.reader = connection.cmd.ExecuteReader
                 Do While connection.reader.Read
 
