@@ -209,6 +209,7 @@ Partial Public Class pathodashboard
             cmbtestname.Select()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         Dim filepath As String = My.Application.Info.DirectoryPath
@@ -283,13 +284,22 @@ Partial Public Class pathodashboard
         registrationreport.Show()
     End Sub
 
+    ' Set when a list selection has already added the current item to the receipt.
+    Private addedBySelection As Boolean
+
     ''' <summary>
     ''' Enter adds the typed text as a receipt line, with the other three cells set to 0, before any
-    ''' price is found. If no test matches, txtrecamt keeps whatever amount it already held.
+    ''' price is found, unless a list selection has just added it. If no test matches, txtrecamt
+    ''' keeps whatever amount it already held.
     ''' </summary>
     Private Sub ComboBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox1.KeyDown
+        If e.KeyCode = Keys.Enter AndAlso addedBySelection Then
+            addedBySelection = False
+            Return
+        End If
+        addedBySelection = False
         If e.KeyCode = Keys.Enter Then
-            moneyreceipt.DataGridView1.Rows.Add(ComboBox1.Text, 0, 0, 0)
+            Dim rowIndex As Integer = moneyreceipt.DataGridView1.Rows.Add(ComboBox1.Text, 0, 0, 0)
             Try
                 cmd = New OleDbCommand("select nettestcost from testname where testname=?", cnt)
                 cmd.Parameters.AddWithValue("?", ComboBox1.Text)
@@ -306,9 +316,9 @@ Partial Public Class pathodashboard
             moneyreceipt.GroupBox2.Show()
             Me.AddOwnedForm(moneyreceipt)
             moneyreceipt.Show()
-            ' The amount goes into cell 1 of the receipt grid's current row. This runs after Show,
+            ' The amount goes into cell 1 of the newly added receipt line. This runs after Show,
             ' once the new line has been added.
-            moneyreceipt.DataGridView1.CurrentRow.Cells(1).Value = moneyreceipt.txtrecamt.Text
+            moneyreceipt.DataGridView1.Rows(rowIndex).Cells(1).Value = moneyreceipt.txtrecamt.Text
 
             moneyreceipt.Label3vou.Text = "Receipt"
             moneyreceipt.DateTimePicker1recdate.Select()
@@ -323,7 +333,8 @@ Partial Public Class pathodashboard
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
 
-        moneyreceipt.DataGridView1.Rows.Add(ComboBox1.Text, 0, 0, 0)
+        addedBySelection = True
+        Dim rowIndex As Integer = moneyreceipt.DataGridView1.Rows.Add(ComboBox1.Text, 0, 0, 0)
 
         Try
 
@@ -343,7 +354,7 @@ Partial Public Class pathodashboard
         moneyreceipt.GroupBox2.Show()
         Me.AddOwnedForm(moneyreceipt)
         moneyreceipt.Show()
-        moneyreceipt.DataGridView1.CurrentRow.Cells(1).Value = moneyreceipt.txtrecamt.Text
+        moneyreceipt.DataGridView1.Rows(rowIndex).Cells(1).Value = moneyreceipt.txtrecamt.Text
 
         moneyreceipt.Label3vou.Text = "Receipt"
         moneyreceipt.DateTimePicker1recdate.Select()
@@ -353,6 +364,7 @@ Partial Public Class pathodashboard
         ' Receipt mode: the registration number box gets focus. The voucher menu disables that box
         ' and enables the name box instead.
         moneyreceipt.GroupBox2.Show()
+        moneyreceipt.cmbregno.Enabled = True
         moneyreceipt.cmbregno.Select()
         Me.AddOwnedForm(moneyreceipt)
 
@@ -363,7 +375,7 @@ Partial Public Class pathodashboard
 
     Private Sub VoucherExpensesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VoucherExpensesToolStripMenuItem.Click
         ' Voucher mode: the name box is enabled rather than the registration number. Receipt mode
-        ' below does not enable cmbregno again.
+        ' above enables cmbregno again.
         moneyreceipt.cmbregno.Enabled = False
         moneyreceipt.cmbname.Enabled = True
         moneyreceipt.DateTimePicker1recdate.Select()
