@@ -19,8 +19,8 @@ Partial Public Class pathodashboard
 
                 newtestdone.DataGridView1.Hide()
                 ' OleDb binds "?" by position, so parameters must be added in placeholder order.
-                cmd = New OleDbCommand("select * from testname where testname=?", cnt)
-                cmd.Parameters.AddWithValue("?", newtestdone.cmbtestname.Text)
+                cmd = New OleDbCommand("select * from testname where testid=?", cnt)
+                cmd.Parameters.AddWithValue("?", newtestdone.TextBox1.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
                     ' If several rows match, the last one wins, and its column 0 becomes the
@@ -32,6 +32,7 @@ Partial Public Class pathodashboard
 
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
 
@@ -115,9 +116,8 @@ Partial Public Class pathodashboard
 
             Dim counter As Integer
             For counter = 0 To newtestdone.MaskedTextimetime.Rows.Count - 1
-                ' Late-bound comparison converts "0000" to a number when the cell holds a number,
-                ' so the placeholder's 0 also matches.
-                If newtestdone.MaskedTextimetime.Rows(counter).Cells(1).Value = "0000" Then
+                ' The cell is compared as text, so the placeholder's 0 does not match.
+                If Convert.ToString(newtestdone.MaskedTextimetime.Rows(counter).Cells(1).Value) = "0000" Then
 
                     newtestdone.MaskedTextimetime.Rows(counter).Cells(2).Value = "0000"
                     newtestdone.MaskedTextimetime.Rows(counter).Cells(2).Style.BackColor = Color.Brown
@@ -134,6 +134,7 @@ Partial Public Class pathodashboard
 
 
             newtestdone.DataGridView1.Rows.Clear()
+            Try
             cmd = New OleDbCommand("select * from testnameparameter where testid=? order by ascno asc", cnt)
             cmd.Parameters.AddWithValue("?", "" & DataGridView2testname.CurrentRow.Cells(1).Value)
 
@@ -145,6 +146,10 @@ Partial Public Class pathodashboard
 
             End While
             reader.Close()
+            Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+                MsgBox(ex.Message)
+            End Try
 
             If newtestdone.DataGridView1.Rows.Count > 0 Then
 
