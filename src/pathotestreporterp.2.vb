@@ -80,6 +80,7 @@ Partial Public Class pathotestreporterp
             ' Focus lands on the date only when every load query succeeded.
             datetimepicker1estbooking.Select()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
