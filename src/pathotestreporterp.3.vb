@@ -110,12 +110,12 @@ Partial Public Class pathotestreporterp
                 ' An empty grid still gets one row, so at least one reporta row carries the
                 ' patient and company details.
                 If DataGridView1.Rows.Count = 0 Then
-                    DataGridView1.Rows.Add((0))
+                    DataGridView1.Rows.Add()
                 End If
 
                 For currect = 0 To DataGridView1.Rows.Count - 1
-                    ' If no parameter row matches, methodprint keeps the value from the previous
-                    ' grid row.
+                    ' If no parameter row matches, methodprint is empty for this grid row.
+                    methodprint = Nothing
                     cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
                     cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(currect).Cells(0).Value))
                     reader = cmd.ExecuteReader()
