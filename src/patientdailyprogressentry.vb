@@ -193,6 +193,7 @@ Public Class patientdailyprogressentry
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -253,10 +254,10 @@ Public Class patientdailyprogressentry
             cmd.Parameters.AddWithValue("?", CDbl(txtregno.Text))
             reader = cmd.ExecuteReader
             While reader.Read
-                txtname.Text = reader.Item(5)
-                txtaddress1.Text = reader.Item(8)
-                txtheight.Text = reader.Item(18)
-                txtweight.Text = reader.Item(19)
+                txtname.Text = reader.Item(5).ToString()
+                txtaddress1.Text = reader.Item(8).ToString()
+                txtheight.Text = reader.Item(18).ToString()
+                txtweight.Text = reader.Item(19).ToString()
                 txtregno.Text = reader.Item(2)
             End While
             reader.Close()
@@ -337,7 +338,12 @@ Public Class patientdailyprogressentry
         Dim res As String = My.Application.Info.DirectoryPath
         ' Copies the template to P-<reg no>.xlsx in the same folder, so the reg no text must be
         ' valid in a file name.
-        FileCopy(Application.StartupPath + "\EXPORT_FILE\patientprogressnotes.xlsx", Application.StartupPath + "\EXPORT_FILE\P-" & cmbopdregnumber.Text & ".xlsx")
+        Try
+            FileCopy(Application.StartupPath + "\EXPORT_FILE\patientprogressnotes.xlsx", Application.StartupPath + "\EXPORT_FILE\P-" & cmbopdregnumber.Text & ".xlsx")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         ' Excel is shown to the user and left open, and this method does not close it.
         Dim xlApp As New Microsoft.Office.Interop.Excel.ApplicationClass
 
@@ -364,7 +370,7 @@ Public Class patientdailyprogressentry
         ' Alerts are turned off before saving so Excel does not stop to ask.
         xlApp.DisplayAlerts = False
 
-        xlApp.SaveWorkspace()
+        xlbook.Save()
 
     End Sub
 
