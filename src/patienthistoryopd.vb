@@ -32,6 +32,10 @@ Public Class patienthistoryopd
 
         projectdirectory = My.Application.Info.DirectoryPath 'Project Directory Path
         ' Starting a folder path opens it in the shell's file browser.
-        Process.Start(projectdirectory & "\patientdoc\" & txtsearchregno.Text & "-" & txtpatientname.Text)
+        If System.IO.Directory.Exists(projectdirectory & "\patientdoc\" & txtsearchregno.Text & "-" & txtpatientname.Text) Then
+            Process.Start(projectdirectory & "\patientdoc\" & txtsearchregno.Text & "-" & txtpatientname.Text)
+        Else
+            MsgBox("Patient folder does not exist")
+        End If
     End Sub
 End Class
