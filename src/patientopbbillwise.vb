@@ -55,7 +55,7 @@ Public Class patientopbbillwise
                         DataGridView1registrationrpt.Rows(item).Cells(13).Value = reader(0)
                         ' The paid amount is read only when the charge column is not null;
                         ' otherwise the receipt for this source is 0.
-                        regrec = reader(1)
+                        regrec = If(IsDBNull(reader(1)), 0D, CDec(reader(1)))
                     End If
                 End While
                 reader.Close()
@@ -70,7 +70,7 @@ Public Class patientopbbillwise
                         samplerec = 0
                     Else
                         DataGridView1registrationrpt.Rows(item).Cells(14).Value = reader(0)
-                        samplerec = reader(1)
+                        samplerec = If(IsDBNull(reader(1)), 0D, CDec(reader(1)))
                     End If
                 End While
                 reader.Close()
@@ -85,7 +85,7 @@ Public Class patientopbbillwise
                         opdbillrec = 0
                     Else
                         DataGridView1registrationrpt.Rows(item).Cells(15).Value = reader(0)
-                        opdbillrec = reader(1)
+                        opdbillrec = If(IsDBNull(reader(1)), 0D, CDec(reader(1)))
                     End If
                 End While
                 reader.Close()
@@ -108,6 +108,7 @@ Public Class patientopbbillwise
 
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -180,12 +181,14 @@ Public Class patientopbbillwise
                 r = r + 1
             Next
             ' The file name is fixed, so every export targets the same path on the desktop.
+            xlApp.DisplayAlerts = False
             xlWorkBook.SaveAs(System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\OPD_REPORT.xlsx")
             MessageBox.Show("Export Successfull-> OPD REPORT")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
             ' Quit runs on both success and failure, after which the references are dropped.
+            xlWorkBook.Close(False)
             xlApp.Quit()
             xlWorkBook = Nothing
             xlApp = Nothing
@@ -219,7 +222,7 @@ Public Class patientopbbillwise
                         regrec = 0
                     Else
                         DataGridView1registrationrpt.Rows(item).Cells(13).Value = reader(0)
-                        regrec = reader(1)
+                        regrec = If(IsDBNull(reader(1)), 0D, CDec(reader(1)))
                     End If
                 End While
                 reader.Close()
@@ -231,7 +234,7 @@ Public Class patientopbbillwise
                         samplerec = 0
                     Else
                         DataGridView1registrationrpt.Rows(item).Cells(14).Value = reader(0)
-                        samplerec = reader(1)
+                        samplerec = If(IsDBNull(reader(1)), 0D, CDec(reader(1)))
                     End If
                 End While
                 reader.Close()
@@ -243,7 +246,7 @@ Public Class patientopbbillwise
                         opdbillrec = 0
                     Else
                         DataGridView1registrationrpt.Rows(item).Cells(15).Value = reader(0)
-                        opdbillrec = reader(1)
+                        opdbillrec = If(IsDBNull(reader(1)), 0D, CDec(reader(1)))
                     End If
                 End While
                 reader.Close()
@@ -259,6 +262,7 @@ Public Class patientopbbillwise
 
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -323,11 +327,11 @@ Public Class patientopbbillwise
     End Sub
     Private Sub DataGridView2accountname_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView2accountname.KeyDown
         If e.KeyCode = Keys.Enter Then
+            ' Val turns the reg no into a number, dropping any text after the leading digits.
+            TextBox1.Text = Val(DataGridView2accountname.CurrentRow.Cells(2).Value)
             ' Setting this text raises TextChanged, which refills and shows the search grid using
             ' the chosen name under the current search type. Button7 hides it again.
             txtsearchname.Text = DataGridView2accountname.CurrentRow.Cells(0).Value
-            ' Val turns the reg no into a number, dropping any text after the leading digits.
-            TextBox1.Text = Val(DataGridView2accountname.CurrentRow.Cells(2).Value)
 
             ' Focus moves to Button7 so the next key press can run the report for the picked
             ' number.
@@ -364,7 +368,7 @@ Public Class patientopbbillwise
                         regrec = 0
                     Else
                         DataGridView1registrationrpt.Rows(item).Cells(13).Value = reader(0)
-                        regrec = reader(1)
+                        regrec = If(IsDBNull(reader(1)), 0D, CDec(reader(1)))
                     End If
                 End While
                 reader.Close()
@@ -377,7 +381,7 @@ Public Class patientopbbillwise
                         samplerec = 0
                     Else
                         DataGridView1registrationrpt.Rows(item).Cells(14).Value = reader(0)
-                        samplerec = reader(1)
+                        samplerec = If(IsDBNull(reader(1)), 0D, CDec(reader(1)))
                     End If
                 End While
                 reader.Close()
@@ -390,7 +394,7 @@ Public Class patientopbbillwise
                         opdbillrec = 0
                     Else
                         DataGridView1registrationrpt.Rows(item).Cells(15).Value = reader(0)
-                        opdbillrec = reader(1)
+                        opdbillrec = If(IsDBNull(reader(1)), 0D, CDec(reader(1)))
                     End If
                 End While
                 reader.Close()
@@ -407,6 +411,7 @@ Public Class patientopbbillwise
 
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
