@@ -46,7 +46,7 @@ Public Class patientopddetailsinsale
                 cmd.Parameters.AddWithValue("?", saleentry.txtproductname.Text)
                 reader = cmd.ExecuteReader
                 Do While reader.Read = True
-                    If IsDBNull(reader(0)) = True Then
+                    If IsDBNull(reader(1)) = True Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                         Else
@@ -54,7 +54,7 @@ Public Class patientopddetailsinsale
                         End If
 
                     Else
-                        If reader(0) = 0 Then
+                        If reader(1) = 0 Then
                             If saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
                                 saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
                             Else
@@ -90,6 +90,7 @@ Public Class patientopddetailsinsale
 
         Catch ex As Exception
             ' Errors are shown and swallowed, leaving rows already filled in place.
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -104,7 +105,7 @@ Public Class patientopddetailsinsale
 
 
 
-            cmd = New OleDb.OleDbCommand("select op.medicinename,op.dose,op.meedicinetime,op.days,op.reegno,op.opdno,op.entrydate from opddetail op,saleentrydetail sa where op.reegno=" & Val(saleentry.txtpatientregno.Text) & "", cnt)
+            cmd = New OleDb.OleDbCommand("select op.medicinename,op.dose,op.meedicinetime,op.days,op.reegno,op.opdno,op.entrydate from opddetail op where op.reegno=" & Val(saleentry.txtpatientregno.Text) & "", cnt)
             reader = cmd.ExecuteReader
             Do While reader.Read = True
                 DataGridView1diagnocis.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6))
