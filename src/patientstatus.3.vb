@@ -54,18 +54,18 @@ Partial Public Class patientstatus
             reader = cmd.ExecuteReader
             ' If several rows match, the last one read fills the fields.
             While reader.Read
-                Label26.Text = reader.Item(0)
-                txtage.Text = reader.Item(1)
-                txtgender.Text = reader.Item(2)
+                Label26.Text = reader.Item(0) & ""
+                txtage.Text = reader.Item(1) & ""
+                txtgender.Text = reader.Item(2) & ""
                 lblagegender.Text = reader.Item(1) & " / " & reader.Item(2)
-                txtaddress.Text = reader.Item(3)
-                txtregno.Text = reader.Item(4)
-                txtregdate.Text = reader.Item(5)
-                txtpayment.Text = reader.Item(6)
-                txtdoctorconsult.Text = reader.Item(7)
+                txtaddress.Text = reader.Item(3) & ""
+                txtregno.Text = reader.Item(4) & ""
+                txtregdate.Text = reader.Item(5) & ""
+                txtpayment.Text = reader.Item(6) & ""
+                txtdoctorconsult.Text = reader.Item(7) & ""
                 Label25.Text = reader.Item(8) & " ," & reader.Item(9)
-                txtparentname.Text = reader.Item(10)
-                txtmanualregno.Text = reader.Item(11)
+                txtparentname.Text = reader.Item(10) & ""
+                txtmanualregno.Text = reader.Item(11) & ""
             End While
             reader.Close()
             '-------room book get data----
