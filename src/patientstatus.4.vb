@@ -45,8 +45,8 @@ Partial Public Class patientstatus
             connection.cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", connection.cnt)
             With connection.cmd.Parameters
                 .AddWithValue("@r1", login.ComboBox1.Text)
-                .AddWithValue("@r2", txtaddress.Text)
-                .AddWithValue("@r3", txtaddress.Text)
+                .AddWithValue("@r2", add1)
+                .AddWithValue("@r3", add2)
                 .AddWithValue("@r4", Convert.ToString(DataGridView1username.Rows(i).Cells(6).Value))
                 .AddWithValue("@r5", Convert.ToString(DataGridView1username.Rows(i).Cells(6).Value))
                 .AddWithValue("@r6", txtparentname.Text)
@@ -203,7 +203,9 @@ Partial Public Class patientstatus
             ' CurrentRow is Nothing when the grid has no rows, so Enter needs a current row here.
             ' The chosen test name is copied back, and focus moves to the exact-match search
             ' button.
-            txttestsearch.Text = DataGridView1username.CurrentRow.Cells(2).Value
+            If DataGridView1username.CurrentRow IsNot Nothing Then
+                txttestsearch.Text = DataGridView1username.CurrentRow.Cells(2).Value
+            End If
             Button11.Select()
         Else
 

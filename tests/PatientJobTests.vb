@@ -267,6 +267,22 @@ Public Class PatientJobTests
         Assert.Empty(data.Messages)
     End Sub
 
+    ' A patient's sample ledger, listed and printed: the print carries the clinic's address.
+    <Fact>
+    Public Sub SampleLedgerPrintCarriesTheClinicsAddress()
+        Admit(1, "RAVI KUMAR")
+        data.Sql("insert into testname (testid, testname, testgroup, nameofchech) values (1, 'HAEMOGLOBIN', 'HAEMATOLOGY', 'HAEMATOLOGY')")
+        data.Sql("insert into sampledetails (testcode, testname, testcharge, receivetestamt, idno, entrydate, patientname, regno) values ('HB', 'HAEMOGLOBIN', 150, 100, 1, '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 'RAVI KUMAR', '1')")
+        fs.homepage.Linkpatientreport.Links(0).Enabled = True
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.homepage.Linkpatientreport, {New LinkLabelLinkClickedEventArgs(fs.homepage.Linkpatientreport.Links(0))})
+        Dim f = fs.patientstatus
+        f.cmbregno.Text = "1"
+        Key(f.cmbregno, Keys.Enter)
+        f.Button12.PerformClick()
+        f.Button4.PerformClick()
+        Assert.Equal("ADDRESS 1|ADDRESS 2", data.Sql("select r2 || '|' || r3 from reporta"))
+    End Sub
+
     ' The day's collection of all types: two lab bills and two money receipts.
     <Fact>
     Public Sub DailyCollectionOfAllTypesCountsLabBillsAndReceipts()
