@@ -203,7 +203,6 @@ Partial Public Class paymentreceipt
             Me.txtbilldate.Text = ""
             Me.txtbillamt.Text = ""
             Me.txtentrytype.Text = ""
-            Me.cmbaccount1.Text = ""
             If chkbillwholsale.Checked = True Then
                 cmd = New OleDbCommand("select invno,invdate,netamt,entrytype from saleentrywho where invno=? and accountname=?", cnt)
                 cmd.Parameters.AddWithValue("@invno", Val(Me.txtbillno.Text))

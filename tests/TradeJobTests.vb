@@ -251,6 +251,19 @@ Public Class TradeJobTests
         Assert.Equal("200", fs.paymentupdate.txtdramt.Text)
     End Sub
 
+    ' A receipt against wholesale bill 7 of RAM TRADERS: the bill's amount comes up for the account.
+    <Fact>
+    Public Sub ReceiptFindsTheWholesaleBillOfTheAccount()
+        data.Sql("insert into saleentrywho (invno, accountname, invdate, netamt, entrytype) values (7, 'RAM TRADERS', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 246, 'SALE')")
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.EntryToolStripMenuItem1.PerformClick()
+        Dim f = fs.paymentreceipt
+        f.cmbaccount1.Text = "RAM TRADERS"
+        f.chkbillwholsale.Checked = True
+        Enter(f, "txtbillno=7")
+        Assert.Equal("246", f.txtbillamt.Text)
+    End Sub
+
     ' A grower's purchase bill of 5 bags (50 kg) of green chilli at 40 from van UP32AB1234.
     Private Sub VegPurchase()
         data.Sql("update accountnameentry set accgroup='COMPANY-SUNDRY CRE' where accname='SHYAM SUPPLIERS'")
