@@ -201,6 +201,9 @@ Public Class paymentupdate
     ''' the cancel screen.
     ''' </summary>
     Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1registrationrpt.KeyDown
+        If DataGridView1registrationrpt.CurrentRow Is Nothing AndAlso (e.KeyCode = Keys.Delete OrElse e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.F4) Then
+            Exit Sub
+        End If
         If e.KeyCode = Keys.Delete Then
             If DataGridView1registrationrpt.CurrentRow.Cells(5).Value = "Cancel(Rec)" Then
                 MsgBox("Sorry Entry Cancel So No Any Action")
@@ -436,11 +439,13 @@ Public Class paymentupdate
                 c = 1
                 r = r + 1
             Next
+            exapp.DisplayAlerts = False
             exbook.SaveAs(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\PAYMENT_REPORT.xlsx")
             MessageBox.Show("Export Successfull-> PAYMENT REPORT")
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
+            exbook.Close(False)
             exapp.Quit()
             exbook = Nothing
             exapp = Nothing
