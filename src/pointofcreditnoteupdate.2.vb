@@ -32,16 +32,21 @@ Partial Public Class pointofcreditnoteupdate
                 ' don't remain.
                 DataGridView1itemdetails.Show()
                 DataGridView1itemdetails.Rows.Clear()
-                cmd = New OleDbCommand("select productname,batchno,mrprate,purrate,saleqty,salefree,disper1 from creditnotedetail  where entryno=?", cnt)
-                ' OLE DB binds "?" placeholders by position, so the parameter name is not used.
-                ' The fifth cell of the current row holds the entry number.
-                cmd.Parameters.AddWithValue("@entryno", DataGridView1registrationrpt.CurrentRow.Cells(4).Value)
-                reader = cmd.ExecuteReader
-                Do While reader.Read
-                    ' Quantity is shown as sale and free joined, e.g. 10 and 2 become "10+2".
-                    DataGridView1itemdetails.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4) & "+" & reader.Item(5), reader.Item(6))
-                Loop
-                reader.Close()
+                Try
+                    cmd = New OleDbCommand("select productname,batchno,mrprate,purrate,saleqty,salefree,disper1 from creditnotedetail  where entryno=?", cnt)
+                    ' OLE DB binds "?" placeholders by position, so the parameter name is not used.
+                    ' The fifth cell of the current row holds the entry number.
+                    cmd.Parameters.AddWithValue("@entryno", DataGridView1registrationrpt.CurrentRow.Cells(4).Value)
+                    reader = cmd.ExecuteReader
+                    Do While reader.Read
+                        ' Quantity is shown as sale and free joined, e.g. 10 and 2 become "10+2".
+                        DataGridView1itemdetails.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4) & "+" & reader.Item(5), reader.Item(6))
+                    Loop
+                    reader.Close()
+                Catch ex As Exception
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+                    MsgBox(ex.Message)
+                End Try
             End If
             If e.KeyCode = Keys.Return Then
 
@@ -109,7 +114,7 @@ Partial Public Class pointofcreditnoteupdate
                     End Try
                 End If
 
-                salewhosaleposcreditnote.lblnoofitem.Text = salewhosalepos.DataGridView1sale.Rows.Count
+                salewhosaleposcreditnote.lblnoofitem.Text = salewhosaleposcreditnote.DataGridView1sale.Rows.Count
                 Try
                     Dim da5Pepurre As OleDb.OleDbDataAdapter
                     Dim ds8Pu As New DataSet
@@ -122,8 +127,8 @@ Partial Public Class pointofcreditnoteupdate
                     sstr8Pu = "select * from creditnoteentry where entryno=" & Val(DataGridView1registrationrpt.CurrentRow.Cells(4).Value) & ""
                     da5Pepurre = New OleDb.OleDbDataAdapter(sstr8Pu, cnt)
                     cmdb8Pu = New OleDb.OleDbCommandBuilder(da5Pepurre)
-                    ' If no entry matches, Rows(0) throws. The empty Catch then leaves every
-                    ' header field as it was, with no message.
+                    ' If no entry matches, Rows(0) throws. The Catch then shows the error and
+                    ' leaves every header field as it was.
                     da5Pepurre.Fill(ds8Pu, "creditnoteentry")
 
                     salewhosaleposcreditnote.txtentryno.Text = ds8Pu.Tables(0).Rows(0).Item(0)
@@ -154,7 +159,7 @@ Partial Public Class pointofcreditnoteupdate
 
                     reader.Close()
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
             End If
             If e.KeyCode = Keys.Delete Then
@@ -216,7 +221,7 @@ Partial Public Class pointofcreditnoteupdate
 
                     reader.Close()
                 Catch ex As Exception
-
+                    MsgBox(ex.Message)
                 End Try
             End If
             ' This check runs for every key except Escape and reads the other sale form, not this

@@ -179,6 +179,22 @@ Public Class ShapeTests
         Assert.Equal(1L, data.Sql("select count(*) from creditnotedetail where productname='TOMATO KETCHUP' and saleqty=2 and salerate=110"))
     End Sub
 
+    ' Today's credit note of two lines, opened for update from the Credinote list with Enter, shows
+    ' its 2 items.
+    <Fact>
+    Public Sub CreditNoteOpenedForUpdateCountsItsLines()
+        data.Sql("insert into creditnoteentry (entryno, invno, invdate, accountname, netamt) values (1, '1', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 'RAM TRADERS', 246)")
+        For Each n In {1, 2}
+            data.Sql("insert into creditnotedetail (ascno, productname, saleqty, entryno) values (" & n & ", 'TOMATO KETCHUP', " & n & ", 1)")
+        Next
+        LogIn("ACCOUNTS")
+        fs.accountwork.CredinoteToolStripMenuItem.PerformClick()
+        Dim l = fs.pointofcreditnoteupdate
+        l.DataGridView1registrationrpt.CurrentCell = l.DataGridView1registrationrpt.Rows(0).Cells(0)
+        Enter(l, "DataGridView1registrationrpt")
+        Assert.Equal("2", fs.salewhosaleposcreditnote.lblnoofitem.Text)
+    End Sub
+
     ' A new patient with two medicines: the registration, the OPD visit and both medicine lines.
     <Fact>
     Public Sub OpdPrescriptionOfANewPatientWithTwoMedicinesIsSaved()
