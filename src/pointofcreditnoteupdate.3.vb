@@ -259,7 +259,8 @@ Partial Public Class pointofcreditnoteupdate
             salewhosalepos.txtnetamt.Text = ds.Tables(0).Rows(0).Item(19)
             reader.Close()
         Catch ex As Exception
-
+            salewhosalepos.btndel.Hide()
+            MsgBox(ex.Message)
         End Try
 
         ' Only these five exact spellings count as a cash or counter sale. Any other casing takes
@@ -332,6 +333,7 @@ Partial Public Class pointofcreditnoteupdate
 
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
 
         End Try
