@@ -85,6 +85,7 @@ Partial Public Class pointofcreditnoteupdate
             Loop
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -107,6 +108,7 @@ Partial Public Class pointofcreditnoteupdate
             Loop
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         ' Runs after the grid is filled so that it sees the rows just loaded.
@@ -141,7 +143,7 @@ Partial Public Class pointofcreditnoteupdate
         If e.KeyCode = System.Windows.Forms.Keys.F3 Then
             ' This row of the two label texts is appended before exporting, so it becomes the last
             ' data row of the sheet.
-            DataGridView1.Rows.Add(Label4.Text, Label6.Text)
+            Dim totalsRow As Integer = DataGridView1.Rows.Add(Label4.Text, Label6.Text)
             Dim appExcel As New Microsoft.Office.Interop.Excel.Application()
             ' create a workbook with 1 sheet
             Dim bk As Microsoft.Office.Interop.Excel.Workbook = appExcel.Workbooks.Add
@@ -233,6 +235,7 @@ Partial Public Class pointofcreditnoteupdate
                 ' Quit runs even when the export fails, so the Excel instance started above is
                 ' closed either way.
                 appExcel.Quit()
+                DataGridView1.Rows.RemoveAt(totalsRow)
                 bk = Nothing
                 appExcel = Nothing
             End Try
@@ -256,6 +259,7 @@ Partial Public Class pointofcreditnoteupdate
             Loop
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
