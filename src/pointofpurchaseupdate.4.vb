@@ -89,6 +89,7 @@ Partial Public Class pointofpurchaseupdate
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -116,6 +117,8 @@ Partial Public Class pointofpurchaseupdate
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
         paymentdetailstotal()
 
@@ -149,7 +152,7 @@ Partial Public Class pointofpurchaseupdate
         If e.KeyCode = Keys.F3 Then
             ' Adding this row first means Rows(0) exists for the colour checks below, even when
             ' the grid was empty.
-            DataGridView1.Rows.Add(Label4.Text, Label6.Text)
+            Dim summaryRow As Integer = DataGridView1.Rows.Add(Label4.Text, Label6.Text)
             'Export to excel
             Dim oXL As Microsoft.Office.Interop.Excel.Application
             Dim oWB As Microsoft.Office.Interop.Excel.Workbook
@@ -238,6 +241,7 @@ Partial Public Class pointofpurchaseupdate
                 oXL.Quit()
                 oWB = Nothing
                 oXL = Nothing
+                DataGridView1.Rows.RemoveAt(summaryRow)
             End Try
         End If
     End Sub
@@ -258,6 +262,7 @@ Partial Public Class pointofpurchaseupdate
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         Dim i As Integer
