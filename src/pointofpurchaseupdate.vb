@@ -56,6 +56,7 @@ Partial Public Class pointofpurchaseupdate
             reader.Close()
 
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(ex.Message)
 
         End Try
@@ -113,6 +114,7 @@ Partial Public Class pointofpurchaseupdate
                 reader.Close()
 
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
 
             End Try
@@ -138,6 +140,7 @@ Partial Public Class pointofpurchaseupdate
                 reader.Close()
 
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
 
             End Try
@@ -170,7 +173,7 @@ Partial Public Class pointofpurchaseupdate
             cmd.Parameters.AddWithValue("?", DataGridView1registrationrpt.Rows(j).Cells(4).Value)
             reader = cmd.ExecuteReader
             While reader.Read
-                If reader(0) = "Cancel" Then
+                If Not IsDBNull(reader(0)) AndAlso reader(0) = "Cancel" Then
                     ' Only the invoice-number cell of a cancelled entry is painted red, so the row
                     ' highlight colours elsewhere stay visible.
                     DataGridView1registrationrpt.Rows(j).Cells(1).Style.BackColor = Color.Red
@@ -269,6 +272,7 @@ Partial Public Class pointofpurchaseupdate
             reader.Close()
 
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(ex.Message)
 
         End Try
