@@ -248,6 +248,9 @@ Partial Public Class posquotationentry
             End While
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then
+                connection.reader.Close()
+            End If
             MsgBox(ex.Message)
         End Try
 
