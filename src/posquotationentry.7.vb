@@ -181,9 +181,9 @@ Partial Public Class posquotationentry
                             If Val(txtroundedoffsale.Text) >= 0.5 Then
                                 txtroundedoffsale.Text = Val(intNetAmt) - Val(txtnetamt.Text)
                             End If
-                            ' Here the net keeps two decimals, and only txtroundedoffsale carries
+                            ' Here the net is rounded to a whole unit, and txtroundedoffsale carries
                             ' the whole-unit adjustment.
-                            txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 2)
+                            txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 0)
                             txtroundedoffsale.Text = Math.Round(Val(txtroundedoffsale.Text), 2)
                         End If
                     Else

@@ -248,6 +248,25 @@ Public Class ValueTests
         Assert.Equal("1", f.Txtnoofitemsale.Text)
     End Sub
 
+    ' With rounding ticked, a quotation line at 12% tax whose quantity is changed in the bill from 2
+    ' to 3 gives a net of 369.60, shown as 370 with 0.40 rounded off, as ticking the box shows it.
+    <Fact>
+    Public Sub QuotationNetStaysRoundedWhenALineIsChanged()
+        LogIn("ACCOUNTS")
+        fs.accountwork.QuotationToolStripMenuItem.PerformClick()
+        Dim f = fs.posquotationentry
+        f.cmbproductname.Text = "TOMATO KETCHUP"
+        f.txtrate.Text = "110"
+        f.cmbtaxper.Text = "12"
+        Enter(f, "txtqty=2")
+        f.CheckBox1rounded.Checked = True
+        Dim g = f.DataGridView1saleentry
+        g.CurrentCell = g.Rows(0).Cells(2)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(2, 0)})
+        g.Rows(0).Cells(2).Value = "3"
+        Assert.Equal("370 0.4", f.txtnetamt.Text & " " & f.txtroundedoffsale.Text)
+    End Sub
+
     ' The stock statement adds up the period's purchases of each product.
     <Fact>
     Public Sub StockStatementShowsThePurchases()
