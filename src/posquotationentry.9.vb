@@ -186,7 +186,7 @@ Partial Public Class posquotationentry
                 ' apistr needs at least two "*" separators, or str(1) or str(2) throws; "A*B*C"
                 ' gives A, number, B, message, C.
                 str = astr.Split("*")
-                neww = str(0) & mno & str(1) & smsid & str(2)
+                neww = str(0) & mno & str(1) & System.Uri.EscapeDataString(smsid) & str(2)
                 request = System.Net.WebRequest.Create(neww)
                 ' A failed request throws WebException out of this method.
                 response = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
