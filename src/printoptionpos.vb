@@ -23,6 +23,9 @@ Public Class printoptionpos
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                reader.Close()
+            End If
             MsgBox(ex.Message)
         End Try
         ' Starts with the layout chosen on sale entry. The handler below writes any change back.
@@ -71,7 +74,7 @@ Public Class printoptionpos
 
                 Dim dc As Integer = 1
                 Dim dr As Integer = 1
-                Dim jx As Integer = 0
+                Dim jx As Integer = 1
                 Dim check As Integer = 0
 
                 For k As Integer = 0 To saleentrywhopos.DataGridView1itemsale.Columns.Count - 1
@@ -135,6 +138,7 @@ Public Class printoptionpos
 
                 ' The file name comes only from the invoice number, so exporting the same invoice
                 ' again targets the same path.
+                excel.DisplayAlerts = False
                 wBook.SaveAs(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\" + "SALEPOS-" + saleentrywhopos.txtinvno.Text + ".xlsx")
 
                 MessageBox.Show("Export Successfull-> SALE POS")
