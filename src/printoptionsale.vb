@@ -19,6 +19,10 @@ Public Class printoptionsale
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                reader.Close()
+            End If
         End Try
         ' The invoice format is taken from the sale entry form here, and
         ' cmbinvformat_SelectedIndexChanged writes it back.
@@ -135,6 +139,7 @@ Public Class printoptionsale
 
                 ' The file name comes from the invoice number, so exporting the same invoice again
                 ' targets the same path on the desktop.
+                excel.DisplayAlerts = False
                 workbook.SaveAs(System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\SALEWHO-" + saleentrywho.txtinvno.Text + ".xlsx")
                 MessageBox.Show("Export Successfull-> SALE WHOSALE")
 
