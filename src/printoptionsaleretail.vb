@@ -27,6 +27,7 @@ Public Class printoptionsaleretail
             Loop
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         ' Runs after the loop, so the sale form's current format always wins over the last
@@ -129,6 +130,7 @@ Public Class printoptionsaleretail
                     rI = rI + 1
                 Next
 
+                excel.DisplayAlerts = False
                 workbook.SaveAs((System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop) + "\SALERETAIL-" & saleentry.txtinvno.Text & ".xlsx"), Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Microsoft.Office.Interop.Excel.XlSaveAsAccessMode.xlNoChange, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing)
 
                 MessageBox.Show("Export Successfull-> SALE RETAIL")
