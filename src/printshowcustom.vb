@@ -44,6 +44,7 @@ Public Class printshowcustom
                 If testreportfindingsingle.chkremarksprintauto.Checked = True Then
 
                     rpt.Load(Application.StartupPath & "\" & Label1printshow.Text & ".rpt")
+                    rpt.SetDataSource(Tortanix1DataSet)
                     Dim symbol As String
                     For remarksingle As Integer = 0 To testreportfindingsingle.DataGridView2.Rows.Count - 1
                         symbol = "-"
@@ -222,13 +223,14 @@ Public Class printshowcustom
                 .FormatOptions = formatTypeOpts
             End With
             rpt.Export()
-            ' The timer is started only after the export succeeds. The catch stops it and shows no
+            ' The timer is started only after the export succeeds. The catch stops it and shows the
             ' message.
             Timer1.Start()
 
         Catch ex As Exception
 
             Timer1.Stop()
+            MsgBox(ex.Message)
         End Try
     End Sub
 
