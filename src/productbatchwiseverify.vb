@@ -347,6 +347,7 @@ Public Class productbatchwiseverify
             cmd = New OleDb.OleDbCommand("select 1,pr.pack2 from productname pr where pr.productname=?", cnt)
             cmd.Parameters.AddWithValue("?", DataGridView1.Rows(i).Cells(0).Value)
             reader = cmd.ExecuteReader
+            Try
 
             While reader.Read
                 If IsDBNull(reader.Item(0)) Then
@@ -374,7 +375,7 @@ Public Class productbatchwiseverify
                         ' never completes a pack, so the whole stock stays loose.
                         For startvalue = 0 To Val(DataGridView1.Rows(i).Cells(2).Value) - 1 Step +1
                             pack = pack + 1
-                            If pack = reader.Item(1) Then
+                            If Not IsDBNull(reader.Item(1)) AndAlso pack = reader.Item(1) Then
                                 packcount = packcount + 1
                                 pack = 0
                             End If
@@ -389,7 +390,9 @@ Public Class productbatchwiseverify
                     End If
                 End If
             End While
-            reader.Close()
+            Finally
+                reader.Close()
+            End Try
         Next
 
 
