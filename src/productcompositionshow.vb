@@ -21,12 +21,16 @@ Public Class productcompositionshow
             cmd = New OleDb.OleDbCommand("select procode from compositionproduct where compositionname=?", cnt)
             cmd.Parameters.AddWithValue("@compositionname", cmbcompositionname.Text)
             reader = cmd.ExecuteReader
+            Dim procodes As New System.Collections.Generic.List(Of Object)
             Do While reader.Read = True
-                ' Only the last procode read stays; setting Text raises
-                ' txtproductidno_TextChanged, which fills the grid.
-                txtproductidno.Text = reader.Item(0)
+                procodes.Add(reader.Item(0))
             Loop
             reader.Close()
+            For Each procode As Object In procodes
+                ' Only the last procode read stays; setting Text raises
+                ' txtproductidno_TextChanged, which fills the grid.
+                txtproductidno.Text = procode
+            Next
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
