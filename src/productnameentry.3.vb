@@ -75,10 +75,11 @@ Partial Public Class productnameentry
             While (reader.Read())
                 ' The query already filters on the name, so any row returned means the name is
                 ' taken and the save stops here.
-                If reader(0) = cmbproductname.Text Then
+                If StrComp(Convert.ToString(reader(0)), cmbproductname.Text, CompareMethod.Text) = 0 Then
                     Me.AddOwnedForm(massagealert)
                     massagealert.Show()
                     massagealert.lblalertname.Text = "Dublicate Product Name."
+                    reader.Close()
                     Exit Sub
                 End If
             End While
@@ -96,6 +97,7 @@ Partial Public Class productnameentry
                     Me.AddOwnedForm(massagealert)
                     massagealert.Show()
                     massagealert.lblalertname.Text = "Dublicate Barcode No."
+                    reader.Close()
                     Exit Sub
                 End If
             End While
@@ -113,6 +115,7 @@ Partial Public Class productnameentry
             txtpack2loose.Text = 1
         End If
         If MsgBox("S U C C E S S - E N T R Y", vbYesNo + vbInformation) = MsgBoxResult.Yes Then
+            Dim trans As OleDbTransaction = Nothing
             Try
                 reader.Close()
                 ' With batches present, the sale rate comes from column 4 of the selected batch
@@ -124,6 +127,8 @@ Partial Public Class productnameentry
                 ' of the AddWithValue calls must match the table's column order. The literals fill
                 ' the three columns between minimum quantity and sale rate.
                 cmd = New OleDbCommand("insert into productname values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'0',0,0,? ,?,?,? )", cnt)
+                trans = cnt.BeginTransaction()
+                cmd.Transaction = trans
                 cmd.Parameters.AddWithValue("@serialno", txtserialno.Text)
                 cmd.Parameters.AddWithValue("@groupname", cmbgroup.Text)
                 cmd.Parameters.AddWithValue("@productname", cmbproductname.Text)
@@ -150,10 +155,10 @@ Partial Public Class productnameentry
                 cmd.ExecuteNonQuery()
 
             Catch ex As Exception
+                If trans IsNot Nothing Then trans.Rollback()
                 MsgBox("< Please Check Product Entry >")
                 Exit Sub
             End Try
-            DataGridView1showitem.Rows.Add(cmbproductname.Text, txtserialno.Text)
             ' One stockentry row is written per batch row. Product, serial and batch barcode are
             ' the same on every row.
             If CheckBox3.Checked = True Then
@@ -163,6 +168,7 @@ Partial Public Class productnameentry
                         ' Binding is positional here too; the literals fill fixed columns between
                         ' the grid values and the quantity fields.
                         cmd = New OleDbCommand("insert into stockentry values(?,?,?,?,?,?,?,?,?,?,'0',0,'0',?,?,?,0,0,?)", cnt)
+                        cmd.Transaction = trans
                         cmd.Parameters.AddWithValue("@productname", cmbproductname.Text)
                         cmd.Parameters.AddWithValue("@serialno", txtserialno.Text)
                         cmd.Parameters.AddWithValue("@batch", Convert.ToString(DataGridView1opening.Rows(i).Cells(0).Value))
@@ -176,9 +182,9 @@ Partial Public Class productnameentry
                         ' Loose quantity is the batch quantity times the loose pack, e.g. 5 × 10 =
                         ' 50.
                         cmd.Parameters.AddWithValue("@looseqty", Val(DataGridView1opening.Rows(i).Cells(1).Value) * Val(txtpack2loose.Text))
-                        ' The amount uses the opening quantity box, so every row gets the same
-                        ' value: 3 × 10 loose at 120 / 10 = 12 each gives 360.
-                        cmd.Parameters.AddWithValue("@amount", Val(Val(txtoppqty.Text) * Val(txtpack2loose.Text)) * Val(Val(txtpur.Text) / Val(txtpack2loose.Text)))
+                        ' The amount uses the row's batch quantity, e.g. 3 × 10 loose at
+                        ' 120 / 10 = 12 each gives 360.
+                        cmd.Parameters.AddWithValue("@amount", Val(Val(DataGridView1opening.Rows(i).Cells(1).Value) * Val(txtpack2loose.Text)) * Val(Val(txtpur.Text) / Val(txtpack2loose.Text)))
                         cmd.Parameters.AddWithValue("@batchbarcode", txtbatchbarcode.Text)
                         ' Column 6 is bound a second time to fill the last column.
                         cmd.Parameters.AddWithValue("@col6again", DataGridView1opening.Rows(i).Cells(6).Value)
@@ -186,12 +192,15 @@ Partial Public Class productnameentry
 
                     Next
                 Catch ex As Exception
-                    ' If a row fails, the product and any rows already inserted stay saved, and
-                    ' the stock update and the form reset are skipped.
+                    ' If a row fails, the product and any rows already inserted are rolled back,
+                    ' and the stock update and the form reset are skipped.
+                    trans.Rollback()
                     MsgBox("< Please Check Stock entry Details >")
                     Exit Sub
                 End Try
             End If
+            trans.Commit()
+            DataGridView1showitem.Rows.Add(cmbproductname.Text, txtserialno.Text)
             ' Stock is refreshed whenever the grid has rows, even when opening stock is not
             ' ticked.
             If DataGridView1opening.Rows.Count > 0 Then

@@ -128,6 +128,49 @@ Public Class AccountsJobTests
         Assert.Equal("AMLA PICKLE 50005 0.0  , KOKUM PICKLE 60006 0.0 0 0, LIME PICKLE 40004 55.0 LIME R11, MANGO PICKLE 30003 55.0 MANGO R12", data.Sql("select group_concat(productname || ' ' || barcodeno || ' ' || SaleRate || ' ' || compositionname || ' ' || rackno, ', ') from (select * from productname where productname like '%PICKLE' order by productname)"))
     End Sub
 
+    ' A new item saved with opening batches of 3 and 5 at purchase rate 40 stores each batch's own
+    ' value, 120 and 200.
+    <Fact>
+    Public Sub OpeningBatchesOfOneItemKeepTheirOwnValues()
+        LogIn("ACCOUNTS")
+        fs.accountwork.ItemNameToolStripMenuItem.PerformClick()
+        Dim f = fs.productnameentry
+        f.cmbproductname.Text = "MANGO PICKLE"
+        f.txtcompanyname.Text = "RAM TRADERS"
+        f.cmbunit.Text = "PCS"
+        f.cmbsaletax.Text = "12"
+        f.cmbpurtax.Text = "12"
+        f.CheckBox3.Checked = True
+        For Each b In {"B1=3", "B2=5"}
+            f.txtbatch.Text = b.Split("="c)(0)
+            f.txtoppqty.Text = b.Split("="c)(1)
+            f.txtloose.Text = "0"
+            f.txtmrp.Text = "60"
+            f.txtsale.Text = "55"
+            f.txttrade.Text = "50"
+            f.txtpur.Text = "40"
+            f.DateTimePicker1exp.Text = "12/2028"
+            Key(f.DateTimePicker1exp, Keys.Enter)
+        Next
+        f.Button7.PerformClick()
+        Assert.Equal("B1 120.0, B2 200.0", data.Sql("select group_concat(batchno || ' ' || stockvalue, ', ') from (select * from stockentry where productname='MANGO PICKLE' order by batchno)"))
+    End Sub
+
+    ' A new item named as a saved one in other letter case, "tomato ketchup", is refused.
+    <Fact>
+    Public Sub ItemNamedAsASavedOneInOtherCaseIsRefused()
+        LogIn("ACCOUNTS")
+        fs.accountwork.ItemNameToolStripMenuItem.PerformClick()
+        Dim f = fs.productnameentry
+        f.cmbproductname.Text = "tomato ketchup"
+        f.txtcompanyname.Text = "RAM TRADERS"
+        f.cmbunit.Text = "PCS"
+        f.cmbsaletax.Text = "12"
+        f.cmbpurtax.Text = "12"
+        f.Button7.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from productname where productname like 'tomato ketchup'"))
+    End Sub
+
     ' An HSN code saved at SGST 6 from Master Creation > New HSN/SAC Code, loaded and updated to SGST 9,
     ' is kept once, at IGST 18.
     <Fact>
