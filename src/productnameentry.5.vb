@@ -59,10 +59,10 @@ Partial Public Class productnameentry
         End If
 
         ' SUM with no GROUP BY always returns one row. It is NULL when the product has no stock
-        ' rows, and that becomes 0. The lookup uses the name as now typed, so for a renamed
-        ' product it sums batches already under the new name.
+        ' rows, and that becomes 0. The lookup uses the name the product had when the form
+        ' opened, so a renamed product still sums its own batches.
         cmd = New OleDbCommand("select sum(totalstock) from stockentry where productname=?", cnt)
-        cmd.Parameters.AddWithValue("@productname", cmbproductname.Text)
+        cmd.Parameters.AddWithValue("@productname", txtproductnamedit.Text)
         reader = cmd.ExecuteReader()
         While reader.Read()
             If IsDBNull(reader(0)) Then
@@ -78,11 +78,13 @@ Partial Public Class productnameentry
                         AddOwnedForm(massagealert)
                         massagealert.Show()
                         massagealert.lblalertname.Text = "Product Pack No Change Becouse Product Stock Available"
+                        reader.Close()
                         Exit Sub
                     End If
                 End If
             End If
         End While
+        reader.Close()
 
         ' This runs after the pack check, so that check sees the typed pack, not the forced 1.
         If chkpack1.Checked = True Then
@@ -139,10 +141,12 @@ Partial Public Class productnameentry
                         cmd.Parameters.AddWithValue("@batchno", CStr(DataGridView1opening.Rows(i).Cells(0).Value))
                         reader = cmd.ExecuteReader()
                         If reader.HasRows Then
+                            reader.Read()
+                            Dim oldoppqty As Double = Val(reader("oppqty").ToString())
                             reader.Close()
-                            ' The added stock is written into the SQL text in loose units, opening
-                            ' qty times pack, e.g. 3 boxes × 10 = 30 added to totalstock.
-                            cmd = New OleDbCommand("update stockentry set productname=?,serialno=?,batchno=?,oppqty=?,opploose=?,mrprate=?,salerate=?,traderate=?,purrate=?,expirydate=?,totalstock=totalstock+" & Val(txtoppqty.Text) * Val(txtpack2loose.Text) & ",batchbarcode=?,costrate=? where productname=? and batchno=?", cnt)
+                            ' The change in stock is written into the SQL text in loose units, the
+                            ' row's opening qty less the stored one, times pack, e.g. (5 - 3) boxes × 10 = 20 added to totalstock.
+                            cmd = New OleDbCommand("update stockentry set productname=?,serialno=?,batchno=?,oppqty=?,opploose=?,mrprate=?,salerate=?,traderate=?,purrate=?,expirydate=?,totalstock=totalstock+(" & (Val(DataGridView1opening.Rows(i).Cells(1).Value) - oldoppqty) * Val(txtpack2loose.Text) & "),batchbarcode=?,costrate=? where productname=? and batchno=?", cnt)
                             cmd.Parameters.AddWithValue("@productname", cmbproductname.Text)
                             cmd.Parameters.AddWithValue("@serialno", txtserialno.Text)
                             cmd.Parameters.AddWithValue("@batchno", CStr(DataGridView1opening.Rows(i).Cells(0).Value))
@@ -168,7 +172,7 @@ Partial Public Class productnameentry
                             ' above. Loose stock is row boxes times pack, e.g. 5 × 10 = 50. Stock
                             ' value is opening qty times pack times purchase rate per loose unit,
                             ' e.g. 3 × 10 × (120 / 10) = 360.
-                            cmd = New OleDbCommand("insert into stockentry values(?,?,?,?,?,?,?,?,?,?,'" & 0 & "'," & 0 & ",'" & Val(txtcurrentqty.Text) + Val(TextBox2.Text) & "'," & Val(DataGridView1opening.Rows(i).Cells(1).Value) * Val(txtpack2loose.Text) & "," & Val(Val(txtoppqty.Text) * Val(txtpack2loose.Text)) * Val(Val(txtpur.Text) / Val(txtpack2loose.Text)) & ",?," & 0 & "," & 0 & ",?)", cnt)
+                            cmd = New OleDbCommand("insert into stockentry values(?,?,?,?,?,?,?,?,?,?,'" & 0 & "'," & 0 & ",'" & Val(txtcurrentqty.Text) + Val(TextBox2.Text) & "'," & Val(DataGridView1opening.Rows(i).Cells(1).Value) * Val(txtpack2loose.Text) & "," & Val(Val(DataGridView1opening.Rows(i).Cells(1).Value) * Val(txtpack2loose.Text)) * Val(Val(DataGridView1opening.Rows(i).Cells(6).Value) / Val(txtpack2loose.Text)) & ",?," & 0 & "," & 0 & ",?)", cnt)
                             cmd.Parameters.AddWithValue("@productname", cmbproductname.Text)
                             cmd.Parameters.AddWithValue("@serialno", txtserialno.Text)
                             cmd.Parameters.AddWithValue("@batchno", CStr(DataGridView1opening.Rows(i).Cells(0).Value))
@@ -196,7 +200,7 @@ Partial Public Class productnameentry
                 ' The stored quantity is the stock summed before this save plus TextBox2, e.g. 40
                 ' + 10 = 50.
                 cmd = New OleDbCommand("update productname set qty=" & Val(txtcurrentqty.Text) + Val(TextBox2.Text) & " where productname=?", cnt)
-                cmd.Parameters.AddWithValue("@oldproductname", txtproductnamedit.Text)
+                cmd.Parameters.AddWithValue("@productname", cmbproductname.Text)
                 cmd.ExecuteNonQuery()
 
                 ' Renames every remaining batch of the old name, including batches that are not in

@@ -171,6 +171,33 @@ Public Class AccountsJobTests
         Assert.Equal(1L, data.Sql("select count(*) from productname where productname like 'tomato ketchup'"))
     End Sub
 
+    ' An item opened from the Price List (F4) with its batch of 10 in stock and updated with a new
+    ' batch of 3 keeps 10 in its old batch and stores 3 in the new one.
+    <Fact>
+    Public Sub ItemUpdatedWithANewBatchKeepsItsOldStock()
+        data.Sql("update productname set " & String.Join(", ", {4, 11, 12, 13, 14}.Select(Function(i) "[" & data.ColumnName("productname", i) & "]='0'")))
+        LogIn("ACCOUNTS")
+        fs.accountwork.PriceListToolStripMenuItem.PerformClick()
+        Dim l = fs.productpricelist
+        l.RadioButton1.Checked = True
+        l.Button3.PerformClick()
+        Dim g = l.DataGridView1testbooking
+        g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(r) "" & r.Cells(0).Value = "TOMATO KETCHUP").Cells(0)
+        Key(g, Keys.F4)
+        Dim f = fs.productnameentry
+        f.txtbatch.Text = "B2"
+        f.txtoppqty.Text = "3"
+        f.txtloose.Text = "0"
+        f.txtmrp.Text = "60"
+        f.txtsale.Text = "55"
+        f.txttrade.Text = "50"
+        f.txtpur.Text = "40"
+        f.DateTimePicker1exp.Text = "12/2028"
+        Key(f.DateTimePicker1exp, Keys.Enter)
+        f.Button1.PerformClick()
+        Assert.Equal("0 10.0, B2 3.0", data.Sql("select group_concat(batchno || ' ' || totalstock, ', ') from (select * from stockentry where productname='TOMATO KETCHUP' order by batchno)"))
+    End Sub
+
     ' An HSN code saved at SGST 6 from Master Creation > New HSN/SAC Code, loaded and updated to SGST 9,
     ' is kept once, at IGST 18.
     <Fact>
