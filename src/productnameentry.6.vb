@@ -66,24 +66,26 @@ Partial Public Class productnameentry
         cmd.Parameters.AddWithValue("?", cmbproductname.Text)
         reader = cmd.ExecuteReader
         Do While reader.Read
-            If reader(0) = cmbproductname.Text Then
+            If StrComp(reader(0), cmbproductname.Text, CompareMethod.Text) = 0 Then
+                reader.Close()
                 MsgBox(" <- SORRY NO ITEM DELETE PLEASE 1ST DELETE STOCK. ->")
                 Exit Sub
             End If
         Loop
+        reader.Close()
         ' Nothing is deleted unless the user answers Yes.
         If MsgBox("S U C C E S S - D E L E T E", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Try
                 ' The three deletes run as separate commands with no transaction. If a later one
                 ' throws, the earlier deletes stay done.
                 cmd = New OleDbCommand("delete from productname where productname=?", cnt)
-                cmd.Parameters.AddWithValue("?", txtproductnamedit.Text)
+                cmd.Parameters.AddWithValue("?", cmbproductname.Text)
                 cmd.ExecuteNonQuery()
                 cmd = New OleDbCommand("delete from medicinemoreinfo where productname=?", cnt)
-                cmd.Parameters.AddWithValue("?", txtproductnamedit.Text)
+                cmd.Parameters.AddWithValue("?", cmbproductname.Text)
                 cmd.ExecuteNonQuery()
                 cmd = New OleDbCommand("delete from stockentry where productname=?", cnt)
-                cmd.Parameters.AddWithValue("?", txtproductnamedit.Text)
+                cmd.Parameters.AddWithValue("?", cmbproductname.Text)
                 cmd.ExecuteNonQuery()
                 ' Removes only the grid row the user is on. The grid is not reloaded from the
                 ' database.
@@ -314,7 +316,7 @@ Partial Public Class productnameentry
         If e.KeyCode = Keys.Space Then
             ' The tax removal needs a nonzero sale tax rate, so focus is sent to the tax box
             ' instead.
-            If cmbsaletax.Text = 0 Then
+            If Val(cmbsaletax.Text) = 0 Then
                 MsgBox("<-- Please Tax % -->")
                 cmbsaletax.Select()
             Else
