@@ -41,8 +41,9 @@ Partial Public Class productnameentry
             ' The query already filters on product and batch, so any row read here means the batch
             ' is in use.
             Do While reader.Read
-                If reader(0) = txtproductnamedit.Text And reader(1) = DataGridView1opening.CurrentRow.Cells(0).Value Then
+                If String.Equals(Convert.ToString(reader(0)), txtproductnamedit.Text, StringComparison.OrdinalIgnoreCase) And String.Equals(Convert.ToString(reader(1)), Convert.ToString(DataGridView1opening.CurrentRow.Cells(0).Value), StringComparison.OrdinalIgnoreCase) Then
                     MsgBox(" <- SORRY NO ITEM DELETE PLEASE 1ST DELETE STOCK.  PUR NO->" & reader(2))
+                    reader.Close()
                     Exit Sub
                 End If
             Loop
@@ -53,8 +54,9 @@ Partial Public Class productnameentry
             cmd.Parameters.AddWithValue("@batchno", Convert.ToString(DataGridView1opening.CurrentRow.Cells(0).Value))
             reader = cmd.ExecuteReader
             Do While reader.Read
-                If reader(0) = txtproductnamedit.Text And reader(1) = DataGridView1opening.CurrentRow.Cells(0).Value Then
+                If String.Equals(Convert.ToString(reader(0)), txtproductnamedit.Text, StringComparison.OrdinalIgnoreCase) And String.Equals(Convert.ToString(reader(1)), Convert.ToString(DataGridView1opening.CurrentRow.Cells(0).Value), StringComparison.OrdinalIgnoreCase) Then
                     MsgBox(" <- SORRY NO ITEM DELETE PLEASE 1ST DELETE STOCK.  PUR EST NO->" & reader(2))
+                    reader.Close()
                     Exit Sub
                 End If
             Loop
@@ -64,8 +66,9 @@ Partial Public Class productnameentry
             cmd.Parameters.AddWithValue("@batchno", Convert.ToString(DataGridView1opening.CurrentRow.Cells(0).Value))
             reader = cmd.ExecuteReader
             Do While reader.Read
-                If reader(0) = txtproductnamedit.Text And reader(1) = DataGridView1opening.CurrentRow.Cells(0).Value Then
+                If String.Equals(Convert.ToString(reader(0)), txtproductnamedit.Text, StringComparison.OrdinalIgnoreCase) And String.Equals(Convert.ToString(reader(1)), Convert.ToString(DataGridView1opening.CurrentRow.Cells(0).Value), StringComparison.OrdinalIgnoreCase) Then
                     MsgBox(" <- SORRY NO ITEM DELETE PLEASE 1ST DELETE STOCK.  SALE RETAIL NO->" & reader(2))
+                    reader.Close()
                     Exit Sub
                 End If
             Loop
@@ -75,8 +78,9 @@ Partial Public Class productnameentry
             cmd.Parameters.AddWithValue("@batchno", Convert.ToString(DataGridView1opening.CurrentRow.Cells(0).Value))
             reader = cmd.ExecuteReader
             Do While reader.Read
-                If reader(0) = txtproductnamedit.Text And reader(1) = DataGridView1opening.CurrentRow.Cells(0).Value Then
+                If String.Equals(Convert.ToString(reader(0)), txtproductnamedit.Text, StringComparison.OrdinalIgnoreCase) And String.Equals(Convert.ToString(reader(1)), Convert.ToString(DataGridView1opening.CurrentRow.Cells(0).Value), StringComparison.OrdinalIgnoreCase) Then
                     MsgBox(" <- SORRY NO ITEM DELETE PLEASE 1ST DELETE STOCK.  SALE RETAIL EST NO->" & reader(2))
+                    reader.Close()
                     Exit Sub
                 End If
             Loop
@@ -86,8 +90,9 @@ Partial Public Class productnameentry
             cmd.Parameters.AddWithValue("@batchno", Convert.ToString(DataGridView1opening.CurrentRow.Cells(0).Value))
             reader = cmd.ExecuteReader
             Do While reader.Read
-                If reader(0) = txtproductnamedit.Text And reader(1) = DataGridView1opening.CurrentRow.Cells(0).Value Then
+                If String.Equals(Convert.ToString(reader(0)), txtproductnamedit.Text, StringComparison.OrdinalIgnoreCase) And String.Equals(Convert.ToString(reader(1)), Convert.ToString(DataGridView1opening.CurrentRow.Cells(0).Value), StringComparison.OrdinalIgnoreCase) Then
                     MsgBox(" <- SORRY NO ITEM DELETE PLEASE 1ST DELETE STOCK.  SALE WHO NO->" & reader(2))
+                    reader.Close()
                     Exit Sub
                 End If
             Loop
@@ -97,8 +102,9 @@ Partial Public Class productnameentry
             cmd.Parameters.AddWithValue("@batchno", Convert.ToString(DataGridView1opening.CurrentRow.Cells(0).Value))
             reader = cmd.ExecuteReader
             Do While reader.Read
-                If reader(0) = txtproductnamedit.Text And reader(1) = DataGridView1opening.CurrentRow.Cells(0).Value Then
+                If String.Equals(Convert.ToString(reader(0)), txtproductnamedit.Text, StringComparison.OrdinalIgnoreCase) And String.Equals(Convert.ToString(reader(1)), Convert.ToString(DataGridView1opening.CurrentRow.Cells(0).Value), StringComparison.OrdinalIgnoreCase) Then
                     MsgBox(" <- SORRY NO ITEM DELETE PLEASE 1ST DELETE STOCK.  SALE WHO EST NO->" & reader(2))
+                    reader.Close()
                     Exit Sub
                 End If
             Loop
