@@ -212,7 +212,7 @@ Public Class productpricelist
                 For l = 0 To DataGridView1testbooking.Columns.Count - 1
                     If DataGridView1testbooking.Rows(0).Cells(l).Style.BackColor = Color.Orange Then
                         ' Empty cells are written as 0.00 so the sheet has no gaps.
-                        If DataGridView1testbooking.Rows(k).Cells(l).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1testbooking.Rows(k).Cells(l).Value) AndAlso DataGridView1testbooking.Rows(k).Cells(l).Value <> Nothing Then
                             _worksheet.Cells(i, a) = DataGridView1testbooking.Rows(k).Cells(l).Value.ToString
                             a = a + 1
                         Else
@@ -222,7 +222,7 @@ Public Class productpricelist
                     End If
 
                     If icount = 0 Then
-                        If DataGridView1testbooking.Rows(k).Cells(l).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1testbooking.Rows(k).Cells(l).Value) AndAlso DataGridView1testbooking.Rows(k).Cells(l).Value <> Nothing Then
                             _worksheet.Cells(i, a) = DataGridView1testbooking.Rows(k).Cells(l).Value.ToString
                             a = a + 1
                         Else
@@ -336,6 +336,7 @@ Public Class productpricelist
                     Do While reader.Read() = True
                         productnameentry.DataGridView1opening.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7))
                     Loop
+                    reader.Close()
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try
@@ -350,11 +351,13 @@ Public Class productpricelist
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1testbooking.CurrentRow.Cells(0).Value))
             reader = cmd.ExecuteReader
             While reader.Read = True
-                If reader(0) = DataGridView1testbooking.CurrentRow.Cells(0).Value Then
+                If StrComp(reader(0), DataGridView1testbooking.CurrentRow.Cells(0).Value, CompareMethod.Text) = 0 Then
                     MsgBox(" <- SORRY NO ITEM DELETE PLEASE 1ST DELETE STOCK. ->")
+                    reader.Close()
                     Exit Sub
                 End If
             End While
+            reader.Close()
 
 
             If MsgBox("DO YOU WANT TO ITEM DELETE -------->", vbInformation + vbYesNo) = vbYes Then
