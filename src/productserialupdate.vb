@@ -146,6 +146,8 @@ Public Class productserialupdate
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
     End Sub
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -255,6 +257,7 @@ Public Class productserialupdate
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
+            ExcelWorkBook.Close(False)
             ExcelApp.Quit()
             ExcelWorkBook = Nothing
             ExcelApp = Nothing
@@ -295,6 +298,7 @@ Public Class productserialupdate
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         MsgBox("UPDATE SUCCESS")
     End Sub
