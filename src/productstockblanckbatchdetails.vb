@@ -48,7 +48,7 @@ Public Class productstockblanckbatchdetails
             ' Matching the old batch value limits the update to lines still blank as loaded.
             cmd.Parameters.AddWithValue("?", DataGridView2stockin.CurrentRow.Cells(1).Value & "")
             cmd.ExecuteNonQuery()
+            MsgBox("< Success >")
         End If
-        MsgBox("< Success >")
     End Sub
 End Class
