@@ -26,13 +26,19 @@ Public Class profitdatewise
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         ' The export writes to a copy on the desktop, so the template under EXPORT_FILE is not
         ' changed.
-        FileCopy(Application.StartupPath & "\EXPORT_FILE\ladgerall.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\ladgerall.xlsx")
+        Try
+            FileCopy(Application.StartupPath & "\EXPORT_FILE\ladgerall.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\ladgerall.xlsx")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
 
         Dim excelapp As New Microsoft.Office.Interop.Excel.ApplicationClass()
         excelapp.Visible = True
         excelapp.Workbooks.Add()
         Dim workSheet As Microsoft.Office.Interop.Excel.Worksheet
-        workSheet = excelapp.Workbooks.Open(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\ladgerall.xlsx").Worksheets(1)
+        Dim workBook As Microsoft.Office.Interop.Excel.Workbook = excelapp.Workbooks.Open(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\ladgerall.xlsx")
+        workSheet = workBook.Worksheets(1)
         Dim dramountxcel, cramountxcel As Decimal
         dramountxcel = 0
         cramountxcel = 0
@@ -55,9 +61,9 @@ Public Class profitdatewise
         Next
 
         workSheet.Cells(2, 2).value = homepage.Labelcompany.Text
-        workSheet.Cells(3, 2).value = homepage.DateTimePicker3to.Text & " To " & homepage.DateTimePicker3to.Text
+        workSheet.Cells(3, 2).value = DateTimePicker1from.Text & " To " & DateTimePicker1to.Text
         excelapp.DisplayAlerts = False
-        excelapp.SaveWorkspace()
+        workBook.Save()
         MsgBox("Success To Excel Export")
     End Sub
 
@@ -177,7 +183,7 @@ Public Class profitdatewise
 again:
         Dim i As Integer
         For i = 0 To DataGridView1.Rows.Count - 1 Step +1
-            If DataGridView1.Rows(i).Cells(1).Value = "Total :" Then
+            If Convert.ToString(DataGridView1.Rows(i).Cells(1).Value) = "Total :" Then
                 DataGridView1.Rows.RemoveAt(i)
                 GoTo again
             End If
@@ -193,15 +199,17 @@ again:
             For j = 0 To DataGridView1.Rows.Count - 1 Step +1
 
 
-                connection.cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,procode,r19,r20,r21,r22) values(?,?,?,?,'& homepage.gst.Text','mdi.Label16state.Text','" & 0 & "','" & 0 & "','" & j + 1 & "',?,?,'" & 0 & "',?,?,?,'" & 0 & "',?," & j + 1 & ",'" & 0 & "',?,?,?)", cnt)
+                connection.cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,procode,r19,r20,r21,r22) values(?,?,?,?,?,?,'" & 0 & "','" & 0 & "','" & j + 1 & "',?,?,'" & 0 & "',?,?,?,'" & 0 & "',?," & j + 1 & ",'" & 0 & "',?,?,?)", cnt)
                 ' OleDb binds "?" placeholders by position, not by name. These Add calls must stay
-                ' in the same order as the placeholders: 4 header fields, grid cells 1 to 5, the
+                ' in the same order as the placeholders: 4 header fields, GST number and state, grid cells 1 to 5, the
                 ' period text, then txtdr, txtcr and txtbal. r9 and procode carry j + 1, which is
                 ' the row number starting at 1.
                 connection.cmd.Parameters.AddWithValue("?", homepage.Labelcompany.Text)
                 connection.cmd.Parameters.AddWithValue("?", homepage.Labeladd1.Text)
                 connection.cmd.Parameters.AddWithValue("?", homepage.Labeladd2.Text)
                 connection.cmd.Parameters.AddWithValue("?", homepage.Labelmob1.Text)
+                connection.cmd.Parameters.AddWithValue("?", accountwork.Labelgstno.Text)
+                connection.cmd.Parameters.AddWithValue("?", accountwork.Labelstate.Text)
                 connection.cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(j).Cells(1).Value))
                 connection.cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(j).Cells(2).Value))
                 connection.cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(j).Cells(3).Value))
@@ -271,14 +279,14 @@ again:
 
                     datefromsale.Text = DataGridView1.Rows(j).Cells(0).Value
 
-                    connection.cmd = New OleDbCommand("select count(invno) from saleentry", cnt)
+                    connection.cmd = New OleDbCommand("select count(invno) from saleentry where invdate between #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and #" & datefromsale.Value.ToString("MM-dd-yyyy") & "#", cnt)
                     connection.reader = connection.cmd.ExecuteReader()
                     While connection.reader.Read()
                         DataGridView1.Rows(j).Cells(1).Value = connection.reader.Item(0)
                     End While
                     connection.reader.Close()
 
-                    connection.cmd = New OleDbCommand("select sum(netamt) from saleentry", cnt)
+                    connection.cmd = New OleDbCommand("select sum(netamt) from saleentry where invdate between #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and #" & datefromsale.Value.ToString("MM-dd-yyyy") & "#", cnt)
 
                     connection.reader = connection.cmd.ExecuteReader
 
@@ -291,7 +299,7 @@ again:
 
 
                     connection.reader.Close()
-                    connection.cmd = New OleDbCommand("select sum(totalloose) from saleentrydetail where seriesname<>'RETURN'", cnt)
+                    connection.cmd = New OleDbCommand("select sum(totalloose) from saleentrydetail where invdate between #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and seriesname<>'RETURN'", cnt)
                     connection.reader = connection.cmd.ExecuteReader
                     While connection.reader.Read()
 
@@ -301,7 +309,7 @@ again:
                     connection.reader.Close()
 
 
-                    connection.cmd = New OleDbCommand("select sum(itemwaiseprofit) from saleentrydetail where seriesname<>'RETURN'", cnt)
+                    connection.cmd = New OleDbCommand("select sum(itemwaiseprofit) from saleentrydetail where invdate between #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and #" & datefromsale.Value.ToString("MM-dd-yyyy") & "# and seriesname<>'RETURN'", cnt)
                     connection.reader = connection.cmd.ExecuteReader
                     While connection.reader.Read()
 
