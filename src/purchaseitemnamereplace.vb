@@ -121,6 +121,7 @@ Public Class purchaseitemnamereplace
     ''' clicked entry. An exception stops the remaining updates and shows the message.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If txtitemnamenew.Text = "" Then Exit Sub
         If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.Information + vbYesNo) = MsgBoxResult.Yes Then
             Try
 
