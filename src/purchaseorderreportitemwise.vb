@@ -147,7 +147,7 @@ Public Class purchaseorderreportitemwise
                 For col2 As Integer = 0 To DataGridView1ALLNOBATCH.Columns.Count - 1
                     If DataGridView1ALLNOBATCH.Rows(0).Cells(col2).Style.BackColor = Color.Orange Then
                         ' Empty cells are written as "0.00" so the exported columns stay aligned.
-                        If DataGridView1ALLNOBATCH.Rows(Row).Cells(col2).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1ALLNOBATCH.Rows(Row).Cells(col2).Value) AndAlso DataGridView1ALLNOBATCH.Rows(Row).Cells(col2).Value <> Nothing Then
                             ' Values are written as text through ToString, not as numbers.
                             worksheet.Cells(Rowcount, ColumnCount) = DataGridView1ALLNOBATCH.Rows(Row).Cells(col2).Value.ToString
                             ColumnCount = ColumnCount + 1
@@ -157,7 +157,7 @@ Public Class purchaseorderreportitemwise
                         End If
                     End If
                     If ColumnAdd = 0 Then
-                        If DataGridView1ALLNOBATCH.Rows(Row).Cells(col2).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1ALLNOBATCH.Rows(Row).Cells(col2).Value) AndAlso DataGridView1ALLNOBATCH.Rows(Row).Cells(col2).Value <> Nothing Then
                             worksheet.Cells(Rowcount, ColumnCount) = DataGridView1ALLNOBATCH.Rows(Row).Cells(col2).Value.ToString
                             ColumnCount = ColumnCount + 1
                         Else
@@ -272,13 +272,13 @@ Public Class purchaseorderreportitemwise
     End Sub
     Private Sub ComboBox1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbviewtype.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' "ALL" and "PRODUCT WISE" are compared here. Enter moves focus to the company combo
+            ' "ALL PRODUCT" and "SINGLE PRODUCT" are compared here. Enter moves focus to the company combo
             ' for any other text.
-            If cmbviewtype.Text = "ALL" Then
+            If cmbviewtype.Text = "ALL PRODUCT" Then
                 cmbcompanyname.Enabled = False
                 Button1.Select()
                 Exit Sub
-            ElseIf cmbviewtype.Text = "PRODUCT WISE" Then
+            ElseIf cmbviewtype.Text = "SINGLE PRODUCT" Then
                 txtitemname.Select()
                 Exit Sub
             Else
@@ -292,10 +292,11 @@ Public Class purchaseorderreportitemwise
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbviewtype.SelectedIndexChanged
-        ' Each selection of GROUP WISE appends the distinct group names to the list filled at
-        ' load. The list is not cleared first.
+        ' Each selection of GROUP WISE replaces the list filled at load with the distinct group
+        ' names.
         If cmbviewtype.Text = "GROUP WISE" Then
             cmbitemgroup.Enabled = True
+            cmbitemgroup.Items.Clear()
 
             cmd = New OleDbCommand("select distinct groupname from productname order by groupname", cnt)
             reader = cmd.ExecuteReader
