@@ -207,7 +207,7 @@ Lable1:
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Dues are debit minus credit, so debit 1500 and credit 400 give 1100. The phone number
         ' comes from column 3 of the current row.
-        Process.Start("https://api.whatsapp.com/send?phone=91Hi%20%'" & DataGridView1.CurrentRow.Cells(3).Value & "'&text=Hi%20%20%20'" & "Dear Sir : " & DataGridView1.CurrentRow.Cells(1).Value & " ,Your Dues Amt : " & Val(DataGridView1.CurrentRow.Cells(4).Value) - Val(DataGridView1.CurrentRow.Cells(5).Value) & " ,Please Clear Dues Amt And Smooth Working Start , Reguard : " & accountwork.Labelcompany.Text & "'%20%F0%9F%91%8B")
+        Process.Start("https://api.whatsapp.com/send?phone=91" & Uri.EscapeDataString((DataGridView1.CurrentRow.Cells(3).Value & "").Trim()) & "&text=Hi%20%20%20" & Uri.EscapeDataString("Dear Sir : " & DataGridView1.CurrentRow.Cells(1).Value & " ,Your Dues Amt : " & Val(DataGridView1.CurrentRow.Cells(4).Value) - Val(DataGridView1.CurrentRow.Cells(5).Value) & " ,Please Clear Dues Amt And Smooth Working Start , Reguard : " & accountwork.Labelcompany.Text) & "%20%F0%9F%91%8B")
     End Sub
 
     Private Sub Button16_Click(sender As Object, e As EventArgs)
