@@ -69,13 +69,15 @@ Partial Public Class ladgeraccountvegetable
 
                 ' This writes each listed row's id into saleentrydetail by account name. It must
                 ' run before the blank row and the "Total :" row are added, or those rows would be
-                ' written too.
-                For a = 0 To DataGridView1.Rows.Count - 1
-                    cmd = New OleDbCommand("update saleentrydetail set accountcode=? where accountname=?", cnt)
-                    cmd.Parameters.AddWithValue("@accountcode", DataGridView1.Rows(a).Cells(0).Value)
-                    cmd.Parameters.AddWithValue("@accountname", Convert.ToString(Me.DataGridView1.Rows(a).Cells(1).Value))
-                    cmd.ExecuteNonQuery()
-                Next
+                ' written too. Employee mode is skipped, since column 0 is the employee id there.
+                If Not Me.cmbgroupname.Text = "EMPLOY" Then
+                    For a = 0 To DataGridView1.Rows.Count - 1
+                        cmd = New OleDbCommand("update saleentrydetail set accountcode=? where accountname=?", cnt)
+                        cmd.Parameters.AddWithValue("@accountcode", DataGridView1.Rows(a).Cells(0).Value)
+                        cmd.Parameters.AddWithValue("@accountname", Convert.ToString(Me.DataGridView1.Rows(a).Cells(1).Value))
+                        cmd.ExecuteNonQuery()
+                    Next
+                End If
 
                 For g = 0 To DataGridView1.Rows.Count - 1
 
@@ -95,12 +97,11 @@ Partial Public Class ladgeraccountvegetable
                         ' Item(0) throws, and the Catch below stops the remaining rows and the
                         ' totals.
                         reader.Read()
-                        ' Only oppdr is tested for null. When it holds a value, oppcr is read as
-                        ' well.
+                        ' oppcr is read whenever oppdr is present, and a null oppcr counts as 0.
                         If IsDBNull(reader.Item(0)) Then
                         Else
                             debitamt = Val(reader.Item(0))
-                            creditamt = Val(reader.Item(1))
+                            If Not IsDBNull(reader.Item(1)) Then creditamt = Val(reader.Item(1))
                         End If
                         reader.Close()
 
@@ -386,8 +387,8 @@ Partial Public Class ladgeraccountvegetable
                 Me.DataGridView1.Rows.Add(0, "Total :", "-", "-", Val(totdr), Val(totc))
                 txtdr.Text = Val(totdr)
                 txtcr.Text = Val(totc)
-                ' totb is never changed after the reset, so this always shows 0.
-                txtbal.Text = Val(totb)
+                ' The balance box shows total debit minus total credit.
+                txtbal.Text = Val(totdr - totc)
                 ' Setting the box to checked hides the id column on every load.
                 CheckBox1.Checked = True
                 If CheckBox1.Checked = True Then
