@@ -39,8 +39,8 @@ Partial Public Class ladgeraccountsingle
                 txtaddress1.Text = connection.reader(1)
                 txtpartymob1.Text = connection.reader(3)
                 ' The sign of the opening balance depends on the group in TextBox1. COMPANY-SUNDRY
-                ' CRE uses oppcr - oppdr, and every other group uses oppdr - oppcr.
-                If TextBox1.Text = "COMPANY-SUNDRY CRE" Then
+                ' CRE and SUPPLIER-SUNDRY CRE use oppcr - oppdr, and every other group uses oppdr - oppcr.
+                If TextBox1.Text = "COMPANY-SUNDRY CRE" Or TextBox1.Text = "SUPPLIER-SUNDRY CRE" Then
                     txtopp.Text = connection.reader(5) - connection.reader(4)
                 Else
                     txtopp.Text = connection.reader(4) - connection.reader(5)
