@@ -66,9 +66,9 @@ Partial Public Class ladgeraccountsingle
             While reader.Read
                 txtaddress1.Text = reader(1)
                 txtpartymob1.Text = reader(3)
-                ' For this group the opening balance is credit minus debit. For example, oppdr 0
+                ' For these groups the opening balance is credit minus debit. For example, oppdr 0
                 ' and oppcr 500 give 500 instead of -500.
-                If TextBox1.Text = "COMPANY-SUNDRY CRE" Then
+                If TextBox1.Text = "COMPANY-SUNDRY CRE" Or TextBox1.Text = "SUPPLIER-SUNDRY CRE" Then
 
                     txtopp.Text = reader(5) - reader(4)
                 Else
@@ -240,9 +240,9 @@ Partial Public Class ladgeraccountsingle
                 txtbal.Text = Math.Abs(Math.Round(Val(txtopp.Text) + Val(txtdramt.Text) - Val(txtcramt.Text), 2))
             End If
 
-            ' The opening balance is on both sides, so Cr is shown only when total credit exceeds
-            ' total debit. For example, credit 500 against debit 300 gives Cr.
-            If Val(Val(txtcramt.Text) + Val(txtopp.Text)) > Val(Val(txtopp.Text) + Val(txtdramt.Text)) Then
+            ' txtopp goes on the side matching its sign for the group, so Cr means the credit side
+            ' is larger. A tie is marked Dr.
+            If (TextBox1.Text = "SUPPLIER-SUNDRY CRE" And Val(Val(txtcramt.Text) + Val(txtopp.Text)) > Val(txtdramt.Text)) Or (TextBox1.Text <> "SUPPLIER-SUNDRY CRE" And Val(txtcramt.Text) > Val(Val(txtopp.Text) + Val(txtdramt.Text))) Then
                 txtbal.Text = txtbal.Text & "  Cr"
             Else
                 txtbal.Text = txtbal.Text & "  Dr"
