@@ -6,8 +6,13 @@ Partial Public Class ladgeraccountsingle
 
         ' The template is copied to the desktop and the copy is the file opened below, so the
         ' template itself is never written to.
-        FileCopy(Application.StartupPath & "\EXPORT_FILE\minist.xlsx",
-     Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\minist.xlsx")
+        Try
+            FileCopy(Application.StartupPath & "\EXPORT_FILE\minist.xlsx",
+         Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\minist.xlsx")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         Dim creditamt, debitamt As Decimal
         Dim appXcl As New Excel.Application
         appXcl.Visible = True
