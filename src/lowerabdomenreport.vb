@@ -375,16 +375,18 @@ Public Class lowerabdomenreport
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If MsgBox("S U C C E S S - U P D AT E", vbYesNo + MsgBoxStyle.Information) = vbYes Then
+            Dim tx As OleDb.OleDbTransaction = Nothing
             Try
                 ' An update removes the entry and inserts the form contents again. txtentryno was
                 ' filled from the loaded row, so the new row keeps the same entry number unless
                 ' that box was edited.
-                cmd = New OleDb.OleDbCommand("delete from lowerabdomen where entryno=?", cnt)
+                tx = cnt.BeginTransaction()
+                cmd = New OleDb.OleDbCommand("delete from lowerabdomen where entryno=?", cnt, tx)
                 ' ComboBox2.Text decides which entry is replaced. If it is empty or holds an entry
                 ' number that is not found, nothing is deleted, and the insert still adds a row.
                 cmd.Parameters.AddWithValue("?", ComboBox2.Text)
                 cmd.ExecuteNonQuery()
-                cmd = New OleDb.OleDbCommand("insert into lowerabdomen values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                cmd = New OleDb.OleDbCommand("insert into lowerabdomen values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt, tx)
                 cmd.Parameters.AddWithValue("?", txtentryno.Text)
                 cmd.Parameters.AddWithValue("?", datetimepickerservicedt.Text)
                 cmd.Parameters.AddWithValue("?", txtregno.Text)
@@ -407,9 +409,11 @@ Public Class lowerabdomenreport
                 cmd.Parameters.AddWithValue("?", txtimp1.Text)
                 cmd.Parameters.AddWithValue("?", txtimp2.Text)
                 cmd.ExecuteNonQuery()
+                tx.Commit()
                 lowerabdomenprint()
 
             Catch ex As Exception
+                If tx IsNot Nothing AndAlso tx.Connection IsNot Nothing Then tx.Rollback()
                 MsgBox(ex.Message)
             End Try
         End If
