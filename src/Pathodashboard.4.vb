@@ -123,7 +123,7 @@ Partial Public Class pathodashboard
 
             ' A first value of "0000" locks the row. The second value is forced to "0000", both
             ' cells become read-only, and the second is coloured brown.
-            If newtestdone.MaskedTextimetime.Rows(i).Cells(1).Value = "0000" Then
+            If Convert.ToString(newtestdone.MaskedTextimetime.Rows(i).Cells(1).Value) = "0000" Then
                 newtestdone.MaskedTextimetime.Rows(i).Cells(2).Value = "0000"
                 newtestdone.MaskedTextimetime.Rows(i).Cells(2).ReadOnly = True
                 newtestdone.MaskedTextimetime.Rows(i).Cells(1).ReadOnly = True
