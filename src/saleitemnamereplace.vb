@@ -145,6 +145,7 @@ Public Class saleitemnamereplace
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If txtitemnamenew.Text = "" Then Exit Sub
         ' Pressing No leaves every table unchanged.
         If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
             Try
