@@ -119,6 +119,7 @@ Public Class ultrasoundpage
         moneyreceipt.TextBox1t.Text = "ULTRASOUND"
         moneyreceipt.txtadjusttype.Text = "RECEIPT"
         moneyreceipt.Label3vou.Text = "RECEIPT"
+        moneyreceipt.cmbregno.Enabled = True
         Me.AddOwnedForm(moneyreceipt)
         moneyreceipt.Show()
     End Sub
