@@ -86,7 +86,7 @@ Partial Public Class newtestdone
 
         ' With no result rows, one row is added so that reporta still gets a row for the patient
         ' and company fields.
-        If MaskedTextimetime.Rows.Count = 0 Then MaskedTextimetime.Rows.Add(0)
+        If MaskedTextimetime.Rows.Count = 0 Then MaskedTextimetime.Rows.Add()
 
         cmd = New OleDbCommand("delete from reporta", cnt)
         cmd.ExecuteNonQuery()
