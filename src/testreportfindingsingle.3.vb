@@ -239,7 +239,7 @@ Partial Public Class testreportfindingsingle
             reader.Close()
             ' An empty grid gets one row so that reporta receives at least one record.
             If DataGridView1result.Rows.Count = 0 Then
-                DataGridView1result.Rows.Add(0)
+                DataGridView1result.Rows.Add()
             End If
 
 
