@@ -56,7 +56,7 @@ Partial Public Class testreportfindingsingle
         ' With no result rows, one placeholder row is added so at least one reporta row
         ' carries the patient and clinic details.
         If DataGridView1result.Rows.Count = 0 Then
-            DataGridView1result.Rows.Add(0)
+            DataGridView1result.Rows.Add()
         End If
         For r = 0 To DataGridView1result.Rows.Count - 1
             ' methodprint is not reset per row. A parameter with no testnamedetail row
