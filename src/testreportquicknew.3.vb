@@ -195,7 +195,7 @@ Nt:
             reader.Close()
 
             If DataGridView1.Rows.Count = 0 Then
-                DataGridView1.Rows.Add(0)
+                DataGridView1.Rows.Add()
             End If
             For t = 0 To DataGridView1.Rows.Count - 1
 
