@@ -58,7 +58,7 @@ Partial Public Class testreportquicknew
         ' An empty grid gets one blank row so that one reporta row still carries the company and
         ' patient fields to the preview.
         If DataGridView1.Rows.Count = 0 Then
-            DataGridView1.Rows.Add(0)
+            DataGridView1.Rows.Add()
         End If
 
         For k = 0 To DataGridView1.Rows.Count - 1 Step +1
