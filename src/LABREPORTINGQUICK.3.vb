@@ -77,9 +77,9 @@ Partial Public Class labreportingquick
                 For i As Integer = 0 To DataGridView1result.Rows.Count - 1
                     cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
                     cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(i).Cells(0).Value & "")
+                    methodprint = ""
                     reader = cmd.ExecuteReader
-                    ' If no remarks row matches, methodprint keeps the value from the previous
-                    ' grid row or an earlier run.
+                    ' If no remarks row matches, methodprint is empty for this grid row.
                     While reader.Read
                         methodprint = reader.Item(0)
                     End While
@@ -189,6 +189,7 @@ Partial Public Class labreportingquick
         For x = 0 To DataGridView1result.Rows.Count - 1
             cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
             cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(x).Cells(0).Value & "")
+            methodprint = ""
             reader = cmd.ExecuteReader
             While reader.Read
                 methodprint = reader.Item(0)
