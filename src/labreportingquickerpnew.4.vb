@@ -172,6 +172,7 @@ Partial Public Class labreportingquickerpnew
         For j = 0 To DataGridView1result.Rows.Count - 1
             cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
             cmd.Parameters.AddWithValue("?", "" & DataGridView1result.Rows(j).Cells(0).Value)
+            methodprint = ""
             reader = cmd.ExecuteReader
             While reader.Read
                 methodprint = reader(0)
