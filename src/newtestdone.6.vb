@@ -92,10 +92,10 @@ Partial Public Class newtestdone
         cmd.ExecuteNonQuery()
 
         For i = 0 To MaskedTextimetime.Rows.Count - 1
-            ' methodprint is a field. When no remarks row matches, it keeps the value from the
-            ' previous row or an earlier call.
+            ' methodprint is a field. When no remarks row matches, it is empty for this row.
             cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
             cmd.Parameters.AddWithValue("?", MaskedTextimetime.Rows(i).Cells(0).Value & "")
+            methodprint = ""
             reader = cmd.ExecuteReader
             While (reader.Read() = True)
                 methodprint = reader(0)
