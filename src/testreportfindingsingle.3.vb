@@ -247,11 +247,11 @@ Partial Public Class testreportfindingsingle
 
                 cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
                 cmd.Parameters.AddWithValue("?", SqlValue(DataGridView1result.Rows(i).Cells(0).Value))
+                methodprint = ""
                 reader = cmd.ExecuteReader
                 While reader.Read
 
-                    ' If no testnamedetail row matches, methodprint keeps the value from the
-                    ' previous parameter.
+                    ' If no testnamedetail row matches, methodprint is empty for this parameter.
                     methodprint = reader(0)
                 End While
                 reader.Close()
