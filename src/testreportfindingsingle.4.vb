@@ -59,10 +59,11 @@ Partial Public Class testreportfindingsingle
             DataGridView1result.Rows.Add()
         End If
         For r = 0 To DataGridView1result.Rows.Count - 1
-            ' methodprint is not reset per row. A parameter with no testnamedetail row
-            ' inherits the previous row's remarks.
+            ' methodprint is reset per row. A parameter with no testnamedetail row prints no
+            ' remarks.
             connection.cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", connection.cnt)
             connection.cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(r).Cells(0).Value & "")
+            methodprint = ""
             connection.reader = connection.cmd.ExecuteReader()
             While connection.reader.Read
                 methodprint = connection.reader(0)
