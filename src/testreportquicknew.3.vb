@@ -199,10 +199,11 @@ Nt:
             End If
             For t = 0 To DataGridView1.Rows.Count - 1
 
-                ' methodprint takes the last matching remarks value. If no row matches, it keeps
-                ' the value from the previous parameter.
+                ' methodprint takes the last matching remarks value. If no row matches, it is
+                ' empty for this parameter.
                 cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
                 cmd.Parameters.AddWithValue("@parameter", Convert.ToString(DataGridView1.Rows(t).Cells(0).Value))
+                methodprint = ""
                 reader = cmd.ExecuteReader
                 While reader.Read
                     methodprint = reader(0)
