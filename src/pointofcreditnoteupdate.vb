@@ -76,6 +76,7 @@ Partial Public Class pointofcreditnoteupdate
             ' connection, which allows only one open reader.
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -135,6 +136,7 @@ Partial Public Class pointofcreditnoteupdate
             Loop
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -194,6 +196,7 @@ Partial Public Class pointofcreditnoteupdate
             Loop
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
 
