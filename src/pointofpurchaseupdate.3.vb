@@ -287,6 +287,7 @@ Partial Public Class pointofpurchaseupdate
                 reader.Close()
             End If
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -314,7 +315,7 @@ Partial Public Class pointofpurchaseupdate
             While reader.Read
                 ' Only an entrytype of exactly "Cancel" turns that entry's invoice-number cell
                 ' red. This runs one query per grid row.
-                If reader(0) = "Cancel" Then
+                If Not IsDBNull(reader(0)) AndAlso reader(0) = "Cancel" Then
                     DataGridView1registrationrpt.Rows(i).Cells(1).Style.BackColor = Color.Red
                 End If
             End While
