@@ -26,6 +26,7 @@ Partial Public Class pointofpurchaseupdate
             DataGridView1itemdetails.Show()
             ' The grid is cleared first so that items from the previous bill do not remain.
             DataGridView1itemdetails.Rows.Clear()
+            If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
 
             cmd = New OleDbCommand("select productname,batchno,mrprate,purrate,saleqty,salefree,disper1 from purchaseentrydetail  where entryno=?", cnt)
             cmd.Parameters.AddWithValue("@entryno", DataGridView1registrationrpt.CurrentRow.Cells(4).Value)
@@ -44,7 +45,7 @@ Partial Public Class pointofpurchaseupdate
             Do While reader.Read()
                 ' A bill whose entrytype is "Cancel" returns here, before the purchase form opens
                 ' or any of its fields change.
-                If reader(0) = "Cancel" Then
+                If Not IsDBNull(reader(0)) AndAlso reader(0) = "Cancel" Then
                     MsgBox("Sorry Bill Cancel So No Any Action ")
                     Exit Sub
                 End If
@@ -161,7 +162,7 @@ Partial Public Class pointofpurchaseupdate
             cmd.Parameters.AddWithValue("@entryno", DataGridView1registrationrpt.CurrentRow.Cells(4).Value)
             reader = cmd.ExecuteReader
             Do While reader.Read()
-                If reader(0) = "Cancel" Then
+                If Not IsDBNull(reader(0)) AndAlso reader(0) = "Cancel" Then
                     MsgBox("Sorry Bill Cancel So No Any Action ")
                     Exit Sub
                 End If
@@ -220,7 +221,7 @@ Partial Public Class pointofpurchaseupdate
 
                 reader.Close()
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
         End If
