@@ -145,6 +145,7 @@ Public Class printshow
             If testreportfindingsingle.chkremarksprint.Checked Then
                 If testreportfindingsingle.chkremarksprintauto.Checked Then
                     rpt.Load(Application.StartupPath + "\" + Label1printshow.Text + ".rpt")
+                    rpt.SetDataSource(Tortanix1DataSet)
 
                     For jj = 0 To testreportfindingsingle.DataGridView2.Rows.Count - 1 Step 1
                         kk = "-"
