@@ -439,8 +439,9 @@ Public Class printshow
             Timer1.Start()
 
         Catch ex As Exception
-            ' If the export fails, no Tab is sent and no message is shown.
+            ' If the export fails, no Tab is sent and the message is shown.
             Timer1.Stop()
+            MsgBox(ex.Message)
         End Try
 
 
