@@ -78,7 +78,7 @@ Partial Public Class registration
                 ' apistr must hold at least two '*' markers: the mobile number goes after the
                 ' first part and the filled message after the second. With fewer markers,
                 ' arrmes(1) or arrmes(2) is out of range.
-                s = arrmes(0) & mobileno & arrmes(1) & smstext & arrmes(2)
+                s = arrmes(0) & mobileno & arrmes(1) & System.Uri.EscapeDataString(smstext) & arrmes(2)
                 request = System.Net.WebRequest.Create(s)
 
                 ' A failed request throws out of this method, and no message is sent.
@@ -152,7 +152,7 @@ Partial Public Class registration
                 messageDLT = apistr.Replace("tempid", tempidapp)
 
                 Dim arrmes As [String]() = messageDLT.Split("*"c)
-                s = arrmes(0) & mobileno & arrmes(1) & smstext & arrmes(2)
+                s = arrmes(0) & mobileno & arrmes(1) & System.Uri.EscapeDataString(smstext) & arrmes(2)
                 request = System.Net.WebRequest.Create(s)
 
                 response = DirectCast(request.GetResponse(), System.Net.HttpWebResponse)
