@@ -85,7 +85,7 @@ Partial Public Class registrationnewerp
                 ' strvariable(2) throws. The mobile goes after the first piece and the message
                 ' after the second: "a*b*c" gives "a" + mobile + "b" + msg + "c".
                 Dim strvariable As String() = blockvar.Split("*")
-                Dim Address1 As String = strvariable(0) + mobile + strvariable(1) + msg + strvariable(2)
+                Dim Address1 As String = strvariable(0) + mobile + strvariable(1) + System.Uri.EscapeDataString(msg) + strvariable(2)
 
                 request = WebRequest.Create(Address1)
                 ' A failed request throws here and is not caught, so the exception reaches the
@@ -169,7 +169,7 @@ Partial Public Class registrationnewerp
                 blockvar = connection.apistr
                 blockvar = connection.apistr.Replace("tempid", tempid)
                 Dim strvariable As String() = blockvar.Split("*")
-                Dim Address1 As String = strvariable(0) + mobile + strvariable(1) + msg + strvariable(2)
+                Dim Address1 As String = strvariable(0) + mobile + strvariable(1) + System.Uri.EscapeDataString(msg) + strvariable(2)
                 request = WebRequest.Create(Address1)
                 response = request.GetResponse()
                 data = response.GetResponseStream
