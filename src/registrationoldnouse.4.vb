@@ -80,7 +80,7 @@ Partial Public Class registrationoldnouse
                 ' apistr needs at least two asterisks. For "A*B*C" the URL is A, then the mobile,
                 ' then B, then the message, then C. Fewer asterisks make str2(1) or str2(2) throw.
                 str2 = m.Split("*")
-                str = str2(0) & mob & str2(1) & str3 & str2(2)
+                str = str2(0) & mob & str2(1) & System.Uri.EscapeDataString(str3) & str2(2)
 
                 request = System.Net.WebRequest.Create(str)
 
@@ -163,7 +163,7 @@ Partial Public Class registrationoldnouse
                 m = apistr
                 m = apistr.Replace("tempid", tempid)
                 str2 = m.Split("*")
-                str = str2(0) & mob & str2(1) & str3 & str2(2)
+                str = str2(0) & mob & str2(1) & System.Uri.EscapeDataString(str3) & str2(2)
 
                 request = System.Net.WebRequest.Create(str)
 
