@@ -144,7 +144,7 @@ Partial Public Class salebillprint
 
                 ' Apistr must hold at least two "*" separators. The phone goes between the first
                 ' two parts and the message between the second and third.
-                Dim url As String = connection.apistr.Split("*")(0) + phones + connection.apistr.Split("*")(1) + mobpart + connection.apistr.Split("*")(2)
+                Dim url As String = connection.apistr.Split("*")(0) + phones + connection.apistr.Split("*")(1) + System.Uri.EscapeDataString(mobpart) + connection.apistr.Split("*")(2)
 
                 request = Net.WebRequest.Create(url)
                 ' A gateway failure raises out of this call uncaught. The response body is read
