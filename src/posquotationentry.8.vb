@@ -102,13 +102,13 @@ Partial Public Class posquotationentry
                 cmd = New OleDb.OleDbCommand("delete from salepos where invno=? and maxno=?", cnt)
                 cmd.Parameters.AddWithValue("?", DataGridView1saleentry.CurrentRow.Cells(9).Value)
                 cmd.Parameters.AddWithValue("?", DataGridView1saleentry.CurrentRow.Cells(17).Value)
-                reader = cmd.ExecuteReader
+                cmd.ExecuteNonQuery()
                 txtbillamt.Text = Val(txtbillamt.Text) - Val(DataGridView1saleentry.CurrentRow.Cells(3).Value)
                 txtproductdis.Text = Val(txtproductdis.Text) - Val(DataGridView1saleentry.CurrentRow.Cells(11).Value)
                 txttaxamtfooter.Text = Val(txttaxamtfooter.Text) - Val(Val(DataGridView1saleentry.CurrentRow.Cells(14).Value))
                 txtnetamt.Text = Val(txtnetamt.Text) - Val(DataGridView1saleentry.CurrentRow.Cells(12).Value)
-                txtbcode.Text = DataGridView1saleentry.CurrentRow.Cells(12).Value
-                cmbtaxper.Text = DataGridView1saleentry.CurrentRow.Cells(13).Value
+                txtbcode.Text = DataGridView1saleentry.CurrentRow.Cells(13).Value
+                cmbtaxper.Text = DataGridView1saleentry.CurrentRow.Cells(6).Value
                 txttaxamt.Text = DataGridView1saleentry.CurrentRow.Cells(14).Value
                 txthsn.Text = DataGridView1saleentry.CurrentRow.Cells(15).Value
                 txtbcodestock.Text = Val(txtbcodestock.Text) + Val(DataGridView1saleentry.CurrentRow.Cells(2).Value)
@@ -141,12 +141,12 @@ Partial Public Class posquotationentry
         dlno = Nothing
         gstno = Nothing
         ' The last matching account wins. With none, the fields stay empty, and a null column
-        ' raises an exception in CStr.
+        ' gives an empty string.
         While reader.Read
-            add2 = CStr(reader.Item(0))
-            mob1 = CStr(reader.Item(1))
-            dlno = CStr(reader.Item(2))
-            gstno = CStr(reader.Item(3))
+            add2 = "" & reader.Item(0)
+            mob1 = "" & reader.Item(1)
+            dlno = "" & reader.Item(2)
+            gstno = "" & reader.Item(3)
         End While
         reader.Close()
         For i = 0 To DataGridView1saleentry.Rows.Count - 1

@@ -188,6 +188,21 @@ Public Class LedgerStockTests
         Assert.Equal("COUNTER SALE ", data.Sql("select r6 || ' ' || r5 from reporta"))
     End Sub
 
+    ' Quotation Print (DOS) for RAM TRADERS, whose account holds no phone or licence number: the
+    ' print rows are written with its GST number.
+    <Fact>
+    Public Sub QuotationDosPrintTakesAPartyWithNoPhone()
+        data.Sql("insert into accmaster (accname, address2, gstin) values ('RAM TRADERS', 'MAIN ROAD', '27AAAPR1234A1Z5')")
+        LogIn("ACCOUNTS")
+        fs.accountwork.QuotationToolStripMenuItem.PerformClick()
+        Dim f = fs.posquotationentry
+        Enter(f, "cmbpartyname=RAM TRADERS", "cmbproductname=TOMATO KETCHUP")
+        f.TextBox1.Text = "PCS"
+        Enter(f, "txtqty=2", "ComboBox1=PCS")
+        f.Button12.PerformClick()
+        Assert.Equal("RAM TRADERS 27AAAPR1234A1Z5", data.Sql("select partyname || ' ' || partyregno from reporsale"))
+    End Sub
+
     ' Pos Retail Bill: a bill of 2 by Save and Print with the print-option screen open (which prints
     ' straight away on a default printer) is saved, and its print rows hold no control name.
     <Fact>
