@@ -212,7 +212,7 @@ Partial Public Class salebillprint
                             If Val(txtroundedoffsale.Text) >= 0.5 Then
                                 txtroundedoffsale.Text = Val(doneden) - Val(txtnetamt.Text)
                             End If
-                            txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 2)
+                            txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 0)
                             txtroundedoffsale.Text = Math.Round(Val(txtroundedoffsale.Text), 2)
 
                         End If
