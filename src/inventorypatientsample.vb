@@ -159,7 +159,7 @@ Public Class inventorypatientsample
                         For w = strippackvalues To Val(saleentry.DataGridView1ALLNOBATCH.Rows(i).Cells(9).Value) - 1
 
                             packing = packing + 1
-                            If packing = reader.Item(1) Then
+                            If Not IsDBNull(reader.Item(1)) AndAlso packing = reader.Item(1) Then
                                 cases = cases + 1
                                 packing = 0
                             End If
