@@ -155,7 +155,7 @@ Public Class inventoryproductlistdischargesumaryeye
                         ' loose. A non-numeric stock reads as 0, which gives "0 - 0".
                         For i = 0 To Val(saleentry.DataGridView1ALLNOBATCH.Rows(index).Cells(9).Value) - 1
                             sumunit = sumunit + 1
-                            If sumunit = reader.Item(1) Then
+                            If Not IsDBNull(reader.Item(1)) AndAlso sumunit = reader.Item(1) Then
                                 sumstrip = sumstrip + 1
                                 sumunit = 0
                             End If
