@@ -148,7 +148,7 @@ Public Class inventoryproductlistdischargesummary
                         ' "0 - 0".
                         For i As Double = 0 To Val(saleentry.DataGridView1ALLNOBATCH.Rows(j).Cells(9).Value) - 1
                             loosecount = loosecount + 1
-                            If loosecount = reader(1) Then
+                            If Not IsDBNull(reader(1)) AndAlso loosecount = reader(1) Then
                                 casecount = casecount + 1
                                 loosecount = 0
                             End If
