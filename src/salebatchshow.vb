@@ -180,7 +180,7 @@ Public Class salebatchshow
                         ' so all stock shows as loose.
                         For cb As Double = 0 To Val(DataGridView1ALLNOBATCH.Rows(i).Cells(9).Value) - 1
                             loose1 = loose1 + 1
-                            If loose1 = reader.Item(1) Then
+                            If Not IsDBNull(reader.Item(1)) AndAlso loose1 = reader.Item(1) Then
                                 case3 = case3 + 1
                                 loose1 = 0
                             Else
