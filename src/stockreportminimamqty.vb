@@ -218,7 +218,7 @@ Public Class stockreportminimamqty
                             For lz As Double = 0 To Val(DataGridView1ALLNOBATCH.Rows(stc).Cells(2).Value) - 1
 
                                 ldisp = ldisp + 1
-                                If ldisp = reader(1) Then
+                                If Not IsDBNull(reader(1)) AndAlso ldisp = reader(1) Then
                                     lbox = lbox + 1
                                     ldisp = 0
                                 End If
@@ -386,7 +386,7 @@ Public Class stockreportminimamqty
                                 For lz As Double = 0 To Val(DataGridView1ALLNOBATCH.CurrentRow.Cells(2).Value) - 1
 
                                     ldisp = ldisp + 1
-                                    If ldisp = reader(1) Then
+                                    If Not IsDBNull(reader(1)) AndAlso ldisp = reader(1) Then
                                         lbox = lbox + 1
                                         ldisp = 0
                                     End If
