@@ -121,7 +121,7 @@ Partial Public Class stockreportretail
 
                             ' Pack2 starts counting at 1, so a pack2 of 0 never closes a case and
                             ' every unit stays loose.
-                            If Pack2 = reader.Item(1) Then
+                            If Not IsDBNull(reader.Item(1)) AndAlso Pack2 = reader.Item(1) Then
                                 CaseCount += 1
 
                                 Pack2 = 0
@@ -286,7 +286,7 @@ Partial Public Class stockreportretail
                             Pack2 += 1
 
 
-                            If Pack2 = reader.Item(1) Then
+                            If Not IsDBNull(reader.Item(1)) AndAlso Pack2 = reader.Item(1) Then
                                 CaseCount += 1
 
                                 Pack2 = 0
