@@ -224,7 +224,7 @@ Public Class stockstatment
                                 For j = 0 To Val(DataGridView1registrationrpt.Rows(i).Cells(27).Value) - 1 Step 1
 
                                     z = z + 1
-                                    If z = reader(1) Then
+                                    If Not IsDBNull(reader(1)) AndAlso z = reader(1) Then
                                         y = y + 1
                                         z = 0
 
@@ -389,7 +389,7 @@ Public Class stockstatment
                                 For b = 0 To Val(DataGridView1registrationrpt.Rows(k).Cells(28).Value) - 1 Step 1
 
                                     m = m + 1
-                                    If m = reader(1) Then
+                                    If Not IsDBNull(reader(1)) AndAlso m = reader(1) Then
                                         l = l + 1
                                         m = 0
                                     End If
@@ -448,7 +448,7 @@ Public Class stockstatment
                                 For d = 0 To Val(DataGridView1registrationrpt.Rows(n).Cells(26).Value) - 1 Step 1
 
                                     o = o + 1
-                                    If o = reader(1) Then
+                                    If Not IsDBNull(reader(1)) AndAlso o = reader(1) Then
                                         p = p + 1
                                         o = 0
                                     End If
