@@ -127,7 +127,7 @@ Partial Public Class stockstatmentdatewise
                             ' 0.
                             For i = 0 To Val(DataGridView1itemsale.CurrentRow.Cells(5).Value) - 1 Step 1
                                 val2 = val2 + 1
-                                If val2 = reader(1) Then
+                                If Not IsDBNull(reader(1)) AndAlso val2 = reader(1) Then
                                     val1 = val1 + 1
                                     val2 = 0
                                 End If
