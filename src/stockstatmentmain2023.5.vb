@@ -99,7 +99,7 @@ Partial Public Class stockstatmentmain2023
                                 ' so 7 with pack2 of 10 shows "0 - 7".
                                 For i As Double = 0 To Val(DataGridView1registrationrpt.CurrentRow.Cells.Item(5).Value) - 1
                                     r2 = r2 + 1
-                                    If r2 = reader(1) Then
+                                    If Not IsDBNull(reader(1)) AndAlso r2 = reader(1) Then
                                         r1 = r1 + 1
                                         r2 = 0
                                     End If
