@@ -322,7 +322,7 @@ Partial Class stockstatmentmain2023
 
                                 For mloop = 0 To Val(DataGridView1registrationrpt.Rows(iii).Cells(5).Value) - 1
                                     kkk = kkk + 1
-                                    If kkk = reader(1) Then
+                                    If Not IsDBNull(reader(1)) AndAlso kkk = reader(1) Then
                                         jjj = jjj + 1
                                         kkk = 0
                                     End If
