@@ -112,7 +112,7 @@ Partial Public Class stockvaluebatchwise
                             ' box ever closes and all stock stays loose.
                             For i = 0 To Val(DataGridView1itemsale.CurrentRow.Cells(5).Value) - 1
                                 toclose = toclose + 1
-                                If toclose = reader(1) Then
+                                If Not IsDBNull(reader(1)) AndAlso toclose = reader(1) Then
                                     fromclose = fromclose + 1
                                     toclose = 0
                                 End If
@@ -364,7 +364,7 @@ ZROND:
                         ' pack2 10 puts 2 in cell 7 and 5 in cell 8.
                         For i = 0 To Val(DataGridView1itemsale.Rows(rwcont).Cells(5).Value) - 1
                             tocloset = tocloset + 1
-                            If tocloset = reader(1) Then
+                            If Not IsDBNull(reader(1)) AndAlso tocloset = reader(1) Then
                                 fromcloset = fromcloset + 1
                                 tocloset = 0
                             End If
