@@ -422,7 +422,7 @@ Public Class veryficitionaccountandstockcurrent
                             ' once per unit, so its cost grows with the stock size.
                             For s = 0 To Val(DataGridView4openigstock.Rows(z).Cells(3).Value) - 1
                                 loosecalls = loosecalls + 1
-                                If loosecalls = reader.Item(1) Then
+                                If Not IsDBNull(reader.Item(1)) AndAlso loosecalls = reader.Item(1) Then
                                     cartoncalls = cartoncalls + 1
                                     loosecalls = 0
                                 End If
@@ -1089,7 +1089,7 @@ Public Class veryficitionaccountandstockcurrent
                             ' pack2 12 give "2 - 1".
                             For s = 0 To Val(DataGridView1casestock.Rows(z).Cells(2).Value) - 1
                                 loosecalls = loosecalls + 1
-                                If loosecalls = reader.Item(1) Then
+                                If Not IsDBNull(reader.Item(1)) AndAlso loosecalls = reader.Item(1) Then
                                     cartoncalls = cartoncalls + 1
                                     loosecalls = 0
                                 End If
