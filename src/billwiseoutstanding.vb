@@ -292,7 +292,12 @@ Public Class billwiseoutstanding
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' FileCopy overwrites the desktop copy, so each export starts from a fresh template.
-        FileSystem.FileCopy(Application.StartupPath + "\ps.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\ps.xlsx")
+        Try
+            FileSystem.FileCopy(Application.StartupPath + "\ps.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\ps.xlsx")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         Dim oExcel As New Excel.Application
         Dim oBook As Excel.Workbook
         Dim oSheet As Excel.Worksheet
