@@ -50,7 +50,13 @@ Public Class gstr1ontıme
         Dim ms As String
 
         Dim ab5 = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\gstr1.xlsx"
-        FileCopy(ab, ab5)
+        Try
+            FileCopy(ab, ab5)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            picwatch1.Hide()
+            Exit Sub
+        End Try
         Dim xlApp As New Microsoft.Office.Interop.Excel.Application
         Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook
         Dim xlWorkSheet As Microsoft.Office.Interop.Excel.Worksheet
