@@ -5,7 +5,13 @@ Partial Public Class gstr1ontımehospital
         picwatch1.Show()
         ' Each run copies the blank template from the program folder onto the desktop copy. That
         ' template must sit beside the executable.
-        FileSystem.FileCopy(Application.StartupPath & "\GSTR1.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\GSTR1.xlsx")
+        Try
+            FileSystem.FileCopy(Application.StartupPath & "\GSTR1.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\GSTR1.xlsx")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            picwatch1.Hide()
+            Exit Sub
+        End Try
         Dim excelApp As New Microsoft.Office.Interop.Excel.Application
         Try
         excelApp.Visible = True
