@@ -206,7 +206,12 @@ Public Class openingbalaceentry
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         ' The template is copied from EXPORT_FILE under the startup folder to the desktop, and the
         ' copy is what gets filled.
-        FileCopy(System.Windows.Forms.Application.StartupPath & "\EXPORT_FILE\ladgerall.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\ladgerall.xlsx")
+        Try
+            FileCopy(System.Windows.Forms.Application.StartupPath & "\EXPORT_FILE\ladgerall.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\ladgerall.xlsx")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         Dim app As New Microsoft.Office.Interop.Excel.Application
         app.Visible = True
         app.Workbooks.Add()
