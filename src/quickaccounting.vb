@@ -686,7 +686,12 @@ Public Class quickaccounting
 
         ' The template in EXPORT_FILE is copied to the Desktop and filled there, so the template
         ' itself is never written to.
-        FileCopy(Application.StartupPath & "\EXPORT_FILE\minist.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\minist.xlsx")
+        Try
+            FileCopy(Application.StartupPath & "\EXPORT_FILE\minist.xlsx", Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\minist.xlsx")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         Dim APP As New Microsoft.Office.Interop.Excel.Application
         ' The workbook is left open and visible for the user. Nothing here quits Excel.
         APP.Visible = True
