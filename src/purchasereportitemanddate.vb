@@ -196,7 +196,8 @@ Public Class purchasereportitemanddate
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            ' Excel is quit even when the export fails.
+            ' The workbook is closed and Excel is quit even when the export fails.
+            workbook.Close(False)
             application.Quit()
             workbook = Nothing
             application = Nothing
