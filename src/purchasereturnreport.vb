@@ -90,6 +90,9 @@ Public Class purchasereturnreport
 
 
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then
+                connection.reader.Close()
+            End If
             MsgBox(ex.Message)
         End Try
 
@@ -197,7 +200,7 @@ Public Class purchasereturnreport
         Dim i As Integer
 
         If e.KeyCode = Keys.Escape Then
-            ' Escape resets only the back colour of highlighted rows and the fore colour of the
+            ' Escape resets both colours of highlighted rows and the fore colour of the
             ' other rows, then moves focus to the start date.
             For i = 0 To DataGridView1registrationrpt.Rows.Count - 1
 
@@ -207,6 +210,7 @@ Public Class purchasereturnreport
                Or DataGridView1registrationrpt.Rows(i).Cells(3).Selected = True _
               Or DataGridView1registrationrpt.Rows(i).Cells(4).Selected = True Then
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.BackColor = Color.White
+                    DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
 
                 Else
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
