@@ -279,7 +279,7 @@ Partial Public Class purchasevegetable
         If txtproductname.Text = "" Then
             MsgBox("<-- Please Ennter Item Name -->")
             txtproductname.Select()
-        ElseIf txtqty.Text = "" Or txtqty.Text = "" Then
+        ElseIf txtqty.Text = "" Or txtpurrate.Text = "" Then
             MsgBox("<-- PLEASE CHECK QTY OR PUR RATE -->")
             txtqty.Select()
         Else
@@ -337,9 +337,9 @@ Partial Public Class purchasevegetable
     Sub midcal()
         Dim c As Integer = 0
         For c = 0 To DataGridView1.Rows.Count - 1
-            ' Column 5 is rebuilt from rate (cell 2) times quantity (cell 3), e.g. 40 x 3 = 120.
+            ' Column 5 is rebuilt from weight (cell 4) times rate (cell 2), e.g. 12.5 x 40 = 500.
             ' It replaces whatever amount was stored when the row was added.
-            DataGridView1.Rows(c).Cells(5).Value = Val(DataGridView1.Rows(c).Cells(2).Value) * Val(DataGridView1.Rows(c).Cells(3).Value)
+            DataGridView1.Rows(c).Cells(5).Value = Val(DataGridView1.Rows(c).Cells(4).Value) * Val(DataGridView1.Rows(c).Cells(2).Value)
 
 
             ' Column 12 is amount per unit of quantity: 120 / 3 = 40. Val returns Double, so a

@@ -297,6 +297,25 @@ Public Class TradeJobTests
         Assert.Equal("GREEN CHILLI", b.DataGridView2.Rows(0).Cells(0).Value)
     End Sub
 
+    ' Leaving a cell of the purchase grid recomputes its lines: the line of 50 kg at 40 keeps its
+    ' amount of weight times rate, 2000, and the bill is saved at 2000.
+    <Fact>
+    Public Sub VegetablePurchaseLineKeepsWeightTimesRateWhenACellIsLeft()
+        data.Sql("update accountnameentry set accgroup='COMPANY-SUNDRY CRE' where accname='SHYAM SUPPLIERS'")
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.PurchaseToolStripMenuItem.PerformClick()
+        Dim f = fs.purchasevegetable
+        f.DATETIMEPIKERreg.Value = Date.Today
+        Enter(f, "DATETIMEPIKERreg", "txtinvnoparty=PV-8", "txtname=SHYAM", "txtvanno=UP32AB1234", "txtnotes")
+        f.txtproductname.Text = "GREEN CHILLI"
+        Enter(f, "txtproductname", "txtcode", "txtpurrate=40", "txtqty=5", "txtweight=50")
+        f.Button1.PerformClick()
+        GetType(DataGridView).GetMethod("OnCellValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(3, 0)})
+        Assert.Equal("2000", f.txtnetamt.Text)
+        f.Button5.PerformClick()
+        Assert.Equal(2000.0, data.Sql("select totalnetamt from purgreenveg where invno='PV-8'"))
+    End Sub
+
     ' Bijak Edit opens two bijaks of today (2930 and 1200 of sale) and updates them unchanged: each
     ' keeps its gross and net sale; the first, opened again with its labour changed, stores the new net;
     ' the second, opened again with its line's rate changed, keeps one line, at the new rate.
