@@ -22,6 +22,7 @@ Partial Public Class purreport
             txtcnadjamt.Text = 0
             txtcnround.Text = 0
             txtcnfrieght.Text = 0
+            txtcnnetamt.Text = 0
             totalamtest = Nothing
             totaldisest = Nothing
             totaltaxest = Nothing
@@ -187,6 +188,7 @@ Partial Public Class purreport
             End If
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
