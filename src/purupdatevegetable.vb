@@ -71,6 +71,7 @@ Public Class purupdatevegetable
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(ex.Message)
         End Try
         ' Row colours are set by hand instead of relying on the grid's selection colour. Any
@@ -108,15 +109,8 @@ Public Class purupdatevegetable
                 txtnetamt.Text = Math.Round(Val(txtnetamt.Text) + reader.Item(2), 2)
             End While
             reader.Close()
-            cmd = New OleDbCommand("select entryno,invno,totalnetamt,accountname,entryno from purgreenveg where invno=?", cnt)
-            cmd.Parameters.AddWithValue("@invno", TextBox1.Text)
-            reader = cmd.ExecuteReader
-            While reader.Read
-                DataGridView1registrationrpt.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4))
-                txtnetamt.Text = Math.Round(Val(txtnetamt.Text) + reader.Item(2), 2)
-            End While
-            reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(ex.Message)
         End Try
         For i As Integer = 0 To DataGridView1registrationrpt.Rows.Count - 1
@@ -156,6 +150,7 @@ Public Class purupdatevegetable
             For i As Integer = 0 To DataGridView1registrationrpt.Rows.Count - 1
                 If DataGridView1registrationrpt.Rows(i).Cells(0).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(1).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(2).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(3).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(4).Selected = True Then
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.BackColor = Color.White
+                    DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 Else
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 End If
@@ -361,6 +356,7 @@ Public Class purupdatevegetable
             Next
 
             ' The file name is fixed, so every export targets the same file on the desktop.
+            objApp.DisplayAlerts = False
             objBook.SaveAs(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\PUR_REPORT.xlsx")
             MessageBox.Show("Export Successfull-> PUR REPORT")
         Catch ex As Exception
