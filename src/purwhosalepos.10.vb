@@ -143,9 +143,9 @@ Partial Public Class purwhosalepos
 
             asale_ret_pos = 0
             ' asale_ret_pos holds breakage and expiry quantities. This query takes the batch from
-            ' column 2 of the row, unlike the other queries.
+            ' column 1 of the row, like the other queries.
             connection.cmd = New OleDbCommand("select sum(qtybr+freebr) from breakageexpiryentry where batchbr=? and productnamebr=?", connection.cnt)
-            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(2).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
             connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
             connection.reader = connection.cmd.ExecuteReader
             connection.reader.Read()
@@ -182,6 +182,9 @@ Partial Public Class purwhosalepos
                 connection.reader.Close()
             End If
             op_qty_select = 0
+            connection.cmd = New OleDbCommand("select pack2 from productname where productname=?", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            Dim pack_size As Double = Val("" & connection.cmd.ExecuteScalar())
             ' Opening stock is held as whole packs plus loose units.
             connection.cmd = New OleDbCommand("select sum(oppqty),sum(opploose) from stockentry where batchno=? and productname=?", connection.cnt)
             connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
@@ -191,8 +194,8 @@ Partial Public Class purwhosalepos
             If IsDBNull(connection.reader(0)) Then
             Else
                 ' Only the packs column is checked for NULL; a NULL loose column reads as 0
-                ' through Val. Example: oppqty 2, column 4 value 12, opploose 3 gives 27.
-                op_qty_select = Val(connection.reader(0)) * Val(DataGridView1sale.Rows(m).Cells(4).Value) + Val(connection.reader(1))
+                ' through Val. Example: oppqty 2, pack2 12, opploose 3 gives 27.
+                op_qty_select = Val(connection.reader(0)) * pack_size + Val(connection.reader(1))
             End If
             connection.reader.Close()
 
@@ -313,14 +316,14 @@ Partial Public Class purwhosalepos
                 connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(i).Cells(0).Value)
                 connection.reader = connection.cmd.ExecuteReader()
                 While connection.reader.Read
-                    If IsDBNull(connection.reader(0)) Then
+                    If IsDBNull(connection.reader(1)) Then
                         If DataGridView1sale.Rows(i).Cells(1).Value = "" Then
                             DataGridView1sale.Rows(i).Cells(15).Value = ""
                         Else
                             DataGridView1sale.Rows(i).Cells(15).Value = 0
                         End If
                     Else
-                        If connection.reader(0) = 0 Then
+                        If connection.reader(1) = 0 Then
                             If DataGridView1sale.Rows(i).Cells(1).Value = "" Then
                                 DataGridView1sale.Rows(i).Cells(15).Value = ""
                             Else
@@ -331,8 +334,8 @@ Partial Public Class purwhosalepos
                             cntr = 0
                             intVal = 0
                             ' Counts units one by one and wraps intVal back to 0 at each full
-                            ' pack. Example: 27 units with packqty 12 gives "2 - 3". With packqty
-                            ' 0 no pack ever fills, so the result is "0 - 27". The loop runs once
+                            ' pack. Example: 27 units with packqty 12 gives "2 - 3". Packqty 0
+                            ' or NULL is handled above. The loop runs once
                             ' per unit.
                             For z = 0 To Val(Val(DataGridView1sale.Rows(i).Cells(4).Value)) - 1
                                 intVal = intVal + 1
@@ -349,6 +352,7 @@ Partial Public Class purwhosalepos
                 connection.reader.Close()
             Next
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -364,7 +368,7 @@ Partial Public Class purwhosalepos
     End Sub
 
     Private Sub DataGridView4posgride_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView4posgride.KeyDown
-        If e.KeyCode = Keys.Shift Then
+        If e.KeyCode = Keys.ShiftKey Then
             GroupBox7item.Show()
         End If
         If e.KeyCode = Keys.Enter Then

@@ -77,6 +77,25 @@ Public Class SaleTests
         Assert.Equal(10.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
+    ' A batch opened with 2 packs of 12 and 3 loose (27) takes a purchase of 10 into it: 37.
+    <Fact>
+    Public Sub PurchaseIntoABatchWithOpeningPacksCountsThePackSize()
+        data.Sql("update productname set pack2=12")
+        data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values ('TOMATO KETCHUP', 0, '0', '2026-12-10 00:00:00', 2, 3, 120, 110, 100, 80, '0', 0, '0', 27, 800, '1PB-500', 89.6, 80, 80)")
+        LogIn("ACCOUNTS")
+        fs.accountwork.PurchaseToolStripMenuItem1.PerformClick()
+        fs.pointofpurchaseupdate.Button8.PerformClick()
+        Dim f = fs.purwhosalepos
+        f.DateTimePicker3entry.Value = New Date(2026, 12, 10)
+        Enter(f, "DateTimePicker3entry", "txtname=SHYAM SUPPLIERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
+              "txtproductname=TOMATO KETCHUP", "txtmrp=120", "txtpurrate=80", "txtqty=10", "txtdisper", "txtdisamt", "txttaxper=12",
+              "txtsaleratepur=110", "txttraderate=100")
+        f.Button6.PerformClick()
+        f.txtinvnopur.Text = "PB-502"
+        f.btnsave.PerformClick()
+        Assert.Equal("0 37.0", data.Sql("select group_concat(batchno || ' ' || totalstock) from stockentry where productname='TOMATO KETCHUP'"))
+    End Sub
+
     <Fact>
     Public Sub PointOfSaleBillIsSavedWithItsNetAndTakenFromStock()
         Stock(10)
