@@ -81,9 +81,8 @@ Partial Public Class purwhosalepos
                     .AddWithValue("?", DataGridView1sale.Rows(a).Cells(7).Value)
                     .AddWithValue("?", DataGridView1sale.Rows(a).Cells(11).Value)
                     ' Net rate is line net amount divided by paid quantity. For example, 1180 over
-                    ' 10 gives 118. Val returns Double, so a zero or blank quantity gives Infinity
-                    ' or NaN here rather than an error.
-                    .AddWithValue("?", Val(DataGridView1sale.Rows(a).Cells(12).Value) / Val(DataGridView1sale.Rows(a).Cells(4).Value))
+                    ' 10 gives 118. A zero or blank quantity stores 0 as the net rate.
+                    .AddWithValue("?", If(Val(DataGridView1sale.Rows(a).Cells(4).Value) = 0, 0, Val(DataGridView1sale.Rows(a).Cells(12).Value) / Val(DataGridView1sale.Rows(a).Cells(4).Value)))
                     .AddWithValue("?", DataGridView1sale.Rows(a).Cells(12).Value)
                     .AddWithValue("?", DateTimePicker3entry.Text)
                     .AddWithValue("?", txtname.Text)
@@ -123,7 +122,7 @@ Partial Public Class purwhosalepos
                     .AddWithValue("?", DataGridView1sale.Rows(a).Cells(7).Value)
                     .AddWithValue("?", DataGridView1sale.Rows(a).Cells(11).Value)
                     .AddWithValue("?", DateTimePicker3entry.Text)
-                    .AddWithValue("?", Val(DataGridView1sale.Rows(a).Cells(12).Value) / Val(DataGridView1sale.Rows(a).Cells(4).Value))
+                    .AddWithValue("?", If(Val(DataGridView1sale.Rows(a).Cells(4).Value) = 0, 0, Val(DataGridView1sale.Rows(a).Cells(12).Value) / Val(DataGridView1sale.Rows(a).Cells(4).Value)))
                     .AddWithValue("?", DataGridView1sale.Rows(a).Cells(12).Value)
                     .AddWithValue("?", txtentryno.Text)
                     .AddWithValue("?", DateTimePicker3entry.Text)
@@ -165,7 +164,7 @@ Partial Public Class purwhosalepos
                     .AddWithValue("?", DataGridView1sale.Rows(a).Cells(5).Value)
                     .AddWithValue("?", Val(DataGridView1sale.Rows(a).Cells(4).Value) + Val(DataGridView1sale.Rows(a).Cells(14).Value))
                     .AddWithValue("?", DataGridView1sale.Rows(a).Cells(8).Value)
-                    .AddWithValue("?", Val(DataGridView1sale.Rows(a).Cells(12).Value) / Val(DataGridView1sale.Rows(a).Cells(4).Value))
+                    .AddWithValue("?", If(Val(DataGridView1sale.Rows(a).Cells(4).Value) = 0, 0, Val(DataGridView1sale.Rows(a).Cells(12).Value) / Val(DataGridView1sale.Rows(a).Cells(4).Value)))
                     .AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(a).Cells(0).Value))
                     .AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(a).Cells(1).Value))
                 End With
@@ -190,7 +189,7 @@ Partial Public Class purwhosalepos
                     ' Both values are strings, so + joins them. Entry "12" and invoice "A45" give
                     ' "12A45".
                     .AddWithValue("?", txtentryno.Text + txtinvnopur.Text)
-                    .AddWithValue("?", Val(DataGridView1sale.Rows(a).Cells(12).Value) / Val(DataGridView1sale.Rows(a).Cells(4).Value))
+                    .AddWithValue("?", If(Val(DataGridView1sale.Rows(a).Cells(4).Value) = 0, 0, Val(DataGridView1sale.Rows(a).Cells(12).Value) / Val(DataGridView1sale.Rows(a).Cells(4).Value)))
                     ' The purchase rate in cell 3 is written to two separate columns.
                     .AddWithValue("?", DataGridView1sale.Rows(a).Cells(3).Value)
                     .AddWithValue("?", DataGridView1sale.Rows(a).Cells(3).Value)
