@@ -17,6 +17,7 @@ Partial Public Class purwhosalepos
         ' The product name must match a row in the productname table exactly, or nothing is added.
         If reader.HasRows Then
         Else
+            reader.Close()
             MsgBox("<-- Please Select Correct Product Name -->")
             txtproductname.Select()
             Exit Sub
@@ -128,11 +129,11 @@ Partial Public Class purwhosalepos
 
 
             If txtseries.Text = "RETURN" Then
-                DataGridView1sale.Rows.Add(txtproductname.Text, txtbatchno.Text, txtmrp.Text, txtpurrate.Text, txtqty.Text, txtdisper.Text, txtdisamt.Text, txttaxper.Text, "-" & (Val(itemamt) - Val(disamtmid + Val(txtdisamt.Text))), disamtmid + Val(txtdisamt.Text), Val(itemamt) - Val(disamtmid + Val(txtdisamt.Text)), "-" & taxamtmid, Val(txtamount.Text) - Val(disamtmid + Val(txtdisamt.Text)) + taxamtmid, RichTextBox1.Text, txtfreeqty.Text, "0", "0", txtseries.Text, txtsaleratepur.Text, txttraderate.Text, "-" & txtamount.Text, cmbgodownbranchname.Text, 0)
+                DataGridView1sale.Rows.Add(txtproductname.Text, txtbatchno.Text, txtmrp.Text, txtpurrate.Text, txtqty.Text, txtdisper.Text, txtdisamt.Text, txttaxper.Text, "-" & (Val(itemamt) - Val(disamtmid + Val(txtdisamt.Text))), disamtmid + Val(txtdisamt.Text), Val(itemamt) - Val(disamtmid + Val(txtdisamt.Text)), "-" & taxamtmid, Val(itemamt) - Val(disamtmid + Val(txtdisamt.Text)) + taxamtmid, RichTextBox1.Text, txtfreeqty.Text, "0", "0", txtseries.Text, txtsaleratepur.Text, txttraderate.Text, "-" & txtamount.Text, cmbgodownbranchname.Text, 0)
 
             Else
 
-                DataGridView1sale.Rows.Add(txtproductname.Text, txtbatchno.Text, txtmrp.Text, txtpurrate.Text, txtqty.Text, txtdisper.Text, txtdisamt.Text, txttaxper.Text, Val(itemamt) - Val(disamtmid + Val(txtdisamt.Text)), disamtmid + Val(txtdisamt.Text), Val(itemamt) - Val(disamtmid + Val(txtdisamt.Text)), taxamtmid, Val(txtamount.Text) - Val(disamtmid + Val(txtdisamt.Text)) + taxamtmid, RichTextBox1.Text, txtfreeqty.Text, "0", "0", txtseries.Text, txtsaleratepur.Text, txttraderate.Text, txtamount.Text, cmbgodownbranchname.Text, 0)
+                DataGridView1sale.Rows.Add(txtproductname.Text, txtbatchno.Text, txtmrp.Text, txtpurrate.Text, txtqty.Text, txtdisper.Text, txtdisamt.Text, txttaxper.Text, Val(itemamt) - Val(disamtmid + Val(txtdisamt.Text)), disamtmid + Val(txtdisamt.Text), Val(itemamt) - Val(disamtmid + Val(txtdisamt.Text)), taxamtmid, Val(itemamt) - Val(disamtmid + Val(txtdisamt.Text)) + taxamtmid, RichTextBox1.Text, txtfreeqty.Text, "0", "0", txtseries.Text, txtsaleratepur.Text, txttraderate.Text, txtamount.Text, cmbgodownbranchname.Text, 0)
             End If
         End If
 
