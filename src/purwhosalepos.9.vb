@@ -64,10 +64,9 @@ Partial Public Class purwhosalepos
             Next
             ' Rounded to three places, as is the bill amount below.
             netamtreturn = Math.Round(Val(totalamtreturn) + Val(totaltaxreturn) - Val(totaldisreturn), 3)
-            ' The bill amount is amount + tax − discount + add/less. Freight and txtdisperamtfoot
-            ' are not in this sum, so any later call replaces the value set by pressing Enter in
-            ' txtaddless.
-            netamtfinal = Math.Round(Val(txtamountfooter.Text) + Val(txttaxamtfooter.Text) - Val(txtdisfooter.Text) + Val(txtaddless.Text), 3)
+            ' The bill amount is amount + tax − discount + add/less + freight − txtdisperamtfoot,
+            ' matching the value set by pressing Enter in txtaddless.
+            netamtfinal = Math.Round(Val(txtamountfooter.Text) + Val(txttaxamtfooter.Text) - Val(txtdisfooter.Text) + Val(txtaddless.Text) + Val(txtfrieghtamt.Text) - Val(txtdisperamtfoot.Text), 3)
             lblreturn.Text = netamtreturn
             lblbillamt.Text = netamtfinal
             ' The payable net is the bill amount less the returns.
@@ -175,6 +174,7 @@ Partial Public Class purwhosalepos
                             If reader(0) = 0 Then
                             Else
                                 MsgBox("< Sorry Bill Delete Lock,Please Open Admin -->")
+                                reader.Close()
                                 Exit Sub
                             End If
                         End While
