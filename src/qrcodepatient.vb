@@ -122,6 +122,7 @@ Public Class qrcodepatient
     Sub qrcodeprint()
 
         If MsgBox("DO YOU WANT TO PRINT QR....", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = vbYes Then
+            Try
             ' reporta is emptied first so that only the row inserted below is in the table.
             cmd = New OleDb.OleDbCommand("delete from reporta", cnt)
             cmd.ExecuteNonQuery()
@@ -138,7 +139,7 @@ Public Class qrcodepatient
             cmd.ExecuteNonQuery()
             ' This is the same file as above. Windows file names ignore case, so ".Jpeg" matches
             ' ".jpeg".
-            Dim fs As New FileStream(AppDomain.CurrentDomain.BaseDirectory + "\productpic\qrcode\" + TextBox2.Text + ".Jpeg", FileMode.Open)
+            Dim fs As New FileStream(AppDomain.CurrentDomain.BaseDirectory + "\productpic\qrcode\" + TextBox2.Text + ".Jpeg", FileMode.Open, FileAccess.Read)
             Dim br As New BinaryReader(fs)
             Dim imgbytes(fs.Length) As Byte
             ' ReadBytes returns a new array, so it replaces the one sized above. Convert.ToInt32
@@ -165,6 +166,9 @@ Public Class qrcodepatient
             printshow.Label1printshow.Text = "qrcode"
             Me.AddOwnedForm(printshow)
             printshow.Show()
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
         End If
     End Sub
 
@@ -203,7 +207,7 @@ Public Class qrcodepatient
 
             qrGenerator.ImageFormat = System.Drawing.Imaging.ImageFormat.Jpeg
             qrGenerator.generateBarcodeToImageFile(Application.StartupPath + "\productpic\qrcode\" + TextBox2.Text + ".jpeg")
-            PictureBox1qr.Image = Image.FromFile(Application.StartupPath + "\productpic\qrcode\" + TextBox2.Text + ".jpeg")
+            PictureBox1qr.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Application.StartupPath + "\productpic\qrcode\" + TextBox2.Text + ".jpeg")))
             ' qrcodeprint asks its own Yes/No before clearing reporta.
             qrcodeprint()
         End If
@@ -226,8 +230,10 @@ Public Class qrcodepatient
                 PictureBox2pic.Load(Application.StartupPath + "\patientpic\noregpic.jpg")
                 cmd = New OleDb.OleDbCommand("delete from reporta", cnt)
                 cmd.ExecuteNonQuery()
-                ' FileMode.Open throws FileNotFoundException when no photo exists for this regno.
-                Dim fs As New FileStream(AppDomain.CurrentDomain.BaseDirectory + "\patientpic\" & DataGridView1.CurrentRow.Cells(1).Value & ".Jpg", FileMode.Open)
+                ' When no photo exists for this regno, noregpic.jpg is used, as in the display.
+                Dim photopath As String = AppDomain.CurrentDomain.BaseDirectory + "\patientpic\" & DataGridView1.CurrentRow.Cells(1).Value & ".Jpg"
+                If Not File.Exists(photopath) Then photopath = AppDomain.CurrentDomain.BaseDirectory + "\patientpic\noregpic.jpg"
+                Dim fs As New FileStream(photopath, FileMode.Open, FileAccess.Read)
                 Dim br As New BinaryReader(fs)
                 Dim imgbytes(fs.Length) As Byte
                 imgbytes = br.ReadBytes(Convert.ToInt32(fs.Length))
@@ -300,7 +306,11 @@ Public Class qrcodepatient
     End Sub
 
     Private Sub Button2_Click_2(sender As Object, e As EventArgs) Handles Button2.Click
-        print_1()
+        Try
+            print_1()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
     ''' <summary>
     ''' Prints the current row's photo with only r1-r4 and ro61 filled, without asking first. It
