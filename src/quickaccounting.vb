@@ -120,7 +120,7 @@ Public Class quickaccounting
                     cmd = New OleDbCommand("insert into incomeexp values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
                     addparams(entryno, DATETIMEPIKERreg.Text, cmbmodeofpay.Text, txtnotes.Text, Val(txtamount.Text), 0, "RECEIPT", cmbmodeofpay.Text, "0", DATETIMEPIKERreg.Text, "0", CStr(entryno), "RECEIPT", 2, "Dr")
                     cmd.ExecuteNonQuery()
-                    DataGridView1.Rows.Add(DATETIMEPIKERreg.Text, txtnotes.Text, "Receipt", 0, txtamount.Text, 0, 0)
+                    DataGridView1.Rows.Add(DATETIMEPIKERreg.Text, txtnotes.Text, "Receipt", 0, txtamount.Text, 0, entryno)
                 End If
 
                 If lblentrytype.Text = "Voucher" Then
@@ -130,7 +130,7 @@ Public Class quickaccounting
                     cmd = New OleDbCommand("insert into incomeexp values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
                     addparams(entryno, DATETIMEPIKERreg.Text, cmbmodeofpay.Text, txtnotes.Text, 0, Val(txtamount.Text), "CASH-IN-HAND", cmbmodeofpay.Text, "0", DATETIMEPIKERreg.Text, "0", CStr(entryno), "VOUCHER", 2, "Cr")
                     cmd.ExecuteNonQuery()
-                    DataGridView1.Rows.Add(DATETIMEPIKERreg.Text, txtnotes.Text, "Give", txtamount.Text, 0, 0)
+                    DataGridView1.Rows.Add(DATETIMEPIKERreg.Text, txtnotes.Text, "Give", txtamount.Text, 0, 0, entryno)
                 End If
                 txtamount.Text = ""
                 txtnotes.Text = ""
@@ -147,13 +147,13 @@ Public Class quickaccounting
 
 
                         cmd = New OleDbCommand("insert into incomeexp values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
-                        addparams(Val(lblentryno.Text), DATETIMEPIKERreg.Text, lblname.Text, txtnotes.Text, Val(txtamount.Text), 0, "RECEIPT", cmbmodeofpay.Text, "0", DATETIMEPIKERreg.Text, "0", CStr(entryno), "RECEIPT", 1, "Cr")
+                        addparams(Val(lblentryno.Text), DATETIMEPIKERreg.Text, lblname.Text, txtnotes.Text, Val(txtamount.Text), 0, "RECEIPT", cmbmodeofpay.Text, "0", DATETIMEPIKERreg.Text, "0", CStr(Val(lblentryno.Text)), "RECEIPT", 1, "Cr")
                         cmd.ExecuteNonQuery()
 
                         cmd = New OleDbCommand("insert into incomeexp values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
-                        addparams(Val(lblentryno.Text), DATETIMEPIKERreg.Text, cmbmodeofpay.Text, txtnotes.Text, Val(txtamount.Text), 0, "RECEIPT", cmbmodeofpay.Text, "0", DATETIMEPIKERreg.Text, "0", CStr(entryno), "RECEIPT", 2, "Dr")
+                        addparams(Val(lblentryno.Text), DATETIMEPIKERreg.Text, cmbmodeofpay.Text, txtnotes.Text, Val(txtamount.Text), 0, "RECEIPT", cmbmodeofpay.Text, "0", DATETIMEPIKERreg.Text, "0", CStr(Val(lblentryno.Text)), "RECEIPT", 2, "Dr")
                         cmd.ExecuteNonQuery()
-                        DataGridView1.Rows.Add(DATETIMEPIKERreg.Text, txtnotes.Text, "Receipt", 0, txtamount.Text)
+                        DataGridView1.Rows.Add(DATETIMEPIKERreg.Text, txtnotes.Text, "Receipt", 0, txtamount.Text, 0, Val(lblentryno.Text))
 
                     End If
 
@@ -162,13 +162,13 @@ Public Class quickaccounting
                         cmd.ExecuteNonQuery()
 
                         cmd = New OleDbCommand("insert into incomeexp values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
-                        addparams(Val(lblentryno.Text), DATETIMEPIKERreg.Text, lblname.Text, txtnotes.Text, 0, Val(txtamount.Text), "VOUCHER", cmbmodeofpay.Text, "0", DATETIMEPIKERreg.Text, "0", CStr(entryno), "VOUCHER", 1, "Dr")
+                        addparams(Val(lblentryno.Text), DATETIMEPIKERreg.Text, lblname.Text, txtnotes.Text, 0, Val(txtamount.Text), "VOUCHER", cmbmodeofpay.Text, "0", DATETIMEPIKERreg.Text, "0", CStr(Val(lblentryno.Text)), "VOUCHER", 1, "Dr")
                         cmd.ExecuteNonQuery()
 
                         cmd = New OleDbCommand("insert into incomeexp values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
-                        addparams(Val(lblentryno.Text), DATETIMEPIKERreg.Text, cmbmodeofpay.Text, txtnotes.Text, 0, Val(txtamount.Text), "CASH-IN-HAND", cmbmodeofpay.Text, "0", DATETIMEPIKERreg.Text, "0", CStr(entryno), "VOUCHER", 2, "Cr")
+                        addparams(Val(lblentryno.Text), DATETIMEPIKERreg.Text, cmbmodeofpay.Text, txtnotes.Text, 0, Val(txtamount.Text), "CASH-IN-HAND", cmbmodeofpay.Text, "0", DATETIMEPIKERreg.Text, "0", CStr(Val(lblentryno.Text)), "VOUCHER", 2, "Cr")
                         cmd.ExecuteNonQuery()
-                        DataGridView1.Rows.Add(DATETIMEPIKERreg.Text, txtnotes.Text, "Give", txtamount.Text, 0)
+                        DataGridView1.Rows.Add(DATETIMEPIKERreg.Text, txtnotes.Text, "Give", txtamount.Text, 0, 0, Val(lblentryno.Text))
                     End If
 
                 Else
@@ -233,10 +233,14 @@ Public Class quickaccounting
     End Sub
 
     ''' <summary>
-    ''' KeyPress fires before the typed key reaches Text, so the filter uses the text as it stood
-    ''' before this keystroke.
+    ''' The filter runs in TextChanged, after the typed key has reached Text, so it uses the text
+    ''' including this keystroke.
     ''' </summary>
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
+
+    End Sub
+
+    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         DataGridView1accname.Rows.Clear()
         cmd = New OleDbCommand("select distinct accname,mob1 from accountnameentry where accname like ? order by accname asc", cnt)
         addparams("%" & TextBox1.Text & "%")
@@ -248,11 +252,6 @@ Public Class quickaccounting
         End While
         reader.Close()
 
-
-    End Sub
-
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-
     End Sub
 
     Private Sub TextBox2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox2.KeyDown
@@ -263,6 +262,10 @@ Public Class quickaccounting
     End Sub
 
     Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
+
+    End Sub
+
+    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
         DataGridView1accname.Rows.Clear()
         cmd = New OleDbCommand("select distinct accname,mob1 from accountnameentry where mob1 like ? order by accname asc", cnt)
         addparams("%" & TextBox2.Text & "%")
@@ -273,11 +276,6 @@ Public Class quickaccounting
 
         End While
         reader.Close()
-
-
-    End Sub
-
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
 
     End Sub
 
@@ -363,9 +361,9 @@ Public Class quickaccounting
         Else
             lblduestotal.Text = Math.Abs(Math.Round(Val(lbloppamt.Text) + Val(lbltotalgive.Text) - Val(lbltotalrec.Text), 2))
         End If
-        ' The opening amount appears on both sides and cancels out, so the suffix depends only on
-        ' receipts versus gives. Receipts 400 against gives 1000 gives "900  Dr".
-        If Val(Val(lbltotalrec.Text) + Val(lbloppamt.Text)) > Val((Val(lbloppamt.Text) + Val(lbltotalgive.Text))) Then
+        ' The suffix compares receipts and gives with the opening amount on the side its group
+        ' stores it. Opening 300, receipts 400 against gives 1000 gives "900  Dr".
+        If (lblgroupname.Text = "COMPANY-SUNDRY CRE" And Val(lbltotalrec.Text) + Val(lbloppamt.Text) > Val(lbltotalgive.Text)) Or (lblgroupname.Text <> "COMPANY-SUNDRY CRE" And Val(lbltotalrec.Text) > Val(lbloppamt.Text) + Val(lbltotalgive.Text)) Then
             lblduestotal.Text = lblduestotal.Text & "  Cr"
         Else
             lblduestotal.Text = lblduestotal.Text & "  Dr"
@@ -479,7 +477,7 @@ Public Class quickaccounting
                     DATETIMEPIKERreg.Text = reader(0)
                     txtnotes.Text = reader(1)
                     lblentrytype.Text = reader(2)
-                    txtamount.Text = reader(3)
+                    txtamount.Text = Val(reader(3)) + Val(reader(4))
                     lblentryno.Text = reader(6)
                 End While
                 reader.Close()
@@ -637,9 +635,9 @@ Public Class quickaccounting
             balanceamtprint = 0
 
             For i = 0 To DataGridView1.Rows.Count - 1
-                If DataGridView1.Rows(i).Cells(1).Value = "RECEIPT" Or DataGridView1.Rows(i).Cells(1).Value = "VOUCHER" Then
+                If DataGridView1.Rows(i).Cells(2).Value = "RECEIPT" Or DataGridView1.Rows(i).Cells(2).Value = "VOUCHER" Then
                     cmd = New OleDbCommand("select chno,remarks from incomeexp where billno=?", cnt)
-                    addparams(DataGridView1.Rows(i).Cells(2).Value & "")
+                    addparams(DataGridView1.Rows(i).Cells(6).Value & "")
                     reader = cmd.ExecuteReader()
                     While reader.Read
                         If IsDBNull(reader(0)) Then
