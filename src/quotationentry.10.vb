@@ -22,9 +22,9 @@ Partial Public Class quotationentry
                 opcr = Val(reader(1))
             End If
             reader.Close()
-            ' These are Integers, so each summed amount is rounded to a whole number when
-            ' assigned. Paise are lost before the totals are formed.
-            Dim ds, ss, dd, pp, cc, uu, ee, pop, omo, oo, pio, oio, olo, poo, oop, dcd, ppu, pie, posr, roon As Integer
+            ' These are Doubles, so each summed amount keeps its fractional part when
+            ' assigned. Paise are kept when the totals are formed.
+            Dim ds, ss, dd, pp, cc, uu, ee, pop, omo, oo, pio, oio, olo, poo, oop, dcd, ppu, pie, posr, roon As Double
             ss = 0
             cmd = New OleDbCommand("select sum(netamt) from saleentry where accountname=?", cnt)
             cmd.Parameters.AddWithValue("@accountname", txtname.Text)
@@ -243,9 +243,8 @@ Partial Public Class quotationentry
             reader.Close()
 
             ' Credits to the account: credit notes, income, journal credits, purchase bills
-            ' (regular and estimate), and amounts received against the regular, estimate and POS
-            ' sale tables.
-            cramt = Val(Val(ds) + Val(pop) + Val(olo) + Val(oop) + Val(ppu) + Val(omo) + Val(oio) + ee + pio)
+            ' (regular and estimate), and amounts received against the four sale tables and POS.
+            cramt = Val(Val(ds) + Val(pop) + Val(olo) + Val(oop) + Val(ppu) + Val(omo) + Val(oio) + ee + pio + oo)
             ' Debits: sale bills from the four sale tables and POS, journal debits, expenses,
             ' debit notes, and amounts paid on both purchase tables.
             dramt = Val(Val(ss) + dd + pp + Val(uu) + Val(cc) + Val(poo) + Val(pie) + Val(dcd) + roon + posr)
@@ -263,6 +262,9 @@ Partial Public Class quotationentry
         Catch ex As Exception
             ' Any failing query stops the remaining sums and the update. The stored balance is
             ' then left as it was.
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then
+                reader.Close()
+            End If
             MsgBox(ex.Message)
 
         End Try
@@ -272,19 +274,19 @@ Partial Public Class quotationentry
             Dim p As String = ""
 
             For r As Integer = 0 To DataGridView1sale.Rows.Count - 1
-                ' Column 0 is the constant 1, so each row that is found goes to the pack-count
+                ' Column 1 is the pack size, so a null or zero pack size skips the pack-count
                 ' branch. A product with no row leaves column 15 unchanged.
                 cmd = New OleDbCommand("select 1,pr.packqty from productname pr where pr.productname=?", cnt)
                 cmd.Parameters.AddWithValue("@productname", DataGridView1sale.Rows(r).Cells(0).Value & "")
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    If IsDBNull(reader(0)) = True Then
+                    If IsDBNull(reader(1)) = True Then
                         If DataGridView1sale.Rows(r).Cells(1).Value = "" Then
                             DataGridView1sale.Rows(r).Cells(15).Value = ""
                         Else
                             DataGridView1sale.Rows(r).Cells(15).Value = 0
                         End If
-                    ElseIf reader(0) = 0 Then
+                    ElseIf reader(1) = 0 Then
                         If DataGridView1sale.Rows(r).Cells(1).Value = "" Then
                             DataGridView1sale.Rows(r).Cells(15).Value = ""
                         Else
@@ -332,7 +334,7 @@ Partial Public Class quotationentry
     End Sub
 
     Private Sub DataGridView4posgride_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGridView4posgride.KeyDown
-        If e.KeyCode = Keys.Shift Then
+        If e.KeyCode = Keys.ShiftKey Then
             GroupBox7item.Show()
         End If
 
