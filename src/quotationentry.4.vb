@@ -27,6 +27,8 @@ Partial Public Class quotationentry
             connection.reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
         End Try
         ' The form closes even if loading the sales list failed.
         Me.Close()
@@ -51,9 +53,13 @@ Partial Public Class quotationentry
         da.SelectCommand.Parameters.AddWithValue("?", txtproductname.Text)
         cb = New OleDbCommandBuilder(da)
         da.Fill(ds, "productname")
-        ' Assumes the barcode matched at least one row; with none, Rows(0) raises an exception.
+        ' With no matching row the method returns and focus stays on the name box.
         ' From here on txtproductname holds the product name, and the stock queries below depend
         ' on that.
+        If ds.Tables(0).Rows.Count = 0 Then
+            txtproductname.Select()
+            Exit Sub
+        End If
         txtproductname.Text = ds.Tables(0).Rows(0).Item(0)
         txttaxper.Text = ds.Tables(0).Rows(0).Item(1)
         txtsalerate.Select()
@@ -72,6 +78,7 @@ Partial Public Class quotationentry
                 DataGridView4posgride.Show()
                 DataGridView4batch.Show()
                 DataGridView4batch.Rows.Clear()
+                connection.reader.Close()
 
                 connection.cmd = New OleDbCommand("select batchno,totalstock,mrprate,SaleRate,purrate,traderate,scheme,expirydate from stockentry where productname=?", connection.cnt)
                 connection.cmd.Parameters.AddWithValue("?", txtproductname.Text)
@@ -168,6 +175,7 @@ Partial Public Class quotationentry
                                 DataGridView4posgride.Show()
                                 DataGridView4batch.Show()
                                 DataGridView4batch.Rows.Clear()
+                                connection.reader.Close()
 
                                 connection.cmd = New OleDbCommand("select batchno,totalstock,mrprate,SaleRate,purrate,traderate,scheme,expirydate from stockentry where productname=?", connection.cnt)
                                 connection.cmd.Parameters.AddWithValue("?", txtproductname.Text)
