@@ -9,7 +9,7 @@ Partial Public Class quotationentry
 
     Private Sub TextBox8_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtsalerate.KeyDown
         If e.KeyCode = Keys.Space Then
-            If txttaxper.Text = 0 Then
+            If Val(txttaxper.Text) = 0 Then
                 MsgBox("<-- Please Tax % -->", MsgBoxStyle.OkOnly)
                 txttaxper.Select()
                 Exit Sub
@@ -254,6 +254,9 @@ Partial Public Class quotationentry
             txtdisfooter.Text = 0
             txttaxamtfooter.Text = 0
             txtnetamt.Text = 0
+            totalamtreturn = 0
+            totaldisreturn = 0
+            totaltaxreturn = 0
 
 
         End If
@@ -403,9 +406,6 @@ Partial Public Class quotationentry
         DataGridView3.Hide()
         RichTextBox1.Text = "-"
         txtbarcodeno.Text = ""
-        totalamtreturn = 0
-        totaldisreturn = 0
-        totaltaxreturn = 0
         netamtreturn = 0
 
         txtproductname.BackColor = Color.Yellow
