@@ -7,6 +7,7 @@ Partial Public Class quotationentry
     ''' then one detail line per grid row.
     ''' </summary>
     Sub saleetrywhosetup()
+        Dim tr As OleDbTransaction = Nothing
 
         Try
             ' An empty table gives NULL here, so numbering starts at 1.
@@ -32,12 +33,14 @@ Partial Public Class quotationentry
                 End If
             End While
             reader.Close()
-            ' The series counter is stored before the header insert, so a failed insert below
-            ' still uses up this number.
+            ' The series counter is stored before the header insert, in one transaction with the
+            ' header and lines, so a failed save below gives this number back.
+            tr = cnt.BeginTransaction()
             cmd = New OleDbCommand("update invno set invno=? where invname=?", cnt)
+            cmd.Transaction = tr
             cmd.Parameters.AddWithValue("?", txtinvno.Text)
             cmd.Parameters.AddWithValue("?", txtseries.Text)
-            reader = cmd.ExecuteReader
+            cmd.ExecuteNonQuery()
             ' Values are positional, so they must follow the table's column order. The quoted
             ' zeros and SALE-W fill fixed columns. Cash plus online is inlined as one number: cash
             ' 500 and online 250 give 750.
@@ -84,6 +87,7 @@ Partial Public Class quotationentry
        & ")", cnt)
             ' OLE DB binds these by position, not by name, so these 21 values must stay in the
             ' same order as the 21 placeholders in the insert above.
+            cmd.Transaction = tr
             cmd.Parameters.AddWithValue("?", txtentryno.Text)
             cmd.Parameters.AddWithValue("?", txtinvno.Text)
             cmd.Parameters.AddWithValue("?", txtseries.Text)
@@ -107,6 +111,7 @@ Partial Public Class quotationentry
             cmd.Parameters.AddWithValue("?", txtgstno.Text)
             cmd.ExecuteNonQuery()
         Catch ex As Exception
+            If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
             MsgBox(ex.Message)
             MsgBox("<-- Please Check sale Entery -->")
             ' Marks a failure. This method never resets it to 0.
@@ -136,7 +141,7 @@ Partial Public Class quotationentry
                                        & ",?" _
                                        & ",?" _
                                        & ",?" _
-                                       & "," & Val(DataGridView1sale.Rows(i).Cells(12).Value) / Val(DataGridView1sale.Rows(i).Cells(4).Value) _
+                                       & "," & IIf(Val(DataGridView1sale.Rows(i).Cells(4).Value) = 0, 0, Val(DataGridView1sale.Rows(i).Cells(12).Value) / Val(DataGridView1sale.Rows(i).Cells(4).Value)) _
                                        & ",?" _
                                        & "," & 0 _
                                        & "," & 0 _
@@ -159,6 +164,7 @@ Partial Public Class quotationentry
                 ' Parameters bind by position, so this order follows the placeholders, not the
                 ' cell numbers: cells 8, 9 and 10 come before cell 7, and cell 14 is bound twice.
                 ' Keep the 22 values in step with the 22 placeholders.
+                cmd.Transaction = tr
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(1).Value))
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(2).Value))
@@ -184,7 +190,9 @@ Partial Public Class quotationentry
 
                 cmd.ExecuteNonQuery()
             Next
+            tr.Commit()
         Catch ex As Exception
+            If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
             MsgBox(ex.Message)
             MsgBox("<-- Please Check sale details Entery -->")
             erroshow = 1

@@ -229,6 +229,22 @@ Public Class TradeJobTests
         Assert.Equal(2L, data.Sql("select count(*) from userwork where entrytype='QUATATION' and workname='NEW' and systemdate='" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"))
     End Sub
 
+    ' A quotation of 2 at 110 with a free line (quantity 0, free 1) is stored with its header and
+    ' both lines.
+    <Fact>
+    Public Sub QuotationWithAFreeLineIsSaved()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.QuatationEntryToolStripMenuItem.PerformClick()
+        Dim f = fs.quotationentry
+        Enter(f, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtmobileno=9876500002",
+              "txtproductname=TOMATO KETCHUP", "txtbatchno=0", "txtmrp=120", "txtsalerate=110", "txtqty=2", "txtdisper=0", "txtdisamt=0", "txttaxper=0")
+        f.Button6.PerformClick()
+        Enter(f, "txtproductname=GREEN CHILLI", "txtbatchno=0", "txtmrp=120", "txtsalerate=110", "txtqty=0", "txtfreeqty=1", "txtdisper=0", "txtdisamt=0", "txttaxper=0")
+        f.Button6.PerformClick()
+        f.Button4.PerformClick()
+        Assert.Equal("220 2", data.Sql("select cast(h.netamt as int) || ' ' || count(*) from quatationentry h join quatationdetails d on d.entryno = h.entryno group by h.entryno"))
+    End Sub
+
     ' A receipt and a payment voucher from the Receipt / Payment menus, each for an account picked
     ' in the screen's list, come into the voucher list.
     <Fact>
