@@ -19,11 +19,11 @@ Partial Public Class quotationentry
         Label57.Text = "Item Stock : "
         ' A blank stock cell becomes 0 first. If the sum below is null, the cell keeps that 0 or
         ' its earlier value.
-        If IsDBNull(DataGridView3.CurrentRow.Cells(1).Value) Then
+        If DataGridView3.CurrentRow IsNot Nothing AndAlso IsDBNull(DataGridView3.CurrentRow.Cells(1).Value) Then
             DataGridView3.CurrentRow.Cells(1).Value = 0
         End If
 
-        If DataGridView3.Rows.Count > 0 Then
+        If DataGridView3.Rows.Count > 0 AndAlso DataGridView3.CurrentRow IsNot Nothing Then
             ' OleDb binds ? parameters by position, so the "@productname" name is ignored and the
             ' order of Add calls must match the placeholders.
             cmd = New OleDbCommand("select sum(totalstock) from stockentry  where productname=?", cnt)
@@ -151,6 +151,8 @@ Partial Public Class quotationentry
                 reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
             ' This returns focus to the grid after the panel is shown, so key navigation continues
             ' there.
@@ -227,6 +229,8 @@ Partial Public Class quotationentry
                     reader.Close()
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                Finally
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 End Try
                 DataGridView4posgride.Select()
             End If
