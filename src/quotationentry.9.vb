@@ -137,7 +137,7 @@ Partial Public Class quotationentry
             Dim bal2 As Integer
             bal2 = 0
             cmd = New OleDbCommand("select sum(qtybr+freebr) from breakageexpiryentry where batchbr=? and productnamebr=?", connection.cnt)
-            cmd.Parameters.AddWithValue("@batchbr", Convert.ToString(DataGridView1sale.Rows(j).Cells(2).Value))
+            cmd.Parameters.AddWithValue("@batchbr", Convert.ToString(DataGridView1sale.Rows(j).Cells(1).Value))
             cmd.Parameters.AddWithValue("@productnamebr", Convert.ToString(DataGridView1sale.Rows(j).Cells(0).Value))
             reader = cmd.ExecuteReader
             reader.Read()
