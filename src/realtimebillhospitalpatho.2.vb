@@ -41,6 +41,8 @@ Partial Public Class realtimebillhospitalpatho
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
             DataGridView1registrationrpt.Select()
         End If
@@ -65,6 +67,7 @@ Partial Public Class realtimebillhospitalpatho
                 reader.Close()
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
             DataGridView1registrationrpt.Select()
