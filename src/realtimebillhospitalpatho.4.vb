@@ -224,6 +224,7 @@ Partial Public Class realtimebillhospitalpatho
             expensesentryhospital.btnok.Hide()
             expensesentryhospital.btnupdate.Show()
         End While
+        reader.Close()
     End Sub
 
 End Class
