@@ -19,6 +19,7 @@ Partial Public Class realtimebillopen
             ' purchaseentry.
             If reader(0) = "Cancel" Then
                 MsgBox("Sorry Bill Cancel So No Any Action ")
+                reader.Close()
                 Exit Sub
             End If
         End While
@@ -133,6 +134,7 @@ Partial Public Class realtimebillopen
                     reader.Close()
 
                 Catch ex As Exception
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                     MsgBox(ex.Message)
                 End Try
 
