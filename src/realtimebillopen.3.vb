@@ -21,6 +21,8 @@ Partial Public Class realtimebillopen
             End While
             reader.Close()
 
+            txtnetamt.Text = 0
+            DataGridView1registrationrpt.Rows.Clear()
             cmd = New OleDb.OleDbCommand("select invdate,invno,netamt,accountname,entryno from saleentrywhoest where invno=" & Val(TextBox1.Text) & "", cnt)
             reader = cmd.ExecuteReader
             While reader.Read
@@ -59,6 +61,7 @@ Partial Public Class realtimebillopen
             ' touched.
             If reader(0) = "Cancel" Then
                 MsgBox("Sorry Bill Cancel So No Any Action ")
+                reader.Close()
                 Exit Sub
             End If
 
@@ -161,6 +164,7 @@ Partial Public Class realtimebillopen
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         Next
