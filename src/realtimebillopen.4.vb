@@ -34,6 +34,8 @@ Partial Public Class realtimebillopen
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
             Dim i, count As Integer
             ' On an empty grid count is -1, so the loop below does nothing.
@@ -86,6 +88,7 @@ Partial Public Class realtimebillopen
                 reader.Close()
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
             Dim i, count As Integer
@@ -334,7 +337,7 @@ Partial Public Class realtimebillopen
             cmd.Parameters.AddWithValue("?", Val(DataGridView1registrationrpt.Rows(i).Cells(4).Value))
             reader = cmd.ExecuteReader
             While reader.Read
-                If Val(DataGridView1registrationrpt.Rows(i).Cells(2).Value) <> reader.Item(0) Then
+                If Not IsDBNull(reader.Item(0)) AndAlso Val(DataGridView1registrationrpt.Rows(i).Cells(2).Value) <> reader.Item(0) Then
 
                     ' This runs after the selection colors, so a row whose amount differs from
                     ' invoiceamt shows red text even on gray.
