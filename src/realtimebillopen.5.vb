@@ -32,6 +32,7 @@ Partial Public Class realtimebillopen
                 ' cmd and reader are shared by every step.
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
             For i As Integer = 0 To DataGridView1registrationrpt.Rows.Count - 1
@@ -68,6 +69,7 @@ Partial Public Class realtimebillopen
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
             For i As Integer = 0 To DataGridView1registrationrpt.Rows.Count - 1
@@ -122,6 +124,7 @@ Partial Public Class realtimebillopen
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         Else
@@ -138,6 +141,7 @@ Partial Public Class realtimebillopen
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If
