@@ -35,6 +35,8 @@ Partial Public Class realtimebillopen
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
 
             For i As Integer = 0 To DataGridView1registrationrpt.Rows.Count - 1
@@ -80,6 +82,7 @@ Partial Public Class realtimebillopen
 
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
 
@@ -280,9 +283,12 @@ Partial Public Class realtimebillopen
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
-        ' This runs outside the Try, so a database error in this loop goes to the caller rather
-        ' than a message box. One query runs for each row, keyed on entryno in cell 4.
+        ' This runs in its own Try, so a database error in these loops shows a message box. One
+        ' query runs for each row, keyed on entryno in cell 4.
+        Try
         For so = 0 To DataGridView1registrationrpt.Rows.Count - 1
             cmd = New OleDbCommand("select invoiceamt from purchaseentry where entryno=" & Val(Me.DataGridView1registrationrpt.Rows(so).Cells(4).Value) & "", cnt)
             reader = cmd.ExecuteReader
@@ -313,6 +319,11 @@ Partial Public Class realtimebillopen
             End While
             reader.Close()
         Next
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+        End Try
 
 
         DataGridView1registrationrpt.Select()
