@@ -19,6 +19,7 @@ Partial Public Class realtimebillopen
             Loop
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         DataGridView1registrationrpt.Select()
@@ -36,6 +37,7 @@ Partial Public Class realtimebillopen
             Loop
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         ' The cancel marking runs outside the Try, so a database error here is not caught by this
