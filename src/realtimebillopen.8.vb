@@ -42,6 +42,7 @@ Partial Public Class realtimebillopen
                 ' The entry type must match "Cancel" exactly for the bill to be refused.
                 If reader(0) = "Cancel" Then
                     MsgBox("Sorry Bill Cancel So No Any Action ")
+                    reader.Close()
                     Exit Sub
                 End If
             End While
