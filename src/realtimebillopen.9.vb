@@ -20,6 +20,7 @@ Partial Public Class realtimebillopen
             ' check and the dues label.
             If reader.Item(0) = "Cancel" Then
                 MsgBox("Sorry Bill Cancel So No Any Action ")
+                reader.Close()
                 Exit Sub
 
             End If
@@ -42,7 +43,7 @@ Partial Public Class realtimebillopen
             cb = New OleDbCommandBuilder(da)
             da.Fill(ds, "saleentrywho")
             ' Rows(0) assumes the entry number matches a row. If none matches, the exception is
-            ' shown by the Catch below, and the tax check and dues label still run.
+            ' shown by the Catch below, and the tax check and dues label are skipped.
             saleentrywho.txtentryno.Text = ds.Tables(0).Rows(0).Item(0)
             ' The invoice number comes from the report grid, not from the table.
             saleentrywho.txtinvno.Text = DataGridView1registrationrpt.CurrentRow.Cells(1).Value
@@ -116,6 +117,7 @@ Partial Public Class realtimebillopen
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' Each line item gets its own query against productname.
         For rr = 0 To saleentrywho.DataGridView1.Rows.Count - 1
@@ -148,6 +150,7 @@ Partial Public Class realtimebillopen
 
                 connection.reader.Close()
             Catch ex As Exception
+                If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                 MsgBox(ex.Message)
             End Try
         Next
