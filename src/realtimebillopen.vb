@@ -101,6 +101,7 @@ Partial Public Class realtimebillopen
 
     Private Sub GroupBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles GroupBox1.KeyDown
         If e.KeyCode = Keys.Escape Then
+            formclosesetup()
             Me.Close()
         End If
     End Sub
@@ -249,6 +250,7 @@ Partial Public Class realtimebillopen
             End While
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
         For i As Integer = 0 To DataGridView1registrationrpt.Rows.Count - 1
