@@ -319,7 +319,7 @@ Partial Public Class receiptentrypathoerp
                     cmd.Parameters.AddWithValue("?", txtadjustno.Text)
                     cmd.Parameters.AddWithValue("?", txtcashpay.Text)
                     cmd.Parameters.AddWithValue("?", txtotherpay.Text)
-                    cmd.Parameters.AddWithValue("?", ipdservice.txtregmaxbillno.Text)
+                    cmd.Parameters.AddWithValue("?", txtmaxbillno.Text)
                     cmd.Parameters.AddWithValue("?", txtentryno.Text)
                     cmd.ExecuteNonQuery()
 
@@ -337,8 +337,9 @@ Partial Public Class receiptentrypathoerp
 
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    Exit Sub
                 End Try
-                ' These calls sit after the Try, so they run whether or not the updates succeeded.
+                ' These calls sit after the Try, so they run only when the updates succeeded.
                 paitentinfo()
                 ipdservice.ipdserviceedit()
 
@@ -420,10 +421,10 @@ Partial Public Class receiptentrypathoerp
 
                 While reader.Read()
 
-                    txtpateintname.Text = reader(0)
-                    txtaddress1.Text = reader(1)
+                    txtpateintname.Text = reader(0).ToString()
+                    txtaddress1.Text = reader(1).ToString()
 
-                    txtmob1.Text = reader(2)
+                    txtmob1.Text = reader(2).ToString()
 
                 End While
 
