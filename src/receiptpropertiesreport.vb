@@ -133,13 +133,13 @@ Public Class receiptpropertiesreport
                 connection.reader.Close()
 
                 ' Vouchers fill only the debit column; the credit column is the literal 0. The
-                ' last three cells are fixed, 0, 0 and "Vou", so the row matches the 13-column
+                ' last three cells are fixed, 0, 0 and "VOU", so the row matches the 13-column
                 ' grid.
                 connection.cmd = New OleDb.OleDbCommand("select entryno,entrydate,accountname,0,expamount,paymenttype,paymenttype,chddno,remarks,username from voucherhospital where entrydate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# order by entrydate asc", connection.cnt)
                 connection.reader = connection.cmd.ExecuteReader
                 Do While connection.reader.Read
 
-                    datagrideview1.Rows.Add(connection.reader(0), connection.reader(1), connection.reader(2), connection.reader(3), connection.reader(4), connection.reader(5), connection.reader(6), connection.reader(7), connection.reader(8), connection.reader(9), 0, 0, "Vou")
+                    datagrideview1.Rows.Add(connection.reader(0), connection.reader(1), connection.reader(2), connection.reader(3), connection.reader(4), connection.reader(5), connection.reader(6), connection.reader(7), connection.reader(8), connection.reader(9), 0, 0, "VOU")
                     totvou = totvou + connection.reader(4)
                 Loop
 
@@ -154,7 +154,7 @@ Public Class receiptpropertiesreport
 
                 connection.reader.Close()
             Else
-                connection.cmd = New OleDb.OleDbCommand("select recno,recdate,accountname,cramt,dramt,type,bankname,ddchcardno,remarks,adjustno,cashpay,otherpay,typeof from moneyreceiptamt where pateintname=? and recdate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# order by recdate asc", connection.cnt)
+                connection.cmd = New OleDb.OleDbCommand("select recno,recdate,pateintname,recamt,0,type,bankname,ddchcardno,remarks,adjustno,cashpay,otherpay,typeof from moneyreceiptamt where pateintname=? and recdate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker2.Value.ToString("MM-dd-yyyy") & "# order by recdate asc", connection.cnt)
                 ' OleDb binds "?" parameters by position, not by name, so the order of the
                 ' AddWithValue calls must follow the order of the placeholders in the SQL.
                 connection.cmd.Parameters.AddWithValue("?", cmbparty.Text)
@@ -214,6 +214,7 @@ Public Class receiptpropertiesreport
             Next
             amtopening()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
         ' Runs even if loading failed, so the results panel always replaces the filter panel.
@@ -235,7 +236,7 @@ Public Class receiptpropertiesreport
         ' debit of 0, and CheckBox1 gates the receipt and voucher forms but not the journal form.
         If datagrideview1.CurrentRow.Cells(11).Selected Then
 
-            If CheckBox1.Checked = True And datagrideview1.CurrentRow.Cells(4).Value = 0 And datagrideview1.CurrentRow.Cells(10).Value = "MRT" Then
+            If CheckBox1.Checked = True And datagrideview1.CurrentRow.Cells(4).Value = 0 And datagrideview1.CurrentRow.Cells(12).Value = "MRT" Then
                 Dim receiptproperties As New receiptproperties()
 
                 Me.AddOwnedForm(receiptproperties)
@@ -243,7 +244,7 @@ Public Class receiptpropertiesreport
                 receiptproperties.Show()
                 receiptproperties.txtentryno.Text = datagrideview1.CurrentRow.Cells(0).Value
             End If
-            If CheckBox1.Checked = True And datagrideview1.CurrentRow.Cells(10).Value = "VOU" Then
+            If CheckBox1.Checked = True And datagrideview1.CurrentRow.Cells(12).Value = "VOU" Then
                 Dim voucherproperties As New voucherproperties()
 
                 Me.AddOwnedForm(voucherproperties)
@@ -251,7 +252,7 @@ Public Class receiptpropertiesreport
                 voucherproperties.Show()
                 voucherproperties.txtentryno.Text = datagrideview1.CurrentRow.Cells(0).Value
             End If
-            If datagrideview1.CurrentRow.Cells(10).Value = "JNR" Then
+            If datagrideview1.CurrentRow.Cells(12).Value = "JNR" Then
                 Dim journalentryproperties As New journalentryproperties()
 
                 Me.AddOwnedForm(journalentryproperties)
@@ -314,7 +315,8 @@ OUT:    For i As Integer = 0 To datagrideview1.Rows.Count - 1
         DateTimePicker4.Text = DateTimePicker4.Value.AddYears(-4)
 
         DateTimePicker3.Text = DateTimePicker1.Value.AddDays(-1)
-        connection.cmd = New OleDb.OleDbCommand("select entryno,entrydate,accountname,0,expamount,paymenttype,paymenttype,chddno,remarks,username from voucherhospital where entrydate between #" & DateTimePicker4.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker3.Value.ToString("MM-dd-yyyy") & "# order by entrydate asc", connection.cnt)
+        connection.cmd = New OleDb.OleDbCommand("select entryno,entrydate,accountname,0,expamount,paymenttype,paymenttype,chddno,remarks,username from voucherhospital where " & If(cmbparty.Text = "ALL", "", "accountname=? and ") & "entrydate between #" & DateTimePicker4.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker3.Value.ToString("MM-dd-yyyy") & "# order by entrydate asc", connection.cnt)
+        If cmbparty.Text <> "ALL" Then connection.cmd.Parameters.AddWithValue("?", cmbparty.Text)
         connection.reader = connection.cmd.ExecuteReader
         Do While connection.reader.Read
 
@@ -323,7 +325,8 @@ OUT:    For i As Integer = 0 To datagrideview1.Rows.Count - 1
         Loop
 
         connection.reader.Close()
-        connection.cmd = New OleDb.OleDbCommand("select recno,recdate,pateintname,recamt,0,type,bankname,ddchcardno,remarks,adjustno from moneyreceiptamt where recdate between #" & DateTimePicker4.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker3.Value.ToString("MM-dd-yyyy") & "# order by recdate asc", connection.cnt)
+        connection.cmd = New OleDb.OleDbCommand("select recno,recdate,pateintname,recamt,0,type,bankname,ddchcardno,remarks,adjustno from moneyreceiptamt where " & If(cmbparty.Text = "ALL", "", "pateintname=? and ") & "recdate between #" & DateTimePicker4.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker3.Value.ToString("MM-dd-yyyy") & "# order by recdate asc", connection.cnt)
+        If cmbparty.Text <> "ALL" Then connection.cmd.Parameters.AddWithValue("?", cmbparty.Text)
         ' These rows are added after the sort and after the totals loop, so they sit at the end of
         ' the grid and are not counted in the receive or voucher totals.
         connection.reader = connection.cmd.ExecuteReader

@@ -204,6 +204,40 @@ Public Class ValueTests
         Assert.Equal({"RAVI KUMAR 250", "RAM TRADERS 150"}, r.datagrideview1.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(2).Value & " " & x.Cells(3).Value).ToArray())
     End Sub
 
+    ' The Receipt & Voucher list for one party lists that party's receipt and journal entry, and its
+    ' opening figure counts only that party's earlier receipts.
+    <Fact>
+    Public Sub ReceiptAndVoucherListForOnePartyShowsItsRowsAndOpening()
+        Dim yesterday = Date.Today.AddDays(-1).ToString("yyyy-MM-dd") & " 00:00:00"
+        For Each v In {"1|" & day & "|RAM TRADERS|250", "2|" & yesterday & "|RAM TRADERS|100", "3|" & yesterday & "|SHYAM SUPPLIERS|70"}
+            Dim p = v.Split("|"c)
+            data.Sql("insert into moneyreceiptamt (recno, recdate, pateintname, recamt, disamt, balanceamt, ""type"", cashpay, otherpay, typeof) values (" & p(0) & ", '" & p(1) & "', '" & p(2) & "', " & p(3) & ", 0, " & p(3) & ", 'CASH', " & p(3) & ", 0, 'RECEIPT')")
+        Next
+        data.Sql("insert into journalentry (billno, dateentry, accountname, remarks, cramt, dramt, mode, type, chno, billadj) values (4, '" & day & "', 'RAM TRADERS', 'ADJUST', 150, 0, 'JOURNAL', 'SHYAM SUPPLIERS', '', '0')")
+        LogIn("PATHO_ERP")
+        fs.softwizpathoerp.ReceiptVoucherReportToolStripMenuItem.PerformClick()
+        Dim r = fs.receiptpropertiesreport
+        r.cmbparty.Text = "RAM TRADERS"
+        r.Button7.PerformClick()
+        Assert.Equal({"RAM TRADERS 250", "RAM TRADERS 150", "RAM TRADERS 100"}, r.datagrideview1.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(2).Value & " " & x.Cells(3).Value).ToArray())
+        Assert.Equal("100", r.txtopening.Text)
+    End Sub
+
+    ' A voucher in the Receipt & Voucher list opens its voucher when its row is clicked.
+    <Fact>
+    Public Sub ReceiptAndVoucherListOpensAClickedVoucher()
+        data.Sql("insert into voucherhospital (entryno, entrydate, accountname, expamount, paymenttype, cashpay, otherpay, otherpaytype) values (7, '" & day & "', 'SHYAM SUPPLIERS', 50, 'CASH', 50, 0, '')")
+        LogIn("PATHO_ERP")
+        fs.softwizpathoerp.ReceiptVoucherReportToolStripMenuItem.PerformClick()
+        Dim r = fs.receiptpropertiesreport
+        r.cmbparty.Text = "ALL"
+        r.Button7.PerformClick()
+        Dim g = r.datagrideview1
+        g.CurrentCell = g.Rows(0).Cells(11)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(11, 0)})
+        Assert.Equal("7", Application.OpenForms.OfType(Of tortanix.voucherproperties)().Single().txtentryno.Text)
+    End Sub
+
     ' The patient ledger finds lab bills that sample entry left without a stay number.
     <Fact>
     Public Sub PatientLedgerShowsLabBillsAndDues()
