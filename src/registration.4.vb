@@ -213,7 +213,7 @@ Partial Public Class registration
                 ' With CheckBox6 ticked, date of birth is the registration date minus the years
                 ' typed in txtyearedit, not in this box. CInt rounds halves to even, so 35.5 years
                 ' subtracts 36.
-                dateofbirthedit.Value = DATETIMEPIKERreg.Value.AddYears(CInt(-Val(txtyearedit.Text)))
+                dateofbirthedit.Value = datetimepikeredit.Value.AddYears(CInt(-Val(txtyearedit.Text)))
             End If
             txtmonthedit.Select()
         End If
@@ -378,6 +378,7 @@ Partial Public Class registration
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -553,20 +554,21 @@ Partial Public Class registration
             End While
             reader.Close()
             If CheckBox9.Checked = False Then
-                txtcashpay.Text = txtviewfee.Text
                 txtviewfee.Text = Val(txtregfee.Text)
+                txtcashpay.Text = txtviewfee.Text
                 txtpaidfee.Text = txtviewfee.Text
 
             Else
-                txtcashpay.Text = txtviewfee.Text
                 ' Example: a registration fee of 200 and a doctor's fee of 300 with CheckBox9
                 ' ticked give a view fee of 500, which is also copied into paid.
                 txtviewfee.Text = Val(txtregfee.Text) + Val(txtdrfee.Text)
+                txtcashpay.Text = txtviewfee.Text
                 txtpaidfee.Text = txtviewfee.Text
 
             End If
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

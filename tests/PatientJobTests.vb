@@ -69,6 +69,22 @@ Public Class PatientJobTests
         f.Button15.PerformClick()
         Assert.Equal(250.0, data.Sql("select cashreceive from registration where regid=2"))
     End Sub
+
+    ' A patient type picked on Registration > New fills cash with its fee, so the patient is saved
+    ' as having paid it.
+    <Fact>
+    Public Sub PatientTypeFeeIsSavedAsCashPaid()
+        data.Sql("insert into feesetup values ('GENERAL', 200, 'OPD')")
+        fs.homepage.NewToolStripMenuItem10.PerformClick()
+        Dim f = fs.registration
+        f.cmbnewoldgroup.Text = "NEW"
+        f.txtname.Text = "RAVI KUMAR"
+        Key(f.cmbpatienttype, Keys.F5)
+        f.cmbpatienttype.SelectedItem = "GENERAL"
+        f.Button11.PerformClick()
+        Assert.Equal(200.0, data.Sql("select cashreceive from registration where regid=1"))
+        Assert.Equal(200.0, data.Sql("select paidfee from registration where regid=1"))
+    End Sub
     ' A registered patient, as the registration screen leaves one, admitted to a bed.
     Private Sub Admit(regno As Integer, name As String)
         data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, mob1, age, sex, weight, paidfee, consltant, manualregno, regbillno) values ('NEW', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', '9876543210', '40', 'MALE', 0, 0, 'DR SHARMA', '', " & regno & ")")
