@@ -22,9 +22,9 @@ Partial Public Class registration
                 ' The edit fields are cleared so details from an earlier pick are not shown
                 ' alongside the new visit list.
                 CMBgroupedit.Text = ""
-                ' This leaves cmbsearchregnoedit as "0", not empty. The check in
+                ' This leaves cmbsearchregnoedit empty. The check in
                 ' cmbregprevies_KeyDown treats only an empty box as having no edit in progress.
-                cmbsearchregnoedit.Text = 0
+                cmbsearchregnoedit.Text = ""
                 txtregidedit.Text = ""
                 cmbrefedit.Text = ""
                 cmbcategoryofpatientedit.Text = ""
@@ -138,6 +138,7 @@ Partial Public Class registration
             cmbrefby.Items.Clear()
             cmbconsltantby.Items.Clear()
             cmbrefedit.Items.Clear()
+            cmbconsltantbyedit.Items.Clear()
             cmd = New OleDbCommand("select * from doctornameentry order by doctorname asc", cnt)
             reader = cmd.ExecuteReader()
             While (reader.Read = True)
@@ -148,6 +149,7 @@ Partial Public Class registration
                 cmbconsltantbyedit.Items.Add(reader(1))
                 cmbconsltantby.Items.Add(reader(1))
             End While
+            reader.Close()
         End If
     End Sub
 
@@ -228,6 +230,7 @@ Partial Public Class registration
                 While (reader.Read = True)
                     cmbconsltantbyedit.Items.Add(reader(1))
                 End While
+                reader.Close()
                 cmbconsltantbyedit.Select()
             End If
             If generalon = 1 Then
@@ -373,10 +376,10 @@ Partial Public Class registration
             ' Focus moves to the name even after a failed load.
             txtname.Select()
         End If
-        ' This block runs for every key, not only Enter. An empty cmbsearchregnoedit opens the
-        ' old-registration picker. Otherwise focus moves to the edit name box and the Back check
-        ' below is never reached.
-        If cmbsearchregnoedit.Text = "" Then
+        ' This block runs for every key, not only Enter. On Enter, an empty cmbsearchregnoedit opens
+        ' the old-registration picker. A filled box moves focus to the edit name box and the Back
+        ' check below is never reached.
+        If cmbsearchregnoedit.Text = "" AndAlso e.KeyCode = Keys.Enter Then
             Dim ps As New patientregnoold
             Me.AddOwnedForm(ps)
             ps.Show()
@@ -386,7 +389,7 @@ Partial Public Class registration
             ps.DataGridView1.Columns(0).Width = 100
             ps.DataGridView1.Columns(1).Width = 400
             suggest.sign = 0
-        Else
+        ElseIf cmbsearchregnoedit.Text <> "" Then
             txtnameedit.Select()
             Exit Sub
         End If
