@@ -87,8 +87,9 @@ Partial Public Class registration
             reader.Close()
         Catch aq As Exception
             MsgBox(aq.Message)
+            Exit Sub
         End Try
-        ' Shown after the Try block, so it also appears after an error message.
+        ' Shown after the Try block, only when the query completed without an error.
         MsgBox("<-- success refresh -->")
     End Sub
 
