@@ -96,11 +96,11 @@ Partial Public Class registration
                 txtviewedit.Text = ds.Tables(0).Rows(0).Item(33)
 
 
-                ' The photo file is named after the search box text plus ".jpg" in the patientpic
+                ' The photo file is named after grid cell 1 of the selected row plus ".jpg" in the patientpic
                 ' folder under the startup path. If it is absent, noregpic.jpg is loaded instead,
                 ' and if that also fails the Catch reports it.
-                If (IO.File.Exists(Application.StartupPath & "\patientpic\" & cmbbarcodeserach.Text & ".jpg")) Then
-                    Me.picture1photo.Load(Application.StartupPath & "\patientpic\" & cmbbarcodeserach.Text & ".jpg")
+                If (IO.File.Exists(Application.StartupPath & "\patientpic\" & DataGridView2showregdetails.CurrentRow.Cells.Item(1).Value & ".jpg")) Then
+                    Me.picture1photo.Load(Application.StartupPath & "\patientpic\" & DataGridView2showregdetails.CurrentRow.Cells.Item(1).Value & ".jpg")
                 Else
 
                     Me.picture1photo.Load(Application.StartupPath & "\patientpic\noregpic.jpg")
@@ -119,17 +119,18 @@ Partial Public Class registration
                     cmbrefedit.Items.Add(reader.Item(1))
                     cmbconsltantbyedit.Items.Add(reader.Item(1))
                 End While
+                reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
 
             ' Only distinct account names in the INSURANCE group are offered as patient
-            ' categories.
+            ' categories, each once, beside the fixed GENERAL, INSURANCE and GOV items.
             cmd = New OleDbCommand("select distinct accname from accountnameentry where accgroup='INSURANCE'", cnt)
             reader = cmd.ExecuteReader
 
             While reader.Read
-                cmbcategoryofpatientedit.Items.Add(reader.Item(0))
+                If Not cmbcategoryofpatientedit.Items.Contains(reader.Item(0)) Then cmbcategoryofpatientedit.Items.Add(reader.Item(0))
             End While
             reader.Close()
 
