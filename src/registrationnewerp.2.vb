@@ -6,6 +6,10 @@ Imports System.Data.SqlClient
 Partial Public Class registrationnewerp
     Inherits System.Windows.Forms.Form
 
+    ' The doctor box whose search last filled the shared grid, or Nothing when the grid holds
+    ' other content.
+    Private doctorgridfor As Object = Nothing
+
     ''' <summary>
     ''' Load proposes the next numbers, applies the registration setup and then the user's locks,
     ''' and lists today's registrations; the locks come after the setup so they decide Enabled for
@@ -404,6 +408,10 @@ Partial Public Class registrationnewerp
 
     Private Sub cmbrefby_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbrefby.KeyDown
         If e.KeyCode = Keys.Enter Then
+            If doctorgridfor IsNot cmbrefby Then
+                RadioButton1ref.Checked = True
+                cmbrefby_TextChanged(cmbrefby, EventArgs.Empty)
+            End If
 
             ' No rows means the search matched no doctor; the alert is shown and focus stays in
             ' the box.
@@ -457,6 +465,7 @@ Partial Public Class registrationnewerp
                     DataGridView1registrationrpt.Rows.Add(connection.reader(1))
                 End While
                 connection.reader.Close()
+                doctorgridfor = cmbrefby
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -472,6 +481,10 @@ Partial Public Class registrationnewerp
     Private Sub cmbconsltantby_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbconsltantby.KeyDown
 
         If e.KeyCode = Keys.Enter Then
+            If doctorgridfor IsNot cmbconsltantby Then
+                RadioButton2con.Checked = True
+                cmbconsltantby_TextChanged(cmbconsltantby, EventArgs.Empty)
+            End If
 
             If DataGridView1registrationrpt.Rows.Count = 0 Then
                 AddOwnedForm(massagealert)
@@ -517,6 +530,7 @@ Partial Public Class registrationnewerp
                     DataGridView1registrationrpt.Rows.Add(connection.reader(1))
                 End While
                 connection.reader.Close()
+                doctorgridfor = cmbconsltantby
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
