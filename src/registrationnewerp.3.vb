@@ -107,8 +107,8 @@ Partial Public Class registrationnewerp
                 txtpaidfee.Text = Val(txtcashpay.Text) + Val(txtotherpay.Text)
 
                 ' Only the number lookup and the two inserts depend on this answer. If it is No,
-                ' or if the Try fails, the slip, the photo handling and the number advance below
-                ' still run.
+                ' the slip, the photo handling and the number advance below still run. If the Try
+                ' fails, the handler ends there.
                 If MsgBox("S U C C E S S - [REG PRINT] E N T R Y", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = vbYes Then
                     Try
                         ' For an OLD entry with auto numbering checked, the registration number
@@ -232,6 +232,7 @@ Partial Public Class registrationnewerp
 
                     Catch ex As Exception
                         MsgBox(ex.Message)
+                        Exit Sub
                     End Try
                 End If
                 ' The valid-until date is the registration date plus the number of days in
@@ -364,10 +365,11 @@ Partial Public Class registrationnewerp
                     Dim p11() As Byte
 
                     ' The photo file is read back under the registration number. Windows file
-                    ' names ignore case, so ".Jpg" finds the ".jpg" written above. This block has
-                    ' no Try, so a missing file ends the handler here, before the slip is shown
-                    ' and the numbers advance.
-                    fs = New FileStream(System.AppDomain.CurrentDomain.BaseDirectory + "\patientpic\" & txtregno.Text & ".Jpg", FileMode.Open)
+                    ' names ignore case, so ".Jpg" finds the ".jpg" written above. If there is no
+                    ' such file, the placeholder picture is read instead.
+                    Dim photofile As String = System.AppDomain.CurrentDomain.BaseDirectory + "\patientpic\" & txtregno.Text & ".Jpg"
+                    If Not File.Exists(Application.StartupPath + "\patientpic\" & txtregno.Text & ".jpg") Then photofile = Application.StartupPath + "\patientpic\" & "noregpic.jpg"
+                    fs = New FileStream(photofile, FileMode.Open)
                     r1 = New BinaryReader(fs)
                     ReDim p11(fs.Length)
                     p11 = r1.ReadBytes(Convert.ToInt32(fs.Length))
@@ -453,6 +455,7 @@ Partial Public Class registrationnewerp
                     End If
 
                 End While
+                reader.Close()
                 ' These are the numbers shown for the next entry. On the next save they are taken
                 ' again from MAX, except in the OLD auto-number case.
                 txtregno.Text = Val(txtregno.Text) + 1
@@ -462,8 +465,8 @@ Partial Public Class registrationnewerp
                 smsreceiptsetup()
 
 
-                moneyreceipt.cmbregno.Items.Add(txtregno.Text)
-                moneyreceipt.cmbregno.Text = txtregno.Text
+                moneyreceipt.cmbregno.Items.Add(txtregnoextra.Text)
+                moneyreceipt.cmbregno.Text = txtregnoextra.Text
 
                 cmbondnewgroup.Focus()
 

@@ -71,6 +71,25 @@ Public Class LabTests
         Assert.Equal("3", f.txtregno.Text)
     End Sub
 
+    ' The photo slip of a patient with no photo (no capture, no file chosen) prints the placeholder
+    ' picture, and the numbers move on.
+    <Fact>
+    Public Sub RegisteringWithThePhotoSlipAndNoPhotoShowsTheSlip()
+        IO.File.Delete(IO.Path.Combine(Application.StartupPath, "patientpic", "1.jpg"))
+        Dim f = tortanix.My.MyProject.Forms.registrationnewerp
+        f.Show()
+        f.cmbondnewgroup.Text = "NEW"
+        f.txtname.Text = "RAVI KUMAR"
+        f.txtviewfee.Text = "350"
+        f.txtcashpay.Text = "300"
+        f.chkdefultpicture.Checked = True
+        f.Button1.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from registration where regid=1"))
+        Assert.Equal(1L, data.Sql("select count(*) from reporta where r1='RAVI KUMAR' and ro61 is not null"))
+        Assert.True(tortanix.My.MyProject.Forms.regview.Visible)
+        Assert.Equal("2", f.txtregno.Text)
+    End Sub
+
     <Fact>
     Public Sub EnteringASampleSavesTheBookingAndItsTests()
         AddPatientAndTest()
