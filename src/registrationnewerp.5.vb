@@ -56,6 +56,7 @@ Partial Public Class registrationnewerp
                     AddOwnedForm(massagealert)
                     massagealert.Show()
                     massagealert.lblalertname.Text = "Sorry No Update Becouse Patient Shift In ' DISCHARGE '"
+                    reader.Close()
                     Exit Sub
                 End If
 
@@ -64,6 +65,7 @@ Partial Public Class registrationnewerp
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
 
@@ -210,7 +212,7 @@ Partial Public Class registrationnewerp
                 cmd.Parameters.AddWithValue("@regno", txtregno.Text)
                 cmd.ExecuteNonQuery()
                 cmd = New OleDbCommand("update roombooking set mob=? where regnumber=?", cnt)
-                cmd.Parameters.AddWithValue("@mob", txtname.Text)
+                cmd.Parameters.AddWithValue("@mob", txtmob1.Text)
                 cmd.Parameters.AddWithValue("@regnumber", txtregno.Text)
                 cmd.ExecuteNonQuery()
 
@@ -339,11 +341,13 @@ Partial Public Class registrationnewerp
 
                     cmd = New OleDbCommand("delete from reporta", cnt)
                     cmd.ExecuteNonQuery()
-                    ' The photo file must exist under patientpic, named after the registration
-                    ' number. FileMode.Open throws if it is missing. The related-table name
-                    ' updates above have already run by then.
-                    fs = New FileStream(System.AppDomain.CurrentDomain.BaseDirectory() & "\patientpic\" & txtregno.Text & ".Jpg", FileMode.Open)
+                    ' The photo file is read from patientpic, named after the registration number.
+                    ' If there is no such file, the placeholder picture is read instead.
+                    Dim photofile As String = System.AppDomain.CurrentDomain.BaseDirectory() & "\patientpic\" & txtregno.Text & ".Jpg"
+                    If Not File.Exists(Application.StartupPath & "\patientpic\" & txtregno.Text & ".jpg") Then photofile = Application.StartupPath & "\patientpic\noregpic.jpg"
+                    fs = New FileStream(photofile, FileMode.Open)
                     br = New BinaryReader(fs)
+                    Try
                     ReDim ax(fs.Length)
 
                     ax = br.ReadBytes(Convert.ToInt32(fs.Length))
@@ -402,8 +406,10 @@ Partial Public Class registrationnewerp
                     cmd.Parameters.AddWithValue("@r54", txtlefteye.Text)
                     cmd.ExecuteNonQuery()
 
+                    Finally
                     br.Close()
                     fs.Close()
+                    End Try
 
 
                 End If
