@@ -14,7 +14,7 @@ Partial Public Class registrationnewerp
     Private Sub cmbtitle_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbtitle.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Only these exact titles set Female. Any other title, blank included, sets Male.
-            If cmbtitle.Text = "Ms" Or cmbtitle.Text = "Miss" Or cmbtitle.Text = "Shri" Or cmbtitle.Text = "Shrimati" Or cmbtitle.Text = "Kumari" Then
+            If cmbtitle.Text = "Ms" Or cmbtitle.Text = "Miss" Or cmbtitle.Text = "Shrimati" Or cmbtitle.Text = "Kumari" Then
                 cmbgender.Text = "Female"
             Else
                 cmbgender.Text = "Male"
@@ -134,14 +134,19 @@ Partial Public Class registrationnewerp
                     massagealert.lblalertname.Text = "Sorry No Delete Becouse Patient Shift In ' IPD/DISCHARGE '"
 
                     ' Returning here skips the delete prompt and the delete.
+                    connection.reader.Close()
                     Return
                 End If
             End While
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then
+                connection.reader.Close()
+            End If
             MsgBox(ex.Message)
+            Return
         End Try
-        ' If the IPD check throws, the error is only shown and this prompt still comes up.
+        ' If the IPD check throws, the error is shown and this prompt does not come up.
         If MsgBox("S U C C E S S - D E L E T E", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Try
                 ' The delete, the log insert and the picture removal share one Try, so a failure
@@ -275,6 +280,9 @@ Partial Public Class registrationnewerp
             End While
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then
+                connection.reader.Close()
+            End If
             MsgBox(ex.Message)
         End Try
 
@@ -285,7 +293,7 @@ Partial Public Class registrationnewerp
         DataGridView1registrationrpt.Hide()
         ' KeyDown runs before the key changes Text, so this check sees the name as it was before
         ' the key.
-        If txtname.Text = "" Then
+        If e.KeyCode = Keys.Enter AndAlso txtname.Text = "" Then
             Me.AddOwnedForm(massagealert)
             massagealert.Show()
             massagealert.lblalertname.Text = "Please Enter Patient Name"
