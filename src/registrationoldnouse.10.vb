@@ -20,8 +20,8 @@ Partial Public Class registrationoldnouse
             txtdays.Text = 0
             txtddold.Text = dateofbirthedit.Value.ToString("dd")
             txtddtoday.Text = DATETIMEPIKERreg.Value.ToString("dd")
-            ' Day, month and year are each subtracted on their own, with no borrowing between
-            ' them. A part is negative when the birth part is larger. Example: birth 2010-03-05
+            ' Day, month and year are each subtracted on their own, then a negative day borrows
+            ' from the month and a negative month from the year. Example: birth 2010-03-05
             ' and registration 2024-08-20 give year 14, month 5, day 15.
             txtdayedit.Text = Val(txtddtoday.Text) - Val(txtddold.Text)
             txtmonthold.Text = 0
@@ -36,6 +36,14 @@ Partial Public Class registrationoldnouse
             txtyearold.Text = dateofbirthedit.Value.ToString("yyyy")
             txtyeartoday.Text = DATETIMEPIKERreg.Value.ToString("yyyy")
             txtyearedit.Text = Val(txtyeartoday.Text) - Val(txtyearold.Text)
+            If Val(txtdayedit.Text) < 0 Then
+                txtdayedit.Text = Val(txtdayedit.Text) + Date.DaysInMonth(DATETIMEPIKERreg.Value.AddMonths(-1).Year, DATETIMEPIKERreg.Value.AddMonths(-1).Month)
+                txtmonthedit.Text = Val(txtmonthedit.Text) - 1
+            End If
+            If Val(txtmonthedit.Text) < 0 Then
+                txtmonthedit.Text = Val(txtmonthedit.Text) + 12
+                txtyearedit.Text = Val(txtyearedit.Text) - 1
+            End If
         End If
     End Sub
     ''' <summary>
@@ -59,9 +67,9 @@ Partial Public Class registrationoldnouse
         ' Val keeps only the leading number. Example: "00123" gives 123, and "12A" gives 12.
         txtregnodublicate.Text = Val(txtregno.Text)
         txtregnoextra.Text = txtregno.Text
-        ' From here to the end of this routine, a failing statement is passed over and the next
-        ' one runs, so errors never reach the caller.
-        On Error Resume Next
+        ' From here to the end of this routine, a failing statement stops it and the error
+        ' reaches the caller.
+        On Error GoTo 0
         Dim app As New KeepAutomation.Barcode.Crystal.BarCode
         app.Symbology = KeepAutomation.Barcode.Symbology.QRCode
         ' The payment reference is both the QR content and the image file name, so it has to be
@@ -98,7 +106,7 @@ Partial Public Class registrationoldnouse
         ' GB.
         byteimage = binaryreader.ReadBytes(Convert.ToInt32(filestream.Length))
 
-        connection.cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r47,r48,r49,r50,ro61,r51,r52,r53,r54) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,,?,?,?,?,?,?,?,?,?)", connection.cnt)
+        connection.cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r47,r48,r49,r50,ro61,r51,r52,r53,r54) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", connection.cnt)
         ' OLE DB binds parameters by position, not by name, so the order of these AddWithValue
         ' calls has to follow the column list exactly. The "@pN" names are only labels. That is
         ' why "@ro61" sits between p45 and p47: it lines up with the ro61 column.
@@ -280,7 +288,9 @@ Partial Public Class registrationoldnouse
             Dim binaryreader As New BinaryReader(filestream)
             Dim byteimage() As Byte = New Byte(filestream.Length) {}
             byteimage = binaryreader.ReadBytes(Convert.ToInt32(filestream.Length))
-            connection.cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r47,r48,r49,r50,ro61,r51,r52) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,,?,?,?,?,?,?,?)", connection.cnt)
+            binaryreader.Close()
+            filestream.Close()
+            connection.cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28,r29,r30,r31,r32,r33,r34,r35,r36,r37,r38,r39,r40,r41,r42,r47,r48,r49,r50,ro61,r51,r52) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", connection.cnt)
             connection.cmd.Parameters.AddWithValue("@p1", txtname.Text)
             connection.cmd.Parameters.AddWithValue("@p2", txtyear.Text)
             connection.cmd.Parameters.AddWithValue("@p3", cmbgender.Text)
@@ -330,8 +340,6 @@ Partial Public Class registrationoldnouse
             connection.cmd.Parameters.AddWithValue("@p47", txtmonth.Text)
             connection.cmd.Parameters.AddWithValue("@p48", txtdays.Text)
             connection.cmd.ExecuteNonQuery()
-            binaryreader.Close()
-            filestream.Close()
         End If
     End Sub
     ''' <summary>
