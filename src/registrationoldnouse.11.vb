@@ -20,12 +20,13 @@ Partial Public Class registrationoldnouse
                 connection.reader = connection.cmd.ExecuteReader()
                 While connection.reader.Read()
                     ' The aggregate returns a single row, so this loop assigns the label once.
-                    lblmaxregno.Text = connection.reader(0)
+                    lblmaxregno.Text = connection.reader(0).ToString()
                 End While
                 connection.reader.Close()
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                lblmaxregno.Text = ""
             End Try
 
             Try
@@ -40,46 +41,45 @@ Partial Public Class registrationoldnouse
                 ' twice, so items 22 and 23 set the same boxes again.
                 SQL = "select regdate,namepatient,address1,mob1,typeofpatient,selectgroup,nameofgroup,address2,city,state,occupation,dateofbirth,age,sex,height,weight,remarks,paidfee,diagnosis,consltant,patienttype,barcodeno,namepatient,address1,manualregno,regid from registrationprevies where regbillno=?"
                 DA = New OleDbDataAdapter(SQL, connection.cnt)
-                ' If the lookup above failed, the label keeps the bill number from an earlier
-                ' lookup, and that bill is loaded instead.
+                ' If the lookup above failed, the label is cleared, so no bill from an earlier
+                ' lookup is loaded.
                 DA.SelectCommand.Parameters.AddWithValue("?", Val(lblmaxregno.Text))
                 cb = New OleDbCommandBuilder(DA)
                 DA.Fill(ds, "registration")
-                ' When no row matches, Rows(0) throws and the Catch shows the message. A DBNull in
-                ' any column also throws, at the point of conversion to String. In both cases,
-                ' boxes filled before that point keep their new values.
-                DateTimePicker2pre.Text = ds.Tables(0).Rows(0).Item(0)
-                txtname.Text = ds.Tables(0).Rows(0).Item(1)
-                txtaddress1.Text = ds.Tables(0).Rows(0).Item(2)
-                txtmob1.Text = ds.Tables(0).Rows(0).Item(3)
-                cmbcatogryofpatient.Text = ds.Tables(0).Rows(0).Item(4)
-                cmbselectrelation.Text = ds.Tables(0).Rows(0).Item(5)
-                txtnameofrelation.Text = ds.Tables(0).Rows(0).Item(6)
-                txtaddress2.Text = ds.Tables(0).Rows(0).Item(7)
-                txtcity.Text = ds.Tables(0).Rows(0).Item(8)
-                txtstate.Text = ds.Tables(0).Rows(0).Item(9)
-                cmboccupation.Text = ds.Tables(0).Rows(0).Item(10)
-                datetimetxtdateofbirth.Text = ds.Tables(0).Rows(0).Item(11)
-                txtyear.Text = ds.Tables(0).Rows(0).Item(12)
-                cmbsexedit.Text = ds.Tables(0).Rows(0).Item(13)
-                txtheight.Text = ds.Tables(0).Rows(0).Item(14)
-                txtweight.Text = ds.Tables(0).Rows(0).Item(15)
-                txtremarks.Text = ds.Tables(0).Rows(0).Item(16)
-                txtpaidfee.Text = ds.Tables(0).Rows(0).Item(17)
-                cmbdiagnosis.Text = ds.Tables(0).Rows(0).Item(18)
-                cmbconsltantby.Text = ds.Tables(0).Rows(0).Item(19)
-                cmbpatienttype.Text = ds.Tables(0).Rows(0).Item(20)
-                txtbarcode.Text = ds.Tables(0).Rows(0).Item(21)
-                txtname.Text = ds.Tables(0).Rows(0).Item(22)
-                txtaddress1.Text = ds.Tables(0).Rows(0).Item(23)
-                txtmanualregno.Text = ds.Tables(0).Rows(0).Item(24)
-                txtregno.Text = ds.Tables(0).Rows(0).Item(25)
+                ' When no row matches, Rows(0) throws and the Catch shows the message before any
+                ' box is filled. A DBNull in any column is shown as empty text.
+                DateTimePicker2pre.Text = ds.Tables(0).Rows(0).Item(0) & ""
+                txtname.Text = ds.Tables(0).Rows(0).Item(1) & ""
+                txtaddress1.Text = ds.Tables(0).Rows(0).Item(2) & ""
+                txtmob1.Text = ds.Tables(0).Rows(0).Item(3) & ""
+                cmbcatogryofpatient.Text = ds.Tables(0).Rows(0).Item(4) & ""
+                cmbselectrelation.Text = ds.Tables(0).Rows(0).Item(5) & ""
+                txtnameofrelation.Text = ds.Tables(0).Rows(0).Item(6) & ""
+                txtaddress2.Text = ds.Tables(0).Rows(0).Item(7) & ""
+                txtcity.Text = ds.Tables(0).Rows(0).Item(8) & ""
+                txtstate.Text = ds.Tables(0).Rows(0).Item(9) & ""
+                cmboccupation.Text = ds.Tables(0).Rows(0).Item(10) & ""
+                datetimetxtdateofbirth.Text = ds.Tables(0).Rows(0).Item(11) & ""
+                txtyear.Text = ds.Tables(0).Rows(0).Item(12) & ""
+                cmbsexedit.Text = ds.Tables(0).Rows(0).Item(13) & ""
+                txtheight.Text = ds.Tables(0).Rows(0).Item(14) & ""
+                txtweight.Text = ds.Tables(0).Rows(0).Item(15) & ""
+                txtremarks.Text = ds.Tables(0).Rows(0).Item(16) & ""
+                txtpaidfee.Text = ds.Tables(0).Rows(0).Item(17) & ""
+                cmbdiagnosis.Text = ds.Tables(0).Rows(0).Item(18) & ""
+                cmbconsltantby.Text = ds.Tables(0).Rows(0).Item(19) & ""
+                cmbpatienttype.Text = ds.Tables(0).Rows(0).Item(20) & ""
+                txtbarcode.Text = ds.Tables(0).Rows(0).Item(21) & ""
+                txtname.Text = ds.Tables(0).Rows(0).Item(22) & ""
+                txtaddress1.Text = ds.Tables(0).Rows(0).Item(23) & ""
+                txtmanualregno.Text = ds.Tables(0).Rows(0).Item(24) & ""
+                txtregno.Text = ds.Tables(0).Rows(0).Item(25) & ""
 
 
-                ' Age is worked out as separate differences of day, month and year, with no
-                ' borrowing between them. For birth 20-11-1990 and registration 05-03-2024, this
-                ' gives days -15, months -8 and year 34. It replaces the stored age loaded at item
-                ' 12.
+                ' Age is worked out as differences of day, month and year, borrowing a month or a
+                ' year when the day or month comes out negative. For birth 20-11-1990 and
+                ' registration 05-03-2024, this gives days 14, months 3 and year 33. It replaces
+                ' the stored age loaded at item 12.
                 If CheckBox3.Checked = True Then
                     txtddold.Text = 0
                     txtddtoday.Text = 0
@@ -100,6 +100,14 @@ Partial Public Class registrationoldnouse
                     txtyearold.Text = datetimetxtdateofbirth.Value.ToString("yyyy")
                     txtyeartoday.Text = DATETIMEPIKERreg.Value.ToString("yyyy")
                     txtyear.Text = Val(txtyeartoday.Text) - Val(txtyearold.Text)
+                    If Val(txtdays.Text) < 0 Then
+                        txtdays.Text = Val(txtdays.Text) + Date.DaysInMonth(DATETIMEPIKERreg.Value.AddMonths(-1).Year, DATETIMEPIKERreg.Value.AddMonths(-1).Month)
+                        txtmonth.Text = Val(txtmonth.Text) - 1
+                    End If
+                    If Val(txtmonth.Text) < 0 Then
+                        txtmonth.Text = Val(txtmonth.Text) + 12
+                        txtyear.Text = Val(txtyear.Text) - 1
+                    End If
                 End If
 
 
@@ -226,8 +234,7 @@ Partial Public Class registrationoldnouse
 
     Private Sub txtregfee_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtregfee.TextChanged
         ' While CheckBox9 is unchecked, the total is the registration fee alone, and the doctor's
-        ' fee is ignored. Toggling CheckBox9 recomputes nothing, because its handler is empty. The
-        ' total changes only on the next fee edit.
+        ' fee is ignored. Toggling CheckBox9 runs this same recompute.
         If CheckBox9.Checked = False Then
             txtviewfee.Text = Val(txtregfee.Text)
         Else
@@ -275,7 +282,7 @@ Partial Public Class registrationoldnouse
 
 
     Private Sub CheckBox9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox9.CheckedChanged
-
+        txtregfee_TextChanged(sender, e)
     End Sub
 
     Private Sub Label143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label143leedit.Click
@@ -348,12 +355,12 @@ Partial Public Class registrationoldnouse
     ''' <summary>
     ''' Moves the whole amount from one mode to the other and zeroes the source. The target is
     ''' overwritten, not added to. With cash 100 and online 300, ONLINE TO CASH leaves cash 300 and
-    ''' online 0. Comparing the text with 0 converts it to a number, so non-numeric text throws.
+    ''' online 0. The source is read with Val, so empty or non-numeric text counts as 0.
     ''' </summary>
     Private Sub ComboBox17_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox17.SelectedIndexChanged
         If ComboBox17.Text = "ONLINE TO CASH" Then
 
-            If txtotherreceiveedit.Text = 0 Then
+            If Val(txtotherreceiveedit.Text) = 0 Then
                 MsgBox("< Sorry No Formula Run >")
                 Exit Sub
             Else
@@ -365,7 +372,7 @@ Partial Public Class registrationoldnouse
 
         If ComboBox17.Text = "CASH TO ONLINE" Then
 
-            If txtcashpayedit.Text = 0 Then
+            If Val(txtcashpayedit.Text) = 0 Then
                 MsgBox("< Sorry No Formula Run >")
                 Exit Sub
             Else
