@@ -84,10 +84,10 @@ Partial Public Class registrationoldnouse
                 dateofbirthedit.Text = ds.Tables(0).Rows(0).Item(15)
                 DateTimePicker4edittime.Text = ds.Tables(0).Rows(0).Item(30)
                 txtviewedit.Text = ds.Tables(0).Rows(0).Item(33)
-                ' The photo file is named after the barcode search text plus ".jpg" in the
+                ' The photo file is named after cell 1 of the selected row plus ".jpg" in the
                 ' patientpic folder. When that file is absent, noregpic.jpg is shown.
-                If System.IO.File.Exists(Application.StartupPath & "\patientpic\" & cmbbarcodeserach.Text & ".jpg") Then
-                    picture1photo.Load(Application.StartupPath & "\patientpic\" & cmbbarcodeserach.Text & ".jpg")
+                If System.IO.File.Exists(Application.StartupPath & "\patientpic\" & DataGridView2showregdetails.CurrentRow.Cells(1).Value & ".jpg") Then
+                    picture1photo.Load(Application.StartupPath & "\patientpic\" & DataGridView2showregdetails.CurrentRow.Cells(1).Value & ".jpg")
                 Else
                     picture1photo.Load(Application.StartupPath & "\patientpic\noregpic.jpg")
                 End If
@@ -104,6 +104,7 @@ Partial Public Class registrationoldnouse
                     cmbrefedit.Items.Add(reader(1))
                     cmbconsltantbyedit.Items.Add(reader(1))
                 Loop
+                reader.Close()
 
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -111,20 +112,22 @@ Partial Public Class registrationoldnouse
             End Try
             ' This sits outside the Try, so insurance names still load when the record lookup
             ' failed, and an error here is not caught. Only accounts in the INSURANCE group are
-            ' listed.
+            ' listed, each once, beside the fixed GENERAL, INSURANCE and GOV items.
             cmd = New OleDbCommand("select distinct accname from accountnameentry where accgroup='INSURANCE'", cnt)
             reader = cmd.ExecuteReader
             Do While reader.Read = True
-                cmbcategoryofpatientedit.Items.Add(reader(0))
+                If Not cmbcategoryofpatientedit.Items.Contains(reader(0)) Then cmbcategoryofpatientedit.Items.Add(reader(0))
             Loop
             reader.Close()
             ' DataGridView3 is reset to one row noting the entry just loaded: cells 0 to 2 of the
             ' selected row.
             DataGridView3.Rows.Clear()
-            DataGridView3.Rows.Add(DataGridView2showregdetails.CurrentRow.Cells(0).Value, DataGridView2showregdetails.CurrentRow.Cells(1).Value, DataGridView2showregdetails.CurrentRow.Cells(2).Value)
-            ' The search text is updated only after the photo lookup above has already used its
-            ' earlier value.
-            cmbbarcodeserach.Text = DataGridView2showregdetails.CurrentRow.Cells(1).Value
+            If DataGridView2showregdetails.CurrentRow IsNot Nothing Then
+                DataGridView3.Rows.Add(DataGridView2showregdetails.CurrentRow.Cells(0).Value, DataGridView2showregdetails.CurrentRow.Cells(1).Value, DataGridView2showregdetails.CurrentRow.Cells(2).Value)
+                ' The search text is updated only after cmbsearchregnoedit above has already used
+                ' its earlier value.
+                cmbbarcodeserach.Text = DataGridView2showregdetails.CurrentRow.Cells(1).Value
+            End If
         End If
 
     End Sub
