@@ -15,7 +15,7 @@ Partial Public Class registrationoldnouse
             ' Both ends of the range are the same picked date, so only that day's rows are
             ' returned. Access-style # date literals are read month first, which is why the
             ' MM-dd-yyyy format is used.
-            cmd = New OleDb.OleDbCommand("select regdate,entrytime,regbillno,regid,patientno,namepatient,sex,mob1,address1,patienttype,group,paidfee,cashreceive,otherreceive,othertype,manualregno from registration where regdate between #" & DateTimePicker4regdefulttoday.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker4regdefulttoday.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
+            cmd = New OleDb.OleDbCommand("select regdate,entrytime,regbillno,regid,patientno,namepatient,sex,mob1,address1,patienttype,[group],paidfee,cashreceive,otherreceive,othertype,manualregno from registration where regdate between #" & DateTimePicker4regdefulttoday.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker4regdefulttoday.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
             reader = cmd.ExecuteReader
             Dim regdate As Date
             While reader.Read
@@ -45,6 +45,7 @@ Partial Public Class registrationoldnouse
                 End If
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         ' The form closes whether or not the load succeeded, after any error has been shown.
