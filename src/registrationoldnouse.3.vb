@@ -661,6 +661,7 @@ Partial Public Class registrationoldnouse
             reader.Close()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         ' This runs after every Try block, so the state field comes from the home page even when a
