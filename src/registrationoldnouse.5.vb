@@ -228,7 +228,7 @@ Partial Public Class registrationoldnouse
                 ' When CheckBox6 is checked, the date of birth is the registration date minus the
                 ' years typed. For example, 35 gives a date 35 years earlier. CInt rounds half to
                 ' even, so 2.5 moves back 2 years, and blank text moves back 0.
-                dateofbirthedit.Value = Me.DATETIMEPIKERreg.Value.AddYears(CInt(-Val(txtyearedit.Text)))
+                dateofbirthedit.Value = Me.datetimepikeredit.Value.AddYears(CInt(-Val(txtyearedit.Text)))
             Else
             End If
             txtmonthedit.Select()
@@ -272,7 +272,7 @@ Partial Public Class registrationoldnouse
     Private Sub txtheightedit_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txtheightedit.KeyDown
         If e.KeyCode = Keys.Enter Then
             If txtweightedit.Enabled = False Then
-                txtspo2.Select()
+                txtspo2edit.Select()
             Else
                 txtweightedit.Select()
             End If
@@ -584,20 +584,20 @@ Partial Public Class registrationoldnouse
             connection.reader.Close()
 
             If CheckBox9.Checked = False Then
-                ' At this point txtviewfee still holds the 0 set above, so cash pay takes that
-                ' value before the total is rebuilt.
-                txtcashpay.Text = txtviewfee.Text
                 ' Without CheckBox9 the total is the registration fee alone. With it, the doctor
                 ' fee is added, e.g. 100 + 200 = 300.
                 txtviewfee.Text = Val(txtregfee.Text)
+                ' Cash pay takes the total once it is rebuilt.
+                txtcashpay.Text = txtviewfee.Text
                 ' Amount paid is set to the full total on this path, so nothing is left due.
                 txtpaidfee.Text = txtviewfee.Text
             Else
-                txtcashpay.Text = txtviewfee.Text
                 txtviewfee.Text = Val(txtregfee.Text) + Val(txtdrfee.Text)
+                txtcashpay.Text = txtviewfee.Text
                 txtpaidfee.Text = txtviewfee.Text
             End If
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
             Exit Sub
         End Try
@@ -698,9 +698,9 @@ Partial Public Class registrationoldnouse
                 connection.reader.Close()
 
                 ' Edit fields are blanked so no details of a previously loaded patient sit beside
-                ' the new visit list. The search number resets to 0, not blank.
+                ' the new visit list. The search number resets to blank.
                 CMBgroupedit.Text = ""
-                cmbsearchregnoedit.Text = 0
+                cmbsearchregnoedit.Text = ""
                 txtregidedit.Text = ""
                 cmbrefedit.Text = ""
                 cmbcategoryofpatientedit.Text = ""
