@@ -131,6 +131,7 @@ Partial Public Class registrationoldnouse
             cmbrefby.Items.Clear()
             cmbconsltantby.Items.Clear()
             cmbrefedit.Items.Clear()
+            cmbconsltantbyedit.Items.Clear()
 
             cmd = New OleDbCommand("select * from doctornameentry order by doctorname asc", cnt)
             reader = cmd.ExecuteReader
@@ -142,6 +143,7 @@ Partial Public Class registrationoldnouse
                 cmbconsltantby.Items.Add(reader(1))
 
             End While
+            reader.Close()
 
         Else
 
@@ -248,6 +250,7 @@ Partial Public Class registrationoldnouse
                     cmbconsltantbyedit.Items.Add(reader(1))
 
                 End While
+                reader.Close()
                 cmbconsltantbyedit.Select()
 
             End If
@@ -376,13 +379,13 @@ Partial Public Class registrationoldnouse
                     txtbarcode.Text = .Item(0)(21)
 
 
-                    cmbregprevies.Text = .Item(0)(22)
+                    cmbregprevies.Text = .Item(0)(25)
 
-                    txtname.Text = .Item(0)(23)
-                    txtaddress1.Text = .Item(0)(24)
-                    txtmanualregno.Text = .Item(0)(25)
+                    txtname.Text = .Item(0)(22)
+                    txtaddress1.Text = .Item(0)(23)
+                    txtmanualregno.Text = .Item(0)(24)
 
-                    txtregno.Text = .Item(0)(26)
+                    txtregno.Text = .Item(0)(25)
 
                     Dim date1, date2 As DateTime
                     date1 = Convert.ToDateTime(DateTimePicker2pre.Text)
@@ -431,9 +434,9 @@ Partial Public Class registrationoldnouse
 
         End If
 
-        ' This check runs on every key pressed in the box, not only after Enter. An empty edit
-        ' search box opens the search window.
-        If cmbsearchregnoedit.Text = "" Then
+        ' After Enter, an empty edit search box opens the search window. A filled one moves
+        ' focus on every key pressed in the box.
+        If e.KeyCode = Keys.Enter And cmbsearchregnoedit.Text = "" Then
 
             Dim search As New patientregnoold
             AddOwnedForm(search)
@@ -444,7 +447,7 @@ Partial Public Class registrationoldnouse
             search.DataGridView1.Columns(0).Width = 100
             search.DataGridView1.Columns(1).Width = 400
             sign = 0
-        Else
+        ElseIf cmbsearchregnoedit.Text <> "" Then
             txtnameedit.Select()
             Exit Sub
 
