@@ -42,8 +42,9 @@ Partial Public Class registrationoldnouse
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' This message comes after the Try block, so it shows even when the query failed.
+        ' This message comes after the Try block, only when the query completed without an error.
         MsgBox("<-- success refresh -->")
     End Sub
 
@@ -187,6 +188,7 @@ Partial Public Class registrationoldnouse
                     ' doctorname, so the list comes out alphabetical.
                     cmbconsltantbyedit.Items.Add(reader.Item(1))
                 End While
+                reader.Close()
                 cmbconsltantbyedit.Select()
         End Select
     End Sub
@@ -200,7 +202,7 @@ Partial Public Class registrationoldnouse
             ' Only these exact titles give Female. Any other text, including an empty box, gives
             ' Male. The same list appears in the three other title handlers, so keep all four in
             ' step.
-            If cmbtitle.Text = "Ms" Or cmbtitle.Text = "Miss" Or cmbtitle.Text = "Shri" Or cmbtitle.Text = "Shrimati" Or cmbtitle.Text = "Kumari" Then
+            If cmbtitle.Text = "Ms" Or cmbtitle.Text = "Miss" Or cmbtitle.Text = "Shrimati" Or cmbtitle.Text = "Kumari" Then
 
                 cmbgender.Text = "Female"
             Else
@@ -214,7 +216,7 @@ Partial Public Class registrationoldnouse
     End Sub
 
     Private Sub cmbtitle_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbtitle.SelectedIndexChanged
-        If cmbtitle.Text = "Ms" Or cmbtitle.Text = "Miss" Or cmbtitle.Text = "Shri" Or cmbtitle.Text = "Shrimati" Or cmbtitle.Text = "Kumari" Then
+        If cmbtitle.Text = "Ms" Or cmbtitle.Text = "Miss" Or cmbtitle.Text = "Shrimati" Or cmbtitle.Text = "Kumari" Then
 
             cmbgender.Text = "Female"
         Else
@@ -228,7 +230,7 @@ Partial Public Class registrationoldnouse
 
     Private Sub ComboBox2_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbtitleedit.KeyDown
         If e.KeyCode = Keys.Enter Then
-            If cmbtitleedit.Text = "Ms" Or cmbtitleedit.Text = "Miss" Or cmbtitleedit.Text = "Shri" Or cmbtitleedit.Text = "Shrimati" Or cmbtitleedit.Text = "Kumari" Then
+            If cmbtitleedit.Text = "Ms" Or cmbtitleedit.Text = "Miss" Or cmbtitleedit.Text = "Shrimati" Or cmbtitleedit.Text = "Kumari" Then
 
                 cmbsexedit.Text = "Female"
             Else
@@ -240,7 +242,7 @@ Partial Public Class registrationoldnouse
     End Sub
 
     Private Sub ComboBox2_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbtitleedit.SelectedIndexChanged
-        If cmbtitleedit.Text = "Ms" Or cmbtitleedit.Text = "Miss" Or cmbtitleedit.Text = "Shri" Or cmbtitleedit.Text = "Shrimati" Or cmbtitleedit.Text = "Kumari" Then
+        If cmbtitleedit.Text = "Ms" Or cmbtitleedit.Text = "Miss" Or cmbtitleedit.Text = "Shrimati" Or cmbtitleedit.Text = "Kumari" Then
 
             cmbsexedit.Text = "Female"
         Else
