@@ -118,6 +118,7 @@ Partial Public Class registrationoldnouse
             ' nothing is inserted.
             Dim streampicj As New FileStream(AppDomain.CurrentDomain.BaseDirectory & "\patientpic\" & cmbsearchregnoedit.Text & ".Jpg", FileMode.Open)
             Dim binaryreaderj As New BinaryReader(streampicj)
+            Try
             Dim images() As Byte = New Byte(streampicj.Length) {}
             ' ReadBytes returns a new array holding the whole file, so the earlier allocation is
             ' replaced. Convert.ToInt32 throws for files of 2 GB or more.
@@ -173,8 +174,10 @@ Partial Public Class registrationoldnouse
             cmd.Parameters.AddWithValue("@r53", txtrighteyeedit.Text)
             cmd.Parameters.AddWithValue("@r54", txtlefteyeedit.Text)
             cmd.ExecuteNonQuery()
+            Finally
             binaryreaderj.Close()
             streampicj.Close()
+            End Try
         End If
         ' In the photo branch this repeats the copy made above, so the stored picture is always
         ' the last one picked.
@@ -225,7 +228,8 @@ Partial Public Class registrationoldnouse
             cmbbarcodeserach.Hide()
             Try
                 ' Access date literals between # are read month-first whatever the locale, hence
-                ' MM-dd-yyyy. Items are not cleared here, so each check adds the range again.
+                ' MM-dd-yyyy. Items are cleared first, so each check lists the range once.
+                cmbpatientmobnoedit.Items.Clear()
                 cmd = New OleDb.OleDbCommand("select * from registration where regdate between #" & homepage.DateTimePicker3to.Value.ToString("MM-dd-yyyy") & "# and #" & homepage.DATETIMEPIKER1today.Value.ToString("MM-dd-yyyy") & "# order by regid asc", cnt)
                 reader = cmd.ExecuteReader
                 While reader.Read
@@ -252,6 +256,7 @@ Partial Public Class registrationoldnouse
             Button17.Show()
             Try
                 ' Newest first, unlike the mobile list, which is oldest first.
+                cmbbarcodeserach.Items.Clear()
                 cmd = New OleDb.OleDbCommand("select * from registration where regdate between #" & homepage.DateTimePicker3to.Value.ToString("MM-dd-yyyy") & "# and #" & homepage.DATETIMEPIKER1today.Value.ToString("MM-dd-yyyy") & "# order by regid desc", cnt)
                 reader = cmd.ExecuteReader
                 While reader.Read
