@@ -49,6 +49,8 @@ Public Class registrationreporteye
             ' it.
             MsgBox(ex.Message)
 
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
         ' The search boxes start hidden. chkadvsearch shows them and also gates every search
         ' handler below.
@@ -102,6 +104,8 @@ Public Class registrationreporteye
             Catch ex As Exception
                 MsgBox(ex.Message)
 
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         Else
             Try
@@ -125,6 +129,8 @@ Public Class registrationreporteye
             Catch ex As Exception
                 MsgBox(ex.Message)
 
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         End If
 
@@ -142,6 +148,7 @@ Public Class registrationreporteye
         Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
 
+            app.DisplayAlerts = False
             oSheet = oBook.ActiveSheet
             oSheet.Name = "ExportedFromDatGrid"
             Dim iRow As Integer = 1
@@ -209,6 +216,7 @@ Public Class registrationreporteye
         Finally
             ' Quit runs whether or not the save succeeded.
             app.Quit()
+            oSheet = Nothing
             oBook = Nothing
             app = Nothing
         End Try
@@ -234,6 +242,10 @@ Public Class registrationreporteye
             registrationentryeye.btnsave.Show()
 
         ElseIf e.KeyCode = Keys.F6 Then
+            If DataGridView1registrationrpt.CurrentRow Is Nothing Then
+                MsgBox("< Please Select Reg No >")
+                Exit Sub
+            End If
             Me.AddOwnedForm(registrationentryeye)
             registrationentryeye.Show()
             registrationentryeye.DataGridView3.Show()
@@ -255,7 +267,7 @@ Public Class registrationreporteye
             registrationentryeye.GroupBox2.Enabled = False
 
         ElseIf e.KeyCode = Keys.F4 Then
-            ' The guard checks only that the grid has rows. The F6 branch has no such check.
+            ' The guard checks only that the grid has rows. The F6 branch checks for a current row.
             If DataGridView1registrationrpt.Rows.Count = 0 Then
                 MsgBox("< Please Select Reg No >")
             Else
@@ -367,6 +379,8 @@ Public Class registrationreporteye
             Catch ex As Exception
                 MsgBox(ex.Message)
 
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         End If
 
@@ -393,6 +407,8 @@ Public Class registrationreporteye
             Catch ex As Exception
                 MsgBox(ex.Message)
 
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         End If
 
@@ -419,6 +435,8 @@ Public Class registrationreporteye
             Catch ex As Exception
                 MsgBox(ex.Message)
 
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         End If
     End Sub
@@ -448,6 +466,8 @@ Public Class registrationreporteye
             Catch ex As Exception
                 MsgBox(ex.Message)
 
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         End If
     End Sub
@@ -476,6 +496,8 @@ Public Class registrationreporteye
             Catch ex As Exception
                 MsgBox(ex.Message)
 
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         End If
     End Sub
@@ -502,6 +524,8 @@ Public Class registrationreporteye
             Catch ex As Exception
                 MsgBox(ex.Message)
 
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         End If
     End Sub
@@ -528,6 +552,8 @@ Public Class registrationreporteye
             Catch ex As Exception
                 MsgBox(ex.Message)
 
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         End If
     End Sub

@@ -83,6 +83,18 @@ Public Class PatientJob2Tests
         Assert.Equal("350", f.txtpaidfee.Text)
     End Sub
 
+    ' The eye OPD register opened on a day with no registrations: F6 (print only) on its empty grid
+    ' asks for a Reg No.
+    <Fact>
+    Public Sub EyeRegisterF6OnAnEmptyListAsksForARegNo()
+        LogIn("HOSPITAL_EYE")
+        fs.evlazoeyehomepage.OPDRegistrationToolStripMenuItem.PerformClick()
+        Dim f = fs.registrationreporteye
+        Assert.Equal(0, f.DataGridView1registrationrpt.Rows.Count)
+        Press(f.DataGridView1registrationrpt, Keys.F6)
+        Assert.Equal({"< Please Select Reg No >"}, data.Messages)
+    End Sub
+
     ' The bulk delete in sample mode removes the sample of the clicked row, not a registration.
     <Fact>
     Public Sub BulkDeleteInSampleModeDeletesTheSample()
