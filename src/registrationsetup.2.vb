@@ -87,6 +87,7 @@ Partial Public Class registrationsetup
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If MsgBox("DO YOU WANT TO NEW - REGISTRATION SET-UP", MsgBoxStyle.YesNo _
         + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+            Dim tran As OleDbTransaction = Nothing
             Try
 
                 ' The patient-number field on homepage is shown or hidden here, before any
@@ -101,7 +102,9 @@ Partial Public Class registrationsetup
 
                 ' The settings table holds one row. Every existing row is removed before the new
                 ' one is inserted.
+                tran = cnt.BeginTransaction()
                 cmd = New OleDbCommand("delete from registrationsetup", cnt)
+                cmd.Transaction = tran
                 cmd.ExecuteNonQuery()
 
                 ' These 42 values are inserted by position because the insert names no columns.
@@ -118,10 +121,13 @@ Partial Public Class registrationsetup
                 ' OleDb binds placeholders by position, so parameter names play no part.
                 cmd = New OleDbCommand("insert into registrationsetup " & _
                                        "values(" & String.Join(",", Enumerable.Repeat("?", values.Length)) & " )", cnt)
+                cmd.Transaction = tran
                 For Each value As String In values
                     cmd.Parameters.AddWithValue("?", value)
                 Next
                 cmd.ExecuteNonQuery()
+                tran.Commit()
+                tran = Nothing
 
                 ' OleDb binds the parameters in the order they are added. The new number must go
                 ' first and the old number second.
@@ -137,6 +143,9 @@ Partial Public Class registrationsetup
                 MsgBox("<----- SUCCESS- REGISTRATION SETUP ---->")
 
             Catch ex As Exception
+                If tran IsNot Nothing Then
+                    tran.Rollback()
+                End If
                 MsgBox(ex.Message)
             End Try
         End If
