@@ -3,8 +3,8 @@ Public Class restoredatafile
     Private pathname As String
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
-        Dim fileDialog As New OpenFileDialog(), path As String = Application.StartupPath & "tortanix1.mdb"
-        fileDialog.Filter = "Image Files(*.jpg)|*.jpg|(*.jpeg)|*.jpeg|(*.png)|*.png|All Files (*.*)|*.*"
+        Dim fileDialog As New OpenFileDialog(), path As String = Application.StartupPath & "\tortanix1.mdb"
+        fileDialog.Filter = "Access (*.mdb)|*.mdb|(*.Accdb)|*.accdb|All Files (*.*)|*.*"
         If fileDialog.ShowDialog() = DialogResult.OK Then
 
             Dim strSource As String = fileDialog.FileName
@@ -22,10 +22,11 @@ Public Class restoredatafile
             pathname = OpenFileDialog1.FileName
             ' An empty file name skips the copy.
             If pathname <> "" Then
-                ' File.Copy below is called without overwrite and throws if the target exists, so
-                ' the old data file is removed first; Delete does nothing when the file is absent.
+                ' The chosen file is copied beside the data file first, so the old data file is
+                ' removed only after that copy succeeds; Delete does nothing when the file is absent.
+                File.Copy(pathname, Application.StartupPath & "\tortanix1.mdb.tmp", True)
                 File.Delete(Application.StartupPath & "\tortanix1.mdb")
-                File.Copy(pathname, Application.StartupPath & "\tortanix1.mdb")
+                File.Move(Application.StartupPath & "\tortanix1.mdb.tmp", Application.StartupPath & "\tortanix1.mdb")
             End If
             MessageBox.Show("Success")
         End If
