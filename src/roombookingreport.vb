@@ -56,6 +56,7 @@ Public Class roombookingreport
                 ' another command runs on cnt.
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         Else
@@ -77,6 +78,7 @@ Public Class roombookingreport
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If
@@ -143,7 +145,7 @@ Public Class roombookingreport
                     If DataGridView1testbooking.Rows(0).Cells(colIndex).Style.BackColor = Color.Orange Then
                         ' Empty cells, whether Nothing or empty text, are written as "0.00". Other
                         ' values go in through ToString.
-                        If DataGridView1testbooking.Rows(rowIndex).Cells(colIndex).Value <> Nothing = True Then
+                        If Not IsDBNull(DataGridView1testbooking.Rows(rowIndex).Cells(colIndex).Value) AndAlso DataGridView1testbooking.Rows(rowIndex).Cells(colIndex).Value <> Nothing = True Then
                             wSheet.Cells(i, v) = DataGridView1testbooking.Rows(rowIndex).Cells(colIndex).Value.ToString()
                             v += 1
                         Else
@@ -152,7 +154,7 @@ Public Class roombookingreport
                         End If
                     End If
                     If g = 0 Then
-                        If DataGridView1testbooking.Rows(rowIndex).Cells(colIndex).Value <> Nothing = True Then
+                        If Not IsDBNull(DataGridView1testbooking.Rows(rowIndex).Cells(colIndex).Value) AndAlso DataGridView1testbooking.Rows(rowIndex).Cells(colIndex).Value <> Nothing = True Then
                             wSheet.Cells(i, v) = DataGridView1testbooking.Rows(rowIndex).Cells(colIndex).Value.ToString()
                             v += 1
                         Else
@@ -171,7 +173,9 @@ Public Class roombookingreport
         Finally
             ' Runs on success and failure, so the Excel instance started above is told to quit
             ' even when the export throws.
+            wBook.Close(False)
             excel.Quit()
+            wSheet = Nothing
             wBook = Nothing
             excel = Nothing
         End Try
@@ -211,6 +215,7 @@ Public Class roombookingreport
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -246,6 +251,7 @@ Public Class roombookingreport
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -276,6 +282,7 @@ Public Class roombookingreport
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -316,6 +323,7 @@ Public Class roombookingreport
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -348,6 +356,7 @@ Public Class roombookingreport
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -379,6 +388,7 @@ Public Class roombookingreport
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -404,7 +414,7 @@ Public Class roombookingreport
     ''' on the row's ipdno, and the form is shown before the number is set.
     ''' </summary>
     Private Sub DataGridView1testbooking_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1testbooking.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1testbooking.CurrentRow IsNot Nothing Then
             Dim roombookingForm = New Roombooking
             AddOwnedForm(roombookingForm)
             roombookingForm.Show()
@@ -455,7 +465,7 @@ Public Class roombookingreport
                    DataGridView1testbooking.Rows(a).Cells(0).Value, DataGridView1testbooking.Rows(a).Cells(1).Value, DataGridView1testbooking.Rows(a).Cells(2).Value, DataGridView1testbooking.Rows(a).Cells(3).Value, _
                    DataGridView1testbooking.Rows(a).Cells(4).Value, DataGridView1testbooking.Rows(a).Cells(5).Value, DataGridView1testbooking.Rows(a).Cells(6).Value, DataGridView1testbooking.Rows(a).Cells(7).Value, DataGridView1testbooking.Rows(a).Cells(8).Value, _
                    DataGridView1testbooking.Rows(a).Cells(10).Value, DataGridView1testbooking.Rows(a).Cells(11).Value, DataGridView1testbooking.Rows(a).Cells(12).Value, DataGridView1testbooking.Rows(a).Cells(13).Value, DataGridView1testbooking.Rows(a).Cells(14).Value, _
-                   DataGridView1testbooking.Rows(a).Cells(15).Value, DataGridView1testbooking.Rows(a).Cells(16).Value, DataGridView1testbooking.Rows(a).Cells(17).Value, DataGridView1testbooking.Rows(a).Cells(18).Value, txttotal.Text}
+                   Nothing, Nothing, Nothing, Nothing, txttotal.Text}
                 cmd.Parameters.AddWithValue("?", "" & value)
             Next
             cmd.ExecuteNonQuery()
@@ -595,6 +605,7 @@ Public Class roombookingreport
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

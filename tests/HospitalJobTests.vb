@@ -227,4 +227,21 @@ Public Class HospitalJobTests
         Assert.True(fs.regview.Visible)
         Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("UPDATE") And Not m.Contains("PRINT")))
     End Sub
+
+    ' Two room bookings listed by Room Booking > Update/Delete with ALL, then Print: a report row
+    ' for each booking, with the total of their charges.
+    <Fact>
+    Public Sub RoomBookingListPrintsEachBooking()
+        For Each p In {"1,RAVI KUMAR,500", "2,SITA DEVI,800"}
+            Dim v = p.Split(","c)
+            data.Sql("insert into roombooking values (" & v(0) & ", '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & v(0) & ", 'GENERAL', 'BED " & v(0) & "', " & v(2) & ", '0', '" & v(1) & "', 'MG ROAD', 'NAGPUR', 'MH', '9876543210', 'RAM', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '0', '', '40', 'MALE', '0', 'BED " & v(0) & "', 'Admin', '10:00', '', " & v(0) & ")")
+        Next
+        fs.homepage.UpdateDeleteToolStripMenuItem.PerformClick()
+        Dim r = fs.roombookingreport
+        r.cmbshowtype.Text = "ALL"
+        r.Button2.PerformClick()
+        r.Button3.PerformClick()
+        Assert.Equal("RAVI KUMAR,SITA DEVI", data.Sql("select group_concat(r18) from (select r18 from reporta order by r10)"))
+        Assert.Equal(2L, data.Sql("select count(*) from reporta where r29='1300'"))
+    End Sub
 End Class
