@@ -41,6 +41,7 @@ Public Class roomnameupdate
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
     End Sub
     Private Sub txtroomname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtroomname.TextChanged
@@ -143,19 +144,20 @@ Public Class roomnameupdate
             Roomname.cmbroomstatus.Enabled = False
         End If
         If e.KeyCode = Keys.F4 Then
+            If DataGridView1.CurrentRow Is Nothing Then Exit Sub
             Me.AddOwnedForm(Roomname)
             Roomname.Show()
             ' F4 copies columns 0 to 7 into the room form by position. The grid column order must
             ' match these assignments. Showing delete and edit while hiding done puts the form in
             ' edit mode.
-            Roomname.txtroomidno.Text = DataGridView1.CurrentRow.Cells(0).Value
-            Roomname.txtroomname.Text = DataGridView1.CurrentRow.Cells(1).Value
-            Roomname.cmbroomtype.Text = DataGridView1.CurrentRow.Cells(2).Value
-            Roomname.cmbtaxname.Text = DataGridView1.CurrentRow.Cells(3).Value
-            Roomname.txtrentamt.Text = DataGridView1.CurrentRow.Cells(4).Value
-            Roomname.txtnetamt.Text = DataGridView1.CurrentRow.Cells(5).Value
-            Roomname.txtremarks.Text = DataGridView1.CurrentRow.Cells(6).Value
-            Roomname.cmbroomstatus.Text = DataGridView1.CurrentRow.Cells(7).Value
+            Roomname.txtroomidno.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value)
+            Roomname.txtroomname.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(1).Value)
+            Roomname.cmbroomtype.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(2).Value)
+            Roomname.cmbtaxname.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(3).Value)
+            Roomname.txtrentamt.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(4).Value)
+            Roomname.txtnetamt.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(5).Value)
+            Roomname.txtremarks.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(6).Value)
+            Roomname.cmbroomstatus.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(7).Value)
             Roomname.btndeleteromm.Show()
             Roomname.btneditroom.Show()
             Roomname.btndoneroom.Hide()
@@ -268,11 +270,15 @@ Public Class roomnameupdate
         ' in the order rentamt, netame, roomtype. Rent and net are both set to the same typed
         ' value, e.g. type "Deluxe" with 1500 gives every Deluxe room rent 1500 and net 1500. The
         ' type must match exactly, unlike the filter box, which matches any part of the type.
-        cmd = New OleDbCommand("update roomname set rentamt=?,netame=? where roomtype=?", cnt)
-        cmd.Parameters.AddWithValue("?", txtgrouprate.Text)
-        cmd.Parameters.AddWithValue("?", txtgrouprate.Text)
-        cmd.Parameters.AddWithValue("?", txtroomtype.Text)
-        cmd.ExecuteNonQuery()
-        MsgBox("<-- Success -->")
+        Try
+            cmd = New OleDbCommand("update roomname set rentamt=?,netame=? where roomtype=?", cnt)
+            cmd.Parameters.AddWithValue("?", txtgrouprate.Text)
+            cmd.Parameters.AddWithValue("?", txtgrouprate.Text)
+            cmd.Parameters.AddWithValue("?", txtroomtype.Text)
+            cmd.ExecuteNonQuery()
+            MsgBox("<-- Success -->")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 End Class
