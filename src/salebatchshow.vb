@@ -149,7 +149,7 @@ Public Class salebatchshow
                 cmd.Parameters.AddWithValue("?", saleentry.txtproductname.Text)
                 reader = cmd.ExecuteReader()
                 While reader.Read
-                    If IsDBNull(reader.Item(0)) Then
+                    If IsDBNull(reader.Item(1)) Then
                         If DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
 
                             DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
@@ -158,7 +158,7 @@ Public Class salebatchshow
                             DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = 0
                         End If
 
-                    ElseIf reader.Item(0) = 0 Then
+                    ElseIf reader.Item(1) = 0 Then
                         If DataGridView1ALLNOBATCH.Rows(i).Cells(1).Value = "" Then
 
                             DataGridView1ALLNOBATCH.Rows(i).Cells(0).Value = ""
@@ -176,8 +176,8 @@ Public Class salebatchshow
 
                         ' Counts units one by one and rolls over to a new case each time pack2 is
                         ' reached. For example, stock 25 with pack2 10 gives "2 - 5". A fractional
-                        ' stock such as 2.5 runs only two passes. A pack2 of 0 is never reached,
-                        ' so all stock shows as loose.
+                        ' stock such as 2.5 runs only two passes. A pack2 of 0 is handled above
+                        ' and does not reach this loop.
                         For cb As Double = 0 To Val(DataGridView1ALLNOBATCH.Rows(i).Cells(9).Value) - 1
                             loose1 = loose1 + 1
                             If Not IsDBNull(reader.Item(1)) AndAlso loose1 = reader.Item(1) Then
@@ -199,6 +199,7 @@ Public Class salebatchshow
             Next
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
