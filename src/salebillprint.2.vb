@@ -93,6 +93,8 @@ Partial Public Class salebillprint
                 reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing Then reader.Close()
             End Try
             ' Moves focus on from the rate field whether or not the lookup succeeded or raised an
             ' error.
