@@ -222,28 +222,28 @@ Partial Public Class salebillprint
             ' table's column order must match these indexes. With no matching row, Rows(0) throws
             ' and the Catch below shows the message, leaving the totals at the zeros set above.
             DateTimePicker1.Text = ds.Tables(0).Rows(0).Item(0)
-            txtinvno.Text = ds.Tables(0).Rows(0).Item(1)
-            cmbpartyname.Text = ds.Tables(0).Rows(0).Item(2)
-            txtnetamt.Text = ds.Tables(0).Rows(0).Item(4)
-            cmbpaydetail.Text = ds.Tables(0).Rows(0).Item(5)
-            txtpartydetals.Text = ds.Tables(0).Rows(0).Item(6)
-            txtreceiveamt.Text = ds.Tables(0).Rows(0).Item(7)
-            cmbperson.Text = ds.Tables(0).Rows(0).Item(8)
-            cmbtransport.Text = ds.Tables(0).Rows(0).Item(9)
-            cmbvehıcla.Text = ds.Tables(0).Rows(0).Item(10)
-            txtremarks.Text = ds.Tables(0).Rows(0).Item(11)
-            txtonamt.Text = ds.Tables(0).Rows(0).Item(12)
-            txtper.Text = ds.Tables(0).Rows(0).Item(13)
-            txtcashdisamt.Text = ds.Tables(0).Rows(0).Item(14)
-            txtfrieght.Text = ds.Tables(0).Rows(0).Item(15)
-            txtaddress1.Text = ds.Tables(0).Rows(0).Item(16)
-            txtmob1.Text = ds.Tables(0).Rows(0).Item(17)
-            txtroundedoffsale.Text = ds.Tables(0).Rows(0).Item(18)
+            txtinvno.Text = ds.Tables(0).Rows(0).Item(1).ToString()
+            cmbpartyname.Text = ds.Tables(0).Rows(0).Item(2).ToString()
+            txtnetamt.Text = ds.Tables(0).Rows(0).Item(4).ToString()
+            cmbpaydetail.Text = ds.Tables(0).Rows(0).Item(5).ToString()
+            txtpartydetals.Text = ds.Tables(0).Rows(0).Item(6).ToString()
+            txtreceiveamt.Text = ds.Tables(0).Rows(0).Item(7).ToString()
+            cmbperson.Text = ds.Tables(0).Rows(0).Item(8).ToString()
+            cmbtransport.Text = ds.Tables(0).Rows(0).Item(9).ToString()
+            cmbvehıcla.Text = ds.Tables(0).Rows(0).Item(10).ToString()
+            txtremarks.Text = ds.Tables(0).Rows(0).Item(11).ToString()
+            txtonamt.Text = ds.Tables(0).Rows(0).Item(12).ToString()
+            txtper.Text = ds.Tables(0).Rows(0).Item(13).ToString()
+            txtcashdisamt.Text = ds.Tables(0).Rows(0).Item(14).ToString()
+            txtfrieght.Text = ds.Tables(0).Rows(0).Item(15).ToString()
+            txtaddress1.Text = ds.Tables(0).Rows(0).Item(16).ToString()
+            txtmob1.Text = ds.Tables(0).Rows(0).Item(17).ToString()
+            txtroundedoffsale.Text = ds.Tables(0).Rows(0).Item(18).ToString()
 
-            txtchallanno.Text = ds.Tables(0).Rows(0).Item(19)
+            txtchallanno.Text = ds.Tables(0).Rows(0).Item(19).ToString()
 
-            txtroadpermitno.Text = ds.Tables(0).Rows(0).Item(20)
-            txtbillfrieght.Text = ds.Tables(0).Rows(0).Item(21)
+            txtroadpermitno.Text = ds.Tables(0).Rows(0).Item(20).ToString()
+            txtbillfrieght.Text = ds.Tables(0).Rows(0).Item(21).ToString()
             DateTimePicker2.Text = ds.Tables(0).Rows(0).Item(23)
 
 
@@ -428,9 +428,9 @@ Partial Public Class salebillprint
                 Else
 
                     txtrate.Text = reader.Item(0)
-                    txtmrprate.Text = reader.Item(1)
+                    txtmrprate.Text = reader.Item(1).ToString()
                     txtbcode.Text = reader.Item(2)
-                    txtbcodestock.Text = reader.Item(3)
+                    txtbcodestock.Text = reader.Item(3).ToString()
                 End If
                 ' Quantity defaults to 1 once a stock row is found.
                 txtqty.Text = 1
