@@ -42,8 +42,9 @@ Partial Public Class salebillprint
         cmd.ExecuteNonQuery()
 
         ' Rows.Count includes the grid's blank new-entry row when users may add rows, so that row
-        ' is inserted too.
+        ' is skipped.
         For i As Integer = 0 To DataGridView1saleentry.Rows.Count - 1
+            If DataGridView1saleentry.Rows(i).IsNewRow Then Continue For
 
             ' Grid cells are not read in order. For example, parameter 7 comes from cell 10 and
             ' parameter 8 from cell 4, so moving a grid column changes what lands in each field.
