@@ -17,10 +17,10 @@ Partial Public Class salebillprint
             ' Header and detail rows are both removed by the same invoice number text.
             cmd = New OleDbCommand("delete from salepos where invno=?", cnt)
             cmd.Parameters.AddWithValue("?", txtinvno.Text)
-            reader = cmd.ExecuteReader
+            cmd.ExecuteNonQuery()
             cmd = New OleDbCommand("delete from saleposdetails where invno=?", cnt)
             cmd.Parameters.AddWithValue("?", txtinvno.Text)
-            reader = cmd.ExecuteReader
+            cmd.ExecuteNonQuery()
             DataGridView1saleentry.Rows.Clear()
             txtbillamt.Text = 0
             cmbproductname.Select()
@@ -95,16 +95,16 @@ Partial Public Class salebillprint
     Private Sub ComboBox2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComboBox2.KeyDown
         If e.KeyCode = Keys.Enter Then
             Try
-                cmd = New OleDbCommand("select p.product_name from product p where p.codeno=?", cnt)
+                cmd = New OleDbCommand("select * from product p where p.codeno=?", cnt)
                 cmd.Parameters.AddWithValue("?", ComboBox2.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    cmbproductname.Text = reader(0)
+                    cmbproductname.Text = reader(3)
+                    txtpno.Text = reader(0)
                 End While
                 reader.Close()
                 cmd = New OleDbCommand("select ps.salerate from productstock ps where ps.procode=?", cnt)
-                ' Uses txtpno as set by the selection handler, so the rate follows the last
-                ' selected product even if only the code was typed.
+                ' Uses txtpno as read above for the typed code.
                 cmd.Parameters.AddWithValue("?", txtpno.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
@@ -284,10 +284,12 @@ Partial Public Class salebillprint
         Try
             cmd = New OleDbCommand("select address2,phone1 from accmaster where accname=?", cnt)
             cmd.Parameters.AddWithValue("?", cmbpartyname.Text)
+            add2 = Nothing
+            mob1 = Nothing
             reader = cmd.ExecuteReader
             While reader.Read
-                ' add2 and mob1 are form fields. When no account matches, they keep the values
-                ' read for the previous print.
+                ' add2 and mob1 are form fields. When no account matches, they are left empty
+                ' for this print.
                 add2 = reader(0)
                 mob1 = reader(1)
             End While
@@ -319,8 +321,8 @@ Partial Public Class salebillprint
                 cmd.Parameters.AddWithValue("?", CStr(i + 1))
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1saleentry.Rows(i).Cells(10).Value))
                 ' Net rate is line amount over quantity, for example 500 / 4 = 125. Quantity 0
-                ' gives a non-finite Double, not an error.
-                cmd.Parameters.AddWithValue("?", CStr(Val(DataGridView1saleentry.Rows(i).Cells(10).Value) / Val(DataGridView1saleentry.Rows(i).Cells(2).Value)))
+                ' gives 0.
+                cmd.Parameters.AddWithValue("?", CStr(If(Val(DataGridView1saleentry.Rows(i).Cells(2).Value) = 0, 0, Val(DataGridView1saleentry.Rows(i).Cells(10).Value) / Val(DataGridView1saleentry.Rows(i).Cells(2).Value))))
                 cmd.Parameters.AddWithValue("?", cmbperson.Text)
                 cmd.Parameters.AddWithValue("?", Txtnoofitemsale.Text)
                 cmd.Parameters.AddWithValue("?", txtbillamt.Text)
@@ -407,10 +409,12 @@ Partial Public Class salebillprint
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1saleentry.Rows(a).Cells(0).Value))
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1saleentry.Rows(a).Cells(13).Value))
                 reader = cmd.ExecuteReader
+                Dim found As Boolean = reader.HasRows
+                reader.Close()
 
                 ' If no stockentry row matches this product and batch, the line is skipped and no
                 ' stock row is created.
-                If reader.HasRows Then
+                If found Then
                     ' The quantity goes into the SQL text through Val, so it is always a number:
                     ' "3" lowers stock by 3, and text that isn't a number gives 0.
                     cmd = New OleDbCommand("update stockentry set totalstock=totalstock -" & Val(Val(DataGridView1saleentry.Rows(a).Cells(2).Value)) & " where productname=? and batchno=?", cnt)
