@@ -5,13 +5,16 @@ Public Class saleentryretailerror
         ' Access date literals in MM-dd-yyyy order; BETWEEN includes both ends.
         connection.cmd = New OleDb.OleDbCommand("select entryno,invdate,productname,ascno,amount,gstper,totaldis,gstamt from saleentrydetail where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", connection.cnt)
         connection.reader = connection.cmd.ExecuteReader
+        Try
         Do While connection.reader.Read
             ' Cell 4 holds the taxable part and cell 6 the GST backed out of the discounted
             ' amount, both rounded to 2 places. Amount 118, discount 0 and GST 18% give 100.00 and
             ' 18.00.
-            DataGridView1.Rows.Add(connection.reader(0), connection.reader(1), connection.reader(2), connection.reader(3), Math.Round(Val(connection.reader(4) - connection.reader(6)) - connection.reader(4) * Val(connection.reader(5) / Val(Val(connection.reader(5) + 100))), 2), connection.reader(5), Math.Round(Val(connection.reader(4) - connection.reader(6)) * Val(connection.reader(5) / Val(Val(connection.reader(5) + 100))), 2))
+            DataGridView1.Rows.Add(connection.reader(0), connection.reader(1), connection.reader(2), connection.reader(3), Math.Round(Val(connection.reader(4) - connection.reader(6)) - Val(connection.reader(4) - connection.reader(6)) * Val(connection.reader(5) / Val(Val(connection.reader(5) + 100))), 2), connection.reader(5), Math.Round(Val(connection.reader(4) - connection.reader(6)) * Val(connection.reader(5) / Val(Val(connection.reader(5) + 100))), 2))
         Loop
-        connection.reader.Close()
+        Finally
+            connection.reader.Close()
+        End Try
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
