@@ -42,19 +42,19 @@ Partial Public Class saleentrywhopos
             cmd = New OleDb.OleDbCommand("select hsncode,unitname,companyname,pack1,barcodeno from productname where productname=?", cnt)
             cmd.Parameters.AddWithValue("?", "" & DataGridView1itemsale.Rows(i).Cells(0).Value)
             reader = cmd.ExecuteReader
-            Dim hsn As String
+            Dim hsn As String = ""
             Dim expiry As Date
-            Dim pack1 As String
-            Dim unitname As String
-            Dim companyname As String
-            Dim barcodeno As String
+            Dim pack1 As String = ""
+            Dim unitname As String = ""
+            Dim companyname As String = ""
+            Dim barcodeno As String = ""
             ' If several products share the name, the last row read wins.
             While reader.Read
-                hsn = reader(0)
-                unitname = reader(1)
-                companyname = reader(2)
-                pack1 = reader(3)
-                barcodeno = reader(4)
+                hsn = "" & reader(0)
+                unitname = "" & reader(1)
+                companyname = "" & reader(2)
+                pack1 = "" & reader(3)
+                barcodeno = "" & reader(4)
             End While
             reader.Close()
             ' The cell must convert to a Date. Only month and year are printed, as MM/yyyy.
@@ -93,13 +93,13 @@ Partial Public Class saleentrywhopos
                 ' When no product has this name, the loop body never runs and Cells(26) keeps
                 ' whatever it held before.
                 While reader.Read
-                    If IsDBNull(reader(0)) Then
+                    If IsDBNull(reader(1)) Then
                         If DataGridView1itemsale.Rows(i).Cells(1).Value = "" Then
                             DataGridView1itemsale.Rows(i).Cells(26).Value = ""
                         Else
                             DataGridView1itemsale.Rows(i).Cells(26).Value = 0
                         End If
-                    ElseIf reader(0) = 0 Then
+                    ElseIf reader(1) = 0 Then
                         If DataGridView1itemsale.Rows(i).Cells(1).Value = "" Then
                             DataGridView1itemsale.Rows(i).Cells(26).Value = ""
                         Else
@@ -114,8 +114,7 @@ Partial Public Class saleentrywhopos
                         ' 1". An empty or zero quantity gives "0 - 0".
                         For j As Double = 0 To Val(Val(DataGridView1itemsale.Rows(i).Cells(11).Value)) - 1
                             contpcs = contpcs + 1
-                            ' A packqty of 0 never matches, so the whole quantity stays loose. For
-                            ' example, 25 becomes "0 - 25".
+                            ' A packqty of 0 is handled above, so it never reaches this loop.
                             If contpcs = reader(1) Then
                                 cases = cases + 1
                                 contpcs = 0
@@ -128,6 +127,7 @@ Partial Public Class saleentrywhopos
                 reader.Close()
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             ' Any error shows the message and stops the remaining rows. Rows already handled keep
             ' their new text.
             MsgBox(ex.Message)
