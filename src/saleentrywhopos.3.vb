@@ -149,7 +149,7 @@ Partial Public Class saleentrywhopos
 
             Dim breakageqty As Integer = 0
             cmd = New OleDbCommand("select sum(qtybr+freebr) from breakageexpiryentry where batchbr=? and productnamebr=?", cnt)
-            cmd.Parameters.AddWithValue("batchbr", Convert.ToString(DataGridView1itemsale.Rows(increase).Cells(2).Value))
+            cmd.Parameters.AddWithValue("batchbr", Convert.ToString(DataGridView1itemsale.Rows(increase).Cells(1).Value))
             cmd.Parameters.AddWithValue("productnamebr", Convert.ToString(DataGridView1itemsale.Rows(increase).Cells(0).Value))
             reader = cmd.ExecuteReader
             reader.Read()
