@@ -54,10 +54,12 @@ Partial Public Class saleentrywhopos
         ' Choosing No saves nothing but leaves the zero defaults and the received amount filled in
         ' above.
         If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Dim tran As OleDbTransaction = Nothing
             Try
+                tran = cnt.BeginTransaction()
                 ' The entry number is always recomputed as the highest saved entryno plus one, and
                 ' is 1 when the table is empty.
-                cmd = New OleDbCommand("select max(entryno)+1 from saleentrywho", cnt)
+                cmd = New OleDbCommand("select max(entryno)+1 from saleentrywho", cnt, tran)
                 reader = cmd.ExecuteReader
                 While reader.Read
                     If IsDBNull(reader(0)) Then
@@ -69,7 +71,7 @@ Partial Public Class saleentrywhopos
                 reader.Close()
                 ' The typed invoice number is replaced here by the stored counter for the series
                 ' plus one. If the series has no row, max() is NULL and the number becomes 1.
-                cmd = New OleDbCommand("select max(invno+1) from invno where invname=?", cnt)
+                cmd = New OleDbCommand("select max(invno+1) from invno where invname=?", cnt, tran)
                 cmd.Parameters.AddWithValue("@invname", txtseries.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
@@ -80,19 +82,24 @@ Partial Public Class saleentrywhopos
                     End If
                 End While
                 reader.Close()
-                ' This changes only an existing invno row for the series and adds none, so a
-                ' series with no row gets 1 again on every save.
-                cmd = New OleDbCommand("update invno set invno=? where invname=?", cnt)
+                ' This changes the invno row for the series, and adds one when the series has
+                ' none.
+                cmd = New OleDbCommand("update invno set invno=? where invname=?", cnt, tran)
                 cmd.Parameters.AddWithValue("@invno", txtinvno.Text)
                 cmd.Parameters.AddWithValue("@invname", txtseries.Text)
-                reader = cmd.ExecuteReader
+                If cmd.ExecuteNonQuery() = 0 Then
+                    cmd = New OleDbCommand("insert into invno (invno, invname) values(?,?)", cnt, tran)
+                    cmd.Parameters.AddWithValue("@invno", txtinvno.Text)
+                    cmd.Parameters.AddWithValue("@invname", txtseries.Text)
+                    cmd.ExecuteNonQuery()
+                End If
 
                 ' OleDb binds each ? by position and ignores parameter names, so the AddWithValue
                 ' calls must follow the table's column order. The fixed '0', 'SALE-W' and '0' fill
                 ' the columns between orderno and challanno and just after challanno. There are 35
                 ' ? marks and 35 parameters, so adding a column means adding a value at the
                 ' matching place in both.
-                cmd = New OleDbCommand("insert into saleentrywho values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'0','SALE-W',?,'0',?,?,?,?,?,?,?)", cnt)
+                cmd = New OleDbCommand("insert into saleentrywho values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'0','SALE-W',?,'0',?,?,?,?,?,?,?)", cnt, tran)
                 cmd.Parameters.AddWithValue("@entryno", txtentryno.Text)
                 cmd.Parameters.AddWithValue("@invno", txtinvno.Text)
                 cmd.Parameters.AddWithValue("@series", txtseries.Text)
@@ -132,12 +139,13 @@ Partial Public Class saleentrywhopos
             Catch ex As Exception
                 MsgBox(ex.Message)
                 MsgBox("<-- Please Check sale Entery -->")
+                If tran IsNot Nothing Then tran.Rollback()
                 Exit Sub
             End Try
 
             ' Details are written only after the header insert succeeded, and they reuse the entry
-            ' number set above. There is no transaction, so rows inserted before a failure stay
-            ' saved when the handler exits.
+            ' number set above. A failure rolls back the header, the counter and any rows already
+            ' inserted.
             Try
                 Dim s As Integer = 0
                 Dim m As Integer = DataGridView1itemsale.Rows.Count - 1
@@ -147,7 +155,7 @@ Partial Public Class saleentrywhopos
                     ' 13, 8, ...), so this sequence alone maps grid columns to table columns. Keep
                     ' the 33 ? marks and 33 parameters in step. Prefixing "" turns an empty cell
                     ' into an empty string.
-                    cmd = New OleDbCommand("insert into salewhosaledetail values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                    cmd = New OleDbCommand("insert into salewhosaledetail values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt, tran)
                     cmd.Parameters.AddWithValue("@c23", "" & row.Cells(23).Value)
                     cmd.Parameters.AddWithValue("@c0", "" & row.Cells(0).Value)
                     cmd.Parameters.AddWithValue("@c1", "" & row.Cells(1).Value)
@@ -183,9 +191,11 @@ Partial Public Class saleentrywhopos
                     cmd.Parameters.AddWithValue("@c29", "" & row.Cells(29).Value)
                     cmd.ExecuteNonQuery()
                 Next
+                tran.Commit()
             Catch ex As Exception
                 MsgBox(ex.Message)
                 MsgBox("<-- Please Check sale details Entery -->")
+                tran.Rollback()
                 Exit Sub
             End Try
 
@@ -212,6 +222,7 @@ Partial Public Class saleentrywhopos
                     End While
                     reader.Close()
                 Catch ex As Exception
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                     MsgBox(ex.Message)
                 End Try
             Next

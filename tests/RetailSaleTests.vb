@@ -119,6 +119,15 @@ Public Class RetailSaleTests
         Assert.Equal("1 2", data.Sql("select group_concat(cast(invno as int), ' ') from saleentrywho where invseries='T/'"))
     End Sub
 
+    ' Two classic bills of a series typed in, which has no counter yet, are numbered 1 and 2.
+    <Fact>
+    Public Sub TwoClassicBillsOfANewSeriesAreNumbered1And2()
+        Click(fs.accountwork.linksalewho)
+        fs.saleentrywho.txtseries.Text = "B/"
+        SaveBills(fs.saleentrywho, 1, 1)
+        Assert.Equal("1 2", data.Sql("select group_concat(cast(invno as int), ' ') from saleentrywho where invseries='B/'"))
+    End Sub
+
     ' Presses Enter on the first report row of the type in cell 9, as a user opens a bill from a report.
     Private Shared Sub Open(g As DataGridView, type As String)
         g.CurrentCell = g.Rows.Cast(Of DataGridViewRow).First(Function(r) "" & r.Cells(9).Value = type).Cells(0)
