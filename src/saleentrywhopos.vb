@@ -114,6 +114,7 @@ Partial Public Class saleentrywhopos
                 End If
             Else
                 schm = Val(Me.DataGridView1itemsale.CurrentRow.Cells(21).Value)
+                actualgrireason = schm
             End If
             ' Both values come through Val as Double. A zero divisor ends in an exception from
             ' CDec, which the Catch below shows as a message.
@@ -184,6 +185,7 @@ Partial Public Class saleentrywhopos
                 End While
                 connection.reader.Close()
             Catch ex As Exception
+                If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                 MsgBox(ex.Message)
             End Try
             Try
@@ -234,7 +236,7 @@ Partial Public Class saleentrywhopos
                 While connection.reader.Read
                     Dim fromdate As Date = connection.reader.Item(4)
                     Dim todate As Date = connection.reader.Item(5)
-                    If DateTimePicker1.Value.Date >= fromdate And DateTimePicker1.Value.Date <= todate Then
+                    If DATETIMEPIKERreg.Value.Date >= fromdate And DATETIMEPIKERreg.Value.Date <= todate Then
                         Me.txtdisper.Text = Val(txtdisper.Text) + connection.reader.Item(6)
                         Me.txtdisamt.Text = Val(txtdisamt.Text) + connection.reader.Item(7)
                     End If
