@@ -244,7 +244,7 @@ Partial Public Class salegrennvegreturn
 
             txtamt.Text = Val(txtamt.Text) + Val(DataGridView1.Rows(i).Cells(10).Value)
             txtdis.Text = Val(txtdis.Text) + Val(DataGridView1.Rows(i).Cells(7).Value)
-            txttax.Text = Val(txtdis.Text) + Val(DataGridView1.Rows(i).Cells(9).Value)
+            txttax.Text = Val(txttax.Text) + Val(DataGridView1.Rows(i).Cells(9).Value)
 
             ' This is rewritten on every pass, so only the last pass counts: the sum of all line
             ' totals plus the three bill-level charges.
@@ -327,6 +327,8 @@ Partial Public Class salegrennvegreturn
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
 
     End Sub
@@ -349,9 +351,9 @@ Partial Public Class salegrennvegreturn
         If e.KeyCode = Keys.Enter Then
 
             ' Cell 2 of the account row is not copied.
-            txtname.Text = DataGridView2accountname.CurrentRow.Cells(0).Value
             txtaddress1.Text = DataGridView2accountname.CurrentRow.Cells(1).Value
             txtmobno.Text = DataGridView2accountname.CurrentRow.Cells(3).Value
+            txtname.Text = DataGridView2accountname.CurrentRow.Cells(0).Value
             txtvanno.Select()
             DataGridView2accountname.Hide()
         Else

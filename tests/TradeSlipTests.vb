@@ -125,6 +125,30 @@ Public Class TradeSlipTests
         Assert.Equal(15.0, Stock())
     End Sub
 
+    ' A vegetable return of two lines with labour 10 and 20, its grid's labour cell then left (which
+    ' totals the grid again), is saved with 30 as its labour total.
+    <Fact>
+    Public Sub VegetableReturnSavesTheLabourOfEveryLine()
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.SaleReturnCnToolStripMenuItem.PerformClick()
+        Dim f = fs.salegrennvegreturn
+        f.txtinvnoparty.Text = "74"
+        f.txtname.Text = "RAM TRADERS"
+        For Each l In {"10", "20"}
+            f.txtproductname.Text = "TOMATO KETCHUP"
+            f.txtcode.Text = "B1"
+            f.txtcarry.Text = "PCS"
+            f.txtqty.Text = "2"
+            f.txtweight.Text = "3"
+            f.txtsalerate.Text = "100"
+            f.txtlabour.Text = l
+            f.Button1.PerformClick()
+        Next
+        GetType(DataGridView).GetMethod("OnCellValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(9, 1)})
+        f.Button5.PerformClick()
+        Assert.Equal("630 30", data.Sql("select cast(totalamt as int) || ' ' || cast(totaltaxamt as int) from salegreenvegreturn"))
+    End Sub
+
     ' A wholesale bill of 2 listed by Sale Report (W)'s party search opens on Enter, its line in the
     ' screen's order (net rate 123.2, net amount 246.4) and kept so when its series cell is edited,
     ' and a line of 1 added updates it, and the party's balance, to 370.
