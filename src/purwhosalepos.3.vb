@@ -329,6 +329,8 @@ Partial Public Class purwhosalepos
             End While
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            connection.reader.Close()
         End Try
         ' A new bill offers no update or delete.
         btnupdate.Hide()
@@ -579,7 +581,7 @@ Partial Public Class purwhosalepos
             ' A bill marked "Cancel" may not be updated at all.
             If connection.reader(0) = "Cancel" Then
                 MsgBox("Sorry Bill Cancel So No Any Action ")
-
+                connection.reader.Close()
                 Exit Sub
             End If
         End While
@@ -609,6 +611,7 @@ Partial Public Class purwhosalepos
 
             Else
                 MsgBox("<-- Please Created User In User Control -->")
+                connection.reader.Close()
                 Exit Sub
             End If
             connection.reader.Close()
@@ -621,6 +624,7 @@ Partial Public Class purwhosalepos
                 ' A saledelmed value of 0 allows updating. Any other value blocks it with a
                 ' message.
                 If connection.reader(0) = 0 Then
+                    connection.reader.Close()
                     If MsgBox("DO YOU WANT TO UPDATE", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         '----------SALE DEL---------
 
@@ -681,6 +685,7 @@ Partial Public Class purwhosalepos
                     '---------------------------   User Work End -----------------------   
                 Else
                     MsgBox("< Sorry Bill Update Lock,Please Open Admin -->")
+                    connection.reader.Close()
                     Exit Sub
                 End If
             End If
