@@ -32,6 +32,7 @@ Partial Public Class purwhosalepos
             reader.Close()
 
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(ex.Message)
         End Try
         ' This runs outside the Try, so the form closes even when the query fails and only the
@@ -63,8 +64,12 @@ Partial Public Class purwhosalepos
         da.SelectCommand.Parameters.AddWithValue("?", txtproductname.Text)
         Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(da)
         da.Fill(dt, "productname")
-        ' An unknown barcode leaves the table empty, so Rows(0) throws here, and nothing in this
-        ' method catches it.
+        ' An unknown barcode leaves the table empty, so nothing is filled and focus stays in the
+        ' product box.
+        If dt.Tables(0).Rows.Count = 0 Then
+            txtproductname.Select()
+            Exit Sub
+        End If
         txtproductname.Text = dt.Tables(0).Rows(0).Item(0)
         txttaxper.Text = dt.Tables(0).Rows(0).Item(1)
         txtpurrate.Select()
@@ -309,6 +314,7 @@ Partial Public Class purwhosalepos
                 da.SelectCommand.Parameters.AddWithValue("?", txtproductname.Text & "%")
                 Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(da)
                 da.Fill(dt, "productlistpos")
+                DataGridView4posgride.DataSource = (dt.Tables(0))
                 DataGridView4posgride.Columns(0).Width = 300
                 If DataGridView4posgride.Rows.Count > 0 Then
 
@@ -323,6 +329,7 @@ Partial Public Class purwhosalepos
                 da.SelectCommand.Parameters.AddWithValue("?", txtproductname.Text & "%")
                 Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(da)
                 da.Fill(dt, "productlistpos")
+                DataGridView4posgride.DataSource = (dt.Tables(0))
                 DataGridView4posgride.Columns(0).Width = 300
                 If DataGridView4posgride.Rows.Count > 0 Then
 
@@ -337,6 +344,7 @@ Partial Public Class purwhosalepos
                 da.SelectCommand.Parameters.AddWithValue("?", txtproductname.Text & "%")
                 Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(da)
                 da.Fill(dt, "productlistpos")
+                DataGridView4posgride.DataSource = (dt.Tables(0))
                 DataGridView4posgride.Columns(0).Width = 300
                 If DataGridView4posgride.Rows.Count > 0 Then
 
