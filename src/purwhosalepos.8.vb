@@ -110,6 +110,7 @@ Partial Public Class purwhosalepos
                         productnameentry.Button3.Show()
                         productnameentry.Button7.Hide()
                         productnameentry.Label3.Text = "Hindi" & " " & "Name:"
+                        productnameentry.txtproductnamedit.Text = ""
                         Dim ds As New DataSet
                         Dim str As String
                         ' The fields below are read by position from select *, so they depend on
@@ -163,6 +164,7 @@ Partial Public Class purwhosalepos
                         Do While connection.reader.Read
                             productnameentry.DataGridView1opening.Rows.Add(connection.reader(0), connection.reader(1), connection.reader(2), connection.reader(3), connection.reader(4), connection.reader(5), connection.reader(6), connection.reader(7))
                         Loop
+                        connection.reader.Close()
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     End Try
@@ -176,6 +178,7 @@ Partial Public Class purwhosalepos
                 Do While connection.reader.Read
                     productnameentry.txtboxqty.Enabled = False
                 Loop
+                connection.reader.Close()
             End If
             ' CheckBox4 is set by a click on the sale grid, so after such a click any key other
             ' than Back or Enter shows the item group.
@@ -235,6 +238,7 @@ Partial Public Class purwhosalepos
                 Loop
                 connection.reader.Close()
             Catch ex As Exception
+                If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                 MsgBox(ex.Message)
             End Try
             Try
