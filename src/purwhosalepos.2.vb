@@ -111,7 +111,7 @@ Partial Class purwhosalepos
         ' Returns are netted the same way as sales but without the add/less figure, which only
         ' adjusts the bill. Both are rounded to 3 places before the net is taken.
         netamtreturn = Math.Round(Val(totalamtreturn) + Val(totaltaxreturn) - Val(totaldisreturn), 3)
-        netamtfinal = Math.Round(Val(txtamountfooter.Text) + Val(txttaxamtfooter.Text) - Val(txtdisfooter.Text) + Val(txtaddless.Text), 3)
+        netamtfinal = Math.Round(Val(txtamountfooter.Text) + Val(txttaxamtfooter.Text) - Val(txtdisfooter.Text) + Val(txtaddless.Text) + Val(txtfrieghtamt.Text) - Val(txtdisperamtfoot.Text), 3)
         lblreturn.Text = netamtreturn
         lblbillamt.Text = netamtfinal
         ' Net to pay is the bill minus the returns. Example: bill 500, returns 120, net 380.

@@ -96,6 +96,24 @@ Public Class SaleTests
         Assert.Equal("0 37.0", data.Sql("select group_concat(batchno || ' ' || totalstock) from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
+    ' Freight of 50 on a purchase bill of 896 is in the net the bill is saved with: 946.
+    <Fact>
+    Public Sub PurchaseBillIsSavedWithItsFreight()
+        LogIn("ACCOUNTS")
+        fs.accountwork.PurchaseToolStripMenuItem1.PerformClick()
+        fs.pointofpurchaseupdate.Button8.PerformClick()
+        Dim f = fs.purwhosalepos
+        f.DateTimePicker3entry.Value = New Date(2026, 12, 10)
+        Enter(f, "DateTimePicker3entry", "txtname=SHYAM SUPPLIERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
+              "txtproductname=TOMATO KETCHUP", "txtmrp=120", "txtpurrate=80", "txtqty=10", "txtdisper", "txtdisamt", "txttaxper=12",
+              "txtsaleratepur=110", "txttraderate=100")
+        f.Button6.PerformClick()
+        f.txtinvnopur.Text = "PB-503"
+        Enter(f, "txtfrieghtamt=50")
+        f.btnsave.PerformClick()
+        Assert.Equal(946.0, data.Sql("select netamt from purchaseentry where invno='PB-503'"))
+    End Sub
+
     <Fact>
     Public Sub PointOfSaleBillIsSavedWithItsNetAndTakenFromStock()
         Stock(10)
