@@ -115,14 +115,6 @@ Public Class saleupdatevegetable
                 txtnetamt.Text = Math.Round(Val(txtnetamt.Text) + reader(2), 2)
             End While
             reader.Close()
-            cmd = New OleDbCommand("select entryno,invno,totalnetamt,accountname,entryno from salegreenveg where invno=?", cnt)
-            cmd.Parameters.AddWithValue("@invno", TextBox1.Text)
-            reader = cmd.ExecuteReader
-            While (reader.Read() = True)
-                Me.DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4))
-                txtnetamt.Text = Math.Round(Val(txtnetamt.Text) + reader(2), 2)
-            End While
-            reader.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -193,6 +185,7 @@ Public Class saleupdatevegetable
             For I = 0 To DataGridView1registrationrpt.Rows.Count - 1
                 If DataGridView1registrationrpt.Rows(I).Cells(0).Selected = True Or DataGridView1registrationrpt.Rows(I).Cells(1).Selected = True Or DataGridView1registrationrpt.Rows(I).Cells(2).Selected = True Or DataGridView1registrationrpt.Rows(I).Cells(3).Selected = True Or DataGridView1registrationrpt.Rows(I).Cells(4).Selected = True Then
                     DataGridView1registrationrpt.Rows(I).DefaultCellStyle.BackColor = Color.White
+                    DataGridView1registrationrpt.Rows(I).DefaultCellStyle.ForeColor = Color.Black
                 Else
                     DataGridView1registrationrpt.Rows(I).DefaultCellStyle.ForeColor = Color.Black
                 End If
