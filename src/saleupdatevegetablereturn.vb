@@ -104,14 +104,6 @@ Public Class saleupdatevegetablereturn
                 txtnetamt.Text = Math.Round(Val(txtnetamt.Text) + connection.reader(2), 2)
             End While
             connection.reader.Close()
-            connection.cmd = New OleDb.OleDbCommand("select entryno,invno,totalnetamt,accountname,entryno from salegreenvegreturn where invno=?", connection.cnt)
-            connection.cmd.Parameters.AddWithValue("@invno", TextBox1.Text)
-            connection.reader = connection.cmd.ExecuteReader
-            While connection.reader.Read = True
-                DataGridView1registrationrpt.Rows.Add(connection.reader(0), connection.reader(1), connection.reader(2), connection.reader(3), connection.reader(4))
-                txtnetamt.Text = Math.Round(Val(txtnetamt.Text) + connection.reader(2), 2)
-            End While
-            connection.reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -169,11 +161,12 @@ Public Class saleupdatevegetablereturn
     ''' </summary>
     Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1registrationrpt.KeyDown
         If (e.KeyCode = Keys.Escape) Then
-            ' On Escape, selected rows get only a white background, and other rows get only black
-            ' text.
+            ' On Escape, selected rows get a white background and black text, and other rows get
+            ' only black text.
             For i As Integer = 0 To Me.DataGridView1registrationrpt.Rows.Count - 1
                 If DataGridView1registrationrpt.Rows(i).Cells(0).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(1).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(2).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(3).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(4).Selected = True Then
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.BackColor = Color.White
+                    DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 Else
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 End If
