@@ -268,9 +268,9 @@ Partial Class estimateoutwhosalepos
 
             asale_ret_pos = 0
             ' asale_ret_pos holds breakage and expiry quantities. This query takes the batch from
-            ' column 2 of the row, unlike the other queries.
+            ' column 1 of the row, like the other queries.
             connection.cmd = New OleDbCommand("select sum(qtybr+freebr) from breakageexpiryentry where batchbr=? and productnamebr=?", connection.cnt)
-            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(2).Value)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
             connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
             connection.reader = connection.cmd.ExecuteReader
             connection.reader.Read()
@@ -307,6 +307,9 @@ Partial Class estimateoutwhosalepos
                 connection.reader.Close()
             End If
             op_qty_select = 0
+            connection.cmd = New OleDbCommand("select pack2 from productname where productname=?", connection.cnt)
+            connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(0).Value)
+            Dim pack_size As Double = Val("" & connection.cmd.ExecuteScalar())
             ' Opening stock is held as whole packs plus loose units.
             connection.cmd = New OleDbCommand("select sum(oppqty),sum(opploose) from stockentry where batchno=? and productname=?", connection.cnt)
             connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1sale.Rows(m).Cells(1).Value)
@@ -316,8 +319,8 @@ Partial Class estimateoutwhosalepos
             If IsDBNull(connection.reader(0)) Then
             Else
                 ' Only the packs column is checked for NULL; a NULL loose column reads as 0
-                ' through Val. Example: oppqty 2, column 4 value 12, opploose 3 gives 27.
-                op_qty_select = Val(connection.reader(0)) * Val(DataGridView1sale.Rows(m).Cells(4).Value) + Val(connection.reader(1))
+                ' through Val. Example: oppqty 2, pack2 12, opploose 3 gives 27.
+                op_qty_select = Val(connection.reader(0)) * pack_size + Val(connection.reader(1))
             End If
             connection.reader.Close()
 
