@@ -272,21 +272,20 @@ Partial Public Class estimateoutwhosalepos
             Dim y As String
             y = ""
             For i = 0 To DataGridView1sale.Rows.Count - 1
-                ' The first column is the constant 1, so the null and zero branches below never
-                ' run for a product that exists; a product name with no match leaves column 15 as
-                ' it was.
+                ' A null or zero packqty takes the branches below; a product name with no match
+                ' leaves column 15 as it was.
                 cmd = New OleDbCommand("select 1,pr.packqty from productname pr where pr.productname=?", cnt)
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    If IsDBNull(reader(0)) = True Then
+                    If IsDBNull(reader(1)) = True Then
                         If DataGridView1sale.Rows(i).Cells(1).Value = "" Then
                             DataGridView1sale.Rows(i).Cells(15).Value = ""
                         Else
                             DataGridView1sale.Rows(i).Cells(15).Value = 0
                         End If
                     Else
-                        If reader(0) = 0 Then
+                        If reader(1) = 0 Then
                             If DataGridView1sale.Rows(i).Cells(1).Value = "" Then
                                 DataGridView1sale.Rows(i).Cells(15).Value = ""
                             Else
@@ -301,8 +300,8 @@ Partial Public Class estimateoutwhosalepos
                             numberofboxpot = 0
                             ' Counts the quantity in cell 4 one piece at a time and turns each
                             ' full pack into a case. For a quantity of 25 and packqty 12, column
-                            ' 15 becomes "2 - 1". A packqty of 0, or one larger than the quantity,
-                            ' puts every piece in the loose count, e.g. "0 - 25".
+                            ' 15 becomes "2 - 1". A packqty larger than the quantity puts every
+                            ' piece in the loose count, e.g. "0 - 25".
                             For j = 0 To Val(Val(DataGridView1sale.Rows(i).Cells(4).Value)) - 1
                                 numberofboxpot = numberofboxpot + 1
                                 If numberofboxpot = reader(1) Then
