@@ -35,8 +35,10 @@ Partial Public Class quotationentry
         ' it.
         AddOwnedForm(saleorderquick)
         saleorderquick.Show()
-        ' With no current row in the grid, CurrentRow is Nothing and this line throws.
-        saleorderquick.txtname.Text = DataGridView4posgride.CurrentRow.Cells(0).Value
+        ' With no current row in the grid, CurrentRow is Nothing and the name is left as is.
+        If DataGridView4posgride.CurrentRow IsNot Nothing Then
+            saleorderquick.txtname.Text = DataGridView4posgride.CurrentRow.Cells(0).Value
+        End If
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
@@ -87,10 +89,12 @@ Partial Public Class quotationentry
             ' Every stock row for the product is read in turn, so the last matching batch sets the
             ' batch, MRP and sale rate.
             While reader.Read()
-                ' A null batch number shows "-" and keeps the MRP and sale rate from any earlier
-                ' scan.
+                ' A null batch number shows "-" but still takes the MRP and sale rate from the
+                ' row.
                 If IsDBNull(reader(0)) Then
                     txtbatchno.Text = "-"
+                    txtmrp.Text = reader(1).ToString()
+                    txtsalerate.Text = reader(2).ToString()
                 Else
                     txtbatchno.Text = reader(0)
                     txtmrp.Text = reader(1)
