@@ -57,6 +57,7 @@ Partial Public Class quotationentry
                         DataGridView4posgride.Show()
                         DataGridView4batch.Show()
                         DataGridView4batch.Rows.Clear()
+                        reader.Close()
                         cmd = New OleDbCommand("select batchno,totalstock,mrprate,SaleRate,purrate,traderate,scheme,expirydate from stockentry where productname=?", cnt)
                         cmd.Parameters.AddWithValue("?", txtproductname.Text)
                         reader = cmd.ExecuteReader
@@ -209,6 +210,7 @@ Partial Public Class quotationentry
                             While reader.Read
                                 productnameentry.DataGridView1opening.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7))
                             End While
+                            reader.Close()
                         Catch ex As Exception
                             MsgBox(ex.Message)
                         End Try
@@ -222,6 +224,7 @@ Partial Public Class quotationentry
                     While reader.Read
                         productnameentry.txtboxqty.Enabled = False
                     End While
+                    reader.Close()
                 End If
                 ' This runs for every key except Back and Enter, F4 included.
                 If CheckBox4.Checked = True Then
@@ -291,6 +294,7 @@ Partial Public Class quotationentry
 
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
             ' The name check has its own Try, so it still runs when the tax check failed.
