@@ -296,7 +296,7 @@ Partial Public Class salewhosaleposcreditnote
                 connection.reader = cmd.ExecuteReader
 
                 Do While connection.reader.Read
-                    If IsDBNull(connection.reader(0)) = True Then
+                    If IsDBNull(connection.reader(1)) = True Then
 
                         If DataGridView1sale.Rows(i).Cells(1).Value = "" Then
 
@@ -305,7 +305,7 @@ Partial Public Class salewhosaleposcreditnote
                             DataGridView1sale.Rows(i).Cells(15).Value = 0
 
                         End If
-                    ElseIf connection.reader(0) = 0 Then
+                    ElseIf connection.reader(1) = 0 Then
                         If DataGridView1sale.Rows(i).Cells(1).Value = "" Then
 
                             DataGridView1sale.Rows(i).Cells(15).Value = ""
