@@ -262,15 +262,15 @@ Partial Public Class salewhosaleposjms
                 reader = cmd.ExecuteReader
                 Do While reader.Read
                     ' The query selects the constant 1 as the first column, so these checks test
-                    ' that constant, not the pack size in column 1.
-                    If IsDBNull(reader(0)) = True Then
+                    ' the pack size in column 1 instead.
+                    If IsDBNull(reader(1)) = True Then
                         If DataGridView1sale.Rows(i).Cells(1).Value = "" Then
                             DataGridView1sale.Rows(i).Cells(15).Value = ""
                         Else
                             DataGridView1sale.Rows(i).Cells(15).Value = 0
                         End If
                     Else
-                        If reader(0) = 0 Then
+                        If reader(1) = 0 Then
                             If DataGridView1sale.Rows(i).Cells(1).Value = "" Then
                                 DataGridView1sale.Rows(i).Cells(15).Value = ""
                             Else
