@@ -13,14 +13,14 @@ Partial Class salewhosalepos
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.Rows(i).Cells(0).Value))
                 reader = cmd.ExecuteReader
                 Do While reader.Read
-                    If IsDBNull(reader(0)) = True Then
+                    If IsDBNull(reader(1)) = True Then
                         If DataGridView1sale.Rows(i).Cells(1).Value = "" Then
                             DataGridView1sale.Rows(i).Cells(15).Value = ""
                         Else
                             DataGridView1sale.Rows(i).Cells(15).Value = 0
                         End If
                     Else
-                        If reader(0) = 0 Then
+                        If reader(1) = 0 Then
                             If DataGridView1sale.Rows(i).Cells(1).Value = "" Then
                                 DataGridView1sale.Rows(i).Cells(15).Value = ""
                             Else
