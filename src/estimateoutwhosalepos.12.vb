@@ -111,7 +111,9 @@ Partial Public Class estimateoutwhosalepos
         saleorderquick.Show()
         ' The quick sale order opens with the name from the first cell of the current sale grid
         ' row.
-        saleorderquick.txtname.Text = DataGridView4posgride.CurrentRow.Cells(0).Value
+        If DataGridView4posgride.CurrentRow IsNot Nothing Then
+            saleorderquick.txtname.Text = DataGridView4posgride.CurrentRow.Cells(0).Value
+        End If
     End Sub
 
     Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
@@ -167,10 +169,12 @@ Partial Public Class estimateoutwhosalepos
             ' in the fields.
             While reader.Read
 
-                ' A NULL batch shows "-" and leaves MRP, sale rate and name as they were.
+                ' A NULL batch shows "-" but still takes the MRP and sale rate from the row.
                 If IsDBNull(reader(0)) Then
 
                     txtbatchno.Text = "-"
+                    txtmrp.Text = reader(1).ToString()
+                    txtsalerate.Text = reader(2).ToString()
 
                 Else
                     txtbatchno.Text = reader(0)
