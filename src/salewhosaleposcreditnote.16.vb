@@ -213,7 +213,9 @@ Partial Public Class salewhosaleposcreditnote
         AddOwnedForm(saleorderquick)
 
         saleorderquick.Show()
-        saleorderquick.txtname.Text = DataGridView4posgride.CurrentRow.Cells(0).Value
+        If DataGridView4posgride.CurrentRow IsNot Nothing Then
+            saleorderquick.txtname.Text = DataGridView4posgride.CurrentRow.Cells(0).Value
+        End If
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
@@ -266,10 +268,12 @@ Partial Public Class salewhosaleposcreditnote
             reader = cmd.ExecuteReader
             ' With several batches, each row overwrites the batch, MRP and rate fields, so the
             ' last row read wins and quantity is reset to 1 each time. A null batch number sets
-            ' "-" and leaves the other fields unchanged.
+            ' "-" but still takes the MRP and rate from the row.
             While reader.Read
                 If IsDBNull(reader.Item(0)) Then
                     txtbatchno.Text = "-"
+                    txtmrp.Text = reader.Item(1).ToString()
+                    txtsalerate.Text = reader.Item(2).ToString()
                 Else
                     txtbatchno.Text = reader.Item(0)
                     txtmrp.Text = reader.Item(1)
