@@ -232,8 +232,10 @@ Partial Public Class salewhosaleposjms
         AddOwnedForm(saleorderquick)
         saleorderquick.Show()
 
-        ' With no rows in the grid, CurrentRow is Nothing and this line throws.
-        saleorderquick.txtname.Text = DataGridView4posgride.CurrentRow.Cells(0).Value
+        ' With no rows in the grid, CurrentRow is Nothing and the name is left as is.
+        If DataGridView4posgride.CurrentRow IsNot Nothing Then
+            saleorderquick.txtname.Text = DataGridView4posgride.CurrentRow.Cells(0).Value
+        End If
 
     End Sub
 
@@ -287,9 +289,11 @@ Partial Public Class salewhosaleposjms
 
             ' With several batches of the item, the last batch read sets batch, MRP and rate.
             While reader.Read
-                ' A null batch number shows "-" and leaves MRP and rate as they were.
+                ' A null batch number shows "-" but still takes the MRP and rate from the row.
                 If IsDBNull(reader(0)) = True Then
                     txtbatchno.Text = "-"
+                    txtmrp.Text = reader(1).ToString()
+                    txtsalerate.Text = reader(2).ToString()
 
                 Else
                     txtbatchno.Text = reader(0)
