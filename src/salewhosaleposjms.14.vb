@@ -487,12 +487,12 @@ Partial Public Class salewhosaleposjms
 
         ' A null stock cell is set to 0 so the row holds a number even when the product has no
         ' stock rows.
-        If IsDBNull(DataGridView3.CurrentRow.Cells(1).Value) Then
+        If DataGridView3.CurrentRow IsNot Nothing AndAlso IsDBNull(DataGridView3.CurrentRow.Cells(1).Value) Then
             DataGridView3.CurrentRow.Cells(1).Value = 0
 
         End If
 
-        If DataGridView3.Rows.Count > 0 Then
+        If DataGridView3.Rows.Count > 0 AndAlso DataGridView3.CurrentRow IsNot Nothing Then
             cmd = New OleDbCommand("select sum(totalstock) from stockentry  where productname=?", cnt)
             ' Concatenating with "" passes an empty string instead of a null when the product cell
             ' is empty.
