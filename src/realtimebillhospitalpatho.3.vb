@@ -168,6 +168,7 @@ Partial Public Class realtimebillhospitalpatho
             While reader.Read = True
                 If reader(0) = "Cancel" Then
                     MsgBox("Sorry Bill Cancel So No Any Action ")
+                    reader.Close()
                     Exit Sub
                 Else
 
