@@ -29,6 +29,7 @@ Partial Public Class Roombooking
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         Else
@@ -45,6 +46,7 @@ Partial Public Class Roombooking
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If
@@ -82,20 +84,25 @@ Partial Public Class Roombooking
             While reader.Read
                 If reader(0) = Me.txtregnumber.Text Then
                     MsgBox(" <- Sorry No Update/Delete Becouse Patient ' DISCHARGE ' ->")
+                    reader.Close()
                     Return
                 End If
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
             Return
         End Try
 
 
+        Dim tr As OleDb.OleDbTransaction = Nothing
         Try
             ' The delete runs before the insert, so changing the IPD number in the combo inserts a
             ' row under the new number and does not touch the old one.
+            tr = cnt.BeginTransaction()
             cmd = New OleDb.OleDbCommand("delete from roombooking where ipdno=?", cnt)
+            cmd.Transaction = tr
             cmd.Parameters.AddWithValue("?", Me.cmbipdentrynumber.Text)
             cmd.ExecuteNonQuery()
             Dim st As String = ""
@@ -105,6 +112,7 @@ Partial Public Class Roombooking
             st = "insert into roombooking values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
 
             cmd = New OleDb.OleDbCommand(st, cnt)
+            cmd.Transaction = tr
             cmd.Parameters.AddWithValue("?", Me.cmbipdentrynumber.Text)
             ' The admission date and date of birth are stored as dd-MMM-yyyy text, not as date
             ' values.
@@ -132,6 +140,8 @@ Partial Public Class Roombooking
             cmd.Parameters.AddWithValue("?", txtmanualregno.Text)
             cmd.Parameters.AddWithValue("?", txtregmaxbillno.Text)
             cmd.ExecuteNonQuery()
+            tr.Commit()
+            tr = Nothing
             ' The slip is printed only after the insert has succeeded. lbloldtime then takes the
             ' new time.
             If MsgBox("UPDATE SUCCESS-> DO YOU WANT TO PRINT ..... ", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = vbYes Then
@@ -185,6 +195,7 @@ Partial Public Class Roombooking
 
             End If
         Catch ex As Exception
+            If tr IsNot Nothing Then tr.Rollback()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -328,6 +339,7 @@ Partial Public Class Roombooking
                     End While
                     reader.Close()
                 Catch ex As Exception
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                     MsgBox(ex.Message)
                 End Try
                 Try

@@ -50,6 +50,20 @@ Public Class ShapeTests
         Assert.Equal(1.0, data.Sql("select booked from roomname where roomname='BED-7'"))
     End Sub
 
+    ' An edit of a booking whose new row is refused (the room charge cleared) keeps the booking.
+    <Fact>
+    Public Sub BedBookingEditThatFailsKeepsTheBooking()
+        data.Sql("insert into roombooking values (1, '2026-12-01 00:00:00', 5, 'GENERAL WARD', 'BED-7', 900, '0', 'RAVI KUMAR', '12 MG ROAD', 'NAGPUR', 'MH', '9876543210', 'RAM', '1980-01-01 00:00:00', '0', '', '46', 'MALE', '0', 'BED-7', 'Admin', '10:00', '', 5)")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem9.PerformClick()
+        Dim f = fs.Roombooking
+        f.cmbipdentrynumber.Text = "1"
+        Assert.Equal("RAVI KUMAR", f.txtname.Text)
+        f.txtroomcharge.Text = ""
+        f.BTNEDIT.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from roombooking where ipdno=1 and regnumber=5 and roomcharge=900 and patientname='RAVI KUMAR'"))
+    End Sub
+
     <Fact>
     Public Sub LeaveEntryKeepsDesignationAndDays()
         LogIn("HOSPITAL_PATHO")
