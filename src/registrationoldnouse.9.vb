@@ -130,6 +130,7 @@ Partial Public Class registrationoldnouse
 
                     cmbconsltantbyedit.Items.Add(connection.reader(1))
                 End While
+                connection.reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
@@ -137,7 +138,7 @@ Partial Public Class registrationoldnouse
             connection.reader = connection.cmd.ExecuteReader
 
             While connection.reader.Read
-                cmbcategoryofpatientedit.Items.Add(connection.reader(0))
+                If Not cmbcategoryofpatientedit.Items.Contains(connection.reader(0)) Then cmbcategoryofpatientedit.Items.Add(connection.reader(0))
             End While
             connection.reader.Close()
         Else
@@ -280,11 +281,12 @@ Partial Public Class registrationoldnouse
                 connection.cmd.Parameters.AddWithValue("?", Val(TextBox2.Text))
                 connection.reader = connection.cmd.ExecuteReader
                 While connection.reader.Read
-                    lblmaxregno.Text = connection.reader(0)
+                    lblmaxregno.Text = connection.reader(0).ToString()
                 End While
                 connection.reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                lblmaxregno.Text = ""
             End Try
             Try
 
@@ -299,36 +301,37 @@ Partial Public Class registrationoldnouse
                 da1.Fill(ds, "registration")
                 ' Item indexes follow the column order of the select list above. namepatient and
                 ' address1 appear twice, so items 22 and 23 write the same values again.
-                DateTimePicker2pre.Text = ds.Tables(0).Rows(0).Item(0)
-                txtname.Text = ds.Tables(0).Rows(0).Item(1)
-                lblpatientname.Text = ds.Tables(0).Rows(0).Item(1)
-                txtaddress1.Text = ds.Tables(0).Rows(0).Item(2)
-                txtmob1.Text = ds.Tables(0).Rows(0).Item(3)
-                cmbcatogryofpatient.Text = ds.Tables(0).Rows(0).Item(4)
-                cmbselectrelation.Text = ds.Tables(0).Rows(0).Item(5)
-                txtnameofrelation.Text = ds.Tables(0).Rows(0).Item(6)
-                txtaddress2.Text = ds.Tables(0).Rows(0).Item(7)
-                txtcity.Text = ds.Tables(0).Rows(0).Item(8)
-                txtstate.Text = ds.Tables(0).Rows(0).Item(9)
-                cmboccupation.Text = ds.Tables(0).Rows(0).Item(10)
-                datetimetxtdateofbirth.Text = ds.Tables(0).Rows(0).Item(11)
-                txtyear.Text = ds.Tables(0).Rows(0).Item(12)
-                cmbgender.Text = ds.Tables(0).Rows(0).Item(13)
-                txtheight.Text = ds.Tables(0).Rows(0).Item(14)
-                txtweight.Text = ds.Tables(0).Rows(0).Item(15)
-                txtremarks.Text = ds.Tables(0).Rows(0).Item(16)
-                txtpaidfee.Text = ds.Tables(0).Rows(0).Item(17)
-                cmbdiagnosis.Text = ds.Tables(0).Rows(0).Item(18)
-                cmbconsltantby.Text = ds.Tables(0).Rows(0).Item(19)
-                cmbpatienttype.Text = ds.Tables(0).Rows(0).Item(20)
-                txtbarcode.Text = ds.Tables(0).Rows(0).Item(21)
-                txtname.Text = ds.Tables(0).Rows(0).Item(22)
-                txtaddress1.Text = ds.Tables(0).Rows(0).Item(23)
-                txtmanualregno.Text = ds.Tables(0).Rows(0).Item(24)
-                txtregno.Text = ds.Tables(0).Rows(0).Item(25)
-                cmbrefby.Text = ds.Tables(0).Rows(0).Item(26)
-                ' Age is worked out part by part, so each part can be negative. Example: birth
-                ' 20-08-2000 and registration 05-03-2024 give days -15, months -5, years 24.
+                DateTimePicker2pre.Text = ds.Tables(0).Rows(0).Item(0) & ""
+                txtname.Text = ds.Tables(0).Rows(0).Item(1) & ""
+                lblpatientname.Text = ds.Tables(0).Rows(0).Item(1) & ""
+                txtaddress1.Text = ds.Tables(0).Rows(0).Item(2) & ""
+                txtmob1.Text = ds.Tables(0).Rows(0).Item(3) & ""
+                cmbcatogryofpatient.Text = ds.Tables(0).Rows(0).Item(4) & ""
+                cmbselectrelation.Text = ds.Tables(0).Rows(0).Item(5) & ""
+                txtnameofrelation.Text = ds.Tables(0).Rows(0).Item(6) & ""
+                txtaddress2.Text = ds.Tables(0).Rows(0).Item(7) & ""
+                txtcity.Text = ds.Tables(0).Rows(0).Item(8) & ""
+                txtstate.Text = ds.Tables(0).Rows(0).Item(9) & ""
+                cmboccupation.Text = ds.Tables(0).Rows(0).Item(10) & ""
+                datetimetxtdateofbirth.Text = ds.Tables(0).Rows(0).Item(11) & ""
+                txtyear.Text = ds.Tables(0).Rows(0).Item(12) & ""
+                cmbgender.Text = ds.Tables(0).Rows(0).Item(13) & ""
+                txtheight.Text = ds.Tables(0).Rows(0).Item(14) & ""
+                txtweight.Text = ds.Tables(0).Rows(0).Item(15) & ""
+                txtremarks.Text = ds.Tables(0).Rows(0).Item(16) & ""
+                txtpaidfee.Text = ds.Tables(0).Rows(0).Item(17) & ""
+                cmbdiagnosis.Text = ds.Tables(0).Rows(0).Item(18) & ""
+                cmbconsltantby.Text = ds.Tables(0).Rows(0).Item(19) & ""
+                cmbpatienttype.Text = ds.Tables(0).Rows(0).Item(20) & ""
+                txtbarcode.Text = ds.Tables(0).Rows(0).Item(21) & ""
+                txtname.Text = ds.Tables(0).Rows(0).Item(22) & ""
+                txtaddress1.Text = ds.Tables(0).Rows(0).Item(23) & ""
+                txtmanualregno.Text = ds.Tables(0).Rows(0).Item(24) & ""
+                txtregno.Text = ds.Tables(0).Rows(0).Item(25) & ""
+                cmbrefby.Text = ds.Tables(0).Rows(0).Item(26) & ""
+                ' Age is worked out part by part, then a negative day borrows from the month and a
+                ' negative month from the year. Example: birth 20-08-2000 and registration
+                ' 05-03-2024 give days 14, months 6, years 23.
                 If CheckBox3.Checked = True Then
 
                     txtddold.Text = 0
@@ -349,6 +352,14 @@ Partial Public Class registrationoldnouse
                     txtyearold.Text = datetimetxtdateofbirth.Value.ToString("yyyy")
                     txtyeartoday.Text = DATETIMEPIKERreg.Value.ToString("yyyy")
                     txtyear.Text = Val(txtyeartoday.Text) - Val(txtyearold.Text)
+                    If Val(txtdays.Text) < 0 Then
+                        txtdays.Text = Val(txtdays.Text) + Date.DaysInMonth(DATETIMEPIKERreg.Value.AddMonths(-1).Year, DATETIMEPIKERreg.Value.AddMonths(-1).Month)
+                        txtmonth.Text = Val(txtmonth.Text) - 1
+                    End If
+                    If Val(txtmonth.Text) < 0 Then
+                        txtmonth.Text = Val(txtmonth.Text) + 12
+                        txtyear.Text = Val(txtyear.Text) - 1
+                    End If
 
                 End If
                 ' Days since the previous visit are the homepage's today date minus this visit's
@@ -442,6 +453,14 @@ Partial Public Class registrationoldnouse
             txtyearold.Text = datetimetxtdateofbirth.Value.ToString("yyyy")
             txtyeartoday.Text = DATETIMEPIKERreg.Value.ToString("yyyy")
             txtyear.Text = Val(txtyeartoday.Text) - Val(txtyearold.Text)
+            If Val(txtdays.Text) < 0 Then
+                txtdays.Text = Val(txtdays.Text) + Date.DaysInMonth(DATETIMEPIKERreg.Value.AddMonths(-1).Year, DATETIMEPIKERreg.Value.AddMonths(-1).Month)
+                txtmonth.Text = Val(txtmonth.Text) - 1
+            End If
+            If Val(txtmonth.Text) < 0 Then
+                txtmonth.Text = Val(txtmonth.Text) + 12
+                txtyear.Text = Val(txtyear.Text) - 1
+            End If
 
         End If
     End Sub
