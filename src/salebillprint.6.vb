@@ -141,7 +141,7 @@ Partial Public Class salebillprint
                     cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1saleentry.Rows(r).Cells(12).Value))
                     ' This is the net amount per unit. For example, a net amount of 250 and a
                     ' quantity of 10 give "25".
-                    cmd.Parameters.AddWithValue("?", CStr(DataGridView1saleentry.Rows(r).Cells(12).Value / (Val(DataGridView1saleentry.Rows(r).Cells(2).Value))))
+                    cmd.Parameters.AddWithValue("?", CStr(If(Val(DataGridView1saleentry.Rows(r).Cells(2).Value) = 0, 0, DataGridView1saleentry.Rows(r).Cells(12).Value / (Val(DataGridView1saleentry.Rows(r).Cells(2).Value)))))
                     cmd.Parameters.AddWithValue("?", txtbillamt.Text)
                     cmd.Parameters.AddWithValue("?", txtproductdis.Text)
                     cmd.Parameters.AddWithValue("?", txttaxamtfooter.Text)
@@ -162,8 +162,8 @@ Partial Public Class salebillprint
 
                 ' Numeric fields are built into the SQL through Val, so text that is not a number
                 ' is stored as 0. The 13 "?" placeholders bind in the order of the calls below. If
-                ' no header has this invno, nothing is updated or inserted.
-                cmd = New OleDbCommand("update saleposdetails set saledate=?,invno=" & Val(txtinvno.Text) & ",partyname=?,partyid=" & Val(txtpno.Text) & ",salebillamt=" & Val(txtnetamt.Text) & ",mode=?,paymentdetails=?,recamt=" & Val(txtreceiveamt.Text) & ",person=?,transport=?,lrno=?,remarks=?,onamt=" & Val(txtonamt.Text) & ",per=" & Val(txtper.Text) & ",cashdis=" & Val(txtcashdisamt.Text) & ",frieght=" & Val(txtfrieght.Text) & ",add1=?,mob1=?,roundedoff=" & Val(txtroundedoffsale.Text) & ",challanno=?,roadpermitno=?,totalbillfrieght=" & Val(txtbillfrieght.Text) & ",deliverydate=? where invno=" & Val(txtinvno.Text) & "", cnt)
+                ' no header has the original invno, nothing is updated or inserted.
+                cmd = New OleDbCommand("update saleposdetails set saledate=?,invno=" & Val(txtinvno.Text) & ",partyname=?,partyid=" & Val(txtpno.Text) & ",salebillamt=" & Val(txtnetamt.Text) & ",mode=?,paymentdetails=?,recamt=" & Val(txtreceiveamt.Text) & ",person=?,transport=?,lrno=?,remarks=?,onamt=" & Val(txtonamt.Text) & ",per=" & Val(txtper.Text) & ",cashdis=" & Val(txtcashdisamt.Text) & ",frieght=" & Val(txtfrieght.Text) & ",add1=?,mob1=?,roundedoff=" & Val(txtroundedoffsale.Text) & ",challanno=?,roadpermitno=?,totalbillfrieght=" & Val(txtbillfrieght.Text) & ",deliverydate=? where invno=" & Val(DataGridView1saleentry.Rows(0).Cells(9).Value) & "", cnt)
                 cmd.Parameters.AddWithValue("?", DateTimePicker1.Text)
                 cmd.Parameters.AddWithValue("?", cmbpartyname.Text)
                 cmd.Parameters.AddWithValue("?", cmbpaydetail.Text)

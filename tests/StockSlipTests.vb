@@ -94,6 +94,43 @@ Public Class StockSlipTests
         Assert.Equal("6.0 5.0", data.Sql("select group_concat(totalstock, ' ') from stockentry"))
     End Sub
 
+    ' Pos Retail Bill > Update: a saved bill of 2 ketchup opened and its line's quantity changed to
+    ' 0; Update and Print prints the line's rate per unit as 0.
+    <Fact>
+    Public Sub PosBillUpdatedToAZeroQuantityPrintsAZeroUnitRate()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem17.PerformClick()
+        Dim f = fs.salebillprint
+        Enter(f, "cmbproductname=TOMATO KETCHUP", "txtqty=2")
+        f.Button6.PerformClick()
+        f.Close()
+        fs.accountwork.UpdateToolStripMenuItem8.PerformClick()
+        f = fs.salebillprint
+        f.txtinvno.SelectedIndex = 0
+        f.DataGridView1saleentry.Rows(0).Cells(2).Value = 0
+        f.Button2.PerformClick()
+        Assert.Equal("TOMATO KETCHUP 0 0", data.Sql("select r17 || ' ' || r28 || ' ' || r34 from reporta"))
+    End Sub
+
+    ' Pos Retail Bill > Update: a saved bill of 2 ketchup opened and its number changed to 7; Update
+    ' and Print moves both the bill and its line to number 7.
+    <Fact>
+    Public Sub PosBillRenumberedOnUpdateMovesTheBillAndItsLine()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem17.PerformClick()
+        Dim f = fs.salebillprint
+        Enter(f, "cmbproductname=TOMATO KETCHUP", "txtqty=2")
+        f.Button6.PerformClick()
+        f.Close()
+        fs.accountwork.UpdateToolStripMenuItem8.PerformClick()
+        f = fs.salebillprint
+        f.txtinvno.SelectedIndex = 0
+        f.txtinvno.Text = "7"
+        f.Button2.PerformClick()
+        Assert.Equal("7 246.0", data.Sql("select group_concat(cast(invno as int) || ' ' || salebillamt, ' ') from saleposdetails"))
+        Assert.Equal("7 TOMATO KETCHUP", data.Sql("select group_concat(cast(invno as int) || ' ' || productname, ' ') from salepos"))
+    End Sub
+
     ' Pos Retail Bill > New: a line of ketchup entered with its quantity left empty goes into the
     ' bill at an amount of 0.
     <Fact>
