@@ -264,7 +264,7 @@ Partial Public Class salebillprint
                 cmd.Parameters.AddWithValue("?", DataGridView1saleentry.Rows(i).Cells(12).Value & "")
                 ' This gives cell 12 per unit of cell 2. For example, 240 over 12 gives "20". Val
                 ' makes a blank or non-numeric cell 2 a divisor of 0.
-                cmd.Parameters.AddWithValue("?", DataGridView1saleentry.Rows(i).Cells(12).Value / Val(DataGridView1saleentry.Rows(i).Cells(2).Value) & "")
+                cmd.Parameters.AddWithValue("?", If(Val(DataGridView1saleentry.Rows(i).Cells(2).Value) = 0, 0, DataGridView1saleentry.Rows(i).Cells(12).Value / Val(DataGridView1saleentry.Rows(i).Cells(2).Value)) & "")
                 cmd.Parameters.AddWithValue("?", txtbillamt.Text)
                 cmd.Parameters.AddWithValue("?", txtproductdis.Text)
                 cmd.Parameters.AddWithValue("?", txttaxamtfooter.Text)
