@@ -96,9 +96,8 @@ Partial Public Class posquotationentry
                 cmd.Parameters.AddWithValue("?", CStr(i + 1))
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1saleentry.Rows(i).Cells(12).Value))
                 ' Net rate is line amount divided by quantity, for example 250 / 5 = 50. Val turns
-                ' an empty or zero quantity into 0, and Double division then gives infinity or
-                ' NaN, not an error.
-                cmd.Parameters.AddWithValue("?", CStr(Val(DataGridView1saleentry.Rows(i).Cells(12).Value) / Val(DataGridView1saleentry.Rows(i).Cells(2).Value)))
+                ' an empty or zero quantity into 0, which gives a net rate of 0.
+                cmd.Parameters.AddWithValue("?", CStr(If(Val(DataGridView1saleentry.Rows(i).Cells(2).Value) = 0, 0, Val(DataGridView1saleentry.Rows(i).Cells(12).Value) / Val(DataGridView1saleentry.Rows(i).Cells(2).Value))))
                 cmd.Parameters.AddWithValue("?", cmbperson.Text)
                 cmd.Parameters.AddWithValue("?", Txtnoofitemsale.Text)
                 cmd.Parameters.AddWithValue("?", txtbillamt.Text)
