@@ -242,9 +242,8 @@ Partial Public Class posquotationentry
                 cmd.Parameters.AddWithValue("@r32", Convert.ToString(DataGridView1saleentry.Rows(i).Cells(14).Value))
                 cmd.Parameters.AddWithValue("@r33", Convert.ToString(DataGridView1saleentry.Rows(i).Cells(12).Value))
                 ' This is cell 12 divided by Val of cell 2, for example 250 / 5 = 50. Val turns a
-                ' blank or non-numeric cell into 0. The division then gives Infinity or NaN
-                ' instead of throwing.
-                cmd.Parameters.AddWithValue("@r34", Convert.ToString(DataGridView1saleentry.Rows(i).Cells(12).Value / Val(DataGridView1saleentry.Rows(i).Cells(2).Value)))
+                ' blank or non-numeric cell into 0, which gives 0.
+                cmd.Parameters.AddWithValue("@r34", Convert.ToString(If(Val(DataGridView1saleentry.Rows(i).Cells(2).Value) = 0, 0, DataGridView1saleentry.Rows(i).Cells(12).Value / Val(DataGridView1saleentry.Rows(i).Cells(2).Value))))
                 cmd.Parameters.AddWithValue("@r35", txtbillamt.Text)
                 cmd.Parameters.AddWithValue("@r36", txtproductdis.Text)
                 cmd.Parameters.AddWithValue("@r37", txttaxamtfooter.Text)
