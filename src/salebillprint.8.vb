@@ -29,6 +29,7 @@ Partial Public Class salebillprint
             cmd.ExecuteNonQuery()
         End While
         reader.Close()
+        con.Close()
 
         ' Runs after reader.Close(), so it can use cnt again.
         For i As Integer = 0 To DataGridView1saleentry.Rows.Count - 1
@@ -58,6 +59,7 @@ Partial Public Class salebillprint
             cmd.ExecuteNonQuery()
         End While
         reader.Close()
+        con.Close()
     End Sub
 
     Private Sub TextBox3_TextChanged_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles txttaxamt.TextChanged
@@ -99,6 +101,7 @@ Partial Public Class salebillprint
             reader.Close()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
