@@ -38,6 +38,7 @@ Partial Public Class salebillprint
 
             Dim iscon As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\tortanix1.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<password>")
             iscon.Open()
+            iscon.Close()
             ' reporsale is emptied so the printed bill holds only this invoice. This runs before
             ' the Try, so an error here is not caught by the handler below.
             cmd = New OleDb.OleDbCommand("delete from reporsale", cnt)
