@@ -11,6 +11,7 @@ Partial Public Class salebillprint
         While reader.Read
             roundoff = reader(0)
         End While
+        reader.Close()
 
         Dim y, x, g As Decimal
         Dim doneden As Integer
@@ -35,10 +36,10 @@ Partial Public Class salebillprint
             txtcashdisamt.Text = Math.Round(Val(y), 2)
             netrnd = txtnetamt.Text
             If CheckBox1rounded.Checked = True Then
-                ' Val returns a Double, so Math.Round rounds exact halves to the nearest even
-                ' whole number: 1054.50 gives 1054 and 1055.50 gives 1056. doneden and donenod are
+                ' Val returns a Double, and exact halves are rounded away from zero to a whole
+                ' number: 1054.50 gives 1055 and 1055.50 gives 1056. doneden and donenod are
                 ' Integer, so a net amount outside Integer range throws an overflow on assignment.
-                doneden = Math.Round(Val(txtnetamt.Text))
+                doneden = Math.Round(Val(txtnetamt.Text), MidpointRounding.AwayFromZero)
 
                 ' code for nearest rupee
 
@@ -48,7 +49,7 @@ Partial Public Class salebillprint
                     If netamount < Val(txtnetamt.Text) Then
                         txtroundedoffsale.Text = Val(doneden) - Val(txtnetamt.Text)
                     End If
-                    txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 2)
+                    txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 0, MidpointRounding.AwayFromZero)
                     txtroundedoffsale.Text = Math.Round(Val(txtroundedoffsale.Text), 2)
 
                   ' code for upto fifty paise or equal to fifty paise
@@ -58,8 +59,10 @@ Partial Public Class salebillprint
                     txtroundedoffsale.Text = Val(txtnetamt.Text) - donenod
                     If Val(txtroundedoffsale.Text) >= 0.5 Then
                         txtroundedoffsale.Text = Val(doneden) - Val(txtnetamt.Text)
+                    Else
+                        txtroundedoffsale.Text = donenod - Val(txtnetamt.Text)
                     End If
-                    txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 0)
+                    txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 0, MidpointRounding.AwayFromZero)
                     txtroundedoffsale.Text = Math.Round(Val(txtroundedoffsale.Text), 2)
 
                 End If
@@ -179,9 +182,15 @@ Partial Public Class salebillprint
                 Dim doneven As Integer
                 Dim donenod As Integer
 
-                ' This sets the rounding mode to the fifty-paise rule and ignores the salessetup
-                ' value. The field stays at 2 afterwards.
+                ' The fifty-paise rule is the default, and the salessetup value replaces it when a
+                ' row is found.
                 roundoff = 2
+                cmd = New OleDbCommand("select roundoffvalue from salessetup", cnt)
+                reader = cmd.ExecuteReader
+                While reader.Read
+                    roundoff = reader(0)
+                End While
+                reader.Close()
 
                 y = Val(txtonamt.Text) * Val(txtper.Text) / 100
                 txtcashdisamt.Text = Math.Round(Val(y), 2)
@@ -193,7 +202,7 @@ Partial Public Class salebillprint
                     txtcashdisamt.Text = Math.Round(Val(y), 2)
                     netrnd = txtnetamt.Text
                     If CheckBox1rounded.Checked = True Then
-                        doneden = Math.Round(Val(txtnetamt.Text))
+                        doneden = Math.Round(Val(txtnetamt.Text), MidpointRounding.AwayFromZero)
 
                         ' code for nearest rupee
 
@@ -203,7 +212,7 @@ Partial Public Class salebillprint
                             If netamount < Val(txtnetamt.Text) Then
                                 txtroundedoffsale.Text = Val(doneden) - Val(txtnetamt.Text)
                             End If
-                            txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 2)
+                            txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 0, MidpointRounding.AwayFromZero)
                             txtroundedoffsale.Text = Math.Round(Val(txtroundedoffsale.Text), 2)
 
                         ElseIf roundoff = 2 Then
@@ -211,8 +220,10 @@ Partial Public Class salebillprint
                             txtroundedoffsale.Text = Val(txtnetamt.Text) - donenod
                             If Val(txtroundedoffsale.Text) >= 0.5 Then
                                 txtroundedoffsale.Text = Val(doneden) - Val(txtnetamt.Text)
+                            Else
+                                txtroundedoffsale.Text = donenod - Val(txtnetamt.Text)
                             End If
-                            txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 0)
+                            txtnetamt.Text = Math.Round(Val(txtnetamt.Text), 0, MidpointRounding.AwayFromZero)
                             txtroundedoffsale.Text = Math.Round(Val(txtroundedoffsale.Text), 2)
 
                         End If

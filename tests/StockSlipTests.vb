@@ -131,6 +131,18 @@ Public Class StockSlipTests
         Assert.Equal("7 TOMATO KETCHUP", data.Sql("select group_concat(cast(invno as int) || ' ' || productname, ' ') from salepos"))
     End Sub
 
+    ' Pos Retail Bill > New: a bill of 2 ketchup at 12% (246.40) is saved at 246, with -0.40 as
+    ' its round-off.
+    <Fact>
+    Public Sub PosBillRoundedDownSavesANegativeRoundOff()
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem17.PerformClick()
+        Dim f = fs.salebillprint
+        Enter(f, "cmbproductname=TOMATO KETCHUP", "txtqty=2")
+        f.Button6.PerformClick()
+        Assert.Equal("246.0 -0.4", data.Sql("select salebillamt || ' ' || roundedoff from saleposdetails"))
+    End Sub
+
     ' Pos Retail Bill > New: a line of ketchup entered with its quantity left empty goes into the
     ' bill at an amount of 0.
     <Fact>
