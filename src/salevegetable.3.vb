@@ -283,7 +283,7 @@ Partial Public Class salevegetable
         For j = 0 To DataGridView1.Rows.Count - 1
             txtamt.Text = Val(txtamt.Text) + Val(DataGridView1.Rows(j).Cells(10).Value)
             txtdis.Text = Val(txtdis.Text) + Val(DataGridView1.Rows(j).Cells(7).Value)
-            txttax.Text = Val(txtdis.Text) + Val(DataGridView1.Rows(j).Cells(9).Value)
+            txttax.Text = Val(txttax.Text) + Val(DataGridView1.Rows(j).Cells(9).Value)
 
             ' Net is the summed line totals plus the charge, fare and carrying boxes. It is
             ' reassigned on each row, and the value after the last row is what stays.
