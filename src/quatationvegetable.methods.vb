@@ -73,7 +73,7 @@ Partial Class quatationvegetable
         For j = 0 To DataGridView1.Rows.Count - 1
             txtamt.Text = Val(txtamt.Text) + Val(DataGridView1.Rows(j).Cells(10).Value)
             txtdis.Text = Val(txtdis.Text) + Val(DataGridView1.Rows(j).Cells(7).Value)
-            txttax.Text = Val(txtdis.Text) + Val(DataGridView1.Rows(j).Cells(9).Value)
+            txttax.Text = Val(txttax.Text) + Val(DataGridView1.Rows(j).Cells(9).Value)
             txtnetamt.Text = Val(txtamt.Text) + Val(txttotalcharge.Text) + Val(txtfareamt.Text) + Val(txtcarringcharge.Text)
         Next
     End Sub
