@@ -54,14 +54,17 @@ Partial Public Class salegrennvegreturn
         ' 0, fare 30 and carrying 15, the total charge is 80 and the net is 800+80+30+15=925.
         txtnetamt.Text = Val(txtnetamt.Text) + Val(txttotalcharge.Text) + Val(txtfareamt.Text) + Val(txtcarringcharge.Text)
         If MsgBox("DO YOU WANT TO UPDATE", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+            Dim tr As OleDbTransaction = cnt.BeginTransaction()
             Try
                 ' The stored lines are read before the update overwrites them, so the stock taken
                 ' back out is the old quantities, and the edited ones go in below.
                 cmd = New OleDbCommand("select qty,productname,batchno from salegreenvegdetailsreturn where entryno=?", cnt)
+                cmd.Transaction = tr
                 cmd.Parameters.AddWithValue("?", txtinvnoauoto.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
                     cmd = New OleDbCommand("update stockentry set totalstock=totalstock - ? where productname=? and batchno=?", cnt)
+                    cmd.Transaction = tr
                     cmd.Parameters.AddWithValue("?", Val(reader(0)))
                     cmd.Parameters.AddWithValue("?", reader(1) & "")
                     cmd.Parameters.AddWithValue("?", reader(2) & "")
@@ -72,6 +75,7 @@ Partial Public Class salegrennvegreturn
                 ' below must stay in exactly the column order of this statement. The last one
                 ' fills the WHERE entryno.
                 cmd = New OleDbCommand("update salegreenvegreturn set entryno=?,entrydate=?,accountname=?,mobileno=?,address1=?,invno=?,vanno=?,transportname=?,mode=?,person=?,totalamt=?,totaldisamt=?,totaltaxamt=?,totalnetamt=?,transportamt=?,carringamt=?,gaddiamt=?,labouramt=?,otheramt=?,fareamt=?,fareheadingname=?,carringheadingname=?,billnotes=? where entryno=?", cnt)
+                cmd.Transaction = tr
                 cmd.Parameters.AddWithValue("?", txtinvnoauoto.Text)
                 cmd.Parameters.AddWithValue("?", DATETIMEPIKERreg.Text)
                 cmd.Parameters.AddWithValue("?", txtname.Text)
@@ -97,11 +101,16 @@ Partial Public Class salegrennvegreturn
                 cmd.Parameters.AddWithValue("?", txtnotes.Text)
                 cmd.Parameters.AddWithValue("?", txtinvnoauoto.Text)
                 cmd.ExecuteNonQuery()
+                cmd = New OleDbCommand("delete from salegreenvegdetailsreturn where entryno=?", cnt)
+                cmd.Transaction = tr
+                cmd.Parameters.AddWithValue("?", txtinvnoauoto.Text)
+                cmd.ExecuteNonQuery()
                 For c As Integer = 0 To DataGridView1.Rows.Count - 1
                     ' A detail row is matched on entry no, product name and batch no. A match is
                     ' updated and anything else is inserted, so changing a product or batch in the
                     ' grid writes a new row.
                     cmd = New OleDbCommand("select * from salegreenvegdetailsreturn where entryno=? and productname=? and batchno=?", cnt)
+                    cmd.Transaction = tr
                     cmd.Parameters.AddWithValue("?", txtinvnoauoto.Text)
                     cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(c).Cells(0).Value))
                     cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(c).Cells(1).Value))
@@ -112,6 +121,7 @@ Partial Public Class salegrennvegreturn
                         ' vanno. The last three values repeat the lookup key of entry no, product
                         ' name and batch no.
                         cmd = New OleDbCommand("update salegreenvegdetailsreturn set productname=?,batchno=?,trademark=?,carry=?,qty=?,weight=?,salerate=?,charge=?,amount=?,labouramt=?,totalamtmid=?,disamt=?,onamt=?,taxamt=?,netrate=?,netamt=?,entryno=?,entrydate=?,accountname=?,vanno=? where entryno=? and productname=? and batchno=?", cnt)
+                        cmd.Transaction = tr
                         For col As Integer = 0 To 15
                             cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(c).Cells(col).Value))
                         Next
@@ -130,6 +140,7 @@ Partial Public Class salegrennvegreturn
                         ' entry no, date, account, user name and cell 16. Adding a table column or
                         ' reordering the values breaks this insert.
                         cmd = New OleDbCommand("insert into salegreenvegdetailsreturn values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'G.Exp','Labour','Discount A/c' )", cnt)
+                        cmd.Transaction = tr
                         For col As Integer = 0 To 15
                             cmd.Parameters.AddWithValue("?", ParamValue(DataGridView1.Rows(c).Cells(col).Value))
                         Next
@@ -143,9 +154,12 @@ Partial Public Class salegrennvegreturn
                     reader.Close()
                 Next
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+                tr.Rollback()
                 MsgBox(ex.Message)
-
+                Exit Sub
             End Try
+            tr.Commit()
 
             'update stock entry 
             For z = 0 To DataGridView1.Rows.Count - 1
@@ -196,12 +210,12 @@ Partial Public Class salegrennvegreturn
             ' If several product rows match, the last one wins. If none match, mfgname stays
             ' Nothing and is sent as an empty string.
             While (reader.Read())
-                hsncode = reader(0)
-                unitname = reader(1)
-                companyname = reader(2)
-                pack1 = reader(3)
-                barcodeno = reader(4)
-                mfgname = reader(5)
+                hsncode = reader(0).ToString()
+                unitname = reader(1).ToString()
+                companyname = reader(2).ToString()
+                pack1 = reader(3).ToString()
+                barcodeno = reader(4).ToString()
+                mfgname = reader(5).ToString()
             End While
             reader.Close()
             ' Column r15 is skipped. The 27 values below follow r1..r28 in this listed order, and

@@ -241,6 +241,31 @@ Public Class LedgerStockTests
         Assert.Equal(3.0, data.Sql("select qty from salegreenvegdetailsreturn"))
     End Sub
 
+    ' Vegetable sale return of 1 in batch B1, opened from the return list, its line's batch changed
+    ' to B2 and updated: the return keeps one line, in B2.
+    <Fact>
+    Public Sub VegetableReturnUpdateReplacesAChangedLine()
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.SaleReturnCnToolStripMenuItem.PerformClick()
+        Dim f = fs.salegrennvegreturn
+        f.txtinvnoparty.Text = "71"
+        f.txtname.Text = "RAM TRADERS"
+        f.txtproductname.Text = "TOMATO KETCHUP"
+        f.txtcode.Text = "B1"
+        f.txtcarry.Text = "PCS"
+        f.txtqty.Text = "1"
+        f.txtsalerate.Text = "100"
+        f.Button1.PerformClick()
+        f.Button5.PerformClick()
+        f.Close()
+        fs.greenvegetablework.SaleReturnCnEditToolStripMenuItem.PerformClick()
+        Key(fs.saleupdatevegetablereturn.DataGridView1registrationrpt, Keys.Enter)
+        fs.salegrennvegreturn.DataGridView1.Rows(0).Cells(1).Value = "B2"
+        fs.salegrennvegreturn.txtnameedit.Text = "RAM"
+        fs.salegrennvegreturn.Button4.PerformClick()
+        Assert.Equal("1 B2", data.Sql("select count(*) || ' ' || max(batchno) from salegreenvegdetailsreturn"))
+    End Sub
+
     ' Item Edit/Delete (Master Creation > Entry): with its blank last row clicked (its current cell
     ' then on the grid's new row), Show with an empty search lists both items.
     <Fact>
