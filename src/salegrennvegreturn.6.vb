@@ -32,14 +32,14 @@ Partial Public Class salegrennvegreturn
     End Sub
 
     ''' <summary>
-    ''' Same pricing as the other amount handlers, but the deduction in txtlessamt is not subtracted
-    ''' here. For example 10 x 25 + 30 = 280.
+    ''' Same pricing as the other amount handlers, less the deduction in txtlessamt. For example
+    ''' 10 x 25 + 30 - 0 = 280.
     ''' </summary>
     Private Sub txtsalerate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtsalerate.TextChanged
         If txtcarry.Text = "HUNDA" Then
-            txtamountmid.Text = Val(txtqty.Text) * Val(txtsalerate.Text) + Val(txtgexp.Text)
+            txtamountmid.Text = Val(txtqty.Text) * Val(txtsalerate.Text) + Val(txtgexp.Text) - Val(txtlessamt.Text)
         Else
-            txtamountmid.Text = Val(txtweight.Text) * Val(txtsalerate.Text) + Val(txtgexp.Text)
+            txtamountmid.Text = Val(txtweight.Text) * Val(txtsalerate.Text) + Val(txtgexp.Text) - Val(txtlessamt.Text)
         End If
         ' Total before freight is the amount plus labour, for example 1820 + 60 = 1880.
         txtamounttotalmid.Text = Val(txtamountmid.Text) + Val(txtlabour.Text)
@@ -114,6 +114,7 @@ Partial Public Class salegrennvegreturn
                 reader.Close()
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
 
             End Try
@@ -142,6 +143,7 @@ Partial Public Class salegrennvegreturn
             reader.Close()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
 
         End Try
@@ -158,7 +160,7 @@ Partial Public Class salegrennvegreturn
     ''' CheckBox5 checked lists every date; unchecked lists only the day in DATETIMEPIKERreg.
     ''' </summary>
     Private Sub DataGridView2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView2.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView2.CurrentRow IsNot Nothing Then
             DataGridView2.Hide()
             txtproductname.Text = DataGridView2.CurrentRow.Cells(0).Value
             DataGridView3productname.Show()
@@ -248,8 +250,8 @@ Partial Public Class salegrennvegreturn
     Private Sub txtcarringcharge_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcarringcharge.TextChanged
         If CheckBox2.Checked = True Then
             txttotalcharge.Text = Val(txttransportcharge.Text) + Val(txtgaddicharge.Text) + Val(txtlabourcharge.Text) + Val(txtothercharge.Text)
-            ' Net here is amount + total charge, without the carrying charge.
-            txtnetamt.Text = Val(txtamt.Text) + Val(txttotalcharge.Text)
+            ' Net here is amount + total charge + carrying charge.
+            txtnetamt.Text = Val(txtamt.Text) + Val(txttotalcharge.Text) + Val(txtcarringcharge.Text)
         End If
     End Sub
 
@@ -464,7 +466,7 @@ Partial Public Class salegrennvegreturn
 
             End Try
 
-            chkfare.Select()
+            cmbfare.Select()
         Else
             cmbfare.Enabled = False
         End If

@@ -149,6 +149,27 @@ Public Class TradeSlipTests
         Assert.Equal("630 30", data.Sql("select cast(totalamt as int) || ' ' || cast(totaltaxamt as int) from salegreenvegreturn"))
     End Sub
 
+    ' A vegetable return line of weight 3 with a less amount of 10 typed before its rate of 100 is
+    ' saved at 290.
+    <Fact>
+    Public Sub VegetableReturnKeepsTheLessAmountWhenTheRateIsTypedAfterIt()
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.SaleReturnCnToolStripMenuItem.PerformClick()
+        Dim f = fs.salegrennvegreturn
+        f.txtinvnoparty.Text = "75"
+        f.txtname.Text = "RAM TRADERS"
+        f.txtproductname.Text = "TOMATO KETCHUP"
+        f.txtcode.Text = "B1"
+        f.txtcarry.Text = "PCS"
+        f.txtqty.Text = "2"
+        f.txtweight.Text = "3"
+        f.txtlessamt.Text = "10"
+        f.txtsalerate.Text = "100"
+        f.Button1.PerformClick()
+        f.Button5.PerformClick()
+        Assert.Equal(290L, data.Sql("select cast(totalamt as int) from salegreenvegreturn"))
+    End Sub
+
     ' A wholesale bill of 2 listed by Sale Report (W)'s party search opens on Enter, its line in the
     ' screen's order (net rate 123.2, net amount 246.4) and kept so when its series cell is edited,
     ' and a line of 1 added updates it, and the party's balance, to 370.
