@@ -105,6 +105,7 @@ Public Class saleitemwisesummary
         If e.KeyCode = Keys.Enter Then
             ' ALL loads every product name.
             If txtreporttype.Text = "ALL" Then
+                Me.chkinfosale.Items.Clear()
                 cmd = New OleDb.OleDbCommand("select productname from productname", cnt)
 
                 reader = cmd.ExecuteReader
@@ -219,6 +220,10 @@ Public Class saleitemwisesummary
                 Case Else
             End Select
         Next
+        If view = "" Then
+            MsgBox("Select at least one product.")
+            Exit Sub
+        End If
         DataGridView1.Rows.Clear()
         Dim str As String
         str = ""
@@ -277,6 +282,13 @@ Public Class saleitemwisesummary
                 Me.DataGridView1.Rows(i).Cells(8).Value = (taxamt)
                 Me.DataGridView1.Rows(i).Cells(9).Value = (cessamt)
                 Me.DataGridView1.Rows(i).Cells(10).Value = (netamt)
+                If chkestpur.Checked = False Then
+                    Me.txttotalamt.Text = Val(txttotalamt.Text) + Val(DataGridView1.Rows(i).Cells(5).Value)
+                    Me.txttotaldis.Text = Val(txttotaldis.Text) + Val(DataGridView1.Rows(i).Cells(6).Value)
+                    Me.txttotaltax.Text = Val(txttotaltax.Text) + Val(DataGridView1.Rows(i).Cells(8).Value)
+                    Me.txttotalcess.Text = Val(txttotalcess.Text) + Val(DataGridView1.Rows(i).Cells(9).Value)
+                    Me.txtnetsaletotal.Text = Val(txtnetsaletotal.Text) + Val(DataGridView1.Rows(i).Cells(10).Value)
+                End If
             Next
         End If
         If chkestpur.Checked = True Then
@@ -321,7 +333,7 @@ Public Class saleitemwisesummary
                 Me.DataGridView1.Rows(ITEM).Cells(9).Value = (Val(Me.DataGridView1.Rows(ITEM).Cells(9).Value)) + cessamtest
                 Me.DataGridView1.Rows(ITEM).Cells(10).Value = (Val(Me.DataGridView1.Rows(ITEM).Cells(10).Value)) + netamtest
                 ' The footer totals are built per row here, after the estimate amounts are added.
-                ' They are summed only inside this estimate loop.
+                ' They are summed inside this estimate loop, or in the regular loop when estimates are left out.
                 Me.txttotalamt.Text = Val(txttotalamt.Text) + Val(DataGridView1.Rows(ITEM).Cells(5).Value)
                 Me.txttotaldis.Text = Val(txttotaldis.Text) + Val(DataGridView1.Rows(ITEM).Cells(6).Value)
                 Me.txttotaltax.Text = Val(txttotaltax.Text) + Val(DataGridView1.Rows(ITEM).Cells(8).Value)
@@ -465,8 +477,11 @@ ONLY:
         Finally
             ' Excel is quit in Finally, so the process is closed even when the export fails.
             opApp.Quit()
+            opWs = Nothing
             opWb = Nothing
             opApp = Nothing
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
 
         End Try
     End Sub

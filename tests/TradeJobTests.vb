@@ -420,6 +420,22 @@ Public Class TradeJobTests
         Assert.Equal({"TOMATO KETCHUP", "3", "39.6"}, {CStr(row.Cells(0).Value), CStr(row.Cells(3).Value), CStr(row.Cells(8).Value)})
     End Sub
 
+    ' With the estimate box unticked the footer still adds up the listed sale rows.
+    <Fact>
+    Public Sub SaleSummaryWithoutEstimatesTotalsTheSale()
+        LogIn("ACCOUNTS")
+        SaleBill()
+        fs.accountwork.ProductCompanyGroupWiseSummaryToolStripMenuItem1.PerformClick()
+        Dim f = fs.saleitemwisesummary
+        f.txtreporttype.Text = "ALL"
+        Key(f.txtreporttype, Keys.Enter)
+        f.cmbsearchparty.Text = "ALL"
+        Key(f.cmbsearchparty, Keys.Enter)
+        f.chkestpur.Checked = False
+        f.Button1.PerformClick()
+        Assert.Equal("39.6", f.txttotaltax.Text)
+    End Sub
+
     ' Delete from the purchase list removes the bill and takes its lot out of stock again.
     <Fact>
     Public Sub VegetablePurchaseDeleteTakesItsStockBack()
