@@ -7,6 +7,8 @@ Public Class salepartyprovegsabji
 
         Me.DataGridView1saleallproduct.Rows.Clear()
 
+        Dim CON3 As OleDb.OleDbConnection = Nothing
+        Dim CON4 As OleDb.OleDbConnection = Nothing
         Try
             Dim selstring As String = ""
             Dim selparties As New List(Of Object)
@@ -29,6 +31,18 @@ Public Class salepartyprovegsabji
 
 
             Me.DataGridView1saleallproduct.Rows.Clear()
+
+            Dim prodfilter As String = ""
+            Dim selproducts As New List(Of Object)
+            For Each prod As Object In Me.chkproductlist.CheckedItems
+                If prodfilter = "" Then
+                    prodfilter = " and sd.productname in(?"
+                Else
+                    prodfilter = prodfilter & ",?"
+                End If
+                selproducts.Add(prod)
+            Next
+            If prodfilter <> "" Then prodfilter = prodfilter & ")"
 
             Dim strparty As String = ""
             Dim i1 As Integer = 0
@@ -54,13 +68,13 @@ Public Class salepartyprovegsabji
 
             ' The database file is named by accountwork.txtdataname, and |DataDirectory| expands
             ' to the application's data directory.
-            Dim CON3 As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" & tortanix.accountwork.txtdataname.Text & ".mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER")
+            CON3 = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" & tortanix.accountwork.txtdataname.Text & ".mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER")
             CON3.Open()
 
 
             'Open 2nd connection
 
-            Dim CON4 As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" & tortanix.accountwork.txtdataname.Text & ".mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER")
+            CON4 = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" & tortanix.accountwork.txtdataname.Text & ".mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER")
             CON4.Open()
 
             ' Each nested reader has its own connection (reader on cnt, reader3 on CON3, reader4
@@ -118,10 +132,13 @@ Public Class salepartyprovegsabji
                     ' The first selected value is a constant 0, which lands in the Procode column.
                     ' The dates are truncated to midnight, so the range covers whole days at both
                     ' ends.
-                    cmd = New OleDb.OleDbCommand("select distinct 0,sd.productname from salegreenvegdetails sd where sd.accountname= ? and sd.entrydate between ? and ?", CON3)
+                    cmd = New OleDb.OleDbCommand("select distinct 0,sd.productname from salegreenvegdetails sd where sd.accountname= ? and sd.entrydate between ? and ?" & prodfilter, CON3)
                     cmd.Parameters.AddWithValue("?", reader.Item(0))
                     cmd.Parameters.AddWithValue("?", datefromsale.Value.Date)
                     cmd.Parameters.AddWithValue("?", datetosale.Value.Date)
+                    For Each prod As Object In selproducts
+                        cmd.Parameters.AddWithValue("?", prod)
+                    Next
                     reader3 = cmd.ExecuteReader
                     Do While reader3.Read = True
                         Me.DataGridView1saleallproduct.Rows.Add("", reader3.Item(0), reader3.Item(1))
@@ -191,6 +208,7 @@ Public Class salepartyprovegsabji
             reader.Close()
 
             CON3.Close()
+            CON4.Close()
             Me.DataGridView1saleallproduct.Select()
             Me.DataGridView1saleallproduct.Rows.Add("", "", "Total :", Val(grandamount), Val(grandtotalqty), Val(nettoalqty), Val(nettotalamt), Val(grandtotaldiscamt), Val(cqty), Val(camount))
             Me.DataGridView1saleallproduct.Rows.Add("")
@@ -201,6 +219,9 @@ Public Class salepartyprovegsabji
 
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+            If CON3 IsNot Nothing Then CON3.Close()
+            If CON4 IsNot Nothing Then CON4.Close()
 
             MsgBox(ex.Message)
         End Try
