@@ -60,6 +60,7 @@ Partial Public Class salepointofsaleupdate
                 reader.Close()
             End If
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -78,10 +79,10 @@ Partial Public Class salepointofsaleupdate
         paymentdetailstotal()
         invmodeamtshow()
         Dim xcnt As Integer
-        ' Runs one query per row, using the value in column 1. Only that cell turns red, and only
+        ' Runs one query per row, using the entry number in column 4. Only cell 1 turns red, and only
         ' when entrytype is exactly "Cancel".
         For xcnt = 0 To DataGridView1registrationrpt.Rows.Count - 1
-            cmd = New OleDbCommand("select entrytype from saleentrywho where entryno=" & DataGridView1registrationrpt.Rows(xcnt).Cells(1).Value & "", cnt)
+            cmd = New OleDbCommand("select entrytype from saleentrywho where entryno=" & DataGridView1registrationrpt.Rows(xcnt).Cells(4).Value & "", cnt)
             reader = cmd.ExecuteReader
             Do While reader.Read
                 If reader(0) = "Cancel" Then
