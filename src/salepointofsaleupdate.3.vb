@@ -21,9 +21,9 @@ Partial Public Class salepointofsaleupdate
     Private Sub DataGridView1_KeyDown1(sender As Object, e As KeyEventArgs) Handles DataGridView1.KeyDown
         If e.KeyCode = Keys.F3 Then
             ' This row is appended before export, so the grid always has a first row for the
-            ' colour checks below, and it comes out as the last exported row. It stays in the grid
-            ' afterwards, so each F3 press adds another one.
-            DataGridView1.Rows.Add(Label4.Text, Label6.Text)
+            ' colour checks below, and it comes out as the last exported row. It is removed again
+            ' after the export.
+            Dim labelRow As Integer = DataGridView1.Rows.Add(Label4.Text, Label6.Text)
             Dim ObjExcel As New Microsoft.Office.Interop.Excel.Application  'creating new instance of excel
             Dim Workbook As Microsoft.Office.Interop.Excel._Workbook
             Dim Worksheet As Microsoft.Office.Interop.Excel._Worksheet
@@ -99,6 +99,7 @@ Partial Public Class salepointofsaleupdate
             Finally
                 ' Quit runs in Finally so the Excel instance is closed even when the export fails.
                 ObjExcel.Quit()
+                DataGridView1.Rows.RemoveAt(labelRow)
                 Workbook = Nothing
                 ObjExcel = Nothing
             End Try
@@ -125,6 +126,8 @@ Partial Public Class salepointofsaleupdate
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
         End Try
         ' A row is shown in grey if any of its first five cells is selected. This loop also runs
         ' when loading failed.

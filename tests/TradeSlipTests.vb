@@ -231,6 +231,135 @@ Public Class TradeSlipTests
         Assert.Equal({-146.0, 33.0}, {afterSale, balance()})
     End Sub
 
+    ' A cash credit note of 2 (246.40, rounded off to 246) from Credinote > New is paid in full:
+    ' it stores 246 received and leaves the party's balance at 0.
+    <Fact>
+    Public Sub CashCreditNoteIsTakenInFull()
+        LogIn("ACCOUNTS")
+        fs.accountwork.CredinoteToolStripMenuItem.PerformClick()
+        fs.pointofcreditnoteupdate.Button8.PerformClick()
+        Dim f = fs.salewhosaleposcreditnote
+        f.cmbbilltype.Text = "Cash"
+        Enter(f, "txtname=RAM TRADERS", "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=2", "txtdisper", "txtdisamt", "txttaxper")
+        f.Button6.PerformClick()
+        f.Button4.PerformClick()
+        Assert.Contains("<---- Success ---->", data.Messages)
+        Assert.Equal({246.0, 246.0, 0.0}, {data.Sql("select netamt from creditnoteentry"), data.Sql("select receiveamt from creditnoteentry"), data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'")})
+    End Sub
+
+    ' With barcode billing on, a credit note's barcode that matches no product fills nothing in.
+    <Fact>
+    Public Sub CreditNoteSkipsAnUnknownBarcode()
+        LogIn("ACCOUNTS")
+        fs.accountwork.CredinoteToolStripMenuItem.PerformClick()
+        fs.pointofcreditnoteupdate.Button8.PerformClick()
+        Dim f = fs.salewhosaleposcreditnote
+        f.chkbarcodebill.Checked = True
+        Enter(f, "txtproductname=999")
+        Assert.Equal("999", f.txtproductname.Text)
+    End Sub
+
+    ' A point-of-sale bill of 1 (123) from Accounts' Sale Retails screen, for a party with an
+    ' opening credit of 100 and no opening debit, puts the party's balance at 23.
+    <Fact>
+    Public Sub RetailScreenBillCountsTheOpeningCredit()
+        data.Sql("update accountnameentry set oppdr=NULL, oppcr=100 where accname='RAM TRADERS'")
+        LogIn("ACCOUNTS")
+        fs.accountwork.SaleRetailsToolStripMenuItem.PerformClick()
+        fs.salepointofsaleupdatejms.Button8.PerformClick()
+        Dim f = fs.salewhosaleposjms
+        f.txtname.Text = "RAM TRADERS"
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=1", "txtdisper", "txtdisamt", "txttaxper")
+        f.Button6.PerformClick()
+        f.Button4.PerformClick()
+        Assert.Equal({123.0, 23.0}, {data.Sql("select netamt from saleentrywho"), data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'")})
+    End Sub
+
+    ' On the same screen, a bill for a party with no e-mail and a batch with no barcode (both null,
+    ' as columns added by a software update leave older rows) is printed, its line in the print
+    ' table.
+    <Fact>
+    Public Sub RetailScreenPrintsABillWithEmptyFields()
+        data.Sql("update accountnameentry set emailno=NULL where accname='RAM TRADERS'")
+        data.Sql("update stockentry set batchbarcode=NULL where productname='TOMATO KETCHUP'")
+        LogIn("ACCOUNTS")
+        fs.accountwork.SaleRetailsToolStripMenuItem.PerformClick()
+        fs.salepointofsaleupdatejms.Button8.PerformClick()
+        Dim f = fs.salewhosaleposjms
+        f.txtname.Text = "RAM TRADERS"
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=1", "txtdisper", "txtdisamt", "txttaxper")
+        f.Button6.PerformClick()
+        f.Button4.PerformClick()
+        Assert.Equal("TOMATO KETCHUP", data.Sql("select group_concat(r42) from reporta"))
+    End Sub
+
+    ' On the same screen in barcode billing, a barcode that matches no product leaves the box as
+    ' typed, and the product's own barcode then fills its name and a quantity of 1.
+    <Fact>
+    Public Sub RetailScreenSkipsAnUnknownBarcode()
+        LogIn("ACCOUNTS")
+        fs.accountwork.SaleRetailsToolStripMenuItem.PerformClick()
+        fs.salepointofsaleupdatejms.Button8.PerformClick()
+        Dim f = fs.salewhosaleposjms
+        f.chkbarcodebill.Checked = True
+        Enter(f, "txtproductname=999")
+        Assert.Equal("999", f.txtproductname.Text)
+        Enter(f, "txtproductname=890100001")
+        Assert.Equal({"TOMATO KETCHUP", "1"}, {f.txtproductname.Text, f.txtqty.Text})
+    End Sub
+
+    ' A point-of-sale bill of 1 (123) for a party with an opening credit of 100 and no opening debit
+    ' puts the party's balance at 23.
+    <Fact>
+    Public Sub PointOfSaleBillCountsTheOpeningCredit()
+        data.Sql("update accountnameentry set oppdr=NULL, oppcr=100 where accname='RAM TRADERS'")
+        LogIn("ACCOUNTS")
+        fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+        fs.salepointofsaleupdate.Button8.PerformClick()
+        Enter(fs.salewhosalepos, "txtname=RAM TRADERS", "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=1", "txtdisper", "txtdisamt", "txttaxper")
+        fs.salewhosalepos.Button6.PerformClick()
+        fs.salewhosalepos.btnsave.PerformClick()
+        Assert.Equal({123.0, 23.0}, {data.Sql("select netamt from saleentrywho"), data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'")})
+    End Sub
+
+    ' A point-of-sale bill of 1, opened from the party's ledger, given a quantity of 2 and updated, is
+    ' stored at 246 and its screen closes with no error shown.
+    <Fact>
+    Public Sub UpdatedBillIsStoredAndItsScreenCloses()
+        LogIn("ACCOUNTS")
+        fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+        fs.salepointofsaleupdate.Button8.PerformClick()
+        Enter(fs.salewhosalepos, "txtname=RAM TRADERS", "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=1", "txtdisper", "txtdisamt", "txttaxper")
+        fs.salewhosalepos.Button6.PerformClick()
+        fs.salewhosalepos.btnsave.PerformClick()
+        fs.salewhosalepos.Close()
+        Dim l = fs.ladgeraccountsingle
+        l.txtname.Text = "RAM TRADERS"
+        l.Show()
+        l.Button2.PerformClick()
+        l.DataGridView1.CurrentCell = l.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) "" & r.Cells(1).Value = "SALE-POS").Cells(0)
+        Key(l.DataGridView1, Keys.Enter)
+        Dim f = fs.salewhosalepos
+        f.DataGridView1sale.Rows(0).Cells(4).Value = 2
+        data.Messages.Clear()
+        f.btnupdate.PerformClick()
+        Assert.Equal({"DO YOU WANT TO UPDATE", "SAVE SUCCESS [ DO YOU WANT TO PRINT ]... "}, data.Messages)
+        Assert.False(f.Visible)
+        Assert.Equal({246.0, 8.0}, {data.Sql("select netamt from saleentrywho where entryno=1"), data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'")})
+    End Sub
+
+    ' Each F3 export of the payment totals on the sale list leaves the totals grid as it was.
+    <Fact>
+    Public Sub PaymentTotalsExportedTwiceKeepTheirRows()
+        LogIn("ACCOUNTS")
+        fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+        Dim g = fs.salepointofsaleupdate.DataGridView1
+        Dim rows = g.Rows.Count
+        Key(g, Keys.F3)
+        Key(g, Keys.F3)
+        Assert.Equal(rows, g.Rows.Count)
+    End Sub
+
     ' With fast print on (as Setting > Software Setup stores it), two point-of-sale bills of 1 and 2
     ' (123 and 246) each raise the party's balance, each with its log row, "Success" and the reset
     ' to a blank bill under the next entry number; on a default printer each bill's preview has
