@@ -143,8 +143,11 @@ Partial Public Class salepointofsaleupdate
             ' This runs whether or not the save succeeded, so Excel is asked to quit after a
             ' failed export too.
             app.Quit()
+            worksheet = Nothing
             workbook = Nothing
             app = Nothing
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
         End Try
     End Sub
 
@@ -218,6 +221,7 @@ Partial Public Class salepointofsaleupdate
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -248,7 +252,7 @@ Partial Public Class salepointofsaleupdate
             salewhosalepos.txtnetamt.Text = asdfsa.Tables(0).Rows(0).Item(19)
             reader.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         ' Only these five exact spellings count as a walk-in sale. Other casings fall to the Else
         ' branch.
