@@ -90,6 +90,8 @@ Partial Public Class salepointofsaleupdatejms
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
 
     End Sub
@@ -265,6 +267,8 @@ Partial Public Class salepointofsaleupdatejms
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
         Dim i As Integer
         For i = 0 To DataGridView1registrationrpt.Rows.Count - 1
