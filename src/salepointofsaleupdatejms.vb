@@ -24,6 +24,7 @@ Partial Public Class salepointofsaleupdatejms
                 ' Else branch.
                 If DataGridView1registrationrpt.Rows(i).Cells(0).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(1).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(2).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(3).Selected = True Or DataGridView1registrationrpt.Rows(i).Cells(4).Selected = True Then
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.BackColor = Color.White
+                    DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 Else
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 End If
@@ -58,6 +59,7 @@ Partial Public Class salepointofsaleupdatejms
             connection.reader.Close()
 
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
         ' Both summaries read the date pickers, not the home page date used above.
@@ -202,6 +204,7 @@ Partial Public Class salepointofsaleupdatejms
                     DataGridView1.Rows.Add("CASH-IN-HAND", connection.reader(0), connection.reader(1))
                 End If
             Loop
+            connection.reader.Close()
 
 
             connection.cmd = New OleDbCommand("select sum(receiveamt) from saleentrywho where invdate between #" & DateTimePicker1start.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1end.Value.ToString("MM-dd-yyyy") & "#", connection.cnt)
@@ -213,6 +216,7 @@ Partial Public Class salepointofsaleupdatejms
                     Label6.Text = connection.reader(0)
                 End If
             Loop
+            connection.reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
