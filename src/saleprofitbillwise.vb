@@ -3,6 +3,8 @@ Imports System.Data
 Imports System.Drawing.Color
 Public Class saleprofitbillwise
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim cn1 As OleDbConnection = Nothing
+        Dim cn As OleDbConnection = Nothing
         Try
             ' The total boxes below are running sums re-read with Val for every row. They must be
             ' zeroed first, or a second Show would add onto the previous result.
@@ -20,8 +22,6 @@ Public Class saleprofitbillwise
             txtroundedoff.Text = 0
             ' The date panel is hidden before loading. The RE-OPEN link or Escape brings it back.
             GroupBox1.Hide()
-            Dim cn1 As OleDbConnection
-            Dim cn As OleDbConnection
             Dim rplast As OleDb.OleDbDataReader
             Dim i As Integer
             Dim total As Decimal
@@ -43,8 +43,8 @@ Public Class saleprofitbillwise
                 cmd.Parameters.AddWithValue("@entryno", reader(1))
                 rplast = cmd.ExecuteReader
                 rplast.Read()
-                DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(3).Value = rplast(0)
-                DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(4).Value = rplast(1)
+                DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(3).Value = IIf(IsDBNull(rplast(0)), 0, rplast(0))
+                DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(4).Value = IIf(IsDBNull(rplast(1)), 0, rplast(1))
                 rplast.Close()
             End While
             reader.Close()
@@ -156,6 +156,9 @@ Public Class saleprofitbillwise
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If cn IsNot Nothing Then cn.Close()
+            If cn1 IsNot Nothing Then cn1.Close()
         End Try
     End Sub
 
@@ -418,6 +421,7 @@ Public Class saleprofitbillwise
                 reader.Close()
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
