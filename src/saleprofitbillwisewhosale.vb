@@ -6,10 +6,10 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class saleprofitbillwisewhosale
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim con As OleDbConnection = Nothing
+        Dim con1 As OleDbConnection = Nothing
         Try
             Dim isldproq, fvalueisoq As Decimal
-            Dim con As OleDbConnection
-            Dim con1 As OleDbConnection
             Dim reader3 As OleDbDataReader
             Dim i As Integer
 
@@ -54,8 +54,8 @@ Public Class saleprofitbillwisewhosale
                 ' The aggregate always returns exactly one row, so one Read is enough; both sums
                 ' are DBNull when the bill has no detail lines.
                 reader3.Read()
-                DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(3).Value = reader3(0)
-                DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(4).Value = reader3(1)
+                DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(3).Value = IIf(IsDBNull(reader3(0)), 0, reader3(0))
+                DataGridView1.Rows(DataGridView1.Rows.Count - 1).Cells(4).Value = IIf(IsDBNull(reader3(1)), 0, reader3(1))
                 reader3.Close()
             Loop
             reader.Close()
@@ -97,7 +97,9 @@ Public Class saleprofitbillwisewhosale
                     da22.SelectCommand.Parameters.AddWithValue("?", DataGridView1.Rows(i).Cells(1).Value)
                     Dim ab22 As New OleDbCommandBuilder(da22)
                     da22.Fill(ds2, "salewhosaledetail")
-                    fvalueisoq = fvalueisoq + (ds2.Tables(0).Rows(0).Item(0) * ds2.Tables(0).Rows(0).Item(1))
+                    For Each r2 As DataRow In ds2.Tables(0).Rows
+                        fvalueisoq = fvalueisoq + (r2.Item(0) * r2.Item(1))
+                    Next
 
                     DataGridView1.Rows(i).Cells(5).Value = Math.Round(fvalueisoq, 2)
                     DataGridView1.Rows(i).Cells(6).Value = Math.Round(Val(DataGridView1.Rows(i).Cells(4).Value) - Val(DataGridView1.Rows(i).Cells(5).Value), 2)
@@ -115,7 +117,7 @@ Public Class saleprofitbillwisewhosale
                 End If
             Next
 
-            cmd = New OleDbCommand("select sum(totaldis),sum(frieghtamt),sum(adjamt),sum(cashdisamt),sum(roundedamt) from saleentry where invdate between ? and ?", con1)
+            cmd = New OleDbCommand("select sum(totaldis),sum(frieghtamt),sum(adjamt),sum(cashdisamt),sum(roundedamt) from saleentrywho where invdate between ? and ?", con1)
             cmd.Parameters.Add("?", OleDbType.Date).Value = datefromsale.Value.Date
             cmd.Parameters.Add("?", OleDbType.Date).Value = datetosale.Value.Date
             reader = cmd.ExecuteReader
@@ -177,8 +179,12 @@ Public Class saleprofitbillwisewhosale
             DataGridView1.Select()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
 
+        Finally
+            If con IsNot Nothing Then con.Close()
+            If con1 IsNot Nothing Then con1.Close()
         End Try
     End Sub
 
@@ -368,6 +374,7 @@ Public Class saleprofitbillwisewhosale
             Next
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -404,7 +411,7 @@ Public Class saleprofitbillwisewhosale
         End If
         If e.KeyCode = Keys.Enter Then
             If Me.DataGridView1.CurrentRow.Cells(1).Selected Then
-                Dim c As New saleentry
+                Dim c As New saleentrywho
                 Me.AddOwnedForm(c)
                 If accountwork.Labeldays.Text <= 0 Then
                     saleentry.Enabled = False
