@@ -349,6 +349,7 @@ Partial Public Class saleproperties
                                     reader.Close()
                                 Next
 
+                                Call printsetup()
 
                             Catch ex As Exception
 
@@ -357,9 +358,6 @@ Partial Public Class saleproperties
 
                             End Try
                         End If
-                        ' This runs outside the Yes check and after the Try, so the bill is
-                        ' prepared even when the user answers No or an error was caught.
-                        Call printsetup()
 
 
                     End If
