@@ -198,6 +198,7 @@ Partial Public Class salereport
 
 
                 For rowindex1 = 0 To DataGridView1registrationrpt.Rows.Count - 1
+                    If Convert.ToString(DataGridView1registrationrpt.Rows(rowindex1).Cells(9).Value) <> "EST-SALE" Then Continue For
 
                     If (chkinclusivevalue.Checked = True) Then
                         cmd = New OleDbCommand("select sum(s.onamt) from saleentrydetailest s,saleentryest sd where s.entryno=sd.entryno and sd.entrytype='EST-SALE' and s.entryno=" & Val(DataGridView1registrationrpt.Rows(rowindex1).Cells(8).Value) & "", cnt)
@@ -305,6 +306,7 @@ Partial Public Class salereport
         Catch ex As Exception
             ' Any failure is reported as a message only. Rows added before the failure stay in the
             ' grid.
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
