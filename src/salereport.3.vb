@@ -42,6 +42,7 @@ Partial Public Class salereport
 
     Public Sub billinfo()
         ' Needs a current row with at least 12 cells: cell 11 gives the user, cell 10 the time.
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
         lbluser.Text = DataGridView1registrationrpt.CurrentRow.Cells(11).Value
         lbltime.Text = DataGridView1registrationrpt.CurrentRow.Cells(10).Value
     End Sub

@@ -6,6 +6,7 @@ Partial Public Class salereport
 
         datagrideview1itemname.Rows.Clear()
         datagrideview1itemname.Show()
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
 
         ' Cells(8) is the entryno column of the invoice grid, so this lists the items of the
         ' selected invoice.
