@@ -37,7 +37,7 @@ Partial Public Class salereport
         ' This needs a selected row, because CurrentRow is Nothing on an empty grid. Cell 9 holds
         ' the bill type and cell 8 holds the entry number. A type other than "SALE-R", "EST-SALE"
         ' or "CN" opens nothing.
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1registrationrpt.CurrentRow IsNot Nothing Then
             If DataGridView1registrationrpt.CurrentRow.Cells(9).Value = "SALE-R" Then
                 ' AddOwnedForm keeps the entry form above this report and closes it along with the
                 ' report. The form is shown before the fetch, so if the fetch fails it stays open

@@ -93,6 +93,23 @@ Public Class RetailSaleTests
         Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
+    ' Sale Report's invoice search for a number no bill has empties the list; Enter pressed and
+    ' released there opens nothing and fails nowhere.
+    <Fact>
+    Public Sub EnterOnAnEmptiedSaleReportOpensNothing()
+        fs.accountwork.EntryToolStripMenuItem.PerformClick()
+        SaveBills(fs.saleentry, 1)
+        fs.accountwork.btnsalereportretail.PerformClick()
+        fs.salereport.Button1.PerformClick()
+        Dim g = fs.salereport.DataGridView1registrationrpt
+        fs.salereport.TextBox2.Text = "9"
+        data.Messages.Clear()
+        Key(g, Keys.Enter)
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New KeyEventArgs(Keys.Enter)})
+        Assert.Equal(0, g.Rows.Count)
+        Assert.Empty(data.Messages)
+    End Sub
+
     Private Shared Sub Click(l As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
     End Sub
