@@ -62,6 +62,7 @@ Partial Public Class salereport
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         'Connect to Excel application 
         Dim xlApp As Microsoft.Office.Interop.Excel._Application = New Microsoft.Office.Interop.Excel.Application
+        xlApp.DisplayAlerts = False
         'Create Nes WorkBook 
         Dim xlWb As Microsoft.Office.Interop.Excel._Workbook = xlApp.Workbooks.Add()
         Dim xlWs As Microsoft.Office.Interop.Excel._Worksheet = Nothing
@@ -143,6 +144,7 @@ Partial Public Class salereport
         Finally
             ' Excel is quit on success and on failure, so no Excel process is left running after
             ' an export.
+            xlWb.Close(False)
             xlApp.Quit()
             xlWb = Nothing
             xlApp = Nothing
@@ -232,7 +234,7 @@ Partial Public Class salereport
                 Me.DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3) & ", " & reader(4), reader(5), reader(6), reader(7), reader(8), reader(9))
                 ' Rounding is applied after each addition. For example, net amounts 120.456 and
                 ' 80.1 give 120.46 and then 200.56.
-                Me.txtcramt.Text = Math.Round(Val((Me.txtcramt.Text)) + Val(reader(6)), 2)
+                Me.txtcramt.Text = Math.Round(Val((Me.txtcramt.Text)) + Val("" & reader(6)), 2)
             Loop
             reader.Close()
 
@@ -253,9 +255,9 @@ Partial Public Class salereport
                     Me.txttotaladj.Text = Val(0)
                 Else
                     Me.txttotalamt.Text = Math.Round(reader(0), 2)
-                    Me.txttotaldis.Text = Math.Round(reader(1), 2)
-                    Me.txttotaltax.Text = Math.Round(reader(2), 2)
-                    Me.txttotaladj.Text = Math.Round(reader(3), 2)
+                    Me.txttotaldis.Text = If(IsDBNull(reader(1)), 0, Math.Round(reader(1), 2))
+                    Me.txttotaltax.Text = If(IsDBNull(reader(2)), 0, Math.Round(reader(2), 2))
+                    Me.txttotaladj.Text = If(IsDBNull(reader(3)), 0, Math.Round(reader(3), 2))
 
                 End If
             Loop
@@ -264,6 +266,7 @@ Partial Public Class salereport
             ' r12 both read it.
             Me.Label3.Text = Me.DateTimePicker1from.Text & " TO " & Me.DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
