@@ -55,9 +55,9 @@ Partial Public Class salereport
                     txttotaladj.Text = 0
                 Else
                     txttotalamt.Text = Math.Round(reader(0), 2)
-                    txttotaldis.Text = Math.Round(reader(1), 2)
-                    txttotaltax.Text = Math.Round(reader(2), 2)
-                    txttotaladj.Text = Math.Round(reader(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader(1)), 0, Math.Round(reader(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader(2)), 0, Math.Round(reader(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader(3)), 0, Math.Round(reader(3), 2))
                 End If
             End While
             reader.Close()
@@ -68,6 +68,8 @@ Partial Public Class salereport
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
     End Sub
 
@@ -103,9 +105,9 @@ Partial Public Class salereport
                     txttotaladj.Text = 0
                 Else
                     txttotalamt.Text = Math.Round(reader(0), 2)
-                    txttotaldis.Text = Math.Round(reader(1), 2)
-                    txttotaltax.Text = Math.Round(reader(2), 2)
-                    txttotaladj.Text = Math.Round(reader(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader(1)), 0, Math.Round(reader(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader(2)), 0, Math.Round(reader(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader(3)), 0, Math.Round(reader(3), 2))
                 End If
             End While
             reader.Close()
@@ -113,6 +115,7 @@ Partial Public Class salereport
             Label3.Text = DateTimePicker1from.Text + " TO " + DateTimePicker1to.Text
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -148,9 +151,9 @@ Partial Public Class salereport
                     txttotaladj.Text = 0
                 Else
                     txttotalamt.Text = Math.Round(reader(0), 2)
-                    txttotaldis.Text = Math.Round(reader(1), 2)
-                    txttotaltax.Text = Math.Round(reader(2), 2)
-                    txttotaladj.Text = Math.Round(reader(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader(1)), 0, Math.Round(reader(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader(2)), 0, Math.Round(reader(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader(3)), 0, Math.Round(reader(3), 2))
                 End If
             End While
             reader.Close()
@@ -158,6 +161,7 @@ Partial Public Class salereport
             Label3.Text = DateTimePicker1from.Text + " TO " + DateTimePicker1to.Text
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -203,15 +207,16 @@ Partial Public Class salereport
                     txttotaladj.Text = 0
                 Else
                     txttotalamt.Text = Math.Round(reader(0), 2)
-                    txttotaldis.Text = Math.Round(reader(1), 2)
-                    txttotaltax.Text = Math.Round(reader(2), 2)
-                    txttotaladj.Text = Math.Round(reader(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader(1)), 0, Math.Round(reader(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader(2)), 0, Math.Round(reader(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader(3)), 0, Math.Round(reader(3), 2))
                 End If
             End While
             reader.Close()
 
             Label3.Text = DateTimePicker1from.Text + " TO " + DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
