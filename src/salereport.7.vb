@@ -73,9 +73,9 @@ Partial Public Class salereport
                     Else
 
                         txttotalamt.Text = Math.Round(reader.Item(0), 2)
-                        txttotaldis.Text = Math.Round(reader.Item(1), 2)
-                        txttotaltax.Text = Math.Round(reader.Item(2), 2)
-                        txttotaladj.Text = Math.Round(reader.Item(3), 2)
+                        txttotaldis.Text = If(IsDBNull(reader.Item(1)), 0, Math.Round(reader.Item(1), 2))
+                        txttotaltax.Text = If(IsDBNull(reader.Item(2)), 0, Math.Round(reader.Item(2), 2))
+                        txttotaladj.Text = If(IsDBNull(reader.Item(3)), 0, Math.Round(reader.Item(3), 2))
 
                     End If
 
@@ -91,7 +91,7 @@ Partial Public Class salereport
                 cmd.Parameters.AddWithValue("?", cmbrefby.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    lblcommissionper.Text = reader(0)
+                    If Not IsDBNull(reader(0)) Then lblcommissionper.Text = reader(0)
                 End While
                 reader.Close()
 
@@ -99,6 +99,7 @@ Partial Public Class salereport
                 lblcommissionamt.Text = Val(txtnetsaletotal.Text) * Val(lblcommissionper.Text) / 100
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 aa = ex
                 MsgBox(aa.Message)
             End Try
