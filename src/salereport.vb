@@ -50,6 +50,7 @@ Partial Public Class salereport
         DateTimePicker1from.Select()
         cmd = New OleDbCommand("select salerateinclusive from salessetup", cnt)
         reader = cmd.ExecuteReader
+        Try
         While reader.Read = True
             ' Every row is applied and the last one wins. With no rows, the checkbox keeps its
             ' designer state.
@@ -66,7 +67,9 @@ Partial Public Class salereport
         End While
         ' Each reader must be closed before the next ExecuteReader, because all three commands
         ' share one connection.
-        reader.Close()
+        Finally
+            reader.Close()
+        End Try
         cmd = New OleDbCommand("select * from doctornameentry order by doctorname asc", cnt)
         reader = cmd.ExecuteReader
         While reader.Read = True
