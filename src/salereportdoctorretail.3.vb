@@ -30,7 +30,7 @@ Partial Public Class salereportdoctorretail
             datagrideview1itemname.Hide()
             DateTimePicker1from.Select()
         End If
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1registrationrpt.CurrentRow IsNot Nothing Then
             ' Column 9 holds the document type and column 8 its entry number. Only the exact texts
             ' "SALE-R", "EST-SALE" and "CN" open a form; any other type does nothing.
             If DataGridView1registrationrpt.CurrentRow.Cells(9).Value = "SALE-R" Then
@@ -49,19 +49,20 @@ Partial Public Class salereportdoctorretail
                     Dim custbuild As New OleDbCommandBuilder(custadapter)
                     custadapter.Fill(custrecover, "saleentry")
                     ' These fields are read by column position from select *, so the mapping
-                    ' depends on the saleentry column order. A null in any column throws at that
-                    ' field, and the fields after it stay unfilled.
+                    ' depends on the saleentry column order. A null in the address, mobile,
+                    ' referrer or notes column loads as empty text; a null in any other column
+                    ' throws at that field, and the fields after it stay unfilled.
                     saleentry.txtentryno.Text = custrecover.Tables(0).Rows(0).Item(0)
                     saleentry.txtinvno.Text = custrecover.Tables(0).Rows(0).Item(0)
                     saleentry.txtseries.Text = custrecover.Tables(0).Rows(0).Item(2)
                     saleentry.DATETIMEPIKERreg.Text = custrecover.Tables(0).Rows(0).Item(3)
                     saleentry.txttime.Text = custrecover.Tables(0).Rows(0).Item(4)
                     saleentry.txtname.Text = custrecover.Tables(0).Rows(0).Item(5)
-                    saleentry.txtaddress1.Text = custrecover.Tables(0).Rows(0).Item(6)
-                    saleentry.txtaddress2.Text = custrecover.Tables(0).Rows(0).Item(7)
-                    saleentry.txtmobno.Text = custrecover.Tables(0).Rows(0).Item(8)
-                    saleentry.cmbrefby.Text = custrecover.Tables(0).Rows(0).Item(9)
-                    saleentry.txtnotes.Text = custrecover.Tables(0).Rows(0).Item(10)
+                    saleentry.txtaddress1.Text = custrecover.Tables(0).Rows(0).Item(6).ToString()
+                    saleentry.txtaddress2.Text = custrecover.Tables(0).Rows(0).Item(7).ToString()
+                    saleentry.txtmobno.Text = custrecover.Tables(0).Rows(0).Item(8).ToString()
+                    saleentry.cmbrefby.Text = custrecover.Tables(0).Rows(0).Item(9).ToString()
+                    saleentry.txtnotes.Text = custrecover.Tables(0).Rows(0).Item(10).ToString()
                     saleentry.txtamt.Text = custrecover.Tables(0).Rows(0).Item(11)
                     saleentry.txtdis.Text = custrecover.Tables(0).Rows(0).Item(12)
                     saleentry.txttax.Text = custrecover.Tables(0).Rows(0).Item(13)
@@ -115,11 +116,11 @@ Partial Public Class salereportdoctorretail
                     saleentryretailest.DATETIMEPIKERreg.Text = custrecover.Tables(0).Rows(0).Item(3)
                     saleentryretailest.txttime.Text = custrecover.Tables(0).Rows(0).Item(4)
                     saleentryretailest.txtname.Text = custrecover.Tables(0).Rows(0).Item(5)
-                    saleentryretailest.txtaddress1.Text = custrecover.Tables(0).Rows(0).Item(6)
-                    saleentryretailest.txtaddress2.Text = custrecover.Tables(0).Rows(0).Item(7)
-                    saleentryretailest.txtmobno.Text = custrecover.Tables(0).Rows(0).Item(8)
-                    saleentryretailest.cmbrefby.Text = custrecover.Tables(0).Rows(0).Item(9)
-                    saleentryretailest.txtnotes.Text = custrecover.Tables(0).Rows(0).Item(10)
+                    saleentryretailest.txtaddress1.Text = custrecover.Tables(0).Rows(0).Item(6).ToString()
+                    saleentryretailest.txtaddress2.Text = custrecover.Tables(0).Rows(0).Item(7).ToString()
+                    saleentryretailest.txtmobno.Text = custrecover.Tables(0).Rows(0).Item(8).ToString()
+                    saleentryretailest.cmbrefby.Text = custrecover.Tables(0).Rows(0).Item(9).ToString()
+                    saleentryretailest.txtnotes.Text = custrecover.Tables(0).Rows(0).Item(10).ToString()
                     saleentryretailest.txtamt.Text = custrecover.Tables(0).Rows(0).Item(11)
                     saleentryretailest.txtdis.Text = custrecover.Tables(0).Rows(0).Item(12)
                     saleentryretailest.txttax.Text = custrecover.Tables(0).Rows(0).Item(13)
@@ -163,11 +164,11 @@ Partial Public Class salereportdoctorretail
                     creditnoteentry.DATETIMEPIKERreg.Text = custrecover.Tables(0).Rows(0).Item(3)
                     creditnoteentry.txttime.Text = custrecover.Tables(0).Rows(0).Item(4)
                     creditnoteentry.txtname.Text = custrecover.Tables(0).Rows(0).Item(5)
-                    creditnoteentry.txtaddress1.Text = custrecover.Tables(0).Rows(0).Item(6)
-                    creditnoteentry.txtaddress2.Text = custrecover.Tables(0).Rows(0).Item(7)
-                    creditnoteentry.txtmobno.Text = custrecover.Tables(0).Rows(0).Item(8)
-                    creditnoteentry.cmbrefby.Text = custrecover.Tables(0).Rows(0).Item(9)
-                    creditnoteentry.txtnotes.Text = custrecover.Tables(0).Rows(0).Item(10)
+                    creditnoteentry.txtaddress1.Text = custrecover.Tables(0).Rows(0).Item(6).ToString()
+                    creditnoteentry.txtaddress2.Text = custrecover.Tables(0).Rows(0).Item(7).ToString()
+                    creditnoteentry.txtmobno.Text = custrecover.Tables(0).Rows(0).Item(8).ToString()
+                    creditnoteentry.cmbrefby.Text = custrecover.Tables(0).Rows(0).Item(9).ToString()
+                    creditnoteentry.txtnotes.Text = custrecover.Tables(0).Rows(0).Item(10).ToString()
                     creditnoteentry.txtamt.Text = custrecover.Tables(0).Rows(0).Item(11)
                     creditnoteentry.txtdis.Text = custrecover.Tables(0).Rows(0).Item(12)
                     creditnoteentry.txttax.Text = custrecover.Tables(0).Rows(0).Item(13)
