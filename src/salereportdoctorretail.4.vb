@@ -49,6 +49,7 @@ Partial Public Class salereportdoctorretail
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim excel As Microsoft.Office.Interop.Excel._Application = New Microsoft.Office.Interop.Excel.Application()
+        excel.DisplayAlerts = False
         Dim workbook As Microsoft.Office.Interop.Excel._Workbook = excel.Workbooks.Add(Type.Missing)
         Dim worksheet As Microsoft.Office.Interop.Excel._Worksheet = Nothing
 
@@ -90,7 +91,7 @@ Partial Public Class salereportdoctorretail
                     ' Every row uses the first row's colours to pick its columns, so data rows
                     ' line up with the header written above.
                     If DataGridView1registrationrpt.Rows(0).Cells(j).Style.BackColor = Color.Orange Then
-                        If DataGridView1registrationrpt.Rows(i).Cells(j).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1registrationrpt.Rows(i).Cells(j).Value) AndAlso DataGridView1registrationrpt.Rows(i).Cells(j).Value <> Nothing Then
                             worksheet.Cells(cellRowIndex, cellColumnIndex) = DataGridView1registrationrpt.Rows(i).Cells(j).Value.ToString()
                             cellColumnIndex = cellColumnIndex + 1
                         Else
@@ -101,7 +102,7 @@ Partial Public Class salereportdoctorretail
                         End If
                     End If
                     If stoper = 0 Then
-                        If DataGridView1registrationrpt.Rows(i).Cells(j).Value <> Nothing Then
+                        If Not IsDBNull(DataGridView1registrationrpt.Rows(i).Cells(j).Value) AndAlso DataGridView1registrationrpt.Rows(i).Cells(j).Value <> Nothing Then
                             worksheet.Cells(cellRowIndex, cellColumnIndex) = DataGridView1registrationrpt.Rows(i).Cells(j).Value.ToString()
                             cellColumnIndex = cellColumnIndex + 1
                         Else
@@ -120,6 +121,7 @@ Partial Public Class salereportdoctorretail
             MessageBox.Show(ex.Message)
         Finally
             ' Quit runs in Finally so Excel is shut down even when the export or save fails.
+            workbook.Close(False)
             excel.Quit()
             workbook = Nothing
             excel = Nothing
@@ -200,15 +202,16 @@ Partial Public Class salereportdoctorretail
                     txttotaladj.Text = 0
                 Else
                     txttotalamt.Text = Math.Round(reader.Item(0), 2)
-                    txttotaldis.Text = Math.Round(reader.Item(1), 2)
-                    txttotaltax.Text = Math.Round(reader.Item(2), 2)
-                    txttotaladj.Text = Math.Round(reader.Item(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader.Item(1)), 0, Math.Round(reader.Item(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader.Item(2)), 0, Math.Round(reader.Item(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader.Item(3)), 0, Math.Round(reader.Item(3), 2))
                 End If
             End While
             reader.Close()
             ' Label3 also becomes part of the export file name.
             Label3.Text = DateTimePicker1from.Text + " TO " + DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
 
         End Try
@@ -242,14 +245,15 @@ Partial Public Class salereportdoctorretail
                     txttotaladj.Text = 0
                 Else
                     txttotalamt.Text = Math.Round(reader.Item(0), 2)
-                    txttotaldis.Text = Math.Round(reader.Item(1), 2)
-                    txttotaltax.Text = Math.Round(reader.Item(2), 2)
-                    txttotaladj.Text = Math.Round(reader.Item(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader.Item(1)), 0, Math.Round(reader.Item(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader.Item(2)), 0, Math.Round(reader.Item(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader.Item(3)), 0, Math.Round(reader.Item(3), 2))
                 End If
             End While
             reader.Close()
             Label3.Text = DateTimePicker1from.Text + " TO " + DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
 
         End Try
