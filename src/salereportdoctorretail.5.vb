@@ -44,8 +44,8 @@ Partial Public Class salereportdoctorretail
             cmd.Parameters.AddWithValue("?", "%" & TextBox4.Text & "%")
             reader = cmd.ExecuteReader()
             While reader.Read = True
-                ' SUM over zero matching rows still returns one row, with NULLs. Only the first
-                ' column is checked, and the other three are assumed null with it.
+                ' SUM over zero matching rows still returns one row, with NULLs. The first column
+                ' decides that case, and the other three are each checked for null on their own.
                 If IsDBNull(reader(0)) = True Then
                     txttotalamt.Text = Val(0)
                     txttotaldis.Text = Val(0)
@@ -53,9 +53,9 @@ Partial Public Class salereportdoctorretail
                     txttotaladj.Text = Val(0)
                 Else
                     txttotalamt.Text = Math.Round(reader(0), 2)
-                    txttotaldis.Text = Math.Round(reader(1), 2)
-                    txttotaltax.Text = Math.Round(reader(2), 2)
-                    txttotaladj.Text = Math.Round(reader(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader(1)), Val(0), Math.Round(reader(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader(2)), Val(0), Math.Round(reader(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader(3)), Val(0), Math.Round(reader(3), 2))
                 End If
             End While
             reader.Close()
@@ -63,6 +63,7 @@ Partial Public Class salereportdoctorretail
             ' database.
             Label3.Text = DateTimePicker1from.Text & " TO " & DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
 
         End Try
@@ -95,14 +96,15 @@ Partial Public Class salereportdoctorretail
                     txttotaladj.Text = Val(0)
                 Else
                     txttotalamt.Text = Math.Round(reader(0), 2)
-                    txttotaldis.Text = Math.Round(reader(1), 2)
-                    txttotaltax.Text = Math.Round(reader(2), 2)
-                    txttotaladj.Text = Math.Round(reader(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader(1)), Val(0), Math.Round(reader(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader(2)), Val(0), Math.Round(reader(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader(3)), Val(0), Math.Round(reader(3), 2))
                 End If
             End While
             reader.Close()
             Label3.Text = DateTimePicker1from.Text & " TO " & DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
 
         End Try
@@ -146,14 +148,15 @@ Partial Public Class salereportdoctorretail
                     txttotaladj.Text = Val(0)
                 Else
                     txttotalamt.Text = Math.Round(reader(0), 2)
-                    txttotaldis.Text = Math.Round(reader(1), 2)
-                    txttotaltax.Text = Math.Round(reader(2), 2)
-                    txttotaladj.Text = Math.Round(reader(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader(1)), Val(0), Math.Round(reader(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader(2)), Val(0), Math.Round(reader(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader(3)), Val(0), Math.Round(reader(3), 2))
                 End If
             End While
             reader.Close()
             Label3.Text = DateTimePicker1from.Text & " TO " & DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
 
         End Try
@@ -205,6 +208,7 @@ Partial Public Class salereportdoctorretail
         datagrideview1itemname.Show()
         ' Cell 8 holds entryno. CurrentRow must not be Nothing, so a row has to be selected before
         ' calling this. Val turns the cell into a number before it is joined into the SQL.
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
         cmd = New OleDbCommand("select * from saleentrydetail where entryno=" & Val(DataGridView1registrationrpt.CurrentRow.Cells(8).Value) & "", cnt)
         reader = cmd.ExecuteReader
         While reader.Read = True
