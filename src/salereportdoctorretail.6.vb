@@ -71,6 +71,8 @@ Partial Public Class salereportdoctorretail
             Catch ex As Exception
                 ' An error stops the load midway, so the grid may keep the rows already added.
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         End If
 
