@@ -12,8 +12,8 @@ Partial Public Class salereportdoctorretail
     ''' fills the total boxes. Rows are appended in that order, and later steps depend on it.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' This tests only whether the list has items, not whether any of them is checked.
-        If chkstep2hqt.Items.Count = 0 Then
+        ' This tests whether any doctor in the list is checked.
+        If chkstep2hqt.CheckedItems.Count = 0 Then
             MsgBox("< Please Select Doctor Name >")
             Exit Sub
         End If
@@ -100,8 +100,11 @@ Partial Public Class salereportdoctorretail
 
 
 
-                ' These sums take every sale in the date range and are not filtered by doctor.
-                cmd = New OleDb.OleDbCommand("select sum(totalamt),sum(cashdisamt+totaldis),sum(totaltax),sum(adjamt),sum(frieghtamt),sum(roundedamt),sum(netamt) from saleentry where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
+                ' These sums take the chosen doctors' sales in the date range.
+                cmd = New OleDb.OleDbCommand("select sum(totalamt),sum(cashdisamt+totaldis),sum(totaltax),sum(adjamt),sum(frieghtamt),sum(roundedamt),sum(netamt) from saleentry where drname in(" & ss & ") and invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
+                For Each dn As String In drnames
+                    cmd.Parameters.AddWithValue("?", dn)
+                Next
                 reader = cmd.ExecuteReader()
                 Do While reader.Read = True
                     ' SUM over no rows still returns one row of NULLs. A null first column zeroes
@@ -194,7 +197,10 @@ Partial Public Class salereportdoctorretail
 
                     Loop
                     reader.Close()
-                    cmd = New OleDb.OleDbCommand("select sum(totalamt),sum(cashdisamt+totaldis),sum(totaltax),sum(adjamt),sum(frieghtamt),sum(roundedamt) from saleentryest where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
+                    cmd = New OleDb.OleDbCommand("select sum(totalamt),sum(cashdisamt+totaldis),sum(totaltax),sum(adjamt),sum(frieghtamt),sum(roundedamt) from saleentryest where drname in(" & ss & ") and invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
+                    For Each dn As String In drnames
+                        cmd.Parameters.AddWithValue("?", dn)
+                    Next
 
                     reader = cmd.ExecuteReader()
                     Do While reader.Read = True
@@ -220,6 +226,7 @@ Partial Public Class salereportdoctorretail
                     ' from the net amount in cell 5. When no detail rows match, SUM returns null
                     ' and the row colour is left as it is.
                     For k = 0 To DataGridView1registrationrpt.Rows.Count - 1
+                        If CStr(DataGridView1registrationrpt.Rows(k).Cells(9).Value) <> "EST-SALE" Then Continue For
                         cmd = New OleDb.OleDbCommand("select sum(s.onamt+s.gstamt),sum(sd.netamt) from saleentrydetailest s,saleentryest sd where s.entryno=sd.entryno  and sd.entrytype='EST-SALE' and s.entryno=" & Val(DataGridView1registrationrpt.Rows(k).Cells(8).Value) & "", cnt)
                         reader = cmd.ExecuteReader()
                         Do While reader.Read = True
@@ -257,7 +264,10 @@ Partial Public Class salereportdoctorretail
                 reader.Close()
 
 
-                cmd = New OleDb.OleDbCommand("select sum(totalamt),sum(cashdisamt+totaldis),sum(totaltax),sum(adjamt),sum(frieghtamt),sum(roundedamt) from creditnoteentry where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
+                cmd = New OleDb.OleDbCommand("select sum(totalamt),sum(cashdisamt+totaldis),sum(totaltax),sum(adjamt),sum(frieghtamt),sum(roundedamt) from creditnoteentry where drname in(" & ss & ") and invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
+                For Each dn As String In drnames
+                    cmd.Parameters.AddWithValue("?", dn)
+                Next
                 reader = cmd.ExecuteReader()
                 Do While reader.Read = True
                     If IsDBNull(reader(0)) Then
@@ -309,6 +319,7 @@ Partial Public Class salereportdoctorretail
                 DataGridView1registrationrpt.Select()
             End If
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
