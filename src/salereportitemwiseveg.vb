@@ -13,6 +13,7 @@ Public Class salereportitemwiseveg
         txttotalcharge.Text = 0
         datagrideview1purchase.Rows.Clear()
         DataGridView1registrationrpt.Rows.Clear()
+        DataGridView1itemdetailw.Rows.Clear()
         txttotallabour.Text = 0
         txtdisamt.Text = 0
         If txtname.Text = "ALL" Then
@@ -76,13 +77,13 @@ Public Class salereportitemwiseveg
                 cmd = New OleDbCommand("select sum(carringamt),sum(fareamt),sum(transportamt),sum(gaddiamt),sum(otheramt) from salegreenveg where entrydate between #" & DATETIMEPIKERreg.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "#", cnt)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    txtcarringcharge.Text = reader.Item(0)
+                    txtcarringcharge.Text = reader.Item(0) & ""
 
-                    txtfareamt.Text = reader.Item(1)
+                    txtfareamt.Text = reader.Item(1) & ""
 
                     ' Total charge is transport plus gaddi plus other, for example 40 + 25 + 10 =
                     ' 75.
-                    txttotalcharge.Text = reader.Item(2) + reader.Item(3) + reader.Item(4)
+                    txttotalcharge.Text = Val(reader.Item(2) & "") + Val(reader.Item(3) & "") + Val(reader.Item(4) & "")
 
                 End While
                 reader.Close()
@@ -90,12 +91,13 @@ Public Class salereportitemwiseveg
                 cmd = New OleDbCommand("select sum(sd.labouramt) from salegreenvegdetails sd where sd.entrydate between #" & DATETIMEPIKERreg.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "#", cnt)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    txttotallabour.Text = reader.Item(0)
+                    txttotallabour.Text = reader.Item(0) & ""
 
                 End While
                 reader.Close()
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
 
                 MsgBox(ex.Message)
             End Try
@@ -134,11 +136,11 @@ Public Class salereportitemwiseveg
                 cmd.Parameters.AddWithValue("?", txtname.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    txtcarringcharge.Text = reader.Item(0)
+                    txtcarringcharge.Text = reader.Item(0) & ""
 
-                    txtfareamt.Text = reader.Item(1)
+                    txtfareamt.Text = reader.Item(1) & ""
 
-                    txttotalcharge.Text = reader.Item(2) + reader.Item(3) + reader.Item(4)
+                    txttotalcharge.Text = Val(reader.Item(2) & "") + Val(reader.Item(3) & "") + Val(reader.Item(4) & "")
 
                 End While
                 reader.Close()
@@ -147,12 +149,13 @@ Public Class salereportitemwiseveg
                 cmd.Parameters.AddWithValue("?", txtname.Text)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    txttotallabour.Text = reader.Item(0)
+                    txttotallabour.Text = reader.Item(0) & ""
                 End While
                 reader.Close()
 
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
 
                 MsgBox(ex.Message)
             End Try
@@ -524,10 +527,10 @@ Public Class salereportitemwiseveg
             reader.Close()
 
 
-            ' In this query salerate is selected twice and vanno twice, so G.Exp (cell 7) shows
-            ' the sale rate, and both Vanno columns (16, 17) show the detail vanno. DISTINCT
+            ' In this query vanno is selected twice, so both Vanno columns (16, 17) show the
+            ' detail vanno. DISTINCT
             ' merges detail lines that are identical in every selected field into one row.
-            cmd = New OleDbCommand("select distinct sd.productname,sd.batchno,sd.trademark,sd.carry,sd.qty,sd.weight,sd.salerate,sd.salerate,sd.amount,sd.labouramt,sd.totalamtmid,sd.netamt,sd.entryno,sd.entrydate,sd.accountname,sd.username,sd.vanno,sd.vanno,sd.disamt from salegreenvegdetails sd where sd.entrydate between #" & DATETIMEPIKERreg.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and sd.vanno=?", cnt)
+            cmd = New OleDbCommand("select distinct sd.productname,sd.batchno,sd.trademark,sd.carry,sd.qty,sd.weight,sd.salerate,sd.charge,sd.amount,sd.labouramt,sd.totalamtmid,sd.netamt,sd.entryno,sd.entrydate,sd.accountname,sd.username,sd.vanno,sd.vanno,sd.disamt from salegreenvegdetails sd where sd.entrydate between #" & DATETIMEPIKERreg.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and sd.vanno=?", cnt)
             cmd.Parameters.AddWithValue("?", cmbvanno.Text)
             reader = cmd.ExecuteReader
 
@@ -560,15 +563,15 @@ Public Class salereportitemwiseveg
                 reader.Close()
             Next
 
-            cmd = New OleDbCommand("select sum(s.carringamt),sum(s.fareamt),sum(transportamt),sum(gaddiamt),sum(otheramt) from salegreenveg s,salegreenvegdetails sd where sd.entryno=s.entryno and s.entrydate between #" & DATETIMEPIKERreg.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and sd.vanno=?", cnt)
+            cmd = New OleDbCommand("select sum(s.carringamt),sum(s.fareamt),sum(transportamt),sum(gaddiamt),sum(otheramt) from salegreenveg s where s.entrydate between #" & DATETIMEPIKERreg.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and s.entryno in (select sd.entryno from salegreenvegdetails sd where sd.vanno=?)", cnt)
             cmd.Parameters.AddWithValue("?", cmbvanno.Text)
             reader = cmd.ExecuteReader
             While reader.Read
-                txtcarringcharge.Text = reader.Item(0)
+                txtcarringcharge.Text = reader.Item(0) & ""
 
-                txtfareamt.Text = reader.Item(1)
+                txtfareamt.Text = reader.Item(1) & ""
 
-                txttotalcharge.Text = reader.Item(2) + reader.Item(3) + reader.Item(4)
+                txttotalcharge.Text = Val(reader.Item(2) & "") + Val(reader.Item(3) & "") + Val(reader.Item(4) & "")
 
             End While
             reader.Close()
@@ -577,12 +580,13 @@ Public Class salereportitemwiseveg
             cmd.Parameters.AddWithValue("?", cmbvanno.Text)
             reader = cmd.ExecuteReader
             While reader.Read
-                txttotallabour.Text = reader.Item(0)
+                txttotallabour.Text = reader.Item(0) & ""
 
             End While
             reader.Close()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
 
             MsgBox(ex.Message)
         End Try
