@@ -58,6 +58,7 @@ Partial Public Class salereportwholsale
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim xlapp As Microsoft.Office.Interop.Excel._Application = New Microsoft.Office.Interop.Excel.ApplicationClass
+        xlapp.DisplayAlerts = False
         Dim xlbok As Microsoft.Office.Interop.Excel._Workbook = xlapp.Workbooks.Add(Type.Missing)
         Dim xlsheet As Microsoft.Office.Interop.Excel._Worksheet = Nothing
 
@@ -133,7 +134,9 @@ Partial Public Class salereportwholsale
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            ' Quit runs on success and on failure, so Excel is always closed when the export ends.
+            ' The workbook is closed without saving and Quit runs on success and on failure, so
+            ' Excel is always closed when the export ends.
+            xlbok.Close(False)
             xlapp.Quit()
             xlbok = Nothing
             xlapp = Nothing
@@ -195,7 +198,7 @@ Partial Public Class salereportwholsale
             DataGridView1registrationrpt.Rows.Clear()
             ' Access date literals between # signs are read month-first, so the dates are
             ' formatted MM-dd-yyyy whatever the machine locale. BETWEEN includes both end dates.
-            cmd = New OleDbCommand("select invdate,invno,accountname,address1,address2,mobileno,netamt,invnotes,drname,entryno from saleentry where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# and invno like ? order by entryno asc", cnt)
+            cmd = New OleDbCommand("select invdate,invno,accountname,address1,address2,mobileno,netamt,invnotes,drname,entryno from saleentrywho where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# and invno like ? order by entryno asc", cnt)
             ' Wrapping the text in % makes this a contains match. An empty box matches every
             ' invoice in the range.
             cmd.Parameters.AddWithValue("?", "%" & TextBox2.Text & "%")
@@ -211,7 +214,7 @@ Partial Public Class salereportwholsale
             txttotaldis.Text = 0
             txttotaltax.Text = 0
             txttotaladj.Text = 0
-            cmd = New OleDbCommand("select sum(totalamt),sum(totaldis),sum(totaltax),sum(adjamt) from saleentry where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# and invno like ?", cnt)
+            cmd = New OleDbCommand("select sum(totalamt),sum(totaldis),sum(totaltax),sum(adjamt) from saleentrywho where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# and invno like ?", cnt)
             cmd.Parameters.AddWithValue("?", "%" & TextBox2.Text & "%")
             reader = cmd.ExecuteReader
             While reader.Read
@@ -223,9 +226,9 @@ Partial Public Class salereportwholsale
                     txttotaladj.Text = 0
                 Else
                     txttotalamt.Text = Math.Round(reader.Item(0), 2)
-                    txttotaldis.Text = Math.Round(reader.Item(1), 2)
-                    txttotaltax.Text = Math.Round(reader.Item(2), 2)
-                    txttotaladj.Text = Math.Round(reader.Item(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader.Item(1)), 0, Math.Round(reader.Item(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader.Item(2)), 0, Math.Round(reader.Item(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader.Item(3)), 0, Math.Round(reader.Item(3), 2))
                 End If
             End While
             reader.Close()
@@ -233,6 +236,7 @@ Partial Public Class salereportwholsale
             ' previous export file name, in place.
             Label3.Text = DateTimePicker1from.Text + " TO " + DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -267,14 +271,15 @@ Partial Public Class salereportwholsale
                     txttotaladj.Text = 0
                 Else
                     txttotalamt.Text = Math.Round(reader.Item(0), 2)
-                    txttotaldis.Text = Math.Round(reader.Item(1), 2)
-                    txttotaltax.Text = Math.Round(reader.Item(2), 2)
-                    txttotaladj.Text = Math.Round(reader.Item(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader.Item(1)), 0, Math.Round(reader.Item(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader.Item(2)), 0, Math.Round(reader.Item(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader.Item(3)), 0, Math.Round(reader.Item(3), 2))
                 End If
             End While
             reader.Close()
             Label3.Text = DateTimePicker1from.Text + " TO " + DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub

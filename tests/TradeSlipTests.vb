@@ -195,6 +195,31 @@ Public Class TradeSlipTests
         Assert.Equal("123.2 246.4, 123.2 123.2", data.Sql("select group_concat(netrate || ' ' || netamt, ', ') from salewhosaledetail where entryno=1"))
     End Sub
 
+    ' A retail bill of 1 (123) and a wholesale bill of 2 (246), each number 1: Sale Report (W)'s
+    ' invoice search for 1 lists the wholesale bill and totals it, not the retail one.
+    <Fact>
+    Public Sub SaleReportWInvoiceSearchListsTheWholesaleBill()
+        LogIn("ACCOUNTS")
+        fs.accountwork.EntryToolStripMenuItem.PerformClick()
+        Dim r = fs.saleentry
+        r.txtname.Text = "RAM TRADERS"
+        r.cmbinvmode.Text = "CREDIT"
+        Enter(r, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=1")
+        r.Button1.PerformClick()
+        r.Close()
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(fs.accountwork.linksalewho, {New LinkLabelLinkClickedEventArgs(fs.accountwork.linksalewho.Links(0))})
+        Dim f = fs.saleentrywho
+        f.txtname.Text = "RAM TRADERS"
+        f.cmbinvmode.Text = "CREDIT"
+        Enter(f, "txtproductname=TOMATO KETCHUP", "DataGridView1ALLNOBATCH", "txtsalerate=110", "txtqty=2")
+        f.Button1.PerformClick()
+        f.Close()
+        fs.accountwork.SaleReportToolStripMenuItem3.PerformClick()
+        Dim w = fs.salereportwholsale
+        w.TextBox2.Text = "1"
+        Assert.Equal("[1 RAM TRADERS 246] 220", String.Join(" ", w.DataGridView1registrationrpt.Rows.Cast(Of DataGridViewRow).Select(Function(x) "[" & x.Cells(1).Value & " " & x.Cells(2).Value & " " & x.Cells(5).Value & "]")) & " " & w.txttotalamt.Text)
+    End Sub
+
     ' Two point-of-sale bills of 1 and 2 and two purchases of 1 and 2 for the party; the second
     ' bill, deleted from the sale list, and the second purchase, from the purchase list, leave the
     ' balance at the remaining bills: 123 less the purchases' 269, then 123 less 90.
