@@ -27,7 +27,7 @@ Partial Public Class salereportwholsale
             ' Access SQL reads dates between # signs as month-day-year, so the pickers are
             ' formatted MM-dd-yyyy whatever the machine's culture. BETWEEN includes both end
             ' dates.
-            cmd = New OleDb.OleDbCommand("select invdate,invno,accountname,address1,address2,mobileno,netamt,invnotes,drname,entryno from saleentry where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# and address1 like ? order by entryno asc", cnt)
+            cmd = New OleDb.OleDbCommand("select invdate,invno,accountname,address1,address2,mobileno,netamt,invnotes,drname,entryno from saleentrywho where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# and address1 like ? order by entryno asc", cnt)
             ' OleDb binds ? placeholders by position, not by name. The % on both sides makes this
             ' a contains match, so an empty box matches every row with a non-null address1.
             cmd.Parameters.AddWithValue("?", "%" & TextBox4.Text & "%")
@@ -51,7 +51,7 @@ Partial Public Class salereportwholsale
             txttotaladj.Text = 0
             ' With no matching rows SUM still returns one row of NULLs, which is why the first
             ' column is checked for DBNull before rounding.
-            cmd = New OleDb.OleDbCommand("select sum(totalamt),sum(totaldis),sum(totaltax),sum(adjamt) from saleentry where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# and address1 like ?", cnt)
+            cmd = New OleDb.OleDbCommand("select sum(totalamt),sum(totaldis),sum(totaltax),sum(adjamt) from saleentrywho where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# and address1 like ?", cnt)
             cmd.Parameters.AddWithValue("?", "%" & TextBox4.Text & "%")
             reader = cmd.ExecuteReader
             While reader.Read
@@ -62,15 +62,16 @@ Partial Public Class salereportwholsale
                     txttotaladj.Text = 0
                 Else
                     txttotalamt.Text = Math.Round(reader(0), 2)
-                    txttotaldis.Text = Math.Round(reader(1), 2)
-                    txttotaltax.Text = Math.Round(reader(2), 2)
-                    txttotaladj.Text = Math.Round(reader(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader(1)), 0, Math.Round(reader(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader(2)), 0, Math.Round(reader(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader(3)), 0, Math.Round(reader(3), 2))
                 End If
             End While
             reader.Close()
             ' Shows the pickers' display text, not the MM-dd-yyyy format used in the query.
             Label3.Text = DateTimePicker1from.Text & " TO " & DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -79,7 +80,7 @@ Partial Public Class salereportwholsale
         Try
             txtcramt.Text = 0
             DataGridView1registrationrpt.Rows.Clear()
-            cmd = New OleDb.OleDbCommand("select invdate,invno,accountname,address1,address2,mobileno,netamt,invnotes,drname,entryno from saleentry where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# and mobileno like ? order by entryno asc", cnt)
+            cmd = New OleDb.OleDbCommand("select invdate,invno,accountname,address1,address2,mobileno,netamt,invnotes,drname,entryno from saleentrywho where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# and mobileno like ? order by entryno asc", cnt)
             cmd.Parameters.AddWithValue("?", "%" & TextBox5.Text & "%")
             reader = cmd.ExecuteReader
             While reader.Read
@@ -91,7 +92,7 @@ Partial Public Class salereportwholsale
             txttotaldis.Text = 0
             txttotaltax.Text = 0
             txttotaladj.Text = 0
-            cmd = New OleDb.OleDbCommand("select sum(totalamt),sum(totaldis),sum(totaltax),sum(adjamt) from saleentry where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# and mobileno like ?", cnt)
+            cmd = New OleDb.OleDbCommand("select sum(totalamt),sum(totaldis),sum(totaltax),sum(adjamt) from saleentrywho where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# and mobileno like ?", cnt)
             cmd.Parameters.AddWithValue("?", "%" & TextBox5.Text & "%")
             reader = cmd.ExecuteReader
             While reader.Read
@@ -102,14 +103,15 @@ Partial Public Class salereportwholsale
                     txttotaladj.Text = 0
                 Else
                     txttotalamt.Text = Math.Round(reader(0), 2)
-                    txttotaldis.Text = Math.Round(reader(1), 2)
-                    txttotaltax.Text = Math.Round(reader(2), 2)
-                    txttotaladj.Text = Math.Round(reader(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader(1)), 0, Math.Round(reader(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader(2)), 0, Math.Round(reader(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader(3)), 0, Math.Round(reader(3), 2))
                 End If
             End While
             reader.Close()
             Label3.Text = DateTimePicker1from.Text & " TO " & DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -151,14 +153,15 @@ Partial Public Class salereportwholsale
                     txttotaladj.Text = 0
                 Else
                     txttotalamt.Text = Math.Round(reader(0), 2)
-                    txttotaldis.Text = Math.Round(reader(1), 2)
-                    txttotaltax.Text = Math.Round(reader(2), 2)
-                    txttotaladj.Text = Math.Round(reader(3), 2)
+                    txttotaldis.Text = If(IsDBNull(reader(1)), 0, Math.Round(reader(1), 2))
+                    txttotaltax.Text = If(IsDBNull(reader(2)), 0, Math.Round(reader(2), 2))
+                    txttotaladj.Text = If(IsDBNull(reader(3)), 0, Math.Round(reader(3), 2))
                 End If
             End While
             reader.Close()
             Label3.Text = DateTimePicker1from.Text & " TO " & DateTimePicker1to.Text
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -208,6 +211,7 @@ Partial Public Class salereportwholsale
         datagrideview1itemname.Show()
         ' Needs a current row, because with an empty grid CurrentRow is Nothing. The value in
         ' column 9 picks which detail table the lines come from.
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
         If DataGridView1registrationrpt.CurrentRow.Cells(9).Value = "SALE-W" Then
             ' Column 8 holds entryno, since the filter handlers put reader(9) there. Val turns a
             ' blank or non-numeric cell into 0, so the query stays numeric.
