@@ -124,7 +124,8 @@ Partial Public Class salereportwholsale
             DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3) & ", " & reader(4), reader(5) & " [ " & reader(11) & " ]", reader(6), reader(10) & "," & reader(7), reader(8), reader(9), "SALE-F", reader(12), reader(13))
         Loop
         reader.Close()
-        cmd = New OleDb.OleDbCommand("select sum(totalamt),sum(cashdisamt+totaldis),sum(totaltax),sum(adjamt),sum(frieghtamt),sum(roundedamt),sum(netamt) from saleentryflex where invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
+        cmd = New OleDb.OleDbCommand("select sum(totalamt),sum(cashdisamt+totaldis),sum(totaltax),sum(adjamt),sum(frieghtamt),sum(roundedamt),sum(netamt) from saleentryflex where invmode=? and invdate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
+        cmd.Parameters.AddWithValue("@invmode", cmbinvmode.Text)
         reader = cmd.ExecuteReader
         Do While reader.Read
             If IsDBNull(reader(0)) = True Then
@@ -229,9 +230,9 @@ Partial Public Class salereportwholsale
                         txttotaladj.Text = 0
                     Else
                         txttotalamt.Text = Math.Round(reader(0), 2)
-                        txttotaldis.Text = Math.Round(reader(1), 2)
-                        txttotaltax.Text = Math.Round(reader(2), 2)
-                        txttotaladj.Text = Math.Round(reader(3), 2)
+                        txttotaldis.Text = If(IsDBNull(reader(1)), 0, Math.Round(reader(1), 2))
+                        txttotaltax.Text = If(IsDBNull(reader(2)), 0, Math.Round(reader(2), 2))
+                        txttotaladj.Text = If(IsDBNull(reader(3)), 0, Math.Round(reader(3), 2))
                     End If
                 Loop
                 reader.Close()
@@ -239,6 +240,7 @@ Partial Public Class salereportwholsale
                 ' form used in the queries.
                 Label3.Text = DateTimePicker1from.Text & " TO " & DateTimePicker1to.Text
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 ' Any error during the rebuild is only shown to the user. The grid may then hold a
                 ' partial list.
                 MsgBox(ex.Message)
