@@ -28,11 +28,12 @@ Partial Public Class salereportwholsale
         End If
         ' 13 is the Enter key code. The four type checks are separate If blocks, but a row holds
         ' only one type, so at most one form is loaded.
-        If e.KeyCode = 13 Then
+        If e.KeyCode = 13 AndAlso DataGridView1registrationrpt.CurrentRow IsNot Nothing Then
 
             If DataGridView1registrationrpt.CurrentRow.Cells(9).Value = "SALE-W" Then
                 Me.AddOwnedForm(saleentrywho)
                 saleentrywho.Show()
+                recamt = 0
 
                 Try
 
@@ -103,6 +104,9 @@ Partial Public Class salereportwholsale
                     saleentrywho.Button2.Show()
                     saleentrywho.Label17.Text = "Update"
                 Catch ex As Exception
+                    If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then
+                        connection.reader.Close()
+                    End If
                     MsgBox(ex.Message)
                 End Try
             End If
@@ -181,6 +185,7 @@ Partial Public Class salereportwholsale
 
 
                 Catch ex As Exception
+                    If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                     MsgBox(ex.Message)
                 End Try
             End If
@@ -243,6 +248,7 @@ Partial Public Class salereportwholsale
                     saleentrywhoest.btnupdate.Show()
                     saleentrywhoest.Label17.Text = "Update"
                 Catch ex As Exception
+                    If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                     MsgBox(ex.Message)
                 End Try
             End If
@@ -308,6 +314,7 @@ Partial Public Class salereportwholsale
                     creditnoteentry.Label17.Text = "Update"
 
                 Catch ex As Exception
+                    If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                     MsgBox(ex.Message)
                 End Try
             End If
