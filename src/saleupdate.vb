@@ -247,6 +247,7 @@ Public Class saleupdate
             For i = 0 To Me.DataGridView1registrationrpt.Rows.Count - 1
                 If (Me.DataGridView1registrationrpt.Rows(i).Cells(0).Selected = True Or Me.DataGridView1registrationrpt.Rows(i).Cells(1).Selected = True Or Me.DataGridView1registrationrpt.Rows(i).Cells(2).Selected = True Or Me.DataGridView1registrationrpt.Rows(i).Cells(3).Selected = True Or Me.DataGridView1registrationrpt.Rows(i).Cells(4).Selected = True) Then
                     Me.DataGridView1registrationrpt.Rows(i).DefaultCellStyle.BackColor = Color.White
+                    Me.DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
 
                 Else
 
@@ -307,9 +308,9 @@ Public Class saleupdate
                 saleentry.ComboBox1.Text = datas.Tables(0).Rows(0).Item(21)
                 ' Indexes follow the column order of the saleentry table because the query uses
                 ' select *. Adding or reordering table columns shifts every Item(n) here. Items 22
-                ' to 30 and 33 are not read.
+                ' to 30 and 32 are not read.
                 saleentry.txtpatientregno.Text = datas.Tables(0).Rows(0).Item(31)
-                saleentry.lblusername.Text = datas.Tables(0).Rows(0).Item(32)
+                saleentry.lblusername.Text = datas.Tables(0).Rows(0).Item(33)
 
                 saleentry.txtageandgender.Text = datas.Tables(0).Rows(0).Item(34)
 
@@ -394,6 +395,7 @@ Public Class saleupdate
 
 
                     Catch ex As Exception
+                        If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                         MsgBox(ex.Message)
                     End Try
                 Next
@@ -422,6 +424,7 @@ Public Class saleupdate
             End If
             ' Nothing is removed in this method; the entry is opened in saleentry with btndel
             ' shown.
+            If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
             If MsgBox("DO YOU WANT TO BIILL DELETE : " & DataGridView1registrationrpt.CurrentRow.Cells(4).Value & " ", vbInformation + vbYesNo) = vbYes Then
                 Try
                     Dim datas As New DataSet
@@ -453,6 +456,8 @@ Public Class saleupdate
                     saleentry.txtreceiveamt.Text = datas.Tables(0).Rows(0).Item(20)
                     saleentry.ComboBox1.Text = datas.Tables(0).Rows(0).Item(21)
                     saleentry.txtpatientregno.Text = datas.Tables(0).Rows(0).Item(31)
+                    saleentry.lblusername.Text = datas.Tables(0).Rows(0).Item(33) & ""
+                    saleentry.txtageandgender.Text = datas.Tables(0).Rows(0).Item(34) & ""
                     saleentry.DataGridView1itemsale.Rows.Clear()
 
                     cmd = New OleDbCommand("select * from saleentrydetail where entryno=" & Val(DataGridView1registrationrpt.CurrentRow.Cells(4).Value) & " and seriesname<>'RETURN'", cnt)
@@ -632,6 +637,7 @@ Public Class saleupdate
                 rows += 1
             Next
             ' Every export saves to the same file name on the desktop.
+            app.DisplayAlerts = False
             book.SaveAs(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\SALE_REPORT.xlsx")
             MessageBox.Show("Export Successfull-> SALE REPORT")
         Catch ex As Exception
@@ -641,6 +647,7 @@ Public Class saleupdate
         Finally
             ' Quit runs in Finally so the Excel instance is asked to close whether or not the
             ' export succeeded.
+            book.Close(False)
             app.Quit()
             book = Nothing
             app = Nothing
@@ -673,6 +680,7 @@ Public Class saleupdate
 
 
         ' Same load as the Delete key, but saleentry is shown before its fields are filled.
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
         If MsgBox("DO YOU WANT TO BIILL DELETE : " & DataGridView1registrationrpt.CurrentRow.Cells(4).Value & " ", vbInformation + vbYesNo) = vbYes Then
             Try
 
@@ -709,6 +717,8 @@ Public Class saleupdate
                 saleentry.txtreceiveamt.Text = datas.Tables(0).Rows(0).Item(20)
                 saleentry.ComboBox1.Text = datas.Tables(0).Rows(0).Item(21)
                 saleentry.txtpatientregno.Text = datas.Tables(0).Rows(0).Item(31)
+                saleentry.lblusername.Text = datas.Tables(0).Rows(0).Item(33) & ""
+                saleentry.txtageandgender.Text = datas.Tables(0).Rows(0).Item(34) & ""
                 saleentry.DataGridView1itemsale.Rows.Clear()
 
                 cmd = New OleDbCommand("select * from saleentrydetail where entryno=" & Val(DataGridView1registrationrpt.CurrentRow.Cells(4).Value) & " and seriesname<>'RETURN'", cnt)
@@ -822,6 +832,7 @@ Public Class saleupdate
                     lblnoofitem.Text = reader(0) & " / " & reader(1) & " / " & reader(2)
 
                 End While
+                reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
