@@ -115,9 +115,9 @@ Partial Public Class salevegetable
                     ' Assigning txtname.Text raises TextChanged, which re-runs the search and
                     ' shows the grid again. The Hide must stay after this assignment, or the list
                     ' stays visible.
+                    txtaddress1.Text = Convert.ToString(DataGridView2accountname.CurrentRow.Cells(1).Value)
+                    txtmobno.Text = Convert.ToString(DataGridView2accountname.CurrentRow.Cells(3).Value)
                     txtname.Text = DataGridView2accountname.CurrentRow.Cells(0).Value
-                    txtaddress1.Text = DataGridView2accountname.CurrentRow.Cells(1).Value
-                    txtmobno.Text = DataGridView2accountname.CurrentRow.Cells(3).Value
                     txtnotes.Select()
                     DataGridView2accountname.Hide()
                 End If
