@@ -54,9 +54,9 @@ Partial Public Class salevegetable
                     Next
                     ' For example, transport 50, gaddi 20, labour 30 and other 0 give 100.
                     txttotalcharge.Text = Val(txttransportcharge.Text) + Val(txtgaddicharge.Text) + Val(txtlabourcharge.Text) + Val(txtothercharge.Text)
-                    ' Net starts at 0, so with total charges 100, fare 40 and carrying 10 it
-                    ' becomes 150.
-                    txtnetamt.Text = Val(txtnetamt.Text) + Val(txttotalcharge.Text) + Val(txtfareamt.Text) + Val(txtcarringcharge.Text)
+                    ' Net starts at 0, so with goods 200, total charges 100, fare 40 and carrying
+                    ' 10 it becomes 350.
+                    txtnetamt.Text = Val(txtnetamt.Text) + Val(txtamt.Text) + Val(txttotalcharge.Text) + Val(txtfareamt.Text) + Val(txtcarringcharge.Text)
                     chkroundedoff.Checked = True
                     Try
                         ' The inserts below use positional VALUES with no column list, so each
@@ -95,6 +95,7 @@ Partial Public Class salevegetable
                         End While
                         reader.Close()
 
+                        Dim tr As OleDbTransaction = cnt.BeginTransaction()
                         Try
                             Dim a As Integer
                             For a = 0 To DataGridView1.Rows.Count - 1
@@ -103,6 +104,7 @@ Partial Public Class salevegetable
                                 ' follow them. OleDb binds by position, so the AddWithValue order
                                 ' must match the table. Null cells are sent as "".
                                 cmd = New OleDbCommand("insert into salegreenvegdetails values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'G.Exp','Labour','Discount A/c' )", cnt)
+                                cmd.Transaction = tr
                                 Dim c As Integer
                                 For c = 0 To 15
                                     cmd.Parameters.AddWithValue("?", If(DataGridView1.Rows(a).Cells(c).Value, ""))
@@ -118,6 +120,7 @@ Partial Public Class salevegetable
 
                         Catch ex As Exception
 
+                            tr.Rollback()
                             MsgBox("<-- Please Check sale details Entery -->")
                             Exit Sub
                         End Try
@@ -127,6 +130,7 @@ Partial Public Class salevegetable
                             ' There are 23 placeholders, the 'SALE-VEG' literal, then 2 more,
                             ' making 26 columns. The 25 parameters below must stay in this order.
                             cmd = New OleDbCommand("insert into salegreenveg values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'SALE-VEG',?,?)", cnt)
+                            cmd.Transaction = tr
                             cmd.Parameters.AddWithValue("?", txtinvnoauoto.Text)
                             cmd.Parameters.AddWithValue("?", DATETIMEPIKERreg.Text)
                             cmd.Parameters.AddWithValue("?", txtname.Text)
@@ -157,9 +161,11 @@ Partial Public Class salevegetable
 
 
                         Catch ex As Exception
+                            tr.Rollback()
                             MsgBox("<-- Please Check sale Entery -->")
                             Exit Sub
                         End Try
+                        tr.Commit()
                         Dim j As Integer
                         ' Stock is reduced only after the header insert succeeds. Each row is
                         ' matched on product (cell 0) and batch (cell 1), and its quantity (cell
