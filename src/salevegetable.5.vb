@@ -121,6 +121,9 @@ Partial Public Class salevegetable
                 End While
                 connection.reader.Close()
             Catch ex As Exception
+                If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then
+                    connection.reader.Close()
+                End If
                 MsgBox(ex.Message)
             End Try
             txtqty.Select()
@@ -146,6 +149,9 @@ Partial Public Class salevegetable
             End While
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then
+                connection.reader.Close()
+            End If
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -153,7 +159,7 @@ Partial Public Class salevegetable
 
     End Sub
     Private Sub DataGridView2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView2.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView2.CurrentRow IsNot Nothing Then
             DataGridView2.Hide()
             ' The chosen product name drives every query below.
             txtproductname.Text = DataGridView2.CurrentRow.Cells(0).Value
@@ -338,8 +344,8 @@ Partial Public Class salevegetable
     Private Sub txtcarringcharge_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcarringcharge.TextChanged
         If CheckBox2.Checked = True Then
             txttotalcharge.Text = Val(txttransportcharge.Text) + Val(txtgaddicharge.Text) + Val(txtlabourcharge.Text) + Val(txtothercharge.Text)
-            ' Net here is amount plus the four-part total only, without the carrying charge.
-            txtnetamt.Text = Val(txtamt.Text) + Val(txttotalcharge.Text)
+            ' Net here is amount plus the four-part total plus the carrying charge.
+            txtnetamt.Text = Val(txtamt.Text) + Val(txttotalcharge.Text) + Val(txtcarringcharge.Text)
         End If
     End Sub
     Private Sub txtgaddicharge_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtgaddicharge.TextChanged
