@@ -21,7 +21,7 @@ Partial Public Class salevegetable
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
-            chkfare.Select()
+            cmbfare.Select()
         Else
             ' Unticking only disables the list, so its loaded names and any selection stay in
             ' place.
