@@ -37,10 +37,10 @@ Partial Public Class salewhosalepos
                         DataGridView1sale.Rows(i).Cells(18).Value = Math.Round(Val(DataGridView1sale.Rows(i).Cells(3).Value) * Val(DataGridView1sale.Rows(i).Cells(4).Value), 2)
                         DataGridView1sale.Rows(i).Cells(9).Value = Math.Round(Val(DataGridView1sale.Rows(i).Cells(18).Value) * Val(DataGridView1sale.Rows(i).Cells(5).Value) / 100 + Val(DataGridView1sale.Rows(i).Cells(6).Value), 2)
                         DataGridView1sale.Rows(i).Cells(8).Value = Math.Round(Val(DataGridView1sale.Rows(i).Cells(18).Value) - Val(DataGridView1sale.Rows(i).Cells(9).Value), 2)
-                        DataGridView1sale.Rows(i).Cells(10).Value = Math.Round(Val(DataGridView1sale.Rows(i).Cells(8).Value) - Val(DataGridView1sale.Rows(i).Cells(11).Value), 2)
                         ' Tax is taken out of an amount that already includes it. For example, 118
                         ' at 18% gives 118*18/118 = 18.
                         DataGridView1sale.Rows(i).Cells(11).Value = Math.Round((Val(DataGridView1sale.Rows(i).Cells(8).Value) * Val(DataGridView1sale.Rows(i).Cells(7).Value) / Val(100 + Val(DataGridView1sale.Rows(i).Cells(7).Value))), 2)
+                        DataGridView1sale.Rows(i).Cells(10).Value = Math.Round(Val(DataGridView1sale.Rows(i).Cells(8).Value) - Val(DataGridView1sale.Rows(i).Cells(11).Value), 2)
                         DataGridView1sale.Rows(i).Cells(12).Value = Math.Round(Val(DataGridView1sale.Rows(i).Cells(10).Value) + Val(DataGridView1sale.Rows(i).Cells(11).Value), 2)
                         txtamountfooter.Text = Math.Round(Val(txtamountfooter.Text) + Val(DataGridView1sale.Rows(i).Cells(18).Value), 2)
                         txtdisfooter.Text = Math.Round(Val(txtdisfooter.Text) + Val(DataGridView1sale.Rows(i).Cells(9).Value), 2)
@@ -229,6 +229,7 @@ Partial Public Class salewhosalepos
                                 If reader(0) = 0 Then
                                 Else
                                     MsgBox("< Sorry Bill Delete Lock,Please Open Admin -->")
+                                    reader.Close()
                                     Exit Sub
                                 End If
                             End While
