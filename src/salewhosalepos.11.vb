@@ -279,7 +279,7 @@ Partial Public Class salewhosalepos
                         lblpurrateitem.Text = "P.Rate : " & salesdibdataset.Tables(0).Rows(0)(0)
                         lblsalerate.Text = salesdibdataset.Tables(0).Rows(0)(1)
                         lblmrp.Text = salesdibdataset.Tables(0).Rows(0)(4)
-                        lblprofitper.Text = Math.Round((Val((Val(lblpurrate.Text) - Val(lblsalerate.Text))) * 100) / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblpurrate.Text) - Val(lblsalerate.Text) & ")"
+                        lblprofitper.Text = Math.Round((Val((Val(lblsalerate.Text) - Val(lblpurrate.Text))) * 100) / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblsalerate.Text) - Val(lblpurrate.Text) & ")"
                         lblscheme.Text = salesdibdataset.Tables(0).Rows(0)(2) & " Dis%:" & salesdibdataset.Tables(0).Rows(0)(3)
                     End If
                 End While
@@ -287,6 +287,7 @@ Partial Public Class salewhosalepos
 
 
             Catch ex As Exception
+                If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                 MsgBox(ex.Message)
             End Try
             DataGridView3.Select()
@@ -349,7 +350,7 @@ Partial Public Class salewhosalepos
                             lblsalerate.Text = salesdibdataset.Tables(0).Rows(0)(1)
                             lblpurrateitem.Text = "P.Rate : " & salesdibdataset.Tables(0).Rows(0)(0)
                             lblmrp.Text = salesdibdataset.Tables(0).Rows(0)(4)
-                            lblprofitper.Text = Math.Round((Val((Val(lblpurrate.Text) - Val(lblsalerate.Text))) * 100) / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblpurrate.Text) - Val(lblsalerate.Text) & ")"
+                            lblprofitper.Text = Math.Round((Val((Val(lblsalerate.Text) - Val(lblpurrate.Text))) * 100) / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblsalerate.Text) - Val(lblpurrate.Text) & ")"
                             lblscheme.Text = salesdibdataset.Tables(0).Rows(0)(2) & " Dis%:" & salesdibdataset.Tables(0).Rows(0)(3)
                         End If
                     End While
@@ -357,6 +358,7 @@ Partial Public Class salewhosalepos
 
 
                 Catch ex As Exception
+                    If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                     MsgBox(ex.Message)
                 End Try
                 DataGridView4posgride.Select()
