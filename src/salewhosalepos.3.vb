@@ -75,10 +75,10 @@ Partial Public Class salewhosalepos
                     ' For example, 1000 at 5% plus 10 gives 60.
                     DataGridView1sale.Rows(i).Cells(9).Value = Math.Round(((Val(DataGridView1sale.Rows(i).Cells(18).Value) * Val(DataGridView1sale.Rows(i).Cells(5).Value) / 100) + Val(DataGridView1sale.Rows(i).Cells(6).Value)), 2)
                     DataGridView1sale.Rows(i).Cells(8).Value = Math.Round((Val(DataGridView1sale.Rows(i).Cells(18).Value) - Val(DataGridView1sale.Rows(i).Cells(9).Value)), 2)
-                    DataGridView1sale.Rows(i).Cells(10).Value = Math.Round((Val(DataGridView1sale.Rows(i).Cells(8).Value) - Val(DataGridView1sale.Rows(i).Cells(11).Value)), 2)
                     ' This is inclusive tax extraction. An amount of 118 at 18% gives 118*18/118 =
                     ' 18 tax.
                     DataGridView1sale.Rows(i).Cells(11).Value = Math.Round((Val(DataGridView1sale.Rows(i).Cells(8).Value) * Val(DataGridView1sale.Rows(i).Cells(7).Value) / Val((100 + Val(DataGridView1sale.Rows(i).Cells(7).Value)))), 2)
+                    DataGridView1sale.Rows(i).Cells(10).Value = Math.Round((Val(DataGridView1sale.Rows(i).Cells(8).Value) - Val(DataGridView1sale.Rows(i).Cells(11).Value)), 2)
                     DataGridView1sale.Rows(i).Cells(12).Value = Math.Round((Val(DataGridView1sale.Rows(i).Cells(10).Value) + Val(DataGridView1sale.Rows(i).Cells(11).Value)), 2)
                     txtamountfooter.Text = Math.Round((Val(txtamountfooter.Text) + Val(DataGridView1sale.Rows(i).Cells(18).Value)), 2)
                     txtdisfooter.Text = Math.Round((Val(txtdisfooter.Text) + Val(DataGridView1sale.Rows(i).Cells(9).Value)), 2)
@@ -192,9 +192,9 @@ Partial Public Class salewhosalepos
         cmd.Parameters.AddWithValue("?", txtname.Text)
         reader = cmd.ExecuteReader
         If reader.HasRows Then
-
+            reader.Close()
         Else
-
+            reader.Close()
             Me.AddOwnedForm(massagealert)
             massagealert.Show()
             massagealert.lblalertname.Text = "Please Select Correct Account Name"

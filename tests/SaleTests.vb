@@ -192,4 +192,20 @@ Public Class SaleTests
         Assert.Equal("11.984", f.txttaxamtfooter.Text)
         Assert.Equal("112", f.txtnetamt.Text)
     End Sub
+
+    ' Saved with the inclusive-rate setting, the line of 112 at 12% is stored as 100 taxable,
+    ' 12 tax and 112 net.
+    <Fact>
+    Public Sub InclusiveRateBillSavesTheLineAtTheRate()
+        Stock(10)
+        data.Sql("update salessetup set pointofsaleinclusiverate='1'")
+        LogIn("ACCOUNTS")
+        fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+        fs.salepointofsaleupdate.Button8.PerformClick()
+        Dim f = fs.salewhosalepos
+        Enter(f, "txtname=RAM TRADERS", "txtproductname=TOMATO KETCHUP", "txtsalerate=112", "txtqty=1", "txtdisper=0", "txtdisamt", "txttaxper=12")
+        f.Button6.PerformClick()
+        f.btnsave.PerformClick()
+        Assert.Equal({100.0, 12.0, 112.0}, {data.Sql("select onamt from salewhosaledetail"), data.Sql("select gstamt from salewhosaledetail"), data.Sql("select netamt from salewhosaledetail")})
+    End Sub
 End Class
