@@ -74,6 +74,7 @@ Partial Public Class salewhosalepos
                 Me.txtseries.Text = "Seires"
                 If Me.txtseries.Text = "Seires" Then
                     MsgBox("< Please Add Series Name Sale Entry >")
+                    reader.Close()
                     Exit Sub
                 End If
             Else
@@ -240,6 +241,7 @@ Partial Public Class salewhosalepos
                 '''printsetup
                 ''format
             End While
+            reader.Close()
             ' Only formats registered for the POSBILL type are listed. The box stays disabled, as
             ' set at the top.
             cmd = New OleDbCommand("select rptname from invoicebillfortmat where billtype='POSBILL'", cnt)
