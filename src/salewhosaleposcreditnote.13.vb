@@ -22,6 +22,7 @@ Partial Public Class salewhosaleposcreditnote
                             If reader.Item(0) = 0 Then
                             Else
                                 MsgBox("< Sorry Bill Delete Lock,Please Open Admin -->")
+                                reader.Close()
                                 Exit Sub
                             End If
                         End While
