@@ -93,6 +93,7 @@ Partial Public Class salewhosaleposcreditnote
                 If connection.reader.HasRows Then
 
                 Else
+                    connection.reader.Close()
                     MsgBox("<-- Please Select Correct Account Name -->")
                     txtname.Select()
                     Exit Sub
