@@ -82,9 +82,6 @@ Partial Public Class salewhosaleposcreditnote
             txtname.Select()
             Exit Sub
         End If
-        If cmbbilltype.Text = "CASH" Or cmbbilltype.Text = "Cash" Then
-            txtcash.Text = txtnetamt.Text
-        End If
         If cmbbilltype.Text = "Credit" Or cmbbilltype.Text = "CREDIT" Then
             txtcash.Text = 0
             txtonline.Text = 0
@@ -96,6 +93,9 @@ Partial Public Class salewhosaleposcreditnote
         ' Totals are recomputed here so the due amount and the saved entry use the current grid.
         middlecalsettle()
         ckhroundedoff.Checked = True
+        If cmbbilltype.Text = "CASH" Or cmbbilltype.Text = "Cash" Then
+            txtcash.Text = txtnetamt.Text
+        End If
         dueamatshow()
         If (MsgBox("DO YOU WANT TO SAVE", MsgBoxStyle.YesNo + MsgBoxStyle.Information)) = MsgBoxResult.Yes Then
             If casebox = 1 Then
