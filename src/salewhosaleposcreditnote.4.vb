@@ -249,6 +249,7 @@ Partial Public Class salewhosaleposcreditnote
                 End If
                 printdoswin = connection.reader.Item(17)
             End While
+            connection.reader.Close()
 
             ''' invoice winform
             connection.cmd = New OleDbCommand("select rptname from invoicebillfortmat where billtype='POSBILL'", connection.cnt)
@@ -344,6 +345,9 @@ Partial Public Class salewhosaleposcreditnote
             connection.reader.Close()
 
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then
+                connection.reader.Close()
+            End If
             MsgBox(ex.Message)
         End Try
         ' These run whether or not the setup reads succeeded.
