@@ -51,6 +51,7 @@ Partial Public Class salewhosaleposcreditnote
 
                                 DataGridView4batch.Show()
                                 DataGridView4batch.Rows.Clear()
+                                reader.Close()
 
                                 cmd = New OleDbCommand("select batchno,totalstock,mrprate,SaleRate,purrate,traderate,scheme,expirydate from stockentry where productname=?", cnt)
                                 cmd.Parameters.AddWithValue("@productname", txtproductname.Text)
@@ -126,18 +127,21 @@ Partial Public Class salewhosaleposcreditnote
                                                 txtmrp.Select()
                                                 txtproductname.BackColor = Color.White
                                                 txtmrp.BackColor = Color.Yellow
+                                                reader.Close()
                                                 Exit Sub
                                             End If
                                             If stopcursor = "SALE" Then
                                                 txtsalerate.Select()
                                                 txtproductname.BackColor = Color.White
                                                 txtsalerate.BackColor = Color.Yellow
+                                                reader.Close()
                                                 Exit Sub
                                             End If
                                             If stopcursor = "QTY" Then
                                                 txtqty.Select()
                                                 txtproductname.BackColor = Color.White
                                                 txtqty.BackColor = Color.Yellow
+                                                reader.Close()
                                                 Exit Sub
                                             End If
 
@@ -149,18 +153,21 @@ Partial Public Class salewhosaleposcreditnote
 
                                                 txtproductname.BackColor = Color.White
                                                 txtmrp.BackColor = Color.Yellow
+                                                reader.Close()
                                                 Exit Sub
                                             End If
                                             If stopcursor = "SALE" Then
                                                 txtsalerate.Select()
                                                 txtproductname.BackColor = Color.White
                                                 txtsalerate.BackColor = Color.Yellow
+                                                reader.Close()
                                                 Exit Sub
                                             End If
                                             If stopcursor = "QTY" Then
                                                 txtqty.Select()
                                                 txtproductname.BackColor = Color.White
                                                 txtqty.BackColor = Color.Yellow
+                                                reader.Close()
                                                 Exit Sub
                                             End If
 
@@ -249,6 +256,7 @@ Partial Public Class salewhosaleposcreditnote
                 da.SelectCommand.Parameters.AddWithValue("@search", txtproductname.Text & "%")
                 Dim builder As New OleDbCommandBuilder(da)
                 da.Fill(ds, "productlistpos")
+                DataGridView4posgride.DataSource = ds.Tables(0)
                 If DataGridView4posgride.Rows.Count > 0 Then
                     DataGridView4posgride.CurrentCell = DataGridView4posgride.Rows(0).Cells(0)
                 End If
@@ -260,6 +268,7 @@ Partial Public Class salewhosaleposcreditnote
                 da.SelectCommand.Parameters.AddWithValue("@search", txtproductname.Text & "%")
                 Dim builder As New OleDbCommandBuilder(da)
                 da.Fill(ds, "productlistpos")
+                DataGridView4posgride.DataSource = ds.Tables(0)
                 DataGridView4posgride.Columns(0).Width = 300
                 If DataGridView4posgride.Rows.Count > 0 Then
                     DataGridView4posgride.CurrentCell = DataGridView4posgride.Rows(0).Cells(0)
@@ -273,6 +282,7 @@ Partial Public Class salewhosaleposcreditnote
                 da.SelectCommand.Parameters.AddWithValue("@search", txtproductname.Text & "%")
                 Dim builder As New OleDbCommandBuilder(da)
                 da.Fill(ds, "productlistpos")
+                DataGridView4posgride.DataSource = ds.Tables(0)
                 DataGridView4posgride.Columns(0).Width = 300
                 If DataGridView4posgride.Rows.Count > 0 Then
                     DataGridView4posgride.CurrentCell = DataGridView4posgride.Rows(0).Cells(0)
