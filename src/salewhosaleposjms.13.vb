@@ -32,6 +32,7 @@ Partial Public Class salewhosaleposjms
                             ' delete.
                             If reader(0) = 0 Then
                             Else
+                                reader.Close()
                                 MsgBox("< Sorry Bill Delete Lock,Please Open Admin -->")
                                 Exit Sub
                             End If
