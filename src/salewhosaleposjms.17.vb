@@ -15,7 +15,6 @@ Partial Public Class salewhosaleposjms
         Dim line3 As String
         Dim fcomp As String
         Dim finvterms As String
-        Dim companyname As String
         Dim fsgstab As String
         Dim fsstab As String
         Dim faddless As String
@@ -130,7 +129,7 @@ Partial Public Class salewhosaleposjms
             ' empty footer prints 0 instead of failing.
             newspace = newspace & ("REMARKS :") & LSet(("remarks"), 10) & vbTab & ("        SALE AMOUNT:") & Math.Round(Val(txtamountfooter.Text), 2) & line2 & (vbNewLine)
 
-            newspace = newspace & ("NO OF ITEM-") & LSet((0), 10) & (vbTab) & ("DISCOUNT:") & (txtdisfooter.Text) & (vbNewLine)
+            newspace = newspace & ("NO OF ITEM-") & LSet((DataGridView1sale.Rows.Count), 10) & (vbTab) & ("DISCOUNT:") & (txtdisfooter.Text) & (vbNewLine)
 
             ' The tax total is split in half between CGST and SGST without rounding: 25 prints
             ' 12.5 on each line, and 0.05 prints 0.025.
@@ -234,14 +233,15 @@ Partial Public Class salewhosaleposjms
         itemsnoonoof = 1
         itembatchnoonoof = 1
         For j As Integer = 0 To DataGridView1sale.Rows.Count - 1
+            Dim rowy As Single = 400 + j * fntitemname.GetHeight(e.Graphics)
             If (itemsnoonoof) = 1 Then
-                e.Graphics.DrawString(j + 1, fntitemsno, Brushes.Black, 70, 400)
+                e.Graphics.DrawString(j + 1, fntitemsno, Brushes.Black, 70, rowy)
             End If
             If (itemnameonoff) = 1 Then
-                e.Graphics.DrawString(DataGridView1sale.Rows(j).Cells(0).Value, fntitemname, Brushes.Black, 100, 400)
+                e.Graphics.DrawString(DataGridView1sale.Rows(j).Cells(0).Value, fntitemname, Brushes.Black, 100, rowy)
             End If
             If (itembatchnoonoof) = 1 Then
-                e.Graphics.DrawString(DataGridView1sale.Rows(j).Cells(1).Value, fntitemname, Brushes.Black, 200, 400)
+                e.Graphics.DrawString(DataGridView1sale.Rows(j).Cells(1).Value, fntitemname, Brushes.Black, 200, rowy)
 
             End If
         Next
@@ -257,6 +257,6 @@ Partial Public Class salewhosaleposjms
         ' the grid gets no columns, and Columns(0) throws.
         fac.DataGridView1casestock.DataSource = ds.Tables("productlistshow")
         fac.DataGridView1casestock.Columns(0).Width = 400
-        veryficitionaccountandstock.Label5.Text = "OPEN"
+        fac.Label5.Text = "OPEN"
     End Sub
 End Class
