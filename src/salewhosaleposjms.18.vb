@@ -11,11 +11,11 @@ Partial Public Class salewhosaleposjms
     ''' </summary>
     Sub realtimepartydues()
 
-        ' Each Val result is stored in an Integer, so fractional sums are rounded to the
-        ' nearest even whole number. For example, 12.5 becomes 12 and 13.5 becomes 14.
-        Dim a, cra, crar, crarr, crarrr, crarrrr, crarrrrr, crarrrrrr, crarrrrrrr, crarrrrrrrr As Integer
-        Dim dra, drar, drarr, drarrr, drarrrr, drarrrrr, drarrrrrr, drarrrrrrr, drarrrrrrrr As Integer
-        Dim xamount, xamout As Integer
+        ' Each Val result is stored in a Double, so fractional sums keep their fraction.
+        ' For example, 12.5 stays 12.5.
+        Dim a, cra, crar, crarr, crarrr, crarrrr, crarrrrr, crarrrrrr, crarrrrrrr, crarrrrrrrr As Double
+        Dim dra, drar, drarr, drarrr, drarrrr, drarrrrr, drarrrrrr, drarrrrrrr, drarrrrrrrr As Double
+        Dim xamount, xamout As Double
         Dim arr() As String
         xamount = 0
         xamout = 0
@@ -23,12 +23,14 @@ Partial Public Class salewhosaleposjms
         cmd = New OleDbCommand("select oppdr,oppcr from accountnameentry where accname=?", cnt)
         cmd.Parameters.AddWithValue("@accname", txtname.Text)
         reader = cmd.ExecuteReader
-        ' Only the first matching account row is read. If oppdr is null, both opening values
-        ' stay 0 even when oppcr holds a value.
+        ' Only the first matching account row is read. A null opening value stays 0.
         reader.Read()
         If IsDBNull(reader.Item(0)) Then
         Else
             xamount = Val(reader.Item(0))
+        End If
+        If IsDBNull(reader.Item(1)) Then
+        Else
             xamout = Val(reader.Item(1))
         End If
         reader.Close()
@@ -222,7 +224,7 @@ Partial Public Class salewhosaleposjms
             lblbackdues.Text = Val(dramttotal) - Val(cramttotal)
         End If
 
-        ' Every part of the totals is an Integer, so the dues are a whole number. Val reads
+        ' Every part of the totals is a Double, so the dues may hold a fraction. Val reads
         ' the label text back without loss, for example "-200" gives -200, and the value is
         ' placed directly into the SQL text. The only bound parameter is the account name,
         ' matched by position to the one ?.
