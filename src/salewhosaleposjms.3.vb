@@ -282,6 +282,7 @@ Partial Public Class salewhosaleposjms
                 realtimebalanceshow = reader(18)
 
             Loop
+            reader.Close()
 
             ' The POS formats are listed, but cmbformatname was disabled at the start of Load and
             ' is not re-enabled here.
@@ -392,6 +393,7 @@ Partial Public Class salewhosaleposjms
             reader.Close()
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         ' These hides run after the Try block, so the buttons are hidden even when settings failed
