@@ -59,6 +59,7 @@ Partial Public Class salewhosaleposjms
                             ' A failed plan lookup, such as a null date in a row, is shown as a
                             ' message. Billing then goes on with whatever discount was set before
                             ' the failure.
+                            If reader IsNot Nothing Then reader.Close()
                             MsgBox(ex.Message)
                         End Try
                         cmd = New OleDbCommand("select count(s.batchno) from stockentry s,productname p  where p.productname=s.productname and s.productname=?", cnt)
@@ -73,6 +74,7 @@ Partial Public Class salewhosaleposjms
                                 DataGridView4posgride.Show()
                                 DataGridView4batch.Show()
                                 DataGridView4batch.Rows.Clear()
+                                reader.Close()
                                 ' Column order matches DataGridView4batch: batch, stock, MRP,
                                 ' sale, purchase, trade rate, scheme, expiry.
                                 cmd = New OleDbCommand("select batchno,totalstock,mrprate,SaleRate,purrate,traderate,scheme,expirydate from stockentry where productname=?", cnt)
@@ -135,16 +137,19 @@ Partial Public Class salewhosaleposjms
                                             txtmrp.Select()
                                             txtproductname.BackColor = Color.White
                                             txtmrp.BackColor = Color.Yellow
+                                            reader.Close()
                                             Exit Sub
                                         ElseIf stopcursor = "SALE" Then
                                             txtsalerate.Select()
                                             txtproductname.BackColor = Color.White
                                             txtsalerate.BackColor = Color.Yellow
+                                            reader.Close()
                                             Exit Sub
                                         ElseIf stopcursor = "QTY" Then
                                             txtqty.Select()
                                             txtproductname.BackColor = Color.White
                                             txtqty.BackColor = Color.Yellow
+                                            reader.Close()
                                             Exit Sub
                                         End If
                                     Else
@@ -154,16 +159,19 @@ Partial Public Class salewhosaleposjms
                                             txtmrp.Select()
                                             txtproductname.BackColor = Color.White
                                             txtmrp.BackColor = Color.Yellow
+                                            reader.Close()
                                             Exit Sub
                                         ElseIf stopcursor = "SALE" Then
                                             txtsalerate.Select()
                                             txtproductname.BackColor = Color.White
                                             txtsalerate.BackColor = Color.Yellow
+                                            reader.Close()
                                             Exit Sub
                                         ElseIf stopcursor = "QTY" Then
                                             txtqty.Select()
                                             txtproductname.BackColor = Color.White
                                             txtqty.BackColor = Color.Yellow
+                                            reader.Close()
                                             Exit Sub
                                         End If
                                     End If
@@ -171,7 +179,7 @@ Partial Public Class salewhosaleposjms
                                 End If
                             Loop
                             reader.Close()
-                            Exit Sub
+                            Exit Do
                         Loop
                         DataGridView3.Hide()
                         GroupBox7itemgride.Hide()
@@ -234,6 +242,7 @@ Partial Public Class salewhosaleposjms
                 dataadapt.SelectCommand.Parameters.AddWithValue("?", txtproductname.Text & "%")
                 Dim cb = New OleDbCommandBuilder(dataadapt)
                 dataadapt.Fill(ds, "productlistpos")
+                DataGridView4posgride.DataSource = ds.Tables(0)
                 If DataGridView4posgride.Rows.Count > 0 Then
                     DataGridView4posgride.CurrentCell = DataGridView4posgride.Rows(0).Cells(0)
                 End If
@@ -245,6 +254,7 @@ Partial Public Class salewhosaleposjms
                 dataadapt.SelectCommand.Parameters.AddWithValue("?", txtproductname.Text & "%")
                 Dim cb = New OleDbCommandBuilder(dataadapt)
                 dataadapt.Fill(ds, "productlistpos")
+                DataGridView4posgride.DataSource = ds.Tables(0)
                 DataGridView4posgride.Columns(0).Width = 300
                 If DataGridView4posgride.Rows.Count > 0 Then
                     DataGridView4posgride.CurrentCell = DataGridView4posgride.Rows(0).Cells(0)
@@ -257,6 +267,7 @@ Partial Public Class salewhosaleposjms
                 dataadapt.SelectCommand.Parameters.AddWithValue("?", txtproductname.Text & "%")
                 Dim cb = New OleDbCommandBuilder(dataadapt)
                 dataadapt.Fill(ds, "productlistpos")
+                DataGridView4posgride.DataSource = ds.Tables(0)
                 DataGridView4posgride.Columns(0).Width = 300
                 If DataGridView4posgride.Rows.Count > 0 Then
                     DataGridView4posgride.CurrentCell = DataGridView4posgride.Rows(0).Cells(0)
