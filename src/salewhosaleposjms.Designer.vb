@@ -12,6 +12,11 @@ Partial Class salewhosaleposjms
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing Then
+                For Each f As Font In New Font() {fntheadettext, fntcom, fntcompadd1, fntcompadd2, fntcompemail, fntcompwebsite, fntcompmobno, fntcompdlno, fntcompgstno, fntcompfoodno, fntitemsno, fntitemname, fntmrp, fnt, fnt1, fntindianrup, bcodefnt}
+                    If f IsNot Nothing Then f.Dispose()
+                Next
+            End If
         Finally
             MyBase.Dispose(disposing)
         End Try
