@@ -150,6 +150,7 @@ Public Class salewhosaleposupdate
             For a As Integer = 0 To DataGridView1registrationrpt.Rows.Count - 1
                 If DataGridView1registrationrpt.Rows(a).Cells(0).Selected = True Or DataGridView1registrationrpt.Rows(a).Cells(1).Selected = True Or DataGridView1registrationrpt.Rows(a).Cells(2).Selected = True Or DataGridView1registrationrpt.Rows(a).Cells(3).Selected = True Or DataGridView1registrationrpt.Rows(a).Cells(4).Selected = True Then
                     DataGridView1registrationrpt.Rows(a).DefaultCellStyle.BackColor = Color.White
+                    DataGridView1registrationrpt.Rows(a).DefaultCellStyle.ForeColor = Color.Black
                 Else
                     DataGridView1registrationrpt.Rows(a).DefaultCellStyle.ForeColor = Color.Black
                 End If
@@ -233,7 +234,7 @@ Public Class salewhosaleposupdate
                 ' the item grid is filled, and again after the tax check. The dues line below uses
                 ' that value.
                 saleentrywhopos.txtreceiveamt.Text = recamt
-                AddOwnedForm(saleentrywho)
+                AddOwnedForm(saleentrywhopos)
                 saleentrywhopos.Show()
                 saleentrywhopos.Button1.Hide()
                 saleentrywhopos.Label17.Text = "Update"
@@ -265,6 +266,7 @@ Public Class salewhosaleposupdate
                     End While
                     connection.reader.Close()
                 Catch ex As Exception
+                    If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                     MsgBox(ex.Message)
                 End Try
             Next
