@@ -235,6 +235,7 @@ Public Class salewhosaleupdate
             For a = 0 To DataGridView1registrationrpt.Rows.Count() - 1
                 If DataGridView1registrationrpt.Rows(a).Cells(0).Selected Or DataGridView1registrationrpt.Rows(a).Cells(1).Selected Or DataGridView1registrationrpt.Rows(a).Cells(2).Selected Or DataGridView1registrationrpt.Rows(a).Cells(3).Selected Or DataGridView1registrationrpt.Rows(a).Cells(4).Selected Then
                     DataGridView1registrationrpt.Rows(a).DefaultCellStyle.BackColor = Color.White
+                    DataGridView1registrationrpt.Rows(a).DefaultCellStyle.ForeColor = Color.Black
                 Else
                     DataGridView1registrationrpt.Rows(a).DefaultCellStyle.ForeColor = Color.Black
                 End If
@@ -244,6 +245,8 @@ Public Class salewhosaleupdate
         End If
 
 
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
+
         If e.KeyCode = Keys.Enter Then
             ' A cancelled invoice ends the handler here with a message, before saleentrywho is
             ' shown or filled.
@@ -252,6 +255,7 @@ Public Class salewhosaleupdate
             Do While reader.Read
                 If reader.Item(0) = "Cancel" Then
                     MsgBox("Sorry Bill Cancel So No Any Action ")
+                    reader.Close()
                     Exit Sub
                 End If
             Loop
@@ -384,6 +388,7 @@ Public Class salewhosaleupdate
             Do While reader.Read
                 If reader.Item(0) = "Cancel" Then
                     MsgBox("Sorry Bill Cancel So No Any Action ")
+                    reader.Close()
                     Exit Sub
                 End If
             Loop
@@ -468,7 +473,7 @@ Public Class salewhosaleupdate
             billcancelsetup.lblentrytype.Text = "SALE"
             billcancelsetup.lblbillno.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
             billcancelsetup.lblaccountname.Text = DataGridView1registrationrpt.CurrentRow.Cells(3).Value
-            billcancelsetup.lblbillamt.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
+            billcancelsetup.lblbillamt.Text = DataGridView1registrationrpt.CurrentRow.Cells(2).Value
             billcancelsetup.lblopenbilltype.Text = "SALE-W"
         End If
     End Sub
@@ -812,6 +817,7 @@ Public Class salewhosaleupdate
                 Do While reader.Read
                     lblnoofitem.Text = reader.Item(0) & " / " & reader.Item(1) & " / " & reader.Item(2)
                 Loop
+                reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

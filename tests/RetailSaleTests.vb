@@ -129,6 +129,15 @@ Public Class RetailSaleTests
         Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
+    ' Enter on the update list of a day with no bills opens nothing.
+    <Fact>
+    Public Sub EnterOnAnEmptySaleUpdateListOpensNothing()
+        Click(fs.accountwork.LinkLabel1)
+        fs.salewhosaleupdate.Button1.PerformClick()
+        Key(fs.salewhosaleupdate.DataGridView1registrationrpt, Keys.Enter)
+        Assert.Equal(0, fs.salewhosaleupdate.DataGridView1registrationrpt.Rows.Count)
+    End Sub
+
     <Fact>
     Public Sub TwoClassicBillsAreNumbered1And2()
         Click(fs.accountwork.linksalewho)
