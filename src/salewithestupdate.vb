@@ -28,6 +28,7 @@ Public Class salewithestupdate
             End While
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -106,14 +107,6 @@ Public Class salewithestupdate
                 Me.txtnetamt.Text = Math.Round(Val(Me.txtnetamt.Text) + connection.reader(2), 2)
             End While
             connection.reader.Close()
-            connection.cmd = New OleDb.OleDbCommand("select invdate,invno,netamt,accountname,entryno from saleentry where invno=?", connection.cnt)
-            connection.cmd.Parameters.AddWithValue("@invno", TextBox1.Text)
-            connection.reader = connection.cmd.ExecuteReader
-            While connection.reader.Read
-                Me.DataGridView1registrationrpt.Rows.Add(connection.reader(0), connection.reader(1), connection.reader(2), connection.reader(3), connection.reader(4))
-                Me.txtnetamt.Text = Math.Round(Val(Me.txtnetamt.Text) + connection.reader(2), 2)
-            End While
-            connection.reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -167,6 +160,7 @@ Public Class salewithestupdate
                     DataGridView1registrationrpt.Rows(i).Cells(3).Selected Or _
                     DataGridView1registrationrpt.Rows(i).Cells(4).Selected Then
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.BackColor = Color.White
+                    DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 Else
                     DataGridView1registrationrpt.Rows(i).DefaultCellStyle.ForeColor = Color.Black
                 End If
@@ -289,10 +283,12 @@ Public Class salewithestupdate
                             connection.cmd.Parameters.AddWithValue("@entryno", Me.DataGridView1registrationrpt.CurrentRow.Cells(4).Value)
                             connection.cmd.ExecuteNonQuery()
 
+                            Me.txtnetamt.Text = Math.Round(Val(Me.txtnetamt.Text) - Val(Me.DataGridView1registrationrpt.CurrentRow.Cells(2).Value), 2)
                             Me.DataGridView1registrationrpt.Rows.Remove(Me.DataGridView1registrationrpt.CurrentRow)
                         End If
                     Else
                         MsgBox("< Sorry Bill Delete Lock,Please Open Admin -->")
+                        connection.reader.Close()
                         Exit Sub
                     End If
                 End While
@@ -421,8 +417,11 @@ Public Class salewithestupdate
             ' Quit runs whether or not the save succeeded, so the Excel process started above is
             ' always asked to close.
             Excelball.Quit()
+            sheetobj = Nothing
             Excelbookobj = Nothing
             Excelball = Nothing
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
 
         End Try
     End Sub
@@ -467,10 +466,12 @@ Public Class salewithestupdate
                         connection.cmd.Parameters.AddWithValue("@entryno", Me.DataGridView1registrationrpt.CurrentRow.Cells(4).Value)
                         connection.cmd.ExecuteNonQuery()
 
+                        Me.txtnetamt.Text = Math.Round(Val(Me.txtnetamt.Text) - Val(Me.DataGridView1registrationrpt.CurrentRow.Cells(2).Value), 2)
                         Me.DataGridView1registrationrpt.Rows.Remove(Me.DataGridView1registrationrpt.CurrentRow)
                     End If
                 Else
                     MsgBox("< Sorry Bill Delete Lock,Please Open Admin -->")
+                    connection.reader.Close()
                     Exit Sub
                 End If
             End While

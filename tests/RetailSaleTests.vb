@@ -110,6 +110,22 @@ Public Class RetailSaleTests
         Assert.Empty(data.Messages)
     End Sub
 
+    ' A bill found by its number is listed once, and deleting it takes its amount off the total.
+    <Fact>
+    Public Sub RetailBillFoundByNumberIsListedOnceAndDeleted()
+        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+        fs.accountwork.EntryToolStripMenuItem.PerformClick()
+        SaveBills(fs.saleentry, 1)
+        fs.accountwork.UpdateBillWithEstimateSaleToolStripMenuItem.PerformClick()
+        Dim f = fs.salewithestupdate
+        Enter(f, "TextBox1=1")
+        f.Button1.PerformClick()
+        Assert.Equal("1 123", String.Join(" ", f.DataGridView1registrationrpt.Rows.Count, f.txtnetamt.Text))
+        Key(f.DataGridView1registrationrpt, Keys.Delete)
+        Assert.Equal("0 0", String.Join(" ", f.DataGridView1registrationrpt.Rows.Count, f.txtnetamt.Text))
+        Assert.Equal(0L, data.Sql("select count(*) from saleentry"))
+    End Sub
+
     Private Shared Sub Click(l As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
     End Sub
