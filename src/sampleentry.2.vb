@@ -13,7 +13,7 @@ Partial Public Class sampleentry
         If chkautoregno.Checked = False Then
             ' With manual registration numbers, a number above zero is accepted only when the
             ' patient text equals Label53's text. The ">" compares the combo text as a number.
-            If Not (cmbpatient.Text = Label53.Text) And cmbregno.Text > 0 Then
+            If Not (cmbpatient.Text = Label53.Text) And Val(cmbregno.Text) > 0 Then
                 Me.AddOwnedForm(massagealert)
                 massagealert.Show()
                 massagealert.lblalertname.Text = "Please Select Reg No / Patient Name"
@@ -115,10 +115,12 @@ Partial Public Class sampleentry
                 Else
                     nextdateon = 0
                 End If
+                Dim trans As OleDbTransaction = cnt.BeginTransaction()
                 Try
                     ' OLE DB binds "?" by position. The 33 values below must stay in sampleentry's
                     ' column order.
                     cmd = New OleDbCommand("insert into sampleentry values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                    cmd.Transaction = trans
                     With cmd.Parameters
                         .AddWithValue("?", txtidno.Text)
                         .AddWithValue("?", DATETIMEPIKER1testbooking.Text)
@@ -156,6 +158,7 @@ Partial Public Class sampleentry
                     End With
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
+                    trans.Rollback()
                     MsgBox("<-- Please check Sample Short -->")
                     Exit Sub
                 End Try
@@ -164,6 +167,7 @@ Partial Public Class sampleentry
                         ' 14 positional values. Grid cells 1–4, 7, 8 and 10–13 map by index, and
                         ' idno plus the booking date tie each row to its header.
                         cmd = New OleDbCommand("insert into sampledetails values(?,?,?,?,?,?,?,?,?,?,?,?,?,? )", cnt)
+                        cmd.Transaction = trans
                         With cmd.Parameters
                             .AddWithValue("?", Convert.ToString(DataGridView1username.Rows(i).Cells(1).Value))
                             .AddWithValue("?", Convert.ToString(DataGridView1username.Rows(i).Cells(2).Value))
@@ -183,9 +187,11 @@ Partial Public Class sampleentry
                         cmd.ExecuteNonQuery()
                     Next
                 Catch ex As Exception
+                    trans.Rollback()
                     MsgBox("<-- Please check Sample Details -->")
                     Exit Sub
                 End Try
+                trans.Commit()
                 ' Company details for the receipt. If no row matches, add1 through mobile1 keep
                 ' whatever they held before. If several rows match, the last one wins.
                 cmd = New OleDbCommand("select * from companyinfo where companyname=?", cnt)
@@ -206,8 +212,9 @@ Partial Public Class sampleentry
                     cmd.ExecuteNonQuery()
 
                     For i As Integer = 0 To DataGridView1username.Rows.Count - 1
-                        ' If a test name has no match, grouptype and printgruop keep the previous
-                        ' test's values.
+                        ' If a test name has no match, grouptype and printgruop stay empty.
+                        grouptype = Nothing
+                        printgruop = Nothing
                         cmd = New OleDbCommand("select testgroup,nameofchech from testname where testname=?", cnt)
                         cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1username.Rows(i).Cells(2).Value))
 

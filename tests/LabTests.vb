@@ -116,6 +116,18 @@ Public Class LabTests
         Assert.Equal(0, f.DataGridView1username.Rows.Count)
     End Sub
 
+    ' Manual reg no mode with the reg no box left empty: the save stops and asks for the reg no.
+    <Fact>
+    Public Sub SavingASampleWithNoRegNoAsksForIt()
+        AddPatientAndTest()
+        tortanix.My.MyProject.Forms.homepage.NewToolStripMenuItem7.PerformClick()
+        Dim f = tortanix.My.MyProject.Forms.sampleentry
+        f.cmbregno.Text = ""
+        Press(f.cmbtestname, Keys.Escape)
+        Assert.Equal("PLEASE SELECT REG NO / PATIENT NAME", tortanix.My.MyProject.Forms.massagealert.lblalertname.Text)
+        Assert.Equal(0L, data.Sql("select count(*) from sampleentry"))
+    End Sub
+
     <Fact>
     Public Sub SavingATestResultSavesTheReport()
         AddPatientAndTest()
