@@ -178,7 +178,7 @@ Partial Public Class sampleentry
 
     Private Sub DataGridView1username_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1username.KeyDown
 
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso DataGridView1username.CurrentRow IsNot Nothing AndAlso Not DataGridView1username.CurrentRow.IsNewRow Then
             If MsgBox("DO YOU WANT TO REMOVE THIS ROW", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = vbYes Then
                 ' Rows are matched by test name (cell 2) within the booking, so every detail row
                 ' with that name is removed, not just this one.
@@ -280,6 +280,7 @@ Partial Public Class sampleentry
                     End While
                     reader.Close()
                 Catch ex As Exception
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                     MsgBox(ex.Message)
                 End Try
             End If
@@ -312,6 +313,7 @@ Partial Public Class sampleentry
                 reader.Close()
             End If
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -359,6 +361,8 @@ Partial Public Class sampleentry
             txtpaidamt.Text = 0
             txtdisamt.Text = 0
             txtdiscountdramt.Text = 0
+            txtnetamt.Text = 0
+            txtdue.Text = 0
 
             txtotherpay.Text = 0
             txtcashpay.Text = 0
@@ -391,11 +395,6 @@ Partial Public Class sampleentry
     Private Sub ComboBox1_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Enter Then
             Try
-                ' A loaded booking already exists, so Save is hidden and Update and Delete are
-                ' shown.
-                btnsave.Hide()
-                btnupdate.Show()
-                btndel.Show()
 
                 txtpaidamt.Text = 0
                 ' This is cleared before the query, so a failed load leaves an empty grid.
@@ -432,6 +431,12 @@ Partial Public Class sampleentry
                 txtdue.Text = DS.Tables(0).Rows(0)(16)
                 DateTimePicker1.Text = DS.Tables(0).Rows(0)(17)
 
+                ' A loaded booking already exists, so Save is hidden and Update and Delete are
+                ' shown.
+                btnsave.Hide()
+                btnupdate.Show()
+                btndel.Show()
+
                 cmd = New OleDbCommand("select * from sampledetails where idno=?", cnt)
                 cmd.Parameters.AddWithValue("?", txtidno.Text)
                 reader = cmd.ExecuteReader
@@ -444,6 +449,7 @@ Partial Public Class sampleentry
                 reader.Close()
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If

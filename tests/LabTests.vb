@@ -128,6 +128,17 @@ Public Class LabTests
         Assert.Equal(0L, data.Sql("select count(*) from sampleentry"))
     End Sub
 
+    ' Delete pressed on the booking's test grid while it holds no test: nothing is asked or removed.
+    <Fact>
+    Public Sub DeleteOnAnEmptyTestGridAsksNothing()
+        tortanix.My.MyProject.Forms.homepage.NewToolStripMenuItem7.PerformClick()
+        Dim f = tortanix.My.MyProject.Forms.sampleentry
+        data.Messages.Clear()
+        Press(f.DataGridView1username, Keys.Delete)
+        Assert.Empty(data.Messages)
+        Assert.Equal(0, f.DataGridView1username.Rows.Count)
+    End Sub
+
     <Fact>
     Public Sub SavingATestResultSavesTheReport()
         AddPatientAndTest()
