@@ -15,10 +15,10 @@ Partial Public Class sampleentry
             txtnetamt.Text = Val(txtnetamt.Text) + reader(2)
             txtpaidamt.Text = Val(txtpaidamt.Text) + reader(2)
             txtcashpay.Text = Val(txtcashpay.Text) + reader(2)
-            ' Val reads only the leading digits of cell 1 of the current row. A value of "3" puts
+            ' Val reads only the leading digits of the added test's code. A value of "3" puts
             ' this date three days after booking, and a non-numeric value gives 0, which is the
             ' booking date itself.
-            Me.DateTimePicker2.Value = DATETIMEPIKER1testbooking.Value.AddDays(Val(DataGridView1username.CurrentRow.Cells(1).Value))
+            Me.DateTimePicker2.Value = DATETIMEPIKER1testbooking.Value.AddDays(Val(reader(0)))
         End While
         reader.Close()
     End Sub
@@ -68,7 +68,7 @@ Partial Public Class sampleentry
                         txtnetamt.Text = Val(txtnetamt.Text) + reader(2)
                         txtpaidamt.Text = Val(txtpaidamt.Text) + reader(2)
                         txtcashpay.Text = Val(txtcashpay.Text) + reader(2)
-                        Me.DateTimePicker2.Value = DATETIMEPIKER1testbooking.Value.AddDays(Val(DataGridView1username.CurrentRow.Cells(1).Value))
+                        Me.DateTimePicker2.Value = DATETIMEPIKER1testbooking.Value.AddDays(Val(reader(0)))
                     End While
                     reader.Close()
                 Next
@@ -116,8 +116,10 @@ Partial Public Class sampleentry
             cmd.ExecuteNonQuery()
 
             For i As Integer = 0 To Me.DataGridView1username.Rows.Count - 1
-                ' grouptype and printgruop are not reset for each row. If no test matches, they
-                ' keep the previous row's values, and if several match, the last one wins.
+                ' grouptype and printgruop are reset for each row. If no test matches, they
+                ' stay empty, and if several match, the last one wins.
+                grouptype = Nothing
+                printgruop = Nothing
                 cmd = New OleDb.OleDbCommand("select testgroup,nameofchech from testname where testname=?", cnt)
                 cmd.Parameters.AddWithValue("@testname", Convert.ToString(Me.DataGridView1username.Rows(i).Cells(2).Value))
                 reader = cmd.ExecuteReader
@@ -209,9 +211,13 @@ Partial Public Class sampleentry
     Private Sub ComboBox1_KeyDown2(sender As Object, e As KeyEventArgs) Handles ComboBox1.KeyDown
         If e.KeyCode = 13 Then
 
-            ' Only the grid is cleared. The four total boxes keep their earlier values, and the
-            ' package charges are added on top of them.
+            ' The grid and the four total boxes are cleared, and the package charges are then
+            ' added from zero.
             DataGridView1username.Rows.Clear()
+            txttotalamt.Text = 0
+            txtnetamt.Text = 0
+            txtpaidamt.Text = 0
+            txtcashpay.Text = 0
             cmd = New OleDb.OleDbCommand("select  servicename,charge from packageentry where treatmentname=?", cnt)
             cmd.Parameters.AddWithValue("@treatmentname", ComboBox1.Text)
             reader = cmd.ExecuteReader
@@ -241,16 +247,15 @@ Partial Public Class sampleentry
             Me.txttotalcashrec.Hide()
             txtcashpay.Show()
             Me.GroupBox10.Hide()
-            ' This loop runs only when CheckBox7 is unticked, so it always makes cell 4 editable.
-            ' Ticking the box leaves the read-only state unchanged.
-            For i As Integer = 0 To DataGridView1username.Rows.Count - 1
-                If CheckBox7.Checked = True Then
-                    DataGridView1username.Rows(i).Cells(4).ReadOnly = True
-                Else
-                    DataGridView1username.Rows(i).Cells(4).ReadOnly = False
-                End If
-            Next
         End If
+        ' This loop runs on both tick and untick, so cell 4 is read-only while the box is ticked.
+        For i As Integer = 0 To DataGridView1username.Rows.Count - 1
+            If CheckBox7.Checked = True Then
+                DataGridView1username.Rows(i).Cells(4).ReadOnly = True
+            Else
+                DataGridView1username.Rows(i).Cells(4).ReadOnly = False
+            End If
+        Next
     End Sub
 
     Private Sub txttotalcashrec_KeyDown(sender As Object, e As KeyEventArgs) Handles txttotalcashrec.KeyDown
@@ -262,7 +267,9 @@ Partial Public Class sampleentry
                     ' current row. Rows of 100, 200 and 300 with 500 received end as 0, 0 and 500.
                     DataGridView1username.Rows(i).Cells(4).Value = 0
                 Next
-                DataGridView1username.CurrentRow.Cells(4).Value = txttotalcashrec.Text
+                If DataGridView1username.CurrentRow IsNot Nothing Then
+                    DataGridView1username.CurrentRow.Cells(4).Value = txttotalcashrec.Text
+                End If
             Else
 
             End If
@@ -278,7 +285,9 @@ Partial Public Class sampleentry
                 ' empty.
                 DataGridView1username.Rows(i).Cells(4).Value = 0
             Next
-            DataGridView1username.CurrentRow.Cells(4).Value = txttotalcashrec.Text
+            If DataGridView1username.CurrentRow IsNot Nothing Then
+                DataGridView1username.CurrentRow.Cells(4).Value = txttotalcashrec.Text
+            End If
             txtcashpay.Text = txttotalcashrec.Text
         Else
 
@@ -295,24 +304,23 @@ Partial Public Class sampleentry
 
     Private Sub ComboBox17_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox17.SelectedIndexChanged
         If ComboBox17.Text = "ONLINE TO CASH" Then
-            ' Comparing the text with 0 converts it to Double, so "0.00" counts as zero and empty
-            ' text throws.
-            If txtotherpay.Text = 0 Then
+            ' Val reads the text as a number, so "0.00" and empty text both count as zero.
+            If Val(txtotherpay.Text) = 0 Then
                 MsgBox("< Sorry No Formula Run >")
             Else
-                ' The whole amount moves and overwrites the target. With cash 500 and online 200,
-                ' this direction gives cash 200 and online 0.
-                txtcashpay.Text = txtotherpay.Text
+                ' The whole amount moves and is added to the target. With cash 500 and online 200,
+                ' this direction gives cash 700 and online 0.
+                txtcashpay.Text = Val(txtcashpay.Text) + Val(txtotherpay.Text)
                 txtotherpay.Text = 0
             End If
         End If
 
         If ComboBox17.Text = "CASH TO ONLINE" Then
-            If txtcashpay.Text = 0 Then
+            If Val(txtcashpay.Text) = 0 Then
                 MsgBox("< Sorry No Formula Run >")
             Else
-                ' With cash 500 and online 200, online becomes 500 and cash becomes 0.
-                txtotherpay.Text = txtcashpay.Text
+                ' With cash 500 and online 200, online becomes 700 and cash becomes 0.
+                txtotherpay.Text = Val(txtotherpay.Text) + Val(txtcashpay.Text)
                 txtcashpay.Text = 0
             End If
         End If
@@ -346,9 +354,9 @@ Partial Public Class sampleentry
             cmd.Parameters.AddWithValue("@todate", homepage.DATETIMEPIKER1today.Value.Date)
 
             reader = cmd.ExecuteReader
+            ' Items are cleared first, so ticking the box again lists each registration once.
+            cmbregnoday.Items.Clear()
             While reader.Read
-                ' Items are never cleared, so ticking the box again appends the same registrations
-                ' a second time.
                 cmbregnoday.Items.Add(reader(2))
             End While
             reader.Close()
