@@ -141,6 +141,9 @@ Partial Public Class sampleentry
     Sub samplebillshow()
         ' Outside edit mode, clicks and key presses in the list change nothing.
         If CheckBox10.Checked = True Then
+            If DataGridView2showsamplentry.CurrentRow Is Nothing OrElse DataGridView2showsamplentry.CurrentRow.Cells(0).Value Is Nothing Then
+                Exit Sub
+            End If
             btnupdate.Show()
             btndel.Show()
             btnsave.Hide()
