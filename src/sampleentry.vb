@@ -188,6 +188,7 @@ Partial Public Class sampleentry
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         lblusermake.Text = homepage.Label2user.Text
