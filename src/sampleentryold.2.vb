@@ -104,6 +104,7 @@ Partial Public Class sampleentryold
     Private Sub ComboBox1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbregno.KeyDown
         If e.KeyCode = Keys.Enter Then
             Try
+                txtconsl.Text = " "
                 txtage.Text = 0
                 cmbgender.Text = 0
                 txtmob.Text = 0
@@ -125,6 +126,7 @@ Partial Public Class sampleentryold
                     txtconsl.Text = reader.Item(6)
                     ' Only the first matching row is used. Exit Sub means focus moves to txtage
                     ' only when no row matched.
+                    reader.Close()
                     Exit Sub
                 End While
                 reader.Close()
@@ -142,6 +144,7 @@ Partial Public Class sampleentryold
         ' Enter does.
         If RadioButton3.Checked = True Then
             Try
+                txtconsl.Text = " "
                 txtage.Text = 0
                 cmbgender.Text = 0
                 txtmob.Text = 0
@@ -159,6 +162,7 @@ Partial Public Class sampleentryold
                     cmbdoctor.Text = reader.Item(4)
                     cmbpatient.Text = reader.Item(5)
                     txtconsl.Text = reader.Item(6)
+                    reader.Close()
                     Exit Sub
                 End While
 
