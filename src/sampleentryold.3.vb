@@ -93,6 +93,13 @@ Partial Public Class sampleentryold
                     txtreceiptno.Text = connection.reader(0)
                 End While
                 connection.reader.Close()
+                lblusermake.Text = ds.Tables(0).Rows(0).Item(19)
+                Label4time.Text = ds.Tables(0).Rows(0).Item(20)
+                CheckBox5.Checked = (ds.Tables(0).Rows(0).Item(21) = 1)
+                DateTimePicker2.Text = ds.Tables(0).Rows(0).Item(22)
+                DateTimePicker3dob.Text = ds.Tables(0).Rows(0).Item(23)
+                txttokenno.Text = ds.Tables(0).Rows(0).Item(24)
+                txtconsl.Text = ds.Tables(0).Rows(0).Item(25)
 
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -437,10 +444,10 @@ Partial Public Class sampleentryold
                     Me.txtnetamt.Text = Val(Me.txtnetamt.Text) + connection.reader(2)
                     Me.txtpaidamt.Text = Val(Me.txtpaidamt.Text) + connection.reader(2)
                     Me.ComboBox3.Select()
-                    ' Due date is the booking date plus the leading number in cell 1 of the
-                    ' current grid row. A value of "3" gives booking day + 3; text with no leading
+                    ' Due date is the booking date plus the leading number in the added test's
+                    ' code. A value of "3" gives booking day + 3; text with no leading
                     ' digits gives the booking date itself.
-                    Me.DateTimePicker2.Value = Me.DATETIMEPIKER1testbooking.Value.AddDays(Val(DataGridView1username.CurrentRow.Cells(1).Value))
+                    Me.DateTimePicker2.Value = Me.DATETIMEPIKER1testbooking.Value.AddDays(Val(connection.reader(0)))
                     connection.reader.Close()
                     Exit Sub
                 End While
