@@ -100,6 +100,7 @@ Partial Public Class sampleentryold
                 Next
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If
@@ -167,6 +168,7 @@ Partial Public Class sampleentryold
                     cmd.Parameters.AddWithValue("@testname", Convert.ToString(DataGridView1username.Rows(i).Cells.Item(2).Value))
                     reader = cmd.ExecuteReader
                     If reader.Read = True Then
+                        reader.Close()
                         cmd = New OleDbCommand("update sampledetails set testcode=?,testname=?,testcharge=?,receivetestamt=?,idno=?,entrydate=?,patientname=?,regno=?,username=? where idno=? and testname=?", cnt)
                         cmd.Parameters.AddWithValue("@testcode", Convert.ToString(DataGridView1username.Rows(i).Cells.Item(1).Value))
                         cmd.Parameters.AddWithValue("@testname", Convert.ToString(DataGridView1username.Rows(i).Cells.Item(2).Value))
@@ -219,8 +221,10 @@ Partial Public Class sampleentryold
                 cmd = New OleDbCommand("delete from reporta", cnt)
                 cmd.ExecuteNonQuery()
                 For i = 0 To DataGridView1username.Rows.Count - 1
-                    ' grouptype and printgruop are not reset per row. A test with no entry in
-                    ' testname keeps the previous row's values.
+                    ' grouptype and printgruop are reset per row. A test with no entry in
+                    ' testname gets empty values.
+                    grouptype = ""
+                    printgruop = ""
                     cmd = New OleDbCommand("select testgroup,nameofchech from testname where testname=?", cnt)
                     cmd.Parameters.AddWithValue("@testname", Convert.ToString(DataGridView1username.Rows(i).Cells.Item(2).Value))
                     reader = cmd.ExecuteReader
