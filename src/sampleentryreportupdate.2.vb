@@ -46,6 +46,8 @@ Partial Public Class sampleentryreportupdate
                 Next
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
         Else
             Try
@@ -86,6 +88,8 @@ Partial Public Class sampleentryreportupdate
                 Next
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
 
         End If
