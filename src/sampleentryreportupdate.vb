@@ -98,7 +98,7 @@ Partial Public Class sampleentryreportupdate
                     ' therefore needs at least one row; with none, Rows(0) throws and the Catch
                     ' shows the message.
                     If DataGridView1registrationrpt.Rows(0).Cells(colE).Style.BackColor = Color.Orange Then
-                        If (DataGridView1registrationrpt.Rows(rowE).Cells(colE).Value <> Nothing) Then
+                        If (Not IsDBNull(DataGridView1registrationrpt.Rows(rowE).Cells(colE).Value) AndAlso DataGridView1registrationrpt.Rows(rowE).Cells(colE).Value <> Nothing) Then
                             excelsheet.Cells(ROW, Col) = DataGridView1registrationrpt.Rows(rowE).Cells(colE).Value.ToString
                             Col = Col + 1
 
@@ -111,7 +111,7 @@ Partial Public Class sampleentryreportupdate
                         End If
                     End If
                     If colex = 0 Then
-                        If (DataGridView1registrationrpt.Rows(rowE).Cells(colE).Value <> Nothing) Then
+                        If (Not IsDBNull(DataGridView1registrationrpt.Rows(rowE).Cells(colE).Value) AndAlso DataGridView1registrationrpt.Rows(rowE).Cells(colE).Value <> Nothing) Then
                             excelsheet.Cells(ROW, Col) = DataGridView1registrationrpt.Rows(rowE).Cells(colE).Value.ToString
                             Col = Col + 1
 
