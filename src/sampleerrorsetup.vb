@@ -43,10 +43,10 @@ Public Class sampleerrorsetup
             cmd.ExecuteNonQuery()
             cmd = New OleDb.OleDbCommand("alter table sampleentry drop  column sno", cnt)
             cmd.ExecuteNonQuery()
+            MsgBox("<--- Success Dublicate --->")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        MsgBox("<--- Success Dublicate --->")
 
     End Sub
 
@@ -146,10 +146,10 @@ Public Class sampleerrorsetup
             cmd.ExecuteNonQuery()
             cmd = New OleDb.OleDbCommand("alter table testname drop  column sno", cnt)
             cmd.ExecuteNonQuery()
+            MsgBox("<--- Success Dublicate --->")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        MsgBox("<--- Success Dublicate --->")
     End Sub
 
     Private Sub sampleerrorsetup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
