@@ -14,6 +14,10 @@ Public Class sampleprintview
 
         Try
             Dim report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
+            AddHandler Me.FormClosed, Sub(s As Object, args As FormClosedEventArgs)
+                                          report.Close()
+                                          report.Dispose()
+                                      End Sub
             Dim sql As String = "select * from reporta"
             Dim da As New OleDb.OleDbDataAdapter(sql, connection.cnt)
             Dim cb As New OleDb.OleDbCommandBuilder(da)
@@ -27,6 +31,7 @@ Public Class sampleprintview
             Me.CrystalReportViewer1.Refresh()
             connection.cmd = New OleDb.OleDbCommand("select samplefastprint from settingoption", connection.cnt)
             connection.reader = connection.cmd.ExecuteReader
+            Try
             While connection.reader.Read
                 ' Every "Y" row triggers a print.
                 If connection.reader.Item(0) = "Y" Then
@@ -35,7 +40,9 @@ Public Class sampleprintview
                     Me.Close()
                 End If
             End While
+            Finally
             connection.reader.Close()
+            End Try
 
         Catch ex As Exception
             MsgBox(ex.Message())
