@@ -25,6 +25,7 @@ Public Class samplereceivereport
       connection.reader.Close()
 
     Catch ex As Exception
+      If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
       MsgBox(ex.Message, MsgBoxStyle.OkOnly)
     End Try
 
@@ -47,6 +48,7 @@ Public Class samplereceivereport
       connection.reader.Close()
 
     Catch ex As Exception
+      If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
       MsgBox(ex.Message, MsgBoxStyle.OkOnly)
     End Try
 
@@ -152,6 +154,7 @@ Public Class samplereceivereport
       connection.reader.Close()
 
     Catch ex As Exception
+      If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
       MsgBox(ex.Message, MsgBoxStyle.OkOnly)
     End Try
 
