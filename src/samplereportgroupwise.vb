@@ -162,12 +162,12 @@ Public Class samplereportgroupwise
         ' values from the previous print, or Nothing. The inserts turn Nothing into an empty
         ' string.
         While reader.Read
-            add1 = reader(1)
-            add2 = reader(2)
-            email = reader(7)
-            website = reader(8)
-            regno = reader(9)
-            mobile1 = reader(10)
+            add1 = reader(1).ToString()
+            add2 = reader(2).ToString()
+            email = reader(7).ToString()
+            website = reader(8).ToString()
+            regno = reader(9).ToString()
+            mobile1 = reader(10).ToString()
 
         End While
         reader.Close()
@@ -217,6 +217,7 @@ Public Class samplereportgroupwise
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         cmbprintformat.Text = "samplereportdoctorwise"
+        Me.Label1.Text = txtrefby.Text
         Me.DataGridView1testbooking.Rows.Clear()
         ' Only bookings whose sampleentry doctor matches the typed name exactly are listed.
         cmd = New OleDbCommand("select s.patientname,s.testname,s.idno,s.entrydate,s.receivetestamt from sampledetails s,sampleentry sa where s.idno=sa.idno and sa.selectdoctor=? and s.entrydate between #" & DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
@@ -378,6 +379,8 @@ Public Class samplereportgroupwise
             Finally
                 ' This runs whether the save worked or failed, so the Excel instance is closed
                 ' either way.
+                xcelworksheet = Nothing
+                xcelworkbook.Close(False)
                 xcelapp.Quit()
                 xcelworkbook = Nothing
                 xcelapp = Nothing
