@@ -9,7 +9,7 @@ Public Class settingoption
                 cmd = New OleDb.OleDbCommand("delete from settingoption where testid=?", cnt)
                 ' CLng throws on non-numeric id text, and the Catch reports it before anything is
                 ' deleted.
-                cmd.Parameters.AddWithValue("@testid", CLng(txtidno.Text))
+                cmd.Parameters.AddWithValue("@testid", CLng(txttestidedit.Text))
                 cmd.ExecuteNonQuery()
 
                 Dim rowcounter As Integer = 0
@@ -18,8 +18,8 @@ Public Class settingoption
                     ' The placeholders are positional, so values must be added in the table's
                     ' column order: test name, test id, parameter. The "@" names are not matched.
                     cmd = New OleDb.OleDbCommand("insert into settingoption values(?,?,?)", cnt)
-                    cmd.Parameters.AddWithValue("@testname", cmbtestname.Text)
-                    cmd.Parameters.AddWithValue("@testid", CLng(txtidno.Text))
+                    cmd.Parameters.AddWithValue("@testname", cmbtestnameedit.Text)
+                    cmd.Parameters.AddWithValue("@testid", CLng(txttestidedit.Text))
                     ' Appending "" turns an empty cell's Nothing into an empty string.
                     cmd.Parameters.AddWithValue("@parameter", DataGridView1parammeterdetail.Rows(rowcounter).Cells(0).Value & "")
 
@@ -180,11 +180,11 @@ Public Class settingoption
 
                     cmd.ExecuteNonQuery()
                 Next
+                ' The grid is cleared only after every row has been written.
+                DataGridView1parammeterdetail.Rows.Clear()
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
-            ' This runs after the Catch, so the grid is cleared even when an insert failed.
-            DataGridView1parammeterdetail.Rows.Clear()
         End If
     End Sub
 
