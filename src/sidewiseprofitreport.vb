@@ -137,9 +137,9 @@ Public Class sidewiseprofitreport
                     ' Every row takes its column choice from the colours of row 0, so the exported
                     ' data keeps the same columns as the header row.
                     If datagrideview1.Rows(0).Cells(j).Style.BackColor = Color.Orange Then
-                        ' A value of Nothing, or one that compares equal to it such as 0 or an
-                        ' empty string, is written as "0.00".
-                        If datagrideview1.Rows(i).Cells(j).Value <> Nothing Then
+                        ' A value of Nothing, a database null, or one that compares equal to Nothing
+                        ' such as 0 or an empty string, is written as "0.00".
+                        If Not IsDBNull(datagrideview1.Rows(i).Cells(j).Value) AndAlso datagrideview1.Rows(i).Cells(j).Value <> Nothing Then
                             sheet.Cells(dataGridViewRow_index, dataGridViewCell_index) = (datagrideview1.Rows(i).Cells(j).Value).ToString()
                             dataGridViewCell_index = dataGridViewCell_index + 1
 
@@ -151,7 +151,7 @@ Public Class sidewiseprofitreport
                         End If
                     End If
                     If isblnk = 0 Then
-                        If datagrideview1.Rows(i).Cells(j).Value <> Nothing Then
+                        If Not IsDBNull(datagrideview1.Rows(i).Cells(j).Value) AndAlso datagrideview1.Rows(i).Cells(j).Value <> Nothing Then
 
                             sheet.Cells(dataGridViewRow_index, dataGridViewCell_index) = (datagrideview1.Rows(i).Cells(j).Value).ToString()
                             dataGridViewCell_index = dataGridViewCell_index + 1
