@@ -50,6 +50,7 @@ Partial Public Class salewhosaleposcreditnote
                     End If
                 Else
                     MsgBox("< Sorry Bill Delete Lock,Please Open Admin -->")
+                    reader.Close()
                     Exit Sub
                 End If
                 reader.Close()
@@ -119,8 +120,8 @@ Partial Public Class salewhosaleposcreditnote
         fdatan.SelectCommand.Parameters.AddWithValue("?", txtproductname.Text)
         scmdbuild = New OleDbCommandBuilder(fdatan)
         fdatan.Fill(dstep, "productname")
-        ' If no product carries this barcode, Rows(0) raises an exception. This method does not
-        ' catch it.
+        ' If no product carries this barcode, nothing is filled in.
+        If dstep.Tables(0).Rows.Count = 0 Then Exit Sub
         txtproductname.Text = dstep.Tables(0).Rows(0)(0)
         txttaxper.Text = dstep.Tables(0).Rows(0)(1)
         txtsalerate.Select()
@@ -137,6 +138,7 @@ Partial Public Class salewhosaleposcreditnote
                 DataGridView4posgride.Show()
                 DataGridView4batch.Show()
                 DataGridView4batch.Rows.Clear()
+                reader.Close()
                 cmd = New OleDbCommand("select batchno,totalstock,mrprate,SaleRate,purrate,traderate,scheme,expirydate from stockentry where productname=?", cnt)
                 cmd.Parameters.AddWithValue("?", txtproductname.Text)
                 reader = cmd.ExecuteReader
