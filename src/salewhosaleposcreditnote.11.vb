@@ -86,6 +86,7 @@ Partial Public Class salewhosaleposcreditnote
                     DataGridView4batch.Show()
                     ' Cleared so that batches from an earlier product do not stay in the grid.
                     DataGridView4batch.Rows.Clear()
+                    reader.Close()
                     cmd = New OleDbCommand("select batchno,totalstock,mrprate,SaleRate,purrate,traderate,scheme,expirydate from stockentry where productname=?", cnt)
                     cmd.Parameters.AddWithValue("?", txtproductname.Text)
                     ' This reuses the outer reader variable. The Exit Sub below keeps the outer
@@ -257,6 +258,7 @@ Partial Public Class salewhosaleposcreditnote
                         While reader.Read
                             productnameentry.DataGridView1opening.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7))
                         End While
+                        reader.Close()
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     End Try
@@ -270,6 +272,7 @@ Partial Public Class salewhosaleposcreditnote
                 While reader.Read
                     productnameentry.txtboxqty.Enabled = False
                 End While
+                reader.Close()
             End If
 
             If CheckBox4.Checked = True Then
