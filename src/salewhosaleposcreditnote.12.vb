@@ -40,7 +40,7 @@ Partial Public Class salewhosaleposcreditnote
             cmd = New OleDbCommand("update invno set invno=? where invname=?", cnt)
             cmd.Parameters.AddWithValue("?", ToNumber(txtinvno.Text))
             cmd.Parameters.AddWithValue("?", txtseries.Text)
-            reader = cmd.ExecuteReader
+            cmd.ExecuteNonQuery()
 
             ' Placeholders are positional, so the order of the AddWithValue calls below must match
             ' the order of the ? marks. With no column list, the values must also follow the
