@@ -78,11 +78,11 @@ Partial Public Class salewhosaleposcreditnote
                         lblpurrateitem.Text = "P.Rate : " & ds.Tables(0).Rows(0)(0)
                         lblsalerate.Text = ds.Tables(0).Rows(0)(1)
                         lblmrp.Text = ds.Tables(0).Rows(0)(4)
-                        ' Profit % is (purrate − salerate) × 100 / purrate, rounded to 2 places,
-                        ' and the amount is purrate − salerate. For example, purrate 100 and
-                        ' salerate 80 show "20 (Profit Amt:.20)". Val returns Double, so a zero
+                        ' Profit % is (salerate − purrate) × 100 / purrate, rounded to 2 places,
+                        ' and the amount is salerate − purrate. For example, purrate 100 and
+                        ' salerate 80 show "-20 (Profit Amt:.-20)". Val returns Double, so a zero
                         ' purrate gives a non-finite value instead of an exception.
-                        lblprofitper.Text = Math.Round(Val(Val(lblpurrate.Text) - Val(lblsalerate.Text)) * 100 / Val(lblpurrate.Text), 2) & " (Profit Amt:." & (Val(lblpurrate.Text) - Val(lblsalerate.Text)) & ")"
+                        lblprofitper.Text = Math.Round(Val(Val(lblsalerate.Text) - Val(lblpurrate.Text)) * 100 / Val(lblpurrate.Text), 2) & " (Profit Amt:." & (Val(lblsalerate.Text) - Val(lblpurrate.Text)) & ")"
                         lblscheme.Text = ds.Tables(0).Rows(0)(2) & " Dis%:" & ds.Tables(0).Rows(0)(3)
                     End If
 
@@ -90,6 +90,7 @@ Partial Public Class salewhosaleposcreditnote
                 connection.reader.Close()
 
             Catch ex As Exception
+                If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                 MsgBox(ex.Message)
             End Try
             DataGridView3.Select()
@@ -157,7 +158,7 @@ Partial Public Class salewhosaleposcreditnote
                             lblsalerate.Text = ds.Tables(0).Rows(0)(1)
                             lblpurrateitem.Text = "P.Rate : " & ds.Tables(0).Rows(0)(0)
                             lblmrp.Text = ds.Tables(0).Rows(0)(4)
-                            lblprofitper.Text = Math.Round(Val(Val(lblpurrate.Text) - Val(lblsalerate.Text)) * 100 / Val(lblpurrate.Text), 2) & " (Profit Amt:." & (Val(lblpurrate.Text) - Val(lblsalerate.Text)) & ")"
+                            lblprofitper.Text = Math.Round(Val(Val(lblsalerate.Text) - Val(lblpurrate.Text)) * 100 / Val(lblpurrate.Text), 2) & " (Profit Amt:." & (Val(lblsalerate.Text) - Val(lblpurrate.Text)) & ")"
                             lblscheme.Text = ds.Tables(0).Rows(0)(2) & " Dis%:" & ds.Tables(0).Rows(0)(3)
                         End If
 
@@ -165,6 +166,7 @@ Partial Public Class salewhosaleposcreditnote
                     connection.reader.Close()
 
                 Catch ex As Exception
+                    If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                     MsgBox(ex.Message)
                 End Try
                 DataGridView4posgride.Select()
@@ -390,6 +392,7 @@ Partial Public Class salewhosaleposcreditnote
                     GroupBox7batchdetails.Show()
 
                     DataGridView4batch.Rows.Clear()
+                    connection.reader.Close()
 
 
                     cmd = New OleDbCommand("select batchno,totalstock,mrprate,SaleRate,purrate,traderate,scheme,expirydate from stockentry where productname=?", connection.cnt)
