@@ -12,11 +12,6 @@ Partial Public Class salewhosaleposcreditnote
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Label12.Hide()
-        ' Only these two spellings of the bill type are matched. Any other casing leaves the cash
-        ' field as it was.
-        If cmbbilltype.Text = "CASH" Or cmbbilltype.Text = "Cash" Then
-            txtcash.Text = txtnetamt.Text
-        End If
         If cmbbilltype.Text = "Credit" Or cmbbilltype.Text = "CREDIT" Then
             ' A credit note takes no payment, so the received amount saved in the header comes to
             ' 0.
@@ -30,6 +25,11 @@ Partial Public Class salewhosaleposcreditnote
 
         middlecalsettle()
         ckhroundedoff.Checked = True
+        ' Only these two spellings of the bill type are matched. Any other casing leaves the cash
+        ' field as it was.
+        If cmbbilltype.Text = "CASH" Or cmbbilltype.Text = "Cash" Then
+            txtcash.Text = txtnetamt.Text
+        End If
 
         Try
             ' A user with no userlock row gets a message and nothing is saved.
