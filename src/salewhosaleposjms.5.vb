@@ -33,6 +33,7 @@ Partial Public Class salewhosaleposjms
 
             Else
                 MsgBox("<-- Please Created User In User Control -->")
+                connection.reader.Close()
                 Exit Sub
             End If
             connection.reader.Close()
@@ -78,6 +79,7 @@ Partial Public Class salewhosaleposjms
                         realtimepartydues()
                         lblnoofitem.Text = DataGridView1sale.Rows.Count
                     Else
+                        lockreader.Close()
                         Exit Sub
                     End If
                     ' The print prompts and the userwork log below run only once the update is
@@ -111,6 +113,7 @@ Partial Public Class salewhosaleposjms
                     ckhroundedoff.Checked = False
                 Else
                     MsgBox("< Sorry Bill Update Lock,Please Open Admin -->")
+                    lockreader.Close()
                     Exit Sub
                 End If
             End While
