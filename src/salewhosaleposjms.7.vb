@@ -3,6 +3,8 @@ Imports System.Data.OleDb
 Partial Public Class salewhosaleposjms
     Inherits System.Windows.Forms.Form
 
+    Private stocklessrestorefailed As Boolean
+
     ''' <summary>
     ''' Bill deletion needs the user's saledelmed flag in userlock to be 0. Any other value shows
     ''' the lock message and nothing is changed.
@@ -28,6 +30,7 @@ Partial Public Class salewhosaleposjms
                             ' reader is shared across the form. It is closed before the connection
                             ' runs the next commands.
                             reader.Close()
+                            If stocklessrestorefailed Then Exit Sub
                             ' The deletion is logged before the rows are removed, so the log keeps
                             ' the bill's party and net amount. The entry number fills two of the
                             ' slots.
@@ -57,6 +60,7 @@ Partial Public Class salewhosaleposjms
                         End Try
                     End If
                 Else
+                    reader.Close()
                     MsgBox("< Sorry Bill Delete Lock,Please Open Admin -->")
                     Exit Sub
                 End If
@@ -76,6 +80,7 @@ Partial Public Class salewhosaleposjms
     ''' and batch number. For example, 10 sold and 2 free adds 12 to totalstock.
     ''' </summary>
     Public Sub stockless()
+        stocklessrestorefailed = False
         Try
             reader.Close()
             cmd = New OleDbCommand("select saleqty,salefree,productname,batchno from salewhosaledetail where entryno=?", cnt)
@@ -94,6 +99,7 @@ Partial Public Class salewhosaleposjms
             End While
             reader.Close()
         Catch ex As Exception
+            stocklessrestorefailed = True
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -151,6 +157,7 @@ Partial Public Class salewhosaleposjms
         da12.SelectCommand.Parameters.AddWithValue("?", txtproductname.Text)
         Dim mycommandbulder12 As New OleDbCommandBuilder(da12)
         da12.Fill(mydataset12, "productname")
+        If mydataset12.Tables(0).Rows.Count = 0 Then Exit Sub
         txtproductname.Text = mydataset12.Tables(0).Rows(0).Item(0)
         txttaxper.Text = mydataset12.Tables(0).Rows(0).Item(1)
         txtsalerate.Select()
@@ -168,6 +175,7 @@ Partial Public Class salewhosaleposjms
                 DataGridView4batch.Rows.Clear()
                 cmd = New OleDbCommand("select batchno,totalstock,mrprate,SaleRate,purrate,traderate,scheme,expirydate from stockentry where productname=?", cnt)
                 cmd.Parameters.AddWithValue("?", txtproductname.Text)
+                reader.Close()
                 reader = cmd.ExecuteReader
                 While (reader.Read)
 
