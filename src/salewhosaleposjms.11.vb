@@ -40,6 +40,7 @@ Partial Public Class salewhosaleposjms
             txtproductname.Select()
         ElseIf e.KeyCode = Keys.Enter Then
             CheckBox4.Checked = False
+            If DataGridView3.CurrentRow Is Nothing Then Exit Sub
             txtproductname.Text = DataGridView3.CurrentRow.Cells(0).Value
             ' With several stock rows, the loop leaves the values of the last row read.
             cmd = New OleDbCommand("select s.SaleRate,s.mrprate,p.saletax,p.unitname,s.totalstock from stockentry s,productname p where p.productname=s.productname and s.productname=?", cnt)
@@ -90,6 +91,7 @@ Partial Public Class salewhosaleposjms
                 reader.Close()
 
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
 
@@ -106,6 +108,7 @@ Partial Public Class salewhosaleposjms
                     DataGridView4posgride.Show()
                     DataGridView4batch.Show()
                     DataGridView4batch.Rows.Clear()
+                    reader.Close()
                     cmd = New OleDbCommand("select batchno,totalstock,mrprate,SaleRate,purrate,traderate,scheme,expirydate from stockentry where productname=?", cnt)
                     cmd.Parameters.AddWithValue("?", txtproductname.Text)
                     reader = cmd.ExecuteReader
@@ -258,6 +261,7 @@ Partial Public Class salewhosaleposjms
                         While reader.Read = True
                             productnameentry.DataGridView1opening.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7))
                         End While
+                        reader.Close()
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     End Try
@@ -270,6 +274,7 @@ Partial Public Class salewhosaleposjms
                 While reader.Read = True
                     productnameentry.txtboxqty.Enabled = False
                 End While
+                reader.Close()
             End If
             ' With CheckBox4 ticked, the item panel stays visible after keys other than Enter.
             If CheckBox4.Checked = True Then
@@ -325,6 +330,7 @@ Partial Public Class salewhosaleposjms
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
             Try
