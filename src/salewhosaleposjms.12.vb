@@ -37,7 +37,7 @@ Partial Public Class salewhosaleposjms
             cmd = New OleDbCommand("update invno set invno=? where invname=?", cnt)
             cmd.Parameters.AddWithValue("?", Val(txtinvno.Text))
             cmd.Parameters.AddWithValue("?", txtseries.Text)
-            reader = cmd.ExecuteReader
+            cmd.ExecuteNonQuery()
 
             ' OLE DB binds "?" placeholders by position, not name. The AddWithValue calls below
             ' must stay in the table's column order. The literal zeros fill the columns this
