@@ -107,7 +107,7 @@ Partial Public Class salewhosaleposjms
 
                 MsgBox("<-- Please Select Correct Account Name -->")
                 txtname.Select()
-
+                reader.Close()
                 Exit Sub
             End If
             reader.Close()
