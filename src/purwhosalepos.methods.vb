@@ -21,6 +21,9 @@ Partial Class purwhosalepos
         If IsDBNull(reader.Item(0)) Then
         Else
             xamount = Val(reader.Item(0))
+        End If
+        If IsDBNull(reader.Item(1)) Then
+        Else
             xamout = Val(reader.Item(1))
         End If
         reader.Close()
