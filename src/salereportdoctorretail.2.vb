@@ -20,6 +20,7 @@ Partial Public Class salereportdoctorretail
     ''' columns must exist.
     ''' </summary>
     Sub billinfo()
+        If DataGridView1registrationrpt.CurrentRow Is Nothing Then Exit Sub
         lbluser.Text = DataGridView1registrationrpt.CurrentRow.Cells(11).Value
         lbltime.Text = DataGridView1registrationrpt.CurrentRow.Cells(10).Value
     End Sub
