@@ -13,6 +13,7 @@ Partial Public Class salewhosalepos
         While reader.Read
             If reader(0) = "Cancel" Then
                 MsgBox("Sorry Bill Cancel So No Any Action ")
+                reader.Close()
                 Exit Sub
 
             End If
@@ -23,7 +24,9 @@ Partial Public Class salewhosalepos
         cmd.Parameters.AddWithValue("?", txtname.Text)
         reader = cmd.ExecuteReader()
         If reader.HasRows Then
+            reader.Close()
         Else
+            reader.Close()
             MsgBox("<-- Please Select Correct Account Name -->")
             txtname.Select()
             Exit Sub
@@ -73,6 +76,7 @@ Partial Public Class salewhosalepos
                     End If
                 Else
                     MsgBox("< Sorry Bill Delete Lock,Please Open Admin -->")
+                    reader.Close()
                     Exit Sub
 
                 End If
@@ -155,7 +159,8 @@ Partial Public Class salewhosalepos
         da3.SelectCommand.Parameters.AddWithValue("?", txtproductname.Text)
         cb = New OleDbCommandBuilder(da3)
         da3.Fill(ds3, "productname")
-        ' An unknown barcode leaves no row 0, so this line throws to the caller.
+        ' An unknown barcode leaves no row 0, so the sub stops before it is read.
+        If ds3.Tables(0).Rows.Count = 0 Then Exit Sub
         txtproductname.Text = ds3.Tables(0).Rows(0).Item(0)
         txttaxper.Text = ds3.Tables(0).Rows(0).Item(1)
         txtsalerate.Select()
@@ -174,6 +179,7 @@ Partial Public Class salewhosalepos
                 DataGridView4posgride.Show()
                 DataGridView4batch.Show()
                 DataGridView4batch.Rows.Clear()
+                reader.Close()
                 cmd = New OleDbCommand("select batchno,totalstock,mrprate,SaleRate,purrate,traderate,scheme,expirydate from stockentry where productname=?", cnt)
                 cmd.Parameters.AddWithValue("?", txtproductname.Text)
                 reader = cmd.ExecuteReader()
