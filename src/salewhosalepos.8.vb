@@ -212,7 +212,7 @@ Partial Public Class salewhosalepos
         If Me.txtseries.Text = "RETURN" Then
             totalamtreturn = Val(totalamtreturn) + Val(Val(Me.txtsalerate.Text) * Val(Me.txtqty.Text))
             totaldisreturn = Val(totaldisreturn) + Val(disamtmid) + Val(Me.txtdisamt.Text)
-            totaldisreturn = Val(totaldisreturn) + Val(taxamtmid)
+            totaltaxreturn = Val(totaltaxreturn) + Val(taxamtmid)
         End If
         ' lblreturn = return amount + return tax - return discount, rounded to 2 places.
         Me.lblreturn.Text = Math.Round(totalamtreturn + totaltaxreturn - totaldisreturn, 2)
