@@ -128,6 +128,7 @@ Partial Public Class salewhosalepos
 
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
 
@@ -145,6 +146,7 @@ Partial Public Class salewhosalepos
                     DataGridView4posgride.Show()
                     DataGridView4batch.Show()
                     DataGridView4batch.Rows.Clear()
+                    reader.Close()
                     cmd = New OleDbCommand("select batchno,totalstock,mrprate,SaleRate,purrate,traderate,scheme,expirydate from stockentry where productname=?", cnt)
                     cmd.Parameters.AddWithValue("?", txtproductname.Text)
                     reader = cmd.ExecuteReader
@@ -347,6 +349,7 @@ Partial Public Class salewhosalepos
                             productnameentry.DataGridView1opening.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4), reader.Item(5), reader.Item(6), reader.Item(7))
 
                         End While
+                        reader.Close()
                     Catch ex As Exception
                         MsgBox(ex.Message)
                     End Try
@@ -364,6 +367,7 @@ Partial Public Class salewhosalepos
                     productnameentry.txtboxqty.Enabled = False
 
                 End While
+                reader.Close()
 
             End If
 
