@@ -19,6 +19,7 @@ Partial Public Class salewhosalepos
                 massagealert.Show()
                 massagealert.lblalertname.Text = "Sorry Bill Cancel So No Any Action "
                 txtname.Select()
+                reader.Close()
                 Exit Sub
             End If
         End While
@@ -44,8 +45,10 @@ Partial Public Class salewhosalepos
             massagealert.Show()
             massagealert.lblalertname.Text = "Please Select Correct Account Name"
             txtname.Select()
+            reader.Close()
             Exit Sub
         End If
+        reader.Close()
         ' This runs before a cash bill copies txtnetamt into txtcash, so cash receives the net
         ' amount as it stands after this call.
         middlecalsettle()
@@ -65,17 +68,18 @@ Partial Public Class salewhosalepos
                 AddOwnedForm(massagealert)
                 massagealert.Show()
                 massagealert.lblalertname.Text = "Please Created User In User Control"
+                reader.Close()
                 Exit Sub
             End If
             reader.Close()
 
             cmd = New OleDbCommand("select saledelmed from userlock where username=?", cnt)
             cmd.Parameters.AddWithValue("@username", accountwork.txtusername.Text)
-            reader = cmd.ExecuteReader
-            While reader.Read
+            Dim lockreader As OleDbDataReader = cmd.ExecuteReader
+            While lockreader.Read
                 ' A saledelmed value of 0 allows the update. Any other value shows the lock
                 ' message and leaves the bill unchanged.
-                If reader(0) = 0 Then
+                If lockreader(0) = 0 Then
                     Dim delk As Boolean
                     delk = MsgBox("DO YOU WANT TO UPDATE", MsgBoxStyle.Information + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton1) = MsgBoxResult.Yes
                     If delk = True Then
@@ -112,6 +116,7 @@ Partial Public Class salewhosalepos
                         ' The item count reflects the grid row count after the save.
                         lblnoofitem.Text = DataGridView1sale.Rows.Count
                     Else
+                        lockreader.Close()
                         Exit Sub
                     End If
                     ' printdoswin picks the print route ("WIN", "DOS" or "CUI"). Any other value
@@ -154,10 +159,11 @@ Partial Public Class salewhosalepos
                     AddOwnedForm(massagealert)
                     massagealert.Show()
                     massagealert.lblalertname.Text = "Sorry Bill Update Lock,Please Open Admin"
+                    lockreader.Close()
                     Exit Sub
                 End If
             End While
-            reader.Close()
+            lockreader.Close()
             ' The form closes after the update, whether or not anything was printed.
             Me.Close()
         Catch ex As Exception
