@@ -54,12 +54,13 @@ Partial Class estimateoutwhosalepos
                         lblpurrateitem.Text = "P.Rate : " & ds.Tables(0).Rows(0).Item(0)
                         lblsalerate.Text = ds.Tables(0).Rows(0).Item(1)
                         lblmrp.Text = ds.Tables(0).Rows(0).Item(4)
-                        lblprofitper.Text = Math.Round(((Val(lblpurrate.Text) - Val(lblsalerate.Text)) * 100) / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblpurrate.Text) - Val(lblsalerate.Text) & ")"
+                        lblprofitper.Text = Math.Round(((Val(lblsalerate.Text) - Val(lblpurrate.Text)) * 100) / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblsalerate.Text) - Val(lblpurrate.Text) & ")"
                         lblscheme.Text = ds.Tables(0).Rows(0).Item(2) & " Dis%:" & ds.Tables(0).Rows(0).Item(3)
                     End If
                 Loop
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
             DataGridView3.Select()
@@ -115,12 +116,13 @@ Partial Class estimateoutwhosalepos
                             lblsalerate.Text = ds.Tables(0).Rows(0).Item(1)
                             lblpurrateitem.Text = "P.Rate : " & ds.Tables(0).Rows(0).Item(0)
                             lblmrp.Text = ds.Tables(0).Rows(0).Item(4)
-                            lblprofitper.Text = Math.Round(((Val(lblpurrate.Text) - Val(lblsalerate.Text)) * 100) / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblpurrate.Text) - Val(lblsalerate.Text) & ")"
+                            lblprofitper.Text = Math.Round(((Val(lblsalerate.Text) - Val(lblpurrate.Text)) * 100) / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblsalerate.Text) - Val(lblpurrate.Text) & ")"
                             lblscheme.Text = ds.Tables(0).Rows(0).Item(2) & " Dis%:" & ds.Tables(0).Rows(0).Item(3)
                         End If
                     Loop
                     reader.Close()
                 Catch ex As Exception
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                     MsgBox(ex.Message)
                 End Try
                 DataGridView4posgride.Select()
