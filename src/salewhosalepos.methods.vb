@@ -179,6 +179,9 @@ Partial Class salewhosalepos
         If IsDBNull(reader.Item(0)) Then
         Else
             xamount = Val(reader.Item(0))
+        End If
+        If IsDBNull(reader.Item(1)) Then
+        Else
             xamout = Val(reader.Item(1))
         End If
         reader.Close()
@@ -377,7 +380,7 @@ Partial Class salewhosalepos
             cmd = New OleDbCommand("update invno set invno=? where invname=?", cnt)
             cmd.Parameters.AddWithValue("?", Val(txtinvno.Text))
             cmd.Parameters.AddWithValue("?", txtseries.Text)
-            reader = cmd.ExecuteReader
+            cmd.ExecuteNonQuery()
             cmd = New OleDbCommand("insert into saleentrywho values(?,?,?,?,?,?,?,?,?,?,'" & 0 & "',?,?,?,?," & 0 & "," & 0 & "," & 0 & ",?,?,?,?,'" & 0 & "','" & 0 & "','" & 0 & "',?,'" & 0 & "','" & 0 & "','SALE-POS','" & 0 & "','" & 0 & "','" & 0 & "','" & 0 & "','" & 0 & "','" & 0 & "','" & 0 & "',?,?,?,?,?)", cnt)
             cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
             cmd.Parameters.AddWithValue("?", Val(txtinvno.Text))
@@ -461,13 +464,14 @@ Partial Class salewhosalepos
         cmd.Parameters.AddWithValue("@accname", txtname.Text)
         reader = cmd.ExecuteReader
         While reader.Read
-            If txtgstno.Text = "" Or txtgstno.Text = "0" Or txtgstno.Text = " " Then txtgstno.Text = reader(0)
-            lblstatename.Text = reader(1) : vpincode = reader(2)
-            vemailno = reader(3) : vpanno = reader(4)
-            vadharno = reader(5) : vregno = reader(6) : vhqtname = reader(7) : vcity = reader(8) : vprtname = reader(9)
+            If txtgstno.Text = "" Or txtgstno.Text = "0" Or txtgstno.Text = " " Then txtgstno.Text = Convert.ToString(reader(0))
+            lblstatename.Text = Convert.ToString(reader(1)) : vpincode = Convert.ToString(reader(2))
+            vemailno = Convert.ToString(reader(3)) : vpanno = Convert.ToString(reader(4))
+            vadharno = Convert.ToString(reader(5)) : vregno = Convert.ToString(reader(6)) : vhqtname = Convert.ToString(reader(7)) : vcity = Convert.ToString(reader(8)) : vprtname = Convert.ToString(reader(9))
         End While
         reader.Close()
         For j = 0 To DataGridView1sale.Rows.Count - 1
+            vunitname = "" : vhsncode = "" : vdate = Nothing : vbatchmfgdate = "" : vbatchbarcode = "" : vbatchmfgname = "" : saleratemaster = Nothing
             cmd = New OleDbCommand("select unitname,hsncode from productname where productname=? ", cnt)
             cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1sale.Rows(j).Cells(0).Value))
             reader = cmd.ExecuteReader
@@ -480,8 +484,8 @@ Partial Class salewhosalepos
             cmd.Parameters.AddWithValue("@batchno", Convert.ToString(DataGridView1sale.Rows(j).Cells(1).Value))
             reader = cmd.ExecuteReader
             While reader.Read
-                vdate = reader(0) : vbatchmfgdate = reader(1) : vbatchbarcode = reader(2)
-                vbatchmfgname = reader(3) : saleratemaster = reader(4)
+                vdate = If(IsDBNull(reader(0)), Nothing, CDate(reader(0))) : vbatchmfgdate = Convert.ToString(reader(1)) : vbatchbarcode = Convert.ToString(reader(2))
+                vbatchmfgname = Convert.ToString(reader(3)) : saleratemaster = reader(4)
             End While
             reader.Close()
             If ckhqrcode.Checked = False And ckhqrcodebilldetails.Checked = False Then
