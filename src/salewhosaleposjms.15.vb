@@ -77,15 +77,16 @@ Partial Public Class salewhosaleposjms
                         lblpurrateitem.Text = "P.Rate : " & ds.Tables(0).Rows(0).Item(0)
                         lblsalerate.Text = ds.Tables(0).Rows(0).Item(1)
                         lblmrp.Text = ds.Tables(0).Rows(0).Item(4)
-                        ' Profit is purchase rate minus sale rate, over purchase rate: purrate 80
-                        ' and salerate 100 give -25 and an amount of -20. A purchase rate of 0
+                        ' Profit is sale rate minus purchase rate, over purchase rate: purrate 80
+                        ' and salerate 100 give 25 and an amount of 20. A purchase rate of 0
                         ' gives a division by zero in Double.
-                        lblprofitper.Text = Math.Round(((Val(lblpurrate.Text) - Val(lblsalerate.Text)) * 100) / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblpurrate.Text) - Val(lblsalerate.Text) & ")"
+                        lblprofitper.Text = Math.Round(((Val(lblsalerate.Text) - Val(lblpurrate.Text)) * 100) / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblsalerate.Text) - Val(lblpurrate.Text) & ")"
                         lblscheme.Text = ds.Tables(0).Rows(0).Item(2) & " Dis%:" & ds.Tables(0).Rows(0).Item(3)
                     End If
                 Loop
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
             DataGridView3.Select()
@@ -145,12 +146,13 @@ Partial Public Class salewhosaleposjms
                             lblsalerate.Text = ds.Tables(0).Rows(0).Item(1)
                             lblpurrateitem.Text = "P.Rate : " & ds.Tables(0).Rows(0).Item(0)
                             lblmrp.Text = ds.Tables(0).Rows(0).Item(4)
-                            lblprofitper.Text = Math.Round(((Val(lblpurrate.Text) - Val(lblsalerate.Text)) * 100) / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblpurrate.Text) - Val(lblsalerate.Text) & ")"
+                            lblprofitper.Text = Math.Round(((Val(lblsalerate.Text) - Val(lblpurrate.Text)) * 100) / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblsalerate.Text) - Val(lblpurrate.Text) & ")"
                             lblscheme.Text = ds.Tables(0).Rows(0).Item(2) & " Dis%:" & ds.Tables(0).Rows(0).Item(3)
                         End If
                     Loop
                     reader.Close()
                 Catch ex As Exception
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                     MsgBox(ex.Message)
                 End Try
                 DataGridView4posgride.Select()
