@@ -35,6 +35,7 @@ Partial Class salepointofsaleupdate
                     DataGridView1.Rows.Add("CASH-IN-HAND", connection.reader(0), connection.reader(1))
                 End If
             Loop
+            connection.reader.Close()
             connection.cmd = New OleDbCommand("select sum(receiveamt) from saleentrywho where invdate between #" & DateTimePicker1start.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1end.Value.ToString("MM-dd-yyyy") & "#", connection.cnt)
             connection.reader = connection.cmd.ExecuteReader
             Do While connection.reader.Read = True
@@ -44,6 +45,7 @@ Partial Class salepointofsaleupdate
                     Label6.Text = connection.reader(0)
                 End If
             Loop
+            connection.reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
