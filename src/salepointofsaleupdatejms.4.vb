@@ -188,6 +188,7 @@ Partial Public Class salepointofsaleupdatejms
             End While
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
         Try
@@ -284,6 +285,7 @@ Partial Public Class salepointofsaleupdatejms
                 connection.reader.Close()
             End If
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
         Dim k As Integer
