@@ -133,7 +133,7 @@ Partial Public Class realtimebillopen
             billcancelsetup.lblentrytype.Text = "SALE"
             billcancelsetup.lblbillno.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
             billcancelsetup.lblaccountname.Text = DataGridView1registrationrpt.CurrentRow.Cells(3).Value
-            billcancelsetup.lblbillamt.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
+            billcancelsetup.lblbillamt.Text = DataGridView1registrationrpt.CurrentRow.Cells(2).Value
             billcancelsetup.lblopenbilltype.Text = "SALE-W"
         End If
     End Sub
