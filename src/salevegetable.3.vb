@@ -414,9 +414,9 @@ Partial Public Class salevegetable
     Private Sub DataGridView2accountname_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView2accountname.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Cell 2 is skipped, and the mobile number comes from cell 3.
+            txtaddress1.Text = Convert.ToString(DataGridView2accountname.CurrentRow.Cells(1).Value)
+            txtmobno.Text = Convert.ToString(DataGridView2accountname.CurrentRow.Cells(3).Value)
             txtname.Text = DataGridView2accountname.CurrentRow.Cells(0).Value
-            txtaddress1.Text = DataGridView2accountname.CurrentRow.Cells(1).Value
-            txtmobno.Text = DataGridView2accountname.CurrentRow.Cells(3).Value
 
 
             txtnotes.Select()

@@ -153,6 +153,30 @@ Public Class SaleTests
         Assert.Equal(8.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
+    ' A vegetable sale of two lines with labour 10 and 20, its grid's labour cell then left (which
+    ' totals the grid again), is saved with 30 as its labour total.
+    <Fact>
+    Public Sub VegetableSaleSavesTheLabourOfEveryLine()
+        Stock(10)
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.SaleToolStripMenuItem.PerformClick()
+        Dim f = fs.salevegetable
+        Enter(f, "DATETIMEPIKERreg", "txtname=RAM TRADERS", "txtnotes=FRESH LOT")
+        For Each l In {"10", "20"}
+            f.txtproductname.Text = "TOMATO KETCHUP"
+            f.txtcode.Text = "B1"
+            f.txtcarry.Text = "PCS"
+            f.txtqty.Text = "2"
+            f.txtweight.Text = "3"
+            f.txtsalerate.Text = "100"
+            f.txtlabour.Text = l
+            f.Button1.PerformClick()
+        Next
+        GetType(DataGridView).GetMethod("OnCellValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(9, 1)})
+        f.Button5.PerformClick()
+        Assert.Equal(30L, data.Sql("select cast(totaltaxamt as int) from salegreenveg where billnotes='FRESH LOT'"))
+    End Sub
+
     ' The vegetable sale of 210 shows as that day's Sale in the party's ledger for the month.
     <Fact>
     Public Sub VegetableSaleShowsInThePartyLedgerForThePeriod()
