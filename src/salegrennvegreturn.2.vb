@@ -100,8 +100,8 @@ Partial Public Class salegrennvegreturn
                 Else
                     ' Only columns 0, 1 and 3 (name, address, phone) are copied. Column 2,
                     ' hqtname, is not used here.
-                    txtaddress1.Text = Me.DataGridView2accountname.CurrentRow.Cells(1).Value
-                    txtmobno.Text = Me.DataGridView2accountname.CurrentRow.Cells(3).Value
+                    txtaddress1.Text = Convert.ToString(Me.DataGridView2accountname.CurrentRow.Cells(1).Value)
+                    txtmobno.Text = Convert.ToString(Me.DataGridView2accountname.CurrentRow.Cells(3).Value)
                     ' Setting txtname.Text raises TextChanged, which searches again and shows the
                     ' grid. The grid must be hidden after this line, or it stays visible.
                     txtname.Text = Me.DataGridView2accountname.CurrentRow.Cells(0).Value
