@@ -136,9 +136,9 @@ Partial Public Class salegrennvegreturn
         ' Recalculated only when the weight text changes. With HUNDA, qty 5, rate 20 and charge 10
         ' give 110, and labour 15 makes 125.
         If txtcarry.Text = "HUNDA" Then
-            txtamountmid.Text = Val(txtqty.Text) * Val(txtsalerate.Text) + Val(txtgexp.Text)
+            txtamountmid.Text = Val(txtqty.Text) * Val(txtsalerate.Text) + Val(txtgexp.Text) - Val(txtlessamt.Text)
         Else
-            txtamountmid.Text = Val(txtweight.Text) * Val(txtsalerate.Text) + Val(txtgexp.Text)
+            txtamountmid.Text = Val(txtweight.Text) * Val(txtsalerate.Text) + Val(txtgexp.Text) - Val(txtlessamt.Text)
         End If
 
         txtamounttotalmid.Text = Val(txtamountmid.Text) + Val(txtlabour.Text)
@@ -351,8 +351,8 @@ Partial Public Class salegrennvegreturn
         If e.KeyCode = Keys.Enter Then
 
             ' Cell 2 of the account row is not copied.
-            txtaddress1.Text = DataGridView2accountname.CurrentRow.Cells(1).Value
-            txtmobno.Text = DataGridView2accountname.CurrentRow.Cells(3).Value
+            txtaddress1.Text = Convert.ToString(DataGridView2accountname.CurrentRow.Cells(1).Value)
+            txtmobno.Text = Convert.ToString(DataGridView2accountname.CurrentRow.Cells(3).Value)
             txtname.Text = DataGridView2accountname.CurrentRow.Cells(0).Value
             txtvanno.Select()
             DataGridView2accountname.Hide()
