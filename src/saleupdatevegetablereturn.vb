@@ -30,6 +30,7 @@ Public Class saleupdatevegetablereturn
             End While
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -66,10 +67,11 @@ Public Class saleupdatevegetablereturn
                 DataGridView1registrationrpt.Rows.Add(connection.reader(0), connection.reader(1), connection.reader(2), connection.reader(3), connection.reader(4))
                 ' Rounding to 2 places after each addition keeps the box at two decimals, e.g.
                 ' 120.456 + 79.2 shows 199.66.
-                txtnetamt.Text = Math.Round(Val(txtnetamt.Text) + connection.reader(2), 2)
+                txtnetamt.Text = Convert.ToString(Math.Round(Val(txtnetamt.Text) + connection.reader(2), 2), System.Globalization.CultureInfo.InvariantCulture)
             End While
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
         ' A row counts as selected if any of its five cells is selected. Its own style is then set
@@ -101,10 +103,11 @@ Public Class saleupdatevegetablereturn
             connection.reader = connection.cmd.ExecuteReader
             While connection.reader.Read = True
                 DataGridView1registrationrpt.Rows.Add(connection.reader(0), connection.reader(1), connection.reader(2), connection.reader(3), connection.reader(4))
-                txtnetamt.Text = Math.Round(Val(txtnetamt.Text) + connection.reader(2), 2)
+                txtnetamt.Text = Convert.ToString(Math.Round(Val(txtnetamt.Text) + connection.reader(2), 2), System.Globalization.CultureInfo.InvariantCulture)
             End While
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
         For i = 0 To DataGridView1registrationrpt.Rows.Count - 1
