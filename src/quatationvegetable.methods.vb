@@ -10,12 +10,12 @@ Partial Class quatationvegetable
             reader = cmd.ExecuteReader
             Dim barcodeno, companyname, hsncode, pack1, unitname, mfgname As String
             While (reader.Read())
-                hsncode = reader(0)
-                unitname = reader(1)
-                companyname = reader(2)
-                pack1 = reader(3)
-                barcodeno = reader(4)
-                mfgname = reader(5)
+                hsncode = reader(0).ToString()
+                unitname = reader(1).ToString()
+                companyname = reader(2).ToString()
+                pack1 = reader(3).ToString()
+                barcodeno = reader(4).ToString()
+                mfgname = reader(5).ToString()
             End While
             reader.Close()
             cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12,r13,r14,r16,r17,r18,r19,r20,r21,r22,r23,r24,r25,r26,r27,r28) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
