@@ -42,6 +42,7 @@ Public Class softwareclosingsetup
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         MsgBox("<-- Success -->")
@@ -172,7 +173,7 @@ Public Class softwareclosingsetup
 
             connection.cmd.ExecuteNonQuery()
 
-            connection.cmd = New OleDbCommand("delete from  registration", connection.cnt)
+            connection.cmd = New OleDbCommand("delete from  registration where regdate between #" & DateTimePicker2hospitalstatrt.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1hospitalend.Value.ToString("MM-dd-yyyy") & "# ", connection.cnt)
 
             connection.cmd.ExecuteNonQuery()
 
@@ -266,6 +267,7 @@ Public Class softwareclosingsetup
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
 
         End Try
 
@@ -440,6 +442,7 @@ Public Class softwareclosingsetup
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         MsgBox("<-- Success -->")
@@ -711,7 +714,7 @@ Public Class softwareclosingsetup
         veryfication.DataGridView1casestock.DataSource = (suggest.ds.Tables("productlistshow"))
         veryfication.DataGridView1casestock.Columns(0).Width = 400
 
-        veryficitionaccountandstock.Label5.Text = "OPEN"
+        veryfication.Label5.Text = "OPEN"
 
     End Sub
 
