@@ -5,11 +5,12 @@ Public Class softwaresetup
             ' Takes a copy of tortanix1.mdb before any delete. The name joins day, month, year,
             ' hour, minute and second with no zero padding, so 5 stays "5", not "05", and names do
             ' not sort by time. A second copy within the same second throws because the name
-            ' already exists. If the copy fails, the message is shown and the clear prompts below
-            ' still follow.
+            ' already exists. If the copy fails, the message is shown and nothing below is
+            ' cleared.
             IO.File.Copy(Application.StartupPath & "\tortanix1.mdb", Application.StartupPath & "\" & Now.Day & "-" & Now.Month & "-" & Now.Year & "-" & Now.Hour & "-" & Now.Minute & "-" & Now.Second & "ClearData.mdb")
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' This prompt and the bill prompt below are asked separately, so either group can be
         ' cleared alone. Each delete runs on its own with no transaction, and nothing here catches
@@ -219,7 +220,9 @@ Public Class softwaresetup
             While reader.Read
                 ComboBox1.Text = reader.Item(0)
             End While
+            reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
