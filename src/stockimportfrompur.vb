@@ -98,15 +98,19 @@ check2:
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         For i As Integer = 0 To DataGridView1.Rows.Count - 1
             ' Overwrites the first column with new serial numbers. If max(serialno) is 41, procode
             ' is 42 and the rows become 42, 43, 44 and so on.
             DataGridView1.Rows(i).Cells(0).Value = procode + i
+            For Each c As DataGridViewCell In DataGridView1.Rows(i).Cells
+                If IsDBNull(c.Value) Then c.Value = 0
+            Next
             ' In VB, = Nothing is also true for an empty string and for numeric zero, so blank
-            ' text cells end up as 0 as well. The loop reads up to Cells(22), so a sheet with
-            ' fewer than 23 columns throws here, outside any Try.
+            ' text cells end up as 0 as well. Cells(18) to Cells(22) are only checked when the
+            ' sheet has those columns.
             If DataGridView1.Rows(i).Cells(0).Value = Nothing Then
                 DataGridView1.Rows(i).Cells(0).Value = 0
             End If
@@ -171,20 +175,20 @@ check2:
                 DataGridView1.Rows(i).Cells(17).Value = 0
             End If
 
-            If DataGridView1.Rows(i).Cells(18).Value = Nothing Then
+            If DataGridView1.Columns.Count > 18 AndAlso DataGridView1.Rows(i).Cells(18).Value = Nothing Then
                 DataGridView1.Rows(i).Cells(18).Value = 0
             End If
 
-            If DataGridView1.Rows(i).Cells(19).Value = Nothing Then
+            If DataGridView1.Columns.Count > 19 AndAlso DataGridView1.Rows(i).Cells(19).Value = Nothing Then
                 DataGridView1.Rows(i).Cells(19).Value = 0
             End If
-            If DataGridView1.Rows(i).Cells(20).Value = Nothing Then
+            If DataGridView1.Columns.Count > 20 AndAlso DataGridView1.Rows(i).Cells(20).Value = Nothing Then
                 DataGridView1.Rows(i).Cells(20).Value = 0
             End If
-            If DataGridView1.Rows(i).Cells(21).Value = Nothing Then
+            If DataGridView1.Columns.Count > 21 AndAlso DataGridView1.Rows(i).Cells(21).Value = Nothing Then
                 DataGridView1.Rows(i).Cells(21).Value = 0
             End If
-            If DataGridView1.Rows(i).Cells(22).Value = Nothing Then
+            If DataGridView1.Columns.Count > 22 AndAlso DataGridView1.Rows(i).Cells(22).Value = Nothing Then
                 DataGridView1.Rows(i).Cells(22).Value = 0
             End If
 
@@ -200,12 +204,14 @@ check2:
                 reader = cmd.ExecuteReader
                 While reader.Read
                     MsgBox("Dublicate Item Name:( " & reader(0) & "  ) And Idno ( " & reader(1) & ")")
+                    reader.Close()
                     Exit Sub
                 End While
                 reader.Close()
             Next
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         Button2.Show()
         Button1.Hide()
@@ -241,10 +247,10 @@ check2:
                     End While
                     reader.Close()
 
-                    ' The pack lookup uses the Cells(0) text as the product name. When several
+                    ' The pack lookup uses the Cells(1) text as the product name. When several
                     ' rows match, the last one read wins.
                     cmd = New OleDbCommand("select pack2 from productname where productname=? ", cnt)
-                    cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(i).Cells(0).Value))
+                    cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(i).Cells(1).Value))
                     reader = cmd.ExecuteReader
                     While reader.Read
                         packproduct = reader(0)
@@ -318,7 +324,7 @@ check2:
                     End If
 
                     cmd = New OleDbCommand("select pack2 from productname where productname=? ", cnt)
-                    cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(i).Cells(0).Value))
+                    cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(i).Cells(1).Value))
                     reader = cmd.ExecuteReader
                     While reader.Read
                         packproduct = reader(0)
@@ -621,6 +627,7 @@ check2:
         Finally
             ' Quit runs whether the save succeeded or failed.
             excel.Quit()
+            worksheet = Nothing
             workbook = Nothing
             excel = Nothing
         End Try
@@ -646,7 +653,7 @@ check2:
     End Sub
 
     Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso DataGridView1.CurrentRow IsNot Nothing AndAlso Not DataGridView1.CurrentRow.IsNewRow Then
             DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
         End If
     End Sub
