@@ -47,7 +47,7 @@ Public Class stockratewisewithbatch
     End Sub
 
     ''' <summary>
-    ''' Builds the statement with one row per stockentry row. For each row it fills product details,
+    ''' Builds the statement with one row per product and batch in stockentry. For each row it fills product details,
     ''' the chosen rate, and the opening quantity. It then adds inward and outward quantities within
     ''' the picked dates and computes closing figures, adding each value to the totals on the right.
     ''' </summary>
@@ -60,12 +60,13 @@ Public Class stockratewisewithbatch
         txtoutvalue.Text = 0
         txtclosingvalue.Text = 0
 
-        cmd = New OleDb.OleDbCommand("select productname,serialno,0,0,0,0,0,0,0,batchno from stockentry  order by productname asc ", cnt)
+        Try
+        cmd = New OleDb.OleDbCommand("select productname,min(serialno),0,0,0,0,0,0,0,batchno from stockentry group by productname,batchno order by productname asc ", cnt)
         reader = cmd.ExecuteReader
         While reader.Read = True
             ' Only cells 0 to 9 are filled here: name, serial, zero placeholders for cells 2 to 8,
-            ' and batch in cell 9. The later queries key on name and batch. Each stockentry row
-            ' becomes its own grid row, so rows sharing a product and batch each receive the full
+            ' and batch in cell 9. The later queries key on name and batch. Stockentry rows
+            ' sharing a product and batch form one grid row, which receives the full
             ' sums below.
             DataGridView1registrationrpt.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7), reader(8), reader(9))
         End While
@@ -128,7 +129,7 @@ Public Class stockratewisewithbatch
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1registrationrpt.Rows(a).Cells(9).Value))
             reader = cmd.ExecuteReader
             While reader.Read = True
-                DataGridView1registrationrpt.Rows(a).Cells(11).Value = reader(0)
+                DataGridView1registrationrpt.Rows(a).Cells(11).Value = If(IsDBNull(reader(0)), 0, reader(0))
             End While
             reader.Close()
             ' This is the same sum as above, read again to form the opening value as sum times the
@@ -138,7 +139,7 @@ Public Class stockratewisewithbatch
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1registrationrpt.Rows(a).Cells(9).Value))
             reader = cmd.ExecuteReader
             While reader.Read = True
-                DataGridView1registrationrpt.Rows(a).Cells(12).Value = Val(reader(0)) * Val(DataGridView1registrationrpt.Rows(a).Cells(10).Value)
+                DataGridView1registrationrpt.Rows(a).Cells(12).Value = If(IsDBNull(reader(0)), 0, Val(reader(0))) * Val(DataGridView1registrationrpt.Rows(a).Cells(10).Value)
                 ' Totals are stored as text and re-parsed with Val on each row, so they only stay
                 ' correct if nothing else writes to these boxes during the loop.
                 txtoppvalue.Text = Val(txtoppvalue.Text) + Val(DataGridView1registrationrpt.Rows(a).Cells(12).Value)
@@ -272,7 +273,9 @@ Public Class stockratewisewithbatch
             DataGridView1registrationrpt.Rows(a).Cells(18).Value = Val(DataGridView1registrationrpt.Rows(a).Cells(12).Value) + Val(DataGridView1registrationrpt.Rows(a).Cells(14).Value) - Val(DataGridView1registrationrpt.Rows(a).Cells(16).Value)
             txtclosingvalue.Text = Val(txtclosingvalue.Text) + Val(DataGridView1registrationrpt.Rows(a).Cells(18).Value)
         Next
-
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+        End Try
 
     End Sub
 
@@ -409,6 +412,7 @@ Public Class stockratewisewithbatch
             MessageBox.Show(ex.Message)
         Finally
             ' Quit runs in Finally, so Excel is closed whether saving succeeded or failed.
+            oBook.Close(False)
             oExcel.Quit()
             oBook = Nothing
             oExcel = Nothing
