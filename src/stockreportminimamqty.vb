@@ -236,6 +236,7 @@ Public Class stockreportminimamqty
 
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -341,6 +342,7 @@ Public Class stockreportminimamqty
                 reader.Close()
 
             Catch exp As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(exp.Message)
             End Try
             '**************end price info***
@@ -484,6 +486,7 @@ Public Class stockreportminimamqty
                         da40.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text)
                         Dim cb40 As New OleDbCommandBuilder(da40)
                         da40.Fill(dt40, "stockminqty")
+                        DataGridView1ALLNOBATCH.DataSource = dt40.Tables(0)
                         DataGridView1ALLNOBATCH.Columns(0).Width = 400
                         If DataGridView1ALLNOBATCH.Rows.Count > 0 Then
                             DataGridView1ALLNOBATCH.CurrentCell = (DataGridView1ALLNOBATCH.Rows(0).Cells(0))
@@ -612,6 +615,7 @@ Public Class stockreportminimamqty
         Finally
             ' Runs on success and on failure, so Excel is always quit.
             app.Quit()
+            worksheet = Nothing
             workbook = Nothing
             app = Nothing
         End Try
@@ -631,12 +635,12 @@ Public Class stockreportminimamqty
         While reader.Read = True
             ' Company details are read by column position. If no company row matches, the fields
             ' keep their earlier values, or become "" through If below.
-            add1 = reader(1)
-            add2 = reader(2)
-            email = reader(7)
-            website = reader(8)
-            regno = reader(9)
-            mobile1 = reader(10)
+            add1 = Convert.ToString(reader(1))
+            add2 = Convert.ToString(reader(2))
+            email = Convert.ToString(reader(7))
+            website = Convert.ToString(reader(8))
+            regno = Convert.ToString(reader(9))
+            mobile1 = Convert.ToString(reader(10))
 
 
         End While
