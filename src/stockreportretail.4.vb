@@ -267,9 +267,11 @@ Partial Public Class stockreportretail
     ''' into full packs and loose units.
     ''' </summary>
     Private Sub DataGridView1itemlist_SelectionChanged(sender As Object, e As EventArgs) Handles DataGridView1itemlist.SelectionChanged
+        Dim reader As OleDb.OleDbDataReader = Nothing
         If chkqtyloose.Checked = True Then
 
             If DataGridView1itemlist.Rows.Count > 0 Then
+                lblqtydata.Text = 0
                 cmd = New OleDb.OleDbCommand("select sum(totalstock) from stockentry  where productname=?", cnt)
                 cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1itemlist.CurrentRow.Cells(1).Value))
                 reader = cmd.ExecuteReader
@@ -328,6 +330,8 @@ Partial Public Class stockreportretail
                 ' Any failure in the lookup or the split is shown in a message box instead of
                 ' stopping the selection change.
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             End Try
 
         End If
