@@ -139,7 +139,7 @@ Partial Public Class stockreportshort
             For j As Integer = 0 To DataGridView1productlist.Rows.Count - 1
                 ' Runs one query per grid row, so a large match list costs one round trip per
                 ' product.
-                cmd = New OleDbCommand("select sum(oppqty),sum(opploose),sum(packqty) from stockentry s,productname p where p.productname=s.productname and s.productname=?", cnt)
+                cmd = New OleDbCommand("select sum(oppqty*packqty),sum(opploose),sum(packqty) from stockentry s,productname p where p.productname=s.productname and s.productname=?", cnt)
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1productlist.Rows(j).Cells(0).Value))
 
                 reader = cmd.ExecuteReader()
@@ -155,7 +155,7 @@ Partial Public Class stockreportshort
 
                         ' Total loose units are boxes times units per box, plus loose. One stock
                         ' row of 3 boxes of 10 and 4 loose gives 34.
-                        DataGridView1productlist.Rows(j).Cells(6).Value = Val(reader(0) * reader(2)) + Val(reader(1))
+                        DataGridView1productlist.Rows(j).Cells(6).Value = Val(reader(0)) + Val(reader(1))
 
                     End If
                 End While
@@ -243,6 +243,7 @@ Partial Public Class stockreportshort
                 lblrackno.Text = "-"
                 lblminqty.Text = "-"
                 lblmrprate.Text = "-"
+                lblserialno.Text = "-"
 
 
                 Dim dt1 As New DataSet
@@ -301,17 +302,18 @@ Partial Public Class stockreportshort
                         lblpurrate.Text = dt.Tables(0).Rows(0).Item(0)
                         lblsalerate.Text = dt.Tables(0).Rows(0).Item(1)
                         lblmrprate.Text = dt.Tables(0).Rows(0).Item(4)
-                        ' The percentage is (purrate - salerate) * 100 / purrate, rounded to 2
-                        ' places. For example, purrate 100 and salerate 120 give -20 and "Profit
-                        ' Amt:.-20". Val returns Double, so a purrate of 0 gives Infinity or NaN
+                        ' The percentage is (salerate - purrate) * 100 / purrate, rounded to 2
+                        ' places. For example, purrate 100 and salerate 120 give 20 and "Profit
+                        ' Amt:.20". Val returns Double, so a purrate of 0 gives Infinity or NaN
                         ' and no exception.
-                        lblprofitper.Text = Math.Round(Val(Val(lblpurrate.Text) - Val(lblsalerate.Text)) * 100 / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblpurrate.Text) - Val(lblsalerate.Text) & ")"
+                        lblprofitper.Text = Math.Round(Val(Val(lblsalerate.Text) - Val(lblpurrate.Text)) * 100 / Val(lblpurrate.Text), 2) & " (Profit Amt:." & Val(lblsalerate.Text) - Val(lblpurrate.Text) & ")"
                         ' Scheme and discount percent share one label.
                         lblscheme.Text = dt.Tables(0).Rows(0).Item(2) & " Dis%:" & dt.Tables(0).Rows(0).Item(3)
                     End If
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing Then reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If
@@ -399,22 +401,24 @@ Partial Public Class stockreportshort
                 While reader.Read()
                     productnameentry.DataGridView1opening.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7))
                 End While
+                reader.Close()
 
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
-        End If
-        ' This is outside the Yes/No If, so it runs on either answer. Any stock row for the
-        ' product disables editing of the box quantity.
-        cmd = New OleDbCommand("select productname from stockentry where productname=?", cnt)
-        cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1productlist.CurrentRow.Cells(0).Value))
-        reader = cmd.ExecuteReader()
-        While reader.Read()
-            productnameentry.txtboxqty.Enabled = False
-        End While
+            ' This runs only on a Yes answer. Any stock row for the
+            ' product disables editing of the box quantity.
+            cmd = New OleDbCommand("select productname from stockentry where productname=?", cnt)
+            cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1productlist.CurrentRow.Cells(0).Value))
+            reader = cmd.ExecuteReader()
+            While reader.Read()
+                productnameentry.txtboxqty.Enabled = False
+            End While
+            reader.Close()
 
-        ' Set on either answer.
-        productnameentry.lblproductutentrytype.Text = "UPDATE.PRODUCT"
+            ' Set only on a Yes answer.
+            productnameentry.lblproductutentrytype.Text = "UPDATE.PRODUCT"
+        End If
     End Sub
 
     Private Sub txtprosuctnamesearch_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
