@@ -110,7 +110,7 @@ Partial Public Class stockreportshortwho
                             ' and gives "0 - 0".
                             For i As Double = 0 To Val(DataGridView1itemlist.CurrentRow.Cells(6).Value) - 1 'for each pack
                                 ppack = ppack + 1
-                                If ppack = reader(1) Then ' if pack reach sets pack qty and makes ppack to zero
+                                If Not IsDBNull(reader(1)) AndAlso ppack = reader(1) Then ' if pack reach sets pack qty and makes ppack to zero
                                     pbox = pbox + 1
                                     ppack = 0
                                 End If
@@ -146,6 +146,7 @@ Partial Public Class stockreportshortwho
                 Next
             End If
             Try
+                txttotalstockvalue.Text = 0
                 For i As Integer = 0 To DataGridView1itemlist.Rows.Count - 1 'only for qty column
                     ' Closes the reader left by the earlier queries before a new command runs on
                     ' the shared connection. Closing a reader that is already closed does nothing.
@@ -191,7 +192,7 @@ Partial Public Class stockreportshortwho
                     End If
                     ' Val turns empty or non-numeric cells into 0. Rate 12.5 and qty 4 give 50.
                     DataGridView1itemlist.Rows(i).Cells(7).Value = Val(DataGridView1itemlist.Rows(i).Cells(2).Value) * Val(DataGridView1itemlist.Rows(i).Cells(1).Value)
-                    ' Adds onto the box's current text. Button6 is where it is set back to 0.
+                    ' Adds onto the box's current text. It is set back to 0 before this loop and in Button6.
                     txttotalstockvalue.Text = Val(txttotalstockvalue.Text) + Val(DataGridView1itemlist.Rows(i).Cells(7).Value)
                     ' Any non-zero qty, including a negative one, shows green. Zero or non-numeric
                     ' shows red.
@@ -286,7 +287,9 @@ Partial Public Class stockreportshortwho
             MessageBox.Show(ex.Message)
         Finally
             ' Runs whether the save succeeds or throws.
+            xlt.Close(False)
             xla.Quit()
+            xlws = Nothing
             xlt = Nothing
             xla = Nothing
         End Try
@@ -317,7 +320,7 @@ Partial Public Class stockreportshortwho
                 Dim sumstvalue As Decimal
                 sumstvalue = 0
                 cmd = New OleDbCommand("select sum(stockvalue) from stockentry where productname=?", cnt)
-                cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1itemlist.Rows(int).Cells(1).Value))
+                cmd.Parameters.AddWithValue("@productname", Convert.ToString(DataGridView1itemlist.Rows(int).Cells(0).Value))
                 reader = cmd.ExecuteReader
                 reader.Read()
                 ' No stockentry rows gives a null SUM, and sumstvalue stays 0.
