@@ -100,7 +100,7 @@ Partial Public Class stockreportshortwho
             ' reuses the shared reader field.
             reader.Close()
             For j = 0 To DataGridView1itemlist.Rows.Count - 1 Step 1
-                cmd = New OleDbCommand("select sum(oppqty),sum(opploose),sum(packqty) from stockentry s,productname p where p.productname=s.productname and s.productname=?", cnt)
+                cmd = New OleDbCommand("select sum(oppqty*packqty),sum(opploose),sum(packqty) from stockentry s,productname p where p.productname=s.productname and s.productname=?", cnt)
                 cmd.Parameters.AddWithValue("?", "" & DataGridView1itemlist.Rows(j).Cells(0).Value)
                 reader = cmd.ExecuteReader
                 While reader.Read
@@ -110,7 +110,7 @@ Partial Public Class stockreportshortwho
                         ' The loose total is boxes times pack size plus loose units. For one stock
                         ' row with 3 boxes of 10 and 4 loose, this gives 34. A null box sum gives
                         ' 0.
-                        DataGridView1itemlist.Rows(j).Cells(6).Value = Val(reader(0) * reader(2)) + Val(reader(1))
+                        DataGridView1itemlist.Rows(j).Cells(6).Value = Val(reader(0)) + Val(reader(1))
                     End If
                 End While
                 reader.Close()
@@ -376,7 +376,7 @@ Partial Public Class stockreportshortwho
                         ' The percentage is the difference between the two rates measured against
                         ' the purchase rate, rounded to 2 places. The plain difference is shown in
                         ' brackets.
-                        lblprofitper.Text = Math.Round((Val(Val(lblpurrate.Text) - Val(lblsalerate.Text)) * 100) / (Val(lblpurrate.Text)), 2) & " (Profit Amt:." & Val(lblpurrate.Text) - Val(lblsalerate.Text) & ")"
+                        lblprofitper.Text = Math.Round((Val(Val(lblsalerate.Text) - Val(lblpurrate.Text)) * 100) / (Val(lblpurrate.Text)), 2) & " (Profit Amt:." & Val(lblsalerate.Text) - Val(lblpurrate.Text) & ")"
                         ' The scheme and the discount percent are shown together in one label.
                         lblscheme.Text = ds.Tables(0).Rows(0).Item(2) & " Dis%:" & ds.Tables(0).Rows(0).Item(3)
                     End If
@@ -384,6 +384,7 @@ Partial Public Class stockreportshortwho
                 reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                If reader IsNot Nothing Then reader.Close()
             End Try
         End If
         DataGridView1itemlist.Select()
@@ -445,11 +446,11 @@ Partial Public Class stockreportshortwho
                             boxqty = 0
                             loosqty = 0
 
-                            ' This uses column 5, whereas the search button splits column 6. Both
+                            ' This uses column 6, as the search button does. Both
                             ' use the same roll-over count into boxes of the pack size.
-                            For i As Double = 0 To Val(DataGridView1itemlist.CurrentRow.Cells(5).Value) - 1 Step 1
+                            For i As Double = 0 To Val(DataGridView1itemlist.CurrentRow.Cells(6).Value) - 1 Step 1
                                 loosqty = loosqty + 1
-                                If loosqty = reader(1) Then
+                                If Not IsDBNull(reader(1)) AndAlso loosqty = reader(1) Then
                                     boxqty = boxqty + 1
                                     loosqty = 0
                                 End If
