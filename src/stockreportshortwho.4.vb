@@ -8,8 +8,9 @@ Partial Public Class stockreportshortwho
             cmd = New OleDbCommand("select sum(totalstock) from stockentry  where productname=?", cnt)
             ' OleDb binds ? placeholders by position, so the name given to AddWithValue is
             ' ignored.
-            cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1itemlist.CurrentRow.Cells(1).Value))
+            cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1itemlist.CurrentRow.Cells(0).Value))
             reader = cmd.ExecuteReader
+            lblqtydata.Text = "0"
             While (reader.Read())
                 ' SUM returns one row, holding NULL when no stockentry row matches the product;
                 ' zero is then added.
