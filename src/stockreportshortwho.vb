@@ -73,13 +73,13 @@ Partial Public Class stockreportshortwho
                     Dim qtyrecord1 As String = ""
                     Dim qty As Integer = 0
                     Dim qty1 As Integer = 0
-                    ' Counts the stock in column 5 one unit at a time and rolls every packqty
+                    ' Counts the loose total in column 6 one unit at a time and rolls every packqty
                     ' units into one pack. For example, 25 units with packqty 10 gives "2 - 5".
                     ' Val turns an empty or non-numeric cell into 0, so the loop does not run and
                     ' the result is "0 - 0".
-                    For i = 0 To Val(DataGridView1itemlist.CurrentRow.Cells(5).Value) - 1
+                    For i = 0 To Val(DataGridView1itemlist.CurrentRow.Cells(6).Value) - 1
                         qty1 = qty1 + 1
-                        If qty1 = connection.reader(1) Then
+                        If Not IsDBNull(connection.reader(1)) AndAlso qty1 = connection.reader(1) Then
                             qty = qty + 1
                             qty1 = 0
                         End If
@@ -92,6 +92,7 @@ Partial Public Class stockreportshortwho
             ' connection allows only one open reader at a time.
             connection.reader.Close()
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -206,7 +207,7 @@ Partial Public Class stockreportshortwho
 
                 Try 'report refresh stock enty batch
                     connection.cmd = New OleDbCommand("select batchno,oppqty,mrprate,salerate,traderate,purrate from stockentry where productname=?", connection.cnt)
-                    connection.cmd.Parameters.AddWithValue("?", productnameentry.txtserialno.Text)
+                    connection.cmd.Parameters.AddWithValue("?", DataGridView1itemlist.CurrentRow.Cells(0).Value & "")
                     connection.reader = connection.cmd.ExecuteReader
                     ' Each batch row overwrites the same fields, so when there are several batches
                     ' the last one read is what shows.
@@ -220,19 +221,22 @@ Partial Public Class stockreportshortwho
                         productnameentry.txtpur.Text = connection.reader(5)
 
                     End While
+                    connection.reader.Close()
                 Catch ex As Exception
+                    If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                     MsgBox(ex.Message)
                 End Try
-            End If
-            ' This runs whether or not the update was confirmed. If the item has any stock entry,
-            ' the box quantity cannot be edited.
-            connection.cmd = New OleDbCommand("select productname from stockentry where productname=?", connection.cnt)
-            connection.cmd.Parameters.AddWithValue("?", DataGridView1itemlist.CurrentRow.Cells(0).Value & "")
-            connection.reader = connection.cmd.ExecuteReader
-            While connection.reader.Read
-                productnameentry.txtboxqty.Enabled = False
+                ' This runs only when the update was confirmed. If the item has any stock entry,
+                ' the box quantity cannot be edited.
+                connection.cmd = New OleDbCommand("select productname from stockentry where productname=?", connection.cnt)
+                connection.cmd.Parameters.AddWithValue("?", DataGridView1itemlist.CurrentRow.Cells(0).Value & "")
+                connection.reader = connection.cmd.ExecuteReader
+                While connection.reader.Read
+                    productnameentry.txtboxqty.Enabled = False
 
-            End While
+                End While
+                connection.reader.Close()
+            End If
 
         End If
         ' An item is deleted only when no stockentry row references it, and only after
@@ -244,9 +248,11 @@ Partial Public Class stockreportshortwho
             While connection.reader.Read
                 If connection.reader(0) = DataGridView1itemlist.CurrentRow.Cells(0).Value Then
                     MsgBox(" <- SORRY NO ITEM DELETE PLEASE 1ST DELETE STOCK. ->")
+                    connection.reader.Close()
                     Exit Sub
                 End If
             End While
+            connection.reader.Close()
             Dim result3 As Integer = MsgBox("DO YOU WANT TO ITEM DELETE -------->", MsgBoxStyle.Information + MsgBoxStyle.YesNo)
             If result3 = MsgBoxResult.Yes Then
                 connection.cmd = New OleDbCommand("delete from productname where productname=?", connection.cnt)
@@ -312,13 +318,13 @@ Partial Public Class stockreportshortwho
     End Sub
     ''' <summary>
     ''' Writes the same pack split into column 6 for every row of the item list. This version looks
-    ''' products up by serialno and splits by pack2.
+    ''' products up by product name and splits by pack2.
     ''' </summary>
     Sub casestockcurrent()
         Try 'For BILL QTYTABLE
             Dim qtyrecord As String = ""
             For icount = 0 To DataGridView1itemlist.Rows.Count - 1
-                connection.cmd = New OleDbCommand("select 1,pr.pack2 from productname pr where pr.serialno=?", connection.cnt)
+                connection.cmd = New OleDbCommand("select 1,pr.pack2 from productname pr where pr.productname=?", connection.cnt)
                 connection.cmd.Parameters.AddWithValue("?", DataGridView1itemlist.Rows(icount).Cells(0).Value)
                 connection.reader = connection.cmd.ExecuteReader
                 While connection.reader.Read
