@@ -62,7 +62,7 @@ Partial Public Class stockreportshortwhoerp2025
                                 pac = pac + 1
                                 ' If the pack size is 0 or larger than the quantity, pac never
                                 ' matches it, so every piece stays loose.
-                                If pac = reader.Item(1) Then
+                                If Not IsDBNull(reader.Item(1)) AndAlso pac = reader.Item(1) Then
                                     box = box + 1 : pac = 0
                                 End If
                             Next
@@ -76,6 +76,7 @@ Partial Public Class stockreportshortwhoerp2025
                 reader.Close()
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
 
@@ -92,16 +93,16 @@ Partial Public Class stockreportshortwhoerp2025
 
         If DataGridView1itemlist.Rows.Count > 0 Then
             cmd = New OleDb.OleDbCommand("select sum(totalstock) from stockentry  where productname=?", cnt)
-            cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1itemlist.CurrentRow.Cells(1).Value))
+            cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1itemlist.CurrentRow.Cells(0).Value))
             reader = cmd.ExecuteReader
             While reader.Read
                 ' SUM over no matching rows returns NULL, which is treated as 0.
                 If IsDBNull(reader.Item(0)) Then
-                    lblqtydata.Text = Val(lblqtydata.Text) + 0
+                    lblqtydata.Text = "0"
                 Else
-                    ' The sum is added to the number already in the label, not put in its place.
-                    ' For example, a label of 10 and a sum of 5 show 15.
-                    lblqtydata.Text = Val(lblqtydata.Text) + reader.Item(0)
+                    ' The sum replaces the number already in the label.
+                    ' For example, a label of 10 and a sum of 5 show 5.
+                    lblqtydata.Text = reader.Item(0)
                 End If
             End While
 
