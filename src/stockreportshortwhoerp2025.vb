@@ -102,7 +102,7 @@ Partial Public Class stockreportshortwhoerp2025
                             ' reaches it, so everything stays loose ("0 - 25"). A zero, negative
                             ' or non-numeric quantity skips the loop and gives "0 - 0".
                             data3 = data3 + 1
-                            If data3 = connection.reader(1) Then
+                            If Not IsDBNull(connection.reader(1)) AndAlso data3 = connection.reader(1) Then
                                 data2 = data2 + 1
                                 data3 = 0
                             End If
@@ -117,6 +117,7 @@ Partial Public Class stockreportshortwhoerp2025
             connection.reader.Close()
 
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
         ' Clearing first keeps one item's batches from being added below another's.
@@ -229,7 +230,7 @@ Partial Public Class stockreportshortwhoerp2025
 
                 Try
                     connection.cmd = New OleDbCommand("select batchno,oppqty,mrprate,salerate,traderate,purrate from stockentry where productname=?", connection.cnt)
-                    connection.cmd.Parameters.AddWithValue("?", productnameentry.txtserialno.Text)
+                    connection.cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1itemlist.CurrentRow.Cells(0).Value))
                     connection.reader = connection.cmd.ExecuteReader
                     ' With several batches, the batch fields end up holding the last row read.
                     Do While connection.reader.Read
@@ -241,22 +242,23 @@ Partial Public Class stockreportshortwhoerp2025
                         productnameentry.txttrade.Text = connection.reader(4)
                         productnameentry.txtpur.Text = connection.reader(5)
                     Loop
+                    connection.reader.Close()
 
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try
 
+                ' This runs only when the update was confirmed. Once any stock entry
+                ' exists for the item, its box quantity can no longer be edited.
+                connection.cmd = New OleDbCommand("select productname from stockentry where productname=?", connection.cnt)
+                connection.cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1itemlist.CurrentRow.Cells(0).Value))
+                connection.reader = connection.cmd.ExecuteReader
+                While connection.reader.Read
+                    productnameentry.txtboxqty.Enabled = False
+
+                End While
+                connection.reader.Close()
             End If
-
-            ' This runs on every F4, whether or not the update was confirmed. Once any stock entry
-            ' exists for the item, its box quantity can no longer be edited.
-            connection.cmd = New OleDbCommand("select productname from stockentry where productname=?", connection.cnt)
-            connection.cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1itemlist.CurrentRow.Cells(0).Value))
-            connection.reader = connection.cmd.ExecuteReader
-            While connection.reader.Read
-                productnameentry.txtboxqty.Enabled = False
-
-            End While
         End If
         ' An item can be deleted only when no stock entry rows refer to it. Its stock has to be
         ' removed first.
@@ -269,9 +271,11 @@ Partial Public Class stockreportshortwhoerp2025
                 ' confirmation is asked.
                 If connection.reader(0) = DataGridView1itemlist.CurrentRow.Cells(0).Value Then
                     MsgBox(" <- SORRY NO ITEM DELETE PLEASE 1ST DELETE STOCK. ->")
+                    connection.reader.Close()
                     Exit Sub
                 End If
             End While
+            connection.reader.Close()
             Dim dialog As DialogResult
             dialog = MsgBox("DO YOU WANT TO ITEM DELETE -------->", MsgBoxStyle.YesNo + MsgBoxStyle.Information)
             If dialog = DialogResult.Yes Then
