@@ -60,9 +60,9 @@ Partial Public Class stockstatmentdatewise
                 If IsDBNull(reader(0)) Then
                     DataGridView1itemsale.Rows(c).Cells(29).Value = 0
                 Else
-                    ' Paid and free quantities both count towards stock. The NULL check looks only
-                    ' at the first sum.
-                    DataGridView1itemsale.Rows(c).Cells(29).Value = reader(0) + reader(1)
+                    ' Paid and free quantities both count towards stock. An empty free sum counts
+                    ' as 0.
+                    DataGridView1itemsale.Rows(c).Cells(29).Value = reader(0) + If(IsDBNull(reader(1)), 0, reader(1))
                 End If
             Loop
             reader.Close()
@@ -74,7 +74,7 @@ Partial Public Class stockstatmentdatewise
                 If IsDBNull(reader(0)) Then
                     DataGridView1itemsale.Rows(c).Cells(35).Value = 0
                 Else
-                    DataGridView1itemsale.Rows(c).Cells(35).Value = reader(0) + reader(1)
+                    DataGridView1itemsale.Rows(c).Cells(35).Value = reader(0) + If(IsDBNull(reader(1)), 0, reader(1))
                 End If
             Loop
             reader.Close()
@@ -85,7 +85,7 @@ Partial Public Class stockstatmentdatewise
                 If IsDBNull(reader(0)) Then
                     DataGridView1itemsale.Rows(c).Cells(30).Value = 0
                 Else
-                    DataGridView1itemsale.Rows(c).Cells(30).Value = reader(0) + reader(1)
+                    DataGridView1itemsale.Rows(c).Cells(30).Value = reader(0) + If(IsDBNull(reader(1)), 0, reader(1))
                 End If
             Loop
 
@@ -98,7 +98,7 @@ Partial Public Class stockstatmentdatewise
                 If IsDBNull(reader(0)) Then
                     DataGridView1itemsale.Rows(c).Cells(31).Value = 0
                 Else
-                    DataGridView1itemsale.Rows(c).Cells(31).Value = reader(0) + reader(1)
+                    DataGridView1itemsale.Rows(c).Cells(31).Value = reader(0) + If(IsDBNull(reader(1)), 0, reader(1))
                 End If
             Loop
             reader.Close()
@@ -109,7 +109,7 @@ Partial Public Class stockstatmentdatewise
                 If IsDBNull(reader(0)) Then
                     DataGridView1itemsale.Rows(c).Cells(32).Value = 0
                 Else
-                    DataGridView1itemsale.Rows(c).Cells(32).Value = reader(0) + reader(1)
+                    DataGridView1itemsale.Rows(c).Cells(32).Value = reader(0) + If(IsDBNull(reader(1)), 0, reader(1))
                 End If
             Loop
 
