@@ -85,6 +85,7 @@ Partial Public Class stockstatmentdatewise
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
 
@@ -141,6 +142,7 @@ Partial Public Class stockstatmentdatewise
                 End If
 
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
 
@@ -231,6 +233,7 @@ Partial Public Class stockstatmentdatewise
                     productnameentry.DataGridView1opening.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7))
 
                 End While
+                reader.Close()
 
 
             Catch ex As Exception
@@ -243,6 +246,7 @@ Partial Public Class stockstatmentdatewise
                 ' Box quantity is locked as soon as any stockentry row exists for the product.
                 productnameentry.txtboxqty.Enabled = False
             End While
+            reader.Close()
             productnameentry.lblproductutentrytype.Text = "UPDATE.PRODUCT"
         End If
     End Sub
