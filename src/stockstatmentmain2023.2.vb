@@ -52,6 +52,7 @@ Partial Public Class stockstatmentmain2023
             End While
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
         ' Selecting ComboBox2 fires its GotFocus handler, which drops the month list open.
