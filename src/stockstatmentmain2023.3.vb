@@ -7,7 +7,7 @@ Partial Public Class stockstatmentmain2023
 
     ''' <summary>
     ''' Picking "N" restores the full period from accountwork and unchecks CheckBox1. Any other
-    ''' choice checks CheckBox1 and fills a whole month of the current calendar year.
+    ''' choice checks CheckBox1 and fills a whole month of the financial year shown on accountwork.
     ''' </summary>
     Private Sub cmbmonthselect_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
         If ComboBox2.Text <> "N" Then
@@ -29,48 +29,56 @@ Partial Public Class stockstatmentmain2023
         ' in the table leaves both dates as they were.
         If CheckBox1.Checked = True Then
             If ComboBox2.Text = "JAN" Then
-                ' The year always comes from Now. Picking DEC in January therefore gives December
-                ' of the new year, not the one just ended.
-                datefromgstr1.Text = "01/01/" + Now.ToString("yyyy")
-                datetogstr1.Text = "31/01/" + Now.ToString("yyyy")
+                ' The year comes from the financial year's start. A month before the start
+                ' month falls in the following calendar year.
+                datefromgstr1.Text = "01/01/" + periodyear(1).ToString()
+                datetogstr1.Text = "31/01/" + periodyear(1).ToString()
             ElseIf ComboBox2.Text = "FEB" Then
-                datefromgstr1.Text = "01/02/" + Now.ToString("yyyy")
+                datefromgstr1.Text = "01/02/" + periodyear(2).ToString()
                 ' February's last day comes from DaysInMonth. For example, 2024 gives "29/02/2024"
                 ' and 2023 gives "28/02/2023".
-                datetogstr1.Text = DateTime.DaysInMonth(Now.Year, 2).ToString("00") + "/02/" + Now.ToString("yyyy")
+                datetogstr1.Text = DateTime.DaysInMonth(periodyear(2), 2).ToString("00") + "/02/" + periodyear(2).ToString()
             ElseIf ComboBox2.Text = "MAR" Then
-                datefromgstr1.Text = "01/03/" + Now.ToString("yyyy")
-                datetogstr1.Text = "31/03/" + Now.ToString("yyyy")
+                datefromgstr1.Text = "01/03/" + periodyear(3).ToString()
+                datetogstr1.Text = "31/03/" + periodyear(3).ToString()
             ElseIf ComboBox2.Text = "APR" Then
-                datefromgstr1.Text = "01/04/" + Now.ToString("yyyy")
-                datetogstr1.Text = "30/04/" + Now.ToString("yyyy")
+                datefromgstr1.Text = "01/04/" + periodyear(4).ToString()
+                datetogstr1.Text = "30/04/" + periodyear(4).ToString()
             ElseIf ComboBox2.Text = "MAY" Then
-                datefromgstr1.Text = "01/05/" + Now.ToString("yyyy")
-                datetogstr1.Text = "31/05/" + Now.ToString("yyyy")
+                datefromgstr1.Text = "01/05/" + periodyear(5).ToString()
+                datetogstr1.Text = "31/05/" + periodyear(5).ToString()
             ElseIf ComboBox2.Text = "JUN" Then
-                datefromgstr1.Text = "01/06/" + Now.ToString("yyyy")
-                datetogstr1.Text = "30/06/" + Now.ToString("yyyy")
+                datefromgstr1.Text = "01/06/" + periodyear(6).ToString()
+                datetogstr1.Text = "30/06/" + periodyear(6).ToString()
             ElseIf ComboBox2.Text = "JUL" Then
-                datefromgstr1.Text = "01/07/" + Now.ToString("yyyy")
-                datetogstr1.Text = "31/07/" + Now.ToString("yyyy")
+                datefromgstr1.Text = "01/07/" + periodyear(7).ToString()
+                datetogstr1.Text = "31/07/" + periodyear(7).ToString()
             ElseIf ComboBox2.Text = "AUG" Then
-                datefromgstr1.Text = "01/08/" + Now.ToString("yyyy")
-                datetogstr1.Text = "31/08/" + Now.ToString("yyyy")
+                datefromgstr1.Text = "01/08/" + periodyear(8).ToString()
+                datetogstr1.Text = "31/08/" + periodyear(8).ToString()
             ElseIf ComboBox2.Text = "SEP" Then
-                datefromgstr1.Text = "01/09/" + Now.ToString("yyyy")
-                datetogstr1.Text = "30/09/" + Now.ToString("yyyy")
+                datefromgstr1.Text = "01/09/" + periodyear(9).ToString()
+                datetogstr1.Text = "30/09/" + periodyear(9).ToString()
             ElseIf ComboBox2.Text = "OCT" Then
-                datefromgstr1.Text = "01/10/" + Now.ToString("yyyy")
-                datetogstr1.Text = "31/10/" + Now.ToString("yyyy")
+                datefromgstr1.Text = "01/10/" + periodyear(10).ToString()
+                datetogstr1.Text = "31/10/" + periodyear(10).ToString()
             ElseIf ComboBox2.Text = "NOV" Then
-                datefromgstr1.Text = "01/11/" + Now.ToString("yyyy")
-                datetogstr1.Text = "30/11/" + Now.ToString("yyyy")
+                datefromgstr1.Text = "01/11/" + periodyear(11).ToString()
+                datetogstr1.Text = "30/11/" + periodyear(11).ToString()
             ElseIf ComboBox2.Text = "DEC" Then
-                datefromgstr1.Text = "01/12/" + Now.ToString("yyyy")
-                datetogstr1.Text = "31/12/" + Now.ToString("yyyy")
+                datefromgstr1.Text = "01/12/" + periodyear(12).ToString()
+                datetogstr1.Text = "31/12/" + periodyear(12).ToString()
             End If
         End If
     End Sub
+
+    Private Function periodyear(ByVal month As Integer) As Integer
+        Dim periodstart As Date = accountwork.DateTimePicker4startfinan.Value
+        If month < periodstart.Month Then
+            Return periodstart.Year + 1
+        End If
+        Return periodstart.Year
+    End Function
 
     ''' <summary>
     ''' Enter moves focus along a chain: from date, to date, rate, ComboBox1, qtyloose, company
