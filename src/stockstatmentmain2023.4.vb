@@ -282,8 +282,8 @@ Partial Public Class stockstatmentmain2023
                 Dim ds As New DataSet
                 Dim sql2 As String = "select * from productname where productname=?"
                 Dim da2 As New OleDbDataAdapter(sql2, cnt)
-                ' The editor looks the product up by Cells(0), while the totals match on Cells(1).
-                da2.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(DataGridView1registrationrpt.CurrentRow.Cells(0).Value))
+                ' The editor looks the product up by Cells(1), the same cell the totals match on.
+                da2.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(DataGridView1registrationrpt.CurrentRow.Cells(1).Value))
                 Dim cb2 As New OleDbCommandBuilder(da2)
                 da2.Fill(ds, "productname")
                 ' If no product matches, Rows(0) throws and the message box appears. By then the
