@@ -3,8 +3,8 @@ Partial Public Class stockstatmentmain2023
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The first two lookups key on the current row of DataGridView1, while the row-count check and
-    ''' the loose-quantity lookup use DataGridView1registrationrpt.
+    ''' The first two lookups key on the current row of DataGridView1, while the row-count check uses
+    ''' DataGridView1registrationrpt and the loose-quantity lookup uses whichever of the two grids is shown.
     ''' </summary>
     Sub iteminfodetals()
         If DataGridView1registrationrpt.Rows.Count > 0 Then
@@ -63,30 +63,32 @@ Partial Public Class stockstatmentmain2023
                 End While
                 reader.Close()
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
 
             Try
                 lblqtyloose.Text = "-"
                 Dim abc As String = ""
+                Dim grid As DataGridView = If(DataGridView1.Visible, DataGridView1, DataGridView1registrationrpt)
                 ' A quantity cell holding "0" leaves the loose label at "-".
-                If DataGridView1registrationrpt.CurrentRow.Cells.Item(5).Value <> "0" Then
+                If grid.CurrentRow.Cells.Item(5).Value <> "0" Then
                     cmd = New OleDbCommand("select 1,pr.pack2 from productname pr where pr.productname=?", cnt)
-                    cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1registrationrpt.CurrentRow.Cells.Item(0).Value))
+                    cmd.Parameters.AddWithValue("?", Convert.ToString(grid.CurrentRow.Cells.Item(0).Value))
                     reader = cmd.ExecuteReader
                     While reader.Read
                         If IsDBNull(reader(0)) Then
-                            If DataGridView1registrationrpt.CurrentRow.Cells.Item(1).Value = "" Then
-                                DataGridView1registrationrpt.CurrentRow.Cells.Item(0).Value = ""
+                            If grid.CurrentRow.Cells.Item(1).Value = "" Then
+                                grid.CurrentRow.Cells.Item(0).Value = ""
                             Else
-                                DataGridView1registrationrpt.CurrentRow.Cells.Item(0).Value = 0
+                                grid.CurrentRow.Cells.Item(0).Value = 0
                             End If
                         Else
                             If reader(0) = 0 Then
-                                If DataGridView1registrationrpt.CurrentRow.Cells.Item(1).Value = "" Then
-                                    DataGridView1registrationrpt.CurrentRow.Cells.Item(0).Value = ""
+                                If grid.CurrentRow.Cells.Item(1).Value = "" Then
+                                    grid.CurrentRow.Cells.Item(0).Value = ""
                                 Else
-                                    DataGridView1registrationrpt.CurrentRow.Cells.Item(0).Value = 0
+                                    grid.CurrentRow.Cells.Item(0).Value = 0
                                 End If
                             Else
 
@@ -97,7 +99,7 @@ Partial Public Class stockstatmentmain2023
                                 ' packs and r2 is the loose remainder, so 25 with pack2 of 10
                                 ' shows "2 - 5". If pack2 is larger than the quantity, r1 stays 0,
                                 ' so 7 with pack2 of 10 shows "0 - 7".
-                                For i As Double = 0 To Val(DataGridView1registrationrpt.CurrentRow.Cells.Item(5).Value) - 1
+                                For i As Double = 0 To Val(grid.CurrentRow.Cells.Item(5).Value) - 1
                                     r2 = r2 + 1
                                     If Not IsDBNull(reader(1)) AndAlso r2 = reader(1) Then
                                         r1 = r1 + 1
@@ -112,6 +114,7 @@ Partial Public Class stockstatmentmain2023
                     reader.Close()
                 End If
             Catch ex As Exception
+                If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                 MsgBox(ex.Message)
             End Try
 
@@ -131,9 +134,9 @@ Partial Public Class stockstatmentmain2023
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        ' Only an exact "N" or "n" prints the full list. Any other text, including empty, prints
-        ' the manufacturer-filtered grid DataGridView1.
-        If cmbcompanyname.Text = "N" Or cmbcompanyname.Text = "n" Then
+        ' Only an exact "Y" or "y" prints the manufacturer-filtered grid DataGridView1. Any other
+        ' text, including empty, prints the full list.
+        If Not (cmbcompanyname.Text = "Y" Or cmbcompanyname.Text = "y") Then
             ' reporta is emptied first, so the printout holds only this run's rows. This delete
             ' runs outside the Try.
             cmd = New OleDbCommand("delete from reporta", cnt)
@@ -288,7 +291,7 @@ Partial Public Class stockstatmentmain2023
                 ' fields keep whatever they held.
                 Dim str = "select * from productname where productname=?"
                 Dim da As New OleDbDataAdapter(str, cnt)
-                da.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.CurrentRow.Cells.Item(0).Value))
+                da.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.CurrentRow.Cells.Item(1).Value))
                 Dim cb As New OleDbCommandBuilder(da)
                 da.Fill(ds, "productname")
                 productnameentry.txtserialno.Text = ds.Tables(0).Rows(0)(0)
@@ -331,6 +334,7 @@ Partial Public Class stockstatmentmain2023
                 TextBox1.Select()
                 Exit Sub
             End If
+            If DataGridView2companylist.CurrentRow Is Nothing Then Exit Sub
             GroupBox5.Show()
             ' Needs a current row in the company list. Nothing stops the same company being added
             ' twice, and a second add appends its products again.
