@@ -22,6 +22,7 @@ Partial Public Class stockstatmentmain2023
             ' The shared reader is closed before the next command runs on the shared connection.
             reader.Close()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -32,7 +33,7 @@ Partial Public Class stockstatmentmain2023
 
     Private Sub DataGridView3selectedcom_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGridView3selectedcom.KeyDown
         ' Delete removes only the current row, and F4 clears the whole selection.
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso DataGridView3selectedcom.CurrentRow IsNot Nothing Then
             DataGridView3selectedcom.Rows.Remove(DataGridView3selectedcom.CurrentRow)
         End If
 
@@ -56,6 +57,7 @@ Partial Public Class stockstatmentmain2023
                 GroupBox7.Show()
                 Exit Sub
             End If
+            If DataGridView2itemlist.CurrentRow Is Nothing Then Exit Sub
             With DataGridView3selecteditemlist.Rows
                 .Add(DataGridView2itemlist.CurrentRow.Cells(0).Value)
             End With
@@ -102,6 +104,7 @@ Partial Public Class stockstatmentmain2023
                 reader.Close()
             Next
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -112,7 +115,7 @@ Partial Public Class stockstatmentmain2023
 
     Private Sub DataGridView3selecteditemlist_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGridView3selecteditemlist.KeyDown
         ' Delete removes only the current item, and F4 clears all selected items.
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso DataGridView3selecteditemlist.CurrentRow IsNot Nothing Then
             DataGridView3selecteditemlist.Rows.Remove(DataGridView3selecteditemlist.CurrentRow)
         End If
 
@@ -129,6 +132,7 @@ Partial Public Class stockstatmentmain2023
 
         If e.KeyCode = Keys.Enter Then
             GroupBox5.Show()
+            If DataGridView2companylist.CurrentRow Is Nothing Then Exit Sub
             With DataGridView3selectedcom.Rows
                 .Add(DataGridView2companylist.CurrentRow.Cells(0).Value)
             End With
@@ -154,7 +158,7 @@ Partial Public Class stockstatmentmain2023
     End Sub
 
     Private Sub DataGridView2itemlist_KeyDown(sender As Object, e As KeyEventArgs) Handles DataGridView2itemlist.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView2itemlist.CurrentRow IsNot Nothing Then
             With DataGridView3selecteditemlist.Rows
                 .Add(DataGridView2itemlist.CurrentRow.Cells(0).Value)
             End With
@@ -199,6 +203,7 @@ Partial Public Class stockstatmentmain2023
             GroupBox3.Hide()
             companywisereport()
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -242,7 +247,7 @@ Partial Public Class stockstatmentmain2023
                 Else
                     ' Opening stock is whole packs times pack2 plus loose units. Example: 3 packs,
                     ' pack2 of 10 and 4 loose gives 34.
-                    oppqty = (Val(reader(0)) * pack2item) + reader(1)
+                    oppqty = (Val(reader(0)) * pack2item) + If(IsDBNull(reader(1)), 0, reader(1))
                 End If
             Loop
             reader.Close()
