@@ -45,24 +45,23 @@ Partial Public Class stockstatmentmain2023
                 If IsDBNull(reader(0)) = True Then
                     oppqty = Nothing
                 Else
-                    oppqty = Val(reader(0)) * pack2item + reader(1)
+                    oppqty = Val(reader(0)) * pack2item + If(IsDBNull(reader(1)), 0, reader(1))
                 End If
             End While
             reader.Close()
 
-            ' This query is not aggregated. It returns one row per stock entry, and the last row
-            ' read sets oppvalue. It runs after the quantity query because it multiplies by
-            ' oppqty.
-            cmd = New OleDbCommand("select s.purrate/p.pack2 from stockentry s,productname p where s.productname=p.productname and p.productname=?", cnt)
+            ' This query is not aggregated. It returns one row per stock entry, and each row adds
+            ' its own quantity times its own rate to oppvalue. It runs after the pack2 query
+            ' because it multiplies by pack2item.
+            oppvalue = Nothing
+            cmd = New OleDbCommand("select s.purrate/p.pack2, s.oppqty, s.opploose from stockentry s,productname p where s.productname=p.productname and p.productname=?", cnt)
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(n).Cells(1).Value))
             reader = cmd.ExecuteReader
             While reader.Read
-                If IsDBNull(reader(0)) = True Then
-                    oppvalue = Nothing
-                Else
+                If IsDBNull(reader(0)) = False Then
                     ' purrate is per pack, and dividing by pack2 gives a per-unit rate. With
                     ' purrate 120 and pack2 12, the rate is 10, and 34 units give 340.
-                    oppvalue = Val(oppqty) * reader(0)
+                    oppvalue = oppvalue + (If(IsDBNull(reader(1)), 0, Val(reader(1))) * pack2item + If(IsDBNull(reader(2)), 0, Val(reader(2)))) * reader(0)
                 End If
             End While
             reader.Close()
