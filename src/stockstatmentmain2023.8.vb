@@ -240,6 +240,7 @@ Partial Public Class stockstatmentmain2023
 
             ' Any error stops the pass at the current row. Rows already filled keep their new
             ' text.
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
 
 
