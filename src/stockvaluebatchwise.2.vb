@@ -72,6 +72,7 @@ Partial Public Class stockvaluebatchwise
                 row += 1
             Next
 
+            xlExp.DisplayAlerts = False
             xlWb.SaveAs((Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\Stock_Report.xlsx"), System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, Microsoft.Office.Interop.Excel.XlSaveAsAccessMode.xlNoChange, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
 
             MessageBox.Show("Export Successful")
@@ -80,6 +81,7 @@ Partial Public Class stockvaluebatchwise
             MessageBox.Show(ex.Message)
         Finally
             xlExp.Quit()
+            oSheet = Nothing
             xlWb = Nothing
             xlExp = Nothing
         End Try
@@ -178,6 +180,7 @@ Partial Public Class stockvaluebatchwise
             Catch ex As Exception
 
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
 
 
@@ -198,6 +201,7 @@ Partial Public Class stockvaluebatchwise
                 While reader.Read()
                     productnameentry.DataGridView1opening.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7))
                 End While
+                reader.Close()
             Catch ex As Exception
 
                 MsgBox(ex.Message)
@@ -214,6 +218,7 @@ Partial Public Class stockvaluebatchwise
 
 
             End While
+            reader.Close()
             ' This label puts the entry form in update mode rather than new-product mode.
             productnameentry.lblproductutentrytype.Text = "UPDATE.PRODUCT"
         End If
