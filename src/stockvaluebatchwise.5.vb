@@ -21,6 +21,7 @@ Partial Public Class stockvaluebatchwise
             cb = New OleDbCommandBuilder(da)
             da.Fill(ds, "stockbatchwise")
 
+            DataGridView1itemsale.DataSource = ds.Tables(0)
             DataGridView1itemsale.Columns(0).Width = 400
 
             If DataGridView1itemsale.Rows.Count > 0 Then
@@ -68,6 +69,8 @@ Partial Public Class stockvaluebatchwise
             cb = New OleDbCommandBuilder(da)
             da.Fill(ds, "stockbatchwise")
 
+            DataGridView1itemsale.DataSource = ds.Tables(0)
+
             DataGridView1itemsale.Columns(0).Width = 400
 
             If DataGridView1itemsale.Rows.Count > 0 Then
@@ -109,11 +112,13 @@ Partial Public Class stockvaluebatchwise
             ds = New DataSet
             ssql = "SELECT p.productname,p.batchno,p.mrprate,p.salerate,p.purrate,p.totalstock,p.stockvalue,0 AS QTY,0 AS LOOSE from stockentry p,productname pr where p.productname=pr.productname and pr.companyname like ?"
             da = New OleDbDataAdapter(ssql, cnt)
-            ' This pattern is "%" & text, so it matches company names ending in the typed text:
-            ' "Labs" finds "Acme Labs" but not "Labs Ltd".
-            da.SelectCommand.Parameters.AddWithValue("?", "%" & Me.lblsearch.Text)
+            ' This pattern is text & "%", so it matches company names starting with the typed text:
+            ' "Labs" finds "Labs Ltd" but not "Acme Labs".
+            da.SelectCommand.Parameters.AddWithValue("?", Me.lblsearch.Text & "%")
             cb = New OleDbCommandBuilder(da)
             da.Fill(ds, "stockbatchwise")
+
+            DataGridView1itemsale.DataSource = ds.Tables(0)
 
             DataGridView1itemsale.Columns(0).Width = 400
 
@@ -210,6 +215,7 @@ Partial Public Class stockvaluebatchwise
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
 
@@ -221,8 +227,8 @@ Partial Public Class stockvaluebatchwise
             productnameentry.DataGridView1opening.Rows.Clear()
 
             cmd = New OleDbCommand("select batchno,oppqty,opploose,mrprate,salerate,traderate,purrate,expirydate from stockentry where productname=?", cnt)
-            ' This reads txtproductnamedit, which the first Try fills. If that Try failed, the
-            ' batches come from whatever name the box held before.
+            ' This reads txtproductnamedit, which the first Try fills. If that Try fails, the
+            ' handler returns before this point.
             cmd.Parameters.AddWithValue("?", productnameentry.txtproductnamedit.Text)
             reader = cmd.ExecuteReader
             While reader.Read = True
@@ -232,6 +238,7 @@ Partial Public Class stockvaluebatchwise
                     .DataGridView1opening.Rows.Add(reader(0), reader(1), reader(2), reader(3), reader(4), reader(5), reader(6), reader(7))
                 End With
             End While
+            reader.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -245,6 +252,7 @@ Partial Public Class stockvaluebatchwise
         While reader.Read = True
             productnameentry.txtboxqty.Enabled = False
         End While
+        reader.Close()
         productnameentry.lblproductutentrytype.Text = "UPDATE.PRODUCT"
 
     End Sub
@@ -300,6 +308,8 @@ Partial Public Class stockvaluebatchwise
             da = New OleDbDataAdapter(ssql, cnt)
             cb = New OleDbCommandBuilder(da)
             da.Fill(ds, "stockbatchwise")
+
+            DataGridView1itemsale.DataSource = ds.Tables(0)
 
             DataGridView1itemsale.Columns(0).Width = 400
 
