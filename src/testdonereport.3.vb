@@ -186,6 +186,9 @@ Partial Public Class testdonereport
         End Try
         Try
 
+            cmbidnumber.Items.Clear()
+            DataGridView1idnumber.Rows.Clear()
+
             cmd = New OleDbCommand("select * from registration", cnt)
 
             reader = cmd.ExecuteReader
@@ -279,13 +282,15 @@ Partial Public Class testdonereport
         Dim result As Integer = MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.YesNo + MsgBoxStyle.Information)
         ' Nothing is saved unless the user answers Yes.
         If result = DialogResult.Yes Then
+            Dim tx As OleDbTransaction = Nothing
             Try
+                tx = cnt.BeginTransaction()
 
                 ' The insert is positional: OLE DB ignores the parameter names and binds the 29
                 ' values by order, so they must follow the column order of testdonereport exactly.
                 ' The first value is the report number, which is why the load code reads it as
                 ' column 0.
-                cmd = New OleDbCommand("insert into testdonereport values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                cmd = New OleDbCommand("insert into testdonereport values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt, tx)
                 cmd.Parameters.AddWithValue("@reportregno", cmbregno.Text)
                 cmd.Parameters.AddWithValue("@idnumber", cmbidnumber.Text)
                 ' Dates are stored as day-month-year text with two-digit day and month. Any code
@@ -326,7 +331,7 @@ Partial Public Class testdonereport
                     ' One row is written per grid row, tagged with the report number and test id,
                     ' which ties the result lines to their header. The five placeholders bind in
                     ' order.
-                    cmd = New OleDbCommand("insert into testdeonedetail values(?,?,?,?,?)", cnt)
+                    cmd = New OleDbCommand("insert into testdeonedetail values(?,?,?,?,?)", cnt, tx)
                     ' Concatenating with an empty string turns an unset cell into empty text, so
                     ' empty cells are stored as blank text.
                     cmd.Parameters.AddWithValue("@value0", "" & MaskedTextimetime.Rows(k).Cells(0).Value)
@@ -337,6 +342,8 @@ Partial Public Class testdonereport
 
                     cmd.ExecuteNonQuery()
                 Next
+                tx.Commit()
+                tx = Nothing
                 ' Printing happens only after the header and every result line have been written.
                 reportdoneprint()
                 ' Patient fields are reset to a single space, and the numeric fields to 0.00,
@@ -362,6 +369,12 @@ Partial Public Class testdonereport
                 cmbregno.Text = Val(cmbregno.Text) + Val(1)
                 cmbregno.Focus()
             Catch ex As Exception
+                If tx IsNot Nothing Then
+                    Try
+                        tx.Rollback()
+                    Catch
+                    End Try
+                End If
 
                 MsgBox(ex.Message)
 
@@ -375,21 +388,23 @@ Partial Public Class testdonereport
         Dim result As Integer = MsgBox("S U C C E S S - U P D A T E", MsgBoxStyle.YesNo + MsgBoxStyle.Information)
         If result = DialogResult.Yes Then
 
+            Dim tx As OleDbTransaction = Nothing
             Try
+                tx = cnt.BeginTransaction()
 
                 ' An edit replaces the report rather than updating it. The result lines go first,
                 ' then the header, then both are inserted again under the same report number. Any
                 ' column added to either table must be added to both the entry and the edit path.
-                cmd = New OleDbCommand("delete from testdeonedetail where testdonreg=?", cnt)
+                cmd = New OleDbCommand("delete from testdeonedetail where testdonreg=?", cnt, tx)
                 cmd.Parameters.AddWithValue("@testdonreg", Val(cmbregno.Text))
 
                 cmd.ExecuteNonQuery()
-                cmd = New OleDbCommand("delete from testdonereport where reportregno=?", cnt)
+                cmd = New OleDbCommand("delete from testdonereport where reportregno=?", cnt, tx)
                 cmd.Parameters.AddWithValue("@reportregno", Val(cmbregno.Text))
 
                 cmd.ExecuteNonQuery()
 
-                cmd = New OleDbCommand("insert into testdonereport values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                cmd = New OleDbCommand("insert into testdonereport values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt, tx)
                 cmd.Parameters.AddWithValue("@reportregno", cmbregno.Text)
                 cmd.Parameters.AddWithValue("@idnumber", cmbidnumber.Text)
                 cmd.Parameters.AddWithValue("@reportdate", DateTimePicker1reportdate.Value.ToString("dd-MM-yyyy"))
@@ -424,7 +439,7 @@ Partial Public Class testdonereport
                 Dim k As Integer
                 For k = 0 To MaskedTextimetime.Rows.Count - 1
 
-                    cmd = New OleDbCommand("insert into testdeonedetail values(?,?,?,?,?)", cnt)
+                    cmd = New OleDbCommand("insert into testdeonedetail values(?,?,?,?,?)", cnt, tx)
                     cmd.Parameters.AddWithValue("@value0", "" & MaskedTextimetime.Rows(k).Cells(0).Value)
                     cmd.Parameters.AddWithValue("@value1", "" & MaskedTextimetime.Rows(k).Cells(1).Value)
                     cmd.Parameters.AddWithValue("@value2", "" & MaskedTextimetime.Rows(k).Cells(2).Value)
@@ -433,13 +448,21 @@ Partial Public Class testdonereport
 
                     cmd.ExecuteNonQuery()
                 Next
+                tx.Commit()
+                tx = Nothing
+                reportdoneprint()
             Catch ex As Exception
+                If tx IsNot Nothing Then
+                    Try
+                        tx.Rollback()
+                    Catch
+                    End Try
+                End If
 
                 MsgBox(ex.Message)
 
             End Try
         End If
-        reportdoneprint()
 
     End Sub
     Private Sub cmbidnumber_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbidnumber.KeyDown
