@@ -15,29 +15,28 @@ Partial Public Class testdonereport
             reader = cmd.ExecuteReader
             ' If several rows share the id, the last row read wins.
             Do While reader.Read
-                txtname.Text = reader.Item(5)
-                txtaddress1.Text = reader.Item(8)
-                txtcity.Text = reader.Item(9)
-                txtstate.Text = reader.Item(10)
-                txtmob1.Text = reader.Item(12)
-                txtnameofrelation.Text = reader.Item(7)
-                ' A NULL in any of these columns fails the assignment and jumps to the outer
-                ' Catch, which also skips the balance step.
+                txtname.Text = reader.Item(5) & ""
+                txtaddress1.Text = reader.Item(8) & ""
+                txtcity.Text = reader.Item(9) & ""
+                txtstate.Text = reader.Item(10) & ""
+                txtmob1.Text = reader.Item(12) & ""
+                txtnameofrelation.Text = reader.Item(7) & ""
+                ' Appending "" turns a NULL column into empty text, so the balance step still runs.
                 datetimetxtdateofbirth.Text = reader.Item(15)
-                txtage.Text = reader.Item(16)
-                cmbgender.Text = reader.Item(17)
-                txtheight.Text = reader.Item(18)
-                txtweight.Text = reader.Item(19)
-                txtpaidfee.Text = reader.Item(21)
+                txtage.Text = reader.Item(16) & ""
+                cmbgender.Text = reader.Item(17) & ""
+                txtheight.Text = reader.Item(18) & ""
+                txtweight.Text = reader.Item(19) & ""
+                txtpaidfee.Text = reader.Item(21) & ""
             Loop
             ' The shared connection allows only one open reader, so each reader is closed before
             ' the next ExecuteReader.
             reader.Close()
 
             Try
-                ' r and r1 are Integer, so the Double from Val is rounded to a whole number before
+                ' r and r1 are Double, so the Double from Val keeps its fractional part through
                 ' the subtraction.
-                Dim r, r1 As Integer
+                Dim r, r1 As Double
                 r = 0
                 cmd = New OleDbCommand("select sum(netamt) from testbooking where idnumber=?", cnt)
                 cmd.Parameters.AddWithValue("?", Val(cmbidnumber.Text))
@@ -73,6 +72,7 @@ Partial Public Class testdonereport
                 MsgBox(ex.Message)
             End Try
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
