@@ -148,7 +148,7 @@ Partial Public Class testdonereport
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         Me.AddOwnedForm(conformbooking)
         conformbooking.Show()
-        conformbooking.patientidno.Text = DataGridView1idnumber.CurrentRow.Cells(0).Value
+        If DataGridView1idnumber.CurrentRow IsNot Nothing Then conformbooking.patientidno.Text = DataGridView1idnumber.CurrentRow.Cells(0).Value
 
     End Sub
 
