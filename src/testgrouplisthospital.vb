@@ -65,28 +65,13 @@ Public Class testgrouplisthospital
         End If
 
         If e.KeyCode = Keys.F4 Then
-            ' F4 acts only when the selected cell of the current row is in column 1.
-            If DataGridView1testbooking.CurrentRow.Cells(1).Selected = True Then
+            ' F4 (Update Test) acts only when the selected cell of the current row is in column 1,
+            ' the test name, and opens the test form, whose edit part updates the test.
+            If DataGridView1testbooking.CurrentRow IsNot Nothing AndAlso DataGridView1testbooking.CurrentRow.Cells(1).Selected = True Then
                 Me.AddOwnedForm(testname)
                 testname.Show()
-                testgroupname.Label5.Text = "Update Group"
-                testgroupname.txtgroupname.Text = DataGridView1testbooking.CurrentRow.Cells(1).Value()
-                cmd = New OleDb.OleDbCommand("select titlename,rateper,printfomatename,id,groupname from testgroupname where groupname=?", cnt)
-                ' OLE DB parameters bind by position, not by name. Appending "" turns a Nothing
-                ' cell into an empty string.
-                cmd.Parameters.AddWithValue("?", DataGridView1testbooking.CurrentRow.Cells(1).Value & "")
-                reader = cmd.ExecuteReader
-                While reader.Read
-                    testgroupname.txttitle.Text = reader(0)
-                    testgroupname.txtrate.Text = reader(1)
-                    testgroupname.txtprintformatr.Text = reader(2)
-                    testgroupname.txtidno.Text = reader(3)
-                    testgroupname.txtgroupnameselect.Text = reader(4)
-                End While
-                reader.Close()
-
             Else
-                MsgBox("<-- Please Select / Click Test Group Name Then F4 -->")
+                MsgBox("<-- Please Select / Click Test Name Then F4 -->")
             End If
         End If
     End Sub
@@ -190,12 +175,12 @@ Public Class testgrouplisthospital
 
             ' These ordinals depend on the column order of companyinfo, because the query is
             ' select *.
-            add1 = reader(1)
-            add2 = reader(2)
-            email = reader(7)
-            website = reader(8)
-            regno = reader(9)
-            mobile1 = reader(10)
+            add1 = reader(1).ToString()
+            add2 = reader(2).ToString()
+            email = reader(7).ToString()
+            website = reader(8).ToString()
+            regno = reader(9).ToString()
+            mobile1 = reader(10).ToString()
 
         End While
         reader.Close()
