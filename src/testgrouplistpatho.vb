@@ -65,7 +65,7 @@ Public Class testgrouplistpatho
         If e.KeyCode = Keys.F4 Then
             ' F4 acts only when the group name cell of the current row is selected, since that
             ' value keys the lookup below.
-            If DataGridView1testbooking.CurrentRow.Cells(1).Selected = True Then
+            If DataGridView1testbooking.CurrentRow IsNot Nothing AndAlso DataGridView1testbooking.CurrentRow.Cells(1).Selected = True Then
                 Me.AddOwnedForm(testgroupname)
                 testgroupname.Show()
                 testgroupname.Label5.Text = "Update Group"
@@ -76,9 +76,9 @@ Public Class testgrouplistpatho
                 cmd.Parameters.AddWithValue("@groupname", DataGridView1testbooking.CurrentRow.Cells(1).Value & "")
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    testgroupname.txttitle.Text = reader(0)
-                    testgroupname.txtrate.Text = reader(1)
-                    testgroupname.txtprintformatr.Text = reader(2)
+                    testgroupname.txttitle.Text = reader(0) & ""
+                    testgroupname.txtrate.Text = reader(1) & ""
+                    testgroupname.txtprintformatr.Text = reader(2) & ""
                     testgroupname.txtidno.Text = reader(3)
                     testgroupname.txtgroupnameselect.Text = reader(4)
                 End While
@@ -198,15 +198,18 @@ Public Class testgrouplistpatho
         cmd = New OleDbCommand("select * from companyinfo where companyname=?", cnt)
         cmd.Parameters.AddWithValue("@companyname", login.ComboBox1.Text)
         reader = cmd.ExecuteReader
-        While reader.Read
-            add1 = reader(1)
-            add2 = reader(2)
-            email = reader(7)
-            website = reader(8)
-            regno = reader(9)
-            mobile1 = reader(10)
-        End While
-        reader.Close()
+        Try
+            While reader.Read
+                add1 = reader(1) & ""
+                add2 = reader(2) & ""
+                email = reader(7) & ""
+                website = reader(8) & ""
+                regno = reader(9) & ""
+                mobile1 = reader(10) & ""
+            End While
+        Finally
+            reader.Close()
+        End Try
         For i As Integer = 0 To DataGridView1testbooking.Rows.Count - 1
 
             cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,r11,r12) values(?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
