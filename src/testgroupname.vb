@@ -166,13 +166,13 @@ Public Class testgroupname
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        txtgroupname.Text = DataGridView1.CurrentRow.Cells(0).Value
-        txttitle.Text = DataGridView1.CurrentRow.Cells(1).Value
-        txtrate.Text = DataGridView1.CurrentRow.Cells(2).Value
-        txtprintformatr.Text = DataGridView1.CurrentRow.Cells(3).Value
+        txttitle.Text = DataGridView1.CurrentRow.Cells(1).Value & ""
+        txtrate.Text = DataGridView1.CurrentRow.Cells(2).Value & ""
+        txtprintformatr.Text = DataGridView1.CurrentRow.Cells(3).Value & ""
         txtidno.Text = DataGridView1.CurrentRow.Cells(4).Value
         ' This keeps the name as picked, for the update's where clause.
         txtgroupnameselect.Text = DataGridView1.CurrentRow.Cells(0).Value
+        txtgroupname.Text = txtgroupnameselect.Text
         Me.txtgroupname.Select()
     End Sub
 
@@ -181,12 +181,12 @@ Public Class testgroupname
 
     Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
         If e.KeyCode = Keys.Enter Then
-            txtgroupname.Text = DataGridView1.CurrentRow.Cells(0).Value
-            txttitle.Text = DataGridView1.CurrentRow.Cells(1).Value
-            txtrate.Text = DataGridView1.CurrentRow.Cells(2).Value
-            txtprintformatr.Text = DataGridView1.CurrentRow.Cells(3).Value
+            txttitle.Text = DataGridView1.CurrentRow.Cells(1).Value & ""
+            txtrate.Text = DataGridView1.CurrentRow.Cells(2).Value & ""
+            txtprintformatr.Text = DataGridView1.CurrentRow.Cells(3).Value & ""
             txtidno.Text = DataGridView1.CurrentRow.Cells(4).Value
             txtgroupnameselect.Text = DataGridView1.CurrentRow.Cells(0).Value
+            txtgroupname.Text = txtgroupnameselect.Text
             Me.txtgroupname.Select()
         ElseIf e.KeyCode = Keys.Delete Then
             If MsgBox("S U C C E S S - D E L E T E", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
