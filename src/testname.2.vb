@@ -151,6 +151,7 @@ Partial Public Class testname
             connection.reader.Close()
 
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
 
@@ -202,6 +203,7 @@ Partial Public Class testname
 
 
         Catch ex As Exception
+            If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
         End Try
 
