@@ -151,6 +151,7 @@ Partial Public Class testname
         While reader.Read()
             MsgBox("DUBLICATE TEST NAME ENTRY")
             txttestname.Select()
+            reader.Close()
             Exit Sub
         End While
         reader.Close() 'dublicate enrey
@@ -263,7 +264,7 @@ Partial Public Class testname
                 ' row is found before it takes the new name.
                 cmd = New OleDbCommand("update testgroupname set groupname=?,id=?,rateper=?,titlename=? where groupname=?", cnt)
                 cmd.Parameters.AddWithValue("?", txttestnameedit.Text)
-                cmd.Parameters.AddWithValue("?", txtcodeedit.Text)
+                cmd.Parameters.AddWithValue("?", txttestidedit.Text)
                 cmd.Parameters.AddWithValue("?", txttestchargeedit.Text)
                 cmd.Parameters.AddWithValue("?", cmbgroupedit.Text)
                 cmd.Parameters.AddWithValue("?", cmbtestnameedit.Text)
@@ -295,11 +296,13 @@ Partial Public Class testname
             reader = cmd.ExecuteReader
             While reader.Read()
                 MsgBox(" NO DELETE TEST NAME BESOUSE [ SAMPLE BILL -" & reader(0) & " ]-PLEASE CHECK")
+                reader.Close()
                 Exit Sub
             End While
             reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
 
@@ -313,12 +316,13 @@ Partial Public Class testname
                 cmd = New OleDbCommand("delete from testname where testname=?", cnt)
                 cmd.Parameters.AddWithValue("?", cmbtestnamedelete.Text)
                 cmd.ExecuteNonQuery()
-                cmbtestnameedit.Items.Remove(cmbtestnameedit.Text)
-                cmbtestnameedit.Items.Add(txttestnameedit.Text)
+                cmbtestnameedit.Items.Remove(cmbtestnamedelete.Text)
+                cmbtestnamedelete.Items.Remove(cmbtestnamedelete.Text)
                 cmbtestnamedelete.Text = ""
                 gridfill()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
             File.Delete(Application.StartupPath + "\productpic\" + txtidnodelete.Text + ".jpg")
 
@@ -348,6 +352,7 @@ Partial Public Class testname
             DataGridView1testname.Rows.Add(reader(0), reader(1))
         End While
         reader.Close()
+        DataGridView1.Rows.Clear()
         cmd = New OleDbCommand("select * from testnamezeropara", cnt)
         reader = cmd.ExecuteReader
         While reader.Read
