@@ -29,7 +29,7 @@ Partial Public Class testname
                     cmd.Parameters.AddWithValue("@testid", txttestidedit.Text)
                     reader = cmd.ExecuteReader()
                     While reader.Read
-                        TextBox3.Text = reader(0)
+                        If Not IsDBNull(reader(0)) Then TextBox3.Text = reader(0) + 1
                     End While
                     reader.Close()
                     ' The grid row goes only after the database delete and the counter reload have
@@ -254,8 +254,11 @@ Command1:
             ' Second pass: rows with a blank name are dropped, a null column 6 becomes 0, and rows
             ' whose column 7 equals 0 are dropped. Any exception ends the pass and shows its
             ' message instead of the success box.
-            For i As Integer = 0 To DataGridView1testnormalvalue.Rows.Count - 1
-                If DataGridView1testnormalvalue.Rows(i).Cells(0).Value = "" Then DataGridView1testnormalvalue.Rows.RemoveAt(i)
+            For i As Integer = DataGridView1testnormalvalue.Rows.Count - 1 To 0 Step -1
+                If DataGridView1testnormalvalue.Rows(i).Cells(0).Value = "" Then
+                    DataGridView1testnormalvalue.Rows.RemoveAt(i)
+                    Continue For
+                End If
                 If IsDBNull(DataGridView1testnormalvalue.Rows(i).Cells(6).Value) = True Then DataGridView1testnormalvalue.Rows(i).Cells(6).Value = 0
                 If DataGridView1testnormalvalue.Rows(i).Cells(7).Value = 0 Then DataGridView1testnormalvalue.Rows.RemoveAt(i)
             Next
@@ -281,8 +284,11 @@ Command1:
             ' Second pass for the edit grid: rows with a blank name are dropped, a null column 6
             ' becomes 0, and rows whose column 1 equals 0 are dropped. Any exception ends the pass
             ' and shows its message.
-            For i As Integer = 0 To DataGridView1normalvalueedit.Rows.Count - 1
-                If DataGridView1normalvalueedit.Rows(i).Cells(0).Value = "" Then DataGridView1normalvalueedit.Rows.RemoveAt(i)
+            For i As Integer = DataGridView1normalvalueedit.Rows.Count - 1 To 0 Step -1
+                If DataGridView1normalvalueedit.Rows(i).Cells(0).Value = "" Then
+                    DataGridView1normalvalueedit.Rows.RemoveAt(i)
+                    Continue For
+                End If
                 If IsDBNull(DataGridView1normalvalueedit.Rows(i).Cells(6).Value) = True Then DataGridView1normalvalueedit.Rows(i).Cells(6).Value = 0
                 If DataGridView1normalvalueedit.Rows(i).Cells(1).Value = 0 Then DataGridView1normalvalueedit.Rows.RemoveAt(i)
             Next
