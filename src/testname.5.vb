@@ -24,17 +24,26 @@ Partial Public Class testname
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         Dim ct As Integer
         ' An update is done as delete then insert, matched on test name and parameter name.
-        cmd = New OleDbCommand("delete from testnamezeropara where testname=? and parametername=?", cnt)
-        cmd.Parameters.AddWithValue("?", ComboBox1.Text)
-        cmd.Parameters.AddWithValue("?", ComboBox2.Text)
-        ct = cmd.ExecuteNonQuery
+        Dim tr As OleDbTransaction = cnt.BeginTransaction()
+        Try
+            cmd = New OleDbCommand("delete from testnamezeropara where testname=? and parametername=?", cnt)
+            cmd.Transaction = tr
+            cmd.Parameters.AddWithValue("?", ComboBox1.Text)
+            cmd.Parameters.AddWithValue("?", ComboBox2.Text)
+            ct = cmd.ExecuteNonQuery
 
 
-        cmd = New OleDbCommand("insert into testnamezeropara values(?,?,?)", cnt)
-        cmd.Parameters.AddWithValue("?", ComboBox1.Text)
-        cmd.Parameters.AddWithValue("?", TextBox9.Text)
-        cmd.Parameters.AddWithValue("?", ComboBox2.Text)
-        ct = cmd.ExecuteNonQuery
+            cmd = New OleDbCommand("insert into testnamezeropara values(?,?,?)", cnt)
+            cmd.Transaction = tr
+            cmd.Parameters.AddWithValue("?", ComboBox1.Text)
+            cmd.Parameters.AddWithValue("?", TextBox9.Text)
+            cmd.Parameters.AddWithValue("?", ComboBox2.Text)
+            ct = cmd.ExecuteNonQuery
+            tr.Commit()
+        Catch
+            tr.Rollback()
+            Throw
+        End Try
         ' The row was removed from the grid when editing began, so adding it here restores it
         ' rather than duplicating it.
         DataGridView1.Rows.Add(ComboBox1.Text, TextBox9.Text, ComboBox2.Text)
@@ -48,7 +57,9 @@ Partial Public Class testname
         cmd.Parameters.AddWithValue("?", ComboBox1.Text)
         cmd.Parameters.AddWithValue("?", ComboBox2.Text)
         ct = cmd.ExecuteNonQuery
-        DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
+        If DataGridView1.CurrentRow IsNot Nothing AndAlso Not DataGridView1.CurrentRow.IsNewRow AndAlso Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value) = ComboBox1.Text AndAlso Convert.ToString(DataGridView1.CurrentRow.Cells(2).Value) = ComboBox2.Text Then
+            DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
+        End If
         MsgBox("< - - Delete Success - - - >")
     End Sub
 
@@ -58,7 +69,7 @@ Partial Public Class testname
             If MsgBox("DO YOU WANT TO EDIT TEST NAME", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
 
                 ComboBox1.Text = DataGridView1.CurrentRow.Cells(0).Value
-                TextBox1.Text = DataGridView1.CurrentRow.Cells(1).Value
+                TextBox9.Text = DataGridView1.CurrentRow.Cells(1).Value
                 ComboBox2.Text = DataGridView1.CurrentRow.Cells(2).Value
 
                 ' Removed now so that saving the edit can add the row back without leaving a copy.
