@@ -60,10 +60,11 @@ Public Class testnamefixed
             fireName = Application.StartupPath & "\" & Now.Day & "\" & Now.Month & "\" & Now.Year & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second & ".mdb"
             ' The backup name joins the current day, month, year, hour, minute and second with
             ' hyphens. File.Copy does not overwrite, so two saves in the same second fail here. A
-            ' failed copy is only shown; the delete and inserts below still run.
+            ' failed copy is shown and the save stops before the delete and inserts below.
             Copy(Application.StartupPath & "\tortanix1.mdb", Application.StartupPath & "\" & Now.Day & "-" & Now.Month & "-" & Now.Year & "-" & Now.Hour & "-" & Now.Minute & "-" & Now.Second & "_defult_test_name.mdb")
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         ' Every stored test is removed first, so afterwards the table holds exactly the grid rows
@@ -191,7 +192,9 @@ Public Class testnamefixed
             MessageBox.Show(ex.Message)
         Finally
             ' Quit runs even when the export fails, so Excel is always closed.
+            workbook.Close(False)
             excel.Quit()
+            worksheet = Nothing
             workbook = Nothing
             excel = Nothing
         End Try
