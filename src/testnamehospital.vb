@@ -170,12 +170,14 @@ Public Class testnamehospital
                 reader = cmd.ExecuteReader
                 Do While reader.Read
                     MsgBox(" NO DELETE TEST NAME BESOUSE [ SAMPLE BILL -" & reader(0) & " ]-PLEASE CHECK", MsgBoxStyle.OkOnly)
+                    reader.Close()
                     Exit Sub
                 Loop
                 reader.Close()
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
 
 
@@ -184,6 +186,9 @@ Public Class testnamehospital
                 Try
                     ' The delete matches on the name, so every row with that name goes.
                     cmd = New OleDbCommand("delete from testname where testname=?", cnt)
+                    cmd.Parameters.AddWithValue("?", DataGridView1testbooking.CurrentRow.Cells(0).Value)
+                    cmd.ExecuteNonQuery()
+                    cmd = New OleDbCommand("delete from testgroupname where groupname=?", cnt)
                     cmd.Parameters.AddWithValue("?", DataGridView1testbooking.CurrentRow.Cells(0).Value)
                     cmd.ExecuteNonQuery()
 
@@ -270,9 +275,9 @@ Public Class testnamehospital
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If MsgBox(" DO YOU WANT TO SAVE", MsgBoxStyle.Information + vbYesNo) = vbYes Then
-            ' The rate-2 text is compared as a number here, so it must hold a numeric value. A
+            ' The rate-2 text is read with Val, so an empty box counts as 0. A
             ' rate 2 of 0 takes rate 1, so 250 and 0 are saved as 250 and 250.
-            If (txttestnet.Text = 0) Then
+            If (Val(txttestnet.Text) = 0) Then
                 txttestnet.Text = txttestcharge.Text
             End If
 
@@ -324,17 +329,23 @@ Public Class testnamehospital
             reader = cmd.ExecuteReader
             Do While reader.Read
                 MsgBox(" NO DELETE TEST NAME BESOUSE [ SAMPLE BILL -" & reader(0) & " ]-PLEASE CHECK", MsgBoxStyle.OkOnly)
+                reader.Close()
                 Exit Sub
             Loop
             reader.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         If MsgBox(" DO YOU WANT TO DELETE", MsgBoxStyle.Information + vbYesNo) = vbYes Then
 
             Try
                 cmd = New OleDbCommand("delete from testname where testname=?", cnt)
+                cmd.Parameters.AddWithValue("?", txttestname.Text)
+                cmd.ExecuteNonQuery()
+                cmd = New OleDbCommand("delete from testgroupname where id=? and groupname=?", cnt)
+                cmd.Parameters.AddWithValue("?", txttestid.Text)
                 cmd.Parameters.AddWithValue("?", txttestname.Text)
                 cmd.ExecuteNonQuery()
                 txttestname.Text = ""
@@ -370,7 +381,7 @@ Public Class testnamehospital
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If MsgBox(" DO YOU WANT TO UPDATE", MsgBoxStyle.Information + vbYesNo) = vbYes Then
-            If (txttestnet.Text = 0) Then
+            If (Val(txttestnet.Text) = 0) Then
                 txttestnet.Text = txttestcharge.Text
             End If
             ' The update is keyed by testid. The id is written back to itself, so the key never
