@@ -8,23 +8,30 @@ Public Class testnameparameterfixed
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         ' Empties the whole table first, so Save leaves it holding exactly the grid's rows.
-        connection.cmd = New OleDbCommand("delete from testnameparameter", connection.cnt)
-        connection.cmd.ExecuteNonQuery()
-        For i As Integer = 0 To DataGridView1.Rows.Count - 1
-            ' OleDb binds the ? marks by position, so values must be added in grid column order 0
-            ' to 13.
-            connection.cmd = New OleDbCommand("insert into testnameparameter values(?,?,?,?,?,?,?,?,?,?,?,?,?,?)", connection.cnt)
-            connection.cmd.Parameters.AddWithValue("@p0", DataGridView1.Rows(i).Cells(0).Value)
-            connection.cmd.Parameters.AddWithValue("@p1", DataGridView1.Rows(i).Cells(1).Value)
-            For j As Integer = 2 To 13
-                ' Prefixing "" turns an empty cell into an empty string and stores the numbers as
-                ' text.
-                connection.cmd.Parameters.AddWithValue("@p" & j, "" & DataGridView1.Rows(i).Cells(j).Value)
-            Next
+        Dim tr As OleDbTransaction = connection.cnt.BeginTransaction()
+        Try
+            connection.cmd = New OleDbCommand("delete from testnameparameter", connection.cnt, tr)
             connection.cmd.ExecuteNonQuery()
+            For i As Integer = 0 To DataGridView1.Rows.Count - 1
+                ' OleDb binds the ? marks by position, so values must be added in grid column order 0
+                ' to 13.
+                connection.cmd = New OleDbCommand("insert into testnameparameter values(?,?,?,?,?,?,?,?,?,?,?,?,?,?)", connection.cnt, tr)
+                connection.cmd.Parameters.AddWithValue("@p0", DataGridView1.Rows(i).Cells(0).Value)
+                connection.cmd.Parameters.AddWithValue("@p1", DataGridView1.Rows(i).Cells(1).Value)
+                For j As Integer = 2 To 13
+                    ' Prefixing "" turns an empty cell into an empty string and stores the numbers as
+                    ' text.
+                    connection.cmd.Parameters.AddWithValue("@p" & j, "" & DataGridView1.Rows(i).Cells(j).Value)
+                Next
+                connection.cmd.ExecuteNonQuery()
 
 
-        Next
+            Next
+            tr.Commit()
+        Catch
+            tr.Rollback()
+            Throw
+        End Try
     End Sub
 
     Private Sub testnameparameterfixed_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
