@@ -124,9 +124,10 @@ Public Class testnameremarkssetup
             End While
             reader.Close()
         Catch ex As Exception
-            ' Any failure, including an empty grid with no current row, ends here with only a
-            ' message, and the fields keep whatever was set before it.
+            ' Any failure, including an empty grid with no current row, ends here with a message
+            ' and the reader closed, and the fields keep whatever was set before it.
             MsgBox(ex.Message)
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
     End Sub
 
@@ -166,8 +167,9 @@ Public Class testnameremarkssetup
                 cmd.Parameters.AddWithValue("?", DataGridView1.CurrentRow.Cells(0).Value)
                 cmd.ExecuteNonQuery()
 
-                ' Fields reset to a single space, not "-", and Update stays visible, so pressing
-                ' Update again writes spaces to the same group.
+                btnupdate.Hide()
+                ' Fields reset to a single space, not "-", and Update is hidden until a group is
+                ' picked again, so the spaces are not written back to the same group.
                 txtrem1.Text = " "
                 txtrem2.Text = " "
                 txtrem3.Text = " "
@@ -383,8 +385,8 @@ Public Class testnameremarkssetup
     End Sub
 
     Private Sub btnsave_Click(sender As Object, e As EventArgs) Handles btnsave.Click
-        ' The insert runs only on Yes. Afterwards the fields are not cleared and Save stays
-        ' visible, so another click inserts another row for the same group.
+        ' The insert runs only on Yes. Afterwards the fields are not cleared and Update replaces
+        ' Save, so another click changes the saved row instead of inserting another.
         If MsgBox("S U C C E S S - S A V E", MsgBoxStyle.Information + vbYesNo) = vbYes Then
             Try
 
@@ -415,6 +417,8 @@ Public Class testnameremarkssetup
                 cmd.Parameters.AddWithValue("?", txtrem20.Text)
                 cmd.Parameters.AddWithValue("?", txtrem21.Text)
                 cmd.ExecuteNonQuery()
+                btnsave.Hide()
+                btnupdate.Show()
 
 
             Catch ex As Exception
