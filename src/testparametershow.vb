@@ -11,14 +11,14 @@ Public Class testparametershow
         Dim field As New AutoCompleteStringCollection()
 
         Do While reader.Read
-            field.Add(reader.Item(0))
+            field.Add(reader.Item(0).ToString())
 
-            Dim str As String = reader(0)
+            Dim str As String = reader(0).ToString()
             Dim lst As New List(Of String)
             ' The values are not trimmed, so "Pos, Neg" gives "Pos" and " Neg".
             lst = str.Split(CChar(",")).ToList()
 
-            If reader(0) = "r1" Or reader(0) = "R1" Or reader(0) = "" Or reader(0) = " " Then
+            If str = "r1" Or str = "R1" Or str = "" Or str = " " Then
 
             Else
                 ' Each row replaces the list, so the last row that is not "r1", "R1", blank or a
@@ -26,6 +26,7 @@ Public Class testparametershow
                 ComboBox1.DataSource = lst
             End If
         Loop
+        reader.Close()
     End Sub
 
     Private Sub ComboBox1_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBox1.GotFocus
