@@ -10,6 +10,7 @@ Public Class testparametershowerp
         Dim field As New AutoCompleteStringCollection()
 
         Do While reader.Read
+            If IsDBNull(reader(0)) Then Continue Do
             field.Add(reader.Item(0))
 
             Dim str As String = reader(0)
@@ -24,6 +25,7 @@ Public Class testparametershowerp
                 ComboBox1.DataSource = lst
             End If
         Loop
+        reader.Close()
     End Sub
 
     Private Sub ComboBox1_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBox1.GotFocus
