@@ -32,18 +32,22 @@ Partial Public Class testreportentrysingle
     Private Sub cmbregno_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbregno.KeyDown
         ' Escape hides the results and returns focus to the search box, keeping the typed text.
         If e.KeyCode = Keys.Escape Then
+            e.SuppressKeyPress = True
             DataGridView1.Hide()
             cmbregno.Select()
         ElseIf e.KeyCode = Keys.Return Then
+            e.SuppressKeyPress = True
             ' Cells(0) to Cells(6) follow the SELECT order regid, namepatient, address1,
-            ' regbillno, mob1, age, refby. This needs a current row in DataGridView1.
-            txtpatientname.Text = DataGridView1.CurrentRow.Cells(1).Value
-            txtaddress1.Text = DataGridView1.CurrentRow.Cells(2).Value
-            txtregmaxbillno.Text = DataGridView1.CurrentRow.Cells(3).Value
-            cmbregno.Text = DataGridView1.CurrentRow.Cells(0).Value
-            txtmobileno.Text = DataGridView1.CurrentRow.Cells(4).Value
-            txtage.Text = DataGridView1.CurrentRow.Cells(5).Value
-            cmbrefby.Text = DataGridView1.CurrentRow.Cells(6).Value
+            ' regbillno, mob1, age, refby. Nothing is copied when DataGridView1 has no current row.
+            If DataGridView1.CurrentRow IsNot Nothing Then
+                txtpatientname.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(1).Value)
+                txtaddress1.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(2).Value)
+                txtregmaxbillno.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(3).Value)
+                cmbregno.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value)
+                txtmobileno.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(4).Value)
+                txtage.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(5).Value)
+                cmbrefby.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(6).Value)
+            End If
             DataGridView1.Hide()
             txtmobileno.Select()
 
@@ -58,10 +62,11 @@ Partial Public Class testreportentrysingle
 
     ''' <summary>
     ''' KeyPress is raised before the typed character reaches the box, so every filter below uses
-    ''' the text as it stood before this key.
+    ''' the text as it will stand after this key.
     ''' </summary>
     Private Sub cmbregno_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cmbregno.KeyPress
-        ' Any key in the search box shows the results grid and the mode selector.
+        Dim searchtext As String = PendingSearchText(e.KeyChar)
+        ' Any key that reaches KeyPress in the search box shows the results grid and the mode selector.
         DataGridView1.Show()
         Label21.Show()
         ComboBox1.Show()
@@ -72,7 +77,7 @@ Partial Public Class testreportentrysingle
         If ComboBox1.Text = "REG" Then
             If likeproduct = 0 Then
                 Dim ds3 As DataSet = New DataSet
-                Dim al3 As String = "SELECT regid,namepatient,address1,regbillno,mob1,age,refby from registration where regid=" & Val(cmbregno.Text) & ""
+                Dim al3 As String = "SELECT regid,namepatient,address1,regbillno,mob1,age,refby from registration where regid=" & Val(searchtext) & ""
                 Dim da2 As OleDbDataAdapter = New OleDbDataAdapter(al3, cnt)
                 Dim cb2 As OleDbCommandBuilder = New OleDbCommandBuilder(da2)
                 da2.Fill(ds3, "registration")
@@ -88,7 +93,7 @@ Partial Public Class testreportentrysingle
                 Dim al3 As String = "SELECT regid,namepatient,address1,regbillno,mob1,age,refby from registration where regid like ?"
                 Dim da2 As OleDbDataAdapter = New OleDbDataAdapter(al3, cnt)
                 ' This is a prefix match: "12" finds 12, 120 and 1234.
-                da2.SelectCommand.Parameters.AddWithValue("@regid", cmbregno.Text & "%")
+                da2.SelectCommand.Parameters.AddWithValue("@regid", searchtext & "%")
                 Dim cb2 As OleDbCommandBuilder = New OleDbCommandBuilder(da2)
                 da2.Fill(ds3, "registration")
                 DataGridView1.DataSource = ds3.Tables(0)
@@ -107,7 +112,7 @@ Partial Public Class testreportentrysingle
             Dim ds3 As DataSet = New DataSet
             Dim al3 As String = "SELECT regid,namepatient,address1,regbillno,mob1,age,refby from registration where manualregno like ?"
             Dim da2 As OleDbDataAdapter = New OleDbDataAdapter(al3, cnt)
-            da2.SelectCommand.Parameters.AddWithValue("@manualregno", cmbregno.Text & "%")
+            da2.SelectCommand.Parameters.AddWithValue("@manualregno", searchtext & "%")
             Dim cb2 As OleDbCommandBuilder = New OleDbCommandBuilder(da2)
             da2.Fill(ds3, "registration")
             DataGridView1.DataSource = ds3.Tables(0)
@@ -123,7 +128,7 @@ Partial Public Class testreportentrysingle
             Dim ds3 As DataSet = New DataSet
             Dim al3 As String = "SELECT regid,namepatient,address1,regbillno,mob1,age,refby from registration where namepatient like ?"
             Dim da2 As OleDbDataAdapter = New OleDbDataAdapter(al3, cnt)
-            da2.SelectCommand.Parameters.AddWithValue("@namepatient", cmbregno.Text & "%")
+            da2.SelectCommand.Parameters.AddWithValue("@namepatient", searchtext & "%")
             Dim cb2 As OleDbCommandBuilder = New OleDbCommandBuilder(da2)
             da2.Fill(ds3, "registration")
             DataGridView1.DataSource = ds3.Tables(0)
@@ -138,6 +143,26 @@ Partial Public Class testreportentrysingle
     End Sub
 
 
+
+    ''' <summary>
+    ''' Returns the text cmbregno will hold once the pressed key has been applied.
+    ''' </summary>
+    Private Function PendingSearchText(ByVal key As Char) As String
+        Dim text As String = cmbregno.Text
+        Dim start As Integer = Math.Max(0, Math.Min(cmbregno.SelectionStart, text.Length))
+        Dim length As Integer = Math.Max(0, Math.Min(cmbregno.SelectionLength, text.Length - start))
+        If key = ChrW(8) Then
+            If length = 0 AndAlso start > 0 Then
+                start -= 1
+                length = 1
+            End If
+            Return text.Remove(start, length)
+        End If
+        If Char.IsControl(key) Then
+            Return text
+        End If
+        Return text.Remove(start, length).Insert(start, key.ToString())
+    End Function
 
     Private Sub cmbregno_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbregno.KeyUp
 
@@ -158,16 +183,17 @@ Partial Public Class testreportentrysingle
             DataGridView1.Hide()
             cmbregno.Select()
         ElseIf e.KeyCode = Keys.Return Then
+            If DataGridView1.CurrentRow Is Nothing Then Exit Sub
             ' These fields are filled before the sample query because each added row copies
             ' txtpatientname.Text and cmbregno.Text.
-            txtpatientname.Text = DataGridView1.CurrentRow.Cells(1).Value
-            txtaddress1.Text = DataGridView1.CurrentRow.Cells(2).Value
+            txtpatientname.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(1).Value)
+            txtaddress1.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(2).Value)
             ' Cells(3) is regbillno or manualregno, depending on which query last filled the grid.
-            txtregmaxbillno.Text = DataGridView1.CurrentRow.Cells(3).Value
-            cmbregno.Text = DataGridView1.CurrentRow.Cells(0).Value
-            txtmobileno.Text = DataGridView1.CurrentRow.Cells(4).Value
-            txtage.Text = DataGridView1.CurrentRow.Cells(5).Value
-            cmbrefby.Text = DataGridView1.CurrentRow.Cells(6).Value
+            txtregmaxbillno.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(3).Value)
+            cmbregno.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(0).Value)
+            txtmobileno.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(4).Value)
+            txtage.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(5).Value)
+            cmbrefby.Text = Convert.ToString(DataGridView1.CurrentRow.Cells(6).Value)
             DataGridView1username.Show()
             ' Clearing first stops a second Return from adding the same tests twice.
             DataGridView1username.Rows.Clear()
@@ -262,8 +288,8 @@ Partial Public Class testreportentrysingle
         End If
         If ComboBox1.Text = "NAME" Then
             Dim ds3 As DataSet = New DataSet
-            ' This selects four columns, fewer than the seven that Return reads.
-            Dim al3 As String = "SELECT regid,namepatient,address1,manualregno from registration where namepatient like ?"
+            ' This selects the seven columns that Return reads.
+            Dim al3 As String = "SELECT regid,namepatient,address1,manualregno,mob1,age,refby from registration where namepatient like ?"
             Dim da2 As OleDbDataAdapter = New OleDbDataAdapter(al3, cnt)
             da2.SelectCommand.Parameters.AddWithValue("@namepatient", cmbregno.Text & "%")
             Dim cb2 As OleDbCommandBuilder = New OleDbCommandBuilder(da2)
