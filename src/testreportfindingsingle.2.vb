@@ -24,7 +24,7 @@ Partial Public Class testreportfindingsingle
         Next
         saveprint()
         If chktestformopn.Checked Then
-            If DataGridView1selecttest.Rows.Count > 0 Then findreportopen()
+            If DataGridView1selecttest.Rows.Count > 0 And DataGridView1result.Rows.Count = 0 Then findreportopen()
         End If
     End Sub
 
@@ -76,9 +76,10 @@ Partial Public Class testreportfindingsingle
                 Exit Sub
             End If
         Catch ex As Exception
-            ' A failed insert only shows the message. Reading settings, logging, printing,
-            ' numbering and row removal below still run.
+            ' A failed insert shows the message and leaves the results in place; nothing below
+            ' runs.
             MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         connection.cmd = New OleDb.OleDbCommand("select autoboldresult from settingoption ", connection.cnt)
@@ -129,13 +130,13 @@ Partial Public Class testreportfindingsingle
 ' it starts, so the scan restarts from row 0 after each removal instead of running on. Rows whose
 ' column 8 is "0000" are always kept, even with an empty or "0" result.
 LOOP1:      For i = 0 To DataGridView1result.Rows.Count - 1
-                If DataGridView1result.Rows(i).Cells(2).Value = "0" And DataGridView1result.Rows(i).Cells(8).Value <> "0000" Then
+                If Convert.ToString(DataGridView1result.Rows(i).Cells(2).Value) = "0" And DataGridView1result.Rows(i).Cells(8).Value <> "0000" Then
                     DataGridView1result.Rows.RemoveAt(i)
                     GoTo LOOP1
                 ElseIf IsDBNull(DataGridView1result.Rows(i).Cells(2).Value) And DataGridView1result.Rows(i).Cells(8).Value <> "0000" Then
                     DataGridView1result.Rows.RemoveAt(i)
                     GoTo LOOP1
-                ElseIf DataGridView1result.Rows(i).Cells(2).Value = " " And DataGridView1result.Rows(i).Cells(8).Value <> "0000" Then
+                ElseIf Convert.ToString(DataGridView1result.Rows(i).Cells(2).Value) = " " And DataGridView1result.Rows(i).Cells(8).Value <> "0000" Then
                     DataGridView1result.Rows.RemoveAt(i)
                     GoTo LOOP1
                 End If
@@ -151,10 +152,10 @@ LOOP1:      For i = 0 To DataGridView1result.Rows.Count - 1
                 ' A row is only checked when it has a low (col 6) or high (col 7) limit above
                 ' zero. Val reads non-numeric text as 0.
                 If Val(DataGridView1result.Rows(i).Cells(6).Value) > 0 Or Val(DataGridView1result.Rows(i).Cells(7).Value) > 0 Then
-                    If IsNumeric(Val(DataGridView1result.Rows(i).Cells(2).Value)) Then
+                    If IsNumeric(DataGridView1result.Rows(i).Cells(2).Value) Or Val("" & DataGridView1result.Rows(i).Cells(2).Value) <> 0 Then
                         ' The comparisons are strict, so a value equal to a limit is in range.
                         ' With limits 13 and 17, "11.2" is marked and "13" is not.
-                        If Val(DataGridView1result.Rows(i).Cells(2).Value) < Val(DataGridView1result.Rows(i).Cells(6).Value) Or Val(DataGridView1result.Rows(i).Cells(2).Value) > Val(DataGridView1result.Rows(i).Cells(7).Value) Then
+                        If Val(DataGridView1result.Rows(i).Cells(2).Value) < Val(DataGridView1result.Rows(i).Cells(6).Value) Or (Val(DataGridView1result.Rows(i).Cells(7).Value) > 0 And Val(DataGridView1result.Rows(i).Cells(2).Value) > Val(DataGridView1result.Rows(i).Cells(7).Value)) Then
                             DataGridView1result.Rows(i).Cells(14).Value = "<b>" & DataGridView1result.Rows(i).Cells(2).Value & "</b>"
                         Else
                             DataGridView1result.Rows(i).Cells(14).Value = DataGridView1result.Rows(i).Cells(2).Value
@@ -164,8 +165,8 @@ LOOP1:      For i = 0 To DataGridView1result.Rows.Count - 1
             Else
                 DataGridView1result.Rows(i).Cells(14).Value = DataGridView1result.Rows(i).Cells(2).Value
                 If Val(DataGridView1result.Rows(i).Cells(6).Value) > 0 Or Val(DataGridView1result.Rows(i).Cells(7).Value) > 0 Then
-                    If IsNumeric(Val(DataGridView1result.Rows(i).Cells(2).Value)) Then
-                        If Val(DataGridView1result.Rows(i).Cells(2).Value) < Val(DataGridView1result.Rows(i).Cells(6).Value) Or Val(DataGridView1result.Rows(i).Cells(2).Value) > Val(DataGridView1result.Rows(i).Cells(7).Value) Then
+                    If IsNumeric(DataGridView1result.Rows(i).Cells(2).Value) Or Val("" & DataGridView1result.Rows(i).Cells(2).Value) <> 0 Then
+                        If Val(DataGridView1result.Rows(i).Cells(2).Value) < Val(DataGridView1result.Rows(i).Cells(6).Value) Or (Val(DataGridView1result.Rows(i).Cells(7).Value) > 0 And Val(DataGridView1result.Rows(i).Cells(2).Value) > Val(DataGridView1result.Rows(i).Cells(7).Value)) Then
                             DataGridView1result.Rows(i).Cells(14).Value = "<h1><font size=" & pathosize & " face=" & pathofont & " color=" & pathocolour & "><u> " & DataGridView1result.Rows(i).Cells(2).Value & "</h1></font></u>"
                         Else
                             DataGridView1result.Rows(i).Cells(14).Value = DataGridView1result.Rows(i).Cells(2).Value
@@ -174,21 +175,21 @@ LOOP1:      For i = 0 To DataGridView1result.Rows.Count - 1
                 End If
             End If
             If pathomarkprint = "ARROW" Then
-                If IsNumeric(Val(DataGridView1result.Rows(i).Cells(2).Value)) Then
+                If (IsNumeric(DataGridView1result.Rows(i).Cells(2).Value) Or Val("" & DataGridView1result.Rows(i).Cells(2).Value) <> 0) And (Val(DataGridView1result.Rows(i).Cells(6).Value) > 0 Or Val(DataGridView1result.Rows(i).Cells(7).Value) > 0) Then
                     ' The equality checks come last, so a value equal to either limit always ends
                     ' with "@", even after "$" or "#".
                     If Val(DataGridView1result.Rows(i).Cells(2).Value) < Val(DataGridView1result.Rows(i).Cells(6).Value) Then DataGridView1result.Rows(i).Cells(11).Value = "$"
-                    If Val(DataGridView1result.Rows(i).Cells(2).Value) > Val(DataGridView1result.Rows(i).Cells(7).Value) Then DataGridView1result.Rows(i).Cells(11).Value = "#"
+                    If Val(DataGridView1result.Rows(i).Cells(7).Value) > 0 And Val(DataGridView1result.Rows(i).Cells(2).Value) > Val(DataGridView1result.Rows(i).Cells(7).Value) Then DataGridView1result.Rows(i).Cells(11).Value = "#"
                     If Val(DataGridView1result.Rows(i).Cells(2).Value) = Val(DataGridView1result.Rows(i).Cells(6).Value) Then DataGridView1result.Rows(i).Cells(11).Value = "@"
                     If Val(DataGridView1result.Rows(i).Cells(2).Value) = Val(DataGridView1result.Rows(i).Cells(7).Value) Then DataGridView1result.Rows(i).Cells(11).Value = "@"
                 End If
             End If
             If pathomarkprint = "H-L" Then
-                If IsNumeric(Val(DataGridView1result.Rows(i).Cells(2).Value)) Then
+                If (IsNumeric(DataGridView1result.Rows(i).Cells(2).Value) Or Val("" & DataGridView1result.Rows(i).Cells(2).Value) <> 0) And (Val(DataGridView1result.Rows(i).Cells(6).Value) > 0 Or Val(DataGridView1result.Rows(i).Cells(7).Value) > 0) Then
                     ' The same order applies here: a value on a limit ends with a blank rather
                     ' than "[ L ]" or "[ H ]".
                     If Val(DataGridView1result.Rows(i).Cells(2).Value) < Val(DataGridView1result.Rows(i).Cells(6).Value) Then DataGridView1result.Rows(i).Cells(11).Value = "[ L ]"
-                    If Val(DataGridView1result.Rows(i).Cells(2).Value) > Val(DataGridView1result.Rows(i).Cells(7).Value) Then DataGridView1result.Rows(i).Cells(11).Value = "[ H ]"
+                    If Val(DataGridView1result.Rows(i).Cells(7).Value) > 0 And Val(DataGridView1result.Rows(i).Cells(2).Value) > Val(DataGridView1result.Rows(i).Cells(7).Value) Then DataGridView1result.Rows(i).Cells(11).Value = "[ H ]"
                     If Val(DataGridView1result.Rows(i).Cells(2).Value) = Val(DataGridView1result.Rows(i).Cells(6).Value) Then DataGridView1result.Rows(i).Cells(11).Value = " "
                     If Val(DataGridView1result.Rows(i).Cells(2).Value) = Val(DataGridView1result.Rows(i).Cells(7).Value) Then DataGridView1result.Rows(i).Cells(11).Value = " "
                 End If
