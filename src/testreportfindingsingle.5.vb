@@ -305,6 +305,7 @@ Partial Public Class testreportfindingsingle
             End If
 
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
 
