@@ -27,14 +27,15 @@ Partial Public Class testreportfindingsingle
 
             If pathocoloursetp = 0 Then
 
-                If IsNumeric(Val(DataGridView1result.Rows(i).Cells(2).Value)) = True Then
+                DataGridView1result.Rows(i).Cells(14).Value = DataGridView1result.Rows(i).Cells(2).Value
+                If IsNumeric(DataGridView1result.Rows(i).Cells(2).Value) Or Val("" & DataGridView1result.Rows(i).Cells(2).Value) <> 0 Then
 
 
                     ' A result is out of range when it is below cell 6 or above cell 7. For
                     ' example, with a range of 4.0 to 11.0, a result of 12.5 becomes
-                    ' "<b>12.5</b>". Val returns 0 for text that is not a number, so such a result
-                    ' counts as low whenever the lower bound is above 0.
-                    If (Val(DataGridView1result.Rows(i).Cells(2).Value) < Val(DataGridView1result.Rows(i).Cells(6).Value)) Or (Val(DataGridView1result.Rows(i).Cells(2).Value) > Val(DataGridView1result.Rows(i).Cells(7).Value)) Then
+                    ' "<b>12.5</b>". A result that is not a number, or a row whose bounds are
+                    ' both 0, keeps the plain value.
+                    If ((Val(DataGridView1result.Rows(i).Cells(6).Value) > 0) Or (Val(DataGridView1result.Rows(i).Cells(7).Value) > 0)) And ((Val(DataGridView1result.Rows(i).Cells(2).Value) < Val(DataGridView1result.Rows(i).Cells(6).Value)) Or (Val(DataGridView1result.Rows(i).Cells(7).Value) > 0 And Val(DataGridView1result.Rows(i).Cells(2).Value) > Val(DataGridView1result.Rows(i).Cells(7).Value))) Then
 
                         DataGridView1result.Rows(i).Cells(14).Value = "<b>" & DataGridView1result.Rows(i).Cells(2).Value & "</b>"
                         resultname = DataGridView1result.Rows(i).Cells(14).Value
@@ -48,8 +49,8 @@ Partial Public Class testreportfindingsingle
                 ' there is no range, and the plain value set above is kept.
                 If (Val(DataGridView1result.Rows(i).Cells(6).Value) > 0) Or (Val(DataGridView1result.Rows(i).Cells(7).Value) > 0) Then
 
-                    If IsNumeric(Val(DataGridView1result.Rows(i).Cells(2).Value)) = True Then
-                        If (Val(DataGridView1result.Rows(i).Cells(2).Value) < Val(DataGridView1result.Rows(i).Cells(6).Value)) Or (Val(DataGridView1result.Rows(i).Cells(2).Value) > Val(DataGridView1result.Rows(i).Cells(7).Value)) Then
+                    If IsNumeric(DataGridView1result.Rows(i).Cells(2).Value) Or Val("" & DataGridView1result.Rows(i).Cells(2).Value) <> 0 Then
+                        If (Val(DataGridView1result.Rows(i).Cells(2).Value) < Val(DataGridView1result.Rows(i).Cells(6).Value)) Or (Val(DataGridView1result.Rows(i).Cells(7).Value) > 0 And Val(DataGridView1result.Rows(i).Cells(2).Value) > Val(DataGridView1result.Rows(i).Cells(7).Value)) Then
                             DataGridView1result.Rows(i).Cells(14).Value = "<h1><font size=" & pathosize & " face=" & pathofont & " color=" & pathocolour & "><u> " & DataGridView1result.Rows(i).Cells(2).Value & "</h1></font></u>"
                         Else
                             DataGridView1result.Rows(i).Cells(14).Value = DataGridView1result.Rows(i).Cells(2).Value
@@ -122,6 +123,7 @@ Partial Public Class testreportfindingsingle
             da.Fill(ro63, "sampleentry")
             ' If no sampleentry row matches, Rows(0) throws. The catch below then shows the
             ' message and the preview never opens.
+            txtyearday.Text = " "
             txtyearday.Text = (ro63.Tables(0).Rows(0)(0))
 
             For i = 0 To DataGridView2.Rows.Count - 1
@@ -132,6 +134,7 @@ Partial Public Class testreportfindingsingle
 
                     cmd = New OleDbCommand("select testremarks1,testremarks2,testremarks3,testremarks4,testremarks5,testremarks6,testremarks7,testremarks8,testremarks9,testremarks10 from testremarks where testgroup=?", cnt)
                     cmd.Parameters.AddWithValue("@testgroup", "" & DataGridView2.Rows(i).Cells(3).Value)
+                    rm1 = "" : rm2 = "" : rm3 = "" : rm4 = "" : rm5 = "" : rm6 = "" : rm7 = "" : rm8 = "" : rm9 = "" : rm10 = ""
 
                     reader = cmd.ExecuteReader
                     While reader.Read
@@ -149,7 +152,6 @@ Partial Public Class testreportfindingsingle
                     End While
                     reader.Close()
                 End If
-                txtyearday.Text = " "
                 For k = 0 To DataGridView1result.Rows.Count - 1
 
                     regno = DataGridView1result.Rows(i).Cells(11).Value
