@@ -40,10 +40,10 @@ Partial Public Class testreportfindingsingle
                 If IsDBNull(DataGridView1result.Rows(row).Cells(2).Value) And DataGridView1result.Rows(row).Cells(8).Value <> "0000" Then
                     DataGridView1result.Rows.RemoveAt(row)
                     Exit For
-                ElseIf DataGridView1result.Rows(row).Cells(2).Value = " " And DataGridView1result.Rows(row).Cells(8).Value <> "0000" Then
+                ElseIf Convert.ToString(DataGridView1result.Rows(row).Cells(2).Value) = " " And DataGridView1result.Rows(row).Cells(8).Value <> "0000" Then
                     DataGridView1result.Rows.RemoveAt(row)
                     Exit For
-                ElseIf IsDBNull(DataGridView1result.Rows(row).Cells(2).Value) Or DataGridView1result.Rows(row).Cells(2).Value = " " Or _
+                ElseIf IsDBNull(DataGridView1result.Rows(row).Cells(2).Value) OrElse DataGridView1result.Rows(row).Cells(2).Value = " " OrElse _
                 (DataGridView1result.Rows(row).Cells(2).Value = "" And DataGridView1result.Rows(row).Cells(8).Value <> "0000") Then
                     DataGridView1result.Rows.RemoveAt(row)
                     Exit For
@@ -60,15 +60,14 @@ Partial Public Class testreportfindingsingle
             If pathocoloursetp = 0 Then
                 DataGridView1result.Rows(coloumn).Cells(14).Value = DataGridView1result.Rows(coloumn).Cells(2).Value
                 ' Cells 6 and 7 are the low and high limits. The check runs only when at least one
-                ' limit is above 0. An unset limit counts as 0. With low 3 and high 0, any result
-                ' above 0 is marked.
+                ' limit is above 0. An unset limit counts as 0 and is not checked. With low 3 and
+                ' high 0, only a result below 3 is marked.
                 If Val(DataGridView1result.Rows(coloumn).Cells(6).Value) > 0 Or Val(DataGridView1result.Rows(coloumn).Cells(7).Value) > 0 Then
-                    ' Val turns text such as "Nil" into 0, so with a positive low limit that
-                    ' result counts as below range.
-                    If IsNumeric(Val(DataGridView1result.Rows(coloumn).Cells(2).Value)) Then
+                    ' Text with no leading number, such as "Nil", is not checked.
+                    If IsNumeric(DataGridView1result.Rows(coloumn).Cells(2).Value) Or Val("" & DataGridView1result.Rows(coloumn).Cells(2).Value) <> 0 Then
                         ' Results are marked outside the limits only. With low 4 and high 10, a
                         ' result of 12 is marked, while 4 and 10 are not.
-                        If Val(DataGridView1result.Rows(coloumn).Cells(2).Value) < Val(DataGridView1result.Rows(coloumn).Cells(6).Value) Or Val(DataGridView1result.Rows(coloumn).Cells(2).Value) > Val(DataGridView1result.Rows(coloumn).Cells(7).Value) Then
+                        If Val(DataGridView1result.Rows(coloumn).Cells(2).Value) < Val(DataGridView1result.Rows(coloumn).Cells(6).Value) Or (Val(DataGridView1result.Rows(coloumn).Cells(7).Value) > 0 And Val(DataGridView1result.Rows(coloumn).Cells(2).Value) > Val(DataGridView1result.Rows(coloumn).Cells(7).Value)) Then
                             DataGridView1result.Rows(coloumn).Cells(14).Value = "<b>" & DataGridView1result.Rows(coloumn).Cells(2).Value & "</b>"
                         Else
                             DataGridView1result.Rows(coloumn).Cells(14).Value = DataGridView1result.Rows(coloumn).Cells(2).Value
@@ -78,8 +77,8 @@ Partial Public Class testreportfindingsingle
             Else
                 DataGridView1result.Rows(coloumn).Cells(14).Value = DataGridView1result.Rows(coloumn).Cells(2).Value
                 If Val(DataGridView1result.Rows(coloumn).Cells(6).Value) > 0 Or Val(DataGridView1result.Rows(coloumn).Cells(7).Value) > 0 Then
-                    If IsNumeric(Val(DataGridView1result.Rows(coloumn).Cells(2).Value)) Then
-                        If Val(DataGridView1result.Rows(coloumn).Cells(2).Value) < Val(DataGridView1result.Rows(coloumn).Cells(6).Value) Or Val(DataGridView1result.Rows(coloumn).Cells(2).Value) > Val(DataGridView1result.Rows(coloumn).Cells(7).Value) Then
+                    If IsNumeric(DataGridView1result.Rows(coloumn).Cells(2).Value) Or Val("" & DataGridView1result.Rows(coloumn).Cells(2).Value) <> 0 Then
+                        If Val(DataGridView1result.Rows(coloumn).Cells(2).Value) < Val(DataGridView1result.Rows(coloumn).Cells(6).Value) Or (Val(DataGridView1result.Rows(coloumn).Cells(7).Value) > 0 And Val(DataGridView1result.Rows(coloumn).Cells(2).Value) > Val(DataGridView1result.Rows(coloumn).Cells(7).Value)) Then
                             DataGridView1result.Rows(coloumn).Cells(14).Value = "<h1><font size=" & pathosize & " face=" & pathofont & " color=" & pathocolour & "><u> " & DataGridView1result.Rows(coloumn).Cells(2).Value & "</h1></font></u>"
                         Else
                             DataGridView1result.Rows(coloumn).Cells(14).Value = DataGridView1result.Rows(coloumn).Cells(2).Value
@@ -92,12 +91,12 @@ Partial Public Class testreportfindingsingle
             ' value exactly on a limit ends up blank. An in-range value does not write cell 11 at
             ' all.
             If pathomarkprint = "ARROW" Then
-                If IsNumeric(Val(DataGridView1result.Rows(coloumn).Cells(2).Value)) Then
+                If IsNumeric(DataGridView1result.Rows(coloumn).Cells(2).Value) Or Val("" & DataGridView1result.Rows(coloumn).Cells(2).Value) <> 0 Then
                     If Val(DataGridView1result.Rows(coloumn).Cells(6).Value) > 0 Or Val(DataGridView1result.Rows(coloumn).Cells(7).Value) > 0 Then
                         If Val(DataGridView1result.Rows(coloumn).Cells(2).Value) < Val(DataGridView1result.Rows(coloumn).Cells(6).Value) Then
                             DataGridView1result.Rows(coloumn).Cells(11).Value = "$"
                         End If
-                        If Val(DataGridView1result.Rows(coloumn).Cells(2).Value) > Val(DataGridView1result.Rows(coloumn).Cells(7).Value) Then
+                        If Val(DataGridView1result.Rows(coloumn).Cells(7).Value) > 0 And Val(DataGridView1result.Rows(coloumn).Cells(2).Value) > Val(DataGridView1result.Rows(coloumn).Cells(7).Value) Then
                             DataGridView1result.Rows(coloumn).Cells(11).Value = "#"
                         End If
                         If Val(DataGridView1result.Rows(coloumn).Cells(2).Value) = Val(DataGridView1result.Rows(coloumn).Cells(6).Value) Then
@@ -111,12 +110,12 @@ Partial Public Class testreportfindingsingle
             End If
             ' Same rules as the arrow marks, using "[ L ]" and "[ H ]".
             If pathomarkprint = "H-L" Then
-                If IsNumeric(Val(DataGridView1result.Rows(coloumn).Cells(2).Value)) Then
+                If IsNumeric(DataGridView1result.Rows(coloumn).Cells(2).Value) Or Val("" & DataGridView1result.Rows(coloumn).Cells(2).Value) <> 0 Then
                     If Val(DataGridView1result.Rows(coloumn).Cells(6).Value) > 0 Or Val(DataGridView1result.Rows(coloumn).Cells(7).Value) > 0 Then
                         If Val(DataGridView1result.Rows(coloumn).Cells(2).Value) < Val(DataGridView1result.Rows(coloumn).Cells(6).Value) Then
                             DataGridView1result.Rows(coloumn).Cells(11).Value = "[ L ]"
                         End If
-                        If Val(DataGridView1result.Rows(coloumn).Cells(2).Value) > Val(DataGridView1result.Rows(coloumn).Cells(7).Value) Then
+                        If Val(DataGridView1result.Rows(coloumn).Cells(7).Value) > 0 And Val(DataGridView1result.Rows(coloumn).Cells(2).Value) > Val(DataGridView1result.Rows(coloumn).Cells(7).Value) Then
                             DataGridView1result.Rows(coloumn).Cells(11).Value = "[ H ]"
                         End If
                         If Val(DataGridView1result.Rows(coloumn).Cells(2).Value) = Val(DataGridView1result.Rows(coloumn).Cells(6).Value) Then
@@ -169,14 +168,17 @@ Partial Public Class testreportfindingsingle
             cmd = New OleDbCommand("select titlename,rateper,printfomatename,id,groupname from testgroupname where groupname=?", cnt)
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView2.CurrentRow.Cells(3).Value))
             reader = cmd.ExecuteReader
-            While reader.Read
-                testgroupname.txttitle.Text = reader(0)
-                testgroupname.txtrate.Text = reader(1)
-                testgroupname.txtprintformatr.Text = reader(2)
-                testgroupname.txtidno.Text = reader(3)
-                testgroupname.txtgroupnameselect.Text = reader(4)
-            End While
-            reader.Close()
+            Try
+                While reader.Read
+                    testgroupname.txttitle.Text = reader(0)
+                    testgroupname.txtrate.Text = reader(1)
+                    testgroupname.txtprintformatr.Text = reader(2)
+                    testgroupname.txtidno.Text = reader(3)
+                    testgroupname.txtgroupnameselect.Text = reader(4)
+                End While
+            Finally
+                reader.Close()
+            End Try
         End If
     End Sub
     ''' <summary>
