@@ -65,10 +65,10 @@ Partial Public Class testreportfindingsingle
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "Albumin" Then v25 = Val(Me.DataGridView1result.Rows(aa).Cells(2).Value)
                 ' Globulin is total protein minus albumin. For example, 7.0 − 4.0 = 3.0.
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "Globulin" Then Me.DataGridView1result.Rows(aa).Cells(2).Value = v24 - v25 : v26 = Val(Me.DataGridView1result.Rows(aa).Cells(2).Value)
-                ' A/G is albumin / (total − albumin), rounded to 0 places. For example, 4.0 / 3.0
-                ' = 1.33 is shown as 1. The Total Protien and biochemistry branches round to 2
-                ' places instead.
-                If Me.DataGridView1result.Rows(aa).Cells(0).Value = "A/G Ratio" Then Me.DataGridView1result.Rows(aa).Cells(2).Value = Math.Round(Val(v25) / Val(v24 - v25), 0)
+                ' A/G is albumin / (total − albumin), rounded to 2 places. For example, 4.0 / 3.0
+                ' = 1.33. The Total Protien and biochemistry branches round to 2
+                ' places as well.
+                If Me.DataGridView1result.Rows(aa).Cells(0).Value = "A/G Ratio" Then Me.DataGridView1result.Rows(aa).Cells(2).Value = Math.Round(Val(v25) / Val(v24 - v25), 2)
 
             End If
             If txttestname.Text = "RFT" Then
@@ -77,9 +77,9 @@ Partial Public Class testreportfindingsingle
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "Total Proteins" Then v34 = Val(Me.DataGridView1result.Rows(aa).Cells(2).Value)
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "S. Albumin" Then v35 = Val(Me.DataGridView1result.Rows(aa).Cells(2).Value)
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "S. Globulin" Then Me.DataGridView1result.Rows(aa).Cells(2).Value = Val(v34 - v35)
-                ' This is rounded to 0 places, as in the LFT branch. For example, 4.2 / 2.8 = 1.5
-                ' becomes 2, with the half going to the even neighbour.
-                If Me.DataGridView1result.Rows(aa).Cells(0).Value = "A/G Ratio" Then Me.DataGridView1result.Rows(aa).Cells(2).Value = Math.Round(Val(v35) / Val(v34 - v35), 0)
+                ' This is rounded to 2 places, as in the LFT branch. For example, 4.2 / 2.8 = 1.5
+                ' stays 1.5.
+                If Me.DataGridView1result.Rows(aa).Cells(0).Value = "A/G Ratio" Then Me.DataGridView1result.Rows(aa).Cells(2).Value = Math.Round(Val(v35) / Val(v34 - v35), 2)
             End If
             If txttestname.Text = "LIPID PRIOFILE" Then
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "Serum Total Cholesterol" Then v40 = Val(Me.DataGridView1result.Rows(aa).Cells(2).Value)
@@ -147,7 +147,7 @@ Partial Public Class testreportfindingsingle
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "S. Total Protien" Then v71 = Val(Me.DataGridView1result.Rows(aa).Cells(2).Value)
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "S. Albumin" Then v72 = Val(Me.DataGridView1result.Rows(aa).Cells(2).Value)
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "Globulin" Then Me.DataGridView1result.Rows(aa).Cells(2).Value = Val(v71) - Val(v72) : v73 = Val(Me.DataGridView1result.Rows(aa).Cells(2).Value)
-                ' Unlike the LFT and RFT A/G rows, this one is rounded to 2 places. For example,
+                ' As in the LFT and RFT A/G rows, this one is rounded to 2 places. For example,
                 ' 4.0 / 3.0 gives 1.33.
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "A/G Ratio" Then Me.DataGridView1result.Rows(aa).Cells(2).Value = Math.Round(Val(v72) / Val(Val(v71) - Val(v72)), 2)
             End If
