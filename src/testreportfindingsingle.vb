@@ -106,28 +106,28 @@ Partial Public Class testreportfindingsingle
             cmd = New OleDbCommand("select pathoautocal,advanceprint,pathoautofullpage,pathomarkprint,pathocoloursetup,pathofontname,pathofontsize,pathofontcolour,pathoremarksprint from settingoption", cnt)
             reader = cmd.ExecuteReader
             While reader.Read
-                If reader.Item(0) = 1 Then
+                If Not IsDBNull(reader.Item(0)) AndAlso reader.Item(0) = 1 Then
                     chkformulaon.Checked = True
                 Else
                     chkformulaon.Checked = False
                 End If
-                If reader.Item(1) = 1 Then
+                If Not IsDBNull(reader.Item(1)) AndAlso reader.Item(1) = 1 Then
                     chkadvanceprinton.Checked = True
                 Else
                     chkadvanceprinton.Checked = False
                 End If
-                If reader.Item(2) = 1 Then
+                If Not IsDBNull(reader.Item(2)) AndAlso reader.Item(2) = 1 Then
                     ' Stored as the text "1" or "0", because the field is a String.
                     autofullpagepatho = 1
                 Else
                     autofullpagepatho = 0
                 End If
-                pathomarkprint = reader.Item(3)
-                pathocoloursetp = reader.Item(4)
-                pathofont = reader.Item(5)
-                pathosize = reader.Item(6)
-                pathocolour = reader.Item(7)
-                If reader.Item(8) = 1 Then
+                pathomarkprint = reader.Item(3) & ""
+                If Not IsDBNull(reader.Item(4)) Then pathocoloursetp = reader.Item(4)
+                pathofont = reader.Item(5) & ""
+                pathosize = reader.Item(6) & ""
+                pathocolour = reader.Item(7) & ""
+                If Not IsDBNull(reader.Item(8)) AndAlso reader.Item(8) = 1 Then
                     chkremarksprintauto.Checked = True
                 Else
                     chkremarksprintauto.Checked = False
@@ -137,7 +137,7 @@ Partial Public Class testreportfindingsingle
             cmd = New OleDbCommand("select pathoautoopentestreport from settingoption", cnt)
             reader = cmd.ExecuteReader
             While reader.Read
-                If reader.Item(0) = 1 Then
+                If Not IsDBNull(reader.Item(0)) AndAlso reader.Item(0) = 1 Then
                     chktestformopn.Checked = True
                 Else
                     chktestformopn.Checked = False
@@ -188,7 +188,7 @@ Partial Public Class testreportfindingsingle
         cmd = New OleDbCommand("select pathoautocal from settingoption", cnt)
         reader = cmd.ExecuteReader
         While reader.Read
-            If reader.Item(0) = 1 Then
+            If Not IsDBNull(reader.Item(0)) AndAlso reader.Item(0) = 1 Then
                 chkformulaon.Checked = True
             Else
                 chkformulaon.Checked = False
@@ -322,7 +322,7 @@ Partial Public Class testreportfindingsingle
                     ' Rows whose result is exactly "-" get bold/underline markup added for the
                     ' printed report.
                     If DataGridView1result.Rows(i).Cells(1).Value = "-" Then
-                        DataGridView1result.Rows(i).Cells(1).Value = "<b><u>" & DataGridView1result.Rows(i).Cells(1).Value & "/<b></u>"
+                        DataGridView1result.Rows(i).Cells(1).Value = "<b><u>" & DataGridView1result.Rows(i).Cells(1).Value & "</u></b>"
                     End If
                 Next
                 ' Auto-calculation is switched off before the values are reformatted below, so the
@@ -340,9 +340,9 @@ Partial Public Class testreportfindingsingle
                 Next
                 saveprint()
                 ' When the auto-open setting is on and tests remain in the list, the next report
-                ' opens straight after saving.
+                ' opens straight after saving; a failed save keeps its results instead.
                 If chktestformopn.Checked = True Then
-                    If DataGridView1selecttest.Rows.Count > 0 Then
+                    If DataGridView1selecttest.Rows.Count > 0 And DataGridView1result.Rows.Count = 0 Then
                         findreportopen()
                     End If
                 End If
@@ -372,8 +372,8 @@ Partial Public Class testreportfindingsingle
             End While
             reader.Close()
 
-        Else
-            ' Every key other than Enter stops here, so the repaint below runs only after Enter.
+        ElseIf e.KeyCode <> Keys.F3 Then
+            ' Every key other than Enter and F3 stops here, so the repaint below runs only after those keys.
             Exit Sub
         End If
         ' In this pass column 2 carries the Wheat/Blue style and column 8 marks header rows.
