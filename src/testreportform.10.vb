@@ -34,6 +34,7 @@ Partial Public Class testreportform
                         If Val(lblasc24.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst25.Select()
                             exit sub
                         End If
@@ -71,6 +72,7 @@ Partial Public Class testreportform
                             ' including the print-format lookup.
                             Button2_Click(sender, e)
                         Else
+                            reader.Close()
                             cmbrst26.Select()
                             exit sub
                         End If
@@ -106,6 +108,7 @@ Partial Public Class testreportform
                         If Val(lblasc26.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst27.Select()
                             exit sub
                         End If
@@ -141,6 +144,7 @@ Partial Public Class testreportform
                         If Val(lblasc27.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst28.Select()
                             exit sub
                         End If
@@ -176,6 +180,7 @@ Partial Public Class testreportform
                         If Val(lblasc28.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst29.Select()
                             exit sub
                         End If
@@ -211,6 +216,7 @@ Partial Public Class testreportform
                         If Val(lblasc29.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst30.Select()
                             exit sub
                         End If
@@ -246,6 +252,7 @@ Partial Public Class testreportform
                         If Val(lblasc30.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst31.Select()
                             exit sub
                         End If
@@ -281,6 +288,7 @@ Partial Public Class testreportform
                         If Val(lblasc31.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst32.Select()
                             exit sub
                         End If
@@ -314,6 +322,7 @@ Partial Public Class testreportform
                         If Val(lblasc32.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst33.Select()
                             exit sub
                         End If
@@ -347,6 +356,7 @@ Partial Public Class testreportform
                         If Val(lblasc33.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst34.Select()
                             exit sub
                         End If
@@ -382,6 +392,7 @@ Partial Public Class testreportform
                         If Val(lblasc34.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst35.Select()
                             exit sub
                         End If
@@ -417,6 +428,7 @@ Partial Public Class testreportform
                         If Val(lblasc35.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst36.Select()
                             exit sub
                         End If
@@ -452,6 +464,7 @@ Partial Public Class testreportform
                         If Val(lblasc36.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst37.Select()
                             exit sub
                         End If
@@ -486,6 +499,7 @@ Partial Public Class testreportform
                         If Val(lblasc37.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst38.Select()
                             exit sub
                         End If
@@ -521,6 +535,7 @@ Partial Public Class testreportform
                         If Val(lblasc38.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst39.Select()
                             exit sub
                         End If
@@ -556,6 +571,7 @@ Partial Public Class testreportform
                         If Val(lblasc39.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst40.Select()
                             exit sub
                         End If
@@ -593,6 +609,7 @@ Partial Public Class testreportform
                         If Val(lblasc40.Text) = Val(reader.Item(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst41.Select()
                             exit sub
                         End If
