@@ -414,10 +414,10 @@ Partial Public Class testreportform
             GroupBox1616.Show()
             If (lblp1.Text = "HAEMOGLOBIN") Then
                 txthbper.Show()
-                Label6.Show()
+                Label5.Show()
             Else
                 txthbper.Hide()
-                Label6.Hide()
+                Label5.Hide()
             End If
         End While
         reader.Close()
