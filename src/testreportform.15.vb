@@ -537,6 +537,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst42.Select()
+                            connection.reader.Close()
                             Exit Sub
                         End If
 
@@ -598,6 +599,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst43.Select()
+                            connection.reader.Close()
                             Exit Sub
                         End If
 
@@ -647,6 +649,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst44.Select()
+                            connection.reader.Close()
                             Exit Sub
                         End If
 
@@ -698,6 +701,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst45.Select()
+                            connection.reader.Close()
                             Exit Sub
                         End If
 
