@@ -55,9 +55,8 @@ Partial Public Class testreportform
             lblnormal1.Text = reader(9)
             cmbrst1.Text = reader(5)
             GroupBox1.Show()
-            ' Here only the exact text HAEMOGLOBIN shows the percentage field. The other two
-            ' spellings that datashow1 accepts hide it in this variant.
-            If lblp1.Text = "HAEMOGLOBIN" Then
+            ' The same three spellings that datashow1 accepts show the percentage field here.
+            If lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" Or lblp1.Text = "HAEMOGLOBIN ESTIMATION ( Hb % )" Then
                 txthbper.Show()
                 Label5.Show()
             Else
