@@ -18,6 +18,7 @@ Partial Public Class testreportform
         ' cmd and reader are shared form fields on the connection cnt, which must already be open.
         ' Each call replaces the command and reader left by the previous call.
         reader = cmd.ExecuteReader
+        Try
         ' If several rows match, each one overwrites the same controls and the last row read wins.
         ' If no row matches, the loop body never runs, so the group box keeps its earlier
         ' visibility and the controls keep their old text.
@@ -34,7 +35,9 @@ Partial Public Class testreportform
         End While
         ' The reader must be closed before the next datashow call runs a command on the same
         ' connection, because OleDb allows only one open reader per connection.
-        reader.Close()
+        Finally
+            reader.Close()
+        End Try
     End Sub
 
     ''' <summary>
