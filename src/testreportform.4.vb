@@ -15,8 +15,8 @@ Partial Public Class testreportform
         reader = cmd.ExecuteReader
         Do While reader.Read
             lblp44.Text = reader.Item(3)
-            lblnormal44.Text = reader.Item(6)
-            cmbrst44.Text = reader.Item(5)
+            lblnormal44.Text = reader.Item(6).ToString()
+            cmbrst44.Text = reader.Item(5).ToString()
 
             GroupBox44.Show()
         Loop
