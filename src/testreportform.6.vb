@@ -95,6 +95,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst2.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     Loop
@@ -144,9 +145,8 @@ Partial Public Class testreportform
             cmbrst11.ReadOnly = False
         End If
 
-        ' And binds tighter than Or, so the test-name check applies only to "HEMOGLOBIN".
-        ' "Haemoglobin" and "HAEMOGLOBIN" match under any test name.
-        If lblp1.Text = "Haemoglobin" Or lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)" Then
+        ' The spellings are grouped, so the test-name check applies to all three of them.
+        If (lblp1.Text = "Haemoglobin" Or lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)" Then
 
 
             ' cmbrst1 = 14 and cmbrst2 = 5 give 28, and cmbrst12 = 40 gives cmbrst15 = 35. An
@@ -277,6 +277,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst9.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     Loop
@@ -293,7 +294,7 @@ Partial Public Class testreportform
     End Sub
 
     Private Sub cmbrst8_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbrst8.TextChanged
-        If lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)" Then
+        If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)" Then
             ' The & operator binds looser than the arithmetic, so "0" is put in front of the whole
             ' difference. A sum of 60+30+3+2 gives "05", and 88 gives "012".
             cmbrst9.Text = "0" & 100.0 - Math.Round(Val(Val(cmbrst5.Text) + Val(cmbrst6.Text) + Val(cmbrst7.Text) + Val(cmbrst8.Text)), 2)
@@ -334,6 +335,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst8.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     Loop
@@ -350,7 +352,7 @@ Partial Public Class testreportform
 
     Private Sub cmbrst7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbrst7.TextChanged
 
-        If lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)" Then
+        If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)" Then
 
             cmbrst9.Text = 100.0 - Val(Val(cmbrst5.Text) + Val(cmbrst6.Text) + Val(cmbrst7.Text) + Val(cmbrst8.Text))
         End If
@@ -362,10 +364,9 @@ Partial Public Class testreportform
         End If
 
         If lbltestname.Text = "LIVER FUNCTION TESTS (LFT)" Then
-            ' This line reads cmbrst8 and then replaces it. The new value raises
-            ' cmbrst8_TextChanged, whose LFT branch sets cmbrst9 from it. With cmbrst7 = 5 and
-            ' cmbrst8 = 2 this gives cmbrst8 = 3 and cmbrst9 = 2.
-            cmbrst8.Text = Math.Round(Val(Val(cmbrst7.Text) - Val(cmbrst8.Text)), 2)
+            ' This line sets cmbrst9 from cmbrst7 and cmbrst8, as the LFT branch of
+            ' cmbrst8_TextChanged does. With cmbrst7 = 5 and cmbrst8 = 2 this gives cmbrst9 = 3.
+            cmbrst9.Text = Math.Round(Val(Val(cmbrst7.Text) - Val(cmbrst8.Text)), 2)
 
 
         End If
@@ -393,6 +394,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst7.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     Loop
