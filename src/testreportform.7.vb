@@ -3,9 +3,8 @@ Partial Public Class testreportform
     Inherits System.Windows.Forms.Form
 
     Private Sub cmbrst6_TextChanged(sender As Object, e As EventArgs) Handles cmbrst6.TextChanged
-        ' And binds tighter than Or, so HAEMOGLOBIN in lblp1 matches under any test name, while
-        ' HEMOGLOBIN matches only under HAEMOGRAM (CBC).
-        If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)") = True Then
+        ' Either spelling in lblp1 matches, and only under HAEMOGRAM (CBC).
+        If ((lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)") = True Then
             ' The fourth differential fills in as 100 minus the other four; Val reads empty or
             ' non-numeric text as 0, so a partly typed row still computes. Example: 60+30+6+2
             ' leaves 2.
@@ -50,8 +49,9 @@ Partial Public Class testreportform
                         If Val(lblasc5.Text) = Val(connection.reader(0)) Then
                             testreportfill()
                         Else
-                            ' Exit Sub leaves before the reader is closed below.
+                            ' The reader is closed here because Exit Sub skips the close below.
                             Me.cmbrst6.Select()
+                            connection.reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -67,7 +67,7 @@ Partial Public Class testreportform
     End Sub
 
     Private Sub cmbrst5_TextChanged(sender As Object, e As EventArgs) Handles cmbrst5.TextChanged
-        If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)") = True Then
+        If ((lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)") = True Then
             cmbrst9.Text = 100 - Math.Round(Val(Val(cmbrst5.Text) + Val(cmbrst6.Text) + Val(cmbrst7.Text) + Val(cmbrst8.Text)), 2)
         End If
         If lbltestname.Text = "HB TC DC" Then
@@ -103,11 +103,13 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             Me.cmbrst13.Select()
+                            connection.reader.Close()
                             Exit Sub
                         End If
                     End While
                     connection.reader.Close()
                 Catch ex As Exception
+                    If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                     MsgBox(ex.Message)
                 End Try
             Else
@@ -118,7 +120,7 @@ Partial Public Class testreportform
     End Sub
 
     Private Sub cmbrst12_TextChanged(sender As Object, e As EventArgs) Handles cmbrst12.TextChanged
-        If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)") = True Then
+        If ((lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)") = True Then
             cmbrst13.Text = Math.Round(Val(Val(cmbrst12.Text) / Val(cmbrst2.Text)) * 10, 2)
             cmbrst15.Text = Math.Round(Val(Val(cmbrst1.Text) / Val(cmbrst12.Text)) * 100, 2)
 
@@ -163,6 +165,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             Me.cmbrst3.Select()
+                            connection.reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -178,7 +181,7 @@ Partial Public Class testreportform
     End Sub
 
     Private Sub cmbrst2_TextChanged(sender As Object, e As EventArgs) Handles cmbrst2.TextChanged
-        If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)") = True Then
+        If ((lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)") = True Then
             cmbrst13.Text = Math.Round(Val(Val(cmbrst12.Text) / Val(cmbrst2.Text)) * 10, 2)
             cmbrst14.Text = Math.Round(Val(Val(cmbrst1.Text) / Val(cmbrst2.Text)) * 10, 2)
         End If
@@ -239,6 +242,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             Me.cmbrst5.Select()
+                            connection.reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -282,6 +286,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             Me.cmbrst4.Select()
+                            connection.reader.Close()
                             Exit Sub
                         End If
                     End While
