@@ -19,10 +19,10 @@ Partial Public Class testreportform
             ' Each absolute count is cmbrst3 times a percentage over 100, rounded to 2 places. For
             ' example, 8000 and 62 give 4960.
             cmbrst14.Text = Math.Round(Val(Val(cmbrst3.Text) * Val(cmbrst9.Text)) / 100, 2)
-            cmbrst14.Text = Math.Round(Val(Val(cmbrst3.Text) * Val(cmbrst10.Text)) / 100, 2)
-            cmbrst14.Text = Math.Round(Val(Val(cmbrst3.Text) * Val(cmbrst11.Text)) / 100, 2)
-            cmbrst14.Text = Math.Round(Val(Val(cmbrst3.Text) * Val(cmbrst12.Text)) / 100, 2)
-            cmbrst14.Text = Math.Round(Val(Val(cmbrst3.Text) * Val(cmbrst13.Text)) / 100, 2)
+            cmbrst15.Text = Math.Round(Val(Val(cmbrst3.Text) * Val(cmbrst10.Text)) / 100, 2)
+            cmbrst16.Text = Math.Round(Val(Val(cmbrst3.Text) * Val(cmbrst11.Text)) / 100, 2)
+            cmbrst17.Text = Math.Round(Val(Val(cmbrst3.Text) * Val(cmbrst12.Text)) / 100, 2)
+            cmbrst18.Text = Math.Round(Val(Val(cmbrst3.Text) * Val(cmbrst13.Text)) / 100, 2)
         End If
     End Sub
 
@@ -59,6 +59,8 @@ Partial Public Class testreportform
                     ' Any failure in the lookup or in testreportfill is shown to the user, and
                     ' focus stays in this box.
                     MsgBox(ex.Message)
+                Finally
+                    If reader IsNot Nothing Then reader.Close()
                 End Try
             Else
                 cmbrst20.Select()
@@ -89,6 +91,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst19.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -133,6 +136,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst12.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -178,6 +182,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst18.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -218,6 +223,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst10.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -263,6 +269,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst11.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -300,6 +307,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst15.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -337,6 +345,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst16.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -374,6 +383,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst17.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -411,6 +421,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst21.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -448,6 +459,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst22.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -485,6 +497,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst23.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
@@ -522,6 +535,7 @@ Partial Public Class testreportform
                             testreportfill()
                         Else
                             cmbrst24.Select()
+                            reader.Close()
                             Exit Sub
                         End If
                     End While
