@@ -53,6 +53,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             ' Same pattern as ascno 1, shifted by one: ascno 2 feeds ComboBox1. Each block from
             ' here to ascno 21 follows this mapping.
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 2 & "", cnt)
@@ -72,6 +73,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 3 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
             reader = cmd.ExecuteReader
@@ -89,6 +91,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 4 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
             reader = cmd.ExecuteReader
@@ -106,6 +109,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 5 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
             reader = cmd.ExecuteReader
@@ -123,6 +127,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 6 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
             reader = cmd.ExecuteReader
@@ -140,6 +145,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             ' From ascno 6 on, the collected remarks also become typing suggestions for the
             ' matching result box. They appear only while that box's AutoCompleteSource is set to
             ' CustomSource. Assigning here replaces any suggestions the box had before.
@@ -161,6 +167,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             ' ascno 7 gives drop-down ComboBox6 and suggestion box cmbrst7, keeping the one-step
             ' offset between the two control series.
             cmbrst7.AutoCompleteCustomSource = s7
@@ -181,6 +188,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst8.AutoCompleteCustomSource = s8
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 9 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
@@ -199,6 +207,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst9.AutoCompleteCustomSource = s9
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 10 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
@@ -217,6 +226,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst10.AutoCompleteCustomSource = s10
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 11 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
@@ -235,6 +245,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst11.AutoCompleteCustomSource = s11
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 12 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
@@ -253,6 +264,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst12.AutoCompleteCustomSource = s12
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 13 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
@@ -271,6 +283,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst13.AutoCompleteCustomSource = s13
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 14 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
@@ -289,6 +302,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst14.AutoCompleteCustomSource = s14
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 15 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
@@ -307,6 +321,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst15.AutoCompleteCustomSource = s15
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 16 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
@@ -325,6 +340,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst16.AutoCompleteCustomSource = s16
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 17 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
@@ -343,6 +359,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst17.AutoCompleteCustomSource = s17
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 18 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
@@ -361,6 +378,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst18.AutoCompleteCustomSource = s18
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 19 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
@@ -379,6 +397,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst19.AutoCompleteCustomSource = s19
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=?  and ascno=" & 20 & "", cnt)
             cmd.Parameters.AddWithValue("?", lbltestname.Text)
@@ -397,6 +416,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst20.AutoCompleteCustomSource = s20
             ' ascno 21 is the last line handled. A group with more lines gets no drop-down or
             ' suggestions beyond this one.
@@ -417,6 +437,7 @@ Partial Public Class testreportform
                 End If
 
             End While
+            reader.Close()
             cmbrst21.AutoCompleteCustomSource = s21
 
         Catch ex As Exception
@@ -424,6 +445,8 @@ Partial Public Class testreportform
             ' remaining lines and is shown to the user as a message box. Controls already updated
             ' keep their changes.
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
         End Try
     End Sub
 End Class
