@@ -55,6 +55,7 @@ Partial Public Class testreportformquick
 
             ' Same steps as ascno 1, here for ascno 2 into ComboBox1. Each later block repeats
             ' them with the next ascno and the next control.
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 2 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -76,6 +77,7 @@ Partial Public Class testreportformquick
             End While
 
 
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 3 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -95,6 +97,7 @@ Partial Public Class testreportformquick
 
 
             End While
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 4 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -114,6 +117,7 @@ Partial Public Class testreportformquick
 
 
             End While
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 5 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -133,6 +137,7 @@ Partial Public Class testreportformquick
 
 
             End While
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 6 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -156,6 +161,7 @@ Partial Public Class testreportformquick
             ' later cmbrst number matches its block's ascno.
             cmbrst6.AutoCompleteCustomSource = source10
 
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 7 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -176,6 +182,7 @@ Partial Public Class testreportformquick
 
             End While
             cmbrst7.AutoCompleteCustomSource = source11
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 8 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -196,6 +203,7 @@ Partial Public Class testreportformquick
 
             End While
             cmbrst8.AutoCompleteCustomSource = source12
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 9 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -219,6 +227,7 @@ Partial Public Class testreportformquick
 
             ' From here the source and result variable numbers no longer follow the ascno. The
             ' ascno literal and the control names are what tie each block together.
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 10 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -239,6 +248,7 @@ Partial Public Class testreportformquick
             End While
             cmbrst10.AutoCompleteCustomSource = source4
 
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 11 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -260,6 +270,7 @@ Partial Public Class testreportformquick
             cmbrst11.AutoCompleteCustomSource = source3
 
 
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 12 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -281,6 +292,7 @@ Partial Public Class testreportformquick
             End While
             cmbrst12.AutoCompleteCustomSource = source32
 
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 13 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -302,6 +314,7 @@ Partial Public Class testreportformquick
             End While
             cmbrst13.AutoCompleteCustomSource = source33
 
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 14 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -323,6 +336,7 @@ Partial Public Class testreportformquick
             End While
             cmbrst14.AutoCompleteCustomSource = source34
 
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 15 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -344,6 +358,7 @@ Partial Public Class testreportformquick
             End While
             cmbrst15.AutoCompleteCustomSource = source35
 
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 16 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -365,6 +380,7 @@ Partial Public Class testreportformquick
             End While
             cmbrst16.AutoCompleteCustomSource = source36
 
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 17 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -386,6 +402,7 @@ Partial Public Class testreportformquick
             End While
             cmbrst17.AutoCompleteCustomSource = source37
 
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 18 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -407,6 +424,7 @@ Partial Public Class testreportformquick
             End While
             cmbrst18.AutoCompleteCustomSource = source38
 
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 19 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -428,6 +446,7 @@ Partial Public Class testreportformquick
             End While
             cmbrst19.AutoCompleteCustomSource = source29
 
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 20 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -449,6 +468,7 @@ Partial Public Class testreportformquick
             End While
             cmbrst20.AutoCompleteCustomSource = source39
 
+            reader.Close()
             cmd = New OleDbCommand("select remarks1 from testnameerp where testgroupname=? " & " and ascno=" & 21 & "", cnt)
             cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
 
@@ -473,6 +493,8 @@ Partial Public Class testreportformquick
             ' Any failure ends the whole fill. The blocks after the failing ascno are skipped, so
             ' their dropdowns and suggestion boxes keep whatever they held before.
             MsgBox(ex.Message)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
         End Try
     End Sub
 #End Region
