@@ -19,6 +19,7 @@ Partial Public Class testreportformquick
         ' another ? earlier in the text would shift this binding.
         cmd.Parameters.AddWithValue("@testgroupname", Label23.Text)
         reader = cmd.ExecuteReader
+        Try
         ' If several rows share this group and ascno, each pass overwrites the controls and the
         ' last row read wins. If no row matches, the loop body never runs: the group box is not
         ' shown and the labels keep whatever text they already had.
@@ -43,7 +44,9 @@ Partial Public Class testreportformquick
         Loop
         ' cmd and reader are shared fields that the next datashow call replaces, so the reader is
         ' closed here before that happens.
+        Finally
         reader.Close()
+        End Try
         '------------------------------------------------------------------------------
     End Sub
     ''' <summary>
