@@ -12,6 +12,7 @@ Partial Public Class testreportformquick
         ' name from Label23 and fills the only placeholder in the text.
         cmd.Parameters.AddWithValue("?", Label23.Text)
         reader = cmd.ExecuteReader
+        Try
         ' If several rows share this group and ascno, each row overwrites the controls and the
         ' last one read wins. The order by cannot decide which row that is, since every matched
         ' row has the same ascno. If no row matches, the controls keep their earlier text and this
@@ -29,9 +30,11 @@ Partial Public Class testreportformquick
             ' matched.
             GroupBox18.Show()
         End While
+        Finally
         ' cmd and reader are form-level fields that every datashow method replaces. The reader is
         ' closed here, before the next datashow call opens its own on cnt.
-        reader.Close()
+            reader.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Same lookup as datashow18, except the normal range comes from column 9, the female range,
