@@ -23,9 +23,9 @@ Partial Public Class testreportformquick
         ' one shown.
         While connection.reader.Read
 
-            lblp45.Text = connection.reader(3)
-            lblnormal45.Text = connection.reader(6)
-            cmbrst45.Text = connection.reader(5)
+            lblp45.Text = connection.reader(3).ToString()
+            lblnormal45.Text = connection.reader(6).ToString()
+            cmbrst45.Text = connection.reader(5).ToString()
 
 
             GroupBox45.Show()
