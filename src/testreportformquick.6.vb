@@ -9,7 +9,7 @@ Partial Public Class testreportformquick
     ''' rather than an exception.
     ''' </summary>
     Private Sub cmbrst1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbrst1.TextChanged
-        If lblp1.Text = "Haemoglobin" Or lblp1.Text = "HAEMOGLOBIN" And Label23.Text = "HAEMOGRAM (CBC)" Then
+        If (lblp1.Text = "Haemoglobin" Or lblp1.Text = "HAEMOGLOBIN") And Label23.Text = "HAEMOGRAM (CBC)" Then
             ' Example: cmbrst1 14 and cmbrst2 4.5 give 31.11; with cmbrst12 at 42 the next line
             ' gives 33.33.
             cmbrst14.Text = Math.Round(Val((Val(cmbrst1.Text) / Val(cmbrst2.Text))) * 10, 2) 'MCH
@@ -118,8 +118,8 @@ Partial Public Class testreportformquick
         End If
 
         If Label23.Text = "LIVER FUNCTION TESTS (LFT)" Then
-            ' Writing cmbrst8 fires cmbrst8_TextChanged, whose LFT branch then refreshes cmbrst9.
-            cmbrst8.Text = Math.Round(Val(Val(cmbrst7.Text) - Val(cmbrst8.Text)), 2)
+            ' cmbrst9 is refreshed here as in the LFT branch of cmbrst8_TextChanged.
+            cmbrst9.Text = Math.Round(Val(Val(cmbrst7.Text) - Val(cmbrst8.Text)), 2)
         End If
     End Sub
     Private Sub cmbrst6_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbrst6.KeyDown
