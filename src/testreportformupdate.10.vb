@@ -46,6 +46,7 @@ Partial Public Class testreportformupdate
                             testreportfill()
                         Else
                             ' Not the last test, so focus moves to the next result field in order.
+                            reader.Close()
                             cmbrst25.Select()
                             Exit Sub
                         End If
@@ -88,6 +89,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc25.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst26.Select()
                             Exit Sub
                         End If
@@ -123,6 +125,7 @@ Partial Public Class testreportformupdate
                             testreportfill()
                         Else
 
+                            reader.Close()
                             cmbrst27.Select()
                             Exit Sub
                         End If
@@ -158,6 +161,7 @@ Partial Public Class testreportformupdate
                             testreportfill()
                         Else
 
+                            reader.Close()
                             cmbrst28.Select()
                             Exit Sub
                         End If
@@ -193,6 +197,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc28.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst29.Select()
                             Exit Sub
                         End If
@@ -228,6 +233,7 @@ Partial Public Class testreportformupdate
                             testreportfill()
                         Else
 
+                            reader.Close()
                             cmbrst30.Select()
                             Exit Sub
                         End If
@@ -262,6 +268,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc30.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst31.Select()
                             Exit Sub
                         End If
@@ -296,6 +303,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc31.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst32.Select()
                             Exit Sub
                         End If
@@ -330,6 +338,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc32.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst33.Select()
                             Exit Sub
                         End If
@@ -364,6 +373,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc33.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst34.Select()
                             Exit Sub
                         End If
@@ -398,6 +408,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc34.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst35.Select()
                             Exit Sub
                         End If
@@ -432,6 +443,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc35.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst36.Select()
                             Exit Sub
                         End If
@@ -466,6 +478,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc36.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst37.Select()
                             Exit Sub
                         End If
@@ -500,6 +513,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc37.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst38.Select()
                             Exit Sub
                         End If
@@ -534,6 +548,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc38.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst39.Select()
                             Exit Sub
                         End If
@@ -568,6 +583,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc39.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst40.Select()
                             Exit Sub
                         End If
@@ -606,6 +622,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc40.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst41.Select()
                             Exit Sub
                         End If
