@@ -74,6 +74,7 @@ Partial Public Class testreportformupdate
         ' whatever name it is given.
         cmd.Parameters.AddWithValue("@testgroupname", lbltestname.Text)
         reader = cmd.ExecuteReader
+        Try
         ' If several rows share this group and ascno, each one overwrites the controls and the
         ' last row read wins. If none match, the loop never runs: the group box keeps its current
         ' visibility and the labels keep their earlier text.
@@ -84,7 +85,7 @@ Partial Public Class testreportformupdate
             lblp1.Text = reader.Item(3)
             lblnormal1.Text = reader.Item(12)
             ' A NULL in any of these three columns cannot convert to String. It throws here,
-            ' before reader.Close runs.
+            ' and the Finally block still closes the reader.
             cmbrst1.Text = reader.Item(5)
             ' The row's box is shown only when a matching record exists. This lets a group with
             ' fewer parameters leave the later rows hidden.
@@ -99,9 +100,11 @@ Partial Public Class testreportformupdate
                 Label5.Hide()
             End If
         End While
+        Finally
         ' The reader is closed before the next load method puts a new one in the same field on the
         ' same connection.
         reader.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Loads parameter row 2. It follows the same steps and column positions as row 1.
