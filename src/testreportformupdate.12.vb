@@ -23,10 +23,10 @@ Partial Public Class testreportformupdate
         Do While reader.Read
             ' Columns are read by ordinal from select *, so 3, 12 and 5 follow the table's column
             ' order, and adding or reordering table columns shifts them. A DBNull in any of the
-            ' three fails the String conversion, and reader.Close is then never reached.
-            lblp24.Text = reader.Item(3)
-            lblnormal24.Text = reader.Item(12)
-            cmbrst24.Text = reader.Item(5)
+            ' three is shown as empty text.
+            lblp24.Text = Convert.ToString(reader.Item(3))
+            lblnormal24.Text = Convert.ToString(reader.Item(12))
+            cmbrst24.Text = Convert.ToString(reader.Item(5))
             GroupBox24.Show()
             ' This checks the name in row 1, not this row, so every datashow method gives the same
             ' answer. The match is exact. The check runs only when a row was found.
