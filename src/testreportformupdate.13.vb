@@ -113,7 +113,7 @@ Partial Public Class testreportformupdate
             lblnormal28.Text = reader(9)
             cmbrst28.Text = reader(5)
 
-            GroupBox25.Show()
+            GroupBox28.Show()
         End While
         reader.Close()
     End Sub
