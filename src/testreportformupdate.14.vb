@@ -38,6 +38,7 @@ Partial Public Class testreportformupdate
         ' added counts.
         connection.cmd.Parameters.AddWithValue("@testgroupname", lbltestname.Text)
         connection.reader = connection.cmd.ExecuteReader
+        Try
 
         ' If no row matches, the body never runs. lblp19, lblnormal19 and cmbrst19 keep their
         ' earlier text, and GroupBox19 is not shown. If several rows match, the last one read
@@ -47,7 +48,7 @@ Partial Public Class testreportformupdate
             ' Columns are read by ordinal from select *, so the table's column order is part of
             ' this code. Column 3 is the parameter name, 15 the female child normal range and 5
             ' the default result. A DBNull in any of them fails when converted to Text, and Close
-            ' below is then skipped.
+            ' below still runs in Finally.
             lblp19.Text = connection.reader(3)
 
 
@@ -72,9 +73,11 @@ Partial Public Class testreportformupdate
             End If
 
         End While
+        Finally
         ' connection.cmd and connection.reader are shared, and the next routine replaces both.
         ' Closing here releases this reader on cnt first.
         connection.reader.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Same steps as the row 19 routine, for ascno 20 and the row 20 controls.
