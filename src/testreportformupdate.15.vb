@@ -461,6 +461,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc41.Text) = Val(connection.reader(0)) Then
                             testreportfill()
                         Else
+                            connection.reader.Close()
                             cmbrst42.Select()
                             Exit Sub
 
@@ -518,6 +519,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc42.Text) = Val(connection.reader(0)) Then
                             testreportfill()
                         Else
+                            connection.reader.Close()
                             cmbrst43.Select()
                             Exit Sub
 
@@ -562,6 +564,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc43.Text) = Val(connection.reader(0)) Then
                             testreportfill()
                         Else
+                            connection.reader.Close()
                             cmbrst44.Select()
                             Exit Sub
 
@@ -607,6 +610,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc44.Text) = Val(connection.reader(0)) Then
                             testreportfill()
                         Else
+                            connection.reader.Close()
                             cmbrst45.Select()
                             Exit Sub
 
