@@ -40,6 +40,7 @@ Partial Public Class testreportformupdate
                             testreportfill()
                         Else
                             cmbrst46.Select()
+                            connection.reader.Close()
                             Exit Sub
 
                         End If
@@ -92,6 +93,7 @@ Partial Public Class testreportformupdate
                             testreportfill()
                         Else
                             cmbrst47.Select()
+                            connection.reader.Close()
                             Exit Sub
 
                         End If
@@ -140,6 +142,7 @@ Partial Public Class testreportformupdate
                             testreportfill()
                         Else
                             cmbrst48.Select()
+                            connection.reader.Close()
                             Exit Sub
 
                         End If
@@ -192,6 +195,7 @@ Partial Public Class testreportformupdate
                             testreportfill()
                         Else
                             cmbrst48.Select()
+                            connection.reader.Close()
                             Exit Sub
 
                         End If
