@@ -13,6 +13,7 @@ Partial Public Class testreportformupdate
         ' datashow method.
         cmd.Parameters.AddWithValue("@testgroupname", lbltestname.Text)
         reader = cmd.ExecuteReader
+        Try
         ' If no row matches, nothing in the loop runs, so the labels keep their previous text and
         ' GroupBox1 keeps whatever visibility it already had. If several rows in the group share
         ' the same ascno, each is written in turn, and the last one read stays on screen.
@@ -37,9 +38,11 @@ Partial Public Class testreportformupdate
                 Label5.Hide()
             End If
         End While
+        Finally
         ' Closes the shared reader so the next datashow call can open a new one on cnt through the
         ' same cmd and reader fields.
         reader.Close()
+        End Try
     End Sub
 
     ''' <summary>
