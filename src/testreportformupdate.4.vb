@@ -16,6 +16,7 @@ Partial Class testreportformupdate
         ' The reader is kept in the shared connection object. It must be closed below before
         ' another command can run on connection.cnt.
         connection.reader = connection.cmd.ExecuteReader
+        Try
         ' If several rows share this group and position, each pass overwrites the same controls
         ' and the last row read stays. The ORDER BY does not choose among them, because they all
         ' tie on ascno.
@@ -34,7 +35,9 @@ Partial Class testreportformupdate
         Loop
         ' Closing frees the connection for the next datashow call, which builds its own command on
         ' connection.cnt.
-        connection.reader.Close()
+        Finally
+            connection.reader.Close()
+        End Try
 
     End Sub
     ''' <summary>
