@@ -14,16 +14,19 @@ Partial Public Class testreportformupdate
         connection.cmd = New OleDb.OleDbCommand("select * from testnameerp where testgroupname=? and ascno=" & 44 & "  order by ascno asc", connection.cnt)
         connection.cmd.Parameters.AddWithValue("@testgroupname", lbltestname.Text)
         connection.reader = connection.cmd.ExecuteReader
-        While connection.reader.Read()
-            lblp44.Text = connection.reader(3)
-            lblnormal44.Text = connection.reader(6)
-            cmbrst44.Text = connection.reader(5)
-            GroupBox44.Show()
+        Try
+            While connection.reader.Read()
+                lblp44.Text = connection.reader(3)
+                lblnormal44.Text = connection.reader(6)
+                cmbrst44.Text = connection.reader(5)
+                GroupBox44.Show()
 
-        End While
-        ' The reader sits in the shared connection module, so it must be closed before the next
-        ' datashow call reuses connection.cmd and connection.reader.
-        connection.reader.Close()
+            End While
+        Finally
+            ' The reader sits in the shared connection module, so it must be closed before the next
+            ' datashow call reuses connection.cmd and connection.reader.
+            connection.reader.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Same as datashow44, for slot 45.
