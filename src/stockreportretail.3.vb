@@ -165,6 +165,7 @@ Partial Public Class stockreportretail
         Do While reader.Read
             likeproduct = reader.Item(0)
         Loop
+        reader.Close()
 
         ' Control characters other than Backspace and Enter leave the search text and the list
         ' unchanged, while the breakdown and colouring below still run.
@@ -221,7 +222,7 @@ Partial Public Class stockreportretail
 
             DataGridView1itemlist.Rows.Clear()
             cmd = New OleDb.OleDbCommand("select distinct serialno,productname,companyname,pack1,unitname from productname where productname like ? order by productname asc", cnt)
-                cmd.Parameters.AddWithValue("?", lblsearch.Text & "%")
+                cmd.Parameters.AddWithValue("?", "%" & lblsearch.Text & "%")
                 reader = cmd.ExecuteReader()
                 Do While reader.Read
                     DataGridView1itemlist.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4), 0)
@@ -410,12 +411,14 @@ Partial Public Class stockreportretail
                             Next
 
                             LOOSEresult = CaseCount & " - " & Pack2
+                            lblqtyloose.Text = LOOSEresult
                         End If
 
                     Loop
                     reader.Close()
 
                 Catch ex As Exception
+                    If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
                     MsgBox(ex.Message)
                 End Try
 
