@@ -71,6 +71,25 @@ Public Class OutputTests
         End Try
     End Sub
 
+    ' The template's own sheet, 18 columns, passes Check Data: its row is numbered and saving offered.
+    <Fact>
+    Public Sub TemplateSheetPassesCheckData()
+        Dim xf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "Stock_Import.xlsx")
+        Directory.CreateDirectory(Path.GetDirectoryName(xf))
+        Try
+            Dim f = tortanix.My.MyProject.Forms.stockimportfrompur
+            f.Show()
+            f.Button4.PerformClick()
+            data.PickFile = xf
+            f.Button1.PerformClick()
+            f.Button5.PerformClick()
+            Assert.Equal("1", Convert.ToString(f.DataGridView1.Rows(0).Cells(0).Value))
+            Assert.False(f.Button1.Visible)
+        Finally
+            File.Delete(xf)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ProductBarcodeIsDrawnAsCode128()
         data.Sql("insert into productname (serialno, productname, barcodeno, pack2) values (501, 'PARACETAMOL 500', 'PCM500-8901', 10)")
