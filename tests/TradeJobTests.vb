@@ -207,6 +207,18 @@ Public Class TradeJobTests
         Assert.Equal(1L, data.Sql("select count(*) from userwork where entrytype='PRODUCT' and workname='UPDATE' and systemdate='" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00'"))
     End Sub
 
+    ' Current Stock with the loose box ticked: typing "T" lists TOMATO KETCHUP with its stock split.
+    <Fact>
+    Public Sub CurrentStockSearchWithLooseBoxTicked()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.CurrentStockToolStripMenuItem.PerformClick()
+        Dim f = fs.stockreportretail
+        f.chkqtyloose.Checked = True
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1itemlist, {New KeyPressEventArgs("T"c)})
+        Assert.Equal({"TOMATO KETCHUP"}, f.DataGridView1itemlist.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value)).ToArray())
+        Assert.Equal("10 - 0", f.lblqtyloose.Text)
+    End Sub
+
     ' homepage's Quotation Entry saves two quotations for RAM TRADERS, of 2 and 3 at 110, each
     ' without a date question, its header, line and today's log row stored and the form reset; the
     ' accounts dashboard is never opened.
