@@ -32,7 +32,7 @@ Partial Class stockstatmentmain2023
                 If IsDBNull(reader(0)) Then
                     oppqty = 0
                 Else
-                    oppqty = (Val(reader(0)) * pack2item) + reader(1)
+                    oppqty = (Val(reader(0)) * pack2item) + If(IsDBNull(reader(1)), 0, reader(1))
                 End If
             Loop
             reader.Close()
@@ -180,19 +180,18 @@ Partial Class stockstatmentmain2023
                 If IsDBNull(reader(0)) = True Then
                     oppqty = Nothing
                 Else
-                    oppqty = Val(reader(0)) * pack2item + reader(1)
+                    oppqty = Val(reader(0)) * pack2item + If(IsDBNull(reader(1)), 0, reader(1))
                 End If
             End While
             reader.Close()
 
-            cmd = New OleDbCommand("select s.purrate/p.pack2 from stockentry s,productname p where s.productname=p.productname and p.productname=?", cnt)
+            oppvalue = Nothing
+            cmd = New OleDbCommand("select s.purrate/p.pack2, s.oppqty, s.opploose from stockentry s,productname p where s.productname=p.productname and p.productname=?", cnt)
             cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1registrationrpt.Rows(n).Cells(1).Value))
             reader = cmd.ExecuteReader
             While reader.Read
-                If IsDBNull(reader(0)) = True Then
-                    oppvalue = Nothing
-                Else
-                    oppvalue = Val(oppqty) * reader(0)
+                If IsDBNull(reader(0)) = False Then
+                    oppvalue = oppvalue + (If(IsDBNull(reader(1)), 0, Val(reader(1))) * pack2item + If(IsDBNull(reader(2)), 0, Val(reader(2)))) * reader(0)
                 End If
             End While
             reader.Close()
@@ -340,7 +339,7 @@ Partial Class stockstatmentmain2023
             Next
 
         Catch ex As Exception
-
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
 
         End Try
