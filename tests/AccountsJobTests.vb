@@ -367,6 +367,33 @@ Public Class AccountsJobTests
         Assert.Equal({"TOMATO KETCHUP 10", "TOMATO PUREE 10"}, g.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(5).Value).ToArray())
     End Sub
 
+    ' Stock Statement by item: an item with a second opening batch, 5 at purchase rate 100 beside 10
+    ' at 80, opens at 1300, each batch at its own rate; F4 opens that item in the product editor.
+    <Fact>
+    Public Sub StockStatementValuesEachBatchAndOpensTheItem()
+        data.Sql("insert into stockentry (productname, batchno, oppqty, opploose, purrate, totalstock) values ('TOMATO KETCHUP', 'B2', 0, 5, 100, 5)")
+        LogIn("ACCOUNTS")
+        fs.accountwork.StockStatmentToolStripMenuItem1.PerformClick()
+        Dim s = fs.stockstatmentmain2023
+        s.cmbcompanyname.SelectedItem = "Y"
+        s.DataGridView3selecteditemlist.Rows.Add("TOMATO KETCHUP")
+        s.Button6.PerformClick()
+        Assert.Equal(1300.0, Val(s.DataGridView1.Rows(0).Cells(5).Value))
+        s.DataGridView1.CurrentCell = s.DataGridView1.Rows(0).Cells(1)
+        Key(s.DataGridView1, Keys.F4)
+        Assert.Equal("TOMATO KETCHUP", fs.productnameentry.txtproductnamedit.Text)
+    End Sub
+
+    ' Stock Statement: JAN picked in the financial year from 1 April 2020 is January 2021.
+    <Fact>
+    Public Sub StockStatementMonthIsInTheYear()
+        LogIn("ACCOUNTS")
+        fs.accountwork.DateTimePicker4startfinan.Value = New Date(2020, 4, 1)
+        fs.accountwork.StockStatmentToolStripMenuItem1.PerformClick()
+        fs.stockstatmentmain2023.ComboBox2.SelectedItem = "JAN"
+        Assert.Equal(New Date(2021, 1, 1), fs.stockstatmentmain2023.datefromgstr1.Value.Date)
+    End Sub
+
     ' Stock Valuation (Stock Value Batch Wise): Show as opened lists nothing; after a search it lists
     ' both items with their batch, their stock read afresh (real-time stock), written into its
     ' table-bound grid, and their value at purchase rate, with the purchase total. Searched again by
