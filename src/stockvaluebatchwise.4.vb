@@ -92,6 +92,7 @@ Partial Public Class stockvaluebatchwise
             Next
 
             'Save To Desktop
+            app.DisplayAlerts = False
             wb.SaveAs(Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & _
                 "\" & "STOCK_REPORT.xlsx", Missing.Value, Missing.Value, _
                 Missing.Value, Missing.Value, Missing.Value, Excel.XlSaveAsAccessMode.xlNoChange, _
