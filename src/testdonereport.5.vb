@@ -175,12 +175,14 @@ Partial Public Class testdonereport
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If MsgBox("S U C C E S S - E N T R Y", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
+            Dim tx As OleDb.OleDbTransaction = Nothing
             Try
+                tx = cnt.BeginTransaction()
                 ' OleDb binds parameters by position, not by name, so the 29 AddWithValue calls
                 ' below must stay in the same order as the columns of testdonereport, and there
                 ' must be exactly 29 of them. Adding, removing or reordering one shifts every
                 ' value after it into the wrong column.
-                cmd = New OleDb.OleDbCommand("insert into testdonereport values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                cmd = New OleDb.OleDbCommand("insert into testdonereport values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt, tx)
                 cmd.Parameters.AddWithValue("@regno", cmbregno.Text)
                 cmd.Parameters.AddWithValue("@idnumber", cmbidnumber.Text)
                 ' Dates are saved as day-month-year text rather than as date values, so anything
@@ -216,12 +218,12 @@ Partial Public Class testdonereport
                 cmd.Parameters.AddWithValue("@personname", cmbpersonname.Text)
                 cmd.ExecuteNonQuery()
                 ' Each result row in the grid becomes one testdeonedetail row, tied to the report
-                ' by regno and testid. Each insert takes effect as soon as it runs, so an
-                ' exception partway through leaves the header and any earlier detail rows saved.
+                ' by regno and testid. All inserts run in one transaction, so an exception
+                ' partway through rolls back the header and any earlier detail rows.
                 ' The form is also not reset in that case.
                 Dim incc As Integer = 0
                 While (incc) <= (MaskedTextimetime.Rows.Count - 1)
-                    cmd = New OleDb.OleDbCommand("insert into testdeonedetail values(?,?,?,?,?)", cnt)
+                    cmd = New OleDb.OleDbCommand("insert into testdeonedetail values(?,?,?,?,?)", cnt, tx)
                     ' Concatenating with "" turns an empty cell (Nothing) into an empty string, so
                     ' a blank cell is stored as text instead of raising an error.
                     cmd.Parameters.AddWithValue("@cell0", MaskedTextimetime.Rows(incc).Cells(0).Value & "")
@@ -232,6 +234,8 @@ Partial Public Class testdonereport
                     cmd.ExecuteNonQuery()
                     incc += 1
                 End While
+                tx.Commit()
+                tx = Nothing
                 ' Fields are reset only after every insert has succeeded. Patient text fields get
                 ' a single space, and the numeric fields go back to their default values.
                 txtname.Text = " "
@@ -257,6 +261,7 @@ Partial Public Class testdonereport
                 cmbregno.Text = Val(cmbregno.Text) + Val(1)
                 cmbregno.Focus()
             Catch ex As Exception
+                If tx IsNot Nothing Then tx.Rollback()
                 MsgBox(ex.Message)
             End Try
 
@@ -308,7 +313,7 @@ Partial Public Class testdonereport
             grouppatient.Hide()
             cmbidnumber.Focus()
         End If
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1idnumber.CurrentRow IsNot Nothing Then
             ' Column 0 of the chosen row is copied into the id field. The Tab then moves focus on
             ' from that field, the same way Enter does elsewhere on the form.
             cmbidnumber.Text = DataGridView1idnumber.CurrentRow.Cells(0).Value
@@ -465,7 +470,7 @@ Partial Public Class testdonereport
             groupregno.Hide()
             cmbregno.Focus()
         End If
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DataGridView1regno.CurrentRow IsNot Nothing Then
             ' Column 0 of the chosen row becomes the registration number, and Tab moves on from
             ' that field.
             cmbregno.Text = DataGridView1regno.CurrentRow.Cells(0).Value
