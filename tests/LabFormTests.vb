@@ -149,6 +149,22 @@ Public Class LabFormTests
         Assert.Equal("2", d.cmbregno.Text)
     End Sub
 
+    ' A group picked in the group master (F4 on the patho group list) after a search fills its own
+    ' fields, though its name is part of the group listed above it.
+    <Fact>
+    Public Sub GroupPickedAfterASearchFillsItsOwnFields()
+        data.Sql("insert into testgroupname values (1, 'BLOOD SUGAR', 'SUGAR PROFILE', 100, 'testprint'), (2, 'SUGAR', 'SUGAR', 60, 'testprint')")
+        LogIn("PATHO")
+        fs.pathodashboard.TestListToolStripMenuItem1.PerformClick()
+        Dim l = fs.testgrouplistpatho.DataGridView1testbooking
+        l.CurrentCell = l.Rows(0).Cells(1)
+        Press(l, Keys.F4)
+        Dim f = fs.testgroupname
+        f.TextBox1.Text = "SUGAR"
+        Click(f.DataGridView1, 1)
+        Assert.Equal("SUGAR SUGAR 2", f.txtgroupname.Text & " " & f.txttitle.Text & " " & f.txtidno.Text)
+    End Sub
+
     ' A quick lab report of a patient's two booked tests, saved on the quick report screen that the
     ' PATHO_ERP screen opens, comes back with both test lines when picked from the report list, one
     ' report header per test, and prints both tests' results.
