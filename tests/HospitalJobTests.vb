@@ -33,6 +33,18 @@ Public Class HospitalJobTests
         data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, city, state, mob1, mob2, dateofbirth, age, sex, height, weight, paidfee, patienttype, consltant, barcodeno, manualregno, regbillno, cashreceive, otherreceive, othertype, entrytime, viewfee) values ('NEW', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', 'NAGPUR', 'MH', '9876543210', '', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '40', 'MALE', 0, 0, 0, 'GENERAL', 'DR SHARMA', '', '', " & regno & ", 0, 0, '', '10:00', 0)")
     End Sub
 
+    ' Test Done Report shows the patient's balance, booked less received, with its paise.
+    <Fact>
+    Public Sub TestDoneReportShowsTheBalanceWithPaise()
+        Register(1, "RAVI KUMAR")
+        data.Sql("insert into testbooking values (1, 150.5)")
+        data.Sql("insert into moneyreceiptamt (recno, pateintname, recamt) values (1, 'RAVI KUMAR', 100)")
+        fs.homepage.TestDoneReportToolStripMenuItem.PerformClick()
+        fs.testdonereport.cmbidnumber.SelectedIndex = 0
+        Assert.Empty(data.Messages)
+        Assert.Equal("50.5", fs.testdonereport.txtroomno.Text)
+    End Sub
+
     ' Two receipts saved and printed from Accounts > Receipts > New; the second opened and updated,
     ' the first printed again from Re-Print, and both read back by the receipt register.
     <Fact>
