@@ -161,6 +161,19 @@ Public Class PatientJob2Tests
         Assert.Equal(1L, data.Sql("select count(*) from testname where testname='ESR' and testgroup='HAEMATOLOGY' and nameofchech='HAEMATOLOGY'"))
         Assert.Equal(2L, data.Sql("select count(*) from testname"))
     End Sub
+    ' An edit of a test keeps its group row under the test's id, not its code.
+    <Fact>
+    Public Sub TestMasterEditKeepsTheGroupRowId()
+        data.Sql("insert into testname values (5, 'ESR', 'E9', 80, '0', 80, 'BLOOD', '', 'BLOOD', '', 'testreport')")
+        data.Sql("insert into testgroupname values (5, 'ESR', 5, 80, 'testprint')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.OldToolStripMenuItem.PerformClick()
+        Dim f = fs.testname
+        f.cmbtestnameedit.SelectedItem = "ESR"
+        f.txttestchargeedit.Text = "90"
+        f.Button4.PerformClick()
+        Assert.Equal("5 90", data.Sql("select id || ' ' || rateper from testgroupname where groupname='ESR'"))
+    End Sub
     ' A bed transfer of an admitted patient: the new bed from the rooms, its rent, and the new bed's
     ' charge line in the patient's IPD bill under the booking's IPD number.
     <Fact>
