@@ -174,6 +174,18 @@ Public Class PatientJob2Tests
         f.Button4.PerformClick()
         Assert.Equal("5 90", data.Sql("select id || ' ' || rateper from testgroupname where groupname='ESR'"))
     End Sub
+    ' A test deleted on the hospital test screen takes its own group row with it, and only that.
+    <Fact>
+    Public Sub HospitalTestDeleteRemovesItsGroupRow()
+        data.Sql("insert into testname (testid, testname, testgroup) values (1, 'HAEMOGLOBIN', 'BLOOD')")
+        data.Sql("insert into testgroupname values (1, 'HAEMOGLOBIN', 1, 150, 'testprint'), (1, 'LIVER PROFILE', '', 0, 'testprint')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem16.PerformClick()
+        Dim f = fs.testnamehospital
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1testbooking, {New KeyEventArgs(Keys.Down)})
+        f.Button3.PerformClick()
+        Assert.Equal("LIVER PROFILE", data.Sql("select group_concat(groupname) from testgroupname"))
+    End Sub
     ' A bed transfer of an admitted patient: the new bed from the rooms, its rent, and the new bed's
     ' charge line in the patient's IPD bill under the booking's IPD number.
     <Fact>
