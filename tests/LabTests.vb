@@ -199,4 +199,17 @@ Public Class LabTests
         Assert.Equal("3", "" & f.DataGridView1result.Rows(3).Cells(2).Value)
         Assert.Equal("1.33", "" & f.DataGridView1result.Rows(4).Cells(2).Value)
     End Sub
+    ' The report entry's patient search lists the names that start with the typed text, and Return
+    ' takes the patient found, who has no mobile number.
+    <Fact>
+    Public Sub ReportEntryTakesThePatientFoundByName()
+        data.Sql("insert into registration (regid, namepatient, address1, regbillno) values (7, 'RAVI KUMAR', 'MG ROAD', 7), (8, 'SITA DEVI', 'MG ROAD', 8)")
+        Dim f = tortanix.My.MyProject.Forms.testreportentrysingle
+        f.Show()
+        f.ComboBox1.Text = "NAME"
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.cmbregno, {New KeyPressEventArgs("S"c)})
+        f.cmbregno.Text = "S"
+        Press(f.cmbregno, Keys.Return)
+        Assert.Equal("SITA DEVI 8", f.txtpatientname.Text & " " & f.cmbregno.Text)
+    End Sub
 End Class
