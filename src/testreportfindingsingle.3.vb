@@ -159,8 +159,9 @@ Partial Public Class testreportfindingsingle
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' This is reached whether or not the Try block above finished.
+        ' This is reached only when the Try block above finished.
         MsgBox("<-- Success Test Report [ " & txttestname.Text & " ]")
         'printing -------------------strat
         If chkonebyoneprint.Checked = True Then
