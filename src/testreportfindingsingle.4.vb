@@ -252,6 +252,7 @@ Partial Public Class testreportfindingsingle
                     cmbformatname.Text = "testreport"
                 End If
             Catch ex As Exception
+                If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
                 MsgBox(ex.Message)
             End Try
         End If
