@@ -28,6 +28,7 @@ Partial Class testreportfindingsingle
                 If chkremarksprintauto.Checked Then
                     cmd = New OleDbCommand("select testremarks1,testremarks2,testremarks3,testremarks4,testremarks5,testremarks6,testremarks7,testremarks8,testremarks9,testremarks10 from testremarks where testgroup=?", cnt)
                     cmd.Parameters.AddWithValue("@testgroup", DataGridView2.Rows(k).Cells(3).Value & "")
+                    rm1 = "" : rm2 = "" : rm3 = "" : rm4 = "" : rm5 = "" : rm6 = "" : rm7 = "" : rm8 = "" : rm9 = "" : rm10 = ""
                     reader = cmd.ExecuteReader
                     While reader.Read = True
                         rm1 = reader(0)
@@ -44,7 +45,6 @@ Partial Class testreportfindingsingle
                     reader.Close()
                 End If
                 If (DataGridView2.Rows(k).Cells(6).Value = True) Or (DataGridView2.Rows(k).Cells(6).Value = 1) Then
-                    txtyearday.Text = " "
                     cmd = New OleDb.OleDbCommand("select parameter,normalvalue,result,unitname from newtestdonereportdetailprint where testdonreg=? and testidno=?", cnt)
                     cmd.Parameters.AddWithValue("@testdonreg", DataGridView2.Rows(k).Cells(1).Value)
                     cmd.Parameters.AddWithValue("@testidno", DataGridView2.Rows(k).Cells(2).Value)
