@@ -237,6 +237,48 @@ Public Class HospitalSlipTests
         Assert.Equal("SITA DEVI", data.Sql("select group_concat(patientname) from newtestdonedetail"))
     End Sub
 
+    ' The found report's bold marks: a result above a lone lower limit, or a text result, stays plain.
+    <Fact>
+    Public Sub FoundLabReportBoldsOnlyResultsOutOfRange()
+        LogIn("PATHO")
+        fs.pathodashboard.UpdaeToolStripMenuItem.PerformClick()
+        Dim f = fs.testreportfindingsingle
+        f.cmbformatname.Text = "testreport"
+        For Each r In {"12.5|13|17", "40|10|0", "NIL|4|10"}
+            Dim v = r.Split("|"c)
+            f.DataGridView1result.Rows.Add("P", "", v(0), "1", "1", "1", v(1), v(2), "g/dL", "1")
+        Next
+        f.calculation1()
+        Assert.Equal({"<b>12.5</b>", "40", "NIL"}, f.DataGridView1result.Rows.Cast(Of DataGridViewRow).Select(Function(x) CStr(x.Cells(14).Value)).ToArray())
+    End Sub
+
+    ' An LFT worked out on the found report keeps two decimals in its A/G ratio.
+    <Fact>
+    Public Sub FoundLabReportLftRatioKeepsTwoDecimals()
+        LogIn("PATHO")
+        fs.pathodashboard.UpdaeToolStripMenuItem.PerformClick()
+        Dim f = fs.testreportfindingsingle
+        f.txttestname.Text = "LIVER FUNCTION TESTS (LFT)"
+        For Each p In {"Total Proteins|7", "Albumin|4", "Globulin|", "A/G Ratio|"}
+            f.DataGridView1result.Rows.Add(p.Split("|"c)(0), "", p.Split("|"c)(1))
+        Next
+        f.chkautocalculation()
+        Assert.Equal("1.33", "" & f.DataGridView1result.Rows(3).Cells(2).Value)
+    End Sub
+
+    ' F3 on a result cell of the found report opens that parameter's result picker.
+    <Fact>
+    Public Sub FoundLabReportF3OpensTheResultPicker()
+        LogIn("PATHO")
+        fs.pathodashboard.UpdaeToolStripMenuItem.PerformClick()
+        Dim f = fs.testreportfindingsingle
+        f.DataGridView1result.Rows.Add("HAEMOGLOBIN", "", "13.5")
+        f.DataGridView1result.CurrentCell = f.DataGridView1result.Rows(0).Cells(2)
+        Key(f.DataGridView1result, Keys.F3)
+        Assert.True(fs.testparametershowerp.Visible)
+        Assert.Equal("HAEMOGLOBIN", fs.testparametershowerp.lbltestparameter.Text)
+    End Sub
+
     ' Two eye registrations, then a money receipt from the eye dashboard finds each by reg no
     ' with no message.
     <Fact>
