@@ -180,6 +180,41 @@ Public Class LabTests
         Assert.Equal("47", "" & data.Sql("select ageday from sampleentry where idno=1"))
     End Sub
 
+    ' The results screen, CBC Complete: each differential count gets its own absolute count.
+    <Fact>
+    Public Sub CbcCompleteFillsEachAbsoluteCount()
+        Dim f = tortanix.My.MyProject.Forms.testreportform
+        f.lblp1.Text = "CBC Complete"
+        f.cmbrst3.Text = "8000"
+        f.cmbrst9.Text = "60" : f.cmbrst10.Text = "30" : f.cmbrst11.Text = "5" : f.cmbrst12.Text = "3"
+        f.cmbrst13.Text = "0"
+        Assert.Equal("4800|2400|400|240|160", String.Join("|", {f.cmbrst14.Text, f.cmbrst15.Text, f.cmbrst16.Text, f.cmbrst17.Text, f.cmbrst18.Text}))
+    End Sub
+
+    ' The results screen, LFT: a total bilirubin typed after the direct one keeps the direct one
+    ' and works out the indirect one.
+    <Fact>
+    Public Sub LiverPanelKeepsTheTypedDirectBilirubin()
+        Dim f = tortanix.My.MyProject.Forms.testreportform
+        f.lbltestname.Text = "LIVER FUNCTION TESTS (LFT)"
+        f.cmbrst8.Text = "2"
+        f.cmbrst7.Text = "5"
+        Assert.Equal("2|3", f.cmbrst8.Text & "|" & f.cmbrst9.Text)
+    End Sub
+
+    ' A Child Male patient's test loads the child male reference range.
+    <Fact>
+    Public Sub ChildMaleTestLoadsTheChildRange()
+        data.Sql("insert into testnameerp (id, ascno, testgroupname, testname, unitname, defultvalue, malevalue, malelower, maleupper, malechaildvalue, malechildlower, malechildupper) values (1, 1, 'HB', 'HAEMOGLOBIN', 'g/dL', '', '13 - 17', '13', '17', '11 - 14', '11', '14')")
+        Dim s = tortanix.My.MyProject.Forms.testreportfindingsingle
+        s.txtgender.Text = "Child Male"
+        s.DataGridView1selecttest.Rows.Add("HB", "", "")
+        s.DataGridView1selecttest.CurrentCell = s.DataGridView1selecttest.Rows(0).Cells(0)
+        tortanix.My.MyProject.Forms.testreportform.testload()
+        Dim r = s.DataGridView1result.Rows(0)
+        Assert.Equal("11 - 14|11|14", r.Cells(1).Value & "|" & r.Cells(6).Value & "|" & r.Cells(7).Value)
+    End Sub
+
     ' An LFT panel typed in with AST below Total Proteins: Globulin is total proteins less albumin,
     ' and the A/G ratio keeps two decimals.
     <Fact>
