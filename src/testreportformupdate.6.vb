@@ -99,6 +99,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc1.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst2.Select()
                             Exit Sub
                         End If
@@ -147,10 +148,9 @@ Partial Public Class testreportformupdate
             cmbrst11.ReadOnly = False
         End If
 
-        ' And binds tighter than Or, so "Haemoglobin" or "HAEMOGLOBIN" alone is enough here; only
-        ' "HEMOGLOBIN" also needs the CBC test name. With cmbrst1 at 12 and cmbrst2 at 4, cmbrst14
-        ' gets 12 / 4 × 10 = 30.
-        If lblp1.Text = "Haemoglobin" Or lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)" Then
+        ' Any of the three spellings, on the CBC test only. With cmbrst1 at 12 and cmbrst2 at 4,
+        ' cmbrst14 gets 12 / 4 × 10 = 30.
+        If (lblp1.Text = "Haemoglobin" Or lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)" Then
             ' Val gives 0 for empty or non-numeric text, so an empty divisor makes a Double
             ' division that shows "Infinity" or "NaN" instead of raising an error.
             cmbrst14.Text = Math.Round(Val(Val(cmbrst1.Text) / Val(cmbrst2.Text)) * 10, 2)
@@ -245,6 +245,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc8.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst9.Select()
                             Exit Sub
                         End If
@@ -262,7 +263,7 @@ Partial Public Class testreportformupdate
     End Sub
 
     Private Sub cmbrst8_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbrst8.TextChanged
-        If lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)" Then
+        If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)" Then
             ' The "0" is put before the number, so a sum of 95 shows "05" and a sum of 105 shows
             ' "0-5".
             cmbrst9.Text = "0" & (100 - Math.Round(Val(Val(cmbrst5.Text) + Val(cmbrst6.Text) + Val(cmbrst7.Text) + Val(cmbrst8.Text)), 2))
@@ -294,6 +295,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc7.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst8.Select()
                             Exit Sub
                         End If
@@ -311,7 +313,7 @@ Partial Public Class testreportformupdate
     End Sub
 
     Private Sub cmbrst7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbrst7.TextChanged
-        If lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)" Then
+        If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)" Then
             cmbrst9.Text = 100 - Val(Val(cmbrst5.Text) + Val(cmbrst6.Text) + Val(cmbrst7.Text) + Val(cmbrst8.Text))
         End If
         If lbltestname.Text = "HB TC DC" Then
@@ -321,9 +323,8 @@ Partial Public Class testreportformupdate
         End If
 
         If lbltestname.Text = "LIVER FUNCTION TESTS (LFT)" Then
-            ' Writing cmbrst8 also runs cmbrst8_TextChanged, which sets cmbrst9 from the new
-            ' value. With 5 and 2, cmbrst8 becomes 3 and then cmbrst9 becomes 5 − 3 = 2.
-            cmbrst8.Text = Math.Round(Val(Val(cmbrst7.Text) - Val(cmbrst8.Text)), 2)
+            ' Globulin is total protein less albumin, as in cmbrst8_TextChanged: 7 and 4 give 3.
+            cmbrst9.Text = Math.Round(Val(Val(cmbrst7.Text) - Val(cmbrst8.Text)), 2)
         End If
     End Sub
 End Class
