@@ -26,6 +26,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc6.Text) = Val(reader(0)) Then
                             Call testreportfill()
                         Else
+                            reader.Close()
                             cmbrst7.Select()
                             Exit Sub
                         End If
@@ -49,7 +50,7 @@ Partial Public Class testreportformupdate
         ' The four counts and cmbrst9 add up to 100. For example, 60, 30, 6 and 2 leave 2. The
         ' same formula is repeated in cmbrst5_TextChanged, so editing either box keeps cmbrst9
         ' current.
-        If lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)" Then
+        If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)" Then
             cmbrst9.Text = 100 - Math.Round(Val(Val(cmbrst5.Text) + Val(cmbrst6.Text) + Val(cmbrst7.Text) + Val(cmbrst8.Text)), 2)
         End If
 
@@ -93,6 +94,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc5.Text) = Val(reader(0)) Then
                             Call testreportfill()
                         Else
+                            reader.Close()
                             cmbrst6.Select()
                             Exit Sub
                         End If
@@ -111,7 +113,7 @@ Partial Public Class testreportformupdate
 
 
     Private Sub cmbrst5_TextChanged(sender As System.Object, e As System.EventArgs) Handles cmbrst5.TextChanged
-        If lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)" Then
+        If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)" Then
             cmbrst9.Text = 100 - Math.Round(Val(Val(cmbrst5.Text) + Val(cmbrst6.Text) + Val(cmbrst7.Text) + Val(cmbrst8.Text)), 2)
         End If
 
@@ -152,6 +154,7 @@ Partial Public Class testreportformupdate
                         If Val(lbl12.Text) = Val(reader(0)) Then
                             Call testreportfill()
                         Else
+                            reader.Close()
                             cmbrst13.Select()
                             Exit Sub
                         End If
@@ -170,7 +173,7 @@ Partial Public Class testreportformupdate
 
 
     Private Sub cmbrst12_TextChanged(sender As System.Object, e As System.EventArgs) Handles cmbrst12.TextChanged
-        If lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)" Then
+        If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)" Then
             ' For example, cmbrst12 = 90 and cmbrst2 = 30 give 30. With cmbrst1 = 10, cmbrst15 =
             ' 10 / 90 * 100 = 11.11.
             cmbrst13.Text = Math.Round(Val(Val(cmbrst12.Text) / Val(cmbrst2.Text)) * 10, 2)
@@ -213,6 +216,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc2.Text) = Val(reader(0)) Then
                             Call testreportfill()
                         Else
+                            reader.Close()
                             cmbrst3.Select()
                             Exit Sub
                         End If
@@ -231,7 +235,7 @@ Partial Public Class testreportformupdate
 
 
     Private Sub cmbrst2_TextChanged(sender As System.Object, e As System.EventArgs) Handles cmbrst2.TextChanged
-        If lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN" And lbltestname.Text = "HAEMOGRAM (CBC)" Then
+        If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)" Then
             cmbrst13.Text = Math.Round(Val(Val(cmbrst12.Text) / Val(cmbrst2.Text)) * 10, 2)
             cmbrst14.Text = Math.Round(Val(Val(cmbrst1.Text) / Val(cmbrst2.Text)) * 10, 2)
         End If
@@ -298,6 +302,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc4.Text) = Val(reader(0)) Then
                             Call testreportfill()
                         Else
+                            reader.Close()
                             cmbrst5.Select()
                             Exit Sub
                         End If
@@ -345,6 +350,7 @@ Partial Public Class testreportformupdate
                         If Val(lblasc3.Text) = Val(reader(0)) Then
                             Call testreportfill()
                         Else
+                            reader.Close()
                             cmbrst4.Select()
                             Exit Sub
                         End If
