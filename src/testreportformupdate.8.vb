@@ -349,7 +349,7 @@ Partial Public Class testreportformupdate
                 ' The grid is cleared first so rows from a previously selected test are not mixed
                 ' with the new ones.
                 testreportfindingsingle.DataGridView1result.Rows.Clear()
-                ' Male and Child Male read reference fields 6, 7 and 8. Female uses 9 to 11 and
+                ' Male reads reference fields 6, 7 and 8, Female 9 to 11, Child Male 12 to 14 and
                 ' Child Female 15 to 17. The column order of testnameerp must stay as these
                 ' indexes expect.
                 If testreportfindingsingle.txtgender.Text = "Male" Or testreportfindingsingle.txtgender.Text = "MALE" Then
@@ -383,7 +383,7 @@ Partial Public Class testreportformupdate
                     End While
                     reader.Close()
                 End If
-                ' Child Male shares the adult Male reader fields.
+                ' Child Male takes its reference values from fields 12, 13 and 14.
                 If testreportfindingsingle.txtgender.Text = "Child Male" Then
                     cmd = New Data.OleDb.OleDbCommand("select * from testnameerp where testgroupname=?  order by ascno asc", cnt)
                     cmd.Parameters.AddWithValue("@testgroupname", Convert.ToString(testreportfindingsingle.DataGridView1selecttest.CurrentRow.Cells(0).Value))
@@ -391,7 +391,7 @@ Partial Public Class testreportformupdate
                     reader = cmd.ExecuteReader
 
                     While reader.Read
-                        testreportfindingsingle.DataGridView1result.Rows.Add(reader(3), reader(6), reader(5), testreportfindingsingle.txtentryno.Text, testreportfindingsingle.DataGridView1selecttest.CurrentRow.Cells(2).Value, testreportfindingsingle.txtregno.Text, reader(7), reader(8), reader(4), reader(1), reader(2), "@", " ", " ", " ", reader(19), "testprint")
+                        testreportfindingsingle.DataGridView1result.Rows.Add(reader(3), reader(12), reader(5), testreportfindingsingle.txtentryno.Text, testreportfindingsingle.DataGridView1selecttest.CurrentRow.Cells(2).Value, testreportfindingsingle.txtregno.Text, reader(13), reader(14), reader(4), reader(1), reader(2), "@", " ", " ", " ", reader(19), "testprint")
                     End While
                     reader.Close()
                 End If
@@ -502,6 +502,7 @@ Partial Public Class testreportformupdate
                         If Val(lbl13.Text) = Val(reader(0)) Then
                             testreportfill()
                         Else
+                            reader.Close()
                             cmbrst14.Select()
                             Exit Sub
 
