@@ -17,10 +17,10 @@ Partial Public Class testreportformupdate
             ' Each of these lines scales cmbrst3 by one percentage, rounded to 2 places: 8000 with
             ' 60 gives 4800.
             cmbrst14.Text = Math.Round((Val(Val(cmbrst3.Text) * Val(cmbrst9.Text)) / 100), 2)
-            cmbrst14.Text = Math.Round((Val(Val(cmbrst3.Text) * Val(cmbrst10.Text)) / 100), 2)
-            cmbrst14.Text = Math.Round((Val(Val(cmbrst3.Text) * Val(cmbrst11.Text)) / 100), 2)
-            cmbrst14.Text = Math.Round((Val(Val(cmbrst3.Text) * Val(cmbrst12.Text)) / 100), 2)
-            cmbrst14.Text = Math.Round((Val(Val(cmbrst3.Text) * Val(cmbrst13.Text)) / 100), 2)
+            cmbrst15.Text = Math.Round((Val(Val(cmbrst3.Text) * Val(cmbrst10.Text)) / 100), 2)
+            cmbrst16.Text = Math.Round((Val(Val(cmbrst3.Text) * Val(cmbrst11.Text)) / 100), 2)
+            cmbrst17.Text = Math.Round((Val(Val(cmbrst3.Text) * Val(cmbrst12.Text)) / 100), 2)
+            cmbrst18.Text = Math.Round((Val(Val(cmbrst3.Text) * Val(cmbrst13.Text)) / 100), 2)
         End If
     End Sub
 
@@ -50,6 +50,7 @@ Partial Public Class testreportformupdate
                         ' A field whose ascno equals the group's highest ascno is the last result.
                         ' Val on both sides makes "3" and "3.0" match. An empty label reads as 0.
                         If Val(lblasc19.Text) <> Val(reader(0)) Then
+                            reader.Close()
                             cmbrst20.Select()
                             Exit Sub
                         Else
@@ -95,6 +96,7 @@ Partial Public Class testreportformupdate
                     reader = cmd.ExecuteReader
                     While reader.Read
                         If Val(lblasc18.Text) <> Val(reader(0)) Then
+                            reader.Close()
                             cmbrst19.Select()
                             Exit Sub
                         Else
@@ -140,6 +142,7 @@ Partial Public Class testreportformupdate
                     reader = cmd.ExecuteReader
                     While reader.Read
                         If Val(lblasc11.Text) <> Val(reader(0)) Then
+                            reader.Close()
                             cmbrst12.Select()
                             Exit Sub
                         Else
@@ -186,6 +189,7 @@ Partial Public Class testreportformupdate
                     reader = cmd.ExecuteReader
                     While reader.Read
                         If Val(lblasc17.Text) <> Val(reader(0)) Then
+                            reader.Close()
                             cmbrst18.Select()
                             Exit Sub
                         Else
@@ -230,6 +234,7 @@ Partial Public Class testreportformupdate
                     reader = cmd.ExecuteReader
                     While reader.Read
                         If Val(lblasc9.Text) <> Val(reader(0)) Then
+                            reader.Close()
                             cmbrst10.Select()
                             Exit Sub
                         Else
@@ -277,6 +282,7 @@ Partial Public Class testreportformupdate
                     reader = cmd.ExecuteReader
                     While reader.Read
                         If Val(lblasc10.Text) <> Val(reader(0)) Then
+                            reader.Close()
                             cmbrst11.Select()
                             Exit Sub
                         Else
@@ -318,6 +324,7 @@ Partial Public Class testreportformupdate
                     reader = cmd.ExecuteReader
                     While reader.Read
                         If Val(lblasc14.Text) <> Val(reader(0)) Then
+                            reader.Close()
                             cmbrst15.Select()
                             Exit Sub
                         Else
@@ -359,6 +366,7 @@ Partial Public Class testreportformupdate
                     reader = cmd.ExecuteReader
                     While reader.Read
                         If Val(lblasc15.Text) <> Val(reader(0)) Then
+                            reader.Close()
                             cmbrst16.Select()
                             Exit Sub
                         Else
@@ -400,6 +408,7 @@ Partial Public Class testreportformupdate
                     reader = cmd.ExecuteReader
                     While reader.Read
                         If Val(lblasc16.Text) <> Val(reader(0)) Then
+                            reader.Close()
                             cmbrst17.Select()
                             Exit Sub
                         Else
@@ -441,6 +450,7 @@ Partial Public Class testreportformupdate
                     reader = cmd.ExecuteReader
                     While reader.Read
                         If Val(lblasc20.Text) <> Val(reader(0)) Then
+                            reader.Close()
                             cmbrst21.Select()
                             Exit Sub
                         Else
@@ -482,6 +492,7 @@ Partial Public Class testreportformupdate
                     reader = cmd.ExecuteReader
                     While reader.Read
                         If Val(lblasc21.Text) <> Val(reader(0)) Then
+                            reader.Close()
                             cmbrst22.Select()
                             Exit Sub
                         Else
@@ -523,6 +534,7 @@ Partial Public Class testreportformupdate
                     reader = cmd.ExecuteReader
                     While reader.Read
                         If Val(lblasc22.Text) <> Val(reader(0)) Then
+                            reader.Close()
                             cmbrst23.Select()
                             Exit Sub
                         Else
@@ -564,6 +576,7 @@ Partial Public Class testreportformupdate
                     reader = cmd.ExecuteReader
                     While reader.Read
                         If Val(lblasc23.Text) <> Val(reader(0)) Then
+                            reader.Close()
                             cmbrst24.Select()
                             Exit Sub
                         Else
