@@ -247,4 +247,43 @@ Public Class LabTests
         Press(f.cmbregno, Keys.Return)
         Assert.Equal("SITA DEVI 8", f.txtpatientname.Text & " " & f.cmbregno.Text)
     End Sub
+
+    ' The report form's LFT panel: total protein typed after albumin keeps the albumin and gives
+    ' globulin.
+    <Fact>
+    Public Sub ReportFormKeepsAlbuminWhenTotalProteinIsTyped()
+        Dim f = tortanix.My.MyProject.Forms.testreportformquick
+        f.Show()
+        f.Label23.Text = "LIVER FUNCTION TESTS (LFT)"
+        f.cmbrst8.Text = "4"
+        f.cmbrst7.Text = "7"
+        Assert.Equal("4", f.cmbrst8.Text)
+        Assert.Equal("3", f.cmbrst9.Text)
+    End Sub
+
+    ' A Haemoglobin result typed on the ESR panel leaves the CBC boxes alone.
+    <Fact>
+    Public Sub HaemoglobinOnAnotherPanelLeavesTheCbcBoxes()
+        Dim f = tortanix.My.MyProject.Forms.testreportformquick
+        f.Show()
+        f.Label23.Text = "ESR"
+        f.lblp1.Text = "Haemoglobin"
+        Dim mch = f.cmbrst14.Text
+        f.cmbrst1.Text = "10"
+        Assert.Equal(mch, f.cmbrst14.Text)
+        Assert.Equal("5", f.cmbrst4.Text)
+    End Sub
+
+    ' A woman's report opened for update shows the group's 28th parameter in its own panel.
+    <Fact>
+    Public Sub ReportUpdateShowsTheTwentyEighthParameter()
+        data.Sql("insert into testnameerp (id, ascno, testgroupname, testname, defultvalue, femalevalue) values (1, 28, 'URINE', 'PUS CELLS', '2', '0 - 5')")
+        tortanix.My.MyProject.Forms.testreportfindingsingle.txtgender.Text = "FEMALE"
+        Dim f = tortanix.My.MyProject.Forms.testreportformupdate
+        f.Show()
+        f.lbltestname.Text = "URINE"
+        f.shownesttest()
+        Assert.True(f.GroupBox28.Visible)
+        Assert.Equal("0 - 5", f.lblnormal28.Text)
+    End Sub
 End Class
