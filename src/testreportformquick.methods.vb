@@ -34,7 +34,7 @@ Partial Class testreportformquick
                     cmd.Parameters.AddWithValue("@testgroupname", "" & testreportfindingsingle.DataGridView1selecttest.CurrentRow.Cells(0).Value)
                     reader = cmd.ExecuteReader()
                     While reader.Read()
-                        testreportfindingsingle.DataGridView1result.Rows.Add(reader(3), reader(6), reader(5), testreportfindingsingle.txtentryno.Text, testreportfindingsingle.DataGridView1selecttest.CurrentRow.Cells(2).Value, testreportfindingsingle.txtregno.Text, reader(7), reader(8), reader(4), reader(1), reader(2), "@", " ", " ", " ", reader(19), "testprint")
+                        testreportfindingsingle.DataGridView1result.Rows.Add(reader(3), reader(12), reader(5), testreportfindingsingle.txtentryno.Text, testreportfindingsingle.DataGridView1selecttest.CurrentRow.Cells(2).Value, testreportfindingsingle.txtregno.Text, reader(13), reader(14), reader(4), reader(1), reader(2), "@", " ", " ", " ", reader(19), "testprint")
                     End While
                     reader.Close()
 
