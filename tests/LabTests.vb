@@ -274,6 +274,17 @@ Public Class LabTests
         Assert.Equal("5", f.cmbrst4.Text)
     End Sub
 
+    ' The update form, CBC Complete: each differential count gets its own absolute count.
+    <Fact>
+    Public Sub ReportUpdateFillsEachCbcAbsoluteCount()
+        Dim f = tortanix.My.MyProject.Forms.testreportformupdate
+        f.lblp1.Text = "CBC Complete"
+        f.cmbrst3.Text = "8000"
+        f.cmbrst9.Text = "60" : f.cmbrst10.Text = "30" : f.cmbrst11.Text = "5" : f.cmbrst12.Text = "3"
+        f.cmbrst13.Text = "0"
+        Assert.Equal("4800|2400|400|240|160", String.Join("|", {f.cmbrst14.Text, f.cmbrst15.Text, f.cmbrst16.Text, f.cmbrst17.Text, f.cmbrst18.Text}))
+    End Sub
+
     ' A woman's report opened for update shows the group's 28th parameter in its own panel.
     <Fact>
     Public Sub ReportUpdateShowsTheTwentyEighthParameter()
