@@ -335,4 +335,35 @@ Public Class StockSlipTests
         Key(f.DataGridView1itemlist, Keys.Delete)
         Assert.Equal("TOMATO KETCHUP 0 80 0,TOMATO PUREE 10 80 800,TOMATO SOUP 0 45 0", String.Join(",", f.DataGridView1itemlist.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value & " " & r.Cells(1).Value & " " & r.Cells(2).Value & " " & r.Cells(7).Value)))
     End Sub
+
+    ' Item Edit/Delete: an item in two stock rows (2 boxes of 5, then 10 loose) shows 20 loose.
+    <Fact>
+    Public Sub ItemEditDeleteCountsEachStockRowOnce()
+        data.Sql("update productname set packqty=5")
+        data.Sql("insert into stockentry (productname, oppqty, opploose) values ('TOMATO KETCHUP', 2, 0)")
+        LogIn("ACCOUNTS")
+        fs.accountwork.EntryToolStripMenuItem10.PerformClick()
+        Dim f = Application.OpenForms.OfType(Of tortanix.stockreportshort)().First(Function(o) o.Visible)
+        f.Button2.PerformClick()
+        Assert.Equal("20", CStr(f.DataGridView1productlist.Rows(0).Cells(6).Value))
+    End Sub
+
+    ' Stock > Whosale: typed "TO" totals the two items once, the first one's profit is on its
+    ' purchase rate (80 to 110), and Print totals their stored stock values.
+    <Fact>
+    Public Sub WhosaleTotalsAndProfitFollowTheItems()
+        LogIn("ACCOUNTS")
+        fs.accountwork.WhosaleToolStripMenuItem.PerformClick()
+        Dim f = fs.stockreportshortwho
+        f.cmbrealtimestock.SelectedItem = "Y"
+        f.cmbrate.SelectedItem = "PUR"
+        For Each c In "TO"
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1itemlist, {New KeyPressEventArgs(c)})
+        Next
+        Assert.Equal("1600", f.txttotalstockvalue.Text)
+        Key(f.DataGridView1itemlist, Keys.ShiftKey)
+        Assert.Equal("37.5 (Profit Amt:.30)", f.lblprofitper.Text)
+        f.Button6.PerformClick()
+        Assert.Equal("1600", f.txttotalstockvalue.Text)
+    End Sub
 End Class
