@@ -394,6 +394,22 @@ Public Class AccountsJobTests
         Assert.Equal(New Date(2021, 1, 1), fs.stockstatmentmain2023.datefromgstr1.Value.Date)
     End Sub
 
+    ' Stock Whosale 2025: the item moved to shows its own stock (4), and with no pack size stored
+    ' its split shows all of it loose, with no message.
+    <Fact>
+    Public Sub StockWhosale2025ShowsTheCurrentItemsStock()
+        data.Sql("update stockentry set totalstock=4 where productname='TOMATO PUREE'")
+        data.Sql("update productname set packqty=null")
+        LogIn("ACCOUNTS")
+        fs.accountwork.btnstockreportwhoerp2025.PerformClick()
+        Dim f = fs.stockreportshortwhoerp2025
+        f.DataGridView1itemlist.CurrentCell = f.DataGridView1itemlist.Rows(1).Cells(0)
+        data.Messages.Clear()
+        Key(f.DataGridView1itemlist, Keys.ShiftKey)
+        Assert.Equal({"4", "0 - 4"}, {f.lblqtydata.Text, f.TextBox1.Text})
+        Assert.Empty(data.Messages)
+    End Sub
+
     ' Stock Valuation (Stock Value Batch Wise): Show as opened lists nothing; after a search it lists
     ' both items with their batch, their stock read afresh (real-time stock), written into its
     ' table-bound grid, and their value at purchase rate, with the purchase total. Searched again by
