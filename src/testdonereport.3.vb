@@ -369,12 +369,7 @@ Partial Public Class testdonereport
                 cmbregno.Text = Val(cmbregno.Text) + Val(1)
                 cmbregno.Focus()
             Catch ex As Exception
-                If tx IsNot Nothing Then
-                    Try
-                        tx.Rollback()
-                    Catch
-                    End Try
-                End If
+                If tx IsNot Nothing Then tx.Rollback()
 
                 MsgBox(ex.Message)
 
@@ -452,12 +447,7 @@ Partial Public Class testdonereport
                 tx = Nothing
                 reportdoneprint()
             Catch ex As Exception
-                If tx IsNot Nothing Then
-                    Try
-                        tx.Rollback()
-                    Catch
-                    End Try
-                End If
+                If tx IsNot Nothing Then tx.Rollback()
 
                 MsgBox(ex.Message)
 
