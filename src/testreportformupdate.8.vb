@@ -460,11 +460,11 @@ Partial Public Class testreportformupdate
                 ' Rows whose column 8 holds exactly the text "0000" are tinted wheat, and their
                 ' result cell in column 2 gets the same colour. An empty or different value leaves
                 ' the row unchanged.
-                If (testreportfindingsingle.DataGridView1result.Rows(i).Cells(8).Value = "0000") Then
+                If (Convert.ToString(testreportfindingsingle.DataGridView1result.Rows(i).Cells(8).Value) = "0000") Then
                     testreportfindingsingle.DataGridView1result.Rows(i).DefaultCellStyle.BackColor = Color.Wheat
 
                 End If
-                If (testreportfindingsingle.DataGridView1result.Rows(i).Cells(8).Value = "0000") Then
+                If (Convert.ToString(testreportfindingsingle.DataGridView1result.Rows(i).Cells(8).Value) = "0000") Then
                     testreportfindingsingle.DataGridView1result.Rows(i).Cells(2).Style.BackColor = Color.Wheat
 
                 End If
