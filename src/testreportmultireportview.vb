@@ -115,4 +115,9 @@ Public Class testreportmultireportview
         End Try
     End Sub
 
+    Private Sub testreportmultireportview_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        rpt.Close()
+        rpt.Dispose()
+    End Sub
+
 End Class
