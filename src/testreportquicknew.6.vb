@@ -43,11 +43,12 @@ Partial Public Class testreportquicknew
             ' stops the whole print, after reporta has already been emptied.
             txtyearday.Text = ds.Tables(0).Rows(0).Item(0)
             For k As Integer = 0 To DataGridView2.Rows.Count - 1
-                ' Remarks are looked up per test group. A group with no testremarks row leaves rm1
-                ' to rm10 holding the previous group's or previous run's remarks.
+                ' Remarks are looked up per test group. A group with no testremarks row prints no
+                ' remarks.
                 If chkremarksprintauto.Checked Then
                     cmd = New OleDbCommand("select testremarks1,testremarks2,testremarks3,testremarks4,testremarks5,testremarks6,testremarks7,testremarks8,testremarks9,testremarks10 from testremarks where testgroup=?", cnt)
                     cmd.Parameters.AddWithValue("@testgroup", DataGridView2.Rows(k).Cells(3).Value & "")
+                    rm1 = "" : rm2 = "" : rm3 = "" : rm4 = "" : rm5 = "" : rm6 = "" : rm7 = "" : rm8 = "" : rm9 = "" : rm10 = ""
                     reader = cmd.ExecuteReader
                     While reader.Read = True
                         rm1 = reader(0)
@@ -66,7 +67,6 @@ Partial Public Class testreportquicknew
                 ' Column 6 is the print selection and may hold a Boolean or a number, so both True
                 ' and 1 count as selected.
                 If (DataGridView2.Rows(k).Cells(6).Value = True) Or (DataGridView2.Rows(k).Cells(6).Value = 1) Then
-                    txtyearday.Text = " "
                     cmd = New OleDb.OleDbCommand("select parameter,normalvalue,result,unitname from newtestdonereportdetailprint where testdonreg=? and testidno=?", cnt)
                     cmd.Parameters.AddWithValue("@testdonreg", DataGridView2.Rows(k).Cells(1).Value)
                     cmd.Parameters.AddWithValue("@testidno", DataGridView2.Rows(k).Cells(2).Value)
@@ -135,6 +135,7 @@ Partial Public Class testreportquicknew
                 printshow.Show()
             End If
         Catch ex As Exception
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
