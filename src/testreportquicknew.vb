@@ -129,12 +129,12 @@ Partial Public Class testreportquicknew
             connection.cmd = New OleDbCommand("select pathoautocal,advanceprint from settingoption", connection.cnt)
             connection.reader = connection.cmd.ExecuteReader
             While connection.reader.Read
-                If connection.reader(0) = 1 Then
+                If Not IsDBNull(connection.reader(0)) AndAlso connection.reader(0) = 1 Then
                     chkformulaon.Checked = True
                 Else
                     chkformulaon.Checked = False
                 End If
-                If connection.reader(1) = 1 Then
+                If Not IsDBNull(connection.reader(1)) AndAlso connection.reader(1) = 1 Then
                     chkadvanceprinton.Checked = True
                 Else
                     chkadvanceprinton.Checked = False
