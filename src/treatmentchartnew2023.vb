@@ -52,27 +52,34 @@ Public Class treatmentchartnew2023
                 ' Val turns non-numeric text into 0. If the query returns several rows, the last
                 ' row read wins. max returns one row, so lblmaxregno ends up holding that
                 ' patient's highest regbillno.
+                lblmaxregno.Text = "0"
                 cmd = New OleDb.OleDbCommand("select max(regbillno) from registration where regid=" & Val(txtregno.Text) & "", cnt)
                 reader = cmd.ExecuteReader
                 While reader.Read
-                    lblmaxregno.Text = reader.Item(0)
+                    lblmaxregno.Text = reader.Item(0) & ""
                 End While
-                reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                If reader IsNot Nothing Then reader.Close()
             End Try
 
             Try
+                txtpatient.Text = ""
+                txtaddress.Text = ""
+                txtage.Text = ""
+                txtgender.Text = ""
+                txtdoctroname.Text = ""
                 Dim dt As New DataSet
                 Dim cm As String
-                ' This depends on the first query having set lblmaxregno. If that query failed,
-                ' the label keeps its previous value, which is 0 at start-up.
+                ' This depends on the first query having set lblmaxregno. If that query failed
+                ' or found no bill, Val reads the label as 0.
                 cm = "select namepatient,address1,age,sex,mob2,consltant from registration where regbillno=" & Val(lblmaxregno.Text) & ""
                 Dim adp As New OleDb.OleDbDataAdapter(cm, cnt)
                 Dim cb As OleDb.OleDbCommandBuilder = New OleDb.OleDbCommandBuilder(adp)
                 adp.Fill(dt, "registration")
                 ' If no registration row matches, Rows(0) throws. The message box shows the error
-                ' and the patient fields keep their old text.
+                ' and the patient fields stay empty.
                 txtpatient.Text = dt.Tables(0).Rows(0).Item(0)
                 txtaddress.Text = dt.Tables(0).Rows(0).Item(1)
                 ' The age box shows age and mob2 joined by one space.
