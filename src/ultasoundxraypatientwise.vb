@@ -55,7 +55,7 @@ Public Class ultasoundxraypatientwise
                     If DataGridView1registrationrpt.Rows.Item(0).Cells(J).Style.BackColor = Color.Orange Then
                         ' Empty cells are written as "0.00", so the sheet columns stay aligned
                         ' with the headers.
-                        If (DataGridView1registrationrpt.Rows(q).Cells(J).Value <> Nothing) Then
+                        If (Not IsDBNull(DataGridView1registrationrpt.Rows(q).Cells(J).Value) AndAlso DataGridView1registrationrpt.Rows(q).Cells(J).Value <> Nothing) Then
                             Sht.Cells.Item(s, t) = DataGridView1registrationrpt.Rows(q).Cells(J).Value.ToString
                             t = t + 1
                         Else
@@ -64,7 +64,7 @@ Public Class ultasoundxraypatientwise
                         End If
                     End If
                     If p = 0 Then
-                        If (DataGridView1registrationrpt.Rows(q).Cells(J).Value <> Nothing) Then
+                        If (Not IsDBNull(DataGridView1registrationrpt.Rows(q).Cells(J).Value) AndAlso DataGridView1registrationrpt.Rows(q).Cells(J).Value <> Nothing) Then
                             Sht.Cells.Item(s, t) = DataGridView1registrationrpt.Rows(q).Cells(J).Value.ToString
                             t = t + 1
                         Else
