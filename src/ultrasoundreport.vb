@@ -93,6 +93,8 @@ Public Class ultrasoundreport
                 Me.DataGridView1testbooking.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3), reader.Item(4), reader.Item(5))
             End While
 
+            reader.Close()
+
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
