@@ -302,12 +302,22 @@ Public Class ultrasoundtestprint
             connection.cmd = New OleDb.OleDbCommand("select testname from testname where testid=?", connection.cnt)
             connection.cmd.Parameters.AddWithValue("?", Val(TextBox1.Text))
             connection.reader = connection.cmd.ExecuteReader
+            Dim tname As String = Nothing
             While connection.reader.Read
                 ' Only the first matching test name is used.
-                ComboBox2.Text = connection.reader(0)
-                Exit Sub
+                tname = connection.reader(0)
+                Exit While
             End While
             connection.reader.Close()
+            If tname IsNot Nothing Then
+                ' The reopened rows are kept, so the test-list handler must not reload the template.
+                RemoveHandler ComboBox2.SelectedIndexChanged, AddressOf ComboBox2_SelectedIndexChanged
+                Try
+                    ComboBox2.Text = tname
+                Finally
+                    AddHandler ComboBox2.SelectedIndexChanged, AddressOf ComboBox2_SelectedIndexChanged
+                End Try
+            End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
