@@ -22,11 +22,11 @@ Partial Public Class updatesoftware
             ' only this block is skipped.
             cmd = New OleDbCommand("create table userlock (username text(255));", cnt)
             cmd.ExecuteNonQuery()
-            ' This UPDATE is reached only when the CREATE just above succeeds, so an existing
+            ' This INSERT is reached only when the CREATE just above succeeds, so an existing
             ' table keeps its rows as they are. Every block below follows the same pattern. A
             ' default is written once, when its column is first added, and never overwrites values
             ' already in the table.
-            cmd = New OleDbCommand("update userlock set username='Admin'", cnt)
+            cmd = New OleDbCommand("insert into userlock (username) values ('Admin')", cnt)
             cmd.ExecuteNonQuery()
         Catch ex As Exception
         End Try
