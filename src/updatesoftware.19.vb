@@ -191,7 +191,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table ipdbillquatation add column ipddate datetime", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update ipdbillquatation set servicedate='" & "0" & "'", cnt)
+            cmd = New OleDbCommand("update ipdbillquatation set ipddate='" & "0" & "'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
