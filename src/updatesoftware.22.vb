@@ -31,7 +31,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table treatmententry add remarks text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd treatmententry remarks='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update treatmententry set remarks='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -40,7 +40,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table treatmententry add timeentry text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd treatmententry timeentry='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update treatmententry set timeentry='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -49,7 +49,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table treatmententry add regno number", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd treatmententry regno='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update treatmententry set regno='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -67,7 +67,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table treatmententry add doctorname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd treatmententry doctorname='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update treatmententry set doctorname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -109,7 +109,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add moname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform moname='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set moname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -118,7 +118,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add bloodbank text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform bloodbank='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set bloodbank='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -127,7 +127,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add remarks text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform remarks='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set remarks='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -137,7 +137,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add bloodgroup text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform bloodgroup='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set bloodgroup='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -146,7 +146,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add asoname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform asoname='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set asoname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -155,7 +155,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add rhname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform rhname='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set rhname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -165,7 +165,7 @@ Partial Public Class updatesoftware
             ' regno is a number column here and in treatmententry, but text in ultrasoundreport.
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add regno number", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform regno='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set regno='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -174,7 +174,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add patientname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform patientname='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set patientname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -183,7 +183,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add woname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform woname='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set woname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -192,7 +192,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add atname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform atname='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set atname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -201,7 +201,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add add1 text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform add1='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set add1='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -210,7 +210,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add poname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform poname='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set poname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -219,7 +219,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add psname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform psname='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set psname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -228,7 +228,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table bloodrequerestform add distname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd bloodrequerestform distname='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update bloodrequerestform set distname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -252,7 +252,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table ultrasoundreport add column remarksname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update opd ultrasoundreport remarksname='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update ultrasoundreport set remarksname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
