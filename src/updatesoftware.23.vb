@@ -94,7 +94,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table saleentrydetail add column disper1 number", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update saleentrydetail set disper='0'", cnt)
+            cmd = New OleDbCommand("update saleentrydetail set disper1='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
