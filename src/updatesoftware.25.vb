@@ -88,7 +88,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table debitnoteentrydetail add column disper1 number", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update debitnoteentrydetail set disper='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update debitnoteentrydetail set disper1='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
