@@ -385,9 +385,9 @@ Partial Public Class updatesoftware
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
-        ' The message appears only when both fields are empty. One filled field is enough to
-        ' continue to the password screen.
-        If login.txtuserid.Text = "" And login.Txtpassword.Text = "" Then
+        ' The message appears when the user id is empty. A password may be empty, as a login
+        ' may have none.
+        If login.txtuserid.Text = "" Then
             MsgBox("<---- Please Type User And Password ---->")
         Else
             ' The user id shown on homepage is set from the login box before the password screen
