@@ -21,7 +21,7 @@ Partial Public Class updatesoftware
         Try
             ' When the create above has just run, saledate already exists, so this add fails and
             ' is skipped.
-            cmd = New OleDb.OleDbCommand("alter table saleposdetails add column saledate date/time", cnt)
+            cmd = New OleDb.OleDbCommand("alter table saleposdetails add column saledate datetime", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -46,7 +46,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table saleposdetails add column partyname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update saleposdetails set invno='" & 0 & "'", cnt)
+            cmd = New OleDb.OleDbCommand("update saleposdetails set partyname='" & 0 & "'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -237,7 +237,7 @@ Partial Public Class updatesoftware
         Try
             ' There is no backfill here, so rows that existed before this column was added keep a
             ' null deliverydate.
-            cmd = New OleDb.OleDbCommand("alter table saleposdetails add column deliverydate date/time", cnt)
+            cmd = New OleDb.OleDbCommand("alter table saleposdetails add column deliverydate datetime", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
