@@ -23,7 +23,7 @@ Partial Public Class updatesoftware
 
             ' saledate is named again here so that an existing table without it still gets the
             ' column. When the column is already present, this step fails quietly.
-            cmd = New OleDbCommand("alter table saleposdetailsqtn add column saledate date/time", cnt)
+            cmd = New OleDbCommand("alter table saleposdetailsqtn add column saledate datetime", cnt)
             cmd.ExecuteNonQuery()
 
             reader.Close()
@@ -50,7 +50,7 @@ Partial Public Class updatesoftware
             ' A text(255) column holds at most 255 characters per value.
             cmd = New OleDbCommand("alter table saleposdetailsqtn add column partyname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update saleposdetailsqtn set invno='" & 0 & "'", cnt)
+            cmd = New OleDbCommand("update saleposdetailsqtn set partyname='" & 0 & "'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
