@@ -107,7 +107,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table salegreenvegdetails add column labouramt decimal", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update salegreenvegdetails set gstper='0'", cnt)
+            cmd = New OleDbCommand("update salegreenvegdetails set labouramt='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -116,7 +116,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table salegreenvegdetails add column totalamtmid decimal", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update salegreenvegdetails set disper='0'", cnt)
+            cmd = New OleDbCommand("update salegreenvegdetails set totalamtmid='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -344,7 +344,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table salegreenvegdetailsreturn add column labouramt decimal", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update salegreenvegdetailsreturn set gstper='0'", cnt)
+            cmd = New OleDbCommand("update salegreenvegdetailsreturn set labouramt='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -353,7 +353,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table salegreenvegdetailsreturn add column totalamtmid decimal", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update salegreenvegdetailsreturn set disper='0'", cnt)
+            cmd = New OleDbCommand("update salegreenvegdetailsreturn set totalamtmid='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
