@@ -35,7 +35,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table testnameerp add column ascno decimal", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api testnameerp ascno='0'", cnt)
+            cmd = New OleDbCommand("update testnameerp set ascno='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -48,7 +48,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table testnameerp add column testgroupname text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api testnameerp testgroupname='0'", cnt)
+            cmd = New OleDbCommand("update testnameerp set testgroupname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -59,7 +59,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table testnameerp add column testname text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api testnameerp testname='0'", cnt)
+            cmd = New OleDbCommand("update testnameerp set testname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -70,7 +70,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table testnameerp add column unitname text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api testnameerp unitname='0'", cnt)
+            cmd = New OleDbCommand("update testnameerp set unitname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -83,7 +83,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table testnameerp add column defultvalue text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api testnameerp defultvalue='0'", cnt)
+            cmd = New OleDbCommand("update testnameerp set defultvalue='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -96,7 +96,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table testnameerp add column malevalue Memo", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api testnameerp malevalue='0'", cnt)
+            cmd = New OleDbCommand("update testnameerp set malevalue='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -107,7 +107,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table testnameerp add column malelower text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api testnameerp malelower='0'", cnt)
+            cmd = New OleDbCommand("update testnameerp set malelower='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -414,7 +414,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table testgroupname add column groupname text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api testgroupname groupname='0'", cnt)
+            cmd = New OleDbCommand("update testgroupname set groupname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -425,7 +425,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table testgroupname add column titlename text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api testgroupname titlename='0'", cnt)
+            cmd = New OleDbCommand("update testgroupname set titlename='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -436,7 +436,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table testgroupname add column rateper decimal", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api testgroupname rateper='0'", cnt)
+            cmd = New OleDbCommand("update testgroupname set rateper='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -447,7 +447,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table testgroupname add column printfomatename text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api testgroupname printfomatename='0'", cnt)
+            cmd = New OleDbCommand("update testgroupname set printfomatename='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -481,7 +481,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table enqueryentry add column entrydate datetime", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api enqueryentry entrydate='0'", cnt)
+            cmd = New OleDbCommand("update enqueryentry set entrydate='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -492,7 +492,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table enqueryentry add column entrytime text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api enqueryentry entrytime='0'", cnt)
+            cmd = New OleDbCommand("update enqueryentry set entrytime='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -503,7 +503,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table enqueryentry add column customername text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api enqueryentry customername='0'", cnt)
+            cmd = New OleDbCommand("update enqueryentry set customername='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -514,7 +514,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table enqueryentry add column customermobno text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api enqueryentry customermobno='0'", cnt)
+            cmd = New OleDbCommand("update enqueryentry set customermobno='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -525,7 +525,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table enqueryentry add column enquerydescription text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api enqueryentry enquerydescription='0'", cnt)
+            cmd = New OleDbCommand("update enqueryentry set enquerydescription='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -536,7 +536,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table enqueryentry add column customeraddress1 text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api enqueryentry customeraddress1='0'", cnt)
+            cmd = New OleDbCommand("update enqueryentry set customeraddress1='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -547,7 +547,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table enqueryentry add column customercityname text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api enqueryentry customercityname='0'", cnt)
+            cmd = New OleDbCommand("update enqueryentry set customercityname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -558,7 +558,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table enqueryentry add column itemdetails text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api enqueryentry itemdetails='0'", cnt)
+            cmd = New OleDbCommand("update enqueryentry set itemdetails='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -570,7 +570,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table enqueryentry add column nextvisitdate datetime", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api enqueryentry nextvisitdate='0'", cnt)
+            cmd = New OleDbCommand("update enqueryentry set nextvisitdate='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
@@ -581,7 +581,7 @@ Partial Public Class updatesoftware
             cmd = New OleDbCommand("alter table enqueryentry add column personname text(255)", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("update api enqueryentry personname='0'", cnt)
+            cmd = New OleDbCommand("update enqueryentry set personname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
 
