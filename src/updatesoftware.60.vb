@@ -138,7 +138,7 @@ Partial Class updatesoftware
             cmd = New OleDb.OleDbCommand("alter table quagreenvegdetails add column labouramt decimal", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDb.OleDbCommand("update quagreenvegdetails set gstper='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update quagreenvegdetails set labouramt='0'", cnt)
             cmd.ExecuteNonQuery()
 
             reader.Close()
@@ -152,7 +152,7 @@ Partial Class updatesoftware
             cmd = New OleDb.OleDbCommand("alter table quagreenvegdetails add column totalamtmid decimal", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDb.OleDbCommand("update quagreenvegdetails set disper='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update quagreenvegdetails set totalamtmid='0'", cnt)
             cmd.ExecuteNonQuery()
 
             reader.Close()
