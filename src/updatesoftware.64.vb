@@ -93,7 +93,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table creditnotedetailest add column disper1 number", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update creditnotedetailest set disper='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update creditnotedetailest set disper1='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -316,7 +316,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table accountotherinfo add column accountname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update api accountotherinfo accountname='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update accountotherinfo set accountname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -326,7 +326,7 @@ Partial Public Class updatesoftware
             ' them in an existing block would tie them to that block's success.
             cmd = New OleDb.OleDbCommand("alter table accountotherinfo add column accountgroup text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update api accountotherinfo accountgroup='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update accountotherinfo set accountgroup='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -334,7 +334,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table accountotherinfo add column saledisper decimal", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update api accountotherinfo saledisper='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update accountotherinfo set saledisper='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -342,7 +342,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table accountotherinfo add column saledisamt decimal", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update api accountotherinfo saledisamt='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update accountotherinfo set saledisamt='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -350,7 +350,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table accountotherinfo add column purdisper decimal", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update api accountotherinfo purdisper='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update accountotherinfo set purdisper='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -358,7 +358,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table accountotherinfo add column purdisamt decimal", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update api accountotherinfo purdisamt='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update accountotherinfo set purdisamt='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -366,7 +366,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table accountotherinfo add column salefrieghtamt decimal", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update api accountotherinfo salefrieghtamt='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update accountotherinfo set salefrieghtamt='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -374,7 +374,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table accountotherinfo add column purfrieghtamt decimal", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update api accountotherinfo purfrieghtamt='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update accountotherinfo set purfrieghtamt='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -382,7 +382,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDb.OleDbCommand("alter table accountotherinfo add column companyprofitper decimal", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update api accountotherinfo companyprofitper='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update accountotherinfo set companyprofitper='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
