@@ -173,9 +173,9 @@ Partial Public Class updatesoftware
     Public Sub registrationprevies()
         Try
             ' A new table gets only the group column, and the blocks below add all the others.
-            cmd = New OleDb.OleDbCommand("create table registrationprevies (group text(255));", cnt)
+            cmd = New OleDb.OleDbCommand("create table registrationprevies ([group] text(255));", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDb.OleDbCommand("update registrationprevies set group='0'", cnt)
+            cmd = New OleDb.OleDbCommand("update registrationprevies set [group]='0'", cnt)
             cmd.ExecuteNonQuery()
         Catch ex As Exception
         End Try
