@@ -23,24 +23,24 @@ Partial Public Class updatesoftware
         ' is skipped, so it only adds the column to an older table that lacks it.
         Try
             cmd = New OleDbCommand("alter table advicemedicineqty add column qtyname text(255)", cnt) : cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update api advicemedicineqty qtyname='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
+            cmd = New OleDbCommand("update advicemedicineqty set qtyname='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
         Catch ex As Exception
         End Try
         ' Each column gets its own Try so that one column that already exists does not stop the
         ' rest from being added.
         Try
             cmd = New OleDbCommand("alter table advicemedicineqty add column medicinename text(255)", cnt) : cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update api advicemedicineqty medicinename='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
+            cmd = New OleDbCommand("update advicemedicineqty set medicinename='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
         Catch ex As Exception
         End Try
         Try
             cmd = New OleDbCommand("alter table advicemedicineqty add column autouse text(255)", cnt) : cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update api advicemedicineqty autouse='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
+            cmd = New OleDbCommand("update advicemedicineqty set autouse='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
         Catch ex As Exception
         End Try
         Try
             cmd = New OleDbCommand("alter table advicemedicineqty add column entrytype text(255)", cnt) : cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update api advicemedicineqty entrytype='MED'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
+            cmd = New OleDbCommand("update advicemedicineqty set entrytype='MED'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
         Catch ex As Exception
         End Try
     End Sub
@@ -60,38 +60,38 @@ Partial Public Class updatesoftware
         End Try
         Try
             cmd = New OleDbCommand("alter table opdadvicemedicineauto add column medicinename text(255)", cnt) : cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update api opdadvicemedicineauto medicinename='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
+            cmd = New OleDbCommand("update opdadvicemedicineauto set medicinename='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
         Catch ex As Exception
         End Try
 
         Try
             cmd = New OleDbCommand("alter table opdadvicemedicineauto add column daysname text(255)", cnt) : cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update api opdadvicemedicineauto daysname='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
+            cmd = New OleDbCommand("update opdadvicemedicineauto set daysname='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
         Catch ex As Exception
         End Try
         Try
             cmd = New OleDbCommand("alter table opdadvicemedicineauto add column usename text(255)", cnt) : cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update api opdadvicemedicineauto usename='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
+            cmd = New OleDbCommand("update opdadvicemedicineauto set usename='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
         Catch ex As Exception
         End Try
         Try
             cmd = New OleDbCommand("alter table opdadvicemedicineauto add column qtyname text(255)", cnt) : cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update api opdadvicemedicineauto qtyname='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
+            cmd = New OleDbCommand("update opdadvicemedicineauto set qtyname='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
         Catch ex As Exception
         End Try
         Try
             cmd = New OleDbCommand("alter table opdadvicemedicineauto add column dosename text(255)", cnt) : cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update api opdadvicemedicineauto dosename='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
+            cmd = New OleDbCommand("update opdadvicemedicineauto set dosename='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
         Catch ex As Exception
         End Try
         Try
             cmd = New OleDbCommand("alter table opdadvicemedicineauto add column usetime text(255)", cnt) : cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update api opdadvicemedicineauto usetime='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
+            cmd = New OleDbCommand("update opdadvicemedicineauto set usetime='0'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
         Catch ex As Exception
         End Try
         Try
             cmd = New OleDbCommand("alter table opdadvicemedicineauto add column entrytype text(255)", cnt) : cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update api opdadvicemedicineauto entrytype='MED'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
+            cmd = New OleDbCommand("update opdadvicemedicineauto set entrytype='MED'", cnt) : cmd.ExecuteNonQuery() : reader.Close()
         Catch ex As Exception
         End Try
     End Sub
