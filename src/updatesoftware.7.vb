@@ -6,13 +6,13 @@ Partial Public Class updatesoftware
 
     ''' <summary>
     ''' Each step has its own Try, so a failure such as an existing table or column skips only that
-    ''' step. The update after a create or alter runs only if that create or alter succeeded.
+    ''' step. The write after a create or alter runs only if that create or alter succeeded.
     ''' </summary>
     Sub finencialyearsetup()
         Try
             cmd = New OleDbCommand("create table financialyeardate (startdate datetime);", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update financialyeardate set startdate='01/04/2025'", cnt)
+            cmd = New OleDbCommand("insert into financialyeardate (startdate) values ('01/04/2025')", cnt)
             cmd.ExecuteNonQuery()
         Catch ex As Exception
         End Try
