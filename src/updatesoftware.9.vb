@@ -24,7 +24,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table newultrasoundreport add column testname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update opd newultrasoundreport newultrasoundreport='0'", cnt)
+            cmd = New OleDbCommand("update newultrasoundreport set testname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -39,7 +39,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table newultrasoundreport add column titlename text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update opd newultrasoundreport titlename='0'", cnt)
+            cmd = New OleDbCommand("update newultrasoundreport set titlename='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -47,7 +47,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table newultrasoundreport add column patientname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update opd newultrasoundreport patientname='0'", cnt)
+            cmd = New OleDbCommand("update newultrasoundreport set patientname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -55,7 +55,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table newultrasoundreport add column age text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update opd newultrasoundreport age='0'", cnt)
+            cmd = New OleDbCommand("update newultrasoundreport set age='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -63,7 +63,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table newultrasoundreport add column drname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update opd newultrasoundreport drname='0'", cnt)
+            cmd = New OleDbCommand("update newultrasoundreport set drname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -71,7 +71,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table newultrasoundreport add column testdetail text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update opd newultrasoundreport testdetail='0'", cnt)
+            cmd = New OleDbCommand("update newultrasoundreport set testdetail='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
@@ -93,7 +93,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table testheadingbame add column headingname text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update opd testheadingbame headingname='0'", cnt)
+            cmd = New OleDbCommand("update testheadingbame set headingname='0'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
