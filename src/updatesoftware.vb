@@ -270,7 +270,7 @@ Partial Public Class updatesoftware
         Else
         End If
         If Not System.IO.Directory.Exists(StartUpPath & "\BILLPRINT") Then
-            System.IO.Directory.CreateDirectory(StartUpPath & "\BILPRINT")
+            System.IO.Directory.CreateDirectory(StartUpPath & "\BILLPRINT")
         Else
         End If
         If Not System.IO.Directory.Exists(StartUpPath & "\BACKUP") Then
@@ -356,7 +356,7 @@ Partial Public Class updatesoftware
         cmd.ExecuteNonQuery()
         cmd = New OleDbCommand("update accountnameentry set accname=" & 12 & " where accname='GST12%'", cnt)
         cmd.ExecuteNonQuery()
-        cmd = New OleDbCommand("update accountnameentry set accname=" & 5 & " where accname='GST12'", cnt)
+        cmd = New OleDbCommand("update accountnameentry set accname=" & 12 & " where accname='GST12'", cnt)
         cmd.ExecuteNonQuery()
         cmd = New OleDbCommand("update accountnameentry set accname=" & 18 & " where accname='GST18%'", cnt)
         cmd.ExecuteNonQuery()
