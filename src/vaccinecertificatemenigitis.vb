@@ -100,9 +100,8 @@ Public Class vaccinecertificatemenigitis
                 ' When no registration matches, Rows(0) throws. The catch shows the message and
                 ' the fields stay cleared.
                 txtpaientname.Text = ds.Tables(0).Rows(0).Item(0)
-                ' The address is address1, then " ,", then address2, then ", " and column 11
-                ' appended below.
-                addressss.Text = ds.Tables(0).Rows(0).Item(1) & " ," & ds.Tables(0).Rows(0).Item(6)
+                ' The address is address1, then ", " and column 11 (address2) appended below.
+                addressss.Text = ds.Tables(0).Rows(0).Item(1)
                 cmbgender.Text = ds.Tables(0).Rows(0).Item(2)
                 txtageyear.Text = ds.Tables(0).Rows(0).Item(8)
                 txtagemonth.Text = ds.Tables(0).Rows(0).Item(9)
@@ -141,6 +140,7 @@ Public Class vaccinecertificatemenigitis
             txtageyear.Text = ds.Tables(0).Rows(0).Item(2)
             txtagemonth.Text = ds.Tables(0).Rows(0).Item(3)
             txtagedays.Text = ds.Tables(0).Rows(0).Item(4)
+            addressss.Text = ds.Tables(0).Rows(0).Item(5) & ", " & ds.Tables(0).Rows(0).Item(6)
             txtpatientadd1.Text = ds.Tables(0).Rows(0).Item(5)
 
         Catch ex As Exception
@@ -183,12 +183,13 @@ Public Class vaccinecertificatemenigitis
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
             printsetup()
         End If
 
-        ' This runs after either answer to the prompt. Val("8") + 1 puts 9 in the box for the next
-        ' entry.
+        ' This runs after a save and after a No to the prompt. Val("8") + 1 puts 9 in the box for
+        ' the next entry.
         cmbentryno.Text = Val(cmbentryno.Text) + 1
         txtpaientname.Text = ""
         txtpasspoetno.Text = ""
@@ -274,10 +275,9 @@ Public Class vaccinecertificatemenigitis
 
 
     ''' <summary>
-    ''' This handler fires on every key, not just Enter, and it does not load the vaccine name,
-    ''' unlike the SelectedIndexChanged handler.
+    ''' This handler fires on every key, not just Enter, once the key is released.
     ''' </summary>
-    Private Sub cmbentryno_KeyDown(sender As Object, e As KeyEventArgs) Handles cmbentryno.KeyDown
+    Private Sub cmbentryno_KeyUp(sender As Object, e As KeyEventArgs) Handles cmbentryno.KeyUp
         Try
 
             ' Loading an existing entry switches the form to update and delete mode.
@@ -291,8 +291,9 @@ Public Class vaccinecertificatemenigitis
             txtpasspoetno.Text = ""
             txtbatchno.Text = ""
             DateTimePicker1exp.Text = ""
+            cmbvaccinename.Text = ""
 
-            cmd = New OleDbCommand("select regno,entrydate,patinetname,passportno,batchno,expdate from vaccinecerentry where entryno=? order by entryno asc", cnt)
+            cmd = New OleDbCommand("select regno,entrydate,patinetname,passportno,batchno,expdate,vaccinename from vaccinecerentry where entryno=? order by entryno asc", cnt)
             cmd.Parameters.AddWithValue("?", cmbentryno.Text)
             reader = cmd.ExecuteReader
             ' If several rows share the entry number, the last one read fills the fields. If none
@@ -304,6 +305,7 @@ Public Class vaccinecertificatemenigitis
                 txtpasspoetno.Text = reader(3)
                 txtbatchno.Text = reader(4)
                 DateTimePicker1exp.Text = reader(5)
+                cmbvaccinename.Text = reader(6)
             End While
             reader.Close()
 
@@ -349,15 +351,19 @@ Public Class vaccinecertificatemenigitis
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         If MsgBox("DO YOU WANT TO UPDATE", vbYesNo + vbInformation) = vbYes Then
 
+            Dim tr As OleDbTransaction = Nothing
             Try
                 ' Update is a delete followed by a fresh insert under the same entry number, so
                 ' this insert must stay in step with the one in Button4_Click.
+                tr = cnt.BeginTransaction()
                 cmd = New OleDbCommand("delete from vaccinecerentry where entryno=?", cnt)
+                cmd.Transaction = tr
                 cmd.Parameters.AddWithValue("?", cmbentryno.Text)
                 cmd.ExecuteNonQuery()
                 reader.Close()
 
                 cmd = New OleDbCommand("insert into vaccinecerentry values(?,?,?,?,?,?,?,? )", cnt)
+                cmd.Transaction = tr
                 cmd.Parameters.AddWithValue("?", cmbregno.Text)
                 cmd.Parameters.AddWithValue("?", cmbentryno.Text)
                 cmd.Parameters.AddWithValue("?", datetimepicker1entry.Text)
@@ -367,9 +373,12 @@ Public Class vaccinecertificatemenigitis
                 cmd.Parameters.AddWithValue("?", DateTimePicker1exp.Text)
                 cmd.Parameters.AddWithValue("?", cmbvaccinename.Text)
                 cmd.ExecuteNonQuery()
+                tr.Commit()
 
             Catch ex As Exception
+                If tr IsNot Nothing Then tr.Rollback()
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
             printsetup()
         End If
@@ -392,7 +401,6 @@ Public Class vaccinecertificatemenigitis
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
-            printsetup()
         End If
     End Sub
     ''' <summary>
