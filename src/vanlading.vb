@@ -162,6 +162,7 @@ Public Class vanlading
         Next
 
 
+        If resvalue = "" Then Exit Sub
         cmd = New OleDb.OleDbCommand("select distinct sa.product,sa.mrp from saleentrydetail sa,accmaster ac where sa.billno in (" & resvalue & ") ", cnt)
         For Each billvalue As Object In billvalues
             cmd.Parameters.AddWithValue("?", billvalue)
@@ -196,7 +197,7 @@ Public Class vanlading
             Loop
             reader.Close()
 
-            cmd = New OleDb.OleDbCommand("select 1,pr.cases from product pr where pr.product_name=?", cnt)
+            cmd = New OleDb.OleDbCommand("select pr.cases,pr.cases from product pr where pr.product_name=?", cnt)
             cmd.Parameters.AddWithValue("?", DataGridView1.Rows(i1).Cells(0).Value)
             reader = cmd.ExecuteReader
             Do While reader.Read = True
@@ -209,7 +210,8 @@ Public Class vanlading
                     End If
                 Else
 
-                    If reader.Item(0) = 0 Then
+                    ' cases is a text column, so an empty value reads as 0 here too.
+                    If Val(reader.Item(0)) = 0 Then
                         If DataGridView1.Rows(i1).Cells(1).Value = "" Then
                             DataGridView1.Rows(i1).Cells(8).Value = ""
                         Else
