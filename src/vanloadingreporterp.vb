@@ -28,6 +28,7 @@ Public Class vanloadingreporterp
     End Sub
 
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+        DataGridView1registrationrpt.Rows.Clear()
         If chksale.Checked = True Then
 
             ' OLE DB binds each ? placeholder by position, not by name, so the from and to
