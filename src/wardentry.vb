@@ -112,6 +112,14 @@ Public Class wardentry
         result = MsgBox("S U C C E S S - W A R D - E N T R Y", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
         If (result = MsgBoxResult.Yes) Then
             Try
+                ' The id box may hold an existing id copied from the grid, so take the next free id.
+                cmd = New OleDb.OleDbCommand("select max(idno)+1 from wardname", cnt)
+                Dim nextid As Object = cmd.ExecuteScalar()
+                If (IsDBNull(nextid)) Then
+                    txtidno.Text = 1
+                Else
+                    txtidno.Text = nextid
+                End If
                 cmd = New OleDb.OleDbCommand("insert into wardname values(?,?,?,?,?,?)", cnt)
                 ' CDbl throws if the id box is not numeric. The Catch shows the message and
                 ' nothing is written.
@@ -175,15 +183,19 @@ Public Class wardentry
         Dim result As MsgBoxResult
         result = MsgBox("S U C C E S S - W A R D - U P D A T E", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
         If (result = MsgBoxResult.Yes) Then
+            Dim tr As OleDb.OleDbTransaction = Nothing
             Try
+                tr = cnt.BeginTransaction()
                 ' An update is a delete followed by an insert with the same idno. If no row has
                 ' that id, only the insert takes effect.
                 cmd = New OleDb.OleDbCommand("delete from wardname where idno=?", cnt)
+                cmd.Transaction = tr
                 cmd.Parameters.AddWithValue("?", CDbl(txtidno.Text))
                 cmd.ExecuteNonQuery()
                 ' The values must follow the table's column order, because the insert names no
                 ' columns.
                 cmd = New OleDb.OleDbCommand("insert into wardname values(?,?,?,?,?,?)", cnt)
+                cmd.Transaction = tr
                 cmd.Parameters.AddWithValue("?", CDbl(txtidno.Text))
                 cmd.Parameters.AddWithValue("?", txtwardname.Text)
                 cmd.Parameters.AddWithValue("?", cmbbuilding.Text)
@@ -191,10 +203,15 @@ Public Class wardentry
                 cmd.Parameters.AddWithValue("?", txtbedroom.Text)
                 cmd.Parameters.AddWithValue("?", cmbbedroomtype.Text)
                 cmd.ExecuteNonQuery()
+                tr.Commit()
+                tr = Nothing
                 gridefill()
 
                 txtwardname.Focus()
             Catch ex As Exception
+                If tr IsNot Nothing Then
+                    tr.Rollback()
+                End If
                 MsgBox(ex.Message)
             End Try
         End If
