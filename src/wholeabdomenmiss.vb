@@ -97,10 +97,10 @@ Public Class wholeabdomenmiss
         newultrasoundprint.Show()
 
         ''-----------------------------------------------------------------
-        cmd = New OleDb.OleDbCommand("delete * from newultrasoundreport where sno=?", cnt)
+        cmd = New OleDb.OleDbCommand("delete * from newultrasoundreport where sno=? and testname='Whole Abdomen'", cnt)
         ' An update is a delete and a re-insert under the same sno, so the entry keeps its number.
         cmd.Parameters.AddWithValue("?", Val(ComboBox1.Text))
-        cmd.ExecuteNonQuery()
+        If cmd.ExecuteNonQuery() = 0 Then Exit Sub
         cmd = New OleDb.OleDbCommand("insert into newultrasoundreport values(?,?,?,?,?,?,?,?)", cnt)
         cmd.Parameters.AddWithValue("?", Val(ComboBox1.Text))
         cmd.Parameters.AddWithValue("?", Label1.Text)
@@ -116,7 +116,7 @@ Public Class wholeabdomenmiss
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        cmd = New OleDb.OleDbCommand("delete * from newultrasoundreport where sno=?", cnt)
+        cmd = New OleDb.OleDbCommand("delete * from newultrasoundreport where sno=? and testname='Whole Abdomen'", cnt)
         cmd.Parameters.AddWithValue("?", Val(ComboBox1.Text))
         cmd.ExecuteNonQuery()
         RichTextBox1.Text = ""
