@@ -22,8 +22,8 @@ Public Class wholeabdomenmr
         End While
         reader.Close()
 
-        ' Every stored entry number is listed here, whatever its test name.
-        cmd = New OleDbCommand("select sno from newultrasoundreport", cnt)
+        ' Only Whole Abdomen entry numbers are listed here.
+        cmd = New OleDbCommand("select sno from newultrasoundreport where testname='Whole Abdomen'", cnt)
         reader = cmd.ExecuteReader
         While reader.Read
             ComboBox1.Items.Add(reader(0))
@@ -41,17 +41,14 @@ Public Class wholeabdomenmr
         cmd = New OleDbCommand("delete from reporta", cnt)
         cmd.ExecuteNonQuery()
 
-        cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8,r9,r10) values(?,?,?,?,?,?,?,?,?,?)", cnt)
-        cmd.Parameters.AddWithValue("@r1", newultrasound.Label1.Text)
-        cmd.Parameters.AddWithValue("@r2", newultrasound.Label2.Text)
-        cmd.Parameters.AddWithValue("@r3", newultrasound.Label3.Text)
-        cmd.Parameters.AddWithValue("@r4", newultrasound.DateTimePicker1from.Text)
-        cmd.Parameters.AddWithValue("@r5", newultrasound.cmbtitle.Text)
-        cmd.Parameters.AddWithValue("@r6", newultrasound.txtname.Text)
-        cmd.Parameters.AddWithValue("@r7", newultrasound.cmbgender.Text)
-        cmd.Parameters.AddWithValue("@r8", newultrasound.txtage.Text)
-        cmd.Parameters.AddWithValue("@r9", newultrasound.cmbdoctro.Text)
-        cmd.Parameters.AddWithValue("@r10", Label1.Text)
+        cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7) values(?,?,?,?,?,?,?)", cnt)
+        cmd.Parameters.AddWithValue("@r1", newultrasound.DateTimePicker1from.Text)
+        cmd.Parameters.AddWithValue("@r2", newultrasound.cmbtitle.Text)
+        cmd.Parameters.AddWithValue("@r3", newultrasound.txtname.Text)
+        cmd.Parameters.AddWithValue("@r4", newultrasound.cmbgender.Text)
+        cmd.Parameters.AddWithValue("@r5", newultrasound.txtage.Text)
+        cmd.Parameters.AddWithValue("@r6", newultrasound.cmbdoctro.Text)
+        cmd.Parameters.AddWithValue("@r7", Label1.Text)
         cmd.ExecuteNonQuery()
         newultrasoundprint.Label1.Text = "newaltrasoundprint"
         newultrasoundprint.Label2.Text = Label1.Text
@@ -59,6 +56,16 @@ Public Class wholeabdomenmr
         ' As an owned form, the print form stays in front of this form and closes with it.
         Me.AddOwnedForm(newultrasoundprint)
         newultrasoundprint.Show()
+        cmd = New OleDbCommand("insert into newultrasoundreport values(?,?,?,?,?,?,?,? )", cnt)
+        cmd.Parameters.AddWithValue("@sno", ComboBox1.Text)
+        cmd.Parameters.AddWithValue("@testname", Label1.Text)
+        cmd.Parameters.AddWithValue("@date", newultrasound.DateTimePicker1from.Text)
+        cmd.Parameters.AddWithValue("@title", newultrasound.cmbtitle.Text)
+        cmd.Parameters.AddWithValue("@name", newultrasound.txtname.Text)
+        cmd.Parameters.AddWithValue("@age", newultrasound.txtage.Text)
+        cmd.Parameters.AddWithValue("@doctor", newultrasound.cmbdoctro.Text)
+        cmd.Parameters.AddWithValue("@report", RichTextBox1.Text)
+        cmd.ExecuteNonQuery()
         ' The text is converted to a number and advanced, so "42" becomes 43 for the next report.
         ComboBox1.Text = ComboBox1.Text + 1
         MsgBox("SUCCESS ok")
