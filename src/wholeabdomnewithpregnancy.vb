@@ -280,18 +280,25 @@ Public Class wholeabdomnewithpregnancy
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If MsgBox("S U C C E S S -U P D A T E", vbInformation + vbYesNo) = MsgBoxResult.Yes Then
+            Dim tx As OleDbTransaction = Nothing
             Try
+                tx = cnt.BeginTransaction()
                 ' An update is a delete and then a full re-insert. The new row gets its entryno
                 ' from txtentryno, which was loaded from the selected row, while the delete uses
                 ' cmbentryno.
                 cmd = New OleDbCommand("delete from wholeabdomenpregnancy where entryno=?", cnt)
+                cmd.Transaction = tx
                 cmd.Parameters.AddWithValue("?", cmbentryno.Text)
                 cmd.ExecuteNonQuery()
                 cmd = New OleDbCommand("insert into wholeabdomenpregnancy values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                cmd.Transaction = tx
                 AddEntryParameters()
                 cmd.ExecuteNonQuery()
+                tx.Commit()
+                tx = Nothing
                 Call wholeabdomenpregency()
             Catch ex As Exception
+                If tx IsNot Nothing Then tx.Rollback()
                 MsgBox(ex.Message)
             End Try
         End If
