@@ -28,9 +28,9 @@ Public Class zeroregnoerror
         ' Acts only on clicks in the Update button column (index 7). Columns 3, 4 and 6 hold the
         ' patient name, reg no and bill no.
         If DataGridView1ipd.CurrentRow.Cells(7).Selected = True Then
-            ' Refuses to save while the reg no cell still reads "0", so a row is never saved back
-            ' as still faulty.
-            If DataGridView1ipd.CurrentRow.Cells(4).Value = "0" Then
+            ' Refuses to save while the reg no cell is empty or still reads "0", so a row is never
+            ' saved back as still faulty.
+            If String.IsNullOrWhiteSpace(Convert.ToString(DataGridView1ipd.CurrentRow.Cells(4).Value)) OrElse DataGridView1ipd.CurrentRow.Cells(4).Value = "0" Then
                 MsgBox("<-- Please Enter Reg no -->") : Exit Sub
             End If
             ' Label41 doubles as the mode flag. Its text must match the strings set by the list
@@ -139,13 +139,16 @@ Public Class zeroregnoerror
             Loop
             reader.Close()
             If Label41.Text = "DISCHARGE BILL" Then
-                ' Each pass rewrites every discharge row whose regnoipd still equals the combo
-                ' value, using this grid row's reg no, name and ascno.
-                cmd = New OleDb.OleDbCommand("update dischargebill set regnoipd=?,patientname=?,ascno=? where regnoipd=?", cnt)
+                ' Each pass rewrites the discharge rows whose regnoipd still equals the combo
+                ' value and whose service name and date match this grid row, using this grid
+                ' row's reg no, name and ascno. Those two cells can't be edited; ascno can.
+                cmd = New OleDb.OleDbCommand("update dischargebill set regnoipd=?,patientname=?,ascno=? where regnoipd=? and servicename=? and servicedate=?", cnt)
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1ipd.Rows(j).Cells(4).Value))
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1ipd.Rows(j).Cells(3).Value))
                 cmd.Parameters.AddWithValue("?", Val(Convert.ToString(DataGridView1ipd.Rows(j).Cells(5).Value)))
                 cmd.Parameters.AddWithValue("?", Val(cmbrednoedit.Text))
+                cmd.Parameters.AddWithValue("?", DataGridView1ipd.Rows(j).Cells(0).Value)
+                cmd.Parameters.AddWithValue("?", DataGridView1ipd.Rows(j).Cells(2).Value)
                 cmd.ExecuteNonQuery()
             End If
         Next
@@ -165,9 +168,10 @@ Public Class zeroregnoerror
                 DataGridView1ipd.Rows.Add(reader.Item(0), reader.Item(1), reader.Item(2), reader.Item(3))
             Loop
             reader.Close()
-            ' Reset first so a bill with no registration shows 0. The name label is not reset and
-            ' keeps the previous patient's name.
+            ' Reset first so a bill with no registration shows 0. The name label is reset the
+            ' same way.
             lblregno.Text = 0
+            lblpatietname.Text = "0"
             cmd = New OleDb.OleDbCommand("select distinct regid,namepatient from registration where regbillno=?", cnt)
             cmd.Parameters.AddWithValue("?", Val(ComboBox1.Text))
             reader = cmd.ExecuteReader
@@ -191,6 +195,7 @@ Public Class zeroregnoerror
         Loop
         reader.Close()
         lblregno.Text = 0
+        lblpatietname.Text = "0"
         cmd = New OleDb.OleDbCommand("select distinct regid,namepatient from registration where regbillno=?", cnt)
         cmd.Parameters.AddWithValue("?", Val(ComboBox1.Text))
         reader = cmd.ExecuteReader
