@@ -73,7 +73,7 @@ Partial Public Class updatesoftware
             ' as strings. Code that reads them has to convert them before using them as numbers.
             cmd = New OleDbCommand("alter table printsetupcui add column printheadsize text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update printsetupcui set printheadnamesize='9'", cnt)
+            cmd = New OleDbCommand("update printsetupcui set printheadsize='9'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
