@@ -95,4 +95,38 @@ Public Class DataRulesTests
         Assert.Equal(1, f.DataGridView1att.Rows.Count)
         Assert.Equal("RAVI", f.DataGridView1att.Rows(0).Cells(1).Value)
     End Sub
+
+    ' Setup run on a data file whose table lacks a column that setup adds: the default goes into
+    ' the new column only, and the rows' other values stay as they were.
+    <Fact>
+    Public Sub SetupAddingPartyNameKeepsTheBillNumbers()
+        data.Sql("insert into saleposdetails (invno, partyname) values (7, 'RAM')")
+        data.Sql("alter table saleposdetails drop column partyname")
+        Dim setup = tortanix.My.MyProject.Forms.updatesoftware
+        setup.Show()
+        setup.Button1.PerformClick()
+        Assert.Equal(7.0, data.Sql("select invno from saleposdetails"))
+        Assert.Equal("0", data.Sql("select partyname from saleposdetails"))
+    End Sub
+
+    <Fact>
+    Public Sub SetupAddingLabourAmountGivesOldRowsZero()
+        data.Sql("insert into salegreenvegdetails (productname, labouramt) values ('TOMATO', 5)")
+        data.Sql("alter table salegreenvegdetails drop column labouramt")
+        Dim setup = tortanix.My.MyProject.Forms.updatesoftware
+        setup.Show()
+        setup.Button1.PerformClick()
+        Assert.Equal(0.0, data.Sql("select labouramt from salegreenvegdetails where productname='TOMATO'"))
+    End Sub
+
+    ' Setup renames the tax accounts to their rates: GST12 becomes 12.
+    <Fact>
+    Public Sub SetupRenamesTheGst12AccountTo12()
+        data.Sql("insert into accountnameentry (accname) values ('GST12')")
+        Dim setup = tortanix.My.MyProject.Forms.updatesoftware
+        setup.Show()
+        setup.Button1.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from accountnameentry where accname='12'"))
+        Assert.Equal(0L, data.Sql("select count(*) from accountnameentry where accname='5'"))
+    End Sub
 End Class
