@@ -65,12 +65,12 @@ Partial Public Class pathotestreporterp
             cmd = New OleDbCommand("select pathoautocal,advanceprint from settingoption", cnt)
             reader = cmd.ExecuteReader
             Do While reader.Read
-                If reader.Item(0) = 1 Then
+                If Not IsDBNull(reader.Item(0)) AndAlso reader.Item(0) = 1 Then
                     chkformulaon.Checked = True
                 Else
                     chkformulaon.Checked = False
                 End If
-                If reader.Item(1) = 1 Then
+                If Not IsDBNull(reader.Item(1)) AndAlso reader.Item(1) = 1 Then
                     chkadvanceprinton.Checked = True
                 Else
                     chkadvanceprinton.Checked = False
