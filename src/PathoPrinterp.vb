@@ -135,4 +135,9 @@ Public Class pathoprinterp
         Me.TableAdapterManager.UpdateAll(Me.Tortanix1DataSet2)
 
     End Sub
+
+    Private Sub pathoprinterp_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        rpt.Close()
+        rpt.Dispose()
+    End Sub
 End Class
