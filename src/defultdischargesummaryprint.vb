@@ -161,4 +161,9 @@ Public Class defultdischargesummaryprint
             RichTextBox1.Hide()
         End If
     End Sub
+
+    Private Sub defultdischargesummaryprint_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        rpt.Close()
+        rpt.Dispose()
+    End Sub
 End Class
