@@ -329,4 +329,9 @@ Public Class printshowcustom
         ' The group box is shown even when loading fails, in which case the grid stays empty.
         GroupBox1.Show()
     End Sub
+
+    Private Sub printshowcustom_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        rpt.Close()
+        rpt.Dispose()
+    End Sub
 End Class
