@@ -122,4 +122,8 @@ Public Class defultprintdischarebill
 
     End Sub
 
+    Private Sub defultprintdischarebill_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        rpt.Close()
+        rpt.Dispose()
+    End Sub
 End Class
