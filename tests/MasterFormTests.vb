@@ -108,6 +108,56 @@ Public Class MasterFormTests
         Assert.Equal("TEST SHOP|MAIN ROAD|CITY|1", data.Sql("select r1 || '|' || r2 || '|' || r3 || '|' || r5 from reporta"))
     End Sub
 
+    ' The vaccine certificate screen, opened on two patients registered today; two entries are then
+    ' saved at another desk, so they are not in the screen's list.
+    Private Function VaccineCertificate() As tortanix.vaccinecertificatemenigitis
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        data.Sql("insert into registration (regid, regdate, namepatient, address1, address2, sex, age, agemonth, ageday) values (1, '" & today & "', 'RAVI KUMAR', '12 MG ROAD', 'NAGPUR', 'MALE', '46', '0', '0')")
+        data.Sql("insert into registration (regid, regdate, namepatient, address1, address2, sex, age, agemonth, ageday) values (2, '" & today & "', 'SITA DEVI', '4 PARK STREET', 'PUNE', 'FEMALE', '30', '0', '0')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.VaccineCertificateToolStripMenuItem.PerformClick()
+        data.Sql("insert into vaccinecerentry values ('1', 1, '2026-12-01 00:00:00', 'RAVI KUMAR', 'P1234567', 'B-77', '31-12-2027', 'MENINGOCOCCAL')")
+        data.Sql("insert into vaccinecerentry values ('2', 2, '2026-12-02 00:00:00', 'SITA DEVI', 'P7654321', 'B-78', '31-12-2027', 'YELLOW FEVER')")
+        Return fs.vaccinecertificatemenigitis
+    End Function
+
+    ' An entry number typed into the box: the key goes down before the digit is in the box.
+    Private Shared Sub TypeEntryNo(f As tortanix.vaccinecertificatemenigitis, digit As String)
+        f.RadioButton1.Checked = True
+        f.cmbentryno.Text = ""
+        Key(f.cmbentryno, Keys.D0 + CInt(digit))
+        f.cmbentryno.Text = digit
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.cmbentryno, {New KeyEventArgs(Keys.D0 + CInt(digit))})
+    End Sub
+
+    <Fact>
+    Public Sub VaccineCertificateShowsThePickedPatientsAddressOnce()
+        Dim f = VaccineCertificate()
+        f.cmbregno.Text = "1"
+        Key(f.cmbregno, Keys.Enter)
+        Assert.Equal("12 MG ROAD, NAGPUR", f.addressss.Text)
+        f.cmbregno.SelectedIndex = 1
+        Assert.Equal("4 PARK STREET, PUNE", f.addressss.Text)
+    End Sub
+
+    <Fact>
+    Public Sub VaccineEntryTypedByNumberKeepsItsVaccineThroughUpdate()
+        Dim f = VaccineCertificate()
+        TypeEntryNo(f, "1")
+        Assert.Equal("RAVI KUMAR MENINGOCOCCAL", f.txtpaientname.Text & " " & f.cmbvaccinename.Text)
+        f.Button3.PerformClick()
+        Assert.Equal("RAVI KUMAR MENINGOCOCCAL", data.Sql("select patinetname || ' ' || vaccinename from vaccinecerentry where entryno=1"))
+    End Sub
+
+    <Fact>
+    Public Sub VaccineEntryDeletedIsNotPrinted()
+        Dim f = VaccineCertificate()
+        TypeEntryNo(f, "2")
+        f.Button2.PerformClick()
+        Assert.Equal("RAVI KUMAR", data.Sql("select group_concat(patinetname) from vaccinecerentry"))
+        Assert.Equal(0L, data.Sql("select count(*) from reporta"))
+    End Sub
+
     ' A bill of the items typed on the flex screen, picked through the flex item list.
     Private Sub FlexLine(f As tortanix.saleflexentry, item As String, ParamArray steps As String())
         Enter(f, "txtproductname=" & item)
