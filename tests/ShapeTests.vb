@@ -147,6 +147,31 @@ Public Class ShapeTests
         Assert.Equal("142 B/M", data.Sql("select ftheartrate from fetalstudy where entryno=1 and patientname='SITA DEVI'"))
     End Sub
 
+    ' An update of a saved pregnancy report that cannot be saved (its entry number box emptied) keeps the report.
+    <Fact>
+    Public Sub PregnancyReportUpdateThatFailsKeepsTheSavedReport()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.UltrasoundToolStripMenuItem.PerformClick()
+        fs.ultrasoundpage.Button2.PerformClick()
+        Dim f = fs.wholeabdomnewithpregnancy
+        f.txtregno.Text = "7"
+        f.txtname.Text = "SITA DEVI"
+        f.txtimp1.Text = "SINGLE LIVE FETUS"
+        data.Answer = DialogResult.Yes
+        f.Button3.PerformClick()
+        f.Close()
+        fs.ultrasoundpage.Button2.PerformClick()
+        f = fs.wholeabdomnewithpregnancy
+        f.cmbrednoedit.SelectedIndex = 0
+        f.cmbentryno.SelectedIndex = 0
+        Assert.Equal("SINGLE LIVE FETUS", f.txtimp1.Text)
+        f.txtimp1.Text = "TWIN LIVE FETUSES"
+        f.txtentryno.Text = ""
+        f.Button4.PerformClick()
+        Assert.Equal("Data type mismatch in criteria expression.", data.Messages.Last())
+        Assert.Equal("SINGLE LIVE FETUS", data.Sql("select imp1 from wholeabdomenpregnancy where entryno=1 and patientname='SITA DEVI'"))
+    End Sub
+
     ' The van loading report offers the series of the sale bills, each ticked.
     <Fact>
     Public Sub VanLoadingReportListsTheSaleSeries()
