@@ -328,4 +328,21 @@ Public Class EntryScreenTests
         r.Button3.PerformClick()
         Assert.Equal({"1 RAVI KUMAR CATARACT 15000 DR MEHTA 1", "2 SITA DEVI CATARACT 18000 DR RAO 2"}, r.DataGridView1registrationrpt.Rows.Cast(Of DataGridViewRow).Select(Function(x) String.Join(" ", {2, 4, 5, 8, 9, 12}.Select(Function(c) x.Cells(c).Value))).OrderBy(Function(t) t).ToArray())
     End Sub
+
+    ' A ward loaded from the grid and saved again is a new ward with the next id; the loaded ward
+    ' keeps its own id.
+    <Fact>
+    Public Sub WardSavedAfterPickingARowTakesTheNextId()
+        LogIn()
+        fs.homepage.EntryToolStripMenuItem1.PerformClick()
+        Dim f = fs.wardentry
+        f.txtwardname.Text = "GENERAL"
+        f.Button3save.PerformClick()
+        Dim g = f.DataGridView1ward
+        g.CurrentCell = g.Rows(0).Cells(1)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(1, 0)})
+        f.txtwardname.Text = "ICU"
+        f.Button3save.PerformClick()
+        Assert.Equal("1 GENERAL|2 ICU", data.Sql("select group_concat(cast(idno as int) || ' ' || wardname, '|') from (select * from wardname order by idno)"))
+    End Sub
 End Class
