@@ -349,4 +349,38 @@ Public Class PatientJobTests
         f.Button5.PerformClick()
         Assert.Equal("250", CStr(f.datagrideview1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(3).Value) = "Total Amount :").Cells(4).Value))
     End Sub
+
+    ' Zero Reg No Error: discharge rows saved under reg no 0 get the reg no typed in each row,
+    ' and each keeps its own Acs No.
+    <Fact>
+    Public Sub ZeroRegNoRepairKeepsEachDischargeRowsAcsNo()
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        data.Sql("insert into dischargebill (servicedate, servicename, patientname, regnoipd, regbillno, ascno) values ('" & today & "', 'DRESSING', 'RAVI KUMAR', 0, 1, 1)")
+        data.Sql("insert into dischargebill (servicedate, servicename, patientname, regnoipd, regbillno, ascno) values ('" & today & "', 'INJECTION', 'RAVI KUMAR', 0, 1, 2)")
+        fs.homepage.ZeroRegNoErrorToolStripMenuItem.PerformClick()
+        Dim f = fs.zeroregnoerror
+        f.cmbrednoedit.SelectedIndex = 0
+        Assert.Equal(2, f.DataGridView1ipd.Rows.Count)
+        For Each r As DataGridViewRow In f.DataGridView1ipd.Rows
+            r.Cells(4).Value = "5"
+        Next
+        f.Button4.PerformClick()
+        Assert.Equal("DRESSING 5 1|INJECTION 5 2", data.Sql("select group_concat(servicename || ' ' || cast(regnoipd as int) || ' ' || cast(ascno as int), '|') from (select * from dischargebill order by servicename)"))
+    End Sub
+
+    ' Zero Reg No Error: a bill with no registration, picked after one that has one, has its
+    ' service rows saved with reg no 0 and name 0, not the other patient's.
+    <Fact>
+    Public Sub ZeroRegNoBillWithoutRegistrationTakesNoOtherName()
+        data.Sql("insert into registration (regid, regbillno, namepatient) values (1, 1, 'RAVI KUMAR')")
+        data.Sql("insert into ipdservice (servicename, patientname, regnoipd, regbillno) values ('DRESSING', '0', 0, 1)")
+        data.Sql("insert into ipdservice (servicename, patientname, regnoipd, regbillno) values ('INJECTION', '0', 0, 2)")
+        fs.homepage.ZeroRegNoErrorToolStripMenuItem.PerformClick()
+        Dim f = fs.zeroregnoerror
+        f.ComboBox1.SelectedIndex = 0
+        Assert.Equal("RAVI KUMAR", f.lblpatietname.Text)
+        f.ComboBox1.SelectedIndex = 1
+        f.Button5.PerformClick()
+        Assert.Equal("0 0", data.Sql("select cast(regnoipd as int) || ' ' || patientname from ipdservice where regbillno=2"))
+    End Sub
 End Class
