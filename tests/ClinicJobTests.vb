@@ -198,4 +198,21 @@ Public Class ClinicJobTests
         Assert.Equal("RAVI KUMAR", data.Sql("select nameofpaintent from opd where opdidno=3 and idnumber=1"))
         Assert.Equal("SITA DEVI", data.Sql("select nameofpaintent from opd where opdidno=4 and idnumber=2"))
     End Sub
+
+    ' Treatment Chart 2023: a reg no with no registration, entered after a patient was loaded,
+    ' leaves the patient fields empty, so the chart isn't printed with the other patient's details.
+    <Fact>
+    Public Sub TreatmentChartUnknownRegNoLoadsNoEarlierPatient()
+        data.Sql("insert into registration (regid, regbillno, namepatient, address1, age, sex, mob2, consltant) values (1, 1, 'RAVI KUMAR', 'DELHI', '46', 'MALE', 'YEARS', 'DR SHARMA')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.Entry2023ToolStripMenuItem.PerformClick()
+        Dim f = fs.treatmentchartnew2023
+        f.txtregno.Text = "1"
+        Key(f.txtregno, Keys.Enter)
+        Assert.Equal("RAVI KUMAR", f.txtpatient.Text)
+        f.txtregno.Text = "7"
+        Key(f.txtregno, Keys.Enter)
+        Assert.Equal("", f.txtpatient.Text)
+        Assert.Equal("", f.txtdoctroname.Text)
+    End Sub
 End Class
