@@ -129,4 +129,16 @@ Public Class DataRulesTests
         Assert.Equal(1L, data.Sql("select count(*) from accountnameentry where accname='12'"))
         Assert.Equal(0L, data.Sql("select count(*) from accountnameentry where accname='5'"))
     End Sub
+
+    ' Setup run on an older data file whose quotation lines lack ipddate: the column is added and
+    ' each line keeps its own service date.
+    <Fact>
+    Public Sub SetupAddingIpdDateKeepsQuotationServiceDates()
+        data.Sql("alter table ipdbillquatation drop column ipddate")
+        data.Sql("insert into ipdbillquatation (servicename, servicedate) values ('DRESSING', '2026-01-02 00:00:00')")
+        Dim setup = tortanix.My.MyProject.Forms.updatesoftware
+        setup.Show()
+        setup.Button1.PerformClick()
+        Assert.Equal(#1/2/2026#, CDate(data.Sql("select servicedate from ipdbillquatation where servicename='DRESSING'")))
+    End Sub
 End Class
