@@ -170,4 +170,12 @@ Public Class FirstRunTests
         Assert.Contains(data.Messages, Function(m) m.Contains("Your Valid Date '0'"))
         Assert.False(Application.OpenForms.Cast(Of Form)().Any(Function(x) x.GetType().Name = dashboard AndAlso x.Visible))
     End Sub
+
+    ' The first run gives the built-in Admin its userlock row, every right open, so the screens
+    ' that need the user's row (a bill's update) do not send Admin to User Control.
+    <Fact>
+    Public Sub FirstRunGivesAdminItsUserRights()
+        Assert.Equal(1L, data.Sql("select count(*) from userlock where username='Admin'"))
+        Assert.Equal(1L, data.Sql("select count(*) from userlock where username='Admin' and usertype='admin' and saledelmed=0 and dailycollectionhos=1"))
+    End Sub
 End Class
