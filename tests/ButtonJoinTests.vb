@@ -15,7 +15,7 @@ Public Class ButtonJoinTests
         data.Sql("insert into companyinfo (companyname, address1, address2) values ('TEST CLINIC', 'ADDRESS 1', 'ADDRESS 2')")
         data.Sql("update companyinfo set " & String.Join(", ", Enumerable.Range(3, 17).Select(Function(i) "[" & data.ColumnName("companyinfo", i) & "]=''")))
         data.Sql("insert into financialyeardate (startdate, enddate) values ('2026-04-01 00:00:00', '2027-03-31 00:00:00')")
-        data.Sql("insert into userlock (username, saledelmed, purdelmed) values ('Admin', 0, 0)")
+        data.Sql("update userlock set saledelmed=0, purdelmed=0 where username='Admin'")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -113,7 +113,7 @@ Public Class RetailSaleTests
     ' A bill found by its number is listed once, and deleting it takes its amount off the total.
     <Fact>
     Public Sub RetailBillFoundByNumberIsListedOnceAndDeleted()
-        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+        data.Sql("update userlock set saledelmed=0 where username='Admin'")
         fs.accountwork.EntryToolStripMenuItem.PerformClick()
         SaveBills(fs.saleentry, 1)
         fs.accountwork.UpdateBillWithEstimateSaleToolStripMenuItem.PerformClick()
@@ -179,7 +179,7 @@ Public Class RetailSaleTests
     ' Updates of an opened credit note or purchase bill need the user's row of the User Control screen.
     <Fact>
     Public Sub CreditNoteOpenedFromTheSaleReportIsUpdated()
-        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+        data.Sql("update userlock set saledelmed=0 where username='Admin'")
         fs.homepage.NewToolStripMenuItem4.PerformClick()
         Enter(fs.creditnoteentry, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
               "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=2", "txtdisper", "txtdisamt", "txttaxper")
@@ -197,7 +197,7 @@ Public Class RetailSaleTests
 
     <Fact>
     Public Sub PurchaseBillOpenedFromThePurchaseReportIsUpdated()
-        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+        data.Sql("update userlock set saledelmed=0 where username='Admin'")
         Click(fs.accountwork.LinkLabel2)
         Enter(fs.purchaseentry, "txtname=RAM TRADERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1",
               "txtproductname=TOMATO KETCHUP", "txtmrp=120", "txtpurrate=80", "txtqty=5", "txtdisper", "txtdisamt", "txttaxper=12",

@@ -83,7 +83,7 @@ Public Class TradeJobTests
     ' opened.
     <Fact>
     Public Sub StockOutBillsAreListedAndOneUpdated()
-        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+        data.Sql("update userlock set saledelmed=0 where username='Admin'")
         LogIn("HOSPITAL_PATHO")
         Dim h = fs.homepage
         h.NewToolStripMenuItem22.PerformClick()
@@ -169,7 +169,7 @@ Public Class TradeJobTests
     ' stays as saved, with no update logged, and stays open with the edit.
     <Fact>
     Public Sub StockOutUpdateAnsweredNoKeepsTheBill()
-        data.Sql("insert into userlock (username, saledelmed) values ('Admin', 0)")
+        data.Sql("update userlock set saledelmed=0 where username='Admin'")
         LogIn("HOSPITAL_PATHO")
         Dim h = fs.homepage
         h.NewToolStripMenuItem22.PerformClick()
