@@ -22,7 +22,7 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table opdtextsetup add column h1 text(255)", cnt)
             cmd.ExecuteNonQuery()
-            cmd = New OleDbCommand("update opd opdtextsetup h1='Rx'", cnt)
+            cmd = New OleDbCommand("update opdtextsetup set h1='Rx'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception
