@@ -141,4 +141,33 @@ Public Class DataRulesTests
         setup.Button1.PerformClick()
         Assert.Equal(#1/2/2026#, CDate(data.Sql("select servicedate from ipdbillquatation where servicename='DRESSING'")))
     End Sub
+
+    ' Setup run on older tables that lack later columns: the default written after each ADD
+    ' reaches the column just added, so the rows kept from before hold it, not Null.
+    <Fact>
+    Public Sub SetupFillsTheTreatmentColumnsItAddsToKeptRows()
+        data.Sql("drop table treatmententry")
+        data.Sql("create table treatmententry (servicename TEXT(255) COLLATE NOCASE)")
+        data.Sql("insert into treatmententry values ('DRESSING')")
+        Dim setup = tortanix.My.MyProject.Forms.updatesoftware
+        setup.Show()
+        setup.Button1.PerformClick()
+        Assert.Equal("0 0 0", data.Sql("select ifnull(remarks, 'Null') || ' ' || ifnull(timeentry, 'Null') || ' ' || ifnull(doctorname, 'Null') from treatmententry where servicename='DRESSING'"))
+    End Sub
+
+    ' The same for a kept sale line's discount and a kept print format's head size.
+    <Fact>
+    Public Sub SetupFillsTheDiscountAndPrintColumnsItAddsToKeptRows()
+        data.Sql("drop table saleentrydetail")
+        data.Sql("create table saleentrydetail (ascno DOUBLE)")
+        data.Sql("insert into saleentrydetail values (1)")
+        data.Sql("drop table printsetupcui")
+        data.Sql("create table printsetupcui (formatname TEXT(255) COLLATE NOCASE)")
+        data.Sql("insert into printsetupcui values ('DEFULT')")
+        Dim setup = tortanix.My.MyProject.Forms.updatesoftware
+        setup.Show()
+        setup.Button1.PerformClick()
+        Assert.Equal("0.0", data.Sql("select ifnull(disper1 || '', 'Null') from saleentrydetail where ascno=1"))
+        Assert.Equal("9", data.Sql("select ifnull(printheadsize, 'Null') from printsetupcui where formatname='DEFULT'"))
+    End Sub
 End Class
