@@ -45,16 +45,17 @@ Public Class ultrasoundpage
         reader = cmd.ExecuteReader()
         ' If several rows match, the last one wins. If none match, the labels keep their designer
         ' text.
-        While reader.Read()
-            Label1.Text = login.ComboBox1.Text
-            ' Columns are read by index from "select *", so this depends on the column order of
-            ' companyinfo.
-            Label2.Text = reader(1)
-            Label3.Text = reader(10)
-        End While
-
-
-        reader.Close()
+        Try
+            While reader.Read()
+                Label1.Text = login.ComboBox1.Text
+                ' Columns are read by index from "select *", so this depends on the column order of
+                ' companyinfo.
+                Label2.Text = reader(1)
+                Label3.Text = reader(10)
+            End While
+        Finally
+            reader.Close()
+        End Try
 
         cmd = New OleDbCommand("select versionon from settingoption", cnt)
         reader = cmd.ExecuteReader()
