@@ -172,6 +172,40 @@ Public Class ShapeTests
         Assert.Equal("SINGLE LIVE FETUS", data.Sql("select imp1 from wholeabdomenpregnancy where entryno=1 and patientname='SITA DEVI'"))
     End Sub
 
+    ' A saved ultrasound entry reopened from the list keeps its own remarks, and an update saves them.
+    <Fact>
+    Public Sub UltrasoundEntryReopenedKeepsItsRemarks()
+        data.Sql("insert into testname (testid, testname, testgroup) values (7, 'LIVER SCAN', 'ULTRASOUND')")
+        data.Sql("insert into testnamedetail (parameter, normalvalue, testid, ascno) values ('LIVER', 'NORMAL SIZE', 7, 1)")
+        data.Sql("insert into ultrasoundreport values ('LIVER', 'ENLARGED', '1', '7', '5', '1', '17-12-2026', 'SELF')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.UltrasoundToolStripMenuItem.PerformClick()
+        fs.ultrasoundpage.PrintReportToolStripMenuItem.PerformClick()
+        Dim f = fs.ultrasoundtestprint
+        f.ComboBox3.SelectedIndex = 0
+        Assert.Equal("LIVER SCAN", f.ComboBox2.Text)
+        Assert.Equal("ENLARGED", f.DataGridView1.Rows(0).Cells(1).Value)
+        f.Button3.PerformClick()
+        Assert.Equal("ENLARGED", data.Sql("select remarksname from ultrasoundreport where entryno='1'"))
+    End Sub
+
+    ' Another test's report picked by its number in the Whole Abdomen screen is neither replaced
+    ' by Update nor erased by Delete.
+    <Fact>
+    Public Sub WholeAbdomenKeepsAnotherTestsReport()
+        data.Sql("insert into newultrasoundreport values (1, 'Lower Abdomen', '2026-12-17 00:00:00', 'MR', 'RAVI KUMAR', '40', 'DR MEHTA', 'UTERUS NORMAL')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.UltrasoundToolStripMenuItem.PerformClick()
+        fs.ultrasoundpage.NewToolStripMenuItem.PerformClick()
+        fs.newultrasound.txtname.Text = "SITA DEVI"
+        fs.ultrasoundpage.Button1.PerformClick()
+        Dim f = fs.wholeabdomen
+        f.ComboBox1.SelectedIndex = 0
+        f.Button2.PerformClick()
+        f.Button3.PerformClick()
+        Assert.Equal("UTERUS NORMAL", "" & data.Sql("select group_concat(testdetail) from newultrasoundreport where sno=1"))
+    End Sub
+
     ' The van loading report offers the series of the sale bills, each ticked.
     <Fact>
     Public Sub VanLoadingReportListsTheSaleSeries()
