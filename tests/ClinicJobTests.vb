@@ -2,8 +2,9 @@ Imports System.IO
 Imports System.Reflection
 Imports Xunit
 
-' The discharge summary, the IPD admitted report, the quick lab report and the eye prescription's
-' old-patient visit, each from the login and its dashboard's menu or button.
+' The discharge summary, the IPD admitted report, the X-ray patient-wise report, the quick lab
+' report and the eye prescription's old-patient visit, each from the login and its dashboard's
+' menu or button.
 Public Class ClinicJobTests
     Implements IDisposable
 
@@ -140,6 +141,25 @@ Public Class ClinicJobTests
         Assert.Equal("RAVI KUMAR", f.DataGridView1insuranceaayshman.Rows(0).Cells(3).Value)
         f.Button4.PerformClick()
         Assert.Contains("Export Successfull-> INSURANCE/AAYUSHMAN REPORT", data.Messages)
+        Assert.True(File.Exists(xf))
+        File.Delete(xf)
+    End Sub
+
+    ' An X-ray/ultrasound entry saved with no referrer is listed by the patient-wise report and
+    ' exported to Excel.
+    <Fact>
+    Public Sub XrayPatientWiseReportExportsAnEntryWithNoReferrer()
+        data.Sql("insert into ultrasoundreport (parametername, remarksname, ascno, testid, regno, entryno, entrydate) values ('LIVER', 'ENLARGED', '1', '7', '5', '1', '" & CStr(Date.Today) & "')")
+        Dim xf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "REPROT.xlsx")
+        Directory.CreateDirectory(Path.GetDirectoryName(xf))
+        If File.Exists(xf) Then File.Delete(xf)
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.XRayReportToolStripMenuItem.PerformClick()
+        Dim f = fs.ultasoundxraypatientwise
+        f.Button2.PerformClick()
+        Assert.Equal("1", CStr(f.DataGridView1registrationrpt.Rows(0).Cells(0).Value))
+        f.Button3.PerformClick()
+        Assert.Contains("Export Successfull->REPROT", data.Messages)
         Assert.True(File.Exists(xf))
         File.Delete(xf)
     End Sub
