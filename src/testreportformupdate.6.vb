@@ -73,8 +73,8 @@ Partial Public Class testreportformupdate
                 Loop
                 reader.Close()
                 For i = 0 To testnameerpedit.DataGridView2.Rows.Count - 1
-                    ' Rows whose default value is exactly the text "0000" are tinted.
-                    If testnameerpedit.DataGridView2.Rows(i).Cells(3).Value = "0000" Then
+                    ' Rows whose unit name (cell 3) is exactly the text "0000" are tinted.
+                    If Convert.ToString(testnameerpedit.DataGridView2.Rows(i).Cells(3).Value) = "0000" Then
                         testnameerpedit.DataGridView2.Rows(i).DefaultCellStyle.BackColor = Color.Wheat
 
                     End If
@@ -264,9 +264,9 @@ Partial Public Class testreportformupdate
 
     Private Sub cmbrst8_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbrst8.TextChanged
         If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)" Then
-            ' The "0" is put before the number, so a sum of 95 shows "05" and a sum of 105 shows
-            ' "0-5".
-            cmbrst9.Text = "0" & (100 - Math.Round(Val(Val(cmbrst5.Text) + Val(cmbrst6.Text) + Val(cmbrst7.Text) + Val(cmbrst8.Text)), 2))
+            ' The remainder is shown with at least two digits, so a sum of 95 shows "05" and a sum
+            ' of 105 shows "-5".
+            cmbrst9.Text = Format(100 - Math.Round(Val(Val(cmbrst5.Text) + Val(cmbrst6.Text) + Val(cmbrst7.Text) + Val(cmbrst8.Text)), 2), "00.##;-0.##")
         End If
         If lbltestname.Text = "LIVER FUNCTION TESTS (LFT)" Then
             cmbrst9.Text = Val(Val(cmbrst7.Text) - Val(cmbrst8.Text))
