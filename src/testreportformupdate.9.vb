@@ -117,8 +117,8 @@ Partial Public Class testreportformupdate
     Private Sub cmbrst18_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbrst18.TextChanged
         If lbltestname.Text = "BIO-CHEMISTRY REPORT (Full)" Then
             ' This is the same difference as in cmbrst17's handler, so editing either input
-            ' refreshes cmbrst19. Unlike that handler, this result is not rounded.
-            cmbrst19.Text = Val(cmbrst17.Text) - Val(cmbrst18.Text)
+            ' refreshes cmbrst19. As in that handler, this result is rounded to 2 places.
+            cmbrst19.Text = Math.Round(Val(cmbrst17.Text) - Val(cmbrst18.Text), 2)
         End If
     End Sub
 
