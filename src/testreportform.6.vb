@@ -65,7 +65,7 @@ Partial Public Class testreportform
                 For ig = 0 To testnameerpedit.DataGridView2.Rows.Count - 1
                     ' Cell 3 holds unitname because cell 0 holds the label. Rows whose unit is
                     ' "0000" are tinted.
-                    If testnameerpedit.DataGridView2.Rows(ig).Cells(3).Value = "0000" Then
+                    If Convert.ToString(testnameerpedit.DataGridView2.Rows(ig).Cells(3).Value) = "0000" Then
                         testnameerpedit.DataGridView2.Rows(ig).DefaultCellStyle.BackColor = Color.Wheat
                     End If
                 Next
@@ -295,9 +295,9 @@ Partial Public Class testreportform
 
     Private Sub cmbrst8_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbrst8.TextChanged
         If (lblp1.Text = "HAEMOGLOBIN" Or lblp1.Text = "HEMOGLOBIN") And lbltestname.Text = "HAEMOGRAM (CBC)" Then
-            ' The & operator binds looser than the arithmetic, so "0" is put in front of the whole
-            ' difference. A sum of 60+30+3+2 gives "05", and 88 gives "012".
-            cmbrst9.Text = "0" & 100.0 - Math.Round(Val(Val(cmbrst5.Text) + Val(cmbrst6.Text) + Val(cmbrst7.Text) + Val(cmbrst8.Text)), 2)
+            ' The remainder is shown with at least two digits: a sum of 60+30+3+2 gives "05", 88
+            ' gives "12" and 105 gives "-5".
+            cmbrst9.Text = Format(100.0 - Math.Round(Val(Val(cmbrst5.Text) + Val(cmbrst6.Text) + Val(cmbrst7.Text) + Val(cmbrst8.Text)), 2), "00.##;-0.##")
 
         End If
         If lbltestname.Text = "LIVER FUNCTION TESTS (LFT)" Then
