@@ -224,10 +224,10 @@ Partial Public Class labreportingquick
                     If DataGridView1result.Rows(i).Cells(0).Value = "Monocytes" Then
                         MONo = Val(DataGridView1result.Rows(i).Cells(2).Value)
                     End If
-                    ' The rest of 100 after the four counts above. 60 + 30 + 4 + 5 gives 1. The
-                    ' cell receives text beginning with "0", so 1 is stored as "01".
+                    ' The rest of 100 after the four counts above, with at least two digits: 60 + 30
+                    ' + 4 + 5 gives "01", and 60 + 25 + 4 + 1 gives "10".
                     If DataGridView1result.Rows(i).Cells(0).Value = "Basophils" Then
-                        DataGridView1result.Rows(i).Cells(2).Value = "0" & (100 - Val(Val(POLY) + Val(LYM) + Val(EOS) + Val(MONo)))
+                        DataGridView1result.Rows(i).Cells(2).Value = Format(100 - Val(Val(POLY) + Val(LYM) + Val(EOS) + Val(MONo)), "00.##;-0.##")
                     End If
                     If DataGridView1result.Rows(i).Cells(0).Value = "M.C.H." Then
                         ' Hb 15 and RBC 5 give 30.
