@@ -297,4 +297,28 @@ Public Class LabTests
         Assert.True(f.GroupBox28.Visible)
         Assert.Equal("0 - 5", f.lblnormal28.Text)
     End Sub
+
+    ' A parameter saved with no unit loads into the update form's result grid.
+    <Fact>
+    Public Sub ReportUpdateLoadsAParameterWithNoUnit()
+        data.Sql("insert into testnameerp (id, ascno, testgroupname, testname, defultvalue, malevalue, malelower, maleupper) values (1, 1, 'HB', 'HAEMOGLOBIN', '', '13 - 17', '13', '17')")
+        Dim s = tortanix.My.MyProject.Forms.testreportfindingsingle
+        s.txtgender.Text = "MALE"
+        s.DataGridView1selecttest.Rows.Add("HB", "", "")
+        s.DataGridView1selecttest.CurrentCell = s.DataGridView1selecttest.Rows(0).Cells(0)
+        tortanix.My.MyProject.Forms.testreportformupdate.testload()
+        Assert.Equal("HAEMOGLOBIN 13 - 17", s.DataGridView1result.Rows(0).Cells(0).Value & " " & s.DataGridView1result.Rows(0).Cells(1).Value)
+    End Sub
+
+    ' The CBC differential on both result forms: counts of 60, 25, 4 and 1 leave 10 for the last.
+    <Fact>
+    Public Sub CbcDifferentialRemainderHasNoStrayZero()
+        Dim u = tortanix.My.MyProject.Forms.testreportformupdate
+        u.lblp1.Text = "HAEMOGLOBIN" : u.lbltestname.Text = "HAEMOGRAM (CBC)"
+        u.cmbrst5.Text = "60" : u.cmbrst6.Text = "25" : u.cmbrst7.Text = "4" : u.cmbrst8.Text = "1"
+        Dim f = tortanix.My.MyProject.Forms.testreportform
+        f.lblp1.Text = "HAEMOGLOBIN" : f.lbltestname.Text = "HAEMOGRAM (CBC)"
+        f.cmbrst5.Text = "60" : f.cmbrst6.Text = "25" : f.cmbrst7.Text = "4" : f.cmbrst8.Text = "1"
+        Assert.Equal("10|10", u.cmbrst9.Text & "|" & f.cmbrst9.Text)
+    End Sub
 End Class
