@@ -112,9 +112,8 @@ Partial Public Class testreportform
     ''' </summary>
     Private Sub cmbrst18_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbrst18.TextChanged
         If lbltestname.Text = "BIO-CHEMISTRY REPORT (Full)" Then
-            ' This path writes the difference without rounding, so floating-point tails can reach
-            ' the text. The cmbrst17 handler rounds to 2 places.
-            cmbrst19.Text = Val(cmbrst17.Text) - Val(cmbrst18.Text)
+            ' Rounded to 2 places, as in the cmbrst17 handler.
+            cmbrst19.Text = Math.Round(Val(cmbrst17.Text) - Val(cmbrst18.Text), 2)
         End If
     End Sub
 
