@@ -201,9 +201,9 @@ Partial Public Class labreportingquickerpnew
                     ElseIf DataGridView1result.Rows(rowss).Cells(0).Value = "Monocytes" Then
                         fourthm = Val(DataGridView1result.Rows(rowss).Cells(2).Value)
                     ElseIf DataGridView1result.Rows(rowss).Cells(0).Value = "Basophils" Then
-                        ' The result is stored as text with a leading "0". For example, 60 + 30 +
-                        ' 5 + 3 leaves 2, stored as "02".
-                        DataGridView1result.Rows(rowss).Cells(2).Value = "0" & CStr(100 - Val(Val(firstp) + Val(secondl) + Val(thirde) + Val(fourthm)))
+                        ' The result is stored as text with at least two digits. For example, 60 +
+                        ' 30 + 5 + 3 leaves 2, stored as "02", and 60 + 25 + 4 + 1 leaves "10".
+                        DataGridView1result.Rows(rowss).Cells(2).Value = Format(100 - Val(Val(firstp) + Val(secondl) + Val(thirde) + Val(fourthm)), "00.##;-0.##")
                     ElseIf DataGridView1result.Rows(rowss).Cells(0).Value = "M.C.H." Then
                         ' MCH = Hb / RBC × 10, so 14 and 4.5 give 31.11.
                         DataGridView1result.Rows(rowss).Cells(2).Value = Math.Round(Val(first6) / Val(second6) * 10, 2)
