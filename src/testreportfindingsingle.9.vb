@@ -127,9 +127,9 @@ Partial Public Class testreportfindingsingle
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "Lymphocytes" Then v47 = Val(Me.DataGridView1result.Rows(aa).Cells(2).Value)
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "Eosinophils" Then v48 = Val(Me.DataGridView1result.Rows(aa).Cells(2).Value)
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "Monocytes" Then v49 = Val(Me.DataGridView1result.Rows(aa).Cells(2).Value)
-                ' The result is stored as text with a leading "0". For example, 60 + 30 + 5 + 4 =
-                ' 99 leaves 1, stored as "01". A differential that sums to 100 gives "00".
-                If Me.DataGridView1result.Rows(aa).Cells(0).Value = "Basophils" Then Me.DataGridView1result.Rows(aa).Cells(2).Value = "0" & Math.Round(100 - Val(Val(v46) + Val(v47) + Val(v48) + Val(v49)), 1)
+                ' The result is stored as text with at least two digits. For example, 60 + 30 + 5
+                ' + 4 = 99 leaves 1, stored as "01", and a sum of 100 gives "00".
+                If Me.DataGridView1result.Rows(aa).Cells(0).Value = "Basophils" Then Me.DataGridView1result.Rows(aa).Cells(2).Value = Format(Math.Round(100 - Val(Val(v46) + Val(v47) + Val(v48) + Val(v49)), 1), "00.##;-0.##")
                 ' MCH is Hb / RBC × 10. For example, 14 / 4.5 gives 31.11.
                 If Me.DataGridView1result.Rows(aa).Cells(0).Value = "M.C.H." Then Me.DataGridView1result.Rows(aa).Cells(2).Value = Math.Round(Val(v6) / Val(v7) * 10, 2)
                 ' MCHC is Hb / HCT × 100. For example, 14 / 42 gives 33.33.
