@@ -15,6 +15,9 @@ Public Class ProgramData
     Public Answer As DialogResult = DialogResult.Yes
     ' The file the next open-file dialog is answered with.
     Public PickFile As String
+    ' The data file as the setup screen left it, kept from the run's first setup: setup makes the
+    ' same tables in each new file, and running it again took most of each test's time.
+    Private Shared setUpFile As String
 
     ' Makes the data file; with runSetup, the setup screen's Button1 then builds the tables it makes.
     Public Sub New(Optional runSetup As Boolean = False)
@@ -28,14 +31,19 @@ Public Class ProgramData
         Directory.CreateDirectory(backup)
         File.Copy(DataFile, Path.Combine(Application.StartupPath, "tortanix1.mdb"), True)
         AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
+        If runSetup AndAlso setUpFile IsNot Nothing Then File.Copy(setUpFile, DataFile, True)
         answerer.Start()
         tortanix.connect()
-        If runSetup Then
+        If runSetup AndAlso setUpFile Is Nothing Then
             Dim setup = tortanix.My.MyProject.Forms.updatesoftware
             setup.Show()
             setup.Button1.PerformClick()
             Messages.Clear()
             tortanix.connect()
+            Dim made = Path.Combine(Path.GetTempPath(), "tortanix-setup-" & Guid.NewGuid().ToString("N") & ".mdb")
+            File.Copy(DataFile, made)
+            setUpFile = made
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() File.Delete(made)
         End If
     End Sub
 
@@ -93,13 +101,31 @@ Public Class ProgramData
             f.Dispose()
         Next
         For Each p In GetType(tortanix.My.MyProject.MyForms).GetFields(BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
-            If GetType(Form).IsAssignableFrom(p.FieldType) Then p.SetValue(tortanix.My.MyProject.Forms, Nothing)
+            If GetType(Form).IsAssignableFrom(p.FieldType) Then
+                CType(p.GetValue(tortanix.My.MyProject.Forms), Form)?.Dispose()
+                p.SetValue(tortanix.My.MyProject.Forms, Nothing)
+            End If
+        Next
+        ' Mono keeps the drop-down menus, calendars and tool tips of disposed forms, and the records
+        ' of their destroyed windows, so that each test ran slower than the one before: they go too.
+        Dim hwnd = GetType(Form).Assembly.GetType("System.Windows.Forms.Hwnd")
+        Dim windows = CType(hwnd.GetField("windows", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Hashtable)
+        For Each popup In windows.Values.Cast(Of Object)().Select(Function(w) Control.FromHandle(CType(hwnd.GetProperty("Handle").GetValue(w), IntPtr))).Where(Function(c) TypeOf c Is ToolStripDropDown OrElse TypeOf c Is MonthCalendar OrElse c IsNot Nothing AndAlso c.GetType().Name = "ToolTipWindow").ToList()
+            popup.Dispose()
+        Next
+        Dim zombie = hwnd.GetField("zombie", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each w In windows.Values.Cast(Of Object)().Where(Function(x) CBool(zombie.GetValue(x))).Distinct().ToList()
+            CType(w, IDisposable).Dispose()
         Next
         ' A new start of the program: its shared look-up data and flags begin empty.
         tortanix.suggest.ds = New DataSet()
         tortanix.suggest.sign = 0
         tortanix.connection.incharge = Nothing
         SqliteConnection.ClearAllPools()
+        ' The disposed forms' fonts are finalized here, while no form draws: libgdiplus was seen to
+        ' abort, freeing a font family twice, when they were finalized while the next test drew.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         Try
             Directory.Delete(Folder, True)
         Catch
