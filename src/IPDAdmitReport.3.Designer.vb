@@ -1,4 +1,0 @@
-Partial Class ipdadmitreport
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class accountworkprintsetup
-    Inherits System.Windows.Forms.Form
-
-End Class

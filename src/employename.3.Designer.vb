@@ -1,4 +1,0 @@
-Partial Class employename
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class greenvegetablework
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class newjobentry
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class testdonereport
-    Inherits System.Windows.Forms.Form
-
-End Class

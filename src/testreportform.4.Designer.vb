@@ -1,4 +1,0 @@
-Partial Class testreportform
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class testreportformquick
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class testreportformupdate
-    Inherits System.Windows.Forms.Form
-
-End Class
