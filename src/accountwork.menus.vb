@@ -1,5 +1,5 @@
-' The dashboard's buttons and menu items that had no handler, each joined to the screen its caption
-' names, as the menu items of the same kind open theirs.
+' The dashboard's buttons and menu items, each opening the screen its caption names, as the menu
+' items of the same kind open theirs.
 Partial Public Class accountwork
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

@@ -1,5 +1,5 @@
-' The dashboard's menu items and buttons that had no handler, each joined to the screen or routine
-' its caption names, as the items of the same kind open theirs.
+' The dashboard's menu items and buttons, each opening the screen or running the routine its caption
+' names, as the items of the same kind do.
 Partial Public Class homepage
 
     Private Sub MedicineUpdateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MedicineUpdateToolStripMenuItem.Click
