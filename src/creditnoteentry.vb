@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Sale return (credit note), retail. Sale reports and lists fill it, as a new note or an opened one.
-''' It is the first commit's sale return (credit note) screen, salewhosaleposcreditnote, which saves into creditnoteentry and creditnotedetail.
+''' It is the sale return (credit note) screen salewhosaleposcreditnote, which saves into creditnoteentry and creditnotedetail.
 ''' </summary>
 Public Class creditnoteentry
     Inherits salewhosaleposcreditnote

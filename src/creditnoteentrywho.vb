@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Sale return (credit note), wholesale. The credit note list fills it when a note is opened.
-''' It is the retail credit note screen, creditnoteentry (the first commit's salewhosaleposcreditnote), under the
+''' It is the retail credit note screen, creditnoteentry (salewhosaleposcreditnote), under the
 ''' item grid's name its callers use.
 ''' </summary>
 Public Class creditnoteentrywho

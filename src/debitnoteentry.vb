@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 ''' <summary>
 ''' Purchase return (debit note). The return list, the ledger and the batch list fill it, as a new note or an opened one.
-''' No screen of the first commit saves a debit note; this one saves into debitnoteentry and
+''' It saves into debitnoteentry and
 ''' debitnoteentrydetail in the column order the return list, the ledger and the stock sums read.
 ''' </summary>
 Public Class debitnoteentry

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Voucher report and update: the first commit's receiptreporthospital already lists the
+''' Voucher report and update: receiptreporthospital lists the
 ''' voucherhospital rows by date, account, number and user, totals them and deletes them, so the
 ''' menus' voucher report is that screen.
 ''' </summary>

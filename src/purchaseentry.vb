@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Purchase bill. Purchase lists, the ledger and the account lists fill it, as a new bill or an opened one.
-''' It is the first commit's purchase screen, purwhosalepos, which saves into purchaseentry, purchaseentrydetail and stockentry.
+''' It is the purchase screen purwhosalepos, which saves into purchaseentry, purchaseentrydetail and stockentry.
 ''' </summary>
 Public Class purchaseentry
     Inherits purwhosalepos

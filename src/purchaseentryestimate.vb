@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 ''' <summary>
 ''' Purchase estimate bill. Purchase lists and the ledger fill it, as a new bill or an opened one.
-''' No screen of the first commit saves one; this one saves into purchaseentryestimate and
+''' It saves into purchaseentryestimate and
 ''' purchaseentrydetailest in the column order the purchase report, the ledger and the stock sums
 ''' read, and puts the quantity into stock.
 ''' </summary>

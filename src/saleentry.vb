@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 ''' <summary>
 ''' Retail sale bill. Sale reports, the hospital bill screens and the batch lists fill it, as a new bill or an opened one.
-''' It is the first commit's sale screen saleentrywhopos, the screen whose item grid and batch list these callers fill; it saves the
+''' It is the sale screen saleentrywhopos, the screen whose item grid and batch list these callers fill; it saves the
 ''' bill into saleentry and its lines into saleentrydetail, the tables the retail sale report, the ledgers, the day book, GSTR-1 and
 ''' the outstanding reports read (entrytype SALE), in the column order setup makes them (saleentrysetup, saleentrydetailsetup).
 ''' </summary>

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Retail estimate sale bill. Sale reports fill it when a bill is opened.
-''' It is the first commit's estimate screen, estimateoutwhosalepos, which saves into saleentrywhoest and salewholsaleestmatedetail.
+''' It is the estimate screen estimateoutwhosalepos, which saves into saleentrywhoest and salewholsaleestmatedetail.
 ''' </summary>
 Public Class saleentryretailest
     Inherits estimateoutwhosalepos

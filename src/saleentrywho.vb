@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Wholesale sale bill. Sale lists, ledgers and the batch list fill it, as a new bill or an opened one.
-''' It is the first commit's wholesale sale screen, saleentrywhopos, which saves into saleentrywho.
+''' It is the wholesale sale screen saleentrywhopos, which saves into saleentrywho.
 ''' </summary>
 Public Class saleentrywho
     Inherits saleentrywhopos

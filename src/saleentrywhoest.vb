@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Wholesale estimate sale bill. The estimate lists and the batch list fill it, as a new bill or an opened one.
-''' It is the first commit's estimate screen, estimateoutwhosalepos, which saves into saleentrywhoest and salewholsaleestmatedetail.
+''' It is the estimate screen estimateoutwhosalepos, which saves into saleentrywhoest and salewholsaleestmatedetail.
 ''' </summary>
 Public Class saleentrywhoest
     Inherits estimateoutwhosalepos

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 ''' <summary>
 ''' Quick sale order: the product lists hand it the party name.
-''' No screen of the first commit saves one; this one saves its lines into saleorderquick, the
+''' It saves its lines into saleorderquick, the
 ''' table the sale order list (saleorderupdate) reads: one row per item with the customer's name,
 ''' mobile and address, the delivery date and remarks.
 ''' </summary>
