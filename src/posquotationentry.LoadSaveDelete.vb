@@ -346,7 +346,7 @@ Partial Public Class posquotationentry
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Try
             Dim db As String = Application.StartupPath & "\tortanix1.mdb"
-            System.IO.File.Copy(db, Application.StartupPath & "\BACKUP\" & CStr(Now.Day) & "-" & CStr(Now.Month) & "-" & CStr(Now.Year) & "-" & CStr(Now.Hour) & "-" & CStr(Now.Minute) & "-" & CStr(Now.Second) & "POS_DELETE.mdb")
+            System.IO.File.Copy(db, Application.StartupPath & "\BACKUP\" & Now.Day & "-" & Now.Month & "-" & Now.Year & "-" & Now.Hour & "-" & Now.Minute & "-" & Now.Second & "POS_DELETE.mdb")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
