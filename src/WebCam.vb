@@ -6,12 +6,12 @@ Imports WebCam_Capture
 Public Class WebCam
     Private webcam As WebCamCapture
     Private _FrameImage As System.Windows.Forms.PictureBox
-    Private FrameNumber As Integer = 30
+    Private CaptureMilliseconds As Integer = 30
 
     Public Sub InitializeWebCam(ByRef ImageControl As System.Windows.Forms.PictureBox)
         webcam = New WebCamCapture()
         webcam.FrameNumber = 0
-        webcam.TimeToCapture_milliseconds = FrameNumber
+        webcam.TimeToCapture_milliseconds = CaptureMilliseconds
         AddHandler webcam.ImageCaptured, AddressOf webcam_ImageCaptured
         _FrameImage = ImageControl
     End Sub
@@ -21,7 +21,7 @@ Public Class WebCam
     End Sub
 
     Public Sub Start()
-        webcam.TimeToCapture_milliseconds = FrameNumber
+        webcam.TimeToCapture_milliseconds = CaptureMilliseconds
         webcam.Start(0)
     End Sub
 
