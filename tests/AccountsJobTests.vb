@@ -1,8 +1,8 @@
 Imports System.Reflection
 Imports Xunit
 
-' The accounts jobs of issue 29 (items 4-9): the optical bill, opening stock in the product master,
-' the stock reports, GSTR-1, the debit note and the dashboard's joined items, each through the
+' The accounts jobs: the optical bill, opening stock in the product master, the stock reports,
+' GSTR-1, the debit note and the dashboard's menu items, links and buttons, each through the
 ' screen its menu opens, on a data file set up by the setup screen with a company, a financial year,
 ' two accounts and two products put in as test data.
 Public Class AccountsJobTests
@@ -481,7 +481,7 @@ Public Class AccountsJobTests
         IO.File.Delete(xf)
     End Sub
 
-    ' The dashboard's joined items and buttons open the screens their captions name.
+    ' The dashboard's menu items, links and buttons open the screens their captions name.
     <Fact>
     Public Sub JoinedDashboardItemsOpenTheirScreens()
         LogIn("ACCOUNTS")

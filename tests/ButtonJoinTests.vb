@@ -2,8 +2,8 @@ Imports System.IO
 Imports System.Reflection
 Imports Xunit
 
-' Buttons joined to the work their captions name (issue 42, buttons on other screens), each on the
-' screen its dashboard opens, on a data file set up by the setup screen.
+' Buttons that do the work their captions name, each on the screen its dashboard opens, on a data
+' file set up by the setup screen.
 Public Class ButtonJoinTests
     Implements IDisposable
 

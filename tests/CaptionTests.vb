@@ -1,7 +1,7 @@
 Imports System.Text.RegularExpressions
 Imports Xunit
 
-' The rebuilt layouts' captions: on each screen as it opens, no visible control shows its own
+' The screens' captions: on each screen as it opens, no visible control shows its own
 ' name ("Button2", "Label9", "GroupBox12" ...) instead of what it is for.
 Public Class CaptionTests
     Implements IDisposable

@@ -298,8 +298,8 @@ Public Class EntryScreenTests
             f.txtpaidfee.Text = p.Split("|"c)(1)
             f.btnsave.PerformClick()
         Next
-        ' The eye register's own list selects the unbracketed column group (issue 24's mend); the eye
-        ' dashboard's daily collection reads the same rows.
+        ' The eye register's own list selects the unbracketed column group; the eye dashboard's
+        ' daily collection reads the same rows.
         fs.evlazoeyehomepage.IncomeAndExpensesToolStripMenuItem.PerformClick()
         Dim d = fs.dailycollection
         d.cmbdepartment.Text = "OPD REGISTRATION"

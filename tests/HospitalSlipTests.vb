@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Xunit
 
-' Issue 34: hospital, doctor, eye and lab jobs that stored or showed a wrong result, each from its
+' Hospital, doctor, eye and lab jobs and what each stores or shows, each from its
 ' dashboard's menu, on two items.
 Public Class HospitalSlipTests
     Implements IDisposable

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Xunit
 
-' The saves that rest on the rebuilt layouts' starting values and grid columns: the account and
+' The saves that rest on the layouts' starting values and grid columns: the account and
 ' product masters, the vegetable sale return, the classic test result and the patient receipt,
 ' each through the screen its menu opens.
 Public Class LayoutTests

@@ -1,10 +1,10 @@
 Imports System.Reflection
 Imports Xunit
 
-' Issue 40, items 6-11 (and issue 42's quotation Delete): bills opened from the party ledger, the
-' quotation's bill list, Save and Print and Delete, the POS print, the vegetable return's update
-' and Item Edit/Delete, each through the screen its menu opens, on a data file set up by the setup
-' screen with a company, a financial year, an account and two products in stock put in as test data.
+' Bills opened from the party ledger, the quotation's bill list, Save and Print and Delete, the POS
+' print, the vegetable return's update and Item Edit/Delete, each through the screen its menu opens,
+' on a data file set up by the setup screen with a company, a financial year, an account and two
+' products in stock put in as test data.
 Public Class LedgerStockTests
     Implements IDisposable
 

@@ -1,8 +1,8 @@
 Imports System.Reflection
 Imports Xunit
 
-' Forms the first commit opened but lacked: the print-format master, the sample bill's lab picker, the property-deal
-' dashboard and the flex sale bill, each run from its caller on a data file set up by the setup screen.
+' The print-format master, the sample bill's lab picker, the property-deal dashboard, the vaccine
+' certificate and the flex sale bill, each run from its caller on a data file set up by the setup screen.
 Public Class MasterFormTests
     Implements IDisposable
 

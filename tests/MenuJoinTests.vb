@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Xunit
 
-' The dashboards' menu items and buttons joined to the screens and routines they name (issue 42),
+' The dashboards' menu items and buttons open the screens and run the routines they name,
 ' on a data file set up by the setup screen, with two medicines in stock, a product, a test name,
 ' a purchase line and a sale line each entered twice, and a room.
 Public Class MenuJoinTests

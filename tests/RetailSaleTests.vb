@@ -206,7 +206,7 @@ Public Class RetailSaleTests
         fs.purchaseentry.txtinvnoparty.Text = "PB-9"
         fs.purchaseentry.Button1.PerformClick()
         fs.purchaseentry.Close()
-        data.Sql("update purchaseentry set entrytype='PUR'") ' as the save writes it on main (issue 28)
+        data.Sql("update purchaseentry set entrytype='PUR'") ' as the purchase save writes it
         fs.accountwork.btnpurreport.PerformClick()
         fs.purreport.Button1.PerformClick()
         Open(fs.purreport.DataGridView1registrationrpt, "PUR")

@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Issue 37, on a data file set up by the setup screen with the company saved through Company
+' Start-up jobs, on a data file set up by the setup screen with the company saved through Company
 ' Header: the service job card's company, the first-start setup form and the financial year menu.
 Public Class StartJobTests
     Implements IDisposable

@@ -2,11 +2,11 @@ Imports System.IO
 Imports System.Reflection
 Imports Xunit
 
-' Issue 35, items 6-11: the POS retail bill, the stock statement, the vegetable entry numbers, Item
-' Edit/Delete, Medicine > Update under DR_PRESCRIBE and the test master's empty save, each through
-' the screen its menu opens, on a data file set up by the setup screen with a company, a financial
-' year, two accounts and two products in stock put in as test data. Issue 47, items 1 and 2: the
-' opening stock imported from Excel and the Stock > Whosale list.
+' The POS retail bill, the stock statement, the vegetable entry numbers, Item Edit/Delete,
+' Medicine > Update under DR_PRESCRIBE, the test master's empty save, the opening stock imported
+' from Excel and the Stock > Whosale list, each through the screen its menu opens, on a data file
+' set up by the setup screen with a company, a financial year, two accounts and two products in
+' stock put in as test data.
 Public Class StockSlipTests
     Implements IDisposable
 

@@ -1,12 +1,11 @@
 Imports System.Reflection
 Imports Xunit
 
-' Sale returns, opened bills, the retail sale's party balance and the quotation (issue 35, items
-' 1-5), the return's and the wholesale bill's party balance and the lab bill's net (issue 40), the
-' balance after bill deletes, returns and stock-out bills saved on a default printer and the
-' quotation's update (issue 45), a quantity changed in an opened quotation's grid (issue 51) and
-' point-of-sale bills saved with fast print on (issue 50), each through its menu on a data file set
-' up by the setup screen, with an account, a product and a stock batch of 10.
+' Sale returns, opened bills, the retail sale's party balance, the quotation, the return's and the
+' wholesale bill's party balance, the lab bill's net, the balance after bill deletes, returns and
+' stock-out bills saved on a default printer, the quotation's update, a quantity changed in an
+' opened quotation's grid and point-of-sale bills saved with fast print on, each through its menu
+' on a data file set up by the setup screen, with an account, a product and a stock batch of 10.
 Public Class TradeSlipTests
     Implements IDisposable
 

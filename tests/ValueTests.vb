@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports Xunit
 
-' Values that one part of the program writes and another reads (issue 28): the company details,
+' Values that one part of the program writes and another reads: the company details,
 ' today's date, the receipt type, the journal's columns, the lab bills of a patient, starting
 ' values, table shapes and the test-wise dates, each through the screen its menu opens, on a data
 ' file set up by the setup screen with a company saved in full.
