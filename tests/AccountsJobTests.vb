@@ -483,7 +483,7 @@ Public Class AccountsJobTests
 
     ' The dashboard's menu items, links and buttons open the screens their captions name.
     <Fact>
-    Public Sub JoinedDashboardItemsOpenTheirScreens()
+    Public Sub DashboardItemsOpenTheirScreens()
         LogIn("ACCOUNTS")
         Dim a = fs.accountwork
         Dim items As Object() = {a.AccountNameToolStripMenuItem, "ladzerentery", a.ItemNameToolStripMenuItem, "productnameentry", a.Gstr1ToolStripMenuItem, "gstr1allnew",

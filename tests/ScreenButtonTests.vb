@@ -4,7 +4,7 @@ Imports Xunit
 
 ' Buttons that do the work their captions name, each on the screen its dashboard opens, on a data
 ' file set up by the setup screen.
-Public Class ButtonJoinTests
+Public Class ScreenButtonTests
     Implements IDisposable
 
     Private ReadOnly data As New ProgramData(runSetup:=True)
@@ -40,7 +40,7 @@ Public Class ButtonJoinTests
     ' the two quick report screens, 2 leaving 1; of purchase bills 1 (3 pcs) and 2 (4 pcs), 2, first
     ' in the purchase list, is deleted and its 4 taken out of stock; the Back buttons close.
     <Fact>
-    Public Sub JoinedDeletesRemoveTheShownReportAndBill()
+    Public Sub DeleteButtonsRemoveTheShownReportAndBill()
         For Each n In {1, 2}
             data.Sql("insert into newtestdonereport (reportregno, customerid, datereport, doctorname, patientname, address1, age, sex, testname) values (" & n & ", " & n & ", '" & today & "', 'SELF', 'PATIENT " & n & "', 'CBC', '30', 'MALE', 'CBC')")
             data.Sql("insert into newtestdonedetail values ('HB', '12-16', '13', '" & n & "', '1', '" & n & "', '16', '12', 'g/dl', '1', 'HB', '', 'PATIENT " & n & "', 'testreport')")
@@ -83,7 +83,7 @@ Public Class ButtonJoinTests
     ' two, listed by the registration screen's Today Registation, 2 is deleted; Update Product
     ' opens the chosen stock item in the product editor.
     <Fact>
-    Public Sub JoinedButtonsListExportDeleteAndOpen()
+    Public Sub ButtonsListExportDeleteAndOpen()
         For Each n In {1, 2}
             data.Sql("insert into registration (regdate, regid, namepatient, regbillno, mob1, paidfee, cashreceive, otherreceive, remarks, consltant, username, entrytime, patientno, refby) values ('" & today & "', " & n & ", 'PATIENT " & n & "', " & n & ", '98765', 100, 100, 0, '', 'DR MEHTA', '" & {"Admin", "RECEPTION"}(n - 1) & "', '10:00', " & n & ", 'SELF')")
             data.Sql("insert into productname (serialno, groupname, productname, companyname, unitname, pack1, pack2, hsncode, purtax, saletax, barcodeno, packqty, minqty, Qty_Loose, Qty, totallooseqty, SaleRate, cesstaxper, cesstaxamt) values (" & n & ", 'GENERAL', '" & {"MANGO JAM", "TOMATO KETCHUP"}(n - 1) & "', 'RAM TRADERS', 'PCS', '1', 1, '2103', '12', '12', '89010000" & n & "', 1, 0, '0', 0, 0, 110, 0, 0)")

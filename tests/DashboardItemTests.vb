@@ -4,7 +4,7 @@ Imports Xunit
 ' The dashboards' menu items and buttons open the screens and run the routines they name,
 ' on a data file set up by the setup screen, with two medicines in stock, a product, a test name,
 ' a purchase line and a sale line each entered twice, and a room.
-Public Class MenuJoinTests
+Public Class DashboardItemTests
     Implements IDisposable
 
     Private ReadOnly data As New ProgramData(runSetup:=True)
@@ -59,7 +59,7 @@ Public Class MenuJoinTests
     ' Medicine Update lists the two medicines in stock, Branch/Lab Name saves two accounts under
     ' BRANCH, &Refresh shows the room, and the clean-ups leave one of each twice-entered row.
     <Fact>
-    Public Sub JoinedDashboardItemsOpenTheirScreensAndRunTheirRoutines()
+    Public Sub DashboardItemsOpenTheirScreensAndRunTheirRoutines()
         LogIn("HOSPITAL_PATHO")
         Dim h = fs.homepage
         h.MedicineUpdateToolStripMenuItem.PerformClick()
