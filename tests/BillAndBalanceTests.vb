@@ -6,7 +6,7 @@ Imports Xunit
 ' stock-out bills saved on a default printer, the quotation's update, a quantity changed in an
 ' opened quotation's grid and point-of-sale bills saved with fast print on, each through its menu
 ' on a data file set up by the setup screen, with an account, a product and a stock batch of 10.
-Public Class TradeSlipTests
+Public Class BillAndBalanceTests
     Implements IDisposable
 
     Private ReadOnly data As New ProgramData(runSetup:=True)

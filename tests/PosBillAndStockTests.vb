@@ -7,7 +7,7 @@ Imports Xunit
 ' from Excel and the Stock > Whosale list, each through the screen its menu opens, on a data file
 ' set up by the setup screen with a company, a financial year, two accounts and two products in
 ' stock put in as test data.
-Public Class StockSlipTests
+Public Class PosBillAndStockTests
     Implements IDisposable
 
     Private ReadOnly data As New ProgramData(runSetup:=True)

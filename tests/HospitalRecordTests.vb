@@ -3,7 +3,7 @@ Imports Xunit
 
 ' Hospital, doctor, eye and lab jobs and what each stores or shows, each from its
 ' dashboard's menu, on two items.
-Public Class HospitalSlipTests
+Public Class HospitalRecordTests
     Implements IDisposable
 
     Private ReadOnly data As New ProgramData(runSetup:=True)
