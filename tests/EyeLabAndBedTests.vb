@@ -3,7 +3,7 @@ Imports Xunit
 
 ' The eye prescription and eye register, the bed transfer, the test master, the lab bill's totals
 ' and the bulk delete, each through its dashboard's menu and its own screen.
-Public Class PatientJob2Tests
+Public Class EyeLabAndBedTests
     Implements IDisposable
 
     Private ReadOnly data As New ProgramData(runSetup:=True)
