@@ -149,7 +149,7 @@ Public Class ClinicJobTests
     ' exported to Excel.
     <Fact>
     Public Sub XrayPatientWiseReportExportsAnEntryWithNoReferrer()
-        data.Sql("insert into ultrasoundreport (parametername, remarksname, ascno, testid, regno, entryno, entrydate) values ('LIVER', 'ENLARGED', '1', '7', '5', '1', '" & CStr(Date.Today) & "')")
+        data.Sql("insert into ultrasoundreport (parametername, remarksname, ascno, testid, regno, entryno, entrydate) values ('LIVER', 'ENLARGED', '1', '7', '5', '1', '" & Date.Today & "')")
         Dim xf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "REPROT.xlsx")
         Directory.CreateDirectory(Path.GetDirectoryName(xf))
         If File.Exists(xf) Then File.Delete(xf)
