@@ -565,7 +565,7 @@ Namespace Global.System.Data.OleDb
                     End Using
                 End Using
             Catch ex As SqliteException
-                Throw New OleDbException(ex.Message.Split(ChrW(10)).Last(), ex)
+                Throw New OleDbException(ex.Message.Split(ControlChars.Lf).Last(), ex)
             End Try
             If kind = "create" OrElse kind = "alter" OrElse kind = "drop" Then tables.Clear()
             Return r
