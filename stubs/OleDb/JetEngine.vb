@@ -67,7 +67,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Private Shared Function Tokens(sql As String) As List(Of Tok)
-            Dim L As New List(Of Tok), i = 0, sp = False, n = sql.Length
+            Dim toks As New List(Of Tok), i = 0, sp = False, n = sql.Length
             While i < n
                 Dim c = sql(i), j = i + 1, k = "o"c, t As String = Nothing
                 If Char.IsWhiteSpace(c) Then
@@ -108,10 +108,10 @@ Namespace Global.System.Data.OleDb
                 ElseIf j < n AndAlso Array.IndexOf({"<>", "<=", ">=", "!=", "||"}, sql.Substring(i, 2)) >= 0 Then
                     j += 1
                 End If
-                L.Add(New Tok With {.K = k, .T = If(t, sql.Substring(i, j - i)), .Sp = sp})
+                toks.Add(New Tok With {.K = k, .T = If(t, sql.Substring(i, j - i)), .Sp = sp})
                 sp = False : i = j
             End While
-            Return L
+            Return toks
         End Function
 
         Private Shared Function IsName(t As Tok) As Boolean
