@@ -222,8 +222,7 @@ Namespace Microsoft.Office.Interop.Excel
                 Dim row = ws.sheet.GetRow(r)
                 Dim cell = If(row Is Nothing, Nothing, row.GetCell(c))
                 If cell Is Nothing Then Return Nothing
-                Dim t = If(cell.CellType = CellType.Formula, cell.CachedFormulaResultType, cell.CellType)
-                Select Case t
+                Select Case If(cell.CellType = CellType.Formula, cell.CachedFormulaResultType, cell.CellType)
                     Case CellType.Numeric
                         If DateUtil.IsCellDateFormatted(cell) Then Return cell.DateCellValue
                         Return cell.NumericCellValue

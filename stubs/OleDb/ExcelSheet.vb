@@ -48,8 +48,7 @@ Namespace Global.System.Data.OleDb
 
         Private Function Value(cell As ICell) As Object
             If cell Is Nothing Then Return DBNull.Value
-            Dim t = If(cell.CellType = CellType.Formula, cell.CachedFormulaResultType, cell.CellType)
-            Select Case t
+            Select Case If(cell.CellType = CellType.Formula, cell.CachedFormulaResultType, cell.CellType)
                 Case CellType.Numeric
                     If DateUtil.IsCellDateFormatted(cell) Then Return cell.DateCellValue
                     Return cell.NumericCellValue
