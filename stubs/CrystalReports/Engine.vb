@@ -190,8 +190,7 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
         ' A value as one line of text: line breaks inside become " / ", trailing ones are dropped.
         Private Shared Function CellText(ByVal v As Object) As String
             If v Is Nothing OrElse v Is DBNull.Value Then Return ""
-            Dim s As String = Convert.ToString(v).Replace(vbCrLf, vbLf).Replace(vbCr, vbLf).TrimEnd(ControlChars.Lf)
-            Return s.Replace(vbLf, " / ")
+            Return Convert.ToString(v).Replace(vbCrLf, vbLf).Replace(vbCr, vbLf).TrimEnd(ControlChars.Lf).Replace(vbLf, " / ")
         End Function
     End Class
 
