@@ -193,7 +193,7 @@ Public Class EyeLabAndBedTests
         For Each room In {"GENERAL-1", "GENERAL-2", "PRIVATE-1"}
             data.Sql("insert into roomname (roomname, booked, roomtype, rentamt, netame) values ('" & room & "', 0, 'WARD', 500, 500)")
         Next
-        ' Bookings as the bed booking screen writes them, by position (src/Roombooking.2.vb:68).
+        ' Bookings as the bed booking screen writes them, by position (src/Roombooking.SaveAndDelete.vb:68).
         For i = 1 To 2
             data.Sql("insert into roombooking values (" & (i + 6) & ", '2026-12-01 00:00:00', " & i & ", 'WARD', 'GENERAL-" & i & "', 500, '0', 'PATIENT " & i & "', 'ADDRESS', 'CITY', 'STATE', '98765', 'REL', '1980-01-01 00:00:00', '0', '', '46', 'MALE', '0', '', 'Admin', '10:00', '0', " & i & ")")
         Next
