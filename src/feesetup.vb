@@ -26,8 +26,8 @@ Public Class feesetup
                 End If
 
 
-                ' This one flag disables the whole grid, which blocks the Delete buttons too.
-                If reader.Item(1) = 1 Then
+                ' Either flag disables the whole grid, which blocks the Delete buttons too.
+                If reader.Item(1) = 1 Or reader.Item(2) = 1 Then
                     Me.DataGridView2.Enabled = False
                     Label2.Text = "[  Update And Delete Lock  ]"
                 Else

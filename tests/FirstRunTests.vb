@@ -105,6 +105,17 @@ Public Class FirstRunTests
         Assert.False(fs.feesetup.Button5.Enabled)
     End Sub
 
+    ' A user whose fee delete is locked, its update not: the fee list, whose one action is
+    ' Delete, is shut.
+    <Fact>
+    Public Sub FeeDeleteLockShutsTheFeeList()
+        data.Sql("update login set type='HOSPITAL'")
+        data.Sql("update userlock set feeupdate=0, feedelete=1 where username='Admin'")
+        LogIn("Admin", "Admin")
+        fs.homepage.FeeSetupToolStripMenuItem.PerformClick()
+        Assert.False(fs.feesetup.DataGridView2.Enabled)
+    End Sub
+
     <Fact>
     Public Sub MessageSettingsAreReadBackAsSaved()
         data.Sql("update login set type='HOSPITAL'")
