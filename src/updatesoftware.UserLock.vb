@@ -34,10 +34,10 @@ Partial Public Class updatesoftware
         Try
             cmd = New OleDbCommand("alter table userlock add column userpassword text(255)", cnt)
             cmd.ExecuteNonQuery()
-            ' The UPDATE has no WHERE clause, so every existing row receives this password, not
-            ' only one account. The same holds for each later default: all users start with an
-            ' identical value for a newly added column.
-            cmd = New OleDbCommand("update userlock set userpassword='Admin'", cnt)
+            ' Only the built-in Admin row receives this password; other existing rows keep it
+            ' empty. Each later default has no WHERE clause: all users start with an identical
+            ' value for a newly added column.
+            cmd = New OleDbCommand("update userlock set userpassword='Admin' where username='Admin'", cnt)
             cmd.ExecuteNonQuery()
             reader.Close()
         Catch ex As Exception

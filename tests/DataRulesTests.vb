@@ -170,4 +170,17 @@ Public Class DataRulesTests
         Assert.Equal("0.0", data.Sql("select ifnull(disper1 || '', 'Null') from saleentrydetail where ascno=1"))
         Assert.Equal("9", data.Sql("select ifnull(printheadsize, 'Null') from printsetupcui where formatname='DEFULT'"))
     End Sub
+
+    ' Setup run on an older data file whose user rights rows lack userpassword: the column's
+    ' 'Admin' goes to the built-in Admin alone, not to each kept user.
+    <Fact>
+    Public Sub SetupAddingUserPasswordGivesItToAdminAlone()
+        data.Sql("alter table userlock drop column userpassword")
+        data.Sql("insert into userlock (username) values ('RAVI')")
+        Dim setup = tortanix.My.MyProject.Forms.updatesoftware
+        setup.Show()
+        setup.Button1.PerformClick()
+        Assert.Equal("Admin", data.Sql("select userpassword from userlock where username='Admin'"))
+        Assert.Equal(DBNull.Value, data.Sql("select userpassword from userlock where username='RAVI'"))
+    End Sub
 End Class
