@@ -366,7 +366,7 @@ Partial Public Class homepage
             ' The booked flag is joined in as a literal, and only the room name is a parameter.
             ' OleDb binds "?" by position, so AddWithValue calls must stay in the same order as
             ' the placeholders.
-            cmd = New OleDbCommand("select rb.regnumber,rb.patientname,rb.add,rb.mob,rb.dateadmitt from roombooking rb,roomname rn where rn.booked=" & 1 & " and rb.nameofroom=?", cnt)
+            cmd = New OleDbCommand("select rb.regnumber,rb.patientname,rb.add,rb.mob,rb.dateadmitt from roombooking rb,roomname rn where rn.roomname=rb.nameofroom and rn.booked=" & 1 & " and rb.nameofroom=?", cnt)
             cmd.Parameters.AddWithValue("?", TextBox1.Text)
             reader = cmd.ExecuteReader()
             ' If several rows come back, each one overwrites the fields. The values of the last

@@ -214,6 +214,15 @@ Public Class HospitalJobTests
         Assert.Equal("1000 400 600", fs.homepage.TextBox7.Text & " " & fs.homepage.TextBox8.Text & " " & fs.homepage.TextBox9.Text)
     End Sub
 
+    ' BED 1 freed after its patient left while BED 2 is taken: BED 1's panel shows no patient.
+    <Fact>
+    Public Sub BedPanelOfAFreedBedShowsNoPatient()
+        data.Sql("insert into roomname values (1, 'BED 1', 'GENERAL', '', 500, 500, '', 0), (2, 'BED 2', 'GENERAL', '', 500, 500, '', 1)")
+        data.Sql("insert into roombooking values (1, '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 1, 'GENERAL', 'BED 1', 500, '0', 'RAVI KUMAR', 'MG ROAD', 'NAGPUR', 'MH', '9876543210', 'RAM', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', '0', '', '40', 'MALE', '0', 'BED 1', 'Admin', '10:00', '', 1)")
+        fs.homepage.TextBox1.Text = "BED 1"
+        Assert.Equal("", fs.homepage.TextBox3.Text)
+    End Sub
+
     ' Two registered patients admitted to beds from Indoor > IPD Registration Direct: each found
     ' by reg no, picked from the visit list and saved with Save Room Booking.
     <Fact>
