@@ -121,6 +121,8 @@ Public Class Roomtype
         End Try
 
         Try
+            txtroomytpeid.Items.Clear()
+            DataGridView1roomtypeid.Rows.Clear()
             connection.cmd = New OleDbCommand("select * from roomtype", connection.cnt)
 
             connection.reader = connection.cmd.ExecuteReader

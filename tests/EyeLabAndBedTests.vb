@@ -211,4 +211,20 @@ Public Class EyeLabAndBedTests
         Assert.Equal(8.0, CDbl(data.Sql("select ipdno from ipdservice where regnoipd=2 and roomname='PRIVATE-1' and doctocrname='Bed-Allow'")))
         Assert.Equal(1L, data.Sql("select count(*) from ipdservice where regnoipd=1 and doctocrname='Bed-Allow'"))
     End Sub
+
+    ' Two room types saved one after the other: the id list and the lookup grid hold each once.
+    <Fact>
+    Public Sub RoomTypesSavedAreListedOnce()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.RoomTypeToolStripMenuItem.PerformClick()
+        Dim f = fs.Roomtype
+        For Each t In {"GENERAL WARD", "PRIVATE"}
+            f.txtroomtypename.Text = t
+            f.btndoneroom.PerformClick()
+        Next
+        Assert.Equal(2L, data.Sql("select count(*) from roomtype"))
+        Assert.Equal(2, f.txtroomytpeid.Items.Count)
+        Assert.Equal(2, f.DataGridView1roomtypeid.Rows.Count)
+        Assert.Equal("3", f.txtroomytpeid.Text)
+    End Sub
 End Class
