@@ -273,12 +273,9 @@ Partial Public Class Roombooking
                 txtroomcharge.Text = reader(5)
                 If reader(7) = 0 Then
 
-                    ' txtroombooked changes only when chkroombookonoff agrees with the flag.
-                    ' Otherwise it keeps its earlier value, and that value still decides the
-                    ' patient lookup below.
-                    If Not chkroombookonoff.Checked Then
-                        txtroombooked.Text = "NO"
-                    End If
+                    ' txtroombooked follows the flag whatever chkroombookonoff shows, so it decides
+                    ' the patient lookup below for this room, not the one shown before.
+                    txtroombooked.Text = "NO"
                     ' A free room has no current patient, so its detail fields are cleared.
                     Me.TextBox12.Text = ""
 
@@ -288,9 +285,7 @@ Partial Public Class Roombooking
                     Label7.Hide()
                     GroupBox3.Hide()
                 Else
-                    If chkroombookonoff.Checked Then
-                        txtroombooked.Text = "YES"
-                    End If
+                    txtroombooked.Text = "YES"
                     GroupBox3.Show()
                     Label7.Show()
                 End If
@@ -298,8 +293,7 @@ Partial Public Class Roombooking
             reader.Close()
 
 
-            ' This test reads the text box, not column 7, so it follows whatever the check box
-            ' logic left there.
+            ' This test reads the text box, which the loop above set from column 7.
             If txtroombooked.Text = "YES" Then
                 ' dischargeyesno = 0 keeps only patients not yet discharged; if several match, the
                 ' last row read fills the fields.

@@ -64,6 +64,19 @@ Public Class ShapeTests
         Assert.Equal(1L, data.Sql("select count(*) from roombooking where ipdno=1 and regnumber=5 and roomcharge=900 and patientname='RAVI KUMAR'"))
     End Sub
 
+    ' A taken bed picked with Room Booked Msg unticked shows as booked, with its patient.
+    <Fact>
+    Public Sub BedBookingShowsTheTakenBedsPatient()
+        data.Sql("insert into roomname (roomname, booked, roomtype, rentamt, netame) values ('BED-7', 1, 'GENERAL WARD', 900, 900)")
+        data.Sql("insert into ipdservice (servicename, ipdno, patientname, regnoipd, roomname, dischargeyesno) values ('Bed-Allow', 1, 'RAVI KUMAR', 5, 'BED-7', 0)")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.NewToolStripMenuItem9.PerformClick()
+        Dim f = fs.Roombooking
+        f.Cmbroomname.Text = "BED-7"
+        Assert.Equal("YES", f.txtroombooked.Text)
+        Assert.Equal("RAVI KUMAR", f.TextBox12.Text)
+    End Sub
+
     <Fact>
     Public Sub LeaveEntryKeepsDesignationAndDays()
         LogIn("HOSPITAL_PATHO")
