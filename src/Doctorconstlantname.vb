@@ -191,9 +191,9 @@ Public Class Doctorconstlantname
                 ' Adds the new name to the registration form's lists so it can be chosen there
                 ' without reopening.
                 registration.cmbconsltantby.Items.Add(txtdoctorname.Text)
-                registration.cmbconsltantbyedit.Items.Add(txtdoctornameedit.Text)
+                registration.cmbconsltantbyedit.Items.Add(txtdoctorname.Text)
                 registration.cmbconsltantby.Text = txtdoctorname.Text
-                registration.cmbconsltantbyedit.Text = txtdoctornameedit.Text
+                registration.cmbconsltantbyedit.Text = txtdoctorname.Text
                 txtdoctorname.Text = ""
                 txtqualification.Text = ""
                 txtpersent.Text = "0.00"

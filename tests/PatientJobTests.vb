@@ -85,6 +85,17 @@ Public Class PatientJobTests
         Assert.Equal(200.0, data.Sql("select cashreceive from registration where regid=1"))
         Assert.Equal(200.0, data.Sql("select paidfee from registration where regid=1"))
     End Sub
+
+    ' A doctor saved on the consultant screen's add tab is offered by the registration's edit list.
+    <Fact>
+    Public Sub ConsultantSavedIsOfferedByTheRegistrationEditList()
+        fs.homepage.DoToolStripMenuItem.PerformClick()
+        Dim f = fs.Doctorconstlantname
+        f.txtdoctorname.Text = "DR MEHTA"
+        f.Button1.PerformClick()
+        Assert.Equal({"DR MEHTA"}, fs.registration.cmbconsltantbyedit.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
+        Assert.Equal("DR MEHTA", fs.registration.cmbconsltantbyedit.Text)
+    End Sub
     ' A registered patient, as the registration screen leaves one, admitted to a bed.
     Private Sub Admit(regno As Integer, name As String)
         data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, mob1, age, sex, weight, paidfee, consltant, manualregno, regbillno) values ('NEW', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', '9876543210', '40', 'MALE', 0, 0, 'DR SHARMA', '', " & regno & ")")
