@@ -49,7 +49,7 @@ Public Class defultprintdischarebill
             companyMob1 = companyMob1 & homepage.lblmobileno1.Text & vbNewLine
             patientName = patientName & dischargebill.txtname.Text & vbNewLine
             patientAge = patientAge & dischargebill.txtage.Text & vbNewLine
-            refBy = refBy & dischargebill.txtdiscounttotal.Text & vbNewLine
+            refBy = refBy & dischargebill.txtdoctorconsult.Text & vbNewLine
             gender = gender & dischargebill.txtgender.Text & vbNewLine
             admitDate = admitDate & dischargebill.txtadmitdate.Text & vbNewLine
             address1 = address1 & dischargebill.txtaddress.Text & vbNewLine

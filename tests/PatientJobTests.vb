@@ -250,6 +250,21 @@ Public Class PatientJobTests
         Assert.Equal("FEVER", data.Sql("select Diagnosis from dischargesummary where entryno=1 and regno='2'"))
     End Sub
 
+    ' A discharge bill printed for an admitted patient names the patient's consultant as referred by.
+    <Fact>
+    Public Sub DischargeBillPrintNamesTheConsultantAsRefBy()
+        Admit(1, "RAVI KUMAR")
+        Service(1, "RAVI KUMAR", "DRESSING", 400)
+        fs.homepage.DischargeBillToolStripMenuItem1.PerformClick()
+        Dim f = fs.dischargebill
+        f.cmbregno.Text = "1"
+        Key(f.cmbregno, Keys.Enter)
+        f.Button14.PerformClick()
+        Dim shown = ProgramData.All(fs.defultprintdischarebill.CrystalReportViewer1).OfType(Of DataGridView)().SelectMany(Function(g) g.Rows.Cast(Of DataGridViewRow)()).
+            Select(Function(r) Convert.ToString(r.Cells(0).Value) & " " & Convert.ToString(r.Cells(1).Value)).ToList()
+        Assert.Contains("refby DR SHARMA", shown)
+    End Sub
+
     ' The consolidated bill of a discharged patient whose IPD services carry tax: the bill shows
     ' the tax of those services.
     <Fact>
