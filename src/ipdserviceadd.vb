@@ -25,10 +25,10 @@ Public Class ipdserviceadd
                 ' This is a running total, e.g. 500 already shown plus a row amount of 200 gives
                 ' 700.
                 ipdservice.txtamounttotal.Text = Val(ipdservice.txtamounttotal.Text) + Val(DataGridView1ipdaddnew.Rows(i).Cells(4).Value)
-                ipdservice.txtpay.Text = REGCHARGE
+                ipdservice.txtpay.Text = Val(ipdservice.txtpay.Text) + REGCHARGE
                 ' For example, a total of 700 with a registration charge of 200 leaves dues of
                 ' 500.
-                ipdservice.txtdues.Text = Val(ipdservice.txtamounttotal.Text) - REGCHARGE
+                ipdservice.txtdues.Text = Val(ipdservice.txtamounttotal.Text) - Val(ipdservice.txtpay.Text)
             Next
             cmd = New OleDbCommand("select max(ascno) from ipdservice where regbillno=?", cnt)
             cmd.Parameters.AddWithValue("?", ipdservice.txtregmaxbillno.Text)

@@ -137,6 +137,25 @@ Public Class PatientJobTests
         Assert.Empty(data.Messages)
     End Sub
 
+    ' An admitted patient's bed, registration fee and sample added to the bill together: the fee
+    ' counts as paid and the rest as dues.
+    <Fact>
+    Public Sub IpdServiceAddCountsTheRegistrationFeeAsPaid()
+        Admit(1, "RAVI KUMAR")
+        data.Sql("update registration set paidfee=100 where regid=1")
+        data.Sql("insert into sampledetails (testname, receivetestamt, entrydate, patientname, regno, regbillno) values ('HAEMOGLOBIN', 150, '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 'RAVI KUMAR', '1', 1)")
+        fs.homepage.NewToolStripMenuItem17.PerformClick()
+        Dim f = fs.ipdservice
+        f.cmbregno.Text = "1"
+        Key(f.cmbregno, Keys.Enter)
+        fs.ipdserviceadd.Button2.PerformClick()
+        Assert.Equal(3, fs.ipdserviceadd.DataGridView1ipdaddnew.Rows.Count)
+        fs.ipdserviceadd.Button6.PerformClick()
+        Assert.Equal("750", f.txtamounttotal.Text)
+        Assert.Equal("100", f.txtpay.Text)
+        Assert.Equal("650", f.txtdues.Text)
+    End Sub
+
     ' A service line of the day before removed with Delete: the line added next still carries the
     ' bill's date, the admitted patient's registration date.
     <Fact>
