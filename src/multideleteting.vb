@@ -43,22 +43,24 @@ Public Class multideleteting
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If lbldeletetype.Text = "REGISTRATION" Then
             Try
-                ' The in-patient check uses the selected row's Reg No and Entry No. A match stops
+                ' The in-patient check uses each row's Reg No and Entry No. A match stops
                 ' the whole batch before anything is deleted.
-                connection.cmd = New OleDb.OleDbCommand("select regnoipd from ipdservice where regnoipd=? and regbillno=?", connection.cnt)
-                ' OleDb binds ? placeholders in the order the parameters are added, not by name,
-                ' so keep the AddWithValue calls in query order.
-                connection.cmd.Parameters.AddWithValue("@regnoipd", DataGridView1registrationrpt.CurrentRow.Cells(1).Value)
-                connection.cmd.Parameters.AddWithValue("@regbillno", DataGridView1registrationrpt.CurrentRow.Cells(2).Value)
-                connection.reader = connection.cmd.ExecuteReader
-                While connection.reader.Read
-                    If connection.reader(0) = DataGridView1registrationrpt.CurrentRow.Cells(1).Value Then
-                        MsgBox(" <- Sorry No Delete Becouse Patient Shift In ' IPD/DISCHARGE ' ->" & DataGridView1registrationrpt.CurrentRow.Cells(2).Value)
-                        connection.reader.Close()
-                        Exit Sub
-                    End If
-                End While
-                connection.reader.Close()
+                For i = 0 To DataGridView1registrationrpt.Rows.Count - 1
+                    connection.cmd = New OleDb.OleDbCommand("select regnoipd from ipdservice where regnoipd=? and regbillno=?", connection.cnt)
+                    ' OleDb binds ? placeholders in the order the parameters are added, not by name,
+                    ' so keep the AddWithValue calls in query order.
+                    connection.cmd.Parameters.AddWithValue("@regnoipd", DataGridView1registrationrpt.Rows(i).Cells(1).Value)
+                    connection.cmd.Parameters.AddWithValue("@regbillno", DataGridView1registrationrpt.Rows(i).Cells(2).Value)
+                    connection.reader = connection.cmd.ExecuteReader
+                    While connection.reader.Read
+                        If connection.reader(0) = DataGridView1registrationrpt.Rows(i).Cells(1).Value Then
+                            MsgBox(" <- Sorry No Delete Becouse Patient Shift In ' IPD/DISCHARGE ' ->" & DataGridView1registrationrpt.Rows(i).Cells(2).Value)
+                            connection.reader.Close()
+                            Exit Sub
+                        End If
+                    End While
+                    connection.reader.Close()
+                Next
             Catch ex As Exception
                 MsgBox(ex.Message)
                 Exit Sub

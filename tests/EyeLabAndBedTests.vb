@@ -117,6 +117,26 @@ Public Class EyeLabAndBedTests
         Assert.Equal(2L, data.Sql("select count(*) from registration"))
         Assert.Equal(1L, data.Sql("select count(*) from sampleentry"))
     End Sub
+
+    ' The bulk registration delete, with the clicked row's patient an out-patient and the other's
+    ' shifted to IPD: nothing is deleted.
+    <Fact>
+    Public Sub BulkRegistrationDeleteKeepsAnIpdPatientsRow()
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        For i = 1 To 2
+            data.Sql("insert into registration (regdate, regid, regbillno, namepatient) values ('" & today & "', " & i & ", " & i & ", 'PATIENT " & i & "')")
+        Next
+        data.Sql("insert into ipdservice (servicename, regnoipd, regbillno) values ('DRESSING', 1, 1)")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.MultiDeleteingToolStripMenuItem.PerformClick()
+        Dim f = fs.multideleteting
+        f.DateTimePicker1from.Value = Date.Today
+        f.DateTimePicker1.Value = Date.Today
+        f.Button1.PerformClick()
+        f.DataGridView1registrationrpt.CurrentCell = f.DataGridView1registrationrpt.Rows(1).Cells(0)
+        f.Button3.PerformClick()
+        Assert.Equal(2L, data.Sql("select count(*) from registration"))
+    End Sub
     ' The lab bill's totals follow the bill-wise setting: with it off, each test is paid in full.
     <Fact>
     Public Sub LabBillSavesWhatWasPaid()
