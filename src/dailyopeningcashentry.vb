@@ -84,10 +84,13 @@ Public Class dailyopeningcashentry
                 txtamount.Text = DataGridView1registrationrpt.CurrentRow.Cells(1).Value
                 txtremarks.Text = DataGridView1registrationrpt.CurrentRow.Cells(2).Value
                 cmbpersonname.Text() = DataGridView1registrationrpt.CurrentRow.Cells(3).Value
-                ' Any row with this amount on the picker's date matches, because BETWEEN with
-                ' equal bounds covers that single date. Only the current grid row is removed.
-                cmd = New OleDbCommand("delete from dailycashopening where amounttotal=? and entrydate between ? and ?", cnt)
+                ' The row's amount, remarks and person on the picker's date pick its entry, because
+                ' BETWEEN with equal bounds covers that single date. Only the current grid row is
+                ' removed.
+                cmd = New OleDbCommand("delete from dailycashopening where amounttotal=? and remarks=? and personname=? and entrydate between ? and ?", cnt)
                 cmd.Parameters.AddWithValue("?", DataGridView1registrationrpt.CurrentRow.Cells(1).Value)
+                cmd.Parameters.AddWithValue("?", DataGridView1registrationrpt.CurrentRow.Cells(2).Value)
+                cmd.Parameters.AddWithValue("?", DataGridView1registrationrpt.CurrentRow.Cells(3).Value)
                 cmd.Parameters.AddWithValue("?", DateTimePicker1start.Value.Date)
                 cmd.Parameters.AddWithValue("?", DateTimePicker1start.Value.Date)
                 cmd.ExecuteNonQuery()
@@ -111,8 +114,10 @@ Public Class dailyopeningcashentry
                 txtamount.Text = DataGridView1registrationrpt.CurrentRow.Cells(1).Value
                 txtremarks.Text = DataGridView1registrationrpt.CurrentRow.Cells(2).Value
                 cmbpersonname.Text() = DataGridView1registrationrpt.CurrentRow.Cells(3).Value
-                cmd = New OleDbCommand("delete from dailycashopening where amounttotal=? and entrydate between ? and ?", cnt)
+                cmd = New OleDbCommand("delete from dailycashopening where amounttotal=? and remarks=? and personname=? and entrydate between ? and ?", cnt)
                 cmd.Parameters.AddWithValue("?", DataGridView1registrationrpt.CurrentRow.Cells(1).Value)
+                cmd.Parameters.AddWithValue("?", DataGridView1registrationrpt.CurrentRow.Cells(2).Value)
+                cmd.Parameters.AddWithValue("?", DataGridView1registrationrpt.CurrentRow.Cells(3).Value)
                 cmd.Parameters.AddWithValue("?", DateTimePicker1start.Value.Date)
                 cmd.Parameters.AddWithValue("?", DateTimePicker1start.Value.Date)
                 cmd.ExecuteNonQuery()

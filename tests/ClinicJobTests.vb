@@ -235,4 +235,23 @@ Public Class ClinicJobTests
         Assert.Equal("", f.txtpatient.Text)
         Assert.Equal("", f.txtdoctroname.Text)
     End Sub
+
+    ' Two opening cash entries of the same amount on today's date: Delete on one removes that entry
+    ' only, and the other stays saved.
+    <Fact>
+    Public Sub OpeningCashEntryDeletedLeavesItsTwinOfTheSameAmount()
+        LogIn("ACCOUNTS")
+        fs.accountwork.OpeningCashEntryToolStripMenuItem.PerformClick()
+        Dim f = fs.dailyopeningcashentry
+        For Each p In {"TEA|RAM", "MILK|SHYAM"}
+            f.txtamount.Text = "500"
+            f.txtremarks.Text = p.Split("|"c)(0)
+            f.cmbpersonname.Text = p.Split("|"c)(1)
+            f.Button2.PerformClick()
+        Next
+        Dim g = f.DataGridView1registrationrpt
+        g.CurrentCell = g.Rows(g.Rows.Count - 1).Cells(0)
+        Key(g, Keys.Delete)
+        Assert.Equal("TEA RAM", data.Sql("select ifnull(group_concat(remarks || ' ' || personname), '') from dailycashopening where amounttotal=500"))
+    End Sub
 End Class
