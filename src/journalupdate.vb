@@ -1,5 +1,7 @@
 Imports System.Data.OleDb
 Public Class journalupdate
+    ' The table the grid rows were last read from, which Delete removes them from.
+    Dim gridtable As String = "journalentry"
 
     Private Sub saleupdale_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The type combo and the number-search button start hidden. F3 in the grid shows the
@@ -73,6 +75,7 @@ Public Class journalupdate
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' ALL uses the same two-pass journalentry fill as the form load. Other types take the
         ' single incomeexp query below.
+        gridtable = If(ComboBox1.Text = "ALL", "journalentry", "incomeexp")
         If ComboBox1.Text = "ALL" Then
             Try
 
@@ -139,7 +142,7 @@ Public Class journalupdate
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        
+        gridtable = "journalentry"
             Try
                 txtcramt.Text = Val(0) : txtdramt.Text = Val(0)
                 DataGridView1registrationrpt.Rows.Clear()
@@ -200,12 +203,12 @@ Public Class journalupdate
         If e.KeyCode = Keys.Delete Then
             ' Totals are reduced by the row's Cr and Dr cells before the delete and before the row
             ' is removed, because after Remove the CurrentRow points at another row. Val of an
-            ' empty cell gives 0. The delete has no ascno filter, so every journalentry line with
-            ' this billno goes, not only the line shown.
+            ' empty cell gives 0. The delete has no ascno filter, so every line with this billno in
+            ' the table the grid was read from goes, not only the line shown.
             If DataGridView1registrationrpt.CurrentRow IsNot Nothing AndAlso Not DataGridView1registrationrpt.CurrentRow.IsNewRow AndAlso DataGridView1registrationrpt.CurrentRow.Cells(1).Value IsNot Nothing AndAlso MsgBox("DO YOU WANT TO DELETE ENTRY NO : " & DataGridView1registrationrpt.CurrentRow.Cells(1).Value & " ", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
                 txtcramt.Text = Val(txtcramt.Text) - Val(DataGridView1registrationrpt.CurrentRow.Cells(2).Value)
                 txtdramt.Text = Val(txtdramt.Text) - Val(DataGridView1registrationrpt.CurrentRow.Cells(3).Value)
-                cmd = New OleDbCommand("delete from journalentry where billno=" & DataGridView1registrationrpt.CurrentRow.Cells(1).Value & "", cnt)
+                cmd = New OleDbCommand("delete from " & gridtable & " where billno=" & DataGridView1registrationrpt.CurrentRow.Cells(1).Value & "", cnt)
                 cmd.ExecuteNonQuery()
                 DataGridView1registrationrpt.Rows.Remove(DataGridView1registrationrpt.CurrentRow)
             End If

@@ -286,6 +286,25 @@ Public Class EntryScreenTests
         Assert.True(f.Visible)
     End Sub
 
+    ' Delete on a receipt row of the journal edit list, shown for RECEIPT, removes that receipt and
+    ' keeps the journal entry of the same number.
+    <Fact>
+    Public Sub DeleteOnAReceiptRowInTheJournalListRemovesTheReceipt()
+        Dim day = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        data.Sql("insert into journalentry (billno, dateentry, accountname, remarks, cramt, dramt, mode, type, chno, billadj, entrytype, ascno) values (1, '" & day & "', 'RAM TRADERS', 'ADJUST', 150, 0, 'JOURNAL', 'SHYAM SUPPLIERS', '', '0', 'JOURNAL', 1)")
+        data.Sql("insert into incomeexp (billno, dateentry, accountname, entrytype, incomeamt, expamt, remarks) values (1, '" & day & "', 'RAM TRADERS', 'RECEIPT', 500, 0, '')")
+        data.Answer = DialogResult.No
+        LogIn("VEG_WORK")
+        data.Answer = DialogResult.Yes
+        fs.greenvegetablework.EditDeleteToolStripMenuItem.PerformClick()
+        Dim f = fs.journalupdate
+        f.ComboBox1.Text = "RECEIPT"
+        f.Button2.PerformClick()
+        f.DataGridView1registrationrpt.CurrentCell = f.DataGridView1registrationrpt.Rows(0).Cells(1)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1registrationrpt, {New KeyEventArgs(Keys.Delete)})
+        Assert.Equal("0 1", data.Sql("select (select count(*) from incomeexp) || ' ' || (select count(*) from journalentry)"))
+    End Sub
+
     <Fact>
     Public Sub EyeRegistrationsEnteredAreInTheEyeRegister()
         LogIn("HOSPITAL_EYE")
