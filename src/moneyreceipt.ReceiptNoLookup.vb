@@ -63,9 +63,6 @@ Partial Public Class moneyreceipt
         txtadd1.Text = ""
         txtmob1.Text = ""
         cmbregno.Text = 0
-        ' The form closes right after the reset, so the cleared values are not seen on this
-        ' instance.
-        Me.Close()
     End Sub
 
     Private Sub DataGridView1recno_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1recno.CellContentClick

@@ -136,6 +136,28 @@ Public Class HospitalJobTests
         Assert.Equal("RAVI KUMAR", data.Sql("select pateintname from moneyreceiptamt where recno=1 and regno=1 and recamt=300 and typeof='RECEIPT'"))
     End Sub
 
+    ' A receipt begun for one patient and set aside with New Receipt: the screen stays open, cleared,
+    ' and the receipt then entered for another patient is the one saved.
+    <Fact>
+    Public Sub NewReceiptStartsAFreshReceiptOnTheSameScreen()
+        Register(1, "RAVI KUMAR")
+        Register(2, "SITA DEVI")
+        fs.homepage.NewToolStripMenuItem14.PerformClick()
+        Dim f = fs.moneyreceipt
+        For Each p In {"1,DRESSING,300", "2,OXYGEN,450"}
+            Dim v = p.Split(","c)
+            f.TextBox1.Text = v(0)
+            Key(f.TextBox1, Keys.Enter)
+            f.ComboBox1.Text = v(1)
+            f.txtrecamttest.Text = v(2)
+            f.Button7.PerformClick()
+            If v(0) = "1" Then f.Button2.PerformClick()
+        Next
+        f.cmbtype.Text = "CASH"
+        f.btnok.PerformClick()
+        Assert.Equal("1 SITA DEVI 450", data.Sql("select ifnull(group_concat(cast(recno as int) || ' ' || pateintname || ' ' || cast(recamt as int)), '') from moneyreceiptamt"))
+    End Sub
+
     ' With fast print on (as Setting > Software Setup stores it), a blood request for a patient
     ' registered today is saved from Blood Request Form; opened again, picked by its entry number
     ' and given another blood bank, Update stores it in its place.
