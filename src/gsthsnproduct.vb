@@ -181,12 +181,12 @@ Public Class gsthsnproduct
         If e.KeyCode = Keys.F6 Then
             ' F6 writes only the HSN and the two tax rates; pack sizes and barcode are left as
             ' stored.
-            cmd = New OleDbCommand("update productname set hsncode=?,saletax=?,purtax=? where procode=? and product_name=?", cnt)
+            cmd = New OleDbCommand("update productname set hsncode=?,saletax=?,purtax=? where serialno=? and productname=?", cnt)
             cmd.Parameters.AddWithValue("@hsncode", "" & DataGridView1.CurrentRow.Cells(1).Value)
             cmd.Parameters.AddWithValue("@saletax", "" & DataGridView1.CurrentRow.Cells(6).Value)
             cmd.Parameters.AddWithValue("@purtax", "" & DataGridView1.CurrentRow.Cells(7).Value)
-            cmd.Parameters.AddWithValue("@procode", DataGridView1.CurrentRow.Cells(0).Value)
-            cmd.Parameters.AddWithValue("@product_name", "" & DataGridView1.CurrentRow.Cells(3).Value)
+            cmd.Parameters.AddWithValue("@serialno", DataGridView1.CurrentRow.Cells(0).Value)
+            cmd.Parameters.AddWithValue("@productname", "" & DataGridView1.CurrentRow.Cells(3).Value)
             cmd.ExecuteNonQuery()
             MsgBox(" Update Success Product Name:- " & DataGridView1.CurrentRow.Cells(3).Value)
         End If

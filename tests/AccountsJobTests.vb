@@ -220,6 +220,22 @@ Public Class AccountsJobTests
         Assert.Equal("18.0", data.Sql("select group_concat(igstper) from hsnsaccodename where hsnsaccode='2106'").ToString())
     End Sub
 
+    ' Product Pack Convert 1 lists the items; F6 on the second row, given HSN 2104 and sale GST 18,
+    ' saves them to that item only.
+    <Fact>
+    Public Sub HsnProductF6SavesTheRowsItem()
+        LogIn("ACCOUNTS")
+        fs.accountwork.ProductPackConvert1ToolStripMenuItem.PerformClick()
+        Dim f = fs.gsthsnproduct
+        f.Button1.PerformClick()
+        Dim r = f.DataGridView1.Rows(1)
+        r.Cells(1).Value = "2104"
+        r.Cells(6).Value = "18"
+        f.DataGridView1.CurrentCell = r.Cells(1)
+        Key(f.DataGridView1, Keys.F6)
+        Assert.Equal("2103 12|2104 18", data.Sql("select group_concat(x, '|') from (select hsncode || ' ' || saletax as x from productname order by serialno)"))
+    End Sub
+
     ' Bill Rate's "Update Zero Rate To Actual Mrp Rate" gives the zero-rate product its stock MRP of
     ' 120 and leaves the other product's sale rate of 110.
     <Fact>
