@@ -216,70 +216,70 @@ Partial Public Class gstr1gov
     End Sub
 
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
-        ' Month presets apply only while RadioButton1 is checked. Any text other than the twelve
-        ' abbreviations leaves the dates unchanged.
+        ' Month presets apply only while RadioButton1 is checked, in the current year. Any text other
+        ' than the twelve abbreviations leaves the dates unchanged.
         If RadioButton1.Checked = True Then
             If ComboBox2.Text = "JAN" Then
 
-                datefromsale.Text = "01/01/2023"
-                datetosale.Text = "31/01/2023"
+                datefromsale.Text = "01/01/" & Now.ToString("yyyy")
+                datetosale.Text = "31/01/" & Now.ToString("yyyy")
 
             ElseIf ComboBox2.Text = "FEB" Then
 
-                datefromsale.Text = "01/02/2023"
-                ' The year is fixed at 2023, so February always ends on the 28th.
-                datetosale.Text = "28/02/2023"
+                datefromsale.Text = "01/02/" & Now.ToString("yyyy")
+                ' February's last day comes from DaysInMonth, so a leap year gives 29.
+                datetosale.Text = Date.DaysInMonth(Now.Year, 2) & "/02/" & Now.ToString("yyyy")
 
             ElseIf ComboBox2.Text = "MAR" Then
 
-                datefromsale.Text = "01/03/2023"
-                datetosale.Text = "31/03/2023"
+                datefromsale.Text = "01/03/" & Now.ToString("yyyy")
+                datetosale.Text = "31/03/" & Now.ToString("yyyy")
 
             ElseIf ComboBox2.Text = "APR" Then
 
-                datefromsale.Text = "01/04/2023"
-                datetosale.Text = "30/04/2023"
+                datefromsale.Text = "01/04/" & Now.ToString("yyyy")
+                datetosale.Text = "30/04/" & Now.ToString("yyyy")
 
             ElseIf ComboBox2.Text = "MAY" Then
 
-                datefromsale.Text = "01/05/2023"
-                datetosale.Text = "31/05/2023"
+                datefromsale.Text = "01/05/" & Now.ToString("yyyy")
+                datetosale.Text = "31/05/" & Now.ToString("yyyy")
 
             ElseIf ComboBox2.Text = "JUN" Then
 
-                datefromsale.Text = "01/06/2023"
-                datetosale.Text = "30/06/2023"
+                datefromsale.Text = "01/06/" & Now.ToString("yyyy")
+                datetosale.Text = "30/06/" & Now.ToString("yyyy")
 
 
             ElseIf ComboBox2.Text = "JUL" Then
 
-                datefromsale.Text = "01/07/2023"
-                datetosale.Text = "31/07/2023"
+                datefromsale.Text = "01/07/" & Now.ToString("yyyy")
+                datetosale.Text = "31/07/" & Now.ToString("yyyy")
 
             ElseIf ComboBox2.Text = "AUG" Then
 
-                datefromsale.Text = "01/08/2023"
-                datetosale.Text = "31/08/2023"
+                datefromsale.Text = "01/08/" & Now.ToString("yyyy")
+                datetosale.Text = "31/08/" & Now.ToString("yyyy")
 
             ElseIf ComboBox2.Text = "SEP" Then
 
-                datefromsale.Text = "01/09/2023"
-                datetosale.Text = "30/09/2023"
+                datefromsale.Text = "01/09/" & Now.ToString("yyyy")
+                datetosale.Text = "30/09/" & Now.ToString("yyyy")
 
             ElseIf ComboBox2.Text = "OCT" Then
 
-                datefromsale.Text = "01/10/2023"
-                datetosale.Text = "31/10/2023"
+                datefromsale.Text = "01/10/" & Now.ToString("yyyy")
+                datetosale.Text = "31/10/" & Now.ToString("yyyy")
 
             ElseIf ComboBox2.Text = "NOV" Then
 
-                datefromsale.Text = "01/11/2023"
-                datetosale.Text = "30/11/2023"
+                datefromsale.Text = "01/11/" & Now.ToString("yyyy")
+                datetosale.Text = "30/11/" & Now.ToString("yyyy")
 
             ElseIf ComboBox2.Text = "DEC" Then
 
-                datefromsale.Text = "01/12/2023"
-                datetosale.Text = "31/12/2023"
+                datefromsale.Text = "01/12/" & Now.ToString("yyyy")
+                datetosale.Text = "31/12/" & Now.ToString("yyyy")
 
             End If
 

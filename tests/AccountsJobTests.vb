@@ -373,6 +373,16 @@ Public Class AccountsJobTests
         Assert.Equal({"1 100 112 12", "2 200 224 24", " 300 336 36"}, g.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(3).Value & " " & r.Cells(8).Value & " " & r.Cells(17).Value & " " & r.Cells(18).Value).ToArray())
     End Sub
 
+    ' GSTR-1's HSN screen, with its month box on, fills JAN as January of the current year.
+    <Fact>
+    Public Sub Gstr1HsnMonthIsInTheCurrentYear()
+        Dim g = fs.gstr1gov
+        g.Show()
+        g.RadioButton1.Checked = True
+        g.ComboBox2.SelectedIndex = 0
+        Assert.Equal({New Date(Date.Today.Year, 1, 1), New Date(Date.Today.Year, 1, 31)}, {g.datefromsale.Value.Date, g.datetosale.Value.Date})
+    End Sub
+
     ' Stock Whosale 2025 lists each item in stock with its stock.
     <Fact>
     Public Sub StockWhosale2025ListsTheItems()
