@@ -96,6 +96,7 @@ Public Class gstr1ontıme
         Next
         ' With alerts off, the save and quit run without a prompt to the user.
         xlApp.DisplayAlerts = False
+        xlWorkBook.Save()
         xlApp.SaveWorkspace()
         xlApp.Application.Quit()
 
@@ -124,6 +125,7 @@ Public Class gstr1ontıme
             xlrowbb2cl = xlrowbb2cl + 1
         Next
         xlApp.DisplayAlerts = False
+        xlWorkBook.Save()
         xlApp.SaveWorkspace()
         xlApp.Application.Quit()
 
@@ -151,6 +153,7 @@ Public Class gstr1ontıme
             xl3rowlocate = xl3rowlocate + 1
         Next
         xlApp.DisplayAlerts = False
+        xlWorkBook.Save()
         xlApp.SaveWorkspace()
         xlApp.Application.Quit()
         '------------------------------------------------------------------------------------
@@ -203,6 +206,7 @@ Public Class gstr1ontıme
             hsnrow = hsnrow + 1
         Next
         xlApp.DisplayAlerts = False
+        xlWorkBook.Save()
         xlApp.SaveWorkspace()
         xlApp.Application.Quit()
 
@@ -233,6 +237,7 @@ Public Class gstr1ontıme
             fubextxlrow = fubextxlrow + 1
         Next
         xlApp.DisplayAlerts = False
+        xlWorkBook.Save()
         xlApp.SaveWorkspace()
         xlApp.Application.Quit()
 
@@ -268,6 +273,7 @@ Public Class gstr1ontıme
         Next
 
         xlApp.DisplayAlerts = False
+        xlWorkBook.Save()
         xlApp.SaveWorkspace()
         xlApp.Application.Quit()
         picwatch1.Hide()
