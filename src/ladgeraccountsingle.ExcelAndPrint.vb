@@ -49,6 +49,7 @@ Partial Public Class ladgeraccountsingle
         wsSheet1.Cells(4, 6).value = txtbal.Text
 
         appXcl.DisplayAlerts = False
+        anotherWorkbook.Save()
         appXcl.SaveWorkspace()
 
     End Sub
