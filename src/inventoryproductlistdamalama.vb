@@ -224,10 +224,9 @@ Public Class inventoryproductlistdamalama
                             Dim sql As String
                             Dim da As OleDb.OleDbDataAdapter
                             Dim builder As OleDb.OleDbCommandBuilder
-                            ' Column 1 is a constant 0 so the grid has the six columns the
-                            ' highlight loops expect. The pack column is shown as pack1*pack2, for
-                            ' example "10*15".
-                            sql = "SELECT p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            ' Column 1 is the loose stock, which productbatchdetails checks. The
+                            ' pack column is shown as pack1*pack2, for example "10*15".
+                            sql = "SELECT p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             da = New OleDb.OleDbDataAdapter(sql, cnt)
                             ' Prefix match: typing "para" finds every name that starts with
                             ' "para".
@@ -244,7 +243,7 @@ Public Class inventoryproductlistdamalama
                             Dim sql As String
                             Dim DA As OleDb.OleDbDataAdapter
                             Dim builder As OleDb.OleDbCommandBuilder
-                            sql = "SELECT  p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            sql = "SELECT  p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             DA = New OleDb.OleDbDataAdapter(sql, cnt)
                             DA.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")
                             builder = New OleDb.OleDbCommandBuilder(DA)
