@@ -203,7 +203,7 @@ Public Class inventoryproductlistipd
                     If curcell = 0 Then
                         If likeproduct = 0 Then
                             Dim ds As DataSet = New DataSet
-                            Dim pr As String = "SELECT p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            Dim pr As String = "SELECT p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             Dim da As New OleDbDataAdapter(pr, cnt)
                             ' Prefix match: typing "par" searches for "par%".
                             da.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")
@@ -216,7 +216,7 @@ Public Class inventoryproductlistipd
                         Else
 
                             Dim ds As DataSet = New DataSet
-                            Dim pr As String = "SELECT  p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            Dim pr As String = "SELECT  p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             Dim da As New OleDbDataAdapter(pr, cnt)
                             da.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")
                             Dim cmdb As New OleDbCommandBuilder(da)
