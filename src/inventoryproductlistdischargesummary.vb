@@ -200,10 +200,10 @@ Public Class inventoryproductlistdischargesummary
                         If likeproduct = 0 Then
                             Dim sl As New DataSet
                             ' The trailing "%" added to the parameter makes this a prefix match,
-                            ' so "PAR" finds "PARACETAMOL". The six columns are name, a fixed 0,
-                            ' unit, company, "pack1*pack2" (for example "10*15") and serial
+                            ' so "PAR" finds "PARACETAMOL". The six columns are name, loose
+                            ' stock, unit, company, "pack1*pack2" (for example "10*15") and serial
                             ' number.
-                            Dim cquery As String = "SELECT p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            Dim cquery As String = "SELECT p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             Dim sa As New OleDbDataAdapter(cquery, cnt)
                             sa.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")
                             Dim sc As New OleDbCommandBuilder(sa)
@@ -216,7 +216,7 @@ Public Class inventoryproductlistdischargesummary
 
                         Else
                             Dim sl As New DataSet
-                            Dim cquery As String = "SELECT  p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            Dim cquery As String = "SELECT  p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             Dim sa As New OleDbDataAdapter(cquery, cnt)
                             sa.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")
                             Dim sc As New OleDbCommandBuilder(sa)
