@@ -123,14 +123,14 @@ Public Class inventoryproductlistdischargesummary
                 cmd.Parameters.AddWithValue("?", saleentry.txtproductname.Text)
                 reader = cmd.ExecuteReader()
                 While reader.Read = True
-                    If IsDBNull(reader(0)) Then
+                    If IsDBNull(reader(1)) Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(j).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(j).Cells(0).Value = ""
                         Else
                             saleentry.DataGridView1ALLNOBATCH.Rows(j).Cells(0).Value = 0
                         End If
 
-                    ElseIf reader(0) = 0 Then
+                    ElseIf reader(1) = 0 Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(j).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(j).Cells(0).Value = ""
                         Else
