@@ -26,7 +26,7 @@ Public Class ipdserviceadd
                 ' 700.
                 ipdservice.txtamounttotal.Text = Val(ipdservice.txtamounttotal.Text) + Val(DataGridView1ipdaddnew.Rows(i).Cells(4).Value)
                 ipdservice.txtpay.Text = Val(ipdservice.txtpay.Text) + REGCHARGE
-                ' For example, a total of 700 with a registration charge of 200 leaves dues of
+                ' For example, a total of 700 with 200 paid (the registration charge) leaves dues of
                 ' 500.
                 ipdservice.txtdues.Text = Val(ipdservice.txtamounttotal.Text) - Val(ipdservice.txtpay.Text)
             Next
