@@ -137,13 +137,17 @@ Partial Public Class salewhosaleposjms
     Private Sub DataGridView1_CellValidated(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1sale.CellValidated
         middleedit()
     End Sub
+    ' Set while middleedit runs, so the CellValueChanged raised by its own cell writes does not
+    ' start it again over the footers it is summing.
+    Private middleeditrunning As Boolean
     ''' <summary>
     ''' Recalculates every row and the footers from scratch. It does this only while CheckBox4 is
     ''' checked. Rounding is unticked because the totals it applied to have changed.
     ''' </summary>
     Sub middleedit()
         ckhroundedoff.Checked = False
-        If CheckBox4.Checked = True Then
+        If CheckBox4.Checked = True And Not middleeditrunning Then
+            middleeditrunning = True
 
             txtamountfooter.Text = 0
             txtdisfooter.Text = 0
@@ -157,7 +161,7 @@ Partial Public Class salewhosaleposjms
 
 
             ' Setting cell values in this loop raises CellValueChanged, which calls this method
-            ' again.
+            ' again; middleeditrunning makes that call return at once.
             For ii As Integer = 0 To DataGridView1sale.Rows.Count - 1
 
                 If DataGridView1sale.Rows(ii).Cells(17).Value <> "RETURN" Then
@@ -217,6 +221,7 @@ Partial Public Class salewhosaleposjms
             lblbillamt.Text = netamtfinal
             ' The payable amount is the bill less the returned goods.
             txtnetamt.Text = netamtfinal - netamtreturn
+            middleeditrunning = False
         End If
     End Sub
     Private Sub DataGridView1_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles DataGridView1sale.CellValidating
