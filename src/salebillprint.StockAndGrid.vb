@@ -187,12 +187,13 @@ Partial Public Class salebillprint
                     cmd.Parameters.AddWithValue("?", Me.DataGridView1saleentry.CurrentRow.Cells(9).Value)
                     cmd.Parameters.AddWithValue("?", Me.DataGridView1saleentry.CurrentRow.Cells(17).Value)
                     cmd.ExecuteNonQuery()
-                    ' Footer totals lose this row's amount (cell 3), tax (cell 14) and net (cell
-                    ' 10). The displayed batch stock gets the row's quantity (cell 2) back.
+                    ' Footer totals lose this row's amount (cell 3), discount (cell 11), tax (cell
+                    ' 14) and net (cell 12). The displayed batch stock gets the row's quantity (cell
+                    ' 2) back.
                     txtbillamt.Text = Val(txtbillamt.Text) - Val(Me.DataGridView1saleentry.CurrentRow.Cells(3).Value)
-                    txtproductdis.Text = Val(txtproductdis.Text) - Val(Me.DataGridView1saleentry.CurrentRow.Cells(9).Value)
+                    txtproductdis.Text = Val(txtproductdis.Text) - Val(Me.DataGridView1saleentry.CurrentRow.Cells(11).Value)
                     txttaxamtfooter.Text = Val(txttaxamtfooter.Text) - Val(Val(Me.DataGridView1saleentry.CurrentRow.Cells(14).Value))
-                    txtnetamt.Text = Val(txtnetamt.Text) - Val(Me.DataGridView1saleentry.CurrentRow.Cells(10).Value)
+                    txtnetamt.Text = Val(txtnetamt.Text) - Val(Me.DataGridView1saleentry.CurrentRow.Cells(12).Value)
                     txtbcode.Text = Me.DataGridView1saleentry.CurrentRow.Cells(13).Value
                     cmbtaxper.Text = Me.DataGridView1saleentry.CurrentRow.Cells(6).Value()
                     txttaxamt.Text = Me.DataGridView1saleentry.CurrentRow.Cells(14).Value

@@ -133,6 +133,21 @@ Public Class SaleTests
         Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
+    ' Pos Retail Bill > New: of two lines of 2 and 1 at 110 with 12% tax, the first, removed with
+    ' Delete in the grid, leaves the bill at the second's 110, the product discount at 0 and the
+    ' net at its 123.2.
+    <Fact>
+    Public Sub PosRetailBillLineDeletedInTheGridLeavesTheOtherLinesTotals()
+        Stock(10)
+        LogIn("ACCOUNTS")
+        fs.accountwork.NewToolStripMenuItem17.PerformClick()
+        Dim f = fs.salebillprint
+        Enter(f, "cmbproductname=TOMATO KETCHUP", "txtqty=2", "cmbproductname=TOMATO KETCHUP", "txtqty=1")
+        f.DataGridView1saleentry.CurrentCell = f.DataGridView1saleentry.Rows(0).Cells(0)
+        Key(f.DataGridView1saleentry, Keys.Delete)
+        Assert.Equal({"110", "0", "123.2"}, {f.txtbillamt.Text, f.txtproductdis.Text, f.txtnetamt.Text})
+    End Sub
+
     <Fact>
     Public Sub VegetableSaleBillIsSaved()
         Stock(10)
