@@ -32,16 +32,16 @@ Public Class retailstockpackandamterror
                 'tota; amtwith tax
                 DataGridView1.Rows(i).Cells(12).Value = (Val(DataGridView1.Rows(i).Cells(6).Value) + Val(DataGridView1.Rows(i).Cells(10).Value))
 
-                ' Cell 9 is only recomputed below, so at this point it still holds its earlier
-                ' value. Val yields Double, so a zero divisor gives Infinity or NaN rather than an
-                ' exception.
-                DataGridView1.Rows(i).Cells(11).Value = (Val(DataGridView1.Rows(i).Cells(12).Value)) / (Val(DataGridView1.Rows(i).Cells(9).Value))
-
                 DataGridView1.Rows(i).Cells(8).Value = (reader(1))
 
                 ' Total loose units are packs times pack size plus loose quantity, e.g. 3 packs of
                 ' 10 plus 2 loose gives 32.
                 DataGridView1.Rows(i).Cells(9).Value = Val(Val(DataGridView1.Rows(i).Cells(2).Value) * (reader(1))) + DataGridView1.Rows(i).Cells(3).Value
+
+                ' The net rate is the net amount per loose unit, so it is taken from cell 9 as just
+                ' computed. Val yields Double, so a zero divisor gives Infinity or NaN rather than an
+                ' exception.
+                DataGridView1.Rows(i).Cells(11).Value = (Val(DataGridView1.Rows(i).Cells(12).Value)) / (Val(DataGridView1.Rows(i).Cells(9).Value))
             Loop
             reader.Close()
         Next
@@ -90,11 +90,11 @@ Public Class retailstockpackandamterror
                 'tota; amtwith tax
                 DataGridView1.Rows(i).Cells(12).Value = (Val(DataGridView1.Rows(i).Cells(6).Value) + Val(DataGridView1.Rows(i).Cells(10).Value))
 
-                DataGridView1.Rows(i).Cells(11).Value = (Val(DataGridView1.Rows(i).Cells(12).Value)) / (Val(DataGridView1.Rows(i).Cells(9).Value))
-
                 DataGridView1.Rows(i).Cells(8).Value = (reader(1))
 
                 DataGridView1.Rows(i).Cells(9).Value = Val(Val(DataGridView1.Rows(i).Cells(2).Value) * (reader(1))) + DataGridView1.Rows(i).Cells(3).Value
+
+                DataGridView1.Rows(i).Cells(11).Value = (Val(DataGridView1.Rows(i).Cells(12).Value)) / (Val(DataGridView1.Rows(i).Cells(9).Value))
             Loop
             reader.Close()
         Next

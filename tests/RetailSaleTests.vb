@@ -195,6 +195,24 @@ Public Class RetailSaleTests
         Assert.Equal("3 369.6 B1", data.Sql("select cast(saleqty as int) || ' ' || netamt || ' ' || batchno from creditnotedetail where entryno=1"))
     End Sub
 
+    ' Accounts' Retail Stock Pack And Amt screen: a sold line of 3 packs of 10 and 2 loose for 330
+    ' at 12% tax, shown from the bills (Pakka) and from the estimates (Kacha), has 32 loose units
+    ' and a net rate of 11.55 a unit (369.6 / 32).
+    <Fact>
+    Public Sub RetailStockPackScreenShowsTheNetRatePerLooseUnit()
+        data.Sql("update productname set pack2=10")
+        For Each t In {"saleentrydetail", "saleentrydetailest"}
+            data.Sql("insert into " & t & " (productname, batchno, saleqty, salefree, amount, totaldis, onamt, entryno) values ('TOMATO KETCHUP', 'B1', 3, 2, 330, 0, 330, 1)")
+        Next
+        fs.accountwork.RetailStockPackAndAmtToolStripMenuItem.PerformClick()
+        Dim f = fs.retailstockpackandamterror
+        For Each b In {f.Button1, f.Button6}
+            b.PerformClick()
+            Dim r = f.DataGridView1.Rows(0)
+            Assert.Equal({32.0, 11.55}, {CDbl(r.Cells(9).Value), Math.Round(CDbl(r.Cells(11).Value), 2)})
+        Next
+    End Sub
+
     <Fact>
     Public Sub PurchaseBillOpenedFromThePurchaseReportIsUpdated()
         data.Sql("update userlock set saledelmed=0 where username='Admin'")
