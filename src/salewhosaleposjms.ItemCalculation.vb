@@ -70,14 +70,16 @@ Partial Public Class salewhosaleposjms
     Sub stripcal()
 
 
-        ' amountcal runs first, but txtamount is then set to rate × qty rounded to 2 places,
-        ' whatever lblcalculation selects.
+        ' amountcal runs first. Unless lblcalculation selects T or N, whose amount amountcal has
+        ' set, txtamount is then set to rate × qty rounded to 2 places.
         amountcal()
 
         Dim salerate As Decimal
         Label96.Show()
         salerate = Val(txtsalerate.Text) * Val(txtqty.Text)
-        txtamount.Text = Math.Round(Val(salerate), 2)
+        If lblcalculation.Text <> "T" And lblcalculation.Text <> "N" Then
+            txtamount.Text = Math.Round(Val(salerate), 2)
+        End If
         ' These are per-unit values. netsalerate1 holds only the tax on the discounted rate.
         ' Example: rate 100, 10%, flat 5, tax 18 gives 100 - 10 - 5 = 85, plus 15.3, so 100.3.
         disamt1 = Val(txtsalerate.Text) * Val(txtdisper.Text) / 100
@@ -245,8 +247,8 @@ Partial Public Class salewhosaleposjms
 
     End Sub
     Private Sub TextBox12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txttaxper.TextChanged
-        ' stripcal already calls amountcal, but stripcal ends by setting the gross amount. Calling
-        ' amountcal again leaves the lblcalculation result in txtamount.
+        ' stripcal already calls amountcal, but outside T and N it ends by setting the rounded
+        ' gross amount. Calling amountcal again leaves the lblcalculation result in txtamount.
         stripcal()
         amountcal()
 

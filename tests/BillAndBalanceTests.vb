@@ -348,6 +348,24 @@ Public Class BillAndBalanceTests
         Assert.Equal({"220", "26.4", "246.4"}, {f.txtamountfooter.Text, f.txttaxamtfooter.Text, f.txtnetamt.Text})
     End Sub
 
+    ' On the same screen, a line at 110 less 10% with 12% tax, its quantity then typed as 2 under
+    ' calculation T and as 3 under N, shows the amount after discount (198) and after discount
+    ' with tax (332.64).
+    <Fact>
+    Public Sub RetailScreenAmountFollowsTheCalculationWhenTheQuantityChanges()
+        LogIn("ACCOUNTS")
+        fs.accountwork.SaleRetailsToolStripMenuItem.PerformClick()
+        fs.salepointofsaleupdatejms.Button8.PerformClick()
+        Dim f = fs.salewhosaleposjms
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=1", "txtdisper=10", "txtdisamt", "txttaxper")
+        f.lblcalculation.Text = "T"
+        f.txtqty.Text = "2"
+        Assert.Equal("198", f.txtamount.Text)
+        f.lblcalculation.Text = "N"
+        f.txtqty.Text = "3"
+        Assert.Equal("332.64", f.txtamount.Text)
+    End Sub
+
     ' A point-of-sale bill of 1 (123) for a party with an opening credit of 100 and no opening debit
     ' puts the party's balance at 23.
     <Fact>
