@@ -104,7 +104,7 @@ Public Class retailstockpackandamterror
         Try
             Dim i As Integer
             For i = 0 To DataGridView1.Rows.Count - 1
-                cmd = New OleDb.OleDbCommand("update saleentrydetail set totalloose=" & "" & Val(DataGridView1.Rows(i).Cells(9).Value) & " where productname=? and batchno=? and entryno=?", cnt)
+                cmd = New OleDb.OleDbCommand("update saleentrydetailest set totalloose=" & "" & Val(DataGridView1.Rows(i).Cells(9).Value) & " where productname=? and batchno=? and entryno=?", cnt)
                 cmd.Parameters.AddWithValue("?", DataGridView1.Rows(i).Cells(0).Value)
                 cmd.Parameters.AddWithValue("?", DataGridView1.Rows(i).Cells(1).Value)
                 cmd.Parameters.AddWithValue("?", DataGridView1.Rows(i).Cells(13).Value)

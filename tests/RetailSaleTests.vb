@@ -213,6 +213,21 @@ Public Class RetailSaleTests
         Next
     End Sub
 
+    ' On the same screen, Update Loose Qty Kacha after Show All Out Stock Kacha writes the 12 loose
+    ' units of an estimate line of 1 pack of 10 and 2 loose to that estimate line, and leaves the bill
+    ' line of the same number as it was.
+    <Fact>
+    Public Sub RetailStockPackScreenWritesTheKachaLooseQtyToTheEstimate()
+        data.Sql("update productname set pack2=10")
+        data.Sql("insert into saleentrydetail (productname, batchno, saleqty, salefree, amount, totaldis, onamt, entryno, totalloose) values ('TOMATO KETCHUP', 'B1', 3, 0, 330, 0, 330, 1, 30)")
+        data.Sql("insert into saleentrydetailest (productname, batchno, saleqty, salefree, amount, totaldis, onamt, entryno, totalloose) values ('TOMATO KETCHUP', 'B1', 1, 2, 110, 0, 110, 1, 0)")
+        fs.accountwork.RetailStockPackAndAmtToolStripMenuItem.PerformClick()
+        Dim f = fs.retailstockpackandamterror
+        f.Button6.PerformClick()
+        f.Button2.PerformClick()
+        Assert.Equal({12.0, 30.0}, {data.Sql("select totalloose from saleentrydetailest"), data.Sql("select totalloose from saleentrydetail")})
+    End Sub
+
     <Fact>
     Public Sub PurchaseBillOpenedFromThePurchaseReportIsUpdated()
         data.Sql("update userlock set saledelmed=0 where username='Admin'")
