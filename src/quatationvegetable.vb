@@ -182,7 +182,7 @@ Partial Public Class quatationvegetable
                 txtnetamt.Text = Val(txtnetamt.Text) + Val(txttotalcharge.Text) + Val(txtfareamt.Text) + Val(txtcarringcharge.Text)
                 Dim result As Integer = MsgBox("DO YOU WANT TO SAVE", MsgBoxStyle.YesNo + MsgBoxStyle.Information)
                 If result = MsgBoxResult.Yes Then
-
+                    Dim tr As OleDbTransaction = Nothing
                     Try
                         ' The query yields a single row, and a NULL maximum means the table has no
                         ' entries yet.
@@ -196,9 +196,13 @@ Partial Public Class quatationvegetable
                             End If
                         End While
                         connection.reader.Close()
+                        ' The header and its detail rows are written in one transaction, so a
+                        ' failed row leaves none of this quotation behind.
+                        tr = connection.cnt.BeginTransaction()
                         ' The 21 placeholders are positional. OleDb ignores parameter names, so
                         ' the values below must follow the quagreenveg column order exactly.
                         connection.cmd = New OleDbCommand("insert into quagreenveg values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,? )", connection.cnt)
+                        connection.cmd.Transaction = tr
                         connection.cmd.Parameters.AddWithValue("?", txtinvnoauoto.Text)
                         ' The date is stored as the picker's display text, so its stored form
                         ' follows the control's format.
@@ -230,6 +234,7 @@ Partial Public Class quatationvegetable
                             ' date, name, user and cell 16. That makes 21 values, matching the
                             ' placeholder count.
                             connection.cmd = New OleDbCommand("insert into quagreenvegdetails values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,? )", connection.cnt)
+                            connection.cmd.Transaction = tr
                             For col = 0 To 15
                                 connection.cmd.Parameters.AddWithValue("?", DataGridView1.Rows(i).Cells(col).Value)
                             Next
@@ -240,11 +245,14 @@ Partial Public Class quatationvegetable
                             connection.cmd.Parameters.AddWithValue("?", DataGridView1.Rows(i).Cells(16).Value)
                             connection.cmd.ExecuteNonQuery()
                         Next
-
+                        tr.Commit()
                     Catch ex As Exception
-                        ' An insert error only shows its message. Rows already written stay, and
-                        ' the print prompt and reset below still run.
+                        ' An insert error rolls back the rows already written and shows its
+                        ' message. Exit Sub leaves the form filled so the entry can be corrected
+                        ' and saved again.
+                        If tr IsNot Nothing Then tr.Rollback()
                         MsgBox(ex.Message)
+                        Exit Sub
                     End Try
                 End If
                 ' Printing is offered before the reset, so the fields and grid still hold this
@@ -255,8 +263,8 @@ Partial Public Class quatationvegetable
                         billprintshow()
                     End If
                 End If
-                ' This reset runs whether the save was declined, succeeded or failed, so the
-                ' entered quotation is cleared in every case.
+                ' This reset runs whether the save was declined or succeeded, so the entered
+                ' quotation is cleared in both cases.
                 DataGridView2accountname.Hide()
                 DataGridView3productname.Hide()
                 ' Val reads only leading digits, so "12" becomes 13 and a non-numeric entry

@@ -404,6 +404,27 @@ Public Class TradeJobTests
         Assert.Equal(1L, data.Sql("select count(*) from quagreenvegdetails where productname='TOMATO KETCHUP' and qty=2 and salerate=105 and netamt=210"))
     End Sub
 
+    ' A vegetable quotation whose line has "2 KG" in the quantity box fails at its line and leaves
+    ' no header behind; the form keeps the entry, and with the quantity put right it saves once.
+    <Fact>
+    Public Sub VegetableQuotationWithABadLineSavesNothingAndKeepsTheEntry()
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.QuatationBillToolStripMenuItem.PerformClick()
+        Dim f = fs.quatationvegetable
+        f.txtinvnoparty.Text = "7"
+        f.txtname.Text = "RAM TRADERS"
+        f.txtproductname.Text = "TOMATO"
+        Key(f.txtproductname, Keys.Down)
+        Enter(f, "DataGridView2", "DataGridView3productname", "txtqty=2 KG", "txtweight=2", "txtsalerate=105")
+        f.Button1.PerformClick()
+        f.Button5.PerformClick()
+        Assert.Equal("0 0", data.Sql("select (select count(*) from quagreenveg) || ' ' || (select count(*) from quagreenvegdetails)"))
+        Assert.Equal({"7", "RAM TRADERS", "1"}, {f.txtinvnoparty.Text, f.txtname.Text, CStr(f.DataGridView1.Rows.Count)})
+        f.DataGridView1.Rows(0).Cells(4).Value = "2"
+        f.Button5.PerformClick()
+        Assert.Equal("1 1", data.Sql("select (select count(*) from quagreenveg where invno='7') || ' ' || (select count(*) from quagreenvegdetails where qty=2)"))
+    End Sub
+
     ' A point-of-sale bill of 3 at 110 with 12% tax (net 369.6), as the sale screen saves it.
     Private Sub SaleBill()
         fs.accountwork.SaleToolStripMenuItem2.PerformClick()
