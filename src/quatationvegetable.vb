@@ -263,8 +263,9 @@ Partial Public Class quatationvegetable
                         billprintshow()
                     End If
                 End If
-                ' This reset runs whether the save was declined or succeeded, so the entered
-                ' quotation is cleared in both cases.
+                ' A declined save leaves the entry and its numbers on the form; the reset
+                ' below runs only after a save.
+                If result <> MsgBoxResult.Yes Then Exit Sub
                 DataGridView2accountname.Hide()
                 DataGridView3productname.Hide()
                 ' Val reads only leading digits, so "12" becomes 13 and a non-numeric entry

@@ -52,7 +52,8 @@ Partial Public Class salegrennvegreturn
                     cmd.ExecuteNonQuery()
                 Catch ex As Exception
                 End Try
-                If MsgBox("DO YOU WANT TO SAVE", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                Dim result As Integer = MsgBox("DO YOU WANT TO SAVE", MsgBoxStyle.Information + MsgBoxStyle.YesNo)
+                If result = MsgBoxResult.Yes Then
                     ' The next entry number is the highest one plus one.
                     cmd = New OleDbCommand("select max(entryno)+1 from salegreenvegreturn", cnt)
                     reader = cmd.ExecuteReader()
@@ -159,6 +160,8 @@ Partial Public Class salegrennvegreturn
                         billprintshow()
                     End If
                 End If
+                ' A declined save leaves the entry and its numbers on the form.
+                If result <> MsgBoxResult.Yes Then Exit Sub
                 DataGridView2accountname.Hide()
                 DataGridView3productname.Hide()
 

@@ -224,6 +224,42 @@ Public Class PosBillAndStockTests
         Assert.DoesNotContain("<-- Please Check BIll Date -->", data.Messages)
     End Sub
 
+    ' A vegetable sale return "CN-1" and a quotation "Q-1" answered No at the save question keep
+    ' their party, invoice number and line on the form; answered Yes then, each saves once.
+    <Fact>
+    Public Sub VegetableBillsDeclinedAtSaveStayOnTheForm()
+        LogIn("VEG_WORK")
+        Dim g = fs.greenvegetablework
+        g.SaleReturnCnToolStripMenuItem.PerformClick()
+        Dim r = fs.salegrennvegreturn
+        Enter(r, "txtname=RAM TRADERS")
+        r.txtinvnoparty.Text = "CN-1"
+        r.txtproductname.Text = "TOMATO KETCHUP"
+        r.txtcarry.Text = "1"
+        r.txtqty.Text = "1"
+        r.txtweight.Text = "1"
+        r.txtsalerate.Text = "105"
+        r.Button1.PerformClick()
+        g.QuatationBillToolStripMenuItem.PerformClick()
+        Dim q = fs.quatationvegetable
+        q.txtinvnoparty.Text = "Q-1"
+        q.txtname.Text = "RAM TRADERS"
+        q.txtproductname.Text = "TOMATO"
+        Key(q.txtproductname, Keys.Down)
+        Enter(q, "DataGridView2", "DataGridView3productname", "txtqty=2", "txtweight=2", "txtsalerate=105")
+        q.Button1.PerformClick()
+        data.Answer = DialogResult.No
+        r.Button5.PerformClick()
+        q.Button5.PerformClick()
+        data.Answer = DialogResult.Yes
+        Assert.Equal("CN-1 RAM TRADERS 1", r.txtinvnoparty.Text & " " & r.txtname.Text & " " & r.DataGridView1.Rows.Count)
+        Assert.Equal("Q-1 RAM TRADERS 1", q.txtinvnoparty.Text & " " & q.txtname.Text & " " & q.DataGridView1.Rows.Count)
+        r.Button5.PerformClick()
+        q.Button5.PerformClick()
+        Assert.Equal("CN-1 1", data.Sql("select group_concat(invno) || ' ' || (select count(*) from salegreenvegdetailsreturn) from salegreenvegreturn"))
+        Assert.Equal("Q-1 1", data.Sql("select group_concat(invno) || ' ' || (select count(*) from quagreenvegdetails) from quagreenveg"))
+    End Sub
+
     ' Item Edit/Delete (Master Creation > Entry): its search lists both items.
     <Fact>
     Public Sub ItemEditDeleteFindsTheItems()
