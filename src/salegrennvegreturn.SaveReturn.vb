@@ -65,11 +65,15 @@ Partial Public Class salegrennvegreturn
                         End If
                     End While
                     reader.Close()
+                    ' The detail rows and the header are written in one transaction, so a failed
+                    ' insert leaves none of this return behind.
+                    Dim tr As OleDbTransaction = cnt.BeginTransaction()
                     Try
                         For I As Integer = 0 To DataGridView1.Rows.Count - 1
                             ' No column list is given, so the 21 parameters and the three fixed
                             ' texts must follow the table's column order exactly.
                             cmd = New OleDbCommand("insert into salegreenvegdetailsreturn values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'G.Exp','Labour','Discount A/c' )", cnt)
+                            cmd.Transaction = tr
                             ' Appending "" turns an empty cell into an empty string for the text
                             ' columns.
                             cmd.Parameters.AddWithValue("?", DataGridView1.Rows(I).Cells(0).Value & "")
@@ -98,6 +102,7 @@ Partial Public Class salegrennvegreturn
                     Catch ex As Exception
                         ' Exit Sub leaves the form filled so the entry can be corrected and saved
                         ' again.
+                        tr.Rollback()
                         MsgBox("<-- Please Check sale details Entery -->")
                         Exit Sub
                     End Try
@@ -105,6 +110,7 @@ Partial Public Class salegrennvegreturn
                         ' Here too the values follow column order, with 'SALE-VEG' fixed just
                         ' before the notes.
                         cmd = New OleDbCommand("insert into salegreenvegreturn values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,'SALE-VEG',?)", cnt)
+                        cmd.Transaction = tr
                         cmd.Parameters.AddWithValue("?", txtinvnoauoto.Text)
                         cmd.Parameters.AddWithValue("?", DATETIMEPIKERreg.Text)
                         cmd.Parameters.AddWithValue("?", txtname.Text)
@@ -130,7 +136,9 @@ Partial Public Class salegrennvegreturn
                         cmd.Parameters.AddWithValue("?", cmbcarring.Text)
                         cmd.Parameters.AddWithValue("?", txtnotes.Text)
                         cmd.ExecuteNonQuery()
+                        tr.Commit()
                     Catch ex As Exception
+                        tr.Rollback()
                         MsgBox("<-- Please Check sale Entery -->")
                         Exit Sub
                     End Try

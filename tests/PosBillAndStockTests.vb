@@ -260,6 +260,30 @@ Public Class PosBillAndStockTests
         Assert.Equal("Q-1 1", data.Sql("select group_concat(invno) || ' ' || (select count(*) from quagreenvegdetails) from quagreenveg"))
     End Sub
 
+    ' A vegetable sale return saved with its transport charge box emptied fails at its header and
+    ' leaves no line behind; with the box back at 0 it saves one header and one line.
+    <Fact>
+    Public Sub VegetableReturnThatFailsAtItsHeaderLeavesNoLine()
+        LogIn("VEG_WORK")
+        fs.greenvegetablework.SaleReturnCnToolStripMenuItem.PerformClick()
+        Dim r = fs.salegrennvegreturn
+        Enter(r, "txtname=RAM TRADERS")
+        r.txtinvnoparty.Text = "CN-1"
+        r.txtproductname.Text = "TOMATO KETCHUP"
+        r.txtcarry.Text = "1"
+        r.txtqty.Text = "1"
+        r.txtweight.Text = "1"
+        r.txtsalerate.Text = "105"
+        r.Button1.PerformClick()
+        r.txttransportcharge.Text = ""
+        r.Button5.PerformClick()
+        Assert.Contains("<-- Please Check sale Entery -->", data.Messages)
+        Assert.Equal(0L, data.Sql("select count(*) from salegreenvegdetailsreturn"))
+        r.txttransportcharge.Text = "0"
+        r.Button5.PerformClick()
+        Assert.Equal("1 1", data.Sql("select count(*) || ' ' || (select count(*) from salegreenvegdetailsreturn) from salegreenvegreturn"))
+    End Sub
+
     ' Item Edit/Delete (Master Creation > Entry): its search lists both items.
     <Fact>
     Public Sub ItemEditDeleteFindsTheItems()
