@@ -382,6 +382,11 @@ Public Class productbatchwiseverify
                         Next
 
                         qtyloose = packcount & " - " & pack
+                        ' totallooseqty takes the product's stock summed over all its batches, as
+                        ' rewritten above.
+                        cmd = New OleDb.OleDbCommand("select sum(totalstock) from stockentry where productname=?", cnt)
+                        cmd.Parameters.AddWithValue("?", DataGridView1.Rows(i).Cells(0).Value)
+                        inqty = Val(cmd.ExecuteScalar & "")
                         ' The update is keyed on productname only. When several grid rows hold
                         ' batches of one product, the last row's batch stock decides Qty_Loose.
                         cmd = New OleDb.OleDbCommand("update productname set Qty_Loose='" & qtyloose & "',totallooseqty=" & Val(inqty) - Val(outqty) & " where productname=?", cnt)

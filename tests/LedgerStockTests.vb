@@ -294,4 +294,23 @@ Public Class LedgerStockTests
             Assert.Equal(l.Name & " 0 B1", l.Name & String.Concat(fs.saleentry.DataGridView1ALLNOBATCH.Rows.Cast(Of DataGridViewRow)().Select(Function(r) " " & Convert.ToString(r.Cells(0).Value) & " " & Convert.ToString(r.Cells(1).Value))))
         Next
     End Sub
+
+    ' Stock Selected Product (batch-wise verify): Finish on both batches of a product, 10 and 5 in
+    ' stock, leaves the product's total loose quantity at their sum, 15.
+    <Fact>
+    Public Sub BatchVerifyKeepsTheProductsTotalLooseQuantity()
+        data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) values ('TOMATO KETCHUP', 1, 'B2', '2027-03-10 00:00:00', 5, 0, 120, 110, 100, 80, '0', 0, '0', 5, 400, 'B2', 110, 80, 80)")
+        data.Sql("update productname set totallooseqty=15 where productname='TOMATO KETCHUP'")
+        LogIn("ACCOUNTS")
+        fs.accountwork.StockSelectedProductToolStripMenuItem.PerformClick()
+        Dim f = fs.productbatchwiseverify
+        For Each b In {"B1", "B2"}
+            Enter(f, "txtproductname=TOMATO KETCHUP")
+            f.cmbbatchno.Text = b
+            f.Button4.PerformClick()
+        Next
+        f.Button1.PerformClick()
+        Assert.Contains("<-- Success -->", data.Messages)
+        Assert.Equal(15.0, CDbl(data.Sql("select totallooseqty from productname where productname='TOMATO KETCHUP'")))
+    End Sub
 End Class
