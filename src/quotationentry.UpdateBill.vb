@@ -41,11 +41,14 @@ Partial Public Class quotationentry
             cmd = New OleDbCommand("select saledelmed from userlock where username=?", cnt)
             cmd.Parameters.AddWithValue("@username", accountwork.txtusername.Text)
             reader = cmd.ExecuteReader
-            Do While reader.Read
+            ' The user's one userlock row is read once and closed before the save:
+            ' salebillupdateset reuses the reader, so a loop would read it again closed.
+            If reader.Read Then
                 ' A saledelmed value of 0 allows the update. Any other value shows the lock
                 ' message and exits before anything is saved or logged.
                 If reader.Item(0) = 0 Then
                     If MsgBox("DO YOU WANT TO UPDATE", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                        reader.Close()
                         ' When casebox is 1, casesprint runs before the bill is saved.
                         If casebox = 1 Then
                             casesprint()
@@ -76,7 +79,7 @@ Partial Public Class quotationentry
                     MsgBox("< Sorry Bill Update Lock,Please Open Admin -->")
                     Exit Sub
                 End If
-            Loop
+            End If
             reader.Close()
             Me.Close()
         Catch ex As Exception

@@ -313,4 +313,26 @@ Public Class LedgerStockTests
         Assert.Contains("<-- Success -->", data.Messages)
         Assert.Equal(15.0, CDbl(data.Sql("select totallooseqty from productname where productname='TOMATO KETCHUP'")))
     End Sub
+
+    ' homepage's Quotation Entry: a quotation of 2 saved, then entered again as 3 under its number
+    ' and updated, is stored as 3, logged as an update, and the form closes with no error box.
+    <Fact>
+    Public Sub QuotationUpdateSavesAndCloses()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.QuatationEntryToolStripMenuItem.PerformClick()
+        Dim f = fs.quotationentry
+        For Each q In {2, 3}
+            Enter(f, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtmobileno=9876500002",
+                  "txtproductname=TOMATO KETCHUP", "txtbatchno=B1", "txtmrp=120", "txtsalerate=110", "txtqty=" & q, "txtdisper=0", "txtdisamt=0", "txttaxper=0")
+            f.Button6.PerformClick()
+            If q = 2 Then f.Button4.PerformClick()
+        Next
+        f.txtentryno.Text = "1"
+        f.Button2.Show()
+        f.Button2.PerformClick()
+        Assert.DoesNotContain("Invalid attempt to call Read when reader is closed.", data.Messages)
+        Assert.False(f.Visible)
+        Assert.Equal("330 3", data.Sql("select cast(h.netamt as int) || ' ' || group_concat(cast(d.saleqty as int)) from quatationentry h join quatationdetails d on d.entryno = h.entryno"))
+        Assert.Equal(1L, data.Sql("select count(*) from userwork where entrytype='QUATATION' and workname='UPDATE'"))
+    End Sub
 End Class
