@@ -187,10 +187,9 @@ Public Class stockreportproperties
                 stockqty = stockqty + Val(DataGridView1registrationrpt.Rows(i).Cells(8).Value)
                 stockvalue = stockvalue + Val(DataGridView1registrationrpt.Rows(i).Cells(9).Value)
             Next
+            ' The totals row closes the list just filled, with the totals reset above.
+            DataGridView1registrationrpt.Rows.Add("-", "-", "-", "Total :", purqty, purvalue, saleqty, salevalue, stockqty, stockvalue)
         End If
-        ' This runs for every choice, but the totals are reset only inside the branch above. Any
-        ' other choice appends whatever totals were last left.
-        DataGridView1registrationrpt.Rows.Add("-", "-", "-", "Total :", purqty, purvalue, saleqty, salevalue, stockqty, stockvalue)
         ' Hiding the options panel uncovers the grid. The Re-open link shows the panel again.
         GroupBox3.Hide()
     End Sub

@@ -335,4 +335,18 @@ Public Class ValueTests
         GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p.DataGridView1, {New DataGridViewCellEventArgs(0, 0)})
         Assert.Equal("13.5", data.Sql("select result from newtestdonereportdetailprint where parameter='HB' and normalvalue='12 - 16' and testdonreg=1"))
     End Sub
+
+    ' The properties stock report lists the product and its totals row for "ALL WITHOUT DATE";
+    ' "ALL DATE WISE", shown twice after it, adds no further totals rows.
+    <Fact>
+    Public Sub PropertiesStockReportShowsOneTotalsRow()
+        Dim f = fs.stockreportproperties
+        f.Show()
+        For Each c In {"ALL WITHOUT DATE", "ALL DATE WISE", "ALL DATE WISE"}
+            f.GroupBox3.Show()
+            f.cmbparty.Text = c
+            f.Button7.PerformClick()
+        Next
+        Assert.Equal({"TOMATO KETCHUP", "Total :"}, f.DataGridView1registrationrpt.Rows.Cast(Of DataGridViewRow)().Select(Function(r) If(CStr(r.Cells(0).Value) = "-", CStr(r.Cells(3).Value), CStr(r.Cells(0).Value))).ToArray())
+    End Sub
 End Class
