@@ -75,6 +75,10 @@ Partial Public Class stockvaluebatchwise
                 reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                ' A batch with no stockentry row throws at Rows(0) above, so the reader is also
+                ' closed here.
+                reader.Close()
             End Try
 
             Try
