@@ -374,6 +374,9 @@ Partial Public Class quotationentry
         Catch ex As Exception
             MsgBox(ex.Message)
 
+        Finally
+            ' Closed whether the settings were read in full or the read failed midway.
+            reader.Close()
         End Try
 
         Button2.Hide()
