@@ -213,7 +213,7 @@ Partial Public Class newtestdone
             cmd.Parameters.AddWithValue("?", ss10)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("UPDATE reporta SET r31=?", cnt)
+            cmd = New OleDbCommand("UPDATE reporta SET r32=?", cnt)
             cmd.Parameters.AddWithValue("?", ss11)
             cmd.ExecuteNonQuery()
             ' These are set after the inserts have used them. They only reach a later call in
@@ -256,7 +256,7 @@ Partial Public Class newtestdone
             cmd = New OleDbCommand("UPDATE reporta SET r31=''", cnt)
             cmd.ExecuteNonQuery()
 
-            cmd = New OleDbCommand("UPDATE reporta SET r31=''", cnt)
+            cmd = New OleDbCommand("UPDATE reporta SET r32=''", cnt)
             cmd.ExecuteNonQuery()
             parameter1 = ""
             parameter2 = ""

@@ -124,6 +124,22 @@ Public Class LabFormTests
         Assert.Equal(0L, data.Sql("select count(*) from reporta where r14='HB'"))
     End Sub
 
+    ' The results screen's report print (its Save and Print) with the special report accepted: the
+    ' special grid's columns 10 and 11 each reach their own print column.
+    <Fact>
+    Public Sub SpecialReportPrintsItsLastTwoColumns()
+        LogIn("PATHO")
+        fs.pathodashboard.TestReportEntryToolStripMenuItem.PerformClick()
+        Dim d = fs.newtestdone
+        d.txtname.Text = "RAVI KUMAR"
+        d.cmbtestregnumber.Text = "1"
+        d.MaskedTextimetime.Rows.Add("HAEMOGLOBIN", "13 - 17", "14.2", "1", "HB", "0", "13", "17", "g/dL", 1, "HAEMOGLOBIN", "")
+        d.DataGridView1.Rows.Add("A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L")
+        d.testreportprint()
+        Assert.Equal({"<- DO YOU WANT TO [ PRINT & SAVE ] SPECIAL REPORT ->"}, data.Messages)
+        Assert.Equal("K" & vbNewLine & "|L" & vbNewLine, data.Sql("select r31 || '|' || r32 from reporta where r1='RAVI KUMAR'"))
+    End Sub
+
     ' Enter on an empty name opens the registration list over the locked results screen: Escape
     ' gives it back as it was, a row picked gives it back with the row's reg no.
     <Fact>
