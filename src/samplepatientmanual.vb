@@ -75,10 +75,10 @@ Public Class samplepatientmanual
     End Sub
 
     ''' <summary>
-    ''' KeyPress runs before the typed character reaches Text. The query therefore uses the text as
-    ''' it stood before this key.
+    ''' Runs on each change of the box's text, so the query uses the text as it now stands, with the
+    ''' key just typed or deleted.
     ''' </summary>
-    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtpatientname.KeyPress
+    Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtpatientname.TextChanged
         DataGridView1.Rows.Clear()
         ' Unlike Load, the range here runs from homepage's DateTimePicker3to date to its
         ' DATETIMEPIKER1today date. DISTINCT covers all five columns, so one patient with two
@@ -136,7 +136,7 @@ Public Class samplepatientmanual
     ''' <summary>
     ''' Same search as the name box, run against phone1.
     ''' </summary>
-    Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtmobileno.KeyPress
+    Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtmobileno.TextChanged
         DataGridView1.Rows.Clear()
         cmd = New OleDbCommand("select distinct paitentname,phone1,ageday,add1,geneder from sampleentry where phone1 like ? and receivedate between #" + homepage.DateTimePicker3to.Value.ToString("MM-dd-yyyy") + "# and #" + homepage.DATETIMEPIKER1today.Value.ToString("MM-dd-yyyy") + "#", cnt)
         cmd.Parameters.AddWithValue("@search", "%" + txtmobileno.Text + "%")
@@ -186,7 +186,7 @@ Public Class samplepatientmanual
     ''' <summary>
     ''' Same search as the name box, run against ageday.
     ''' </summary>
-    Private Sub txtage_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtage.KeyPress
+    Private Sub txtage_KeyPress(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtage.TextChanged
         DataGridView1.Rows.Clear()
         cmd = New OleDbCommand("select distinct paitentname,phone1,ageday,add1,geneder from sampleentry where ageday like ? and receivedate between #" + homepage.DateTimePicker3to.Value.ToString("MM-dd-yyyy") + "# and #" + homepage.DATETIMEPIKER1today.Value.ToString("MM-dd-yyyy") + "#", cnt)
         cmd.Parameters.AddWithValue("@search", "%" + txtage.Text + "%")
@@ -238,7 +238,7 @@ Public Class samplepatientmanual
     ''' <summary>
     ''' Same search as the name box, run against add1.
     ''' </summary>
-    Private Sub txtaddress_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtaddress.KeyPress
+    Private Sub txtaddress_KeyPress(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtaddress.TextChanged
         DataGridView1.Rows.Clear()
         cmd = New OleDbCommand("select distinct paitentname,phone1,ageday,add1,geneder from sampleentry where add1 like ? and receivedate between #" + homepage.DateTimePicker3to.Value.ToString("MM-dd-yyyy") + "# and #" + homepage.DATETIMEPIKER1today.Value.ToString("MM-dd-yyyy") + "#", cnt)
         cmd.Parameters.AddWithValue("@search", "%" + txtaddress.Text + "%")
@@ -290,7 +290,7 @@ Public Class samplepatientmanual
     ''' <summary>
     ''' Same search as the name box, run against geneder.
     ''' </summary>
-    Private Sub txtgender_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtgender.KeyPress
+    Private Sub txtgender_KeyPress(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtgender.TextChanged
         DataGridView1.Rows.Clear()
         cmd = New OleDbCommand("select distinct paitentname,phone1,ageday,add1,geneder from sampleentry where geneder like ? and receivedate between #" + homepage.DateTimePicker3to.Value.ToString("MM-dd-yyyy") + "# and #" + homepage.DATETIMEPIKER1today.Value.ToString("MM-dd-yyyy") + "#", cnt)
         cmd.Parameters.AddWithValue("@search", "%" + txtgender.Text + "%")

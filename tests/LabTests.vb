@@ -116,6 +116,27 @@ Public Class LabTests
         Assert.Equal(0, f.DataGridView1username.Rows.Count)
     End Sub
 
+    ' The sample screen's manual patient search (Backspace on the reg no, find type MNL) lists the
+    ' names holding the text as typed, a letter added or taken away.
+    <Fact>
+    Public Sub ManualPatientSearchFollowsTheTypedName()
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        data.Sql("insert into sampleentry (idno, receivedate, paitentname, ageday, geneder, phone1, add1) values (1, '" & today & "', 'RAVI KUMAR', 46, 'MALE', '98765', 'MG ROAD'), (2, '" & today & "', 'SITA DEVI', 32, 'FEMALE', '91234', 'MG ROAD')")
+        tortanix.My.MyProject.Forms.homepage.NewToolStripMenuItem7.PerformClick()
+        Dim f = tortanix.My.MyProject.Forms.sampleentry
+        f.cmbpatientfindtype.Text = "MNL"
+        Press(f.cmbregno, Keys.Back)
+        Dim m = tortanix.My.MyProject.Forms.samplepatientmanual
+        Assert.Equal(2, m.DataGridView1.Rows.Count)
+        ' Each step: the key pressed, the box's text after it, and the names listed.
+        For Each k In {"S|S|SITA DEVI", ChrW(8) & "||RAVI KUMAR,SITA DEVI", "R|R|RAVI KUMAR"}
+            Dim v = k.Split("|"c)
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.txtpatientname, {New KeyPressEventArgs(v(0)(0))})
+            m.txtpatientname.Text = v(1)
+            Assert.Equal(v(2), String.Join(",", m.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).OrderBy(Function(x) x)))
+        Next
+    End Sub
+
     ' Manual reg no mode with the reg no box left empty: the save stops and asks for the reg no.
     <Fact>
     Public Sub SavingASampleWithNoRegNoAsksForIt()
