@@ -121,6 +121,8 @@ Partial Public Class realtimebillopen
             End While
             reader.Close()
 
+            txtnetamt.Text = 0
+            DataGridView1registrationrpt.Rows.Clear()
             cmd = New OleDbCommand("select invdate,invno,netamt,accountname,entryno from debitnoteentry where invno=?", cnt)
             cmd.Parameters.AddWithValue("?", TextBox1.Text)
             reader = cmd.ExecuteReader
@@ -149,6 +151,8 @@ Partial Public Class realtimebillopen
             End While
             reader.Close()
 
+            txtnetamt.Text = 0
+            DataGridView1registrationrpt.Rows.Clear()
             cmd = New OleDbCommand("select invdate,invno,netamt,accountname,entryno from saleentryest where invno=?", cnt)
             cmd.Parameters.AddWithValue("?", TextBox1.Text)
             reader = cmd.ExecuteReader
@@ -190,6 +194,8 @@ Partial Public Class realtimebillopen
             End While
             reader.Close()
 
+            txtnetamt.Text = 0
+            DataGridView1registrationrpt.Rows.Clear()
             cmd = New OleDbCommand("select invdate,invno,netamt,accountname,entryno from creditnoteentry where invno=?", cnt)
             cmd.Parameters.AddWithValue("?", TextBox1.Text)
             reader = cmd.ExecuteReader

@@ -555,4 +555,23 @@ Public Class AccountsJobTests
         Assert.Equal({"TOMATO KETCHUP 5 56", "TOMATO PUREE 0 0"}, r.DataGridView1item.Rows.Cast(Of DataGridViewRow)().Select(Function(x) x.Cells(1).Value & " " & x.Cells(6).Value & " " & x.Cells(11).Value).ToArray())
         Assert.Equal("GENERAL 56 5", String.Join(" ", r.DataGridView1.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value)))
     End Sub
+
+    ' Bills found by their invoice number X1 (of 150 and 50) in the debit notes, the retail estimate
+    ' sales and the credit notes are each listed once, with a net total of 200.
+    <Fact>
+    Public Sub BillsFoundByInvoiceNumberAreListedOnce()
+        For Each t In {"debitnoteentry", "saleentryest", "creditnoteentry"}
+            For Each b In {"1, 150", "2, 50"}
+                data.Sql("insert into " & t & " (entryno, netamt, invno, invdate, accountname) values (" & b & ", 'X1', '2026-12-01 00:00:00', 'RAM TRADERS')")
+            Next
+        Next
+        Dim f = fs.realtimebillopen
+        f.Show()
+        For Each c In {"DN", "SALERETEST", "CNRET"}
+            f.lblbillopentype.Text = c
+            f.TextBox1.Text = "X1"
+            f.Button1.PerformClick()
+            Assert.Equal(c & " 2 200", c & " " & f.DataGridView1registrationrpt.Rows.Count & " " & f.txtnetamt.Text)
+        Next
+    End Sub
 End Class
