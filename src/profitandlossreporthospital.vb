@@ -388,6 +388,7 @@ Public Class profitandlossreporthospital
                     DataGridView1.Rows.Add(".", ".", "  | ", "closing stock", 0)
                 Else
                     DataGridView1.Rows.Add(".", ".", "  | ", "closing stock", reader.Item(0))
+                    closing = reader.Item(0)
                 End If
             Loop
             reader.Close()

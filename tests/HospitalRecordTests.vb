@@ -218,6 +218,28 @@ Public Class HospitalRecordTests
         Next
     End Sub
 
+    ' Reports > Profit and Loss over today, estimates included: sales 1000 and 300, purchases 600
+    ' and closing stock 5 at 100 give a gross profit of 1200, and each side totals 1800.
+    <Fact>
+    Public Sub ProfitAndLossCountsEachTradingRowItShows()
+        data.Sql("insert into saleentrydetail (productname, onamt, invdate) values ('TOMATO', 1000, '" & today & "')")
+        data.Sql("insert into salewholsaleestmatedetail (productname, onamt, invdate) values ('TOMATO', 300, '" & today & "')")
+        data.Sql("insert into purchaseentrydetail (productname, onamt, invdate) values ('TOMATO', 600, '" & today & "')")
+        data.Sql("insert into stockentry (productname, oppqty, purrate, netpurrate, totalstock) values ('TOMATO', 0, 100, 100, 5)")
+        LogIn("HOSPITAL_PATHO")
+        For Each datewise In {"Y"}
+            fs.homepage.ProfitAndLossToolStripMenuItem.PerformClick()
+            Dim f = fs.profitandlossreporthospital
+            f.cmbdatewisereport.Text = datewise
+            f.cmbestimatetrans.Text = "Y"
+            f.Button6.PerformClick()
+            Dim rows = f.DataGridView1.Rows.Cast(Of DataGridViewRow).ToList()
+            Dim gross = rows.FindIndex(Function(r) CStr(r.Cells(0).Value) = "Gross Profit")
+            Assert.Equal(datewise & " 1200 1800", datewise & " " & rows(gross).Cells(1).Value & " " & rows(gross + 2).Cells(4).Value)
+            f.Close()
+        Next
+    End Sub
+
     ' A found lab report (Updae, report no picked) is deleted with its results; the other stays.
     <Fact>
     Public Sub FoundLabReportIsDeleted()
