@@ -205,6 +205,7 @@ Public Class profitandlossreporthospital
                         DataGridView1.Rows.Add(".", ".", "  | ", "Sale Account(Est)", 0)
                     Else
                         DataGridView1.Rows.Add(".", ".", "  | ", "Sale Account(Est)", reader.Item(0))
+                        saleestout = Val(reader.Item(0))
                     End If
                 Loop
                 reader.Close()

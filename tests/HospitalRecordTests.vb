@@ -218,8 +218,9 @@ Public Class HospitalRecordTests
         Next
     End Sub
 
-    ' Reports > Profit and Loss over today, estimates included: sales 1000 and 300, purchases 600
-    ' and closing stock 5 at 100 give a gross profit of 1200, and each side totals 1800.
+    ' Reports > Profit and Loss over today and over the year, estimates included: sales 1000 and
+    ' 300, purchases 600 and closing stock 5 at 100 give a gross profit of 1200, and each side
+    ' totals 1800.
     <Fact>
     Public Sub ProfitAndLossCountsEachTradingRowItShows()
         data.Sql("insert into saleentrydetail (productname, onamt, invdate) values ('TOMATO', 1000, '" & today & "')")
@@ -227,7 +228,7 @@ Public Class HospitalRecordTests
         data.Sql("insert into purchaseentrydetail (productname, onamt, invdate) values ('TOMATO', 600, '" & today & "')")
         data.Sql("insert into stockentry (productname, oppqty, purrate, netpurrate, totalstock) values ('TOMATO', 0, 100, 100, 5)")
         LogIn("HOSPITAL_PATHO")
-        For Each datewise In {"Y"}
+        For Each datewise In {"Y", "N"}
             fs.homepage.ProfitAndLossToolStripMenuItem.PerformClick()
             Dim f = fs.profitandlossreporthospital
             f.cmbdatewisereport.Text = datewise
