@@ -436,9 +436,9 @@ Public Class profitandlossreporthospital
 
         DataGridView1.Rows.Add("Indirect Expenses", indirectexp, "  | ", "Gross Profit", Math.Round(Val(grosprofit), 2))
         DataGridView1.Rows.Add(".", "--------", "  | ", ".", "--------")
-        ' With gross 2100, indirect income 400 and direct expenses 300, this row shows (2100 +
-        ' 400) - 300 = 2200.
-        DataGridView1.Rows.Add("Net Profit", Math.Round((grosprofit + indirectincome) - directexp, 2), "  | ", "Indirect Income", indirectincome)
+        ' The direct expenses are already taken off the gross profit, so with gross 2100, indirect
+        ' income 400 and no indirect expenses, this row shows (2100 + 400) - 0 = 2500.
+        DataGridView1.Rows.Add("Net Profit", Math.Round((grosprofit + indirectincome) - indirectexp, 2), "  | ", "Indirect Income", indirectincome)
     End Sub
 
     ''' <summary>

@@ -219,14 +219,16 @@ Public Class HospitalRecordTests
     End Sub
 
     ' Reports > Profit and Loss over today and over the year, estimates included: sales 1000 and
-    ' 300, purchases 600 and closing stock 5 at 100 give a gross profit of 1200, and each side
-    ' totals 1800.
+    ' 300, purchases 600, direct expenses 100 and closing stock 5 at 100 give a gross profit of
+    ' 1100, each side totals 1800, and the net profit is the gross profit.
     <Fact>
     Public Sub ProfitAndLossCountsEachTradingRowItShows()
         data.Sql("insert into saleentrydetail (productname, onamt, invdate) values ('TOMATO', 1000, '" & today & "')")
         data.Sql("insert into salewholsaleestmatedetail (productname, onamt, invdate) values ('TOMATO', 300, '" & today & "')")
         data.Sql("insert into purchaseentrydetail (productname, onamt, invdate) values ('TOMATO', 600, '" & today & "')")
         data.Sql("insert into stockentry (productname, oppqty, purrate, netpurrate, totalstock) values ('TOMATO', 0, 100, 100, 5)")
+        data.Sql("insert into accountnameentry (accgroup, accname) values ('Expenses(Direct)', 'WAGES')")
+        data.Sql("insert into incomeexp (dateentry, accountname, expamt, incomeamt) values ('" & today & "', 'WAGES', 100, 0)")
         LogIn("HOSPITAL_PATHO")
         For Each datewise In {"Y", "N"}
             fs.homepage.ProfitAndLossToolStripMenuItem.PerformClick()
@@ -236,7 +238,8 @@ Public Class HospitalRecordTests
             f.Button6.PerformClick()
             Dim rows = f.DataGridView1.Rows.Cast(Of DataGridViewRow).ToList()
             Dim gross = rows.FindIndex(Function(r) CStr(r.Cells(0).Value) = "Gross Profit")
-            Assert.Equal(datewise & " 1200 1800", datewise & " " & rows(gross).Cells(1).Value & " " & rows(gross + 2).Cells(4).Value)
+            Dim net = rows.FindIndex(Function(r) CStr(r.Cells(0).Value) = "Net Profit")
+            Assert.Equal(datewise & " 1100 1800 1100", datewise & " " & rows(gross).Cells(1).Value & " " & rows(gross + 2).Cells(4).Value & " " & rows(net).Cells(1).Value)
             f.Close()
         Next
     End Sub
