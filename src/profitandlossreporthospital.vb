@@ -1,7 +1,8 @@
 Public Class profitandlossreporthospital
     ''' <summary>
     ''' These totals are form fields rather than locals, so the trading figures at the end of
-    ''' withouttaxwise can read values set by any query earlier in the same run.
+    ''' withouttaxwise can read values set by any query earlier in the same run. Next zeroes them
+    ''' first, since a query that finds nothing leaves its total as it was.
     ''' </summary>
     Dim op, pur, estin, creditnote, saleentrypakka, saleentrypakkaret, saleestout, debit, closing As Decimal
     Dim directexp, indirectexp, indirectincome As Decimal
@@ -55,6 +56,7 @@ Public Class profitandlossreporthospital
         ' Rows are cleared before each run because every report method only appends rows.
         DataGridView1.Rows.Clear()
         pur = 0
+        op = 0 : estin = 0 : creditnote = 0 : saleestout = 0 : debit = 0 : closing = 0 : directexp = 0
         ' These two tests are separate. If the combo holds neither "N" nor "Y", no report is built
         ' and the grid stays empty after Rows.Clear.
         If cmbtaxcalculation.Text = "N" Then

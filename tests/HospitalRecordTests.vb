@@ -244,6 +244,26 @@ Public Class HospitalRecordTests
         Next
     End Sub
 
+    ' Profit and Loss run with estimates (estimate purchases 200 against sales 1000), then opened
+    ' again from RE-OPEN without them, shows the gross profit of the sales alone.
+    <Fact>
+    Public Sub ProfitAndLossRunAgainLeavesOutTheEstimates()
+        data.Sql("insert into saleentrydetail (productname, onamt, invdate) values ('TOMATO', 1000, '" & today & "')")
+        data.Sql("insert into purchaseentrydetailest (productname, onamt, invdate) values ('TOMATO', 200, '" & today & "')")
+        data.Sql("insert into stockentry (productname, oppqty, purrate, netpurrate, totalstock) values ('TOMATO', 0, 0, 0, 0)")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.ProfitAndLossToolStripMenuItem.PerformClick()
+        Dim f = fs.profitandlossreporthospital
+        For Each est In {"Y", "N"}
+            f.cmbestimatetrans.Text = est
+            f.Button6.PerformClick()
+            Dim rows = f.DataGridView1.Rows.Cast(Of DataGridViewRow).ToList()
+            Dim gross = rows.FindIndex(Function(r) CStr(r.Cells(0).Value) = "Gross Profit")
+            Assert.Equal(est & " " & If(est = "Y", 800, 1000), est & " " & rows(gross).Cells(1).Value)
+            GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.LinkLabel1, {New LinkLabelLinkClickedEventArgs(Nothing)})
+        Next
+    End Sub
+
     ' A found lab report (Updae, report no picked) is deleted with its results; the other stays.
     <Fact>
     Public Sub FoundLabReportIsDeleted()
