@@ -59,6 +59,21 @@ Public Class ServiceJobTests
         Assert.Equal("HP", data.Sql("select brandname from jobentrynew where entryno=2 and serviceamt=800"))
     End Sub
 
+    ' A job printed with the UPI QR code option ticked: the sheet's row is there with its three QR images.
+    <Fact>
+    Public Sub JobCardPrintsTheSheetWithItsQrCodes()
+        data.Sql("update login set type='SERVICEWORK'")
+        LogIn()
+        fs.serviceform.JobEntryToolStripMenuItem.PerformClick()
+        Dim f = fs.newjobentry
+        Job(f, "MOHAN LAL", "DELL", "1500", "500")
+        f.ckhqrcode.Checked = True
+        f.btnsave.PerformClick()
+        Assert.True(fs.printshow.Visible)
+        Assert.Equal("MOHAN LAL", data.Sql("select partyname from reporta where partybillno='1'"))
+        Assert.Equal(1L, data.Sql("select count(*) from reporta where ro61 is not null and ro62 is not null and ro63 is not null"))
+    End Sub
+
     ' From the setup screen's Change Password: a new user's rights shown to the admin, all locked
     ' at once, and shown again ticked; a wrong admin password shows nothing.
     <Fact>
