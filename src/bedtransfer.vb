@@ -193,6 +193,7 @@ Public Class bedtransfer
             reader = cmd.ExecuteReader
             While reader.Read
                 MsgBox(" NO DELETE BED TRANSFER BECOUSE [ DISCHARGE BILL -" + cmbregno.Text + " ]-PLEASE CHECK")
+                reader.Close()
                 Exit Sub
             End While
             reader.Close()
@@ -229,6 +230,7 @@ Public Class bedtransfer
             reader = cmd.ExecuteReader
             While reader.Read
                 MsgBox(" NO UPDATE BED TRANSFER BECOUSE [ DISCHARGE BILL -" + cmbregno.Text + " ]-PLEASE CHECK")
+                reader.Close()
                 Exit Sub
             End While
             reader.Close()
