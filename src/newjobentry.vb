@@ -32,19 +32,18 @@ Partial Public Class newjobentry
         End While
         reader.Close()
 
+        ' OLE DB binds ? by position, not by name: the 36 values below must stay in the same
+        ' order as these 36 placeholders. The quoted literals fill party columns this sheet
+        ' does not use.
+        cmd = New OleDbCommand("insert into reporta(companyname,companyadd1,companyadd2,companygstin,companyemailid,companyphone1,companyphone2,companystate,companyregno,companywesite,companypincode,companycityname,partyname,partyadd1,partyadd2,partyadd3,partymob1,partymob2,partymob3,partypincode,partyrelation,partyrelationname,partygender,partyageyear,partyagemonth,partyagedays,partyagestate,partybilldate,partybillno,partyotherdate,itemservicename,itemcompany,itemserialno,r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,partybillamt,partycashrec,r11,r12) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,'partyadd2','partyadd3',?,'partymob2','partymob3','partypincode','partyrelation','partyrelationname','partygender','partyageyear','partyagemonth','partyagedays',?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+        Dim values() As String = {accountwork.Labelcompany.Text, accountwork.Labeladdress1.Text, vaddress2, accountwork.Labelgstno.Text, vemailid, accountwork.Labelmobileno.Text, accountwork.Labelmobileno.Text, accountwork.Labelstate.Text, vregno, vwebsite, vpincode, vcityname, txtaccountname.Text, txtaddress1.Text, txtmobileno.Text, txtstate.Text, DateTimePicker1rec.Text, txtentryno.Text, DateTimePicker2exp.Text, txtmodel.Text, cmbbrand.Text, txtserialimeino.Text, cmbbatteryrec.Text, cmbchargerrec.Text, cmbram.Text, cmbhddsdd.Text, txtbatteryserial.Text, txtchargerserial.Text, txtramserial.Text, txthddssdserial.Text, RichTextBox1.Text, txtbalanceamt.Text, txtserviceamt.Text, txtrecamt.Text, RichTextBox2.Text, RichTextBox3.Text}
+        For Each value As String In values
+            ' Unset strings such as vpincode are stored as "" rather than Nothing.
+            cmd.Parameters.AddWithValue("?", If(value, ""))
+        Next
+        cmd.ExecuteNonQuery()
         ' With either QR option checked, the report row also carries the QR images.
-        If ckhqrcode.Checked = False And ckhqrcodebilldetails.Checked = False Then
-            ' OLE DB binds ? by position, not by name: the 36 values below must stay in the same
-            ' order as these 36 placeholders. The quoted literals fill party columns this sheet
-            ' does not use.
-            cmd = New OleDbCommand("insert into reporta(companyname,companyadd1,companyadd2,companygstin,companyemailid,companyphone1,companyphone2,companystate,companyregno,companywesite,companypincode,companycityname,partyname,partyadd1,partyadd2,partyadd3,partymob1,partymob2,partymob3,partypincode,partyrelation,partyrelationname,partygender,partyageyear,partyagemonth,partyagedays,partyagestate,partybilldate,partybillno,partyotherdate,itemservicename,itemcompany,itemserialno,r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,partybillamt,partycashrec,r11,r12) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,'partyadd2','partyadd3',?,'partymob2','partymob3','partypincode','partyrelation','partyrelationname','partygender','partyageyear','partyagemonth','partyagedays',?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
-            Dim values() As String = {accountwork.Labelcompany.Text, accountwork.Labeladdress1.Text, vaddress2, accountwork.Labelgstno.Text, vemailid, accountwork.Labelmobileno.Text, accountwork.Labelmobileno.Text, accountwork.Labelstate.Text, vregno, vwebsite, vpincode, vcityname, txtaccountname.Text, txtaddress1.Text, txtmobileno.Text, txtstate.Text, DateTimePicker1rec.Text, txtentryno.Text, DateTimePicker2exp.Text, txtmodel.Text, cmbbrand.Text, txtserialimeino.Text, cmbbatteryrec.Text, cmbchargerrec.Text, cmbram.Text, cmbhddsdd.Text, txtbatteryserial.Text, txtchargerserial.Text, txtramserial.Text, txthddssdserial.Text, RichTextBox1.Text, txtbalanceamt.Text, txtserviceamt.Text, txtrecamt.Text, RichTextBox2.Text, RichTextBox3.Text}
-            For Each value As String In values
-                ' Unset strings such as vpincode are stored as "" rather than Nothing.
-                cmd.Parameters.AddWithValue("?", If(value, ""))
-            Next
-            cmd.ExecuteNonQuery()
-        Else
+        If ckhqrcode.Checked = True Or ckhqrcodebilldetails.Checked = True Then
             Dim loadssg As String = accountwork.txtupiname.Text
             Dim loadbnh As String = accountwork.txtpayername.Text
             ' Val reads the leading number, so "1250.50" becomes "1250.5" and non-numeric text
@@ -65,12 +64,8 @@ Partial Public Class newjobentry
 
 
             reader.Close()
-            ' The same 36 values as above, then the three QR images in ro61 to ro63.
-            cmd = New OleDbCommand("insert into reporta(companyname,companyadd1,companyadd2,companygstin,companyemailid,companyphone1,companyphone2,companystate,companyregno,companywesite,companypincode,companycityname,partyname,partyadd1,partyadd2,partyadd3,partymob1,partymob2,partymob3,partypincode,partyrelation,partyrelationname,partygender,partyageyear,partyagemonth,partyagedays,partyagestate,partybilldate,partybillno,partyotherdate,itemservicename,itemcompany,itemserialno,r1,r2,r3,r4,r5,r6,r7,r8,r9,r10,partybillamt,partycashrec,r11,r12,ro61,ro62,ro63) values(?,?,?,?,?,?,?,?,?,?,?,?,?,?,'partyadd2','partyadd3',?,'partymob2','partymob3','partypincode','partyrelation','partyrelationname','partygender','partyageyear','partyagemonth','partyagedays',?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
-            Dim values() As String = {accountwork.Labelcompany.Text, accountwork.Labeladdress1.Text, vaddress2, accountwork.Labelgstno.Text, vemailid, accountwork.Labelmobileno.Text, accountwork.Labelmobileno.Text, accountwork.Labelstate.Text, vregno, vwebsite, vpincode, vcityname, txtaccountname.Text, txtaddress1.Text, txtmobileno.Text, txtstate.Text, DateTimePicker1rec.Text, txtentryno.Text, DateTimePicker2exp.Text, txtmodel.Text, cmbbrand.Text, txtserialimeino.Text, cmbbatteryrec.Text, cmbchargerrec.Text, cmbram.Text, cmbhddsdd.Text, txtbatteryserial.Text, txtchargerserial.Text, txtramserial.Text, txthddssdserial.Text, RichTextBox1.Text, txtbalanceamt.Text, txtserviceamt.Text, txtrecamt.Text, RichTextBox2.Text, RichTextBox3.Text}
-            For Each value As String In values
-                cmd.Parameters.AddWithValue("?", If(value, ""))
-            Next
+            ' reporta holds only this job's row, so the three QR images go into its ro61 to ro63.
+            cmd = New OleDbCommand("update reporta set ro61=?,ro62=?,ro63=?", cnt)
             cmd.Parameters.AddWithValue("@ro61", qrImageBytes1)
             cmd.Parameters.AddWithValue("@ro62", qrImageBytes2)
             cmd.Parameters.AddWithValue("@ro63", qrImageBytes3)
