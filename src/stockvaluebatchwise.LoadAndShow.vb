@@ -72,12 +72,11 @@ Partial Public Class stockvaluebatchwise
                         Me.lblscheme.Text = ds4.Tables(0).Rows(0).Item(2) & " Dis%:" & ds4.Tables(0).Rows(0).Item(3)
                     End If
                 End While
-                reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
             Finally
-                ' A batch with no stockentry row throws at Rows(0) above, so the reader is also
-                ' closed here.
+                ' Closed here, so that a batch with no stockentry row, which throws at Rows(0)
+                ' above, closes it too.
                 reader.Close()
             End Try
 
