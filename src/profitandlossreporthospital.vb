@@ -95,7 +95,7 @@ Public Class profitandlossreporthospital
             ' The Sale Account figure is the sum of both sale detail tables. Here taxwisereport
             ' sums netamt and netpurrate, while withouttaxwise uses onamt and purrate.
             DataGridView1.Rows.Add("Opening Stock", reader.Item(0), "  | ", "Sale Account", saleentrypakka + saleentrypakkaret)
-            op = Val(reader.Item(0))
+            op = Val(reader.Item(0) & "")
         Loop
         reader.Close()
 
@@ -194,7 +194,7 @@ Public Class profitandlossreporthospital
             reader = cmd.ExecuteReader
             Do While reader.Read
                 DataGridView1.Rows.Add("Opening Stock", reader.Item(0), "  | ", "Sale Account", saleentrypakka + saleentrypakkaret)
-                op = Val(reader.Item(0))
+                op = Val(reader.Item(0) & "")
             Loop
             reader.Close()
 
@@ -329,7 +329,7 @@ Public Class profitandlossreporthospital
             reader = cmd.ExecuteReader
             Do While reader.Read
                 DataGridView1.Rows.Add("opening stock", reader.Item(0), " | ", "sale account", saleentrypakka + saleentrypakkaret)
-                op = Val(reader.Item(0))
+                op = Val(reader.Item(0) & "")
             Loop
             reader.Close()
 

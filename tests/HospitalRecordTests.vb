@@ -197,13 +197,12 @@ Public Class HospitalRecordTests
         Assert.Equal("ACCOUNT 2", data.Sql("select group_concat(accountname) from voucherhospital"))
     End Sub
 
-    ' Reports > Profit and Loss: sales above purchases show a gross profit, below them a loss, and
-    ' the debit side then totals the credit side.
+    ' Reports > Profit and Loss, with no stock entered: sales above purchases show a gross profit,
+    ' below them a loss, and the debit side then totals the credit side.
     <Fact>
     Public Sub ProfitAndLossShowsGrossProfitAndLossWithTheirSign()
         data.Sql("insert into saleentrydetail (productname, onamt, invdate) values ('TOMATO', 1000, '" & today & "')")
         data.Sql("insert into purchaseentrydetail (productname, onamt, invdate) values ('TOMATO', 600, '" & today & "')")
-        data.Sql("insert into stockentry (productname, oppqty, purrate, netpurrate, totalstock) values ('TOMATO', 0, 0, 0, 0)")
         LogIn("HOSPITAL_PATHO")
         For Each expected In {400.0, -200.0}
             fs.homepage.ProfitAndLossToolStripMenuItem.PerformClick()
