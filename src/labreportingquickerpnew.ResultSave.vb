@@ -219,6 +219,9 @@ Partial Public Class labreportingquickerpnew
         End While
         reader.Close()
         saveok = True
+        ' The result rows and the report headers are written in one transaction, so a failed
+        ' insert leaves none of this save behind.
+        Dim tr As OleDbTransaction = cnt.BeginTransaction()
         Try
 
             For i As Integer = 0 To DataGridView1result.Rows.Count() - 1
@@ -227,6 +230,7 @@ Partial Public Class labreportingquickerpnew
                 ' newtestdonedetail. Every result-grid row is inserted, including ones already
                 ' saved.
                 cmd = New OleDbCommand("insert into newtestdonedetail values(?,?,?,?,?,?,?,?,?,?,?,?,?,?)", cnt)
+                cmd.Transaction = tr
                 cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(i).Cells(0).Value & "")
                 cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(i).Cells(1).Value & "")
                 cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(i).Cells(2).Value & "")
@@ -250,6 +254,7 @@ Partial Public Class labreportingquickerpnew
             ' header, and the placeholders fill the remaining columns in table order.
             For j As Integer = 0 To DataGridView1confirmtest.Rows.Count - 1
                 cmd = New OleDbCommand("insert into newtestdonereport values(?,?,?,'time',?,'not defult remarks save',?,?,'CITY','STATE','mob','no any',?,?,?,'0','0','0','0','0',?,?,'no any','0','0','0','0','0','no person')", cnt)
+                cmd.Transaction = tr
                 cmd.Parameters.AddWithValue("?", cmbtestregnumber.Text)
                 cmd.Parameters.AddWithValue("?", cmbregno.Text)
                 cmd.Parameters.AddWithValue("?", datetimepicker1estbooking.Text)
@@ -263,11 +268,12 @@ Partial Public Class labreportingquickerpnew
                 cmd.Parameters.AddWithValue("?", cmbregno.Text)
                 cmd.ExecuteNonQuery()
             Next
-            ' This is reached only if every insert above succeeded. There is no transaction, so a
-            ' failure part-way leaves the earlier detail rows in the database, and the save stops
-            ' there.
+            ' This is reached only if every insert above succeeded. A failure part-way rolls the
+            ' earlier rows back, and the save stops there.
+            tr.Commit()
             testregno = testregno + 1
         Catch ex As Exception
+            tr.Rollback()
             MsgBox(ex.Message)
             saveok = False
             Exit Sub

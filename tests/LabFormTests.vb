@@ -183,7 +183,8 @@ Public Class LabFormTests
 
     ' A quick lab report of a patient's two booked tests, saved on the quick report screen that the
     ' PATHO_ERP screen opens, comes back with both test lines when picked from the report list, one
-    ' report header per test, and prints both tests' results.
+    ' report header per test, and prints both tests' results. A save with the report no mistyped as
+    ' "1A" fails at its header and leaves no result row behind.
     <Fact>
     Public Sub QuickReportOfTwoTestsLoadsBothLines()
         Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
@@ -202,6 +203,12 @@ Public Class LabFormTests
         Assert.Equal(2, f.DataGridView1result.Rows.Count)
         f.DataGridView1result.Rows(0).Cells(2).Value = "14"
         f.DataGridView1result.Rows(1).Cells(2).Value = "95"
+        Dim reportno = f.cmbtestregnumber.Text
+        f.cmbtestregnumber.Text = "1A"
+        f.Button5.PerformClick()
+        Assert.Equal("0 True", data.Sql("select count(*) from newtestdonedetail") & " " & f.Button5.Visible)
+        f.cmbtestregnumber.Text = reportno
+        data.Messages.Clear()
         f.Button5.PerformClick()
         f.CheckBox1.Checked = True
         f.cmbtestregnumber.SelectedIndex = 0
