@@ -88,12 +88,11 @@ Public Class gsthsnproduct
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Try
             Me.DataGridView1.Rows.Clear()
-            ' Barcode is not selected here, so column 12 stays blank for rows listed this way.
-            cmd = New OleDbCommand("select serialno,hsncode,groupname,productname,saletax,purtax,pack1,pack2,packqty from productname where hsncode=?", cnt)
+            cmd = New OleDbCommand("select serialno,hsncode,groupname,productname,saletax,purtax,pack1,pack2,packqty,barcodeno from productname where hsncode=?", cnt)
             cmd.Parameters.AddWithValue("@hsncode", TextBox1.Text)
             reader = cmd.ExecuteReader
             While reader.Read
-                Me.DataGridView1.Rows.Add(reader(0), reader(1), reader(2), reader(3), 0, 0, reader(4), reader(5), "Update", reader(6), reader(7), reader(8))
+                Me.DataGridView1.Rows.Add(reader(0), reader(1), reader(2), reader(3), 0, 0, reader(4), reader(5), "Update", reader(6), reader(7), reader(8), reader(9))
             End While
             reader.Close()
             For i = 0 To DataGridView1.Rows.Count - 1
@@ -195,11 +194,11 @@ Public Class gsthsnproduct
     Private Sub Button3_Click_1(sender As Object, e As EventArgs) Handles Button3.Click
         Try
             Me.DataGridView1.Rows.Clear()
-            cmd = New OleDbCommand("select serialno,hsncode,groupname,productname,saletax,purtax from productname where hsncode=?", cnt)
+            cmd = New OleDbCommand("select serialno,hsncode,groupname,productname,saletax,purtax,pack1,pack2,packqty,barcodeno from productname where hsncode=?", cnt)
             cmd.Parameters.AddWithValue("@hsncode", txtfindhsncode.Text)
             reader = cmd.ExecuteReader
             While reader.Read
-                Me.DataGridView1.Rows.Add(reader(0), reader(1), reader(2), reader(3))
+                Me.DataGridView1.Rows.Add(reader(0), reader(1), reader(2), reader(3), 0, 0, reader(4), reader(5), "UPDATE", reader(6), reader(7), reader(8), reader(9))
             End While
             reader.Close()
             For i = 0 To DataGridView1.Rows.Count - 1
@@ -278,12 +277,12 @@ Public Class gsthsnproduct
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         Try
             Me.DataGridView1.Rows.Clear()
-            cmd = New OleDbCommand("select serialno,hsncode,groupname,productname,saletax,purtax,pack1,pack2,packqty from productname where unitname=?", cnt)
+            cmd = New OleDbCommand("select serialno,hsncode,groupname,productname,saletax,purtax,pack1,pack2,packqty,barcodeno from productname where unitname=?", cnt)
             ' The combo's Text is used, so a typed unit works as well as a listed one.
             cmd.Parameters.AddWithValue("@unitname", cmbunitname.Text)
             reader = cmd.ExecuteReader
             While reader.Read
-                Me.DataGridView1.Rows.Add(reader(0), reader(1), reader(2), reader(3), 0, 0, reader(4), reader(5), "UPDATE", reader(6), reader(7), reader(8))
+                Me.DataGridView1.Rows.Add(reader(0), reader(1), reader(2), reader(3), 0, 0, reader(4), reader(5), "UPDATE", reader(6), reader(7), reader(8), reader(9))
             End While
             reader.Close()
             For i = 0 To DataGridView1.Rows.Count - 1

@@ -236,6 +236,24 @@ Public Class AccountsJobTests
         Assert.Equal("2103 12|2104 18", data.Sql("select group_concat(x, '|') from (select hsncode || ' ' || saletax as x from productname order by serialno)"))
     End Sub
 
+    ' Product Pack Convert 1 lists the items of HSN 2103 (Show or Find) or of unit PCS (Show Unit);
+    ' UPDATE on the first row keeps the item's tax, packs and barcode.
+    <Fact>
+    Public Sub HsnProductUpdateAfterShowKeepsTheBarcode()
+        LogIn("ACCOUNTS")
+        fs.accountwork.ProductPackConvert1ToolStripMenuItem.PerformClick()
+        Dim f = fs.gsthsnproduct
+        f.TextBox1.Text = "2103"
+        f.txtfindhsncode.Text = "2103"
+        f.cmbunitname.Text = "PCS"
+        For Each b In {f.Button2, f.Button7, f.Button3}
+            b.PerformClick()
+            f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(8)
+            GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1, {New DataGridViewCellEventArgs(8, 0)})
+            Assert.Equal(b.Name & " 12 12 1 1.0 890100001", b.Name & " " & data.Sql("select saletax || ' ' || purtax || ' ' || pack1 || ' ' || pack2 || ' ' || barcodeno from productname where serialno=1"))
+        Next
+    End Sub
+
     ' Bill Rate's "Update Zero Rate To Actual Mrp Rate" gives the zero-rate product its stock MRP of
     ' 120 and leaves the other product's sale rate of 110.
     <Fact>
