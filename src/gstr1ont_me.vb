@@ -432,7 +432,7 @@ Public Class gstr1ontıme
             qty = 0
 
             'This query For HSN CODE
-            cmd = New OleDb.OleDbCommand("SELECT distinct p.hsncode,sum(s.saleqty),sum(s.saleqty*s.netrate),sum(s.onamt) AS CountOfqty FROM salewhosaledetail AS s,saleentrywho se,productname AS p where s.productname=p.productname and s.invdate between #" & gstr1.DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & gstr1.DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# GROUP BY p.hsncode", cnt)
+            cmd = New OleDb.OleDbCommand("SELECT distinct p.hsncode,sum(s.saleqty),sum(s.saleqty*s.netrate),sum(s.onamt) AS CountOfqty FROM salewhosaledetail AS s,saleentrywho se,productname AS p where s.entryno=se.entryno and s.productname=p.productname and s.invdate between #" & gstr1.DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & gstr1.DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "# GROUP BY p.hsncode", cnt)
             reader = cmd.ExecuteReader
             Do While reader.Read
                 If IsDBNull(reader.Item(0)) = True Then

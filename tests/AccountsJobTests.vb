@@ -391,6 +391,24 @@ Public Class AccountsJobTests
         Assert.Equal({"1 100 112 12", "2 200 224 24", " 300 336 36"}, g.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(3).Value & " " & r.Cells(8).Value & " " & r.Cells(17).Value & " " & r.Cells(18).Value).ToArray())
     End Sub
 
+    ' GSTR-1 online's HSN table, over two wholesale bills of 3 at a net rate of 110 (taxable 330),
+    ' gives HSN 2103 a quantity of 6, a value of 660 and a taxable value of 660.
+    <Fact>
+    Public Sub Gstr1OnlineHsnCountsEachBillOnce()
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        For Each no In {1, 2}
+            data.Sql("insert into saleentrywho (entryno, accountname, invdate, totaltax) values (" & no & ", 'RAM TRADERS', '" & today & "', 0)")
+            data.Sql("insert into salewhosaledetail (entryno, productname, saleqty, netrate, onamt, gstamt, gstper, invdate, accountname) values (" & no & ", 'TOMATO KETCHUP', 3, 110, 330, 0, 0, '" & today & "', 'RAM TRADERS')")
+        Next
+        fs.gstr1.DateTimePicker1from.Value = Date.Today.AddDays(-1)
+        fs.gstr1.DateTimePicker1to.Value = Date.Today
+        Dim g = fs.gstr1ontıme
+        g.Show()
+        g.Button25.PerformClick()
+        Dim r = g.DataGridView1hsn.Rows(0)
+        Assert.Equal("2103 6 660 660", r.Cells(0).Value & " " & r.Cells(3).Value & " " & r.Cells(4).Value & " " & r.Cells(5).Value)
+    End Sub
+
     ' GSTR-1's HSN screen, with its month box on, fills JAN as January of the current year.
     <Fact>
     Public Sub Gstr1HsnMonthIsInTheCurrentYear()
