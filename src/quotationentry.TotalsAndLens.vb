@@ -140,6 +140,12 @@ Partial Public Class quotationentry
             Exit Sub
         End If
 
+        ' Totals are recomputed first, so the cash taken below and the saved and logged net amount
+        ' match the current grid.
+        middlecalsettle()
+
+        ckhroundedoff.Checked = True
+
         ' Bill types match only these exact spellings. Other casings leave cash and online
         ' unchanged.
         If cmbbilltype.Text = "CASH" Or cmbbilltype.Text = "Cash" Then
@@ -157,10 +163,6 @@ Partial Public Class quotationentry
 
         End If
 
-        ' Totals are recomputed here, so the saved and logged net amount matches the current grid.
-        middlecalsettle()
-
-        ckhroundedoff.Checked = True
         If MsgBox("DO YOU WANT TO SAVE", MsgBoxStyle.YesNo + MsgBoxStyle.Information) = MsgBoxResult.Yes Then
             If casebox = 1 Then
                 casesprint()

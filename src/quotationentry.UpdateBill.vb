@@ -9,6 +9,9 @@ Partial Public Class quotationentry
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Label12.Hide()
+        ' Totals are recomputed first, so a cash bill takes the net amount of the current grid.
+        middlecalsettle()
+        ckhroundedoff.Checked = True
         ' Only these exact spellings are matched. For a cash bill the whole net amount is taken as
         ' cash, for credit nothing is received, and for OTHER both fields are opened for a manual
         ' split.
@@ -23,9 +26,6 @@ Partial Public Class quotationentry
             txtcash.Enabled = True
             txtonline.Enabled = True
         End If
-        ' This runs after cash and online are set for the bill type, so it sees those values.
-        middlecalsettle()
-        ckhroundedoff.Checked = True
         Try
             cmd = New OleDbCommand("select * from userlock where username=?", cnt)
             cmd.Parameters.AddWithValue("@username", accountwork.txtusername.Text)

@@ -257,6 +257,32 @@ Public Class TradeJobTests
         Assert.Equal("220 2", data.Sql("select cast(h.netamt as int) || ' ' || count(*) from quatationentry h join quatationdetails d on d.entryno = h.entryno group by h.entryno"))
     End Sub
 
+    ' A cash quotation of 2 at 110 whose quantity is changed to 3 in the grid before saving is
+    ' stored with its net amount of 330 received in cash, not the 220 shown before the change; so
+    ' is its update, entered again as 2 and changed to 4 in the grid (440, not 220).
+    <Fact>
+    Public Sub CashQuotationChangedInTheGridIsReceivedInFull()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.QuatationEntryToolStripMenuItem.PerformClick()
+        Dim f = fs.quotationentry
+        For Each q In {3, 4}
+            Enter(f, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtmobileno=9876500002",
+                  "txtproductname=TOMATO KETCHUP", "txtbatchno=0", "txtmrp=120", "txtsalerate=110", "txtqty=2", "txtdisper=0", "txtdisamt=0", "txttaxper=0")
+            f.Button6.PerformClick()
+            f.DataGridView1sale.Rows(0).Cells(4).Value = CStr(q)
+            f.cmbbilltype.Text = "Cash"
+            If q = 3 Then
+                f.Button4.PerformClick()
+                Assert.Equal("330 330 330", data.Sql("select cast(netamt as int) || ' ' || cast(receiveamt as int) || ' ' || cast(cashreceiveamt as int) from quatationentry"))
+            Else
+                f.txtentryno.Text = "1"
+                f.Button2.Show()
+                f.Button2.PerformClick()
+                Assert.Equal("440 440 440", data.Sql("select cast(netamt as int) || ' ' || cast(receiveamt as int) || ' ' || cast(cashreceiveamt as int) from quatationentry"))
+            End If
+        Next
+    End Sub
+
     ' A receipt and a payment voucher from the Receipt / Payment menus, each for an account picked
     ' in the screen's list, come into the voucher list.
     <Fact>
