@@ -218,6 +218,9 @@ Partial Public Class quotationentry
     Private Sub DataGridView1_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1sale.CellValidated
         middleedit()
     End Sub
+    ' Set while middleedit or middlecalsettle runs, so the CellValueChanged raised by their own
+    ' cell writes does not start middleedit again over the footers being summed.
+    Private middleeditrunning As Boolean
     ''' <summary>
     ''' Recomputes every line and the footer totals. Nothing is recalculated unless CheckBox4 is
     ''' ticked.
@@ -228,7 +231,8 @@ Partial Public Class quotationentry
         ' totals.
         ckhroundedoff.Checked = False
 
-        If CheckBox4.Checked = True Then
+        If CheckBox4.Checked = True And Not middleeditrunning Then
+            middleeditrunning = True
 
             ' Every total restarts from zero and is rebuilt from all rows. The three grid events
             ' can call this repeatedly without double counting.
@@ -289,6 +293,7 @@ Partial Public Class quotationentry
             ' Net is bill minus returns: 206.5 less 50 gives 156.5. It goes negative when returns
             ' exceed sales.
             txtnetamt.Text = netamtfinal - netamtreturn
+            middleeditrunning = False
 
         End If
 

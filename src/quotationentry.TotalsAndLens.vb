@@ -62,7 +62,9 @@ Partial Public Class quotationentry
 
 
         ' All totals are zeroed first, so calling this again recomputes from the grid instead of
-        ' adding to the earlier result.
+        ' adding to the earlier result. middleeditrunning keeps the CellValueChanged raised by the
+        ' cell writes below from running middleedit over the footers summed here.
+        middleeditrunning = True
         txtamountfooter.Text = 0
         txtdisfooter.Text = 0
         txttaxamtfooter.Text = 0
@@ -115,6 +117,7 @@ Partial Public Class quotationentry
         lblreturn.Text = netamtreturn
         lblbillamt.Text = netamtfinal
         txtnetamt.Text = netamtfinal - netamtreturn
+        middleeditrunning = False
     End Sub
 
 

@@ -283,6 +283,27 @@ Public Class TradeJobTests
         Next
     End Sub
 
+    ' On the quotation screen a line of 2 at 110 with 12% tax, clicked in the grid and given a
+    ' quantity of 3 there, shows 330 and its 39.6 tax once in the footers and a net of 369.6; a
+    ' second line of 1 at 110, clicked and saved at once, is counted once too (440, 52.8, 493).
+    <Fact>
+    Public Sub QuotationGridEditCountsEachLineOnce()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.QuatationEntryToolStripMenuItem.PerformClick()
+        Dim f = fs.quotationentry
+        Enter(f, "DateTimePicker3entry", "txtname=RAM TRADERS", "txtaddress1=STATION ROAD", "txtmobileno=9876500002",
+              "txtproductname=TOMATO KETCHUP", "txtbatchno=0", "txtmrp=120", "txtsalerate=110", "txtqty=2", "txtdisper=0", "txtdisamt=0", "txttaxper=12")
+        f.Button6.PerformClick()
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1sale, {New DataGridViewCellEventArgs(4, 0)})
+        f.DataGridView1sale.Rows(0).Cells(4).Value = "3"
+        Assert.Equal({"330", "39.6", "369.6"}, {f.txtamountfooter.Text, f.txttaxamtfooter.Text, f.txtnetamt.Text})
+        Enter(f, "txtproductname=GREEN CHILLI", "txtbatchno=0", "txtmrp=120", "txtsalerate=110", "txtqty=1", "txtdisper=0", "txtdisamt=0", "txttaxper=12")
+        f.Button6.PerformClick()
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1sale, {New DataGridViewCellEventArgs(4, 1)})
+        f.Button4.PerformClick()
+        Assert.Equal("440.0 52.8 493.0", data.Sql("select totalamt || ' ' || totaltax || ' ' || netamt from quatationentry"))
+    End Sub
+
     ' A receipt and a payment voucher from the Receipt / Payment menus, each for an account picked
     ' in the screen's list, come into the voucher list.
     <Fact>
