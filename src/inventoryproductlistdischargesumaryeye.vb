@@ -133,14 +133,14 @@ Public Class inventoryproductlistdischargesumaryeye
                 cmd.Parameters.AddWithValue("?", saleentry.txtproductname.Text)
                 reader = cmd.ExecuteReader
                 Do While reader.Read
-                    If IsDBNull(reader.Item(0)) Then
+                    If IsDBNull(reader.Item(1)) Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(index).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(index).Cells(0).Value = ""
                         Else
                             saleentry.DataGridView1ALLNOBATCH.Rows(index).Cells(0).Value = 0
                         End If
 
-                    ElseIf reader.Item(0) = 0 Then
+                    ElseIf reader.Item(1) = 0 Then
                         If saleentry.DataGridView1ALLNOBATCH.Rows(index).Cells(1).Value = "" Then
                             saleentry.DataGridView1ALLNOBATCH.Rows(index).Cells(0).Value = ""
                         Else
@@ -203,7 +203,7 @@ Public Class inventoryproductlistdischargesumaryeye
                         If (likeproduct = 0) Then
                             Dim stredcdsa As String
                             Dim cdsa As New DataSet
-                            stredcdsa = "SELECT p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            stredcdsa = "SELECT p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             Dim cdaa As New OleDbDataAdapter(stredcdsa, cnt)
                             ' This is a prefix match: typing "par" searches for names like "par%".
                             cdaa.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")
@@ -218,10 +218,10 @@ Public Class inventoryproductlistdischargesumaryeye
                             Dim stredcdsa As String
                             Dim cdsa As New DataSet
 
-                            ' The query returns six columns: the name, a literal 0, the unit, the
-                            ' company, the pack, and the serial number. The pack is formatted as
+                            ' The query returns six columns: the name, the loose stock, the unit,
+                            ' the company, the pack, and the serial number. The pack is formatted as
                             ' pack1*pack2, so pack1 10 and pack2 15 show as "10*15".
-                            stredcdsa = "SELECT  p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            stredcdsa = "SELECT  p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             Dim cdaa As New OleDbDataAdapter(stredcdsa, cnt)
                             cdaa.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")
                             Dim cbldcdsa As New OleDbCommandBuilder(cdaa)
