@@ -10,8 +10,8 @@ Partial Public Class pathotestreporterp
     ''' Cell 14 gets the result, wrapped in &lt;b&gt; when it lies outside the low (cell 6) to high
     ''' (cell 7) range. Cell 11 gets "$" below the low bound and "#" otherwise. For example, with
     ''' low 4 and high 10: 3 gives "&lt;b&gt;3&lt;/b&gt;" and "$", 12 gives "&lt;b&gt;12&lt;/b&gt;"
-    ''' and "#", 7 gives "7" and "#", and 10 gives "10" and a blank flag. Val reads non-numeric text
-    ''' as 0.
+    ''' and "#", 7 gives "7" and "#", and 10 gives "10" and a blank flag. Text that Val reads as 0,
+    ''' such as "Nil", is left plain and never flagged "$"; "12.5 mg" is compared as 12.5.
     ''' </summary>
     Public Sub calculation1()
         Dim linecount, currect As Integer
@@ -27,7 +27,7 @@ Partial Public Class pathotestreporterp
             Next linecount
             For currect = 0 To DataGridView1.Rows.Count - 1
                 DataGridView1.Rows(currect).Cells(14).Value = DataGridView1.Rows(currect).Cells(2).Value
-                If IsNumeric(Val(DataGridView1.Rows(currect).Cells(2).Value)) Then
+                If IsNumeric(DataGridView1.Rows(currect).Cells(2).Value) Or Val("" & DataGridView1.Rows(currect).Cells(2).Value) <> 0 Then
                     If Val(DataGridView1.Rows(currect).Cells(2).Value) < Val(DataGridView1.Rows(currect).Cells(6).Value) Or Val(DataGridView1.Rows(currect).Cells(2).Value) > Val(DataGridView1.Rows(currect).Cells(7).Value) Then
                         DataGridView1.Rows(currect).Cells(14).Value = "<b>" & DataGridView1.Rows(currect).Cells(2).Value & "</b>"
                     Else
@@ -36,7 +36,7 @@ Partial Public Class pathotestreporterp
                 End If
                 ' The two equality checks below run after this one and override it. A result
                 ' exactly on either bound gets a blank flag instead of "$" or "#".
-                If Val(DataGridView1.Rows(currect).Cells(2).Value) < Val(DataGridView1.Rows(currect).Cells(6).Value) Then DataGridView1.Rows(currect).Cells(11).Value = "$" Else DataGridView1.Rows(currect).Cells(11).Value = "#"
+                If (IsNumeric(DataGridView1.Rows(currect).Cells(2).Value) Or Val("" & DataGridView1.Rows(currect).Cells(2).Value) <> 0) AndAlso Val(DataGridView1.Rows(currect).Cells(2).Value) < Val(DataGridView1.Rows(currect).Cells(6).Value) Then DataGridView1.Rows(currect).Cells(11).Value = "$" Else DataGridView1.Rows(currect).Cells(11).Value = "#"
                 If Val(DataGridView1.Rows(currect).Cells(2).Value) = Val(DataGridView1.Rows(currect).Cells(6).Value) Then DataGridView1.Rows(currect).Cells(11).Value = " "
                 If Val(DataGridView1.Rows(currect).Cells(2).Value) = Val(DataGridView1.Rows(currect).Cells(7).Value) Then DataGridView1.Rows(currect).Cells(11).Value = " "
             Next

@@ -249,6 +249,19 @@ Public Class LabFormTests
         Assert.Equal("HAEMOGLOBIN:FASTING NOT NEEDED|GLUCOSE:", data.Sql("select group_concat(r14 || ':' || r45, '|') from reporta"))
     End Sub
 
+    ' The patho test report's flags, for a range of 4 to 10: a text result, "Nil", is printed plain
+    ' and not flagged low ("$"); 3 is printed bold and flagged low.
+    <Fact>
+    Public Sub PathoReportLeavesATextResultUnflagged()
+        Dim f = fs.pathotestreporterp
+        f.Show()
+        f.cmbformatname.Text = "defult"
+        f.DataGridView1.Rows.Add("HBSAG", "", "Nil", "", "", "", "4", "10")
+        f.DataGridView1.Rows.Add("HAEMOGLOBIN", "", "3", "", "", "", "4", "10")
+        f.calculation1()
+        Assert.Equal({"Nil #", "<b>3</b> $"}, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(14).Value & " " & r.Cells(11).Value).ToArray())
+    End Sub
+
     ' Two rates saved for a doctor, one updated and the other deleted through the update menu; the
     ' sample bill lists the doctor's commission tests.
     <Fact>
