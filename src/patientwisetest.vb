@@ -23,10 +23,10 @@ Public Class patientwisetest
     End Sub
 
     ''' <summary>
-    ''' KeyPress fires before the typed character reaches the box, so each search uses the text as
-    ''' it was before this key.
+    ''' Runs on each change of the box's text, so each search uses the text as it now stands, with
+    ''' the key just typed or deleted.
     ''' </summary>
-    Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
+    Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Try
             DataGridView1.Rows.Clear()
             connection.cmd = New OleDbCommand("select patientname,idno,reportregno,address1,mobno,age,sex,doctorname from newtestdonereport where patientname like ?", connection.cnt)
@@ -157,7 +157,7 @@ Public Class patientwisetest
 
     End Sub
 
-    Private Sub TextBox2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox2.KeyPress
+    Private Sub TextBox2_KeyPress(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
         Try
             DataGridView1.Rows.Clear()
             connection.cmd = New OleDbCommand("select patientname,idno,reportregno,address1,mobno,age,sex,doctorname from newtestdonereport where idno=?", connection.cnt)

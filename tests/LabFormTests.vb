@@ -124,6 +124,24 @@ Public Class LabFormTests
         Assert.Equal(0L, data.Sql("select count(*) from reporta where r14='HB'"))
     End Sub
 
+    ' The patient-wise test report's searches list by the box's text as typed: reg no 2, then 25,
+    ' each finds its own patient; the name box with "S" typed finds SITA DEVI.
+    <Fact>
+    Public Sub PatientWiseSearchesUseTheTypedText()
+        data.Sql("insert into newtestdonereport (reportregno, patientname, idno) values (1, 'RAVI KUMAR', 2), (2, 'SITA DEVI', 25)")
+        LogIn("PATHO")
+        fs.pathodashboard.PatientWiseTestReportToolStripMenuItem.PerformClick()
+        Dim p = fs.patientwisetest
+        ' Each step: the box, the key pressed, the box's text after it, and the names listed.
+        For Each k In {"2|2|2|RAVI KUMAR", "2|5|25|SITA DEVI", "1|S|S|SITA DEVI"}
+            Dim v = k.Split("|"c)
+            Dim b = If(v(0) = "1", p.TextBox1, p.TextBox2)
+            GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {New KeyPressEventArgs(v(1)(0))})
+            b.Text = v(2)
+            Assert.Equal(v(3), String.Join(",", p.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value))))
+        Next
+    End Sub
+
     ' The results screen's report print (its Save and Print) with the special report accepted: the
     ' special grid's columns 10 and 11 each reach their own print column.
     <Fact>
