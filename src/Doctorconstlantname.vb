@@ -317,8 +317,8 @@ Public Class Doctorconstlantname
                 cmd = New OleDbCommand("delete from doctorconsltantnameentry where doctorname=?", cnt)
                 cmd.Parameters.AddWithValue("@doctorname", cmbdoctordelete.Text)
                 cmd.ExecuteNonQuery()
-                cmbdoctoredit.Items.Remove(cmbdoctoredit.Text)
-                cmbdoctoredit.Items.Add(txtdoctornameedit.Text)
+                cmbdoctoredit.Items.Remove(cmbdoctordelete.Text)
+                cmbdoctordelete.Items.Remove(cmbdoctordelete.Text)
                 gridfill()
             Catch ex As Exception
                 MsgBox(ex.Message)

@@ -96,6 +96,25 @@ Public Class PatientJobTests
         Assert.Equal({"DR MEHTA"}, fs.registration.cmbconsltantbyedit.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
         Assert.Equal("DR MEHTA", fs.registration.cmbconsltantbyedit.Text)
     End Sub
+
+    ' A doctor chosen in the delete tab's list and deleted leaves both the edit and delete lists,
+    ' and no other name is added to them.
+    <Fact>
+    Public Sub ConsultantDeletedLeavesTheEditAndDeleteLists()
+        fs.homepage.DoToolStripMenuItem.PerformClick()
+        Dim f = fs.Doctorconstlantname
+        For Each name In {"DR MEHTA", "DR RAO"}
+            f.txtdoctorname.Text = name
+            f.Button1.PerformClick()
+        Next
+        f.TabControl1.SelectedTab = f.TabPage2
+        f.cmbdoctoredit.SelectedItem = "DR RAO"
+        f.TabControl1.SelectedTab = f.TabPage3
+        f.cmbdoctordelete.SelectedItem = "DR MEHTA"
+        f.Button5.PerformClick()
+        Assert.Equal(0L, data.Sql("select count(*) from doctorconsltantnameentry where doctorname='DR MEHTA'"))
+        Assert.Equal("DR RAO|DR RAO", String.Join(",", f.cmbdoctoredit.Items.Cast(Of Object)) & "|" & String.Join(",", f.cmbdoctordelete.Items.Cast(Of Object)))
+    End Sub
     ' A registered patient, as the registration screen leaves one, admitted to a bed.
     Private Sub Admit(regno As Integer, name As String)
         data.Sql("insert into registration (""group"", regdate, regid, refby, typeofpatient, namepatient, selectgroup, nameofgroup, address1, mob1, age, sex, weight, paidfee, consltant, manualregno, regbillno) values ('NEW', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', " & regno & ", 'SELF', 'GENERAL', '" & name & "', 'S/O', 'RAM', 'MG ROAD', '9876543210', '40', 'MALE', 0, 0, 'DR SHARMA', '', " & regno & ")")
