@@ -25,7 +25,7 @@ Public Class Roomtype
     End Sub
 
 
-    Private Sub txtroomtype_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtroomtypename.KeyDown, txtroomytpeid.KeyDown
+    Private Sub txtroomtype_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtroomtypename.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
         End If
@@ -305,7 +305,7 @@ Public Class Roomtype
         End If
     End Sub
 
-    Private Sub txtroomidno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtroomytpeid.KeyDown, txtroomytpeid.KeyDown
+    Private Sub txtroomidno_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtroomytpeid.KeyDown
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
         End If
@@ -314,6 +314,9 @@ Public Class Roomtype
             Groupoproomtype.Show()
             DataGridView1roomtypeid.Select()
             SendKeys.Send("{tab}")
+        End If
+        If e.KeyCode = Keys.Escape Then
+            Me.Close()
         End If
 
     End Sub

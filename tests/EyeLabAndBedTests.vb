@@ -247,4 +247,20 @@ Public Class EyeLabAndBedTests
         Assert.Equal(2, f.DataGridView1roomtypeid.Rows.Count)
         Assert.Equal("3", f.txtroomytpeid.Text)
     End Sub
+
+    ' The room type id box's keys act once: its KeyDown runs one of the screen's handlers (Enter
+    ' sends one Tab, as each box's does), F2 opens the lookup and Escape closes the screen.
+    <Fact>
+    Public Sub RoomTypeIdBoxKeysActOnce()
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.RoomTypeToolStripMenuItem.PerformClick()
+        Dim f = fs.Roomtype
+        Dim events = CType(GetType(System.ComponentModel.Component).GetProperty("Events", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f.txtroomytpeid), System.ComponentModel.EventHandlerList)
+        Dim keyDown = GetType(Control).GetField("KeyDownEvent", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Assert.Equal(1, events(keyDown).GetInvocationList().Count(Function(h) h.Target Is f))
+        Press(f.txtroomytpeid, Keys.F2)
+        Assert.True(f.Groupoproomtype.Visible)
+        Press(f.txtroomytpeid, Keys.Escape)
+        Assert.False(f.Visible)
+    End Sub
 End Class
