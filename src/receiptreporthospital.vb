@@ -386,8 +386,10 @@ Public Class receiptreporthospital
             receiptentrypathoerp.txtpateintname.Text = DataGridView1registrationrpt.CurrentRow.Cells(2).Value
             receiptentrypathoerp.cmbcashcredit.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
             receiptentrypathoerp.txtamount.Text = DataGridView1registrationrpt.CurrentRow.Cells(3).Value
-            receiptentrypathoerp.txtdisamt.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
-            receiptentrypathoerp.txtnetrecamt.Text = DataGridView1registrationrpt.CurrentRow.Cells(5).Value
+            ' A voucher row has no discount (its cell 4 is the pay type, cell 5 the cheque no), so
+            ' its discount is 0 and its net is the amount; a receipt row holds both in cells 4 and 5.
+            receiptentrypathoerp.txtdisamt.Text = If(receiptlist, DataGridView1registrationrpt.CurrentRow.Cells(4).Value, 0)
+            receiptentrypathoerp.txtnetrecamt.Text = DataGridView1registrationrpt.CurrentRow.Cells(If(receiptlist, 5, 3)).Value
             receiptentrypathoerp.txtremarks.Text = DataGridView1registrationrpt.CurrentRow.Cells(6).Value
             receiptentrypathoerp.txtcashpay.Text = DataGridView1registrationrpt.CurrentRow.Cells(8).Value
             receiptentrypathoerp.txtotherpay.Text = DataGridView1registrationrpt.CurrentRow.Cells(9).Value

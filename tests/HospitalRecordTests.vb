@@ -197,6 +197,29 @@ Public Class HospitalRecordTests
         Assert.Equal("ACCOUNT 2", data.Sql("select group_concat(accountname) from voucherhospital"))
     End Sub
 
+    ' Enter on a row of the voucher list opens it with no discount and the voucher's amount as its
+    ' net; on a receipt of the receipt list (date Show), with the receipt's discount and net.
+    <Fact>
+    Public Sub VoucherAndReceiptRowsOpenWithTheirDiscountAndNet()
+        data.Sql("insert into voucherhospital (entryno, entrydate, accountname, expamount, paymenttype, chddno, remarks, username, cashpay, otherpay, otherpaytype) values (1, '" & today & "', 'ELECTRICITY', 1200, 'CASH', '', '', 'Admin', 1200, 0, '')")
+        data.Sql("insert into moneyreceiptamt (recno, recdate, pateintname, recamt, disamt, balanceamt, ""type"", ddchcardno, remarks, username, cashpay, otherpay, typeof) values (1, '" & today & "', 'RAVI KUMAR', 100, 10, 90, 'CASH', '', '', 'Admin', 90, 0, 'RECEIPT')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.VoucherReportUpdateToolStripMenuItem.PerformClick()
+        Dim l As tortanix.receiptreporthospital = fs.expensesreporthospital
+        l.DataGridView1registrationrpt.CurrentCell = l.DataGridView1registrationrpt.Rows(0).Cells(0)
+        Key(l.DataGridView1registrationrpt, Keys.Enter)
+        Assert.Equal("0 1200", fs.receiptentrypathoerp.txtdisamt.Text & " " & fs.receiptentrypathoerp.txtnetrecamt.Text)
+        fs.receiptentrypathoerp.Close()
+        fs.homepage.UpdateDeleteToolStripMenuItem1.PerformClick()
+        l = fs.receiptreporthospital
+        l.DateTimePicker1from.Value = Date.Today
+        l.DateTimePicker1to.Value = Date.Today
+        l.Button7.PerformClick()
+        l.DataGridView1registrationrpt.CurrentCell = l.DataGridView1registrationrpt.Rows(0).Cells(0)
+        Key(l.DataGridView1registrationrpt, Keys.Enter)
+        Assert.Equal("10 90", fs.receiptentrypathoerp.txtdisamt.Text & " " & fs.receiptentrypathoerp.txtnetrecamt.Text)
+    End Sub
+
     ' Reports > Profit and Loss, with no stock entered: sales above purchases show a gross profit,
     ' below them a loss, and the debit side then totals the credit side.
     <Fact>
