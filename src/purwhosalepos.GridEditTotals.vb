@@ -195,12 +195,16 @@ Partial Public Class purwhosalepos
                         txtamount.Text = DataGridView1sale.CurrentRow.Cells(8).Value
                         RichTextBox1.Text = DataGridView1sale.CurrentRow.Cells(13).Value
                         txtfreeqty.Text = DataGridView1sale.CurrentRow.Cells(14).Value
-                        ' Puts the line's quantity (cell 4) back into stock for its product and
-                        ' batch before the line is removed.
-                        cmd = New OleDb.OleDbCommand("update stockentry set totalstock=totalstock +" & Val(DataGridView1sale.CurrentRow.Cells(4).Value) & " where productname=? and batchno=?", cnt)
-                        cmd.Parameters.AddWithValue("@productname", DataGridView1sale.CurrentRow.Cells(0).Value & "")
-                        cmd.Parameters.AddWithValue("@batchno", DataGridView1sale.CurrentRow.Cells(1).Value & "")
-                        cmd.ExecuteNonQuery()
+                        ' Takes a saved line's quantity plus free (cells 4 and 14) back out of
+                        ' stock for its product and batch before the line is removed, as the bill's
+                        ' update and delete do for its stored lines. A line not yet saved has ascno
+                        ' 0 in cell 22 and brought nothing into stock.
+                        If Val(DataGridView1sale.CurrentRow.Cells(22).Value) <> 0 Then
+                            cmd = New OleDb.OleDbCommand("update stockentry set totalstock=totalstock -" & Val(DataGridView1sale.CurrentRow.Cells(4).Value) + Val(DataGridView1sale.CurrentRow.Cells(14).Value) & " where productname=? and batchno=?", cnt)
+                            cmd.Parameters.AddWithValue("@productname", DataGridView1sale.CurrentRow.Cells(0).Value & "")
+                            cmd.Parameters.AddWithValue("@batchno", DataGridView1sale.CurrentRow.Cells(1).Value & "")
+                            cmd.ExecuteNonQuery()
+                        End If
                         reader.Close()
                         ' ascno from cell 22 narrows the delete to this line when the same product
                         ' and batch occur more than once in the entry.

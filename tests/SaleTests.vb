@@ -58,6 +58,24 @@ Public Class SaleTests
         Next
     End Sub
 
+    ' Opens a new purchase bill dated d for SHYAM SUPPLIERS.
+    Private Function NewPurchase(d As Date) As tortanix.purwhosalepos
+        LogIn("ACCOUNTS")
+        fs.accountwork.PurchaseToolStripMenuItem1.PerformClick()
+        fs.pointofpurchaseupdate.Button8.PerformClick()
+        Dim f = fs.purwhosalepos
+        f.DateTimePicker3entry.Value = d
+        Enter(f, "DateTimePicker3entry", "txtname=SHYAM SUPPLIERS", "txtaddress1", "txtaddress2", "txtmobileno", "ComboBox1")
+        Return f
+    End Function
+
+    ' Enters a line of TOMATO KETCHUP, qty in the batch given, at 80 with 12% tax.
+    Private Shared Sub PurchaseLine(f As tortanix.purwhosalepos, batch As String, qty As Integer)
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtbatchno=" & batch, "txtmrp=120", "txtpurrate=80", "txtqty=" & qty, "txtdisper", "txtdisamt",
+              "txttaxper=12", "txtsaleratepur=110", "txttraderate=100")
+        f.Button6.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub PurchaseBillIsSavedAndStocked()
         LogIn("ACCOUNTS")
@@ -112,6 +130,47 @@ Public Class SaleTests
         Enter(f, "txtfrieghtamt=50")
         f.btnsave.PerformClick()
         Assert.Equal(946.0, data.Sql("select netamt from purchaseentry where invno='PB-503'"))
+    End Sub
+
+    ' Purchase > Update, on a bill of 10 in batch B1 and 5 in B2: the B2 line, removed with Delete
+    ' in the grid and entered again in batch B3, takes B2's 5 out of stock (0, not 10) and the
+    ' bill keeps B1 and B3.
+    <Fact>
+    Public Sub PurchaseLineMovedToAnotherBatchTakesItsStockOut()
+        data.Sql("update userlock set saledelmed=0, purdelmed=0 where username='Admin'")
+        Dim f = NewPurchase(Date.Today)
+        PurchaseLine(f, "B1", 10)
+        PurchaseLine(f, "B2", 5)
+        f.txtinvnopur.Text = "PB-504"
+        f.btnsave.PerformClick()
+        fs.pointofpurchaseupdate.Close()
+        fs.accountwork.PurchaseToolStripMenuItem1.PerformClick()
+        Dim l = fs.pointofpurchaseupdate.DataGridView1registrationrpt
+        l.CurrentCell = l.Rows(0).Cells(0)
+        Key(l, Keys.Enter)
+        Dim u = fs.purwhosalepos
+        u.DataGridView1sale.CurrentCell = u.DataGridView1sale.Rows(1).Cells(0)
+        Key(u.DataGridView1sale, Keys.Delete)
+        u.txtbatchno.Text = "B3"
+        u.Button6.PerformClick()
+        u.btnupdate.PerformClick()
+        Assert.Equal("B1 10.0,B2 0.0,B3 5.0", data.Sql("select group_concat(batchno || ' ' || totalstock) from (select * from stockentry order by batchno)"))
+        Assert.Equal("B1,B3", data.Sql("select group_concat(batchno) from (select * from purchaseentrydetail order by ascno)"))
+    End Sub
+
+    ' Purchase > New: a line of 4 in batch 0 (10 in stock), removed with Delete before the bill is
+    ' saved, leaves that batch at 10 (not 14) when the bill is saved with a line in B1.
+    <Fact>
+    Public Sub PurchaseLineRemovedBeforeSavingLeavesItsBatchStock()
+        Stock(10)
+        Dim f = NewPurchase(New Date(2026, 12, 10))
+        PurchaseLine(f, "0", 4)
+        f.DataGridView1sale.CurrentCell = f.DataGridView1sale.Rows(0).Cells(0)
+        Key(f.DataGridView1sale, Keys.Delete)
+        PurchaseLine(f, "B1", 4)
+        f.txtinvnopur.Text = "PB-505"
+        f.btnsave.PerformClick()
+        Assert.Equal("0 10.0,B1 4.0", data.Sql("select group_concat(batchno || ' ' || totalstock) from (select * from stockentry order by batchno)"))
     End Sub
 
     <Fact>
