@@ -238,7 +238,9 @@ Partial Public Class purwhosalepos
 
                                 End While
                                 reader.Close()
-                                Exit Sub
+                                ' The count query returns one row, so leaving the loop here goes on
+                                ' to the earlier-sales list below.
+                                Exit While
                             End If
 
                         End While

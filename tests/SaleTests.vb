@@ -173,6 +173,16 @@ Public Class SaleTests
         Assert.Equal("0 10.0,B1 4.0", data.Sql("select group_concat(batchno || ' ' || totalstock) from (select * from stockentry order by batchno)"))
     End Sub
 
+    ' Purchase > New: TOMATO KETCHUP, picked from the product list with Enter, shows the history
+    ' grid beside the line.
+    <Fact>
+    Public Sub PurchaseProductPickedFromTheListShowsTheHistory()
+        Dim f = NewPurchase(New Date(2026, 12, 10))
+        Enter(f, "txtproductname=TOMATO KETCHUP")
+        Key(f.txtproductname, Keys.Enter)
+        Assert.True(f.DataGridView1purinfo.Visible)
+    End Sub
+
     <Fact>
     Public Sub PointOfSaleBillIsSavedWithItsNetAndTakenFromStock()
         Stock(10)
