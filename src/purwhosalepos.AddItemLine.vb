@@ -24,12 +24,17 @@ Partial Public Class purwhosalepos
         End If
         reader.Close()
 
-        ' With no rows yet, the footers start from zero so the running sums below begin clean.
+        ' With no rows yet, the footers and return totals start from zero so the running sums
+        ' below begin clean.
         If DataGridView1sale.Rows.Count = 0 Then
             txtamountfooter.Text = 0
             txtdisfooter.Text = 0
             txttaxamtfooter.Text = 0
             txtnetamt.Text = 0
+            totalamtreturn = 0
+            totaldisreturn = 0
+            totaltaxreturn = 0
+            netamtreturn = 0
         End If
         If txtproductname.Text = "" Then
             MsgBox("< -- Please Check Batch No -->")
@@ -191,12 +196,6 @@ Partial Public Class purwhosalepos
         DataGridView3.Hide()
         RichTextBox1.Text = "-"
         txtbarcodeno.Text = ""
-        ' Return totals are cleared after every line, so lblreturn only ever covers the line just
-        ' added.
-        totalamtreturn = 0
-        totaldisreturn = 0
-        totaltaxreturn = 0
-        netamtreturn = 0
         txtproductname.BackColor = Color.Yellow
         DataGridView1purinfo.Rows.Clear()
         DataGridView1purinfo.Hide()

@@ -183,6 +183,20 @@ Public Class SaleTests
         Assert.True(f.DataGridView1purinfo.Visible)
     End Sub
 
+    ' Purchase > New: a line of 10 at 80 with 12% tax (896), a return line of 2 (179.2) after R in
+    ' the grid and, after S, a line of 1 (89.6) leave the return at 179.2 and the net at 806.4.
+    <Fact>
+    Public Sub PurchaseBillKeepsAnEarlierReturnInTheNet()
+        Dim f = NewPurchase(New Date(2026, 12, 10))
+        PurchaseLine(f, "B1", 10)
+        f.DataGridView1sale.CurrentCell = f.DataGridView1sale.Rows(0).Cells(0)
+        Key(f.DataGridView1sale, Keys.R)
+        PurchaseLine(f, "B1", 2)
+        Key(f.DataGridView1sale, Keys.S)
+        PurchaseLine(f, "B1", 1)
+        Assert.Equal({"179.2", "806.4"}, {f.lblreturn.Text, f.txtnetamt.Text})
+    End Sub
+
     <Fact>
     Public Sub PointOfSaleBillIsSavedWithItsNetAndTakenFromStock()
         Stock(10)
