@@ -1,6 +1,9 @@
 Partial Public Class purwhosalepos
     Inherits System.Windows.Forms.Form
 
+    ' Set while middleedit or middlecalsettle runs, so the CellValueChanged raised by their own
+    ' cell writes does not start middleedit again over the footers being summed.
+    Private middleeditrunning As Boolean
     ''' <summary>
     ''' Recomputes every grid line, then rebuilds the sale footer totals, the return totals and the
     ''' net amount.
@@ -10,7 +13,8 @@ Partial Public Class purwhosalepos
         Dim billins As Integer
         ' Nothing is recalculated unless CheckBox4 is ticked, but the round-off box is cleared
         ' either way.
-        If CheckBox4.Checked = True Then
+        If CheckBox4.Checked = True And Not middleeditrunning Then
+            middleeditrunning = True
             ' Footers and return totals start from zero because the loop adds every row again.
             txtamountfooter.Text = 0
             txtdisfooter.Text = 0
@@ -71,6 +75,7 @@ Partial Public Class purwhosalepos
             lblbillamt.Text = netamtfinal
             ' The payable net is the bill amount less the returns.
             txtnetamt.Text = netamtfinal - netamtreturn
+            middleeditrunning = False
         End If
     End Sub
 

@@ -59,6 +59,9 @@ Partial Class purwhosalepos
     ''' nothing numeric reads as 0 through Val.
     ''' </summary>
     Public Sub middlecalsettle()
+        ' Its cell writes raise CellValueChanged; the flag keeps middleedit from summing the
+        ' footers again in between.
+        middleeditrunning = True
         ' The footers build up through Val(text) + line value, so they must be zeroed first.
         ' Without this, each recalculation would add onto the previous totals.
         txtamountfooter.Text = 0
@@ -116,6 +119,7 @@ Partial Class purwhosalepos
         lblbillamt.Text = netamtfinal
         ' Net to pay is the bill minus the returns. Example: bill 500, returns 120, net 380.
         txtnetamt.Text = netamtfinal - netamtreturn
+        middleeditrunning = False
 
     End Sub
 End Class

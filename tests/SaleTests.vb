@@ -197,6 +197,30 @@ Public Class SaleTests
         Assert.Equal({"179.2", "806.4"}, {f.lblreturn.Text, f.txtnetamt.Text})
     End Sub
 
+    ' Purchase > New with Item Details ticked: a line of 1 at 80 with 12% tax, given a quantity of 2
+    ' in the grid, shows 160 and its 19.2 tax once in the footers and a net of 179.2.
+    <Fact>
+    Public Sub PurchaseGridEditCountsEachLineOnce()
+        Dim f = NewPurchase(New Date(2026, 12, 10))
+        PurchaseLine(f, "B1", 1)
+        f.CheckBox4.Checked = True
+        f.DataGridView1sale.Rows(0).Cells(4).Value = 2
+        Assert.Equal({"160", "19.2", "179.2"}, {f.txtamountfooter.Text, f.txttaxamtfooter.Text, f.txtnetamt.Text})
+    End Sub
+
+    ' Purchase > New: lines of 1 and 2 at 80 with 12% tax, saved with Item Details ticked, are
+    ' saved at their 268.8, not twice that.
+    <Fact>
+    Public Sub PurchaseBillSavedWithItemDetailsTickedCountsEachLineOnce()
+        Dim f = NewPurchase(New Date(2026, 12, 10))
+        PurchaseLine(f, "B1", 1)
+        PurchaseLine(f, "B2", 2)
+        f.CheckBox4.Checked = True
+        f.txtinvnopur.Text = "PB-506"
+        f.btnsave.PerformClick()
+        Assert.Equal(268.8, data.Sql("select netamt from purchaseentry where invno='PB-506'"))
+    End Sub
+
     <Fact>
     Public Sub PointOfSaleBillIsSavedWithItsNetAndTakenFromStock()
         Stock(10)
