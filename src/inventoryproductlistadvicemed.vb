@@ -201,7 +201,7 @@ Public Class inventoryproductlistadvicemed
                     If curcell = 0 Then
                         If likeproduct = 0 Then
                             Dim ds As New DataSet
-                            Dim sd1 = "SELECT p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            Dim sd1 = "SELECT p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             Dim da As New OleDb.OleDbDataAdapter(sd1, cnt)
                             da.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")
                             Dim cb As New OleDb.OleDbCommandBuilder(da)
@@ -213,9 +213,9 @@ Public Class inventoryproductlistadvicemed
                         Else
 
                             Dim ds As New DataSet
-                            ' The second column is a constant 0. Pack joins pack1 and pack2, so 10
-                            ' and 15 show as "10*15".
-                            Dim sd1 = "SELECT  p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            ' The second column is the loose stock. Pack joins pack1 and pack2, so
+                            ' 10 and 15 show as "10*15".
+                            Dim sd1 = "SELECT  p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             Dim da As New OleDb.OleDbDataAdapter(sd1, cnt)
                             ' Prefix match: "PAR" finds every name starting with PAR.
                             da.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")

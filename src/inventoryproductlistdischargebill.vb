@@ -242,7 +242,7 @@ Public Class inventoryproductlistdischargebill
                         If likeproduct = 0 Then
                             Dim ds As New DataSet
                             Dim adsearch As String
-                            adsearch = "SELECT p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            adsearch = "SELECT p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
 
                             Dim adp As OleDbDataAdapter = New OleDbDataAdapter(adsearch, cnt)
                             adp.SelectCommand.Parameters.AddWithValue("@productname", lblsearch.Text & "%")
@@ -259,9 +259,9 @@ Public Class inventoryproductlistdischargebill
                         Else
                             Dim ds As New DataSet
                             Dim adsearch As String
-                            ' Column 1 is a constant 0. Pack shows as pack1*pack2; for example, 10
-                            ' and 15 give "10*15".
-                            adsearch = "SELECT  p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            ' Column 1 is the loose stock. Pack shows as pack1*pack2; for example,
+                            ' 10 and 15 give "10*15".
+                            adsearch = "SELECT  p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
 
                             Dim adp As OleDbDataAdapter = New OleDbDataAdapter(adsearch, cnt)
                             ' Appending % makes a prefix match. For example, "par" finds every

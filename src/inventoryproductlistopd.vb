@@ -207,9 +207,9 @@ Public Class inventoryproductlistopd
                             Dim ds As New DataSet
                             Dim str As String
                             ' Prefix match: search text "PAR" becomes "PAR%", and empty text
-                            ' becomes "%", which lists every product. Column 1 is the constant 0,
+                            ' becomes "%", which lists every product. Column 1 is the loose stock,
                             ' and the highlight loops expect these six columns.
-                            str = "SELECT p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            str = "SELECT p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             Dim da As New OleDbDataAdapter(str, connection.cnt)
                             da.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")
                             Dim cmd As New OleDbCommandBuilder(da)
@@ -224,7 +224,7 @@ Public Class inventoryproductlistopd
                         Else
                             Dim ds As New DataSet
                             Dim str As String
-                            str = "SELECT  p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            str = "SELECT  p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
 
                             Dim da As New OleDbDataAdapter(str, connection.cnt)
                             da.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")

@@ -204,7 +204,7 @@ Public Class inventoryproductlistopdadviceset
                         If likeproduct = 0 Then
                             Dim ds2 As New DataSet
                             Dim sql As String
-                            sql = "SELECT p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            sql = "SELECT p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             Dim da2 As New OleDbDataAdapter(sql, cnt)
                             ' Prefix match on the typed text, so "par" becomes "par%" and matches
                             ' names starting with "par".
@@ -219,8 +219,8 @@ Public Class inventoryproductlistopdadviceset
                             Dim ds2 As New DataSet
                             Dim sql As String
                             ' The pack column joins pack1 and pack2 with an asterisk, so 10 and 15
-                            ' show as "10*15". The second column is always 0.
-                            sql = "SELECT  p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            ' show as "10*15". The second column is the loose stock.
+                            sql = "SELECT  p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             Dim da2 As New OleDbDataAdapter(sql, cnt)
                             da2.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")
                             Dim cb2 As New OleDbCommandBuilder(da2)

@@ -220,7 +220,7 @@ Public Class inventoryproductlistopdcurrentmed
                             Dim cmd As OleDb.OleDbCommandBuilder
                             Dim sql As String
                             ds = New DataSet
-                            sql = "SELECT p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            sql = "SELECT p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             da = New OleDb.OleDbDataAdapter(sql, connection.cnt)
                             ' The search is a prefix match. For example, "PA" becomes "PA%", which
                             ' matches names that start with PA.
@@ -237,7 +237,7 @@ Public Class inventoryproductlistopdcurrentmed
                             Dim cmd As OleDb.OleDbCommandBuilder
                             Dim sql As String
                             ds = New DataSet
-                            sql = "SELECT  p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                            sql = "SELECT  p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                             da = New OleDb.OleDbDataAdapter(sql, connection.cnt)
                             da.SelectCommand.Parameters.AddWithValue("@search", lblsearch.Text & "%")
                             cmd = New OleDb.OleDbCommandBuilder(da)

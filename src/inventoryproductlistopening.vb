@@ -253,7 +253,7 @@ Public Class inventoryproductlistopening
                         Dim query As String
 
                         ds = New DataSet
-                        query = "SELECT p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                        query = "SELECT p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                         da = New OleDbDataAdapter(query, cnt)
                         ' The typed text becomes a prefix pattern, for example "para" becomes
                         ' "para%". It is passed as a parameter, so quotes in the text do not alter
@@ -275,7 +275,7 @@ Public Class inventoryproductlistopening
                         Dim query As String
 
                         ds = New DataSet
-                        query = "SELECT  p.productname,0,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
+                        query = "SELECT  p.productname,p.Qty_Loose,p.unitname,p.companyname,p.pack1 & '*' &  p.pack2 as pack,p.serialno from productname p where p.productname like ?"
                         da = New OleDbDataAdapter(query, cnt)
                         da.SelectCommand.Parameters.AddWithValue("?", lblsearch.Text & "%")
                         cb = New OleDbCommandBuilder(da)

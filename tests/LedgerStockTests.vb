@@ -279,14 +279,16 @@ Public Class LedgerStockTests
         Assert.Equal({"MANGO PICKLE", "TOMATO KETCHUP"}, g.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).OrderBy(Function(s) s).ToArray())
     End Sub
 
-    ' The discharge advice, IPD, discharge summary and eye discharge summary product lists fill the
-    ' sale screen's batch list with the stocked batch of a product in loose stock chosen in their
-    ' grid; with no pack size set, the batch's cases column shows 0.
+    ' The discharge advice, IPD, discharge summary, eye discharge summary, advice medicine,
+    ' discharge bill, OPD, OPD advice set, OPD current medicine and opening stock product lists
+    ' fill the sale screen's batch list with the stocked batch of a product in loose stock chosen
+    ' in their grid; with no pack size set, the batch's cases column shows 0.
     <Fact>
     Public Sub ProductListsShowTheBatchesOfAProductInStock()
         data.Sql("update productname set Qty_Loose='10', pack2=0")
         fs.saleentry.txtproductname.Text = "TOMATO KETCHUP"
-        For Each l As Object In {fs.inventoryproductlistdamalama, fs.inventoryproductlistipd, fs.inventoryproductlistdischargesummary, fs.inventoryproductlistdischargesumaryeye}
+        For Each l As Object In {fs.inventoryproductlistdamalama, fs.inventoryproductlistipd, fs.inventoryproductlistdischargesummary, fs.inventoryproductlistdischargesumaryeye,
+                                 fs.inventoryproductlistadvicemed, fs.inventoryproductlistdischargebill, fs.inventoryproductlistopd, fs.inventoryproductlistopdadviceset, fs.inventoryproductlistopdcurrentmed, fs.inventoryproductlistopening}
             l.Show()
             GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l.Controls.Find("DataGridView1", True)(0), {New KeyPressEventArgs("T"c)})
             fs.saleentry.DataGridView1ALLNOBATCH.Rows.Clear()
