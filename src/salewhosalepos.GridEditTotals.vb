@@ -4,6 +4,9 @@ Imports System.Threading
 Partial Public Class salewhosalepos
     Inherits System.Windows.Forms.Form
 
+    ' Set while middleedit runs, so the CellValueChanged raised by its own cell writes does not
+    ' start it again over the footers it is summing.
+    Private middleeditrunning As Boolean
     ''' <summary>
     ''' Recalculates every line, the footer totals, the return total and the net bill from the grid.
     ''' Val turns empty or non-numeric cells into 0, so such cells count as zero.
@@ -13,7 +16,8 @@ Partial Public Class salewhosalepos
         ' the totals change.
         ckhroundedoff.Checked = False
         'total calculation
-        If CheckBox4.Checked = True Then
+        If CheckBox4.Checked = True And Not middleeditrunning Then
+            middleeditrunning = True
             ' Footers start from zero because the loop adds each line into them.
             txtamountfooter.Text = 0
             txtdisfooter.Text = 0
@@ -114,6 +118,7 @@ Partial Public Class salewhosalepos
                 lblbillamt.Text = netamtfinal
                 txtnetamt.Text = netamtfinal - netamtreturn
             End If
+            middleeditrunning = False
         End If
 
 

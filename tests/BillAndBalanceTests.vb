@@ -366,6 +366,22 @@ Public Class BillAndBalanceTests
         Assert.Equal("332.64", f.txtamount.Text)
     End Sub
 
+    ' On Accounts' Sale point-of-sale screen with Item Details & Desc ticked, a line of 1 at 110
+    ' with 12% tax, given a quantity of 2 in the grid, shows 220 and its 26.4 tax once in the
+    ' footers and a net of 246.4.
+    <Fact>
+    Public Sub PointOfSaleGridEditCountsEachLineOnce()
+        LogIn("ACCOUNTS")
+        fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+        fs.salepointofsaleupdate.Button8.PerformClick()
+        Dim f = fs.salewhosalepos
+        Enter(f, "txtname=RAM TRADERS", "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=1", "txtdisper", "txtdisamt", "txttaxper")
+        f.Button6.PerformClick()
+        f.CheckBox4.Checked = True
+        f.DataGridView1sale.Rows(0).Cells(4).Value = 2
+        Assert.Equal({"220", "26.4", "246.4"}, {f.txtamountfooter.Text, f.txttaxamtfooter.Text, f.txtnetamt.Text})
+    End Sub
+
     ' A point-of-sale bill of 1 (123) for a party with an opening credit of 100 and no opening debit
     ' puts the party's balance at 23.
     <Fact>
