@@ -149,6 +149,9 @@ Partial Public Class salewhosaleposcreditnote
     Private Sub DataGridView1_CellValidated(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1sale.CellValidated
         middleedit()
     End Sub
+    ' Set while middleedit runs, so the CellValueChanged raised by its own cell writes does not
+    ' start it again over the footers it is summing.
+    Private middleeditrunning As Boolean
     ''' <summary>
     ''' All rows are recalculated and the footer is rebuilt from zero, so calling this repeatedly
     ''' gives the same result.
@@ -159,7 +162,8 @@ Partial Public Class salewhosaleposcreditnote
         ckhroundedoff.Checked = False
         ' Totals are recalculated only while CheckBox4 is checked. Otherwise the footer keeps its
         ' last values.
-        If CheckBox4.Checked = True Then
+        If CheckBox4.Checked = True And Not middleeditrunning Then
+            middleeditrunning = True
             txtamountfooter.Text = 0
             txtdisfooter.Text = 0
             txttaxamtfooter.Text = 0
@@ -219,6 +223,7 @@ Partial Public Class salewhosaleposcreditnote
             lblbillamt.Text = netamtfinal
             ' For example, a bill of 206.5 minus a return of 50 gives a net of 156.5.
             txtnetamt.Text = netamtfinal - netamtreturn
+            middleeditrunning = False
         End If
     End Sub
    
