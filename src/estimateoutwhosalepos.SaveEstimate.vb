@@ -151,13 +151,17 @@ Partial Public Class estimateoutwhosalepos
     Private Sub DataGridView1_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1sale.CellValidated
         middleedit()
     End Sub
+    ' Set while middleedit runs, so the CellValueChanged raised by its own cell writes does not
+    ' start it again over the footers it is summing.
+    Private middleeditrunning As Boolean
     ''' <summary>
     ''' Nothing is recalculated unless CheckBox4 is checked. The rounded-off box is still cleared on
     ''' every call.
     ''' </summary>
     Sub middleedit()
         ckhroundedoff.Checked = False
-        If CheckBox4.Checked = True Then
+        If CheckBox4.Checked = True And Not middleeditrunning Then
+            middleeditrunning = True
             ' Footer boxes are summed through Val of their own text, so they must be zeroed before
             ' the loop.
             txtamountfooter.Text = 0
@@ -225,6 +229,7 @@ Partial Public Class estimateoutwhosalepos
             lblbillamt.Text = netamtfinal
             ' The net figure is the sold bill minus returns. For example, 100.3 − 20 = 80.3.
             txtnetamt.Text = netamtfinal - netamtreturn
+            middleeditrunning = False
         End If
     End Sub
 End Class

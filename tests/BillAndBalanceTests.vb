@@ -396,6 +396,20 @@ Public Class BillAndBalanceTests
         Assert.Equal({"220", "26.4", "246.4"}, {f.txtamountfooter.Text, f.txttaxamtfooter.Text, f.txtnetamt.Text})
     End Sub
 
+    ' The same on a new stock-out bill: 220 and 26.4 tax once in the footers, a net of 246.4.
+    <Fact>
+    Public Sub StockOutGridEditCountsEachLineOnce()
+        LogIn("ACCOUNTS")
+        fs.accountwork.StockOutPosToolStripMenuItem.PerformClick()
+        fs.estimateoutpointofsaleupdate.Button8.PerformClick()
+        Dim f = fs.estimateoutwhosalepos
+        Enter(f, "txtname=RAM TRADERS", "txtproductname=TOMATO KETCHUP", "txtbatchno=B1", "txtsalerate=110", "txtqty=1", "txtdisper", "txtdisamt", "txttaxper=12", "txtfreeqty=0")
+        f.Button6.PerformClick()
+        f.CheckBox4.Checked = True
+        f.DataGridView1sale.Rows(0).Cells(4).Value = 2
+        Assert.Equal({"220", "26.4", "246.4"}, {f.txtamountfooter.Text, f.txttaxamtfooter.Text, f.txtnetamt.Text})
+    End Sub
+
     ' A point-of-sale bill of 1 (123) for a party with an opening credit of 100 and no opening debit
     ' puts the party's balance at 23.
     <Fact>
