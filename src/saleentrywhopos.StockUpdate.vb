@@ -16,7 +16,7 @@ Partial Public Class saleentrywhopos
         ' fractional quantity sum is lost.
         Dim netsale, cnpurchase, cnsale, presentstock, spu, presentstock2 As Integer
         For increase As Integer = fg To DataGridView1itemsale.Rows.Count - 1
-            DataGridView1itemsale.Rows(increase).Cells(11).Value = Val(Val(DataGridView1itemsale.Rows(increase).Cells(4).Value) + Val(DataGridView1itemsale.Rows(increase).Cells(4).Value))
+            DataGridView1itemsale.Rows(increase).Cells(11).Value = Val(Val(DataGridView1itemsale.Rows(increase).Cells(4).Value) + Val(DataGridView1itemsale.Rows(increase).Cells(5).Value))
 
             netsale = 0
             ' Rows whose seriesname is NULL fail both the <> and the = test, so they count neither

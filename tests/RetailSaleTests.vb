@@ -145,6 +145,21 @@ Public Class RetailSaleTests
         Assert.Equal(7.0, data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'"))
     End Sub
 
+    ' A wholesale bill of 1, opened from the Sale Update list and updated twice unchanged, keeps a
+    ' total quantity of 1 on its line and leaves 9 in stock.
+    <Fact>
+    Public Sub WholesaleBillUpdatedTwiceKeepsItsTotalQuantity()
+        Click(fs.accountwork.linksalewho)
+        SaveBills(fs.saleentrywho, 1)
+        Click(fs.accountwork.LinkLabel1)
+        fs.salewhosaleupdate.Button1.PerformClick()
+        Key(fs.salewhosaleupdate.DataGridView1registrationrpt, Keys.Enter)
+        Dim f = fs.saleentrywho
+        f.Button2.PerformClick()
+        f.Button2.PerformClick()
+        Assert.Equal({1.0, 9.0}, {Val(f.DataGridView1.Rows(0).Cells(11).Value), data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'")})
+    End Sub
+
     ' Enter on the update list of a day with no bills opens nothing.
     <Fact>
     Public Sub EnterOnAnEmptySaleUpdateListOpensNothing()
