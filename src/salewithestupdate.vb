@@ -250,7 +250,7 @@ Public Class salewithestupdate
                 saleentry.Show()
                 ' These run after Show, so they take effect after the sale entry form's Load event
                 ' has run.
-                saleentry.txtinvno.Text = Me.DataGridView1registrationrpt.CurrentRow.Cells(4).Value
+                saleentry.txtinvno.Text = Me.DataGridView1registrationrpt.CurrentRow.Cells(1).Value
                 saleentry.txtentryno.Text = Me.DataGridView1registrationrpt.CurrentRow.Cells(4).Value
                 saleentry.Button1.Hide()
                 saleentry.Button2.Show()

@@ -126,6 +126,21 @@ Public Class RetailSaleTests
         Assert.Equal(0L, data.Sql("select count(*) from saleentry"))
     End Sub
 
+    ' A bill whose invoice number differs from its entry number (A1 against 1, as Bill Replace
+    ' numbers it), found by that number and opened with Enter, shows invoice number A1.
+    <Fact>
+    Public Sub RetailBillFoundByNumberOpensWithItsInvoiceNumber()
+        fs.accountwork.EntryToolStripMenuItem.PerformClick()
+        SaveBills(fs.saleentry, 1)
+        data.Sql("update saleentry set invno='A1'")
+        fs.accountwork.UpdateBillWithEstimateSaleToolStripMenuItem.PerformClick()
+        Dim f = fs.salewithestupdate
+        Enter(f, "TextBox1=A1")
+        f.Button1.PerformClick()
+        Key(f.DataGridView1registrationrpt, Keys.Enter)
+        Assert.Equal({"A1", "1"}, {fs.saleentry.txtinvno.Text, fs.saleentry.txtentryno.Text})
+    End Sub
+
     Private Shared Sub Click(l As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
     End Sub
