@@ -144,8 +144,10 @@ Partial Public Class salepointofsaleupdatejms
 
                     ' The header is read with select *, so every index here follows the column
                     ' order of saleentrywho; adding or moving a column there shifts every field
-                    ' below. Any failure, such as no header row or a null field, leaves the fields
-                    ' before it filled and the rest unchanged, because the Catch below is empty.
+                    ' below. The cash, ship-to and GSTIN columns, which a wholesale bill's save
+                    ' leaves null, are joined to "" so they show blank. Any failure, such as no
+                    ' header row, leaves the fields before it filled and the rest unchanged,
+                    ' because the Catch below is empty.
                     salewhosaleposjms.txtentryno.Text = product.Tables(0).Rows(0).Item(0)
                     ' The invoice number comes from grid column 1, not from the header row.
                     salewhosaleposjms.txtinvno.Text = DataGridView1registrationrpt.CurrentRow.Cells(1).Value 'invoice no
@@ -166,9 +168,9 @@ Partial Public Class salepointofsaleupdatejms
                     salewhosaleposjms.cmbbilltype.Text = product.Tables(0).Rows(0).Item(21)
                     salewhosaleposjms.txtonline.Text = product.Tables(0).Rows(0).Item(36)  'online
                     salewhosaleposjms.cmbonlinetype.Text = product.Tables(0).Rows(0).Item(37)  'onlinetype
-                    salewhosaleposjms.txtcash.Text = product.Tables(0).Rows(0).Item(38)  'cash
-                    salewhosaleposjms.RichTextBox2shipto.Text = product.Tables(0).Rows(0).Item(39)
-                    salewhosaleposjms.txtgstno.Text = product.Tables(0).Rows(0).Item(40)
+                    salewhosaleposjms.txtcash.Text = "" & product.Tables(0).Rows(0).Item(38)  'cash
+                    salewhosaleposjms.RichTextBox2shipto.Text = "" & product.Tables(0).Rows(0).Item(39)
+                    salewhosaleposjms.txtgstno.Text = "" & product.Tables(0).Rows(0).Item(40)
                     connection.reader.Close()
 
                 Catch ex As Exception
@@ -240,9 +242,9 @@ Partial Public Class salepointofsaleupdatejms
                     salewhosaleposjms.cmbbilltype.Text = product.Tables(0).Rows(0).Item(21)
                     salewhosaleposjms.txtonline.Text = product.Tables(0).Rows(0).Item(36)  'online
                     salewhosaleposjms.cmbonlinetype.Text = product.Tables(0).Rows(0).Item(37)  'onlinetype
-                    salewhosaleposjms.txtcash.Text = product.Tables(0).Rows(0).Item(38)  'cash
-                    salewhosaleposjms.RichTextBox2shipto.Text = product.Tables(0).Rows(0).Item(39)
-                    salewhosaleposjms.txtgstno.Text = product.Tables(0).Rows(0).Item(40)
+                    salewhosaleposjms.txtcash.Text = "" & product.Tables(0).Rows(0).Item(38)  'cash
+                    salewhosaleposjms.RichTextBox2shipto.Text = "" & product.Tables(0).Rows(0).Item(39)
+                    salewhosaleposjms.txtgstno.Text = "" & product.Tables(0).Rows(0).Item(40)
                     connection.reader.Close()
 
                 Catch ex As Exception

@@ -175,6 +175,32 @@ Public Class RetailSaleTests
         Assert.Equal({1.0, 9.0}, {Val(f.DataGridView1.Rows(0).Cells(11).Value), data.Sql("select totalstock from stockentry where productname='TOMATO KETCHUP'")})
     End Sub
 
+    ' On the Sale Retails list, a wholesale bill (which leaves the cash column empty) opened with
+    ' Enter after a point-of-sale bill with a GST number and ship-to shows its own blank cash,
+    ' GST number and ship-to.
+    <Fact>
+    Public Sub WholesaleBillOpenedOnTheRetailListShowsItsOwnHeader()
+        Click(fs.accountwork.linksalewho)
+        SaveBills(fs.saleentrywho, 1)
+        fs.accountwork.SaleRetailsToolStripMenuItem.PerformClick()
+        fs.salepointofsaleupdatejms.Button8.PerformClick()
+        Dim f = fs.salewhosaleposjms
+        f.txtname.Text = "RAM TRADERS"
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=1", "txtdisper", "txtdisamt", "txttaxper")
+        f.Button6.PerformClick()
+        f.txtgstno.Text = "29ABCDE1234F1Z5"
+        f.RichTextBox2shipto.Text = "GODOWN ROAD"
+        f.Button4.PerformClick()
+        Dim l = fs.salepointofsaleupdatejms
+        l.cmbshowtype.Text = "ALL"
+        l.Button2.PerformClick()
+        For Each r In {0, 1}
+            l.DataGridView1registrationrpt.CurrentCell = l.DataGridView1registrationrpt.Rows(r).Cells(0)
+            Key(l.DataGridView1registrationrpt, Keys.Enter)
+        Next
+        Assert.Equal({"1", "", "", ""}, {f.txtentryno.Text, f.txtcash.Text, f.txtgstno.Text, f.RichTextBox2shipto.Text})
+    End Sub
+
     ' Enter on the update list of a day with no bills opens nothing.
     <Fact>
     Public Sub EnterOnAnEmptySaleUpdateListOpensNothing()
