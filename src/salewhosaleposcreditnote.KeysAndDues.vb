@@ -52,9 +52,15 @@ Partial Public Class salewhosaleposcreditnote
                         RichTextBox1.Text = DataGridView1sale.CurrentRow.Cells(13).Value
 
                         txtfreeqty.Text = DataGridView1sale.CurrentRow.Cells(14).Value
-                        ' Stock goes back by the billed quantity in column 4, matched on product
-                        ' and batch. This runs before the stored line is deleted.
-                        cmd = New OleDbCommand("update stockentry set totalstock=totalstock +" & Val(DataGridView1sale.CurrentRow.Cells(4).Value) & " where productname=? and batchno=?", cnt)
+                        ' A saved line's returned quantity plus free (cells 4 and 14) came into
+                        ' stock on save, so it goes back out, matched on product and batch, before
+                        ' the stored line is deleted, as the note's update and delete do for its
+                        ' stored lines. A line not yet saved has no stored line in creditnotedetail
+                        ' and brought nothing into stock.
+                        cmd = New OleDbCommand("update stockentry set totalstock=totalstock -" & Val(DataGridView1sale.CurrentRow.Cells(4).Value) + Val(DataGridView1sale.CurrentRow.Cells(14).Value) & " where productname=? and batchno=? and exists (select * from creditnotedetail where entryno=? and productname=? and batchno=?)", cnt)
+                        cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.CurrentRow.Cells(0).Value))
+                        cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.CurrentRow.Cells(1).Value))
+                        cmd.Parameters.AddWithValue("?", Val(txtentryno.Text))
                         cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.CurrentRow.Cells(0).Value))
                         cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.CurrentRow.Cells(1).Value))
                         cmd.ExecuteNonQuery()
@@ -62,7 +68,7 @@ Partial Public Class salewhosaleposcreditnote
 
                         ' Removes every stored line of this entry with the same product and batch,
                         ' not just one row.
-                        cmd = New OleDbCommand("delete from salewhosaledetail where entryno=" & Val(txtentryno.Text) & " and productname=? and batchno=?", cnt)
+                        cmd = New OleDbCommand("delete from creditnotedetail where entryno=" & Val(txtentryno.Text) & " and productname=? and batchno=?", cnt)
                         cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.CurrentRow.Cells(0).Value))
                         cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1sale.CurrentRow.Cells(1).Value))
                         cmd.ExecuteNonQuery()

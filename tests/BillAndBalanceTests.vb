@@ -271,6 +271,60 @@ Public Class BillAndBalanceTests
         Assert.Equal({246.0, 246.0, 0.0}, {data.Sql("select netamt from creditnoteentry"), data.Sql("select receiveamt from creditnoteentry"), data.Sql("select balanceamt from accountnameentry where accname='RAM TRADERS'")})
     End Sub
 
+    ' Enters a credit-note line of TOMATO KETCHUP, qty in the batch given, at 110.
+    Private Shared Sub CreditNoteLine(f As tortanix.salewhosaleposcreditnote, batch As String, qty As Integer)
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=" & qty, "txtdisper", "txtdisamt", "txttaxper")
+        f.txtbatchno.Text = batch
+        f.Button6.PerformClick()
+    End Sub
+
+    ' Credinote > Update, on a note of 2 in batch B1 and 3 in B2 (stock 12 and 3): the B2 line,
+    ' removed with Delete in the grid, takes its 3 back out of stock (0, not 3) and out of the
+    ' note's stored lines, which keep only B1.
+    <Fact>
+    Public Sub CreditNoteLineRemovedOnUpdateTakesItsStockOut()
+        data.Sql("insert into stockentry (productname, serialno, batchno, expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, totalstock, stockvalue, batchbarcode, netsalerate, netpurrate, costrate) select productname, serialno, 'B2', expirydate, oppqty, opploose, mrprate, salerate, traderate, purrate, scheme, disper, batchmfgname, 0, stockvalue, 'B2', netsalerate, netpurrate, costrate from stockentry")
+        LogIn("ACCOUNTS")
+        fs.accountwork.CredinoteToolStripMenuItem.PerformClick()
+        fs.pointofcreditnoteupdate.Button8.PerformClick()
+        Dim f = fs.salewhosaleposcreditnote
+        f.txtname.Text = "RAM TRADERS"
+        CreditNoteLine(f, "B1", 2)
+        CreditNoteLine(f, "B2", 3)
+        f.Button4.PerformClick()
+        fs.pointofcreditnoteupdate.Close()
+        fs.accountwork.CredinoteToolStripMenuItem.PerformClick()
+        Dim l = fs.pointofcreditnoteupdate
+        l.cmbsearchtype.Text = "NAME"
+        l.txtsearchname.Text = "RAM TRADERS"
+        l.Button7.PerformClick()
+        l.DataGridView1registrationrpt.CurrentCell = l.DataGridView1registrationrpt.Rows(0).Cells(0)
+        Key(l.DataGridView1registrationrpt, Keys.Return)
+        Dim u = fs.salewhosaleposcreditnote
+        u.DataGridView1sale.CurrentCell = u.DataGridView1sale.Rows(1).Cells(0)
+        Key(u.DataGridView1sale, Keys.Delete)
+        u.Button2.PerformClick()
+        Assert.Equal("B1 12.0,B2 0.0", data.Sql("select group_concat(batchno || ' ' || totalstock) from (select * from stockentry order by batchno)"))
+        Assert.Equal("B1", data.Sql("select group_concat(batchno) from creditnotedetail"))
+    End Sub
+
+    ' Credinote > New: a line of 4 in B1 (10 in stock), removed with Delete before the note is
+    ' saved, leaves B1 at 12 (not 16) when the note is saved with a line of 2.
+    <Fact>
+    Public Sub CreditNoteLineRemovedBeforeSavingLeavesItsStock()
+        LogIn("ACCOUNTS")
+        fs.accountwork.CredinoteToolStripMenuItem.PerformClick()
+        fs.pointofcreditnoteupdate.Button8.PerformClick()
+        Dim f = fs.salewhosaleposcreditnote
+        f.txtname.Text = "RAM TRADERS"
+        CreditNoteLine(f, "B1", 4)
+        f.DataGridView1sale.CurrentCell = f.DataGridView1sale.Rows(0).Cells(0)
+        Key(f.DataGridView1sale, Keys.Delete)
+        CreditNoteLine(f, "B1", 2)
+        f.Button4.PerformClick()
+        Assert.Equal(12.0, Stock())
+    End Sub
+
     ' With barcode billing on, a credit note's barcode that matches no product fills nothing in.
     <Fact>
     Public Sub CreditNoteSkipsAnUnknownBarcode()
