@@ -48,11 +48,11 @@ Partial Public Class areawisesalereport
                     Da.Fill(ds, "registration")
 
                     ' The header fields are copied by column position, so the table's column order
-                    ' must match this mapping. Column 0 fills both the entry and invoice boxes,
-                    ' and column 1 is not read. If no header row matches, Rows(0) throws and the
+                    ' must match this mapping. Column 0 fills the entry box and column 1 the
+                    ' invoice box. If no header row matches, Rows(0) throws and the
                     ' message box shows the error, leaving the form open but only partly filled.
                     saleentry.txtentryno.Text = ds.Tables(0).Rows(0).Item(0)
-                    saleentry.txtinvno.Text = ds.Tables(0).Rows(0).Item(0)
+                    saleentry.txtinvno.Text = ds.Tables(0).Rows(0).Item(1)
                     saleentry.txtseries.Text = ds.Tables(0).Rows(0).Item(2)
                     saleentry.DATETIMEPIKERreg.Text = ds.Tables(0).Rows(0).Item(3)
                     saleentry.txttime.Text = ds.Tables(0).Rows(0).Item(4)

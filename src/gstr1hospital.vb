@@ -26,10 +26,10 @@ Partial Public Class gstr1hospital
                     Dim da3 As New OleDb.OleDbDataAdapter(sql3, cnt)
                     Dim bul3 As New OleDb.OleDbCommandBuilder(da3)
                     da3.Fill(ds3, "registration")
-                    ' Entry number and invoice number are both taken from the first column of the
+                    ' Entry number and invoice number are taken from the first two columns of the
                     ' header row.
                     saleentry.txtentryno.Text = ds3.Tables(0).Rows(0).Item(0)
-                    saleentry.txtinvno.Text = ds3.Tables(0).Rows(0).Item(0)
+                    saleentry.txtinvno.Text = ds3.Tables(0).Rows(0).Item(1)
                     saleentry.txtseries.Text = ds3.Tables(0).Rows(0).Item(2)
                     saleentry.DATETIMEPIKERreg.Text = ds3.Tables(0).Rows(0).Item(3)
                     saleentry.txttime.Text = ds3.Tables(0).Rows(0).Item(4)

@@ -198,8 +198,8 @@ Partial Public Class realtimebillopen
 
             Next
             ' This overwrites the invoice and entry numbers loaded from the header with the grid's
-            ' entry number, so both always show the entry number.
-            saleentry.txtinvno.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
+            ' invoice and entry numbers.
+            saleentry.txtinvno.Text = DataGridView1registrationrpt.CurrentRow.Cells(1).Value
             saleentry.txtentryno.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
             ' Hiding Button1, showing Button2 and setting the label to "Update" switch the sale
             ' screen from a new entry to editing this bill.

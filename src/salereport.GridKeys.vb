@@ -56,7 +56,7 @@ Partial Public Class salereport
                     ' column also throws when it is assigned to Text, which stops filling at that
                     ' field.
                     saleentry.txtentryno.Text = ds.Tables(0).Rows(0).Item(0)
-                    saleentry.txtinvno.Text = ds.Tables(0).Rows(0).Item(0)
+                    saleentry.txtinvno.Text = ds.Tables(0).Rows(0).Item(1)
                     saleentry.txtseries.Text = ds.Tables(0).Rows(0).Item(2)
                     saleentry.DATETIMEPIKERreg.Text = ds.Tables(0).Rows(0).Item(3)
                     saleentry.txttime.Text = ds.Tables(0).Rows(0).Item(4)

@@ -53,7 +53,7 @@ Partial Public Class salereportdoctorretail
                     ' referrer or notes column loads as empty text; a null in any other column
                     ' throws at that field, and the fields after it stay unfilled.
                     saleentry.txtentryno.Text = custrecover.Tables(0).Rows(0).Item(0)
-                    saleentry.txtinvno.Text = custrecover.Tables(0).Rows(0).Item(0)
+                    saleentry.txtinvno.Text = custrecover.Tables(0).Rows(0).Item(1)
                     saleentry.txtseries.Text = custrecover.Tables(0).Rows(0).Item(2)
                     saleentry.DATETIMEPIKERreg.Text = custrecover.Tables(0).Rows(0).Item(3)
                     saleentry.txttime.Text = custrecover.Tables(0).Rows(0).Item(4)

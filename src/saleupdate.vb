@@ -282,8 +282,8 @@ Public Class saleupdate
                 Dim adapter As New OleDbDataAdapter(sql, cnt)
                 Dim builder As New OleDbCommandBuilder(adapter)
                 adapter.Fill(datas, "saleentry")
-                ' Both txtentryno and txtinvno are set again from the grid's entry number at the
-                ' end of this block.
+                ' Both txtentryno and txtinvno are set again from the grid's entry and invoice
+                ' numbers at the end of this block.
                 saleentry.txtentryno.Text = datas.Tables(0).Rows(0).Item(0)
                 saleentry.txtinvno.Text = datas.Tables(0).Rows(0).Item(0)
                 saleentry.txtseries.Text = datas.Tables(0).Rows(0).Item(2)
@@ -400,9 +400,9 @@ Public Class saleupdate
                     End Try
                 Next
 
-                ' Invoice and entry boxes both take the entry number from the grid row, replacing
-                ' the values read from the table.
-                saleentry.txtinvno.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
+                ' Invoice and entry boxes take the invoice and entry numbers from the grid row,
+                ' replacing the values read from the table.
+                saleentry.txtinvno.Text = DataGridView1registrationrpt.CurrentRow.Cells(1).Value
                 saleentry.txtentryno.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
                 saleentry.Button1.Hide()
                 saleentry.Button2.Show()
@@ -511,7 +511,7 @@ Public Class saleupdate
                     ' Load handler runs after these values are set.
                     Me.AddOwnedForm(saleentry)
                     saleentry.Show()
-                    saleentry.txtinvno.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
+                    saleentry.txtinvno.Text = DataGridView1registrationrpt.CurrentRow.Cells(1).Value
                     saleentry.txtentryno.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
                     saleentry.Button1.Hide()
                     saleentry.Button2.Show()
@@ -768,7 +768,7 @@ Public Class saleupdate
                 Next
 
 
-                saleentry.txtinvno.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
+                saleentry.txtinvno.Text = DataGridView1registrationrpt.CurrentRow.Cells(1).Value
                 saleentry.txtentryno.Text = DataGridView1registrationrpt.CurrentRow.Cells(4).Value
                 saleentry.Button1.Hide()
                 saleentry.Button2.Show()

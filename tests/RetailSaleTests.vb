@@ -127,7 +127,8 @@ Public Class RetailSaleTests
     End Sub
 
     ' A bill whose invoice number differs from its entry number (A1 against 1, as Bill Replace
-    ' numbers it), found by that number and opened with Enter, shows invoice number A1.
+    ' numbers it), found by that number and opened with Enter, shows invoice number A1; so it does
+    ' opened from the Sale Update list, the bill finder and the Sale Report.
     <Fact>
     Public Sub RetailBillFoundByNumberOpensWithItsInvoiceNumber()
         fs.accountwork.EntryToolStripMenuItem.PerformClick()
@@ -139,6 +140,23 @@ Public Class RetailSaleTests
         f.Button1.PerformClick()
         Key(f.DataGridView1registrationrpt, Keys.Enter)
         Assert.Equal({"A1", "1"}, {fs.saleentry.txtinvno.Text, fs.saleentry.txtentryno.Text})
+        Dim opened As New List(Of String)
+        fs.accountwork.UpdateToolStripMenuItem.PerformClick()
+        Enter(fs.saleupdate, "TextBox1=A1")
+        fs.saleupdate.Button1.PerformClick()
+        Key(fs.saleupdate.DataGridView1registrationrpt, Keys.Enter)
+        opened.Add(fs.saleentry.txtinvno.Text)
+        fs.realtimebillopen.Show()
+        fs.realtimebillopen.lblbillopentype.Text = "SALERET"
+        fs.realtimebillopen.TextBox1.Text = "A1"
+        fs.realtimebillopen.Button1.PerformClick()
+        Key(fs.realtimebillopen.DataGridView1registrationrpt, Keys.Enter)
+        opened.Add(fs.saleentry.txtinvno.Text)
+        fs.accountwork.btnsalereportretail.PerformClick()
+        fs.salereport.Button1.PerformClick()
+        Key(fs.salereport.DataGridView1registrationrpt, Keys.Enter)
+        opened.Add(fs.saleentry.txtinvno.Text)
+        Assert.Equal({"A1", "A1", "A1"}, opened)
     End Sub
 
     Private Shared Sub Click(l As LinkLabel)
