@@ -151,8 +151,8 @@ Partial Public Class estimateoutwhosalepos
     Private Sub DataGridView1_CellValidated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1sale.CellValidated
         middleedit()
     End Sub
-    ' Set while middleedit runs, so the CellValueChanged raised by its own cell writes does not
-    ' start it again over the footers it is summing.
+    ' Set while middleedit or middlecalsettle runs, so the CellValueChanged raised by their own
+    ' cell writes does not start middleedit again over the footers being summed.
     Private middleeditrunning As Boolean
     ''' <summary>
     ''' Nothing is recalculated unless CheckBox4 is checked. The rounded-off box is still cleared on

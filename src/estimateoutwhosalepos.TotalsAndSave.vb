@@ -11,6 +11,9 @@ Partial Public Class estimateoutwhosalepos
     ''' calling this again does not double the totals.
     ''' </summary>
     Public Sub middlecalsettle()
+        ' Its cell writes raise CellValueChanged; the flag keeps middleedit from summing the
+        ' footers again in between.
+        middleeditrunning = True
         txtamountfooter.Text = 0
         txtdisfooter.Text = 0
         txttaxamtfooter.Text = 0
@@ -75,6 +78,7 @@ Partial Public Class estimateoutwhosalepos
         ' What the customer owes is the bill less returns, so a 536.9 bill with 100 returned
         ' leaves 436.9.
         txtnetamt.Text = (netamtfinal - netamtreturn)
+        middleeditrunning = False
     End Sub
     Public Sub dueamatshow()
 

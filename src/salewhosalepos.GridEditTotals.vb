@@ -4,8 +4,8 @@ Imports System.Threading
 Partial Public Class salewhosalepos
     Inherits System.Windows.Forms.Form
 
-    ' Set while middleedit runs, so the CellValueChanged raised by its own cell writes does not
-    ' start it again over the footers it is summing.
+    ' Set while middleedit or middlecalsettle runs, so the CellValueChanged raised by their own
+    ' cell writes does not start middleedit again over the footers being summed.
     Private middleeditrunning As Boolean
     ''' <summary>
     ''' Recalculates every line, the footer totals, the return total and the net bill from the grid.

@@ -51,6 +51,9 @@ Partial Public Class salewhosalepos
         txtmobileno.Text = 0
     End Sub
     Sub middlecalsettle()
+        ' Its cell writes raise CellValueChanged; the flag keeps middleedit from summing the
+        ' footers again in between.
+        middleeditrunning = True
         txtamountfooter.Text = 0
         txtdisfooter.Text = 0
         txttaxamtfooter.Text = 0
@@ -156,6 +159,7 @@ Partial Public Class salewhosalepos
             lblbillamt.Text = netamtfinal
             txtnetamt.Text = netamtfinal - netamtreturn
         End If
+        middleeditrunning = False
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles btnsave.Click

@@ -149,8 +149,8 @@ Partial Public Class salewhosaleposcreditnote
     Private Sub DataGridView1_CellValidated(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1sale.CellValidated
         middleedit()
     End Sub
-    ' Set while middleedit runs, so the CellValueChanged raised by its own cell writes does not
-    ' start it again over the footers it is summing.
+    ' Set while middleedit or middlecalsettle runs, so the CellValueChanged raised by their own
+    ' cell writes does not start middleedit again over the footers being summed.
     Private middleeditrunning As Boolean
     ''' <summary>
     ''' All rows are recalculated and the footer is rebuilt from zero, so calling this repeatedly

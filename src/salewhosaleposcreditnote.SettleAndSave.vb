@@ -4,6 +4,9 @@ Partial Public Class salewhosaleposcreditnote
     Inherits System.Windows.Forms.Form
 
     Sub middlecalsettle()
+        ' Its cell writes raise CellValueChanged; the flag keeps middleedit from summing the
+        ' footers again in between.
+        middleeditrunning = True
         ' The footer boxes double as running totals through Val, so they are zeroed first or a
         ' second call would count every row twice.
         txtamountfooter.Text = 0
@@ -63,6 +66,7 @@ Partial Public Class salewhosaleposcreditnote
         ' Payable is bill minus return, e.g. 95.2 − 30 = 65.2. It can go negative when returns
         ' exceed sales.
         txtnetamt.Text = netamtfinal - netamtreturn
+        middleeditrunning = False
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click

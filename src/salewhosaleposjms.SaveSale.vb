@@ -137,8 +137,8 @@ Partial Public Class salewhosaleposjms
     Private Sub DataGridView1_CellValidated(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1sale.CellValidated
         middleedit()
     End Sub
-    ' Set while middleedit runs, so the CellValueChanged raised by its own cell writes does not
-    ' start it again over the footers it is summing.
+    ' Set while middleedit or middlecalsettle runs, so the CellValueChanged raised by their own
+    ' cell writes does not start middleedit again over the footers being summed.
     Private middleeditrunning As Boolean
     ''' <summary>
     ''' Recalculates every row and the footers from scratch. It does this only while CheckBox4 is

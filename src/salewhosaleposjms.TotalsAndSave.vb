@@ -3,6 +3,9 @@ Partial Public Class salewhosaleposjms
     Inherits System.Windows.Forms.Form
 
     Public Sub middlecalsettle()
+        ' Its cell writes raise CellValueChanged; the flag keeps middleedit from summing the
+        ' footers again in between.
+        middleeditrunning = True
         txtamountfooter.Text = 0
         txtdisfooter.Text = 0
         txttaxamtfooter.Text = 0
@@ -78,6 +81,7 @@ Partial Public Class salewhosaleposjms
         lblbillamt.Text = netamtfinal
         ' The net is the bill less the returns. For example, 467.25 - 100 = 367.25.
         txtnetamt.Text = netamtfinal - netamtreturn
+        middleeditrunning = False
 
     End Sub
 

@@ -387,7 +387,9 @@ Public Class BillAndBalanceTests
     End Sub
 
     ' On the same screen with Item Details & Desc ticked, a line of 1 at 110 with 12% tax, given a
-    ' quantity of 2 in the grid, shows 220 and its 26.4 tax once in the footers and a net of 246.4.
+    ' quantity of 2 in the grid, shows 220 and its 26.4 tax once in the footers and a net of 246.4;
+    ' a second line of 1, clicked in the grid and saved, leaves the bill at its 369.6, rounded off
+    ' to 370.
     <Fact>
     Public Sub RetailScreenGridEditCountsEachLineOnce()
         LogIn("ACCOUNTS")
@@ -400,6 +402,11 @@ Public Class BillAndBalanceTests
         f.CheckBox4.Checked = True
         f.DataGridView1sale.Rows(0).Cells(4).Value = 2
         Assert.Equal({"220", "26.4", "246.4"}, {f.txtamountfooter.Text, f.txttaxamtfooter.Text, f.txtnetamt.Text})
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=1", "txtdisper", "txtdisamt", "txttaxper")
+        f.Button6.PerformClick()
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1sale, {New DataGridViewCellEventArgs(4, 1)})
+        f.Button4.PerformClick()
+        Assert.Equal(370.0, data.Sql("select netamt from saleentrywho"))
     End Sub
 
     ' On the same screen, a line at 110 less 10% with 12% tax, its quantity then typed as 2 under
@@ -422,7 +429,8 @@ Public Class BillAndBalanceTests
 
     ' On Accounts' Sale point-of-sale screen with Item Details & Desc ticked, a line of 1 at 110
     ' with 12% tax, given a quantity of 2 in the grid, shows 220 and its 26.4 tax once in the
-    ' footers and a net of 246.4.
+    ' footers and a net of 246.4; a second line of 1, clicked in the grid and saved, leaves the bill
+    ' at its 369.6, rounded off to 370.
     <Fact>
     Public Sub PointOfSaleGridEditCountsEachLineOnce()
         LogIn("ACCOUNTS")
@@ -434,9 +442,15 @@ Public Class BillAndBalanceTests
         f.CheckBox4.Checked = True
         f.DataGridView1sale.Rows(0).Cells(4).Value = 2
         Assert.Equal({"220", "26.4", "246.4"}, {f.txtamountfooter.Text, f.txttaxamtfooter.Text, f.txtnetamt.Text})
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=1", "txtdisper", "txtdisamt", "txttaxper")
+        f.Button6.PerformClick()
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1sale, {New DataGridViewCellEventArgs(4, 1)})
+        f.btnsave.PerformClick()
+        Assert.Equal(370.0, data.Sql("select netamt from saleentrywho"))
     End Sub
 
-    ' The same on a new credit note: 220 and 26.4 tax once in the footers, a net of 246.4.
+    ' The same on a new credit note: 220 and 26.4 tax once in the footers, a net of 246.4, and a
+    ' second line of 1, clicked in the grid and saved, leaves the bill at 370.
     <Fact>
     Public Sub CreditNoteGridEditCountsEachLineOnce()
         LogIn("ACCOUNTS")
@@ -448,9 +462,15 @@ Public Class BillAndBalanceTests
         f.CheckBox4.Checked = True
         f.DataGridView1sale.Rows(0).Cells(4).Value = 2
         Assert.Equal({"220", "26.4", "246.4"}, {f.txtamountfooter.Text, f.txttaxamtfooter.Text, f.txtnetamt.Text})
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=1", "txtdisper", "txtdisamt", "txttaxper")
+        f.Button6.PerformClick()
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1sale, {New DataGridViewCellEventArgs(4, 1)})
+        f.Button4.PerformClick()
+        Assert.Equal(370.0, data.Sql("select netamt from creditnoteentry"))
     End Sub
 
-    ' The same on a new stock-out bill: 220 and 26.4 tax once in the footers, a net of 246.4.
+    ' The same on a new stock-out bill: 220 and 26.4 tax once in the footers, a net of 246.4, and
+    ' a second line of 1, clicked in the grid and saved, leaves the bill at 370.
     <Fact>
     Public Sub StockOutGridEditCountsEachLineOnce()
         LogIn("ACCOUNTS")
@@ -462,6 +482,12 @@ Public Class BillAndBalanceTests
         f.CheckBox4.Checked = True
         f.DataGridView1sale.Rows(0).Cells(4).Value = 2
         Assert.Equal({"220", "26.4", "246.4"}, {f.txtamountfooter.Text, f.txttaxamtfooter.Text, f.txtnetamt.Text})
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtbatchno=B1", "txtsalerate=110", "txtqty=1", "txtdisper", "txtdisamt", "txttaxper=12", "txtfreeqty=0")
+        f.Button6.PerformClick()
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1sale, {New DataGridViewCellEventArgs(4, 1)})
+        f.cmbbilltype.Text = "Credit"
+        f.btnsave.PerformClick()
+        Assert.Equal(370.0, data.Sql("select netamt from saleentrywhoest"))
     End Sub
 
     ' A point-of-sale bill of 1 (123) for a party with an opening credit of 100 and no opening debit
