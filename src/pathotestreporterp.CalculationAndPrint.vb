@@ -27,7 +27,10 @@ Partial Public Class pathotestreporterp
             Next linecount
             For currect = 0 To DataGridView1.Rows.Count - 1
                 DataGridView1.Rows(currect).Cells(14).Value = DataGridView1.Rows(currect).Cells(2).Value
-                If IsNumeric(DataGridView1.Rows(currect).Cells(2).Value) Or Val("" & DataGridView1.Rows(currect).Cells(2).Value) <> 0 Then
+                ' A result is read as a number when it is one, or when Val finds a number at its start
+                ' ("12.5 mg"); text such as "Nil" is not.
+                Dim numeric As Boolean = IsNumeric(DataGridView1.Rows(currect).Cells(2).Value) Or Val("" & DataGridView1.Rows(currect).Cells(2).Value) <> 0
+                If numeric Then
                     If Val(DataGridView1.Rows(currect).Cells(2).Value) < Val(DataGridView1.Rows(currect).Cells(6).Value) Or Val(DataGridView1.Rows(currect).Cells(2).Value) > Val(DataGridView1.Rows(currect).Cells(7).Value) Then
                         DataGridView1.Rows(currect).Cells(14).Value = "<b>" & DataGridView1.Rows(currect).Cells(2).Value & "</b>"
                     Else
@@ -36,7 +39,7 @@ Partial Public Class pathotestreporterp
                 End If
                 ' The two equality checks below run after this one and override it. A result
                 ' exactly on either bound gets a blank flag instead of "$" or "#".
-                If (IsNumeric(DataGridView1.Rows(currect).Cells(2).Value) Or Val("" & DataGridView1.Rows(currect).Cells(2).Value) <> 0) AndAlso Val(DataGridView1.Rows(currect).Cells(2).Value) < Val(DataGridView1.Rows(currect).Cells(6).Value) Then DataGridView1.Rows(currect).Cells(11).Value = "$" Else DataGridView1.Rows(currect).Cells(11).Value = "#"
+                If numeric AndAlso Val(DataGridView1.Rows(currect).Cells(2).Value) < Val(DataGridView1.Rows(currect).Cells(6).Value) Then DataGridView1.Rows(currect).Cells(11).Value = "$" Else DataGridView1.Rows(currect).Cells(11).Value = "#"
                 If Val(DataGridView1.Rows(currect).Cells(2).Value) = Val(DataGridView1.Rows(currect).Cells(6).Value) Then DataGridView1.Rows(currect).Cells(11).Value = " "
                 If Val(DataGridView1.Rows(currect).Cells(2).Value) = Val(DataGridView1.Rows(currect).Cells(7).Value) Then DataGridView1.Rows(currect).Cells(11).Value = " "
             Next
