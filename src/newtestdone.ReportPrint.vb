@@ -131,7 +131,7 @@ Partial Public Class newtestdone
             cmd.Parameters.AddWithValue("?", parameter2 & "")
             cmd.Parameters.AddWithValue("?", splreport & "")
             cmd.Parameters.AddWithValue("?", MaskedTextimetime.Rows(i).Cells(14).Value & "")
-            cmd.Parameters.AddWithValue("?", MaskedTextimetime.Rows(i).Cells(9).Value)
+            cmd.Parameters.AddWithValue("?", If(MaskedTextimetime.Rows(i).Cells(9).Value, DBNull.Value))
             cmd.Parameters.AddWithValue("?", MaskedTextimetime.Rows(i).Cells(6).Value & "")
             cmd.Parameters.AddWithValue("?", MaskedTextimetime.Rows(i).Cells(7).Value & "")
             cmd.Parameters.AddWithValue("?", RichTextBox2.Text)

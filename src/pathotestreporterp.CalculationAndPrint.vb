@@ -174,7 +174,7 @@ Partial Public Class pathotestreporterp
                     cmd.Parameters.AddWithValue("?", If(parameter2, ""))
                     cmd.Parameters.AddWithValue("?", If(splreport, ""))
                     cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(currect).Cells(14).Value))
-                    cmd.Parameters.AddWithValue("?", DataGridView1.Rows(currect).Cells(9).Value)
+                    cmd.Parameters.AddWithValue("?", If(DataGridView1.Rows(currect).Cells(9).Value, DBNull.Value))
                     cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(currect).Cells(6).Value))
                     cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1.Rows(currect).Cells(7).Value))
                     cmd.Parameters.AddWithValue("?", If(methodprint, ""))

@@ -110,7 +110,7 @@ Partial Public Class testreportfindingsingle
             connection.cmd.Parameters.AddWithValue("?", parameter2 & "")
             connection.cmd.Parameters.AddWithValue("?", splreport & "")
             connection.cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(r).Cells(14).Value & "")
-            connection.cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(r).Cells(9).Value)
+            connection.cmd.Parameters.AddWithValue("?", If(DataGridView1result.Rows(r).Cells(9).Value, DBNull.Value))
             connection.cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(r).Cells(6).Value & "")
             connection.cmd.Parameters.AddWithValue("?", DataGridView1result.Rows(r).Cells(7).Value & "")
             connection.cmd.Parameters.AddWithValue("?", methodprint & "")

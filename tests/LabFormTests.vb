@@ -158,6 +158,26 @@ Public Class LabFormTests
         Assert.Equal("K" & vbNewLine & "|L" & vbNewLine, data.Sql("select r31 || '|' || r32 from reporta where r1='RAVI KUMAR'"))
     End Sub
 
+    ' The results screen's report print with no result rows left (its Save and Print drops the
+    ' empty ones) prints the special report alone, on the one blank row the print adds; the
+    ' report update screen's print does the same.
+    <Fact>
+    Public Sub SpecialReportPrintsWithNoResultRows()
+        LogIn("PATHO")
+        fs.pathodashboard.TestReportEntryToolStripMenuItem.PerformClick()
+        Dim d = fs.newtestdone
+        d.txtname.Text = "RAVI KUMAR"
+        d.cmbtestregnumber.Text = "1"
+        d.DataGridView1.Rows.Add("A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L")
+        d.printspecial()
+        Assert.Equal("A" & vbNewLine & "|L" & vbNewLine, data.Sql("select r21 || '|' || r32 from reporta where r1='RAVI KUMAR'"))
+        ' The report update screen's print of a report with no result rows: the patient's row.
+        Dim s = fs.testreportfindingsingle
+        s.txtpatient.Text = "SITA DEVI"
+        s.testreportprint()
+        Assert.Equal(1L, data.Sql("select count(*) from reporta where r7='SITA DEVI'"))
+    End Sub
+
     ' Enter on an empty name opens the registration list over the locked results screen: Escape
     ' gives it back as it was, a row picked gives it back with the row's reg no.
     <Fact>
