@@ -256,9 +256,9 @@ Public Class testreportdoneproduct
                     ' for all rows.
                     If Me.DataGridView1testreport.Rows(0).Cells(j).Style.BackColor = Color.Orange Then
 
-                        ' A cell whose value is Nothing is written as the text "0.00", so later
-                        ' cells keep their column.
-                        If Me.DataGridView1testreport.Rows(i).Cells(j).Value <> Nothing Then
+                        ' A cell whose value is Nothing or a database null is written as the text
+                        ' "0.00", so later cells keep their column.
+                        If Not IsDBNull(Me.DataGridView1testreport.Rows(i).Cells(j).Value) AndAlso Me.DataGridView1testreport.Rows(i).Cells(j).Value <> Nothing Then
                             ' ToString ignores the dd/MM/yyyy cell format; dates go in as the
                             ' current culture's DateTime text, time included.
                             xlWorkSheet.Cells(row, col) = Me.DataGridView1testreport.Rows(i).Cells(j).Value.ToString()
@@ -272,7 +272,7 @@ Public Class testreportdoneproduct
 
                     If getVal = 0 Then
 
-                        If Me.DataGridView1testreport.Rows(i).Cells(j).Value <> Nothing Then
+                        If Not IsDBNull(Me.DataGridView1testreport.Rows(i).Cells(j).Value) AndAlso Me.DataGridView1testreport.Rows(i).Cells(j).Value <> Nothing Then
                             xlWorkSheet.Cells(row, col) = Me.DataGridView1testreport.Rows(i).Cells(j).Value.ToString()
                             col = col + 1
                         Else

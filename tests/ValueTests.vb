@@ -336,6 +336,26 @@ Public Class ValueTests
         Assert.Equal("13.5", data.Sql("select result from newtestdonereportdetailprint where parameter='HB' and normalvalue='12 - 16' and testdonreg=1"))
     End Sub
 
+    ' A listed lab report saved with no mobile number is exported to Excel with the others.
+    <Fact>
+    Public Sub TestReportListExportsAReportWithNoMobile()
+        data.Sql("insert into newtestdonereport (reportregno, patientname, datereport, testname, idno, doctorname) values (1, 'RAVI KUMAR', '" & day & "', 'HAEMOGLOBIN', 1, 'DR MEHTA')")
+        Dim xf = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "TEST REPORT.xlsx")
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(xf))
+        IO.File.Delete(xf)
+        LogIn("PATHO")
+        fs.pathodashboard.TestReportNameWiseToolStripMenuItem.PerformClick()
+        Dim t = fs.testreportdoneproduct
+        t.DateTimePicker1from.Value = Date.Today
+        t.DateTimePicker1to.Value = Date.Today
+        t.Button1.PerformClick()
+        data.Messages.Clear()
+        t.Button7.PerformClick()
+        Assert.Equal({"Export Successfull-> TEST REPORT"}, data.Messages)
+        Assert.True(IO.File.Exists(xf))
+        IO.File.Delete(xf)
+    End Sub
+
     ' The properties stock report lists the product and its totals row for "ALL WITHOUT DATE";
     ' "ALL DATE WISE", shown twice after it, adds no further totals rows.
     <Fact>
