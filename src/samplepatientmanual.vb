@@ -56,10 +56,10 @@ Public Class samplepatientmanual
             End If
             ' Cells 0 to 4 follow the select order: name, phone, age, address, gender.
             sampleentry.cmbpatient.Text = DataGridView1.CurrentRow.Cells(0).Value
-            sampleentry.txtmob.Text = DataGridView1.CurrentRow.Cells(1).Value
-            sampleentry.txtage.Text = DataGridView1.CurrentRow.Cells(2).Value
-            sampleentry.txtaddress.Text = DataGridView1.CurrentRow.Cells(3).Value
-            sampleentry.cmbgender.Text = DataGridView1.CurrentRow.Cells(4).Value
+            sampleentry.txtmob.Text = "" & DataGridView1.CurrentRow.Cells(1).Value
+            sampleentry.txtage.Text = "" & DataGridView1.CurrentRow.Cells(2).Value
+            sampleentry.txtaddress.Text = "" & DataGridView1.CurrentRow.Cells(3).Value
+            sampleentry.cmbgender.Text = "" & DataGridView1.CurrentRow.Cells(4).Value
             ' Focus goes to the sample-entry address box before this form closes.
             sampleentry.txtaddress.Select()
             Me.Close()
@@ -118,10 +118,10 @@ Public Class samplepatientmanual
                 Exit Sub
             End If
             sampleentry.cmbpatient.Text = DataGridView1.CurrentRow.Cells(0).Value
-            sampleentry.txtmob.Text = DataGridView1.CurrentRow.Cells(1).Value
-            sampleentry.txtage.Text = DataGridView1.CurrentRow.Cells(2).Value
-            sampleentry.txtaddress.Text = DataGridView1.CurrentRow.Cells(3).Value
-            sampleentry.cmbgender.Text = DataGridView1.CurrentRow.Cells(4).Value
+            sampleentry.txtmob.Text = "" & DataGridView1.CurrentRow.Cells(1).Value
+            sampleentry.txtage.Text = "" & DataGridView1.CurrentRow.Cells(2).Value
+            sampleentry.txtaddress.Text = "" & DataGridView1.CurrentRow.Cells(3).Value
+            sampleentry.cmbgender.Text = "" & DataGridView1.CurrentRow.Cells(4).Value
             sampleentry.txtaddress.Select()
             Me.Close()
         End If
@@ -168,10 +168,10 @@ Public Class samplepatientmanual
                 Exit Sub
             End If
             sampleentry.cmbpatient.Text = DataGridView1.CurrentRow.Cells(0).Value
-            sampleentry.txtmob.Text = DataGridView1.CurrentRow.Cells(1).Value
-            sampleentry.txtage.Text = DataGridView1.CurrentRow.Cells(2).Value
-            sampleentry.txtaddress.Text = DataGridView1.CurrentRow.Cells(3).Value
-            sampleentry.cmbgender.Text = DataGridView1.CurrentRow.Cells(4).Value
+            sampleentry.txtmob.Text = "" & DataGridView1.CurrentRow.Cells(1).Value
+            sampleentry.txtage.Text = "" & DataGridView1.CurrentRow.Cells(2).Value
+            sampleentry.txtaddress.Text = "" & DataGridView1.CurrentRow.Cells(3).Value
+            sampleentry.cmbgender.Text = "" & DataGridView1.CurrentRow.Cells(4).Value
             sampleentry.txtaddress.Select()
             Me.Close()
         End If
@@ -220,10 +220,10 @@ Public Class samplepatientmanual
                 Exit Sub
             End If
             sampleentry.cmbpatient.Text = DataGridView1.CurrentRow.Cells(0).Value
-            sampleentry.txtmob.Text = DataGridView1.CurrentRow.Cells(1).Value
-            sampleentry.txtage.Text = DataGridView1.CurrentRow.Cells(2).Value
-            sampleentry.txtaddress.Text = DataGridView1.CurrentRow.Cells(3).Value
-            sampleentry.cmbgender.Text = DataGridView1.CurrentRow.Cells(4).Value
+            sampleentry.txtmob.Text = "" & DataGridView1.CurrentRow.Cells(1).Value
+            sampleentry.txtage.Text = "" & DataGridView1.CurrentRow.Cells(2).Value
+            sampleentry.txtaddress.Text = "" & DataGridView1.CurrentRow.Cells(3).Value
+            sampleentry.cmbgender.Text = "" & DataGridView1.CurrentRow.Cells(4).Value
             sampleentry.txtaddress.Select()
             Me.Close()
         End If
@@ -272,10 +272,10 @@ Public Class samplepatientmanual
                 Exit Sub
             End If
             sampleentry.cmbpatient.Text = DataGridView1.CurrentRow.Cells(0).Value
-            sampleentry.txtmob.Text = DataGridView1.CurrentRow.Cells(1).Value
-            sampleentry.txtage.Text = DataGridView1.CurrentRow.Cells(2).Value
-            sampleentry.txtaddress.Text = DataGridView1.CurrentRow.Cells(3).Value
-            sampleentry.cmbgender.Text = DataGridView1.CurrentRow.Cells(4).Value
+            sampleentry.txtmob.Text = "" & DataGridView1.CurrentRow.Cells(1).Value
+            sampleentry.txtage.Text = "" & DataGridView1.CurrentRow.Cells(2).Value
+            sampleentry.txtaddress.Text = "" & DataGridView1.CurrentRow.Cells(3).Value
+            sampleentry.cmbgender.Text = "" & DataGridView1.CurrentRow.Cells(4).Value
             sampleentry.txtaddress.Select()
             Me.Close()
         End If
@@ -341,10 +341,10 @@ Public Class samplepatientmanual
                 Me.Close()
             Else
                 sampleentry.cmbpatient.Text = DataGridView1.CurrentRow.Cells(0).Value
-                sampleentry.txtmob.Text = DataGridView1.CurrentRow.Cells(1).Value
-                sampleentry.txtage.Text = DataGridView1.CurrentRow.Cells(2).Value
-                sampleentry.txtaddress.Text = DataGridView1.CurrentRow.Cells(3).Value
-                sampleentry.cmbgender.Text = DataGridView1.CurrentRow.Cells(4).Value
+                sampleentry.txtmob.Text = "" & DataGridView1.CurrentRow.Cells(1).Value
+                sampleentry.txtage.Text = "" & DataGridView1.CurrentRow.Cells(2).Value
+                sampleentry.txtaddress.Text = "" & DataGridView1.CurrentRow.Cells(3).Value
+                sampleentry.cmbgender.Text = "" & DataGridView1.CurrentRow.Cells(4).Value
                 sampleentry.txtaddress.Select()
                 Me.Close()
             End If

@@ -137,6 +137,21 @@ Public Class LabTests
         Next
     End Sub
 
+    ' Enter on a listed patient saved with no phone, age, address or gender fills the sample screen
+    ' with the name and leaves those boxes empty.
+    <Fact>
+    Public Sub ManualPatientSearchTakesAPatientWithNoPhone()
+        data.Sql("insert into sampleentry (idno, receivedate, paitentname) values (1, '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00', 'RAVI KUMAR')")
+        tortanix.My.MyProject.Forms.homepage.NewToolStripMenuItem7.PerformClick()
+        Dim f = tortanix.My.MyProject.Forms.sampleentry
+        f.cmbpatientfindtype.Text = "MNL"
+        Press(f.cmbregno, Keys.Back)
+        Dim m = tortanix.My.MyProject.Forms.samplepatientmanual
+        Press(m.txtpatientname, Keys.Enter)
+        Assert.Equal("RAVI KUMAR||||", String.Join("|", {f.cmbpatient.Text, f.txtmob.Text, f.txtage.Text, f.txtaddress.Text, f.cmbgender.Text}))
+        Assert.False(m.Visible)
+    End Sub
+
     ' Manual reg no mode with the reg no box left empty: the save stops and asks for the reg no.
     <Fact>
     Public Sub SavingASampleWithNoRegNoAsksForIt()
