@@ -186,12 +186,12 @@ Partial Public Class testreportfindingsingle
         cmd = New OleDbCommand("delete from reporta", cnt)
         cmd.ExecuteNonQuery()
         Try
-            For i = 0 To DataGridView1result.Rows.Count - 1
+            For i = 0 To DataGridView2.Rows.Count - 1
                 cmd = New OleDbCommand("select parameter,normalvalue,result from newtestdonereportdetailprint where testdonreg=? and testidno=?", cnt)
                 cmd.Parameters.AddWithValue("?", Val(txtregno.Text))
-                ' Each grid row filters by its own cell 4, while the registration number is the
-                ' same for every row.
-                cmd.Parameters.AddWithValue("?", Val(DataGridView1result.Rows(i).Cells(4).Value()))
+                ' Each test row filters by its own test id in cell 2, while the registration number
+                ' is the same for every row.
+                cmd.Parameters.AddWithValue("?", Val(DataGridView2.Rows(i).Cells(2).Value()))
                 reader = cmd.ExecuteReader
                 While reader.Read
 
