@@ -99,8 +99,8 @@ Partial Public Class stockstatmentmain2023
 
         For jjj = 0 To DataGridView1.Rows.Count - 1
 
-            ' In the value pass, debit notes with returnmode RETURN are left out of the amount.
-            cmd = New OleDb.OleDbCommand("select  sum(pr.onamt) from debitnoteentrydetail pr where pr.invdate between #" + datefromgstr1.Value.ToString("MM-dd-yyyy") + "# and #" + datetogstr1.Value.ToString("MM-dd-yyyy") + "# and pr.productname=? and returnmode<>'RETURN'", cnt)
+            ' In the value pass, as in the quantity pass, debit notes are taken in every returnmode.
+            cmd = New OleDb.OleDbCommand("select  sum(pr.onamt) from debitnoteentrydetail pr where pr.invdate between #" + datefromgstr1.Value.ToString("MM-dd-yyyy") + "# and #" + datetogstr1.Value.ToString("MM-dd-yyyy") + "# and pr.productname=?", cnt)
             cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(jjj).Cells(1).Value)
             reader = cmd.ExecuteReader
             Do While reader.Read

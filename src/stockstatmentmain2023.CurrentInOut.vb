@@ -106,7 +106,7 @@ Partial Public Class stockstatmentmain2023
         outamtwholsale = 0
         For i = 0 To DataGridView1registrationrpt.Rows.Count - 1
 
-            cmd = New OleDbCommand("select  sum(pr.onamt) from debitnoteentrydetail pr where pr.invdate between #" + datefromgstr1.Value.ToString("MM-dd-yyyy") + "# and #" + datetogstr1.Value.ToString("MM-dd-yyyy") + "# and pr.productname=? and returnmode<>'RETURN'", cnt)
+            cmd = New OleDbCommand("select  sum(pr.onamt) from debitnoteentrydetail pr where pr.invdate between #" + datefromgstr1.Value.ToString("MM-dd-yyyy") + "# and #" + datetogstr1.Value.ToString("MM-dd-yyyy") + "# and pr.productname=?", cnt)
             cmd.Parameters.AddWithValue("?", Convert.ToString(Me.DataGridView1registrationrpt.Rows(i).Cells(1).Value))
             reader = cmd.ExecuteReader
             While reader.Read
@@ -167,7 +167,7 @@ Partial Public Class stockstatmentmain2023
             End While
             reader.Close()
 
-            ' The outward value is debit notes outside RETURN mode, both sale tables and estimate
+            ' The outward value is debit notes in every returnmode, both sale tables and estimate
             ' sales outside the RETURN series, plus breakage. For example, 100 + 400 + 900 + 60 +
             ' 40 gives 1500 in column 9.
             DataGridView1registrationrpt.Rows(i).Cells(9).Value = outamtdn + outamtwholsale + outamtsale + outamtestout + outamtbrk

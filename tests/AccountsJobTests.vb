@@ -446,6 +446,23 @@ Public Class AccountsJobTests
         Assert.Equal("TOMATO KETCHUP", fs.productnameentry.txtproductnamedit.Text)
     End Sub
 
+    ' Stock Statement by item at TAXABLE rate: a purchase return (debit note) of 2 worth 160 in the
+    ' range is in both the Out Qty and the Out Value of the item.
+    <Fact>
+    Public Sub StockStatementCountsADebitNoteInOutQtyAndValue()
+        data.Sql("insert into debitnoteentrydetail (entryno, productname, batchno, totalloose, onamt, returnmode, invdate) values (1, 'TOMATO KETCHUP', '0', 2, 160, 'RETURN', '" & Date.Today.ToString("yyyy-MM-dd") & " 00:00:00')")
+        LogIn("ACCOUNTS")
+        fs.accountwork.StockStatmentToolStripMenuItem1.PerformClick()
+        Dim s = fs.stockstatmentmain2023
+        s.datefromgstr1.Value = Date.Today.AddDays(-1)
+        s.datetogstr1.Value = Date.Today
+        s.cmbrate.SelectedItem = "TAXABLE"
+        s.cmbcompanyname.SelectedItem = "Y"
+        s.DataGridView3selecteditemlist.Rows.Add("TOMATO KETCHUP")
+        s.Button6.PerformClick()
+        Assert.Equal("2 160", s.DataGridView1.Rows(0).Cells(8).Value & " " & s.DataGridView1.Rows(0).Cells(9).Value)
+    End Sub
+
     ' Stock Statement: JAN picked in the financial year from 1 April 2020 is January 2021.
     <Fact>
     Public Sub StockStatementMonthIsInTheYear()
