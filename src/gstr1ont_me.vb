@@ -706,7 +706,7 @@ Public Class gstr1ontıme
             'this  is NILInter-State supplies to registered persons
 
 
-            cmd = New OleDb.OleDbCommand("select sum(se.onamt) from salewhosaledetail se,accountnameentry acc where se.accountname=acc.accname and acc.gstin<>'0' and acc.statename=? and se.gstper=" & Val(0) & " and se.invdate between #" & gstr1.DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & gstr1.DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
+            cmd = New OleDb.OleDbCommand("select sum(se.onamt) from salewhosaledetail se,accountnameentry acc where se.accountname=acc.accname and acc.gstin<>'0' and acc.statename<>? and se.gstper=" & Val(0) & " and se.invdate between #" & gstr1.DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & gstr1.DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
             cmd.Parameters.AddWithValue("?", accountwork.Labelstate.Text)
             reader = cmd.ExecuteReader
             Do While reader.Read
@@ -720,7 +720,7 @@ Public Class gstr1ontıme
             Loop
             reader.Close()
 
-            cmd = New OleDb.OleDbCommand("select sum(se.onamt) from salewhosaledetail se,accountnameentry acc where se.accountname=acc.accname and acc.gstin<>'0' and acc.statename<>? and se.gstper=" & Val(0) & " and se.invdate between #" & gstr1.DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & gstr1.DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
+            cmd = New OleDb.OleDbCommand("select sum(se.onamt) from salewhosaledetail se,accountnameentry acc where se.accountname=acc.accname and acc.gstin<>'0' and acc.statename=? and se.gstper=" & Val(0) & " and se.invdate between #" & gstr1.DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & gstr1.DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
             cmd.Parameters.AddWithValue("?", accountwork.Labelstate.Text)
             reader = cmd.ExecuteReader
             Do While reader.Read
@@ -732,7 +732,7 @@ Public Class gstr1ontıme
             Loop
             reader.Close()
 
-            cmd = New OleDb.OleDbCommand("select sum(se.onamt) from salewhosaledetail se,accountnameentry acc where se.accountname=acc.accname and acc.gstin='0' and acc.statename=? and se.gstper=" & Val(0) & " and se.invdate between #" & gstr1.DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & gstr1.DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
+            cmd = New OleDb.OleDbCommand("select sum(se.onamt) from salewhosaledetail se,accountnameentry acc where se.accountname=acc.accname and acc.gstin='0' and acc.statename<>? and se.gstper=" & Val(0) & " and se.invdate between #" & gstr1.DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & gstr1.DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
             cmd.Parameters.AddWithValue("?", accountwork.Labelstate.Text)
             reader = cmd.ExecuteReader
             Do While reader.Read
@@ -744,7 +744,7 @@ Public Class gstr1ontıme
             Loop
             reader.Close()
 
-            cmd = New OleDb.OleDbCommand("select sum(se.onamt) from salewhosaledetail se,accountnameentry acc where se.accountname=acc.accname and acc.gstin='0' and acc.statename<>? and se.gstper=" & Val(0) & " and se.invdate between #" & gstr1.DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & gstr1.DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
+            cmd = New OleDb.OleDbCommand("select sum(se.onamt) from salewhosaledetail se,accountnameentry acc where se.accountname=acc.accname and acc.gstin='0' and acc.statename=? and se.gstper=" & Val(0) & " and se.invdate between #" & gstr1.DateTimePicker1from.Value.ToString("MM-dd-yyyy") & "# and #" & gstr1.DateTimePicker1to.Value.ToString("MM-dd-yyyy") & "#", cnt)
             cmd.Parameters.AddWithValue("?", accountwork.Labelstate.Text)
             reader = cmd.ExecuteReader
             Do While reader.Read

@@ -409,6 +409,28 @@ Public Class AccountsJobTests
         Assert.Equal("2103 6 660 660", r.Cells(0).Value & " " & r.Cells(3).Value & " " & r.Cells(4).Value & " " & r.Cells(5).Value)
     End Sub
 
+    ' GSTR-1 online, for a firm in MAHARASHTRA: a nil-rated sale of 100 to a registered party of
+    ' MAHARASHTRA is an intra-state supply, and one of 50 to an unregistered party of GUJARAT an
+    ' inter-state supply (the exempt rows are inter/intra-state to registered, then to unregistered).
+    <Fact>
+    Public Sub Gstr1OnlineNilRatedSalesGoToTheirStateRows()
+        data.Sql("update companyinfo set statename='MAHARASHTRA'")
+        data.Sql("update accountnameentry set statename='MAHARASHTRA', gstin='27ABCDE1234F1Z5' where accname='RAM TRADERS'")
+        data.Sql("update accountnameentry set statename='GUJARAT', gstin='0' where accname='SHYAM SUPPLIERS'")
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        For Each b In {"1, 'RAM TRADERS', 100", "2, 'SHYAM SUPPLIERS', 50"}
+            data.Sql("insert into saleentrywho (entryno, accountname, invdate, totaltax) values (" & b.Split(","c)(0) & "," & b.Split(","c)(1) & ", '" & today & "', 0)")
+            data.Sql("insert into salewhosaledetail (entryno, accountname, onamt, productname, saleqty, netrate, gstamt, gstper, invdate) values (" & b & ", 'TOMATO KETCHUP', 1, 0, 0, 0, '" & today & "')")
+        Next
+        LogIn("ACCOUNTS")
+        fs.gstr1.DateTimePicker1from.Value = Date.Today.AddDays(-1)
+        fs.gstr1.DateTimePicker1to.Value = Date.Today
+        Dim g = fs.gstr1ontıme
+        g.Show()
+        g.Button25.PerformClick()
+        Assert.Equal({"0", "100", "50", "0"}, g.DataGridView1exemp.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)).ToArray())
+    End Sub
+
     ' GSTR-1's HSN screen, with its month box on, fills JAN as January of the current year.
     <Fact>
     Public Sub Gstr1HsnMonthIsInTheCurrentYear()
