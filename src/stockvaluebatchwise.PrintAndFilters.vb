@@ -482,7 +482,7 @@ Partial Public Class stockvaluebatchwise
     Public Sub productsearch()
         If likeproduct = 0 Then
             Dim ds As New DataSet
-            Dim cmd As String = "SELECT productname,batchno,mrprate,salerate,purrate,totalstock,stockvalue,0 AS QTY,0 AS LOOSE,p.companyname,p.unitname,p.hsncode,p.purtax,p.pack2 AS convqty,s.expirydate,0 from stockentry p where p.productname like ?"
+            Dim cmd As String = "SELECT productname,batchno,mrprate,salerate,purrate,totalstock,stockvalue,0 AS QTY,0 AS LOOSE from stockentry p where p.productname like ?"
             Dim da As New OleDb.OleDbDataAdapter(cmd, connection.cnt)
             da.SelectCommand.Parameters.AddWithValue("@search", lblsearch.Text & "%")
             Dim cb As New OleDb.OleDbCommandBuilder(da)
