@@ -488,6 +488,7 @@ Partial Public Class stockvaluebatchwise
             Dim cb As New OleDb.OleDbCommandBuilder(da)
             da.Fill(ds, "stockbatchwise")
             ' Column 0 must exist before its width is set.
+            DataGridView1itemsale.DataSource = ds.Tables(0)
             DataGridView1itemsale.Columns(0).Width = 400
             If DataGridView1itemsale.Rows.Count > 0 Then
                 ' Putting the current cell on column 0 keeps the curcell check in
