@@ -236,13 +236,14 @@ Partial Public Class ipdservicequatation
                 ' literal inside the # delimiters used for dates in the query.
                 Dim billdate As Date = DateTimePicker1.Value
                 DateTimePicker1.Text = DataGridView1ipd.CurrentRow.Cells(7).Value
-                ' Every stored line with this service date, patient, bill number and service name
-                ' is deleted together, so two identical services on one day leave the table
-                ' together while only the clicked grid row goes.
-                cmd = New OleDbCommand("delete from ipdbillquatation where servicedate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and regnoipd=? and regbillno=? and servicename=?", cnt)
+                ' The stored line with this service date, patient, bill number, service name and
+                ' line number (cell 12) is deleted, so of two identical services on one day only
+                ' the clicked one goes.
+                cmd = New OleDbCommand("delete from ipdbillquatation where servicedate between #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker1.Value.ToString("MM-dd-yyyy") & "# and regnoipd=? and regbillno=? and servicename=? and ascno=?", cnt)
                 cmd.Parameters.AddWithValue("?", Val(Convert.ToString(DataGridView1ipd.CurrentRow.Cells(9).Value)))
                 cmd.Parameters.AddWithValue("?", Val(txtregmaxbillno.Text))
                 cmd.Parameters.AddWithValue("?", Convert.ToString(DataGridView1ipd.CurrentRow.Cells(0).Value))
+                cmd.Parameters.AddWithValue("?", Val(Convert.ToString(DataGridView1ipd.CurrentRow.Cells(12).Value)))
                 cmd.ExecuteNonQuery()
                 DateTimePicker1.Value = billdate
 

@@ -16,7 +16,7 @@ Partial Public Class ipdservicequatation
                 DateTimePicker1.Text = DataGridView1ipd.CurrentRow.Cells(7).Value
                 ' OLE DB binds "?" by position, so parameters must be added in exactly this order.
                 ' Both date bounds are the same midnight date.
-                connection.cmd = New OleDbCommand("delete from ipdbillquatation where servicedate between ? and ? and regnoipd=? and regbillno=? and servicename=?", connection.cnt)
+                connection.cmd = New OleDbCommand("delete from ipdbillquatation where servicedate between ? and ? and regnoipd=? and regbillno=? and servicename=? and ascno=?", connection.cnt)
                 connection.cmd.Parameters.Add("?", OleDbType.Date).Value = DateTimePicker1.Value.Date
                 connection.cmd.Parameters.Add("?", OleDbType.Date).Value = DateTimePicker1.Value.Date
                 ' The reg no here comes from row cell 9, while the order save and the report use
@@ -26,6 +26,8 @@ Partial Public Class ipdservicequatation
                 ' Concatenating with "" turns Nothing or DBNull into an empty string instead of
                 ' passing a null parameter.
                 connection.cmd.Parameters.AddWithValue("?", "" & DataGridView1ipd.CurrentRow.Cells(0).Value)
+                ' The line number (cell 12) keeps a second line of the same service and day.
+                connection.cmd.Parameters.AddWithValue("?", Val("" & DataGridView1ipd.CurrentRow.Cells(12).Value))
                 connection.cmd.ExecuteNonQuery()
                 DateTimePicker1.Value = billdate
                 For i = 0 To DataGridView1ipd.Rows.Count - 1

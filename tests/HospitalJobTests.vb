@@ -224,6 +224,37 @@ Public Class HospitalJobTests
         Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("Success")))
     End Sub
 
+    ' An IPD quotation (the screen no menu opens, shown as the program shows it) with DRESSING added
+    ' twice on one day: a line removed with its Delete link, and then one with the Delete key,
+    ' each leaves its twin stored, as it stays in the grid and the total.
+    <Fact>
+    Public Sub QuotationLineRemovedLeavesItsTwinOfTheSameDay()
+        Register(1, "RAVI KUMAR")
+        Dim f = fs.ipdservicequatation
+        f.Show()
+        f.cmbregno.Text = "1"
+        Key(f.cmbregno, Keys.Enter)
+        Dim g = f.DataGridView1ipd
+        For Each byKey In {False, True}
+            While g.Rows.Count < 2
+                f.cmbservicename.Text = "DRESSING"
+                f.txtqty.Text = "1"
+                f.txtcharge.Text = "200"
+                f.Button5.PerformClick()
+            End While
+            g.CurrentCell = g.Rows(0).Cells(5)
+            If byKey Then
+                Key(g, Keys.Delete)
+            Else
+                GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(5, 0)})
+            End If
+            Assert.Equal(1, g.Rows.Count)
+            Assert.Equal(1L, data.Sql("select count(*) from ipdbillquatation where regnoipd=1 and servicename='DRESSING' and regbillno=1"))
+        Next
+        Assert.Equal("200", f.txtamounttotal.Text)
+        Assert.Empty(data.Messages.Where(Function(m) Not m.StartsWith("DO YOU WANT")))
+    End Sub
+
     ' The dashboard's bed panel for BED 1, whose patient has IPD services of 1000 with 400 received
     ' on them and no money receipt: paid 400, balance 600.
     <Fact>
