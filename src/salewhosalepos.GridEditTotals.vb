@@ -79,9 +79,9 @@ Partial Public Class salewhosalepos
                     DataGridView1sale.Rows(i).Cells(11).Value = Val(DataGridView1sale.Rows(i).Cells(10).Value) * Val(DataGridView1sale.Rows(i).Cells(7).Value) / 100
                     DataGridView1sale.Rows(i).Cells(12).Value = Val(DataGridView1sale.Rows(i).Cells(10).Value) + Val(DataGridView1sale.Rows(i).Cells(11).Value)
 
-                    ' The return amount is summed from column 20. Discount and tax come from the
-                    ' columns just recomputed.
-                    totalamtreturn = Val(totalamtreturn) + Val(DataGridView1sale.Rows(i).Cells(20).Value)
+                    ' The return amount is summed from the gross in column 18. Discount and tax
+                    ' come from the columns just recomputed.
+                    totalamtreturn = Val(totalamtreturn) + Val(DataGridView1sale.Rows(i).Cells(18).Value)
                     totaldisreturn = Val(totaldisreturn) + Val(DataGridView1sale.Rows(i).Cells(9).Value)
                     totaltaxreturn = Val(totaltaxreturn) + Val(DataGridView1sale.Rows(i).Cells(11).Value)
                 End If

@@ -189,7 +189,7 @@ Partial Public Class salewhosaleposcreditnote
                     txttaxamtfooter.Text = Val(txttaxamtfooter.Text) + Val(DataGridView1sale.Rows(a).Cells(11).Value)
                 End If
                 ' Return rows use the same line arithmetic. Their totals go to the return sums,
-                ' and the return amount is taken from cell 20 rather than the gross in cell 18.
+                ' the return amount being the gross (rate times quantity) in cell 18.
                 If DataGridView1sale.Rows(a).Cells(17).Value = "RETURN" Then
                     DataGridView1sale.Rows(a).Cells(18).Value = Val(DataGridView1sale.Rows(a).Cells(3).Value) * Val(DataGridView1sale.Rows(a).Cells(4).Value)
                     DataGridView1sale.Rows(a).Cells(9).Value = (Val(DataGridView1sale.Rows(a).Cells(18).Value) * Val(DataGridView1sale.Rows(a).Cells(5).Value) / 100) + Val(DataGridView1sale.Rows(a).Cells(6).Value)
@@ -197,7 +197,7 @@ Partial Public Class salewhosaleposcreditnote
                     DataGridView1sale.Rows(a).Cells(11).Value = (Val(DataGridView1sale.Rows(a).Cells(10).Value) * Val(DataGridView1sale.Rows(a).Cells(7).Value)) / 100
                     DataGridView1sale.Rows(a).Cells(12).Value = (Val(DataGridView1sale.Rows(a).Cells(10).Value) + Val(DataGridView1sale.Rows(a).Cells(11).Value))
 
-                    totalamtreturn = Val(totalamtreturn) + Val(DataGridView1sale.Rows(a).Cells(20).Value)
+                    totalamtreturn = Val(totalamtreturn) + Val(DataGridView1sale.Rows(a).Cells(18).Value)
                     totaldisreturn = Val(totaldisreturn) + Val(DataGridView1sale.Rows(a).Cells(9).Value)
                     totaltaxreturn = Val(totaltaxreturn) + Val(DataGridView1sale.Rows(a).Cells(11).Value)
 

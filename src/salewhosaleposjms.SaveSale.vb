@@ -81,8 +81,7 @@ Partial Public Class salewhosaleposjms
         Try
 
             For ii As Integer = 0 To DataGridView1sale.Rows.Count - 1
-                ' A "0" in cell 20 is replaced by the sale rate (cell 3) before saving. middleedit
-                ' sums cell 20 as the return amount.
+                ' A "0" in cell 20 is replaced by the sale rate (cell 3) before saving.
                 If DataGridView1sale.Rows(ii).Cells(20).Value = "0" Then
                     DataGridView1sale.Rows(ii).Cells(20).Value = DataGridView1sale.Rows(ii).Cells(3).Value
                 End If
@@ -185,7 +184,7 @@ Partial Public Class salewhosaleposjms
 
 
                 ' Return rows use the same row arithmetic but feed only the return totals, never
-                ' the bill footers. Their amount comes from cell 20, not the gross in cell 18.
+                ' the bill footers. Their amount is the gross in cell 18.
                 If DataGridView1sale.Rows(ii).Cells(17).Value = "RETURN" Then
 
                     DataGridView1sale.Rows(ii).Cells(18).Value = Val(DataGridView1sale.Rows(ii).Cells(3).Value) * Val(DataGridView1sale.Rows(ii).Cells(4).Value)
@@ -195,7 +194,7 @@ Partial Public Class salewhosaleposjms
                     DataGridView1sale.Rows(ii).Cells(12).Value = Val(DataGridView1sale.Rows(ii).Cells(10).Value) + Val(DataGridView1sale.Rows(ii).Cells(11).Value)
 
 
-                    totalamtreturn = Val(totalamtreturn) + Val(DataGridView1sale.Rows(ii).Cells(20).Value)
+                    totalamtreturn = Val(totalamtreturn) + Val(DataGridView1sale.Rows(ii).Cells(18).Value)
                     totaldisreturn = Val(totaldisreturn) + Val(DataGridView1sale.Rows(ii).Cells(9).Value)
                     totaltaxreturn = Val(totaltaxreturn) + Val(DataGridView1sale.Rows(ii).Cells(11).Value)
 

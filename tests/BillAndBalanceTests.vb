@@ -469,6 +469,39 @@ Public Class BillAndBalanceTests
         Assert.Equal(370.0, data.Sql("select netamt from creditnoteentry"))
     End Sub
 
+    ' Enters a line of 1 at 110 and, after R in the grid, a return line of 2 at 110, then ticks
+    ' Item Details & Desc and types 3 as the return line's quantity in the grid.
+    Private Shared Sub ReturnLineGivenThree(f As Form)
+        Dim g = CType(f.Controls.Find("DataGridView1sale", True)(0), DataGridView)
+        f.Controls.Find("txtname", True)(0).Text = "RAM TRADERS"
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=1", "txtdisper", "txtdisamt", "txttaxper")
+        CType(f.Controls.Find("Button6", True)(0), Button).PerformClick()
+        g.CurrentCell = g.Rows(0).Cells(0)
+        Key(g, Keys.R)
+        Enter(f, "txtproductname=TOMATO KETCHUP", "txtsalerate=110", "txtqty=2", "txtdisper", "txtdisamt", "txttaxper")
+        CType(f.Controls.Find("Button6", True)(0), Button).PerformClick()
+        CType(f.Controls.Find("CheckBox4", True)(0), CheckBox).Checked = True
+        g.Rows(2).Cells(4).Value = 3
+    End Sub
+
+    ' A return line of 2 at 110 with 12% tax, given 3 in the grid, shows a return of 369.6 (330
+    ' and its 39.6 tax), not 149.6 from the rate of one: on a new credit note, on Sale Retails and
+    ' on Sale point-of-sale.
+    <Fact>
+    Public Sub ReturnLineEditedInTheGridCountsItsQuantity()
+        LogIn("ACCOUNTS")
+        fs.accountwork.CredinoteToolStripMenuItem.PerformClick()
+        fs.pointofcreditnoteupdate.Button8.PerformClick()
+        ReturnLineGivenThree(fs.salewhosaleposcreditnote)
+        fs.accountwork.SaleRetailsToolStripMenuItem.PerformClick()
+        fs.salepointofsaleupdatejms.Button8.PerformClick()
+        ReturnLineGivenThree(fs.salewhosaleposjms)
+        fs.accountwork.SaleToolStripMenuItem2.PerformClick()
+        fs.salepointofsaleupdate.Button8.PerformClick()
+        ReturnLineGivenThree(fs.salewhosalepos)
+        Assert.Equal({"369.6", "369.6", "369.6"}, {fs.salewhosaleposcreditnote.lblreturn.Text, fs.salewhosaleposjms.lblreturn.Text, fs.salewhosalepos.lblreturn.Text})
+    End Sub
+
     ' The same on a new stock-out bill: 220 and 26.4 tax once in the footers, a net of 246.4, and
     ' a second line of 1, clicked in the grid and saved, leaves the bill at 370.
     <Fact>
