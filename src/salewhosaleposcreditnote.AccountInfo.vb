@@ -343,6 +343,9 @@ Partial Public Class salewhosaleposcreditnote
             CmdBuilder = New OleDbCommandBuilder(DataAdapter)
 
             DataAdapter.Fill(myds, "accountnameentry")
+            ' A name that is no account yet, such as a part typed before a capital letter's Shift,
+            ' leaves the dashes without an error box.
+            If myds.Tables(0).Rows.Count = 0 Then Exit Try
             lbldlno.Text = myds.Tables(0).Rows(0).Item(0)
             lblgstin.Text = myds.Tables(0).Rows(0).Item(1)
             lblstate.Text = myds.Tables(0).Rows(0).Item(2)

@@ -44,7 +44,7 @@ Partial Public Class salewhosaleposjms
         End If
 
         ' Shift alone triggers this, so typing capital letters in the name box reloads the account
-        ' panel each time.
+        ' panel each time; a part name leaves it at dashes.
         If e.KeyCode = Keys.ShiftKey Then
             accountinfo()
 
@@ -355,6 +355,9 @@ Partial Public Class salewhosaleposjms
             da.SelectCommand.Parameters.AddWithValue("?", txtname.Text)
             Dim cb As New OleDbCommandBuilder(da)
             da.Fill(conv, "accountnameentry")
+            ' A name that is no account yet, such as a part typed before a capital letter's Shift,
+            ' leaves the dashes without an error box.
+            If conv.Tables(0).Rows.Count = 0 Then Exit Try
             lbldlno.Text = conv.Tables(0).Rows(0).Item(0)
             lblgstin.Text = conv.Tables(0).Rows(0).Item(1)
             lblstate.Text = conv.Tables(0).Rows(0).Item(2)

@@ -386,6 +386,27 @@ Public Class BillAndBalanceTests
         Assert.Equal({"TOMATO KETCHUP", "1"}, {f.txtproductname.Text, f.txtqty.Text})
     End Sub
 
+    ' On the same screen and on a new credit note, Shift pressed in the name box (for a capital
+    ' letter) after "RAM " shows no error box, and after RAM TRADERS shows the party's address.
+    <Fact>
+    Public Sub ShiftInThePartyNameShowsNoErrorForAPartName()
+        LogIn("ACCOUNTS")
+        fs.accountwork.SaleRetailsToolStripMenuItem.PerformClick()
+        fs.salepointofsaleupdatejms.Button8.PerformClick()
+        fs.accountwork.CredinoteToolStripMenuItem.PerformClick()
+        fs.pointofcreditnoteupdate.Button8.PerformClick()
+        data.Messages.Clear()
+        For Each f In {CType(fs.salewhosaleposjms, Form), fs.salewhosaleposcreditnote}
+            Dim n = f.Controls.Find("txtname", True)(0)
+            n.Text = "RAM "
+            Key(n, Keys.ShiftKey)
+            n.Text = "RAM TRADERS"
+            Key(n, Keys.ShiftKey)
+        Next
+        Assert.Equal({"MAIN ROAD", "MAIN ROAD"}, {fs.salewhosaleposjms.lbladd1.Text, fs.salewhosaleposcreditnote.lbladd1.Text})
+        Assert.Empty(data.Messages)
+    End Sub
+
     ' On the same screen with Item Details & Desc ticked, a line of 1 at 110 with 12% tax, given a
     ' quantity of 2 in the grid, shows 220 and its 26.4 tax once in the footers and a net of 246.4;
     ' a second line of 1, clicked in the grid and saved, leaves the bill at its 369.6, rounded off
