@@ -145,10 +145,9 @@ Partial Public Class Roombooking
                 printshow.Label1printshow.Text = "roombooking"
                 Me.AddOwnedForm(printshow)
                 printshow.Show()
-            End If
 
-            ' This runs whether or not printing was chosen, leaving reporta with only the eight
-            ' header fields r1 to r8.
+            ' Once the print view has read the slip, reporta is left with only the eight header
+            ' fields r1 to r8.
             connection.cmd = New OleDbCommand("delete from reporta", connection.cnt)
             connection.cmd.ExecuteNonQuery()
 
@@ -165,6 +164,7 @@ Partial Public Class Roombooking
             printshow.Label1printshow.Text = "roombooking"
             Me.AddOwnedForm(printshow)
             printshow.Show()
+            End If
 
 
 

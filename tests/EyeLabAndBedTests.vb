@@ -232,6 +232,30 @@ Public Class EyeLabAndBedTests
         Assert.Equal(1L, data.Sql("select count(*) from ipdservice where regnoipd=1 and doctocrname='Bed-Allow'"))
     End Sub
 
+    ' A bed booked from Room Booking > Done: answered No at the print prompt, no print view opens;
+    ' answered Yes, the view shows the booking's slip.
+    <Fact>
+    Public Sub BedBookingOpensThePrintViewOnlyWhenAsked()
+        data.Sql("insert into roomname (roomname, booked, roomtype, rentamt, netame) values ('GENERAL-1', 0, 'WARD', 500, 500)")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.RommBookingToolStripMenuItem.PerformClick()
+        Dim f = fs.Roombooking
+        f.txtregnumber.Text = "1"
+        f.txtregmaxbillno.Text = "1"
+        f.Cmbroomname.Text = "GENERAL-1"
+        data.Answer = DialogResult.No
+        f.btndone.PerformClick()
+        Assert.Equal(1L, data.Sql("select count(*) from roombooking"))
+        Assert.False(Application.OpenForms.OfType(Of tortanix.printshow)().Any())
+        f.txtregnumber.Text = "2"
+        f.txtname.Text = "SITA DEVI"
+        data.Answer = DialogResult.Yes
+        f.btndone.PerformClick()
+        Dim shown = ProgramData.All(fs.printshow.CrystalReportViewer1).OfType(Of DataGridView)().SelectMany(Function(g) g.Rows.Cast(Of DataGridViewRow)()).
+            SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)()).Select(Function(c) Convert.ToString(c.Value)).ToList()
+        Assert.Contains("SITA DEVI", shown)
+    End Sub
+
     ' Two room types saved one after the other: the id list and the lookup grid hold each once.
     <Fact>
     Public Sub RoomTypesSavedAreListedOnce()
