@@ -241,25 +241,33 @@ Public Class Roomtype
             Dim intresponse As MsgBoxResult
             intresponse = MsgBox("S U C C E S S - E D I T", MsgBoxStyle.YesNo Or MsgBoxStyle.Information)
             If intresponse = MsgBoxResult.Yes Then
+                Dim tr As OleDbTransaction = Nothing
                 Try
                     ' An update is done as a delete followed by an insert with the same id, so the
-                    ' row keeps its id and all three columns are rewritten.
+                    ' row keeps its id and all three columns are rewritten. Both run in one
+                    ' transaction, so a failed insert leaves the old row in place.
+                    tr = connection.cnt.BeginTransaction()
                     connection.cmd = New OleDbCommand("delete from roomtype where roomtypeid=?", connection.cnt)
+                    connection.cmd.Transaction = tr
                     connection.cmd.Parameters.AddWithValue("?", txtroomytpeid.Text)
                     connection.cmd.ExecuteNonQuery()
 
 
                     connection.cmd = New OleDbCommand("insert into roomtype values(?,?,?)", connection.cnt)
+                    connection.cmd.Transaction = tr
                     connection.cmd.Parameters.AddWithValue("?", txtroomytpeid.Text)
                     connection.cmd.Parameters.AddWithValue("?", txtroomtypename.Text)
                     connection.cmd.Parameters.AddWithValue("?", txtremarks.Text)
                     connection.cmd.ExecuteNonQuery()
+                    tr.Commit()
+                    tr = Nothing
 
                     ' The booking screen's list gets the edited name added.
                     Roomname.cmbroomtype.Items.Add(txtroomtypename.Text)
 
                     gridfill()
                 Catch ex As Exception
+                    If tr IsNot Nothing Then tr.Rollback()
                     MsgBox(ex.Message)
                 End Try
             End If

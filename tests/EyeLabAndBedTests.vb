@@ -272,6 +272,26 @@ Public Class EyeLabAndBedTests
         Assert.Equal("3", f.txtroomytpeid.Text)
     End Sub
 
+    ' A room type edited with a remark too long for its TEXT(255) column: Jet refuses the insert,
+    ' and the type stays as it was; an edit that fits is saved. The stand-in keeps no column sizes,
+    ' so a trigger refuses the long text with Jet's message.
+    <Fact>
+    Public Sub RoomTypeEditThatFailsKeepsTheType()
+        data.Sql("create trigger textsize before insert on roomtype when length(new.remarks) > 255 begin select raise(abort, 'The field is too small to accept the amount of data you attempted to add.'); end")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.RoomTypeToolStripMenuItem.PerformClick()
+        Dim f = fs.Roomtype
+        f.txtroomtypename.Text = "GENERAL WARD"
+        f.txtremarks.Text = "GROUND FLOOR"
+        f.btndoneroom.PerformClick()
+        For Each remark In {New String("X"c, 300), "FIRST FLOOR"}
+            f.txtroomytpeid.SelectedIndex = 0
+            f.txtremarks.Text = remark
+            f.btneditroom.PerformClick()
+            Assert.Equal("GENERAL WARD " & If(remark.Length > 255, "GROUND FLOOR", remark), "" & data.Sql("select group_concat(roomtypename || ' ' || remarks) from roomtype where roomtypeid='1'"))
+        Next
+    End Sub
+
     ' The room type id box's keys act once: its KeyDown runs one of the screen's handlers (Enter
     ' sends one Tab, as each box's does), F2 opens the lookup and Escape closes the screen.
     <Fact>
