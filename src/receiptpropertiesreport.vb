@@ -117,6 +117,9 @@ Public Class receiptpropertiesreport
 
             txtvoucheramt.Text = 0
 
+            ' The opening period's rows that amtopening reads only make txtopening, so the Clear
+            ' below takes them out of the grid before the chosen range is listed.
+            amtopening()
             datagrideview1.Rows.Clear()
             If cmbparty.Text = "ALL" Then
                 ' Dates are embedded as # literals, which Access reads month-first, hence the
@@ -212,7 +215,6 @@ Public Class receiptpropertiesreport
                 txtvoucheramt.Text = Val(txtvoucheramt.Text) + Val(datagrideview1.Rows(i).Cells(4).Value)
 
             Next
-            amtopening()
         Catch ex As Exception
             If connection.reader IsNot Nothing AndAlso Not connection.reader.IsClosed Then connection.reader.Close()
             MsgBox(ex.Message)
@@ -327,8 +329,8 @@ OUT:    For i As Integer = 0 To datagrideview1.Rows.Count - 1
         connection.reader.Close()
         connection.cmd = New OleDb.OleDbCommand("select recno,recdate,pateintname,recamt,0,type,bankname,ddchcardno,remarks,adjustno from moneyreceiptamt where " & If(cmbparty.Text = "ALL", "", "pateintname=? and ") & "recdate between #" & DateTimePicker4.Value.ToString("MM-dd-yyyy") & "# and #" & DateTimePicker3.Value.ToString("MM-dd-yyyy") & "# order by recdate asc", connection.cnt)
         If cmbparty.Text <> "ALL" Then connection.cmd.Parameters.AddWithValue("?", cmbparty.Text)
-        ' These rows are added after the sort and after the totals loop, so they sit at the end of
-        ' the grid and are not counted in the receive or voucher totals.
+        ' These rows are added before Next clears the grid for the chosen range, so they are not
+        ' listed, printed or counted in the receive or voucher totals.
         connection.reader = connection.cmd.ExecuteReader
         Do While connection.reader.Read
 

@@ -108,6 +108,26 @@ Public Class MasterFormTests
         Assert.Equal("TEST SHOP|MAIN ROAD|CITY|1", data.Sql("select r1 || '|' || r2 || '|' || r3 || '|' || r5 from reporta"))
     End Sub
 
+    ' The receipt report for today lists today's receipt 1 only; receipt 2 of 300 and voucher 3 of
+    ' 100, ten days back, make its opening of 200 and are not listed or printed.
+    <Fact>
+    Public Sub ReceiptReportListsOnlyItsRangeAndSumsTheOpening()
+        data.Sql("update salessetup set showsaletype='P'")
+        Dim day = Function(n As Integer) Date.Today.AddDays(n).ToString("yyyy-MM-dd") & " 00:00:00"
+        data.Sql("insert into moneyreceiptamt (recno, recdate, type, pateintname, recamt) values (1, '" & day(0) & "', 'CASH', 'RAM TRADERS', 500)")
+        data.Sql("insert into moneyreceiptamt (recno, recdate, type, pateintname, recamt) values (2, '" & day(-10) & "', 'CASH', 'RAM TRADERS', 300)")
+        data.Sql("insert into voucherhospital (entryno, entrydate, accountname, expamount) values (3, '" & day(-10) & "', 'RAM TRADERS', 100)")
+        LogIn("ACCOUNTS")
+        fs.propertiesdeal.Button4.PerformClick()
+        Dim r = fs.receiptpropertiesreport
+        r.cmbparty.Text = "ALL"
+        r.DateTimePicker1.Value = Date.Today
+        r.DateTimePicker2.Value = Date.Today
+        r.Button7.PerformClick()
+        r.Button3.PerformClick()
+        Assert.Equal("1; 200; 1", String.Join(",", r.datagrideview1.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(0).Value)) & "; " & r.txtopening.Text & "; " & data.Sql("select group_concat(r5) from reporta"))
+    End Sub
+
     ' The vaccine certificate screen, opened on two patients registered today; two entries are then
     ' saved at another desk, so they are not in the screen's list.
     Private Function VaccineCertificate() As tortanix.vaccinecertificatemenigitis

@@ -219,7 +219,7 @@ Public Class ValueTests
         Dim r = fs.receiptpropertiesreport
         r.cmbparty.Text = "RAM TRADERS"
         r.Button7.PerformClick()
-        Assert.Equal({"RAM TRADERS 250", "RAM TRADERS 150", "RAM TRADERS 100"}, r.datagrideview1.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(2).Value & " " & x.Cells(3).Value).ToArray())
+        Assert.Equal({"RAM TRADERS 250", "RAM TRADERS 150"}, r.datagrideview1.Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(2).Value & " " & x.Cells(3).Value).ToArray())
         Assert.Equal("100", r.txtopening.Text)
     End Sub
 
