@@ -270,16 +270,16 @@ Partial Public Class ladgeraccountsingle
             ' sort.
             DataGridView1.Sort(Column1, System.ComponentModel.ListSortDirection.Ascending)
 
-            ' Cell 5 holds the absolute difference between the debits and credits summed up to
-            ' that row. The opening balance is not included. For example, debit 100 followed by
-            ' credit 30 gives 100, then 70.
+            ' Cell 5 holds the opening balance, on the side the closing balance takes it, plus the
+            ' debits less the credits summed up to that row, so the last row matches the closing
+            ' balance. With opening 0, debit 100 followed by credit 130 gives 100, then -30.
             For rowcount1 = 0 To DataGridView1.Rows.Count - 1
                 totalaccrs = totalaccrs + DataGridView1.Rows(rowcount1).Cells(3).Value
                 DataGridView1.Rows(rowcount1).Cells(5).Value = totalaccrs
                 totaladdrs = totaladdrs + DataGridView1.Rows(rowcount1).Cells(4).Value
-                ' This overwrites the value just written to cell 5. Only the absolute difference
-                ' remains, so the Dr or Cr sign is not shown per row.
-                DataGridView1.Rows(rowcount1).Cells(5).Value = Math.Abs(totalaccrs - totaladdrs)
+                ' This overwrites the value just written to cell 5. A credit balance shows
+                ' negative.
+                DataGridView1.Rows(rowcount1).Cells(5).Value = If(TextBox1.Text = "SUPPLIER-SUNDRY CRE", -1, 1) * CDec(Val(txtopp.Text)) + totalaccrs - totaladdrs
 
             Next
             ' Moving focus to the grid lets the KeyUp handler respond straight away.

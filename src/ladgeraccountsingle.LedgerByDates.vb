@@ -341,9 +341,9 @@ Partial Public Class ladgeraccountsingle
             DataGridView1.Sort(Column1, System.ComponentModel.ListSortDirection.Ascending)
 
 
-            ' The running balance is cumulative debit minus cumulative credit in sorted order, and
-            ' it leaves out txtopp. For example, rows debiting 1000 and then crediting 400 show
-            ' 1000 and then 600.
+            ' The running balance is txtopp, on the side the closing balance takes it, plus
+            ' cumulative debit minus cumulative credit in sorted order. For example, with txtopp 0,
+            ' rows debiting 1000 and then crediting 400 show 1000 and then 600.
             For n = 0 To DataGridView1.Rows.Count - 1
 
                 dramt = dramt + DataGridView1.Rows(n).Cells(3).Value
@@ -352,8 +352,8 @@ Partial Public Class ladgeraccountsingle
                 cramt = cramt + DataGridView1.Rows(n).Cells(4).Value
 
                 ' This overwrites the value written after adding the debit, so cell 5 ends as
-                ' dramt - cramt.
-                DataGridView1.Rows(n).Cells(5).Value = dramt - cramt
+                ' the opening plus dramt - cramt.
+                DataGridView1.Rows(n).Cells(5).Value = If(TextBox1.Text = "SUPPLIER-SUNDRY CRE", -1, 1) * CDec(Val(txtopp.Text)) + dramt - cramt
 
             Next n
             DataGridView1.Select()

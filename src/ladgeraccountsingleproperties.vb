@@ -166,15 +166,16 @@ Public Class ladgeraccountsingleproperties
             DataGridView1.Sort(Column1, System.ComponentModel.ListSortDirection.Ascending)
 
             ' This loop must run after the sort, because the balance builds up in grid order. Each
-            ' row shows Abs(total Dr - total Cr) so far, without the opening balance and without a
-            ' sign. For example, Dr 500 then Cr 800 shows 500, then 300.
+            ' row shows the opening balance, on the side the closing balance takes it, plus total Dr
+            ' - total Cr so far, so the last row matches the closing balance. For example, opening
+            ' 0, Dr 500 then Cr 800 shows 500, then -300.
             Dim dr As Decimal
             Dim cr As Decimal
             For i = 0 To DataGridView1.Rows.Count - 1
                 dr = dr + DataGridView1.Rows(i).Cells(3).Value
                 DataGridView1.Rows(i).Cells(5).Value = Math.Abs(Val(dr))
                 cr = cr + DataGridView1.Rows(i).Cells(4).Value
-                DataGridView1.Rows(i).Cells(5).Value = Math.Abs(Val(dr - cr))
+                DataGridView1.Rows(i).Cells(5).Value = If(TextBox1.Text = "SUPPLIER-SUNDRY CRE", -1, 1) * CDec(Val(txtopp.Text)) + dr - cr
 
             Next
             DataGridView1.Select()

@@ -224,13 +224,14 @@ Partial Public Class ladgeraccountsingleveg
             Next
             '------------------------------------------------------------------------------------------------------------------------------
             DataGridView1.Sort(Column1, System.ComponentModel.ListSortDirection.Ascending)
-            ' The running balance is cumulative debits minus cumulative credits and leaves out the
-            ' opening balance. A debit of 100 followed by a credit of 40 shows 100, then 60.
+            ' The running balance is the opening balance, taken on the side the closing balance takes
+            ' it, plus cumulative debits minus cumulative credits, so the last row matches the closing
+            ' balance. With opening 0, a debit of 100 followed by a credit of 40 shows 100, then 60.
             For j = 0 To DataGridView1.Rows.Count - 1
                 asum += DataGridView1.Rows(j).Cells(3).Value
                 DataGridView1.Rows(j).Cells(5).Value = asum
                 bgr = bgr + DataGridView1.Rows(j).Cells(4).Value
-                DataGridView1.Rows(j).Cells(5).Value = asum - bgr
+                DataGridView1.Rows(j).Cells(5).Value = If(TextBox1.Text = "COMPANY-SUNDRY CRE", -1, 1) * CDec(Val(txtopp.Text)) + asum - bgr
             Next
             DataGridView1.Select()
         Catch ex As Exception

@@ -266,13 +266,14 @@ Partial Public Class ladgeraccountsingleveg
             DataGridView1.Sort(Column1, System.ComponentModel.ListSortDirection.Ascending)
             Dim dramnt As Decimal
             Dim cramnt As Decimal
-            ' Running balance starts from zero, not from the opening balance, and is shown as an
-            ' absolute value. Example: debit 1000, then credit 1500, shows 1000 then 500.
+            ' Running balance starts from the opening balance, taken on the side the closing balance
+            ' takes it, and keeps its sign, so the last row matches the closing balance (negative is
+            ' Cr). Example: opening 300, debit 1000, then credit 1500, shows 1300 then -200.
             For bb As Integer = 0 To DataGridView1.Rows.Count - 1
                 dramnt = dramnt + DataGridView1.Rows(bb).Cells(3).Value
                 DataGridView1.Rows(bb).Cells(5).Value = dramnt
                 cramnt = cramnt + DataGridView1.Rows(bb).Cells(4).Value
-                DataGridView1.Rows(bb).Cells(5).Value = Math.Abs(dramnt - cramnt)
+                DataGridView1.Rows(bb).Cells(5).Value = If(TextBox1.Text = "COMPANY-SUNDRY CRE", -1, 1) * CDec(Val(txtopp.Text)) + dramnt - cramnt
 
             Next
             DataGridView1.Select()

@@ -270,6 +270,39 @@ Public Class EntryScreenTests
         Assert.Equal("200  Dr", fs.ladgeraccountsingleveg.txtbal.Text)
     End Sub
 
+    ' An opening of 300 Dr with journals of 100 Dr and 500 Cr leaves 100 Cr: the ledger's running
+    ' balance ends at -100 like its closing balance, whole and for the dates around today.
+    <Fact>
+    Public Sub LedgerRunningBalanceEndsAtTheClosingBalance()
+        For Each acc In {"1, 'PARTY-SUNDRY DEB', 'RAM TRADERS'", "2, 'PARTY-SUNDRY CRE', 'SHYAM SUPPLIERS'"}
+            data.Sql("insert into accountnameentry values (" & acc & ", 'MAIN ROAD', '', '', '', '9876500001', '', '', '', '', '', 0, 0, 0, '', '', '', '', 0, '', '', '2026-12-01 00:00:00', '')")
+        Next
+        data.Sql("update accountnameentry set oppdr=300 where accname='RAM TRADERS'")
+        data.Answer = DialogResult.No
+        LogIn("VEG_WORK")
+        data.Answer = DialogResult.Yes
+        fs.greenvegetablework.NewToolStripMenuItem.PerformClick()
+        Dim f = fs.journalreceipt
+        For Each v In {"RAM TRADERS|SHYAM SUPPLIERS|100", "SHYAM SUPPLIERS|RAM TRADERS|500"}
+            f.cmbaccount1.Text = v.Split("|"c)(0)
+            f.txtdramt1.Text = v.Split("|"c)(2)
+            f.cmbaccount2.Text = v.Split("|"c)(1)
+            f.txtcramt2.Text = v.Split("|"c)(2)
+            f.Button1.PerformClick()
+        Next
+        fs.greenvegetablework.AccountNameWiseToolStripMenuItem.PerformClick()
+        Dim l = fs.ladgeraccountvegetable
+        l.DataGridView1.CurrentCell = l.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "RAM TRADERS").Cells(1)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(l.DataGridView1, {New KeyEventArgs(Keys.Enter)})
+        Dim s = fs.ladgeraccountsingleveg
+        Dim bal = s.txtbal.Text & " " & s.DataGridView1.Rows(s.DataGridView1.Rows.Count - 1).Cells(5).Value
+        s.datefromsale.Value = Date.Today.AddDays(-1)
+        s.datetosale.Value = Date.Today.AddDays(1)
+        s.Button2.PerformClick()
+        bal &= "; " & s.txtbal.Text & " " & s.DataGridView1.Rows(s.DataGridView1.Rows.Count - 1).Cells(5).Value
+        Assert.Equal("100  Cr -100; -100 -100", bal)
+    End Sub
+
     ' Delete in the journal edit list on a day with no journal has no line to remove: the list stays
     ' open and empty, and no question is asked.
     <Fact>

@@ -137,6 +137,34 @@ Public Class LedgerStockTests
         Assert.Equal("1 179 TOMATO KETCHUP 2", f.txtentryno.Text & " " & f.txtnetamt.Text & " " & f.DataGridView1debitnoteitemdetail.Rows(0).Cells(0).Value & " " & f.DataGridView1debitnoteitemdetail.Rows(0).Cells(4).Value)
     End Sub
 
+    ' RAM TRADERS, opening 300 Dr, billed 100 today and paid 500 with it, stands at 100 Cr: the party
+    ' ledger's running balance for the dates around today ends at -100 like its closing balance, and
+    ' so does the property ledger's for a deal of 100 and a receipt of 500.
+    <Fact>
+    Public Sub PartyLedgerRunningBalanceEndsAtTheClosingBalance()
+        Dim today = Date.Today.ToString("yyyy-MM-dd") & " 00:00:00"
+        data.Sql("update accountnameentry set oppdr=300 where accname='RAM TRADERS'")
+        data.Sql("insert into saleentry (entryno, invdate, entrytype, invno, netamt, receiveamt, accountname, invnotes, vehicalname) values (1, '" & today & "', 'SALE', '1', 100, 500, 'RAM TRADERS', '', '')")
+        data.Sql("insert into saleproperties (entryno, entrydate, partyname, totalamt, paymentamt, agentname, sidename) values (1, '" & today & "', 'RAM TRADERS', 100, 0, '', '')")
+        data.Sql("insert into moneyreceiptamt (recno, recdate, typeof, pateintname, recamt, remarks) values (1, '" & today & "', 'RECEIPT', 'RAM TRADERS', 500, '')")
+        LogIn("HOSPITAL_PATHO")
+        fs.homepage.UpdateAndDeleteToolStripMenuItem.PerformClick()
+        Dim u = fs.ladzerenteryupdate.DataGridView1
+        u.CurrentCell = u.Rows.Cast(Of DataGridViewRow).First(Function(r) "" & r.Cells(1).Value = "RAM TRADERS").Cells(1)
+        Key(u, Keys.F5)
+        Dim l = fs.ladgeraccountsingle
+        l.datefromsale.Value = Date.Today.AddDays(-1)
+        l.datetosale.Value = Date.Today.AddDays(1)
+        l.Button2.PerformClick()
+        Dim bal = l.txtbal.Text & " " & l.DataGridView1.Rows(l.DataGridView1.Rows.Count - 1).Cells(5).Value
+        Dim p = fs.ladgeraccountsingleproperties
+        p.txtname.Text = "RAM TRADERS"
+        p.TextBox1.Text = "PARTY-SUNDRY DEB"
+        p.Show()
+        bal &= "; " & p.txtbal.Text & " " & p.DataGridView1.Rows(p.DataGridView1.Rows.Count - 1).Cells(5).Value
+        Assert.Equal("-100 -100; -100 -100", bal)
+    End Sub
+
     ' RAM TRADERS, with no bill, deleted from Account Update & Delete is deleted, and the data file
     ' is first copied to BACKUP under its name.
     <Fact>
