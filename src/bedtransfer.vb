@@ -239,15 +239,19 @@ Public Class bedtransfer
         End Try
 
         If MsgBox("S U C C E S S  U P D A T E", MsgBoxStyle.YesNo Or MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+            ' The deletes and the inserts run in one transaction, so an insert that fails (e.g. on
+            ' an empty rent box) leaves the entry and its charge line as they were.
+            Dim tr As OleDbTransaction = Nothing
             Try
-                cmd = New OleDbCommand("delete from bedtransfer where entryno=?", cnt)
+                tr = cnt.BeginTransaction()
+                cmd = New OleDbCommand("delete from bedtransfer where entryno=?", cnt, tr)
                 cmd.Parameters.AddWithValue("@entryno", CDbl(ComboBox1.Text))
                 cmd.ExecuteNonQuery()
-                cmd = New OleDbCommand("delete from ipdservice where doctocrname='Bed-Allow' and roomname=? and regnoipd=?", cnt)
+                cmd = New OleDbCommand("delete from ipdservice where doctocrname='Bed-Allow' and roomname=? and regnoipd=?", cnt, tr)
                 cmd.Parameters.AddWithValue("@roomname", txtpreveiesbooking.Text)
                 cmd.Parameters.AddWithValue("@regnoipd", CDbl(cmbregno.Text))
                 cmd.ExecuteNonQuery()
-                cmd = New OleDbCommand("insert into bedtransfer values(?,?,?,?,?,?)", cnt)
+                cmd = New OleDbCommand("insert into bedtransfer values(?,?,?,?,?,?)", cnt, tr)
                 cmd.Parameters.AddWithValue("@entryno", CDbl(ComboBox1.Text))
                 cmd.Parameters.AddWithValue("@transferdate", DateTimePicker1from.Value.ToString("dd-MMM-yyyy"))
                 cmd.Parameters.AddWithValue("@regno", CDbl(cmbregno.Text))
@@ -255,7 +259,7 @@ Public Class bedtransfer
                 cmd.Parameters.AddWithValue("@newbed", cmbnewbed.Text)
                 cmd.Parameters.AddWithValue("@rent", CDbl(txtbedrentper.Text))
                 cmd.ExecuteNonQuery()
-                cmd = New OleDbCommand("insert into ipdservice values(?,'Bed-Allow',?," & 1 & ",?,'Delete',?,?,?,?,?,?," & 0 & "," & 0 & ",?,'" & 0 & "','" & 0 & "','" & 0 & "',?,'" & 0 & "'," & 0 & "," & 0 & ")", cnt)
+                cmd = New OleDbCommand("insert into ipdservice values(?,'Bed-Allow',?," & 1 & ",?,'Delete',?,?,?,?,?,?," & 0 & "," & 0 & ",?,'" & 0 & "','" & 0 & "','" & 0 & "',?,'" & 0 & "'," & 0 & "," & 0 & ")", cnt, tr)
                 cmd.Parameters.AddWithValue("@servicename", "ROOM TRANSFER-" + cmbnewbed.Text)
                 cmd.Parameters.AddWithValue("@rate", CDbl(txtbedrentper.Text))
                 cmd.Parameters.AddWithValue("@amount", CDbl(txtbedrentper.Text))
@@ -270,7 +274,10 @@ Public Class bedtransfer
 
 
                 cmd.ExecuteNonQuery()
+                tr.Commit()
+                tr = Nothing
             Catch ex As Exception
+                If tr IsNot Nothing Then tr.Rollback()
                 MsgBox(ex.Message)
             End Try
         End If

@@ -222,6 +222,15 @@ Public Class HospitalJobTests
         Assert.Equal("BED 2", data.Sql("select newbed from bedtransfer where entryno=1 and oldbed='BED 1'"))
         Assert.Equal(800.0, data.Sql("select amount from ipdservice where regnoipd=1 and roomname='BED 2' and doctocrname='Bed-Allow' and regbillno=1 and ipdno=1"))
         Assert.Empty(data.Messages.Where(Function(m) Not m.Contains("Success")))
+        ' Opened again, the entry updated with its rent box emptied fails at its insert and keeps the
+        ' transfer and its charge.
+        f.Close()
+        fs.homepage.BedTransferToolStripMenuItem.PerformClick()
+        f = fs.bedtransfer
+        f.ComboBox1.SelectedIndex = 0
+        f.txtbedrentper.Text = ""
+        f.Button1.PerformClick()
+        Assert.Equal("BED 2 1", data.Sql("select newbed from bedtransfer where entryno=1") & " " & data.Sql("select count(*) from ipdservice where roomname='BED 2'"))
     End Sub
 
     ' An IPD quotation (the screen no menu opens, shown as the program shows it) with DRESSING added
