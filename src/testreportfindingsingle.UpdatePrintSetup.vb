@@ -296,7 +296,7 @@ Partial Public Class testreportfindingsingle
                 cmd.Parameters.AddWithValue("?", SqlValue(parameter2))
                 cmd.Parameters.AddWithValue("?", SqlValue(splreport))
                 cmd.Parameters.AddWithValue("?", SqlValue(DataGridView1result.Rows(i).Cells(14).Value))
-                cmd.Parameters.AddWithValue("?", SqlValue(DataGridView1result.Rows(i).Cells(9).Value))
+                cmd.Parameters.AddWithValue("?", If(DataGridView1result.Rows(i).Cells(9).Value, DBNull.Value))
                 cmd.Parameters.AddWithValue("?", SqlValue(DataGridView1result.Rows(i).Cells(6).Value))
                 cmd.Parameters.AddWithValue("?", SqlValue(DataGridView1result.Rows(i).Cells(7).Value))
                 cmd.Parameters.AddWithValue("?", SqlValue(methodprint))

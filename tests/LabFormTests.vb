@@ -160,7 +160,7 @@ Public Class LabFormTests
 
     ' The results screen's report print with no result rows left (its Save and Print drops the
     ' empty ones) prints the special report alone, on the one blank row the print adds; the
-    ' report update screen's print does the same.
+    ' report update screen's prints (its own and the "defult" format) do the same.
     <Fact>
     Public Sub SpecialReportPrintsWithNoResultRows()
         LogIn("PATHO")
@@ -176,6 +176,11 @@ Public Class LabFormTests
         s.txtpatient.Text = "SITA DEVI"
         s.testreportprint()
         Assert.Equal(1L, data.Sql("select count(*) from reporta where r7='SITA DEVI'"))
+        ' Its print in the "defult" format, on the same blank row.
+        s.txtpatient.Text = "GITA RANI"
+        s.cmbformatname.Text = "defult"
+        s.printsetup()
+        Assert.Equal(1L, data.Sql("select count(*) from reporta where r7='GITA RANI'"))
     End Sub
 
     ' Enter on an empty name opens the registration list over the locked results screen: Escape
