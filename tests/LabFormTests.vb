@@ -183,6 +183,19 @@ Public Class LabFormTests
         Assert.Equal(1L, data.Sql("select count(*) from reporta where r7='GITA RANI'"))
     End Sub
 
+    ' The quick report screen's print in the "defult" format, with no print titles or auto
+    ' remarks set, prints its result rows.
+    <Fact>
+    Public Sub QuickReportPrintsInTheDefultFormat()
+        LogIn("PATHO")
+        Dim q = fs.testreportquicknew
+        q.txtpatient.Text = "MOHAN LAL"
+        q.DataGridView1.Rows.Add("HAEMOGLOBIN", "13 - 17", "14.2", "1", "HB", "1", "13", "17", "g/dL", 1, "HAEMOGLOBIN", "")
+        q.cmbformatname.Text = "defult"
+        q.printsetup()
+        Assert.Equal("HAEMOGLOBIN|1", data.Sql("select r14 || '|' || r60 from reporta where r7='MOHAN LAL'"))
+    End Sub
+
     ' Enter on an empty name opens the registration list over the locked results screen: Escape
     ' gives it back as it was, a row picked gives it back with the row's reg no.
     <Fact>
