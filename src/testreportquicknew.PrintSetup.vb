@@ -260,7 +260,7 @@ Nt:
                 cmd.Parameters.AddWithValue("@r38", If(parameter2, ""))
                 cmd.Parameters.AddWithValue("@r39", If(splreport, ""))
                 cmd.Parameters.AddWithValue("@r40", Convert.ToString(DataGridView1.Rows(t).Cells(14).Value))
-                cmd.Parameters.AddWithValue("@r60", Convert.ToString(DataGridView1.Rows(t).Cells(9).Value))
+                cmd.Parameters.AddWithValue("@r60", If(DataGridView1.Rows(t).Cells(9).Value, DBNull.Value))
                 cmd.Parameters.AddWithValue("@r41", Convert.ToString(DataGridView1.Rows(t).Cells(6).Value))
                 cmd.Parameters.AddWithValue("@r42", Convert.ToString(DataGridView1.Rows(t).Cells(7).Value))
                 cmd.Parameters.AddWithValue("@r44", Convert.ToString(methodprint))

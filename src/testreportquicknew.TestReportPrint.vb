@@ -112,7 +112,7 @@ Partial Public Class testreportquicknew
             cmd.Parameters.AddWithValue("?", "" & parameter2)
             cmd.Parameters.AddWithValue("?", "" & splreport)
             cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(k).Cells(14).Value)
-            cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(k).Cells(9).Value)
+            cmd.Parameters.AddWithValue("?", If(DataGridView1.Rows(k).Cells(9).Value, DBNull.Value))
             cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(k).Cells(6).Value)
             cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(k).Cells(7).Value)
             cmd.Parameters.AddWithValue("?", "" & methodprint)

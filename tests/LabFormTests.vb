@@ -160,7 +160,8 @@ Public Class LabFormTests
 
     ' The results screen's report print with no result rows left (its Save and Print drops the
     ' empty ones) prints the special report alone, on the one blank row the print adds; the
-    ' report update screen's prints (its own and the "defult" format) do the same.
+    ' report update screen's prints (its own and the "defult" format) and the quick report
+    ' screen's do the same.
     <Fact>
     Public Sub SpecialReportPrintsWithNoResultRows()
         LogIn("PATHO")
@@ -181,6 +182,15 @@ Public Class LabFormTests
         s.cmbformatname.Text = "defult"
         s.printsetup()
         Assert.Equal(1L, data.Sql("select count(*) from reporta where r7='GITA RANI'"))
+        ' The quick report screen's two prints, on its blank row.
+        Dim q = fs.testreportquicknew
+        q.txtpatient.Text = "MOHAN LAL"
+        q.testreportprint()
+        Assert.Equal(1L, data.Sql("select count(*) from reporta where r7='MOHAN LAL'"))
+        q.txtpatient.Text = "ASHA RANI"
+        q.cmbformatname.Text = "defult"
+        q.printsetup()
+        Assert.Equal(1L, data.Sql("select count(*) from reporta where r7='ASHA RANI'"))
     End Sub
 
     ' The quick report screen's print in the "defult" format, with no print titles or auto
