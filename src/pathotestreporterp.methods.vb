@@ -43,7 +43,7 @@ Partial Class pathotestreporterp
             reader.Close()
         End If
         If DataGridView1.Rows.Count = 0 Then
-            DataGridView1.Rows.Add(0)
+            DataGridView1.Rows.Add()
         End If
         For k = 0 To DataGridView1.Rows.Count - 1 Step +1
             cmd = New OleDbCommand("select remarks from testnamedetail where parameter=?", cnt)
@@ -85,7 +85,7 @@ Partial Class pathotestreporterp
             cmd.Parameters.AddWithValue("?", "" & parameter2)
             cmd.Parameters.AddWithValue("?", "" & splreport)
             cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(k).Cells(14).Value)
-            cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(k).Cells(9).Value)
+            cmd.Parameters.AddWithValue("?", If(DataGridView1.Rows(k).Cells(9).Value, DBNull.Value))
             cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(k).Cells(6).Value)
             cmd.Parameters.AddWithValue("?", "" & DataGridView1.Rows(k).Cells(7).Value)
             cmd.Parameters.AddWithValue("?", "" & methodprint)

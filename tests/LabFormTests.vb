@@ -160,8 +160,8 @@ Public Class LabFormTests
 
     ' The results screen's report print with no result rows left (its Save and Print drops the
     ' empty ones) prints the special report alone, on the one blank row the print adds; the
-    ' report update screen's prints (its own and the "defult" format) and the quick report
-    ' screen's do the same.
+    ' report update screen's prints (its own and the "defult" format), the quick report
+    ' screen's and the patho report screen's do the same.
     <Fact>
     Public Sub SpecialReportPrintsWithNoResultRows()
         LogIn("PATHO")
@@ -191,6 +191,11 @@ Public Class LabFormTests
         q.cmbformatname.Text = "defult"
         q.printsetup()
         Assert.Equal(1L, data.Sql("select count(*) from reporta where r7='ASHA RANI'"))
+        ' The patho report screen's print in a format other than "defult", on its blank row.
+        Dim p = fs.pathotestreporterp
+        p.txtpatientname.Text = "USHA DEVI"
+        p.testreportprint()
+        Assert.Equal(1L, data.Sql("select count(*) from reporta where r7='USHA DEVI'"))
     End Sub
 
     ' The quick report screen's print in the "defult" format, with no print titles or auto
