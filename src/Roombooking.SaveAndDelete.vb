@@ -146,24 +146,24 @@ Partial Public Class Roombooking
                 Me.AddOwnedForm(printshow)
                 printshow.Show()
 
-            ' Once the print view has read the slip, reporta is left with only the eight header
-            ' fields r1 to r8.
-            connection.cmd = New OleDbCommand("delete from reporta", connection.cnt)
-            connection.cmd.ExecuteNonQuery()
+                ' Once the print view has read the slip, reporta is left with only the eight header
+                ' fields r1 to r8.
+                connection.cmd = New OleDbCommand("delete from reporta", connection.cnt)
+                connection.cmd.ExecuteNonQuery()
 
-            connection.cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8) values(?,?,?,?,?,?,?,?)", connection.cnt)
-            connection.cmd.Parameters.AddWithValue("?", homepage.Labelcompany.Text)
-            connection.cmd.Parameters.AddWithValue("?", homepage.Labeladd1.Text)
-            connection.cmd.Parameters.AddWithValue("?", homepage.Labeladd2.Text)
-            connection.cmd.Parameters.AddWithValue("?", homepage.lblemailid.Text)
-            connection.cmd.Parameters.AddWithValue("?", homepage.lblwebsite.Text)
-            connection.cmd.Parameters.AddWithValue("?", homepage.lblregno.Text)
-            connection.cmd.Parameters.AddWithValue("?", homepage.lblmobileno1.Text)
-            connection.cmd.Parameters.AddWithValue("?", homepage.Label2user.Text)
-            connection.cmd.ExecuteNonQuery()
-            printshow.Label1printshow.Text = "roombooking"
-            Me.AddOwnedForm(printshow)
-            printshow.Show()
+                connection.cmd = New OleDbCommand("insert into reporta(r1,r2,r3,r4,r5,r6,r7,r8) values(?,?,?,?,?,?,?,?)", connection.cnt)
+                connection.cmd.Parameters.AddWithValue("?", homepage.Labelcompany.Text)
+                connection.cmd.Parameters.AddWithValue("?", homepage.Labeladd1.Text)
+                connection.cmd.Parameters.AddWithValue("?", homepage.Labeladd2.Text)
+                connection.cmd.Parameters.AddWithValue("?", homepage.lblemailid.Text)
+                connection.cmd.Parameters.AddWithValue("?", homepage.lblwebsite.Text)
+                connection.cmd.Parameters.AddWithValue("?", homepage.lblregno.Text)
+                connection.cmd.Parameters.AddWithValue("?", homepage.lblmobileno1.Text)
+                connection.cmd.Parameters.AddWithValue("?", homepage.Label2user.Text)
+                connection.cmd.ExecuteNonQuery()
+                printshow.Label1printshow.Text = "roombooking"
+                Me.AddOwnedForm(printshow)
+                printshow.Show()
             End If
 
 
