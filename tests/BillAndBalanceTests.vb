@@ -506,8 +506,8 @@ Public Class BillAndBalanceTests
     End Sub
 
     ' A return line of 2 at 110 with 12% tax, given 3 in the grid, shows a return of 369.6 (330
-    ' and its 39.6 tax), not 149.6 from the rate of one: on a new credit note, on Sale Retails and
-    ' on Sale point-of-sale.
+    ' and its 39.6 tax), not 39.6 from the tax alone (the actual-rate cell summed before holds 0
+    ' here): on a new credit note, on Sale Retails and on Sale point-of-sale.
     <Fact>
     Public Sub ReturnLineEditedInTheGridCountsItsQuantity()
         LogIn("ACCOUNTS")
